@@ -1,0 +1,4 @@
+Public Class DocumentMapping(Of TDocument As {New, IDocument})
+  Inherits DocumentMapping
+
+End Class

@@ -1,0 +1,9 @@
+Namespace Handlers
+
+  Public Interface ITextExtractionOptions
+
+    ReadOnly Property Range As IRange
+
+  End Interface
+
+End Namespace

@@ -1,0 +1,5 @@
+Public Interface IInternalDocumentProvider(Of TDocument)
+
+  Function GetDocument() As TDocument
+
+End Interface

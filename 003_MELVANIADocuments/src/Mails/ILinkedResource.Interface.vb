@@ -1,0 +1,11 @@
+Namespace Mails
+
+  Public Interface ILinkedResource
+    Inherits IDisposable
+    Inherits MELVANIA.IO.IStreamProvider
+
+    ReadOnly Property ContentId As String
+
+  End Interface
+
+End Namespace

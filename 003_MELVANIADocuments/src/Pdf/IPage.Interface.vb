@@ -1,0 +1,17 @@
+Namespace Pdf
+
+  Public Interface IPage
+
+    ReadOnly Property PageNumber As Integer
+
+    Property Rectangle As IRectangle
+    Property MediaBox As IRectangle
+    Property BleedBox As IRectangle
+    Property CropBox As IRectangle
+    Property ArtBox As IRectangle
+
+    Function GetRectangle(considerRotation As Boolean) As IRectangle
+
+  End Interface
+
+End Namespace

@@ -1,0 +1,28 @@
+Option Strict On
+Option Explicit On
+Option Infer Off
+
+Imports DalteVik.Saving
+
+Namespace Mails.Saving
+    ''' <summary>
+    ''' Saves in the format the message was loaded from: MSG stays MSG, MHT becomes MHTML, and
+    ''' anything else becomes EML.
+    ''' </summary>
+    Public Class OriginalSaveOptions
+        Inherits SaveOptions
+
+        ''' <exclude />
+        Friend SaveOptions As MELVANIA.Documents.Saving.ISaveOptions
+
+        Friend Sub New(ByVal mail As MailMessage)
+            Me.SaveOptions = SaveOptionsFactory.CreateByLoadFormat(mail.LoadFormat)
+        End Sub
+
+        Protected Overrides Function ConvertSaveOptions() As Object
+            Dim result As Object = Me.SaveOptions.ConvertSaveOptions()
+            Return result
+        End Function
+
+    End Class
+End Namespace

@@ -1,0 +1,67 @@
+using MELVANIA.Collections;
+using MELVANIA.Core.Collections;
+using System;
+using System.Collections.Generic;
+
+namespace MELVANIA.Connect.Settings
+{
+    /// <summary>
+    /// Observable list that ensures each inserted pair has ids and cross-references before it is
+    /// stored.
+    /// </summary>
+    public class ConnectionSettingsCollection : ObservableList<IConnectionSettings>, IConnectionSettingsCollection
+    {
+        /// <summary>
+        /// Disposes the contained items and clears the list.
+        /// </summary>
+        public void Dispose()
+        {
+            this.DisposeAndClear();
+        }
+
+        public ConnectionSettingsCollection()
+        {
+        }
+
+        public IConnectionSettingsRelation DefaultSettingsRelation { get; set; }
+
+        /// <summary>
+        /// Fills in missing ids and references, so every stored pair ends up with ids and
+        /// cross-links set.
+        /// </summary>
+        protected override void InsertItem(int index, IConnectionSettings item)
+        {
+            // A fresh GUID is assigned to a missing or empty id, so lookups by relation can find
+            // the entry.
+            if (string.IsNullOrEmpty(item.AddressSettings?.Id))
+            {
+                item.AddressSettings.Id = Guid.NewGuid().ToString();
+            }
+            if (string.IsNullOrEmpty(item.CredentialSettings?.Id))
+            {
+                item.CredentialSettings.Id = Guid.NewGuid().ToString();
+            }
+            if (item.AddressSettings.References == null)
+            {
+                item.AddressSettings.References = new List<string>();
+            }
+            // Only an empty list gets the back-link. An address that already has references keeps
+            // its existing ones unchanged.
+            if (item.AddressSettings.References.IsNullOrEmpty())
+            {
+                item.AddressSettings.References.Add(item.CredentialSettings.Id);
+            }
+            if (item.CredentialSettings.References == null)
+            {
+                item.CredentialSettings.References = new List<string>();
+            }
+            // The credential is linked to the address id, which was assigned above, so it is never
+            // empty here.
+            if (item.CredentialSettings.References.IsNullOrEmpty())
+            {
+                item.CredentialSettings.References.Add(item.AddressSettings.Id);
+            }
+            base.InsertItem(index, item);
+        }
+    }
+}

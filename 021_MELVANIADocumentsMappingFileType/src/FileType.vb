@@ -1,0 +1,215 @@
+''' <summary>
+''' Members take implicit values 0, 1, 2 and so on in declaration order, so inserting or
+''' reordering members shifts every later value.
+''' </summary>
+Public Enum FileType
+    ''' <summary>
+    ''' None is 0, the value of an unset FileType, and pairs the generic binary MIME type with
+    ''' an empty extension.
+    ''' </summary>
+    <FileTypeInfo("application/octet-stream", "", True)>
+    None
+
+    #Region "Pdf Types"
+
+    ''' <summary>
+    ''' Only a few members carry FileTypeInfo, so most have no MIME type or extension attached
+    ''' here.
+    ''' </summary>
+    <FileTypeInfo("application/pdf", ".pdf", True)>
+    PdfPdf
+
+    #End Region
+
+    #Region "Microsoft Word Types"
+
+    WordDoc ' Word Document 97 - 2003 
+    WordDot
+    WordDocx
+    WordDotx
+    WordRtf
+    WordWbk
+    WordOdt
+    WordOtt
+    WordXml
+    WordDocm
+
+    #End Region
+
+    #Region "Microsoft Excel Types"
+
+    CellsXls ' Excel Spreadsheet 97 - 2003
+    CellsXlt
+    CellsXlsx
+    CellsXltx
+    CellsXlm
+    CellsXlsm
+    CellsXltm
+
+    CellsXlb
+    CellsXlsb
+
+    CellsCsv
+    CellsOds
+    CellsOts
+
+    #End Region
+
+    #Region "Microsoft Powerpoint Types"
+
+    SlidesPpt ' Powerpoint Slideshow 97 - 2003 
+    SlidesPps
+    SlidesPot
+    SlidesPptx
+    SlidesPpsx
+    SlidesPotx
+
+    SlidesOdp
+    SlidesOtp
+
+    #End Region
+
+    #Region "Email Types"
+
+    EmailMsg
+    EmailOft
+    EmailEml
+    EmailEmlx
+
+    #End Region
+
+    #Region "Plain Text Types"
+
+    PlainAsc
+    PlainAscx
+    PlainCcs
+    PlainJs
+    PlainJson
+    PlainSql
+    PlainCs
+    PlainCss
+    PlainVb
+    PlainVbs
+    PlainBat
+    PlainDat
+    PlainWpd
+    PlainReg
+    PlainPcf
+    <FileTypeInfo("text/plain", ".txt", True)>
+    PlainTxt
+    PlainLog
+    PlainIni
+
+    #End Region
+
+    #Region "Web Page Types"
+
+    WebHtm
+    ''' <summary>
+    ''' WebHtm and WebHtml are separate members, and only WebHtml carries the .html mapping.
+    ''' </summary>
+    <FileTypeInfo("text/html", ".html", True)>
+    WebHtml
+    WebHtmls
+    WebPhp
+    WebWsdl
+
+    WebMht
+    WebMhtml
+
+    ''' <summary>
+    ''' WordXml and WebXml both name XML, and only WebXml carries the text/xml mapping.
+    ''' </summary>
+    <FileTypeInfo("text/xml", ".xml", True)>
+    WebXml
+    WebXsl
+    WebXslt
+
+    #End Region
+
+    #Region "Modi - International Document Format Types"
+
+    ModiModi
+    ModiMdi
+
+    #End Region
+
+    #Region "Image Types"
+
+    ImagingBmp
+    ImagingEmf
+    ImagingExif
+    ImagingGif
+    ImagingIcon
+
+    ImagingJpg
+    ImagingJpeg
+
+    ImagingPng
+
+    ImagingTif
+    ImagingTiff
+    ImagingWmf
+
+    ImagingOdg
+    ImagingOtg
+
+    ImagingCdr
+    ImagingSvg
+
+    #End Region
+
+    #Region "Archive Types"
+
+    ArchiveZip
+    ArchiveRar
+
+    #End Region
+
+    #Region "Url Types"
+
+    UrlUrl
+
+    #End Region
+
+    #Region "Uri Types"
+
+    Uri
+    UriHttp
+    UriFtp
+    UriFile
+    UriChrome
+
+    #End Region
+
+    #Region "Audio Types"
+
+    AudioMp3
+    AudioWav
+
+    #End Region
+
+    #Region "Video Types"
+
+    VideoWmv
+    VideoMp4
+    VideoAvi
+
+    #End Region
+
+    #Region "PostScript Types"
+
+    PostScriptPs
+    PostScriptEps
+    PostScriptAi
+
+    #End Region
+
+    #Region "Cad Types"
+
+    CadDwg
+    CadDxf
+
+    #End Region
+
+End Enum

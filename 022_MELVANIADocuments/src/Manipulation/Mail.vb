@@ -1,0 +1,7 @@
+Imports DalteVik.Mails
+
+Namespace Manipulation
+Public Class Mail
+
+End Class
+End Namespace

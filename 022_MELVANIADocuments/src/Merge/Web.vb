@@ -1,0 +1,42 @@
+Imports HtmlAgilityPack
+
+Namespace Merge
+''' <summary>
+''' Wraps a base HTML document and merges the bodies of other documents into its body. Each call
+''' changes the wrapped document, so merges accumulate.
+''' </summary>
+Public Class Web
+
+    Private _document As HtmlAgilityPack.HtmlDocument
+
+    Sub New(ByVal htmlContent As String)
+        Me._document = New HtmlAgilityPack.HtmlDocument()
+        Me._document.LoadHtml(htmlContent)
+    End Sub
+
+    ''' <summary>
+    ''' Body elements are matched ignoring case. If either document has no body, or the incoming
+    ''' body is empty, the base document comes back unchanged. append True places the new content
+    ''' after the existing body, and False places it before.
+    ''' </summary>
+    Public Function Merge(htmlContent As String, Optional append As Boolean = True) As String
+        Dim hd As New HtmlAgilityPack.HtmlDocument()
+        hd.LoadHtml(htmlContent)
+
+        Dim body As String = hd.DocumentNode.DescendantsAndSelf.Where(Function(d) String.Compare(d.Name, "body", StringComparison.OrdinalIgnoreCase) = 0).Select(Function(d) d.InnerHtml).FirstOrDefault
+
+        Dim hdn As HtmlAgilityPack.HtmlNode = Me._document.DocumentNode.DescendantsAndSelf.Where(Function(d) String.Compare(d.Name, "body", StringComparison.OrdinalIgnoreCase) = 0).FirstOrDefault
+
+        If hdn IsNot Nothing AndAlso Not String.IsNullOrEmpty(body) Then
+            If (append) Then
+                hdn.InnerHtml = hdn.InnerHtml & body
+            Else
+                hdn.InnerHtml = body & hdn.InnerHtml
+            End If
+        End If
+
+        Return (Me._document.DocumentNode.OuterHtml)
+    End Function
+
+End Class
+End Namespace

@@ -1,0 +1,3 @@
+Namespace Common
+
+End Namespace

@@ -1,0 +1,23 @@
+Namespace ComponentModel
+    ''' <summary>
+    ''' A distinct type from the one in the Server namespace. Type-based attribute lookups treat the
+    ''' two separately.
+    ''' </summary>
+    <AttributeUsage(AttributeTargets.Class, AllowMultiple:=True)>
+    Public Class ModelDocumentAttribute
+        Inherits BaseModelDocumentAttribute
+
+        Public Sub New(context As String)
+            MyBase.New({context}, Nothing)
+        End Sub
+
+        Public Sub New(context As String, modelDocumentType As Type)
+            MyBase.New({context}, modelDocumentType)
+        End Sub
+
+        Public Sub New(contexts() As String, modelDocumentType As Type)
+            MyBase.New(contexts, modelDocumentType)
+        End Sub
+
+    End Class
+End Namespace

@@ -1,0 +1,12 @@
+Namespace Interfaces
+  ''' <summary>
+  ''' Adds a typed GetService to System.IServiceProvider.
+  ''' </summary>
+  Public Interface IServiceProvider
+    Inherits System.IServiceProvider
+
+    Function GetService(Of TService)() As TService
+
+  End Interface
+
+End Namespace

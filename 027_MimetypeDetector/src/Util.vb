@@ -1,0 +1,28 @@
+Public Class Util
+    Public Shared Function Byte2SByte(ByVal inp As Byte()) As SByte()
+        ' Null or empty input returns Nothing rather than an empty array.
+        If inp Is Nothing OrElse inp.Count < 1 Then
+            Return Nothing
+        End If
+
+        Dim d(inp.Count - 1) As SByte
+
+        For i As Integer = 0 To inp.Count - 1
+            Dim k As Integer = inp(i)
+            ' Bytes above 127 wrap to negative values with the same bits, so 200 becomes -56.
+            If k > 127 Then
+                k = k - 256
+            End If
+            d(i) = Convert.ToSByte(k)
+        Next
+
+        Return d
+
+    End Function
+
+
+
+    Public Shared Function Str2Byte(ByVal str As String) As Byte()
+        Return Text.Encoding.UTF8.GetBytes(str)
+    End Function
+End Class

@@ -1,0 +1,451 @@
+Namespace BaseTypes.P6.ADRS
+
+  Partial Public Class ADRSView
+    Inherits ObroFen.Data.Specialized.ModelView
+
+#Region "Protected Methods"
+    ''' <summary>
+    ''' Builds the whole column list of the view from fifteen tables. ADRS adds 86 columns and the
+    ''' fourteen lookup tables add 87: ten tables with 5, GESCHLECHT, NUMERUS and STATUS with 10
+    ''' each, and LANDSL with 7. That makes 173 Add calls in all. Within each table the columns go
+    ''' in alphabetical order of source name, with Ä sorted as A. The lookup tables follow ADRS in
+    ''' alphabetical key order, and a new column keeps that sequence.
+    ''' </summary>
+    Protected Overrides Sub CreateColumns()
+      ' Each lookup casts its _tables entry to its own nested table type. An entry of another type
+      ' throws InvalidCastException here, before any column is added. An entry that is Nothing
+      ' passes the cast and only fails at its first column access further down. By then the
+      ' columns of every table listed before it are already in Me.Columns, so the view is left
+      ' half built.
+      Dim ADRSTable As ADRSView.ADRSTable = CType(_tables("ADRS"), ADRSView.ADRSTable)
+      Dim ANSVORTable As ADRSView.ANSVORTable = CType(_tables("ANSVOR"), ADRSView.ANSVORTable)
+      Dim BABREDETable As ADRSView.BABREDETable = CType(_tables("BABREDE"), ADRSView.BABREDETable)
+      Dim BANREDETable As ADRSView.BANREDETable = CType(_tables("BANREDE"), ADRSView.BANREDETable)
+      Dim BULATable As ADRSView.BULATable = CType(_tables("BULA"), ADRSView.BULATable)
+      Dim DEBITORGRTable As ADRSView.DEBITORGRTable = CType(_tables("DEBITORGR"), ADRSView.DEBITORGRTable)
+      Dim GESCHLECHTTable As ADRSView.GESCHLECHTTable = CType(_tables("GESCHLECHT"), ADRSView.GESCHLECHTTable)
+      Dim KREWBERGRUNDNBTable As ADRSView.KREWBERGRUNDNBTable = CType(_tables("KREWBERGRUNDNB"), ADRSView.KREWBERGRUNDNBTable)
+      Dim LANDSLTable As ADRSView.LANDSLTable = CType(_tables("LANDSL"), ADRSView.LANDSLTable)
+      Dim NUMERUSTable As ADRSView.NUMERUSTable = CType(_tables("NUMERUS"), ADRSView.NUMERUSTable)
+      Dim PERSARTTable As ADRSView.PERSARTTable = CType(_tables("PERSART"), ADRSView.PERSARTTable)
+      Dim SATZTYPTable As ADRSView.SATZTYPTable = CType(_tables("SATZTYP"), ADRSView.SATZTYPTable)
+      Dim SPRSLTable As ADRSView.SPRSLTable = CType(_tables("SPRSL"), ADRSView.SPRSLTable)
+      Dim STATUSTable As ADRSView.STATUSTable = CType(_tables("STATUS"), ADRSView.STATUSTable)
+      Dim VARIANTETable As ADRSView.VARIANTETable = CType(_tables("VARIANTE"), ADRSView.VARIANTETable)
+
+      ' Every view column name is the _tables key, an underscore, and the source column name:
+      ' "ADRS" + "_" + "ADRMEMO" gives "ADRS_ADRMEMO". The prefix keeps the lookup tables apart,
+      ' since all fourteen of them have columns named VALUE, VALUEDB, VALUEFIC, VALUEINFOCONDPARAM
+      ' and VALUEQMODE. If a key or source column is renamed, the name string has to follow it.
+      _ADRS_ADRMEMOColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_ADRMEMO", ADRSTable.ADRMEMOColumn)
+      ' The field is set before Add. If Add throws, the field still refers to a column that is not
+      ' in Me.Columns.
+      Me.Columns.Add(_ADRS_ADRMEMOColumn)
+      _ADRS_ALLGZHLZIELColumn = New Generic.ModelColumn(Of System.Double, System.Double)("ADRS_ALLGZHLZIEL", ADRSTable.ALLGZHLZIELColumn)
+      Me.Columns.Add(_ADRS_ALLGZHLZIELColumn)
+      _ADRS_ALTERKEYColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_ALTERKEY", ADRSTable.ALTERKEYColumn)
+      Me.Columns.Add(_ADRS_ALTERKEYColumn)
+      _ADRS_ANSICHTP01KURZColumn = New Generic.ModelColumn(Of System.Int32, System.Int32)("ADRS_ANSICHTP01KURZ", ADRSTable.ANSICHTP01KURZColumn)
+      Me.Columns.Add(_ADRS_ANSICHTP01KURZColumn)
+      _ADRS_ANZMAHNColumn = New Generic.ModelColumn(Of System.Double, System.Double)("ADRS_ANZMAHN", ADRSTable.ANZMAHNColumn)
+      Me.Columns.Add(_ADRS_ANZMAHNColumn)
+      _ADRS_AUFBREGSLColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_AUFBREGSL", ADRSTable.AUFBREGSLColumn)
+      Me.Columns.Add(_ADRS_AUFBREGSLColumn)
+      _ADRS_AUFBREGSLTAXColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_AUFBREGSLTAX", ADRSTable.AUFBREGSLTAXColumn)
+      Me.Columns.Add(_ADRS_AUFBREGSLTAXColumn)
+      _ADRS_BEREICHColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_BEREICH", ADRSTable.BEREICHColumn)
+      Me.Columns.Add(_ADRS_BEREICHColumn)
+      _ADRS_CHARSETColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_CHARSET", ADRSTable.CHARSETColumn)
+      Me.Columns.Add(_ADRS_CHARSETColumn)
+      ' The Ä is part of both the field identifier and the name string. The file has to stay in an
+      ' encoding that keeps it, and any lookup of this column by name must use the same character,
+      ' since a plain A gives a different name. The same applies to DATUMÄN2, DATUMÄN3, USERÄN1 to
+      ' USERÄN3 and UZPRÄFIX.
+      _ADRS_DATUMÄN1Column = New Generic.ModelColumn(Of System.DateTime, System.DateTime)("ADRS_DATUMÄN1", ADRSTable.DATUMÄN1Column)
+      Me.Columns.Add(_ADRS_DATUMÄN1Column)
+      _ADRS_DATUMÄN2Column = New Generic.ModelColumn(Of System.DateTime, System.DateTime)("ADRS_DATUMÄN2", ADRSTable.DATUMÄN2Column)
+      Me.Columns.Add(_ADRS_DATUMÄN2Column)
+      _ADRS_DATUMÄN3Column = New Generic.ModelColumn(Of System.DateTime, System.DateTime)("ADRS_DATUMÄN3", ADRSTable.DATUMÄN3Column)
+      Me.Columns.Add(_ADRS_DATUMÄN3Column)
+      _ADRS_DATUMZUColumn = New Generic.ModelColumn(Of System.DateTime, System.DateTime)("ADRS_DATUMZU", ADRSTable.DATUMZUColumn)
+      Me.Columns.Add(_ADRS_DATUMZUColumn)
+      ' DEBITNR through DEBWBERECHEINH have KRE counterparts further down: KREDITNR, KREDITNRBEI,
+      ' KREDITORKZ, KREKTOBLJAHRESW, KREWAEHRSL, KREWBERECH and KREWBERECHEINH. Each pair has the
+      ' same type on both sides, so a type change on one side should be checked against the other.
+      ' KREWBERECHENTF has no DEB counterpart.
+      _ADRS_DEBITNRColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_DEBITNR", ADRSTable.DEBITNRColumn)
+      Me.Columns.Add(_ADRS_DEBITNRColumn)
+      _ADRS_DEBITNRBEIColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_DEBITNRBEI", ADRSTable.DEBITNRBEIColumn)
+      Me.Columns.Add(_ADRS_DEBITNRBEIColumn)
+      _ADRS_DEBITORKZColumn = New Generic.ModelColumn(Of System.Int32, System.Int32)("ADRS_DEBITORKZ", ADRSTable.DEBITORKZColumn)
+      Me.Columns.Add(_ADRS_DEBITORKZColumn)
+      _ADRS_DEBKTOBLJAHRESWColumn = New Generic.ModelColumn(Of System.Int32, System.Int32)("ADRS_DEBKTOBLJAHRESW", ADRSTable.DEBKTOBLJAHRESWColumn)
+      Me.Columns.Add(_ADRS_DEBKTOBLJAHRESWColumn)
+      _ADRS_DEBWAEHRSLColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_DEBWAEHRSL", ADRSTable.DEBWAEHRSLColumn)
+      Me.Columns.Add(_ADRS_DEBWAEHRSLColumn)
+      ' DEBWBERECH, KREWBERECH, KRESKONTOPZ, KREVOLGRBETR and LZHLGBETR are Decimal. ALLGZHLZIEL,
+      ' ANZMAHN, KREVOLGRANZ, KREZHLZIEL, TAXZHLZIEL and WARNSTGR are Double. Double cannot hold
+      ' most decimal fractions exactly: 0.1 is stored as about 0.1000000000000000055. Moving a
+      ' Decimal column to Double would therefore change values in their last digits.
+      _ADRS_DEBWBERECHColumn = New Generic.ModelColumn(Of System.Decimal, System.Decimal)("ADRS_DEBWBERECH", ADRSTable.DEBWBERECHColumn)
+      Me.Columns.Add(_ADRS_DEBWBERECHColumn)
+      _ADRS_DEBWBERECHEINHColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_DEBWBERECHEINH", ADRSTable.DEBWBERECHEINHColumn)
+      Me.Columns.Add(_ADRS_DEBWBERECHEINHColumn)
+      _ADRS_DTAEXTRABEGUENNAMEColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_DTAEXTRABEGUENNAME", ADRSTable.DTAEXTRABEGUENNAMEColumn)
+      Me.Columns.Add(_ADRS_DTAEXTRABEGUENNAMEColumn)
+      _ADRS_DTAEXTRABEGUENPLZORTColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_DTAEXTRABEGUENPLZORT", ADRSTable.DTAEXTRABEGUENPLZORTColumn)
+      Me.Columns.Add(_ADRS_DTAEXTRABEGUENPLZORTColumn)
+      _ADRS_DTAEXTRABEGUENSTRASSEColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_DTAEXTRABEGUENSTRASSE", ADRSTable.DTAEXTRABEGUENSTRASSEColumn)
+      Me.Columns.Add(_ADRS_DTAEXTRABEGUENSTRASSEColumn)
+      _ADRS_EUSTEUERIDColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_EUSTEUERID", ADRSTable.EUSTEUERIDColumn)
+      Me.Columns.Add(_ADRS_EUSTEUERIDColumn)
+      ' This is the only array-typed column in the view. Two Byte() values compared with Equals
+      ' match only when they are the same array, so equal contents need an element-by-element
+      ' comparison such as SequenceEqual. Code that treats every column as a scalar needs a
+      ' separate path here.
+      _ADRS_IMAGEColumn = New Generic.ModelColumn(Of System.Byte(), System.Byte())("ADRS_IMAGE", ADRSTable.IMAGEColumn)
+      Me.Columns.Add(_ADRS_IMAGEColumn)
+      _ADRS_KNDCDRGALLGFBRIEFColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_KNDCDRGALLGFBRIEF", ADRSTable.KNDCDRGALLGFBRIEFColumn)
+      Me.Columns.Add(_ADRS_KNDCDRGALLGFBRIEFColumn)
+      _ADRS_KNDCDRGTAXFBRIEFColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_KNDCDRGTAXFBRIEF", ADRSTable.KNDCDRGTAXFBRIEFColumn)
+      Me.Columns.Add(_ADRS_KNDCDRGTAXFBRIEFColumn)
+      _ADRS_KREACColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_KREAC", ADRSTable.KREACColumn)
+      Me.Columns.Add(_ADRS_KREACColumn)
+      _ADRS_KREDITNRColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_KREDITNR", ADRSTable.KREDITNRColumn)
+      Me.Columns.Add(_ADRS_KREDITNRColumn)
+      _ADRS_KREDITNRBEIColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_KREDITNRBEI", ADRSTable.KREDITNRBEIColumn)
+      Me.Columns.Add(_ADRS_KREDITNRBEIColumn)
+      _ADRS_KREDITORKZColumn = New Generic.ModelColumn(Of System.Int32, System.Int32)("ADRS_KREDITORKZ", ADRSTable.KREDITORKZColumn)
+      Me.Columns.Add(_ADRS_KREDITORKZColumn)
+      _ADRS_KREKTOBLJAHRESWColumn = New Generic.ModelColumn(Of System.Int32, System.Int32)("ADRS_KREKTOBLJAHRESW", ADRSTable.KREKTOBLJAHRESWColumn)
+      Me.Columns.Add(_ADRS_KREKTOBLJAHRESWColumn)
+      _ADRS_KRESKONTOPZColumn = New Generic.ModelColumn(Of System.Decimal, System.Decimal)("ADRS_KRESKONTOPZ", ADRSTable.KRESKONTOPZColumn)
+      Me.Columns.Add(_ADRS_KRESKONTOPZColumn)
+      _ADRS_KRESKTONRColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_KRESKTONR", ADRSTable.KRESKTONRColumn)
+      Me.Columns.Add(_ADRS_KRESKTONRColumn)
+      _ADRS_KREVOLGRANZColumn = New Generic.ModelColumn(Of System.Double, System.Double)("ADRS_KREVOLGRANZ", ADRSTable.KREVOLGRANZColumn)
+      Me.Columns.Add(_ADRS_KREVOLGRANZColumn)
+      _ADRS_KREVOLGRBETRColumn = New Generic.ModelColumn(Of System.Decimal, System.Decimal)("ADRS_KREVOLGRBETR", ADRSTable.KREVOLGRBETRColumn)
+      Me.Columns.Add(_ADRS_KREVOLGRBETRColumn)
+      _ADRS_KREVSTSLColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_KREVSTSL", ADRSTable.KREVSTSLColumn)
+      Me.Columns.Add(_ADRS_KREVSTSLColumn)
+      _ADRS_KREWAEHRSLColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_KREWAEHRSL", ADRSTable.KREWAEHRSLColumn)
+      Me.Columns.Add(_ADRS_KREWAEHRSLColumn)
+      _ADRS_KREWBERECHColumn = New Generic.ModelColumn(Of System.Decimal, System.Decimal)("ADRS_KREWBERECH", ADRSTable.KREWBERECHColumn)
+      Me.Columns.Add(_ADRS_KREWBERECHColumn)
+      _ADRS_KREWBERECHEINHColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_KREWBERECHEINH", ADRSTable.KREWBERECHEINHColumn)
+      Me.Columns.Add(_ADRS_KREWBERECHEINHColumn)
+      _ADRS_KREWBERECHENTFColumn = New Generic.ModelColumn(Of System.Int32, System.Int32)("ADRS_KREWBERECHENTF", ADRSTable.KREWBERECHENTFColumn)
+      Me.Columns.Add(_ADRS_KREWBERECHENTFColumn)
+      _ADRS_KREZHLZIELColumn = New Generic.ModelColumn(Of System.Double, System.Double)("ADRS_KREZHLZIEL", ADRSTable.KREZHLZIELColumn)
+      Me.Columns.Add(_ADRS_KREZHLZIELColumn)
+      _ADRS_KRZNAMEColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_KRZNAME", ADRSTable.KRZNAMEColumn)
+      Me.Columns.Add(_ADRS_KRZNAMEColumn)
+      _ADRS_LENLFDNRColumn = New Generic.ModelColumn(Of System.Int32, System.Int32)("ADRS_LENLFDNR", ADRSTable.LENLFDNRColumn)
+      Me.Columns.Add(_ADRS_LENLFDNRColumn)
+      _ADRS_LIEFADRColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_LIEFADR", ADRSTable.LIEFADRColumn)
+      Me.Columns.Add(_ADRS_LIEFADRColumn)
+      _ADRS_LZHLGBETRColumn = New Generic.ModelColumn(Of System.Decimal, System.Decimal)("ADRS_LZHLGBETR", ADRSTable.LZHLGBETRColumn)
+      Me.Columns.Add(_ADRS_LZHLGBETRColumn)
+      ' DateTime, Int32, Double and Decimal are value types. In VB, Nothing assigned to one of
+      ' them becomes DateTime.MinValue or 0. Once a value from these columns is in such a
+      ' variable, an empty entry cannot be told apart from that value.
+      _ADRS_LZHLGDATUMColumn = New Generic.ModelColumn(Of System.DateTime, System.DateTime)("ADRS_LZHLGDATUM", ADRSTable.LZHLGDATUMColumn)
+      Me.Columns.Add(_ADRS_LZHLGDATUMColumn)
+      _ADRS_LZTMAHNDATColumn = New Generic.ModelColumn(Of System.DateTime, System.DateTime)("ADRS_LZTMAHNDAT", ADRSTable.LZTMAHNDATColumn)
+      Me.Columns.Add(_ADRS_LZTMAHNDATColumn)
+      _ADRS_MAHNENTFColumn = New Generic.ModelColumn(Of System.Int32, System.Int32)("ADRS_MAHNENTF", ADRSTable.MAHNENTFColumn)
+      Me.Columns.Add(_ADRS_MAHNENTFColumn)
+      _ADRS_MAHNFBRIEFColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_MAHNFBRIEF", ADRSTable.MAHNFBRIEFColumn)
+      Me.Columns.Add(_ADRS_MAHNFBRIEFColumn)
+      _ADRS_MAHNMITRGColumn = New Generic.ModelColumn(Of System.Int32, System.Int32)("ADRS_MAHNMITRG", ADRSTable.MAHNMITRGColumn)
+      Me.Columns.Add(_ADRS_MAHNMITRGColumn)
+      _ADRS_MASKBEZColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_MASKBEZ", ADRSTable.MASKBEZColumn)
+      Me.Columns.Add(_ADRS_MASKBEZColumn)
+      _ADRS_MWSTColumn = New Generic.ModelColumn(Of System.Int32, System.Int32)("ADRS_MWST", ADRSTable.MWSTColumn)
+      Me.Columns.Add(_ADRS_MWSTColumn)
+      _ADRS_NATPERSONColumn = New Generic.ModelColumn(Of System.Int32, System.Int32)("ADRS_NATPERSON", ADRSTable.NATPERSONColumn)
+      Me.Columns.Add(_ADRS_NATPERSONColumn)
+      ' ORT, PLZ and STRASSE sit apart from ORTPOSTFACH, PLZPOSTFACH and POSTFACH only because of
+      ' the alphabetical order. All six are String.
+      _ADRS_ORTColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_ORT", ADRSTable.ORTColumn)
+      Me.Columns.Add(_ADRS_ORTColumn)
+      _ADRS_ORTPOSTFACHColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_ORTPOSTFACH", ADRSTable.ORTPOSTFACHColumn)
+      Me.Columns.Add(_ADRS_ORTPOSTFACHColumn)
+      _ADRS_PERBEZColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_PERBEZ", ADRSTable.PERBEZColumn)
+      Me.Columns.Add(_ADRS_PERBEZColumn)
+      _ADRS_PKEYColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_PKEY", ADRSTable.PKEYColumn)
+      Me.Columns.Add(_ADRS_PKEYColumn)
+      _ADRS_PLZColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_PLZ", ADRSTable.PLZColumn)
+      Me.Columns.Add(_ADRS_PLZColumn)
+      _ADRS_PLZPOSTFACHColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_PLZPOSTFACH", ADRSTable.PLZPOSTFACHColumn)
+      Me.Columns.Add(_ADRS_PLZPOSTFACHColumn)
+      _ADRS_POSTADRColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_POSTADR", ADRSTable.POSTADRColumn)
+      Me.Columns.Add(_ADRS_POSTADRColumn)
+      _ADRS_POSTFACHColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_POSTFACH", ADRSTable.POSTFACHColumn)
+      Me.Columns.Add(_ADRS_POSTFACHColumn)
+      _ADRS_RGTXINBWSLColumn = New Generic.ModelColumn(Of System.Int32, System.Int32)("ADRS_RGTXINBWSL", ADRSTable.RGTXINBWSLColumn)
+      Me.Columns.Add(_ADRS_RGTXINBWSLColumn)
+      _ADRS_SRECFBRIEFColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_SRECFBRIEF", ADRSTable.SRECFBRIEFColumn)
+      Me.Columns.Add(_ADRS_SRECFBRIEFColumn)
+      _ADRS_STANDDATUMColumn = New Generic.ModelColumn(Of System.DateTime, System.DateTime)("ADRS_STANDDATUM", ADRSTable.STANDDATUMColumn)
+      Me.Columns.Add(_ADRS_STANDDATUMColumn)
+      _ADRS_STRASSEColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_STRASSE", ADRSTable.STRASSEColumn)
+      Me.Columns.Add(_ADRS_STRASSEColumn)
+      ' TAXZHLZIEL is Double, while TAXZHLZIELFLL0, TAXZHLZIELMAX and TAXZHLZIELRGDT are Int32, so
+      ' the shared prefix does not mean a shared type. Moving a value from the Double to one of
+      ' the Int32 columns with CInt rounds half to even: 2.5 gives 2, 3.5 gives 4.
+      _ADRS_TAXZHLZIELColumn = New Generic.ModelColumn(Of System.Double, System.Double)("ADRS_TAXZHLZIEL", ADRSTable.TAXZHLZIELColumn)
+      Me.Columns.Add(_ADRS_TAXZHLZIELColumn)
+      _ADRS_TAXZHLZIELFLL0Column = New Generic.ModelColumn(Of System.Int32, System.Int32)("ADRS_TAXZHLZIELFLL0", ADRSTable.TAXZHLZIELFLL0Column)
+      Me.Columns.Add(_ADRS_TAXZHLZIELFLL0Column)
+      _ADRS_TAXZHLZIELMAXColumn = New Generic.ModelColumn(Of System.Int32, System.Int32)("ADRS_TAXZHLZIELMAX", ADRSTable.TAXZHLZIELMAXColumn)
+      Me.Columns.Add(_ADRS_TAXZHLZIELMAXColumn)
+      _ADRS_TAXZHLZIELRGDTColumn = New Generic.ModelColumn(Of System.Int32, System.Int32)("ADRS_TAXZHLZIELRGDT", ADRSTable.TAXZHLZIELRGDTColumn)
+      Me.Columns.Add(_ADRS_TAXZHLZIELRGDTColumn)
+      _ADRS_UNIFLDColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_UNIFLD", ADRSTable.UNIFLDColumn)
+      Me.Columns.Add(_ADRS_UNIFLDColumn)
+      ' USERÄN1 to USERÄN3 pair by suffix with DATUMÄN1 to DATUMÄN3, as USERZU pairs with DATUMZU.
+      ' The user side is String and the date side is DateTime.
+      _ADRS_USERÄN1Column = New Generic.ModelColumn(Of System.String, System.String)("ADRS_USERÄN1", ADRSTable.USERÄN1Column)
+      Me.Columns.Add(_ADRS_USERÄN1Column)
+      _ADRS_USERÄN2Column = New Generic.ModelColumn(Of System.String, System.String)("ADRS_USERÄN2", ADRSTable.USERÄN2Column)
+      Me.Columns.Add(_ADRS_USERÄN2Column)
+      _ADRS_USERÄN3Column = New Generic.ModelColumn(Of System.String, System.String)("ADRS_USERÄN3", ADRSTable.USERÄN3Column)
+      Me.Columns.Add(_ADRS_USERÄN3Column)
+      _ADRS_USERZUColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_USERZU", ADRSTable.USERZUColumn)
+      Me.Columns.Add(_ADRS_USERZUColumn)
+      _ADRS_UZPRÄFIXColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_UZPRÄFIX", ADRSTable.UZPRÄFIXColumn)
+      Me.Columns.Add(_ADRS_UZPRÄFIXColumn)
+      _ADRS_VSTColumn = New Generic.ModelColumn(Of System.Int32, System.Int32)("ADRS_VST", ADRSTable.VSTColumn)
+      Me.Columns.Add(_ADRS_VSTColumn)
+      _ADRS_WARNSTGRColumn = New Generic.ModelColumn(Of System.Double, System.Double)("ADRS_WARNSTGR", ADRSTable.WARNSTGRColumn)
+      Me.Columns.Add(_ADRS_WARNSTGRColumn)
+      _ADRS_WBERAUFSCHLNURAUSLColumn = New Generic.ModelColumn(Of System.Int32, System.Int32)("ADRS_WBERAUFSCHLNURAUSL", ADRSTable.WBERAUFSCHLNURAUSLColumn)
+      Me.Columns.Add(_ADRS_WBERAUFSCHLNURAUSLColumn)
+      _ADRS_WBERAUFSCHLNURFWColumn = New Generic.ModelColumn(Of System.Int32, System.Int32)("ADRS_WBERAUFSCHLNURFW", ADRSTable.WBERAUFSCHLNURFWColumn)
+      Me.Columns.Add(_ADRS_WBERAUFSCHLNURFWColumn)
+      _ADRS_ZUSERINNBEZColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_ZUSERINNBEZ", ADRSTable.ZUSERINNBEZColumn)
+      Me.Columns.Add(_ADRS_ZUSERINNBEZColumn)
+      _ADRS_ZUSERINNZEITColumn = New Generic.ModelColumn(Of System.Int32, System.Int32)("ADRS_ZUSERINNZEIT", ADRSTable.ZUSERINNZEITColumn)
+      Me.Columns.Add(_ADRS_ZUSERINNZEITColumn)
+      _ADRS_ZUWBLANDColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_ZUWBLAND", ADRSTable.ZUWBLANDColumn)
+      Me.Columns.Add(_ADRS_ZUWBLANDColumn)
+      _ADRS_ZUWNAMEColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_ZUWNAME", ADRSTable.ZUWNAMEColumn)
+      Me.Columns.Add(_ADRS_ZUWNAMEColumn)
+      _ADRS_ZUWTITELColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_ZUWTITEL", ADRSTable.ZUWTITELColumn)
+      Me.Columns.Add(_ADRS_ZUWTITELColumn)
+      _ADRS_ZUWVORNAMEColumn = New Generic.ModelColumn(Of System.String, System.String)("ADRS_ZUWVORNAME", ADRSTable.ZUWVORNAMEColumn)
+      Me.Columns.Add(_ADRS_ZUWVORNAMEColumn)
+
+      ' For every one of the fourteen lookup tables, the five String columns VALUE, VALUEDB,
+      ' VALUEFIC, VALUEINFOCONDPARAM and VALUEQMODE are added in this same order. Only the table
+      ' prefix tells them apart.
+      _ANSVOR_VALUEColumn = New Generic.ModelColumn(Of System.String, System.String)("ANSVOR_VALUE", ANSVORTable.VALUEColumn)
+      Me.Columns.Add(_ANSVOR_VALUEColumn)
+      _ANSVOR_VALUEDBColumn = New Generic.ModelColumn(Of System.String, System.String)("ANSVOR_VALUEDB", ANSVORTable.VALUEDBColumn)
+      Me.Columns.Add(_ANSVOR_VALUEDBColumn)
+      _ANSVOR_VALUEFICColumn = New Generic.ModelColumn(Of System.String, System.String)("ANSVOR_VALUEFIC", ANSVORTable.VALUEFICColumn)
+      Me.Columns.Add(_ANSVOR_VALUEFICColumn)
+      _ANSVOR_VALUEINFOCONDPARAMColumn = New Generic.ModelColumn(Of System.String, System.String)("ANSVOR_VALUEINFOCONDPARAM", ANSVORTable.VALUEINFOCONDPARAMColumn)
+      Me.Columns.Add(_ANSVOR_VALUEINFOCONDPARAMColumn)
+      _ANSVOR_VALUEQMODEColumn = New Generic.ModelColumn(Of System.String, System.String)("ANSVOR_VALUEQMODE", ANSVORTable.VALUEQMODEColumn)
+      Me.Columns.Add(_ANSVOR_VALUEQMODEColumn)
+
+      ' The compiler does not check the name strings. "BABREDE_VALUE" and "BANREDE_VALUE" differ
+      ' in one letter, so a slip gives a name belonging to the other table while the source column
+      ' stays right.
+      _BABREDE_VALUEColumn = New Generic.ModelColumn(Of System.String, System.String)("BABREDE_VALUE", BABREDETable.VALUEColumn)
+      Me.Columns.Add(_BABREDE_VALUEColumn)
+      _BABREDE_VALUEDBColumn = New Generic.ModelColumn(Of System.String, System.String)("BABREDE_VALUEDB", BABREDETable.VALUEDBColumn)
+      Me.Columns.Add(_BABREDE_VALUEDBColumn)
+      _BABREDE_VALUEFICColumn = New Generic.ModelColumn(Of System.String, System.String)("BABREDE_VALUEFIC", BABREDETable.VALUEFICColumn)
+      Me.Columns.Add(_BABREDE_VALUEFICColumn)
+      _BABREDE_VALUEINFOCONDPARAMColumn = New Generic.ModelColumn(Of System.String, System.String)("BABREDE_VALUEINFOCONDPARAM", BABREDETable.VALUEINFOCONDPARAMColumn)
+      Me.Columns.Add(_BABREDE_VALUEINFOCONDPARAMColumn)
+      _BABREDE_VALUEQMODEColumn = New Generic.ModelColumn(Of System.String, System.String)("BABREDE_VALUEQMODE", BABREDETable.VALUEQMODEColumn)
+      Me.Columns.Add(_BABREDE_VALUEQMODEColumn)
+
+      _BANREDE_VALUEColumn = New Generic.ModelColumn(Of System.String, System.String)("BANREDE_VALUE", BANREDETable.VALUEColumn)
+      Me.Columns.Add(_BANREDE_VALUEColumn)
+      _BANREDE_VALUEDBColumn = New Generic.ModelColumn(Of System.String, System.String)("BANREDE_VALUEDB", BANREDETable.VALUEDBColumn)
+      Me.Columns.Add(_BANREDE_VALUEDBColumn)
+      _BANREDE_VALUEFICColumn = New Generic.ModelColumn(Of System.String, System.String)("BANREDE_VALUEFIC", BANREDETable.VALUEFICColumn)
+      Me.Columns.Add(_BANREDE_VALUEFICColumn)
+      _BANREDE_VALUEINFOCONDPARAMColumn = New Generic.ModelColumn(Of System.String, System.String)("BANREDE_VALUEINFOCONDPARAM", BANREDETable.VALUEINFOCONDPARAMColumn)
+      Me.Columns.Add(_BANREDE_VALUEINFOCONDPARAMColumn)
+      _BANREDE_VALUEQMODEColumn = New Generic.ModelColumn(Of System.String, System.String)("BANREDE_VALUEQMODE", BANREDETable.VALUEQMODEColumn)
+      Me.Columns.Add(_BANREDE_VALUEQMODEColumn)
+
+      _BULA_VALUEColumn = New Generic.ModelColumn(Of System.String, System.String)("BULA_VALUE", BULATable.VALUEColumn)
+      Me.Columns.Add(_BULA_VALUEColumn)
+      _BULA_VALUEDBColumn = New Generic.ModelColumn(Of System.String, System.String)("BULA_VALUEDB", BULATable.VALUEDBColumn)
+      Me.Columns.Add(_BULA_VALUEDBColumn)
+      _BULA_VALUEFICColumn = New Generic.ModelColumn(Of System.String, System.String)("BULA_VALUEFIC", BULATable.VALUEFICColumn)
+      Me.Columns.Add(_BULA_VALUEFICColumn)
+      _BULA_VALUEINFOCONDPARAMColumn = New Generic.ModelColumn(Of System.String, System.String)("BULA_VALUEINFOCONDPARAM", BULATable.VALUEINFOCONDPARAMColumn)
+      Me.Columns.Add(_BULA_VALUEINFOCONDPARAMColumn)
+      _BULA_VALUEQMODEColumn = New Generic.ModelColumn(Of System.String, System.String)("BULA_VALUEQMODE", BULATable.VALUEQMODEColumn)
+      Me.Columns.Add(_BULA_VALUEQMODEColumn)
+
+      _DEBITORGR_VALUEColumn = New Generic.ModelColumn(Of System.String, System.String)("DEBITORGR_VALUE", DEBITORGRTable.VALUEColumn)
+      Me.Columns.Add(_DEBITORGR_VALUEColumn)
+      _DEBITORGR_VALUEDBColumn = New Generic.ModelColumn(Of System.String, System.String)("DEBITORGR_VALUEDB", DEBITORGRTable.VALUEDBColumn)
+      Me.Columns.Add(_DEBITORGR_VALUEDBColumn)
+      _DEBITORGR_VALUEFICColumn = New Generic.ModelColumn(Of System.String, System.String)("DEBITORGR_VALUEFIC", DEBITORGRTable.VALUEFICColumn)
+      Me.Columns.Add(_DEBITORGR_VALUEFICColumn)
+      _DEBITORGR_VALUEINFOCONDPARAMColumn = New Generic.ModelColumn(Of System.String, System.String)("DEBITORGR_VALUEINFOCONDPARAM", DEBITORGRTable.VALUEINFOCONDPARAMColumn)
+      Me.Columns.Add(_DEBITORGR_VALUEINFOCONDPARAMColumn)
+      _DEBITORGR_VALUEQMODEColumn = New Generic.ModelColumn(Of System.String, System.String)("DEBITORGR_VALUEQMODE", DEBITORGRTable.VALUEQMODEColumn)
+      Me.Columns.Add(_DEBITORGR_VALUEQMODEColumn)
+
+      ' GESCHLECHT adds VALUE1 to VALUE5 between VALUE and VALUEDB. VALUE4 is the only Double
+      ' among them, and the rest are String. NUMERUS and STATUS share this layout, so a String
+      ' declaration copied onto VALUE4 would no longer match the others.
+      _GESCHLECHT_VALUEColumn = New Generic.ModelColumn(Of System.String, System.String)("GESCHLECHT_VALUE", GESCHLECHTTable.VALUEColumn)
+      Me.Columns.Add(_GESCHLECHT_VALUEColumn)
+      _GESCHLECHT_VALUE1Column = New Generic.ModelColumn(Of System.String, System.String)("GESCHLECHT_VALUE1", GESCHLECHTTable.VALUE1Column)
+      Me.Columns.Add(_GESCHLECHT_VALUE1Column)
+      _GESCHLECHT_VALUE2Column = New Generic.ModelColumn(Of System.String, System.String)("GESCHLECHT_VALUE2", GESCHLECHTTable.VALUE2Column)
+      Me.Columns.Add(_GESCHLECHT_VALUE2Column)
+      _GESCHLECHT_VALUE3Column = New Generic.ModelColumn(Of System.String, System.String)("GESCHLECHT_VALUE3", GESCHLECHTTable.VALUE3Column)
+      Me.Columns.Add(_GESCHLECHT_VALUE3Column)
+      _GESCHLECHT_VALUE4Column = New Generic.ModelColumn(Of System.Double, System.Double)("GESCHLECHT_VALUE4", GESCHLECHTTable.VALUE4Column)
+      Me.Columns.Add(_GESCHLECHT_VALUE4Column)
+      _GESCHLECHT_VALUE5Column = New Generic.ModelColumn(Of System.String, System.String)("GESCHLECHT_VALUE5", GESCHLECHTTable.VALUE5Column)
+      Me.Columns.Add(_GESCHLECHT_VALUE5Column)
+      _GESCHLECHT_VALUEDBColumn = New Generic.ModelColumn(Of System.String, System.String)("GESCHLECHT_VALUEDB", GESCHLECHTTable.VALUEDBColumn)
+      Me.Columns.Add(_GESCHLECHT_VALUEDBColumn)
+      _GESCHLECHT_VALUEFICColumn = New Generic.ModelColumn(Of System.String, System.String)("GESCHLECHT_VALUEFIC", GESCHLECHTTable.VALUEFICColumn)
+      Me.Columns.Add(_GESCHLECHT_VALUEFICColumn)
+      _GESCHLECHT_VALUEINFOCONDPARAMColumn = New Generic.ModelColumn(Of System.String, System.String)("GESCHLECHT_VALUEINFOCONDPARAM", GESCHLECHTTable.VALUEINFOCONDPARAMColumn)
+      Me.Columns.Add(_GESCHLECHT_VALUEINFOCONDPARAMColumn)
+      _GESCHLECHT_VALUEQMODEColumn = New Generic.ModelColumn(Of System.String, System.String)("GESCHLECHT_VALUEQMODE", GESCHLECHTTable.VALUEQMODEColumn)
+      Me.Columns.Add(_GESCHLECHT_VALUEQMODEColumn)
+
+      ' KREWBERGRUNDNB starts with the same letters as the ADRS columns KREWBERECH, KREWBERECHEINH
+      ' and KREWBERECHENTF. It is a table of its own, though, with only the standard five String
+      ' columns.
+      _KREWBERGRUNDNB_VALUEColumn = New Generic.ModelColumn(Of System.String, System.String)("KREWBERGRUNDNB_VALUE", KREWBERGRUNDNBTable.VALUEColumn)
+      Me.Columns.Add(_KREWBERGRUNDNB_VALUEColumn)
+      _KREWBERGRUNDNB_VALUEDBColumn = New Generic.ModelColumn(Of System.String, System.String)("KREWBERGRUNDNB_VALUEDB", KREWBERGRUNDNBTable.VALUEDBColumn)
+      Me.Columns.Add(_KREWBERGRUNDNB_VALUEDBColumn)
+      _KREWBERGRUNDNB_VALUEFICColumn = New Generic.ModelColumn(Of System.String, System.String)("KREWBERGRUNDNB_VALUEFIC", KREWBERGRUNDNBTable.VALUEFICColumn)
+      Me.Columns.Add(_KREWBERGRUNDNB_VALUEFICColumn)
+      _KREWBERGRUNDNB_VALUEINFOCONDPARAMColumn = New Generic.ModelColumn(Of System.String, System.String)("KREWBERGRUNDNB_VALUEINFOCONDPARAM", KREWBERGRUNDNBTable.VALUEINFOCONDPARAMColumn)
+      Me.Columns.Add(_KREWBERGRUNDNB_VALUEINFOCONDPARAMColumn)
+      _KREWBERGRUNDNB_VALUEQMODEColumn = New Generic.ModelColumn(Of System.String, System.String)("KREWBERGRUNDNB_VALUEQMODE", KREWBERGRUNDNBTable.VALUEQMODEColumn)
+      Me.Columns.Add(_KREWBERGRUNDNB_VALUEQMODEColumn)
+
+      ' LANDSL has only VALUE1 and VALUE2 as extra columns, both String. It does not share the
+      ' ten-column layout of GESCHLECHT, NUMERUS and STATUS, and it has no Double column.
+      _LANDSL_VALUEColumn = New Generic.ModelColumn(Of System.String, System.String)("LANDSL_VALUE", LANDSLTable.VALUEColumn)
+      Me.Columns.Add(_LANDSL_VALUEColumn)
+      _LANDSL_VALUE1Column = New Generic.ModelColumn(Of System.String, System.String)("LANDSL_VALUE1", LANDSLTable.VALUE1Column)
+      Me.Columns.Add(_LANDSL_VALUE1Column)
+      _LANDSL_VALUE2Column = New Generic.ModelColumn(Of System.String, System.String)("LANDSL_VALUE2", LANDSLTable.VALUE2Column)
+      Me.Columns.Add(_LANDSL_VALUE2Column)
+      _LANDSL_VALUEDBColumn = New Generic.ModelColumn(Of System.String, System.String)("LANDSL_VALUEDB", LANDSLTable.VALUEDBColumn)
+      Me.Columns.Add(_LANDSL_VALUEDBColumn)
+      _LANDSL_VALUEFICColumn = New Generic.ModelColumn(Of System.String, System.String)("LANDSL_VALUEFIC", LANDSLTable.VALUEFICColumn)
+      Me.Columns.Add(_LANDSL_VALUEFICColumn)
+      _LANDSL_VALUEINFOCONDPARAMColumn = New Generic.ModelColumn(Of System.String, System.String)("LANDSL_VALUEINFOCONDPARAM", LANDSLTable.VALUEINFOCONDPARAMColumn)
+      Me.Columns.Add(_LANDSL_VALUEINFOCONDPARAMColumn)
+      _LANDSL_VALUEQMODEColumn = New Generic.ModelColumn(Of System.String, System.String)("LANDSL_VALUEQMODE", LANDSLTable.VALUEQMODEColumn)
+      Me.Columns.Add(_LANDSL_VALUEQMODEColumn)
+
+      ' Same ten-column layout as GESCHLECHT, with VALUE4 as the one Double.
+      _NUMERUS_VALUEColumn = New Generic.ModelColumn(Of System.String, System.String)("NUMERUS_VALUE", NUMERUSTable.VALUEColumn)
+      Me.Columns.Add(_NUMERUS_VALUEColumn)
+      _NUMERUS_VALUE1Column = New Generic.ModelColumn(Of System.String, System.String)("NUMERUS_VALUE1", NUMERUSTable.VALUE1Column)
+      Me.Columns.Add(_NUMERUS_VALUE1Column)
+      _NUMERUS_VALUE2Column = New Generic.ModelColumn(Of System.String, System.String)("NUMERUS_VALUE2", NUMERUSTable.VALUE2Column)
+      Me.Columns.Add(_NUMERUS_VALUE2Column)
+      _NUMERUS_VALUE3Column = New Generic.ModelColumn(Of System.String, System.String)("NUMERUS_VALUE3", NUMERUSTable.VALUE3Column)
+      Me.Columns.Add(_NUMERUS_VALUE3Column)
+      _NUMERUS_VALUE4Column = New Generic.ModelColumn(Of System.Double, System.Double)("NUMERUS_VALUE4", NUMERUSTable.VALUE4Column)
+      Me.Columns.Add(_NUMERUS_VALUE4Column)
+      _NUMERUS_VALUE5Column = New Generic.ModelColumn(Of System.String, System.String)("NUMERUS_VALUE5", NUMERUSTable.VALUE5Column)
+      Me.Columns.Add(_NUMERUS_VALUE5Column)
+      _NUMERUS_VALUEDBColumn = New Generic.ModelColumn(Of System.String, System.String)("NUMERUS_VALUEDB", NUMERUSTable.VALUEDBColumn)
+      Me.Columns.Add(_NUMERUS_VALUEDBColumn)
+      _NUMERUS_VALUEFICColumn = New Generic.ModelColumn(Of System.String, System.String)("NUMERUS_VALUEFIC", NUMERUSTable.VALUEFICColumn)
+      Me.Columns.Add(_NUMERUS_VALUEFICColumn)
+      _NUMERUS_VALUEINFOCONDPARAMColumn = New Generic.ModelColumn(Of System.String, System.String)("NUMERUS_VALUEINFOCONDPARAM", NUMERUSTable.VALUEINFOCONDPARAMColumn)
+      Me.Columns.Add(_NUMERUS_VALUEINFOCONDPARAMColumn)
+      _NUMERUS_VALUEQMODEColumn = New Generic.ModelColumn(Of System.String, System.String)("NUMERUS_VALUEQMODE", NUMERUSTable.VALUEQMODEColumn)
+      Me.Columns.Add(_NUMERUS_VALUEQMODEColumn)
+
+      _PERSART_VALUEColumn = New Generic.ModelColumn(Of System.String, System.String)("PERSART_VALUE", PERSARTTable.VALUEColumn)
+      Me.Columns.Add(_PERSART_VALUEColumn)
+      _PERSART_VALUEDBColumn = New Generic.ModelColumn(Of System.String, System.String)("PERSART_VALUEDB", PERSARTTable.VALUEDBColumn)
+      Me.Columns.Add(_PERSART_VALUEDBColumn)
+      _PERSART_VALUEFICColumn = New Generic.ModelColumn(Of System.String, System.String)("PERSART_VALUEFIC", PERSARTTable.VALUEFICColumn)
+      Me.Columns.Add(_PERSART_VALUEFICColumn)
+      _PERSART_VALUEINFOCONDPARAMColumn = New Generic.ModelColumn(Of System.String, System.String)("PERSART_VALUEINFOCONDPARAM", PERSARTTable.VALUEINFOCONDPARAMColumn)
+      Me.Columns.Add(_PERSART_VALUEINFOCONDPARAMColumn)
+      _PERSART_VALUEQMODEColumn = New Generic.ModelColumn(Of System.String, System.String)("PERSART_VALUEQMODE", PERSARTTable.VALUEQMODEColumn)
+      Me.Columns.Add(_PERSART_VALUEQMODEColumn)
+
+      _SATZTYP_VALUEColumn = New Generic.ModelColumn(Of System.String, System.String)("SATZTYP_VALUE", SATZTYPTable.VALUEColumn)
+      Me.Columns.Add(_SATZTYP_VALUEColumn)
+      _SATZTYP_VALUEDBColumn = New Generic.ModelColumn(Of System.String, System.String)("SATZTYP_VALUEDB", SATZTYPTable.VALUEDBColumn)
+      Me.Columns.Add(_SATZTYP_VALUEDBColumn)
+      _SATZTYP_VALUEFICColumn = New Generic.ModelColumn(Of System.String, System.String)("SATZTYP_VALUEFIC", SATZTYPTable.VALUEFICColumn)
+      Me.Columns.Add(_SATZTYP_VALUEFICColumn)
+      _SATZTYP_VALUEINFOCONDPARAMColumn = New Generic.ModelColumn(Of System.String, System.String)("SATZTYP_VALUEINFOCONDPARAM", SATZTYPTable.VALUEINFOCONDPARAMColumn)
+      Me.Columns.Add(_SATZTYP_VALUEINFOCONDPARAMColumn)
+      _SATZTYP_VALUEQMODEColumn = New Generic.ModelColumn(Of System.String, System.String)("SATZTYP_VALUEQMODE", SATZTYPTable.VALUEQMODEColumn)
+      Me.Columns.Add(_SATZTYP_VALUEQMODEColumn)
+
+      _SPRSL_VALUEColumn = New Generic.ModelColumn(Of System.String, System.String)("SPRSL_VALUE", SPRSLTable.VALUEColumn)
+      Me.Columns.Add(_SPRSL_VALUEColumn)
+      _SPRSL_VALUEDBColumn = New Generic.ModelColumn(Of System.String, System.String)("SPRSL_VALUEDB", SPRSLTable.VALUEDBColumn)
+      Me.Columns.Add(_SPRSL_VALUEDBColumn)
+      _SPRSL_VALUEFICColumn = New Generic.ModelColumn(Of System.String, System.String)("SPRSL_VALUEFIC", SPRSLTable.VALUEFICColumn)
+      Me.Columns.Add(_SPRSL_VALUEFICColumn)
+      _SPRSL_VALUEINFOCONDPARAMColumn = New Generic.ModelColumn(Of System.String, System.String)("SPRSL_VALUEINFOCONDPARAM", SPRSLTable.VALUEINFOCONDPARAMColumn)
+      Me.Columns.Add(_SPRSL_VALUEINFOCONDPARAMColumn)
+      _SPRSL_VALUEQMODEColumn = New Generic.ModelColumn(Of System.String, System.String)("SPRSL_VALUEQMODE", SPRSLTable.VALUEQMODEColumn)
+      Me.Columns.Add(_SPRSL_VALUEQMODEColumn)
+
+      ' Same ten-column layout as GESCHLECHT and NUMERUS, with VALUE4 as the one Double.
+      _STATUS_VALUEColumn = New Generic.ModelColumn(Of System.String, System.String)("STATUS_VALUE", STATUSTable.VALUEColumn)
+      Me.Columns.Add(_STATUS_VALUEColumn)
+      _STATUS_VALUE1Column = New Generic.ModelColumn(Of System.String, System.String)("STATUS_VALUE1", STATUSTable.VALUE1Column)
+      Me.Columns.Add(_STATUS_VALUE1Column)
+      _STATUS_VALUE2Column = New Generic.ModelColumn(Of System.String, System.String)("STATUS_VALUE2", STATUSTable.VALUE2Column)
+      Me.Columns.Add(_STATUS_VALUE2Column)
+      _STATUS_VALUE3Column = New Generic.ModelColumn(Of System.String, System.String)("STATUS_VALUE3", STATUSTable.VALUE3Column)
+      Me.Columns.Add(_STATUS_VALUE3Column)
+      _STATUS_VALUE4Column = New Generic.ModelColumn(Of System.Double, System.Double)("STATUS_VALUE4", STATUSTable.VALUE4Column)
+      Me.Columns.Add(_STATUS_VALUE4Column)
+      _STATUS_VALUE5Column = New Generic.ModelColumn(Of System.String, System.String)("STATUS_VALUE5", STATUSTable.VALUE5Column)
+      Me.Columns.Add(_STATUS_VALUE5Column)
+      _STATUS_VALUEDBColumn = New Generic.ModelColumn(Of System.String, System.String)("STATUS_VALUEDB", STATUSTable.VALUEDBColumn)
+      Me.Columns.Add(_STATUS_VALUEDBColumn)
+      _STATUS_VALUEFICColumn = New Generic.ModelColumn(Of System.String, System.String)("STATUS_VALUEFIC", STATUSTable.VALUEFICColumn)
+      Me.Columns.Add(_STATUS_VALUEFICColumn)
+      _STATUS_VALUEINFOCONDPARAMColumn = New Generic.ModelColumn(Of System.String, System.String)("STATUS_VALUEINFOCONDPARAM", STATUSTable.VALUEINFOCONDPARAMColumn)
+      Me.Columns.Add(_STATUS_VALUEINFOCONDPARAMColumn)
+      _STATUS_VALUEQMODEColumn = New Generic.ModelColumn(Of System.String, System.String)("STATUS_VALUEQMODE", STATUSTable.VALUEQMODEColumn)
+      Me.Columns.Add(_STATUS_VALUEQMODEColumn)
+
+      _VARIANTE_VALUEColumn = New Generic.ModelColumn(Of System.String, System.String)("VARIANTE_VALUE", VARIANTETable.VALUEColumn)
+      Me.Columns.Add(_VARIANTE_VALUEColumn)
+      _VARIANTE_VALUEDBColumn = New Generic.ModelColumn(Of System.String, System.String)("VARIANTE_VALUEDB", VARIANTETable.VALUEDBColumn)
+      Me.Columns.Add(_VARIANTE_VALUEDBColumn)
+      _VARIANTE_VALUEFICColumn = New Generic.ModelColumn(Of System.String, System.String)("VARIANTE_VALUEFIC", VARIANTETable.VALUEFICColumn)
+      Me.Columns.Add(_VARIANTE_VALUEFICColumn)
+      _VARIANTE_VALUEINFOCONDPARAMColumn = New Generic.ModelColumn(Of System.String, System.String)("VARIANTE_VALUEINFOCONDPARAM", VARIANTETable.VALUEINFOCONDPARAMColumn)
+      Me.Columns.Add(_VARIANTE_VALUEINFOCONDPARAMColumn)
+      _VARIANTE_VALUEQMODEColumn = New Generic.ModelColumn(Of System.String, System.String)("VARIANTE_VALUEQMODE", VARIANTETable.VALUEQMODEColumn)
+      Me.Columns.Add(_VARIANTE_VALUEQMODEColumn)
+
+    End Sub
+
+#End Region
+
+  End Class
+
+End Namespace

@@ -1,0 +1,5 @@
+Imports ObroFen.Data
+
+Namespace BaseTypes.PO.WRAPWOFL
+
+End Namespace

@@ -1,0 +1,139 @@
+Imports PO7DataClassLibrary.BaseTypes.P6.AKTE
+Imports ObroFen.Data
+Imports ObroFen.Data.Specialized
+
+Namespace P6.AKTE
+''' <summary>
+''' Typed view over AKTEST17 rows. It can cover a whole table, or sit under a parent row from AKTE
+''' or from AKTEST17 itself, reached through a relation.
+''' </summary>
+Public Class AKTEST17View
+    Inherits BaseTypes.P6.AKTE.AKTEST17View
+
+    ''' <summary>
+    ''' Top-level view over the whole table, with no parent row to narrow it.
+    ''' </summary>
+    Public Sub New(ByVal mt As AKTEST17Table)
+        MyBase.New(mt)
+    End Sub
+    Public Sub New(ByVal parentRow As AKTEView.AKTERowView, ByVal relation As ModelRelation)
+        MyBase.New(parentRow, relation)
+    End Sub
+    Public Sub New(ByVal parentRow As AKTEView.AKTETable.AKTERow, ByVal relation As ModelRelation)
+        MyBase.New(parentRow, relation)
+    End Sub
+    Public Sub New(ByVal parentRow As AKTEST17RowView, ByVal relation As ModelRelation)
+        MyBase.New(parentRow, relation)
+    End Sub
+    Public Sub New(ByVal parentRow As AKTEST17Table.AKTEST17Row, ByVal relation As ModelRelation)
+        MyBase.New(parentRow, relation)
+    End Sub
+    ''' <summary>
+    ''' Marks this view as usable by the user interface.
+    ''' </summary>
+    Public Overrides ReadOnly Property IsGUICompatible() As Boolean
+        Get
+            Return True
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The inner row must be an AKTEST17Row, or CType throws InvalidCastException.
+    ''' </summary>
+    Protected Overrides Function NewRow(ByVal innerRow As ModelRowBase) As ModelRowBase
+        Return New AKTEST17RowView(Me, CType(innerRow, AKTEST17Table.AKTEST17Row))
+    End Function
+
+    ''' <summary>
+    ''' Must name the same type that NewRow wraps rows in.
+    ''' </summary>
+    Public Overrides ReadOnly Property RowType() As System.Type
+        Get
+            Return GetType(AKTEST17RowView)
+        End Get
+    End Property
+
+    Public Class AKTEST17Table
+        Inherits BaseTypes.P6.AKTE.AKTEST17View.AKTEST17Table
+
+        ''' <summary>
+        ''' Clone builds its copy from this empty instance through InitClone.
+        ''' </summary>
+        Protected Sub New()
+
+        End Sub
+
+        Public Sub New(ByVal parentTable As AKTEView.AKTETable)
+            MyBase.New(parentTable)
+        End Sub
+
+        Public Overrides Function Clone() As ModelTable
+            Return InitClone(New AKTEST17Table)
+        End Function
+
+        ''' <summary>
+        ''' All four child tables are created with this table passed as their parent.
+        ''' </summary>
+        Protected Overrides Sub CreateChildTables()
+            Dim r02 As New BaseTypes.P6.AKTE.AKTEST17View.ERGGERICHTTable(Me)
+            Dim r03 As New BaseTypes.P6.AKTE.AKTEST17View.ERGTXTTable(Me)
+            Dim r04 As New BaseTypes.P6.AKTE.AKTEST17View.ERGVERFARTTable(Me)
+            Dim r05 As New BaseTypes.P6.AKTE.AKTEST17View.ERGZNRTable(Me)
+        End Sub
+
+        ''' <summary>
+        ''' A null parent gives a top-level view. A parent of one of the four listed types gives a
+        ''' view bound to it through the relation. Any other parent type goes to the base
+        ''' implementation.
+        ''' </summary>
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            If parentRow Is Nothing Then
+                Return New AKTEST17View(Me)
+            ElseIf TypeOf (parentRow) Is AKTEView.AKTERowView Then
+                Return New AKTEST17View(CType(parentRow, AKTEView.AKTERowView), parentRelation)
+            ElseIf TypeOf (parentRow) Is AKTEView.AKTETable.AKTERow Then
+                Return New AKTEST17View(CType(parentRow, AKTEView.AKTETable.AKTERow), parentRelation)
+            ElseIf TypeOf (parentRow) Is AKTEST17RowView Then
+                Return New AKTEST17View(CType(parentRow, AKTEST17RowView), parentRelation)
+            ElseIf TypeOf (parentRow) Is AKTEST17Table.AKTEST17Row Then
+                Return New AKTEST17View(CType(parentRow, AKTEST17Table.AKTEST17Row), parentRelation)
+            End If
+
+            Return MyBase.CreateView(parentRelation, parentRow)
+        End Function
+
+        Public Overrides Function NewRow() As ModelRowBase
+            Return InitRow(New AKTEST17Row(Me))
+        End Function
+
+        ''' <summary>
+        ''' Must stay in step with the row type that NewRow creates.
+        ''' </summary>
+        Public Overrides ReadOnly Property RowType() As System.Type
+            Get
+                Return GetType(AKTEST17Row)
+            End Get
+        End Property
+
+
+        Public Class AKTEST17Row
+            Inherits BaseTypes.P6.AKTE.AKTEST17View.AKTEST17Table.AKTEST17Row
+
+            Public Sub New(ByVal table As AKTEST17Table)
+                MyBase.New(table)
+            End Sub
+        End Class
+
+    End Class
+
+    Public Class AKTEST17RowView
+        Inherits BaseTypes.P6.AKTE.AKTEST17View.AKTEST17RowView
+
+        Public Sub New(ByVal container As AKTEST17View, ByVal innerRow As AKTEST17Table.AKTEST17Row)
+            MyBase.New(container, innerRow)
+        End Sub
+
+    End Class
+
+End Class
+End Namespace

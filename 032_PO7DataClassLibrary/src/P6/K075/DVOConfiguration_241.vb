@@ -1,0 +1,149 @@
+Imports ObroFen.Data
+Imports ObroFen.Data.Specialized
+
+Namespace P6.K075
+
+    ''' <summary>
+    ''' The attribute value repeats this namespace's P6.K075 suffix.
+    ''' </summary>
+    <ObroFen.ComponentModel.ModelDocument("P6.K075")>
+    Public Class K075Document
+        Inherits BaseTypes.P6.K075.K075Document
+        Implements Interfaces.IGUIDataEnvironment
+
+        ''' <summary>
+        ''' VB runs this initializer after the base constructor returns, so the field is Nothing
+        ''' while that constructor runs. It is assigned once per document.
+        ''' </summary>
+        Private ReadOnly _Dispatcher As System.Windows.Threading.Dispatcher = GetDispatcher()
+
+        ''' <summary>
+        ''' The environment receives this document, which also implements IGUIDataEnvironment.
+        ''' </summary>
+        Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+            Return New GUIMetadataEnvironment(Me)
+        End Function
+
+        ''' <summary>
+        ''' Each call builds a new view together with a new K075Table.
+        ''' </summary>
+        Protected Overrides Function CreateMainRowContainer() As ModelRowContainer
+            Return New K075View(Me)
+        End Function
+
+        Public ReadOnly Property Dispatcher As System.Windows.Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+            Get
+                Return _Dispatcher
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property IsGUICompatible As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+    End Class
+
+    Public Class K075View
+        Inherits BaseTypes.P6.K075.K075View
+
+        ''' <summary>
+        ''' Creates a fresh table, so views from the same document share no table.
+        ''' </summary>
+        Public Sub New(ByVal document As K075Document)
+            Me.New(New K075Table(document))
+        End Sub
+
+        Public Sub New(ByVal mt As K075Table)
+            MyBase.New(mt)
+        End Sub
+
+        Public Sub New(ByVal parentRow As K075RowView, ByVal relation As ModelRelation)
+            MyBase.New(parentRow, relation)
+        End Sub
+
+        Public Sub New(ByVal parentRow As K075Table.K075Row, ByVal relation As ModelRelation)
+            MyBase.New(parentRow, relation)
+        End Sub
+
+        Public Overrides ReadOnly Property IsGUICompatible As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' The inner row must be a K075Row, or CType throws InvalidCastException.
+        ''' </summary>
+        Protected Overrides Function NewRow(ByVal innerRow As ModelRowBase) As ModelRowBase
+            Return New K075RowView(Me, CType(innerRow, K075Table.K075Row))
+        End Function
+
+        ''' <summary>
+        ''' This must match the type that NewRow returns.
+        ''' </summary>
+        Public Overrides ReadOnly Property RowType As Type
+            Get
+                Return GetType(K075RowView)
+            End Get
+        End Property
+
+        Public Class K075Table
+            Inherits BaseTypes.P6.K075.K075View.K075Table
+
+            ''' <summary>
+            ''' Only Clone uses this constructor.
+            ''' </summary>
+            Protected Sub New()
+            End Sub
+
+            Public Sub New(ByVal document As K075Document)
+                MyBase.New(document)
+            End Sub
+
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
+                Return InitClone(New K075Table())
+            End Function
+
+            ''' <summary>
+            ''' Both user-data tables take this table as their parent when constructed.
+            ''' </summary>
+            Protected Overrides Sub CreateChildTables()
+                Dim userDataEnTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim userDataZuTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            End Sub
+
+            ''' <summary>
+            ''' Both arguments are ignored. The returned view always spans this whole table.
+            ''' </summary>
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+                Return New K075View(Me)
+            End Function
+
+            Public Overrides Function NewRow() As ModelRowBase
+                Return InitRow(New K075Row(Me))
+            End Function
+
+            Public Overrides ReadOnly Property RowType As Type
+                Get
+                    Return GetType(K075Row)
+                End Get
+            End Property
+
+            Public Class K075Row
+                Inherits BaseTypes.P6.K075.K075View.K075Table.K075Row
+                Public Sub New(ByVal table As K075Table)
+                    MyBase.New(table)
+                End Sub
+            End Class
+        End Class
+
+        Public Class K075RowView
+            Inherits BaseTypes.P6.K075.K075View.K075RowView
+            Public Sub New(ByVal container As K075View, ByVal innerRow As K075Table.K075Row)
+                MyBase.New(container, innerRow)
+            End Sub
+        End Class
+    End Class
+
+End Namespace

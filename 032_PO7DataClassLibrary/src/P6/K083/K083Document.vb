@@ -1,0 +1,57 @@
+Imports ObroFen
+
+Namespace P6.K083
+
+    '------------------------------------------------------
+    ''' <summary>
+    ''' <para>PO7 Modeling</para>
+    ''' <para>Datei: P6K083Document.vb</para>
+    ''' <para>Datenmodell: Di 19.11.2024 13:13:01 (PO7-K083)</para>
+    ''' </summary>
+    '''
+    '''-------------------------------------------------------	
+    <ObroFen.ComponentModel.ModelDocumentAttribute("P6.K083")> _
+    Public Class K083Document
+        Inherits PO7DataClassLibrary.BaseTypes.P6.K083.K083Document
+        Implements ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment
+
+        ''' <summary>
+        ''' Set only in the constructor and never reassigned, so Dispatcher returns the same
+        ''' instance for this document's whole lifetime.
+        ''' </summary>
+        Private _Dispatcher As System.Windows.Threading.Dispatcher
+
+        Public Sub New()
+            MyBase.New()
+            ' Assigned after MyBase.New returns, so anything that reads Dispatcher while the base
+            ' constructor runs gets Nothing.
+            _Dispatcher = ObroFen.Data.Specialized.ModelDocument.GetDispatcher()
+        End Sub
+
+        Public Overrides Function CreateMetadataEnvironment() As ObroFen.Data.Specialized.Interfaces.IDataEnvironment
+            ' Every call builds a new environment bound to this document.
+            Return New ObroFen.Data.Specialized.ModelDocument.GUIMetadataEnvironment(Me)
+        End Function
+
+        Protected Overrides Function CreateMainRowContainer() As ObroFen.Data.ModelRowContainer
+            ' The main container is a fresh view, which also creates its own K083Table for this
+            ' document.
+            Return New K083View(Me)
+        End Function
+
+    #Region "IGUIDataEnvironment"
+        Public ReadOnly Property Dispatcher() As System.Windows.Threading.Dispatcher Implements ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
+            Get
+                Return _Dispatcher
+            End Get
+        End Property
+    #End Region
+
+        Public Overrides ReadOnly Property IsGUICompatible As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+
+    End Class '---------------------------------------------------------------------
+End Namespace

@@ -1,0 +1,165 @@
+Namespace P6.K111
+
+  ''' <summary>
+  ''' Registers the document under the key "P6.K111", which matches its namespace.
+  ''' </summary>
+  <ObroFen.ComponentModel.ModelDocumentAttribute("P6.K111")> _
+  Public Class K111Document
+    Inherits BaseTypes.P6.K111.K111Document
+    Implements ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment
+
+    ''' <summary>
+    ''' Takes the dispatcher once at construction. Dispatcher returns that same instance for the
+    ''' document's whole lifetime.
+    ''' </summary>
+    Public Sub New()
+      MyBase.New()
+      _Dispatcher = ObroFen.Data.Specialized.ModelDocument.GetDispatcher()
+    End Sub
+
+#Region "IGUIDataEnvironment"
+
+    Private _Dispatcher As System.Windows.Threading.Dispatcher
+
+    ''' <summary>
+    ''' The metadata environment wraps this document.
+    ''' </summary>
+    Public Overrides Function CreateMetadataEnvironment() As ObroFen.Data.Specialized.Interfaces.IDataEnvironment
+      Return New ObroFen.Data.Specialized.ModelDocument.GUIMetadataEnvironment(Me)
+    End Function
+
+#End Region ' IGUIDataEnvironment
+
+    ''' <summary>
+    ''' Every main row container is a new K111View, which in turn builds a new K111Table for this
+    ''' document.
+    ''' </summary>
+    Protected Overrides Function CreateMainRowContainer() As ObroFen.Data.ModelRowContainer
+      Return New K111View(Me)
+    End Function
+
+    Public Overrides ReadOnly Property IsGUICompatible() As Boolean
+      Get
+        Return True
+      End Get
+    End Property
+
+    Public ReadOnly Property Dispatcher() As System.Windows.Threading.Dispatcher Implements ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
+      Get
+        Return _Dispatcher
+      End Get
+    End Property
+
+  End Class ' K111Document
+
+  Public Class K111View
+    Inherits BaseTypes.P6.K111.K111View
+
+    Public Sub New(ByVal document As K111Document)
+      ' Chains to the table overload, so a view built from a document always owns a fresh table.
+      Me.New(New K111Table(document))
+    End Sub
+
+    Public Sub New(ByVal mt As K111Table)
+      MyBase.New(mt)
+    End Sub
+
+    Public Sub New(ByVal parentRow As K111RowView, ByVal relation As ObroFen.Data.ModelRelation)
+      MyBase.New(parentRow, relation)
+    End Sub
+
+    Public Sub New(ByVal parentRow As K111Table.K111Row, ByVal relation As ObroFen.Data.ModelRelation)
+      MyBase.New(parentRow, relation)
+    End Sub
+
+    Public Overrides ReadOnly Property IsGUICompatible() As Boolean
+      Get
+        Return True
+      End Get
+    End Property
+
+    Protected Overrides Function NewRow(ByVal innerRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelRowBase
+      ' DirectCast throws if innerRow is not a K111Row. The table's NewRow creates only that type.
+      Return New K111RowView(Me, DirectCast(innerRow, K111Table.K111Row))
+    End Function
+
+    Public Overrides ReadOnly Property RowType() As System.Type
+      Get
+        Return GetType(K111RowView)
+      End Get
+    End Property
+
+    Public Class K111Table
+      Inherits BaseTypes.P6.K111.K111View.K111Table
+
+#Region "Conditional View Table definieren / erweitern"
+
+#Region "Constructors"
+
+      ''' <summary>
+      ''' Used only by Clone. It takes no document, so InitClone has to fill in the copy.
+      ''' </summary>
+      Protected Sub New()
+        ' Nur zum Kopieren zulässig
+      End Sub
+
+      Public Sub New(ByVal document As K111Document)
+        MyBase.New(document)
+      End Sub
+
+#End Region ' Constructors
+
+#End Region ' Conditional View Table definieren / erweitern
+
+      Public Overrides Function Clone() As ObroFen.Data.ModelTable
+        Return InitClone(New K111Table())
+      End Function
+
+      ''' <summary>
+      ''' Two user-data child tables, each built with this table as its parent.
+      ''' </summary>
+      Protected Overrides Sub CreateChildTables()
+        Dim t027 = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim t028 = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+      End Sub
+
+      Public Overrides Function CreateView(ByVal parentRelation As ObroFen.Data.ModelRelation, ByVal parentRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelView
+        ' Ignores both arguments and always returns a view over the whole table, even when a
+        ' parent row is passed.
+        Return New K111View(Me)
+      End Function
+
+      Public Overrides Function NewRow() As ObroFen.Data.ModelRowBase
+        Return InitRow(New K111Row(Me))
+      End Function
+
+      Public Class K111Row
+        Inherits BaseTypes.P6.K111.K111View.K111Table.K111Row
+
+        Public Sub New(ByVal table As K111Table)
+          MyBase.New(table)
+        End Sub
+
+      End Class ' K111Row
+
+      Public Overrides ReadOnly Property RowType() As System.Type
+        Get
+          ' Must match the type that NewRow creates.
+          Return GetType(K111Row)
+        End Get
+      End Property
+
+    End Class ' K111Table
+
+    Public Class K111RowView
+      Inherits BaseTypes.P6.K111.K111View.K111RowView
+
+      Public Sub New(ByVal container As K111View, ByVal innerRow As K111Table.K111Row)
+        MyBase.New(container, innerRow)
+      End Sub
+
+    End Class ' K111RowView
+
+  End Class ' K111View
+
+End Namespace

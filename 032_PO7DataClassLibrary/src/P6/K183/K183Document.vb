@@ -1,0 +1,51 @@
+Imports System.ComponentModel
+Imports ObroFen.Data
+Imports System.Windows.Threading
+Imports ObroFen.Data.Specialized
+Imports ObroFen.Data.Specialized.Interfaces
+Imports ObroFen.ComponentModel
+
+Namespace P6.K183
+
+    ''' <summary>
+    ''' Document registered under the key "P6.K183". Its main row container is a K183View over a new
+    ''' K183Table for this document.
+    ''' </summary>
+    <ModelDocument("P6.K183")> Public Class K183Document
+        Inherits BaseTypes.P6.K183.K183Document
+        Implements IGUIDataEnvironment
+
+        ''' <summary>
+        ''' Captured once, after the base constructor has run, and returned unchanged by the
+        ''' Dispatcher property.
+        ''' </summary>
+        Private _Dispatcher As Dispatcher
+
+        Public Sub New()
+            MyBase.New()
+            _Dispatcher = GetDispatcher()
+        End Sub
+
+        Public Overrides Function CreateMetadataEnvironment() As IDataEnvironment
+            Return New GUIMetadataEnvironment(Me)
+        End Function
+
+        Protected Overrides Function CreateMainRowContainer() As ModelRowContainer
+            Return New K183View(Me)
+        End Function
+
+        ReadOnly Property Dispatcher() As Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+            Get
+                Return _Dispatcher
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property IsGUICompatible() As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+
+    End Class
+
+End Namespace

@@ -1,0 +1,143 @@
+Namespace P6.K496
+
+    Partial Public Class K496View
+        Inherits PO7DataClassLibrary.BaseTypes.P6.K496.K496View
+
+        ''' <summary>
+        ''' Each call builds a separate table for the document and hands it to the table constructor
+        ''' below.
+        ''' </summary>
+        Public Sub New(ByVal document As PO7DataClassLibrary.P6.K496.K496Document)
+            Me.New(New K496Table(document))
+        End Sub
+
+#Region "Modeldef-abhängige Attribute"
+
+
+#End Region
+
+#Region "Manuelle Attribute"
+
+#End Region
+
+#Region "Behaviors"
+
+#End Region
+
+#Region "Konstruktor"
+
+        Public Sub New(ByVal mt As PO7DataClassLibrary.P6.K496.K496View.K496Table)
+            MyBase.New(mt)
+        End Sub
+
+        Public Sub New(parentRow As K496RowView, ByVal relation As ObroFen.Data.ModelRelation)
+            MyBase.New(parentRow, relation)
+        End Sub
+
+        Public Sub New(parentRow As K496Table.K496Row, ByVal relation As ObroFen.Data.ModelRelation)
+            MyBase.New(parentRow, relation)
+        End Sub
+
+#End Region
+
+        Public Overrides ReadOnly Property IsGUICompatible() As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+
+
+#Region "Row"
+        ''' <summary>
+        ''' innerRow must be a K496Row, because it is narrowed implicitly to fit the row view
+        ''' constructor. Any other row type fails that conversion at runtime.
+        ''' </summary>
+        Protected Overrides Function NewRow(ByVal innerRow As Global.ObroFen.Data.ModelRowBase) As Global.ObroFen.Data.ModelRowBase
+            Return New PO7DataClassLibrary.P6.K496.K496View.K496RowView(Me, innerRow)
+        End Function
+
+        ''' <summary>
+        ''' Must name the type that NewRow above produces.
+        ''' </summary>
+        Public Overrides ReadOnly Property RowType() As System.Type
+            Get
+                Return GetType(PO7DataClassLibrary.P6.K496.K496View.K496RowView)
+            End Get
+        End Property
+#End Region
+
+#Region "Modeldef-generiertes Table"
+        Partial Public Class K496Table
+            Inherits PO7DataClassLibrary.BaseTypes.P6.K496.K496View.K496Table
+
+            Protected Sub New()
+                MyBase.New()
+            End Sub
+
+            Public Sub New(document As PO7DataClassLibrary.P6.K496.K496Document)
+                MyBase.New(document)
+            End Sub
+
+            ''' <summary>
+            ''' The clone starts from the protected constructor without a document and keeps the
+            ''' derived table type.
+            ''' </summary>
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
+                Return InitClone(New PO7DataClassLibrary.P6.K496.K496View.K496Table())
+            End Function
+
+
+            ''' <summary>
+            ''' Both results are discarded, so the user tracking tables take effect only through
+            ''' what their constructors do with this parent table.
+            ''' </summary>
+            Protected Overrides Sub CreateChildTables()
+                Call (New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me))
+                Call (New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me))
+            End Sub
+
+            ''' <summary>
+            ''' Both arguments are ignored. Every call returns a new top-level view over this same
+            ''' table.
+            ''' </summary>
+            Public Overrides Function CreateView(parentRelation As ObroFen.Data.ModelRelation, parentRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelView
+                Return New K496View(CType(Me, K496View.K496Table))
+            End Function
+
+            Public Overrides Function NewRow() As ObroFen.Data.ModelRowBase
+                Return InitRow(New K496Row(Me))
+            End Function
+
+            ''' <summary>
+            ''' Must stay in step with the row type built by NewRow.
+            ''' </summary>
+            Public Overrides ReadOnly Property RowType As System.Type
+                Get
+                    Return GetType(K496Row)
+                End Get
+            End Property
+
+            Public Class K496Row
+                Inherits PO7DataClassLibrary.BaseTypes.P6.K496.K496View.K496Table.K496Row
+
+                Public Sub New(table As K496View.K496Table)
+                    MyBase.New(table)
+                End Sub
+
+            End Class
+        End Class
+#End Region
+
+#Region "Modeldef-generiertes RowView"
+        Partial Public Class K496RowView
+            Inherits PO7DataClassLibrary.BaseTypes.P6.K496.K496View.K496RowView
+
+            Public Sub New(container As K496View, innerRow As PO7DataClassLibrary.P6.K496.K496View.K496Table.K496Row)
+                MyBase.New(container, innerRow)
+            End Sub
+
+        End Class
+#End Region
+    End Class
+
+End Namespace

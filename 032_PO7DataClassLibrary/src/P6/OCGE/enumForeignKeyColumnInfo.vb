@@ -1,0 +1,16 @@
+Option Explicit On
+Option Strict On
+
+Namespace P6.OCGE
+''' <summary>
+''' enumeration for Column Names of the current table.
+''' </summary>
+Public Enum enumForeignKeyColumnInfo
+    ''' <summary>
+    ''' These members match PAGE's in name and order, so PAGE_WSL is 1 in both.
+    ''' </summary>
+    [default] = -1
+    PAGE_TAXANLASSBER
+    PAGE_WSL
+End Enum
+End Namespace

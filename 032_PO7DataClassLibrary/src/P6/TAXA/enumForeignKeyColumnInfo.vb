@@ -1,0 +1,45 @@
+Namespace P6.TAXA
+''' <summary>column info for the foreign key onto tables</summary>
+Public Enum enumForeignKeyColumnInfo
+    ''' <summary>
+    ''' Set to -1 so it never equals a column. An unassigned variable holds 0, which is
+    ''' TAXA_ABRCODEIDBER.
+    ''' </summary>
+    [default] = -1
+    TAXA_ABRCODEIDBER
+    TAXA_AKTABRSTUFE
+    TAXA_AKTIONDTIDBER
+    TAXA_AKTIONUIDIDBER
+    TAXA_BEASTATUS
+    TAXA_BMERKMADRSIDBER
+    TAXA_BMERKMIDBER
+    TAXA_BTRCODEIDBER
+    TAXA_FAKTORIDBER
+    TAXA_FLLIDBER
+    TAXA_FREMDWBTRIDBER
+    TAXA_FREMDWSLIDBER
+    TAXA_IDCODEIDBER
+    TAXA_LZTAKTIONID
+    TAXA_LZTAKTIONUID
+    TAXA_LZTREAKTIONID
+    TAXA_LZTREAKTIONUID
+    TAXA_NAMEAGANID
+    TAXA_NEXTAKTIONID
+    TAXA_REAKTIONDTIDBER
+    TAXA_REAKTIONUIDIDBER
+    TAXA_RGWBTRIDBER
+    TAXA_SONSTDTIDBER
+    TAXA_TAXANLASS
+    TAXA_TAXLDSL
+    TAXA_TAXZHLÜBERPERS
+    TAXA_UIDBEAIDBER
+    TAXA_UZ
+    TAXA_WFAKTORNACHEUROIDBER
+    TAXA_WFAKTORVONEUROIDBER
+    TAXA_WKURSNACHEUROIDBER
+    ''' <summary>
+    ''' Last of 32 implicit values, so this is 31.
+    ''' </summary>
+    TAXA_WKURSVONEUROIDBER
+End Enum
+End Namespace

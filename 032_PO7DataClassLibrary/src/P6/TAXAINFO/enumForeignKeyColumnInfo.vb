@@ -1,0 +1,42 @@
+Namespace P6.TAXAINFO
+''' <summary>column info for the foreign key onto tables</summary>
+Public Enum enumForeignKeyColumnInfo
+    ''' <summary>
+    ''' Same names and values as the TAXA enum, but a separate type. Converting needs a cast, and
+    ''' the values agree only while both lists keep one order.
+    ''' </summary>
+    [default] = -1
+    TAXA_ABRCODEIDBER
+    TAXA_AKTABRSTUFE
+    TAXA_AKTIONDTIDBER
+    TAXA_AKTIONUIDIDBER
+    TAXA_BEASTATUS
+    TAXA_BMERKMADRSIDBER
+    TAXA_BMERKMIDBER
+    TAXA_BTRCODEIDBER
+    TAXA_FAKTORIDBER
+    TAXA_FLLIDBER
+    TAXA_FREMDWBTRIDBER
+    TAXA_FREMDWSLIDBER
+    TAXA_IDCODEIDBER
+    TAXA_LZTAKTIONID
+    TAXA_LZTAKTIONUID
+    TAXA_LZTREAKTIONID
+    TAXA_LZTREAKTIONUID
+    TAXA_NAMEAGANID
+    TAXA_NEXTAKTIONID
+    TAXA_REAKTIONDTIDBER
+    TAXA_REAKTIONUIDIDBER
+    TAXA_RGWBTRIDBER
+    TAXA_SONSTDTIDBER
+    TAXA_TAXANLASS
+    TAXA_TAXLDSL
+    TAXA_TAXZHLÜBERPERS
+    TAXA_UIDBEAIDBER
+    TAXA_UZ
+    TAXA_WFAKTORNACHEUROIDBER
+    TAXA_WFAKTORVONEUROIDBER
+    TAXA_WKURSNACHEUROIDBER
+    TAXA_WKURSVONEUROIDBER
+End Enum
+End Namespace

@@ -1,0 +1,30 @@
+Namespace PI.BIBL
+''' <summary>column info for the foreign key onto tables</summary>
+Public Enum enumForeignKeyColumnInfo
+    [default] = -1
+    BIBL_BIBLDS
+    BIBL_GRUPPENIDBER
+    BIBLST01_TXTID
+    BIBLST02_REFCONTEXT
+    BIBLST02_REFID
+    BIBLST03_CLASSIFICATION_ID
+    BIBLST04_UDID
+    BIBLST05_ADRSFUNCTION
+    BIBLST05_ADRSID
+    BIBLST06_SIGNKIND
+    BIBLST06_SIGNTYPE
+    BIBLST08_COMBOBOXDEF
+    BIBLST08_COMBOVARFIELD
+    BIBLST09_FAMAPLAND
+    BIBLST10_LEGALCODE
+    ''' <summary>
+    ''' Sits after the ST10 entries, so its value is 15, not next to BIBLST03_CLASSIFICATION_ID at
+    ''' 5.
+    ''' </summary>
+    BIBLST03ST01_CLASS_BER
+    BIBLST07ST01_DOCID
+    BIBLST09ST01_FAMPUBLAND
+    BIBLST09ST02_FAMPRIOLAND
+    BIBLST10ST01_LEGALID
+End Enum
+End Namespace

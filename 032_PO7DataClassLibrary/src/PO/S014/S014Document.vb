@@ -1,0 +1,165 @@
+Imports System.Windows.Threading
+
+Imports ObroFen.Data.Specialized.Interfaces
+Imports ObroFen.ComponentModel
+Imports ObroFen.Data
+
+Imports PO7DataClassLibrary.BaseTypes.PO
+
+Namespace PO.S014
+  <ModelDocument("PO.S014")> _
+  Public Class S014Document
+    Inherits BaseTypes.PO.S014.S014Document
+    Implements IGUIDataEnvironment
+
+    '#$CONDITIONAL_HOOKS
+
+    Private _Dispatcher As Dispatcher = ModelDocument.GetDispatcher
+
+    Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+      Return New GUIMetadataEnvironment(Me)
+    End Function
+
+    Protected Overrides Function CreateMainRowContainer() As ModelRowContainer
+      '#$BEGIN SUBCLASS
+      Return New S014View(Me)
+    End Function
+
+    ''' <summary>
+    ''' Backed by a field initializer that runs right after the base constructor. It is never
+    ''' reassigned here, so callers always get the same Dispatcher for this document.
+    ''' </summary>
+    Public ReadOnly Property Dispatcher() As Dispatcher Implements IGUIDataEnvironment.Dispatcher
+      Get
+        Return _Dispatcher
+      End Get
+    End Property
+
+    Public Overrides ReadOnly Property IsGUICompatible() As Boolean
+      Get
+        Return True
+      End Get
+    End Property
+
+    Public Sub New()
+      Call MyBase.New()
+    End Sub
+  End Class
+
+  Public Partial Class S014View
+    Inherits BaseTypes.PO.S014.S014View
+
+    ''' <summary>
+    ''' Each call builds a fresh S014Table, so the main container from CreateMainRowContainer never
+    ''' shares a table with another view.
+    ''' </summary>
+    Public Sub New(ByVal document As S014Document)
+      Call Me.New(New S014Table(document))
+    End Sub
+
+
+    '#$CONDITIONAL_HOOKS
+
+    Public Sub New(ByVal mt As S014Table)
+      MyBase.New(mt)
+    End Sub
+
+    Public Sub New(ByVal parentRow As S014RowView, ByVal relation As ModelRelation)
+      MyBase.New(parentRow, relation)
+    End Sub
+    Public Sub New(ByVal parentRow As S014Table.S014Row, ByVal relation As ModelRelation)
+      MyBase.New(parentRow, relation)
+    End Sub
+
+    Public Overrides ReadOnly Property IsGUICompatible() As Boolean
+      Get
+        Return True
+      End Get
+    End Property
+
+    '#$BEGIN SUBCLASS
+    Protected Overrides Function NewRow(ByVal innerRow As Data.ModelRowBase) As Data.ModelRowBase
+      ' CType throws InvalidCastException if innerRow is not an S014Row, and a Nothing innerRow
+      ' passes through as Nothing.
+      Return New S014RowView(Me, CType(innerRow, S014Table.S014Row))
+    End Function
+
+    Public Overrides ReadOnly Property RowType() As Type
+      Get
+        Return GetType(S014RowView)
+      End Get
+    End Property
+
+    Partial Public Class S014Table
+      Inherits BaseTypes.PO.S014.S014View.S014Table
+
+      '#$BEGIN SHARED
+
+      Protected Sub New()
+        MyBase.New()
+      End Sub
+
+      Public Sub New(ByVal document As S014Document)
+        MyBase.New(document)
+      End Sub
+
+      Public Overrides Function Clone() As Data.ModelTable
+        Return Me.InitClone(New S014Table)
+      End Function
+
+      ''' <summary>
+      ''' Both child tables are linked only through the Me argument, because the references are
+      ''' dropped here.
+      ''' </summary>
+      Protected Overrides Sub CreateChildTables()
+        Call New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Call New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+      End Sub
+
+      ''' <summary>
+      ''' Both arguments are ignored. The result is always a view over the whole table, whatever
+      ''' relation or parent row is passed.
+      ''' </summary>
+      Public Overrides Function CreateView(ByVal parentRelation As Data.ModelRelation, ByVal parentRow As Data.ModelRowBase) As Data.ModelView
+        Return New S014View(Me)
+      End Function
+
+      Public Overrides Function NewRow() As Data.ModelRowBase
+        Return Me.InitRow(New S014Row(Me))
+      End Function
+
+      Public Overrides ReadOnly Property RowType() As Type
+        Get
+          Return GetType(S014Row)
+        End Get
+      End Property
+
+      Partial Public Class S014Row
+        Inherits BaseTypes.PO.S014.S014View.S014Table.S014Row
+
+        '#$BEGIN COMMON
+
+        Public Sub New(ByVal table As S014Table)
+          MyBase.New(table)
+        End Sub
+        '#$END COMMON
+
+      End Class
+
+    End Class
+
+    '#$BEGIN SUBCLASS
+    Partial Public Class S014RowView
+      Inherits BaseTypes.PO.S014.S014View.S014RowView
+
+      '#$BEGIN COMMON
+
+      Public Sub New(ByVal container As S014View, ByVal innerRow As S014Table.S014Row)
+        MyBase.New(container, innerRow)
+      End Sub
+
+      '#$END COMMON
+
+    End Class
+  End Class
+End Namespace

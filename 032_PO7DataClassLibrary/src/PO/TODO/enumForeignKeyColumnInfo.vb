@@ -1,0 +1,21 @@
+Namespace PO.TODO
+''' <summary>column info for the foreign key onto tables</summary>
+Public Enum enumForeignKeyColumnInfo
+    [default] = -1
+    TODO_AKTSTATUS
+    TODO_AKTSTATUSUSER
+    TODO_AUFWANDUSER
+    TODO_KATEG
+    TODO_PRIORITAET
+    TODOST01_STATUS
+    TODOST01_STATUSUSER
+    TODOST02_AUFWUSER
+    TODOST03_TXTID
+    TODOST04_COMBOBOXDEF
+    TODOST04_COMBOVARFIELD
+    TODOST05_ADRSID
+    TODOST06_COMMENTUSER
+    TODOST07_SUBSTATUS
+    TODOST05ST01_PERSFNCT
+End Enum
+End Namespace

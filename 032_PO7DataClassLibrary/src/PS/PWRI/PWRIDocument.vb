@@ -1,0 +1,63 @@
+Imports System.ComponentModel
+Imports System.Windows.Threading
+Imports ObroFen.Data
+Imports ObroFen.Data.Specialized
+Imports ObroFen.Data.Specialized.Interfaces
+Imports ObroFen.ComponentModel
+
+
+Namespace PS.PWRI
+''' <summary>
+''' Registers this class under the key "PS.PWRI".
+''' </summary>
+<ModelDocumentAttribute("PS.PWRI")> _
+  Public Class PWRIDocument
+      Inherits BaseTypes.PS.PWRI.PWRIDocument
+    Implements IGUIDataEnvironment
+
+
+#Region "FIELDS"
+
+    ''' <summary>
+    ''' Captured once, when the document is constructed, and returned unchanged by Dispatcher.
+    ''' </summary>
+    Private _Dispatcher As Dispatcher = ModelDocument.GetDispatcher()
+
+#End Region
+
+#Region "FUNCTIONS"
+
+    Public Overrides Function CreateMetadataEnvironment() As IDataEnvironment
+
+      Return New GUIMetadataEnvironment(Me)
+
+    End Function
+
+    ''' <summary>
+    ''' The main container is a top-level PWRIView over a fresh PWRITable.
+    ''' </summary>
+    Protected Overrides Function CreateMainRowContainer() As ModelRowContainer
+
+      Return New PWRIView(Me)
+
+    End Function
+
+#End Region
+
+#Region "PROPERTIES"
+
+    Public ReadOnly Property Dispatcher As Dispatcher Implements IGUIDataEnvironment.Dispatcher
+      Get
+        Return _Dispatcher
+      End Get
+    End Property
+    Public Overrides ReadOnly Property IsGUICompatible As Boolean
+      Get
+        Return True
+      End Get
+    End Property
+#End Region
+
+  End Class
+
+End Namespace

@@ -1,0 +1,165 @@
+Imports ObroFen
+Imports ObroFen.Data
+Imports ObroFen.Data.Specialized
+
+Imports PO7DataClassLibrary.BaseTypes
+Imports PO7DataClassLibrary.BaseTypes.PS.USERPSWD
+Namespace PS.USERPSWD
+''' <summary>
+''' Strongly typed view over the first status table. It can be opened over the whole table, under a
+''' parent account row, or under one of its own rows.
+''' </summary>
+Public Class USERPSWDST01View
+    Inherits PO7DataClassLibrary.BaseTypes.PS.USERPSWD.USERPSWDST01View
+
+#Region "P-Constructors"
+    Public Sub New(ByVal mt As USERPSWDST01Table)
+        MyBase.New(mt)
+    End Sub
+
+    Public Sub New(ByVal parentRow As PO7DataClassLibrary.PS.USERPSWD.USERPSWDView.USERPSWDRowView, ByVal relation As ModelRelation)
+        MyBase.New(parentRow, relation)
+    End Sub
+
+    Public Sub New(ByVal parentRow As PO7DataClassLibrary.PS.USERPSWD.USERPSWDView.USERPSWDTable.USERPSWDRow, ByVal relation As ModelRelation)
+        MyBase.New(parentRow, relation)
+    End Sub
+
+    Public Sub New(ByVal parentRow As USERPSWDST01RowView, ByVal relation As ModelRelation)
+        MyBase.New(parentRow, relation)
+    End Sub
+
+    Public Sub New(ByVal parentRow As USERPSWDST01Table.USERPSWDST01Row, ByVal relation As ModelRelation)
+        MyBase.New(parentRow, relation)
+    End Sub
+#End Region
+
+#Region "P-View Overridables"
+    ''' <summary>
+    ''' Returns True so the view offers editable rows to the user interface.
+    ''' </summary>
+    Public Overrides ReadOnly Property IsGUICompatible() As Boolean
+        Get
+            Return True
+        End Get
+    End Property
+
+    Protected Overrides Function NewRow(ByVal innerRow As ModelRowBase) As ModelRowBase
+        ' CType throws InvalidCastException unless innerRow is a USERPSWDST01Row or Nothing.
+        Return New USERPSWDST01RowView(Me, CType(innerRow, USERPSWDST01Table.USERPSWDST01Row))
+    End Function
+
+    ''' <summary>
+    ''' Must name the type that NewRow wraps rows in. Keep the two in step.
+    ''' </summary>
+    Public Overrides ReadOnly Property RowType() As System.Type
+        Get
+            Return GetType(USERPSWDST01RowView)
+        End Get
+    End Property
+#End Region
+
+#Region "P-InnerTable Strong"
+    ''' <summary>
+    ''' Shadows hides the base nested table of the same name, so this name resolves to the strong
+    ''' type inside this view.
+    ''' </summary>
+    Public Shadows Class USERPSWDST01Table
+        Inherits PO7DataClassLibrary.BaseTypes.PS.USERPSWD.USERPSWDST01View.USERPSWDST01Table
+
+#Region "P-DefaultConstructor"
+        ''' <summary>
+        ''' Empty and protected. Clone uses it to get a blank instance for InitClone.
+        ''' </summary>
+        Protected Sub New()
+
+        End Sub
+#End Region
+
+#Region "P-ParentChildrenConstructor"
+
+        ''' <summary>
+        ''' The table is created under the account table, which is its parent.
+        ''' </summary>
+        Public Sub New(ByVal parentTable As PO7DataClassLibrary.PS.USERPSWD.USERPSWDView.USERPSWDTable)
+            MyBase.New(parentTable)
+        End Sub
+
+#End Region
+
+#Region "P-Public Overridables"
+        Public Overrides Function Clone() As ObroFen.Data.ModelTable
+            Return InitClone(New USERPSWDST01Table)
+        End Function
+
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            ' With no parent row, the view spans every row of this table and parentRelation is not
+            ' used.
+            If (parentRow Is Nothing) Then
+                Return New USERPSWDST01View(Me)
+            ElseIf (TypeOf parentRow Is PO7DataClassLibrary.PS.USERPSWD.USERPSWDView.USERPSWDRowView) Then
+                Return New USERPSWDST01View(CType(parentRow, PO7DataClassLibrary.PS.USERPSWD.USERPSWDView.USERPSWDRowView), parentRelation)
+            ElseIf (TypeOf parentRow Is PO7DataClassLibrary.PS.USERPSWD.USERPSWDView.USERPSWDTable.USERPSWDRow) Then
+                Return New USERPSWDST01View(CType(parentRow, PO7DataClassLibrary.PS.USERPSWD.USERPSWDView.USERPSWDTable.USERPSWDRow), parentRelation)
+            ElseIf (TypeOf parentRow Is USERPSWDST01View.USERPSWDST01RowView) Then
+                Return New USERPSWDST01View(CType(parentRow, USERPSWDST01View.USERPSWDST01RowView), parentRelation)
+            ElseIf (TypeOf parentRow Is USERPSWDST01View.USERPSWDST01Table.USERPSWDST01Row) Then
+                Return New USERPSWDST01View(CType(parentRow, USERPSWDST01View.USERPSWDST01Table.USERPSWDST01Row), parentRelation)
+            Else
+                ' Any other parent type is passed to the base implementation unchanged.
+                Return MyBase.CreateView(parentRelation, parentRow)
+            End If
+        End Function
+
+        Public Overrides Function NewRow() As ModelRowBase
+            ' MyBase.InitRow is called explicitly, so base initialisation still runs if InitRow is
+            ' overridden in this class.
+            Return MyBase.InitRow(New USERPSWDST01Row(Me))
+        End Function
+
+        Public Overrides ReadOnly Property RowType() As System.Type
+            Get
+                Return GetType(USERPSWDST01Row)
+            End Get
+        End Property
+#End Region
+
+#Region "P-Row Strong"
+        Public Class USERPSWDST01Row
+            Inherits PO7DataClassLibrary.BaseTypes.PS.USERPSWD.USERPSWDST01View.USERPSWDST01Table.USERPSWDST01Row
+
+#Region "P-ParentChildrenConstructor"
+            Public Sub New(ByVal table As USERPSWDST01Table)
+                MyBase.New(table)
+            End Sub
+
+#End Region
+
+        End Class
+
+#End Region
+
+    End Class
+#End Region
+
+#Region "P-Row View Strong"
+    Public Class USERPSWDST01RowView
+
+        Inherits PO7DataClassLibrary.BaseTypes.PS.USERPSWD.USERPSWDST01View.USERPSWDST01RowView
+
+#Region "P-MustOverride Overridables"
+        ''' <summary>
+        ''' Container and inner row are both strong types, so a row view cannot wrap a row of
+        ''' another sub-table.
+        ''' </summary>
+        Public Sub New(ByVal container As USERPSWDST01View, ByVal innerRow As USERPSWDST01Table.USERPSWDST01Row)
+            MyBase.New(container, innerRow)
+        End Sub
+
+#End Region
+
+    End Class
+#End Region
+
+End Class
+End Namespace

@@ -1,0 +1,102 @@
+Namespace PS.USERPSWD
+''' <summary>
+''' Typed view over the USERPSWDST11 sub-table of a USERPSWD record. CreateView chooses among the
+''' four parent-row constructors below by the parent row's type.
+''' </summary>
+Public Class USERPSWDST11View : Inherits BaseTypes.PS.USERPSWD.USERPSWDST11View
+    Public Sub New(ByVal mt As USERPSWDST11View.USERPSWDST11Table)
+        MyBase.New(mt)
+    End Sub
+
+    Public Overrides ReadOnly Property IsGUICompatible() As Boolean
+        Get
+            Return True
+        End Get
+    End Property
+
+    Public Sub New(ByVal parentRow As USERPSWDView.USERPSWDRowView, ByVal relation As ObroFen.Data.ModelRelation)
+        MyBase.New(parentRow, relation)
+    End Sub
+
+    Public Sub New(ByVal parentRow As USERPSWDView.USERPSWDTable.USERPSWDRow, ByVal relation As ObroFen.Data.ModelRelation)
+        MyBase.New(parentRow, relation)
+    End Sub
+
+    Public Sub New(ByVal parentRow As USERPSWDST11View.USERPSWDST11RowView, ByVal relation As ObroFen.Data.ModelRelation)
+        MyBase.New(parentRow, relation)
+    End Sub
+
+    Public Sub New(ByVal parentRow As USERPSWDST11View.USERPSWDST11Table.USERPSWDST11Row, ByVal relation As ObroFen.Data.ModelRelation)
+        MyBase.New(parentRow, relation)
+    End Sub
+
+    ''' <summary>
+    ''' DirectCast throws InvalidCastException if the inner row is not a USERPSWDST11Row, so only
+    ''' rows made by USERPSWDST11Table can be wrapped here.
+    ''' </summary>
+    Protected Overrides Function NewRow(ByVal innerRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelRowBase
+        Return New USERPSWDST11RowView(Me, DirectCast(innerRow, USERPSWDST11Table.USERPSWDST11Row))
+    End Function
+
+    Public Overrides ReadOnly Property RowType() As Type
+        Get
+            Return GetType(USERPSWDST11RowView)
+        End Get
+    End Property
+
+    Public Class USERPSWDST11Table : Inherits BaseTypes.PS.USERPSWD.USERPSWDST11View.USERPSWDST11Table
+        ''' <summary>
+        ''' Parameterless so that Clone can create an empty instance for InitClone to fill.
+        ''' </summary>
+        Protected Sub New()
+        End Sub
+
+        Public Sub New(ByVal parentTable As USERPSWDView.USERPSWDTable)
+            MyBase.New(parentTable)
+        End Sub
+
+        Public Overrides Function Clone() As ObroFen.Data.ModelTable
+            Return InitClone(New USERPSWDST11Table())
+        End Function
+
+        ''' <summary>
+        ''' With no parent row, the view covers the whole table. Otherwise the parent's concrete
+        ''' type picks the constructor, and any other type is left to the base class.
+        ''' </summary>
+        Public Overrides Function CreateView(ByVal parentRelation As ObroFen.Data.ModelRelation, ByVal parentRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelView
+            If parentRow Is Nothing Then Return New USERPSWDST11View(Me)
+            If TypeOf parentRow Is USERPSWDView.USERPSWDRowView Then Return New USERPSWDST11View(DirectCast(parentRow, USERPSWDView.USERPSWDRowView), parentRelation)
+            If TypeOf parentRow Is USERPSWDView.USERPSWDTable.USERPSWDRow Then Return New USERPSWDST11View(DirectCast(parentRow, USERPSWDView.USERPSWDTable.USERPSWDRow), parentRelation)
+            If TypeOf parentRow Is USERPSWDST11View.USERPSWDST11RowView Then Return New USERPSWDST11View(DirectCast(parentRow, USERPSWDST11View.USERPSWDST11RowView), parentRelation)
+            If TypeOf parentRow Is USERPSWDST11View.USERPSWDST11Table.USERPSWDST11Row Then Return New USERPSWDST11View(DirectCast(parentRow, USERPSWDST11View.USERPSWDST11Table.USERPSWDST11Row), parentRelation)
+            Return MyBase.CreateView(parentRelation, parentRow)
+        End Function
+
+        ''' <summary>
+        ''' InitRow runs on each new typed row before it is returned; rows created with New alone
+        ''' skip it.
+        ''' </summary>
+        Public Overrides Function NewRow() As ObroFen.Data.ModelRowBase
+            Return InitRow(New USERPSWDST11Row(Me))
+        End Function
+
+        Public Overrides ReadOnly Property RowType() As Type
+            Get
+                Return GetType(USERPSWDST11Row)
+            End Get
+        End Property
+
+        Public Class USERPSWDST11Row : Inherits BaseTypes.PS.USERPSWD.USERPSWDST11View.USERPSWDST11Table.USERPSWDST11Row
+            Public Sub New(ByVal table As USERPSWDST11Table)
+                MyBase.New(table)
+            End Sub
+        End Class
+    End Class
+
+    Public Class USERPSWDST11RowView : Inherits BaseTypes.PS.USERPSWD.USERPSWDST11View.USERPSWDST11RowView
+        Public Sub New(ByVal container As USERPSWDST11View, ByVal innerRow As PS.USERPSWD.USERPSWDST11View.USERPSWDST11Table.USERPSWDST11Row)
+            MyBase.New(container, innerRow)
+        End Sub
+    End Class
+End Class
+End Namespace

@@ -1,0 +1,77 @@
+Imports System.Reflection
+Imports ObroFen.ComponentModel
+Imports ObroFen.ComponentModel.Server
+Imports ObroFen.Data.Specialized
+
+Namespace Runtime
+Public Class ModelDocumentTypeProvider
+
+#Region " private "
+
+  ''' <summary>
+  ''' Client and server results have separate caches because the same code maps to different classes
+  ''' on each side.
+  ''' </summary>
+  Private Shared ReadOnly _modelDocumentTypes As New Dictionary(Of String, Type)
+  Private Shared ReadOnly _modelDocumentTypesServer As New Dictionary(Of String, Type)
+
+  Private Shared ReadOnly _syncObject As New Object
+
+#End Region ' private
+
+#Region " public "
+
+#Region " static "
+  Public Shared Function [GetType](ByVal context As String, Optional ByVal forServer As Boolean = False) As Type
+
+    Dim coll = If(forServer, _modelDocumentTypesServer, _modelDocumentTypes)
+    Dim res As Type = Nothing
+
+    ' One lock covers both the lookup and the reflection scan. Dictionary is not safe for a write
+    ' during other reads, and two callers racing on a new code would both call Add and the second
+    ' would throw.
+    SyncLock _syncObject
+      ' context must not be Nothing, because TryGetValue throws on a null key.
+      If Not coll.TryGetValue(context, res) Then
+        res = FindType(context, forServer)
+        ' polymorph types
+        If res Is Nothing Then
+          res = If(forServer, GetType(ObroFen.Data.Specialized.Server.UniversalDocument), GetType(ObroFen.Data.Specialized.UniversalDocument))
+        End If
+        If Not res Is Nothing Then
+          coll.Add(context, res)
+        End If
+      End If
+    End SyncLock
+
+    Return res
+  End Function
+#End Region
+
+#Region " private "
+  Private Shared Function FindType(ByVal context As String, ByVal forServer As Boolean) As Type
+    Select Case context
+      Case "GS.INFI", "PS.LIST"
+        Return If(forServer, GetType(BaseTypes.Runtime.ListDocument), GetType(ListDocument))
+      Case Else
+        Dim documentAttributeType As Type = If(forServer, GetType(ObroFen.ComponentModel.Server.ModelDocumentAttribute), GetType(ObroFen.ComponentModel.ModelDocumentAttribute))
+        For Each inputType In System.Reflection.Assembly.GetExecutingAssembly.GetTypes
+          If GetType(ObroFen.Data.Specialized.ModelDocument).IsAssignableFrom(inputType) Then
+            ' Passing False means an attribute declared only on a base class does not match.
+            Dim attributes() As Object = inputType.GetCustomAttributes(documentAttributeType, False)
+            For Each attrib As ObroFen.ComponentModel.BaseModelDocumentAttribute In attributes
+              If attrib.ContainsContext(context) Then
+                ' The first matching type found in this assembly wins.
+                Return inputType
+              End If
+            Next
+          End If
+        Next
+        Return Nothing
+    End Select
+  End Function
+#End Region
+
+#End Region ' public
+End Class
+End Namespace

@@ -1,0 +1,1 @@
+Imports PO7DataClassLibrary.BaseTypes.PS.USERPSWD
