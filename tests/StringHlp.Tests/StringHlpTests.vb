@@ -1,0 +1,47 @@
+Imports Xunit
+
+Public Class StringHlpTests
+
+    <Fact>
+    Public Sub CalcDate_AppliesStepsLeftToRight()
+        Dim baseDate As New DateTime(2024, 3, 1)
+        Assert.Equal(New DateTime(2024, 3, 31), StringHelper.CalcDate(baseDate, "+1M-1D"))
+        Assert.Equal(New DateTime(2024, 3, 29), StringHelper.CalcDate(baseDate, "-1D+1M"))
+        Assert.Equal(DateTime.Today.AddDays(-3), StringHelper.CalcDate("-3"))
+        ' A term that is not a formula leaves the base date unchanged.
+        Assert.Equal(baseDate, StringHelper.CalcDate(baseDate, "+x"))
+    End Sub
+
+    <Fact>
+    Public Sub DivideParams_KeepsBracketedSeparators()
+        Dim s As String = "a,(b,c),d"
+        Assert.Equal({"a", "(b,c)", "d"}, StringHelper.DivideParams(s, ","c, {"(", ")"}))
+    End Sub
+
+    <Fact>
+    Public Sub VB6Formatter_FormatsDatesAndNumbers()
+        Dim d As New DateTime(2024, 3, 5, 9, 7, 30)
+        Assert.Equal("2024-03-05", VB6Formatter.Format(d, "yyyy-mm-dd"))
+        Assert.Equal("09:07:30", VB6Formatter.Format(d, "hh:mm:ss"))
+        Assert.Equal((1234.5).ToString("#,##0.00"), VB6Formatter.Format(1234.5, "#,##0.00"))
+    End Sub
+
+    <Fact>
+    Public Sub StringNode_StoresAndRebuildsValues()
+        Dim node As New StringNode("NAME", "a<b")
+        node("CITY", 1) = "Bern"
+        Assert.Equal(2, node.InnerValueCount("CITY"))
+        Dim copy As New StringNode(node.ToString())
+        Assert.Equal("a<b", copy("NAME"))
+        Assert.Equal("Bern", copy("CITY", 1))
+        Assert.Equal("", copy("CITY"))
+        Assert.Null(copy("MISSING"))
+    End Sub
+
+    <Fact>
+    Public Sub Translation_ReplacesCharactersAndWords()
+        Assert.Equal("Strasse aeu", New Translation("ßäü", "ss", "ae", "u").Replace("Straße äü"))
+        Dim words As New Translation({"cat", "dog"}, {"dog", "cat"})
+        Assert.Equal("dog chases cat", words.Replace("cat chases dog"))
+    End Sub
+End Class
