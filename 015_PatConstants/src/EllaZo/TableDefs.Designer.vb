@@ -2,54 +2,11 @@ Option Strict Off
 Option Explicit On
 
 Imports PatConstants
-Namespace Global.EllaZo
 Partial Public Class TableDefs
     Inherits Global.System.Data.DataSet
     
     Partial Public Class FIELDINFOREQUESTDataTable
         Inherits Global.System.Data.TypedTableBase(Of FIELDINFOREQUESTRow)
-        
-        Private columnNODEVALUE As Global.System.Data.DataColumn
-        
-        Private columnVIEWHANDLE As Global.System.Data.DataColumn
-        
-        Private columnQMODE As Global.System.Data.DataColumn
-        
-        Private columnINFOCONDPARAM As Global.System.Data.DataColumn
-        
-        Private columnROWIDENTIFIER As Global.System.Data.DataColumn
-        
-        Private columnCOLUMNNAME As Global.System.Data.DataColumn
-        
-        Private columnINFOCONTEXT As Global.System.Data.DataColumn
-        
-        Private columnBASECONTEXT As Global.System.Data.DataColumn
-        
-        Private columnBASEFIRM As Global.System.Data.DataColumn
-        
-        Private columnBASEPKEY As Global.System.Data.DataColumn
-        
-        Private columnREADONLY As Global.System.Data.DataColumn
-        
-        Private columnOBJECTIDENTIFIER As Global.System.Data.DataColumn
-        
-        Private columnFIELDINFOTYPE As Global.System.Data.DataColumn
-        
-        Private columnTAG As Global.System.Data.DataColumn
-        
-        Private columnSELECTEDPKEYS As Global.System.Data.DataColumn
-        
-        Private columnMULTISELECT As Global.System.Data.DataColumn
-        
-        Private columnUNIQUE As Global.System.Data.DataColumn
-        
-        Private columnHIDDEN As Global.System.Data.DataColumn
-        
-        Private columnGETLISTDIRECTLY As Global.System.Data.DataColumn
-        
-        Private columnPKEYBEZFILTER As Global.System.Data.DataColumn
-        
-        Private columnOPENINNEWTAB As Global.System.Data.DataColumn
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Event FIELDINFOREQUESTRowDeleted As FIELDINFOREQUESTRowChangeEventHandler
@@ -308,18 +265,6 @@ Partial Public Class TableDefs
     Partial Public Class FILEUPLOADDataTable
         Inherits Global.System.Data.TypedTableBase(Of FILEUPLOADRow)
         
-        Private columnGUID As Global.System.Data.DataColumn
-        
-        Private columnCHUNKNR As Global.System.Data.DataColumn
-        
-        Private columnFILENAME As Global.System.Data.DataColumn
-        
-        Private columnOFFSET As Global.System.Data.DataColumn
-        
-        Private columnCHUNK As Global.System.Data.DataColumn
-        
-        Private columnHASH As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub New()
@@ -441,4 +386,3 @@ Partial Public Class TableDefs
     End Class
     
 End Class
-End Namespace

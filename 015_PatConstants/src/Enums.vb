@@ -1,0 +1,1303 @@
+' The PatConstants enums that the parts use: members as the callers name them, values where the code shows them.
+Option Strict Off
+Option Explicit On
+
+Public Enum enumReturnCode
+    OK = 0
+    NoConnection = -102
+    NotConnected = -10055
+    ERRORCODE_UNSPECIFIED = -255
+    NoInternetConnection = 1
+    success = 2
+    internalServerError = 3
+    clientToOldOrIncompatible = 4
+    userPasswordWillExpire = 5
+    thisCrmPasswordMustBeChanged = 6
+    securityAuthenticationNotAllowed = 7
+    securityAuthenticationInvalid = 8
+    unknown = 9
+    internalError = 10
+    CURRENT_APPLICATIONSERVER_NOT_UP = 11
+    NoError = 12
+    CommFailed = 13
+    SrvErrNoMatch = 14
+    SrvErrNoUniqueMatch = 15
+    errUndefinedConnectionError = 16
+    errServerConnectionNoResponse = 17
+    errServerNotInstalled = 18
+    errServerAdressNotInstalled = 19
+    Aborted = 20
+    Timeout = 21
+    utcException = 22
+    AuthenticationFailed = 23
+    SessionNotEstablished = 24
+    DatenFehler = 25
+    ObjectNotFound = 26
+    Normal = 27
+    UnknonwError = 28
+    SERVER_SKEYNOTFOUND = 29
+    SERVER_OK = 30
+    ThinClientVersionMismatchNoError = 31
+    ThinClientVersionMismatch = 32
+End Enum
+
+''' <summary>
+''' Kind of a table in a model document (the TableKind overrides of the generated PO7 classes name the members).
+''' </summary>
+Public Enum enumTableKind
+    Undefined = 0
+    View = 1
+    FINoBerTable = 2
+    chart = 3
+    Root = 4
+    Obsolete = 5
+    Mixed = 6
+    TKIND_AUXILIARY = 7
+    TKIND_VIRTUAL = 8
+    ExtensionTable = 9
+    ARRAYWITHPROPERTIES = 10
+    UNKNOWN = 11
+    mtReference = 12
+    DataValuesList = 13
+    DataValuesSingle = 14
+    Master = 15
+    TkUsrStatic = 16
+    TkProtocol = 17
+    TkUsrDynamic = 18
+    SubTable = 19
+    ConstDefault = 20
+    Main = 21
+    UserData = 22
+    T_01_NORMAL = 23
+    FIELDDEFINITION = 24
+    ConfDat = 25
+    MainTable = 26
+    referenceTable = 27
+    LinkTable = 28
+    Model = 29
+    Normal = 30
+    Data = 31
+    VALUE = 32
+    Values = 33
+    normalDataTable = 34
+    ChildTable = 35
+    Table = 36
+    EnidberTable = 37
+    TBData = 38
+    Userdated = 39
+    DetailTable = 40
+    FieldTable = 41
+    Documents = 42
+    ViewTable = 43
+    Standard = 44
+    PatTKMaster = 45
+    PatTKUserdata = 46
+    ModelData = 47
+    tk_PERS = 48
+    SystemTable = 49
+    Regular = 50
+    TASTE_GUI_CONFIGURATOR_STATIC = 51
+    PatSubTable = 52
+    InMemory = 53
+    PersistIfEmpty = 54
+    [interface] = 55
+    embedded = 56
+    UI = 57
+    Inner = 58
+    DERIVED = 59
+    weakTable = 60
+    SubST01Table = 61
+    SubST02Table = 62
+    Child = 63
+    STTable = 64
+    STContainer = 65
+    MultiFunction = 66
+    Specialized = 67
+    cBSEG = 68
+    Customer = 69
+    Ref = 70
+    PO7Table = 71
+    isP61 = 72
+    INPUTDATA = 73
+    tableViewtable = 74
+    DatenObjekt = 75
+    DataObject = 76
+    BaseType = 77
+    PrimaryData = 78
+    List = 79
+    EAT_BereichsTabelle = 80
+    VARIANTDATA = 81
+    Item = 82
+    Klasse = 83
+    BaseView = 84
+    BaseDataCLN = 85
+    TranslationTable = 86
+    Simple_1_1_Table = 87
+    Parent = 88
+    DetailMaskTable = 89
+    MultiRow = 90
+    SingleRow = 91
+    KindList = 92
+    CstTableKindCDXTable = 93
+    DocumentSub = 94
+    Reftable = 95
+    FORM = 96
+    P6_Sub = 97
+    Detail = 98
+    TECHNIQUETABLE = 99
+    BaseProperties = 100
+    BaseLists = 101
+    Child1 = 102
+    ZuordnungsTabelle = 103
+    Definition = 104
+    TDB = 105
+    OneOne = 106
+    ktTable = 107
+    Extension = 108
+    Collection = 109
+    CodeTable = 110
+    aklistobjecttable = 111
+    aklistlinktable = 112
+    Main_Table = 113
+    Sub_Table = 114
+    ttVirtualTable = 115
+    ttVirtualChildTable = 116
+    Fnd56 = 117
+    Fnd56Suchkrit = 118
+    IndividualValueInfo = 119
+    SubRoot = 120
+    ml_Table = 121
+    ml_TSub = 122
+    txtinfo = 123
+    DetailPO7Table = 124
+    PropertyPO7Table = 125
+    t03MainView = 126
+    t04View = 127
+    MT = 128
+    DT = 129
+    V0100 = 130
+    V0200 = 131
+    Peer = 132
+    clsp_BCX = 133
+    oknnBCX = 134
+    ValueTable = 135
+    SingleValue = 136
+    FreeContainer = 137
+    PropertyTable = 138
+    MasterDetail = 139
+    tableWVPosition = 140
+    tableVGPosition = 141
+    Content = 142
+    Language = 143
+    Standard_Detail = 144
+    Common_Detail = 145
+    MicroTable = 146
+    P6DATA_EXTENSIONS = 147
+    P6DATA_EXTENSIONS_DETAIL = 148
+    Child_Table = 149
+    Attribut_table = 150
+    Item2 = 151
+    tkPrimaryTable = 152
+    tkChildTabE = 153
+    ConfigArray = 154
+    StandardAuftrag = 155
+    StandardStamm = 156
+    ChildProperty = 157
+    SecondTable = 158
+    BT_Daten = 159
+    XMLData = 160
+    [SUB] = 161
+    MTM = 162
+    RTTable = 163
+    NoSave = 164
+    Native = 165
+    DomainClass = 166
+    LayoutSection = 167
+    SQLServerBoundTable = 168
+    P6 = 169
+    KindData = 170
+    EFT = 171
+    Selektion = 172
+    Key = 173
+    Undefinded = 174
+    NotCustImportand = 175
+    DataTable = 176
+    BaseTable = 177
+    Rage = 178
+    Context = 179
+    BackupData = 180
+    FI = 181
+    UNVWFLOATTABLE = 182
+    NineFieldPlusPrimaryKey = 183
+    BusinessView = 184
+    DEVTBL_WWWTABLE = 185
+    BV_Table = 186
+    LocalizeAble = 187
+    [Readonly] = 188
+    Dict = 189
+    tkP6 = 190
+    tkP6ID = 191
+    Cascading = 192
+    Children = 193
+    enDefinition = 194
+    ctMasterTable = 195
+    ctDetailTable = 196
+    Document = 197
+    CHR = 198
+    TableView = 199
+    TableViewChild = 200
+    FirstLevelTables = 201
+    ChildStandard = 202
+    Field = 203
+    Base = 204
+    SIMPLEDATATABLE = 205
+    SIMPLEDATALINKEXTTABLE = 206
+    Stored = 207
+    NO_IMAGE_TO_SAVE = 208
+    BaseFactData = 209
+    Label = 210
+    Mapping = 211
+    Displayable = 212
+    PrimaryTable = 213
+    SapEntity = 214
+    DOVE = 215
+    TableB = 216
+    Dictionary = 217
+    InsertUpdate = 218
+    tblCOREData = 219
+    MasterTable = 220
+    BV = 221
+    P6_Formel = 222
+    P6_Standard = 223
+    tkTables = 224
+    datadef = 225
+    SYSTEMTABELLE = 226
+    BASISTABELLE = 227
+    Zwischen1 = 228
+    ValueList = 229
+    TEMPTABLE = 230
+    Nested = 231
+    BaseViewTable = 232
+    Hidden = 233
+    View_Computed = 234
+    DTO = 235
+    tView = 236
+    DisplayOnly = 237
+    SimpleText = 238
+    ParentChild = 239
+    IncludeTable = 240
+    Configuration = 241
+    PatTable = 242
+    OneToOne = 243
+    TKAutonomicMaster = 244
+    TKAutonomicDetail = 245
+    [Partial] = 246
+    None = 247
+    Draft = 248
+    T1 = 249
+    Dump = 250
+    RT_TABLE = 251
+    [DEFAULT] = 252
+    TemporaryData = 253
+    CollectionTable = 254
+    IdxTab = 255
+    Q = 256
+    K011Main = 257
+    K011Values = 258
+    HeadSystem = 259
+    use4SearchReplace = 260
+    keyTable = 261
+    [Nothing] = 262
+    SatelliteTable = 263
+    USERDATAPUC = 264
+    NoUserdata = 265
+    ComplexDataGenUserDat = 266
+    A = 267
+    Property_type = 268
+    Compact = 269
+    hstdData = 270
+    RootDataTable = 271
+    po7_Standard_T8MandantspezifischeDatenbank = 272
+    po7_Standard_T8MandantspezifischeViewbezogeneDaten = 273
+    SubTableWeak = 274
+    SubTableStrong = 275
+    Repeat = 276
+    BV_STORTRGAUS = 277
+    BV_STORTRGAUS_DETAIL = 278
+    P6_BaseView = 279
+    P6_BaseBView = 280
+    BaseTypeTable = 281
+    Record = 282
+    Modified = 283
+    tkMD = 284
+    tkCSV = 285
+    [String] = 286
+    PO7Model = 287
+    SeriesGroupTable = 288
+    tkLinkTable = 289
+    RootTable = 290
+    CHILD_C = 291
+    TableKind_PrimaryDataTable = 292
+    TableKind_IndirectRowChildFromUserPBD = 293
+    TK_DOCUMENT = 294
+    TK_ATTRIBUTE = 295
+    PRIMARY_TABLE = 296
+    clsBaseTypes = 297
+    Info = 298
+    Virtual = 299
+    ListTable = 300
+    K6TYPE = 301
+    K6TEXT = 302
+    magicTable = 303
+    Components = 304
+    _base = 305
+    _lookup = 306
+    Repeating = 307
+    PrimaryPO7Table = 308
+    Indexed = 309
+    base_nonmandant = 310
+    references = 311
+    Owner = 312
+    BasicTable = 313
+    RelationTable = 314
+    tableKindEntity = 315
+    tableKindList = 316
+    BaseData = 317
+    SubData = 318
+    tkUndefined = 319
+    tkDetail = 320
+    ttkMasterdata = 321
+    TextTableDB = 322
+    Current = 323
+    DataCustomerDBChild = 324
+    DataCustomerDB = 325
+    Multi = 326
+    Transient = 327
+    IdentityTable = 328
+    InnerUserIdenParentChildTable = 329
+    Column = 330
+    eBaseTable = 331
+    eBaseDataTable = 332
+    tkK499 = 333
+    Pat = 334
+    Cache = 335
+    kNotSet = 336
+    kUserdefinedData = 337
+    Relevant = 338
+    PO7mt = 339
+    PO7dynTab = 340
+    ModelObject = 341
+    ComplexObject = 342
+    VersionView = 343
+    NormalDetailTable = 344
+    EntityTable = 345
+    USERDAT = 346
+    Daten = 347
+    Relation = 348
+    Details = 349
+    tbl_P1_BASE_CAT = 350
+    DYNAMIC = 351
+    werk_ergebnis_Dat = 352
+    KENN_Dat = 353
+    ZUORDIDBER = 354
+    EntityAttributesTable = 355
+    TableKind_MasterData = 356
+    TableKind_ChildTable = 357
+    DICTIONARY_TABLE = 358
+    ADAlone = 359
+    VirtualTable = 360
+    TxtKz = 361
+    SecondLevelTable = 362
+    attachedDataTable = 363
+    PatientenTabelle = 364
+    P6_Main = 365
+    P6_Child = 366
+    OrdinarySegmentHead = 367
+    Mutterhead = 368
+    NormalTable = 369
+    Entity = 370
+    DH = 371
+    Config = 372
+    ZTRGICD = 373
+    Domain = 374
+    Kernel = 375
+    IsMempTable = 376
+    eList = 377
+    KindP6 = 378
+    AuxiliaryTable = 379
+    [Return] = 380
+    MultiRowCount = 381
+    Imc = 382
+    ViewPeer = 383
+    SimpleType = 384
+    Instance = 385
+    Child1N = 386
+    Common = 387
+    StandardTable = 388
+    eReference = 389
+    EntryTable = 390
+    ShareTable = 391
+    DbView = 392
+    DbViewChild = 393
+    UserDataTable = 394
+    ekTableSubTable = 395
+    ekValueTable = 396
+    Struktur = 397
+    Komponente = 398
+    Subdetail = 399
+    FIC = 400
+    tdmora_str = 401
+    TypedView = 402
+    Read = 403
+    AddOn = 404
+    DataStaticValue = 405
+    tabOneFile = 406
+    Views = 407
+    Compounded = 408
+    STD_RGKO = 409
+    Data6 = 410
+    Primary = 411
+    KO = 412
+    Mappingtable = 413
+    Attributes = 414
+    SYSTEM = 415
+    PEERPERSISTED = 416
+    eMtDbObjectTable = 417
+    TDoubleKey = 418
+    importdiclookup = 419
+    SMALL = 420
+    KeyValue = 421
+    Strukturklasse = 422
+    enumTableHistorized = 423
+    ReadonlyDBTable = 424
+    InternalDynamic = 425
+    Primary2 = 426
+    Container = 427
+    Data_Only = 428
+    ITSelf = 429
+    Misc = 430
+    PT = 431
+    RGPO = 432
+    detached = 433
+    CollectiveTable = 434
+    SingleInstanceTable = 435
+    TemporaryTable = 436
+    ParentTable = 437
+    TABLE_QUERY = 438
+    kindIndexTable = 439
+    ModT = 440
+    ParameterTable = 441
+    Dependenttable = 442
+    PrimaryReference = 443
+    ReferenceTextInfos = 444
+    GeneralAdminDataColumnsOnlyTable = 445
+    MasterData = 446
+    PO7DB = 447
+    IndexTable = 448
+    OtherNew = 449
+    concreteSlave = 450
+    DesignWithoutData = 451
+    SubNodeStufe1 = 452
+    BasePatTable = 453
+    BatPlugInTable = 454
+    Persistent = 455
+    DBTable = 456
+    ReportsBase = 457
+    UserDatTable = 458
+    CoreTable = 459
+    TranslateTable = 460
+    LeftTableForField_Row_Detail = 461
+    Child_Tables = 462
+    BaseViewDetail = 463
+    viewtaskcontainer = 464
+    viewtask = 465
+    Standalone = 466
+    PropertiesTable = 467
+    rowLess = 468
+    managed = 469
+    StaticData = 470
+    Lookup = 471
+    ModelView = 472
+    NewEntryTable = 473
+    tkTemp = 474
+    Query = 475
+    EnumTable = 476
+    UserTable = 477
+    SelectTable = 478
+    LinkExtTable = 479
+    TK_ViewTable = 480
+    TK_DataTable = 481
+    Rectangle = 482
+    tkView = 483
+    InnerLines = 484
+    InnerBase = 485
+    subjoined = 486
+    TY_VALUE = 487
+    FSet = 488
+    Usercontrol = 489
+    ChildOfEntity = 490
+    ChildOfModule = 491
+    TKStandard = 492
+    P6Model = 493
+    DCTypeTable = 494
+    VGAR = 495
+    Complex = 496
+    Logical = 497
+    Kost = 498
+    eDerived = 499
+    tk_raw = 500
+    VocabularyTable = 501
+    virtualdependent = 502
+    STAMMDATEN = 503
+    AttributeTable = 504
+    VZDF = 505
+    NoInfo = 506
+    Tool = 507
+    TableKindDetail = 508
+    TableKindTyped = 509
+    PrimärSatz = 510
+    Properties = 511
+    BasisTabelleLangText = 512
+    BasisTabelleZiel = 513
+    DescriptionTable = 514
+    BC_DOC = 515
+    BC_TABLE = 516
+    Text = 517
+    DataChild = 518
+    Joined = 519
+    IndexData = 520
+    ptMultiRefChild = 521
+    ptSingleRefChild = 522
+    One_To_Many = 523
+    One_To_One = 524
+    DialogComboboxDef = 525
+    CommonModelTable = 526
+    PER01 = 527
+    LNK01 = 528
+    rtcore = 529
+    rtcoremap = 530
+    SecondaryTable = 531
+    DataChildTable = 532
+    SubDetailData = 533
+    SubDetailText = 534
+    INDIRECT_REP_NODEEDGEDEF_MASKTILEDEF = 535
+    wrapper = 536
+    ClassPrimary = 537
+    ClassChild = 538
+    ItemValues = 539
+    nattab = 540
+    schmtab = 541
+    SubType = 542
+    Meta = 543
+    StaticDataSynchronized = 544
+    TblDef = 545
+    Are_Functional = 546
+    Dependant = 547
+    VarFieldTable = 548
+    GridIndexNosrt = 549
+    GridKnotNosrt = 550
+    DepositTemp = 551
+    Reference = 552
+    SecondaryChild = 553
+    COMBOBOXDEFdetail = 554
+    PersistentUserTable = 555
+    SpecialUserTable = 556
+    MasterCollection = 557
+    BaseDependentCollection = 558
+    PI = 559
+    ttMaster = 560
+    ttSlave = 561
+    UTable = 562
+    ChildGroup = 563
+    ChildValues = 564
+    General = 565
+    PO7DataSource = 566
+    PO7MasterDataValue = 567
+    ZVT = 568
+    enumTableKind_EXTENSION = 569
+    enumTableKind_CHANGE = 570
+    ktPO5 = 571
+    CHILD_RECORDSET = 572
+    SELFVALIDATING = 573
+    ChildTableLevel1 = 574
+    ChildTableLevel2 = 575
+    cTableKindPersistent = 576
+    cTableKindDerivedPersistent = 577
+    Defined = 578
+    SingleModelTableOfParentRow = 579
+    ClassifiedList = 580
+    AuftragDokument = 581
+    AuftragDokumentPosition = 582
+    DefaultTable = 583
+    Composite = 584
+    n_tab = 585
+    child_tab = 586
+    Tag = 587
+    Registration = 588
+    FixedType = 589
+    MODELTABLE_REF = 590
+    MODELTABLE_ENT = 591
+    tkBaseTable = 592
+    tkPWTable = 593
+    Attribute = 594
+    GridSearchResult = 595
+    tkMaster = 596
+    tkCollection = 597
+    Referenz = 598
+    Filterbestimmung = 599
+    HeaderTable = 600
+    Sub2 = 601
+    DATA_TABLE = 602
+    LOOKUP_TABLE = 603
+    StammTable = 604
+    LeadAll = 605
+    ChildAll = 606
+    InternalTable = 607
+    ChildDetail = 608
+    eDepositV02 = 609
+    eConditionV02 = 610
+    SpecificTable = 611
+    LIPMassendaten_Haupt = 612
+    LIPMassendaten_ADRS_Dat_ANSP_PFG = 613
+    Workflow = 614
+    ComplexDependant = 615
+    AscBase = 616
+    TableKind_THREE = 617
+    MatRif = 618
+    SUPPORT = 619
+    LookupTable = 620
+    me_subtable = 621
+    FieldType = 622
+    DynamicTable = 623
+    TableKindUserDefined = 624
+    legacy = 625
+    StandardMasterTable = 626
+    StandardSubTable = 627
+    ST = 628
+    TAB = 629
+    DAT = 630
+    Stammdatentabelle = 631
+    Referenztabelle = 632
+    Std_Table_Matrix = 633
+    Std_Table_ChildTable = 634
+    dataMain = 635
+    other = 636
+    MDTable = 637
+    DTable = 638
+    JointTable = 639
+    Material = 640
+    GenericCode = 641
+    PO = 642
+    TXTPO = 643
+    SingleRecordTable = 644
+    MitarbeiterSpezielleTabelle = 645
+    ERFASSUNGSDATEN = 646
+    REFSET = 647
+    TSubTable = 648
+    TChildTable = 649
+    Head = 650
+    [Shared] = 651
+    ParameterSplitted = 652
+    Temporary = 653
+    ModelTable = 654
+    JoinTable = 655
+    Map = 656
+    LETZTE_GCAV_TABELLE_LTB = 657
+    enSpecialized = 658
+    ObjectView = 659
+    ttComplex = 660
+    Header = 661
+    SubHeader = 662
+    FixedPartner = 663
+    RealTable = 664
+    Sub11ChldTable = 665
+    NLSN = 666
+    SINGLELANGUAGE = 667
+    DetailInfoTable = 668
+    infoTable = 669
+    Improvised = 670
+    ePdmTable = 671
+    Original = 672
+    Generated = 673
+    VarTypes = 674
+    ltObject = 675
+    ltDependent = 676
+    PatMainstay = 677
+    PatMainstayDetail = 678
+    TK_Structure = 679
+    TK_ValueDefinition = 680
+    TransientView = 681
+    History = 682
+    HISTST01 = 683
+    CHANGEDUSERID = 684
+    TableType_Content = 685
+    ChildTableSingle = 686
+    DBObject = 687
+    pat_STANDART = 688
+    DocumentBase = 689
+    ChildDefault = 690
+    ChildLinkTable = 691
+    UserTableLevel3 = 692
+    UserTableLevel4 = 693
+    Tablekind_Data = 694
+    Tablekind_SubData = 695
+    AA_ZR_Table = 696
+    MultiOcc_ZR_Table = 697
+    TBL_stamm = 698
+    TBL_sub = 699
+    ChildDynTable = 700
+    tabNormal = 701
+    tabRelationExplicit = 702
+    Transact = 703
+    Documented = 704
+    DbDetailTable = 705
+    FicChild = 706
+    IDTable = 707
+    PLANTDATA = 708
+    LANGUAGESDATA = 709
+    VektorMolecule = 710
+    VectorChild = 711
+    DATA_ENTRY_TAB = 712
+    DATA_ENTRY_TAB_ATTR = 713
+    ChildInOuterTable = 714
+    [Static] = 715
+    PeerToPeer = 716
+    func = 717
+    Simple = 718
+    TTyp1 = 719
+    TTyp2 = 720
+    Dependent = 721
+    ONDEMAND = 722
+    DIRECT = 723
+    DB_NORMAL = 724
+    DB_VIEW = 725
+    Database = 726
+    TableData = 727
+    tkRegular = 728
+    tkChild = 729
+    ControlTable = 730
+    Generic = 731
+    TextTable = 732
+    PComprise = 733
+    WithEntikeDef = 734
+    LAYOUT = 735
+    STAMM02 = 736
+    CaptionTable = 737
+    SubSubTable = 738
+    AttributeST05 = 739
+    basepo = 740
+    XP_BaseDataTable = 741
+    DATAC = 742
+    LoadedFromModel = 743
+    strucAddon = 744
+    uvppStorageTable = 745
+    uvppChildTable = 746
+    GeneratedTable = 747
+    INFODESCR = 748
+    Ganglioni = 749
+    DomainBusiness = 750
+    GxClasses = 751
+    tkData = 752
+    tkChildData = 753
+    LockedForDescription = 754
+    MastertableDependent = 755
+    PartOfData = 756
+    Aggregation = 757
+    Internal = 758
+    Onetomeny = 759
+    TTYPCHILD1 = 760
+    TTYPCHILD2 = 761
+    TransientNoDelete = 762
+    DifferentialTable = 763
+    KOMU_CHKIDLINK = 764
+    UserKommunikationPattern = 765
+    SubDataTable = 766
+    EYEDATA = 767
+    XMLTable = 768
+    loaded = 769
+    SpecializedView = 770
+    MODELVERSION = 771
+    HISTCNTX = 772
+    DicoTable = 773
+    Saetze = 774
+    Parameter = 775
+    Declaration = 776
+    enumTabStruct = 777
+    DesignerTable = 778
+    PS = 779
+    enuFuncPS = 780
+    KeyedReference = 781
+    Ur = 782
+    Secondary = 783
+    FILT = 784
+    PS_QERY_TABLES = 785
+    Batch = 786
+    tabkDEFAULT = 787
+    tabkFIELD = 788
+    ChildRow = 789
+    BaseTableKind = 790
+    otPresentation = 791
+    otTranslatable = 792
+    QO = 793
+    STOR = 794
+    Dataset = 795
+    TT_BASE = 796
+    TT_PROPVALUEMEMO = 797
+    MultiValue = 798
+    [PRIVATE] = 799
+    MultiReltab = 800
+    TKIND_TRANSACTION = 801
+    PSTable = 802
+    ModelList = 803
+    Representation = 804
+    SetTypeText = 805
+    localStore = 806
+    token = 807
+    tk_ChildTable = 808
+    tk_DetailTable = 809
+    Application = 810
+    Tempory = 811
+    EntityBased = 812
+    RT_MainTable = 813
+    RT_ChildTable = 814
+    EnumerationTable = 815
+    LookupBase = 816
+    AttributTable = 817
+    More = 818
+    CorrespondsToChilds = 819
+    RepresentsData = 820
+    ModelLocalTable = 821
+    ADRSTable = 822
+    Redundant = 823
+    P5R = 824
+    UIDBEABER = 825
+    ConstantsTable = 826
+    DomainTable = 827
+    Basic = 828
+    quantity = 829
+    Baseitem = 830
+    TT_VIEWPART = 831
+    Patienten = 832
+    P5Content_Virt = 833
+    P5Content = 834
+    DesignTable = 835
+    REP = 836
+    Plain = 837
+    CODELIST_BEREICH = 838
+    BVTable = 839
+    AKTE = 840
+    P7XmlTable = 841
+    VirtualSpecializedTable = 842
+    TkDbTable = 843
+    SpecialData = 844
+    k_ViewTable = 845
+    contentTable = 846
+    pcTableKindReference = 847
+    ViewRoot = 848
+    MemoryTable = 849
+    MemoryDynamicPlusSubSub = 850
+    TableModel = 851
+    TableReference = 852
+    HierarchyView = 853
+    DetailView = 854
+    Persist = 855
+    BusinessTable = 856
+    PresentationBusinessTable = 857
+    Group = 858
+    VTC_CHILD = 859
+    VTC_EMPTY = 860
+    VIRTUALCHILD = 861
+    TabelleModified = 862
+    Bf = 863
+    ENTRIES = 864
+    ComplexView = 865
+    PW = 866
+    AkteVorgangsBeteiligte = 867
+    TableKind_BASE = 868
+    tk_BaseType = 869
+    tbl_TabPatData = 870
+    fb1derivedtable = 871
+    TechnicalTable = 872
+    IS_VIEW = 873
+    INHERIT_VIEW = 874
+    dbkView = 875
+    dbkTable = 876
+    enuTKQueryN = 877
+    enuTKTable = 878
+    PersistableTable = 879
+    eDataTable = 880
+    eCodeTextTable = 881
+    BaseTableReferences = 882
+    BaseTableThinData = 883
+    NewType = 884
+    OldType = 885
+    ebase = 886
+    euser = 887
+    ENUMVIEWTABLE = 888
+    ttEncapsulationTable = 889
+    Update = 890
+    StdTable = 891
+    WorkTable = 892
+    [Shadows] = 893
+    PropertyAsColumn = 894
+    ConstantConstrainedNavigation = 895
+    THash = 896
+    OSRX = 897
+    DATEN_STAMMDATEN = 898
+    Variable = 899
+    eRENNETO = 900
+    VirtualSingleRowTable = 901
+    transientTempTable = 902
+    ProcessConstraint = 903
+    ModifiedTableHelper = 904
+    Index = 905
+    Attribute_Table = 906
+End Enum
+
+''' <summary>
+''' Edit constraints of tables, rows and columns (bit flags; a parent row passes its flags on with those of value 5 cleared).
+''' </summary>
+<Flags>
+Public Enum enumConstraints
+    csNone = 0
+    None = 0
+    Undefined = 0
+    MELRIDOR_READ = 1
+    MELRIDOR_WRITE = 2
+    [ReadOnly] = 4
+    noEdit = 8
+    noAdd = 16
+    noRemove = 32
+    CONSTRANT_PREFERRED_SELF_RELATION = 64
+    CONSTRAINT_HAS_NOT_MASTER_DATA = 128
+    modifiable = 256
+    CanWrite = 512
+    HasValue = 1024
+    Mandatory = 2048
+    MandatoryFilled = 4096
+End Enum
+
+Public Enum enumApplicationType
+    undefined = 0
+    [Default] = 1
+    noclientImplantation = 2
+    noServerImplementation = 3
+    Client = 4
+    Stage = 5
+    Admin = 6
+    none = 7
+    service = 8
+    notSet = 9
+    ServerApplication = 10
+    Connect = 11
+    WebRESTServer = 12
+    WebFrontend = 13
+    Web = 14
+End Enum
+
+Public Enum enumCryptoMode
+    none = 0
+    noCrypt = 1
+    AES = 2
+    newCrypto = 3
+    oldCrypto = 4
+    TripleDES = 5
+    minimal = 6
+    notSpecified = 7
+    Symmetric = 8
+    Encrypted = 9
+    PatCom02 = 10
+    UserHash = 11
+End Enum
+
+Public Enum enumCompressionMode
+    none = 0
+    LZ4 = 1
+    noCompression = 2
+    gZip = 3
+    Not_Defined = 4
+    ByZIP = 5
+    notSpecified = 6
+    minimum = 7
+End Enum
+
+Public Enum enumDataRepresentationMode
+    Binary = 0
+    Bytes = 1
+    [Default] = 2
+    ebcdic = 3
+End Enum
+
+Public Enum enumMessageType
+    msgError = 0
+    Information = 1
+    CommentRequired = 2
+    Warning = 3
+    ErrorMsg = 4
+    Fehler = 5
+    [Error] = 6
+    SecurityError = 7
+    ServerWarning = 8
+    feedback = 9
+End Enum
+
+Public Enum enumDocInfoType
+    NotSet = 0
+    PrimaryContent = 1
+    history = 2
+    DocCounter = 3
+    AllDocs = 4
+    MainDoc = 5
+    DetailDoc = 6
+End Enum
+
+Public Enum enumFieldInfoType
+    none = 0
+End Enum
+
+Public Enum enumFileType
+    IBS = 0
+End Enum
+
+Public Enum enumFileExistHandling
+    SendUserToCMDST = 0
+    ErrorIfAlreadyExist = 1
+    ReturnExistingIfAlreadyExist = 2
+    CreateNewVersionIfAlreadyExist = 3
+    NewName = 4
+    OverwriteIfExists = 5
+    RenameIfExists = 6
+    ErrorIfExists = 7
+    AppendIfExists = 8
+End Enum
+
+''' <summary>
+''' Position of a chunk in a chunked transfer (bit flags: first, middle, last).
+''' </summary>
+<Flags>
+Public Enum enumChunkPosition
+    none = 0
+    first = 1
+    middle = 2
+    last = 4
+    SingleChunk = first Or last
+    Only = first Or last
+    complete = first Or last
+    whole = first Or last
+    LastChunk = 8
+    noBodyPart = 16
+    ChunkTill = 32
+    chunksExhausted = 64
+    Initial = 128
+    unknown = 256
+End Enum
+
+Public Enum enumEAMode
+    NotSet = 0
+    Insert = 1
+    Change = 2
+    Search = 3
+    Init = 4
+    All = 5
+    Show = 6
+    [New] = 7
+    Edit = 8
+    None = 9
+End Enum
+
+Public Enum enumDatabaseDataTypes
+    enumLongBinary = 0
+    enumChar = 1
+    enumLongChar = 2
+    enumLongText = 3
+    enumDate = 4
+    enumDateTime = 5
+    enumNumeric = 6
+    pvarchar2 = 7
+    pblob = 8
+    pclob = 9
+    pdate = 10
+    pdateBer = 11
+    pdatetime = 12
+    pnumber = 13
+    pnumberBer = 14
+    pxmltype = 15
+    Undefined = 16
+End Enum
+
+Public Enum enumButtonType
+    [Default] = 0
+End Enum
+
+''' <summary>
+''' Icon size: small (16) is 0 and standard (32) is 1, so a Boolean largeIcon maps onto it.
+''' </summary>
+Public Enum enumIconSize
+    small = 0
+    standard = 1
+    Size16 = 0
+End Enum
+
+Public Enum enumHistoryContentType
+    BLOB = 0
+    CLOB = 1
+    [date] = 2
+    number = 3
+    [string] = 4
+    Xml = 5
+End Enum
+
+Public Enum enumEndTransActionResult
+    UnknownTransactionId = 0
+    Commited = 1
+    Rollbacked = 2
+End Enum
+
+Public Enum enumTelteriaClientProgram
+    None = 0
+End Enum
+
+Public Enum enumPrivateWorkingCopy
+    notCheckedOut = 0
+    checkedOutByServer = 2
+    checkedOutByClient = 1
+    checkedOut_NonVersionableResource = 3
+    checkedOut_VersionSeriesId = 4
+    NoPrivateWorkingCopy = 5
+End Enum
+
+Public Enum enumDocMode
+    NoChange = 0
+End Enum
+
+Public Enum enumDocCloseEvents
+    AllTargetsClosed = 0
+    LastTargetClosed = 1
+End Enum
+
+Public Enum enumToolWndPnl
+    NoTarget = 0
+End Enum
+
+Public Enum enumErrorMode
+    load = 0
+End Enum
+
+Public Enum enumContentRestrictions
+    None = 0
+End Enum
+
+Public Enum enumUpdateKeysMode
+    none = 0
+    always = 1
+    untilFirstKnownKey = 2
+End Enum
+
+Public Enum enumInternalErrors
+    eCannotSetLeaf = 0
+End Enum
+
+Public Enum enumLinkedSyncObjects
+    SessionSettings = 0
+    SessionsList = 1
+End Enum
+
+Public Enum enumTraceFlag
+    Exception = 0
+End Enum
+
+Public Enum enumResourceSearchType
+    ByIndex = 0
+    ByAttribute = 1
+End Enum
+
+<Flags>
+Public Enum enumListDefinitionMode
+    UsePKey = 1
+    UseBoth = 3
+End Enum
+
+Public Enum enumButtonMode
+    YesNo = 0
+    OK = 1
+End Enum
+
+Public Enum enumDialogResult
+    YES = 0
+End Enum
+
+Public Enum enumColumnConstraints
+    AllowEdit = 0
+    None = 1
+    [Protected] = 2
+End Enum
+
+Public Enum enumTargetMode
+    tmToolPanel = 0
+    tmDocPanel = 1
+End Enum
+
+Public Enum enumDocumentRelation
+    None = 0
+End Enum
+
+Public Enum enumAuthenticationTyp
+    Password = 0
+    SmartCard = 1
+    TAN = 2
+End Enum
+
+Public Enum enumActivityType
+    None = 0
+End Enum
+
+Public Enum enumContextType
+    ROOT = 0
+End Enum
+
+Public Enum enumListPnlItemSelection
+    None = 0
+End Enum
+
+Public Enum enumSelectionMode
+    Listing = 0
+    Selection = 1
+End Enum
+
+Public Enum enumMenuKinds
+    None = 0
+End Enum
+
+''' <summary>
+''' Operands of a list colour definition (bit flags).
+''' </summary>
+<Flags>
+Public Enum enumFieldColorOperands
+    even = 1
+    odd = 2
+    between = 4
+    after = 8
+    andEquals = 16
+    before = 32
+    [not] = 64
+    [true] = 128
+    evenvalue = 256
+    oddvalue = 512
+    contains = 1024
+    startswith = 2048
+    endswith = 4096
+    equals = 8192
+End Enum
+
+Public Enum buddyAction
+    userLoggedIn = 0
+    userLoggedOut = 1
+    needCurrentUser = 2
+    sendMessage = 3
+End Enum
+
+Public Enum enumCardinality
+    unique = 0
+    multiple = 1
+End Enum
+
