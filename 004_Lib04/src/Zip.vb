@@ -18,7 +18,7 @@ Public Class Zip
         zs.Write(b, 0, b.Length)
         zs.Close()
 
-        r = Convert.ToBase64String(ms.GetBuffer)
+        r = Global.System.Convert.ToBase64String(ms.GetBuffer)
       End If
     Catch e As Exception
     End Try
@@ -31,7 +31,7 @@ Public Class Zip
 
     Try
       Dim b() As Byte
-      b = Convert.FromBase64String(str)
+      b = Global.System.Convert.FromBase64String(str)
       Dim ms As New MemoryStream(b)
       Dim zs As New GZipStream(ms, CompressionMode.Decompress)
 
@@ -64,6 +64,12 @@ Public Class Zip
         Return retStream
       End Using
     End Using
+  End Function
+  ''' <summary>
+  ''' The name the callers use for ZipStream.
+  ''' </summary>
+  Public Shared Function Zip(ByVal stream As MemoryStream) As MemoryStream
+    Return ZipStream(stream)
   End Function
   Public Shared Function UnZip(ByVal stream As MemoryStream) As MemoryStream
 

@@ -1203,7 +1203,7 @@ Public Enum enumLinkedSyncObjects
 End Enum
 
 Public Enum enumTraceFlag
-    Exception = 0
+    Exception = 1
 End Enum
 
 Public Enum enumResourceSearchType

@@ -444,7 +444,7 @@ Namespace Collections
                 fld.SetValue(Me, xmlAttr.Value)
               Else
                 'Convert the xml attribute to field type
-                fld.SetValue(Me, Convert.ChangeType(xmlAttr.Value, fld.FieldType))
+                fld.SetValue(Me, Global.System.Convert.ChangeType(xmlAttr.Value, fld.FieldType))
               End If
             End If
           Next

@@ -369,7 +369,7 @@ Namespace Collections
       Select Case mode
         Case Common.Enums.Enums.enumAcceptChangesMode.complete
           ' Complete mode is passed on, so nested lists also drop all their history.
-          For Each item In _list
+          For Each item As ListEntry In _list
             If item IsNot Nothing Then
               item.Dispose(Common.Enums.Enums.enumAcceptChangesMode.complete)
             End If

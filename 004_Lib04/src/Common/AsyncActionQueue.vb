@@ -31,8 +31,11 @@ Namespace Common
 
             ThreadStart()
             ' Current is Nothing outside a WPF application, and then only the Windows Forms exit
-            ' is hooked.
-            If Windows.Application.Current IsNot Nothing Then AddHandler Windows.Application.Current.Exit, AddressOf WPFApplication_Exit
+            ' is hooked. Where WPF is not installed (Mono) the WPF hook is skipped.
+            Try
+                HookWPFApplicationExit()
+            Catch ex As IO.FileNotFoundException
+            End Try
             AddHandler Windows.Forms.Application.ApplicationExit, AddressOf WinFormsApplication_Exit
         End Sub
 
@@ -171,11 +174,16 @@ Namespace Common
             _thread.Start
         End Sub
         
-        Private Shared Sub WinFormsApplication_Exit(sender As Object, e As EventArgs)
+        Private Shared Sub WinFormsApplication_Exit(sender As Object, e As Global.System.EventArgs)
             Dim runningThread As Thread = _thread
 
             _thread = Nothing
             If runningThread IsNot Nothing Then runningThread.Abort
+        End Sub
+
+        <Global.System.Runtime.CompilerServices.MethodImpl(Global.System.Runtime.CompilerServices.MethodImplOptions.NoInlining)>
+        Private Shared Sub HookWPFApplicationExit()
+            If Windows.Application.Current IsNot Nothing Then AddHandler Windows.Application.Current.Exit, AddressOf WPFApplication_Exit
         End Sub
 
         Private Shared Sub WPFApplication_Exit(sender As Object, e As System.Windows.ExitEventArgs)

@@ -22,7 +22,7 @@ Public Class DataSetComparer
                   resDown += 1
                   ' Each table pair is compared on a pool thread; resDown counts those still
                   ' running.
-                  Dim worker As New Threading.ThreadStart(Sub()
+                  Dim worker As New Global.System.Threading.ThreadStart(Sub()
                                                              'Zeilen_vergleich
                                                              Try
                                                                 If tbB.Rows.Count = t.Rows.Count Then
@@ -58,7 +58,7 @@ Public Class DataSetComparer
          Next
 
          While resDown > 0
-            Threading.Thread.Sleep(5)
+            Global.System.Threading.Thread.Sleep(5)
          End While
 
          result = resUp

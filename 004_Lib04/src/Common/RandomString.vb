@@ -17,7 +17,7 @@ Public Class RandomString
    Private Function GetRandomString(ByVal length As Integer) As Object
       ' Each call atomically takes the next seed, so calls in the same clock tick still get
       ' different sequences.
-      Dim random As New Random(Threading.Interlocked.Increment(Seed))
+      Dim random As New Random(Global.System.Threading.Interlocked.Increment(Seed))
 
       Const POOL As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZabcdefghijklmnopqrstuvwxyz1234567890"
       Dim builder As New Text.StringBuilder()

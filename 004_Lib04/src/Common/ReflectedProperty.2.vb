@@ -6,7 +6,6 @@ Namespace Common
 
 #Region " class ReflectedProperty "
 
-   <TypeConverter(GetType(ReflectedPropertyConverter))>
    Partial Public Class ReflectedProperty
       Implements Lib04.Interfaces.IPropertyTypeProvider
 

@@ -9,6 +9,7 @@ Namespace CompilerService
 			Compile
 			Page
 			XamlAppDef
+			Window
 		End Enum
 	End Module
 End Namespace

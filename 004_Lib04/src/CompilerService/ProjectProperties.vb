@@ -57,20 +57,20 @@ Namespace CompilerService
             Me.TargetFrameworkProfile = targetFrameworkProfile
         End Sub
 
-        <ComponentModel.DefaultValue("Release")>
+        <Global.System.ComponentModel.DefaultValue("Release")>
         <Attributes.AllowedPropertyValues(New String() {"Debug", "Release"})>
         Public Property Configuration As Generic.Nullable(Of String)
-        <ComponentModel.DefaultValue("AnyCPU")>
+        <Global.System.ComponentModel.DefaultValue("AnyCPU")>
         <Attributes.AllowedPropertyValues(New String() {"AnyCPU", "x86"})>
         Public Property Platform As Generic.Nullable(Of String)
-        <ComponentModel.DefaultValue("10.0")>
+        <Global.System.ComponentModel.DefaultValue("10.0")>
         Public Property ProductVersion As Generic.Nullable(Of String)
-        <ComponentModel.DefaultValue("2.0")>
+        <Global.System.ComponentModel.DefaultValue("2.0")>
         Public Property SchemaVersion As Generic.Nullable(Of String)
         Public Property ProjectGuid As Generic.Nullable(Of String)
-        <ComponentModel.DefaultValue("{32f31d43-81cc-4c15-9de6-3fc5453562b6};{F184B08F-C81C-45F6-A57F-5ABD9991F28F}")>
+        <Global.System.ComponentModel.DefaultValue("{32f31d43-81cc-4c15-9de6-3fc5453562b6};{F184B08F-C81C-45F6-A57F-5ABD9991F28F}")>
         Public Property ProjectTypeGuids As Generic.Nullable(Of String)
-        <ComponentModel.DefaultValue("Library")>
+        <Global.System.ComponentModel.DefaultValue("Library")>
         <Attributes.AllowedPropertyValues(New String() {"Exe", "Library"})>
         Public Property OutputType As Generic.Nullable(Of String)
         Public Property StartupObject As Generic.Nullable(Of String)
@@ -81,24 +81,24 @@ Namespace CompilerService
                 Return _assemblyName
             End Get
         End Property
-        <ComponentModel.DefaultValue("512")>
+        <Global.System.ComponentModel.DefaultValue("512")>
         Public Property FileAlignment As Generic.Nullable(Of String)
-        <ComponentModel.DefaultValue("Windows")>
+        <Global.System.ComponentModel.DefaultValue("Windows")>
         <Attributes.AllowedPropertyValues(New String() {"Console", "Windows"})>
         Public Property MyType As Generic.Nullable(Of String)
         ''' <summary>
         ''' A new instance holds v4.8 from the constructor, not this attribute value.
         ''' </summary>
-        <ComponentModel.DefaultValue("v4.0")>
+        <Global.System.ComponentModel.DefaultValue("v4.0")>
         Public Property TargetFrameworkVersion As Generic.Nullable(Of String)
         Public Property TargetFrameworkProfile As Generic.Nullable(Of String)
-        <ComponentModel.DefaultValue("On")>
+        <Global.System.ComponentModel.DefaultValue("On")>
         Public Property OptionExplicit As Generic.Nullable(Of String)
-        <ComponentModel.DefaultValue("Binary")>
+        <Global.System.ComponentModel.DefaultValue("Binary")>
         Public Property OptionCompare As Generic.Nullable(Of String)
-        <ComponentModel.DefaultValue("Off")>
+        <Global.System.ComponentModel.DefaultValue("Off")>
         Public Property OptionStrict As Generic.Nullable(Of String)
-        <ComponentModel.DefaultValue("On")>
+        <Global.System.ComponentModel.DefaultValue("On")>
         Public Property OptionInfer As Generic.Nullable(Of String)
         Public Property PublishUrl As Generic.Nullable(Of String)
         Public Property Install As Generic.Nullable(Of String)
@@ -117,14 +117,14 @@ Namespace CompilerService
         Public Property BootstrapperEnabled As Generic.Nullable(Of String)
         <Attributes.AllowedPropertyValues(New String() {"full", "pdbonly"})>
         Public Property DebugType As Generic.Nullable(Of String)
-        <ComponentModel.DefaultValue("false")>
+        <Global.System.ComponentModel.DefaultValue("false")>
         Public Property DefineDebug As Generic.Nullable(Of String)
-        <ComponentModel.DefaultValue("true")>
+        <Global.System.ComponentModel.DefaultValue("true")>
         Public Property DefineTrace As Generic.Nullable(Of String)
-        <ComponentModel.DefaultValue("true")>
+        <Global.System.ComponentModel.DefaultValue("true")>
         Public Property Optimize As Generic.Nullable(Of String)
         Public Property OutputPath As Generic.Nullable(Of String)
-        <ComponentModel.DefaultValue("42016,41999,42017,42018,42019,42032,42036,42020,42021,42022")>
+        <Global.System.ComponentModel.DefaultValue("42016,41999,42017,42018,42019,42032,42036,42020,42021,42022")>
         Public Property NoWarn As Generic.Nullable(Of String)
         ''' <summary>
         ''' Copies every non-null property into the project under the same name. The project changes

@@ -92,7 +92,7 @@ Namespace Drawing
             Marshal.StructureToPtr(Me, hNewStructGlobal, False)
             Marshal.Copy(hNewStructGlobal, arrNewStruct, 0, iStructSize)
             Marshal.FreeHGlobal(hNewStructGlobal)
-            Return Convert.ToBase64String(Common.CommonFunctions.CommonFunctions.ComputeSHA1Hash(arrNewStruct,
+            Return Global.System.Convert.ToBase64String(Common.CommonFunctions.CommonFunctions.ComputeSHA1Hash(arrNewStruct,
                                                                                                  20))
         End Function
 

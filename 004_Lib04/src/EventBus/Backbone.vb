@@ -283,10 +283,10 @@ Namespace EventBus
         Private _threads As New Dictionary(Of Thread, Object)
 
         Public Sub DispatchEvent(e As EventArgs, runAt As Enums.enumEventBusRunAt)
-            ' With the synchronous bit the listeners run on the caller's thread before this
-            ' returns. Otherwise each dispatch gets its own thread, and the caller cannot see the
-            ' outcome or any exceptions.
-            If e.Action And Enums.enumEventBusAction.synchronous Then
+            ' With the synchronous bit, or runAt CurrentThread, the listeners run on the caller's
+            ' thread before this returns. Otherwise each dispatch gets its own thread, and the
+            ' caller cannot see the outcome or any exceptions.
+            If (e.Action And Enums.enumEventBusAction.synchronous) OrElse (runAt And Enums.enumEventBusRunAt.CurrentThread) = Enums.enumEventBusRunAt.CurrentThread Then
                 DispatchEventCore(e, runAt)
                 Return
             End If
@@ -303,7 +303,7 @@ Namespace EventBus
         End Sub
 
         Public Sub DispatchServiceRequest(e As EventArgs, runAt As Enums.enumEventBusRunAt)
-            If e.Action And Enums.enumEventBusAction.synchronous Then
+            If (e.Action And Enums.enumEventBusAction.synchronous) OrElse (runAt And Enums.enumEventBusRunAt.CurrentThread) = Enums.enumEventBusRunAt.CurrentThread Then
                 DispatchServiceRequestCore(e, runAt)
                 Return
             End If

@@ -339,14 +339,14 @@ Namespace EventBus
 			Dim m = New MemoryStream()
 			s.Serialize(m, value)
 			m.Position = 0
-			Return Convert.ToBase64String(m.ToArray())
+			Return Global.System.Convert.ToBase64String(m.ToArray())
 		End Operator
 
 		Public Shared Widening Operator CType(value As String) As EventArgs
 			If value = "" Then Return Nothing
 			Try
 				Dim s = New BinaryFormatter()
-				Dim m = New MemoryStream(Convert.FromBase64String(value))
+				Dim m = New MemoryStream(Global.System.Convert.FromBase64String(value))
 				Return DirectCast(s.Deserialize(m), EventArgs)
 			Catch
 				Return Nothing

@@ -14,7 +14,7 @@ Namespace EventBus
     Public Sub New(e As EventArgs,
                    eventMode As WeakListener.ThrottleEventMode)
 
-      MyBase.New(e.Action, e.NamedAction, e.Firm, e.Context, e.PKey, e.NewPKey)
+      MyBase.New(e.Action, e.NamedAction, e.Firm, e.Context, e.PKey, e.NewPKey, Nothing)
 
       _eventMode = eventMode : If eventMode <> WeakListener.ThrottleEventMode.none Then Me.Add(e)
 
@@ -24,7 +24,7 @@ Namespace EventBus
     Private Sub New(te As ThrottleEventArgs,
                     deepCopy As Boolean)
 
-      MyBase.New(te.Action, te.NamedAction, te.Firm, te.Context, te.PKey, te.NewPKey)
+      MyBase.New(te.Action, te.NamedAction, te.Firm, te.Context, te.PKey, te.NewPKey, Nothing)
 
       ' This must be set before Add runs, because Add picks what to keep based on _eventMode.
       _eventMode = te._eventMode

@@ -193,7 +193,7 @@ Public Class WeakListener
       )
       ' The wrapper is called with the ThrottleEventArgs bundle that Invoke builds, never with a
       ' single raw event.
-      MyBase.New(Function(e) listener(e), listenOnContext, listenOnPKeys, listenOnActions, listenOnNamedActions)
+      MyBase.New(KeepAliveWith(listener, Function(e) listener(e)), listenOnContext, listenOnPKeys, listenOnActions, listenOnNamedActions)
       _delayMilliseconds = delayMilliseconds
       _eventMode = eventMode
     End Sub
@@ -323,7 +323,7 @@ Public Class WeakListener
         _utcPausedUntil = DateTimeOffset.UtcNow.AddMilliseconds(_delayMilliseconds)
         If _te Is Nothing Then
           _te = New ThrottleEventArgs(e, _eventMode)
-          Threading.ThreadPool.QueueUserWorkItem(
+          Global.System.Threading.ThreadPool.QueueUserWorkItem(
           Sub()
             ' Im Thread-Pool warten bis die Event-Infos mit Prozess-Daten ergänzt wurden!
             Dim t As ThrottleEventArgs = _te
@@ -346,7 +346,7 @@ Public Class WeakListener
                     Exit Do
                   End If
                 End SyncLock
-                Threading.Thread.Sleep(i)
+                Global.System.Threading.Thread.Sleep(i)
               Loop
               ' Exceptions from the callback are swallowed here. An unhandled exception on a
               ' thread-pool thread would end the process, and leaving this block also releases
@@ -390,7 +390,7 @@ Public Class WeakListener
         listenOnActions() As enumEventBusAction,
         listenOnNamedActions() As String
       )
-      MyBase.New(Function(e) listener(e), listenOnContext, listenOnPKeys, listenOnActions, listenOnNamedActions)
+      MyBase.New(KeepAliveWith(listener, Function(e) listener(e)), listenOnContext, listenOnPKeys, listenOnActions, listenOnNamedActions)
       _delayMilliseconds = delayMilliseconds
       _eventMode = eventMode
     End Sub
@@ -515,7 +515,7 @@ Public Class WeakListener
       SyncLock Me
         If _te Is Nothing Then
           _te = New ThrottleEventArgs(e, _eventMode)
-          Threading.ThreadPool.QueueUserWorkItem(
+          Global.System.Threading.ThreadPool.QueueUserWorkItem(
           Sub()
             ' Im Thread-Pool warten bis die Event-Infos mit Prozess-Daten ergänzt wurden!
             Dim t As ThrottleEventArgs = _te
@@ -523,7 +523,7 @@ Public Class WeakListener
               ' Only the rest of the pause left over from the previous call is waited for. If that
               ' pause has already run out, the call is made without sleeping.
               Dim Wartezeit_ms As Integer = CInt(_utcPausedUntil.Subtract(DateTimeOffset.UtcNow).TotalMilliseconds)
-              If Wartezeit_ms > 0 Then Threading.Thread.Sleep(Wartezeit_ms)
+              If Wartezeit_ms > 0 Then Global.System.Threading.Thread.Sleep(Wartezeit_ms)
               SyncLock Me
                 ' The bundle is detached before the callback runs, so events raised during the
                 ' callback start a new bundle that waits for the next pause.
@@ -655,6 +655,22 @@ Public Class WeakListener
 #End Region
 
 #Region "Utils"
+  ''' <summary>
+  ''' The wrapper around a throttled callback lives as long as the callback itself: only a weak
+  ''' reference to it is held here.
+  ''' </summary>
+  Private Shared ReadOnly _wrappers As New Global.System.Runtime.CompilerServices.ConditionalWeakTable(Of Object, List(Of Object))
+
+  Private Shared Function KeepAliveWith(owner As Object, wrapper As Func(Of EventArgs, enumEventBusListenerResult)) As Func(Of EventArgs, enumEventBusListenerResult)
+    If owner IsNot Nothing Then
+      Dim kept As List(Of Object) = _wrappers.GetOrCreateValue(owner)
+      SyncLock kept
+        kept.Add(wrapper)
+      End SyncLock
+    End If
+    Return wrapper
+  End Function
+
   ''' <summary>
   ''' Wraps one value in a one-element array. Nothing becomes an array that holds one Nothing, not
   ''' an empty array.

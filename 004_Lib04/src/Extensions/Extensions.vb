@@ -150,11 +150,11 @@ Namespace Extensions
 	End Function
 
 	<System.Runtime.CompilerServices.Extension()>
-	Public Function GetPKey(row As Data.DataRow) As String
+	Public Function GetPKey(row As Global.System.Data.DataRow) As String
 		If row Is Nothing Then
 			Return Nothing
 		End If
-		Dim tbl As Data.DataTable = row.Table
+		Dim tbl As Global.System.Data.DataTable = row.Table
 
 		Dim KeyCol = row.Table.GetPKeyColumn
 
@@ -166,12 +166,12 @@ Namespace Extensions
 	End Function
 	'Gibt die Spalte des Tabelle zurück, die als Key verwendet wird
 	<System.Runtime.CompilerServices.Extension()>
-	Public Function GetPKeyColumn(table As Data.DataTable) As System.Data.DataColumn
+	Public Function GetPKeyColumn(table As Global.System.Data.DataTable) As System.Data.DataColumn
 		If table Is Nothing Then
 			Return Nothing
 		End If
 
-		Dim KeyCol As Data.DataColumn
+		Dim KeyCol As Global.System.Data.DataColumn
 
 		KeyCol = GetColumnWithExtendedProperty(table, "ColFunction", "KEY")
 
@@ -196,12 +196,12 @@ Namespace Extensions
 
 	'Gibt die Spalte der Tabelle zurück, die als Bezeichnung verwendet wird
 	<System.Runtime.CompilerServices.Extension()>
-	Public Function GetDescColumn(table As Data.DataTable) As System.Data.DataColumn
+	Public Function GetDescColumn(table As Global.System.Data.DataTable) As System.Data.DataColumn
 		If table Is Nothing Then
 			Return Nothing
 		End If
 
-		Dim DescCol As Data.DataColumn
+		Dim DescCol As Global.System.Data.DataColumn
 
 		DescCol = GetColumnWithExtendedProperty(table, "ColFunction", "DESC")
 

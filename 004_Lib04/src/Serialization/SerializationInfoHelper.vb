@@ -2,12 +2,12 @@ Imports System.Runtime.Serialization
 Namespace Serialization
   Public Class SerializationInfoHelper
     Private _entries As New Dictionary(Of String, Object)
-    Private _info As Runtime.Serialization.SerializationInfo
+    Private _info As Global.System.Runtime.Serialization.SerializationInfo
 
-    Public Sub New(info As Runtime.Serialization.SerializationInfo)
+    Public Sub New(info As Global.System.Runtime.Serialization.SerializationInfo)
       _info = info
       Dim enumerator = info.GetEnumerator
-      Dim entry As Runtime.Serialization.SerializationEntry
+      Dim entry As Global.System.Runtime.Serialization.SerializationEntry
       While enumerator.MoveNext
         entry = enumerator.Current
         If Not _entries.ContainsKey(entry.Name) Then _entries.Add(entry.Name, entry.Value)

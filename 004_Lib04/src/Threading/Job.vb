@@ -35,7 +35,7 @@ Namespace Threading
       _timerEnabled = timerEnabled
       If timerEnabled Then
         ' Elapsed runs DoAction on a thread-pool thread, not on _thread.
-        AddHandler _timer.Elapsed, AddressOf DoAction
+        AddHandler _timer.Elapsed, Sub(sender As Object, e As System.Timers.ElapsedEventArgs) DoAction()
       End If
     End Sub
 

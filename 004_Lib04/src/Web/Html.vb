@@ -304,7 +304,7 @@ Public Module Html
             Dim idx As Integer = title.LastIndexOf(">")
             title = title.Substring(idx + 1)
         End If
-        Dim finalResult As String = String.Format(My.Resources.template, title, titleHtml, My.Resources.blue, temp1, result, Convert.ToBase64String(My.Resources.taldeno_jpg), HomeLink, serviceName)
+        Dim finalResult As String = String.Format(My.Resources.template, title, titleHtml, My.Resources.blue, temp1, result, Global.System.Convert.ToBase64String(My.Resources.taldeno_jpg), HomeLink, serviceName)
 
         Return finalResult
 

@@ -23,7 +23,7 @@ Public Module Http
             If String.IsNullOrWhiteSpace(authenticationHeader) Then
                 Return Nothing
             Else
-                Dim bytes() As Byte = Convert.FromBase64String(authenticationHeader)
+                Dim bytes() As Byte = Global.System.Convert.FromBase64String(authenticationHeader)
                 Dim usernameAndPasswordText As String = System.Text.Encoding.UTF8.GetString(bytes)
                 ' The limit of 2 keeps colons inside the password. "user:pa:ss" gives {"user",
                 ' "pa:ss"}. Text without a colon gives a one-element array.

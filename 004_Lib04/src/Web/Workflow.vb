@@ -281,7 +281,7 @@ components:
                             ' Any string that is valid Base64 is decoded, even plain text. For
                             ' example, "abcd" becomes a 3-byte stream. Only strings that fail to
                             ' decode are passed to StringToStream.
-                            Dim buffer() As Byte = Convert.FromBase64String(inputs(ikey).ToString)
+                            Dim buffer() As Byte = Global.System.Convert.FromBase64String(inputs(ikey).ToString)
                             parameter.Add(para.Key, New MemoryStream(buffer))
                         Catch ex As Exception
                             parameter.Add(para.Key, Html.StringToStream(inputs(ikey)))

@@ -191,21 +191,21 @@ Namespace WinAPI
 		''' <summary>
 		''' A nonzero attach joins the input state of the two threads; zero detaches them again.
 		''' </summary>
-		<Runtime.InteropServices.DllImport("User32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
+		<Global.System.Runtime.InteropServices.DllImport("User32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
 		Public Function AttachThreadInput(ByVal threadIdAttach As Integer, ByVal threadIdAttachTo As Integer, ByVal attach As Integer) As Integer
 		End Function
 
 		''' <summary>
 		''' The caller owns the returned bitmap and must free it with DeleteObject.
 		''' </summary>
-		<Runtime.InteropServices.DllImport("GDI32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
+		<Global.System.Runtime.InteropServices.DllImport("GDI32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
 		Public Function CreateCompatibleBitmap(ByVal hDC As IntPtr, ByVal nWidth As Integer, ByVal nHeight As Integer) As IntPtr
 		End Function
 
 		''' <summary>
 		''' The caller owns the returned DC and must free it with DeleteDC, not ReleaseDC.
 		''' </summary>
-		<Runtime.InteropServices.DllImport("GDI32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
+		<Global.System.Runtime.InteropServices.DllImport("GDI32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
 		Public Function CreateCompatibleDC(ByVal hDC As IntPtr) As IntPtr
 		End Function
 
@@ -213,66 +213,66 @@ Namespace WinAPI
 		''' Free the region with DeleteObject. SelectClipRgn selects a copy, so the region may be
 		''' deleted right after selecting it.
 		''' </summary>
-		<Runtime.InteropServices.DllImport("GDI32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
+		<Global.System.Runtime.InteropServices.DllImport("GDI32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
 		Public Function CreateRectRgn(ByVal nLeftRect As Integer, ByVal nTopRect As Integer, ByVal nRightRect As Integer, ByVal nBottomRect As Integer) As IntPtr
 		End Function
 
-		<Runtime.InteropServices.DllImport("GDI32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
+		<Global.System.Runtime.InteropServices.DllImport("GDI32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
 		Public Function DeleteDC(ByVal hDC As IntPtr) As Boolean
 		End Function
 
-		<Runtime.InteropServices.DllImport("GDI32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
+		<Global.System.Runtime.InteropServices.DllImport("GDI32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
 		Public Function DeleteObject(ByVal hObj As IntPtr) As Boolean
 		End Function
 
-		<Runtime.InteropServices.DllImport("User32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
-		Public Function DestroyIcon(ByVal hIcon As IntPtr) As <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.Bool)> Boolean
+		<Global.System.Runtime.InteropServices.DllImport("User32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
+		Public Function DestroyIcon(ByVal hIcon As IntPtr) As <Global.System.Runtime.InteropServices.MarshalAs(Global.System.Runtime.InteropServices.UnmanagedType.Bool)> Boolean
 		End Function
 
 		''' <summary>
 		''' A negative result, with the most significant bit set, means the key is down at the time
 		''' of the call.
 		''' </summary>
-		<Runtime.InteropServices.DllImport("User32.Dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
-		Public Function GetAsyncKeyState(ByVal vKey As Keys) As Short
+		<Global.System.Runtime.InteropServices.DllImport("User32.Dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
+		Public Function GetAsyncKeyState(ByVal vKey As Global.System.Windows.Forms.Keys) As Short
 		End Function
 
 		''' <summary>
 		''' Every DC taken with GetDC must be given back with ReleaseDC for the same window.
 		''' </summary>
-		<Runtime.InteropServices.DllImport("User32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
+		<Global.System.Runtime.InteropServices.DllImport("User32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
 		Public Function GetDC(ByVal hWnd As IntPtr) As IntPtr
 		End Function
 
-		<Runtime.InteropServices.DllImport("User32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
+		<Global.System.Runtime.InteropServices.DllImport("User32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
 		Public Function GetFocus() As IntPtr
 		End Function
 
-		<Runtime.InteropServices.DllImport("User32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
+		<Global.System.Runtime.InteropServices.DllImport("User32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
 		Public Function GetForegroundWindow() As Integer
 		End Function
 
-		<Runtime.InteropServices.DllImport("User32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
+		<Global.System.Runtime.InteropServices.DllImport("User32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
 		Public Function GetParent(ByVal handle As IntPtr) As IntPtr
 		End Function
 
-		<Runtime.InteropServices.DllImport("User32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
+		<Global.System.Runtime.InteropServices.DllImport("User32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
 		Public Function GetScrollPos(ByVal handle As IntPtr, ByVal nBar As enumSB) As Integer
 		End Function
 
-		<Runtime.InteropServices.DllImport("User32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
+		<Global.System.Runtime.InteropServices.DllImport("User32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
 		Public Function GetSystemMetrics(ByVal nIndex As enumSystemMetrics) As Short
 		End Function
 
-		<Runtime.InteropServices.DllImport("User32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
+		<Global.System.Runtime.InteropServices.DllImport("User32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
 		Public Function GetWindow(ByVal hWnd As IntPtr, ByVal Cmd As enumGW) As IntPtr
 		End Function
 
-		<Runtime.InteropServices.DllImport("User32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
+		<Global.System.Runtime.InteropServices.DllImport("User32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
 		Public Function GetWindowLong(ByVal handle As IntPtr, ByVal index As Integer) As Integer
 		End Function
 
-		<Runtime.InteropServices.DllImport("User32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
+		<Global.System.Runtime.InteropServices.DllImport("User32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
 		Public Function GetWindowThreadProcessId(ByVal hWnd As Integer, ByRef processId As Integer) As Integer
 		End Function
 
@@ -280,15 +280,15 @@ Namespace WinAPI
 		''' Queues the message and returns at once. The target window handles it later on its own
 		''' thread.
 		''' </summary>
-		<Runtime.InteropServices.DllImport("User32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
+		<Global.System.Runtime.InteropServices.DllImport("User32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
 		Public Function PostMessage(ByVal hWnd As IntPtr, ByVal Msg As enumMsg, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
 		End Function
 
-		<Runtime.InteropServices.DllImport("User32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
+		<Global.System.Runtime.InteropServices.DllImport("User32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
 		Public Function ReleaseDC(ByVal hWnd As IntPtr, ByVal hDC As IntPtr) As Integer
 		End Function
 
-		<Runtime.InteropServices.DllImport("GDI32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
+		<Global.System.Runtime.InteropServices.DllImport("GDI32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
 		Public Function SelectClipRgn(ByVal hDC As IntPtr, ByVal hRgn As IntPtr) As Integer
 		End Function
 
@@ -296,22 +296,22 @@ Namespace WinAPI
 		''' Returns the object that was selected before. Select it back before the DC or the new
 		''' object is deleted.
 		''' </summary>
-		<Runtime.InteropServices.DllImport("GDI32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
+		<Global.System.Runtime.InteropServices.DllImport("GDI32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
 		Public Function SelectObject(ByVal hDC As IntPtr, ByVal hObj As IntPtr) As IntPtr
 		End Function
 
 		''' <summary>
 		''' Does not return until the target window has processed the message.
 		''' </summary>
-		<Runtime.InteropServices.DllImport("User32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
+		<Global.System.Runtime.InteropServices.DllImport("User32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
 		Public Function SendMessage(ByVal hWnd As IntPtr, ByVal Msg As enumMsg, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
 		End Function
 
-		<Runtime.InteropServices.DllImport("User32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
+		<Global.System.Runtime.InteropServices.DllImport("User32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
 		Public Function SetScrollPos(ByVal hWnd As IntPtr, ByVal nBar As enumSB, ByVal nPos As Short, ByVal bRedraw As Boolean) As Short
 		End Function
 
-		<Runtime.InteropServices.DllImport("User32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
+		<Global.System.Runtime.InteropServices.DllImport("User32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
 		Public Function SetForegroundWindow(ByVal hWnd As Integer) As Integer
 		End Function
 
@@ -358,8 +358,8 @@ Namespace WinAPI
 		''' <summary>
 		''' lpPoint receives the previous origin so a second call can restore it.
 		''' </summary>
-		<Runtime.InteropServices.DllImport("GDI32.dll", CharSet:=Runtime.InteropServices.CharSet.Auto)> _
-		Public Function SetWindowOrgEx(ByVal hDC As IntPtr, ByVal X As Integer, ByVal Y As Integer, ByRef lpPoint As Point) As <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.Bool)> Boolean
+		<Global.System.Runtime.InteropServices.DllImport("GDI32.dll", CharSet:=Global.System.Runtime.InteropServices.CharSet.Auto)> _
+		Public Function SetWindowOrgEx(ByVal hDC As IntPtr, ByVal X As Integer, ByVal Y As Integer, ByRef lpPoint As Point) As <Global.System.Runtime.InteropServices.MarshalAs(Global.System.Runtime.InteropServices.UnmanagedType.Bool)> Boolean
 		End Function
 
 #End Region

@@ -39,13 +39,13 @@ Public MustInherit Class WordPressEntities
     Public Shared Function Deserialize(serializationStream As IO.Stream) As WordPressEntities
         Return Deserialize(serializationStream, Nothing, Nothing)
     End Function
-    <Runtime.CompilerServices.MethodImpl(Runtime.CompilerServices.MethodImplOptions.AggressiveInlining)>
+    <Global.System.Runtime.CompilerServices.MethodImpl(Global.System.Runtime.CompilerServices.MethodImplOptions.AggressiveInlining)>
     Public Shared Function Deserialize(serializationStream As IO.Stream, telteRiaId As String, clientId As String) As WordPressEntities
         If serializationStream Is Nothing Then Return Nothing
 
         Try : serializationStream.Position = 0 : Catch : End Try
 
-        Dim binaryFormatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
+        Dim binaryFormatter As New Global.System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
 
         Try
             Dim item = TryCast(binaryFormatter.Deserialize(serializationStream), WordPressEntities)
@@ -60,7 +60,7 @@ Public MustInherit Class WordPressEntities
     End Function
     Protected Overridable Sub Dispose(disposing As Boolean)
     End Sub
-    Protected Overridable Sub GetObjectData(info As Runtime.Serialization.SerializationInfo, context As StreamingContext) Implements ISerializable.GetObjectData
+    Protected Overridable Sub GetObjectData(info As Global.System.Runtime.Serialization.SerializationInfo, context As StreamingContext) Implements ISerializable.GetObjectData
         info.AddValue("TelteRiaId", TelteRiaId)
         info.AddValue("ClientId", ClientId)
         info.AddValue("Title", Title)
@@ -82,7 +82,7 @@ Public MustInherit Class WordPressEntities
         Return Serialize(Of IO.MemoryStream)(CreateMemoryStreamFactory)
     End Function
     Public Function Serialize(Of TStream As IO.Stream)(streamFactory As Func(Of TStream)) As TStream
-        Dim binaryFormatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
+        Dim binaryFormatter As New Global.System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
         Dim s As TStream = streamFactory.Invoke
         binaryFormatter.Serialize(s, Me)
         Try : s.Position = 0 : Catch : End Try
@@ -106,6 +106,9 @@ Public MustInherit Class WordPressEntities
         TelteRia
         Client
         ClientForm
+        Post = TelteRia
+        ClientPost = Client
+        ClientFormPost = ClientForm
     End Enum
     Public Enum enumStatus
         Draft = 3
@@ -163,7 +166,7 @@ Public MustInherit Class WordPressEntities
         Public KeyReferences As Dictionary(Of String, String)
         Public DataReferences As Dictionary(Of String, List(Of DataSet))
 
-        Protected Overrides Sub GetObjectData(info As Runtime.Serialization.SerializationInfo, context As StreamingContext)
+        Protected Overrides Sub GetObjectData(info As Global.System.Runtime.Serialization.SerializationInfo, context As StreamingContext)
             MyBase.GetObjectData(info, context)
 
             info.AddValue("Content", Content)
@@ -257,7 +260,7 @@ Public MustInherit Class WordPressEntities
             Return telteRiaId
         End Function
 
-        Protected Overrides Sub GetObjectData(info As Runtime.Serialization.SerializationInfo, context As StreamingContext)
+        Protected Overrides Sub GetObjectData(info As Global.System.Runtime.Serialization.SerializationInfo, context As StreamingContext)
             MyBase.GetObjectData(info, context)
 
             info.AddValue("Caption", Caption)

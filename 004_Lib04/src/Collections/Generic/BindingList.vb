@@ -783,7 +783,7 @@ Namespace Collections.Generic
         Public Overridable ReadOnly Property SortDirection() As System.ComponentModel.ListSortDirection Implements System.ComponentModel.IBindingList.SortDirection
             Get
                 ' Ascending is reported while no sort is applied.
-                Return If(_sortingIndex Is Nothing, ComponentModel.ListSortDirection.Ascending, _sortingIndex.SortDirection)
+                Return If(_sortingIndex Is Nothing, Global.System.ComponentModel.ListSortDirection.Ascending, _sortingIndex.SortDirection)
             End Get
         End Property
 

@@ -137,7 +137,7 @@ Namespace Collections.Generic
         ' Scans backwards so RemoveAt(i) does not shift entries not yet visited. Dead entries
         ' found before a match are dropped from both maps.
         For i As Integer = list.Count - 1 To 0 Step -1
-          If list(i).Target Is target Then
+          If CObj(list(i).Target) Is CObj(target) Then
             ' Side effect: a hit becomes the cached last reference, including hits from Contains.
             _lastReference = list(i)
             Return i
@@ -152,7 +152,7 @@ Namespace Collections.Generic
 
     Private Function EqualsLastReference(ByVal target As T) As Boolean
       SyncLock _syncObject
-        Return _lastReference IsNot Nothing AndAlso _lastReference.Target Is target
+        Return _lastReference IsNot Nothing AndAlso CObj(_lastReference.Target) Is CObj(target)
       End SyncLock
     End Function
 

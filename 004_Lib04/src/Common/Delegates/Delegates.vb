@@ -5,7 +5,7 @@ Namespace Common.Delegates
 
 #Region "Delegates"
 
-		Public Delegate Function GetCurrentThreadMethod() As Threading.Thread
+		Public Delegate Function GetCurrentThreadMethod() As Global.System.Threading.Thread
 
 		Public Delegate Sub GenericEventHandler(Of T)(ByVal sender As Object, ByVal e As T)
 		''' <summary>

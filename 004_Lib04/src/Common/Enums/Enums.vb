@@ -73,6 +73,13 @@ Namespace Common.Enums
 
 			<System.ComponentModel.EditorBrowsable(System.ComponentModel.EditorBrowsableState.Never), Obsolete("extern verwenden")> _
 			server = &H2
+
+			''' <summary>
+			''' Local listeners only, run on the caller's thread before DispatchEvent returns.
+			''' </summary>
+			CurrentThread = &H4 Or [intern]
+			Inline = CurrentThread
+			localBefore = CurrentThread
 		End Enum
 
 		''' <summary>
@@ -127,6 +134,15 @@ Namespace Common.Enums
 			externalNotifyDataChanged = &HC00
 			currentUsers = buddyAlarm Or needCurrentUsers
 			openDocument = &HF00
+			BeforeUpdate = &H500
+			PKeyChanged = &H600
+			DocumentDeleted = &H700
+			PublicProperty = &HB00
+			''' <summary>
+			''' [event] covers all event bits, command all service request bits (without preview).
+			''' </summary>
+			[event] = bitwiseEventsMask Or seriallyNumberedEventsMask
+			command = &HFFF000
 			'------------------------------------------------
 			serviceRequestMask = &H8FFF000
 			executeWorkflow = &H1000
@@ -155,6 +171,8 @@ Namespace Common.Enums
 			success = 0
 			removeListener = 1
 			dontCare = 2
+			ContinueListening = success
+			EventHandled = 4
 		End Enum
 
 		Public Enum enumEventBusIdleMode

@@ -99,7 +99,7 @@ Namespace Common.Generic
         Public Function Execute(ParamArray parameter() As TParameter) As TResult
             SyncLock _syncRoot
                 If _busy Then
-                    Dim ex As New Exception("Object is busy")
+                    Dim ex As Exception = Exception.CreateException("Object is busy", Nothing)
                     _lastException = ex
                     If _throwException Then
                         Throw ex

@@ -3,7 +3,7 @@ Namespace Common.Generic
     ''' Subscribes its own handler to an event through reflection and forwards calls to a sink that
     ''' is held only weakly. The first event raised after the sink is gone unsubscribes the proxy.
     ''' </summary>
-    Public Class WeakEventHandlerProxy(Of TEventArgs As EventArgs)
+    Public Class WeakEventHandlerProxy(Of TEventArgs As Global.System.EventArgs)
         Inherits Lib04.Common.WeakEventHandlerProxy
 
 #Region "private variables"

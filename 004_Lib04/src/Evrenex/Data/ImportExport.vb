@@ -83,7 +83,7 @@ Public Class ImportExport
         Dim binaryFormatter As New BinaryFormatter()
         Dim dataSet As DataSet
 
-        Using memoryStream = New MemoryStream(Convert.FromBase64String(data))
+        Using memoryStream = New MemoryStream(Global.System.Convert.FromBase64String(data))
             memoryStream.Position = 0
             dataSet = CType(binaryFormatter.Deserialize(memoryStream), DataSet)
         End Using
@@ -115,7 +115,7 @@ Public Class ImportExport
 
         Using memoryStream = New MemoryStream()
             binaryFormatter.Serialize(memoryStream, document.Table.DataSet)
-            data = Convert.ToBase64String(memoryStream.ToArray())
+            data = Global.System.Convert.ToBase64String(memoryStream.ToArray())
         End Using
 
         Dim encodedData As String = Zip.Compress(data)

@@ -2,7 +2,7 @@ Imports Lib04
 Imports ch = Evrenex.Common
 Imports PatConstants
 
-Namespace Global.Evrenex.Data.CommonFunctions
+Namespace Data.CommonFunctions
 
 <HideModuleName()>
 Public Module CommonFunctions

@@ -21,12 +21,8 @@ Namespace Runtime.Remoting.Proxies
 
         Public MustOverride Sub AcceptChanges()
         Public MustOverride ReadOnly Property ChildRelations() As Relation()
-        ''' <summary>
-        ''' ChildRelations is the class's default property. So table(0) and table("name") return
-        ''' child relations, not rows or columns.
-        ''' </summary>
-        Default Public MustOverride ReadOnly Property ChildRelations(ByVal index As Integer) As Relation
-        Default Public MustOverride ReadOnly Property ChildRelations(ByVal relationName As String) As Relation
+        Public MustOverride ReadOnly Property ChildRelations(ByVal index As Integer) As Relation
+        Public MustOverride ReadOnly Property ChildRelations(ByVal relationName As String) As Relation
         Public MustOverride Sub Clear()
         Public MustOverride ReadOnly Property Columns() As ColumnCollection
         Public MustOverride Function CreateView() As View

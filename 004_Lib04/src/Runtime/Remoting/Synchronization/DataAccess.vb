@@ -28,12 +28,12 @@ Namespace Runtime.Remoting.Synchronization
                 Return _dispatcher.Invoke(Function() _table.ChildRelations)
             End Get
         End Property
-        Default Public Overrides ReadOnly Property ChildRelations(ByVal index As Integer) As Lib04.Runtime.Remoting.Proxies.Relation
+        Public Overrides ReadOnly Property ChildRelations(ByVal index As Integer) As Lib04.Runtime.Remoting.Proxies.Relation
             Get
                 Return _dispatcher.Invoke(Function() _table.ChildRelations(index))
             End Get
         End Property
-        Default Public Overrides ReadOnly Property ChildRelations(ByVal relationName As String) As Lib04.Runtime.Remoting.Proxies.Relation
+        Public Overrides ReadOnly Property ChildRelations(ByVal relationName As String) As Lib04.Runtime.Remoting.Proxies.Relation
             Get
                 Return _dispatcher.Invoke(Function() _table.ChildRelations(relationName))
             End Get

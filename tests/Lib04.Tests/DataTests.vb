@@ -1,0 +1,145 @@
+Imports Lib04.Query
+Imports Lib04.WordPress
+Imports Xunit
+
+Public Class DataTests
+
+    <Fact>
+    Public Sub Zip_CompressAndDecompress_RoundTrip()
+        Dim text As String = String.Join(",", Enumerable.Repeat("Patent application äöü", 50))
+        Dim packed As String = Lib04.Zip.Compress(text)
+        Assert.True(packed.Length < text.Length)
+        Assert.Equal(text, Lib04.Zip.Decompress(packed))
+    End Sub
+
+    <Fact>
+    Public Sub Zip_StreamRoundTrip()
+        Dim bytes As Byte() = Text.Encoding.UTF8.GetBytes(New String("x"c, 10000))
+        Dim zipped As IO.MemoryStream = Lib04.Zip.Zip(New IO.MemoryStream(bytes))
+        Assert.Equal(bytes, Lib04.Zip.UnZip(zipped).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub WordPressPost_SerializeRoundTrip()
+        Dim post As New WordPressEntities.Post(WordPressEntities.enumPostType.ClientPost, "Letter", "Title", "Content",
+                                              WordPressEntities.enumStatus.Draft, New Date(2026, 1, 2),
+                                              New Dictionary(Of String, String) From {{"K", "V"}})
+        Assert.StartsWith("C-", post.TelteRiaId)
+        Dim copy = CType(WordPressEntities.Deserialize(post.Serialize()), WordPressEntities.Post)
+        Assert.Equal(post.TelteRiaId, copy.TelteRiaId)
+        Assert.Equal("Content", copy.Content)
+        Assert.Equal(WordPressEntities.enumPostType.ClientPost, copy.PostType)
+        Assert.Equal(New Date(2026, 1, 2), copy.ExpirationDate)
+        Assert.Equal("V", copy.KeyReferences("K"))
+    End Sub
+
+    <Fact>
+    Public Sub WordPressMediaItem_DeserializeTakesGivenIds()
+        Dim media As New WordPressEntities.MediaItem("Logo", "cap", "desc", "logo.png", WordPressEntities.enumMediaType.image, "image/png",
+                                                     New IO.MemoryStream(New Byte() {1, 2, 3}))
+        Dim copy = CType(WordPressEntities.Deserialize(media.Serialize(), "M-NEW", "CLIENT1"), WordPressEntities.MediaItem)
+        Assert.Equal("M-NEW", copy.TelteRiaId)
+        Assert.Equal("CLIENT1", copy.ClientId)
+        Assert.Equal("logo.png", copy.FileName)
+        Assert.Equal(WordPressEntities.enumEntityType.media, WordPressEntities.GetEntityTypeFromTelteRiaId(media.TelteRiaId))
+        Assert.Null(WordPressEntities.Deserialize(New IO.MemoryStream(New Byte() {1, 2, 3})))
+    End Sub
+
+    <Fact>
+    Public Sub QueryDescriptor_CarriesTheFilterItems()
+        Dim items = FilterItemDescriptor.CreateFilterItems({"NONE.PKEYEXACT", "DOC.DATE"}, Nothing, {"4711", "<FROM>1</FROM><TO>9</TO>"}, 0, 50)
+        Dim qd As New QueryDescriptor("F1", "P6.AKTE", items, "A and B", True, "LIST1", "{T:P6.AKTE}", Nothing, Nothing, False)
+        Assert.Equal({"NONE.STARTROW", "NONE.MAXROWCOUNT", "NONE.PKEYEXACT", "DOC.DATE"}, qd.FilterItems.Select(Function(i) i.FiltPKey).ToArray())
+        Assert.Equal({"X", "Y", "A", "B"}, qd.FilterItems.Select(Function(i) i.SymbolName).ToArray())
+        Assert.Equal("9", qd.FilterItems(3).Parameters("TO"))
+        Assert.Equal("LIST1", qd.ListPKey)
+        Assert.Empty(qd.ListItems)
+
+        ' The descriptor travels serialized (DataProtector.Deflate, DetailListDescriptor).
+        Dim formatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+        Dim ms As New IO.MemoryStream
+        formatter.Serialize(ms, New DetailListDescriptor(qd, "KEY", "REFKEY"))
+        ms.Position = 0
+        Dim copy = CType(formatter.Deserialize(ms), DetailListDescriptor)
+        Assert.Equal("P6.AKTE", copy.Query.Context)
+        Assert.Equal("4711", copy.Query.FilterItems(2).Parameters("VALUE"))
+    End Sub
+
+    <Fact>
+    Public Sub ImportExport_DataRowXmlRoundTrip()
+        Dim ds As New DataSet("DOC")
+        Dim dt = ds.Tables.Add("AKTE")
+        dt.Columns.Add("PKEY")
+        dt.Columns.Add("BEZEICHNUNG")
+        dt.Rows.Add("4711", "Patent file")
+        ds.AcceptChanges()
+
+        Dim node As Xml.XmlNode = Evrenex.Data.ImportExport.GetXmlFromDocument("P6.AKTE", dt.Rows(0))
+        Assert.Equal("Patent file", node.Attributes("Caption").Value)
+
+        Dim context As String = Nothing, pkey As String = Nothing
+        Dim row As DataRow = Evrenex.Data.ImportExport.GetDocumentFromXmlString(node.OuterXml, context, pkey)
+        Assert.Equal("P6.AKTE", context)
+        Assert.Equal("4711", pkey)
+        Assert.Equal("Patent file", row("BEZEICHNUNG"))
+        Assert.Equal(DataRowState.Added, row.RowState)
+    End Sub
+
+    <Fact>
+    Public Sub AccessDenied_CombinesTableRowAndColumnConstraints()
+        Dim dt As New DataTable
+        dt.Columns.Add("NAME")
+        dt.Columns.Add("¶", GetType(Integer))
+        dt.Columns.Add("¶NAME", GetType(Integer))
+        dt.ExtendedProperties("¶") = "MELRIDOR_READ"
+        dt.Rows.Add("a", DBNull.Value, 2)
+        dt.Rows.Add("b", 2, DBNull.Value)
+        Dim view As New DataView(dt)
+        Dim read = PatConstants.enumConstraints.MELRIDOR_READ, write = PatConstants.enumConstraints.MELRIDOR_WRITE
+        Assert.True(Lib04.Data.CommonFunctions.AccessDenied(view, 0, Nothing, read))
+        Assert.False(Lib04.Data.CommonFunctions.AccessDenied(view, 0, Nothing, write))
+        Assert.True(Lib04.Data.CommonFunctions.AccessDenied(view, 0, "NAME", write))
+        Assert.True(Lib04.Data.CommonFunctions.AccessDenied(view, 1, Nothing, write))
+        Assert.False(Lib04.Data.CommonFunctions.AccessDenied(view, 5, "NAME", write))
+    End Sub
+
+    <Fact>
+    Public Sub CommonFunctions_NVLAndParameterStrings()
+        Dim dt As New DataTable
+        dt.Columns.Add("A", GetType(Integer))
+        dt.Columns.Add("B")
+        dt.Rows.Add(DBNull.Value, "7")
+        Dim row = dt.Rows(0)
+        Assert.Equal(-1, Lib04.Common.CommonFunctions.NVL(row, "A", -1))
+        Assert.Equal(7, Lib04.Common.CommonFunctions.NVL(row, "B", 0))
+        Assert.Equal("x", Lib04.Common.CommonFunctions.NVL(row, "MISSING", "x"))
+        Dim view As New DataView(dt)
+        Assert.Equal("7", Lib04.Common.CommonFunctions.NVL(view(0), dt.Columns("B"), Nothing))
+        Assert.Equal(0, Lib04.Common.CommonFunctions.GetDefaultInsteadOfDbNull(GetType(Integer)))
+
+        Dim parameters As New Dictionary(Of String, Object) From {{"a;b", "x=y"}, {"n", 5}, {"empty", Nothing}}
+        Dim back = Lib04.Common.CommonFunctions.StringToDictionary(Lib04.Common.CommonFunctions.DictionaryToString(parameters))
+        Assert.Equal("x=y", back("a;b"))
+        Assert.Equal("5", back("n"))
+        Assert.Null(back("empty"))
+        Assert.Equal(32, Lib04.Common.CommonFunctions.GenerateHash32Id("bucket").Length)
+        Dim x As Byte() = {1, 2}, y As Byte() = {1, 2}, z As Byte() = {1, 3}
+        Assert.True(Lib04.Common.CommonFunctions.CommonFunctions.Equals(x, y))
+        Assert.True(Lib04.Common.CommonFunctions.CommonFunctions.memcmp(x, z) < 0)
+    End Sub
+
+    <Fact>
+    Public Sub BestFitSelector_PrefersTheEarlierValue()
+        Dim dt As New DataTable
+        dt.Columns.Add("LANG")
+        dt.Columns.Add("TEXT")
+        dt.Rows.Add("%", "any")
+        dt.Rows.Add("EN", "english")
+        dt.Rows.Add("DE", "german")
+        Dim best = Lib04.Common.BestFitSelector.Select(dt, Lib04.Common.BestFitSelector.CreateDescriptor("LANG", "DE", "EN", "%"))
+        Assert.Equal("german", best("TEXT"))
+        best = Lib04.Common.BestFitSelector.Select(dt, Lib04.Common.BestFitSelector.CreateDescriptor("LANG", "FR", "%"))
+        Assert.Equal("any", best("TEXT"))
+    End Sub
+
+End Class
