@@ -40,8 +40,8 @@ Public MustInherit Class Enumeration
       Return GetEnumerationFields(type).Select(Function(x) x.GetValue(Nothing))
     End Function
 
-    Private Shared Function GetEnumerationFields(type As Type) As IEnumerable(Of Reflection.FieldInfo)
-      Return type.GetFields(Reflection.BindingFlags.Static Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.DeclaredOnly)
+    Private Shared Function GetEnumerationFields(type As Type) As IEnumerable(Of Global.System.Reflection.FieldInfo)
+      Return type.GetFields(Global.System.Reflection.BindingFlags.Static Or Global.System.Reflection.BindingFlags.Public Or Global.System.Reflection.BindingFlags.DeclaredOnly)
     End Function
 
     Private Shared Function GetFirstOfDefault(type As Type, comparer As Func(Of IEnumeration, Boolean)) As Object

@@ -67,10 +67,10 @@ Public NotInheritable Class Registry
 
 		' A key without a separator yields an empty path and uses the whole key as the name. The
 		' path keeps its trailing separator.
-		Dim splitted As String() = key.Split(System.IO.Path.DirectorySeparatorChar)
+		Dim splitted As String() = key.Split("\"c)
 		If splitted IsNot Nothing Then
 			For i As Integer = 0 To splitted.Length - 2
-				result = result & splitted(i) & System.IO.Path.DirectorySeparatorChar
+				result = result & splitted(i) & "\"c
 			Next
 		End If
 
@@ -80,7 +80,7 @@ Public NotInheritable Class Registry
 	Private Shared Function GetKeyName(key As String) As String
 		Dim result As String = String.Empty
 
-		Dim splitted As String() = key.Split(System.IO.Path.DirectorySeparatorChar)
+		Dim splitted As String() = key.Split("\"c)
 		If splitted IsNot Nothing Then
 			result = splitted(splitted.Length - 1)
 		End If

@@ -27,4 +27,10 @@ Public Enum LogLevel
     Warn
     [Error]
     Fatal
+    ' Other names in use for the same levels; they take the values above and shift nothing.
+    Verbose = Trace
+    Diagnostic = Debug
+    Information = Info
+    Notice = Info
+    Warning = Warn
 End Enum

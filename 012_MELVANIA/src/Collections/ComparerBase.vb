@@ -39,7 +39,7 @@ Public MustInherit Class ComparerBase(Of T As Class)
     End Function
 
     Protected Function TryCompare(Of TItem As {Class, IComparable(Of TItem)})(x As TItem, y As TItem, ByRef result As Integer) As Boolean
-        Dim comparer As IComparer(Of TItem) = Comparer(Of TItem).Default
+        Dim comparer As IComparer(Of TItem) = Global.System.Collections.Generic.Comparer(Of TItem).Default
         Return Me.TryCompare(Of TItem)(x, y, comparer, result)
     End Function
 

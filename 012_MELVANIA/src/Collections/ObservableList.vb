@@ -25,5 +25,15 @@ Public Class ObservableList(Of T)
         MyBase.New(collection)
     End Sub
 
+    ''' <summary>
+    ''' Adds the items one by one, each with its own CollectionChanged. Nothing adds nothing.
+    ''' </summary>
+    Public Sub AddRange(items As IEnumerable(Of T)) Implements IObservableList(Of T).AddRange
+        If items Is Nothing Then Return
+        For Each item As T In items
+            Me.Add(item)
+        Next
+    End Sub
+
 End Class
 End Namespace

@@ -35,6 +35,16 @@ Public MustInherit Class SortableObservableCollectionBase(Of T)
     MyBase.New(list)
   End Sub
 
+  ''' <summary>
+  ''' Adds the items one by one at the end, like Add; Nothing adds nothing.
+  ''' </summary>
+  Public Sub AddRange(items As IEnumerable(Of T)) Implements IObservableList(Of T).AddRange
+    If items Is Nothing Then Return
+    For Each item As T In items
+      Add(item)
+    Next
+  End Sub
+
   Protected Overloads Sub OnCollectionChanged()
     OnCollectionChanged(New NotifyCollectionChangedEventArgs(NotifyCollectionChangedAction.Reset))
   End Sub
@@ -102,7 +112,7 @@ Public MustInherit Class SortableObservableCollectionBase(Of T)
         Dim insertIndex As Integer = 0
 
         If Index < 0 Then
-          insertIndex = Math.Abs(Index) - 1
+          insertIndex = Global.System.Math.Abs(Index) - 1
         Else
           insertIndex = Index + 1
         End If

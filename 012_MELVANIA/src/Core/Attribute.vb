@@ -22,7 +22,7 @@ Namespace Core
             If String.IsNullOrWhiteSpace(attributePropertyName) Then Throw New ArgumentNullException(NameOf(attributePropertyName))
             Dim attrib As System.Attribute = GetAttribute(Of T)(obj)
             If attrib IsNot Nothing Then
-                Dim pi As Reflection.PropertyInfo = attrib.GetType().GetProperty(attributePropertyName)
+                Dim pi As Global.System.Reflection.PropertyInfo = attrib.GetType().GetProperty(attributePropertyName)
                 If pi IsNot Nothing Then
                     Return CTypeDynamic(Of RT)(pi.GetValue(attrib))
                 Else
@@ -44,7 +44,7 @@ Namespace Core
         Public Shared Function GetEnumValueAttributes(Of ET, AT As System.Attribute)(value As ET) As IEnumerable(Of AT)
             Dim t As Type = GetType(ET)
             If t?.IsEnum Then
-                Dim members As Reflection.MemberInfo() = t.GetMember(value.ToString)
+                Dim members As Global.System.Reflection.MemberInfo() = t.GetMember(value.ToString)
                 If (members?.Count <> 0) Then
                     Return GetAttributesCore(Of AT)(members?.FirstOrDefault)
                 End If
@@ -62,20 +62,20 @@ Namespace Core
         ''' </summary>
         Private Shared Function GetAttributesCore(Of T As System.Attribute)(obj As Object) As T()
             If obj Is Nothing Then Throw New ArgumentNullException(NameOf(obj))
-            Dim provider As Reflection.ICustomAttributeProvider = TryCast(obj, Reflection.ICustomAttributeProvider)
+            Dim provider As Global.System.Reflection.ICustomAttributeProvider = TryCast(obj, Global.System.Reflection.ICustomAttributeProvider)
             If provider IsNot Nothing Then
                 Return GetAttributesCore(Of T)(provider)
             End If
             Return obj.GetType().GetCustomAttributes(GetType(T), True)
         End Function
 
-        Private Shared Function GetAttributesCore(Of T As System.Attribute)(attributeProvider As Reflection.ICustomAttributeProvider) As T()
+        Private Shared Function GetAttributesCore(Of T As System.Attribute)(attributeProvider As Global.System.Reflection.ICustomAttributeProvider) As T()
             Dim attributes As T() = attributeProvider.GetCustomAttributes(GetType(T), True)
 
             'WORKAROUND: Because VB Property GetCustomAttributes returns only the Attributes of the current Property if 
             '            the current Property do not override the Base class CustomAttributes
-            If attributes.Count = 0 AndAlso TypeOf attributeProvider Is Reflection.PropertyInfo Then
-                attributes = GetAttributesCore(Of T)(DirectCast(attributeProvider, Reflection.PropertyInfo))
+            If attributes.Count = 0 AndAlso TypeOf attributeProvider Is Global.System.Reflection.PropertyInfo Then
+                attributes = GetAttributesCore(Of T)(DirectCast(attributeProvider, Global.System.Reflection.PropertyInfo))
             End If
 
             Return attributes
@@ -85,13 +85,13 @@ Namespace Core
         ''' The property type's attributes are tried first. If there are none, the same-named
         ''' property of the base class is tried, recursively up the hierarchy.
         ''' </summary>
-        Private Shared Function GetAttributesCore(Of T As System.Attribute)(propertyInfo As Reflection.PropertyInfo) As T()
+        Private Shared Function GetAttributesCore(Of T As System.Attribute)(propertyInfo As Global.System.Reflection.PropertyInfo) As T()
             Dim attributes As T() = propertyInfo.PropertyType.GetCustomAttributes(GetType(T), True)
             If attributes.Count = 0 Then
                 ' ask the Base class if overrides this Property and has set Attributes
-                Dim baseProp As Reflection.PropertyInfo = propertyInfo?.DeclaringType?.BaseType?.GetProperty(propertyInfo.Name)
+                Dim baseProp As Global.System.Reflection.PropertyInfo = propertyInfo?.DeclaringType?.BaseType?.GetProperty(propertyInfo.Name)
                 If baseProp IsNot Nothing Then
-                    attributes = GetAttributesCore(Of T)(DirectCast(baseProp, Reflection.ICustomAttributeProvider))
+                    attributes = GetAttributesCore(Of T)(DirectCast(baseProp, Global.System.Reflection.ICustomAttributeProvider))
                 End If
             End If
 

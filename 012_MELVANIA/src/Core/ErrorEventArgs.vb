@@ -4,7 +4,7 @@ Namespace Core
     ''' Handlers set the inherited Handled flag to mark the error as dealt with.
     ''' </summary>
     Public Class ErrorEventArgs
-        Inherits ComponentModel.HandledEventArgs
+        Inherits Global.System.ComponentModel.HandledEventArgs
 
         Public Sub New(ex As Exception)
             _Error = ex

@@ -14,6 +14,7 @@ Public Module StringBuilderExtensions
    ''' <param name="builder">The <see cref="StringBuilder"/>.</param>  
    ''' <param name="value">The <see cref="String"/> to prepend.</param>
    ''' <returns>A reference to this instance after the append operation has completed.</returns>  
+   <Runtime.CompilerServices.Extension()>
    Public Function PreAppendLine(builder As StringBuilder, value As String) As StringBuilder
       ' Forwards to MELVANIA.StringBuilderExtensions.PrependLine, so the behaviour is defined
       ' there.
@@ -29,6 +30,7 @@ Public Module StringBuilderExtensions
    ''' <param name="newLinesCount">The new lines count.</param>
    ''' <exception cref="ArgumentException">newLinesCount - NewLinesCount has to be greater than zero.</exception>
    ''' <returns>A reference to this instance after the append operation has completed.</returns>
+   <Runtime.CompilerServices.Extension()>
    Public Function PreAppendLine(builder As StringBuilder, value As String, newLinesCount As Int32) As StringBuilder
       ' Forwards newLinesCount unchanged, so PrependLine does the checking and raising described
       ' above.

@@ -125,7 +125,7 @@ Public Class Version
 
         'Wenn wir irgendjemaden anderen Assembly Informationen abrufen möchten, dann wird :-( entry assembly genommen
         'und nicht die eigentlich spezifizierte
-        If Not IO.File.Exists(_Location) Then
+        If Not Global.System.IO.File.Exists(_Location) Then
             Logging.Logger.Log(Logging.LogEntryFactory.Create("Unable to find main Assembly.", String.Format("Assembly: {0}{1}Location: {2}{3}",
                                                                                                               assembly.FullName, Environment.NewLine,
                                                                                                               _Location, Environment.NewLine), Logging.LogLevel.Error, NameOf(Version)))

@@ -38,7 +38,7 @@ Namespace Mvvm
 #Region "CreateErrorHandler"
 
     Protected Overridable Function CreateErrorHandler() As IErrorHandler
-      Return New DefaultErrorHandler(MyBase.ServiceContainer)
+      Return New Handlers.DefaultErrorHandler(MyBase.ServiceContainer)
     End Function
 
 #End Region

@@ -12,4 +12,11 @@ Namespace Cryptography
 
     End Interface
 
+    ''' <summary>
+    ''' Encrypts TDecrypted values to TEncrypted and back.
+    ''' </summary>
+    Public Interface ICryptoProvider(Of TDecrypted, TEncrypted)
+        Inherits IEncryptor(Of TDecrypted, TEncrypted), IDecryptor(Of TEncrypted, TDecrypted)
+    End Interface
+
 End Namespace

@@ -145,7 +145,7 @@ Public Module IDictionaryExtensions
   Public Function GetEntriesAsString(dictionary As IReadOnlyDictionary(Of String, String)) As String
     If dictionary Is Nothing Then Return String.Empty
 
-    Dim Builder As New Text.StringBuilder
+    Dim Builder As New Global.System.Text.StringBuilder
 
     For Each entry As KeyValuePair(Of String, String) In dictionary
       Builder.AppendKeyValue(entry.Key, entry.Value, True)
@@ -158,7 +158,7 @@ Public Module IDictionaryExtensions
   Public Function GetEntriesAsString(dictionary As IReadOnlyDictionary(Of String, Object)) As String
     If dictionary Is Nothing Then Return String.Empty
 
-    Dim Builder As New Text.StringBuilder
+    Dim Builder As New Global.System.Text.StringBuilder
 
     For Each entry As KeyValuePair(Of String, Object) In dictionary
       If TypeOf (entry.Key) Is String Then
@@ -175,7 +175,7 @@ Public Module IDictionaryExtensions
   Public Function GetEntriesAsString(dictionary As IDictionary(Of String, Object)) As String
     If dictionary Is Nothing Then Return String.Empty
 
-    Dim Builder As New Text.StringBuilder
+    Dim Builder As New Global.System.Text.StringBuilder
 
     For Each entry As KeyValuePair(Of String, Object) In dictionary
       Builder.AppendKeyValue(entry.Key, Convert.ToString(entry.Value), True)
@@ -188,7 +188,7 @@ Public Module IDictionaryExtensions
   Public Function GetEntriesAsString(dictionary As IDictionary) As String
     If dictionary Is Nothing Then Return String.Empty
 
-    Dim Builder As New Text.StringBuilder
+    Dim Builder As New Global.System.Text.StringBuilder
 
     Dim EnumKeyValues As IDictionaryEnumerator = dictionary.GetEnumerator()
 

@@ -40,7 +40,7 @@ Namespace Core.Collections
 
         Public Sub AddRange(items As IEnumerable(Of T)) Implements MELVANIA.Collections.IObservableList(Of T).AddRange
             If items IsNot Nothing Then
-                For Each item In items
+                For Each item As T In items
                     ' Items are added one by one, so each raises its own CollectionChanged.
                     MyBase.Add(item)
                 Next

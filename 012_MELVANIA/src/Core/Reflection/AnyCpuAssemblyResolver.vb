@@ -33,13 +33,13 @@ Namespace Core.Reflection
          Dim fileName As String = assemblyName.Name & ".dll"
          Dim directory As String = AppDomain.CurrentDomain.SetupInformation.ApplicationBase
 
-         Return If(LoadFile(IO.Path.Combine(directory, If(Environment.Is64BitProcess, "x64", "x86"), fileName)),
-            LoadFile(IO.Path.Combine(directory, fileName)))
+         Return If(LoadFile(Global.System.IO.Path.Combine(directory, If(Environment.Is64BitProcess, "x64", "x86"), fileName)),
+            LoadFile(Global.System.IO.Path.Combine(directory, fileName)))
       End Function
 
       Private Shared Function LoadFile(path As String) As Assembly
          ' A missing file yields Nothing, so the caller's If falls through to the next path.
-         If Not IO.File.Exists(path) Then Return Nothing
+         If Not Global.System.IO.File.Exists(path) Then Return Nothing
          Return Assembly.LoadFile(path)
       End Function
    End Class
