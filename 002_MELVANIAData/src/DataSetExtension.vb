@@ -7,7 +7,7 @@ Imports System.Reflection
 ''' Extension Functionality for DataSets and DataTables
 ''' </summary>
 ''' <remarks></remarks>
-Public Class DataSetExtension
+Public Module DataSetExtension
 
 #Region " Methods "
 
@@ -19,7 +19,7 @@ Public Class DataSetExtension
     ''' <param name="columnName">The name of the column</param>
     ''' <returns>the DataColumn or Nothing if no valid WHERE can be constructed</returns>
     ''' <remarks></remarks>
-    Private Shared Function TryGetValuePreValidation(
+    Private Function TryGetValuePreValidation(
         ByVal dataSet As DataSet,
         ByVal tableName As String,
         ByVal columnName As String
@@ -54,7 +54,7 @@ Public Class DataSetExtension
     ''' <param name="column">The Column to get the data from</param>
     ''' <returns>the DataColumn or Nothing if no valid WHERE can be constructed</returns>
     ''' <remarks></remarks>
-    Private Shared Function TryGetValuePreValidation(
+    Private Function TryGetValuePreValidation(
         ByVal dataSet As DataSet,
         ByVal tableName As String,
         ByVal column As DataColumn
@@ -89,7 +89,7 @@ Public Class DataSetExtension
     ''' <param name="rowIndex">the index of the row to get the data from</param>
     ''' <returns>The value of the desired cell</returns>
     ''' <remarks></remarks>
-    Public Shared Function TryGetValue(
+    <Extension> Public Function TryGetValue(
         ByVal dataSet As DataSet,
         ByVal tableName As String,
         ByVal rowIndex As Integer,
@@ -114,7 +114,7 @@ Public Class DataSetExtension
     ''' <param name="rowIndex">the index of the row to get the data from</param>
     ''' <returns>The value of the desired cell</returns>
     ''' <remarks></remarks>
-    Public Shared Function TryGetValue(Of RT)(
+    <Extension> Public Function TryGetValue(Of RT)(
         ByVal dataSet As DataSet,
         ByVal tableName As String,
         ByVal rowIndex As Integer,
@@ -134,7 +134,7 @@ Public Class DataSetExtension
     ''' <param name="rowIndex">the index of the row to get the data from</param>
     ''' <returns>The value of the desired cell</returns>
     ''' <remarks></remarks>
-    Public Shared Function TryGetValue(
+    <Extension> Public Function TryGetValue(
         ByVal dataSet As DataSet,
         ByVal tableName As String,
         ByVal rowIndex As Integer,
@@ -157,7 +157,7 @@ Public Class DataSetExtension
     ''' <param name="rowIndex">the index of the row to get the data from</param>
     ''' <returns>The value of the desired cell</returns>
     ''' <remarks></remarks>
-    Public Shared Function TryGetValue(Of RT)(
+    <Extension> Public Function TryGetValue(Of RT)(
         ByVal dataSet As DataSet,
         ByVal tableName As String,
         ByVal rowIndex As Integer,
@@ -169,7 +169,7 @@ Public Class DataSetExtension
     ''' <summary>
     ''' Passes False, so null or empty cells are not filtered out.
     ''' </summary>
-    Public Shared Function TryGetStringValues(
+    <Extension> Public Function TryGetStringValues(
         ByVal dataSet As DataSet,
         ByVal tableName As String,
         ByVal columnName As String
@@ -177,7 +177,7 @@ Public Class DataSetExtension
         Return TryGetStringValues(dataSet, tableName, columnName, False)
     End Function
 
-    Public Shared Function TryGetStringValues(
+    <Extension> Public Function TryGetStringValues(
         ByVal dataSet As DataSet,
         ByVal tableName As String,
         ByVal columnName As String,
@@ -192,7 +192,7 @@ Public Class DataSetExtension
         Return Nothing
     End Function
 
-    Public Shared Function TryGetStringValues(
+    <Extension> Public Function TryGetStringValues(
         ByVal dataSet As DataSet,
         ByVal tableName As String,
         ByVal column As DataColumn
@@ -200,7 +200,7 @@ Public Class DataSetExtension
         Return TryGetStringValues(dataSet, tableName, column, False)
     End Function
 
-    Public Shared Function TryGetStringValues(
+    <Extension> Public Function TryGetStringValues(
         ByVal dataSet As DataSet,
         ByVal tableName As String,
         ByVal column As DataColumn,
@@ -221,7 +221,7 @@ Public Class DataSetExtension
     ''' <param name="columnName">The name of the column</param>
     ''' <returns>The value of the desired cell</returns>
     ''' <remarks></remarks>
-    Public Shared Function TryGetFirstValue(
+    <Extension> Public Function TryGetFirstValue(
         ByVal dataSet As DataSet,
         ByVal tableName As String,
         ByVal columnName As String
@@ -239,7 +239,7 @@ Public Class DataSetExtension
     ''' <param name="columnName">The name of the column</param>
     ''' <returns>The value of the desired cell</returns>
     ''' <remarks></remarks>
-    Public Shared Function TryGetFirstValue(Of RT)(
+    <Extension> Public Function TryGetFirstValue(Of RT)(
         ByVal dataSet As DataSet,
         ByVal tableName As String,
         ByVal columnName As String
@@ -255,7 +255,7 @@ Public Class DataSetExtension
     ''' <param name="column">The Column to get the data from</param>
     ''' <returns>The value of the desired cell</returns>
     ''' <remarks></remarks>
-    Public Shared Function TryGetFirstValue(
+    <Extension> Public Function TryGetFirstValue(
         ByVal dataSet As DataSet,
         ByVal tableName As String,
         ByVal column As DataColumn
@@ -272,7 +272,7 @@ Public Class DataSetExtension
     ''' <param name="column">The Column to get the data from</param>
     ''' <returns>The value of the desired cell</returns>
     ''' <remarks></remarks>
-    Public Shared Function TryGetFirstValue(Of RT)(
+    <Extension> Public Function TryGetFirstValue(Of RT)(
         ByVal dataSet As DataSet,
         ByVal tableName As String,
         ByVal column As DataColumn
@@ -285,7 +285,7 @@ Public Class DataSetExtension
     ''' from SubTableAttribute, e.g. Name "DOVE", Number 1 gives "DOVEST01". With neither
     ''' attribute, the result of the TableAttribute lookup is returned.
     ''' </summary>
-    Public Shared Function GetTableNameFromAttribute(ByVal obj As Object) As String
+    Public Function GetTableNameFromAttribute(ByVal obj As Object) As String
         Dim RV As String = Attribute.GetAttributeProperty(Of TableAttribute)(obj, "Name")
         If String.IsNullOrEmpty(RV) Then
             If Attribute.IsAttributeDefined(Of SubTableAttribute)(obj) Then
@@ -298,7 +298,7 @@ Public Class DataSetExtension
         Return RV
     End Function
 
-    Public Shared Function GetColumnNameFromAttribute(ByVal obj As Object) As String
+    Public Function GetColumnNameFromAttribute(ByVal obj As Object) As String
         Return Attribute.GetAttributeProperty(Of ColumnAttribute)(obj, "Name")
     End Function
 
@@ -307,7 +307,7 @@ Public Class DataSetExtension
     ''' string is present; the result then becomes a String, e.g. "{0:D5}" with 42 gives
     ''' "00042".
     ''' </summary>
-    Public Shared Function GetFormattedValue(ByVal obj As Object, ByVal propertyInfo As PropertyInfo) As Object
+    Public Function GetFormattedValue(ByVal obj As Object, ByVal propertyInfo As PropertyInfo) As Object
         Dim RV As Object = propertyInfo.GetValue(obj)
         '
         If Attribute.IsAttributeDefined(Of DataFormatAttribute)(propertyInfo) Then
@@ -320,13 +320,13 @@ Public Class DataSetExtension
         Return RV
     End Function
 
-    Public Shared Sub InsertAssignment(ByVal ds As DataSet, ByVal id As String, ByVal value As String)
+    <Extension> Public Sub InsertAssignment(ByVal ds As DataSet, ByVal id As String, ByVal value As String)
         ' Needs a DOVE table with at least one row and a PKEY column; the first row's key
         ' becomes the parent key. A missing table or an empty table throws.
         InsertSubTabeRow(ds, "DOVE", 1, CStr(ds.Tables("DOVE").Rows(0).Item("PKEY")), id, value)
     End Sub
 
-    Public Shared Sub InsertAssignment(ByVal ds As DataSet, ByVal parentPkey As String, ByVal id As String, ByVal value As String)
+    <Extension> Public Sub InsertAssignment(ByVal ds As DataSet, ByVal parentPkey As String, ByVal id As String, ByVal value As String)
         InsertSubTabeRow(ds, "DOVE", 1, parentPkey, id, value)
     End Sub
 
@@ -335,7 +335,7 @@ Public Class DataSetExtension
     ''' sub table row plus an ID row that links the id to it. The table name is tableName, "ST"
     ''' and a two-digit number, e.g. "DOVE", 1 gives "DOVEST01".
     ''' </summary>
-    Public Shared Sub InsertSubTabeRow(ByVal ds As DataSet, ByVal tableName As String, ByVal subTableNumber As Integer, ByVal refPkey As String, ByVal id As String, value As String)
+    <Extension> Public Sub InsertSubTabeRow(ByVal ds As DataSet, ByVal tableName As String, ByVal subTableNumber As Integer, ByVal refPkey As String, ByVal id As String, value As String)
         Dim subTableTableName As String = String.Format(tableName & "ST{0:D2}", subTableNumber)
         ' Both tables are created on demand with exactly the columns written below. An
         ' existing table is used as it is, so it must already have these columns.
@@ -388,7 +388,7 @@ Public Class DataSetExtension
     ''' Looks for a row of the sub table with the given REFPKEY whose related ID row has VALUEDB
     ''' equal to id and whose VALUE is null or empty. The DataSet must hold an ID table.
     ''' </summary>
-    Private Shared Function GetEmptySubTableRow(ByVal subTable As DataTable, ByVal refPkey As String, ByVal id As String) As DataRow
+    Private Function GetEmptySubTableRow(ByVal subTable As DataTable, ByVal refPkey As String, ByVal id As String) As DataRow
         Dim idTable As String = "ID"
         Dim idTableObj As DataTable = subTable.DataSet.Tables(idTable)
         ' Without VALUEDB no row can match, so a warning is logged and Nothing is returned.
@@ -416,4 +416,4 @@ Public Class DataSetExtension
 
 #End Region
 
-End Class
+End Module

@@ -12,7 +12,7 @@ Imports System.Reflection
 ''' Maps objects attributed with LINQ to SQL Table and Column attributes (and SubTable) into
 ''' DataSet tables, following nested objects and collections.
 ''' </summary>
-Public Class DataSetMerger
+Public Module DataSetMerger
 
 #Region " Nested Classes "
 
@@ -271,25 +271,25 @@ Public Class DataSetMerger
 
 #End Region
 
-    Public Shared Sub MergeRow(source As DataRow, target As DataRow)
+    Public Sub MergeRow(source As DataRow, target As DataRow)
         source.MergeRow(target)
     End Sub
 
-    Private Shared Sub ValidateDataObject(data As Object)
+    Private Sub ValidateDataObject(data As Object)
         ' Boxed structures fail this check, so only reference-type objects are accepted.
         If Not data.GetType.IsClass Then
             Throw New NotSupportedException("Type of data must be a class!")
         End If
     End Sub
 
-    Public Shared Sub Merge(target As DataSet, item As Object)
+    <Extension> Public Sub Merge(target As DataSet, item As Object)
         If target Is Nothing Then target = New DataSet
         If item Is Nothing Then Throw New ArgumentNullException(NameOf(item))
         ValidateDataObject(item)
         MergeCore(target, item)
     End Sub
 
-    Public Shared Sub Merge(Of T)(target As DataSet, items As IEnumerable(Of T))
+    <Extension> Public Sub Merge(Of T)(target As DataSet, items As IEnumerable(Of T))
         If target Is Nothing Then target = New DataSet
         If items Is Nothing Then Throw New ArgumentNullException(NameOf(items))
         ' Only the collection object is checked here, not its elements.
@@ -302,13 +302,13 @@ Public Class DataSetMerger
         Next
     End Sub
 
-    Private Shared Function MergeCore(destination As DataSet, item As Object) As Boolean
+    Private Function MergeCore(destination As DataSet, item As Object) As Boolean
         ' Nothing in a Boolean function returns False.
         If item Is Nothing Then Return Nothing
         Return MergeCore(destination, item, GetTableMergeItems(destination, item.GetType))
     End Function
 
-    Private Shared Function MergeCore(destination As DataSet, item As Object, tableMergeItems As IEnumerable(Of TableMergeItem)) As Boolean
+    Private Function MergeCore(destination As DataSet, item As Object, tableMergeItems As IEnumerable(Of TableMergeItem)) As Boolean
         If item Is Nothing OrElse tableMergeItems Is Nothing Then Return Nothing
         Dim merged As Boolean
         For Each _tableMergeItem In tableMergeItems
@@ -317,7 +317,7 @@ Public Class DataSetMerger
         Return merged
     End Function
 
-    Public Shared Sub Merge(row As DataRow, obj As Object)
+    Public Sub Merge(row As DataRow, obj As Object)
         If row Is Nothing Then Throw New ArgumentNullException(NameOf(row))
         If row.Table Is Nothing Then Throw New InvalidOperationException("row does not belong to any table")
         If obj Is Nothing Then Throw New ArgumentNullException(NameOf(obj))
@@ -332,25 +332,25 @@ Public Class DataSetMerger
         Next
     End Sub
 
-    Private Shared Function GetPropertyInfosByAttribute(Of T As System.Attribute)(itemType As Type) As IEnumerable(Of PropertyInfo)
+    Private Function GetPropertyInfosByAttribute(Of T As System.Attribute)(itemType As Type) As IEnumerable(Of PropertyInfo)
         Dim props = itemType.GetProperties
         Return props.Where(Function(prop) IsAttributeDefined(Of T)(prop)).ToList
     End Function
 
-    Private Shared Function GetNonCollectionPropetyInfos(itemType As Type) As IEnumerable(Of PropertyInfo)
+    Private Function GetNonCollectionPropetyInfos(itemType As Type) As IEnumerable(Of PropertyInfo)
         Dim props = itemType.GetProperties
         ' A property counts as a collection only if its type implements ICollection. Types
         ' that implement only IEnumerable are treated as single values.
         Return props.Where(Function(propertyInfo) Not GetType(ICollection).IsAssignableFrom(propertyInfo.PropertyType) AndAlso Not IsAttributeDefined(Of IgnoreAttribute)(propertyInfo)).ToArray
     End Function
 
-    Private Shared Function GetCollectionPropertyInfos(item As Object, itemType As Type) As IEnumerable(Of PropertyInfo)
+    Private Function GetCollectionPropertyInfos(item As Object, itemType As Type) As IEnumerable(Of PropertyInfo)
         Dim collectionProps = itemType.GetProperties.Where(Function(propertyInfo) GetType(ICollection).IsAssignableFrom(propertyInfo.PropertyType) AndAlso Not IsAttributeDefined(Of IgnoreAttribute)(propertyInfo)).ToArray
         Dim nonColProps = New List(Of PropertyInfo)
         Return collectionProps
     End Function
 
-    Private Shared Function GetTableName(itemType As Type) As String
+    Private Function GetTableName(itemType As Type) As String
         If IsAttributeDefined(Of IgnoreAttribute)(itemType) Then Return String.Empty
         Dim attrValue As String
         If IsAttributeDefined(Of System.Data.Linq.Mapping.TableAttribute)(itemType) Then
@@ -365,11 +365,11 @@ Public Class DataSetMerger
         Return attrValue
     End Function
 
-    Private Shared Function GetTableMergeItems(data As DataSet, itemType As Type) As IEnumerable(Of TableMergeItem)
+    Private Function GetTableMergeItems(data As DataSet, itemType As Type) As IEnumerable(Of TableMergeItem)
         Return GetTableMergeItems(data, itemType, New List(Of Type))
     End Function
 
-    Private Shared Function GetTableMergeItems(data As DataSet, itemType As Type, processedTypes As ICollection(Of Type)) As IEnumerable(Of TableMergeItem)
+    Private Function GetTableMergeItems(data As DataSet, itemType As Type, processedTypes As ICollection(Of Type)) As IEnumerable(Of TableMergeItem)
         ' Each type is visited once per walk over the property graph. This stops recursion on
         ' self-referencing types and yields at most one table entry per type.
         If itemType Is Nothing OrElse processedTypes.Contains(itemType) Then Return Nothing
@@ -386,7 +386,7 @@ Public Class DataSetMerger
         Return tableMergeItems
     End Function
 
-    Private Shared Function GetOrCreateTable(data As DataSet, itemType As Type) As TableMergeItem
+    Private Function GetOrCreateTable(data As DataSet, itemType As Type) As TableMergeItem
         Dim tableMergeItem As New TableMergeItem(data, itemType)
         Dim tableName = tableMergeItem.Table?.TableName
         ' A TableMergeItem whose type has no table name is dropped here.
@@ -394,4 +394,4 @@ Public Class DataSetMerger
         Return tableMergeItem
     End Function
 
-End Class
+End Module

@@ -5,7 +5,7 @@ Imports MELVANIA.Core
 ''' Shared helpers for DataTable cell reads and for finding columns by the "ColFunction" tag in
 ''' their extended properties.
 ''' </summary>
-Public Class DataTableExtensions
+Public Module DataTableExtensions
 
 #Region "GetValue-Functions"
     ''' <summary>
@@ -15,25 +15,25 @@ Public Class DataTableExtensions
     ''' <param name="rowIndex">Der Index der Datenzeile.</param>
     ''' <param name="columnName">Der Spaltenname.</param>
     ''' <returns>Der Wert des Datenfelds.</returns>
-    Public Shared Function GetValue(ByVal table As DataTable, ByVal rowIndex As Integer, ByVal columnName As String) As Object
+    <Extension> Public Function GetValue(ByVal table As DataTable, ByVal rowIndex As Integer, ByVal columnName As String) As Object
         ' An unknown column name gives a Nothing column, which is passed on unchanged. A Nothing
         ' table throws here.
         Return GetValue(table, rowIndex, table.Columns(columnName))
     End Function
 
-    Public Shared Function GetValue(Of RT)(ByVal table As DataTable, ByVal rowIndex As Integer, ByVal columnName As String) As RT
+    <Extension> Public Function GetValue(Of RT)(ByVal table As DataTable, ByVal rowIndex As Integer, ByVal columnName As String) As RT
         ' The conversion happens at run time, so a value of an unsuitable type fails here and not
         ' at compile time.
         Return CTypeDynamic(Of RT)(GetValue(table, rowIndex, columnName))
     End Function
 
-    Public Shared Function GetValue(ByVal table As DataTable, ByVal rowIndex As Integer, ByVal column As DataColumn) As Object
+    <Extension> Public Function GetValue(ByVal table As DataTable, ByVal rowIndex As Integer, ByVal column As DataColumn) As Object
         ' The row index is not checked, so an index outside the rows throws. Use TryGetValue for a
         ' bounds-checked read.
         Return DataRowExtensions.TryGetValue(table.Rows(rowIndex), column, Nothing)
     End Function
 
-    Public Shared Function GetValue(Of RT)(ByVal table As DataTable, ByVal rowIndex As Integer, ByVal column As DataColumn) As RT
+    <Extension> Public Function GetValue(Of RT)(ByVal table As DataTable, ByVal rowIndex As Integer, ByVal column As DataColumn) As RT
         Return CTypeDynamic(Of RT)(GetValue(table, rowIndex, column))
     End Function
 #End Region
@@ -48,35 +48,35 @@ Public Class DataTableExtensions
     ''' <param name="rowIndex">Der Index der Datenzeile.</param>
     ''' <param name="columnName">Der Spaltenname.</param>
     ''' <returns>Der Wert des Datenfelds.</returns>
-    Public Shared Function TryGetValue(ByVal table As DataTable, ByVal rowIndex As Integer, ByVal columnName As String) As Object
+    <Extension> Public Function TryGetValue(ByVal table As DataTable, ByVal rowIndex As Integer, ByVal columnName As String) As Object
         ' A Nothing table gives a Nothing condition, which If treats as False. So a missing table
         ' or an unknown column returns Nothing.
         Return If(table?.Columns.Contains(columnName), TryGetValueCore(table, rowIndex, columnName), Nothing)
     End Function
 
-    Public Shared Function TryGetValueCore(ByVal table As DataTable, ByVal rowIndex As Integer, ByVal columnName As String) As Object
+    <Extension> Public Function TryGetValueCore(ByVal table As DataTable, ByVal rowIndex As Integer, ByVal columnName As String) As Object
         ' Checks only the row range. Callers must have made sure the table is not Nothing and the
         ' column exists.
         Return If(rowIndex >= 0 AndAlso rowIndex < table.Rows.Count, GetValue(table, rowIndex, columnName), Nothing)
     End Function
 
-    Public Shared Function TryGetValue(Of RT)(ByVal table As DataTable, ByVal rowIndex As Integer, ByVal columnName As String) As RT
+    <Extension> Public Function TryGetValue(Of RT)(ByVal table As DataTable, ByVal rowIndex As Integer, ByVal columnName As String) As RT
         Return CTypeDynamic(Of RT)(TryGetValue(table, rowIndex, columnName))
     End Function
 #End Region
 
 #Region "by DataColumn"
-    Friend Shared Function TryGetValue(ByVal table As DataTable, ByVal rowIndex As Integer, ByVal column As DataColumn) As Object
+    <Extension> Friend Function TryGetValue(ByVal table As DataTable, ByVal rowIndex As Integer, ByVal column As DataColumn) As Object
         ' IndexOf returns -1 for a column of another table, so only a column of this table is
         ' read.
         Return If(column IsNot Nothing AndAlso table?.Columns.IndexOf(column) <> -1, TryGetValueCore(table, rowIndex, column), Nothing)
     End Function
 
-    Friend Shared Function TryGetValueCore(ByVal table As DataTable, ByVal rowIndex As Integer, ByVal column As DataColumn) As Object
+    <Extension> Friend Function TryGetValueCore(ByVal table As DataTable, ByVal rowIndex As Integer, ByVal column As DataColumn) As Object
         Return If(rowIndex >= 0 AndAlso rowIndex < table.Rows.Count, GetValue(table, rowIndex, column), Nothing)
     End Function
 
-    Friend Shared Function TryGetValue(Of RT)(ByVal table As DataTable, ByVal rowIndex As Integer, ByVal column As DataColumn) As RT
+    <Extension> Friend Function TryGetValue(Of RT)(ByVal table As DataTable, ByVal rowIndex As Integer, ByVal column As DataColumn) As RT
         Return CTypeDynamic(Of RT)(TryGetValue(table, rowIndex, column))
     End Function
 #End Region
@@ -85,44 +85,44 @@ Public Class DataTableExtensions
     ''' <summary>
     ''' Reads row 0. An empty table returns Nothing instead of throwing.
     ''' </summary>
-    Public Shared Function TryGetFirstValue(ByVal table As DataTable, ByVal columnName As String) As Object
+    <Extension> Public Function TryGetFirstValue(ByVal table As DataTable, ByVal columnName As String) As Object
         Return TryGetValue(table, 0, columnName)
     End Function
 
 
-    Public Shared Function TryGetFirstValue(Of RT)(ByVal table As DataTable, ByVal columnName As String) As RT
+    <Extension> Public Function TryGetFirstValue(Of RT)(ByVal table As DataTable, ByVal columnName As String) As RT
         Return TryGetValue(Of RT)(table, 0, columnName)
     End Function
 
-    Public Shared Function TryGetFirstValue(ByVal table As DataTable, ByVal column As DataColumn) As Object
+    <Extension> Public Function TryGetFirstValue(ByVal table As DataTable, ByVal column As DataColumn) As Object
         Return TryGetValue(table, 0, column)
     End Function
 
-    Public Shared Function TryGetFirstValue(Of RT)(ByVal table As DataTable, ByVal column As DataColumn) As RT
+    <Extension> Public Function TryGetFirstValue(Of RT)(ByVal table As DataTable, ByVal column As DataColumn) As RT
         Return TryGetValue(Of RT)(table, 0, column)
     End Function
 #End Region
 
 #Region "All"
-    Public Shared Function TryGetStringValues(ByVal table As DataTable, ByVal columnName As String) As ReadOnlyCollection(Of String)
+    <Extension> Public Function TryGetStringValues(ByVal table As DataTable, ByVal columnName As String) As ReadOnlyCollection(Of String)
         Return TryGetStringValues(table, columnName, False)
     End Function
 
-    Public Shared Function TryGetStringValues(ByVal table As DataTable, ByVal columnName As String, ByVal ignoreNullOrEmpty As Boolean) As ReadOnlyCollection(Of String)
+    <Extension> Public Function TryGetStringValues(ByVal table As DataTable, ByVal columnName As String, ByVal ignoreNullOrEmpty As Boolean) As ReadOnlyCollection(Of String)
         Return TryGetStringValues(table, table?.Columns(columnName), ignoreNullOrEmpty)
     End Function
 
-    Public Shared Function TryGetStringValues(ByVal table As DataTable, ByVal column As DataColumn) As ReadOnlyCollection(Of String)
+    <Extension> Public Function TryGetStringValues(ByVal table As DataTable, ByVal column As DataColumn) As ReadOnlyCollection(Of String)
         Return TryGetStringValues(table, column, False)
     End Function
 
-    Public Shared Function TryGetStringValues(ByVal table As DataTable, ByVal column As DataColumn, ByVal ignoreNullOrEmpty As Boolean) As ReadOnlyCollection(Of String)
+    <Extension> Public Function TryGetStringValues(ByVal table As DataTable, ByVal column As DataColumn, ByVal ignoreNullOrEmpty As Boolean) As ReadOnlyCollection(Of String)
         ' The column must belong to this exact table instance. Otherwise the result is an empty
         ' read-only collection.
         Return If(table IsNot Nothing AndAlso column IsNot Nothing AndAlso table Is column.Table, TryGetStringValuesCore(table, column, ignoreNullOrEmpty), New ReadOnlyCollection(Of String)(DirectCast(Enumerable.Empty(Of String)(), IList(Of String))))
     End Function
 
-    Friend Shared Function TryGetStringValuesCore(ByVal table As DataTable, ByVal column As DataColumn, ByVal ignoreNullOrEmpty As Boolean) As ReadOnlyCollection(Of String)
+    <Extension> Friend Function TryGetStringValuesCore(ByVal table As DataTable, ByVal column As DataColumn, ByVal ignoreNullOrEmpty As Boolean) As ReadOnlyCollection(Of String)
         Dim a As List(Of String) = New List(Of String)()
 
         For Each emrDataRow As DataRow In table.Rows
@@ -143,7 +143,7 @@ Public Class DataTableExtensions
     ''' <summary>
     ''' Checks only that the column exists. An empty table still returns True.
     ''' </summary>
-    Public Shared Function CanGetValue(ByVal table As DataTable, ByVal columnName As String) As Boolean
+    <Extension> Public Function CanGetValue(ByVal table As DataTable, ByVal columnName As String) As Boolean
         Return table IsNot Nothing AndAlso
                 Not String.IsNullOrEmpty(columnName) AndAlso
                 table.Columns.Contains(columnName)
@@ -152,7 +152,7 @@ Public Class DataTableExtensions
     ''' <summary>
     ''' Compares by reference, so an equal-named column of another table returns False.
     ''' </summary>
-    Public Shared Function CanGetValue(ByVal table As DataTable, ByVal column As DataColumn) As Boolean
+    <Extension> Public Function CanGetValue(ByVal table As DataTable, ByVal column As DataColumn) As Boolean
         Return table IsNot Nothing AndAlso
                 column IsNot Nothing AndAlso table Is column.Table
     End Function
@@ -161,7 +161,7 @@ Public Class DataTableExtensions
     ''' Returns the first column, in column order, whose "ColFunction" tag matches ignoring case, or
     ''' Nothing if none does. An empty function also throws ArgumentNullException.
     ''' </summary>
-    Public Shared Function GetColumnByColumnFunction(ByVal table As DataTable, ByVal columnFunction As String) As DataColumn
+    <Extension> Public Function GetColumnByColumnFunction(ByVal table As DataTable, ByVal columnFunction As String) As DataColumn
         If String.IsNullOrEmpty(columnFunction) Then
             Throw New ArgumentNullException(NameOf(columnFunction))
         End If
@@ -183,7 +183,7 @@ Public Class DataTableExtensions
     ''' Falls back to a column looked up by name when no column carries the tag. An unknown name
     ''' gives Nothing.
     ''' </summary>
-    Private Shared Function GetColumnByColumnFunction(ByVal table As DataTable, ByVal columnFunction As String, ByVal fallbackColumn As String) As DataColumn
+    Private Function GetColumnByColumnFunction(ByVal table As DataTable, ByVal columnFunction As String, ByVal fallbackColumn As String) As DataColumn
         Dim dc As DataColumn = GetColumnByColumnFunction(table, columnFunction)
 
         If dc Is Nothing Then
@@ -197,7 +197,7 @@ Public Class DataTableExtensions
     ''' <summary>
     ''' Lookup order: the KEY tag, then the ID tag, then a column named PKEY.
     ''' </summary>
-    Public Shared Function GetIdColumnByColumnFunction(ByVal table As DataTable) As DataColumn
+    <Extension> Public Function GetIdColumnByColumnFunction(ByVal table As DataTable) As DataColumn
         Dim dc As DataColumn = GetColumnByColumnFunction(table, "KEY")
 
         If dc IsNot Nothing Then
@@ -210,7 +210,7 @@ Public Class DataTableExtensions
     ''' <summary>
     ''' Only the ID tag counts here. There is no name fallback.
     ''' </summary>
-    Public Shared Function GetIdColumnFromSubTableByColumnFunction(ByVal table As DataTable) As DataColumn
+    <Extension> Public Function GetIdColumnFromSubTableByColumnFunction(ByVal table As DataTable) As DataColumn
         Return GetColumnByColumnFunction(table, "ID")
 
     End Function
@@ -218,7 +218,7 @@ Public Class DataTableExtensions
     ''' <summary>
     ''' Lookup order: the DESC tag, then the VALUE tag, then a column named BEZEICHNUNG.
     ''' </summary>
-    Public Shared Function GetValueColumnByColumnFunction(ByVal table As DataTable) As DataColumn
+    <Extension> Public Function GetValueColumnByColumnFunction(ByVal table As DataTable) As DataColumn
         Return If(GetColumnByColumnFunction(table, "DESC"),
             GetColumnByColumnFunction(table, "VALUE", "BEZEICHNUNG"))
     End Function
@@ -227,7 +227,7 @@ Public Class DataTableExtensions
     ''' Merges only row 0. This does nothing when either data set lacks the table or its table has
     ''' no rows.
     ''' </summary>
-    Public Shared Sub MergeFirstRow(ByVal source As DataSet, ByVal target As DataSet, ByVal tableName As String)
+    <Extension> Public Sub MergeFirstRow(ByVal source As DataSet, ByVal target As DataSet, ByVal tableName As String)
         Dim emrSourceTable As DataTable = source.Tables(tableName)
 
         If emrSourceTable Is Nothing OrElse emrSourceTable.Rows.Count = 0 Then
@@ -267,7 +267,7 @@ Public Class DataTableExtensions
     ''' There is no row check here. An empty table throws on Rows(0), and that exception is
     ''' annotated and rethrown.
     ''' </summary>
-    Public Shared Sub MergeFirstRow(ByVal sourceTable As DataTable, ByVal targetTable As DataTable, ByVal excludedColumnNames As IEnumerable(Of String))
+    <Extension> Public Sub MergeFirstRow(ByVal sourceTable As DataTable, ByVal targetTable As DataTable, ByVal excludedColumnNames As IEnumerable(Of String))
         Try
             DataRowExtensions.MergeRow(sourceTable.Rows(0), targetTable.Rows(0), excludedColumnNames)
         Catch x As Exception
@@ -288,4 +288,4 @@ Public Class DataTableExtensions
 
     End Sub
 
-End Class
+End Module

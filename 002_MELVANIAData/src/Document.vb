@@ -19,7 +19,8 @@ Public Class Document
         Me.Source = source
     End Sub
 
-    Public Property Source As String
-    Public Property Context As String
-    Public Property Id As String
+    Public Property Source As String Implements IDocument.Source
+    Public Property Context As String Implements IDocument.Context
+    Public Property Id As String Implements IDocument.Id
+    Public Property Description As String Implements IDocument.Description
 End Class

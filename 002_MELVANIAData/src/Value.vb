@@ -75,6 +75,15 @@ Public Class Value(Of T As IComparable(Of T))
     If Not (HasValue) Then Return String.Empty
     Return Convert.ToString(_value)
   End Function
+
+  ''' <summary>
+  ''' Orders by Value; a missing value (or a missing other) sorts first.
+  ''' </summary>
+  Public Function CompareTo(ByVal other As Value(Of T)) As Integer Implements IComparable(Of Value(Of T)).CompareTo
+    If other Is Nothing OrElse Not other.HasValue Then Return If(HasValue, 1, 0)
+    If Not HasValue Then Return -1
+    Return _value.CompareTo(other.Value)
+  End Function
 #End Region
 
 End Class

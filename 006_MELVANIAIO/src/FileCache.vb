@@ -7,7 +7,7 @@ Imports MELVANIA.Core.Collections
 ''' Provides a thread-safe cache for files as <see cref="Stream" /> objects.
 ''' </summary>
 Public Class FileCache
-    Inherits ConcurrentDictionary(Of String, Stream)
+    Inherits ConcurrentDictionary(Of String, Global.System.IO.Stream)
     Implements IDisposable
 
     ''' <summary>
@@ -18,14 +18,14 @@ Public Class FileCache
     End Sub
 
     ''' <inheritdoc />
-    Public Overloads Function AddOrUpdate(key As String) As Stream
+    Public Overloads Function AddOrUpdate(key As String) As Global.System.IO.Stream
         ' For a new key the file is read. For an existing key the cached stream is disposed
         ' and the file is read again.
         Return AddOrUpdate(key, AddressOf AddFactory, AddressOf UpdateFactory)
     End Function
 
     ''' <inheritdoc />
-    Public Overridable Overloads Function AddOrUpdate(key As String, value As Stream) As Stream
+    Public Overridable Overloads Function AddOrUpdate(key As String, value As Global.System.IO.Stream) As Global.System.IO.Stream
         ' The passed stream is stored only for a new key. For an existing key it is ignored,
         ' and the cached stream is replaced by a fresh read.
         Return AddOrUpdate(key, value, AddressOf UpdateFactory)
@@ -34,16 +34,16 @@ Public Class FileCache
     ''' <summary>
     ''' Both factories load through here, so overriding this changes how every entry is read.
     ''' </summary>
-    Protected Overridable Function ReadFile(key As String) As Stream
+    Protected Overridable Function ReadFile(key As String) As Global.System.IO.Stream
         Return File.ReadFile(key)
     End Function
 
-    Protected Overridable Function AddFactory(key As String) As Stream
+    Protected Overridable Function AddFactory(key As String) As Global.System.IO.Stream
         Return ReadFile(key)
     End Function
 
     Protected Overridable Function UpdateFactory(key As String,
-                                                 value As Stream) As Stream
+                                                 value As Global.System.IO.Stream) As Global.System.IO.Stream
         ' The old stream is disposed before being replaced, so callers still holding it must
         ' not use it afterwards.
         If value IsNot Nothing Then
@@ -54,16 +54,16 @@ Public Class FileCache
     End Function
 
     ''' <inheritdoc />
-    Public Overloads Function GetOrAdd(key As String) As Stream
+    Public Overloads Function GetOrAdd(key As String) As Global.System.IO.Stream
         ' The file is read only when the key is absent. Every caller then gets the one stream
         ' that was stored.
         Return GetOrAdd(key, AddressOf AddFactory)
     End Function
 
     ''' <inheritdoc />
-    Public Overloads Function TryGetValue(key As String) As Stream
+    Public Overloads Function TryGetValue(key As String) As Global.System.IO.Stream
         ' Returns Nothing for a missing key instead of throwing.
-        Dim result As Stream = Nothing
+        Dim result As Global.System.IO.Stream = Nothing
         TryGetValue(key, result)
         Return result
     End Function

@@ -82,7 +82,7 @@ Public Class FileCollection(Of T As IFile)
     ''' <param name="stream">The file to add.</param>
     ''' <param name="mimeType">The mimetype of the file to add.</param>
     ''' <returns>The added file.</returns>
-    Public Function Add([stream] As Stream,
+    Public Function Add([stream] As Global.System.IO.Stream,
                         mimeType As String) As T
         ' Only the stream is checked. mimeType is passed on unchecked.
         If [stream] Is Nothing Then Throw New ArgumentNullException(NameOf([stream]))
@@ -90,7 +90,7 @@ Public Class FileCollection(Of T As IFile)
         Return AddCore(CreateFile([stream], mimeType))
     End Function
 
-    Protected Overridable Function CreateFile([stream] As Stream,
+    Protected Overridable Function CreateFile([stream] As Global.System.IO.Stream,
                                               mimeType As String) As T
         ' Same run-time conversion as the path overload. Override this when T cannot take an
         ' UnboundMemoryStream.

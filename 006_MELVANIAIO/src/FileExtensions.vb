@@ -9,7 +9,7 @@ Public Module FileExtensions
     ''' Returns False for a null file or an empty type. Rendition-aware files decide for
     ''' themselves. Any other file matches only its own type, compared ignoring case.
     ''' </summary>
-    Public Function TryGetRendition(ByVal file As IFile,
+    <Extension> Public Function TryGetRendition(ByVal file As IFile,
                                     ByVal mimeType As String,
                                     ByRef result As IFile) As Boolean
         If file Is Nothing OrElse

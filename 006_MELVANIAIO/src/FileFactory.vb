@@ -120,7 +120,7 @@ Public NotInheritable Class FileFactory
 		Dim fileLenght As Long
 		' A web address gets the negative marker -2, so it is never measured and is passed
 		' through below as a plain File with the same path and MIME type.
-		If FileTypes.IsHttp( file.Path ) Then
+		If FileTypes.Types.IsHttp( file.Path ) Then
 			fileLenght = -2
 		Else
 			fileLenght = IO.File.GetFileSize( file, FileSizeUnit.MegaByte )
@@ -221,7 +221,7 @@ Public NotInheritable Class FileFactory
 
 		Dim filePath As String = TryCast( source, String )
 		If Not String.IsNullOrEmpty( filePath ) Then
-			result = TryCreate( New File( filePath, FileTypes.GetMimeTypeByFileName( filePath, False ) ) )
+			result = TryCreate( New File( filePath, FileTypes.Types.GetMimeTypeByFileName( filePath, False ) ) )
 			Return True
 		End If
 

@@ -18,7 +18,7 @@ Public MustInherit Class FileShell
 #End Region
 
     Public MustOverride ReadOnly Property Path As String Implements IPathProvider.Path
-    Public MustOverride ReadOnly Property Stream As Stream Implements IStreamProvider.Stream
+    Public MustOverride ReadOnly Property Stream As Global.System.IO.Stream Implements IStreamProvider.Stream
     Public MustOverride ReadOnly Property MimeType As String Implements IMimeTypeProvider.MimeType
 
 End Class

@@ -44,7 +44,7 @@ Public Class LazyFileStreamReader
     Private _MimeType As String
     Private _Path As String
     Private _streamSyncLock As New Object
-    Private _stream As Stream
+    Private _stream As Global.System.IO.Stream
 
     Public Sub New(path As String)
         Me.New(path, Documents.Mapping.FileTypes.Types.GetMimeTypeByFileName(path, False))
@@ -67,7 +67,7 @@ Public Class LazyFileStreamReader
         End Get
     End Property
 
-    Public ReadOnly Property Stream As Stream Implements IStreamProvider.Stream
+    Public ReadOnly Property Stream As Global.System.IO.Stream Implements IStreamProvider.Stream
         Get
 
             If disposedValue Then

@@ -12,7 +12,7 @@ Public Class MemoryFileStreamFactory : Implements IFileFactory
 
 #Region " IFileFactory "
 
-  Private Function ifilefactory_create(ByVal stream As System.IO.Stream, ByVal mimeType As String, ByVal path As String) As MELVANIA.IO.Interfaces.IFile _
+  Private Function ifilefactory_create(ByVal stream As System.IO.Stream, ByVal mimeType As String, ByVal path As String) As MELVANIA.IO.IFile _
     Implements IFileFactory.Create
     ' The wrapper is disposed only after Create returns, and Create has already copied all the
     ' data into the new stream by then.
@@ -94,7 +94,7 @@ Public Class MemoryFileStreamFactory : Implements IFileFactory
     Return mfs
   End Function
 
-  Private Async Function ifilefactory_createasync(ByVal stream As System.IO.Stream, ByVal mimeType As String, ByVal path As String, ByVal cancellationToken As System.Threading.CancellationToken) As Task(Of MELVANIA.IO.Interfaces.IFile) Implements IFileFactory.CreateAsync
+  Private Async Function ifilefactory_createasync(ByVal stream As System.IO.Stream, ByVal mimeType As String, ByVal path As String, ByVal cancellationToken As System.Threading.CancellationToken) As Task(Of MELVANIA.IO.IFile) Implements IFileFactory.CreateAsync
     ' Because of the Await, the wrapper is disposed only after the background copy has finished,
     ' been cancelled or failed.
     Using sourceFile As New File(stream, mimeType, path)

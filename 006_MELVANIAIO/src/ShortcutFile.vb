@@ -15,7 +15,7 @@ Public Class ShortcutFile
     End Sub
 
     Public Shared Function GetUrl(path As String) As String
-        Using stream As Stream = System.IO.File.OpenRead(path)
+        Using stream As Global.System.IO.Stream = System.IO.File.OpenRead(path)
             Return GetUrl(stream)
         End Using
     End Function
@@ -23,7 +23,7 @@ Public Class ShortcutFile
     ''' A null or zero-length stream gives an empty string. When no line holds a non-empty URL
     ''' value, the result is Nothing. Stream.Length requires a seekable stream.
     ''' </summary>
-    Public Shared Function GetUrl(stream As Stream) As String
+    Public Shared Function GetUrl(stream As Global.System.IO.Stream) As String
         If stream Is Nothing OrElse stream.Length = 0 Then
             Return String.Empty
         End If
@@ -45,10 +45,10 @@ Public Class ShortcutFile
             Return Await GetUrlAsync(stream, ct)
         End Using
     End Function
-    Public Shared Async Function GetUrlAsync(stream As Stream) As Task(Of String)
+    Public Shared Async Function GetUrlAsync(stream As Global.System.IO.Stream) As Task(Of String)
         Return Await GetUrlAsync(stream, CancellationToken.None)
     End Function
-    Public Shared Async Function GetUrlAsync(stream As Stream, ct As CancellationToken) As Task(Of String)
+    Public Shared Async Function GetUrlAsync(stream As Global.System.IO.Stream, ct As CancellationToken) As Task(Of String)
         If stream Is Nothing OrElse stream.Length = 0 Then
             Return String.Empty
         End If

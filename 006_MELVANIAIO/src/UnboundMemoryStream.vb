@@ -7,7 +7,7 @@ Imports System.IO
 Public Class UnboundMemoryStream
     Implements IFile
 
-    Private disposedValue As Boolean
+    Protected disposedValue As Boolean
     Private _Path As String
 
     Protected Overridable Overloads Sub Dispose(disposing As Boolean)
@@ -26,10 +26,10 @@ Public Class UnboundMemoryStream
         Dispose(True)
     End Sub
 
-    Public Sub New(stream As Stream)
+    Public Sub New(stream As Global.System.IO.Stream)
         Me.New(stream, "application/octet-stream")
     End Sub
-    Public Sub New(stream As Stream, mimeType As String)
+    Public Sub New(stream As Global.System.IO.Stream, mimeType As String)
         _Stream = stream
         _MimeType = mimeType
     End Sub
@@ -41,12 +41,12 @@ Public Class UnboundMemoryStream
         End Get
     End Property
 
-    Public Overridable ReadOnly Property Stream As Stream Implements IStreamProvider.Stream
+    Public Overridable ReadOnly Property Stream As Global.System.IO.Stream Implements IStreamProvider.Stream
 
     ''' <summary>
     ''' Derived types can swap the stream here. The previous stream is not disposed.
     ''' </summary>
-    Protected Overridable Sub SetStream(value As Stream)
+    Protected Overridable Sub SetStream(value As Global.System.IO.Stream)
         _Stream = value
     End Sub
 

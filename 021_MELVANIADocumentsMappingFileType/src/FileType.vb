@@ -212,4 +212,64 @@ Public Enum FileType
 
     #End Region
 
+    #Region "Further Types"
+
+    ' Appended here so that the values above stay as they are.
+    CellsXlw
+    CellsXla
+    ''' <summary>
+    ''' Macro-enabled binary workbook as a load format of its own; it has no extension and no group.
+    ''' </summary>
+    XlsbMacro
+
+    #End Region
+
+    #Region "Short Names"
+
+    ' Other names for the members above, as the callers name them. Types files each value under its
+    ' first declared name; an alias repeats its member's FileTypeInfo, so either name finds it.
+    <FileTypeInfo("application/pdf", ".pdf", True)>
+    Pdf = PdfPdf
+    Doc = WordDoc
+    DocX = WordDocx
+    Rtf = WordRtf
+    <FileTypeInfo("text/html", ".html", True)>
+    Html = WebHtml
+    Mht = WebMht
+    MHtml = WebMhtml
+    Msg = EmailMsg
+    OfficeMsg = EmailMsg
+    Outlook = EmailOft
+    Eml = EmailEml
+    Emlx = EmailEmlx
+    Xls = CellsXls
+    Xlt = CellsXlt
+    Xlsx = CellsXlsx
+    Xlm = CellsXlm
+    Xlsm = CellsXlsm
+    Xlsb = CellsXlsb
+    Xlw = CellsXlw
+    Xla = CellsXla
+    Csv = CellsCsv
+    Ppt = SlidesPpt
+    Pps = SlidesPps
+    Pot = SlidesPot
+    Pptx = SlidesPptx
+    Ppsx = SlidesPpsx
+    Potx = SlidesPotx
+    Odp = SlidesOdp
+    Otp = SlidesOtp
+    Bmp = ImagingBmp
+    Emf = ImagingEmf
+    Exif = ImagingExif
+    Gif = ImagingGif
+    Icon = ImagingIcon
+    Jpeg = ImagingJpeg
+    Png = ImagingPng
+    Tiff = ImagingTiff
+    Wmf = ImagingWmf
+    Zip = ArchiveZip
+
+    #End Region
+
 End Enum

@@ -30,10 +30,11 @@ Public Class Types
 
         ' load all nodes as GenericTypeItem
 
-        Dim _types = [Enum].GetValues(GetType(FileType)).Cast(Of FileType)()
+        Dim _types = GetDeclaredMembers(Of FileType)()
 
-        For Each _gt In [Enum].GetValues(GetType(GenericType)).Cast(Of GenericType)()
+        For Each _gtm In GetDeclaredMembers(Of GenericType)()
 
+            Dim _gt = _gtm.Value
             Dim gt As New GenericTypeItem(_gt)
 
 
@@ -41,21 +42,31 @@ Public Class Types
             ' GenericType names is added to both groups, and one that starts with none is in
             ' no group. GetFileTypeItem and everything built on it need each FileType in
             ' exactly one group.
-            For Each _ft In _types.Where(Function(item) _
-                                         item.ToString.StartsWith(_gt.ToString, StringComparison.OrdinalIgnoreCase))
+            For Each _ftm In _types.Where(Function(item) _
+                                         item.Key.StartsWith(_gtm.Key, StringComparison.OrdinalIgnoreCase))
 
                 ' The extension is the FileType name minus its GenericType prefix,
                 ' lower-cased. A FileType named WordDocx under GenericType.Word would get
                 ' ".docx". A FileType named exactly like its GenericType gets no extension and
                 ' the single MIME type String.Empty.
-                Dim ext = _ft.ToString.Substring(_gt.ToString.Length).ToLowerInvariant
-                gt.AddSubType(_ft, If(Not String.IsNullOrWhiteSpace(ext), "." + ext, Nothing), GetMimeTypesByExtensionForInitialization(ext))
+                Dim ext = _ftm.Key.Substring(_gtm.Key.Length).ToLowerInvariant
+                gt.AddSubType(_ftm.Value, If(Not String.IsNullOrWhiteSpace(ext), "." + ext, Nothing), GetMimeTypesByExtensionForInitialization(ext))
             Next
 
             _library.Add(gt)
         Next
 
     End Sub
+
+    ''' <summary>
+    ''' The members of an enum with the name each value was first declared under; later names of the
+    ''' same value (aliases) are left out, as their ToString is not certain to give either name.
+    ''' </summary>
+    Private Shared Function GetDeclaredMembers(Of T)() As IEnumerable(Of KeyValuePair(Of String, T))
+        Return GetType(T).GetFields(Global.System.Reflection.BindingFlags.Public Or Global.System.Reflection.BindingFlags.Static) _
+                         .Select(Function(f) New KeyValuePair(Of String, T)(f.Name, CType(f.GetValue(Nothing), T))) _
+                         .GroupBy(Function(m) m.Value).Select(Function(g) g.First).ToList
+    End Function
 
 
     ''' <summary>

@@ -72,7 +72,7 @@ Public Module DataSetLoggerExtensions
 			Dim targetInfoTable = dataSet.Tables("TARGETINFO")
 			Dim firm = targetInfoTable.TryGetFirstValue(Of String)("FIRM")
 			Dim context = targetInfoTable.TryGetFirstValue(Of String)("CONTEXT")
-			Dim sb = New Text.StringBuilder()
+			Dim sb = New Global.System.Text.StringBuilder()
 			' For example: Response of 'Load' for the context 'Order' (Open orders) in the source
 			' 'Main'. The bracketed part is left out when Bezeichnung is empty.
 			sb.AppendFormat("Response of '{0}' ", callerMemberName)

@@ -42,7 +42,7 @@ Public Module IFileSaveToExtensions
     ''' Value to <see cref="Stream"/> that is to be written to <see cref="IFile.Path"/>. <br/>
     ''' </param>
     ''' <returns>False if the <paramref name="file"/> could not be written, otherwise True</returns>
-    Public Function SaveToDisk(file As IFile) As Boolean
+    <Extension> Public Function SaveToDisk(file As IFile) As Boolean
 
         ''If file is not saved to disk
         If IsSaveToDiskRequired(file) Then
@@ -67,7 +67,7 @@ Public Module IFileSaveToExtensions
     ''' 1. A method that will be called on save to disk, giving the user the first and second file objects. <br/>
     ''' </param>
     ''' <returns>False if the <paramref name="file"/> could not be written, otherwise True</returns>
-    Public Function SaveToDisk(file As IFile, fileSavedCallback As Action(Of IFile, IFile)) As Boolean
+    <Extension> Public Function SaveToDisk(file As IFile, fileSavedCallback As Action(Of IFile, IFile)) As Boolean
         ' This uses the default factory. The callback gets the original file first and the
         ' factory's result second, and it runs only when nothing exists at Path yet.
         Return SaveToDisk(file, CreateFileFactory(), fileSavedCallback)
@@ -84,7 +84,7 @@ Public Module IFileSaveToExtensions
     ''' 2. A method that will be called on save to disk, giving the user the first and second file objects. <br/>
     ''' </param>
     ''' <returns>False if the <paramref name="file"/> could not be written, otherwise True</returns>
-    Public Function SaveToDisk(file As IFile,
+    <Extension> Public Function SaveToDisk(file As IFile,
                                fileFactory As IFileFactory,
                                fileSavedCallback As Action(Of IFile, IFile)) As Boolean
 
@@ -117,7 +117,7 @@ Public Module IFileSaveToExtensions
     ''' 2. Value to <see cref="Stream"/> that is to be written to <see cref="IFile.Path"/>. <br/>
     ''' </param>
     ''' <returns></returns>
-    Public Async Function SaveToDiskAsync(file As IFile) As Task(Of Boolean)
+    <Extension> Public Async Function SaveToDiskAsync(file As IFile) As Task(Of Boolean)
         ' CancellationToken.None means this call cannot be cancelled.
         Return Await SaveToDiskAsync(file, CancellationToken.None)
     End Function
@@ -133,7 +133,7 @@ Public Module IFileSaveToExtensions
     ''' Asynchronous operation cancellation callback
     ''' </param>
     ''' <returns></returns>
-    Public Async Function SaveToDiskAsync(file As IFile, cancellationToken As CancellationToken) As Task(Of Boolean)
+    <Extension> Public Async Function SaveToDiskAsync(file As IFile, cancellationToken As CancellationToken) As Task(Of Boolean)
         ' An existing file at Path is never overwritten; the method then returns True without
         ' reading the stream.
         If IsSaveToDiskRequired(file) Then
@@ -159,7 +159,7 @@ Public Module IFileSaveToExtensions
     ''' 1. A method that will be called on save to disk, giving the user the first and second file objects. <br/>
     ''' </param>
     ''' <returns></returns>
-    Public Async Function SaveToDiskAsync(file As IFile,
+    <Extension> Public Async Function SaveToDiskAsync(file As IFile,
                                           fileSavedCallback As Action(Of IFile, IFile)) As Task(Of Boolean)
         ' This behaves like the four-argument overload with the default factory and no
         ' cancellation.
@@ -180,7 +180,7 @@ Public Module IFileSaveToExtensions
     ''' Asynchronous operation cancellation callback
     ''' </param>
     ''' <returns></returns>
-    Public Async Function SaveToDiskAsync(file As IFile,
+    <Extension> Public Async Function SaveToDiskAsync(file As IFile,
                                           fileSavedCallback As Action(Of IFile, IFile),
                                           cancellationToken As CancellationToken) As Task(Of Boolean)
         ' The default factory completes synchronously and ignores the token, and this method never
@@ -202,7 +202,7 @@ Public Module IFileSaveToExtensions
     ''' 1. The <see cref="IFileFactory"/> value that creates the file object to be saved. <br/>
     ''' 2. A method that will be called on save to disk, giving the user the first and second file objects. <br/>
     ''' </param>
-    Public Async Function SaveToDiskAsync(file As IFile,
+    <Extension> Public Async Function SaveToDiskAsync(file As IFile,
                                           fileFactory As IFileFactory,
                                           fileSavedCallback As Action(Of IFile, IFile)) As Task(Of Boolean)
         ' The same rules apply as in the cancellable overload: an existing file is skipped, and
@@ -227,7 +227,7 @@ Public Module IFileSaveToExtensions
     ''' <param name="cancellationToken">
     ''' Asynchronous operation cancellation callback
     ''' </param>
-    Public Async Function SaveToDiskAsync(file As IFile,
+    <Extension> Public Async Function SaveToDiskAsync(file As IFile,
                                           fileFactory As IFileFactory,
                                           fileSavedCallback As Action(Of IFile, IFile),
                                           cancellationToken As CancellationToken) As Task(Of Boolean)

@@ -79,7 +79,7 @@ Namespace SettingsProvider
 
     Public Function CanLoadAll() As Boolean
       ' An empty collection gives True. Stops at the first provider that cannot load.
-      For Each settingsProvider In _settingsProviders
+      For Each settingsProvider As ISettingsProvider(Of Object) In _settingsProviders
         If Not settingsProvider.CanLoad() Then
           Return False
         End If
@@ -96,7 +96,7 @@ Namespace SettingsProvider
     Protected Function ExecuteSettingsProviders(func As Func(Of ISettingsProvider(Of Object), Boolean), checkAll As Boolean) As Boolean
       Dim result As Boolean
 
-      For Each settingsProvider In _settingsProviders
+      For Each settingsProvider As ISettingsProvider(Of Object) In _settingsProviders
         If func(settingsProvider) Then
           If checkAll Then
             result = True
@@ -115,7 +115,7 @@ Namespace SettingsProvider
     Protected Overrides Function LoadFromStorage() As TSettings
       Dim settings = New TSettings
 
-      For Each settingsProvider In _settingsProviders
+      For Each settingsProvider As ISettingsProvider(Of Object) In _settingsProviders
         Dim settingsValue = settingsProvider.Load()
         ' If a provider returns Nothing, the provider's open generic type is passed instead of a
         ' value type. Overrides of Load must accept a Nothing value. A provider type that is not
@@ -140,7 +140,7 @@ Namespace SettingsProvider
     ''' Saves the specified settings instance to the source.
     ''' </summary>
     Protected Overrides Sub SaveToStorage(settings As TSettings)
-      For Each settingsproivder In _settingsProviders
+      For Each settingsproivder As ISettingsProvider(Of Object) In _settingsProviders
         ' The provider's open generic type selects which part of the settings it receives. This
         ' fails for non-generic provider types. A throwing provider stops saving for the rest.
         Dim settingsValueType = settingsproivder.GetType().GetGenericTypeDefinition()
@@ -170,7 +170,7 @@ Namespace SettingsProvider
     End Sub
 
     Public Sub Clear() Implements ICollection(Of ISettingsProvider(Of Object)).Clear
-      For Each settingsProvider In _settingsProviders
+      For Each settingsProvider As ISettingsProvider(Of Object) In _settingsProviders
         RemoveItemHandlers(settingsProvider)
       Next
       _settingsProviders.Clear()

@@ -14,8 +14,8 @@ Public NotInheritable Class Direction
         ' count starts at 0 and Interlocked.Increment returns the new value, so the ids are 0, 1
         ' and 2.
         Inbox = New Direction(count, NameOf(Inbox), "I")
-        Outbox = New Direction(Threading.Interlocked.Increment(count), NameOf(Outbox), "O")
-        Internal = New Direction(Threading.Interlocked.Increment(count), NameOf(Internal), "N")
+        Outbox = New Direction(Global.System.Threading.Interlocked.Increment(count), NameOf(Outbox), "O")
+        Internal = New Direction(Global.System.Threading.Interlocked.Increment(count), NameOf(Internal), "N")
     End Sub
 
     Private Sub New(id As Integer, name As String, value As String)

@@ -142,6 +142,7 @@ Public Class Document
     ''' A new dataset is built on every read. With children, a copy is stored instead of this
     ''' document, and this instance is left unchanged.
     ''' </summary>
+    <DataSetMerger.Ignore>
     Public Overridable ReadOnly Property Data As DocumentDataSet Implements IDocument.Data
         Get
             Dim dataSet As New DocumentDataSet With {.MainTableName = NameOf(DOVE)}
@@ -235,7 +236,7 @@ Public Class Document
 
 #Region "Hierarchy"
 
-    ReadOnly Property Parent As IDocument Implements IDocument.Parent, IHierarchicalItem(Of IDocument).Parent
+    ReadOnly Property Parent As IDocument Implements IDocument.Parent
         Get
             Return _parent
         End Get
@@ -311,7 +312,7 @@ Public Class Document
 
 #Region "Description"
 
-    Public Property Description As String Implements IDocument.Description
+    Public Property Description As String Implements IDocument.Description, Global.MELVANIA.Data.IDocument.Description
         Get
             Return _description
         End Get

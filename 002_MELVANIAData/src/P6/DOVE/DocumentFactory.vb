@@ -70,13 +70,13 @@ Namespace P6.DOVE.IDocumentFactoryExtensions
       document.OriginalFileName = System.IO.Path.GetFileName(filePath)
     End Sub
 
-    Public Function Create(documentFactory As IDocumentFactory, file As MELVANIA.IO.IFile) As IDocument
+    <Extension> Public Function Create(documentFactory As IDocumentFactory, file As MELVANIA.IO.IFile) As IDocument
       Dim document As IDocument = documentFactory.Create
       Create(document, file)
       Return document
     End Function
 
-    Public Function Create(documentFactory As IDocumentFactory, path As String) As IDocument
+    <Extension> Public Function Create(documentFactory As IDocumentFactory, path As String) As IDocument
       ' The content type is looked up from the extension of path.
       Return Create(documentFactory, path, MELVANIA.Documents.Mapping.FileTypes.Types.GetMimeTypeByFileName(path, False))
     End Function
@@ -84,46 +84,46 @@ Namespace P6.DOVE.IDocumentFactoryExtensions
     ''' <summary>
     ''' The stream is Nothing, so the file factory works from path alone.
     ''' </summary>
-    Public Function Create(documentFactory As IDocumentFactory, path As String, mimeType As String) As IDocument
+    <Extension> Public Function Create(documentFactory As IDocumentFactory, path As String, mimeType As String) As IDocument
       ' If file factory will be registered using IoC and we will be able to get instance for IFileFactory interface at anytime
       '  creating file factory at every call is not in efficient
       Return Create(documentFactory, CreateFileFactory(), CType(Nothing, Stream), mimeType, path)
     End Function
 
-    Public Function Create(documentFactory As IDocumentFactory, stream As Stream, mimeType As String) As IDocument
+    <Extension> Public Function Create(documentFactory As IDocumentFactory, stream As Stream, mimeType As String) As IDocument
       ' No name is passed, so description and original name rest only on the path the created file
       ' reports.
       Return Create(documentFactory, CreateFileFactory(), stream, mimeType, String.Empty)
     End Function
 
-    Public Function Create(documentFactory As IDocumentFactory, stream As Stream, mimeType As String, path As String) As IDocument
+    <Extension> Public Function Create(documentFactory As IDocumentFactory, stream As Stream, mimeType As String, path As String) As IDocument
       Return Create(documentFactory, CreateFileFactory(), stream, mimeType, path)
     End Function
 
-    Public Function Create(documentFactory As IDocumentFactory, fileFactory As MELVANIA.IO.IFileFactory, stream As Stream, mimeType As String, path As String) As IDocument
+    <Extension> Public Function Create(documentFactory As IDocumentFactory, fileFactory As MELVANIA.IO.IFileFactory, stream As Stream, mimeType As String, path As String) As IDocument
       Return Create(documentFactory, fileFactory.Create(stream, mimeType, path))
     End Function
 
-    Public Async Function CreateAsync(documentFactory As IDocumentFactory, path As String, mimeType As String, cancellationToken As CancellationToken) As Task(Of IDocument)
+    <Extension> Public Async Function CreateAsync(documentFactory As IDocumentFactory, path As String, mimeType As String, cancellationToken As CancellationToken) As Task(Of IDocument)
       ' The file is disposed only after the awaited creation has finished.
       Using file As MELVANIA.IO.IFile = New MELVANIA.IO.File(path, mimeType)
         Return Await CreateAsync(documentFactory, file, cancellationToken)
       End Using
     End Function
 
-    Public Async Function CreateAsync(documentFactory As IDocumentFactory, stream As Stream, mimeType As String, cancellationToken As CancellationToken) As Task(Of IDocument)
+    <Extension> Public Async Function CreateAsync(documentFactory As IDocumentFactory, stream As Stream, mimeType As String, cancellationToken As CancellationToken) As Task(Of IDocument)
       Using file As MELVANIA.IO.IFile = New MELVANIA.IO.File(stream, mimeType)
         Return Await CreateAsync(documentFactory, file, cancellationToken)
       End Using
     End Function
 
-    Public Async Function CreateAsync(documentFactory As IDocumentFactory, stream As Stream, mimeType As String, path As String, cancellationToken As CancellationToken) As Task(Of IDocument)
+    <Extension> Public Async Function CreateAsync(documentFactory As IDocumentFactory, stream As Stream, mimeType As String, path As String, cancellationToken As CancellationToken) As Task(Of IDocument)
       Using file As MELVANIA.IO.IFile = New MELVANIA.IO.File(stream, mimeType, path)
         Return Await CreateAsync(documentFactory, file, cancellationToken)
       End Using
     End Function
 
-    Public Async Function CreateAsync(documentFactory As IDocumentFactory, file As MELVANIA.IO.IFile, cancellationToken As CancellationToken) As Task(Of IDocument)
+    <Extension> Public Async Function CreateAsync(documentFactory As IDocumentFactory, file As MELVANIA.IO.IFile, cancellationToken As CancellationToken) As Task(Of IDocument)
       ' The file is attached and the names derived only after the factory's task completes.
       Dim document As IDocument = Await documentFactory.CreateAsync(cancellationToken)
       Create(document, file)
@@ -131,7 +131,7 @@ Namespace P6.DOVE.IDocumentFactoryExtensions
       Return document
     End Function
 
-    Public Async Function CreateAsync(documentFactory As IDocumentFactory, path As String, cancellationToken As CancellationToken) As Task(Of IDocument)
+    <Extension> Public Async Function CreateAsync(documentFactory As IDocumentFactory, path As String, cancellationToken As CancellationToken) As Task(Of IDocument)
       Using file As MELVANIA.IO.IFile = New MELVANIA.IO.File(path)
         Return Await CreateAsync(documentFactory, file, cancellationToken)
       End Using

@@ -7,7 +7,7 @@ Namespace P6.DOVE
   ''' copying with the document data and e-mail fields.
   ''' </summary>
   Public Interface IDocument
-    Inherits ComponentModel.INotifyPropertyChanged
+    Inherits Global.System.ComponentModel.INotifyPropertyChanged
     Inherits IDisposable
     Inherits IEquatable(Of IDocument)
     Inherits IDataDocument
@@ -46,17 +46,17 @@ Namespace P6.DOVE
     ''' LengthVerifier(GetType(IDocument)) reads these limits. Attributes on interface members are
     ''' not seen through the matching properties of an implementing class.
     ''' </summary>
-    <ComponentModel.DataAnnotations.MaxLength(4000)>
+    <Global.System.ComponentModel.DataAnnotations.MaxLength(4000)>
     Property EmailTo As String
-    <ComponentModel.DataAnnotations.MaxLength(4000)>
+    <Global.System.ComponentModel.DataAnnotations.MaxLength(4000)>
     Property EmailCC As String
-    <ComponentModel.DataAnnotations.MaxLength(4000)>
+    <Global.System.ComponentModel.DataAnnotations.MaxLength(4000)>
     Property EmailBCC As String
     Property EmailUnsent As Short?
     ''' <summary>
     ''' Outlook-MessageID
     ''' </summary>
-    <ComponentModel.DataAnnotations.MaxLength(1000)>
+    <Global.System.ComponentModel.DataAnnotations.MaxLength(1000)>
     Property MessageId As String
     ''' <summary>
     ''' Outlook-Conversation-ID

@@ -11,7 +11,7 @@ Namespace P6.DOVE
   ''' updates. What Reset clears is up to the implementer.
   ''' </summary>
   Public Interface IExtendedAssignmentPropertyCollection
-    Inherits ComponentModel.INotifyPropertyChanged
+    Inherits Global.System.ComponentModel.INotifyPropertyChanged
 
 #Region "Properties"
     Property ExtendedDescription As String

@@ -7,7 +7,7 @@ Namespace P6.DOVE
   ''' </summary>
   Public Interface IExtendedDocumentPropertyCollection
     Inherits IDictionary(Of String, Object)
-    Inherits ComponentModel.INotifyPropertyChanged
+    Inherits Global.System.ComponentModel.INotifyPropertyChanged
 
 #Region "Properties"
     Property [Error] As Exception

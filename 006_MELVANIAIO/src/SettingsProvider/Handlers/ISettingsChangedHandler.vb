@@ -1,6 +1,9 @@
 Namespace SettingsProvider.Handlers
 Public Interface ISettingsChangedHandler(Of TSettings As Class)
 
+    ''' <summary>Called by a settings provider when its stored settings changed.</summary>
+    Sub OnSettingsChanged(settings As TSettings)
+
 End Interface
 
 ''' <summary>
@@ -10,6 +13,13 @@ Public MustInherit Class SettingsChangedHandlerBase(Of TSettings As Class)
     Implements ISettingsChangedHandler(Of TSettings)
 
     Protected Sub New()
+    End Sub
+
+    Private Sub OnSettingsChanged(settings As TSettings) Implements ISettingsChangedHandler(Of TSettings).OnSettingsChanged
+        SettingsChanged(settings)
+    End Sub
+
+    Protected Overridable Sub SettingsChanged(settings As TSettings)
     End Sub
 
 End Class

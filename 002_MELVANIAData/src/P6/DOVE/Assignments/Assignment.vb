@@ -9,10 +9,10 @@ Namespace P6.DOVE.Assignments
   ''' Verkörpert eine Zuordnung.
   ''' </summary>
   <SubTable("DOVE", 1)>
-  <DebuggerDisplay("Context={" & NameOf(Context) & "}, Value={Value}, Description={" & NameOf(Description) & "}")>
+  <DebuggerDisplay("Context={" & NameOf(Context) & "}, Value={Value}, Description={" & NameOf(Assignment.Description) & "}")>
   Public Class Assignment
     Inherits BindableBase
-    Implements IDocument
+    Implements Global.MELVANIA.Data.IDocument
     Implements ICopyable(Of Assignment)
     Implements IEquatable(Of Assignment)
     Implements IComparable(Of Assignment)
@@ -21,7 +21,7 @@ Namespace P6.DOVE.Assignments
     ''' <summary>
     ''' Ruft die Quelle dieser Zuordnung ab oder legt diese fest.
     ''' </summary>
-    Public Property Source() As String
+    Public Property Source() As String Implements Global.MELVANIA.Data.IDocument.Source
       Get
         Return _source
       End Get
@@ -34,7 +34,7 @@ Namespace P6.DOVE.Assignments
     ''' <summary>
     ''' Ruft den Verwendungszweck fest.
     ''' </summary>
-    Public Property Context As String
+    Public Property Context As String Implements Global.MELVANIA.Data.IDocument.Context
       Get
         Return _context
       End Get
@@ -52,7 +52,7 @@ Namespace P6.DOVE.Assignments
     ''' Ruft die Zuornung fest.
     ''' </summary>
     <Column(Name:="VALUE"), ExtendedProperty("KEY")>
-    Public Property Id As String
+    Public Property Id As String Implements Global.MELVANIA.Data.IDocument.Id
       Get
         Return _value
       End Get
@@ -73,7 +73,7 @@ Namespace P6.DOVE.Assignments
     ''' <summary>
     ''' Ruft die Zuornung fest.
     ''' </summary>
-    Public Property Description As String
+    Public Property Description As String Implements Global.MELVANIA.Data.IDocument.Description
       Get
         Return _description
       End Get
@@ -137,7 +137,7 @@ Namespace P6.DOVE.Assignments
     ''' <summary>
     ''' Resets this Assignment
     ''' </summary>
-    Public Sub Reset() Implements IDocument.Reset
+    Public Sub Reset()
       ' Setting Id resets the task only when Id actually changes. The explicit call covers an Id
       ' that was already empty.
       Me.Id = String.Empty

@@ -89,7 +89,7 @@ Namespace P6.DOVE.Assignments
 
     Public Sub AddRange(items As IEnumerable(Of Assignment))
       If items Is Nothing Then Return
-      For Each item In items
+      For Each item As Assignment In items
         If item Is Nothing Then Continue For
 
         Me.Add(item)
@@ -206,7 +206,7 @@ Namespace P6.DOVE.Assignments
     Public Function ContainsContexts(contexts As IEnumerable(Of String)) As Boolean
       ' A Nothing contexts argument throws when enumerated. An empty one returns True.
       Dim availableContexts = Me.Distinct(New AssignmentContextEqualityComparer).Select(Function(x) x.Context).ToArray
-      For Each item In contexts
+      For Each item As String In contexts
         If Not availableContexts.Contains(item, StringComparer.OrdinalIgnoreCase) Then Return False
       Next
       Return True
@@ -259,7 +259,7 @@ Namespace P6.DOVE.Assignments
       If Me.Count = 0 Then Return True
 
       Dim tasks As New Queue(Of Task(Of Boolean))(Me.Count)
-      For Each item In Me
+      For Each item As Assignment In Me
         tasks.Enqueue(item.UpdateAsync(cancellationToken))
         ' All checks start before any is awaited. Cancellation is tested only after each start, so
         ' checks already started keep running when this throws.

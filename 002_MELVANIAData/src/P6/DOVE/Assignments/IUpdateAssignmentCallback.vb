@@ -8,7 +8,7 @@ Namespace P6.DOVE.Assignments
     ''' Updates one assignment asynchronously, takes a token for cancellation and returns a Boolean
     ''' result.
     ''' </summary>
-    Function UpdateAsync(ByVal assignment As P6.DOVE.Assignment, ByVal ct As CancellationToken) As Task(Of Boolean)
+    Function UpdateAsync(ByVal assignment As P6.DOVE.Assignments.Assignment, ByVal ct As CancellationToken) As Task(Of Boolean)
 #End Region
   End Interface
 End Namespace
