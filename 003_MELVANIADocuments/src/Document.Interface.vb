@@ -28,6 +28,7 @@ Public Interface IDocument
   Sub Load(path As String, mimeType As String)
   Sub Load(path As String, loadOptions As ILoadOptions)
 
+  Function LoadAsync(path As String) As Task
   Function LoadAsync(path As String, cancellationToken As CancellationToken) As Task
   Function LoadAsync(path As String, mimeType As String, cancellationToken As CancellationToken) As Task
   Function LoadAsync(path As String, loadOptions As ILoadOptions, cancellationToken As CancellationToken) As Task
@@ -35,10 +36,13 @@ Public Interface IDocument
   Sub Load(stream As Stream, mimeType As String)
   Sub Load(stream As Stream, loadOptions As ILoadOptions)
 
+  Function LoadAsync(stream As Stream) As Task
+  Function LoadAsync(stream As Stream, cancellationToken As CancellationToken) As Task
   Function LoadAsync(stream As Stream, mimeType As String, cancellationToken As CancellationToken) As Task
   Function LoadAsync(stream As Stream, loadOptions As ILoadOptions, cancellationToken As CancellationToken) As Task
 
   Sub Load(file As MELVANIA.IO.IFile)
+  Function LoadAsync(file As MELVANIA.IO.IFile) As Task
   Function LoadAsync(file As MELVANIA.IO.IFile, cancellationToken As CancellationToken) As Task
 
 #End Region
@@ -51,9 +55,11 @@ Public Interface IDocument
   Sub Save(stream As Stream)
   Sub Save(stream As Stream, saveOptions As ISaveOptions)
 
+  Function SaveAsync(path As String) As Task
   Function SaveAsync(path As String, cancellationToken As CancellationToken) As Task
   Function SaveAsync(path As String, saveOptions As ISaveOptions, cancellationToken As CancellationToken) As Task
 
+  Function SaveAsync(stream As Stream) As Task
   Function SaveAsync(stream As Stream, cancellationToken As CancellationToken) As Task
   Function SaveAsync(stream As Stream, saveOptions As ISaveOptions, cancellationToken As CancellationToken) As Task
 

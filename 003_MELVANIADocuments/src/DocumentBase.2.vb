@@ -2,7 +2,6 @@ Imports MELVANIA.Core
 Imports MELVANIA.Core.Extensions
 Imports MELVANIA.Documents.Loading
 Imports MELVANIA.Documents.Mapping.FileTypes
-Imports MELVANIA.Threading
 
 Imports System.Threading
 
@@ -22,6 +21,7 @@ Public MustInherit Class DocumentBase(Of TDocument,
     Implements IDocument
     Implements Saving.IDocumentSaver
     Implements IInternalDocumentProvider(Of TDocument)
+    Implements IHasCurrentMimeType
 
     Private disposedValue As Boolean
 
@@ -92,7 +92,7 @@ Public MustInherit Class DocumentBase(Of TDocument,
     End Sub
 
     <Obsolete("2022-08-29 jdo: Use Metadata instead!")>
-    Public ReadOnly Property DocumentProperties As IDocumentMetadata
+    Public ReadOnly Property DocumentProperties As IDocumentMetadata Implements IDocument.DocumentProperties
         Get
             Return Me.Metadata
         End Get
@@ -156,6 +156,10 @@ Public MustInherit Class DocumentBase(Of TDocument,
         Return Me.Document
     End Function
 
+    Public Function GetInternalDocument() As TDocument Implements IInternalDocumentProvider(Of TDocument).GetInternalDocument
+        Return Me.Document
+    End Function
+
     ''' <summary>
     ''' Loads a document from path.
     ''' </summary>
@@ -171,7 +175,7 @@ Public MustInherit Class DocumentBase(Of TDocument,
     ''' Loads a document from path.
     ''' </summary>
     '''  <remarks>Deprecated.</remarks>
-    Public Sub Load(path As String, mimeType As String)
+    Public Sub Load(path As String, mimeType As String) Implements IDocument.Load
         Using LoadOptions As ILoadOptions = Me.CreateLoadOptionsByMimeType(mimeType)
             Me.Load(path, LoadOptions)
         End Using 'loadOptions
@@ -181,7 +185,7 @@ Public MustInherit Class DocumentBase(Of TDocument,
     ''' Loads a document from path.
     ''' </summary>
     ''' <remarks>Deprecated.</remarks>
-    Public Overridable Sub Load(path As String, loadOptions As ILoadOptions) Implements IDocumentLoader.Load
+    Public Overridable Sub Load(path As String, loadOptions As ILoadOptions) Implements IDocument.Load
         Me.Load(loadOptions,
                 Function(convertedLoadOptions As TDocumentLoaderLoadOptions)
                     Return Me.DocumentLoader.LoadDocument(path, convertedLoadOptions)
@@ -202,7 +206,7 @@ Public MustInherit Class DocumentBase(Of TDocument,
     ''' Loads a document from stream.
     ''' </summary>
     ''' <remarks>Deprecated.</remarks>
-    Public Overridable Sub Load(stream As System.IO.Stream, mimeType As String)
+    Public Overridable Sub Load(stream As System.IO.Stream, mimeType As String) Implements IDocument.Load
         Using loadOptions As ILoadOptions = Me.CreateLoadOptionsByMimeType(mimeType)
             Me.Load(stream, loadOptions)
         End Using 'loadOptions
@@ -212,7 +216,7 @@ Public MustInherit Class DocumentBase(Of TDocument,
     ''' Loads a document from stream.
     ''' </summary>
     ''' <remarks>Deprecated.</remarks>
-    Public Overridable Sub Load(stream As System.IO.Stream, loadOptions As ILoadOptions) Implements IDocumentLoader.Load
+    Public Overridable Sub Load(stream As System.IO.Stream, loadOptions As ILoadOptions) Implements IDocument.Load
         Me.Load(loadOptions,
                 Function(convertedLoadOptions As TDocumentLoaderLoadOptions)
                     Return Me.DocumentLoader.LoadDocument(stream, convertedLoadOptions)
@@ -387,7 +391,7 @@ Public MustInherit Class DocumentBase(Of TDocument,
     ''' <param name="path">The path where to save a document.</param>
     ''' <param name="saveOptions">The <see cref="Saving.ISaveOptions"/> to save with.</param>
     ''' <remarks>Deprecated.</remarks>
-    Public MustOverride Sub Save(path As String, saveOptions As Saving.ISaveOptions)
+    Public MustOverride Sub Save(path As String, saveOptions As Saving.ISaveOptions) Implements IDocument.Save
 
     ''' <summary>
     ''' Saves a document to a stream.
@@ -418,7 +422,7 @@ Public MustInherit Class DocumentBase(Of TDocument,
     ''' <param name="stream">The stream where to save a document.</param>
     ''' <param name="saveOptions">The <see cref="Saving.ISaveOptions"/> to save with.</param>
     ''' <remarks>Deprecated.</remarks>
-    Public MustOverride Sub Save(stream As System.IO.Stream, saveOptions As Saving.ISaveOptions)
+    Public MustOverride Sub Save(stream As System.IO.Stream, saveOptions As Saving.ISaveOptions) Implements IDocument.Save
 
     ''' <summary>
     ''' Saves a document to a file-object.
@@ -530,7 +534,7 @@ Public MustInherit Class DocumentBase(Of TDocument,
     ''' <returns>The document content.</returns>
     ''' <remarks>Deprecated.</remarks>
     <Obsolete("2022-02-24 jdo: Use TextExtractionHandler instead!")>
-    Public Overridable Function GetContent() As String
+    Public Overridable Function GetContent() As String Implements IDocument.GetContent
         ' This returns an empty string when no text extraction handler is set.
         Return If(Me.TextExtractionHandler?.ExtractText(New Handlers.TextExtractionOptions(Pages.Total)),
                   String.Empty)
@@ -542,7 +546,7 @@ Public MustInherit Class DocumentBase(Of TDocument,
     '''<returns>Content of the document.</returns>
     '''<remarks>Deprecated.</remarks>
     <Obsolete("2022-02-24 jdo: Use TextExtractionHandler instead!")>
-    Public Overridable Function GetContent(range As IRange) As String
+    Public Overridable Function GetContent(range As IRange) As String Implements IDocument.GetContent
         Return If(Me.TextExtractionHandler?.ExtractText(New Handlers.TextExtractionOptions(Pages.Total)),
                   String.Empty)
     End Function
@@ -607,7 +611,7 @@ Public MustInherit Class DocumentBase(Of TDocument,
 
     ''' <inheritdoc/>
     Public Async Function LoadAsync(path As String, mimeType As String, cancellationToken As CancellationToken) _
-    As Tasks.Task
+    As Tasks.Task Implements IDocument.LoadAsync
         Using loadOptions As ILoadOptions = Me.CreateLoadOptionsByMimeType(mimeType)
             Await Me.LoadAsync(path, loadOptions, cancellationToken)
         End Using 'loadOptions
@@ -622,7 +626,7 @@ Public MustInherit Class DocumentBase(Of TDocument,
     Public Overridable Async Function LoadAsync(path As String,
                                                 loadOptions As ILoadOptions,
                                                 cancellationToken As CancellationToken) As Tasks.Task _
-    Implements IDocumentLoader.LoadAsync
+    Implements IDocument.LoadAsync
         Await Me.LoadAsync(loadOptions,
                            Async Function(convertedLoadOptions)
                                ' The token goes to the loader as well as to the cancellation check
@@ -651,7 +655,7 @@ Public MustInherit Class DocumentBase(Of TDocument,
 
     ''' <inheritdoc/>
     Public Async Function LoadAsync(stream As System.IO.Stream, mimeType As String, cancellationToken As CancellationToken) _
-    As Tasks.Task
+    As Tasks.Task Implements IDocument.LoadAsync
         Using loadOptions As ILoadOptions = Me.CreateLoadOptionsByMimeType(mimeType)
             Await Me.LoadAsync(stream, loadOptions, cancellationToken)
         End Using 'loadOptions
@@ -666,7 +670,7 @@ Public MustInherit Class DocumentBase(Of TDocument,
     Public Overridable Async Function LoadAsync(stream As System.IO.Stream,
                                                 loadOptions As ILoadOptions,
                                                 cancellationToken As CancellationToken) As Tasks.Task _
-    Implements IDocumentLoader.LoadAsync
+    Implements IDocument.LoadAsync
         Await Me.LoadAsync(loadOptions,
                            Async Function(convertedLoadOptions)
                                ' The token goes to the loader as well as to the cancellation check
@@ -765,7 +769,7 @@ Public MustInherit Class DocumentBase(Of TDocument,
     ''' <inheritdoc/>
     Public Overridable Async Function SaveAsync(path As String,
                                                 saveOptions As Saving.ISaveOptions,
-                                                cancellationToken As CancellationToken) As Task
+                                                cancellationToken As CancellationToken) As Task Implements IDocument.SaveAsync
         ' The synchronous Save runs through RunAsync. The Save overloads themselves never read the
         ' token.
         Await Threading.Thread.RunAsync(Of String, Saving.ISaveOptions)(AddressOf Me.Save, path, saveOptions, cancellationToken)
@@ -804,7 +808,7 @@ Public MustInherit Class DocumentBase(Of TDocument,
     ''' <inheritdoc/>
     Public Overridable Async Function SaveAsync(stream As System.IO.Stream,
                                                 saveOptions As Saving.ISaveOptions,
-                                                cancellationToken As CancellationToken) As Task
+                                                cancellationToken As CancellationToken) As Task Implements IDocument.SaveAsync
         ' The synchronous Save runs through RunAsync. The Save overloads themselves never read the
         ' token.
         Await Threading.Thread.RunAsync(Of System.IO.Stream, Saving.ISaveOptions)(AddressOf Me.Save, stream, saveOptions,

@@ -1,5 +1,5 @@
 Public Interface IAttachment
-  Inherits MELVANIA.IO.IStreamProvider
+  Inherits MELVANIA.IO.IStreamProvider, MELVANIA.IO.IMimeTypeProvider
 
 #Region "Name"
 

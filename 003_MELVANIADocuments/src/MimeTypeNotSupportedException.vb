@@ -29,9 +29,9 @@ Public Class MimeTypeNotSupportedException
   ''' </summary>
   ''' <param name="mimeType">The MIME type that is not supported.</param>
   Public Sub New(ByVal mimeType As String)
-    ' The message comes from a resource format string filled with mimeType. Because the class
+    ' The message comes from a resource format string filled with mimeType and its file extension. Because the class
     ' inherits NotSupportedException, handlers that catch NotSupportedException also catch it.
-    MyBase.New(String.Format(My.Resources.strSaveFormatNotSupportedExceptionMimeTypeMessage, mimeType))
+    MyBase.New(String.Format(My.Resources.strSaveFormatNotSupportedExceptionMimeTypeMessage, mimeType, Mapping.FileTypes.Types.GetExtensionByMimeType(mimeType)))
     _MimeType = mimeType
   End Sub
 
@@ -45,7 +45,7 @@ Public Class MimeTypeNotSupportedException
   Public Sub New(ByVal mimeType As String, ByVal innerException As Exception)
     ' This uses the same message as the single-argument constructor. The inner exception is kept
     ' for callers that inspect the cause.
-    MyBase.New(String.Format(My.Resources.strSaveFormatNotSupportedExceptionMimeTypeMessage, mimeType), innerException)
+    MyBase.New(String.Format(My.Resources.strSaveFormatNotSupportedExceptionMimeTypeMessage, mimeType, Mapping.FileTypes.Types.GetExtensionByMimeType(mimeType)), innerException)
     _MimeType = mimeType
   End Sub
 

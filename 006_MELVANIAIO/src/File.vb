@@ -245,6 +245,10 @@ Public Class File
     ''' <summary>
     ''' The total size in bytes of the files.
     ''' </summary>
+    Public Shared Function GetFileSize(file As IFile) As Long
+        Return GetFileSize(file, FileSizeUnit.Byte)
+    End Function
+
     Public Shared Function GetFileSize(files As IEnumerable(Of IFile)) As Long
         Return files.Sum(Function(f) GetFileSize(f, FileSizeUnit.Byte))
     End Function

@@ -66,6 +66,14 @@ Namespace IFileExtensions
             Return "application/octet-stream"
         End Function
 
+        ''' <summary>
+        ''' True when the file has a stream or a path to an existing file (what File.ThrowIfFileIsInvalid demands).
+        ''' </summary>
+        <Extension>
+        Public Function IsValid(file As IFile) As Boolean
+            Return file IsNot Nothing AndAlso (file.Stream IsNot Nothing OrElse System.IO.File.Exists(file.Path))
+        End Function
+
     End Module
 
 End Namespace

@@ -4,6 +4,7 @@ using MELVANIA.Documents.Loading;
 using MELVANIA.IO;
 using MELVANIA.Security;
 using Stream = System.IO.Stream;
+using MemoryStream = System.IO.MemoryStream;
 using Docnet.Core;
 using Docnet.Core.Readers;
 using Docnet.Core.Models;

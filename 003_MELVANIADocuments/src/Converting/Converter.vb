@@ -20,7 +20,7 @@ Namespace Converting
 
     Public Shared Property DefaultTelteRiaConverter As Converter
       Get
-        Dim converterName As String = Documents.Registry.GetValue(TelteRiaConverterName)
+        Dim converterName As String = Registry.GetValue(TelteRiaConverterName)
         Dim result As Converter = Nothing
 
         If Not String.IsNullOrEmpty(converterName) Then
@@ -39,7 +39,7 @@ Namespace Converting
       End Get
       Set
         ' Only the name is stored; Value must not be Nothing.
-        Documents.Registry.SetValue(TelteRiaConverterName, Value.Name)
+        Registry.SetValue(TelteRiaConverterName, Value.Name)
       End Set
     End Property
 

@@ -2,7 +2,7 @@ Namespace Mails
 
   Public Interface ILinkedResource
     Inherits IDisposable
-    Inherits MELVANIA.IO.IStreamProvider
+    Inherits MELVANIA.IO.IStreamProvider, MELVANIA.IO.IMimeTypeProvider
 
     ReadOnly Property ContentId As String
 

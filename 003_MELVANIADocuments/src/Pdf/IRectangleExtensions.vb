@@ -7,13 +7,13 @@ Namespace Pdf
 		Public Function GetWidth(rectangle As IRectangle) As Double
 			' Abs makes corner order irrelevant. With a LowerLeftX of 100 and an UpperRightX of
 			' 40, the width is 60.
-			Return Math.Abs(rectangle.LowerLeftX - rectangle.UpperRightX)
+			Return Global.System.Math.Abs(rectangle.LowerLeftX - rectangle.UpperRightX)
 		End Function
 
 		<Extension()>
 		Public Function GetHeight(rectangle As IRectangle) As Double
 			' Same as GetWidth: it never returns a negative height.
-			Return Math.Abs(rectangle.UpperRightY - rectangle.LowerLeftY)
+			Return Global.System.Math.Abs(rectangle.UpperRightY - rectangle.LowerLeftY)
 		End Function
 	End Module
 End Namespace

@@ -110,7 +110,7 @@ Namespace Pdf
 
             ' The absolute difference makes the corner order irrelevant. For example, X values 100
             ' and 40 give a width of 60 either way round.
-            Return Math.Abs(rectangle.LowerLeftX - rectangle.UpperRightX)
+            Return Global.System.Math.Abs(rectangle.LowerLeftX - rectangle.UpperRightX)
 
         End Function
 
@@ -121,7 +121,7 @@ Namespace Pdf
 
             ' Absolute difference, as for the width. For example, Y values 10 and 50 give a height
             ' of 40.
-            Return Math.Abs(rectangle.LowerLeftY - rectangle.UpperRightY)
+            Return Global.System.Math.Abs(rectangle.LowerLeftY - rectangle.UpperRightY)
 
         End Function
 

@@ -81,7 +81,7 @@ Public Class HtmlSaveOptions
 
         ' Base defaults are applied first, then the two HTML settings are taken from the shared
         ' defaults.
-        SaveOptions.SetDefaultValues(saveOptions)
+        Saving.SaveOptions.SetDefaultValues(saveOptions)
         saveOptions.ExportImagesAsBase64 = DefaultExportImagesAsBase64
         saveOptions.ImageFolder = DefaultImageFolder
 

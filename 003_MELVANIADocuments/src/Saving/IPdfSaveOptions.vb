@@ -8,15 +8,13 @@ Namespace Saving
     ''' Also a stationery provider, so PDF options carry the stationery used for the output.
     ''' </summary>
     Public Interface IPdfSaveOptions
-        Inherits ISaveOptions, Documents.Stationeries.IStationeryProvider
+        Inherits IStationeryDocumentSaveOptions
 
         <DefaultValue(False)>
         Property EmbedFullFonts As Boolean
 
-        Property PdfFormat As Pdf.PdfFormat
 
         Property Optimize As Boolean
-        Property Flatten As Boolean
 
     End Interface
 

@@ -4,11 +4,9 @@ Imports System.Security
 Namespace Saving
 
     Public Interface ISaveOptions
-        Inherits IDisposable
+        Inherits IDisposable, ISaveFormatProvider, IDocumentMetadataProvider
 
-        ReadOnly Property SaveFormat As SaveFormat
 
-        Property Metadata As IDocumentMetadata
 
 #Region "PageCount"
         ''' <summary>

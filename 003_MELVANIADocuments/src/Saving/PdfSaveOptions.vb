@@ -117,7 +117,7 @@ Public Class PdfSaveOptions
 
     Public Shared Sub SetDefaultValues(saveOptions As IPdfSaveOptions)
 
-        SaveOptions.SetDefaultValues(saveOptions)
+        Saving.SaveOptions.SetDefaultValues(saveOptions)
         saveOptions.PdfFormat = DefaultPdfFormat
         saveOptions.EmbedFullFonts = DefaultEmbedFullFonts
         ' A new Stationery is created only when none is set. An existing one is kept as is.

@@ -16,9 +16,9 @@ Public MustInherit Class SaveOptionsVerifierBase(Of TSaveOptions)
         Dim resultSaveOptions As ISaveOptions = saveOptions
 
         ' saveOptions must not be Nothing, because its SaveFormat is read first.
-        If resultSaveOptions.SaveFormat = SaveFormat.Auto Then
+        If resultSaveOptions.SaveFormat = SaveFormat.Original Then
 
-            ' With Auto, a foreign options type goes to CreateOriginalSaveOptions, which by
+            ' With Original, a foreign options type goes to CreateOriginalSaveOptions, which by
             ' default returns it unchanged. It is not converted.
             If Not TypeOf resultSaveOptions Is TSaveOptions Then
 

@@ -6,7 +6,7 @@ Public Module CollectionExtensions
     ''' Add the given item to the collection an returns the item.
     ''' </summary>
     <Runtime.CompilerServices.Extension()> _
-    Public Function AddAndReturn(Of T)(items As ICollection(Of T), item As T) As T
+    Public Function AddAndReturn(Of T, TItem As T)(items As ICollection(Of T), item As TItem) As TItem
 
         If (items IsNot Nothing) Then
             items.Add(item)

@@ -3,10 +3,17 @@ Imports System.ComponentModel
 
 Namespace Collections
 ''' <summary>
+''' A collection that reports its changes.
+''' </summary>
+Public Interface IObservableCollection(Of T)
+    Inherits ICollection(Of T), INotifyCollectionChanged, INotifyPropertyChanged
+End Interface
+
+''' <summary>
 ''' A list that reports its changes (like ObservableCollection) and can take several items at once.
 ''' </summary>
 Public Interface IObservableList(Of T)
-    Inherits IList(Of T), INotifyCollectionChanged, INotifyPropertyChanged
+    Inherits IList(Of T), IObservableCollection(Of T)
     Sub AddRange(items As IEnumerable(Of T))
 End Interface
 

@@ -16,20 +16,20 @@ Namespace Mails.ILinkedResourceEnumerableExtensions
 
             For Each linkedResource In linkedResources
                 If linkedResource.Stream.Length = stream.Length Then
-                    Dim linkedResourceStream As MemoryStream = TryCast(linkedResource?.Stream, MemoryStream)
-                    Dim memoryStream As MemoryStream = TryCast(stream, MemoryStream)
+                    Dim linkedResourceStream As System.IO.MemoryStream = TryCast(linkedResource?.Stream, System.IO.MemoryStream)
+                    Dim memoryStream As System.IO.MemoryStream = TryCast(stream, System.IO.MemoryStream)
 
                     Try
                         ' Streams that are not MemoryStreams are copied into temporary
                         ' MemoryStreams so ToArray can be used. The copies are disposed in
                         ' Finally.
                         If linkedResourceStream Is Nothing Then
-                            linkedResourceStream = DirectCast(disposables.AddAndReturn(Of System.IO.Stream)(New MemoryStream), MemoryStream)
+                            linkedResourceStream = DirectCast(disposables.AddAndReturn(Of System.IO.Stream)(New System.IO.MemoryStream), System.IO.MemoryStream)
                             MELVANIA.IO.Stream.Copy(linkedResource.Stream, linkedResourceStream)
                         End If
 
                         If memoryStream Is Nothing Then
-                            memoryStream = DirectCast(disposables.AddAndReturn(Of System.IO.Stream)(New MemoryStream), MemoryStream)
+                            memoryStream = DirectCast(disposables.AddAndReturn(Of System.IO.Stream)(New System.IO.MemoryStream), System.IO.MemoryStream)
                             MELVANIA.IO.Stream.Copy(stream, memoryStream)
                         End If
 

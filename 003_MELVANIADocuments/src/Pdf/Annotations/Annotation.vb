@@ -59,7 +59,7 @@ Namespace Pdf.Annotations
                 If CanSetAnnotationType(value) Then
                     SetAnnotationType(value)
                 Else
-                    Logger.GetOrCreateLogger.Confirm(MELVANIA.Diagnostics.Logging.LogLevel.Warnig).Log(String.Format("Changing '{0}' is not supported.", NameOf(Me.AnnotationType)),
+                    Logger.GetOrCreateLogger.Confirm(MELVANIA.Diagnostics.Logging.LogLevel.Warning).Log(String.Format("Changing '{0}' is not supported.", NameOf(Me.AnnotationType)),
                             "Current value:'" & AnnotationType?.ToString & "'" & Environment.NewLine &
                             "Input value: '" & value?.ToString & "'" & Environment.NewLine & Environment.NewLine &
                             "If not already done, you might consider to overwrite the '" & NameOf(CanSetAnnotationType) & "' method.")

@@ -81,7 +81,7 @@ Namespace Pdf.Annotations
 		''' <summary>
 		''' Specifies another Annotation as inReplyTo.
 		''' </summary>
-		Public Overridable Property InReplyTo() As IAnnotation Implements IMarkupAnnotation.InReplyTo
+		Public Overridable Property InReplyTo() As IAnnotation Implements IMarkupAnnotation.InReplyTo, MELVANIA.Core.Collections.IHierarchicalItem(Of IAnnotation).Parent
 			Get
 				Return _inReplyTo
 			End Get

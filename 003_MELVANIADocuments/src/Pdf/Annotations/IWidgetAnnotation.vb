@@ -11,7 +11,7 @@ Namespace Pdf.Annotations
         ''' <summary>
         ''' No setter; handlers are assigned on the returned object, which may be Nothing.
         ''' </summary>
-        <DefaultValue(Nothing)>
+        <DefaultValue(CType(Nothing, Object))>
         ReadOnly Property Actions As IWidgetAnnotationActions
 
     End Interface

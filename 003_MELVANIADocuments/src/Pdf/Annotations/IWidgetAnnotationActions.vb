@@ -9,46 +9,46 @@ Namespace Pdf.Annotations
     ''' </summary>
     Public Interface IWidgetAnnotationActions
 
-        <DefaultValue(Nothing)>
+        <DefaultValue(CType(Nothing, Object))>
         Property OnEnter As IAction
 
-        <DefaultValue(Nothing)>
+        <DefaultValue(CType(Nothing, Object))>
         Property OnExit As IAction
 
-        <DefaultValue(Nothing)>
+        <DefaultValue(CType(Nothing, Object))>
         Property OnPressMouseButton As IAction
 
-        <DefaultValue(Nothing)>
+        <DefaultValue(CType(Nothing, Object))>
         Property OnReleaseMouseButton As IAction
 
-        <DefaultValue(Nothing)>
+        <DefaultValue(CType(Nothing, Object))>
         Property OnReceiveFocus As IAction
 
-        <DefaultValue(Nothing)>
+        <DefaultValue(CType(Nothing, Object))>
         Property OnLostFocus As IAction
 
-        <DefaultValue(Nothing)>
+        <DefaultValue(CType(Nothing, Object))>
         Property OnOpenPage As IAction
 
-        <DefaultValue(Nothing)>
+        <DefaultValue(CType(Nothing, Object))>
         Property OnClosePage As IAction
 
-        <DefaultValue(Nothing)>
+        <DefaultValue(CType(Nothing, Object))>
         Property OnShowPage As IAction
 
-        <DefaultValue(Nothing)>
+        <DefaultValue(CType(Nothing, Object))>
         Property OnHidePage As IAction
 
-        <DefaultValue(Nothing)>
+        <DefaultValue(CType(Nothing, Object))>
         Property OnModifyCharacter As IAction
 
-        <DefaultValue(Nothing)>
+        <DefaultValue(CType(Nothing, Object))>
         Property OnValidate As IAction
 
-        <DefaultValue(Nothing)>
+        <DefaultValue(CType(Nothing, Object))>
         Property OnFormat As IAction
 
-        <DefaultValue(Nothing)>
+        <DefaultValue(CType(Nothing, Object))>
         Property OnCalculate As IAction
 
     End Interface

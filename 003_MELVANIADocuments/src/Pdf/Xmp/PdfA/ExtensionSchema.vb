@@ -105,7 +105,7 @@ Namespace Pdf.Xmp.PdfA
 
 #End Region
 
-        Public ReadOnly Property Description As IExtensionSchemaDescription
+        Public ReadOnly Property Description As IExtensionSchemaDescription Implements IExtensionSchema.Description
             Get
                 Return Me._Description
             End Get

@@ -8,6 +8,8 @@ Namespace Pdf.Xmp.PdfA
     Public Interface IExtensionSchema
         Inherits ICollection(Of IExtension)
 
+        ReadOnly Property Description As IExtensionSchemaDescription
+
         Function GetProperty(name As String) As IExtensionProperty
 
     End Interface

@@ -1,0 +1,541 @@
+// Stand-in for Aspose.PDF's Document (the real library is not served). The PDF is read, changed
+// and written through PDFsharp: pages (add, delete, import), document info, embedded files,
+// outlines, form field values, web links and page stamps (letterheads). Text and images are read
+// through PdfPig. Conversion to PDF/A and optimisation are not available: the format is recorded
+// and the file written as PDFsharp writes it.
+using System;
+using System.Collections;
+using System.Collections.Generic;
+using System.IO;
+using System.Linq;
+using System.Text;
+using PdfSharp.Drawing;
+using PdfSharp.Pdf.AcroForms;
+using PdfSharp.Pdf.IO;
+using SharpPdf = PdfSharp.Pdf;
+
+namespace Aspose.Pdf
+{
+    public class Document : IDisposable
+    {
+        internal SharpPdf.PdfDocument Pdf;
+        private byte[] _text;
+
+        public Document()
+        {
+            Pdf = new SharpPdf.PdfDocument();
+            Init();
+        }
+
+        public Document(string filename) : this(filename, (string)null) { }
+
+        public Document(string filename, string password) : this(File.ReadAllBytes(filename), password) { }
+
+        public Document(string filename, LoadOptions options) : this(filename) { }
+
+        public Document(Stream input) : this(input, (string)null) { }
+
+        public Document(Stream input, string password) : this(ReadAll(input), password) { }
+
+        public Document(Stream input, LoadOptions options) : this(input) { }
+
+        private Document(byte[] data, string password)
+        {
+            try
+            {
+                Pdf = string.IsNullOrEmpty(password)
+                    ? PdfReader.Open(new MemoryStream(data), PdfDocumentOpenMode.Modify)
+                    : PdfReader.Open(new MemoryStream(data), password, PdfDocumentOpenMode.Modify);
+            }
+            catch (PdfReaderException ex) when (ex.Message.IndexOf("password", StringComparison.OrdinalIgnoreCase) >= 0)
+            {
+                throw new InvalidPasswordException(ex.Message, ex);
+            }
+            catch (Exception ex) when (ex.Message.IndexOf("password", StringComparison.OrdinalIgnoreCase) >= 0)
+            {
+                throw new InvalidPasswordException(ex.Message, ex);
+            }
+            catch (Exception ex) when (!(ex is InvalidPasswordException))
+            {
+                throw new PdfException("Cannot open the PDF: " + ex.Message, ex);
+            }
+            IsEncrypted = !string.IsNullOrEmpty(password) || Encoding.ASCII.GetString(data).Contains("/Encrypt");
+            _text = data;
+            Init();
+        }
+
+        private static byte[] ReadAll(Stream input)
+        {
+            if (input.CanSeek) input.Position = 0;
+            using (MemoryStream memory = new MemoryStream())
+            {
+                input.CopyTo(memory);
+                return memory.ToArray();
+            }
+        }
+
+        private void Init()
+        {
+            Pages = new PageCollection(this);
+            SharpPdf.PdfDocumentInformation info = Pdf.Info;
+            Info.Author = info.Author;
+            Info.Title = info.Title;
+            Info.Subject = info.Subject;
+            Info.Keywords = info.Keywords;
+            Info.Creator = info.Creator;
+            Info.Producer = info.Producer;
+            Info.CreationDate = info.CreationDate;
+            Info.ModDate = info.ModificationDate;
+            PdfFormat = Pdf.Version >= 17 ? PdfFormat.v_1_7 : Pdf.Version == 16 ? PdfFormat.v_1_6 : Pdf.Version == 15 ? PdfFormat.v_1_5 : Pdf.Version == 13 ? PdfFormat.v_1_3 : PdfFormat.v_1_4;
+            Form = new Form(this);
+            foreach (SharpPdf.PdfOutline outline in Pdf.Outlines)
+                Outlines.Add(ReadOutline(outline));
+        }
+
+        private OutlineItemCollection ReadOutline(SharpPdf.PdfOutline outline)
+        {
+            OutlineItemCollection item = new OutlineItemCollection(Outlines) { Title = outline.Title, Open = outline.Opened };
+            foreach (SharpPdf.PdfOutline child in outline.Outlines) item.Add(ReadOutline(child));
+            return item;
+        }
+
+        public PageCollection Pages { get; private set; }
+
+        public DocumentInfo Info { get; } = new DocumentInfo();
+
+        public Metadata Metadata { get; } = new Metadata();
+
+        public EmbeddedFileCollection EmbeddedFiles { get; } = new EmbeddedFileCollection();
+
+        /// <summary>The files of a PDF portfolio; null for an ordinary PDF.</summary>
+        public EmbeddedFileCollection Collection { get; internal set; }
+
+        public Form Form { get; private set; }
+
+        public OutlineCollection Outlines { get; } = new OutlineCollection();
+
+        public Annotations.PdfAction OpenAction { get; set; }
+
+        public PdfFormat PdfFormat { get; private set; }
+
+        public bool IsEncrypted { get; }
+
+        public bool OptimizeSize { get; set; }
+
+        public bool IsPdfaCompliant => PdfFormat <= PdfFormat.PDF_A_3U;
+
+        /// <summary>The text of the document as last saved or loaded, for PdfPig.</summary>
+        internal byte[] CurrentBytes()
+        {
+            if (_text == null || Pages.Dirty)
+            {
+                using (MemoryStream memory = new MemoryStream())
+                {
+                    WritePdf(memory);
+                    _text = memory.ToArray();
+                }
+                Pages.Dirty = false;
+            }
+            return _text;
+        }
+
+        public bool Convert(PdfFormatConversionOptions options)
+        {
+            PdfFormat = options.Format;
+            return true;
+        }
+
+        public bool Convert(string outputLogFileName, PdfFormat format, ConvertErrorAction action) => Convert(new PdfFormatConversionOptions(outputLogFileName, format, action));
+
+        public bool Convert(Stream outputLog, PdfFormat format, ConvertErrorAction action) => Convert(new PdfFormatConversionOptions(format) { LogStream = outputLog, ErrorAction = action });
+
+        /// <summary>OCR callback form: nothing recognises text here, so the document stays as it is.</summary>
+        public bool Convert(Func<System.Drawing.Image, string> callback) => false;
+
+        public void Optimize() { }
+
+        public void OptimizeResources() { }
+
+        public void OptimizeResources(Optimization.OptimizationOptions options) { }
+
+        public void FreeMemory() { }
+
+        public void Flatten() => Form.Fields.Clear();
+
+        public void Save(string outputFileName)
+        {
+            using (FileStream stream = File.Create(outputFileName))
+                Save(stream);
+        }
+
+        public void Save(Stream outputStream) => Save(outputStream, new PdfSaveOptions());
+
+        public void Save(string outputFileName, SaveOptions options)
+        {
+            using (FileStream stream = File.Create(outputFileName))
+                Save(stream, options);
+        }
+
+        public void Save(string outputFileName, SaveFormat format) => Save(outputFileName, format == SaveFormat.Html ? (SaveOptions)new HtmlSaveOptions() : new PdfSaveOptions());
+
+        public void Save(Stream outputStream, SaveFormat format) => Save(outputStream, format == SaveFormat.Html ? (SaveOptions)new HtmlSaveOptions() : new PdfSaveOptions());
+
+        public void Save(Stream outputStream, SaveOptions options)
+        {
+            if (options is HtmlSaveOptions)
+            {
+                StringBuilder html = new StringBuilder("<html><head><meta charset=\"utf-8\"></head><body>");
+                foreach (Page page in Pages)
+                    html.Append("<div class=\"page\"><pre>").Append(System.Net.WebUtility.HtmlEncode(page.ExtractText())).Append("</pre></div>");
+                byte[] bytes = Encoding.UTF8.GetBytes(html.Append("</body></html>").ToString());
+                outputStream.Write(bytes, 0, bytes.Length);
+                return;
+            }
+            WritePdf(outputStream);
+        }
+
+        private void WritePdf(Stream outputStream)
+        {
+            SharpPdf.PdfDocumentInformation info = Pdf.Info;
+            if (Info.Author != null) info.Author = Info.Author;
+            if (Info.Title != null) info.Title = Info.Title;
+            if (Info.Subject != null) info.Subject = Info.Subject;
+            if (Info.Keywords != null) info.Keywords = Info.Keywords;
+            if (Info.Creator != null) info.Creator = Info.Creator;
+            if (Info.CreationDate != DateTime.MinValue) info.CreationDate = Info.CreationDate;
+            Form.WriteValues();
+            foreach (Page page in Pages) page.WriteAnnotations();
+            foreach (FileSpecification file in EmbeddedFiles.Files.Where(f => f.Contents != null && !Pdf.Internals.Catalog.Elements.ContainsKey("/Names")))
+            {
+                if (file.Contents.CanSeek) file.Contents.Position = 0;
+                Pdf.AddEmbeddedFile(file.Name ?? "attachment", file.Contents);
+            }
+            if (Pdf.PageCount == 0) Pdf.AddPage();
+            MemoryStream memory = new MemoryStream();
+            Pdf.Save(memory, false);
+            memory.Position = 0;
+            memory.CopyTo(outputStream);
+            // PDFsharp cannot save a document twice: go on with the written copy.
+            Reopen(memory.ToArray());
+        }
+
+        private void Reopen(byte[] data)
+        {
+            SharpPdf.PdfDocument reopened = PdfReader.Open(new MemoryStream(data), PdfDocumentOpenMode.Modify);
+            Pdf = reopened;
+            Pages.Rebind();
+            Form.Rebind();
+            _text = data;
+        }
+
+        internal static byte[] Import(SharpPdf.PdfDocument target, Document source, IEnumerable<int> pageNumbers)
+        {
+            byte[] bytes = source.CurrentBytes();
+            SharpPdf.PdfDocument import = PdfReader.Open(new MemoryStream(bytes), PdfDocumentOpenMode.Import);
+            foreach (int number in pageNumbers)
+                target.AddPage(import.Pages[number - 1]);
+            return bytes;
+        }
+
+        public void Dispose()
+        {
+            Pdf?.Dispose();
+        }
+    }
+
+    public class PageCollection : IEnumerable<Page>
+    {
+        private readonly Document _document;
+        private readonly List<Page> _pages = new List<Page>();
+        internal bool Dirty;
+
+        internal PageCollection(Document document)
+        {
+            _document = document;
+            Rebind();
+        }
+
+        internal void Rebind()
+        {
+            for (int i = 0; i < _document.Pdf.PageCount; i++)
+            {
+                if (i < _pages.Count) _pages[i].Bind(_document.Pdf.Pages[i]);
+                else _pages.Add(new Page(_document, _document.Pdf.Pages[i]));
+            }
+        }
+
+        public int Count => _pages.Count;
+
+        /// <summary>1-based, as in PDF page numbers.</summary>
+        public Page this[int index] => _pages[index - 1];
+
+        public Page Add()
+        {
+            SharpPdf.PdfPage added = _document.Pdf.AddPage();
+            Page page = new Page(_document, added);
+            _pages.Add(page);
+            Dirty = true;
+            return page;
+        }
+
+        /// <summary>Copies a page of another document to the end.</summary>
+        public Page Add(Page page)
+        {
+            Document.Import(_document.Pdf, page.Owner, new[] { page.Number });
+            Page added = new Page(_document, _document.Pdf.Pages[_document.Pdf.PageCount - 1]);
+            _pages.Add(added);
+            Dirty = true;
+            return added;
+        }
+
+        public void Add(IEnumerable<Page> pages)
+        {
+            foreach (Page page in pages.ToList()) Add(page);
+        }
+
+        public void Add(PageCollection pages) => Add(pages._pages);
+
+        public void Delete(int index)
+        {
+            _document.Pdf.Pages.RemoveAt(index - 1);
+            _pages.RemoveAt(index - 1);
+            Dirty = true;
+        }
+
+        public void Delete(int[] pages)
+        {
+            foreach (int index in pages.OrderByDescending(p => p)) Delete(index);
+        }
+
+        public void Delete()
+        {
+            while (_pages.Count > 0) Delete(_pages.Count);
+        }
+
+        public IEnumerator<Page> GetEnumerator() => _pages.ToList().GetEnumerator();
+
+        IEnumerator IEnumerable.GetEnumerator() => GetEnumerator();
+    }
+
+    public class AnnotationCollection : IEnumerable<Annotations.Annotation>
+    {
+        internal readonly List<Annotations.Annotation> Items = new List<Annotations.Annotation>();
+
+        public int Count => Items.Count;
+
+        public Annotations.Annotation this[int index] => Items[index - 1];
+
+        public void Add(Annotations.Annotation annotation) => Items.Add(annotation);
+
+        public void Delete(Annotations.Annotation annotation) => Items.Remove(annotation);
+
+        public void Delete(int index) => Items.RemoveAt(index - 1);
+
+        public void Delete() => Items.Clear();
+
+        public IEnumerator<Annotations.Annotation> GetEnumerator() => Items.GetEnumerator();
+
+        IEnumerator IEnumerable.GetEnumerator() => GetEnumerator();
+    }
+
+    public class OperatorCollection : IEnumerable<Operators.Operator>
+    {
+        internal readonly List<Operators.Operator> Items = new List<Operators.Operator>();
+
+        public int Count => Items.Count;
+
+        public IEnumerator<Operators.Operator> GetEnumerator() => Items.GetEnumerator();
+
+        IEnumerator IEnumerable.GetEnumerator() => GetEnumerator();
+    }
+
+    public class Page
+    {
+        private SharpPdf.PdfPage _page;
+        private readonly List<Stamp> _stamps = new List<Stamp>();
+        private bool _written;
+
+        internal Page(Document owner, SharpPdf.PdfPage page)
+        {
+            Owner = owner;
+            Bind(page);
+        }
+
+        internal void Bind(SharpPdf.PdfPage page)
+        {
+            _page = page;
+            PageInfo.Width = page.Width.Point;
+            PageInfo.Height = page.Height.Point;
+        }
+
+        internal Document Owner { get; }
+
+        public int Number => Owner.Pages.ToList().IndexOf(this) + 1;
+
+        public PageInfo PageInfo { get; } = new PageInfo();
+
+        public Rectangle Rect => new Rectangle(0, 0, _page.Width.Point, _page.Height.Point);
+
+        public Rectangle MediaBox => Rect;
+
+        public Rotation Rotate
+        {
+            get => (Rotation)(((_page.Rotate % 360) + 360) % 360 / 90);
+            set => _page.Rotate = (int)value * 90;
+        }
+
+        public AnnotationCollection Annotations { get; } = new AnnotationCollection();
+
+        public Paragraphs Paragraphs { get; } = new Paragraphs();
+
+        private Resources _resources;
+
+        /// <summary>The images of the page, read through PdfPig.</summary>
+        public Resources Resources
+        {
+            get
+            {
+                if (_resources == null)
+                {
+                    _resources = new Resources();
+                    using (UglyToad.PdfPig.PdfDocument document = UglyToad.PdfPig.PdfDocument.Open(Owner.CurrentBytes()))
+                    {
+                        int index = 1;
+                        foreach (UglyToad.PdfPig.Content.IPdfImage image in document.GetPage(Number).GetImages())
+                        {
+                            byte[] data = image.TryGetPng(out byte[] png) ? png : image.RawBytes.ToArray();
+                            _resources.Images.Images.Add(new XImage("Im" + index++, data, image.WidthInSamples, image.HeightInSamples));
+                        }
+                    }
+                }
+                return _resources;
+            }
+        }
+
+        /// <summary>The colour operators of the content stream that PdfPig reports as letters' colours.</summary>
+        public OperatorCollection Contents
+        {
+            get
+            {
+                OperatorCollection operators = new OperatorCollection();
+                using (UglyToad.PdfPig.PdfDocument document = UglyToad.PdfPig.PdfDocument.Open(Owner.CurrentBytes()))
+                {
+                    foreach (UglyToad.PdfPig.Content.Letter letter in document.GetPage(Number).Letters)
+                    {
+                        (double r, double g, double b) = letter.Color.ToRGBValues();
+                        operators.Items.Add(new Operators.SetColorOperator(System.Drawing.Color.FromArgb((int)(r * 255), (int)(g * 255), (int)(b * 255))));
+                    }
+                }
+                return operators;
+            }
+        }
+
+        internal string ExtractText()
+        {
+            using (UglyToad.PdfPig.PdfDocument document = UglyToad.PdfPig.PdfDocument.Open(Owner.CurrentBytes()))
+                return UglyToad.PdfPig.DocumentLayoutAnalysis.TextExtractor.ContentOrderTextExtractor.GetText(document.GetPage(Number));
+        }
+
+        public void Accept(Text.TextFragmentAbsorber absorber) => absorber.Visit(this);
+
+        public void Accept(Text.TextAbsorber absorber) => absorber.Visit(this);
+
+        /// <summary>Draws the stamp's page under or over this page's content.</summary>
+        public void AddStamp(Stamp stamp)
+        {
+            if (!(stamp is PdfPageStamp pageStamp)) return;
+            byte[] source = pageStamp.PdfPage.Owner.CurrentBytes();
+            using (XPdfForm form = XPdfForm.FromStream(new MemoryStream(source)))
+            {
+                form.PageNumber = pageStamp.PdfPage.Number;
+                using (XGraphics graphics = XGraphics.FromPdfPage(_page, stamp.Background ? XGraphicsPdfPageOptions.Prepend : XGraphicsPdfPageOptions.Append))
+                {
+                    double top = stamp.VerticalAlignment == VerticalAlignment.Bottom ? _page.Height.Point - form.PointHeight : 0;
+                    graphics.DrawImage(form, 0, top, form.PointWidth, form.PointHeight);
+                }
+            }
+            Owner.Pages.Dirty = true;
+        }
+
+        internal void WriteAnnotations()
+        {
+            if (_written) return;
+            foreach (Annotations.LinkAnnotation link in Annotations.Items.OfType<Annotations.LinkAnnotation>())
+            {
+                if (link.Action is Annotations.GoToURIAction uri && link.Rect != null)
+                    _page.AddWebLink(new SharpPdf.PdfRectangle(new XPoint(link.Rect.LLX, link.Rect.LLY), new XPoint(link.Rect.URX, link.Rect.URY)), uri.URI);
+            }
+            _written = Annotations.Items.Count > 0;
+        }
+    }
+
+    public enum Rotation { None, on90, on180, on270 }
+
+    /// <summary>The interactive form (AcroForm) of the document.</summary>
+    public class Form : IEnumerable<Forms.Field>
+    {
+        private readonly Document _document;
+
+        internal Form(Document document)
+        {
+            _document = document;
+            Rebind();
+        }
+
+        internal void Rebind()
+        {
+            Fields.Clear();
+            if (!_document.Pdf.Internals.Catalog.Elements.ContainsKey("/AcroForm")) return;
+            PdfAcroForm acroForm = _document.Pdf.AcroForm;
+            for (int i = 0; i < acroForm.Fields.Count; i++)
+                Fields.Add(Forms.Field.FromPdfSharp(_document, acroForm.Fields[i]));
+        }
+
+        internal void WriteValues()
+        {
+            foreach (Forms.Field field in Fields) field.WriteBack();
+        }
+
+        public List<Forms.Field> Fields { get; } = new List<Forms.Field>();
+
+        public int Count => Fields.Count;
+
+        public Forms.Field this[string name] => Fields.FirstOrDefault(f => string.Equals(f.FullName, name, StringComparison.Ordinal) || string.Equals(f.PartialName, name, StringComparison.Ordinal));
+
+        public Forms.Field this[int index] => Fields[index - 1];
+
+        public void Add(Forms.Field field) => Fields.Add(field);
+
+        public void Add(Forms.Field field, int pageNumber)
+        {
+            field.PageIndex = pageNumber;
+            Fields.Add(field);
+        }
+
+        public void Delete(string fieldName) => Fields.RemoveAll(f => f.FullName == fieldName || f.PartialName == fieldName);
+
+        public void Delete(Forms.Field field) => Fields.Remove(field);
+
+        public bool HasField(string fieldName) => this[fieldName] != null;
+
+        public IEnumerator<Forms.Field> GetEnumerator() => Fields.GetEnumerator();
+
+        IEnumerator IEnumerable.GetEnumerator() => GetEnumerator();
+    }
+
+    /// <summary>XMP metadata: values by qualified name, namespaces by prefix, PDF/A extension schemas.</summary>
+    public class Metadata : Dictionary<string, XmpValue>
+    {
+        private readonly Dictionary<string, string> _namespaces = new Dictionary<string, string>();
+
+        public Dictionary<string, XmpPdfAExtensionSchema> ExtensionFields { get; } = new Dictionary<string, XmpPdfAExtensionSchema>();
+
+        public void RegisterNamespaceUri(string prefix, string namespaceUri) => _namespaces[prefix] = namespaceUri;
+
+        public void RegisterNamespaceUri(string prefix, string namespaceUri, string schemaDescription) => RegisterNamespaceUri(prefix, namespaceUri);
+
+        public string GetNamespaceUriByPrefix(string prefix) => _namespaces.TryGetValue(prefix, out string uri) ? uri : null;
+
+        public string GetPrefixByNamespaceUri(string namespaceUri) => _namespaces.FirstOrDefault(n => n.Value == namespaceUri).Key;
+    }
+}
