@@ -40,7 +40,7 @@ Public Class DataFacadeRequest
         Dim dtCi = _ds.Tables(PatConstants.CN_CLIENTINFO)
         If Not dtCi Is Nothing Then
             Dim drCi As DataRow
-            Dim VConst As PatConstants.TableDefs.CLIENTINFO
+            Dim VConst As TableColumns.CLIENTINFO
             ' Rows.Find needs a primary key on the client-info table. The key must match the
             ' literal that the CultureInfo setter writes.
             drCi = dtCi.Rows.Find("cultureInfo")
@@ -87,7 +87,7 @@ Public Class DataFacadeRequest
     ''' <remarks></remarks>
     Public ReadOnly Property Context(ByVal index As Integer) As String
         Get
-            Dim vConst As PatConstants.TableDefs.QUERY
+            Dim vConst As TableColumns.QUERY
             Return DataFacade.ColValue(_dtQuery, index, vConst.CONTEXT)
         End Get
     End Property
@@ -162,7 +162,7 @@ Public Class DataFacadeRequest
     ''' <remarks></remarks>
     Public ReadOnly Property FieldInfoRequestCondParam(ByVal index As Integer) As String
         Get
-            Dim fi As PatConstants.TableDefs.FIELDINFOREQUEST
+            Dim fi As TableColumns.FIELDINFOREQUEST
             ' Only row 0 of the query's field-info-request table is read, although
             ' AddFieldInfoRequest appends rows. Later requests on the same query are not
             ' reachable through these properties.
@@ -190,7 +190,7 @@ Public Class DataFacadeRequest
     ''' <remarks></remarks>
     Public ReadOnly Property FieldInfoRequestInfoContext(ByVal index As Integer) As String
         Get
-            Dim fi As PatConstants.TableDefs.FIELDINFOREQUEST
+            Dim fi As TableColumns.FIELDINFOREQUEST
             Return DataFacade.ColValue(Me.Table(index, PatConstants.CN_FIELDINFOREQUEST), 0, fi.INFOCONTEXT)
         End Get
     End Property
@@ -215,7 +215,7 @@ Public Class DataFacadeRequest
     ''' <remarks></remarks>
     Public ReadOnly Property FieldInfoRequestBaseFirm(ByVal index As Integer) As String
         Get
-            Dim fi As PatConstants.TableDefs.FIELDINFOREQUEST
+            Dim fi As TableColumns.FIELDINFOREQUEST
             Return DataFacade.ColValue(Me.Table(index, PatConstants.CN_FIELDINFOREQUEST), 0, fi.BASEFIRM)
         End Get
     End Property
@@ -240,7 +240,7 @@ Public Class DataFacadeRequest
     ''' <remarks></remarks>
     Public ReadOnly Property FieldInfoRequestBaseContext(ByVal index As Integer) As String
         Get
-            Dim fi As PatConstants.TableDefs.FIELDINFOREQUEST
+            Dim fi As TableColumns.FIELDINFOREQUEST
             Return DataFacade.ColValue(Me.Table(index, PatConstants.CN_FIELDINFOREQUEST), 0, fi.BASECONTEXT)
         End Get
     End Property
@@ -265,7 +265,7 @@ Public Class DataFacadeRequest
     ''' <remarks></remarks>
     Public ReadOnly Property FieldInfoRequestBasePKey(ByVal index As Integer) As String
         Get
-            Dim fi As PatConstants.TableDefs.FIELDINFOREQUEST
+            Dim fi As TableColumns.FIELDINFOREQUEST
             Return DataFacade.ColValue(Me.Table(index, PatConstants.CN_FIELDINFOREQUEST), 0, fi.BASEPKEY)
         End Get
     End Property
@@ -290,7 +290,7 @@ Public Class DataFacadeRequest
     ''' <remarks></remarks>
     Public ReadOnly Property FieldInfoRequestObjectIdentifier(ByVal index As Integer) As String
         Get
-            Dim fi As PatConstants.TableDefs.FIELDINFOREQUEST
+            Dim fi As TableColumns.FIELDINFOREQUEST
             Return DataFacade.ColValue(Me.Table(index, PatConstants.CN_FIELDINFOREQUEST), 0, fi.OBJECTIDENTIFIER)
         End Get
     End Property
@@ -315,7 +315,7 @@ Public Class DataFacadeRequest
     ''' <remarks></remarks>
     Public ReadOnly Property FieldInfoRequestQMode(ByVal index As Integer) As String
         Get
-            Dim fi As PatConstants.TableDefs.FIELDINFOREQUEST
+            Dim fi As TableColumns.FIELDINFOREQUEST
             Return DataFacade.ColValue(Me.Table(index, PatConstants.CN_FIELDINFOREQUEST), 0, fi.QMODE)
         End Get
     End Property
@@ -340,7 +340,7 @@ Public Class DataFacadeRequest
     ''' <remarks></remarks>
     Public ReadOnly Property FieldInfoRequestTag(ByVal index As Integer) As String
         Get
-            Dim fi As PatConstants.TableDefs.FIELDINFOREQUEST
+            Dim fi As TableColumns.FIELDINFOREQUEST
             Return DataFacade.ColValue(Me.Table(index, PatConstants.CN_FIELDINFOREQUEST), 0, fi.TAG)
         End Get
     End Property
@@ -365,7 +365,7 @@ Public Class DataFacadeRequest
     ''' <remarks></remarks>
     Public ReadOnly Property FieldInfoRequestValue(ByVal index As Integer) As String
         Get
-            Dim fi As PatConstants.TableDefs.FIELDINFOREQUEST
+            Dim fi As TableColumns.FIELDINFOREQUEST
             Return DataFacade.ColValue(Me.Table(index, PatConstants.CN_FIELDINFOREQUEST), 0, fi.NODEVALUE)
         End Get
     End Property
@@ -390,7 +390,7 @@ Public Class DataFacadeRequest
     ''' <remarks></remarks>
     Public ReadOnly Property FieldInfoReadOnly(ByVal index As Integer) As Boolean
         Get
-            Dim fi As PatConstants.TableDefs.FIELDINFOREQUEST
+            Dim fi As TableColumns.FIELDINFOREQUEST
             Return DataFacade.ColValue(Me.Table(index, PatConstants.CN_FIELDINFOREQUEST), 0, fi.READONLY, False)
         End Get
     End Property
@@ -415,7 +415,7 @@ Public Class DataFacadeRequest
     ''' <remarks></remarks>
     Public ReadOnly Property FieldInfoRequestFIType(ByVal index As Integer) As PatConstants.enumFieldInfoType
         Get
-            Dim fi As PatConstants.TableDefs.FIELDINFOREQUEST
+            Dim fi As TableColumns.FIELDINFOREQUEST
             Return DataFacade.ColValue(Me.Table(index, PatConstants.CN_FIELDINFOREQUEST), 0, fi.FIELDINFOTYPE, PatConstants.enumFieldInfoType.none)
         End Get
     End Property
@@ -440,7 +440,7 @@ Public Class DataFacadeRequest
     ''' <remarks></remarks>
     Public ReadOnly Property FieldInfoGetListDirectly(ByVal index As Integer) As Boolean
         Get
-            Dim fi As PatConstants.TableDefs.FIELDINFOREQUEST
+            Dim fi As TableColumns.FIELDINFOREQUEST
             Return DataFacade.ColValue(Me.Table(index, PatConstants.CN_FIELDINFOREQUEST), 0, fi.GETLISTDIRECTLY, False)
         End Get
     End Property
@@ -467,7 +467,7 @@ Public Class DataFacadeRequest
     ''' <remarks></remarks>
     Public ReadOnly Property FieldInfoPkeyBezFilter(ByVal index As Integer) As String
         Get
-            Dim fi As PatConstants.TableDefs.FIELDINFOREQUEST
+            Dim fi As TableColumns.FIELDINFOREQUEST
             Return DataFacade.ColValue(Me.Table(index, PatConstants.CN_FIELDINFOREQUEST), 0, fi.PKEYBEZFILTER)
         End Get
     End Property
@@ -497,7 +497,7 @@ Public Class DataFacadeRequest
     Public ReadOnly Property FileInfoRequestExists(ByVal index As Integer) As Boolean
         Get
             Dim dt As DataTable
-            Dim vConst As PatConstants.TableDefs.FILEREQUEST
+            Dim vConst As TableColumns.FILEREQUEST
             dt = Me.Table(index, PatConstants.CN_FILEREQUEST)
             ' Returns False when the query has no file-request table.
             If dt IsNot Nothing Then Return dt.Rows.Count > 0
@@ -528,7 +528,7 @@ Public Class DataFacadeRequest
     Public ReadOnly Property FilterInfoExists(ByVal index As Integer) As Boolean
         Get
             Dim dt As DataTable
-            Dim vConst As PatConstants.TableDefs.FILTER
+            Dim vConst As TableColumns.FILTER
             dt = Me.Table(index, PatConstants.CN_FILTER)
             If Not dt Is Nothing Then Return dt.Rows.Count > 0
         End Get
@@ -559,7 +559,7 @@ Public Class DataFacadeRequest
     ''' <remarks></remarks>
     Public ReadOnly Property Firm(ByVal index As Integer) As String
         Get
-            Dim vConst As PatConstants.TableDefs.QUERY
+            Dim vConst As TableColumns.QUERY
             Return DataFacade.ColValue(_dtQuery, index, vConst.FIRM)
         End Get
     End Property
@@ -584,7 +584,7 @@ Public Class DataFacadeRequest
     ''' <remarks></remarks>
     Public ReadOnly Property Method(ByVal index As Integer) As String
         Get
-            Dim vConst As PatConstants.TableDefs.QUERY
+            Dim vConst As TableColumns.QUERY
             Return DataFacade.ColValue(_dtQuery, index, vConst.METHOD)
         End Get
     End Property
@@ -608,7 +608,7 @@ Public Class DataFacadeRequest
     Public ReadOnly Property CopyIntoFirmInfoExists(ByVal index As Integer) As Boolean
         Get
             Dim dt As DataTable
-            Dim vConst As PatConstants.TableDefs.COPYINTOFIRM
+            Dim vConst As TableColumns.COPYINTOFIRM
             dt = Me.Table(index, PatConstants.CN_COPYINTOFIRM)
             If Not dt Is Nothing Then Return dt.Rows.Count > 0
         End Get
@@ -660,7 +660,7 @@ Public Class DataFacadeRequest
     ''' <remarks></remarks>
     Public ReadOnly Property TransactionId(ByVal index As Integer) As String
         Get
-            Dim vConst As PatConstants.TableDefs.QUERY
+            Dim vConst As TableColumns.QUERY
             Return DataFacade.ColValue(Me._dtQuery, index, vConst.TRANSACTIONID)
         End Get
     End Property
@@ -677,7 +677,7 @@ Public Class DataFacadeRequest
     ''' <remarks></remarks>
     Public Sub AddClientInfo(ByVal key As String, ByVal value As String)
         Dim ciRow As TableDefs.CLIENTINFORow
-        Dim vConst As PatConstants.TableDefs.CLIENTINFO
+        Dim vConst As TableColumns.CLIENTINFO
         ' An empty key is ignored. An empty or Nothing value removes an existing key and never
         ' creates a row, so a key can never hold an empty value.
         If key = "" Then Exit Sub
@@ -709,7 +709,7 @@ Public Class DataFacadeRequest
         Dim dt As DataTable = _ds.Tables(CN_CLIENTINFO)
         If Not dt Is Nothing Then
             With dt
-                Dim vConst As PatConstants.TableDefs.CLIENTINFO
+                Dim vConst As TableColumns.CLIENTINFO
                 Dim dr As DataRow = .Rows.Find(key)
                 If Not dr Is Nothing Then Return DataFacade.ColValue(dr, vConst.VALUE).ToString
             End With
@@ -1275,7 +1275,7 @@ Public Class DataFacadeRequest
     ''' <remarks></remarks>
     Public Shared Function FilterExists(ByVal ds As DataSet) As Boolean
         Dim dt As DataTable
-        Dim vConst As PatConstants.TableDefs.FILTER
+        Dim vConst As TableColumns.FILTER
         dt = ds.Tables("FILTER")
         ' Returns False when the data set has no filter table. ds must not be Nothing.
         If Not dt Is Nothing Then Return dt.Rows.Count > 0
@@ -1301,7 +1301,7 @@ Public Class DataFacadeRequest
         ' untouched.
         If (Me.Direction And DirectionEnum.RES) > 0 Then
             Dim dr As TableDefs.QUERYRow
-            Dim vConst As PatConstants.TableDefs.QUERY
+            Dim vConst As TableColumns.QUERY
 
             ' The new query's index is the row count before the insert, for example 2 when two
             ' queries already exist. Row n of the QUERY table and item n added through AddItem

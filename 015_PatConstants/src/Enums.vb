@@ -999,8 +999,8 @@ Public Enum enumCryptoMode
     none = 0
     noCrypt = 1
     AES = 2
-    newCrypto = 3
-    oldCrypto = 4
+    newCrypto = AES
+    oldCrypto = 5
     TripleDES = 5
     minimal = 6
     notSpecified = 7
@@ -1191,6 +1191,11 @@ Public Enum enumUpdateKeysMode
     none = 0
     always = 1
     untilFirstKnownKey = 2
+End Enum
+
+Public Enum enumDataDirection
+    read = 0
+    write = 1
 End Enum
 
 Public Enum enumInternalErrors

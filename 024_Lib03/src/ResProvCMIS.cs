@@ -1,6 +1,5 @@
 using CmisObjectModel;
 using CmisObjectModel.Core;
-using CmisObjectModel.Core.Definitions;
 using CmisObjectModel.Core.Properties;
 using CmisObjectModel.Messaging.Requests;
 using CmisObjectModel.Messaging.Responses;

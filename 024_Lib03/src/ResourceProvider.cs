@@ -1,4 +1,3 @@
-using BS.Cmis;
 using PatConstants;
 using System.IO;
 

@@ -25,7 +25,7 @@ Public Class Client
     End Sub
 
     Public Shared Function AssemblyQualifiedName(ByVal type As Type) As String
-        Dim regex = New Regex(",\s*(Version\s*=\s*[^,\]]*|Culture=[^,\]]*|PublicKeyToken\s*=\s*[0-9a-f]*)", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+        Dim regex = New Regex(",\s*(Version\s*=\s*[^,\]]*|Culture=[^,\]]*|PublicKeyToken\s*=\s*(null|[0-9a-f]*))", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
         Return regex.Replace(type.AssemblyQualifiedName, String.Empty)
     End Function
 
@@ -178,7 +178,7 @@ Public Class Client
         End SyncLock
 
         If request IsNot Nothing Then
-            request.Result = ConvertFromMessageBody(e.Body, If(e.BasicProperties IsNot Nothing, e.BasicProperties.Type, Nothing))
+            request.Result = ConvertFromMessageBody(e.Body.ToArray(), If(e.BasicProperties IsNot Nothing, e.BasicProperties.Type, Nothing))
         End If
     End Sub
 
@@ -208,7 +208,7 @@ Public Class Client
 
                     If _rpcConnection IsNot Nothing Then
                         If _rpcReplyConsumer IsNot Nothing Then
-                            _rpcChannel.BasicCancel(_rpcReplyConsumer.ConsumerTag)
+                            _rpcChannel.BasicCancel(_rpcReplyConsumerTag)
                         End If
                         _rpcChannel.Dispose()
                         _rpcConnection.Dispose()
@@ -245,13 +245,13 @@ Public Class Client
 
             _channel.ExchangeDeclare(exchange, exchangeType.ToString)
             _channel.QueueBind(_queueName, exchange, routingKey)
-            _channel.BasicConsume(_queueName, True, Me)
+            _consumerTag = _channel.BasicConsume(_queueName, True, Me)
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
             RemoveHandler MyBase.Received, AddressOf OnReceived
 
-            _channel.BasicCancel(MyBase.ConsumerTag)
+            _channel.BasicCancel(_consumerTag)
             _channel.QueueDelete(_queueName)
         End Sub
 
@@ -269,11 +269,12 @@ Public Class Client
         End Sub
 
         Protected Overridable Sub OnReceived(sender As Object, e As BasicDeliverEventArgs)
-            _handler.Invoke(e.RoutingKey, e.Body)
+            _handler.Invoke(e.RoutingKey, e.Body.ToArray())
         End Sub
 
         Dim _channel As IModel
         Dim _client As Client
+        Dim _consumerTag As String
         Dim _handler As Action(Of String, Byte())
         Dim _queueName As String
     End Class
@@ -296,11 +297,11 @@ Public Class Client
         Protected Overrides Sub OnReceived(sender As Object, e As BasicDeliverEventArgs)
             Dim messageType = If(e.BasicProperties IsNot Nothing, e.BasicProperties.Type, Nothing)
             If String.IsNullOrEmpty(messageType) Then
-                _handler.Invoke(e.RoutingKey, CType(ConvertFromMessageBody(e.Body, AssemblyQualifiedName(GetType(TMessage))), TMessage))
+                _handler.Invoke(e.RoutingKey, CType(ConvertFromMessageBody(e.Body.ToArray(), AssemblyQualifiedName(GetType(TMessage))), TMessage))
             Else
                 Dim resolvedType = Type.GetType(messageType, False)
                 If resolvedType IsNot Nothing AndAlso GetType(TMessage).IsAssignableFrom(resolvedType) Then
-                    _handler.Invoke(e.RoutingKey, CType(ConvertFromMessageBody(e.Body, messageType), TMessage))
+                    _handler.Invoke(e.RoutingKey, CType(ConvertFromMessageBody(e.Body.ToArray(), messageType), TMessage))
                 Else
                     Throw New ArgumentException($"Unexpected message-type ('{messageType}')")
                 End If
@@ -412,7 +413,7 @@ Public Class Client
                         ._rpcReplyConsumer = New EventingBasicConsumer(._rpcChannel)
                         ._rpcReplyQueueName = ._rpcChannel.QueueDeclare().QueueName
                         AddHandler ._rpcReplyConsumer.Received, AddressOf client.RPCReplyConsumer_Received
-                        ._rpcChannel.BasicConsume(._rpcReplyQueueName, True, ._rpcReplyConsumer)
+                        ._rpcReplyConsumerTag = ._rpcChannel.BasicConsume(._rpcReplyQueueName, True, ._rpcReplyConsumer)
                     End If
 
                     ._rpcPendingRequests(_identifier) = Me
@@ -562,13 +563,13 @@ Public Class Client
 
             _channel.QueueDeclare(serviceName, False, False, False, Nothing)
             _channel.BasicQos(0, 1, False)
-            _channel.BasicConsume(serviceName, False, Me)
+            _consumerTag = _channel.BasicConsume(serviceName, False, Me)
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
             RemoveHandler MyBase.Received, AddressOf OnReceived
 
-            _channel.BasicCancel(MyBase.ConsumerTag)
+            _channel.BasicCancel(_consumerTag)
         End Sub
 
         Protected Overridable Sub OnReceived(sender As Object, e As BasicDeliverEventArgs)
@@ -577,7 +578,7 @@ Public Class Client
 
             properties.CorrelationId = e.BasicProperties.CorrelationId
             Try
-                result = _service.Invoke(_queueName, ConvertFromMessageBody(e.Body, e.BasicProperties.Type))
+                result = _service.Invoke(_queueName, ConvertFromMessageBody(e.Body.ToArray(), e.BasicProperties.Type))
             Catch ex As Exception
                 result = ex
             Finally
@@ -593,6 +594,7 @@ Public Class Client
         Protected ReadOnly _channel As IModel
         Protected ReadOnly _client As Client
         Protected ReadOnly _queueName As String
+        Private _consumerTag As String
         Private _service As Func(Of String, Object, Object)
     End Class
 
@@ -611,12 +613,12 @@ Public Class Client
             Try
                 If String.IsNullOrEmpty(argType) Then
                     _channel.BasicPublish("", e.BasicProperties.ReplyTo, properties,
-                                          ConvertToMessageBody(_service.Invoke(_queueName, CType(ConvertFromMessageBody(e.Body, AssemblyQualifiedName(GetType(TArg))), TArg)), properties))
+                                          ConvertToMessageBody(_service.Invoke(_queueName, CType(ConvertFromMessageBody(e.Body.ToArray(), AssemblyQualifiedName(GetType(TArg))), TArg)), properties))
                 Else
                     Dim resolvedType = Type.GetType(argType, False)
                     If resolvedType IsNot Nothing AndAlso GetType(TArg).IsAssignableFrom(resolvedType) Then
                         _channel.BasicPublish("", e.BasicProperties.ReplyTo, properties,
-                                              ConvertToMessageBody(_service.Invoke(_queueName, CType(ConvertFromMessageBody(e.Body, argType), TArg)), properties))
+                                              ConvertToMessageBody(_service.Invoke(_queueName, CType(ConvertFromMessageBody(e.Body.ToArray(), argType), TArg)), properties))
                     Else
                         Throw New ArgumentException($"Unexpected argument-type ('{argType}')")
                     End If
@@ -648,6 +650,7 @@ Public Class Client
     Private _rpcPendingRequests As New Dictionary(Of String, RPCRequest)()
     Private _rpcReplyQueueName As String
     Private _rpcReplyConsumer As EventingBasicConsumer
+    Private _rpcReplyConsumerTag As String
     Private _rpcServices As New Dictionary(Of String, RPCService)()
 
     Public Sub AddRPCService(serviceName As String, service As Func(Of String, Object, Object))

@@ -41,7 +41,7 @@ Namespace Communication
         ''' Maps each master thread to its slave threads. The dictionary is also the lock object for
         ''' all access to it.
         ''' </summary>
-        Private _threadRelationships As New Dictionary(Of Thread, HashSet(Of Thread))
+        Protected _threadRelationships As New Dictionary(Of Thread, HashSet(Of Thread))
 
         ''' <summary>
         ''' Shared by every instance and set by whichever login last received client update XML.
@@ -119,7 +119,7 @@ Namespace Communication
                 request.Headers.Firm = session.Firm
                 request.Headers.UserHostAddress = session.UserHostAddress
             End If
-            request.Parameters("sessionId") = DataProtector.Protect(request, sessionId)
+            request.Parameters("sessionId") = Global.Lib02.Security.DataProtector.Protect(request, sessionId)
             ExitService(request)
             ' The local session record is removed only after ExitService returns.
             SessionManager.RemoveSessionSetting(sessionId)
@@ -344,7 +344,7 @@ Namespace Communication
             ' verifies against the UTF-8 bytes of the transfer key under the returned signature
             ' identifier. Otherwise one of the two branches below returns an error and no session
             ' is created.
-            If serverSessionId <> "" AndAlso (Not _securitySetting.AuthenticatedServerRequired OrElse (response.Headers(Nothing) <> "" AndAlso DataProtector.CanConvertFromBase64String(response.Headers(Nothing)) AndAlso _securitySetting.VerifySignedHash(Convert.FromBase64String(response.Headers(Nothing)), System.Text.Encoding.UTF8.GetBytes(response.Headers.TransferKey), response.Headers.SignatureIdentifier))) Then
+            If serverSessionId <> "" AndAlso (Not _securitySetting.AuthenticatedServerRequired OrElse (response.Headers(Headers.enumKeys.Signature) <> "" AndAlso Global.Lib02.Security.DataProtector.CanConvertFromBase64String(response.Headers(Headers.enumKeys.Signature)) AndAlso _securitySetting.VerifySignedHash(Convert.FromBase64String(response.Headers(Headers.enumKeys.Signature)), System.Text.Encoding.UTF8.GetBytes(response.Headers.TransferKey), response.Headers.SignatureIdentifier))) Then
                 ' The transfer key is decrypted with the private half of the RSA key made in
                 ' InitService, using PKCS#1 v1.5 padding (the False argument), so it must be the
                 ' same rsa instance.
@@ -519,7 +519,7 @@ Namespace Communication
             Using request = New Protocol(sessionId, _cultureInfo)
                 Dim reqRes As New ReqRes(New System.Globalization.CultureInfo(_cultureInfo), Nothing, Nothing)
                 reqRes.Request.AddQuery(_loginIdentity.Firm, Nothing, "Ping", transactionId, Nothing)
-                request.Parameters("Request") = DataProtector.Protect(request, reqRes.Request.Result())
+                request.Parameters("Request") = Global.Lib02.Security.DataProtector.Protect(request, reqRes.Request.Result(enumDataRepresentationMode.Default))
 
                 Return Ping(request)
             End Using
@@ -733,7 +733,7 @@ Namespace Communication
             ''' Returns Nothing both on success and on a missing response; only a server failure is
             ''' returned as an exception.
             ''' </summary>
-            Private Function Delete(ByVal request As ContentStream, Optional ByVal allVersions As Boolean = True) As System.Exception
+            Private Overloads Function Delete(ByVal request As ContentStream, Optional ByVal allVersions As Boolean = True) As System.Exception
                 request.ExtendedProperty("allVersions") = allVersions
                 Dim response = nmOwner.GenContentStreamRequest(enumContentStreamAction.deleteDocument, request)
                 If response Is Nothing Then Return Nothing
@@ -780,7 +780,7 @@ Namespace Communication
             ''' MemoryStream type lets streamFactory be Nothing; any other type needs it, and a
             ''' missing factory is returned as an exception result rather than thrown.
             ''' </summary>
-            Private Function GetContentStream(Of TStream As {Stream})(ByVal request As ContentStream, ByVal streamFactory As System.Func(Of TStream)) As ContentStream
+            Private Overloads Function GetContentStream(Of TStream As {Stream})(ByVal request As ContentStream, ByVal streamFactory As System.Func(Of TStream)) As ContentStream
                 ' A MemoryStream type makes the result hold the data in memory; any other type
                 ' writes into the stream from the factory.
                 Dim returnType As Boolean = GetType(TStream) Is GetType(MemoryStream)
@@ -927,7 +927,7 @@ Namespace Communication
                 End Using
             End Function
 
-            Private Function GetRenditions(ByVal request As ContentStream, ByVal renditionFilter As String,
+            Private Overloads Function GetRenditions(ByVal request As ContentStream, ByVal renditionFilter As String,
                                            Optional ByVal maxItems As Long? = Nothing,
                                            Optional ByVal skipCount As Long? = Nothing) As ContentStream
                 request.ExtendedProperty("renditionFilter") = renditionFilter
@@ -1025,7 +1025,7 @@ Namespace Communication
             ''' Uploads content in chunks of GetMaxChunkSize. Every chunk is a new request built by
             ''' fnCreateRequest, and the ticket from each reply is carried into the next one.
             ''' </summary>
-            Private Function SetContentStream(ByVal fnCreateRequest As Delegates.SetContentStream.CreateRequest, ByVal content As Stream) As ContentStream
+            Private Overloads Function SetContentStream(ByVal fnCreateRequest As Delegates.SetContentStream.CreateRequest, ByVal content As Stream) As ContentStream
                 Dim offset As Long = 0
                 Dim chunkSize As Long = nmOwner.GetMaxChunkSize()
                 ' A null content gives length 0. The first pass is then a single empty "whole"

@@ -405,7 +405,7 @@ Partial Public Class ThinClient : Implements IDisposable
 						End Using
 
 					Catch ex As Exception
-                        Dim lastException As Exception
+                        Dim lastException As Global.System.Exception
 
 						lastException = ex
 
@@ -711,7 +711,7 @@ Partial Public Class ThinClient : Implements IDisposable
         End If
 
         ' The failure message is the error message and ServerExceptionInfo, joined with CRLF.
-        Return New Exception(String.Join(vbCrLf, msg, sr.ServerExceptionInfo))
+        Return New Global.System.Exception(String.Join(vbCrLf, msg, sr.ServerExceptionInfo))
 	End Function
 
 
@@ -922,7 +922,7 @@ Partial Public Class ThinClient : Implements IDisposable
 			Dim r As DataRow
 
 			qd = ResourceInfo.CreateQueryDescriptor(currentFirm, currentObjectTypeId, currentObjectId)
-			sr = DoQuery(qd, Nothing)
+			sr = DoQuery(qd, CType(Nothing, RequestToken))
 
 			If sr Is Nothing OrElse sr.ServerErrorCode <> enumReturnCode.NoError Then
 				Return Nothing
@@ -938,7 +938,7 @@ Partial Public Class ThinClient : Implements IDisposable
 
 		' A Nothing result is reported as a missing record for the object id and type.
 		If ri Is Nothing Then
-			Return New Exception(String.Format(My.Resources.Helper_.errMissingRecord,
+			Return New Global.System.Exception(String.Format(My.Resources.Helper_.errMissingRecord,
 																	objectId, objectTypeId.ToString()))
 		Else
 			Return ri

@@ -29,7 +29,7 @@ Namespace Communication
             ' "<product>-LTS2304-R05.msi". The file name stays "<product>.msi".
             Dim resource As String = $"{product.ToString}{VersionPostfix}.{GetSetupFileExtension(product)}"
 
-            Dim resInfo As New ResourceInfo(Identity.Firm, "PO.XDOC", Nothing, filename, filename, False, resource, Nothing, "SETUP", Nothing, "application/octet-stream", Nothing)
+            Dim resInfo As New ResourceInfo(Identity.Firm, "PO.XDOC", Nothing, filename, filename, False, resource, Nothing, "SETUP", Nothing, "application/octet-stream")
             Dim fo = GetResourceProvider(resInfo, Nothing, Nothing)
             Dim cs = fo.Success.GetContentStream
             Return cs
@@ -68,7 +68,7 @@ Namespace Communication
             Next
             Dim queryDescriptor As New Lib04.Query.QueryDescriptor(Identity.Firm, context, queryDescriptorFIlter, Nothing, False, qeryDescriptorListingFiels, Nothing, Nothing, Nothing, False)
             ' Returns Nothing when the query gives no response, document or data.
-            Return DoQuery(queryDescriptor, Nothing)?.FirstDocument?.Data?.Tables(0)
+            Return DoQuery(queryDescriptor, CType(Nothing, RequestToken))?.FirstDocument?.Data?.Tables(0)
 
         End Function
         Public ReadOnly Property VersionPostfix As String

@@ -98,7 +98,7 @@ Partial Public Class ThinClient
     Private ReadOnly Property ResourceInfoFor(currentFirm As String, currentObjectTypeId As ObjectTypeId.Resource, currentObjectId As String) As ResourceInfo
         Get
             Dim query As Lib04.Query.QueryDescriptor = ResourceInfo.CreateQueryDescriptor(currentFirm, currentObjectTypeId, currentObjectId)
-            Dim queryResponse As ServerResponse = DoQuery(query, Nothing)
+            Dim queryResponse As ServerResponse = DoQuery(query, CType(Nothing, RequestToken))
             ' A missing response or any nonzero error code gives Nothing. A successful query with
             ' no LISTING table, or with an empty one, still gives a ResourceInfo, built with a
             ' Nothing row.

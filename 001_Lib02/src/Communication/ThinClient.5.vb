@@ -160,13 +160,13 @@ Partial Public Class ThinClient
       Dim retryCount As Integer = If(cOwner._enableAutoReconnect, 1, 0) + 1
       Dim workingContext As Boolean
       Dim fnResult As ContentStream = Nothing
-      Dim abortRequestMode = enumAbortRequestMode.Token
+      Dim abortRequestMode = enumAbortRequestMode.normal
 
       ' A missing provider keeps the token abort mode. Only a provider whose protocol is not
       ' "svrFile" is aborted by thread.
       Dim provider = providerResponse?.Success
       If provider IsNot Nothing AndAlso provider.Protocol <> "svrFile" Then
-        abortRequestMode = enumAbortRequestMode.Thread
+        abortRequestMode = enumAbortRequestMode.abortThread
       End If
 
       Do

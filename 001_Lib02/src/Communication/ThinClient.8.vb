@@ -336,7 +336,7 @@ Partial Public Class ThinClient
                                      Nothing,
                                      Nothing,
                                      False)
-        Dim sr = _owner.DoQuery(q, Nothing)
+        Dim sr = _owner.DoQuery(q, CType(Nothing, RequestToken))
         If sr.ServerErrorCode = 0 Then
           Dim ds = sr.GetFirstDataOf("PS.LIST")
           Dim dt = If(ds Is Nothing, Nothing, ds.Tables("LISTING"))
@@ -845,7 +845,7 @@ Partial Public Class ThinClient
     Private _asyncState As Object
     Private _asyncWaitHandle As Threading.EventWaitHandle
     Private _completedSynchronously As Boolean
-    Public LastException As Exception = Nothing
+    Public LastException As Global.System.Exception = Nothing
     Private _properties As Dictionary(Of String, Object)
     ''' <summary>
     ''' Shared by every instance given no properties, so it must never be modified.

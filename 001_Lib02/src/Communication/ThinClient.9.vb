@@ -35,9 +35,9 @@ Partial Public Class ThinClient
             ) As Command
             Get
                 Dim data As DataSet = New DataSet()
-                Communication.DataFacade.DataFacadeRequest.AddServerParam(data, "targetContext", GetType(String), context)
-                Communication.DataFacade.DataFacadeRequest.AddServerParam(data, "textfield", GetType(String), text)
-                Communication.DataFacade.DataFacadeRequest.AddServerParam(data, "maxCount", GetType(Integer), maxCount)
+                Global.Lib02.DataFacadeRequest.AddServerParam(data, "targetContext", GetType(String), context)
+                Global.Lib02.DataFacadeRequest.AddServerParam(data, "textfield", GetType(String), text)
+                Global.Lib02.DataFacadeRequest.AddServerParam(data, "maxCount", GetType(Integer), maxCount)
                 Return New Command(thinClient, "GetPatternSearchServiceResult", context, data, Nothing, requestToken)
 
             End Get
@@ -54,12 +54,12 @@ Partial Public Class ThinClient
             ) As Command
             Get
                 Dim data As DataSet = New DataSet()
-                Communication.DataFacade.DataFacadeRequest.AddServerParam(data, "targetContext", GetType(String()), context)
-                Communication.DataFacade.DataFacadeRequest.AddServerParam(data, "textfield", GetType(String), text)
-                Communication.DataFacade.DataFacadeRequest.AddServerParam(data, "maxCount", GetType(Integer), maxCount)
+                Global.Lib02.DataFacadeRequest.AddServerParam(data, "targetContext", GetType(String()), context)
+                Global.Lib02.DataFacadeRequest.AddServerParam(data, "textfield", GetType(String), text)
+                Global.Lib02.DataFacadeRequest.AddServerParam(data, "maxCount", GetType(Integer), maxCount)
                 ' The start row lets callers page through suggestions together with maxCount.
-                Communication.DataFacade.DataFacadeRequest.AddServerParam(data, "NONE.STARTROW", GetType(Integer), startindex)
-                Communication.DataFacade.DataFacadeRequest.AddServerParam(data, "ORDERBYLASTMODIFIEDDATE", GetType(Boolean), orderByLastModified)
+                Global.Lib02.DataFacadeRequest.AddServerParam(data, "NONE.STARTROW", GetType(Integer), startindex)
+                Global.Lib02.DataFacadeRequest.AddServerParam(data, "ORDERBYLASTMODIFIEDDATE", GetType(Boolean), orderByLastModified)
                 ' The command context is always NONE; the contexts to search are sent as the
                 ' targetContext parameter.
                 Return New Command(thinClient, "GetAutosuggestServiceResult", "NONE", data, Nothing, requestToken)
@@ -338,10 +338,10 @@ Partial Public Class ThinClient
             Get
 
                 Dim data As DataSet = New DataSet()
-                Communication.DataFacade.DataFacadeRequest.AddServerParam(data, "targetContext", GetType(String), "P6.DOVE")
-                Communication.DataFacade.DataFacadeRequest.AddServerParam(data, "targetpkey", GetType(String), pkey)
-                Communication.DataFacade.DataFacadeRequest.AddServerParam(data, "updateDoveANZTXTSEITE", GetType(Integer), ANZTXTSEITE)
-                Communication.DataFacade.DataFacadeRequest.AddServerParam(data, "updateDoveANZTXTAUFZ", GetType(String), ANZTXTAUFZ)
+                Global.Lib02.DataFacadeRequest.AddServerParam(data, "targetContext", GetType(String), "P6.DOVE")
+                Global.Lib02.DataFacadeRequest.AddServerParam(data, "targetpkey", GetType(String), pkey)
+                Global.Lib02.DataFacadeRequest.AddServerParam(data, "updateDoveANZTXTSEITE", GetType(Integer), ANZTXTSEITE)
+                Global.Lib02.DataFacadeRequest.AddServerParam(data, "updateDoveANZTXTAUFZ", GetType(String), ANZTXTAUFZ)
                 Return New Command(thinClient, "UpdateDoveTXTDATUM", "NONE", data, Nothing, requestToken)
 
             End Get
@@ -361,11 +361,11 @@ Partial Public Class ThinClient
                 ' A DataTable can belong to only one DataSet; a table that already belongs to
                 ' another one makes Tables.Add throw.
                 data.Tables.Add(dove_ref)
-                Communication.DataFacade.DataFacadeRequest.AddServerParam(data, "targetContext", GetType(String), "P6.DOVE")
+                Global.Lib02.DataFacadeRequest.AddServerParam(data, "targetContext", GetType(String), "P6.DOVE")
                 ' Flags travel as integers, -1 for True and 0 for False.
-                Communication.DataFacade.DataFacadeRequest.AddServerParam(data, "autoSync", GetType(Integer), If(autoSync, -1, 0))
-                Communication.DataFacade.DataFacadeRequest.AddServerParam(data, "commitCount", GetType(Integer), commitCount)
-                Communication.DataFacade.DataFacadeRequest.AddServerParam(data, "refreshCache", GetType(Integer), If(refreshCache, -1, 0))
+                Global.Lib02.DataFacadeRequest.AddServerParam(data, "autoSync", GetType(Integer), If(autoSync, -1, 0))
+                Global.Lib02.DataFacadeRequest.AddServerParam(data, "commitCount", GetType(Integer), commitCount)
+                Global.Lib02.DataFacadeRequest.AddServerParam(data, "refreshCache", GetType(Integer), If(refreshCache, -1, 0))
                 Return New Command(thinClient, "UpdateDoveVERBDATEI", "NONE", data, Nothing, requestToken)
 
             End Get

@@ -13,23 +13,17 @@ Partial Public Class ThinClient
       Inherits ThinClient.FileActions
 
       ''' <summary>
-      ''' Typed as TOwner so this nested class can use the owner's private connection and provider
-      ''' lookup. It is expected to be set before any operation runs.
-      ''' </summary>
-      Protected _owner As TOwner
-
-      ''' <summary>
       ''' Turns a check-out request into a Boolean response. A provider or request failure comes
       ''' back as the failure, and a Nothing result is False without any failure.
       ''' </summary>
-      Private Function CheckOutCore(provider As Response(Of ResourceProvider), requestToken As RequestToken) As Response(Of Boolean)
+      Private Overloads Function CheckOutCore(provider As Response(Of ResourceProvider), requestToken As RequestToken) As Response(Of Boolean)
          If provider.Failure IsNot Nothing Then
             Return provider.Failure
          End If
 
          Dim content As ContentStream = GenContractRequest(provider,
             Function()
-               Return provider.Value.CheckOut()
+               Return If(provider.Value.CheckOut(), New ContentStream(), Nothing)
             End Function, requestToken)
          ' A missing result is reported as not checked out rather than as an error.
          If content Is Nothing Then
@@ -71,7 +65,7 @@ Partial Public Class ThinClient
          End If
          Dim content As ContentStream = GenContractRequest(provider,
             Function()
-               Return provider.Value.RefreshIsPrivateWorkingCopy()
+               Return If(provider.Value.RefreshIsPrivateWorkingCopy() <> enumPrivateWorkingCopy.notCheckedOut, New ContentStream(), Nothing)
             End Function, requestToken)
          If content Is Nothing Then
             Return False
@@ -92,7 +86,7 @@ Partial Public Class ThinClient
          End If
          Dim content As ContentStream = GenContractRequest(provider,
             Function()
-               Return provider.Value.IsPrivateWorkingCopy()
+               Return If(provider.Value.IsPrivateWorkingCopy() <> enumPrivateWorkingCopy.notCheckedOut, New ContentStream(), Nothing)
             End Function, requestToken)
          If content Is Nothing Then
             Return False
@@ -122,7 +116,7 @@ Partial Public Class ThinClient
             Return provider.Failure
          End If
 
-         Return GenContractRequest(provider, Function() provider.Value.Create(content), requestToken)
+         Return GenContractRequest(provider, Function() provider.Value.CreateDocument(content), requestToken)
       End Function
 
       Protected NotOverridable Overloads Overrides Function CreateCore(objectTypeId As ObjectTypeId.PredefinedFolder, fileName As String, content As Stream, requestToken As RequestToken) As ContentStream
@@ -142,7 +136,7 @@ Partial Public Class ThinClient
          ' No per-file resource handler applies to a predefined folder, so Nothing is passed as
          ' the provider and the request goes straight to the server connection.
          Return GenContractRequest(Nothing, Function()
-                                               Return ownerClient._serverConnection.Create(ownerClient.OwnerToken, objectTypeId, fileName, content)
+                                               Return ownerClient._serverConnection.File.Create(objectTypeId, fileName, content)
                                             End Function, requestToken)
       End Function
 
@@ -177,7 +171,7 @@ Partial Public Class ThinClient
             If _owner._serverConnection Is Nothing AndAlso _owner.OpenConnectionCore() Is Nothing Then
                Return _notConnectedException
             End If
-            Dim content As ContentStream = GenContractRequest(Nothing, Function() _owner._serverConnection.Delete(_owner.OwnerToken, OwnerToken, SessionId, objectTypeId, objectId, allVersions), requestToken)
+            Dim content As ContentStream = GenContractRequest(Nothing, Function() _owner._serverConnection.File.Delete(objectTypeId, objectId, allVersions), requestToken)
 
             ' Nothing means success, including when the request produced no result. Otherwise the
             ' request's failure is passed back.
@@ -191,7 +185,7 @@ Partial Public Class ThinClient
             Return provider.Failure
          End If
 
-         Dim content As ContentStream = GenContractRequest(provider, Function() provider.Value.Delete(allVersions), requestToken)
+         Dim content As ContentStream = GenContractRequest(provider, Function() provider.Value.DeleteDocument(allVersions), requestToken)
 
          ' A provider failure is returned as is. After that, Nothing means the delete raised no
          ' failure, including when the request returned no result.
@@ -234,11 +228,11 @@ Partial Public Class ThinClient
                Return _notConnectedException
             End If
 
-            Return GenContractRequest(Nothing, Function() _owner._serverConnection.GetAllVersions(OwnerToken, objectTypeId, objectId), requestToken)
+            Return GenContractRequest(Nothing, Function() _owner._serverConnection.File.GetAllVersions(objectTypeId, objectId), requestToken)
          End If
       End Function
 
-      Protected NotOverridable Overrides Function GetContentStreamCore(Of TStream As {Class, Stream})(detail As ResourceInfo, streamFactory As Func(Of TStream),
+      Protected NotOverridable Overrides Function GetContentStreamCore(Of TStream As Stream)(detail As ResourceInfo, streamFactory As Func(Of TStream),
                                                                             dbObjectReader As Func(Of Byte()), dbObjectWriter As Action(Of Byte()), requestToken As RequestToken) As ContentStream
 
          ' When TStream is MemoryStream, an empty Parameter takes the place of the streamFactory
@@ -258,7 +252,7 @@ Partial Public Class ThinClient
          Return GenContractRequest(provider, Function() provider.Value.GetContentStream(streamFactory), requestToken)
       End Function
 
-      Protected NotOverridable Overloads Overrides Function GetContentStreamCore(Of TStream As {Class, Stream})(objectTypeId As ObjectTypeId, objectId As String, streamFactory As Func(Of TStream), dbObjectReader As Func(Of Byte()), dbObjectWriter As Action(Of Byte()), requestToken As RequestToken) As ContentStream
+      Protected NotOverridable Overloads Overrides Function GetContentStreamCore(Of TStream As Stream)(objectTypeId As ObjectTypeId, objectId As String, streamFactory As Func(Of TStream), dbObjectReader As Func(Of Byte()), dbObjectWriter As Action(Of Byte()), requestToken As RequestToken) As ContentStream
          ' As in the detail overload, streamFactory may be null only when TStream is MemoryStream.
          Dim verification = VerifyArguments(NameOf(GetContentStream), CParam(NameOf(objectTypeId), objectTypeId), CParam(NameOf(objectId), objectId), If(GetType(TStream) Is GetType(MemoryStream), New Parameter, CParam(NameOf(streamFactory), streamFactory)))
          If verification.HasFailure Then
@@ -280,7 +274,7 @@ Partial Public Class ThinClient
                Return _notConnectedException
             End If
 
-            Return GenContractRequest(Nothing, Function() _owner._serverConnection.GetContentStream(OwnerToken, objectTypeId, objectId), requestToken)
+            Return GenContractRequest(Nothing, Function() _owner._serverConnection.File.GetContentStream(objectTypeId, objectId, streamFactory), requestToken)
          End If
       End Function
 
@@ -320,11 +314,11 @@ Partial Public Class ThinClient
                Return _notConnectedException
             End If
 
-            Return GenContractRequest(Nothing, Function() _owner._serverConnection.GetObject(OwnerToken, objectTypeId, objectId), requestToken)
+            Return GenContractRequest(Nothing, Function() _owner._serverConnection.File.GetObject(objectTypeId, objectId), requestToken)
          End If
       End Function
 
-      Protected NotOverridable Overrides Function GetRenditionCore(Of TStream As {Class, Stream})(detail As ResourceInfo, streamId As String, streamFactory As Func(Of TStream), requestToken As RequestToken) As ContentStream
+      Protected NotOverridable Overrides Function GetRenditionCore(Of TStream As Stream)(detail As ResourceInfo, streamId As String, streamFactory As Func(Of TStream), requestToken As RequestToken) As ContentStream
 
          ' A null streamFactory passes here only for MemoryStream. streamId is always required.
          Dim verification = VerifyArguments(NameOf(GetRendition), CParam(NameOf(detail), detail), CParam(NameOf(streamId), streamId), If(GetType(TStream) Is GetType(MemoryStream), New Parameter, CParam(NameOf(streamFactory), streamFactory)))
@@ -340,7 +334,7 @@ Partial Public Class ThinClient
          Return GenContractRequest(provider, Function() provider.Value.GetRendition(streamId, streamFactory), requestToken)
       End Function
 
-      Protected NotOverridable Overloads Overrides Function GetRenditionCore(Of TStream As {Class, Stream})(objectTypeId As ObjectTypeId, objectId As String, streamId As String, streamFactory As Func(Of TStream), requestToken As RequestToken) As ContentStream
+      Protected NotOverridable Overloads Overrides Function GetRenditionCore(Of TStream As Stream)(objectTypeId As ObjectTypeId, objectId As String, streamId As String, streamFactory As Func(Of TStream), requestToken As RequestToken) As ContentStream
          ' A null streamFactory passes here only for MemoryStream. objectTypeId, objectId and
          ' streamId are always required.
          Dim verification = VerifyArguments(NameOf(GetRendition), CParam(NameOf(objectTypeId), objectTypeId), CParam(NameOf(objectId), objectId), CParam(NameOf(streamId), streamId), If(GetType(TStream) Is GetType(MemoryStream), New Parameter, CParam(NameOf(streamFactory), streamFactory)))
@@ -359,7 +353,7 @@ Partial Public Class ThinClient
                Return _notConnectedException
             End If
 
-            Return GenContractRequest(Nothing, Function() _owner._serverConnection.GetContentStream(OwnerToken, objectTypeId, objectId), requestToken)
+            Return GenContractRequest(Nothing, Function() _owner._serverConnection.File.GetRendition(objectTypeId, objectId, streamId, streamFactory), requestToken)
          End If
       End Function
 
@@ -400,7 +394,7 @@ Partial Public Class ThinClient
                Return _notConnectedException
             End If
 
-            Return GenContractRequest(Nothing, Function() _owner._serverConnection.GetRenditions(OwnerToken, objectTypeId, objectId, renditionFilter, maxItems, skipCount), requestToken)
+            Return GenContractRequest(Nothing, Function() _owner._serverConnection.File.GetRenditions(objectTypeId, objectId, renditionFilter, maxItems, skipCount), requestToken)
          End If
       End Function
 
@@ -483,7 +477,7 @@ Partial Public Class ThinClient
             Return False
          End If
 
-         Dim content As ContentStream = GenContractRequest(provider, Function() provider.Value.RenameResource(name), requestToken)
+         Dim content As ContentStream = GenContractRequest(provider, Function() If(provider.Value.RenameResource(name), New ContentStream(), Nothing), requestToken)
          If content Is Nothing Then
             Return False
          End If

@@ -92,7 +92,7 @@ Namespace Communication
       ' is other, which skips it. A running WPF Application wins over open Windows Forms. With
       ' neither, the result is other.
       If applicationType = enumExecutableType.default Then
-        If System.Windows.Application.Current IsNot Nothing Then
+        If IO.ResourceProvider.ExecutableTypeSelector.IsWpfApplication() Then
           applicationType = enumExecutableType.wpfApplication
         ElseIf System.Windows.Forms.Application.OpenForms.Count > 0 Then
           applicationType = enumExecutableType.winFormsApplication
@@ -634,7 +634,7 @@ Namespace Communication
                                        ' Exceptions are stored on the result instead of being
                                        ' thrown, because nothing on the pool thread would observe
                                        ' them.
-                                       asyncResult.Exception = ex
+                                       asyncResult.LastException = ex
                                      Finally
                                        ' The callback runs in Finally, so it fires after both
                                        ' success and failure, always on the pool thread.

@@ -846,7 +846,7 @@ Namespace Communication
             ' example, path "C:\docs\report.pdf" passes "report.pdf" as both name arguments. An
             ' empty path skips this step.
             If Not String.IsNullOrEmpty(path) Then
-                Dim filename = IO.Path.GetFileName(path)
+                Dim filename = System.IO.Path.GetFileName(path)
                 ' DirectCast throws InvalidCastException when the converted context is not an
                 ' ObjectTypeId.Resource.
                 ResourceInfo.UpdatePropertiesInData(DirectCast(CType(context, ObjectTypeId), ObjectTypeId.Resource), ds, filename, filename, dataReferences)
@@ -864,7 +864,7 @@ Namespace Communication
             If provider IsNot Nothing Then
                 Dim result = provider.CreateDocument(fileStream)
                 If result.Failure Is Nothing Then
-                    Dim result2 = provider.CheckIn(Nothing)
+                    Dim result2 = provider.CheckIn(CType(Nothing, String))
                     ' When CheckIn succeeds its result replaces the create result, so the
                     ' checked-in file information is what gets written into ds.
                     If result2.Failure Is Nothing Then result = result2

@@ -251,7 +251,7 @@ Namespace Communication
                 ' Builds the ResourceInfo from the owner's identity Firm and the string form of
                 ' objectTypeId. The positional Nothing and False arguments must keep their order
                 ' to match the ResourceInfo constructor.
-                Return Create(New IO.ResourceInfo(Owner._identity.Firm, objectTypeId.ToString(), Nothing, Nothing, Nothing, False, name, lan, storage, container, mimeType, Nothing), content, dbObjectReader, dbObjectWriter, requestToken)
+                Return Create(New IO.ResourceInfo(Owner._identity.Firm, objectTypeId.ToString(), Nothing, Nothing, Nothing, False, name, lan, storage, container, mimeType), content, dbObjectReader, dbObjectWriter, requestToken)
             End Function
 
             Public Overloads Function Create(objectTypeId As ObjectTypeId, name As String, lan As String, storage As String, container As String, mimeType As String, isNewDocument As Boolean, Optional content As System.IO.Stream = Nothing, Optional dbObjectReader As Func(Of Byte()) = Nothing, Optional dbObjectWriter As Action(Of Byte()) = Nothing, Optional requestToken As RequestToken = Nothing) As IO.ContentStream

@@ -101,6 +101,11 @@ Public MustInherit Class WordPressEntities
     Public Enum enumEntityType
         post
         media
+        User
+        WPPost = post
+        WPMedia = media
+        MediaItem = media
+        Attachment = media
     End Enum
     Public Enum enumPostType
         TelteRia
@@ -109,6 +114,7 @@ Public MustInherit Class WordPressEntities
         Post = TelteRia
         ClientPost = Client
         ClientFormPost = ClientForm
+        Letter = TelteRia
     End Enum
     Public Enum enumStatus
         Draft = 3

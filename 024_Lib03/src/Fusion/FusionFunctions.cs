@@ -40,7 +40,7 @@ namespace Lib03.Fusion {
                 }
                 System.DateTime tDate = Microsoft.VisualBasic.DateAndTime.DateSerial(tDateT.Year, tDateT.Month, Microsoft.VisualBasic.DateAndTime.Day(tDateT));
                 tDate = tDate.AddDays(Microsoft.VisualBasic.DateAndTime.TimeSerial(Microsoft.VisualBasic.DateAndTime.Hour(tDateT), tDateT.Minute, tDateT.Second).ToOADate());
-                char[] tChrA = Microsoft.VisualBasic.Strings.Replace(Microsoft.VisualBasic.CompilerServices.Conversions.ToString(tDate.ToOADate()), ",", string.Empty, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary).ToCharArray();
+                char[] tChrA = Microsoft.VisualBasic.Strings.Replace(Microsoft.VisualBasic.CompilerServices.Conversions.ToString(tDate.ToOADate()), ",", string.Empty, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary).Replace(".", string.Empty).ToCharArray();
                 System.Array.Reverse(tChrA);
                 tStrB = new string(tChrA);
                 tIntA = 1;

@@ -120,7 +120,7 @@ Namespace Communication.IO
 				' The working-copy bucket name is a hash of the main bucket id, so every instance
 				' for the same bucket finds the same bucket. It is lowercased because S3 bucket
 				' names must be lowercase.
-				Me.PWCBucketId = CommonFunctions.GenerateHash32Id(bucketId).ToLowerInvariant()
+				Me.PWCBucketId = Lib04.Common.CommonFunctions.CommonFunctions.GenerateHash32Id(bucketId).ToLowerInvariant()
 
 				For loopy = 0 To 1
 					Dim exists = Me.Wait(Client.BucketExistsAsync(New BucketExistsArgs().WithBucket(Me.PWCBucketId), ct), cts, 5000)
@@ -343,6 +343,7 @@ Namespace Communication.IO
 		'''  and, if not <see cref="String.Empty"/> or <c>Nothing</c>, the <paramref name="versionId"/> also.
 		''' </summary>
 		''' <returns><paramref name="args"/> extended by the given parameters</returns>
+		<System.Runtime.CompilerServices.Extension>
 		Public Function WithPath(Of T As ObjectVersionArgs(Of T))(args As T, bucketId As String, objectId As String, Optional versionId As String = Nothing) As T
 			args = args.WithBucket(bucketId).WithObject(objectId)
 			Return If(String.IsNullOrEmpty(versionId), args, args.WithVersionId(versionId))

@@ -66,7 +66,7 @@ Namespace Communication.IO
     Shared Sub New()
       ' Any is excluded, so the per-type calls in GetInstance never reach the Any branch again.
       _validClientTypes = (From value As Tuple(Of String, System.Enum) In CmisObjectModel.Constants.ServiceURIs.GetValues(GetType(CmisObjectModel.Common.enumClientType)).Values
-                           Let clientType As CmisObjectModel.Common.enumClientType = CType(CInt(value.Item2), CmisObjectModel.Common.enumClientType)
+                           Let clientType As CmisObjectModel.Common.enumClientType = DirectCast(CObj(value.Item2), CmisObjectModel.Common.enumClientType)
                            Where Not clientType = CmisObjectModel.Common.enumClientType.Any
                            Select clientType).ToArray
       ' Subscribed once per AppDomain by the shared constructor.
@@ -157,13 +157,12 @@ Namespace Communication.IO
                                    authentication As CmisObjectModel.Common.AuthenticationInfo,
                                    connectTimeout As Integer?,
                                    readWriteTimeout As Integer?) As String
-      Return String.Join(value:=New String() {serviceDocUri.AbsoluteUri,
+      Return String.Join(CStr(Chr(8)), New String() {serviceDocUri.AbsoluteUri,
                                               repositoryId,
                                               authentication.User,
                                               Convert.ToBase64String(authentication.PasswordToUtf8ByteArray),
                                               If(connectTimeout.HasValue, CStr(connectTimeout.Value), Nothing),
-                                              If(readWriteTimeout.HasValue, CStr(readWriteTimeout.Value), Nothing)},
-                         separator:=Chr(8))
+                                              If(readWriteTimeout.HasValue, CStr(readWriteTimeout.Value), Nothing)})
     End Function
     Public Sub Dispose() Implements IDisposable.Dispose
       Dispose(True)

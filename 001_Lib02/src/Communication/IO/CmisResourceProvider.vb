@@ -183,7 +183,7 @@ Namespace Communication.IO
 						Dim cmisDocument As CmisObjectModel.Client.CmisDocument = Me.GetDocument()
 
 						'' Document doesn't exist in our case.
-						If cmisDocument Is Nothing AndAlso GenericRuntimeHelper.GetStatusCode(Me._cmisRepository.LastException) = HttpStatusCode.NotFound Then
+						If cmisDocument Is Nothing AndAlso CmisObjectModel.Common.GenericRuntimeHelper.GetStatusCode(Me._cmisRepository.LastException) = HttpStatusCode.NotFound Then
 							' Only a 404 creates the document. Any other lookup failure is
 							' returned as the result.
 							cmisDocument = Me.CreateCmisDocument(Nothing)
@@ -228,7 +228,7 @@ Namespace Communication.IO
 				End Try
 			End Function
 
-			Protected Overrides Function CreateDocumentCore(Optional content As System.IO.Stream = Nothing) As ContentStream
+			Protected Friend Overrides Function CreateDocumentCore(Optional content As System.IO.Stream = Nothing) As ContentStream
 				Dim cmisDocument As CmisObjectModel.Client.CmisDocument = Me.CreateCmisDocument(content)
 
 				If cmisDocument IsNot Nothing Then
@@ -267,7 +267,7 @@ Namespace Communication.IO
 				Return If(MyBase.DeleteDocument(detail), Me.DeleteDocument(detail, False))
 			End Function
 
-			Private Function DeleteDocument(ByRef resourceDetail As ResourceInfo, allVersions As Boolean) As System.Exception
+			Private Overloads Function DeleteDocument(ByRef resourceDetail As ResourceInfo, allVersions As Boolean) As System.Exception
 				Dim cmisDocument As CmisObjectModel.Client.CmisDocument = Me.GetDocument(resourceDetail)
 				' Read before the delete, because afterwards the object no longer exists.
 				Dim wasPrivateWorkingCopy As Boolean = Me.IsPrivateWorkingCopy(resourceDetail) <> 0
@@ -429,7 +429,7 @@ Namespace Communication.IO
 				Return Me.GetObject(Me.GetDocument(), Me._detail)
 			End Function
 
-			Private Function GetObject(document As CmisObjectModel.Client.CmisDocument, resourceDetail As ResourceInfo) As ContentStream
+			Private Overloads Function GetObject(document As CmisObjectModel.Client.CmisDocument, resourceDetail As ResourceInfo) As ContentStream
 				If document Is Nothing Then
 					If Me._cmisRepository.LastException Is Nothing Then
 						Return CType(New FileNotFoundException($"Object not found: {Me._detail.ObjectId}", Me._detail.ObjectId), Lib02.Communication.IO.ContentStream)

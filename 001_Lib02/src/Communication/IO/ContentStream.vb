@@ -8,7 +8,6 @@ Imports Lib02.Security
 Imports System.IO
 Imports Lib04.Serialization
 Imports System.Runtime.Serialization
-Imports Lib04.Common
 Imports System.Runtime.Serialization.Formatters.Binary
 Imports System.Text.RegularExpressions
 
@@ -1058,7 +1057,7 @@ Namespace Communication.IO
                 SetFileInfosInData(data, user)
                 If updatePropertiesInData Then
                     ' If data contains the sql part of the repository information, that belongs to this content stream, update its properties
-                    ResourceInfo.UpdatePropertiesInData(newDetail.Context, data, newDetail.ObjectId, newDetail.Name, New DataReference() {})
+                    ResourceInfo.UpdatePropertiesInData(newDetail.Context, data, newDetail.ObjectId, newDetail.Name, New Lib04.Common.DataReference() {})
                 End If
             End If
         End Sub

@@ -72,7 +72,7 @@ Partial Public Class ResourceProvider
 
         Public Async Function GetContentStreamAsync() As Task(Of ContentStream) Implements IWordPressResourceProvider.GetContentStreamAsync
 
-            Return Await GetContentStreamAsync(Of MemoryStream)(AddressOf WordPressEntities.CreateMemoryStreamFactory)
+            Return Await GetContentStreamAsync(Of MemoryStream)(WordPressEntities.CreateMemoryStreamFactory)
 
         End Function
 

@@ -120,7 +120,7 @@ Namespace Communication.IO
 
                     With postResp.Success
                         .Content = New WordPressPCL.Models.Content(post.Content)
-                        .Status = post.Status
+                        .Status = CType(post.Status, WordPressPCL.Models.Status)
                         .Title = New WordPressPCL.Models.Title(post.Title)
                         .Type = WIS.Post.GetPostTypeString(post.PostType)
                     End With

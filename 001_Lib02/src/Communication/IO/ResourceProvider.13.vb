@@ -39,7 +39,7 @@ Namespace Communication.IO
                     post = New WordPressEntities.Post(WordPressClient.GetTelteRiaId(resPost.Meta), WordPressClient.GetClientId(resPost.Meta),
                                                       WordPressClient.GetTelteRiaType(resPost.Meta),
                                                       If(resPost.Title.Rendered, resPost.Title.Raw),
-                                                      If(resPost.Content.Raw, resPost.Content.Rendered), resPost.Status,
+                                                      If(resPost.Content.Raw, resPost.Content.Rendered), CType(resPost.Status, WordPressEntities.enumStatus),
                                                       DateTime.MinValue, Nothing, Nothing)
                 End If
 

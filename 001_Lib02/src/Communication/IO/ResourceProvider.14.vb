@@ -131,7 +131,7 @@ Partial Public Class ResourceProvider
       Return False
     End Function
 
-    Protected Overrides Function CreateDocumentCore(Optional content As System.IO.Stream = Nothing) As ContentStream
+    Protected Friend Overrides Function CreateDocumentCore(Optional content As System.IO.Stream = Nothing) As ContentStream
       Return New NotImplementedException
     End Function
 

@@ -111,7 +111,7 @@ Partial Public Class ResourceProvider
 
     End Function
 
-    Protected Overrides Function CreateDocumentCore(Optional content As Stream = Nothing) As ContentStream
+    Protected Friend Overrides Function CreateDocumentCore(Optional content As Stream = Nothing) As ContentStream
       Return _serverConnection.File.Create(_detail, content)
     End Function
 

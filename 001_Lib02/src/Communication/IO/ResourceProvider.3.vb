@@ -40,7 +40,7 @@ Namespace Communication.IO
         End If
         If stream.Renditions IsNot Nothing Then
           stream.Renditions = (From rendition As ContentStream.Rendition In stream.Renditions
-                               Where streamId.Split(New String() {","c}, StringSplitOptions.RemoveEmptyEntries).Any(Function(id As String) (String.CompareOrdinal(id, rendition.Id) = 0))
+                               Where streamId.Split(New String() {","c}, StringSplitOptions.RemoveEmptyEntries).Any(Function(id As String) (String.CompareOrdinal(id, rendition.StreamId) = 0))
                                Select rendition).ToArray()
         End If
         Return stream
@@ -61,7 +61,7 @@ Namespace Communication.IO
         End If
       End Function
 
-      Private Function GetRenditions(ByVal document As CmisObjectModel.Client.CmisDocument) As ContentStream.Rendition()
+      Private Overloads Function GetRenditions(ByVal document As CmisObjectModel.Client.CmisDocument) As ContentStream.Rendition()
         If document Is Nothing Then
           Return Nothing
         Else
@@ -69,7 +69,7 @@ Namespace Communication.IO
         End If
       End Function
 
-      Private Function GetRenditions(ByVal renditions() As CmisObjectModel.Core.cmisRenditionType) As ContentStream.Rendition()
+      Private Overloads Function GetRenditions(ByVal renditions() As CmisObjectModel.Core.cmisRenditionType) As ContentStream.Rendition()
         If renditions Is Nothing Then
           Return Nothing
         Else
@@ -210,7 +210,7 @@ Namespace Communication.IO
         Return GetContentStreamLength(Me.GetDocument())
       End Function
 
-      Private Function GetContentStreamLength(ByVal document As CmisObjectModel.Client.CmisDocument) As Long
+      Private Overloads Function GetContentStreamLength(ByVal document As CmisObjectModel.Client.CmisDocument) As Long
         ' -1 means no document or no known length.
         If document Is Nothing OrElse Not document.ContentStreamLength.HasValue Then
           Return -1

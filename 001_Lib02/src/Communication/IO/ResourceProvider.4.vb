@@ -139,7 +139,7 @@ Partial Public Class ResourceProvider
 
     End Function
 
-    Protected Overrides Function CreateDocumentCore(Optional content As Stream = Nothing) As ContentStream
+    Protected Friend Overrides Function CreateDocumentCore(Optional content As Stream = Nothing) As ContentStream
 
       If (_setter Is Nothing) Then
 
@@ -437,7 +437,7 @@ Partial Public Class ResourceProvider
 
     End Function
 
-    Protected Overrides Function CreateDocumentCore(Optional content As Stream = Nothing) As ContentStream
+    Protected Friend Overrides Function CreateDocumentCore(Optional content As Stream = Nothing) As ContentStream
 
       ' Creating fails if the main file exists. A False result from CheckOut returns Nothing, not
       ' an exception.
@@ -481,7 +481,7 @@ Partial Public Class ResourceProvider
     Public Overrides Function DeleteDocument(ByRef detail As ResourceInfo) As Exception
 
       ' When Me(detail) holds and detail is a version series id, only the PWC path is deleted.
-      Dim idVersionSeries = (Me(detail) AndAlso detail.IsVersionSeriesId)
+      Dim idVersionSeries = (Me.IsPrivateWorkingCopy(detail) AndAlso detail.IsVersionSeriesId)
       Dim path = If(idVersionSeries, GetPrivateWorkingCopyPath(detail), GetPath(detail))
       Return If(MyBase.DeleteDocument(detail), DeleteDocuments(idVersionSeries, path))
 

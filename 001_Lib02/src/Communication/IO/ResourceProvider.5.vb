@@ -30,7 +30,7 @@ Namespace Communication.IO
     Partial Private Class FileResourceProvider
       Inherits ResourceProviderImpl
 
-      Private Function GetPath(ByVal fileName As String) As String
+      Private Overloads Function GetPath(ByVal fileName As String) As String
         Dim segments = {If(String.IsNullOrEmpty(_storageItem.ServerName), _storageItem.DriveOrRepositoryId, _storageItem.ServerName),
                         _storageItem.Path,
                         _detail.Container,
@@ -67,7 +67,7 @@ Namespace Communication.IO
         Dim path = GetPath(name)
         ' An existing target is never overwritten; the rename fails instead.
         If FileExists(path) Then Return False
-        If _IsPrivateWorkingCopy = enumPrivateWorkingCopy.notCheckedOut Then
+        If MyBase.IsPrivateWorkingCopy = enumPrivateWorkingCopy.notCheckedOut Then
           Dim path1 = GetPath()
           If Not FileExists(path1) Then Return False
           ' Errors from the move are swallowed; success is judged only by whether the target file
@@ -160,7 +160,7 @@ Namespace Communication.IO
       Public Overrides Function CheckIn(ByVal major As Boolean, Optional ByVal checkinComment As String = Nothing) As ContentStream
         ' Nothing is committed to the repository here; the state is only marked not checked out.
         ' The real check-in happens in CommitMovement.
-        _IsPrivateWorkingCopy = enumPrivateWorkingCopy.notCheckedOut
+        MyBase.IsPrivateWorkingCopy = enumPrivateWorkingCopy.notCheckedOut
         Return GetObject()
       End Function
 
@@ -174,7 +174,7 @@ Namespace Communication.IO
         If result IsNot Nothing AndAlso result.Failure Is Nothing AndAlso result.Success Then
           ' After a successful check-out the state is recorded as checkedOutByServer, whatever the
           ' base class set.
-          _IsPrivateWorkingCopy = enumPrivateWorkingCopy.checkedOutByServer
+          MyBase.IsPrivateWorkingCopy = enumPrivateWorkingCopy.checkedOutByServer
         End If
         Return result
       End Function
@@ -244,7 +244,7 @@ Namespace Communication.IO
               Next
             End If
 
-            _IsPrivateWorkingCopy = enumPrivateWorkingCopy.notCheckedOut
+            MyBase.IsPrivateWorkingCopy = enumPrivateWorkingCopy.notCheckedOut
             ' Every version of the working copy is removed from the PWC bucket; the main bucket is
             ' untouched.
             RemoveVersionSeries(_pwcBucketId, GetAllVersionsCore(_pwcBucketId, _detail))
@@ -278,7 +278,7 @@ Namespace Communication.IO
             ' checked out and not been locked, then we can not revert and must continue to persist the copy.
 
             If pwcDocument Is Nothing Then
-              _IsPrivateWorkingCopy = enumPrivateWorkingCopy.notCheckedOut
+              MyBase.IsPrivateWorkingCopy = enumPrivateWorkingCopy.notCheckedOut
             Else
               Dim CtSrc As CancellationTokenSource = CreateCancellationTokenSource()
               ' The working copy is copied over the document in the main bucket under the same
@@ -297,7 +297,7 @@ Namespace Communication.IO
               ' On a failed copy the working copy and the check-out state are left as they were,
               ' so the check-in can be repeated.
               If ex IsNot Nothing Then Return ex
-              _IsPrivateWorkingCopy = enumPrivateWorkingCopy.notCheckedOut
+              MyBase.IsPrivateWorkingCopy = enumPrivateWorkingCopy.notCheckedOut
               ' The working copy is removed only after the copy to the main bucket succeeded.
               RemoveVersionSeries(_pwcBucketId, GetAllVersionsCore(_pwcBucketId, _detail))
             End If
@@ -363,7 +363,7 @@ Namespace Communication.IO
               If ex Is Nothing Then
                 ' The caller's application type is stored as the check-out state, so both enums
                 ' must share their values.
-                _IsPrivateWorkingCopy = _applicationType
+                MyBase.IsPrivateWorkingCopy = _applicationType
                 Return True
               Else
                 Return ex
@@ -385,7 +385,7 @@ Namespace Communication.IO
               WithObject(objectId)), GetCancellationToken(CtSrc))
             Dim ex = Wait(Tsk, CtSrc)
             If ex Is Nothing Then
-              _IsPrivateWorkingCopy = _applicationType
+              MyBase.IsPrivateWorkingCopy = _applicationType
               Return True
             Else
               Return ex
@@ -400,7 +400,7 @@ Namespace Communication.IO
           If Not (_applicationType = enumApplicationType.Admin OrElse Not String.Equals(modifiedBy, _userId)) OrElse IsPWCExpired(tags) Then
             Dim CtSrc As CancellationTokenSource = CreateCancellationTokenSource()
             Wait(_client.SetObjectTagsAsync(New SetObjectTagsArgs().WithBucket(_pwcBucketId).WithObject(pwcDocument.ObjectName).WithTagging(tagging), GetCancellationToken(CtSrc)), CtSrc)
-            _IsPrivateWorkingCopy = _applicationType
+            MyBase.IsPrivateWorkingCopy = _applicationType
             Return True
           Else
             Return New IOException($"Document is already checked out by user '{modifiedBy}'")
@@ -437,7 +437,7 @@ Namespace Communication.IO
         Return result
       End Function
 
-      Protected Overrides Function CreateDocumentCore(Optional ByVal content As Stream = Nothing) As ContentStream
+      Protected Friend Overrides Function CreateDocumentCore(Optional ByVal content As Stream = Nothing) As ContentStream
         Dim pwcDocument As ObjectStat = GetDocument(_bucketId)
         ' A delete marker does not block creation, so a deleted document can be created again.
         If pwcDocument IsNot Nothing AndAlso Not pwcDocument.DeleteMarker Then Return New ContentStream.ContentStreamException($"File already exists: {GetObjectId(_detail)}")
@@ -482,7 +482,7 @@ Namespace Communication.IO
             Return New IOException($"Unable to delete document. The document is checked out by user '{GetModifiedBy(GetTags(_pwcBucketId, pwcDocument))}'.")
           Else
             Dim ex As Exception = RemoveVersionSeries(_pwcBucketId, GetAllVersionsCore(_pwcBucketId, _detail))
-            _IsPrivateWorkingCopy = enumPrivateWorkingCopy.notCheckedOut
+            MyBase.IsPrivateWorkingCopy = enumPrivateWorkingCopy.notCheckedOut
             If ex IsNot Nothing Then Return ex
             ' With allVersions False, discarding the caller's own working copy is the whole
             ' deletion; the committed document stays.

@@ -544,7 +544,7 @@ Namespace Communication.IO
 				' precedence over Windows Forms.
 				If _applicationType = PatConstants.enumApplicationType.service Then
 					Return ThinClient.enumExecutableType.other
-				ElseIf System.Windows.Application.Current IsNot Nothing Then
+				ElseIf IsWpfApplication() Then
 					Return ThinClient.enumExecutableType.wpfApplication
 				ElseIf System.Windows.Forms.Application.MessageLoop OrElse IsWindowsFormsApplication() Then
 					Return ThinClient.enumExecutableType.winFormsApplication

@@ -171,7 +171,7 @@ Partial Public Class ResourceProvider
         Protected _storageItem As StorageInfo.StorageItem
         Protected _userId As String
 
-        Protected MustOverride Function CreateDocumentCore(Optional content As System.IO.Stream = Nothing) As ContentStream
+        Protected Friend MustOverride Function CreateDocumentCore(Optional content As System.IO.Stream = Nothing) As ContentStream
 
         Public MustOverride Overrides Function DeleteDocument(Optional allVersions As Boolean = True) As Exception
 
@@ -663,7 +663,7 @@ Partial Public Class ResourceProvider
         ''' Every key part comes from the detail argument except the version series id, which always
         ''' comes from this instance.
         ''' </summary>
-        Default Public Overrides Property IsPrivateWorkingCopy(detail As ResourceInfo) As enumPrivateWorkingCopy
+        Public Overrides Property IsPrivateWorkingCopy(detail As ResourceInfo) As enumPrivateWorkingCopy
             ' circa IsPrivateWorkingCopy-Property
 
             Get
@@ -791,19 +791,19 @@ Partial Public Class ResourceProvider
         Private Shared ReadOnly _fnIsNewDocumentGetter As Func(Of ResourceProviderImpl, Boolean) =
                             Function(source As ResourceProviderImpl) source.IsNewDocument
 
-        Private Shared ReadOnly _fnIsPrivateWorkingCopyGetter As Func(Of ResourceProviderImpl, ResourceProvider.enumPrivateWorkingCopy) _
+        Private Shared ReadOnly _fnIsPrivateWorkingCopyGetter As Func(Of ResourceProviderImpl, enumPrivateWorkingCopy) _
                             = Function(source As ResourceProviderImpl) source.IsPrivateWorkingCopy
 
-        Private Shared ReadOnly _fnIsPrivateWorkingCopySetter As Action(Of ResourceProviderImpl, ResourceProvider.enumPrivateWorkingCopy) _
-                            = Sub(source As ResourceProviderImpl, value As ResourceProvider.enumPrivateWorkingCopy)
+        Private Shared ReadOnly _fnIsPrivateWorkingCopySetter As Action(Of ResourceProviderImpl, enumPrivateWorkingCopy) _
+                            = Sub(source As ResourceProviderImpl, value As enumPrivateWorkingCopy)
                                   source.IsPrivateWorkingCopy = value
                               End Sub
 
-        Private Shared ReadOnly _fnIsPrivateWorkingCopyGetter2 As Func(Of ResourceProviderImpl, ResourceInfo, ResourceProvider.enumPrivateWorkingCopy) _
+        Private Shared ReadOnly _fnIsPrivateWorkingCopyGetter2 As Func(Of ResourceProviderImpl, ResourceInfo, enumPrivateWorkingCopy) _
                                         = Function(source As ResourceProviderImpl, detail As ResourceInfo) source.IsPrivateWorkingCopy(detail)
 
-        Private Shared ReadOnly _fnIsPrivateWorkingCopySetter2 As Action(Of ResourceProviderImpl, (detail As ResourceInfo, value As ResourceProvider.enumPrivateWorkingCopy)) _
-                            = Sub(source As ResourceProviderImpl, args As (detail As ResourceInfo, value As ResourceProvider.enumPrivateWorkingCopy))
+        Private Shared ReadOnly _fnIsPrivateWorkingCopySetter2 As Action(Of ResourceProviderImpl, (detail As ResourceInfo, value As enumPrivateWorkingCopy)) _
+                            = Sub(source As ResourceProviderImpl, args As (detail As ResourceInfo, value As enumPrivateWorkingCopy))
                                   source.IsPrivateWorkingCopy(args.detail) = args.value
                               End Sub
 
@@ -813,7 +813,7 @@ Partial Public Class ResourceProvider
         Private Shared ReadOnly _fnQualifiedCheckOut As Func(Of ResourceProviderImpl, Response(Of Boolean)) =
                             Function(source As ResourceProviderImpl) source.QualifiedCheckOut()
 
-        Private Shared ReadOnly _fnRefreshIsPrivateWorkingCopy As Func(Of ResourceProviderImpl, ResourceProvider.enumPrivateWorkingCopy) _
+        Private Shared ReadOnly _fnRefreshIsPrivateWorkingCopy As Func(Of ResourceProviderImpl, enumPrivateWorkingCopy) _
                             = Function(source As ResourceProviderImpl) source.RefreshIsPrivateWorkingCopy
 
         Private Shared ReadOnly _fnRenameResource As Func(Of ResourceProviderImpl, String, Boolean) =
@@ -1013,7 +1013,7 @@ Partial Public Class ResourceProvider
 
         End Function
 
-        Protected Overrides Function CreateDocumentCore(Optional content As System.IO.Stream = Nothing) As ContentStream
+        Protected Friend Overrides Function CreateDocumentCore(Optional content As System.IO.Stream = Nothing) As ContentStream
 
             Return Wait(_fnCreateDocumentCore, content)
 

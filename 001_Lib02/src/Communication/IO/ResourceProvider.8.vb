@@ -79,7 +79,7 @@ Partial Public Class ResourceProvider
             End Set
         End Property
 
-        Default Public Overrides Property IsPrivateWorkingCopy(detail As ResourceInfo) As enumPrivateWorkingCopy
+        Public Overrides Property IsPrivateWorkingCopy(detail As ResourceInfo) As enumPrivateWorkingCopy
             Get
                 Return Me.Wait(_fnIsPrivateWorkingCopyGetter2, detail)
             End Get
@@ -161,7 +161,7 @@ Partial Public Class ResourceProvider
             Return False
         End Function
 
-        Protected Overrides Function CreateDocumentCore(Optional content As Stream = Nothing) As ContentStream
+        Protected Friend Overrides Function CreateDocumentCore(Optional content As Stream = Nothing) As ContentStream
             ' This returns Nothing rather than an error object, so callers must check for Nothing.
             Return Nothing
         End Function
@@ -256,7 +256,7 @@ Partial Public Class ResourceProvider
                             End Function).Result
         End Function
 
-        Protected Overrides Function CreateDocumentCore(Optional content As Stream = Nothing) As ContentStream
+        Protected Friend Overrides Function CreateDocumentCore(Optional content As Stream = Nothing) As ContentStream
             Dim entity As WordPressEntities = WordPressEntities.Deserialize(content)
             ' Input that cannot be deserialized, including no stream, creates a draft post with
             ' placeholder title and content and DateTime.MinValue as its date.
@@ -319,7 +319,7 @@ Partial Public Class ResourceProvider
             Return GetObject(_detail)
         End Function
 
-        Private Function GetObject(detail As ResourceInfo) As ContentStream
+        Private Overloads Function GetObject(detail As ResourceInfo) As ContentStream
             Dim entityType As WordPressEntities.enumEntityType = WordPressEntities.GetEntityTypeFromTelteRiaId(detail.OriginalObjectId)
             Dim entityId As String = If(IsCheckedOut AndAlso detail.IsVersionSeriesId AndAlso entityType = WordPressEntities.enumEntityType.Post, Me.GetPrivateWorkingCopyId(), detail.OriginalObjectId)
             Return Task.Run(Function() GetContentStreamAsync(entityType, entityId)).Result

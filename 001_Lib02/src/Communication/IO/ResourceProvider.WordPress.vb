@@ -91,7 +91,7 @@ Partial Public Class ResourceProvider
 
         ' Queries the server only when the base reports no working copy, nothing is cached yet,
         ' and an application type is set.
-        If PrivateWorkingCopy = enumPrivateWorkingCopy.NoPrivateWorkingCopy AndAlso
+        If PrivateWorkingCopy = enumPrivateWorkingCopy.notCheckedOut AndAlso
            Not Me._isPrivateWorkingCopy.HasValue() AndAlso
            _applicationType <> enumApplicationType.None Then
 

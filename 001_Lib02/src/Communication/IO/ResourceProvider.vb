@@ -507,7 +507,7 @@ Partial Public Class ResourceProvider
       Return _applicationType
     End Get
     Set
-      Call ResourceProvider.SET_ApplicationType(False, Value)
+      ResourceProvider.ApplicationType(False) = Value
     End Set
   End Property
 #End Region

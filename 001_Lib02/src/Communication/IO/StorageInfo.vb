@@ -914,7 +914,7 @@ Namespace Communication.IO
 		''' <value></value>
 		''' <returns>Where the referenced <see cref="StorageItem"/> cannot be found, <c>Nothing</c> is returned.</returns>
 		''' <remarks></remarks>
-		Default Public ReadOnly Property Item(ByVal identifier As String) As StorageItem
+		Public ReadOnly Property Item(ByVal identifier As String) As StorageItem
 			Get
 				Dim id As String = If(identifier, String.Empty)
 				Dim hasLock As Boolean = False

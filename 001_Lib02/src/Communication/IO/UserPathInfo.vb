@@ -425,7 +425,7 @@ Namespace Communication.IO
           Return (sh.Export(userPathInfo, userId, lanClient, workstation, If(String.IsNullOrEmpty(sessionId), Nothing, SessionManager.SessionSetting(sessionId))))
         End Function
         Private Function Export(userPathInfo As UserPathInfo, userId As String, lanClient As String, workstation As String, settings As SessionSetting) As Byte()
-          For Each lanDocument In userPathInfo._lanDocumentKeys
+          For Each lanDocument As String In userPathInfo._lanDocumentKeys
             Dim upi = userPathInfo.Find(userId, lanClient, lanDocument, workstation)
             If upi IsNot Nothing Then
               Dim storage = upi.StorageXDOC
@@ -473,7 +473,7 @@ Namespace Communication.IO
                   For Each si In sh._storageInfos
                     With StorageInfo.Service._singleton.StorageInfo(si.Firm, si.PKey)
                       .ClearItems()
-                      For Each item In si.Items
+                      For Each item As StorageInfo.StorageItem In si.Items
                         .Item = item
                       Next
                     End With

@@ -138,6 +138,8 @@ Namespace Common.Enums
 			PKeyChanged = &H600
 			DocumentDeleted = &H700
 			PublicProperty = &HB00
+			CreateDocument = &HD00
+			UpdateDocument = &HE00
 			''' <summary>
 			''' [event] covers all event bits, command all service request bits (without preview).
 			''' </summary>

@@ -1,0 +1,77 @@
+Imports Lib02.Communication.IO
+Imports Xunit
+
+Public Class StorageChoiceTests
+
+    Private Shared Function Table(name As String, columns As String(), ParamArray rows As Object()()) As DataTable
+        Dim dt As New DataTable(name)
+        For Each column In columns
+            dt.Columns.Add(column)
+        Next
+        For Each row In rows
+            dt.Rows.Add(row)
+        Next
+        Return dt
+    End Function
+
+    <Fact>
+    Public Sub StorageInfoSplitsAPathIntoItsStorageItemAndTheRest()
+        Dim firm = "F" & Guid.NewGuid().ToString("N")
+        Dim stor = Table("STOR", {"PKEY", "BEZEICHNUNG", "LANDOCUMENTS"}, New Object() {"S1", "Archive", "INT"})
+        Dim st01 = Table("STORST01", {"REFPKEY", "ID", "PROTOCOL", "SERVER", "DRIVE", "PATH"},
+                         New Object() {"S1", "A1", "file", "srv", "D", "docs"},
+                         New Object() {"S1", "B2", "aws", "s3.local", "bucket", Nothing})
+        Dim s495 = Table("S495", {"PKEY", "BEZEICHNUNG"}, New Object() {"A1", "A1@web"})
+        StorageInfo.Service.Singleton.UpdateStorageInfos(firm, stor, st01, s495)
+
+        Dim info = StorageInfo.Service.Singleton.StorageInfo(firm, "S1")
+        Assert.Equal("aws", info.Item("B2").Protocol)
+        Assert.Equal("A1@web", info.Item("A1@web").LogicalRepositoryId)
+        Assert.Equal("svrFile", info.Item("SETUP").Protocol)
+
+        Dim split = info.SplitPath("srv", "D", "\docs\2024\a.pdf", Function(item) If(item.LogicalRepositoryId = "A1", 1, 0))
+        Assert.Equal("A1", split.Item1.LogicalRepositoryId)
+        Assert.Equal("2024\a.pdf", split.Item2)
+        Assert.Null(info.SplitPath("other", "D", "\docs", Nothing))
+    End Sub
+
+    <Fact>
+    Public Sub UserPathInfoChoosesTheDocumentStorageByUserAndLan()
+        Dim firm = "F" & Guid.NewGuid().ToString("N")
+        Dim userPath = Table("USERPATH", {"USERID", "LANCLIENT", "LANDOCUMENT", "WORKSTATION", "STORAGEID", "PO5DOCDIRECT", "PATHBER"},
+                             New Object() {"jdoe", "INT", "INT", "~", "S1", "1", "001D:\Docs"},
+                             New Object() {"~", "EXT", "INT", "~", "S1", "0", "001D:\Docs"})
+        UserPathInfo.Service.Singleton.UpdateUserPathInfos(firm, userPath)
+
+        Dim direct = UserPathInfo.Service.Singleton.UserPathInfo(firm, "jdoe", "INT", "INT", "WS1")
+        Assert.Equal("file", direct("001", Nothing).Protocol)
+        Assert.Equal("D:\", direct("001", Nothing).DriveOrRepositoryId)
+
+        Dim viaServer = UserPathInfo.Service.Singleton.UserPathInfo(firm, "someone", "EXT", "INT", "WS2")
+        Assert.Equal("svrFile", viaServer("001", Nothing).Protocol)
+        Assert.Null(UserPathInfo.Service.Singleton.UserPathInfo(firm, "someone", "INT", "INT", "WS2"))
+    End Sub
+
+    <Fact>
+    Public Sub UserPasswordInfoPassesAdministratorCredentialsOn()
+        Dim firm = "F" & Guid.NewGuid().ToString("N")
+        Dim ds As New DataSet()
+        ds.Tables.Add(Table("USERPSWD", {"PKEY", "BEZEICHNUNG", "PASSWORDHASH", "CNSTPROFILEBER"},
+                            New Object() {"~admin", "Administration", Nothing, "¤Admin¤"},
+                            New Object() {"jdoe", "John Doe", Nothing, Nothing}))
+        ds.Tables.Add(Table("USERPSWDST06", {"REFPKEY", "SERVER", "PROTOCOL", "PATH", "USERNAME", "PASSWORD"},
+                            New Object() {"~admin", "s3.local", "aws", "bucket", "minio", "secret"},
+                            New Object() {"jdoe", "wp.local", "wordPress", "wp-json", "john", "pw"}))
+        UserPasswordInfo.Service.Singleton.UpdateUserPasswordInfos(firm, ds)
+
+        Dim john = UserPasswordInfo.Service.Singleton.UserPasswordInfo(firm, "jdoe")
+        Assert.Equal("John Doe", john.UserDesegnation)
+        Assert.False(john.IsAdmin)
+        Assert.Equal("john", john("wp.local", "wordPress", "wp-json").UserName)
+        Dim inherited = john("s3.local", "aws", "bucket\sub")
+        Assert.Equal("minio", inherited.UserName)
+        Assert.Equal("secret", New String(inherited.ConvertPasswordToCharArray()))
+        Assert.Null(john("other.local", "aws", "bucket"))
+    End Sub
+
+End Class
