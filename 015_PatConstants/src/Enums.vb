@@ -8,7 +8,7 @@ Public Enum enumReturnCode
     NotConnected = -10055
     ERRORCODE_UNSPECIFIED = -255
     NoInternetConnection = 1
-    success = 2
+    success = OK
     internalServerError = 3
     clientToOldOrIncompatible = 4
     userPasswordWillExpire = 5
@@ -18,7 +18,7 @@ Public Enum enumReturnCode
     unknown = 9
     internalError = 10
     CURRENT_APPLICATIONSERVER_NOT_UP = 11
-    NoError = 12
+    NoError = OK
     CommFailed = 13
     SrvErrNoMatch = 14
     SrvErrNoUniqueMatch = 15

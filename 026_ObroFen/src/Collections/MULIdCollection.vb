@@ -176,13 +176,13 @@ Namespace Collections
                     ' Handlers are called one by one so each can be marshalled to its own target's
                     ' thread and a failing one does not stop the rest.
                     For Each lHandler As NotifyCollectionChangedEventHandler In handlers
-                        Dim xControl As Windows.Forms.Control = Nothing
+                        Dim xControl As Global.System.Windows.Forms.Control = Nothing
                         Try
                             'ATTENTION:
                             'you must be aware that if the form was not invoked from the Main (STA) Thread
                             'you will not be able to make that the Form processes a UI Invocation with Control.Invoke
                             'so you should just always invoke the Constructor and Form.Show() from Main Thread only.
-                            If TryDirectCast(Of Windows.Forms.Control)(lHandler.Target,
+                            If TryDirectCast(Of Global.System.Windows.Forms.Control)(lHandler.Target,
                                 xControl) AndAlso xControl.InvokeRequired Then
                                 ' Invoke is synchronous: the raising thread waits until the
                                 ' control's UI thread has run the handler. Handlers whose target

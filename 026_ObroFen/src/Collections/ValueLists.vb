@@ -8,6 +8,13 @@ Public Class ValueLists
     Implements IDictionary(Of String, ModelRowCollection)
 
     ''' <summary>
+    ''' Each value list is kept under its name.
+    ''' </summary>
+    Public Sub New()
+        MyBase.New(Function(valueList As Common.ValueList) valueList.Name)
+    End Sub
+
+    ''' <summary>
     ''' Wraps the base enumerator and casts each value to ModelRowCollection as it is read.
     ''' </summary>
     Private Class Enumerator
@@ -22,7 +29,7 @@ Public Class ValueLists
         Public Overloads ReadOnly Property Current() As KeyValuePair(Of String, ModelRowCollection) Implements IEnumerator(Of KeyValuePair(Of String, ModelRowCollection)).Current
             Get
                 With _enumerator.Current
-                    Return New KeyValuePair(Of String, ModelRowCollection)(.Key, DirectCast(.Value, ModelRowCollection))
+                    Return New KeyValuePair(Of String, ModelRowCollection)(.Key, CType(.Value, ModelRowCollection))
                 End With
             End Get
         End Property
@@ -87,7 +94,7 @@ Public Class ValueLists
     ''' not contained.
     ''' </summary>
     Private Overloads Function IDictionary_Contains(ByVal item As KeyValuePair(Of String, ModelRowCollection)) As Boolean Implements ICollection(Of KeyValuePair(Of String, ModelRowCollection)).Contains
-        Return ContainsKey(item.Key) AndAlso DirectCast(Me(item.Key), ModelRowCollection) Is item.Value
+        Return ContainsKey(item.Key) AndAlso CType(Me(item.Key), ModelRowCollection) Is item.Value
     End Function
 
     Public Overloads Overrides Function ContainsKey(ByVal key As String) As Boolean Implements IDictionary(Of String, ModelRowCollection).ContainsKey
@@ -114,12 +121,12 @@ Public Class ValueLists
 
     Private Property IDictionary_Item(ByVal key As String) As ModelRowCollection Implements IDictionary(Of String, ModelRowCollection).Item
         Get
-            Return DirectCast(Me(key), ModelRowCollection)
+            Return CType(Me(key), ModelRowCollection)
         End Get
         Set(ByVal value As ModelRowCollection)
             ' Throws InvalidCastException unless the value is a Common.ValueList; only that type
             ' can be stored.
-            Me(key) = DirectCast(value, Common.ValueList)
+            Me(key) = CType(value, Common.ValueList)
         End Set
     End Property
 
@@ -150,7 +157,7 @@ Public Class ValueLists
     Public Overloads Function TryGetValue(ByVal key As String, ByRef value As ModelRowCollection) As Boolean Implements IDictionary(Of String, ModelRowCollection).TryGetValue
         Dim valueList As Common.ValueList = Nothing
         If MyBase.TryGetValue(key, valueList) Then
-            value = DirectCast(valueList, ModelRowCollection)
+            value = CType(valueList, ModelRowCollection)
             Return True
         End If
         Return False
@@ -163,7 +170,7 @@ Public Class ValueLists
         Get
             ' Returns an array copy, so later adds and removals do not show in it, and the array
             ' cannot be added to or removed from.
-            Return MyBase.Values.Select(Of ModelRowCollection)(Function(valueList As Common.ValueList) DirectCast(valueList, ModelRowCollection)).ToArray()
+            Return MyBase.Values.Select(Of ModelRowCollection)(Function(valueList As Common.ValueList) CType(valueList, ModelRowCollection)).ToArray()
         End Get
     End Property
 
@@ -224,7 +231,7 @@ Public Class ValueLists
                                 valueList = Me(valueListName)
                                 valueList.AddRef()
                             Else
-                                valueList = DirectCast(Common.CommonFunctions.CreateValueList(dsValueLists, valueListName), Common.ValueList)
+                                valueList = CType(Common.CommonFunctions.CreateValueList(dsValueLists, valueListName), Common.ValueList)
                                 If valueList IsNot Nothing Then
                                     Add(valueList)
                                 End If
@@ -271,7 +278,7 @@ Public Class ValueLists
                                 valueList = Me(valueListName)
                                 valueList.AddRef()
                             Else
-                                valueList = DirectCast(Common.CommonFunctions.CreateValueList(dsValueLists, valueListName), Common.ValueList)
+                                valueList = CType(Common.CommonFunctions.CreateValueList(dsValueLists, valueListName), Common.ValueList)
                                 If valueList IsNot Nothing Then
                                     Add(valueList)
                                 End If
@@ -317,14 +324,14 @@ Public Class ValueLists
     ''' The key of the pair is not used; only the value is passed on to Add.
     ''' </summary>
     Private Sub ICollection_Add(item As KeyValuePair(Of String, ModelRowCollection)) Implements ICollection(Of KeyValuePair(Of String, ModelRowCollection)).Add
-        Add(DirectCast(item.Value, Common.ValueList))
+        Add(CType(item.Value, Common.ValueList))
     End Sub
 
     ''' <summary>
     ''' The key argument is not passed on; only the value goes to Add.
     ''' </summary>
     Private Sub IDictionary_Add(key As String, value As ModelRowCollection) Implements IDictionary(Of String, ModelRowCollection).Add
-        Add(DirectCast(value, Common.ValueList))
+        Add(CType(value, Common.ValueList))
     End Sub
 
 #End Region

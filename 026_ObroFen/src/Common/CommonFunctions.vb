@@ -64,7 +64,7 @@ Namespace Common
         ''' root's own collection is never read; the walk starts with its children at level 0. A
         ''' node's items are yielded before any of its children are visited.
         ''' </summary>
-        <Extension()> Public Iterator Function GetItems(Of TItem, TItemCollection As IEnumerable(Of TItem))(root As Tree(Of Object, TItemCollection), keySelector As KeySelector) As IEnumerable(Of TItem)
+        Public Iterator Function GetItems(Of TItem, TItemCollection As IEnumerable(Of TItem))(root As Tree(Of Object, TItemCollection), keySelector As KeySelector) As IEnumerable(Of TItem)
             Dim collection As TItemCollection
             Dim enumeratorStack As New Stack(Of IEnumerator(Of KeyValuePair(Of Object, Tree(Of Object, TItemCollection))))
             Dim current As KeyValuePair(Of Object, Tree(Of Object, TItemCollection))
@@ -150,7 +150,7 @@ Namespace Common
         ''' <summary>
         ''' Trie form of the walk, with nodes addressed by index.
         ''' </summary>
-        <Extension()> Public Iterator Function GetItems(Of TItem, TItemCollection As IEnumerable(Of TItem))(root As Trie(Of Object, TItemCollection), keySelector As KeySelector) As IEnumerable(Of TItem)
+        Public Iterator Function GetItems(Of TItem, TItemCollection As IEnumerable(Of TItem))(root As Trie(Of Object, TItemCollection), keySelector As KeySelector) As IEnumerable(Of TItem)
             Dim enumeratorStack As New Stack(Of IEnumerator(Of Integer))
             Dim current As Integer
             Dim collection As TItemCollection
@@ -315,7 +315,7 @@ Namespace Common
         ''' Same key path walk for trees whose values are item collections; the collections
         ''' themselves are not read.
         ''' </summary>
-        <Extension()> Public Iterator Function GetKeysCollection(Of TItem, TItemCollection As IEnumerable(Of TItem))(root As Tree(Of Object, TItemCollection), keysLength As Integer, Optional keySelector As KeySelector = Nothing) As IEnumerable(Of Object())
+        Public Iterator Function GetKeysCollection(Of TItem, TItemCollection As IEnumerable(Of TItem))(root As Tree(Of Object, TItemCollection), keysLength As Integer, Optional keySelector As KeySelector = Nothing) As IEnumerable(Of Object())
             Dim enumeratorStack As New Stack(Of IEnumerator(Of KeyValuePair(Of Object, Tree(Of Object, TItemCollection))))
             Dim keyCollection As New ArrayList(CType(Array.CreateInstance(GetType(Object), keysLength), ICollection))
             Dim current As KeyValuePair(Of Object, Tree(Of Object, TItemCollection))
@@ -355,7 +355,7 @@ Namespace Common
             Yield value
         End Function
 
-        <Extension()> Public Iterator Function GetBestfitItems(Of TItem, TItemCollection As IEnumerable(Of TItem))(root As Tree(Of Object, TItemCollection), ParamArray keyCollections As IEnumerable()) As IEnumerable(Of TItem)
+        Public Iterator Function GetBestfitItems(Of TItem, TItemCollection As IEnumerable(Of TItem))(root As Tree(Of Object, TItemCollection), ParamArray keyCollections As IEnumerable()) As IEnumerable(Of TItem)
             Dim current As Tree(Of Object, TItemCollection) = Nothing
             Dim treeStack As New Stack(Of Tree(Of Object, TItemCollection))
             Dim steps As New Stack(Of IEnumerator)
@@ -473,7 +473,7 @@ Namespace Common
         ''' Trie form of the same walk. Nodes are indices and the walk starts at index -1, so with
         ''' no key collections the value at index -1 is returned.
         ''' </summary>
-        <Extension()> Public Iterator Function GetBestfitItems(Of TItem, TItemCollection As IEnumerable(Of TItem))(root As Trie(Of Object, TItemCollection), ParamArray keyCollections As IEnumerable()) As IEnumerable(Of TItem)
+        Public Iterator Function GetBestfitItems(Of TItem, TItemCollection As IEnumerable(Of TItem))(root As Trie(Of Object, TItemCollection), ParamArray keyCollections As IEnumerable()) As IEnumerable(Of TItem)
             Dim indexStack As New Stack(Of Integer)
             Dim steps As New Stack(Of IEnumerator)
             Dim stepsLength As Integer = If(keyCollections Is Nothing, 0, keyCollections.Length)
@@ -2153,20 +2153,20 @@ Namespace Common
             Return Nothing
         End Function
 
-        Public Function TryGetModelTable(value As Object) As ModelTable
+        Public Function TryGetModelTable(value As Object) As Global.ObroFen.Data.ModelTable
             Dim container As ModelRowContainer = TryGetModelRowContainer(value)
             Return If(container Is Nothing, Nothing, container.BasedOn)
         End Function
 
-        Public Function TryGetModelView(value As Object) As ModelView
+        Public Function TryGetModelView(value As Object) As Global.ObroFen.Data.ModelView
             Dim container As ModelRowContainer = TryGetModelRowContainer(value)
             ' A table resolves to its DefaultView.
-            If TypeOf container Is ModelTable Then Return CType(container, ModelTable).DefaultView
-            Return TryCast(container, ModelView)
+            If TypeOf container Is Global.ObroFen.Data.ModelTable Then Return CType(container, Global.ObroFen.Data.ModelTable).DefaultView
+            Return TryCast(container, Global.ObroFen.Data.ModelView)
         End Function
 
         Public Function TryGetModelDocument(value As Object) As ObroFen.Data.Specialized.ModelDocument
-            Dim view As ModelView = TryGetModelView(value)
+            Dim view As Global.ObroFen.Data.ModelView = TryGetModelView(value)
             If TypeOf view Is ObroFen.Data.Specialized.ModelView Then Return CType(view, ObroFen.Data.Specialized.ModelView).Document
             Return Nothing
         End Function

@@ -59,6 +59,10 @@ Namespace Common
       binding = 0
       pathWalk = 1
       source = 2
+      ''' <summary>
+      ''' The first part of a path, read from the data context.
+      ''' </summary>
+      data = 3
     End Enum
 
     Friend Enum enumClearStorageReason

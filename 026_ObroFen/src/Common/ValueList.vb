@@ -9,6 +9,7 @@ Namespace Common
         Private _name As String
         Private _refCounter As Integer
         Private _syncObject As New Object
+        Private _rows As ModelRowCollection
 
         ''' <summary>
         ''' The new list counts one reference for its creator; the name is copied now so it stays

@@ -76,7 +76,7 @@ Namespace Common
             End Sub
 
             Overridable Sub [RemoveHandler](Optional removeFromFactory As Boolean = True) Implements IWeakEventHandler.RemoveHandler
-                For Each addedTo In _addedTos.Keys
+                For Each addedTo As EventInfo In _addedTos.Keys
                     For Each addedTarget In _addedTos.Values(addedTo)
                         Dim target = addedTarget.Target
                         ' A source already collected needs no detaching.
@@ -98,7 +98,7 @@ Namespace Common
                         ' Reverse lookup from this wrapper to its key delegate; the key, its leaf
                         ' and an emptied target branch are all dropped so the next request builds
                         ' a new wrapper.
-                        Dim current = _factory._weakEventHandlers(Me)
+                        Dim current = _factory._weakEventHandlers.GetKey(Me)
                         If current IsNot Nothing Then
                             Dim tree = _factory._keys(current.Target)
                             _factory._weakEventHandlers.RemoveKey(current)

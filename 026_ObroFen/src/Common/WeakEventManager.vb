@@ -22,7 +22,7 @@ Public Class WeakEventManager
         ''' AllowNullDictionary takes Nothing as a key, so handlers on shared methods, whose Target
         ''' is Nothing, are indexed too.
         ''' </summary>
-        Private _weakEventHandlers As AllowNullDictionary(Of Object, AllowNullDictionary(Of RuntimeMethodHandle, HashSet(Of WeakEventHandler))) = New AllowNullDictionary(Of Object, AllowNullDictionary(Of RuntimeMethodHandle, HashSet(Of WeakEventHandler)))(AddressOf CreateInnerCollection)
+        Private _weakEventHandlers As AllowNullDictionary(Of Object, AllowNullDictionary(Of RuntimeMethodHandle, Global.System.Collections.Generic.HashSet(Of WeakEventHandler))) = New AllowNullDictionary(Of Object, AllowNullDictionary(Of RuntimeMethodHandle, Global.System.Collections.Generic.HashSet(Of WeakEventHandler)))(AddressOf CreateInnerCollection)
 
         Public Sub Add([handler] As [Delegate], weakHandler As WeakEventHandler)
             Me._handlers(weakHandler) = [handler]
@@ -31,14 +31,14 @@ Public Class WeakEventManager
             Me._weakEventHandlers([handler].Target)([handler].Method.MethodHandle).Add(weakHandler)
         End Sub
 
-        Private Shared Function CreateInnerCollection(key As Object) As AllowNullDictionary(Of RuntimeMethodHandle, HashSet(Of WeakEventHandler))
-            Return New AllowNullDictionary(Of RuntimeMethodHandle, HashSet(Of WeakEventHandler))(Function(rmh) New HashSet(Of WeakEventHandler)())
+        Private Shared Function CreateInnerCollection(key As Object) As AllowNullDictionary(Of RuntimeMethodHandle, Global.System.Collections.Generic.HashSet(Of WeakEventHandler))
+            Return New AllowNullDictionary(Of RuntimeMethodHandle, Global.System.Collections.Generic.HashSet(Of WeakEventHandler))(Function(rmh) New Global.System.Collections.Generic.HashSet(Of WeakEventHandler)())
         End Function
 
         Public Sub Remove(weakHandler As WeakEventHandler)
             Dim [handler] As [Delegate] = Nothing
-            Dim values As AllowNullDictionary(Of RuntimeMethodHandle, HashSet(Of WeakEventHandler)) = Nothing
-            Dim methods As HashSet(Of WeakEventHandler) = Nothing
+            Dim values As AllowNullDictionary(Of RuntimeMethodHandle, Global.System.Collections.Generic.HashSet(Of WeakEventHandler)) = Nothing
+            Dim methods As Global.System.Collections.Generic.HashSet(Of WeakEventHandler) = Nothing
             ' The delegate must be found first, because its Target and Method locate the nested
             ' entries.
             If Not Me._handlers.TryGetValue(weakHandler, [handler]) Then Return
@@ -64,8 +64,8 @@ Public Class WeakEventManager
         ''' removal detaches only one of them.
         ''' </summary>
         Public Iterator Function GetWeakHandlers([handler] As [Delegate], target As Object, eventName As String) As IEnumerable(Of WeakEventHandler)
-            Dim methods As HashSet(Of WeakEventHandler) = Nothing
-            Dim values As AllowNullDictionary(Of RuntimeMethodHandle, HashSet(Of WeakEventHandler)) = Nothing
+            Dim methods As Global.System.Collections.Generic.HashSet(Of WeakEventHandler) = Nothing
+            Dim values As AllowNullDictionary(Of RuntimeMethodHandle, Global.System.Collections.Generic.HashSet(Of WeakEventHandler)) = Nothing
             If (Not Me._weakEventHandlers.TryGetValue([handler].Target, values)) OrElse (Not values.TryGetValue([handler].Method.MethodHandle, methods)) Then Return
 
             For Each weakHandler As WeakEventHandler In methods

@@ -14,13 +14,13 @@ Namespace Data
 		Inherits ModelRowContainerBase.ModelRowContainerBaseService
 		Implements IObjectIdentifierSupport
 
-		Private _name As String
+		Friend _name As String
 		Protected ReadOnly _displayName As String
-		Private _container As ModelRowContainer
+		Friend Shadows _container As ModelRowContainer
 
-		Private _columnStorage As IModelColumnStorage
+		Friend _columnStorage As IModelColumnStorage
 
-		Private _columnIndex As Integer = -1
+		Friend _columnIndex As Integer = -1
 
 		Public ReadOnly Property Filters As New Collections.ModelColumnFilterCollection(Me)
 
@@ -33,7 +33,7 @@ Namespace Data
 		Private _mulColumns As MULColumnCollection
 		Private _mulId As String
 		Private _IsReadOnly As Boolean = False
-		Private _parentColumn As ModelColumn = Nothing
+		Friend _parentColumn As ModelColumn = Nothing
 
 		Private Shared ReadOnly _fullNameRegEx As New Regex("[A-Z¤¶][A-Z0-9¤¶]*", RegexOptions.IgnoreCase)
 
@@ -46,7 +46,7 @@ Namespace Data
 			_name = name
 			_displayName = displayName
 			If filters IsNot Nothing Then
-				For Each filter In filters
+				For Each filter As ModelColumnFilter In filters
 					Me.Filters.Add(filter)
 				Next
 			End If

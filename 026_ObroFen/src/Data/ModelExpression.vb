@@ -51,11 +51,11 @@ Namespace Data
             Return Copy(True)
         End Function
 
-        Public Overrides Function Convert(serviceProvider As IServiceProvider, value As Object) As Object
+        Public Overrides Function Convert(serviceProvider As Interfaces.IServiceProvider, value As Object) As Object
             Return value
         End Function
 
-        Public Overrides Function ConvertBack(serviceProvider As IServiceProvider, value As Object, currentValue As Object) As Object
+        Public Overrides Function ConvertBack(serviceProvider As Interfaces.IServiceProvider, value As Object, currentValue As Object) As Object
             Return value
         End Function
 
@@ -121,7 +121,7 @@ Namespace Data
 
         End Sub
 
-        <ComponentModel.EditorBrowsable(ComponentModel.EditorBrowsableState.Never)>
+        <Global.System.ComponentModel.EditorBrowsable(Global.System.ComponentModel.EditorBrowsableState.Never)>
         <CodeAnalysis.SuppressMessage("Microsoft.Performance", "CA1801:ReviewUnusedParameters", MessageId:="value")>
         Public Overrides Sub InitRow(row As ModelRowBase, value As Object)
         End Sub
@@ -143,7 +143,7 @@ Namespace Data
             End Get
         End Property
 
-        Private ReadOnly _table As ModelTable
+        Friend ReadOnly _table As ModelTable
         Private _refCounter As Integer
 
         Private Shared ReadOnly _syncObject As New Object

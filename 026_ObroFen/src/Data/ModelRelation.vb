@@ -3,7 +3,6 @@ Imports ObroFen.Data.Collections
 Imports ObroFen.Collections.Generic
 Imports ObroFen.Enumerations
 Imports ObroFen.Interfaces
-Imports ObroFen.Interfaces.IExtendedPropertiesContainer
 
 Namespace Data
 Partial Public Class ModelRelation
@@ -65,7 +64,7 @@ Partial Public Class ModelRelation
         Dim result As Integer
         ' Not h - 1 equals -h - 2. For example, a hash code of 5 gives -7.
         Dim hashCode As Integer = (Not GetHashCode()) - 1
-        Dim storage As Generic.Trie(Of Object, Object) = CType(Me, IExtendedPropertiesContainer).GetPropertiesStorage
+        Dim storage As Global.ObroFen.Collections.Generic.Trie(Of Object, Object) = CType(Me, IExtendedPropertiesContainer).GetPropertiesStorage
 
         If ensureIndex Then
             result = storage.IndexOf(-1, Me, hashCode)
@@ -79,7 +78,7 @@ Partial Public Class ModelRelation
 
     Private Function GetPropertiesTrieIndex(ByVal ensureIndex As Boolean) As Integer Implements IExtendedPropertiesContainer.GetPropertiesTrieIndex
         Dim result As Integer
-        Dim storage As Generic.Trie(Of Object, Object) = CType(Me, IExtendedPropertiesContainer).GetPropertiesStorage
+        Dim storage As Global.ObroFen.Collections.Generic.Trie(Of Object, Object) = CType(Me, IExtendedPropertiesContainer).GetPropertiesStorage
 
         If ensureIndex Then
             result = storage.IndexOf(Me)

@@ -964,7 +964,7 @@ Namespace Data
 
                 'set column error if needed
                 If columnErrors IsNot Nothing Then
-                    For Each item In columnErrors
+                    For Each item As KeyValuePair(Of String, String) In columnErrors
                         ColumnError(item.Key) = item.Value
                     Next
                 End If
@@ -1546,7 +1546,7 @@ Namespace Data
                     _views.Clear()
                 End SyncLock
 
-                For Each item In views
+                For Each item As ModelView In views
                     Try
                         item.Dispose()
                     Catch
@@ -1842,7 +1842,7 @@ Namespace Data
             columnConstraints = New Dictionary(Of String, enumConstraints)(StringComparer.OrdinalIgnoreCase)
 
             rowConstraints = constraintsTrie.Value(_constraintsIndex)
-            For Each item In constraintsTrie.GetItems(_constraintsIndex)
+            For Each item As KeyValuePair(Of String, enumConstraints) In constraintsTrie.GetItems(_constraintsIndex)
                 If columns(item.Key) Is Nothing Then
                     childRowConstraints(item.Key) = item.Value
                 Else
@@ -2296,7 +2296,7 @@ Namespace Data
             End Get
         End Property
 
-        Friend Sub RefreshRowIdentifier(rowIdentifierColumn As ModelColumn)
+        Friend Overloads Sub RefreshRowIdentifier(rowIdentifierColumn As ModelColumn)
             ' Current data is used first, and the original snapshot for a deleted row; a row
             ' without storage is left as it is.
             Dim storageIndex = _currentStorageIndex
@@ -2323,7 +2323,7 @@ Namespace Data
 
             ' Without a source, children are removed depth first, then this row.
             If source Is Nothing Then
-                For Each item In parentKeys
+                For Each item As KeyValuePair(Of ModelRelation, Object) In parentKeys
                     For Each childRow In replaceState.GetChildren(item.Value, item.Key)
                         childRow.ReplaceData(Nothing, True, Nothing, replaceState)
                     Next
@@ -2348,7 +2348,7 @@ Namespace Data
 
             If recursive Then
                 Dim sourceDataSet = source.Table.DataSet
-                For Each item In parentKeys
+                For Each item As KeyValuePair(Of ModelRelation, Object) In parentKeys
                     Dim relation = item.Key
                     Dim dataRelation = If(sourceDataSet Is Nothing, Nothing, sourceDataSet.Relations(relation.Name))
                     Dim childRows = replaceState.GetChildren(item.Value, relation)
@@ -2409,7 +2409,7 @@ Namespace Data
         Protected Class PendingChildRows
             Implements ModelRowBase.IObserver
 
-            Private _rowMapping As ModelRowCollection
+            Private _rowMapping As ArrayBufferStruct(Of ModelRow)
             Private ReadOnly _childColumnName As String
             Private ReadOnly _parentColumnName As String
             Private ReadOnly _owner As ModelRow

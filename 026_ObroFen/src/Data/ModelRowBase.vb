@@ -10,9 +10,9 @@ Partial Public MustInherit Class ModelRowBase
     ''' <summary>
     ''' New rows start Detached until the container attaches them.
     ''' </summary>
-    Private _rowState As DataRowState = DataRowState.Detached
+    Friend _rowState As DataRowState = DataRowState.Detached
     Private _createdBy As ObroFen.Common.Enums.enumCreatedByMode = ObroFen.Common.Enums.enumCreatedByMode.custom
-    Private _containerRowIndex As Integer
+    Friend _containerRowIndex As Integer
 
 #End Region
 #Region " Events + Method-Callers "
@@ -1013,7 +1013,7 @@ Partial Public MustInherit Class ModelRowBase
                         i = Me._trie.TryIndexOf(Me._trieIndex, relationName)
                     End SyncLock
                     If i <> -1 Then
-                        Dim rel = container.Relations(relationName)
+                        Dim rel = container.Relations.Relation(relationName)
                         view = Me._trie.Value(i)
                         ' A disposed cached view is removed and then rebuilt below.
                         If view.IsDisposed Then
@@ -1073,7 +1073,7 @@ Partial Public MustInherit Class ModelRowBase
                                 Me._trie.RemoveAt(refreshIndices(x).Item1)
                             End SyncLock
                         Else ' not disposed
-                            Dim rel = container.Relations(relationName)
+                            Dim rel = container.Relations.Relation(relationName)
                             Dim parentIndex = container.IndexContainer.TryGetIndex(rel.ChildColumn)
                             Dim valueList = If(parentIndex Is Nothing, Nothing, parentIndex(mr.BasedOn.Item(rel.ParentColumn)))
                             If valueList IsNot Nothing AndAlso view.ItemsSource IsNot valueList Then

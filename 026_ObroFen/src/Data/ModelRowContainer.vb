@@ -68,7 +68,7 @@ Namespace Data
         End If
 
         'raise events
-        RaiseEvent Disposed(Me, New EventArgs)
+        RaiseEvent Disposed(Me, New System.EventArgs)
 
       End If
       ' This is set after Disposed is raised, so its handlers still read IsDisposed as False.
@@ -103,11 +103,11 @@ Namespace Data
     Protected Overridable Sub OnPropertyChanged(Of TValue)(propertyName As String,
                                               oldValue As TValue,
                                               newValue As TValue)
-      OnPropertyChanged(New ComponentModel.PropertyChangedEventArgs(Of TValue)(propertyName,
+      OnPropertyChanged(New Global.ObroFen.ComponentModel.PropertyChangedEventArgs(Of TValue)(propertyName,
                                                                               oldValue, newValue))
     End Sub
 
-    Protected Overridable Sub OnPropertyChanged(e As ComponentModel.PropertyChangedEventArgs)
+    Protected Overridable Sub OnPropertyChanged(e As Global.ObroFen.ComponentModel.PropertyChangedEventArgs)
       RaiseEvent PropertyChanged(Me, e)
     End Sub
 
@@ -203,7 +203,7 @@ Namespace Data
       If (_isLoaded = enumTriState.True) Then
         _isLoaded = enumTriState.False
       End If
-      OnLoading(New ComponentModel.PropertyChangedEventArgs(Of enumTriState)("IsLoaded",
+      OnLoading(New Global.ObroFen.ComponentModel.PropertyChangedEventArgs(Of enumTriState)("IsLoaded",
                                                                              oldValue,
                                                                              _isLoaded))
     End Sub
@@ -238,7 +238,7 @@ Namespace Data
 
     Dim _loadedHandler As EventHandler
 
-    Private ReadOnly _loadedSyncObject As New Object
+    Friend ReadOnly _loadedSyncObject As New Object
 
     ''' <summary>
     ''' A handler added to an already loaded container is called at once, outside the lock, and its
@@ -258,7 +258,7 @@ Namespace Data
 
         If (currentState = enumTriState.True) Then
           Try
-            value(Me, EventArgs.Empty)
+            value(Me, Global.System.EventArgs.Empty)
           Catch
           End Try
         End If
@@ -278,7 +278,7 @@ Namespace Data
         End If
       End RemoveHandler
 
-      RaiseEvent(sender As Object, e As EventArgs)
+      RaiseEvent(sender As Object, e As Global.System.EventArgs)
         ' Raising Loaded goes through OnLoaded, so it also sets IsLoaded to True.
         OnLoaded(sender, e)
       End RaiseEvent
@@ -288,7 +288,7 @@ Namespace Data
     ''' Raises an event to signal completion of bulk load.
     ''' </summary>
     Protected Sub OnLoaded()
-      OnLoaded(Me, EventArgs.Empty)
+      OnLoaded(Me, Global.System.EventArgs.Empty)
     End Sub
 
 #End Region
@@ -302,13 +302,13 @@ Namespace Data
     ''' raised before Loaded.
     ''' </summary>
     <IgnoreSyncLockChecker>
-    Protected Overridable Sub OnLoaded(sender As Object, e As EventArgs,
-                              Optional pcea As ComponentModel.PropertyChangedEventArgs(Of enumTriState) = Nothing)
+    Protected Overridable Sub OnLoaded(sender As Object, e As Global.System.EventArgs,
+                              Optional pcea As Global.ObroFen.ComponentModel.PropertyChangedEventArgs(Of enumTriState) = Nothing)
 
       Dim callList As [Delegate]()
       SyncLock _loadedSyncObject
         If (pcea Is Nothing) Then
-          pcea = New ComponentModel.PropertyChangedEventArgs(Of enumTriState)("IsLoaded", _isLoaded, enumTriState.True)
+          pcea = New Global.ObroFen.ComponentModel.PropertyChangedEventArgs(Of enumTriState)("IsLoaded", _isLoaded, enumTriState.True)
           _isLoaded = enumTriState.True
         End If
         callList = _loadedHandler?.GetInvocationList()
@@ -330,7 +330,7 @@ Namespace Data
     ''' <summary>
     ''' PropertyChanged for IsLoaded is raised before Loading.
     ''' </summary>
-    Protected Overridable Sub OnLoading(e As ComponentModel.PropertyChangedEventArgs(Of enumTriState))
+    Protected Overridable Sub OnLoading(e As Global.ObroFen.ComponentModel.PropertyChangedEventArgs(Of enumTriState))
       OnPropertyChanged(e)
       RaiseEvent Loading(Me, DefaultEventArgs)
     End Sub
@@ -353,7 +353,7 @@ Namespace Data
 
 #Region "Private class members"
 
-    Private ReadOnly _getItemPropertiesResults As New Dictionary(Of Type, PropertyDescriptorCollection)
+    Friend ReadOnly _getItemPropertiesResults As New Dictionary(Of Type, PropertyDescriptorCollection)
 #End Region
 
     ''' <summary>
@@ -638,7 +638,7 @@ Namespace Data
         ' ApartmentState is then reset to STA even if the state event throws. A load started while
         ' ApartmentState is MTA uses the first Parallel form; any other state, including Unknown,
         ' uses the second.
-        AddHandler resolveCross.Done, Sub(sender As Object, e As EventArgs)
+        AddHandler resolveCross.Done, Sub(sender As Object, e As Global.System.EventArgs)
                                         Try
                                           LoadThreadState(ds) = ThreadState.Stopped
                                         Finally
@@ -824,7 +824,7 @@ Namespace Data
       Dim sync As New Object
 
       Dim waitForLoading As EventHandler =
-        Sub(sender As Object, e As EventArgs)
+        Sub(sender As Object, e As Global.System.EventArgs)
           ' The lock and the Nothing check keep a late Loaded callback from touching the handle
           ' after the Finally block has disposed it.
           SyncLock sync
@@ -1739,7 +1739,7 @@ Namespace Data
         Dim resolveCross As Parallel = If(ApartmentState = System.Threading.ApartmentState.MTA,
                                           New Parallel(False, True),
                                           New Parallel(1, True))
-        AddHandler resolveCross.Done, Sub(sender As Object, e As EventArgs)
+        AddHandler resolveCross.Done, Sub(sender As Object, e As Global.System.EventArgs)
                                         Try
                                           LoadThreadState(source) = ThreadState.Stopped
                                         Finally

@@ -52,7 +52,7 @@ Namespace Data
         ''' </summary>
         Private _count As Integer
         Friend _rows As ModelRowCollection
-        Private _valueLists As ValueLists
+        Friend _valueLists As ValueLists
         Friend _valueList As DefaultReadOnlyProperty(Of String, ModelRowCollection)
         Friend _detailViews As DetailViewTrie
         ''' <summary>
@@ -1076,7 +1076,7 @@ Namespace Data
 
 #Region " Fields "
 
-            Friend _container As ModelRowContainer
+            Protected Friend _container As ModelRowContainer
             ''' <summary>
             ''' Index of this row's or column's node in the container's handler trie; -1 when none
             ''' is cached.
@@ -1107,8 +1107,8 @@ Namespace Data
 
 #Region " IsDisposed "
 
-            Private _isDisposed As Boolean = False
-            Private _isDisposing As Boolean = False
+            Friend _isDisposed As Boolean = False
+            Friend _isDisposing As Boolean = False
 
             Public ReadOnly Property IsDisposed() As Boolean Implements ObroFen.Interfaces.IDisposable.IsDisposed
                 Get

@@ -187,14 +187,14 @@ Namespace Data
         ''' </summary>
         Public ReadOnly Property SelfRelationView As ModelView
             Get
-                Return Me(True)
+                Return Me.SelfRelationView(True)
             End Get
         End Property
 
         ''' <value>Die neu erstellte <see cref="ModelView"/></value>
         ''' <returns>Das neu erstellte <see cref="ModelView"/> visuell verschachtelter Datensätze oder, wenn keine vorhanden sind, <see langword="Nothing"/></returns>
         ''' <remarks><paramref name="ensureInstance"/> bestimmt, ob nur ein bestehende Instanz geliefert werden soll (False) oder, ob eine neue erstellt werden soll (True)</remarks>
-        Friend Default ReadOnly Property [SelfRelationView](ensureInstance As Boolean) As ModelView
+        Friend ReadOnly Property [SelfRelationView](ensureInstance As Boolean) As ModelView
             Get
                 ' ensureInstance False returns only an existing view. Without an inner row the
                 ' result is always Nothing.
@@ -272,9 +272,9 @@ Namespace Data
         ''' </summary>
         Protected Friend Overridable Sub Refresh(pendingRefreshActions As Queue, innerRow As ModelRow)
             If Not ReferenceEquals(_innerRow, innerRow) Then
-                Dim oldSelfRelationView As ModelView = Me(False)
+                Dim oldSelfRelationView As ModelView = Me.SelfRelationView(False)
                 RefreshCore(pendingRefreshActions, innerRow, True)
-                Dim newSelfRelationView As ModelView = Me(False)
+                Dim newSelfRelationView As ModelView = Me.SelfRelationView(False)
                 If Not ReferenceEquals(oldSelfRelationView, newSelfRelationView) Then
                     If pendingRefreshActions Is Nothing Then
                         OnPropertyChanged(CommonFunctions.CreatePropertyChangedEventArgs("SelfRelationView", oldSelfRelationView, newSelfRelationView))

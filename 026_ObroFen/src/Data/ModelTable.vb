@@ -34,7 +34,7 @@ Partial Public Class ModelTable
     ''' Holds a value only while a column named "¤RowIdentifier" (compared case-insensitively) is in
     ''' the column collection. RowIdentifierChanged is registered on this column.
     ''' </summary>
-    Private _rowIdentifierColumn As ModelColumn
+    Friend _rowIdentifierColumn As ModelColumn
     ''' <summary>
     ''' Created lazily by AddFamilyEventHandler and set back to Nothing when its last entry is
     ''' removed. Each key is an observed column of a related table. The value pairs the relation
@@ -67,7 +67,7 @@ Partial Public Class ModelTable
 
     Default Public Overloads ReadOnly Property Child(ByVal relationName As String) As ModelTable
         Get
-            Dim relation As ModelRelation = Me.Relations(relationName)
+            Dim relation As ModelRelation = Me.Relations.Relation(relationName)
 
             ' Check if table is parent table of relation
             If relation Is Nothing OrElse relation.ParentTable IsNot Me Then
@@ -637,7 +637,7 @@ Partial Public Class ModelTable
     End Function
 
     Public NotOverridable Overrides Function CreateChildView(ByVal relationName As String, Optional parentRow As ModelRowBase = Nothing) As ModelView
-        Dim relation As ModelRelation = Me.Relations(relationName)
+        Dim relation As ModelRelation = Me.Relations.Relation(relationName)
 
         ' Check if table is parent table of relation
         If relation Is Nothing OrElse relation.ParentTable IsNot Me OrElse relation.ChildTable Is Nothing Then
@@ -749,7 +749,7 @@ Partial Public Class ModelTable
     Public Function GetPreferredSelfRelation() As ModelRelation
         Dim relation As ModelRelation
 
-        relation = Relations(String.Join("_", _name, _name))
+        relation = Relations.Relation(String.Join("_", _name, _name))
         If relation Is Nothing OrElse relation.ParentTable IsNot Me OrElse relation.ChildTable IsNot Me Then
             Dim candidates As ModelRelation() = SelfRelations
             relation = If(candidates.Length = 0, Nothing, candidates(0))
@@ -806,7 +806,7 @@ Partial Public Class ModelTable
 
     Public Overrides Sub BeginInvalidate()
         _isLoaded = enumTriState.undefined
-        For Each child In NestedChildren
+        For Each child As ModelTable In NestedChildren
             child.BeginInvalidate()
         Next
     End Sub
@@ -819,7 +819,7 @@ Partial Public Class ModelTable
         result.Add(Me)
 
         _isLoaded = enumTriState.undefined
-        For Each child In NestedChildren
+        For Each child As ModelTable In NestedChildren
             child.BeginInvalidate(result)
         Next
 
@@ -828,7 +828,7 @@ Partial Public Class ModelTable
 
     Public Overrides Sub EndInvalidate()
         MyBase.EndInvalidate()
-        For Each child In NestedChildren
+        For Each child As ModelTable In NestedChildren
             child.EndInvalidate()
         Next
     End Sub

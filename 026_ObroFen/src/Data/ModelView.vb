@@ -648,7 +648,7 @@ Namespace Data
             Else
               ' A nested relation of the source table is matched by name and skipped when it is
               ' missing or its child tables do not match column for column.
-              targetRelation = mt.Relations(nestedRelation.Name)
+              targetRelation = mt.Relations.Relation(nestedRelation.Name)
               If targetRelation Is Nothing OrElse
                     CanDuplicateRows(nestedRelation.ChildTable,
                                      targetRelation.ChildTable) = False Then Continue For
@@ -1014,6 +1014,7 @@ Namespace Data
     ''' </summary>
     Public Sub New(name As String, table As ModelTable, Optional populateColumns As Boolean = True, Optional rowStateFilter As DataViewRowState = DataViewRowState.CurrentRows)
       MyBase.New(name, table)
+      _logicalParent = table
       If rowStateFilter = DataViewRowState.None Then
         _itemsSource = table._rows
       Else
@@ -1485,7 +1486,7 @@ Namespace Data
       ''' </summary>
       Private Sub MoveChildRows(rowView As ModelRowView)
         If rowView IsNot Nothing AndAlso _owner._relation IsNot Nothing AndAlso _owner._relation Is _owner.Relations.NestedInRelation(_owner.BasedOn()) Then
-          Dim childView As ModelView = rowView(False)
+          Dim childView As ModelView = rowView.SelfRelationView(False)
           If childView IsNot Nothing AndAlso childView._rows.Count > 0 Then
             For i As Integer = childView._rows.Count - 1 To 0 Step -1
               Dim childIndex As Integer = IndexOf(childView._rows(i).BasedOn)

@@ -14,7 +14,7 @@ Namespace Interfaces
   ''' </summary>
   Friend Interface IObserverContainerImpl
     Inherits IObserverContainer
-    Function GetObservers(ByRef observer As Object, ByRef observers() As Object) As Integer
+    Overloads Function GetObservers(ByRef observer As Object, ByRef observers() As Object) As Integer
 
   End Interface
 End Namespace

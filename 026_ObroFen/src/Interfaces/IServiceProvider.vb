@@ -5,7 +5,7 @@ Namespace Interfaces
   Public Interface IServiceProvider
     Inherits System.IServiceProvider
 
-    Function GetService(Of TService)() As TService
+    Overloads Function GetService(Of TService)() As TService
 
   End Interface
 

@@ -56,7 +56,7 @@ Namespace Windows
     ''' <summary>
     ''' Hidden from IntelliSense.
     ''' </summary>
-    <ComponentModel.EditorBrowsable(ComponentModel.EditorBrowsableState.Never)>
+    <Global.System.ComponentModel.EditorBrowsable(Global.System.ComponentModel.EditorBrowsableState.Never)>
     Friend NotInheritable Class BindingPartList
       Inherits List(Of BindingPart)
 

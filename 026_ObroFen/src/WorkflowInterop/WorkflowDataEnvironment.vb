@@ -219,7 +219,7 @@ Namespace WorkflowInterop
     ''' Nothing when the resolved document or its main view is missing. params uses the same format
     ''' as Document.
     ''' </summary>
-    Default Public ReadOnly Property MainRow(params As String) As Data.ModelRowView
+    Public ReadOnly Property MainRow(params As String) As Data.ModelRowView
       Get
         Dim theRowView As Data.ModelRowView = Nothing
         Dim theDoc As Data.Specialized.ModelDocument = Document(params)
@@ -232,7 +232,7 @@ Namespace WorkflowInterop
 
     Public ReadOnly Property MainRow() As Data.ModelRowView
       Get
-        Return Me(Nothing)
+        Return MainRow(Nothing)
       End Get
     End Property
 

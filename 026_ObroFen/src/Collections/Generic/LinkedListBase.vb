@@ -13,7 +13,7 @@ Namespace Collections.Generic
 	''' <typeparam name="TLinkedListItem">Type of container or bucket which hold the items</typeparam>
 	Public MustInherit Class LinkedListBase(Of TItem, TLinkedListItem As LinkedListItemBase(Of TItem, TLinkedListItem))
 		Implements IList(Of TItem)
-		Implements Specialized.INotifyCollectionChanged
+		Implements Global.System.Collections.Specialized.INotifyCollectionChanged
 
 		''' <summary>
 		''' Closed range of list positions whose buckets may hold a stale Index; Lower never exceeds
@@ -118,7 +118,7 @@ Namespace Collections.Generic
 		''' <summary>
 		''' Do note that this event has the same implementation as its interface member. They are the same event, if you assign a delegate to either one, both are affected.
 		''' </summary>
-		Public Event CollectionChanged As Specialized.NotifyCollectionChangedEventHandler Implements Specialized.INotifyCollectionChanged.CollectionChanged
+		Public Event CollectionChanged As Global.System.Collections.Specialized.NotifyCollectionChangedEventHandler Implements Global.System.Collections.Specialized.INotifyCollectionChanged.CollectionChanged
 
 #End Region
 #Region "Variables"
@@ -190,7 +190,7 @@ Namespace Collections.Generic
 						Dim listItem As TLinkedListItem = _items(index)
 						' Built before the bucket changes, so the old item can still be read for
 						' the event.
-						Dim args As New Specialized.NotifyCollectionChangedEventArgs(Specialized.NotifyCollectionChangedAction.Replace, value, listItem.Item, index)
+						Dim args As New Global.System.Collections.Specialized.NotifyCollectionChangedEventArgs(Global.System.Collections.Specialized.NotifyCollectionChangedAction.Replace, value, listItem.Item, index)
 
 						_map.Remove(listItem.Item, listItem)
 						' The bucket keeps its position, so no indices go stale here.
@@ -238,7 +238,7 @@ Namespace Collections.Generic
 			_items.Clear()
 			' Dropped so that no later refresh walks a range taken from the emptied list.
 			_dirty = Nothing
-			OnCollectionChanged(New Specialized.NotifyCollectionChangedEventArgs(Specialized.NotifyCollectionChangedAction.Reset))
+			OnCollectionChanged(New Global.System.Collections.Specialized.NotifyCollectionChangedEventArgs(Global.System.Collections.Specialized.NotifyCollectionChangedAction.Reset))
 		End Sub
 
 		''' <summary>
@@ -296,7 +296,7 @@ Namespace Collections.Generic
 			InsertCore(index, item)
 		End Sub
 
-		Protected Overridable Sub OnCollectionChanged(e As Specialized.NotifyCollectionChangedEventArgs)
+		Protected Overridable Sub OnCollectionChanged(e As Global.System.Collections.Specialized.NotifyCollectionChangedEventArgs)
 			RaiseEvent CollectionChanged(Me, e)
 		End Sub
 
@@ -313,7 +313,7 @@ Namespace Collections.Generic
 				_items.Add(listItem)
 				_map.Add(item, listItem)
 
-				OnCollectionChanged(New Specialized.NotifyCollectionChangedEventArgs(Specialized.NotifyCollectionChangedAction.Add, item, index))
+				OnCollectionChanged(New Global.System.Collections.Specialized.NotifyCollectionChangedEventArgs(Global.System.Collections.Specialized.NotifyCollectionChangedAction.Add, item, index))
 				Return listItem
 			End If
 			' Only reached with unique set and a value already present. Nothing is added and no
@@ -345,7 +345,7 @@ Namespace Collections.Generic
 				' covered by the dirty range instead: inserting at 2 into 5 items marks [2,5].
 				_dirty += Interval.Create(index, _items.Count - 1)
 
-				OnCollectionChanged(New Specialized.NotifyCollectionChangedEventArgs(Specialized.NotifyCollectionChangedAction.Add, item, index))
+				OnCollectionChanged(New Global.System.Collections.Specialized.NotifyCollectionChangedEventArgs(Global.System.Collections.Specialized.NotifyCollectionChangedAction.Add, item, index))
 				Return listItem
 			End If
 			Return Nothing
@@ -368,8 +368,8 @@ Namespace Collections.Generic
 				End If
 
 				' Read after the move, so newIndex holds the moved item.
-				OnCollectionChanged(New Specialized.NotifyCollectionChangedEventArgs(
-						Specialized.NotifyCollectionChangedAction.Move,
+				OnCollectionChanged(New Global.System.Collections.Specialized.NotifyCollectionChangedEventArgs(
+						Global.System.Collections.Specialized.NotifyCollectionChangedAction.Move,
 						_items.Item(newIndex).Item, newIndex, oldIndex
 					))
 			End If
@@ -402,7 +402,7 @@ Namespace Collections.Generic
 
 			' listItem.Index still holds the position the item was removed from, which the event
 			' reports.
-			OnCollectionChanged(New Specialized.NotifyCollectionChangedEventArgs(Specialized.NotifyCollectionChangedAction.Remove, listItem.Item, listItem.Index))
+			OnCollectionChanged(New Global.System.Collections.Specialized.NotifyCollectionChangedEventArgs(Global.System.Collections.Specialized.NotifyCollectionChangedAction.Remove, listItem.Item, listItem.Index))
 		End Sub
 
 		''' <summary>

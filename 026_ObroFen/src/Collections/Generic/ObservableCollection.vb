@@ -448,12 +448,10 @@ Namespace Collections.Generic
                     For i As Integer = 0 To d.Length - 1
                         Dim handler As NotifyCollectionChangedEventHandler = CType(d(i), NotifyCollectionChangedEventHandler)
                         Dim control As System.Windows.Forms.Control = Nothing
-                        Dim colView As CollectionView = Nothing
                         Try
                             If TryDirectCast(handler.Target, control) AndAlso control.InvokeRequired Then
                                 CollectionChangedThreadSafe(AddressOf control.Invoke, handler, Me, e, False)
-                            ElseIf TryDirectCast(handler.Target, colView) AndAlso Not colView.Dispatcher.CheckAccess Then
-                                CollectionChangedThreadSafe(AddressOf colView.Dispatcher.Invoke, handler, Me, e, True)
+                            ElseIf InvokeOnForeignCollectionView(handler, e) Then
                             Else
                                 CollectionChangedThreadSafe(handler, Me, e, False)
                             End If

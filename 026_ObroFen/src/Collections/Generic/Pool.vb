@@ -373,7 +373,7 @@ Namespace Collections.Generic
         End Sub
 
         Private Sub ShutdownItem(ByVal item As TItem, Optional ByVal closeItemTimeoutMilliseconds As Integer = DefaultSynchronousWaitOneTimeoutMilliseconds, Optional ByVal incrementCurrentShutdowns As Boolean = True)
-            Using asyncResetEventResult = New System.Threading.EventWaitHandle(False, Threading.EventResetMode.AutoReset)
+            Using asyncResetEventResult = New System.Threading.EventWaitHandle(False, Global.System.Threading.EventResetMode.AutoReset)
                 Dim waiting As Boolean = True
                 Dim closed As Boolean = False
                 Dim finished As Boolean = False
@@ -458,7 +458,7 @@ Namespace Collections.Generic
                 Else
                     Return New TimeoutException()
                 End If
-            Catch e As Threading.ThreadAbortException
+            Catch e As Global.System.Threading.ThreadAbortException
                 doAbort = True
 
                 Return e
@@ -489,7 +489,7 @@ Namespace Collections.Generic
 
                     Return result
                 End If
-            Catch e As Threading.ThreadAbortException
+            Catch e As Global.System.Threading.ThreadAbortException
                 doAbort = True
 
                 Dim result As Exception = e
@@ -593,7 +593,7 @@ Namespace Collections.Generic
                         DirectCast(_strobe, EventWaitHandle)?.Set()
                     End SyncLock
 
-                    Threading.Thread.Sleep(1)
+                    Global.System.Threading.Thread.Sleep(1)
                 End While
             End Sub
 
@@ -615,14 +615,14 @@ Namespace Collections.Generic
 
                             _pulseCounter += 1
 
-                            If _ack Is Nothing Then _ack = New Threading.EventWaitHandle(initialState:=False, mode:=Threading.EventResetMode.ManualReset)
+                            If _ack Is Nothing Then _ack = New Global.System.Threading.EventWaitHandle(initialState:=False, mode:=Global.System.Threading.EventResetMode.ManualReset)
                         End Try
                     End SyncLock
 
                     Try
                         ' Holding the monitor on the ack lets only one hand-over run at a time,
                         ' because _item and _pulseResult carry a single exchange.
-                        Threading.Monitor.Enter(_ack, guardPulse)
+                        Global.System.Threading.Monitor.Enter(_ack, guardPulse)
 
                         _pulseResult = False
 
@@ -645,7 +645,7 @@ Namespace Collections.Generic
                         If guardPulse Then
                             _item = Nothing
 
-                            Threading.Monitor.Exit(_ack)
+                            Global.System.Threading.Monitor.Exit(_ack)
                         End If
                     End Try
                 Finally
@@ -675,7 +675,7 @@ Namespace Collections.Generic
 
                             _waitCounter += 1
 
-                            If _strobe Is Nothing Then _strobe = New Threading.EventWaitHandle(initialState:=False, mode:=Threading.EventResetMode.AutoReset)
+                            If _strobe Is Nothing Then _strobe = New Global.System.Threading.EventWaitHandle(initialState:=False, mode:=Global.System.Threading.EventResetMode.AutoReset)
                         End Try
                     End SyncLock
 
@@ -711,7 +711,7 @@ Namespace Collections.Generic
                 End Try
             End Sub
 
-            Private _ack As Threading.EventWaitHandle
+            Private _ack As Global.System.Threading.EventWaitHandle
 
             Private _item As TItem
 
@@ -721,7 +721,7 @@ Namespace Collections.Generic
 
             Private _pulseResult As Boolean
 
-            Private _strobe As Threading.EventWaitHandle
+            Private _strobe As Global.System.Threading.EventWaitHandle
 
             Private _waitCounter As Integer = 0
         End Class
@@ -806,7 +806,7 @@ Namespace Collections.Generic
 
         Protected _lifetimePeriod As TimeSpan = TimeSpan.FromMilliseconds(DefaultShutdownItemDelayMilliseconds)
 
-        Protected _ewhPurge As New Threading.EventWaitHandle(initialState:=False, mode:=Threading.EventResetMode.AutoReset)
+        Protected _ewhPurge As New Global.System.Threading.EventWaitHandle(initialState:=False, mode:=Global.System.Threading.EventResetMode.AutoReset)
 
         Protected ReadOnly _prhLowestPriority As PendingRequestHelper = New PendingRequestHelper(Me)
 

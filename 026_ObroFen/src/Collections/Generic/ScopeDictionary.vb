@@ -331,7 +331,7 @@ Namespace Collections.Generic
 
 				' Iterate backwards since the last scope has a higher priority
 				For i As Integer = _scopes.Count - 1 To 0 Step -1
-					For Each item In _scopes(i)
+					For Each item As KeyValuePair(Of TKey, TValue) In _scopes(i)
 						If Not _toDictionaryResult.ContainsKey(item.Key) Then
 							_toDictionaryResult.Add(item.Key, item.Value)
 						End If

@@ -120,7 +120,7 @@ Public MustInherit Class Tree(Of TBranchKey, TLeafKey, TLeafValue, TDerived As [
                 _isSealed = True
                 _branches.Seal()
                 _leaves.Seal()
-                For Each branch In _branches.Values
+                For Each branch As TDerived In _branches.Values
                     branch.Seal()
                 Next
             End If
@@ -139,7 +139,7 @@ Public MustInherit Class Tree(Of TBranchKey, TLeafKey, TLeafValue, TDerived As [
                 _unsealKey = unsealKey
                 _branches.Seal(unsealKey)
                 _leaves.Seal(unsealKey)
-                For Each branch In _branches.Values
+                For Each branch As TDerived In _branches.Values
                     branch.Seal(unsealKey)
                 Next
             End If
@@ -156,7 +156,7 @@ Public MustInherit Class Tree(Of TBranchKey, TLeafKey, TLeafValue, TDerived As [
                 _leaves.Unseal(key)
                 ' Children are unsealed with the same key, so a child sealed under a different key
                 ' stays sealed.
-                For Each branch In _branches.Values
+                For Each branch As TDerived In _branches.Values
                     branch.Unseal(key)
                 Next
             End If
@@ -170,7 +170,7 @@ Public MustInherit Class Tree(Of TBranchKey, TLeafKey, TLeafValue, TDerived As [
         SyncLock _syncObject
             ' The tree is never recorded as its own parent, and a (parent, key) pair is recorded
             ' only once. The same child can hang under one parent at several keys.
-            If parent IsNot Me AndAlso Not _parents(parent, key) Then
+            If parent IsNot Me AndAlso Not _parents.Contains(parent, key) Then
                 _parents.Add(parent, key)
             End If
         End SyncLock

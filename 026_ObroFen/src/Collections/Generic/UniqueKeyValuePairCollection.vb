@@ -1344,7 +1344,7 @@ Public MustInherit Class UniqueKeyValuePairCollection(Of TKey, TValue, TItem)
 
 	''' <summary>Adds an item to the collection.</summary>
 	''' <param name="item">Item.</param>
-	Public MustOverride Sub Add(item As TItem) Implements ICollection(Of TItem).Add
+	Protected MustOverride Sub ICollection_Add(item As TItem) Implements ICollection(Of TItem).Add
 
 	''' <summary>Checks to see if the collection contains the specified item.</summary>
 	''' <param name="item">Item.</param>
@@ -1355,10 +1355,14 @@ Public MustInherit Class UniqueKeyValuePairCollection(Of TKey, TValue, TItem)
 	Public MustOverride Function Remove(item As TItem) As Boolean Implements ICollection(Of TItem).Remove
 
 	''' <summary>Compares two keys.</summary>
-	Protected MustOverride Function KeysEqual(x As TKey, y As TKey) As Boolean
+	Protected Overridable Function KeysEqual(x As TKey, y As TKey) As Boolean
+		Return If(GetKeyComparer(), EqualityComparer(Of TKey).Default).Equals(x, y)
+	End Function
 
 	''' <summary>Compares two values.</summary>
-	Protected MustOverride Function ValuesEqual(x As TValue, y As TValue) As Boolean
+	Protected Overridable Function ValuesEqual(x As TValue, y As TValue) As Boolean
+		Return If(GetValueComparer(), EqualityComparer(Of TValue).Default).Equals(x, y)
+	End Function
 
 	''' <summary>Gets the key comparer.</summary>
 	Protected MustOverride Function GetKeyComparer() As IEqualityComparer(Of TKey)

@@ -130,7 +130,7 @@ Namespace Collections.Generic
         ''' </summary>
         Public Overloads Property Key(currentValue As TValue) As TKey
             Get
-                Return MyBase.Item(currentValue)
+                Return MyBase.Key(currentValue)
             End Get
             Set(key As TKey)
                 Me.SetKey(currentValue, key)

@@ -12,7 +12,7 @@ Namespace Common.Generic
 Partial Public Class ModelProperty(Of TProperty)
     Inherits Common.ModelProperty
 
-    Private Shared ReadOnly _comparer As Func(Of TProperty, TProperty, Boolean)
+    Friend Shared ReadOnly _comparer As Func(Of TProperty, TProperty, Boolean)
 
     Shared Sub New()
         ' A new array element holds the type's default, so EmptyValue is Nothing for reference

@@ -357,7 +357,7 @@ Namespace Data.Collections
       ''' </summary>
       ''' <param name="table">The ModelTable to search.</param>
       ''' <returns>The position of the ModelTable; otherwise -1</returns>
-      <Runtime.CompilerServices.MethodImpl(Runtime.CompilerServices.MethodImplOptions.AggressiveInlining)>
+      <Global.System.Runtime.CompilerServices.MethodImpl(Global.System.Runtime.CompilerServices.MethodImplOptions.AggressiveInlining)>
       Public Shadows Function TryIndexOf(table As ModelTable) As Integer
         ' Position 0 is the main table's own entry and is returned as it is; a positive position
         ' is a top-level link, and its CurrentIndex gives the real trie position.

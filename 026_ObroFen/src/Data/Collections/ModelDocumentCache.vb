@@ -26,7 +26,7 @@ Namespace Data.Collections
         End Sub
 
         Public Sub New(ByVal timespan As TimeSpan)
-            MyBase.New(timespan, Nothing)
+            MyBase.New(timespan, CType(Nothing, IEqualityComparer(Of String)))
         End Sub
 
         Public Sub New(ByVal maxDocuments As Integer)

@@ -61,7 +61,7 @@ Namespace Data.Collections
         Public Overrides Sub Clear()
             SyncLock SyncObject
                 ' update the indexes
-                For Each relation In ToArray()
+                For Each relation As ModelRelation In ToArray()
                     ' Entries are removed by key and value pair, so other relations sharing the
                     ' same container or column keep their entries.
                     _childRelations.Remove(relation.ParentContainer, relation)
@@ -112,7 +112,7 @@ Namespace Data.Collections
                 ' Only the child's parent relations are searched. A nested relation wins over the
                 ' others, otherwise the first registered one is returned, and Nothing comes back
                 ' when there are none.
-                For Each relation In ParentRelations(child)
+                For Each relation As ModelRelation In ParentRelations(child)
                     If relation.Nested Then Return relation
 
                     If firstRelation Is Nothing Then firstRelation = relation
@@ -202,7 +202,7 @@ Namespace Data.Collections
                 SyncLock SyncObject
                     Dim children = New List(Of ModelTable)
 
-                    For Each relation In ChildRelations(parent)
+                    For Each relation As ModelRelation In ChildRelations(parent)
                         Dim child = relation.ChildTable
 
                         If child IsNot Nothing AndAlso relation.Nested Then
@@ -232,7 +232,7 @@ Namespace Data.Collections
             Get
                 SyncLock SyncObject
                     ' The first nested relation in the index wins if several are present.
-                    For Each relation In ParentRelations(child)
+                    For Each relation As ModelRelation In ParentRelations(child)
                         If relation.Nested Then Return relation
                     Next
                 End SyncLock
@@ -297,7 +297,7 @@ Namespace Data.Collections
                 SyncLock SyncObject
                     Dim retVal = New List(Of ModelTable)
 
-                    For Each relation In ParentRelations(child)
+                    For Each relation As ModelRelation In ParentRelations(child)
                         Dim parent = relation.ParentTable
                         ' Relations without a parent table are skipped, so the result can be
                         ' shorter than the relation list.
@@ -316,7 +316,7 @@ Namespace Data.Collections
                 SyncLock SyncObject
                     ' A String argument resolves to the base collection's name-keyed indexer, not
                     ' to the default ChildColumns property, which takes a ModelColumn.
-                    Return Me(relationName)
+                    Return Me.Item(relationName)
                 End SyncLock
             End Get
         End Property
@@ -336,7 +336,7 @@ Namespace Data.Collections
         Public Overloads ReadOnly Property ChildContainer(ByVal relationName As String) As ModelRowContainer
             Get
                 SyncLock SyncObject
-                    Return Me(relationName)?.ChildContainer
+                    Return Me.Item(relationName)?.ChildContainer
                 End SyncLock
             End Get
         End Property
@@ -375,7 +375,7 @@ Namespace Data.Collections
         Public Overloads ReadOnly Property ChildTable(ByVal relationName As String) As ModelTable
             Get
                 SyncLock SyncObject
-                    Return Me(relationName)?.ChildTable
+                    Return Me.Item(relationName)?.ChildTable
                 End SyncLock
             End Get
         End Property
@@ -385,7 +385,7 @@ Namespace Data.Collections
                 SyncLock SyncObject
                     Dim retVal = New List(Of ModelTable)
 
-                    For Each relation In ChildRelations(parent)
+                    For Each relation As ModelRelation In ChildRelations(parent)
                         Dim child = relation.ChildTable
                         If child IsNot Nothing Then
                             retVal.Add(child)

@@ -64,7 +64,7 @@ Namespace Data.Collections
         '     When all the load operations are completed, it is necessary that the programmer invoke the 
         '     'ResumeEvents' method for updating all the currently-connected observers.
         ' </summary>
-        Public Sub SuspendEvents() Implements IEventLock.SuspendEvents
+        Public Sub SuspendEvents() Implements Interfaces.IEventLock.SuspendEvents
             ' Calls nest, and each one needs a matching ResumeEvents.
             SyncLock Me
                 _suspendEventsCounter += 1
@@ -75,7 +75,7 @@ Namespace Data.Collections
         ''' At the outermost resume, one Reset is raised outside the lock in place of every dropped
         ''' notification, if any was dropped. Calls made when nothing is suspended do nothing.
         ''' </summary>
-        Public Sub ResumeEvents() Implements IEventLock.ResumeEvents
+        Public Sub ResumeEvents() Implements Interfaces.IEventLock.ResumeEvents
             Dim result As Boolean
 
             SyncLock Me

@@ -127,7 +127,7 @@ Namespace Data.Collections
         ''' Cursor of the BeginInit/GetNextUnusedRow reuse scan. -1 means no scan is active, and any
         ''' add or removal sets it back to -1.
         ''' </summary>
-        Private _firstUnusedRowIndex As Int32 = -1
+        Friend _firstUnusedRowIndex As Int32 = -1
 
         ''' <summary>
         ''' Same length as _buckets (3, 7, 17, ...). Nothing while empty.
@@ -145,7 +145,7 @@ Namespace Data.Collections
         ''' <summary>
         ''' Nesting depth of SuspendEvents. Notifications are raised only at zero.
         ''' </summary>
-        Private _suspendEventsCounter As Int32
+        Friend _suspendEventsCounter As Int32
 
         ''' <summary>
         ''' Packed row count and flags (see CountFlags, IsSealedFlag and

@@ -100,7 +100,7 @@ Namespace Data.Collections
 
             Protected MustOverride Sub RemoveCore(row As ModelRow)
 
-            Private Sub _row_Disposed(sender As Object, e As EventArgs)
+            Private Sub _row_Disposed(sender As Object, e As Global.System.EventArgs)
                 If Not _owner._invalidated Then
                     Me.Remove(DirectCast(sender, ModelRow))
                 End If
@@ -362,7 +362,6 @@ Namespace Data.Collections
                     End If
                     For Each listChangedEvent As System.ComponentModel.ListChangedEventHandler In lis
                         Dim ctrl As System.Windows.Forms.Control = Nothing
-                        Dim uiColl As System.Windows.Data.CollectionView = Nothing
                         Try
                             ' On the REST server type there is no interface thread, so handlers
                             ' are called directly.
@@ -376,14 +375,7 @@ Namespace Data.Collections
                                 Else
                                     CommonFunctions.ListChangedThreadSafe(listChangedEvent, Me, e, False)
                                 End If
-                            ElseIf TryDirectCast(Of System.Windows.Data.CollectionView)(listChangedEvent.Target, uiColl) Then
-                                ' A WPF collection view must be notified on its dispatcher's
-                                ' thread.
-                                If Not uiColl.Dispatcher.CheckAccess Then
-                                    CommonFunctions.ListChangedThreadSafe(AddressOf uiColl.Dispatcher.Invoke, listChangedEvent, Me, e, True)
-                                Else
-                                    CommonFunctions.ListChangedThreadSafe(listChangedEvent, Me, e, False)
-                                End If
+                            ElseIf InvokeOnCollectionView(listChangedEvent, e) Then
                             Else
                                 CommonFunctions.ListChangedThreadSafe(listChangedEvent, Me, e, False)
                             End If

@@ -8,6 +8,11 @@ Namespace Data.ComponentModel
 
 #Region "Ctors"
 
+        ''' <summary>
+        ''' The column whose value changed.
+        ''' </summary>
+        Public ReadOnly Property Column As ModelColumn
+
         Public Sub New(column As ModelColumn)
 
             MyBase.New(column.Name)

@@ -15,7 +15,7 @@ Namespace Data.Expressions
 	''' </summary>
 	''' <seealso cref="ObroFen.Data.Expressions.ExistsExpression"></seealso>
 	Public Class RowFilterExpression
-		Inherits Generic.ModelExpression(Of Boolean)
+		Inherits Global.ObroFen.Data.Generic.ModelExpression(Of Boolean)
 		Implements IRowFilterSupport
 
 		Private Class Factory
@@ -257,7 +257,7 @@ Namespace Data.Expressions
 						End If
 
 						Select Case _operator
-							Case "Not", "Exists"
+							Case "Not", "Exists", "Count"
 								Return Operands.Count = 1
 							Case "<", "<=", "<>", "!=", "=", ">", ">=", "Like", "Is", "+", "-", "*", "/", "%", "AndAlso", "OrElse"
 								Return Operands.Count = 2
@@ -415,7 +415,8 @@ Namespace Data.Expressions
 							Result = NotSupported
 						End If
 
-						Dim existsExpression As Generic.ModelExpression(Of Boolean) = ExistsExpression.CreateExpression(CurrentTable, CType(rowFilterColumn, RowFilterExpression), _factory._rowStateFilter, True)
+						' Count[...] over a nested child table counts; everything else tests for existence.
+						Dim existsExpression As ModelExpression = If(_operator = "Count" AndAlso resultTable.IsNestedIn(CurrentTable), New CountExpression(CurrentTable, CType(rowFilterColumn, RowFilterExpression), _factory._rowStateFilter, True), CType(Global.ObroFen.Data.Expressions.ExistsExpression.CreateExpression(CurrentTable, CType(rowFilterColumn, RowFilterExpression), _factory._rowStateFilter, True), ModelExpression))
 
 						If existsExpression Is Nothing Then
 							rowFilterColumn.ReleaseRef()
@@ -697,8 +698,11 @@ Namespace Data.Expressions
 									table = _container.Peek().BasedOn()
 								End If
 
+								' The Exists/Count operation belongs to the outer table; what follows
+								' in brackets is built against the pushed one.
+								_operations.Push(New Operation(Me) With {.Operator = match.Groups("Operator").Value})
 								_container.Push(table)
-								_operations.Push(New Operation(Me))
+								Continue For
 							End If
 
 							group = match.Groups("Operator")
@@ -1026,7 +1030,7 @@ Namespace Data.Expressions
 		Public Overrides Sub InitRow(ByVal row As ModelRow)
 			Try
 				_currentInitializedRow = row
-				For Each filter In _assignments.Values
+				For Each filter As ModelColumnFilter In _assignments.Values
 					row(filter.Column) = filter.GetValue.Invoke(row)
 				Next
 				If MyBase.InitRowSupported Then MyBase.InitRow(row)

@@ -87,7 +87,7 @@ Namespace Data.Indices
     ''' Add a new observer to recieve Index.IndexUpdated events
     ''' </summary>
     ''' <param name="observer">IObserver implementation</param>
-    Public Overloads Sub AddObserver(observer As IObserver)
+    Public Overloads Overrides Sub AddObserver(observer As IObserver)
       If observer IsNot Nothing Then
         SyncLock Me
           ' _observers holds Nothing, a single observer or an Object() array. Each add builds a
@@ -646,21 +646,21 @@ Namespace Data.Indices
 
 #Region " Fields "
     Private _container As IndexContainer              'Specifies the IndexedRowContainer owing the current index
-    Private _itemsSource As ModelRowCollection                    'Specifies the indexed source of data
-    Private _rowState As DataViewRowState          'Specifies the accepted RowState of the current Index
-    Private _columns As ModelColumn()                             'Specifies the columns on wich the current Index will be built
+    Friend _itemsSource As ModelRowCollection                    'Specifies the indexed source of data
+    Friend _rowState As DataViewRowState          'Specifies the accepted RowState of the current Index
+    Friend _columns As ModelColumn()                             'Specifies the columns on wich the current Index will be built
     Private _columnsLength As Integer                 'Specifies the length of the _columns variable
     ''' <summary>
     ''' True in the shown code, so the monitor is always taken.
     ''' </summary>
-    Private _lockRequired As Boolean = True
+    Friend _lockRequired As Boolean = True
     Private _rowVersion As DataRowVersion             'Specifies the perpective of the row, either equals Original or Current
     Private _observers As Object
     Private Shared _rowStateMapper As DataViewRowState()
     Private _trieIndexes As Integer()
 
     'The Main data container
-    Private ReadOnly _rows As New Trie(Of Object, TTrieValue)
+    Friend ReadOnly _rows As New Trie(Of Object, TTrieValue)
 #End Region
 
   End Class

@@ -26,7 +26,7 @@ Namespace Data.Indices
         ''' <summary>
         ''' Keys are normalised by GetKeys first, so lookups and stored paths use the same form.
         ''' </summary>
-        Default Public Overloads ReadOnly Property Rows(ParamArray keys As Object()) As Collections.ModelRowCollection
+        Public Overloads ReadOnly Property Rows(ParamArray keys As Object()) As Collections.ModelRowCollection
             Get
                 keys = GetKeys(keys)
 

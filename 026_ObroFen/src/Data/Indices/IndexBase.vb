@@ -85,7 +85,7 @@ Namespace Data.Indices
         End Function
 
         Private Shared ReadOnly _emptyColumns As ModelColumn() = New ModelColumn() {}
-        Private _isDisposed As Boolean
+        Friend _isDisposed As Boolean
     End Class
 
     ''' <summary>
@@ -99,7 +99,7 @@ Namespace Data.Indices
             MyBase.New(container, itemsSource, rowState, columns)
         End Sub
 
-        Default Public Overloads ReadOnly Property Row(ParamArray keys() As Object) As ModelRowBase
+        Public Overloads ReadOnly Property Row(ParamArray keys() As Object) As ModelRowBase
             Get
                 keys = GetKeys(keys)
                 SyncLock Me

@@ -28,5 +28,13 @@ Namespace Data.KNNN
     Function StreamOut(contentType As Common.Enums.enumContentType) As Byte()
     Sub StreamOut(ms As MemoryStream, contentType As Common.Enums.enumContentType)
     Sub Write(reader As IDataReader)
+    ''' <summary>
+    ''' The values read for a request (Nothing where none were read).
+    ''' </summary>
+    Default ReadOnly Property ItemArray(requestId As Integer) As Object()
+    ''' <summary>
+    ''' The values read for the request of refId in the table tableId.
+    ''' </summary>
+    Default ReadOnly Property ItemArray(tableId As Integer, refId As String) As Object()
   End Interface
 End Namespace

@@ -18,25 +18,25 @@ Namespace Data.Runtime
 
         Private _startRowIndex As Integer
 
-        Public Shared Function Convert(ByVal dtSource As JSONProvider.Table, ByVal useSingleThread As Boolean) As ModelTable
+        Public Shared Function Convert(ByVal dtSource As JSONProvider.Table, ByVal useSingleThread As Boolean) As Data.ModelTable
 
             Return Convert(dtSource, useSingleThread, AddressOf CreateModelTable, AddressOf CreateModelColumn)
 
         End Function
 
-        Public Shared Function Convert(ByVal dtSource As JSONProvider.Table, ByVal useSingleThread As Boolean, ByVal tableFactory As Func(Of JSONProvider.Table, ModelTable, ModelTable), ByVal columnFactory As Func(Of JSONProvider.Column, Boolean, ModelColumn)) As ModelTable
+        Public Shared Function Convert(ByVal dtSource As JSONProvider.Table, ByVal useSingleThread As Boolean, ByVal tableFactory As Func(Of JSONProvider.Table, Data.ModelTable, Data.ModelTable), ByVal columnFactory As Func(Of JSONProvider.Column, Boolean, ModelColumn)) As Data.ModelTable
 
             Return Convert(dtSource, Nothing, useSingleThread, tableFactory, columnFactory)
 
         End Function
 
-        Public Shared Function Convert(ByVal dtSource As JSONProvider.Table, ByVal result As ModelTable, ByVal useSingleThread As Boolean) As ModelTable
+        Public Shared Function Convert(ByVal dtSource As JSONProvider.Table, ByVal result As Data.ModelTable, ByVal useSingleThread As Boolean) As Data.ModelTable
 
             Return Convert(dtSource, result, useSingleThread, AddressOf CreateModelTable, AddressOf CreateModelColumn)
 
         End Function
 
-        Public Shared Function Convert(ByVal dtSource As JSONProvider.Table, ByVal result As ModelTable, ByVal useSingleThread As Boolean, ByVal tableFactory As Func(Of JSONProvider.Table, ModelTable, ModelTable), ByVal columnFactory As Func(Of JSONProvider.Column, Boolean, ModelColumn)) As ModelTable
+        Public Shared Function Convert(ByVal dtSource As JSONProvider.Table, ByVal result As Data.ModelTable, ByVal useSingleThread As Boolean, ByVal tableFactory As Func(Of JSONProvider.Table, Data.ModelTable, Data.ModelTable), ByVal columnFactory As Func(Of JSONProvider.Column, Boolean, ModelColumn)) As Data.ModelTable
 
             Dim builder As New JsonTableBuilder(dtSource, Nothing, result, tableFactory, columnFactory)
 
@@ -45,7 +45,7 @@ Namespace Data.Runtime
 
         End Function
 
-        Private Sub New(ByVal dtSource As JSONProvider.Table, ByVal parent As JsonTableBuilder, ByVal result As ModelTable, ByVal tableFactory As Func(Of JSONProvider.Table, ModelTable, ModelTable), ByVal columnFactory As Func(Of JSONProvider.Column, Boolean, ModelColumn))
+        Private Sub New(ByVal dtSource As JSONProvider.Table, ByVal parent As JsonTableBuilder, ByVal result As Data.ModelTable, ByVal tableFactory As Func(Of JSONProvider.Table, Data.ModelTable, Data.ModelTable), ByVal columnFactory As Func(Of JSONProvider.Column, Boolean, ModelColumn))
 
             With dtSource
                 _dtSource = dtSource
@@ -110,7 +110,7 @@ Namespace Data.Runtime
         End Sub
 
         Private Sub BuildTableScheme(ByVal dt As JSONProvider.Table,
-                                     ByVal mt As ModelTable,
+                                     ByVal mt As Data.ModelTable,
                                      ByVal builderList As Tree(Of JsonTableBuilder, Object, Object))
 
             Dim SortedRelations As JSONProvider.Relation()
@@ -130,7 +130,7 @@ Namespace Data.Runtime
 
                     ' A child table that the model already holds under this relation name is
                     ' reused; otherwise the factory creates one with this table as its parent.
-                    Dim ChileTable As ModelTable = If(mt.Relations.ChildTable(dr.RelationName), _tableFactory(dr.ChildTable, mt))
+                    Dim ChileTable As Data.ModelTable = CType(If(mt.Relations.ChildTable(dr.RelationName), _tableFactory(dr.ChildTable, mt)), Data.ModelTable)
 
                     Dim builder As New JsonTableBuilder(dr.ChildTable, Me, ChileTable, _tableFactory, _columnFactory)
 
@@ -167,18 +167,18 @@ Namespace Data.Runtime
                     End If
                 End With
             Next
-            mt.OnColumnsCreated()
+            TryCast(mt, ModelTable)?.OnColumnsCreated()
 
         End Sub
 
         Private Shared Function CreateModelColumn(ByVal dc As JSONProvider.Column,
                                                   ByVal isPKeyColumn As Boolean) As ModelColumn
 
-            Return Factory(dc.DataType).CreateColumn(dc, Nothing, isPKeyColumn)
+            Return GenericFactory.Factory(dc.DataType).CreateColumn(dc, Nothing, isPKeyColumn)
 
         End Function
 
-        Private Shared Function CreateModelTable(ByVal dt As JSONProvider.Table, ByVal parentTable As ModelTable) As ModelTable
+        Private Shared Function CreateModelTable(ByVal dt As JSONProvider.Table, ByVal parentTable As Data.ModelTable) As Data.ModelTable
 
             Return New ModelTable(dt.TableName, parentTable)
 
@@ -196,7 +196,7 @@ Namespace Data.Runtime
 
         End Sub
 
-        Public Shared Sub Fill(ByVal dt As JSONProvider.Table, ByVal mt As ModelTable, ByVal dsValueLists As JSONProvider.Source)
+        Public Shared Sub Fill(ByVal dt As JSONProvider.Table, ByVal mt As Data.ModelTable, ByVal dsValueLists As JSONProvider.Source)
 
             Dim mr As ModelRelation
             Dim mc As ModelColumn
@@ -278,7 +278,7 @@ Namespace Data.Runtime
 
                         ' Unused rows already in the table are filled before any new row is
                         ' created.
-                        Dim newRow As ModelRow = DirectCast(If(mt._rows.GetNextUnusedRow(), mt.NewRow()), ModelRow)
+                        Dim newRow As Data.ModelRow = DirectCast(If(mt._rows.GetNextUnusedRow(), mt.NewRow()), Data.ModelRow)
 
                         ' Formal neue Row erzeugen
 
@@ -359,7 +359,7 @@ Namespace Data.Runtime
 
         End Sub
 
-        Public Shared Sub UpdateColumns(ByVal dt As JSONProvider.Table, ByVal mt As ModelTable, ByVal dsValueLists As JSONProvider.Source)
+        Public Shared Sub UpdateColumns(ByVal dt As JSONProvider.Table, ByVal mt As Data.ModelTable, ByVal dsValueLists As JSONProvider.Source)
 
             Dim valueLists As New CounterList(Of String)
 
@@ -390,7 +390,7 @@ Namespace Data.Runtime
 
         End Sub
 
-        Private Shared Sub UpdateMULColumns(ByVal dt As JSONProvider.Table, ByVal mt As ModelTable)
+        Private Shared Sub UpdateMULColumns(ByVal dt As JSONProvider.Table, ByVal mt As Data.ModelTable)
 
             For Each dc As JSONProvider.Column In dt.Columns
                 Dim mulID As String = CStr(dc.ExtendedProperties("MULId"))

@@ -17,19 +17,19 @@ Partial Public Class TableBuilder
 	Private _startRowIndex As Integer
 
 
-	Public Shared Function Convert(dtSource As DataTable, useSingleThread As Boolean) As ModelTable
+	Public Shared Function Convert(dtSource As DataTable, useSingleThread As Boolean) As Data.ModelTable
 		Return Convert(dtSource, useSingleThread, AddressOf CreateModelTable, AddressOf CreateModelColumn)
 	End Function
 
-	Public Shared Function Convert(dtSource As DataTable, useSingleThread As Boolean, tableFactory As Func(Of DataTable, ModelTable, ModelTable), columnFactory As Func(Of DataColumn, Boolean, ModelColumn)) As ModelTable
+	Public Shared Function Convert(dtSource As DataTable, useSingleThread As Boolean, tableFactory As Func(Of DataTable, Data.ModelTable, Data.ModelTable), columnFactory As Func(Of DataColumn, Boolean, ModelColumn)) As Data.ModelTable
 		Return Convert(dtSource, Nothing, useSingleThread, tableFactory, columnFactory)
 	End Function
 
-	Public Shared Function Convert(dtSource As DataTable, result As ModelTable, useSingleThread As Boolean) As ModelTable
+	Public Shared Function Convert(dtSource As DataTable, result As Data.ModelTable, useSingleThread As Boolean) As Data.ModelTable
 		Return Convert(dtSource, result, useSingleThread, AddressOf CreateModelTable, AddressOf CreateModelColumn)
 	End Function
 
-	Public Shared Function Convert(dtSource As DataTable, result As ModelTable, useSingleThread As Boolean, tableFactory As Func(Of DataTable, ModelTable, ModelTable), columnFactory As Func(Of DataColumn, Boolean, ModelColumn)) As ModelTable
+	Public Shared Function Convert(dtSource As DataTable, result As Data.ModelTable, useSingleThread As Boolean, tableFactory As Func(Of DataTable, Data.ModelTable, Data.ModelTable), columnFactory As Func(Of DataColumn, Boolean, ModelColumn)) As Data.ModelTable
 		Dim tb As New TableBuilder(dtSource, Nothing, result, tableFactory, columnFactory)
 		tb.BuildTable(useSingleThread)
 		Return tb._result
@@ -39,7 +39,7 @@ Partial Public Class TableBuilder
 	''' Null factories fall back to the defaults. Nested builders share the root's
 	''' RelationBuilderCollection, so relations anywhere in the tree link to one collection.
 	''' </summary>
-	Private Sub New(dtSource As DataTable, parent As TableBuilder, result As ModelTable, tableFactory As Func(Of DataTable, ModelTable, ModelTable), columnFactory As Func(Of DataColumn, Boolean, ModelColumn))
+	Private Sub New(dtSource As DataTable, parent As TableBuilder, result As Data.ModelTable, tableFactory As Func(Of DataTable, Data.ModelTable, Data.ModelTable), columnFactory As Func(Of DataColumn, Boolean, ModelColumn))
 		_dtSource = dtSource
 		_tableFactory = If(tableFactory, AddressOf CreateModelTable)
 		_columnFactory = If(columnFactory, AddressOf CreateModelColumn)
@@ -87,7 +87,7 @@ Partial Public Class TableBuilder
 		End If
 	End Sub
 
-	Private Sub BuildTableScheme(dt As DataTable, mt As ModelTable, builderList As Tree(Of TableBuilder, Object, Object))
+	Private Sub BuildTableScheme(dt As DataTable, mt As Data.ModelTable, builderList As Tree(Of TableBuilder, Object, Object))
 		' Relations whose child table has no child relations of its own come first, then by name,
 		' so registration order is stable.
 		For Each relation As DataRelation In (From rel As DataRelation In (From item In CType(dt.ChildRelations, IEnumerable)).Select(Function(item) CType(item, DataRelation)) Order By If(rel.ChildTable.ChildRelations.Count = 0, 0, 1), rel.RelationName).ToArray
@@ -95,7 +95,7 @@ Partial Public Class TableBuilder
 				If relation.Nested Then
 					' An existing child model table with the relation's name is reused. Passing it
 					' to the builder keeps the constructor from calling the factory again.
-					Dim childTable As ModelTable = CType(If(mt.Relations.ChildTable(relation.RelationName), _tableFactory(relation.ChildTable, mt)), ModelTable)
+					Dim childTable As Data.ModelTable = CType(If(mt.Relations.ChildTable(relation.RelationName), _tableFactory(relation.ChildTable, mt)), Data.ModelTable)
 
 					Dim builder As New TableBuilder(relation.ChildTable, Me, childTable, _tableFactory, _columnFactory)
 					BuildTableScheme(relation.ChildTable, childTable, builderList.Node(builder))
@@ -123,14 +123,14 @@ Partial Public Class TableBuilder
 			' This links the model column into every relation that uses this source column.
 			If _relationBuilderCollection.Contains(col) Then _relationBuilderCollection.Column(col) = modelColumn
 		Next
-		mt.OnColumnsCreated()
+		TryCast(mt, ModelTable)?.OnColumnsCreated()
 	End Sub
 
 	Private Shared Function CreateModelColumn(dc As DataColumn, isPKeyColumn As Boolean) As ModelColumn
 		Return GenericFactory.Factory(dc.DataType).CreateColumn(dc, Nothing, isPKeyColumn)
 	End Function
 
-	Private Shared Function CreateModelTable(dt As DataTable, parentTable As ModelTable) As ModelTable
+	Private Shared Function CreateModelTable(dt As DataTable, parentTable As Data.ModelTable) As Data.ModelTable
 		Return New ModelTable(dt.TableName, parentTable)
 	End Function
 
@@ -144,13 +144,13 @@ Partial Public Class TableBuilder
 		Fill(_dtSource.Copy, _result, _dtSource.DataSet)
 	End Sub
 
-	Public Shared Sub Fill(dt As DataTable, mt As ModelTable, dsValueLists As DataSet)
+	Public Shared Sub Fill(dt As DataTable, mt As Data.ModelTable, dsValueLists As DataSet)
 		mt.IsLoading = True
 
 		Dim parentRelations As ModelRelation = mt.Relations.NestedInRelation(mt)
 		Dim sParentColumn As String
 
-		If Not parentRelations Is Nothing Then sParentColumn = parentRelations.ChildColumn
+		If Not parentRelations Is Nothing Then sParentColumn = parentRelations.ChildColumn.Name
 
 		Dim notExistingSourcColumns As New List(Of String)
 		Dim existingMTColumns As New List(Of ModelColumn)
@@ -228,7 +228,7 @@ Partial Public Class TableBuilder
 
 				For Each dr As DataRow In rowForeach
 					' Unused rows are reused before new ones are created.
-					Dim modelRow As ModelRow = If(mt._rows.GetNextUnusedRow, mt.NewRow)
+					Dim modelRow As Data.ModelRow = If(mt._rows.GetNextUnusedRow, mt.NewRow)
 					Dim baseConstraints, constraints, secondaryConstraints As PatConstants.enumConstraints
 					' The row stays invalid until every constraint is set. If an exception occurs
 					' partway, it stays invalid.
@@ -281,7 +281,7 @@ Partial Public Class TableBuilder
 	''' Each value-list definition is first removed from the counter. It is added back only when
 	''' dsValueLists is given, and then the counter is passed to ValueLists.Update.
 	''' </summary>
-	Public Shared Sub UpdateColumns(dt As DataTable, mt As ModelTable, dsValueLists As DataSet)
+	Public Shared Sub UpdateColumns(dt As DataTable, mt As Data.ModelTable, dsValueLists As DataSet)
 		Dim definitionCounter As New CounterList(Of String)
 		UpdateMULColumns(dt, mt)
 		For Each modelColumn As ModelColumn In mt.Columns
@@ -303,7 +303,7 @@ Partial Public Class TableBuilder
 	End Sub
 
 
-	Private Shared Sub UpdateMULColumns(dt As DataTable, mt As ModelTable)
+	Private Shared Sub UpdateMULColumns(dt As DataTable, mt As Data.ModelTable)
 		For Each col As DataColumn In dt.Columns
 			' Example: column Name_EN with MULId EN and BaseColumn Name sets MULColumnName("EN") =
 			' "Name_EN" on model column Name. An empty BaseColumn points to the column itself.

@@ -93,7 +93,7 @@ Namespace Data.Serialization
         ''' --------------------------------------------------------------------------------
         Private Sub New(ByVal mt As ModelTable, ByVal isMetadataTable As Boolean, Optional ByVal isRootFormatter As Boolean = False)
 
-            Me.New(mt, isRootFormatter)
+            Me.New(CObj(mt), isRootFormatter)
             _isMetadataTable = isMetadataTable
         End Sub
 
@@ -174,7 +174,7 @@ Namespace Data.Serialization
         ' <param name="current"></param>
         ' <param name="extendedProperties"></param>
         ' ------------------------------------------------------------------------------------
-        Private Sub AppendExtendedProperties(ByVal current As Collections.ExtendedPropertiesCollection, ByVal extendedProperties As Dictionary(Of String, Object))
+        Private Sub AppendExtendedProperties(ByVal current As Global.ObroFen.Collections.ExtendedPropertiesCollection, ByVal extendedProperties As Dictionary(Of String, Object))
 
             If extendedProperties IsNot Nothing Then
                 For Each obj As KeyValuePair(Of String, Object) In extendedProperties
@@ -670,7 +670,7 @@ Namespace Data.Serialization
         ''' <param name="info"></param>
         ''' <param name="current"></param>
         ''' --------------------------------------------------------------------------------
-        Private Sub SerializeExtendedProperties(ByVal info As SerializationInfo, ByVal current As Collections.ExtendedPropertiesCollection)
+        Private Sub SerializeExtendedProperties(ByVal info As SerializationInfo, ByVal current As Global.ObroFen.Collections.ExtendedPropertiesCollection)
             Dim extendedProperties As Dictionary(Of String, Object) = current.ToDictionary
 
             If extendedProperties.Count > 0 Then
@@ -1169,7 +1169,7 @@ Namespace Data.Serialization
                 Get
                     If DataEnvironment Is Nothing Then Return Nothing
 
-                    Dim rel As ModelRelation = DataEnvironment.Relations(relationName)
+                    Dim rel As ModelRelation = DataEnvironment.Relations.Relation(relationName)
                     If rel Is Nothing AndAlso TypeOf DataEnvironment Is Specialized.Interfaces.IDataEnvironment Then
                         Dim doc As Specialized.ModelDocument = DirectCast(DataEnvironment, Specialized.Interfaces.IDataEnvironment).Document
 

@@ -59,7 +59,7 @@ Namespace Data.Specialized
         MyBase.New(document)
       End Sub
 
-      Public Sub New(name As String, document As Data.ModelDocument)
+      Public Sub New(name As String, document As Specialized.ModelDocument)
         MyBase.New(name, document)
       End Sub
 
@@ -145,7 +145,7 @@ Namespace Data.Runtime
 	End Class
 
   Public Class ModelTable
-    Inherits ObroFen.Data.ModelTable
+    Inherits ObroFen.Data.Specialized.ModelTable
 
     ''' <summary>
     ''' Will be called after table columns and relations has been loaded/created!
@@ -200,7 +200,7 @@ Namespace Data.Runtime
 	End Class
 	
 	Public Class ModelView
-		Inherits ObroFen.Data.ModelView
+		Inherits ObroFen.Data.Specialized.ModelView
 	
 		Public Sub New (name As String, table As ModelTable, Optional populateColumns As Boolean = true, Optional rowState As Global.System.Data.DataViewRowState = Global.System.Data.DataViewRowState.CurrentRows)
 			MyBase.new(name, table, populateColumns, rowState)
@@ -334,7 +334,7 @@ Namespace Data.Specialized.Server
         InitClass(document.MainDataTable, True, Nothing)
       End Sub
 
-      Public Sub New(name As String, document As Data.ModelDocument)
+      Public Sub New(name As String, document As Specialized.ModelDocument)
         MyBase.New(name, document)
         _tableKind = PatConstants.enumTableKind.UNKNOWN
         Dim predfinedKey As String = Nothing

@@ -311,10 +311,10 @@ Namespace Data.Specialized
 
         Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         Protected Overridable Sub OnPropertyChanged(Of TValue)(propertyName As String, oldValue As TValue, newValue As TValue)
-            OnPropertyChanged(New ComponentModel.PropertyChangedEventArgs(Of TValue)(propertyName, oldValue, newValue))
+            OnPropertyChanged(New Global.ObroFen.ComponentModel.PropertyChangedEventArgs(Of TValue)(propertyName, oldValue, newValue))
         End Sub
 
-        Protected Overridable Sub OnPropertyChanged(e As ComponentModel.PropertyChangedEventArgs)
+        Protected Overridable Sub OnPropertyChanged(e As Global.ObroFen.ComponentModel.PropertyChangedEventArgs)
             RaiseEvent PropertyChanged(Me, e)
         End Sub
 
@@ -550,7 +550,7 @@ Namespace Data.Specialized
         ''' thread's window, or the application dispatcher. In WinForms it returns the dispatcher of
         ''' the thread that owns the forms. Otherwise it returns Nothing.
         ''' </summary>
-        Public Shared Function GetDispatcher() As System.Windows.Threading.Dispatcher
+        Private Shared Function GetWpfDispatcher() As System.Windows.Threading.Dispatcher
             If Lib04.EventBus.Backbone._ApplicationType = enumApplicationType.Web Then
                 Return Nothing
             End If
@@ -1161,7 +1161,7 @@ Namespace Data.Specialized
                     For Each r In mt.ParentRelations
                         ' A relation is created only if a parent table and parent column of the
                         ' same names exist here.
-                        If Me.Relations(r.Name) Is Nothing Then
+                        If Me.Relations.Relation(r.Name) Is Nothing Then
                             mtParent = Me.Tables(r.ParentTable.Name)
                             If mtParent IsNot Nothing Then
                                 Dim parentColumn = mtParent.Columns(r.ParentColumn.Name)
@@ -1422,7 +1422,7 @@ Namespace Data.Specialized
                         ' Invoke at SystemIdle runs all pending work of higher priority, such as
                         ' the load itself, before the 1 ms sleep. A blocking wait on the UI thread
                         ' would stop the load from finishing.
-                        dispatcher.Invoke(Sub() System.Threading.Thread.Sleep(1), System.Windows.Threading.DispatcherPriority.SystemIdle)
+                        dispatcher.Invoke(System.Windows.Threading.DispatcherPriority.SystemIdle, New Action(Sub() System.Threading.Thread.Sleep(1)))
                     Loop
                     ' Reports whether the deadline was still ahead, not whether loading finished.
                     Return DateTime.UtcNow < timeout

@@ -199,7 +199,7 @@ Namespace Data.Specialized
 
         Protected Overrides Sub SetDefaultPropertyChangedHandler(container As ModelRowContainer)
             ' The document's handler is registered before the base handler.
-            If Me._document IsNot Nothing Then container.AddHandler(_document._rowPropertyChanged, Nothing, Nothing)
+            If Me._document IsNot Nothing Then container.AddHandler(_document._rowPropertyChanged, CType(Nothing, ModelRowBase), CType(Nothing, ModelColumn))
             MyBase.SetDefaultPropertyChangedHandler(container)
         End Sub
 

@@ -10,7 +10,7 @@ Namespace Data.Specialized
 
 		Protected Sub New(name As String, table As ModelTable)
 
-			MyBase.New(name, table, populateColumns:=False, rowState:=DataViewRowState.CurrentRows)
+			MyBase.New(name, table, populateColumns:=False, rowStateFilter:=DataViewRowState.CurrentRows)
 		End Sub
 
 		Protected Sub New(name As String, parentRow As ModelRowBase, relation As ModelRelation)

@@ -7,11 +7,11 @@ Imports ObroFen.Interfaces
 
 Namespace Data.Specialized
     Partial Public Class StatusView
-        Inherits Data.ModelView
-        Implements Interfaces.IStatusViewProviderEx
+        Inherits ModelView
+        Implements Global.ObroFen.Interfaces.IStatusViewProviderEx
 
         Partial Public Class StatusTable
-            Inherits Data.ModelTable
+            Inherits ModelTable
 
             ''' <summary>
             ''' Holds the status columns with their defaults: False for flags, Nothing for strings,
@@ -88,8 +88,8 @@ Namespace Data.Specialized
                     Dim attributes As Object() = Document.GetType().GetCustomAttributes(False)
                     If attributes IsNot Nothing Then
                         For Each attribute As Object In attributes
-                            If TypeOf attribute Is ComponentModel.ModelDocumentAttribute Then
-                                row.Context = CType(attribute, ComponentModel.ModelDocumentAttribute).Context
+                            If TypeOf attribute Is Global.ObroFen.ComponentModel.ModelDocumentAttribute Then
+                                row.Context = CType(attribute, Global.ObroFen.ComponentModel.ModelDocumentAttribute).Context
                                 ' If several matching attributes exist, the first one returned
                                 ' supplies the context.
                                 Exit For
@@ -311,7 +311,7 @@ Namespace Data.Specialized
         ''' All view properties delegate to MainRow, so they share the one row and its change
         ''' notifications.
         ''' </summary>
-        Public Property Busy As Boolean Implements Interfaces.IStatusViewProviderEx.Busy
+        Public Property Busy As Boolean Implements Global.ObroFen.Interfaces.IStatusViewProviderEx.Busy
             Get
                 Return MainRow.Busy
             End Get
@@ -320,7 +320,7 @@ Namespace Data.Specialized
             End Set
         End Property
 
-        Public Property Context As String Implements Interfaces.IStatusViewProviderEx.Context
+        Public Property Context As String Implements Global.ObroFen.Interfaces.IStatusViewProviderEx.Context
             Get
                 Return MainRow.Context
             End Get
@@ -329,7 +329,7 @@ Namespace Data.Specialized
             End Set
         End Property
 
-        Public Property CurrentCulture As String Implements Interfaces.IStatusViewProviderEx.CurrentCulture
+        Public Property CurrentCulture As String Implements Global.ObroFen.Interfaces.IStatusViewProviderEx.CurrentCulture
             Get
                 Return MainRow.CurrentCulture
             End Get
@@ -338,7 +338,7 @@ Namespace Data.Specialized
             End Set
         End Property
 
-        Public Property CurrentMULId As String Implements Interfaces.IStatusViewProviderEx.CurrentMULId
+        Public Property CurrentMULId As String Implements Global.ObroFen.Interfaces.IStatusViewProviderEx.CurrentMULId
             Get
                 Return MainRow.CurrentMULId
             End Get
@@ -347,7 +347,7 @@ Namespace Data.Specialized
             End Set
         End Property
 
-        Public Property CurrentUser As String Implements Interfaces.IStatusViewProviderEx.CurrentUser
+        Public Property CurrentUser As String Implements Global.ObroFen.Interfaces.IStatusViewProviderEx.CurrentUser
             Get
                 Return MainRow.CurrentUser
             End Get
@@ -356,7 +356,7 @@ Namespace Data.Specialized
             End Set
         End Property
 
-        Public Property DevZone As Boolean Implements Interfaces.IStatusViewProviderEx.DevZone
+        Public Property DevZone As Boolean Implements Global.ObroFen.Interfaces.IStatusViewProviderEx.DevZone
             Get
                 Return MainRow.DevZone
             End Get
@@ -368,13 +368,13 @@ Namespace Data.Specialized
         ''' <summary>
         ''' Derived from IsReadOnly; change IsReadOnly to affect it.
         ''' </summary>
-        Public ReadOnly Property IsEnabled As Boolean Implements Interfaces.IStatusViewProviderEx.IsEnabled
+        Public ReadOnly Property IsEnabled As Boolean Implements Global.ObroFen.Interfaces.IStatusViewProviderEx.IsEnabled
             Get
                 Return MainRow.IsEnabled
             End Get
         End Property
 
-        Public Property Firm As String Implements Interfaces.IStatusViewProviderEx.Firm
+        Public Property Firm As String Implements Global.ObroFen.Interfaces.IStatusViewProviderEx.Firm
             Get
                 Return MainRow.Firm
             End Get
@@ -386,13 +386,13 @@ Namespace Data.Specialized
         ''' <summary>
         ''' Derived from Busy; change Busy to affect it.
         ''' </summary>
-        Public ReadOnly Property Idle As Boolean Implements Interfaces.IStatusViewProviderEx.Idle
+        Public ReadOnly Property Idle As Boolean Implements Global.ObroFen.Interfaces.IStatusViewProviderEx.Idle
             Get
                 Return MainRow.Idle
             End Get
         End Property
 
-        Public Property IsReadOnly As Boolean Implements Interfaces.IStatusViewProviderEx.IsReadOnly
+        Public Property IsReadOnly As Boolean Implements Global.ObroFen.Interfaces.IStatusViewProviderEx.IsReadOnly
             Get
                 Return MainRow.IsReadOnly
             End Get
@@ -401,7 +401,7 @@ Namespace Data.Specialized
             End Set
         End Property
 
-        Public ReadOnly Property IsPO7Domain As Boolean Implements Interfaces.IStatusViewProviderEx.IsPO7Domain
+        Public ReadOnly Property IsPO7Domain As Boolean Implements Global.ObroFen.Interfaces.IStatusViewProviderEx.IsPO7Domain
             Get
                 Dim ctx As String = Context
                 ' Empty or missing context counts as in the domain. Only the three prefixes
@@ -412,7 +412,7 @@ Namespace Data.Specialized
             End Get
         End Property
 
-        Public Property SessionId As String Implements Interfaces.IStatusViewProviderEx.SessionId
+        Public Property SessionId As String Implements Global.ObroFen.Interfaces.IStatusViewProviderEx.SessionId
             Get
                 Return MainRow.SessionId
             End Get
@@ -421,7 +421,7 @@ Namespace Data.Specialized
             End Set
         End Property
 
-        Public Property SpellingUserDictionary As String Implements Interfaces.IStatusViewProviderEx.SpellingUserDictionary
+        Public Property SpellingUserDictionary As String Implements Global.ObroFen.Interfaces.IStatusViewProviderEx.SpellingUserDictionary
             Get
                 Return MainRow.SpellingUserDictionary
             End Get
@@ -430,7 +430,7 @@ Namespace Data.Specialized
             End Set
         End Property
 
-        Public Property WindowUsage As String Implements Interfaces.IStatusViewProviderEx.WindowUsage
+        Public Property WindowUsage As String Implements Global.ObroFen.Interfaces.IStatusViewProviderEx.WindowUsage
             Get
                 Return MainRow.WindowUsage
             End Get

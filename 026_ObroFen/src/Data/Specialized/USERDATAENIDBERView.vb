@@ -11,7 +11,7 @@ Namespace Data.Specialized
 
 Partial Public Class USERDATAENIDBERView
 
-  Inherits ObroFen.Data.ModelView
+  Inherits ModelView
 
   ''' <summary>
   ''' Names the view after the parent table when there is one, otherwise after this table. With a
@@ -309,7 +309,7 @@ Partial Public Class USERDATAENIDBERView
     ''' Picks a constructor by the kind of parent row. With no parent row, parentRelation is ignored
     ''' and the view is unparented. Any other row type falls through to the base implementation.
     ''' </summary>
-    Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+    Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As Data.ModelView
       If parentRow Is Nothing Then
         Return New USERDATAENIDBERView(Me)
       ElseIf TypeOf parentRow Is ModelRowView Then

@@ -110,8 +110,8 @@ Namespace Data.Storage
 		''' <param name="storageIndex">Индекс старой строки</param>
 		''' <returns>Индекс новой строки</returns>
 		Public Function DuplicateRow(storageIndex As Integer) As Integer
-			' A negative index names the same slot. Not (i - 1) equals -i, so -3 means slot 3.
-			If storageIndex < 0 Then storageIndex = Not storageIndex - 1
+			' A negative index names the same slot: (Not i) - 1 gives it back, so -5 means slot 3.
+			If storageIndex < 0 Then storageIndex = (Not storageIndex) - 1
 			' AddRow may grow the column buffers, so the copy must come after it. The new slot
 			' maps to the same row number as the source slot.
 			Dim result = AddRow(_rows(storageIndex))
@@ -176,7 +176,7 @@ Namespace Data.Storage
 		End Function
 
 		Public Sub RemoveRow(storageIndex As Integer)
-			If storageIndex < 0 Then storageIndex = Not storageIndex - 1
+			If storageIndex < 0 Then storageIndex = (Not storageIndex) - 1
 			' The slot is linked into the free list and its column values are cleared; it then
 			' becomes the new head.
 			_rows(storageIndex) = Not _nextFreeStorageIndex - 1

@@ -12,6 +12,7 @@ Namespace Data.Storage
 		Friend Class ExpressionStorage(Of TProperty) : Inherits Storage(Of TProperty)
 
 #Region "Declarations"
+			Private _storage As TProperty()
 			Public Sub New(capacity As Integer)
 				ReDim _storage(NormalizeCapacity(capacity) - 1)
 				_hasValues = New System.Collections.BitArray(_storage.Length)
@@ -32,7 +33,7 @@ Namespace Data.Storage
 			End Sub
 
 			Public Overrides Function GetValue(index As Integer) As TProperty
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				' Reads past the end grow the buffer instead of throwing (see CheckIndex).
 				CheckIndex(index)
 				Return _storage(index)
@@ -42,7 +43,7 @@ Namespace Data.Storage
 			''' mulId is ignored here: one value per slot serves every language.
 			''' </summary>
 			Public Overrides Function GetValue(index As Integer, mulId As String) As TProperty
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				CheckIndex(index)
 				Return _storage(index)
 			End Function
@@ -62,19 +63,19 @@ Namespace Data.Storage
 			End Function
 
 			Public Overrides Function GetValueAsObject(index As Integer) As Object
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				CheckIndex(index)
 				Return _storage(index)
 			End Function
 
 			Public Overrides Function GetValueAsObject(index As Integer, mulId As String) As Object
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				CheckIndex(index)
 				Return _storage(index)
 			End Function
 
 			Public Function HasValue(index As Integer) As Boolean
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				CheckIndex(index)
 				Return _hasValues.Item(index)
 			End Function
@@ -84,7 +85,7 @@ Namespace Data.Storage
 			End Sub
 
 			Public Overrides Sub Reset(index As Integer)
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				CheckIndex(index)
 				_storage(index) = Nothing
 				' Clearing the flag makes TryGetValue report no value until the slot is set again.
@@ -107,14 +108,14 @@ Namespace Data.Storage
 			End Sub
 
 			Public Overrides Sub SetValue(index As Integer, value As TProperty)
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				CheckIndex(index)
 				_storage(index) = value
 				_hasValues(index) = True
 			End Sub
 
 			Public Overrides Sub SetValue(index As Integer, mulId As String, value As TProperty)
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				CheckIndex(index)
 				_storage(index) = value
 				_hasValues(index) = True
@@ -124,7 +125,7 @@ Namespace Data.Storage
 			End Sub
 
 			Public Overrides Sub SetValueAsObject(index As Integer, value As Object)
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				CheckIndex(index)
 				' A value that cannot be converted leaves both the slot and its flag unchanged.
 				Try
@@ -135,7 +136,7 @@ Namespace Data.Storage
 			End Sub
 
 			Public Overrides Sub SetValueAsObject(index As Integer, mulId As String, value As Object)
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				CheckIndex(index)
 				Try
 					_storage(index) = CType(value, TProperty)
@@ -145,7 +146,7 @@ Namespace Data.Storage
 			End Sub
 
 			Public Overrides Sub StreamIn(index As Integer, value As Object)
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				CheckIndex(index)
 				Try
 					_storage(index) = CType(value, TProperty)
@@ -155,13 +156,13 @@ Namespace Data.Storage
 			End Sub
 
 			Public Overrides Function StreamOut(index As Integer) As Object
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				CheckIndex(index)
 				Return _storage(index)
 			End Function
 
 			Public Overrides Function TryGetValue(index As Integer, ByRef value As TProperty) As Boolean
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				CheckIndex(index)
 				' Only slots set since the last Reset or clearing Resize report a value. Otherwise
 				' value is left as passed in.
@@ -173,7 +174,7 @@ Namespace Data.Storage
 			End Function
 
 			Public Overrides Function TryGetValue(index As Integer, mulId As String, ByRef value As TProperty) As Boolean
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				CheckIndex(index)
 				If _hasValues(index) Then
 					value = _storage(index)
@@ -183,7 +184,7 @@ Namespace Data.Storage
 			End Function
 
 			Public Overrides Function TryGetValueAsObject(index As Integer, ByRef value As Object) As Boolean
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				CheckIndex(index)
 				If _hasValues(index) Then
 					value = _storage(index)
@@ -193,7 +194,7 @@ Namespace Data.Storage
 			End Function
 
 			Public Overrides Function TryGetValueAsObject(index As Integer, mulId As String, ByRef value As Object) As Boolean
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				CheckIndex(index)
 				If _hasValues(index) Then
 					value = _storage(index)
@@ -206,7 +207,7 @@ Namespace Data.Storage
 			''' Always succeeds, since there is no conversion that could fail.
 			''' </summary>
 			Public Overrides Function TrySetValue(index As Integer, value As TProperty) As Boolean
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				CheckIndex(index)
 				_storage(index) = value
 				_hasValues(index) = True
@@ -214,7 +215,7 @@ Namespace Data.Storage
 			End Function
 
 			Public Overrides Function TrySetValue(index As Integer, mulId As String, value As TProperty) As Boolean
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				CheckIndex(index)
 				_storage(index) = value
 				_hasValues(index) = True
@@ -222,7 +223,7 @@ Namespace Data.Storage
 			End Function
 
 			Public Overrides Function TrySetValueAsObject(index As Integer, value As Object) As Boolean
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				CheckIndex(index)
 				Try
 					_storage(index) = CType(value, TProperty)
@@ -234,7 +235,7 @@ Namespace Data.Storage
 			End Function
 
 			Public Overrides Function TrySetValueAsObject(index As Integer, mulId As String, value As Object) As Boolean
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				CheckIndex(index)
 				Try
 					_storage(index) = CType(value, TProperty)

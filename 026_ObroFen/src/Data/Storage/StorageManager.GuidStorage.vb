@@ -10,6 +10,7 @@ Namespace Data.Storage
 			Inherits Storage(Of String)
 
 #Region "Declarations"
+			Private _storage As String()
 			Public Sub New(capacity As Integer)
 				ReDim _storage(NormalizeCapacity(capacity) - 1)
 			End Sub
@@ -31,14 +32,14 @@ Namespace Data.Storage
 			End Property
 
 			Public Overrides Sub Copy(sourceIndex As Integer, destinationIndex As Integer)
-				If destinationIndex < 0 Then destinationIndex = Not destinationIndex - 1
-				If sourceIndex < 0 Then sourceIndex = Not sourceIndex - 1
+				If destinationIndex < 0 Then destinationIndex = (Not destinationIndex) - 1
+				If sourceIndex < 0 Then sourceIndex = (Not sourceIndex) - 1
 				' The id string is copied, so a duplicated row carries the same id as its source.
 				_storage(destinationIndex) = _storage(sourceIndex)
 			End Sub
 
 			Public Overrides Function [Get](index As Integer) As String
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				Dim value As String = _storage(index)
 				If String.IsNullOrEmpty(value) Then
 					' Format "N" gives 32 hex digits without hyphens. Storing the value keeps the
@@ -50,7 +51,7 @@ Namespace Data.Storage
 			End Function
 
 			Public Overrides Function [Get](index As Integer, mulId As String) As String
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				Dim value As String = _storage(index)
 				If String.IsNullOrEmpty(value) Then
 					value = Guid.NewGuid().ToString("N")
@@ -71,7 +72,7 @@ Namespace Data.Storage
 			End Function
 
 			Public Overrides Function GetValueAsObject(index As Integer) As Object
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				Dim value As String = _storage(index)
 				If String.IsNullOrEmpty(value) Then
 					value = Guid.NewGuid().ToString("N")
@@ -81,7 +82,7 @@ Namespace Data.Storage
 			End Function
 
 			Public Overrides Function GetValueAsObject(index As Integer, mulId As String) As Object
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				Dim value As String = _storage(index)
 				If String.IsNullOrEmpty(value) Then
 					value = Guid.NewGuid().ToString("N")
@@ -91,15 +92,15 @@ Namespace Data.Storage
 			End Function
 
 			Public Overrides Sub Move(sourceIndex As Integer, destinationIndex As Integer)
-				If destinationIndex < 0 Then destinationIndex = Not destinationIndex - 1
-				If sourceIndex < 0 Then sourceIndex = Not sourceIndex - 1
+				If destinationIndex < 0 Then destinationIndex = (Not destinationIndex) - 1
+				If sourceIndex < 0 Then sourceIndex = (Not sourceIndex) - 1
 				_storage(destinationIndex) = _storage(sourceIndex)
 				' The source slot is cleared, so it would generate a fresh id if reused.
 				_storage(sourceIndex) = Nothing
 			End Sub
 
 			Public Overrides Sub Reset(index As Integer)
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				' After a reset, the next read generates a new id.
 				_storage(index) = Nothing
 			End Sub
@@ -121,12 +122,12 @@ Namespace Data.Storage
 			''' read.
 			''' </summary>
 			Public Overrides Sub [Set](index As Integer, value As String)
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				_storage(index) = value
 			End Sub
 
 			Public Overrides Sub [Set](index As Integer, mulId As String, value As String)
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				_storage(index) = value
 			End Sub
 
@@ -144,7 +145,7 @@ Namespace Data.Storage
 			End Sub
 
 			Public Overrides Sub SetValueAsObject(index As Integer, value As Object)
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				Try
 					' Conversion failures are swallowed and the slot keeps its old value.
 					_storage(index) = CStr(value)
@@ -153,7 +154,7 @@ Namespace Data.Storage
 			End Sub
 
 			Public Overrides Sub SetValueAsObject(index As Integer, mulId As String, value As Object)
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				Try
 					_storage(index) = CStr(value)
 				Catch
@@ -161,7 +162,7 @@ Namespace Data.Storage
 			End Sub
 
 			Public Overrides Sub StreamIn(index As Integer, value As Object)
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				Try
 					_storage(index) = CStr(value)
 				Catch
@@ -169,7 +170,7 @@ Namespace Data.Storage
 			End Sub
 
 			Public Overrides Function StreamOut(index As Integer) As Object
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				Dim value As String = _storage(index)
 				If String.IsNullOrEmpty(value) Then
 					' Writing out also fixes the id, so a streamed row always has one.
@@ -180,7 +181,7 @@ Namespace Data.Storage
 			End Function
 
 			Public Overrides Function TryGet(index As Integer, ByRef value As String) As Boolean
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				value = _storage(index)
 				If String.IsNullOrEmpty(value) Then
 					value = Guid.NewGuid().ToString("N")
@@ -191,7 +192,7 @@ Namespace Data.Storage
 			End Function
 
 			Public Overrides Function TryGet(index As Integer, mulId As String, ByRef value As String) As Boolean
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				value = _storage(index)
 				If String.IsNullOrEmpty(value) Then
 					value = Guid.NewGuid().ToString("N")
@@ -201,7 +202,7 @@ Namespace Data.Storage
 			End Function
 
 			Public Overrides Function TryGetValueAsObject(index As Integer, ByRef value As Object) As Boolean
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				value = _storage(index)
 				If String.IsNullOrEmpty(CStr(value)) Then
 					value = Guid.NewGuid().ToString("N")
@@ -211,7 +212,7 @@ Namespace Data.Storage
 			End Function
 
 			Public Overrides Function TryGetValueAsObject(index As Integer, mulId As String, ByRef value As Object) As Boolean
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				value = _storage(index)
 				If String.IsNullOrEmpty(CStr(value)) Then
 					value = Guid.NewGuid().ToString("N")
@@ -223,14 +224,14 @@ Namespace Data.Storage
 			Public Overrides Function TrySet(index As Integer, value As String) As Boolean
 				' Unlike Set, empty values are refused here, so TrySet cannot clear a slot.
 				If String.IsNullOrEmpty(value) Then Return False
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				_storage(index) = value
 				Return True
 			End Function
 
 			Public Overrides Function TrySet(index As Integer, mulId As String, value As String) As Boolean
 				If String.IsNullOrEmpty(value) Then Return False
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				_storage(index) = value
 				Return True
 			End Function
@@ -239,14 +240,14 @@ Namespace Data.Storage
 				' Only actual strings are accepted here, while SetValueAsObject converts with
 				' CStr.
 				If Not TypeOf (value) Is String OrElse String.IsNullOrEmpty(CStr(value)) Then Return False
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				_storage(index) = CStr(value)
 				Return True
 			End Function
 
 			Public Overrides Function TrySetValueAsObject(index As Integer, mulId As String, value As Object) As Boolean
 				If Not TypeOf (value) Is String OrElse String.IsNullOrEmpty(CStr(value)) Then Return False
-				If index < 0 Then index = Not index - 1
+				If index < 0 Then index = (Not index) - 1
 				_storage(index) = CStr(value)
 				Return True
 			End Function

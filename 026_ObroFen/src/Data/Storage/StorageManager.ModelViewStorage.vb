@@ -177,7 +177,7 @@ Namespace Data.Storage
 			End Function
 
 
-			Private Shared ReadOnly _emptyStorage As New ModelViewStorage(Of TProperty)(Nothing)
+			Friend Shared ReadOnly _emptyStorage As New ModelViewStorage(Of TProperty)(Nothing)
 			Private ReadOnly _column As ModelColumn(Of TProperty)
 
 		End Class

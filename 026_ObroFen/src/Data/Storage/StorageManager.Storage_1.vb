@@ -99,6 +99,7 @@ Namespace Data.Storage
 
 #Region "Private members"
 
+			Private Shared ReadOnly _defaultValue As TProperty
 			Private Shared ReadOnly _defaultComparer As Func(Of TProperty, TProperty, Boolean) = Common.CommonFunctions.GetDefaultComparer(Of TProperty)()
 			Protected Shared ReadOnly _emptyStorage As TProperty() = New TProperty(-1) {}
 
@@ -139,20 +140,20 @@ Namespace Data.Storage
 				End Property
 
 				Public Overrides Sub Copy(sourceIndex As Integer, destinationIndex As Integer)
-					If destinationIndex < 0 Then destinationIndex = Not destinationIndex - 1
-					If sourceIndex < 0 Then sourceIndex = Not sourceIndex - 1
+					If destinationIndex < 0 Then destinationIndex = (Not destinationIndex) - 1
+					If sourceIndex < 0 Then sourceIndex = (Not sourceIndex) - 1
 					_parentRows(destinationIndex) = _parentRows(sourceIndex)
 				End Sub
 
 				Public Overrides Function GetValue(index As Integer) As TProperty
-					Dim obj As Object = _parentRows(If(index < 0, Not index - 1, index))
+					Dim obj As Object = _parentRows(If(index < 0, (Not index) - 1, index))
 					' A negative index reads the parent row's Original key, and a positive one
 					' reads its Current key. Raw keys have no versions and are returned as stored.
 					Return If(TypeOf (obj) Is ModelRowBase, CType(CType(obj, ModelRowBase)(_foreignKeyColumn, If(index < 0, DataRowVersion.Original, DataRowVersion.Current)), TProperty), CType(obj, TProperty))
 				End Function
 
 				Public Overrides Function GetValue(index As Integer, mulId As String) As TProperty
-					Dim obj As Object = _parentRows(If(index < 0, Not index - 1, index))
+					Dim obj As Object = _parentRows(If(index < 0, (Not index) - 1, index))
 					Return If(TypeOf (obj) Is ModelRowBase, CType(CType(obj, ModelRowBase)(_foreignKeyColumn, If(index < 0, DataRowVersion.Original, DataRowVersion.Current)), TProperty), CType(obj, TProperty))
 				End Function
 
@@ -173,24 +174,24 @@ Namespace Data.Storage
 				End Function
 
 				Public Overrides Function GetValueAsObject(index As Integer) As Object
-					Dim obj As Object = _parentRows(If(index < 0, Not index - 1, index))
+					Dim obj As Object = _parentRows(If(index < 0, (Not index) - 1, index))
 					Return If(TypeOf (obj) Is ModelRowBase, CType(obj, ModelRowBase)(_foreignKeyColumn, If(index < 0, DataRowVersion.Original, DataRowVersion.Current)), obj)
 				End Function
 
 				Public Overrides Function GetValueAsObject(index As Integer, mulId As String) As Object
-					Dim obj As Object = _parentRows(If(index < 0, Not index - 1, index))
+					Dim obj As Object = _parentRows(If(index < 0, (Not index) - 1, index))
 					Return If(TypeOf (obj) Is ModelRowBase, CType(obj, ModelRowBase)(_foreignKeyColumn, If(index < 0, DataRowVersion.Original, DataRowVersion.Current)), obj)
 				End Function
 
 				Public Overrides Sub Move(sourceIndex As Integer, destinationIndex As Integer)
-					If destinationIndex < 0 Then destinationIndex = Not destinationIndex - 1
-					If sourceIndex < 0 Then sourceIndex = Not sourceIndex - 1
+					If destinationIndex < 0 Then destinationIndex = (Not destinationIndex) - 1
+					If sourceIndex < 0 Then sourceIndex = (Not sourceIndex) - 1
 					_parentRows(destinationIndex) = _parentRows(sourceIndex)
 					_parentRows(sourceIndex) = Nothing
 				End Sub
 
 				Public Overrides Sub Reset(index As Integer)
-					If index < 0 Then index = Not index - 1
+					If index < 0 Then index = (Not index) - 1
 					_parentRows(index) = Nothing
 				End Sub
 
@@ -280,30 +281,30 @@ Namespace Data.Storage
 				End Sub
 
 				Public Overrides Function StreamOut(index As Integer) As Object
-					Dim obj As Object = _parentRows(If(index < 0, Not index - 1, index))
+					Dim obj As Object = _parentRows(If(index < 0, (Not index) - 1, index))
 					Return If(TypeOf (obj) Is ModelRowBase, CType(obj, ModelRowBase)(_foreignKeyColumn, If(index < 0, DataRowVersion.Original, DataRowVersion.Current)), obj)
 				End Function
 
 				Public Overrides Function TryGetValue(index As Integer, ByRef value As TProperty) As Boolean
-					Dim obj As Object = _parentRows(If(index < 0, Not index - 1, index))
+					Dim obj As Object = _parentRows(If(index < 0, (Not index) - 1, index))
 					value = If(TypeOf (obj) Is ModelRowBase, CType(CType(obj, ModelRowBase)(_foreignKeyColumn, If(index < 0, DataRowVersion.Original, DataRowVersion.Current)), TProperty), CType(obj, TProperty))
 					Return True
 				End Function
 
 				Public Overrides Function TryGetValue(index As Integer, mulId As String, ByRef value As TProperty) As Boolean
-					Dim obj As Object = _parentRows(If(index < 0, Not index - 1, index))
+					Dim obj As Object = _parentRows(If(index < 0, (Not index) - 1, index))
 					value = If(TypeOf (obj) Is ModelRowBase, CType(CType(obj, ModelRowBase)(_foreignKeyColumn, If(index < 0, DataRowVersion.Original, DataRowVersion.Current)), TProperty), CType(obj, TProperty))
 					Return True
 				End Function
 
 				Public Overrides Function TryGetValueAsObject(index As Integer, ByRef value As Object) As Boolean
-					Dim obj As Object = _parentRows(If(index < 0, Not index - 1, index))
+					Dim obj As Object = _parentRows(If(index < 0, (Not index) - 1, index))
 					value = If(TypeOf obj Is ModelRowBase, CType(obj, ModelRowBase)(_foreignKeyColumn, If(index < 0, DataRowVersion.Original, DataRowVersion.Current)), obj)
 					Return True
 				End Function
 
 				Public Overrides Function TryGetValueAsObject(index As Integer, mulId As String, ByRef value As Object) As Boolean
-					Dim obj As Object = _parentRows(If(index < 0, Not index - 1, index))
+					Dim obj As Object = _parentRows(If(index < 0, (Not index) - 1, index))
 					value = If(TypeOf obj Is ModelRowBase, CType(obj, ModelRowBase)(_foreignKeyColumn, If(index < 0, DataRowVersion.Original, DataRowVersion.Current)), obj)
 					Return True
 				End Function
@@ -367,7 +368,7 @@ Namespace Data.Storage
 
 				Private ReadOnly _foreignKeyColumn As ModelColumn(Of TProperty)
 				Private _parentRows As Object()
-				Private ReadOnly _uniqueIndex As ModelIndex
+				Private ReadOnly _uniqueIndex As Indices.UniqueIndex
 			End Class
 
 			''' <summary>
@@ -375,6 +376,7 @@ Namespace Data.Storage
 			''' </summary>
 			Private Class StorageImpl
 				Inherits Storage(Of TProperty)
+				Protected _storage As TProperty()
 				Private Sub New()
 					' Used for a throwaway storage that wraps an old array (see
 					' MULStorageImpl.SetStorage).
@@ -420,18 +422,18 @@ Namespace Data.Storage
 				End Property
 
 				Public Overrides Sub Copy(sourceIndex As Integer, destinationIndex As Integer)
-					If destinationIndex < 0 Then destinationIndex = Not destinationIndex - 1
-					If sourceIndex < 0 Then sourceIndex = Not sourceIndex - 1
+					If destinationIndex < 0 Then destinationIndex = (Not destinationIndex) - 1
+					If sourceIndex < 0 Then sourceIndex = (Not sourceIndex) - 1
 					_storage(destinationIndex) = _storage(sourceIndex)
 				End Sub
 
 				Public Overrides Function GetValue(index As Integer) As TProperty
-					If index < 0 Then index = Not index - 1
+					If index < 0 Then index = (Not index) - 1
 					Return _storage(index)
 				End Function
 
 				Public Overrides Function GetValue(index As Integer, mulId As String) As TProperty
-					If index < 0 Then index = Not index - 1
+					If index < 0 Then index = (Not index) - 1
 					Return _storage(index)
 				End Function
 
@@ -450,18 +452,18 @@ Namespace Data.Storage
 				End Function
 
 				Public Overrides Function GetValueAsObject(index As Integer) As Object
-					If index < 0 Then index = Not index - 1
+					If index < 0 Then index = (Not index) - 1
 					Return _storage(index)
 				End Function
 
 				Public Overrides Function GetValueAsObject(index As Integer, mulId As String) As Object
-					If index < 0 Then index = Not index - 1
+					If index < 0 Then index = (Not index) - 1
 					Return _storage(index)
 				End Function
 
 				Public Overrides Sub Move(sourceIndex As Integer, destinationIndex As Integer)
-					If destinationIndex < 0 Then destinationIndex = Not destinationIndex - 1
-					If sourceIndex < 0 Then sourceIndex = Not sourceIndex - 1
+					If destinationIndex < 0 Then destinationIndex = (Not destinationIndex) - 1
+					If sourceIndex < 0 Then sourceIndex = (Not sourceIndex) - 1
 					_storage(destinationIndex) = _storage(sourceIndex)
 					' The vacated source slot is cleared, so a stale value cannot appear when the
 					' slot is reused.
@@ -469,7 +471,7 @@ Namespace Data.Storage
 				End Sub
 
 				Public Overrides Sub Reset(index As Integer)
-					If index < 0 Then index = Not index - 1
+					If index < 0 Then index = (Not index) - 1
 					_storage(index) = Nothing
 				End Sub
 
@@ -485,12 +487,12 @@ Namespace Data.Storage
 				End Sub
 
 				Public Overrides Sub SetValue(index As Integer, value As TProperty)
-					If index < 0 Then index = Not index - 1
+					If index < 0 Then index = (Not index) - 1
 					_storage(index) = value
 				End Sub
 
 				Public Overrides Sub SetValue(index As Integer, mulId As String, value As TProperty)
-					If index < 0 Then index = Not index - 1
+					If index < 0 Then index = (Not index) - 1
 					_storage(index) = value
 				End Sub
 
@@ -506,7 +508,7 @@ Namespace Data.Storage
 				End Sub
 
 				Public Overrides Sub SetValueAsObject(index As Integer, value As Object)
-					If index < 0 Then index = Not index - 1
+					If index < 0 Then index = (Not index) - 1
 					Try
 						' Conversion failures are swallowed and the slot keeps its old value.
 						_storage(index) = CType(value, TProperty)
@@ -516,7 +518,7 @@ Namespace Data.Storage
 				End Sub
 
 				Public Overrides Sub SetValueAsObject(index As Integer, mulId As String, value As Object)
-					If index < 0 Then index = Not index - 1
+					If index < 0 Then index = (Not index) - 1
 					Try
 						_storage(index) = CType(value, TProperty)
 					Catch ex As Exception
@@ -525,7 +527,7 @@ Namespace Data.Storage
 				End Sub
 
 				Public Overrides Sub StreamIn(index As Integer, value As Object)
-					If index < 0 Then index = Not index - 1
+					If index < 0 Then index = (Not index) - 1
 					Try
 						_storage(index) = CType(value, TProperty)
 					Catch ex As Exception
@@ -534,48 +536,48 @@ Namespace Data.Storage
 				End Sub
 
 				Public Overrides Function StreamOut(index As Integer) As Object
-					If index < 0 Then index = Not index - 1
+					If index < 0 Then index = (Not index) - 1
 					Return _storage(index)
 				End Function
 
 				Public Overrides Function TryGetValue(index As Integer, ByRef value As TProperty) As Boolean
-					If index < 0 Then index = Not index - 1
+					If index < 0 Then index = (Not index) - 1
 					value = _storage(index)
 					Return True
 				End Function
 
 				Public Overrides Function TryGetValue(index As Integer, mulId As String, ByRef value As TProperty) As Boolean
-					If index < 0 Then index = Not index - 1
+					If index < 0 Then index = (Not index) - 1
 					value = _storage(index)
 					Return True
 				End Function
 
 				Public Overrides Function TryGetValueAsObject(index As Integer, ByRef value As Object) As Boolean
-					If index < 0 Then index = Not index - 1
+					If index < 0 Then index = (Not index) - 1
 					value = _storage(index)
 					Return True
 				End Function
 
 				Public Overrides Function TryGetValueAsObject(index As Integer, mulId As String, ByRef value As Object) As Boolean
-					If index < 0 Then index = Not index - 1
+					If index < 0 Then index = (Not index) - 1
 					value = _storage(index)
 					Return True
 				End Function
 
 				Public Overrides Function TrySetValue(index As Integer, value As TProperty) As Boolean
-					If index < 0 Then index = Not index - 1
+					If index < 0 Then index = (Not index) - 1
 					_storage(index) = value
 					Return True
 				End Function
 
 				Public Overrides Function TrySetValue(index As Integer, mulId As String, value As TProperty) As Boolean
-					If index < 0 Then index = Not index - 1
+					If index < 0 Then index = (Not index) - 1
 					_storage(index) = value
 					Return True
 				End Function
 
 				Public Overrides Function TrySetValueAsObject(index As Integer, value As Object) As Boolean
-					If index < 0 Then index = Not index - 1
+					If index < 0 Then index = (Not index) - 1
 					Try
 						_storage(index) = CType(value, TProperty)
 						Return True
@@ -585,7 +587,7 @@ Namespace Data.Storage
 				End Function
 
 				Public Overrides Function TrySetValueAsObject(index As Integer, mulId As String, value As Object) As Boolean
-					If index < 0 Then index = Not index - 1
+					If index < 0 Then index = (Not index) - 1
 					Try
 						_storage(index) = CType(value, TProperty)
 						Return True
@@ -840,7 +842,7 @@ Namespace Data.Storage
 				End Function
 
 				Public Overrides Sub Reset(index As Integer)
-					If index < 0 Then index = Not index - 1
+					If index < 0 Then index = (Not index) - 1
 					' Reset writes the custom default, not Nothing.
 					_storage(index) = _customDefaultValue
 				End Sub

@@ -166,7 +166,7 @@ Namespace Data.Validation
         Public ReadOnly RequestCollector As ObroFen.Data.Specialized.Interfaces.IRequestCollector
         Public RequestCounter As Integer = 0
 
-        Private Shared ReadOnly _knnnRequestIdentifiers As New Generic.Dictionary(Of Type, Integer)
+        Private Shared ReadOnly _knnnRequestIdentifiers As New Global.System.Collections.Generic.Dictionary(Of Type, Integer)
 
         Private Shared Function GetKNNNRequestIdentifier(documentType As Type) As Integer
 

@@ -53,7 +53,7 @@ Namespace ValueConverter.Generic
     ''' <remarks>To evaluate the content of the node the InnerText gets used. Override this method to create value from the node.</remarks>
     Protected Overridable Function Convert(ByVal serviceProvider As System.IServiceProvider, ByVal node As System.Xml.XmlNode) As TValue
       ' A missing node converts Nothing, which gives the default for TValue.
-      Return CType(node?.InnerText, TValue)
+      Return CType(CObj(node?.InnerText), TValue)
     End Function
 
     ''' <summary>

@@ -530,7 +530,7 @@ Namespace Collections.Generic.Serialization
 				Try
 
 					' Gets the lock
-					Threading.Monitor.TryEnter(_bf, lockTaken)
+					Global.System.Threading.Monitor.TryEnter(_bf, lockTaken)
 
 					' Gets a internal binary formatter or create a new one. This is for saving an object instance.
 					Dim bf As BinaryFormatter = If(lockTaken, _bf, New BinaryFormatter())
@@ -545,7 +545,7 @@ Namespace Collections.Generic.Serialization
 					ms.MaxLength = Nothing
 
 					' Release the lock
-					If lockTaken Then Threading.Monitor.Exit(_bf)
+					If lockTaken Then Global.System.Threading.Monitor.Exit(_bf)
 				End Try
 
 			End If
@@ -836,7 +836,7 @@ Namespace Collections.Generic.Serialization
 				If graph IsNot Nothing Then
 
 					' Gets the lock
-					Threading.Monitor.TryEnter(_bf, lockTaken)
+					Global.System.Threading.Monitor.TryEnter(_bf, lockTaken)
 
 					' Gets a internal binary formatter or create a new one. This is for saving an object instance.
 					Dim bf As BinaryFormatter = If(lockTaken, _bf, New BinaryFormatter())
@@ -857,7 +857,7 @@ Namespace Collections.Generic.Serialization
 
 			Finally
 				' Release the lock
-				If lockTaken Then Threading.Monitor.Exit(_bf)
+				If lockTaken Then Global.System.Threading.Monitor.Exit(_bf)
 			End Try
 		End Sub
 
@@ -1149,7 +1149,7 @@ Namespace Collections.Generic.Serialization
 			contentType = CType(
 				(CInt(contentType) And &HFFFFFF) Or
 				If(Environment.Is64BitProcess, CInt(enumContentType.is64BitProcess), 0) Or
-				If(Environment.Is64BitOperatingSystem, CInt(enumContentType.is64BitOperatingSystem), 0), enumContentType)
+				If(Environment.Is64BitOperatingSystem, CInt(enumContentType.is64BitOS), 0), enumContentType)
 
 			' write the state of data
 			WriteInteger(ms, CInt(contentType))

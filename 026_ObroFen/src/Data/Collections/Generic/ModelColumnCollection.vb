@@ -1272,7 +1272,7 @@ Partial Public NotInheritable Class ModelColumnCollection(Of TModelColumn As Mod
     ''' <summary>
     ''' Represents the columns in collection order
     ''' </summary>
-    Private ColumnBuffer() As TModelColumn
+    Friend ColumnBuffer() As TModelColumn
     ''' <summary>
     ''' Represents column column identifier
     ''' 0 )Index,Register and Unique

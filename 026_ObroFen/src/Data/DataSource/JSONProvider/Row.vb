@@ -55,7 +55,7 @@ Namespace Data.DataSource.JSONProvider
       End Get
     End Property
 
-    Public ReadOnly Property Item(column As Column) As Object
+    Default Public ReadOnly Property Item(column As Column) As Object
       Get
         If _current Is Nothing Then Return Nothing
         InitRow()
@@ -70,7 +70,7 @@ Namespace Data.DataSource.JSONProvider
     ''' <summary>
     ''' The version is ignored; there is only one set of values.
     ''' </summary>
-    Public ReadOnly Property Item(column As Column, version As DataRowVersion) As Object
+    Default Public ReadOnly Property Item(column As Column, version As DataRowVersion) As Object
       Get
         If _current Is Nothing Then Return Nothing
         InitRow()

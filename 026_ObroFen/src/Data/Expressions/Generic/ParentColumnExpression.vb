@@ -158,7 +158,7 @@ Public Class ParentColumnExpression(Of TProperty)
     Return If(ancestorRow Is Nothing, Nothing, Me.Evaluate(ancestorRow, row, storeResult))
   End Function
 
-  Private Function Evaluate(ByVal ancestorRow As ModelRow, ByVal row As ModelRow, ByVal storeResult As Boolean) As TProperty
+  Private Overloads Function Evaluate(ByVal ancestorRow As ModelRow, ByVal row As ModelRow, ByVal storeResult As Boolean) As TProperty
     ' if table has column in parent hierarchy value is copy of value otherwise is value of child nested column 
 
     Dim ancestorDV As TProperty

@@ -94,7 +94,7 @@ Public Class Index
     ''' column change the row's current value is already the new one.
     ''' </summary>
     Private _keys As New Dictionary(Of DataRow, Object())
-    Private _rowsCollection As New Tree(Of Object, ObservableCollection(Of DataRow))(True)
+    Private _rowsCollection As New Tree(Of Object, Global.ObroFen.Collections.Generic.ObservableCollection(Of DataRow))(True)
     Private _rowVersion As DataRowVersion
 
 #End Region
@@ -160,9 +160,9 @@ Public Class Index
             ' When the number of key collections differs from the column count, the overload
             ' without keys is used.
             If count = 0 OrElse count <> _columns.Length Then
-                result = CommonFunctions.GetBestfitItems(Of DataRow, ObservableCollection(Of DataRow))(_rowsCollection)
+                result = CommonFunctions.GetBestfitItems(Of DataRow, Global.ObroFen.Collections.Generic.ObservableCollection(Of DataRow))(_rowsCollection)
             Else
-                result = CommonFunctions.GetBestfitItems(Of DataRow, ObservableCollection(Of DataRow))(_rowsCollection, keyCollections)
+                result = CommonFunctions.GetBestfitItems(Of DataRow, Global.ObroFen.Collections.Generic.ObservableCollection(Of DataRow))(_rowsCollection, keyCollections)
             End If
         End SyncLock
 
@@ -185,7 +185,7 @@ Public Class Index
         Dim result As IEnumerable(Of Object())
 
         SyncLock _keys
-            result = CommonFunctions.GetKeysCollection(Of DataRow, ObservableCollection(Of DataRow))(_rowsCollection, _columns.Length, keySelector)
+            result = CommonFunctions.GetKeysCollection(Of DataRow, Global.ObroFen.Collections.Generic.ObservableCollection(Of DataRow))(_rowsCollection, _columns.Length, keySelector)
         End SyncLock
 
         Return result
@@ -195,7 +195,7 @@ Public Class Index
         Dim result As IEnumerable(Of DataRow)
 
         SyncLock _keys
-            result = CommonFunctions.GetItems(Of DataRow, ObservableCollection(Of DataRow))(_rowsCollection, keySelector)
+            result = CommonFunctions.GetItems(Of DataRow, Global.ObroFen.Collections.Generic.ObservableCollection(Of DataRow))(_rowsCollection, keySelector)
         End SyncLock
 
         Return result
@@ -230,7 +230,7 @@ Public Class Index
 
     Private Sub RegisterRow(ByVal row As DataRow, ByVal suppressRowIndexCheck As Boolean)
         Dim keys() As Object = GetKeys(row)
-        Dim collection As ObservableCollection(Of DataRow) = _rowsCollection(keys).Value
+        Dim collection As Global.ObroFen.Collections.Generic.ObservableCollection(Of DataRow) = _rowsCollection(keys).Value
         Dim count As Integer
 
         If suppressRowIndexCheck Then
@@ -249,7 +249,7 @@ Public Class Index
             While count <= upperBound
                 midIndex = (count + upperBound) \ 2
 
-                Select Case rowCollection.IndexOf(collection(midIndex))
+                Select Case rowCollection.IndexOf(collection.Item(midIndex))
                     Case rowIndex
                         ' The row is already in the bucket, so the method returns without touching
                         ' _keys.
@@ -270,8 +270,8 @@ Public Class Index
     End Sub
 
     Private Sub UnregisterRow(ByVal row As DataRow, ByVal keys() As Object)
-        Dim treeNodes As New Stack(Of Tree(Of Object, ObservableCollection(Of DataRow)))
-        Dim treeNode As Tree(Of Object, ObservableCollection(Of DataRow)) = _rowsCollection
+        Dim treeNodes As New Stack(Of Tree(Of Object, Global.ObroFen.Collections.Generic.ObservableCollection(Of DataRow)))
+        Dim treeNode As Tree(Of Object, Global.ObroFen.Collections.Generic.ObservableCollection(Of DataRow)) = _rowsCollection
         ' The row leaves _keys first, so it is forgotten even when its path is missing from the
         ' tree.
         Dim keyCount As Integer = keys.Length
@@ -293,7 +293,7 @@ Public Class Index
         Next i
 
         If treeNodes.Peek.TryGetChild(keys(keyCount - 1), treeNode) Then
-            Dim collection As ObservableCollection(Of DataRow) = treeNode.Value
+            Dim collection As Global.ObroFen.Collections.Generic.ObservableCollection(Of DataRow) = treeNode.Value
 
             'Remove row
             collection.Remove(row)
@@ -317,7 +317,7 @@ Public Class Index
 
 #Region "IndexedProperties"
 
-    Default Public ReadOnly Property Rows(ByVal keys() As Object) As ObservableCollection(Of DataRow)
+    Default Public ReadOnly Property Rows(ByVal keys() As Object) As Global.ObroFen.Collections.Generic.ObservableCollection(Of DataRow)
         Get
             ' Reads outside SyncLock _keys.
             Return _rowsCollection(keys).Value

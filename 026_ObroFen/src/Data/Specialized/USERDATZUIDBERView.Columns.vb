@@ -1,0 +1,38 @@
+Imports ObroFen.Data.Generic
+
+Namespace Data.Specialized
+
+Partial Public Class USERDATZUIDBERView
+
+  Private _USERDATZUIDBER_IDColumn As ModelColumn(Of String, String)
+  Private _USERDATZUIDBER_IDFICColumn As ModelColumn(Of String, String)
+  Private _USERDATZUIDBER_IDQMODEColumn As ModelColumn(Of String, String)
+  Private _USERDATZUIDBER_IDINFOCONDPARAMColumn As ModelColumn(Of String, String)
+  Private _USERDATZUIDBER_IDDBColumn As ModelColumn(Of String, String)
+  Private _USERDATZUIDBER_VALUEColumn As ModelColumn(Of String, String)
+  Private _USERDATZUIDBER_VALUEFICColumn As ModelColumn(Of String, String)
+  Private _USERDATZUIDBER_VALUEQMODEColumn As ModelColumn(Of String, String)
+  Private _USERDATZUIDBER_VALUEINFOCONDPARAMColumn As ModelColumn(Of String, String)
+  Private _USERDATZUIDBER_VALUEDBColumn As ModelColumn(Of String, String)
+
+  Partial Public Class USERDATZUIDBERTable
+
+    Public ReadOnly PKEYColumn As ModelColumn(Of String)
+    Public ReadOnly REFPKEYColumn As ModelColumn(Of String)
+    Public ReadOnly IDXColumn As ModelColumn(Of Integer)
+    Public ReadOnly IDColumn As ModelColumn(Of String)
+    Public ReadOnly IDFICColumn As ModelColumn(Of String)
+    Public ReadOnly IDQMODEColumn As ModelColumn(Of String)
+    Public ReadOnly IDINFOCONDPARAMColumn As ModelColumn(Of String)
+    Public ReadOnly IDDBColumn As ModelColumn(Of String)
+    Public ReadOnly VALUEColumn As ModelColumn(Of String)
+    Public ReadOnly VALUEFICColumn As ModelColumn(Of String)
+    Public ReadOnly VALUEQMODEColumn As ModelColumn(Of String)
+    Public ReadOnly VALUEINFOCONDPARAMColumn As ModelColumn(Of String)
+    Public ReadOnly VALUEDBColumn As ModelColumn(Of String)
+
+  End Class
+
+End Class
+
+End Namespace

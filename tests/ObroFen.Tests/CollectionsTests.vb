@@ -1,0 +1,56 @@
+Imports ObroFen.Collections.Generic
+Imports Xunit
+
+Public Class CollectionsTests
+
+    <Fact>
+    Public Sub RingBuffer_OverwritesOldestWhenFull()
+        Dim ring As New RingBuffer(Of Integer)(3)
+        For i = 1 To 4
+            ring.Append(i)
+        Next
+        Assert.Equal(3, ring.Count)
+        Assert.Equal({2, 3, 4}, ring.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub BalancedTree_EnumeratesInOrder()
+        Dim tree As New BalancedTree(Of Integer)()
+        For Each value In {5, 1, 9, 3, 7}
+            tree.Insert(value)
+        Next
+        Assert.Equal({1, 3, 5, 7, 9}, tree.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub Trie_StoresValuesByKeyPath()
+        Dim trie As New Trie(Of String, Integer)()
+        trie.Value(trie.IndexOf(trie.IndexOf(-1, "a"), "b")) = 42
+        Dim index = trie.TryIndexOf(trie.TryIndexOf(-1, "a"), "b")
+        Assert.NotEqual(-1, index)
+        Assert.Equal(42, trie.Value(index))
+        Assert.Equal(-1, trie.TryIndexOf(-1, "x"))
+    End Sub
+
+    <Fact>
+    Public Sub AllowNullDictionary_TakesNothingAsKey()
+        Dim dict As New AllowNullDictionary(Of String, Integer)()
+        dict(Nothing) = 1
+        dict("a") = 2
+        Assert.Equal(1, dict(Nothing))
+        Assert.True(dict.Remove(CStr(Nothing)))
+        Assert.Equal(2, dict.GetValueAt(0))
+    End Sub
+
+    <Fact>
+    Public Sub Cache_EntryExpiresAfterLease()
+        Dim cache As New ObroFen.Collections.Generic.Caching.Cache(Of String, String)(TimeSpan.FromMilliseconds(50))
+        cache.Value("k") = "v"
+        Dim value As String = Nothing
+        Assert.NotEqual(-1, cache.TryGetValue("k", value))
+        Assert.Equal("v", value)
+        Global.System.Threading.Thread.Sleep(300)
+        Assert.Equal(-1, cache.TryGetValue("k", value))
+    End Sub
+
+End Class

@@ -1,0 +1,34 @@
+Imports System.Data
+Imports ObroFen.Data
+Imports Xunit
+
+Public Class FilterTests
+
+    Private Shared Function TwoOrders() As OrderDocument
+        Dim ds = LoadTests.OrderDataSet()
+        ds.Tables("ORDER").Rows.Add("O2", "Second", 1)
+        ds.Tables("ITEM").Rows.Add("I3", "O2", "bolt")
+        ds.AcceptChanges()
+        Dim doc As New OrderDocument()
+        doc.Load(ds)
+        doc.WaitUntilLoaded()
+        Return doc
+    End Function
+
+    <Fact>
+    Public Sub RowFilter_ExistsAndCountOverChildTable()
+        Dim doc = TwoOrders()
+        Dim table = DirectCast(doc.MainTable, OrderTable)
+        Dim view As New ModelView("ORDERS", table)
+        Assert.Equal(2, view.Rows.Count)
+
+        view.RowFilter = "Exists[ITEM](TEXT = 'bolt')"
+        Assert.Equal(1, view.Rows.Count)
+        Assert.Equal("Second", DirectCast(view.Rows(0), ModelRowBase)("NAME"))
+
+        view.RowFilter = "Count[ITEM](TEXT <> '') = 2"
+        Assert.Equal(1, view.Rows.Count)
+        Assert.Equal("First", DirectCast(view.Rows(0), ModelRowBase)("NAME"))
+    End Sub
+
+End Class

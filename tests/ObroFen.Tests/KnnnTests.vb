@@ -1,0 +1,37 @@
+Imports System.Data
+Imports ObroFen.Data.KNNN
+Imports Xunit
+
+Public Class KnnnTests
+
+    <Fact>
+    Public Sub RequestBatch_BuildsSqlAndReadsResults()
+        Dim rc = KNNNRequestCollectorFactory.CreateRequestCollector("F1", 7)
+        Dim tableId = rc.AddTable("CUSTOMER", Nothing, "ACTIVE = 1", False,
+                                  New FieldDefinition("ID"), New FieldDefinition("NAME"))
+        Assert.True(tableId >= 0)
+        Dim r1 = rc.AddRequest(tableId, "K1")
+        Dim r2 = rc.AddRequest(tableId, "K2")
+        Assert.NotEqual(r1, r2)
+        rc.Seal()
+
+        Dim sql = String.Join(vbLf, rc.GetUnionExpressions())
+        ' Table and alias stay placeholders ({T:..}, {A:..}) for the database layer to fill.
+        Assert.Contains("Select {A:CUSTOMER}.ID, {A:CUSTOMER}.NAME, 0", sql)
+        Assert.Contains("From {T:CUSTOMER}", sql)
+        Assert.Contains("Where (PKEY In ('K1', 'K2')) And (ACTIVE = 1)", sql)
+
+        ' What the database answers: key, fields, and the table index last.
+        Dim answer As New DataTable()
+        answer.Columns.Add("ID", GetType(String))
+        answer.Columns.Add("NAME", GetType(String))
+        answer.Columns.Add("TI", GetType(Integer))
+        answer.Rows.Add("K1", "Alice", 0)
+        rc.Write(answer.CreateDataReader())
+
+        Dim found = rc.ItemArray(tableId, "K1")
+        Assert.NotNull(found)
+        Assert.Contains("Alice", found.Select(Function(v) CStr(If(v, "").ToString())))
+    End Sub
+
+End Class

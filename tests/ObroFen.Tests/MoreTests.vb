@@ -1,0 +1,72 @@
+Imports ObroFen.Common
+Imports ObroFen.Data
+Imports ObroFen.Data.Generic
+Imports Xunit
+
+Public Class MoreTests
+
+    Private Shared Function LoadedDocument() As OrderDocument
+        Dim doc As New OrderDocument()
+        doc.Load(LoadTests.OrderDataSet())
+        doc.WaitUntilLoaded()
+        Return doc
+    End Function
+
+    <Fact>
+    Public Sub BinaryFormatter_RoundTripsDocument()
+        Dim bytes = ObroFen.Data.Serialization.BinaryFormatter.ToArray(LoadedDocument())
+        Dim copy = DirectCast(ObroFen.Data.Serialization.BinaryFormatter.Deserialize(bytes), OrderDocument)
+        copy.WaitUntilLoaded()
+        Dim table = DirectCast(copy.MainTable, OrderTable)
+        Assert.Equal("First", DirectCast(table.Rows(0), ModelRow)(table.NAMEColumn))
+        Assert.Equal(2, table.Items.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub TwoTypeColumn_ConvertsBothWays()
+        Dim doc = LoadedDocument()
+        Dim table = DirectCast(doc.MainTable, OrderTable)
+        Dim view As New ModelView("FLAGS", table, False)
+        Dim flag As New ModelColumn(Of Boolean, String)("FLAG", table.NAMEColumn, New ObroFen.ValueConverter.StringBooleanConverter(), False)
+        view.Columns.Add(flag)
+        Dim row = DirectCast(table.Rows(0), ModelRow)
+        row(table.NAMEColumn) = "1"
+        Dim viewRow = DirectCast(view.Rows(0), ModelRowBase)
+        Assert.Equal(True, viewRow(flag))
+        viewRow(flag) = False
+        Assert.NotEqual("1", row(table.NAMEColumn))
+    End Sub
+
+    Private Class Listener
+        Public Calls As Integer
+        Public Sub OnEvent(sender As Object, e As EventArgs)
+            Calls += 1
+        End Sub
+    End Class
+
+    Public Event Something As EventHandler
+
+    <Fact>
+    Public Sub WeakEventManager_LetsListenerGo()
+        Dim weakListener = Subscribe()
+        For i = 1 To 3
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
+        Next
+        Assert.False(weakListener.IsAlive)
+        ' The wrapper finds its handler gone and unhooks itself lazily.
+        RaiseEvent Something(Me, EventArgs.Empty)
+        RaiseEvent Something(Me, EventArgs.Empty)
+    End Sub
+
+    <Global.System.Runtime.CompilerServices.MethodImpl(Global.System.Runtime.CompilerServices.MethodImplOptions.NoInlining)>
+    Private Function Subscribe() As WeakReference
+        Dim l As New Listener()
+        Dim manager As New WeakEventManager()
+        Assert.True(manager.AddHandler(Me, "Something", New EventHandler(AddressOf l.OnEvent)))
+        RaiseEvent Something(Me, EventArgs.Empty)
+        Assert.Equal(1, l.Calls)
+        Return New WeakReference(l)
+    End Function
+
+End Class
