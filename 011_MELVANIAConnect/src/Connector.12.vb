@@ -71,7 +71,7 @@ Partial Public Class Connector
   End Function
 
   Public Async Function GetDoveItemsByCaseAsync(id As String) As Task(Of DataSet)
-    Return Await GetReferencedItemsAsync("P6.DOVE", New DataSet().AddFilterInfo("P6_DOVEUZ_EXACT",
+    Return Await GetReferencedItemsAsync("P6.DOVE", Lib02.DataFacadeRequest.AddFilterInfo(New DataSet(), "P6_DOVEUZ_EXACT",
                                                                               "A",
                                                                               id,
                                                                               True
@@ -79,7 +79,7 @@ Partial Public Class Connector
   End Function
 
   Public Async Function GetDoveItemsByPersonAsync(id As String) As Task(Of DataSet)
-    Return Await GetReferencedItemsAsync("P6.DOVE", New DataSet().AddFilterInfo("P6_DOVEADRS_EXACT",
+    Return Await GetReferencedItemsAsync("P6.DOVE", Lib02.DataFacadeRequest.AddFilterInfo(New DataSet(), "P6_DOVEADRS_EXACT",
                                                                                "A",
                                                                                id,
                                                                                True

@@ -19,7 +19,6 @@ Imports Lib02.Communication
 Imports Lib02.Communication.ThinClient
 Imports Lib02.Communication.Transaction
 
-Imports PatConstants = Lib02.Constants
 
 Partial Public Class Connector
   Implements IConnector
@@ -57,7 +56,7 @@ Partial Public Class Connector
 
   Friend Async Function DeleteDocumentAsync(serverDocument As ServerDocument) As Task
     ' This overload cannot be cancelled.
-    Await DeleteDocumentAsync(serverDocument, Threading.CancellationToken.None)
+    Await DeleteDocumentAsync(serverDocument, Global.System.Threading.CancellationToken.None)
   End Function
 
   Friend Async Function DeleteDocumentAsync(serverDocument As ServerDocument, ct As CancellationToken) As Task
@@ -68,7 +67,7 @@ Partial Public Class Connector
   Public Async Function GetTextMiningResultsAsync(request As MiningRequest, ct As CancellationToken) As Task(Of MELVANIA.Data.Mining.MiningResultCollection)
 
     ' An invalid request yields an empty result without querying the server.
-    If Not CheckMiningRequest(request) Then Return Mining.MiningResultCollection.Empty
+    If Not CheckMiningRequest(request) Then Return MELVANIA.Data.Mining.MiningResultCollection.Empty
 
     Dim resp = Await DoQueryAsync(request, ct)
     Return GetTextMiningResults(request, resp, Nothing, ct)
@@ -76,7 +75,7 @@ Partial Public Class Connector
   End Function
 
   Public Async Function DeleteDocumentAsync(context As String, id As String) As Task
-    Await DeleteDocumentAsync(context, id, Threading.CancellationToken.None)
+    Await DeleteDocumentAsync(context, id, Global.System.Threading.CancellationToken.None)
   End Function
 
   Public Async Function DeleteDocumentAsync(context As String, id As String, ct As CancellationToken) As Task
@@ -94,7 +93,7 @@ Partial Public Class Connector
     Using reqToken = New RequestCancellationToken(Me.Connection, ct)
       ' The blocking delete runs on a thread pool thread; the request token ties ct to this
       ' connection request.
-      ServerResponseValidation(Await Task.Run(Function() Connection.DeleteDocument(context, id, reqToken)), ct)
+      ServerResponseValidation(Await Task.Run(Function() Connection.DeleteDocument(context, id, requestToken:=reqToken)), ct)
     End Using
 
   End Function
@@ -112,7 +111,7 @@ Partial Public Class Connector
   End Function
 
   Public Async Function DeleteDocumentAsync(doc As Data.IDocument) As Task
-    Await DeleteDocumentAsync(doc, Threading.CancellationToken.None)
+    Await DeleteDocumentAsync(doc, Global.System.Threading.CancellationToken.None)
   End Function
 
   Public Async Function DeleteDocumentAsync(doc As Data.IDocument, ct As CancellationToken) As Task

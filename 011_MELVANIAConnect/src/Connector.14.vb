@@ -107,7 +107,7 @@ Partial Public Class Connector
     ''' The task will complete successfully with true if the document is imported successfully
     ''' </summary>
     ''' <param name="doc">The document to import along with document data</param>
-    Public Async Function ImportFileAsync(doc As P6.DOVE.IDocument) As Task(Of Boolean)
+    Public Async Function ImportFileAsync(doc As MELVANIA.Data.P6.DOVE.IDocument) As Task(Of Boolean)
 
         Return Await Me.ImportFileAsync(doc, CancellationToken.None)
 
@@ -120,7 +120,7 @@ Partial Public Class Connector
     ''' The task will complete successfully with true if the document is imported successfully
     ''' </summary>
     ''' <param name="doc">The document to import along with document data</param>
-    Public Async Function ImportFileAsync(doc As P6.DOVE.IDocument, ct As CancellationToken) As Task(Of Boolean)
+    Public Async Function ImportFileAsync(doc As MELVANIA.Data.P6.DOVE.IDocument, ct As CancellationToken) As Task(Of Boolean)
 
         ' Each call through this overload gets a new GUID, so retries never share a
         ' transaction id. Callers that need the same id must use the overload that takes one.
@@ -151,7 +151,7 @@ Partial Public Class Connector
     ''' <param name="doc">The document.</param>
     ''' <param name="transactionId">The transaction identifier.</param>
     ''' <param name="ct">The ct.</param>
-    Public Async Function ImportFileAsync(doc As P6.DOVE.IDocument, transactionId As String, ct As CancellationToken) As Task(Of Boolean)
+    Public Async Function ImportFileAsync(doc As MELVANIA.Data.P6.DOVE.IDocument, transactionId As String, ct As CancellationToken) As Task(Of Boolean)
 
         Return Await Me.ImportFileAsync(doc, Nothing, transactionId, ct)
 

@@ -56,14 +56,14 @@ Partial Public Class Connector
 
       ' The linked request token lets the caller's token cancel the server call. It is disposed
       ' once the call returns, so post-processing below runs without it.
-      Using requestToken As New RequestCancellationToken(DirectCast(Connection, ThinClient.RequestToken), cancellationToken)
+      Using requestToken As New RequestCancellationToken(CType(Connection, ThinClient.RequestToken), cancellationToken)
 
          response =
             Await Task.Run(Of ServerResponse)(
                Function()
                   ' Only row 0 of the main table is sent, so the data must hold at least one
                   ' row; an empty table throws here.
-                  Return Connection.CreateDocument(document.Context, document.Data.MainTable.Rows(0), transactionId, False, ServerResponse.enumCardinality.One, CType(requestToken, ThinClient.RequestToken))
+                  Return Connection.CreateDocument(document.Context, document.Data.MainTable.Rows(0), transactionId, False, ServerResponse.enumCardinality.single, CType(requestToken, ThinClient.RequestToken))
                End Function, cancellationToken)
 
       End Using
@@ -93,7 +93,7 @@ Partial Public Class Connector
 
       Dim miningResults As MiningResultCollection
 
-      Using New RequestCancellationToken(DirectCast(Connection, ThinClient.RequestToken), ct)
+      Using New RequestCancellationToken(CType(Connection, ThinClient.RequestToken), ct)
 
          ' Step 1: find matching concepts
          response = Await Task.Run(Function()

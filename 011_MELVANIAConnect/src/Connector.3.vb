@@ -223,19 +223,19 @@ Partial Public Class Connector
         RemoveHandler connection.ConnectionFaulted, AddressOf ThinClientConnectionFaultedEventHandler
     End Sub
 
-    Private Sub ThinClientConnectionOpeningEventHandler(thread As Threading.Thread)
+    Private Sub ThinClientConnectionOpeningEventHandler(thread As Global.System.Threading.Thread)
         InvokeConnectionStateChangedCallback(ConnectionState.Connecting)
     End Sub
 
-    Private Sub ThinClientConnectionOpenedEventHandler(thread As Threading.Thread)
+    Private Sub ThinClientConnectionOpenedEventHandler(thread As Global.System.Threading.Thread)
         InvokeConnectionStateChangedCallback(ConnectionState.Connected)
     End Sub
 
-    Private Sub ThinClientConnectionClosingEventHandler(thread As Threading.Thread)
+    Private Sub ThinClientConnectionClosingEventHandler(thread As Global.System.Threading.Thread)
         InvokeConnectionStateChangedCallback(ConnectionState.Disconnecting)
     End Sub
 
-    Private Sub ThinClientConnectionClosedEventHandler(thread As Threading.Thread)
+    Private Sub ThinClientConnectionClosedEventHandler(thread As Global.System.Threading.Thread)
         InvokeConnectionStateChangedCallback(ConnectionState.Disconnected)
     End Sub
 
@@ -377,7 +377,7 @@ Partial Public Class Connector
     End Function
 
     ''' <exception cref="InvalidConnectionDataException"></exception>
-    Public Overridable Sub Connect()
+    Public Overridable Sub Connect() Implements IConnector.Connect
         ' A connection already in place is kept. Call Disconnect first to connect with other data.
         If _connection IsNot Nothing Then Return
         Dim connectionDataResult = ValidateConnectionData(ConnectionData)
@@ -439,7 +439,7 @@ Partial Public Class Connector
         Lib02.Communication.IO.ResourceProvider.DefaultLAN(ConnectionData.Identity.Source) = lan
     End Sub
 
-    Public Overridable Sub Disconnect()
+    Public Overridable Sub Disconnect() Implements IConnector.Disconnect
         If _connection Is Nothing Then Return
         InvokeConnectionStateChangedCallback(ConnectionState.Disconnecting)
 
@@ -530,10 +530,10 @@ Partial Public Class Connector
     End Function
 
     Friend Function ServerResponseValidation(response As Lib02.Communication.ServerResponse) As Lib02.Communication.ServerResponse
-        Return ServerResponseValidation(response, Threading.CancellationToken.None)
+        Return ServerResponseValidation(response, Global.System.Threading.CancellationToken.None)
     End Function
 
-    Friend Function ServerResponseValidation(response As Lib02.Communication.ServerResponse, ct As Threading.CancellationToken) As Lib02.Communication.ServerResponse
+    Friend Function ServerResponseValidation(response As Lib02.Communication.ServerResponse, ct As Global.System.Threading.CancellationToken) As Lib02.Communication.ServerResponse
         ' For a Nothing response the comparison yields Nothing, which If treats as False, so
         ' Nothing is returned without an exception. Cancellation is checked only after the error
         ' code.
@@ -650,7 +650,7 @@ Partial Public Class Connector
                                          pkey,
                                          transactionId,
                                          False,
-                                         Lib02.Communication.ServerResponse.enumCardinality.ReturnAllRecords,
+                                         Lib02.Communication.ServerResponse.enumCardinality.multi,
                                          False,
                                          False,
                                          True,

@@ -221,7 +221,7 @@ Partial Public Class Connector
     ''' Baut die Verbindung zum Server auf, sofern noch keine besteht
     ''' </summary>
     ''' <param name="cancellationToken">Token zum Abbrechen des Verbindungsaufbaus</param>
-    Public Overridable Async Function ConnectAsync(cancellationToken As CancellationToken) As Task
+    Public Overridable Async Function ConnectAsync(cancellationToken As CancellationToken) As Task Implements IConnector.ConnectAsync
         ' Does nothing when a connection already exists.
         If _connection Is Nothing Then
             Dim validationResult As IConnectionDataResult = ValidateConnectionData(ConnectionData)
@@ -261,7 +261,7 @@ Partial Public Class Connector
     ''' <summary>
     ''' Trennt die bestehende Verbindung zum Server
     ''' </summary>
-    Public Overridable Async Function DisconnectAsync() As Task
+    Public Overridable Async Function DisconnectAsync() As Task Implements IConnector.DisconnectAsync
         If _connection IsNot Nothing Then
             InvokeConnectionStateChangedCallback(ConnectionState.Disconnecting)
 

@@ -4,7 +4,7 @@ Partial Public Class Connector
   Implements System.IDisposable, MELVANIA.Connect.IConnector, INotifyPropertyChanged
 
 
-  Public Async Function GetAllK562ItemsAsync(ct As Threading.CancellationToken) As Task(Of System.Data.DataSet)
+  Public Async Function GetAllK562ItemsAsync(ct As Global.System.Threading.CancellationToken) As Task(Of System.Data.DataSet)
     Return Await GetAllInfiItemsAsync("P6.K562", ct)
   End Function
 
@@ -13,7 +13,7 @@ Partial Public Class Connector
   ''' Tries to create the document with the import parameters first, then falls back to a request
   ''' without them. The response always ends in post-processing with the import data and path.
   ''' </summary>
-  Public Async Function NewDocumentAsync(importArgs As MELVANIA.Connect.File.ImportArguments, cancellationToken As Threading.CancellationToken) As Task(Of MELVANIA.Data.IDataDocument) Implements IConnector.NewDocumentAsync
+  Public Async Function NewDocumentAsync(importArgs As MELVANIA.Connect.File.ImportArguments, cancellationToken As Global.System.Threading.CancellationToken) As Task(Of MELVANIA.Data.IDataDocument) Implements IImportConnector.NewDocumentAsync
     If importArgs Is Nothing Then Throw New ArgumentNullException("importArgs")
     Dim response As Lib02.Communication.ServerResponse = Nothing
     Dim tmpSerParameterCollection = importArgs.ToServerParameterCollection()
@@ -36,33 +36,33 @@ Partial Public Class Connector
   End Function
 
   Public Async Function GetAllK566ItemsAsync() As Task(Of System.Data.DataSet)
-    Return Await GetAllK566ItemsAsync(Threading.CancellationToken.None)
+    Return Await GetAllK566ItemsAsync(Global.System.Threading.CancellationToken.None)
   End Function
 
-  Public Async Function GetAllK566ItemsAsync(ct As Threading.CancellationToken) As Task(Of System.Data.DataSet)
+  Public Async Function GetAllK566ItemsAsync(ct As Global.System.Threading.CancellationToken) As Task(Of System.Data.DataSet)
     ' Overloads without a number pass 0.
     Return Await GetAllK566ItemsAsync(0, ct)
   End Function
 
   Public Async Function GetAllK566ItemsAsync(number As Integer) As Task(Of System.Data.DataSet)
-    Return Await GetAllK566ItemsAsync(number, Threading.CancellationToken.None)
+    Return Await GetAllK566ItemsAsync(number, Global.System.Threading.CancellationToken.None)
   End Function
 
-  Public Async Function GetAllK566ItemsAsync(number As Integer, ct As Threading.CancellationToken) As Task(Of System.Data.DataSet)
+  Public Async Function GetAllK566ItemsAsync(number As Integer, ct As Global.System.Threading.CancellationToken) As Task(Of System.Data.DataSet)
     Return Await GetAllInfiItemsAsync(MELVANIA.Connect.Contextual.P6.Context.GetContext("K566"), number, ct)
   End Function
 
   Public Async Function GetAdrsItemAsync(id As String) As Task(Of System.Data.DataSet)
-    Return Await GetAdrsItemAsync(id, Threading.CancellationToken.None)
+    Return Await GetAdrsItemAsync(id, Global.System.Threading.CancellationToken.None)
   End Function
 
-  Public Async Function GetAdrsItemAsync(id As String, ct As Threading.CancellationToken) As Task(Of System.Data.DataSet)
+  Public Async Function GetAdrsItemAsync(id As String, ct As Global.System.Threading.CancellationToken) As Task(Of System.Data.DataSet)
     ' Overloads without a transaction id pass an empty string.
     Return Await GetAdrsItemAsync(id, String.Empty, ct)
   End Function
 
   Public Async Function GetAdrsItemAsync(id As String, transactionId As String) As Task(Of System.Data.DataSet)
-    Return Await GetAdrsItemAsync(id, transactionId, Threading.CancellationToken.None)
+    Return Await GetAdrsItemAsync(id, transactionId, Global.System.Threading.CancellationToken.None)
   End Function
 
 

@@ -44,15 +44,15 @@ Partial Public Class Connector
 
       If dataTable IsNot Nothing Then
 
-        Dim idColumn As DataColumn = DataTableExtensions.GetIdColumnByColumnFunction(dataTable)
-        Dim valueColumn As DataColumn = DataTableExtensions.GetValueColumnByColumnFunction(dataTable)
+        Dim idColumn As DataColumn = MELVANIA.Data.DataTableExtensions.GetIdColumnByColumnFunction(dataTable)
+        Dim valueColumn As DataColumn = MELVANIA.Data.DataTableExtensions.GetValueColumnByColumnFunction(dataTable)
 
         Dim result As New SearchResultCollection(Of TSearchResult)()
 
         For Each dataRow As DataRow In dataTable.Rows
 
-          Dim id As Object = DataRowExtensions.TryGetStringValue(dataRow, idColumn)
-          Dim value As Object = DataRowExtensions.TryGetStringValue(dataRow, valueColumn)
+          Dim id As Object = MELVANIA.Data.DataRowExtensions.TryGetStringValue(dataRow, idColumn)
+          Dim value As Object = MELVANIA.Data.DataRowExtensions.TryGetStringValue(dataRow, valueColumn)
 
           Dim searchResult As TSearchResult = searchResultFactory(searchRequest.Context, CType(id, String), CType(value, String))
           ' The id and value columns are passed so they are left out of the extended properties,

@@ -160,7 +160,7 @@ Partial Public Class Connector
             If mainRow.IsNull("VERBDATEI") Then
                 mainRow("VERBDATEI") = System.IO.Path.GetFileName(path)
             Else
-                Dim fileName = Convert.ToString(mainRow("VERBDATEI"))
+                Dim fileName = Global.System.Convert.ToString(mainRow("VERBDATEI"))
 
                 If String.IsNullOrEmpty(System.IO.Path.GetExtension(fileName)) Then
                     mainRow("VERBDATEI") = fileName & System.IO.Path.GetExtension(path)
@@ -251,7 +251,7 @@ Partial Public Class Connector
     ''' document without a main row throws ImportException listing which parts were present.
     ''' </summary>
     Private Sub NewDocumentWorkaround6195(dataDocument As Data.IDataDocument, fileName As String)
-        If Connect.File.FileHandler.IsCmisDocument(dataDocument.Data) Then
+        If MELVANIA.Connect.File.FileHandler.IsCmisDocument(dataDocument.Data) Then
             Dim cmisData = dataDocument.Data.MainTable
 
             If cmisData?.Rows?.Count > 0 Then
@@ -325,7 +325,7 @@ Partial Public Class Connector
     ''' </summary>
     Protected Function ExistsDocumentCore(ByVal context As String, ByVal id As String) As Boolean
 
-        Dim response As Lib02.Communication.ServerResponse = Connection.GetDocument(context, id, Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing)
+        Dim response As Lib02.Communication.ServerResponse = Connection.GetDocument(context, id, CType(Nothing, String), Nothing, Nothing, Nothing, Nothing, True, Nothing)
 
         Select Case response.ServerErrorCode
             Case PatConstants.enumReturnCode.SERVER_SKEYNOTFOUND

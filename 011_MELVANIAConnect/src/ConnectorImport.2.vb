@@ -78,7 +78,7 @@ Partial Public Class Connector
 
   Public Async Function ImportFileAsync(
     ByVal importArgs As ImportArguments) _
-    As Task(Of Boolean) Implements IConnector.ImportFileAsync
+    As Task(Of Boolean) Implements IImportConnector.ImportFileAsync
 
     ' Imports started this way cannot be cancelled.
     Return Await ImportFileAsync(importArgs, System.Threading.CancellationToken.None)
@@ -88,7 +88,7 @@ Partial Public Class Connector
   Public Async Function ImportFileAsync(
     ByVal importArgs As ImportArguments,
     ByVal ct As System.Threading.CancellationToken) _
-    As Task(Of Boolean) Implements IConnector.ImportFileAsync
+    As Task(Of Boolean) Implements IImportConnector.ImportFileAsync
 
     ' Each call without a transaction id gets a new Guid as its transaction id.
     Return Await ImportFileAsync(importArgs, Guid.NewGuid().ToString(), ct)
@@ -98,7 +98,7 @@ Partial Public Class Connector
       ByVal importArgs As ImportArguments,
     transactionId As String,
     ByVal ct As System.Threading.CancellationToken) _
-    As Task(Of Boolean) Implements IConnector.ImportFileAsync
+    As Task(Of Boolean) Implements IImportConnector.ImportFileAsync
 
 
     Dim doc As IDataDocument

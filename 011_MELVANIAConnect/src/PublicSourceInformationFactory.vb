@@ -36,7 +36,7 @@ Public NotInheritable Class PublicSourceInformationFactory
         Dim identity As New Lib02.Security.Identity(source, String.Empty, String.Empty, PatConstants.enumCryptoMode.PatCom02)
         ' This runs on the caller's thread in both paths, so the connection takes the caller's UI
         ' culture even when the request runs through Task.Run.
-        Return ThinClient.CreateInstance(address, identity, Thread.CurrentThread.CurrentUICulture.ToString(), ThinClient.enumExecutableType.Unknown, Nothing, Nothing, Nothing, True, Nothing, 5)
+        Return ThinClient.CreateInstance(address, identity, Thread.CurrentThread.CurrentUICulture.ToString(), ThinClient.enumExecutableType.other, Nothing, Nothing, Nothing, True, Nothing, 5)
     End Function
 
     Private Function GetPublicSourceInformationCore(ByVal address As String, ByVal source As String) As ThinClient.PublicFirmInfos

@@ -23,13 +23,13 @@ Public Class SearchResult
     <Obsolete("06.05.2022 jdo: Use MELVANIA.Connect.Searching.ISearchResultExtensions instead!")>
     Public Function IsExtensionFieldNullOrEmpty(key As String) As Boolean
         ' Forwards to the extension method, passing this instance.
-        Return Searching.ISearchResultExtensions.IsExtensionFieldNullOrEmpty(Me, key)
+        Return Searching.ISearchResultExtensions.ISearchResultExtensions.IsExtensionFieldNullOrEmpty(Me, key)
     End Function
 
     <Obsolete("06.05.2022 jdo: Use MELVANIA.Connect.Searching.ISearchResultExtensions instead!")>
     Public Function TryGetExtensionField(key As String, ByRef result As Searching.ExtendedSearchResultProperty, _
                                          Optional checkIsNullOrEmpty As Boolean = False) As Boolean
-        Return Searching.ISearchResultExtensions.TryGetExtensionField(Me, key, result, checkIsNullOrEmpty)
+        Return Searching.ISearchResultExtensions.ISearchResultExtensions.TryGetExtensionField(Me, key, result, checkIsNullOrEmpty)
     End Function
 
     ''' <summary>

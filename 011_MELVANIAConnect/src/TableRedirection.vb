@@ -37,7 +37,7 @@ Public Class TableRedirection
 
         Dim sd As QueryDescriptor = CreateTableRedirectionQuery(source)
 
-        Dim tbrdResponse As ServerResponse = serverConnection.DoQuery(sd, Nothing)
+        Dim tbrdResponse As ServerResponse = serverConnection.DoQuery(sd, requestToken:=Nothing)
 
         ' The synchronous path passes CancellationToken.None, so every group in the response
         ' is added.
@@ -133,7 +133,7 @@ Public Class TableRedirection
     ''' </summary>
     Public Async Function GetTableRedirectionsAsync(
         ByVal connector As IConnector,
-        ByVal cancellationToken As CancellationToken) As Task(Of IReadOnlyList(Of ITableRedirectionInformation))
+        ByVal cancellationToken As CancellationToken) As Task(Of IReadOnlyList(Of ITableRedirectionInformation)) Implements ITableRedirection.GetTableRedirectionsAsync
 
         Dim tableRedirections As List(Of ITableRedirectionInformation) = New List(Of ITableRedirectionInformation)
 
@@ -153,7 +153,7 @@ Public Class TableRedirection
             Return tableRedirections
         End If
 
-        Dim tableRedirectionResponse As ServerResponse = Await Task.Run(Function() serverConnection.DoQuery(sd, Nothing))
+        Dim tableRedirectionResponse As ServerResponse = Await Task.Run(Function() serverConnection.DoQuery(sd, requestToken:=Nothing))
 
         If cancellationToken.IsCancellationRequested Then
             Return tableRedirections

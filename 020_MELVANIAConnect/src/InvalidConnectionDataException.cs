@@ -10,7 +10,7 @@ namespace MELVANIA.Connect
         /// specific reason.
         /// </summary>
         protected InvalidConnectionDataException(string invalidPropertyName, string message)
-            : base(Resources.strInvalidConnectionData + " " + message)
+            : base(Properties.Resources.strInvalidConnectionData + " " + message)
         {
             // Names the identity property that failed, so callers can point the user at the right
             // field.
@@ -22,17 +22,17 @@ namespace MELVANIA.Connect
 
     public class PasswordNullException : InvalidConnectionDataException
     {
-        public PasswordNullException() : base(nameof(IIdentity.Password), Resources.strPasswordWasNotSet)
+        public PasswordNullException() : base(nameof(IIdentity.Password), Properties.Resources.strPasswordWasNotSet)
         { }
     }
     public class SourceNullException : InvalidConnectionDataException
     {
-        public SourceNullException() : base(nameof(IIdentity.Source), Resources.strSourceMayNotBeEmpty)
+        public SourceNullException() : base(nameof(IIdentity.Source), Properties.Resources.strSourceMayNotBeEmpty)
         { }
     }
     public class UserNullException : InvalidConnectionDataException
     {
-        public UserNullException() : base(nameof(IIdentity.User), Resources.strUserMayNotBeEmpty)
+        public UserNullException() : base(nameof(IIdentity.User), Properties.Resources.strUserMayNotBeEmpty)
         { }
     }
 }

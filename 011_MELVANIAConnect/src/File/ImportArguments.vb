@@ -56,9 +56,11 @@ Namespace File
         End Sub
 #End Region
 
-        Friend Property Source As String
+        Friend Property Source As String Implements IDataDocument.Source
 
-        Friend Property ImportPkey As String
+        Friend Property ImportPkey As String Implements IDataDocument.Id
+
+        Public Property Description As String Implements IDataDocument.Description
 
         Public Property Context As String Implements IDataDocument.Context
 

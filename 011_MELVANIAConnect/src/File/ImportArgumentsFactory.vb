@@ -13,7 +13,7 @@ Namespace File
     ''' </summary>
     Public Class ImportArgumentsFactory
 
-        Public Shared Function Create(ByVal doc As IDocument) As ImportArguments
+        Public Shared Function Create(ByVal doc As MELVANIA.Data.P6.DOVE.IDocument) As ImportArguments
 
             ' This changes the caller's document: empty assignments and comments are removed from
             ' it before its data is copied.

@@ -32,7 +32,7 @@ Namespace Requests
 
         End Function
 
-        Public Shared Function CreateAutoSuggestRequest(searchRequest As SearchRequest) As IO.Interfaces.IRequest
+        Public Shared Function CreateAutoSuggestRequest(searchRequest As SearchRequest) As IRequest
             Return New AutoSuggestRequest(searchRequest)
         End Function
 

@@ -10,7 +10,7 @@ Namespace Requests
             Me.Data = requestData
         End Sub
 
-        Friend Sub New(request As MELVANIA.IO.Interfaces.IRequest)
+        Friend Sub New(request As IRequest)
             ' ToDataSet is called only once, so later changes to the source request are not seen.
             MyClass.New(request.Context, request.ToDataSet())
         End Sub

@@ -98,7 +98,7 @@ Public Class XmlCredentialSettingsCollectionStorage
     ''' other than the local default. It returns False if none can be written, so the local default
     ''' file is never picked as a save target here.
     ''' </summary>
-    Public Overrides Function CanSave() As Boolean Implements Core.SettingsProvider.IXmlFileSettingsStorage(Of ICredentialSettingsCollection).CanSave
+    Public Overrides Function CanSave() As Boolean Implements ICredentialSettingsCollectionStorage.CanSave
         If String.IsNullOrEmpty(Path) OrElse String.Equals(Path, DefaultLocalSettingsPath, StringComparison.OrdinalIgnoreCase) Then
 
             Dim list = GetSettingsPaths()

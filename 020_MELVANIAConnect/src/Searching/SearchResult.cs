@@ -51,6 +51,15 @@ namespace MELVANIA.Connect.Searching
             set => Key = value;
         }
 
+        /// <summary>
+        /// The document description is the Value.
+        /// </summary>
+        string IDocument.Description
+        {
+            get => Value;
+            set => Value = value;
+        }
+
         public virtual string Value { get; private set; }
 
         public ExtendedSearchResultPropertyCollection ExtendedProperties { get; }

@@ -1,4 +1,4 @@
-using MELVANIA.DIEnv.SettingInterfaces;
+
 
 using System;
 

@@ -1,4 +1,4 @@
-using MELVANIA.Connect.Settings.Interfaces;
+
 using System;
 using System.Collections.Generic;
 

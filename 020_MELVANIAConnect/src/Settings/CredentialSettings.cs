@@ -1,7 +1,8 @@
-using MELVANIA.DIEnv.SettingInterfaces;
+
 using MELVANIA.Security;
 using System;
 using System.Security;
+using SecureString = System.Security.SecureString;
 using System.Xml.Serialization;
 
 namespace MELVANIA.Connect.Settings

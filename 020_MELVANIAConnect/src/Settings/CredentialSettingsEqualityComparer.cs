@@ -1,6 +1,7 @@
 using System;
 using System.Collections.Generic;
 using System.Security;
+using SecureString = System.Security.SecureString;
 using MELVANIA.Security;
 
 namespace MELVANIA.Connect.Settings

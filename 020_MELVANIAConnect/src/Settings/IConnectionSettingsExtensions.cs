@@ -1,5 +1,5 @@
-using MELVANIA.Data.Helpers.SettingsCollectionStorage;
-using MELVANIA.IO.Interfaces.Extensions;
+
+
 
 namespace MELVANIA.Connect.Settings
 {

@@ -20,12 +20,12 @@ namespace MELVANIA.Connect.Settings
                 Id = credentialSettings.Id,
                 References = credentialSettings.References,
                 Name = credentialSettings.Name,
-                Password = credentialSettings.Password?.Copy(),
+                Password = (SerializableSecureString)credentialSettings.Password?.Copy(),
                 Source = credentialSettings.Source,
                 CultureName = credentialSettings?.CultureName,
                 ServiceName = credentialSettings.ServiceName,
                 AutomaticConnect = credentialSettings.AutomaticConnect,
-                UseVpn = credentialSettings.UseVpn
+                WcfDBConnect = credentialSettings.UseVpn
             };
             return result;
         }

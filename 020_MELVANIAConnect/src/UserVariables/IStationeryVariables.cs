@@ -8,5 +8,12 @@ namespace MELVANIA.Connect.UserVariables
 		string FirstStationery { get; set; }
 		string OtherStationery { get; set; }
 		bool IsBackground { get; set; }
+
+		System.Collections.Generic.IReadOnlyDictionary<string, string> CreateDictionary(string stationeryFirst, string stationeryOther);
+		System.Collections.Generic.IReadOnlyDictionary<string, string> CreateDictionary(string stationeryFirst, string stationeryOther, bool isBackground);
+		void DeleteFirstStationery();
+		void DeleteOtherStationery();
+		void DeleteIsBackground();
+		void Reset();
 	}
 }

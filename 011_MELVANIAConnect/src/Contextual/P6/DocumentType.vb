@@ -28,15 +28,15 @@ Namespace Contextual.P6
         End Sub
 
         Private Shared Function GetDocument(con As MELVANIA.Connect.Connector, id As String) As DataSet
-            Return con.GetDocument(MELVANIA.Connect.Context.GetContext("K566"), id)
+            Return con.GetDocument(MELVANIA.Connect.Contextual.P6.Context.GetContext("K566"), id)
         End Function
 
-        Public Shared Async Function ApplyAsync(con As MELVANIA.Connect.Connector, id As String, item As MELVANIA.Data.P6.DOVE.IDocument) As Task(Of DOVE.IDocumentType)
+        Public Shared Async Function ApplyAsync(con As MELVANIA.Connect.Connector, id As String, item As MELVANIA.Data.P6.DOVE.IDocument) As Task(Of MELVANIA.Data.P6.DOVE.IDocumentType)
             ' Nothing becomes the default token, which is never cancelled.
             Return Await ApplyAsync(con, id, item, Nothing)
         End Function
 
-        Public Shared Async Function ApplyAsync(con As MELVANIA.Connect.Connector, id As String, item As MELVANIA.Data.P6.DOVE.IDocument, ct As CancellationToken) As Task(Of DOVE.IDocumentType)
+        Public Shared Async Function ApplyAsync(con As MELVANIA.Connect.Connector, id As String, item As MELVANIA.Data.P6.DOVE.IDocument, ct As CancellationToken) As Task(Of MELVANIA.Data.P6.DOVE.IDocumentType)
             If Not String.IsNullOrEmpty(id) AndAlso item IsNot Nothing Then
                 Dim poDoc As DataSet
                 Try
@@ -78,7 +78,7 @@ Namespace Contextual.P6
         End Function
 
         Private Shared Async Function GetDocumentAsync(con As MELVANIA.Connect.Connector, id As String, ct As CancellationToken) As Task(Of DataSet)
-            Return Await con.GetDocumentAsync(MELVANIA.Connect.Context.GetContext("K566"), id, ct)
+            Return Await con.GetDocumentAsync(MELVANIA.Connect.Contextual.P6.Context.GetContext("K566"), id, ct)
         End Function
 
     End Class

@@ -30,7 +30,7 @@ Namespace Contextual.P6.DOVE.Assignments
 #End Region
 #Region "Tasks & Functions: Extended property"
     Private Function GetExtendedAkteDescription(dataSet As DataSet) As String
-      Dim builder As New Text.StringBuilder
+      Dim builder As New Global.System.Text.StringBuilder
 
       Me.GetExtendedDescription(builder, dataSet, "AKTEST24", "C01TEXTEVALUE")
 
@@ -55,7 +55,7 @@ Namespace Contextual.P6.DOVE.Assignments
     End Function
 
     Private Function GetExtendedAdrsDescription(dataSet As DataSet) As String
-      Dim builder As New Text.StringBuilder
+      Dim builder As New Global.System.Text.StringBuilder
 
       Me.GetExtendedDescription(builder, dataSet, "ADRS", "PERBEZ")
       Me.GetExtendedDescription(builder, dataSet, "ADRS", "LIEFADR", False)
@@ -64,7 +64,7 @@ Namespace Contextual.P6.DOVE.Assignments
       Return builder.ToString.Trim(Environment.NewLine.ToCharArray)
     End Function
 
-    Private Sub GetExtendedDescription(builder As Text.StringBuilder, dataSet As DataSet, tableName As String, columnName As String, Optional preAppendLine As Boolean = True)
+    Private Sub GetExtendedDescription(builder As Global.System.Text.StringBuilder, dataSet As DataSet, tableName As String, columnName As String, Optional preAppendLine As Boolean = True)
       Dim values As ReadOnlyCollection(Of String) = dataSet.TryGetStringValues(tableName, columnName, True)
       If values?.Count > 0 Then
         ' A blank line goes only between sections; passing False keeps a section in the previous
@@ -78,12 +78,12 @@ Namespace Contextual.P6.DOVE.Assignments
     End Sub
 #End Region
 
-    Public Shared Sub ApplyUpdateCallback(documents As IEnumerable(Of IDocument), connector As Connector)
-      For Each document As IDocument In documents
+    Public Shared Sub ApplyUpdateCallback(documents As IEnumerable(Of MELVANIA.Data.P6.DOVE.IDocument), connector As Connector)
+      For Each document As MELVANIA.Data.P6.DOVE.IDocument In documents
         ApplyUpdateCallback(document, connector)
       Next
     End Sub
-    Public Shared Sub ApplyUpdateCallback(document As IDocument, connector As Connector)
+    Public Shared Sub ApplyUpdateCallback(document As MELVANIA.Data.P6.DOVE.IDocument, connector As Connector)
       ApplyUpdateCallback(document.Assignments, connector)
     End Sub
     Public Shared Sub ApplyUpdateCallback(assignments As IEnumerable(Of Assignment), connector As Connector)

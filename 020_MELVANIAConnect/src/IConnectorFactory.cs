@@ -1,0 +1,7 @@
+namespace MELVANIA.Connect
+{
+    public interface IConnectorFactory
+    {
+        IConnector Create();
+    }
+}
