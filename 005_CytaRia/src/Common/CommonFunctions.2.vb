@@ -22,6 +22,10 @@ Namespace Common
         Copy = 1
         Move = 3
         Remove = 2
+        ''' <summary>The item is copied into the result (same as Copy).</summary>
+        add = Copy
+        ''' <summary>The item goes to the parent record: moved out of the source into the result.</summary>
+        Parent = Move
     End Enum
 
     Public Enum EnumValueReturnCode

@@ -48,7 +48,7 @@ Public Class Message : Implements IMessage
         ' The DataRow is kept by reference, so later edits to that row show through RawData.
         _rawData = rawData
     End Sub
-    Public ReadOnly Property Message As String Implements IMessage.Message
+    Public ReadOnly Property Message As String
         Get
             Return _msg
         End Get

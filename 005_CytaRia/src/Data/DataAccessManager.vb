@@ -177,14 +177,14 @@ Namespace Data
 
 #Region " Data "
 
-    Private Function GetColumn(view As DataView, baseColumnName As String, direction As enumDataDirection, culture As String) As DataColumn
+    Private Function GetColumn(view As DataView, baseColumnName As String, direction As Common.enumDataDirection, culture As String) As DataColumn
       Dim dt As DataTable = view.Table
       Dim dc As DataColumn = dt.Columns(baseColumnName)
       If dc IsNot Nothing AndAlso culture <> "" AndAlso IsMULColumn(dc) Then
         ' Es ist ein MUL-Feld, also möglichst die Spalte mit dem besten Match finden:
         Dim rankColumn As Func(Of DataColumn, Integer)
         Dim cultureLenght = culture.Length
-        If direction = enumDataDirection.write Then
+        If direction = Common.enumDataDirection.write Then
           ' Writing requires an exact, case-insensitive culture match. Without one, a new column
           ' named with a GUID is added and tagged with the culture and the base column.
           rankColumn = Function(column) If(IsMULColumn(column) AndAlso String.Compare(culture, GetMULId(column), True) = 0, 0, -1)
@@ -493,7 +493,7 @@ Namespace Data
       End If
     End Sub
 
-    Private Function GetDataView(tableName As String, rowFilters As Dictionary(Of String, String), parentRowIndexes As Dictionary(Of String, Integer), direction As enumDataDirection) As DataView
+    Private Function GetDataView(tableName As String, rowFilters As Dictionary(Of String, String), parentRowIndexes As Dictionary(Of String, Integer), direction As Common.enumDataDirection) As DataView
       Dim dv As DataView
       If (rowFilters Is Nothing OrElse rowFilters.Count = 0) AndAlso (parentRowIndexes Is Nothing OrElse parentRowIndexes.Count = 0) Then
         dv = DataView(tableName)
@@ -502,7 +502,7 @@ Namespace Data
         ' indexes stay unchanged.
         Dim md As MetaDataSet = _metadata.Duplicate()
         If rowFilters IsNot Nothing Then
-          For Each filter In rowFilters
+          For Each filter As KeyValuePair(Of String, String) In rowFilters
             Dim mdr As MetaDataSet.MetaDataRow = md.MetaData.Row(filter.Key)
             If mdr IsNot Nothing Then mdr.CurrentRowFilter = filter.Value
           Next
@@ -518,7 +518,7 @@ Namespace Data
       End If
       ' Writing to an empty FINoBer view first adds one row with a new key, so the write has a
       ' target.
-      If dv IsNot Nothing AndAlso TableKind(dv) = enumTableKind.FINoBerTable AndAlso dv.Count = 0 AndAlso direction = enumDataDirection.write Then
+      If dv IsNot Nothing AndAlso TableKind(dv) = enumTableKind.FINoBerTable AndAlso dv.Count = 0 AndAlso direction = Common.enumDataDirection.write Then
         With dv.AddNew()
           .Item("PKEY") = Guid.NewGuid().ToString("N")
           .EndEdit()
@@ -585,6 +585,18 @@ Namespace Data
       End Set
     End Property
 
+    ''' <summary>
+    ''' A column of the current row of the data context's main table.
+    ''' </summary>
+    Public Property Value(columnName As String) As Object
+      Get
+        Return Me.Value(_metadata.Data.MainTableName, columnName)
+      End Get
+      Set(newValue As Object)
+        Me.Value(_metadata.Data.MainTableName, columnName) = newValue
+      End Set
+    End Property
+
     Public Property Value(tableName As String, columnName As String, Optional insteadOfDbNull As Object = Nothing, Optional format As String = Nothing, Optional rowFilters As Dictionary(Of String, String) = Nothing, Optional parentRowIndexes As Dictionary(Of String, Integer) = Nothing) As Object
       Get
         ' When filters or parent indexes are given, row 0 of the resulting view is used, because
@@ -607,7 +619,7 @@ Namespace Data
 
     Public Property Value(tableName As String, rowIndex As Integer, columnName As String, culture As String, Optional insteadOfDbNull As Object = Nothing, Optional format As String = Nothing, Optional rowFilters As Dictionary(Of String, String) = Nothing, Optional parentRowIndexes As Dictionary(Of String, Integer) = Nothing) As Object
       Get
-        Dim dv As DataView = If(tableName IsNot Nothing AndAlso rowIndex >= 0 AndAlso columnName <> "", GetDataView(tableName, rowFilters, parentRowIndexes, enumDataDirection.read), Nothing)
+        Dim dv As DataView = If(tableName IsNot Nothing AndAlso rowIndex >= 0 AndAlso columnName <> "", GetDataView(tableName, rowFilters, parentRowIndexes, Common.enumDataDirection.read), Nothing)
         ' A missing table, a negative index, an empty column name or an index past the end all
         ' return insteadOfDbNull. A denied read returns an Exception object instead of throwing.
         If dv Is Nothing OrElse rowIndex >= dv.Count Then
@@ -615,7 +627,7 @@ Namespace Data
         ElseIf AccessDenied(dv, rowIndex, columnName, enumConstraints.MELRIDOR_READ) Then
           Return New Exception(Messages_AccessDenied())
         Else
-          Dim res As Object = Lib04.Common.CommonFunctions.CommonFunctions.NVL(dv(rowIndex), GetColumn(dv, columnName, enumDataDirection.read, culture), insteadOfDbNull)
+          Dim res As Object = Lib04.Common.CommonFunctions.CommonFunctions.NVL(dv(rowIndex), GetColumn(dv, columnName, Common.enumDataDirection.read, culture), insteadOfDbNull)
           If format <> "" Then
             If culture <> "" Then
               res = String.Format(New CultureInfo(ExpandCulture(culture)), format, res)
@@ -627,8 +639,8 @@ Namespace Data
         End If
       End Get
       Set(newValue As Object)
-        Dim dv As DataView = If(tableName IsNot Nothing AndAlso rowIndex >= 0 AndAlso columnName <> "", GetDataView(tableName, rowFilters, parentRowIndexes, enumDataDirection.write), Nothing)
-        Dim col As DataColumn = If(dv IsNot Nothing AndAlso rowIndex < dv.Count, GetColumn(dv, columnName, enumDataDirection.write, culture), Nothing)
+        Dim dv As DataView = If(tableName IsNot Nothing AndAlso rowIndex >= 0 AndAlso columnName <> "", GetDataView(tableName, rowFilters, parentRowIndexes, Common.enumDataDirection.write), Nothing)
+        Dim col As DataColumn = If(dv IsNot Nothing AndAlso rowIndex < dv.Count, GetColumn(dv, columnName, Common.enumDataDirection.write, culture), Nothing)
         ' The write is dropped without notice when the view, row or column cannot be found, or
         ' when access is denied.
         If col IsNot Nothing AndAlso Not AccessDenied(dv, rowIndex, columnName, enumConstraints.MELRIDOR_WRITE) Then dv(rowIndex).Row(col) = InversNVL(newValue, insteadOfDbNull, col)

@@ -999,7 +999,7 @@ Namespace Data
             If owningSet IsNot Nothing Then
               Try
                 Dim manager As DataAccessManager = owningSet.Owner
-                Dim document As CytaRia.Interop.WFDataDocument = provider.ReadDataDocument(manager.Activity, Firm, Context, PKey, False, "", manager.UId)
+                Dim document As CytaRia.Interop.WFDataDocument = ReadDataDocument(provider, manager)
                 Dim loadedContent As DataSet = If(document Is Nothing, Nothing, document.Data)
                 ' Assigning Content raises ColumnChanged, which rebinds _dtMain to the loaded main
                 ' table.
@@ -1016,6 +1016,11 @@ Namespace Data
           Return currentRow.Content
         End Get
       End Property
+
+      ' Kept apart from Content so that Content runs where System.Activities is missing (Mono).
+      Private Function ReadDataDocument(provider As CytaRia.Contracts.IDataProvider, manager As DataAccessManager) As CytaRia.Interop.WFDataDocument
+        Return provider.ReadDataDocument(manager.Activity, Firm, Context, PKey, False, "", manager.UId)
+      End Function
 
       Public ReadOnly Property Context As String
         Get

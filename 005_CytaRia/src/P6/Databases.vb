@@ -57,7 +57,7 @@ Namespace P6
         ''' </summary>
         Public Shared Function GetP6Environment(firm As String) As P6Environment
 
-            Return CommonFunctions.DataProvider.GetP6Environment(firm)
+            Return Common.CommonFunctions.DataProvider.GetP6Environment(firm)
         End Function
 
         Public Sub New()
@@ -119,13 +119,13 @@ Namespace P6
             Dim re As New RegularExpressions.Regex("\d+")
             Dim c = re.Matches(fibuRow!krelimitber)
             If (c.Count > 0) Then
-                KreLimitEl01 = CommonFunctions.ToInteger(c(0).Value)
+                KreLimitEl01 = Common.CommonFunctions.ToInteger(c(0).Value)
             End If
             If (c.Count > 1) Then
-                KreLimitEl02 = CommonFunctions.ToInteger(c(1).Value)
+                KreLimitEl02 = Common.CommonFunctions.ToInteger(c(1).Value)
             End If
             If (c.Count > 2) Then
-                KreLimitEl03 = CommonFunctions.ToInteger(c(2).Value)
+                KreLimitEl03 = Common.CommonFunctions.ToInteger(c(2).Value)
             End If
             EZBRefKurs = fibuRow!EZBRefKurs
             EZBArchiv = fibuRow!EZBArchiv

@@ -138,8 +138,14 @@ Namespace Common.Enums
 			PKeyChanged = &H600
 			DocumentDeleted = &H700
 			PublicProperty = &HB00
+			BusinessServiceCall = PublicProperty
 			CreateDocument = &HD00
 			UpdateDocument = &HE00
+			''' <summary>
+			''' CREATE and UPDATE are the numbered events CreateDocument and UpdateDocument under their short names.
+			''' </summary>
+			CREATE = CreateDocument
+			UPDATE = UpdateDocument
 			''' <summary>
 			''' [event] covers all event bits, command all service request bits (without preview).
 			''' </summary>
@@ -174,6 +180,7 @@ Namespace Common.Enums
 			removeListener = 1
 			dontCare = 2
 			ContinueListening = success
+			NotConsumed = success
 			EventHandled = 4
 		End Enum
 

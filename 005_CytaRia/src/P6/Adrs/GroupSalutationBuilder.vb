@@ -119,7 +119,7 @@ Public Class GroupSalutationBuilder
             ' so the indexing below still works.
             memberData =
                 DirectCast(
-                    If(CommonFunctions.DataProvider?.GetValue(activity, firm, "P6.ADRS", memberPKey, fields),
+                    If(Common.CommonFunctions.DataProvider?.GetValue(activity, firm, "P6.ADRS", memberPKey, fields),
                        Array.CreateInstance(GetType(Object), fields.Length)),
                     Object())
             salutationLvsNr = CStr(memberData(0))
@@ -164,7 +164,7 @@ Public Class GroupSalutationBuilder
         ' Only a line break is appended, never the text. True when K019 has a BEZEICHNUNG for the
         ' key, which ends the member loop.
         Dim txtValue As String =
-                CStr(CommonFunctions.DataProvider?.GetValue(activity, firm, "P6.K019", salutation, "BEZEICHNUNG"))
+                CStr(Common.CommonFunctions.DataProvider?.GetValue(activity, firm, "P6.K019", salutation, "BEZEICHNUNG"))
         If Not String.IsNullOrEmpty(txtValue) Then
             _sb.AppendLine()
             Return True
@@ -185,7 +185,7 @@ Public Class GroupSalutationBuilder
 
         ' The match is a substring test, so user id "AB" also matches "ABC". A Nothing result
         ' counts as no match.
-        retVal = CommonFunctions.GetBVBerEl(userIds, salutations, Function(value As String) value.Contains(userId))
+        retVal = Common.CommonFunctions.GetBVBerEl(userIds, salutations, Function(value As String) value.Contains(userId))
         Return Not retVal Is Nothing
     End Function
 

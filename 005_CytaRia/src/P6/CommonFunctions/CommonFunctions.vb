@@ -8,6 +8,7 @@ Namespace P6.CommonFunctions
         ''' <summary>
         ''' Any value other than ijChecked or ijUnChecked, ijUndefined included, gives Nothing.
         ''' </summary>
+        <System.Runtime.CompilerServices.Extension>
         Friend Function ConvertToBool(iValue As MELRIDOR20Lib_enumValue1) As Boolean?
             Select Case iValue
                 Case MELRIDOR20Lib_enumValue1.ijChecked

@@ -27,7 +27,7 @@ Namespace P6.K045
         ''' </summary>
         Private _validLandPKeys As Generic.HashSet(Of String)
 
-        Public Sub New(firm As String, mr As Data.ModelRow)
+        Public Sub New(firm As String, mr As ObroFen.Data.ModelRow)
             _firm = firm
             If mr IsNot Nothing Then
                 BackColor = mr("HGruFar")
@@ -59,7 +59,7 @@ Namespace P6.K045
 
         End Sub
 
-        Private Sub Initialize(mr As Data.ModelRow, suffix As String, ByRef backward As Boolean, ByRef forward As Boolean)
+        Private Sub Initialize(mr As ObroFen.Data.ModelRow, suffix As String, ByRef backward As Boolean, ByRef forward As Boolean)
             ' A set Kei flag leaves both directions False for that day type.
             If Not CBool(mr("Kei" & suffix)) Then
                 backward = mr("Vor" & suffix)

@@ -10,7 +10,7 @@ Namespace P6.K067
         Public ReadOnly Property IsErlaubtInC01 As Boolean
         Public ReadOnly Property ReinPKey As String
         Public ReadOnly Property Vertreter As String
-        Sub New(firm As String, mr As Data.ModelRow)
+        Sub New(firm As String, mr As ObroFen.Data.ModelRow)
             If mr IsNot Nothing Then
                 _IsErlaubtInC01 = mr("ERLAUBTINC01")
                 _ReinPKey = mr("REINPKEY")

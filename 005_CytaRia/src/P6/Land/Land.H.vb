@@ -8,7 +8,7 @@ Namespace P6.Land
 Public Class CountryData : Inherits MarshalByRefObject
     Private _sprAdj, _sprInTx, _sprNam As New List(Of String)
 
-    Public Sub New(firm As String, mr As Data.ModelRow)
+    Public Sub New(firm As String, mr As ObroFen.Data.ModelRow)
         If mr IsNot Nothing Then
             _BrEngl = mr("BrEngl")
             _USEngl = mr("USEngl")
