@@ -418,12 +418,12 @@ Public Interface IAdmin
     ''' <summary>Returns the document specified by iconPkey or null, if no such pKey exists.</summary>
     ''' <param name="iconPKey">the icon file pKey</param>
     ''' <returns>Bitmap</returns>
-    Function GetIconData(ByVal iconPKey As String) As Windows.Media.Imaging.BitmapImage
+    Function GetIconData(ByVal iconPKey As String) As Global.System.Windows.Media.Imaging.BitmapImage
     ''' <summary>
     ''' Batch form of GetIconData. It takes several icon pKeys and returns one String-keyed
     ''' dictionary instead of one call per icon.
     ''' </summary>
-    Function GetIconsData(ByVal iconPKeys As String()) As Dictionary(Of String, Windows.Media.Imaging.BitmapImage)
+    Function GetIconsData(ByVal iconPKeys As String()) As Dictionary(Of String, Global.System.Windows.Media.Imaging.BitmapImage)
     ''' <summary>
     ''' Returns raw bytes instead of BitmapImage. A BitmapImage is a WPF DispatcherObject bound
     ''' to the thread that created it unless it is frozen; a byte array is not bound to any
@@ -439,11 +439,11 @@ Public Interface IAdmin
     ''' <summary>
     ''' Single-icon form with an explicit size. The first GetIconData overload takes no size.
     ''' </summary>
-    Function GetIconData(ByVal iconPKey As String, ByVal size As PatConstants.enumIconSize) As Windows.Media.Imaging.BitmapImage
+    Function GetIconData(ByVal iconPKey As String, ByVal size As PatConstants.enumIconSize) As Global.System.Windows.Media.Imaging.BitmapImage
     ''' <summary>
     ''' Batch form with an explicit size, returning WPF images rather than bytes.
     ''' </summary>
-    Function GetIconsData(ByVal iconPKeys As String(), ByVal size As PatConstants.enumIconSize) As Dictionary(Of String, Windows.Media.Imaging.BitmapImage)
+    Function GetIconsData(ByVal iconPKeys As String(), ByVal size As PatConstants.enumIconSize) As Dictionary(Of String, Global.System.Windows.Media.Imaging.BitmapImage)
 
     ''' <summary>Returns an instance of a user control. The user control is provided by the context</summary>
     ''' <param name="id">the user control's identifier</param>

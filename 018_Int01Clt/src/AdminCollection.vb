@@ -177,7 +177,7 @@ End Class
 
 
 Public Class GenericDocumentList(Of TGenericDoc As IDataDocument, TModelRowView As ModelRowBase)
-    Implements Collections.IEnumerable
+    Implements Global.System.Collections.IEnumerable
 
     Private Class SortComparer
         Implements IComparer(Of ModelRowView)
@@ -362,7 +362,7 @@ Public Class GenericDocumentList(Of TGenericDoc As IDataDocument, TModelRowView 
         RemoveHandler e.Data.Loaded, AddressOf Me.ModelDocumentLoadedHandler
     End Sub
 
-    Default Public ReadOnly Property CurrentModelDocument(Optional ByVal waitForLoaded As Boolean = False) As ModelDocument
+    Public ReadOnly Property CurrentModelDocument(Optional ByVal waitForLoaded As Boolean = False) As ModelDocument
         Get
             If Me.Current Is Nothing Then Return Nothing
 
@@ -410,7 +410,7 @@ Public Class GenericDocumentList(Of TGenericDoc As IDataDocument, TModelRowView 
         Return _list
     End Function
 
-    Public Function GetEnumerator() As Collections.IEnumerator Implements Collections.IEnumerable.GetEnumerator
+    Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
         If _list Is Nothing Then Return (New List(Of IDocument)).GetEnumerator()
         Return _list.GetEnumerator()
     End Function
@@ -504,7 +504,7 @@ Public Class DocumentCollection
         For nI = 0 To List.Count - 1
             ' Matches against the document's value for DataRowVersion.Original, so edits that have
             ' not been accepted do not affect the lookup.
-            If DirectCast(List(nI), IDocument)(DataRowVersion.Original) = pkey Then Return DirectCast(List(nI), IDocument)
+            If DirectCast(List(nI), IDocument).PKey(DataRowVersion.Original) = pkey Then Return DirectCast(List(nI), IDocument)
         Next
         Return Nothing
     End Function

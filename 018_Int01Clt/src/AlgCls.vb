@@ -254,7 +254,7 @@ Public Class AlgCls
                                                          If repeatCount = 1 Then
                                                              Return replacement
                                                          Else
-                                                             Dim stringBuilder As New Text.StringBuilder
+                                                             Dim stringBuilder As New Global.System.Text.StringBuilder
                                                              For repeatCounter As Integer = 1 To repeatCount
                                                                  stringBuilder.Append(replacement)
                                                              Next

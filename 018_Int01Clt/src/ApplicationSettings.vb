@@ -75,16 +75,17 @@ Public Class ApplicationSettings
 			End Set
 		End Property
 
+		' FormWindowState carries the names and values of WPF's WindowState (not in Mono).
 		<ConfigurationProperty("WindowState", IsRequired:=True)> _
-		Public Property WindowState() As Windows.WindowState
+		Public Property WindowState() As FormWindowState
 			Get
 				If Me("WindowState") IsNot Nothing Then
-					Return CType(Me("WindowState"), Windows.WindowState)
+					Return CType(Me("WindowState"), FormWindowState)
 				Else
-					Return New Windows.WindowState()
+					Return New FormWindowState()
 				End If
 			End Get
-			Set(ByVal value As Windows.WindowState)
+			Set(ByVal value As FormWindowState)
 				Me("WindowState") = value
 			End Set
 		End Property
@@ -763,7 +764,7 @@ Public Class ApplicationSettings
                 End If
             End If
 
-            Dim sotr As String() = allSettings.firmsSettings.context(Firm)
+            Dim sotr As String() = allSettings.firmsSettings.Contexts(Firm)
             If Not sotr Is Nothing AndAlso sotr.Length > 0 Then
                 For Each scx As String In sotr
                     If Not allSettings.ContextSettings.context(scx) Is Nothing AndAlso allSettings.ContextSettings.context(scx).ContextType = enumContextType.ROOT Then
@@ -818,10 +819,10 @@ Public Class ApplicationSettings
             If _firm IsNot Nothing AndAlso _firm.Length > 0 Then
                 generalSettings.Firm = _firm
                 ' A non-empty UserAlias is preferred over User.
-                If Identity(_firm) IsNot Nothing AndAlso Not String.IsNullOrEmpty(Identity(_firm).UserAlias) Then
-                    generalSettings.LastUser = Identity(_firm).UserAlias
-                ElseIf Identity(_firm) IsNot Nothing Then
-                    generalSettings.LastUser = Identity(_firm).User
+                If AlgCls.Identity(_firm) IsNot Nothing AndAlso Not String.IsNullOrEmpty(AlgCls.Identity(_firm).UserAlias) Then
+                    generalSettings.LastUser = AlgCls.Identity(_firm).UserAlias
+                ElseIf AlgCls.Identity(_firm) IsNot Nothing Then
+                    generalSettings.LastUser = AlgCls.Identity(_firm).User
                 End If
 
                 ' Context is the computed property, so it may be the derived root context.

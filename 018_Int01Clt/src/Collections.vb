@@ -146,7 +146,7 @@ Public Class DocumentList
         If Not doc.Admin Is Nothing Then
             ' The pkey is read with DataRowVersion.Original, so the key stays the one the row
             ' was loaded with even after edits.
-            Return Add(docType, doc.Admin.Firm, doc.Admin.Context, doc(DataRowVersion.Original), doc)
+            Return Add(docType, doc.Admin.Firm, doc.Admin.Context, doc.PKey(DataRowVersion.Original), doc)
         Else
             ' Without Admin data, firm, context and pkey stay Nothing. Such an entry can then
             ' be found by role and index or by the document itself.
@@ -194,7 +194,7 @@ Public Class DocumentList
         ' Unlike Add, there is no Nothing check here, so doc must not be Nothing. The view
         ' group index is always 0 and transId is always Nothing.
         If Not doc.Admin Is Nothing Then
-            docRef = New DocumentReference(docType, doc.Admin.Firm, doc.Admin.Context, doc(DataRowVersion.Original), 0, Nothing, doc)
+            docRef = New DocumentReference(docType, doc.Admin.Firm, doc.Admin.Context, doc.PKey(DataRowVersion.Original), 0, Nothing, doc)
         Else
             docRef = New DocumentReference(docType, Nothing, Nothing, Nothing, 0, Nothing, doc)
         End If
@@ -411,7 +411,7 @@ Public Class DocumentList
             End If
 
             ' der Referenz ein neues Dokument zuweisen
-            docRef.reference = New Lib04.Common.Generic.WeakReference(Of IDocument)(value)
+            docRef.reference = New Lib04.Common.Generic.WeakReference(Of CmdBase.Interfaces.IDocument)(value)
             ' If the entry is no longer in the list, it is appended at the end.
             If Not MyBase.Contains(docRef) Then MyBase.Add(docRef)
 

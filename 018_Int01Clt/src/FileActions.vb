@@ -856,7 +856,7 @@ Public Class FileActions
     ' Builds a new ResourceInfo for the firm in the current settings and for the type's string
     ' form. Name, LAN, storage, container and MIME type come from the caller; the remaining fields
     ' are Nothing or False.
-    Return CreateCore(New Lib02.Communication.IO.ResourceInfo(AlgCls.allSettings.Firm, CType(objectTypeId, Lib02.Communication.ObjectTypeId).ToString, Nothing, Nothing, Nothing, False, name, lan, storage, container, mimeType, Nothing), content, dbObjectReader, dbObjectWriter)
+    Return CreateCore(New Lib02.Communication.IO.ResourceInfo(AlgCls.allSettings.Firm, CType(objectTypeId, Lib02.Communication.ObjectTypeId).ToString, Nothing, Nothing, Nothing, False, name, lan, storage, container, mimeType, CType(Nothing, Byte())), content, dbObjectReader, dbObjectWriter)
 
   End Function
 

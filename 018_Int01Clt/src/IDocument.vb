@@ -3,7 +3,7 @@
 ''' contract it returns Nothing for a service it does not offer.
 ''' </summary>
 Public Interface IDocument
-    Inherits IServiceProvider
+    Inherits IServiceProvider, CmdBase.Interfaces.IDocument
 
 
     ''' <summary>

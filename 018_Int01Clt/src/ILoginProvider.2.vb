@@ -1,4 +1,4 @@
-Public Interface ILoginProvider
+Partial Public Interface ILoginProvider
     Sub ChangeFirm()
     Function ReConnect(ByVal suppressNotification As Boolean) As Boolean
 

@@ -4,7 +4,7 @@ Imports co = PatConstants
 
 ''' <summary>Provides a proxy for login and logout, and supplies some login related information's.</summary>
 ''' <remarks>The login provider represents the proxy for invoking login and logout</remarks>
-Public Interface ILoginProvider
+Partial Public Interface ILoginProvider
     ''' <summary>Returns the last login status code code</summary>
     ReadOnly Property LastLoginResultCode() As Int16
 

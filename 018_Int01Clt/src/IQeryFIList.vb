@@ -22,7 +22,7 @@ Public Interface IQeryFIList
 
 #Region "Properties"
 
-	Property FIList() As Data.DataTable
+	Property FIList() As Global.System.Data.DataTable
 
 #End Region 'Properties
 

@@ -11,8 +11,8 @@ Public Interface IRibbonManager
     ''' <summary>
     ''' subKeys defaults to Nothing, so the view can be requested without keys.
     ''' </summary>
-    ReadOnly Property RibbonPagesView(Optional ByVal subKeys As String() = Nothing) As ModelView
-    ReadOnly Property FunctionConditionsView(Optional ByVal galbeto As String = Nothing) As ModelView
+    ReadOnly Property RibbonPagesView(Optional ByVal subKeys As String() = Nothing) As ObroFen.Data.ModelView
+    ReadOnly Property FunctionConditionsView(Optional ByVal galbeto As String = Nothing) As ObroFen.Data.ModelView
 
     Event RibbonLoaded As EventHandler
 

@@ -41,7 +41,7 @@ Public Interface IWofl
 
 #End Region 'ExternalDesigner
 
-    Function GetSystemWofl() As Data.DataTable
+    Function GetSystemWofl() As Global.System.Data.DataTable
     Function GetIcons(Ids As String()) As Dictionary(Of String, Byte())
 
     Sub InsertST02Pattern(ByVal st02Pkey As String, ByVal woflPkey As String, ByVal workflowPkey As String, baseContext As String)

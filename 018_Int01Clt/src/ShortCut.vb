@@ -30,13 +30,13 @@ Public Class ShortCut
       ' together, and a later key overwrites an earlier one.
       For Each m As Match In keyMatches
          If m.Success Then
-            'MODIFIER
-            If Not m.Groups("MODIFIER").Value Is Nothing Then
-               StrModifier = m.Groups("MODIFIER").Value
+            'MODIFIER (one capture per modifier of the repeated group)
+            For Each modifier As Capture In m.Groups("MODIFIER").Captures
+               StrModifier = modifier.Value
                If Not StrModifier = "" Then
                   Me.ModifierKeys = Me.ModifierKeys Or Convert2Key(StrModifier)
                End If
-            End If
+            Next
             'KEY
             If Not m.Groups("KEY").Value Is Nothing Then
                StrModifier = m.Groups("KEY").Value

@@ -111,7 +111,7 @@ Public MustInherit Class _ViewGroup
     ''' Every read increments the counter: the first read returns 1, the second returns 2. A
     ''' read in a watch window or a second read in one expression uses up a number.
     ''' </summary>
-    Public ReadOnly Property NewGroupIndex() As Integer
+    Public ReadOnly Property NewGroupIndex() As Integer Implements IViewGroup.NewGroupIndex
         Get
             _instanceCounter = _instanceCounter + 1
             Return _instanceCounter

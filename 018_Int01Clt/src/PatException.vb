@@ -1,0 +1,12 @@
+''' <summary>
+''' An error of the client's own making, with an optional detail text (kept in Data("Detail")).
+''' (Declared nowhere in the first commit.)
+''' </summary>
+Public Class PatException
+    Inherits Exception
+
+    Public Sub New(ByVal message As String, ByVal detail As String)
+        MyBase.New(message)
+        If Not String.IsNullOrEmpty(detail) Then Me.Data("Detail") = detail
+    End Sub
+End Class

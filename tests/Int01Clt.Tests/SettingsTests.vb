@@ -1,0 +1,75 @@
+Imports System.IO
+Imports Int01Clt
+Imports Xunit
+
+Public Class ApplicationSettingsTests
+
+    <Fact>
+    Public Sub LoadAppSettings_AddsMissingSectionsAndSaveWritesThemBack()
+        Dim dir = Path.Combine(Path.GetTempPath(), Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(dir)
+        Dim file = Path.Combine(dir, "client.config")
+        IO.File.WriteAllText(file, "<?xml version=""1.0"" encoding=""utf-8""?><configuration></configuration>")
+        Try
+            Dim settings As New ApplicationSettings("Int01Clt.Tests", False)
+            AlgCls.allSettings = settings
+            ' The shell sets the program and user folders before loading.
+            settings.pathSettings.SetPaths(dir, dir, dir, dir, dir)
+            ' A file without PathSettings: the sections are added and the call answers False.
+            Dim loaded = settings.LoadAppSettings(file)
+            Assert.True(settings.LastError Is Nothing, settings.LastError)
+            Assert.False(loaded)
+            settings.generalSettings.Firm = "PAT"
+            settings.generalSettings.LastUser = "mueller"
+            settings.pathSettings.WorkStation = "WS07"
+            settings.pathSettings.Paths("TMP").Path = "/data/tmp"
+            settings.SaveAppSettings(file, True, True)
+
+            Dim again As New ApplicationSettings("Int01Clt.Tests", False)
+            AlgCls.allSettings = again
+            again.pathSettings.SetPaths(dir, dir, dir, dir, dir)
+            Assert.True(again.LoadAppSettings(file), again.LastError)
+            Assert.Equal("PAT", again.generalSettings.Firm)
+            Assert.Equal("mueller", again.generalSettings.LastUser)
+            ' PathSettings: the default items and the changed one come back from the file.
+            Assert.Equal("WS07", again.pathSettings.WorkStation)
+            Assert.Equal("/data/tmp", again.pathSettings.PathAbsolute(PathSetting.enumPathID.TMP))
+            Assert.Equal(".\Templates", again.pathSettings.Path(PathSetting.enumPathID.TPL))
+            ' An unknown id raises the localized error that names it.
+            Dim ex = Assert.Throws(Of Exception)(Function() again.pathSettings.PathAbsolute("NONE"))
+            Assert.Contains("'NONE'", ex.Message)
+        Finally
+            Directory.Delete(dir, True)
+        End Try
+    End Sub
+
+End Class
+
+Public Class GeneralSettingsTests
+
+    <Fact>
+    Public Sub Context_FallsBackToTheFirmsFirstKnownRootContext()
+        Dim settings As New ApplicationSettings("Int01Clt.Tests", False)
+        AlgCls.allSettings = settings
+        settings.firmsSettings.Add("PAT", "Schema PAT", {"XX.UNKNOWN", "PA.AKTE", "PA.ADRS"}, Nothing,
+                                   FirmsSetting.Alignment.NONE, FirmsSetting.ImageLayout.NONE)
+        settings.ContextSettings.Add("PA.AKTE", "Akten", "Akte", "", PatConstants.enumContextType.ROOT)
+        settings.ContextSettings.Add("PA.ADRS", "Adressen", "Adresse", "PA.AKTE", PatConstants.enumContextType.ROOT)
+        settings.Firm = "PAT"
+
+        settings.Context = "PA.ADRS"
+        Assert.Equal("PA.ADRS", settings.Context)
+        ' PS.AUTOMAIL is never the start context: the first context of the firm that is known wins.
+        settings.Context = "PS.AUTOMAIL"
+        Assert.Equal("PA.AKTE", settings.Context)
+        settings.Firm = "OTHER"
+        Assert.Null(settings.Context)
+
+        Assert.True(settings.firmsSettings.ExistsContext("PAT", "PA.ADRS"))
+        Assert.Equal("PA.AKTE", settings.ContextSettings.ReferenceContext("PA.ADRS"))
+        Assert.Equal("PA.AKTE", settings.ContextSettings.ReferenceContext("PA.AKTE"))
+        Assert.Equal("XX.UNKNOWN", settings.ContextSettings.ContextDescription("XX.UNKNOWN"))
+        Assert.Equal("[unknown document]", settings.ContextSettings.ContextDescriptionSingle(""))
+    End Sub
+
+End Class
