@@ -154,7 +154,7 @@ Public Class Document
         Return String.Empty
     End Function
 
-    Public Shared Function GetTitle(stream As Stream, mimeType As String) As String
+    Public Shared Function GetTitle(stream As Global.System.IO.Stream, mimeType As String) As String
         ' A null stream returns an empty string. The mime type alone picks the document type,
         ' and the stream is read from its current position as Load consumes it.
         If stream Is Nothing Then Return String.Empty
@@ -176,7 +176,7 @@ Public Class Document
         End Using
     End Function
 
-    Public Shared Function GetContent(stream As Stream, mimeType As String) As String
+    Public Shared Function GetContent(stream As Global.System.IO.Stream, mimeType As String) As String
 
         If stream Is Nothing Then Return String.Empty
 
@@ -237,7 +237,7 @@ Public Class Document
         End Using
     End Function
 
-    Public Shared Async Function GetTitleAsync(stream As Stream, mimeType As String, ct As CancellationToken) As Task(Of String)
+    Public Shared Async Function GetTitleAsync(stream As Global.System.IO.Stream, mimeType As String, ct As CancellationToken) As Task(Of String)
         If stream Is Nothing Then Return String.Empty
         Using document As IDocument = DocumentMappings.CreateDocument(mimeType)
             Await document.LoadAsync([stream], mimeType, ct)
@@ -253,7 +253,7 @@ Public Class Document
         End Using
     End Function
 
-    Public Shared Async Function GetContentAsync(stream As Stream, mimeType As String, ct As CancellationToken) As Task(Of String)
+    Public Shared Async Function GetContentAsync(stream As Global.System.IO.Stream, mimeType As String, ct As CancellationToken) As Task(Of String)
         If stream Is Nothing Then Return String.Empty
         Using document As IDocument = DocumentMappings.CreateDocument(mimeType)
             Await document.LoadAsync([stream], mimeType, ct)

@@ -979,11 +979,13 @@ End Enum
 
 Public Enum enumApplicationType
     undefined = 0
-    [Default] = 1
-    noclientImplantation = 2
-    noServerImplementation = 3
-    Client = 4
-    Stage = 5
+    ' Lib02's ResourceProvider keeps Client/Stage as the check-out state (checkedOutByClient/Server)
+    ' and reports them as the failure location (noclient/noServerImplementation); Default is unset.
+    [Default] = 0
+    noclientImplantation = 1
+    noServerImplementation = 2
+    Client = 1
+    Stage = 2
     Admin = 6
     none = 7
     service = 8
@@ -1161,8 +1163,8 @@ Public Enum enumPrivateWorkingCopy
     notCheckedOut = 0
     checkedOutByServer = 2
     checkedOutByClient = 1
-    checkedOut_NonVersionableResource = 3
-    checkedOut_VersionSeriesId = 4
+    checkedOut_NonVersionableResource = 1
+    checkedOut_VersionSeriesId = 2
     NoPrivateWorkingCopy = 5
 End Enum
 

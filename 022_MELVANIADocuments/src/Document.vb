@@ -137,7 +137,7 @@ Public Class Document
     ''' The MIME type selects the document type and is also handed to Load, because a stream has
     ''' no extension to infer the format from.
     ''' </summary>
-    Public Shared Function LoadDocument(stream As Stream, mimeType As String) As IDocument
+    Public Shared Function LoadDocument(stream As Global.System.IO.Stream, mimeType As String) As IDocument
         ArgumentValidation.ThrowIfNull(stream, NameOf(stream))
         ArgumentValidation.ThrowIfNullOrEmpty(mimeType, NameOf(mimeType))
 
@@ -201,11 +201,11 @@ Public Class Document
     ''' Alias of TryLoadDocument(Stream, String, IDocument), used by the attachment and stream
     ''' helpers.
     ''' </summary>
-    Public Shared Function TryLoadDocumentByStream(stream As Stream, mimeType As String, ByRef document As IDocument) As Boolean
+    Public Shared Function TryLoadDocumentByStream(stream As Global.System.IO.Stream, mimeType As String, ByRef document As IDocument) As Boolean
         Return TryLoadDocument(stream, mimeType, document)
     End Function
 
-    Public Shared Function TryLoadDocument(stream As Stream, mimeType As String, ByRef document As IDocument) As Boolean
+    Public Shared Function TryLoadDocument(stream As Global.System.IO.Stream, mimeType As String, ByRef document As IDocument) As Boolean
         If DocumentFactory.TryCreateDocumentByMimeType(mimeType, document) Then
             document.Load(stream, mimeType)
 
@@ -340,7 +340,7 @@ Public Class Document
 #End Region
 
 #Region "Overload:  stream and mimeType"
-    Public Shared Overloads Function GetTitle(stream As Stream, mimeType As String) As String
+    Public Shared Overloads Function GetTitle(stream As Global.System.IO.Stream, mimeType As String) As String
         ' A stream carries no file name, so there is nothing to derive a title from. The
         ' fallback is therefore String.Empty rather than GetTitleCore.
         Return Document.LoadDocumentAndExecuteAction(stream, mimeType, AddressOf GetTitleCore,
@@ -409,7 +409,7 @@ Public Class Document
 #End Region
 
 #Region "Overload:  stream and mimeType"
-    Public Shared Overloads Function GetContent(stream As Stream, mimeType As String) As String
+    Public Shared Overloads Function GetContent(stream As Global.System.IO.Stream, mimeType As String) As String
         Return Document.LoadDocumentAndExecuteAction(stream, mimeType, AddressOf Document.GetContentCore, AddressOf Document.GetContentFallbackResult)
     End Function
 #End Region
@@ -465,7 +465,7 @@ Public Class Document
     End Function
 
     Private Shared Function LoadDocumentAndExecuteAction(Of TResult)(
-        stream As Stream,
+        stream As Global.System.IO.Stream,
         mimeType As String,
         documentAction As Func(Of IDocument, TResult),
         fallbackAction As Func(Of TResult)
@@ -634,7 +634,7 @@ Public Class Document
 #End Region
 
 #Region "Overload:  stream and mimeType"
-    Public Shared Overloads Async Function GetTitleAsync(stream As Stream, mimeType As String, cancellationToken As CancellationToken) As Task(Of String)
+    Public Shared Overloads Async Function GetTitleAsync(stream As Global.System.IO.Stream, mimeType As String, cancellationToken As CancellationToken) As Task(Of String)
         Return Await Document.LoadDocumentAndExecuteActionAsync(stream, mimeType,
             AddressOf GetTitleCore,
             Function() String.Empty, cancellationToken)
@@ -720,7 +720,7 @@ Public Class Document
     End Function
 
     Private Shared Async Function LoadDocumentAndExecuteActionAsync(Of TResult)(
-        stream As Stream,
+        stream As Global.System.IO.Stream,
         mimeType As String,
         documentAction As Func(Of IDocument, TResult),
         fallbackAction As Func(Of TResult),

@@ -38,7 +38,7 @@ Public Class ImageExtractor
       cancellationToken.ThrowIfCancellationRequested()
 
       ' The loop includes endPageIndex, which is clamped to the last zero-based page index.
-      Dim endPageIndex = Math.Min(range.Start + range.Length, document.Pages.Count - 1)
+      Dim endPageIndex = Global.System.Math.Min(range.Start + range.Length, document.Pages.Count - 1)
       For pageIndex = range.Start To endPageIndex
         Dim pageImages As List(Of IFile) = New List(Of IFile)()
         For Each image As ResourceImage In document.Pages(pageIndex).GetResourceImages()
@@ -58,7 +58,7 @@ Public Class ImageExtractor
     Return New ReadOnlyDictionary(Of Integer, IReadOnlyList(Of IFile))(images)
   End Function
 
-  Public Overloads Function GetImages(stream As Stream, mimeType As String, range As IRange, cancellationToken As CancellationToken) As IReadOnlyDictionary(Of Integer, IReadOnlyList(Of IFile))
+  Public Overloads Function GetImages(stream As Global.System.IO.Stream, mimeType As String, range As IRange, cancellationToken As CancellationToken) As IReadOnlyDictionary(Of Integer, IReadOnlyList(Of IFile))
     ' The Return sits inside the Using, so the wrapper stays open for the whole extraction.
     Using file As IFile = New MELVANIA.IO.File(stream, mimeType)
       Return GetImages(file, range, cancellationToken)
@@ -83,7 +83,7 @@ Public Class ImageExtractor
       cancellationToken.ThrowIfCancellationRequested()
 
       ' Unlike the sync path, this uses range.End, also clamped to the last page.
-      Dim endPageIndex As Integer = Math.Min(range.End, document.Pages.Count - 1)
+      Dim endPageIndex As Integer = Global.System.Math.Min(range.End, document.Pages.Count - 1)
       For pageIndex = range.Start To endPageIndex
         Dim pageImages As List(Of IFile) = New List(Of IFile)()
 
@@ -106,7 +106,7 @@ Public Class ImageExtractor
     Return New ReadOnlyDictionary(Of Integer, IReadOnlyList(Of IFile))(images)
   End Function
 
-  Public Async Function GetImagesAsync(stream As Stream, mimeType As String, range As IRange, cancellationToken As CancellationToken) As Task(Of IReadOnlyDictionary(Of Integer, IReadOnlyList(Of IFile)))
+  Public Async Function GetImagesAsync(stream As Global.System.IO.Stream, mimeType As String, range As IRange, cancellationToken As CancellationToken) As Task(Of IReadOnlyDictionary(Of Integer, IReadOnlyList(Of IFile)))
     Using file As IFile = New MELVANIA.IO.File(stream, mimeType)
       ' CType throws InvalidCastException when range is an IRange that is not a Range.
       Return Await GetImagesAsync(file, CType(range, Range), cancellationToken)

@@ -6,8 +6,9 @@ Imports Lib04.Serialization
 Namespace Query
 ''' <summary>
 ''' A list query: firm and context, filter items joined by a Boolean operator, the list columns
-''' (or the key of a stored list), table selectors, precondition and value list condition. The
-''' filter and list item lists are kept by reference.
+''' (or the key of a stored list), table selectors, precondition and value list condition, and for
+''' an inline list its detail lists and caption. The filter, list item and detail lists are kept
+''' by reference.
 ''' </summary>
 <Serializable()>
 Public Class QueryDescriptor
@@ -19,43 +20,64 @@ Public Class QueryDescriptor
    Private _context As String
    Private _filterItems As List(Of FilterItemDescriptor)
    Private _boolOp As String
-   Private _distinct As Boolean
+   Private _ignoreRowCount As Boolean
    Private _listItems As List(Of ListItemDescriptor)
    Private _listPKey As String
    Private _tableSelectors As String
    Private _preCondition As String
    Private _valueListCondition As String
-   Private _countOnly As Boolean
+   Private _customizable As Boolean
+   Private _detailLists As List(Of DetailListDescriptor)
+   Private _caption As String
+   Private _dialogResult As Short
 
 #End Region
 
 #Region " Object management "
 
    Public Sub New(ByVal firm As String, ByVal context As String, ByVal filterItems As List(Of FilterItemDescriptor), ByVal boolOp As String,
-         ByVal distinct As Boolean, ByVal listItems As List(Of ListItemDescriptor), ByVal tableSelectors As String,
-         ByVal preCondition As String, ByVal valueListCondition As String, ByVal countOnly As Boolean)
-      Me.New(firm, context, filterItems, boolOp, distinct, CType(Nothing, String), tableSelectors, preCondition, valueListCondition, countOnly)
+         ByVal ignoreRowCount As Boolean, ByVal listItems As List(Of ListItemDescriptor), ByVal tableSelectors As String,
+         ByVal preCondition As String, ByVal valueListCondition As String, ByVal customizable As Boolean)
+      Me.New(firm, context, filterItems, boolOp, ignoreRowCount, CType(Nothing, String), tableSelectors, preCondition, valueListCondition, customizable)
       ' A Nothing list becomes an empty one, so ListItems is never Nothing.
       Me._listItems = If(listItems, New List(Of ListItemDescriptor))
+   End Sub
+
+   Public Sub New(ByVal firm As String, ByVal context As String, ByVal filterItems As List(Of FilterItemDescriptor), ByVal boolOp As String,
+         ByVal ignoreRowCount As Boolean, ByVal listItems As List(Of ListItemDescriptor), ByVal tableSelectors As String,
+         ByVal preCondition As String, ByVal valueListCondition As String, ByVal customizable As Boolean,
+         ByVal detailLists As List(Of DetailListDescriptor))
+      Me.New(firm, context, filterItems, boolOp, ignoreRowCount, listItems, tableSelectors, preCondition, valueListCondition, customizable, detailLists, Nothing, 0)
+   End Sub
+
+   Public Sub New(ByVal firm As String, ByVal context As String, ByVal filterItems As List(Of FilterItemDescriptor), ByVal boolOp As String,
+         ByVal ignoreRowCount As Boolean, ByVal listItems As List(Of ListItemDescriptor), ByVal tableSelectors As String,
+         ByVal preCondition As String, ByVal valueListCondition As String, ByVal customizable As Boolean,
+         ByVal detailLists As List(Of DetailListDescriptor), ByVal caption As String, ByVal dialogResult As Short)
+      Me.New(firm, context, filterItems, boolOp, ignoreRowCount, listItems, tableSelectors, preCondition, valueListCondition, customizable)
+      Me._detailLists = If(detailLists, New List(Of DetailListDescriptor))
+      Me._caption = caption
+      Me._dialogResult = dialogResult
    End Sub
 
    ''' <summary>
    ''' The columns come from the stored list listPKey.
    ''' </summary>
    Public Sub New(ByVal firm As String, ByVal context As String, ByVal filterItems As List(Of FilterItemDescriptor), ByVal boolOp As String,
-         ByVal distinct As Boolean, ByVal listPKey As String, ByVal tableSelectors As String,
-         ByVal preCondition As String, ByVal valueListCondition As String, ByVal countOnly As Boolean)
+         ByVal ignoreRowCount As Boolean, ByVal listPKey As String, ByVal tableSelectors As String,
+         ByVal preCondition As String, ByVal valueListCondition As String, ByVal customizable As Boolean)
       Me._firm = firm
       Me._context = context
       Me._filterItems = If(filterItems, New List(Of FilterItemDescriptor))
       Me._boolOp = boolOp
-      Me._distinct = distinct
+      Me._ignoreRowCount = ignoreRowCount
       Me._listPKey = listPKey
       Me._listItems = New List(Of ListItemDescriptor)
+      Me._detailLists = New List(Of DetailListDescriptor)
       Me._tableSelectors = tableSelectors
       Me._preCondition = preCondition
       Me._valueListCondition = valueListCondition
-      Me._countOnly = countOnly
+      Me._customizable = customizable
    End Sub
 
    Protected Sub New(ByVal info As SerializationInfo, ByVal context As StreamingContext)
@@ -65,13 +87,16 @@ Public Class QueryDescriptor
       Me._context = infoHelper.GetString("_context")
       Me._filterItems = If(TryCast(infoHelper.GetValue("_filterItems", GetType(List(Of FilterItemDescriptor))), List(Of FilterItemDescriptor)), New List(Of FilterItemDescriptor))
       Me._boolOp = infoHelper.GetString("_boolOp")
-      Me._distinct = infoHelper.GetBoolean("_distinct")
+      Me._ignoreRowCount = infoHelper.GetBoolean("_ignoreRowCount")
       Me._listItems = If(TryCast(infoHelper.GetValue("_listItems", GetType(List(Of ListItemDescriptor))), List(Of ListItemDescriptor)), New List(Of ListItemDescriptor))
       Me._listPKey = infoHelper.GetString("_listPKey")
       Me._tableSelectors = infoHelper.GetString("_tableSelectors")
       Me._preCondition = infoHelper.GetString("_preCondition")
       Me._valueListCondition = infoHelper.GetString("_valueListCondition")
-      Me._countOnly = infoHelper.GetBoolean("_countOnly")
+      Me._customizable = infoHelper.GetBoolean("_customizable")
+      Me._detailLists = If(TryCast(infoHelper.GetValue("_detailLists", GetType(List(Of DetailListDescriptor))), List(Of DetailListDescriptor)), New List(Of DetailListDescriptor))
+      Me._caption = infoHelper.GetString("_caption")
+      Me._dialogResult = infoHelper.GetInt16("_dialogResult")
    End Sub
 
    Public Sub GetObjectData(ByVal info As SerializationInfo, ByVal context As StreamingContext) Implements ISerializable.GetObjectData
@@ -79,13 +104,16 @@ Public Class QueryDescriptor
       info.AddValue("_context", Me._context)
       info.AddValue("_filterItems", Me._filterItems, GetType(List(Of FilterItemDescriptor)))
       info.AddValue("_boolOp", Me._boolOp)
-      info.AddValue("_distinct", Me._distinct)
+      info.AddValue("_ignoreRowCount", Me._ignoreRowCount)
       info.AddValue("_listItems", Me._listItems, GetType(List(Of ListItemDescriptor)))
       info.AddValue("_listPKey", Me._listPKey)
       info.AddValue("_tableSelectors", Me._tableSelectors)
       info.AddValue("_preCondition", Me._preCondition)
       info.AddValue("_valueListCondition", Me._valueListCondition)
-      info.AddValue("_countOnly", Me._countOnly)
+      info.AddValue("_customizable", Me._customizable)
+      info.AddValue("_detailLists", Me._detailLists, GetType(List(Of DetailListDescriptor)))
+      info.AddValue("_caption", Me._caption)
+      info.AddValue("_dialogResult", Me._dialogResult)
    End Sub
 
 #End Region
@@ -116,9 +144,9 @@ Public Class QueryDescriptor
       End Get
    End Property
 
-   Public ReadOnly Property Distinct As Boolean
+   Public ReadOnly Property IgnoreRowCount As Boolean
       Get
-         Return Me._distinct
+         Return Me._ignoreRowCount
       End Get
    End Property
 
@@ -152,9 +180,21 @@ Public Class QueryDescriptor
       End Get
    End Property
 
-   Public ReadOnly Property CountOnly As Boolean
+   Public ReadOnly Property Customizable As Boolean
       Get
-         Return Me._countOnly
+         Return Me._customizable
+      End Get
+   End Property
+
+   Public ReadOnly Property DetailLists As List(Of DetailListDescriptor)
+      Get
+         Return Me._detailLists
+      End Get
+   End Property
+
+   Public ReadOnly Property Caption As String
+      Get
+         Return Me._caption
       End Get
    End Property
 

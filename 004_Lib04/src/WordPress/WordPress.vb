@@ -101,7 +101,8 @@ Public MustInherit Class WordPressEntities
     Public Enum enumEntityType
         post
         media
-        User
+        ' Lib02's check-in and cancel of a post's working copy name it User.
+        User = post
         WPPost = post
         WPMedia = media
         MediaItem = media

@@ -29,25 +29,25 @@ Namespace Cells
 			Await LoadAsync(path, mimeType, cancellationToken)
 		End Function
 
-		Public Overloads Async Function LoadFileAsync(path As String, loadFormat As Loading.LoadFormat) As Task
+		Public Overloads Async Function LoadFileAsync(path As String, loadFormat As LoadFormat) As Task
 			' Runs without cancellation.
 			Await LoadFileAsync(path, loadFormat, Threading.CancellationToken.None)
 		End Function
 
-		Public Overloads Async Function LoadFileAsync(path As String, loadFormat As Loading.LoadFormat, cancellationToken As Threading.CancellationToken) As Task
+		Public Overloads Async Function LoadFileAsync(path As String, loadFormat As LoadFormat, cancellationToken As Threading.CancellationToken) As Task
 			' The options are disposed only after the awaited load completes.
-			Using loadOptions = New Loading.LoadOptions(loadFormat)
+			Using loadOptions = New LoadOptions(loadFormat)
 				Await LoadAsync(path, loadOptions, cancellationToken)
 			End Using
 		End Function
 
-		Public Overloads Async Function LoadStreamAsync(stream As IO.Stream, loadFormat As Loading.LoadFormat) As Task
+		Public Overloads Async Function LoadStreamAsync(stream As IO.Stream, loadFormat As LoadFormat) As Task
 			Await LoadStreamAsync(stream, loadFormat, Threading.CancellationToken.None)
 		End Function
 
-		Public Overloads Async Function LoadStreamAsync(stream As IO.Stream, loadFormat As Loading.LoadFormat, cancellationToken As Threading.CancellationToken) As Task
+		Public Overloads Async Function LoadStreamAsync(stream As IO.Stream, loadFormat As LoadFormat, cancellationToken As Threading.CancellationToken) As Task
 			' The options stay alive until the awaited load completes, then they are disposed.
-			Using loadOptions = New Loading.LoadOptions(loadFormat)
+			Using loadOptions = New LoadOptions(loadFormat)
 				Await LoadAsync(stream, loadOptions, cancellationToken)
 			End Using
 		End Function

@@ -16,7 +16,7 @@ Namespace Cells
 	'''     Класс, представляющий объект работы с книгами Excel
 	''' </summary>
 	Public NotInheritable Class Document
-		Inherits DocumentBase(Of Workbook, Aspose.Cells.LoadOptions, Loading.LoadOptions)
+		Inherits DocumentBase(Of Workbook, Aspose.Cells.LoadOptions, LoadOptions)
 
 		''' <summary> Суффикс для имён таблиц, содержащих ссылки на картинки</summary>
 		Private Shared CustomDataSuffix As String = "_60F8DE8D-9A2F-4E07-BDEA-77D5F309DDD9"
@@ -73,7 +73,7 @@ Namespace Cells
 		''' </summary>
 		''' <param name="stream">Поток с данными.</param>
 		''' <param name="format">Формат файла в потоке.</param>
-		Public Sub New(stream As System.IO.Stream, format As Loading.LoadFormat)
+		Public Sub New(stream As System.IO.Stream, format As LoadFormat)
 			Me.New()
 
 			LoadStream(stream, format)
@@ -929,7 +929,7 @@ Namespace Cells
 			' options.
 			Dim result = MyBase.VerifyLoadOptions(loadOptions)
 			If result Is Nothing Then
-				result = New Loading.LoadOptions(loadOptions)
+				result = New LoadOptions(loadOptions)
 			End If
 
 			Return result
@@ -942,7 +942,7 @@ Namespace Cells
 		''' <returns>Параметры загрузки.</returns>
 		Protected Overrides Function CreateLoadOptionsByMimeType(mimeType As String) As MELVANIA.Documents.Loading.ILoadOptions
 			Dim format = LoadFormatConverter.ConvertFromMimeType(mimeType)
-			Return New Loading.LoadOptions(mimeType, format)
+			Return New LoadOptions(mimeType, format)
 		End Function
 
 		''' <summary>
@@ -950,9 +950,9 @@ Namespace Cells
 		''' </summary>
 		''' <param name="loadFormat">Формат загрузки.</param>
 		''' <returns>Параметры загрузки.</returns>
-		Private Function CreateLoadOptions(loadFormat As Loading.LoadFormat) As MELVANIA.Documents.Loading.ILoadOptions
+		Private Function CreateLoadOptions(loadFormat As LoadFormat) As MELVANIA.Documents.Loading.ILoadOptions
 			Dim mimeType = LoadFormatConverter.ConvertToMimeType(loadFormat)
-			Return New Loading.LoadOptions(mimeType, loadFormat)
+			Return New LoadOptions(mimeType, loadFormat)
 		End Function
 
 		''' <summary>
@@ -989,9 +989,9 @@ Namespace Cells
 		''' </summary>
 		''' <param name="path">Путь к файлу.</param>
 		''' <param name="loadFormat">Формат файла.</param>
-		Public Sub LoadFile(path As String, loadFormat As Loading.LoadFormat)
+		Public Sub LoadFile(path As String, loadFormat As LoadFormat)
 			' The options are disposed once the load returns.
-			Using loadOptions = New Loading.LoadOptions(loadFormat)
+			Using loadOptions = New LoadOptions(loadFormat)
 				Load(path, loadOptions)
 			End Using
 		End Sub
@@ -1001,7 +1001,7 @@ Namespace Cells
 		''' </summary>
 		''' <param name="path">Путь к файлу.</param>
 		''' <param name="loadOptions">Параметры загрузки.</param>
-		Public Sub LoadFile(path As String, loadOptions As Loading.LoadOptions)
+		Public Sub LoadFile(path As String, loadOptions As LoadOptions)
 			Load(path, loadOptions)
 		End Sub
 
@@ -1018,9 +1018,9 @@ Namespace Cells
 		''' </summary>
 		''' <param name="stream">Поток с данными.</param>
 		''' <param name="loadFormat">Формат файла в потоке.</param>
-		Public Overloads Sub LoadStream(stream As System.IO.Stream, loadFormat As Loading.LoadFormat)
+		Public Overloads Sub LoadStream(stream As System.IO.Stream, loadFormat As LoadFormat)
 			' The options are verified before the load and disposed after it.
-			Using loadOptions As Loading.LoadOptions = VerifyLoadOptions(New Loading.LoadOptions(loadFormat))
+			Using loadOptions As LoadOptions = VerifyLoadOptions(New LoadOptions(loadFormat))
 				Load(stream, loadOptions)
 			End Using
 		End Sub
@@ -1030,7 +1030,7 @@ Namespace Cells
 		''' </summary>
 		''' <param name="stream">Поток с данными.</param>
 		''' <param name="loadOptions">Параметры загрузки.</param>
-		Public Overloads Sub LoadStream(stream As System.IO.Stream, loadOptions As Loading.LoadOptions)
+		Public Overloads Sub LoadStream(stream As System.IO.Stream, loadOptions As LoadOptions)
 			Load(stream, loadOptions)
 		End Sub
 

@@ -21,7 +21,7 @@ Namespace Mails
 			End Using
 		End Function
 
-		Public Function DetectBodyType(stream As IO.Stream) As MELVANIA.Documents.Mails.BodyType
+		Public Function DetectBodyType(stream As Global.System.IO.Stream) As MELVANIA.Documents.Mails.BodyType
 			' The Using block disposes the message, not the stream, so the caller still owns the
 			' stream.
 			Using mailMessage = Aspose.Email.Mapi.MapiMessage.FromStream(stream)

@@ -70,10 +70,10 @@ Namespace Pdf
                 Me.Add(stream, name, mimeType)
             End Using
         End Sub
-        Public Sub Add(source As Stream, name As String)
+        Public Sub Add(source As Global.System.IO.Stream, name As String)
             Me.Add(source, name, Nothing)
         End Sub
-        Public Sub Add(source As Stream, name As String, mimeType As String)
+        Public Sub Add(source As Global.System.IO.Stream, name As String, mimeType As String)
             MyBase.Add(New FileSpecification(source, mimeType, name))
         End Sub
 

@@ -14,7 +14,7 @@ Imports MELVANIA.Threading
 Imports System.IO
 Imports System.Runtime.CompilerServices
 Imports System.Threading
-Imports LicenseSetter = DalteVik.Exceptions.License
+Imports LicenseSetter = DalteVik.License
 Imports PdfFactory = Aspose.Pdf.DocumentFactory
 Imports OutlineCollection = DalteVik.Pdf.Outlines.OutlineCollection
 
@@ -52,7 +52,7 @@ Namespace Pdf
         ''' Initializes a new instance of the <see cref="Document"/>-Class.
         ''' </summary>
         ''' <param name="stream">The stream containing the data.</param>
-        Public Sub New(ByVal stream As Stream)
+        Public Sub New(ByVal stream As Global.System.IO.Stream)
             MyBase.New(stream)
         End Sub
 
@@ -235,7 +235,7 @@ Namespace Pdf
         ''' <param name="stream">The stream.</param>
         ''' <returns><c>true</c> if it has any textual information; otherwise <c>false</c></returns>
         <Obsolete("01.12.2020 xyz: Use HasTextInformation instead!")>
-        Public Shared Function HasTextInformations(ByVal stream As Stream) As Boolean
+        Public Shared Function HasTextInformations(ByVal stream As Global.System.IO.Stream) As Boolean
             Using doc = PdfFactory.Load(stream)
                 Return HasTextInformation(doc)
             End Using
@@ -277,7 +277,7 @@ Namespace Pdf
         ''' </summary>
         ''' <param name="stream">The stream.</param>
         ''' <returns><c>true</c> if it has any textual information; otherwise <c>false</c></returns>
-        Public Shared Function HasTextInformation(ByVal stream As Stream) As Boolean
+        Public Shared Function HasTextInformation(ByVal stream As Global.System.IO.Stream) As Boolean
             Using doc = PdfFactory.Load(stream)
                 Return HasTextInformation(doc)
             End Using
@@ -365,7 +365,7 @@ Namespace Pdf
         ''' Adds the specified image to this document.
         ''' </summary>
         ''' <param name="stream">The stream containing the image.</param>
-        Public Sub AddImage(ByVal stream As Stream)
+        Public Sub AddImage(ByVal stream As Global.System.IO.Stream)
             Try
                 Using image = Aspose.Imaging.Image.Load(stream)
                     AddImage(image)
@@ -422,37 +422,37 @@ Namespace Pdf
             End If
         End Sub
 
-        Private Sub AddImage(ByVal page As Page, ByVal stream As Stream)
+        Private Sub AddImage(ByVal page As Page, ByVal stream As Global.System.IO.Stream)
             page.NestedObject.AddImage(stream, page.NestedObject.Rect)
         End Sub
 #Region "Image Extraction"
 
-        Public Shared Sub GetContentAsImage(ByVal path As String, ByVal pageNumber As Integer, ByVal result As Stream)
+        Public Shared Sub GetContentAsImage(ByVal path As String, ByVal pageNumber As Integer, ByVal result As Global.System.IO.Stream)
             Using doc = PdfFactory.Load(path)
                 ' The overloads without a resolution all render at 200 x 200.
                 GetContentAsImage(doc, pageNumber, New Resolution(200, 200), result)
             End Using
         End Sub
 
-        Public Shared Sub GetContentAsImage(ByVal path As String, ByVal pageNumber As Integer, ByVal resolution As Resolution, ByVal result As Stream)
+        Public Shared Sub GetContentAsImage(ByVal path As String, ByVal pageNumber As Integer, ByVal resolution As Resolution, ByVal result As Global.System.IO.Stream)
             Using doc = PdfFactory.Load(path)
                 GetContentAsImage(doc, pageNumber, resolution, result)
             End Using
         End Sub
 
-        Public Shared Sub GetContentAsImage(ByVal stream As Stream, ByVal pageNumber As Integer, ByVal result As Stream)
+        Public Shared Sub GetContentAsImage(ByVal stream As Global.System.IO.Stream, ByVal pageNumber As Integer, ByVal result As Global.System.IO.Stream)
             Using doc = PdfFactory.Load(stream)
                 GetContentAsImage(doc, pageNumber, New Resolution(200, 200), result)
             End Using
         End Sub
 
-        Public Shared Sub GetContentAsImage(ByVal stream As Stream, ByVal pageNumber As Integer, ByVal resolution As Resolution, ByVal result As Stream)
+        Public Shared Sub GetContentAsImage(ByVal stream As Global.System.IO.Stream, ByVal pageNumber As Integer, ByVal resolution As Resolution, ByVal result As Global.System.IO.Stream)
             Using doc = PdfFactory.Load(stream)
                 GetContentAsImage(doc, pageNumber, resolution, result)
             End Using
         End Sub
 
-        Private Shared Sub GetContentAsImage(ByVal doc As Aspose.Pdf.Document, ByVal pageNumber As Integer, ByVal resolution As Resolution, ByVal result As Stream)
+        Private Shared Sub GetContentAsImage(ByVal doc As Aspose.Pdf.Document, ByVal pageNumber As Integer, ByVal resolution As Resolution, ByVal result As Global.System.IO.Stream)
             If doc Is Nothing Then
                 Throw New ArgumentNullException(NameOf(doc))
             End If
@@ -472,11 +472,11 @@ Namespace Pdf
             device.Process(page, result)
         End Sub
 
-        Public Sub GetContentAsImage(ByVal pageNumber As Integer, ByVal result As Stream)
+        Public Sub GetContentAsImage(ByVal pageNumber As Integer, ByVal result As Global.System.IO.Stream)
             GetContentAsImage(MyBase.Document, pageNumber, New Resolution(200, 200), result)
         End Sub
 
-        Public Sub GetContentAsImage(ByVal pageNumber As Integer, ByVal resolution As Resolution, ByVal result As Stream)
+        Public Sub GetContentAsImage(ByVal pageNumber As Integer, ByVal resolution As Resolution, ByVal result As Global.System.IO.Stream)
             GetContentAsImage(MyBase.Document, pageNumber, resolution, result)
         End Sub
 #End Region
@@ -513,7 +513,7 @@ Namespace Pdf
         End Property
 
 
-        Public Shared ReadOnly Property IsEncrypted(ByVal stream As Stream) As Boolean
+        Public Shared ReadOnly Property IsEncrypted(ByVal stream As Global.System.IO.Stream) As Boolean
             Get
                 Try
                     Using pif As New Aspose.Pdf.Facades.PdfFileInfo(stream)
@@ -655,7 +655,7 @@ Namespace Pdf
                                   End Function)
         End Function
 
-        Public Async Function ExtractPagesAsync(ByVal pageNumbers As IEnumerable(Of Integer), ByVal mimeType As String, ByVal progress As MELVANIA.IProgress(Of MELVANIA.IPercentageReport), ByVal cancellationToken As CancellationToken) As Tasks.Task(Of IFile) Implements IPageExtractionHandler.ExtractPagesAsync
+        Public Async Function ExtractPagesAsync(ByVal pageNumbers As IEnumerable(Of Integer), ByVal mimeType As String, ByVal progress As Global.System.IProgress(Of MELVANIA.IPercentageReport), ByVal cancellationToken As CancellationToken) As Tasks.Task(Of IFile) Implements IPageExtractionHandler.ExtractPagesAsync
             ' The synchronous ExtractPages runs on the thread pool.
             Return Await Task.Run(Function() ExtractPages(pageNumbers, mimeType))
         End Function
@@ -666,7 +666,7 @@ Namespace Pdf
         ''' </summary>
         ''' <param name="result">The result.</param>
         ''' <param name="pages">The pages to extract.</param>
-        Public Sub ExtractPages(ByVal result As Stream, ByVal ParamArray pages As Integer())
+        Public Sub ExtractPages(ByVal result As Global.System.IO.Stream, ByVal ParamArray pages As Integer())
             Invoker.Invoke(Sub()
                                Using newDoc = ExtractPagesCore(pages)
                                    newDoc.Save(result)
@@ -733,11 +733,11 @@ Namespace Pdf
             Return StationeryHandler.ApplyStationery(stationery, stationeryMode)
         End Function
 
-        Public Function ApplyStationery(ByVal stationery As Stream) As Boolean
+        Public Function ApplyStationery(ByVal stationery As Global.System.IO.Stream) As Boolean
             Return StationeryHandler.ApplyStationery(stationery)
         End Function
 
-        Public Function ApplyStationery(ByVal stationeryFirst As Stream, ByVal stationeryOther As Stream, ByVal isBackground As Boolean) As Boolean
+        Public Function ApplyStationery(ByVal stationeryFirst As Global.System.IO.Stream, ByVal stationeryOther As Global.System.IO.Stream, ByVal isBackground As Boolean) As Boolean
             Return StationeryHandler.ApplyStationery(stationeryFirst, stationeryOther, isBackground)
         End Function
 

@@ -22,7 +22,7 @@ Namespace Pdf
 
 	Partial Public Class DocumentBase
 		Inherits DocumentBase(Of Aspose.Pdf.Document, LoadOptions, LoadOptions)
-		Implements MELVANIA.Documents.Pdf.IDocument, MELVANIA.Documents.Pdf.IPdfDocumentMetadataProvider
+		Implements MELVANIA.Documents.Pdf.IDocument, IStandardPdfDocument, IMetadataProvider(Of DocumentProperties), MELVANIA.Documents.Pdf.IPdfDocumentMetadataProvider
 
 #Region " Construction "
 
@@ -41,7 +41,7 @@ Namespace Pdf
 			Load(path)
 		End Sub
 
-		Public Sub New(ByVal stream As Stream)
+		Public Sub New(ByVal stream As Global.System.IO.Stream)
 			MyBase.Load(stream)
 		End Sub
 

@@ -84,7 +84,7 @@ Namespace Pdf
 			Return DocumentFactory.Load(path, loadOptions)
 		End Function
 
-		Protected Overrides Function LoadDocument(stream As Stream, loadOptions As LoadOptions) As Aspose.Pdf.Document
+		Protected Overrides Function LoadDocument(stream As Global.System.IO.Stream, loadOptions As LoadOptions) As Aspose.Pdf.Document
 			Return DocumentFactory.Load(stream, loadOptions)
 		End Function
 

@@ -12,7 +12,7 @@ Namespace Pdf
 
 #Region " Save "
 
-		Public Overrides Sub Save(ByVal [out] As Stream, ByVal saveOptions As ISaveOptions)
+		Public Overrides Sub Save(ByVal [out] As Global.System.IO.Stream, ByVal saveOptions As ISaveOptions)
 			Try
 				' The base verifies the options and calls this with the result x. The library
 				' writes first, and post-processing then runs on what was written.
@@ -99,7 +99,7 @@ Namespace Pdf
 					  Saving.SaveOptionsFactory.CreateByMimeType(mimeType))
 		End Function
 
-		Public Overloads Sub Save(ByVal [out] As Stream, ByVal saveFormat As MELVANIA.Documents.Saving.SaveFormat)
+		Public Overloads Sub Save(ByVal [out] As Global.System.IO.Stream, ByVal saveFormat As MELVANIA.Documents.Saving.SaveFormat)
 			' Options created here are disposed when Save returns, so nothing may keep a reference
 			' to them.
 			Using saveOptions As ISaveOptions = New Saving.SaveOptions(saveFormat)
@@ -107,12 +107,12 @@ Namespace Pdf
 			End Using
 		End Sub
 
-		Public Overloads Function SaveAsync(ByVal [out] As Stream, ByVal saveFormat As SaveFormat) As Task
+		Public Overloads Function SaveAsync(ByVal [out] As Global.System.IO.Stream, ByVal saveFormat As SaveFormat) As Task
 			' Overloads without a token use CancellationToken.None.
 			Return SaveAsync([out], saveFormat, Threading.CancellationToken.None)
 		End Function
 
-		Public Overloads Async Function SaveAsync(ByVal [out] As Stream, ByVal saveFormat As SaveFormat, ByVal cancellationToken As Threading.CancellationToken) As Task
+		Public Overloads Async Function SaveAsync(ByVal [out] As Global.System.IO.Stream, ByVal saveFormat As SaveFormat, ByVal cancellationToken As Threading.CancellationToken) As Task
 			Using saveOptions As ISaveOptions = New Saving.SaveOptions(saveFormat)
 				' Awaiting inside Using keeps the options undisposed until the save finishes.
 				Await SaveCopyAsync([out], saveOptions, cancellationToken)
@@ -137,7 +137,7 @@ Namespace Pdf
 			End Using
 		End Function
 
-		Private Function SaveCopyAsync(ByVal [out] As Stream, ByVal saveOptions As ISaveOptions, ByVal cancellationToken As Threading.CancellationToken) As Task
+		Private Function SaveCopyAsync(ByVal [out] As Global.System.IO.Stream, ByVal saveOptions As ISaveOptions, ByVal cancellationToken As Threading.CancellationToken) As Task
 			Return MyBase.SaveAsync([out], saveOptions, cancellationToken)
 		End Function
 

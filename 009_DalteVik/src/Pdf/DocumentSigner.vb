@@ -1,5 +1,5 @@
 Imports System.Security
-Imports aspose = Aspose.Pdf
+Imports Aspose.Pdf
 Imports MELVANIA.Documents
 Imports MELVANIA.Documents.Pdf
 Imports MELVANIA.Documents.Pdf.Forms

@@ -15,7 +15,7 @@ Namespace Pdf
             _File = CreateFile(path, mimeType)
         End Sub
 
-        Sub New(ByVal stream As IO.Stream, ByVal mimeType As String)
+        Sub New(ByVal stream As Global.System.IO.Stream, ByVal mimeType As String)
             _File = CreateFile(stream, mimeType)
         End Sub
 
@@ -54,7 +54,7 @@ Namespace Pdf
             End Get
         End Property
 
-        Public Overrides ReadOnly Property Stream As IO.Stream
+        Public Overrides ReadOnly Property Stream As Global.System.IO.Stream
             Get
                 Return File?.Stream
             End Get
@@ -70,7 +70,7 @@ Namespace Pdf
             Return New MELVANIA.IO.LazyFileStreamReader(path, mimeType)
         End Function
 
-        Protected Overridable Function CreateFile(ByVal stream As IO.Stream, ByVal mimeType As String) As MELVANIA.IO.IFile
+        Protected Overridable Function CreateFile(ByVal stream As Global.System.IO.Stream, ByVal mimeType As String) As MELVANIA.IO.IFile
             Return New MELVANIA.IO.UnboundMemoryStream(stream, mimeType)
         End Function
 

@@ -35,7 +35,7 @@ Namespace Pdf
 #End Region
 
 
-            Friend Shared Function ExtractText(document As Aspose.Pdf.Document, textExtractionOptions As Documents.Handlers.ITextExtractionOptions) As String
+            Friend Shared Overloads Function ExtractText(document As Aspose.Pdf.Document, textExtractionOptions As Documents.Handlers.ITextExtractionOptions) As String
                 ' An empty document returns an empty string before any extractor is bound.
                 If document.Pages.Count = 0 Then
                     Return String.Empty
@@ -59,7 +59,7 @@ Namespace Pdf
                 End Try
             End Function
 
-            Friend Shared Function ExtractText(extractor As Aspose.Pdf.Facades.PdfExtractor) As String
+            Friend Shared Overloads Function ExtractText(extractor As Aspose.Pdf.Facades.PdfExtractor) As String
 
                 ' Extraction has to run before GetText can write anything to the stream.
                 extractor.ExtractText()

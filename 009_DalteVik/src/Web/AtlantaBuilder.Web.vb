@@ -25,7 +25,7 @@ Namespace Web
 
         Private removeNodes As List(Of Node)
 
-        Private crLfDomTexts As List(Of Text)
+        Private crLfDomTexts As List(Of Aspose.Html.Dom.Text)
 
         ''' <summary>
         ''' A failed instruction together with the DOM node it came from.
@@ -503,7 +503,7 @@ Namespace Web
         ''' Only element children are copied; text nodes lying directly under the body are not. node
         ''' must have a parent.
         ''' </summary>
-        Private Sub InsertDocumentBodyBeforeNode(documentBody As HTMLElement, node As Node)
+        Private Sub InsertDocumentBodyBeforeNode(documentBody As Aspose.Html.HTMLElement, node As Node)
             If Not documentBody Is Nothing AndAlso Not (documentBody.Children Is Nothing) Then
                 For Each domElement In documentBody.Children
                     Dim element As HTMLElement = DirectCast(domElement, HTMLElement)
@@ -530,7 +530,7 @@ Namespace Web
         ''' Splits the text at each "|zl|" marker and inserts a &lt;br&gt; before the remainder.
         ''' Stops when no marker remains or the remainder has no parent element.
         ''' </summary>
-        Private Sub ReplaceCrLfTag(domText As Text)
+        Private Sub ReplaceCrLfTag(domText As Aspose.Html.Dom.Text)
             If domText IsNot Nothing Then
                 Dim domDocument As Dom.Document = domText.OwnerDocument
                 If domDocument IsNot Nothing Then
@@ -768,12 +768,12 @@ Namespace Web
         ''' </summary>
         Private Function RtfToHtmlElement(rtf As String) As Html.HTMLElement
             Dim htmlElement As Html.HTMLElement
-            Dim document As Words.Document
+            Dim document As Aspose.Words.Document
             Using memoryStream As New System.IO.MemoryStream((New UTF8Encoding).GetBytes(rtf))
-                document = New Words.Document(memoryStream)
+                document = New Aspose.Words.Document(memoryStream)
             End Using
-            Dim asposeHtmlOptions = New Words.Saving.HtmlSaveOptions() With {
-                .SaveFormat = Words.SaveFormat.Html,
+            Dim asposeHtmlOptions = New Aspose.Words.Saving.HtmlSaveOptions() With {
+                .SaveFormat = Aspose.Words.SaveFormat.Html,
                 .Encoding = System.Text.Encoding.UTF8, .ExportImagesAsBase64 = True}
             Using memoryStream As New System.IO.MemoryStream
                 document.Save(memoryStream, asposeHtmlOptions)

@@ -5,7 +5,7 @@ Namespace Words
 	Public Class ExtendedProperties
 		Friend DocumentProperties As BuiltInDocumentProperties
 
-		Friend Sub New(document As Document)
+		Friend Sub New(document As Aspose.Words.Document)
 			DocumentProperties = document.BuiltInDocumentProperties
 			' Refresh the counts so Words matches the current content.
 			document.UpdateWordCount()

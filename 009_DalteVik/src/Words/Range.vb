@@ -14,7 +14,7 @@ Namespace Words
 
 		Private disposedValue As Boolean ' To detect redundant calls
 
-		Private _NestedObject As Document
+		Private _NestedObject As Aspose.Words.Document
 
 #End Region
 
@@ -38,11 +38,11 @@ Namespace Words
 
 		' Constructor methods
 
-		Friend Sub New(document As Document)
+		Friend Sub New(document As Aspose.Words.Document)
 			_NestedObject = document
 		End Sub
 
-		Private ReadOnly Property NestedObject As Document
+		Private ReadOnly Property NestedObject As Aspose.Words.Document
 			Get
 				Return _NestedObject
 			End Get

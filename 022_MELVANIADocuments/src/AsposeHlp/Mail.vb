@@ -136,7 +136,7 @@ Namespace AsposeHlp
         ''' Async counterpart of the synchronous overload. It must write the same fields in the same
         ''' order, or the two will not agree on one message.
         ''' </summary>
-        Public Shared Async Function GetMD5DoVeHashAsync(mailItem As AHlp.Mails.MailMessage, ct As Threading.CancellationToken) As Task(Of PO6.DoVeHash)
+        Public Shared Async Function GetMD5DoVeHashAsync(mailItem As AHlp.Mails.MailMessage, ct As Global.System.Threading.CancellationToken) As Task(Of PO6.DoVeHash)
 
             Dim hash As New PO6.DoVeHash
 
@@ -180,7 +180,7 @@ Namespace AsposeHlp
         ''' Loads into an empty message and then hashes it. Using disposes the message only after
         ''' the awaited hash has completed.
         ''' </summary>
-        Public Shared Async Function GetMD5DoVeHashAsync(path As String, mimeType As String, ct As Threading.CancellationToken) As Task(Of PO6.DoVeHash)
+        Public Shared Async Function GetMD5DoVeHashAsync(path As String, mimeType As String, ct As Global.System.Threading.CancellationToken) As Task(Of PO6.DoVeHash)
 
             Using mailItem As New AHlp.Mails.MailMessage()
                 Await mailItem.LoadAsync(path, mimeType, ct)
@@ -189,7 +189,7 @@ Namespace AsposeHlp
 
         End Function
 
-        Public Shared Async Function GetMD5DoVeHashAsync(stream As IO.Stream, mimeType As String, ct As Threading.CancellationToken) As Task(Of PO6.DoVeHash)
+        Public Shared Async Function GetMD5DoVeHashAsync(stream As IO.Stream, mimeType As String, ct As Global.System.Threading.CancellationToken) As Task(Of PO6.DoVeHash)
 
             Using mailItem As New AHlp.Mails.MailMessage()
                 Await mailItem.LoadAsync(stream, mimeType, ct)

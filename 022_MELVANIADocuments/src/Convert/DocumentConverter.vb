@@ -86,7 +86,7 @@ Public Class DocumentConverter
         Return ConvertFromString(input, Text.Encoding.UTF8, inputMimeType, outputMimeType)
     End Function
 
-    Public Shared Function ConvertFromString(ByVal input As String, ByVal inputEncoding As Text.Encoding, ByVal inputMimeType As String, ByVal outputMimeType As String) As String
+    Public Shared Function ConvertFromString(ByVal input As String, ByVal inputEncoding As Global.System.Text.Encoding, ByVal inputMimeType As String, ByVal outputMimeType As String) As String
         Using inStream As System.IO.Stream = StreamFactory.CreateFromString(input, inputEncoding)
             Using outStream As New MemoryStream(outputMimeType)
                 Using inFile As IFile = New File(inStream, inputMimeType)

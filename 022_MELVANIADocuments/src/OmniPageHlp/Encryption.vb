@@ -18,7 +18,7 @@ Class Encryption
         ' The key is the first 32 derived bytes and the IV the next 16. Decrypt must draw them in
         ' the same order from a fresh instance.
         Dim bEncrypted() As Byte = Encrypt(b, oPassword.GetBytes(32), oPassword.GetBytes(16))
-        Return Convert.ToBase64String(bEncrypted)
+        Return Global.System.Convert.ToBase64String(bEncrypted)
     End Function
 
     Private Shared Function Encrypt(ByVal b() As Byte, ByVal Key() As Byte, ByVal IV() As Byte) As Byte()

@@ -72,7 +72,7 @@ Public Class AdobePDF
 
 #Region "Public Methods"
 
-    Public Sub Print(ByVal items As Collection.DocumentCollection, ByVal saveOptions As Saving.ISaveOptions)
+    Public Overloads Sub Print(ByVal items As Collection.DocumentCollection, ByVal saveOptions As Saving.ISaveOptions)
 
         Using queue As New VirtualPrinterQueue(Converting.Converter.AdobePDF)
             If queue.WaitOne Then
@@ -86,7 +86,7 @@ Public Class AdobePDF
 
     End Sub
 
-    Public Sub Print(ByVal item As Collection.Document, ByVal saveOptions As Saving.ISaveOptions)
+    Public Overloads Sub Print(ByVal item As Collection.Document, ByVal saveOptions As Saving.ISaveOptions)
 
         Using queue As New VirtualPrinterQueue(Converting.Converter.AdobePDF)
             If queue.WaitOne Then

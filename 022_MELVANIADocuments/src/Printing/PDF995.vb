@@ -223,12 +223,12 @@ Namespace Printing
 		''' Writes PDF995.ini File.
 		''' </summary>
 		Private Sub WriteIni(documentDestination As String,
-		                     stationeryMode As StationeryMode,
+		                     stationeryMode As Stationeries.StationeryMode,
 		                     printingPageSize As String)
 
 			' CInt(True) is -1 in VB, so Math.Abs yields "1" for True and "0" for False.
-			Dim activateStationery As String = Math.Abs(CInt(stationeryMode <> StationeryMode.None)).ToString
-			Dim printStationeryOnFirstSideOnly As String = Math.Abs(CInt(stationeryMode = StationeryMode.First)).ToString
+			Dim activateStationery As String = Global.System.Math.Abs(CInt(stationeryMode <> Stationeries.StationeryMode.None)).ToString
+			Dim printStationeryOnFirstSideOnly As String = Global.System.Math.Abs(CInt(stationeryMode = Stationeries.StationeryMode.First)).ToString
 			' An empty or Nothing size falls back to the A4 line in PAGE_SIZE.
 			Dim pageSize As String = If(String.IsNullOrEmpty(printingPageSize), PAGE_SIZE, printingPageSize)
 

@@ -311,8 +311,8 @@ Namespace Printing
             End If
             Dim mode = (New Stationeries.StationeryModeConverter).ToStationeryMode(saveOptions)
             ' In VB CInt(True) is -1, so Math.Abs gives "1" for True and "0" for False.
-            Dim isBackground = Math.Abs(CInt(mode <> Stationeries.StationeryMode.None)).ToString
-            Dim isFirstPage = Math.Abs(CInt(mode = Stationeries.StationeryMode.First)).ToString
+            Dim isBackground = Global.System.Math.Abs(CInt(mode <> Stationeries.StationeryMode.None)).ToString
+            Dim isFirstPage = Global.System.Math.Abs(CInt(mode = Stationeries.StationeryMode.First)).ToString
             ' For example, "de" becomes "DE", which maps to "auf". Languages not in the dictionary
             ' use the value of dict.First.
             Dim ietf = My.Computer.Info.InstalledUICulture.TwoLetterISOLanguageName.ToUpper

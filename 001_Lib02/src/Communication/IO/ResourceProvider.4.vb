@@ -531,10 +531,11 @@ Partial Public Class ResourceProvider
         stack.Push(_detail.Copy(collection))
       End If
       Dim count = stack.Count
-      response.AllVersions = CType(Array.CreateInstance(GetType(ContentStream), count), ContentStream())
+      Dim versions = CType(Array.CreateInstance(GetType(ContentStream), count), ContentStream())
       For n = 0 To count - 1
-        response.AllVersions(n) = getVersion(stack.Pop())
+        versions(n) = getVersion(stack.Pop())
       Next n
+      response.AllVersions = versions
       Return response
 
     End Function

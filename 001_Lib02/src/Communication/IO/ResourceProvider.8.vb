@@ -304,13 +304,14 @@ Partial Public Class ResourceProvider
             End If
 
             Dim count As Integer = detailStack.Count
-            result.AllVersions = CType(Array.CreateInstance(GetType(ContentStream), count), ContentStream())
+            Dim versions = CType(Array.CreateInstance(GetType(ContentStream), count), ContentStream())
             Dim getContentStream As Func(Of ResourceInfo, ContentStream) = Function(resourceInfo As ResourceInfo)
                                                                                Return GetObject(resourceInfo)
                                                                            End Function
             For n = 0 To count - 1
-                result.AllVersions(n) = getContentStream(detailStack.Pop())
+                versions(n) = getContentStream(detailStack.Pop())
             Next
+            result.AllVersions = versions
 
             Return result
         End Function

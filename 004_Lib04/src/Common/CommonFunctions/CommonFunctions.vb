@@ -185,6 +185,13 @@ Namespace Common.CommonFunctions
         End Function
 
         ''' <summary>
+        ''' prefix followed by a random 32 character id (upper case hex of a new Guid).
+        ''' </summary>
+        Public Function GenerateRandom32Id(ByVal prefix As String) As String
+            Return prefix & Guid.NewGuid().ToString("N").ToUpperInvariant()
+        End Function
+
+        ''' <summary>
         ''' A pattern that matches the text literally.
         ''' </summary>
         Public Function CreateRegExPattern(ByVal text As String) As String

@@ -362,7 +362,7 @@ Namespace Pdf.Forms
         Private Shared Function ConvertCentimeterToPoints(ByVal centimeter As Double, ByVal pointsPerCentimeter As Double) As Double
             ' Negative input uses its magnitude, so -0.5 converts like 0.5.
             If centimeter = 0 Then Return 0
-            Return Math.Abs(centimeter) * pointsPerCentimeter
+            Return Global.System.Math.Abs(centimeter) * pointsPerCentimeter
         End Function
 
         ''' <summary>

@@ -12,7 +12,7 @@ Namespace Words.Replacing
 	Friend NotInheritable Class ReplacingCallback
 		Implements IReplacingCallback
 
-		Dim _documentBuilder As DocumentBuilder
+		Dim _documentBuilder As Aspose.Words.DocumentBuilder
 		Dim _bookmarkIndex As Integer
 
 		Friend Sub New(pattern As String)
@@ -51,7 +51,7 @@ Namespace Words.Replacing
 		Private Sub CreateBookmark(row As Row)
 			If _documentBuilder Is Nothing Then
 				' One builder, created from the first row's document, is reused for all bookmarks.
-				_documentBuilder = New DocumentBuilder(CType(row.Document, Document))
+				_documentBuilder = New Aspose.Words.DocumentBuilder(CType(row.Document, Aspose.Words.Document))
 			End If
 
 			' Names are the prefix plus a running index, e.g. prefix & "0", then prefix & "1"; the
@@ -65,11 +65,11 @@ Namespace Words.Replacing
 
 		Private Const AsposeWorkaroundTicket10633Prefix As String = "AsposeWorkaroundTicket10647Entry"
 
-		Friend Sub ReplaceBookmarkWithPageBreak(document As Document)
+		Friend Sub ReplaceBookmarkWithPageBreak(document As Aspose.Words.Document)
 			Invoker.Invoke(New Action(Sub()
 										  Dim processedBookmarks As New Queue(Of String)
 										  ' ToArray takes a snapshot before tables are changed.
-										  Dim bookmarks As IEnumerable(Of Bookmark) = document.Range.Bookmarks.Where(Function(x) x.Name.StartsWith(AsposeWorkaroundTicket10633Prefix, StringComparison.Ordinal)).ToArray()
+										  Dim bookmarks As IEnumerable(Of Aspose.Words.Bookmark) = document.Range.Bookmarks.Where(Function(x) x.Name.StartsWith(AsposeWorkaroundTicket10633Prefix, StringComparison.Ordinal)).ToArray()
 										  ' Last bookmark first: splitting keeps earlier rows in
 										  ' the original table, so earlier bookmarks still find
 										  ' their table.

@@ -212,7 +212,7 @@ Namespace Words.Saving
     ''' <summary>
     ''' Both overloads share SaveCore(Of T); the lambda writes the finished PDF to the destination.
     ''' </summary>
-    Friend Sub Save(doc As Aspose.Words.Document, saveOptions As MELVANIA.Documents.Saving.ISaveOptions, destination As IO.Stream)
+    Friend Sub Save(doc As Aspose.Words.Document, saveOptions As MELVANIA.Documents.Saving.ISaveOptions, destination As Global.System.IO.Stream)
       Me.SaveCore(
           doc,
           saveOptions,
@@ -224,7 +224,7 @@ Namespace Words.Saving
     ''' <summary>
     ''' Plain Aspose.Words save with converted options and no PDF post-processing.
     ''' </summary>
-    Private Sub SaveCore(doc As Aspose.Words.Document, saveOptions As MELVANIA.Documents.Saving.ISaveOptions, result As IO.Stream)
+    Private Sub SaveCore(doc As Aspose.Words.Document, saveOptions As MELVANIA.Documents.Saving.ISaveOptions, result As Global.System.IO.Stream)
       doc.Save(result, DirectCast(saveOptions.ConvertSaveOptions(), Aspose.Words.Saving.SaveOptions))
     End Sub
 

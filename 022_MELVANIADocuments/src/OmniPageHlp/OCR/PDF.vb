@@ -140,7 +140,7 @@ Partial Public Class PDF
 
     Private _syncLockRecognize As ReaderWriterLock
 
-    Private Function Recognize(ByVal item As DocumentItem, ByVal all As Boolean) As MELVANIA.Documents.OmniPageHlp.Status.Attribute
+    Private Overloads Function Recognize(ByVal item As DocumentItem, ByVal all As Boolean) As MELVANIA.Documents.OmniPageHlp.Status.Attribute
         ' Serialises recognition across threads and waits up to one hour. On timeout it throws
         ' before Try, so Finally never releases a lock that was not taken.
         _syncLockRecognize.AcquireWriterLock(New TimeSpan(1, 0, 0))

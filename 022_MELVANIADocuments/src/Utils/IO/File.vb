@@ -149,7 +149,7 @@ Partial Public Class File
     End Function
 
     <Obsolete("abc 24.08.2017: Will be removed soon. Use MELVANIA.IO.File.ReadFile instead!")>
-    Public Shared Function Read(ByVal fp As String) As Stream
+    Public Shared Function Read(ByVal fp As String) As Global.System.IO.Stream
         Dim s As Stream = Nothing
         Dim bytes() As Byte = ReadBytes(fp)
         If bytes Is Nothing Then Return s
@@ -197,7 +197,7 @@ Partial Public Class File
     End Function
 
     <Obsolete("abc 24.08.2017: Will be removed soon. Use MELVANIA.IO.File.WriteStream instead!")>
-    Public Shared Function WriteStream(ByVal s As Stream, ByVal fp As String) As Boolean
+    Public Shared Function WriteStream(ByVal s As Global.System.IO.Stream, ByVal fp As String) As Boolean
         If s IsNot Nothing Then
             Try
                 ' FileMode.Create truncates an existing file. CopyTo reads from the stream's

@@ -50,11 +50,11 @@ Namespace Pdf.Xmp.PdfA
       Me.Document.Metadata.ExtensionFields.Add(key, value.AsposeExtensionSchema)
     End Sub
 
-    Public Overrides Function Remove(key As String) As Boolean
+    Public Overloads Function Remove(key As String) As Boolean
       Return MyBase.Remove(key) And Me.Document.Metadata.ExtensionFields.Remove(key)
     End Function
 
-    Public Overrides Sub Clear()
+    Public Overloads Sub Clear()
       MyBase.Clear()
       Me.Document.Metadata.ExtensionFields.Clear()
     End Sub

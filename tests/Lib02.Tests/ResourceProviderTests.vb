@@ -1,0 +1,195 @@
+Imports System.IO
+Imports System.Text
+Imports Lib02.Communication.IO
+Imports PatConstants
+Imports Xunit
+
+''' <summary>
+''' The document-storage layer: CreateResourceProvider picks the provider by the storage item's
+''' protocol; each provider then runs a document's life (create, content, check-out/in, versions,
+''' rename, delete). The outside stores are the stand-ins' folders.
+''' </summary>
+Public Class ResourceProviderTests
+
+    Private Shared Function Table(name As String, columns As String(), ParamArray rows As Object()()) As DataTable
+        Dim dt As New DataTable(name)
+        For Each column In columns
+            dt.Columns.Add(column)
+        Next
+        For Each row In rows
+            dt.Rows.Add(row)
+        Next
+        Return dt
+    End Function
+
+    ''' <summary>A firm with one storage item of the protocol and the user's credentials for it.</summary>
+    Private Shared Function Setup(protocol As String, server As String, drive As String, path As String) As Tuple(Of StorageInfo.StorageItem, String)
+        ResourceProvider.ApplicationType = enumApplicationType.Client
+        Dim firm = "F" & Guid.NewGuid().ToString("N")
+        Dim stor = Table("STOR", {"PKEY", "BEZEICHNUNG", "LANDOCUMENTS"}, New Object() {"S1", "Archive", "INT"})
+        Dim st01 = Table("STORST01", {"REFPKEY", "ID", "PROTOCOL", "SERVER", "DRIVE", "PATH"},
+                         New Object() {"S1", "A1", protocol, server, drive, path})
+        StorageInfo.Service.Singleton.UpdateStorageInfos(firm, stor, st01, Table("S495", {"PKEY", "BEZEICHNUNG"}))
+        Dim ds As New DataSet()
+        ds.Tables.Add(Table("USERPSWD", {"PKEY", "BEZEICHNUNG", "PASSWORDHASH", "CNSTPROFILEBER"},
+                            New Object() {"jdoe", "John Doe", Nothing, Nothing}))
+        ds.Tables.Add(Table("USERPSWDST06", {"REFPKEY", "SERVER", "PROTOCOL", "PATH", "USERNAME", "PASSWORD"},
+                            New Object() {"jdoe", server, protocol, If(protocol = "wordPress", Nothing, drive), "john", "pw"}))
+        UserPasswordInfo.Service.Singleton.UpdateUserPasswordInfos(firm, ds)
+        Return Tuple.Create(StorageInfo.Service.Singleton.StorageInfo(firm, "S1").Item("A1"), firm)
+    End Function
+
+    Private Shared Function Provider(setupResult As Tuple(Of StorageInfo.StorageItem, String), objectId As String,
+                                     Optional reader As Func(Of Byte()) = Nothing, Optional writer As Action(Of Byte()) = Nothing, Optional isNew As Boolean = True) As ResourceProvider
+        Dim info As New ResourceInfo(setupResult.Item2, "PO.XDOC", "P1", objectId, Nothing, True, objectId, "INT", "A1", "2024", Nothing, isNew)
+        Dim response = ResourceProvider.CreateResourceProvider("session1", "jdoe", setupResult.Item1, info, Nothing, reader, writer)
+        Assert.Null(response.Failure)
+        Return response.Success
+    End Function
+
+    Private Shared Function Content(text As String) As Stream
+        Return New MemoryStream(Encoding.UTF8.GetBytes(text))
+    End Function
+
+    Private Shared Function Read(provider As ResourceProvider) As String
+        Dim cs = provider.GetContentStream()
+        Assert.Null(cs.Failure)
+        If cs.Content Is Nothing Then Return "<no content>"
+        cs.Content.Position = 0
+        Return New StreamReader(cs.Content).ReadToEnd()
+    End Function
+
+    Private Shared Function Message(cs As ContentStream) As String
+        Return If(cs.Failure Is Nothing, Nothing, cs.Failure.Message)
+    End Function
+
+    Private Shared Function NewRoot() As String
+        Dim root = Path.Combine(Path.GetTempPath(), "lib02-rp-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(root)
+        Return root
+    End Function
+
+    ''' <summary>Check out, a new content, check in, versions, rename and delete on a stored document.</summary>
+    Private Shared Sub EditRenameDelete(rp As ResourceProvider, newContent As String, versions As Integer)
+        Assert.True(rp.CheckOut())
+        Assert.True(rp.IsCheckedOut)
+        Assert.Null(Message(rp.SetContentStream(Content(newContent))))
+        Assert.Null(Message(rp.CheckIn(True, "edited")))
+        Assert.False(rp.IsCheckedOut)
+        Assert.Equal(newContent, Read(rp))
+        Assert.Equal(versions, rp.GetAllVersions().AllVersions.Length)
+        Assert.True(rp.RenameResource("renamed.txt"))
+        Assert.Equal(newContent, Read(rp))
+        Assert.Null(rp.DeleteDocument(True))
+        Assert.NotNull(rp.GetContentStream().Failure)
+    End Sub
+
+    <Fact>
+    Public Sub FileStoresTheDocumentAndItsWorkingCopyInTheFolder()
+        Dim root = NewRoot()
+        Dim target = Path.Combine(root, "docs", "2024", "a.txt")
+        Dim rp = Provider(Setup("file", Nothing, root, "docs"), "a.txt")
+        Assert.Equal("file", rp.Protocol)
+        Assert.Null(Message(rp.CreateDocument(Content("first"))))
+        ' A new file document starts checked out; its content waits in the working copy.
+        Assert.True(rp.IsCheckedOut)
+        Assert.Equal(0L, New FileInfo(target).Length)
+        Assert.Null(Message(rp.CheckIn(True, "v1")))
+        Assert.Equal("first", File.ReadAllText(target))
+        ' Checked out, the list holds the working copy and the latest version.
+        Assert.True(rp.CheckOut())
+        Assert.Equal(2, rp.GetAllVersions().AllVersions.Length)
+        Assert.Null(Message(rp.CancelCheckOut()))
+        Assert.NotNull(rp.CreateDocument(Content("again")).Failure)
+        EditRenameDelete(rp, "second", 1)
+        Assert.False(File.Exists(Path.Combine(root, "docs", "2024", "renamed.txt")))
+    End Sub
+
+    <Fact>
+    Public Sub AwsKeepsTheWorkingCopyApartFromTheBucketsVersions()
+        Dim su = Setup("aws", "http://s3-" & Guid.NewGuid().ToString("N") & ".local:9000", "bucket", "docs")
+        Dim rp = Provider(su, "a.txt")
+        Assert.Null(Message(rp.CreateDocument(Content("first"))))
+        Assert.True(rp.IsCheckedOut)
+        Assert.Null(Message(rp.CheckIn(True, "v1")))
+        Assert.Equal("first", Read(rp))
+        Assert.True(rp.CheckOut())
+        ' While checked out the stored version still reads the old content.
+        Assert.Null(Message(rp.SetContentStream(Content("draft"))))
+        Assert.Null(Message(rp.CancelCheckOut()))
+        Assert.Equal("first", Read(rp))
+        ' The bucket keeps each checked-in content as a version of its own.
+        EditRenameDelete(rp, "second", 2)
+    End Sub
+
+    <Fact>
+    Public Sub CmisCreatesAMajorVersionAndRollsANewDocumentBackOnCheckOut()
+        Dim su = Setup("cmis", New Uri(Path.Combine(NewRoot(), "repo")).AbsoluteUri, "repo", Nothing)
+        Dim rp = Provider(su, "a.txt")
+        Assert.Null(Message(rp.CreateDocument(Content("first"))))
+        ' The repository stores a new document as a checked-in major version at once.
+        Assert.False(rp.IsCheckedOut)
+        Assert.Equal("Not checked out.", Message(rp.CheckIn(True, "v1")))
+        Assert.Equal("first", Read(rp))
+        ' The stored document, opened again, is edited through its version series.
+        Dim stored = Provider(su, rp.Detail.ObjectId, isNew:=False)
+        Assert.Equal("first", Read(stored))
+        EditRenameDelete(stored, "second", 2)
+        ' The provider that created a document does not check it out: it removes the new document.
+        Dim fresh = Provider(su, "b.txt")
+        Assert.Null(Message(fresh.CreateDocument(Content("b"))))
+        Dim freshId = fresh.Detail.ObjectId
+        Assert.False(fresh.CheckOut())
+        Assert.NotNull(Provider(su, freshId, isNew:=False).GetContentStream().Failure)
+    End Sub
+
+    <Fact>
+    Public Sub WordPressKeepsAPostAndItsWorkingCopyOnTheSite()
+        Dim su = Setup("wordPress", "wp-" & Guid.NewGuid().ToString("N") & ".local", Nothing, Nothing)
+        Dim rp = Provider(su, "a.txt")
+        ' Without a post in the stream a draft letter is created.
+        Assert.Null(Message(rp.CreateDocument()))
+        Dim id = rp.Detail.OriginalObjectId
+        Dim stored = Provider(su, id, isNew:=False)
+        Dim post = DirectCast(Lib04.WordPress.WordPressEntities.Deserialize(stored.GetContentStream().Content), Lib04.WordPress.WordPressEntities.Post)
+        Assert.Equal("NewContent", post.Content)
+        Assert.True(stored.CheckOut())
+        ' Only a serialized post is taken.
+        Assert.Equal("Unsupported stream.", Message(stored.SetContentStream(Content("plain"))))
+        Dim edited As New Lib04.WordPress.WordPressEntities.Post(id, "Letter", "Title2", "second", Lib04.WordPress.WordPressEntities.enumStatus.Draft)
+        Assert.Null(Message(stored.SetContentStream(edited.Serialize())))
+        ' Checked out, the version series reads the working copy.
+        Dim reread = DirectCast(Lib04.WordPress.WordPressEntities.Deserialize(stored.GetContentStream().Content), Lib04.WordPress.WordPressEntities.Post)
+        Assert.Equal("second", reread.Content)
+        Assert.Equal(2, stored.GetAllVersions().AllVersions.Length)
+    End Sub
+
+    <Fact>
+    Public Sub DbObjHandsTheContentToTheCallersDelegates()
+        Dim db As Byte() = Nothing
+        Dim rp = Provider(Setup("dbObj", Nothing, Nothing, Nothing), "a.txt", Function() db, Sub(b) db = b)
+        Assert.Null(Message(rp.CreateDocument(Content("first"))))
+        Assert.Equal("first", Encoding.UTF8.GetString(db))
+        Assert.True(rp.CheckOut())
+        Assert.Null(Message(rp.SetContentStream(Content("second"))))
+        Assert.Null(Message(rp.CheckIn(True, "v2")))
+        Assert.Equal("second", Read(rp))
+        Assert.Single(rp.GetAllVersions().AllVersions)
+        ' The record's content has no name of its own to change.
+        Assert.False(rp.RenameResource("renamed.txt"))
+        Assert.Null(rp.DeleteDocument(True))
+        Assert.Equal(0L, rp.GetContentStream().StreamLength)
+        ' Without a writer the content cannot be stored.
+        Assert.False(Provider(Setup("dbObj", Nothing, Nothing, Nothing), "a.txt", Function() db).CanWrite())
+    End Sub
+
+    <Fact>
+    Public Sub AnUnknownProtocolGivesTheUnavailableProvider()
+        Dim rp = Provider(Setup("gopher", "srv", "D", Nothing), "a.txt")
+        Assert.False(rp.CanRead())
+        Assert.False(rp.CheckOut())
+        Assert.Equal("Unable to create new document.", Message(rp.CreateDocument(Content("x"))))
+        Assert.Equal(0L, rp.GetContentStream().StreamLength)
+    End Sub
+
+End Class
