@@ -3,6 +3,7 @@
 using System;
 using System.Collections.Generic;
 using System.ComponentModel;
+using System.Runtime.CompilerServices;
 
 namespace DevExpress.Mvvm
 {
@@ -16,8 +17,14 @@ namespace DevExpress.Mvvm
             PropertyChanged?.Invoke(this, new PropertyChangedEventArgs(propertyName));
         }
 
-        /// <summary>False (and nothing raised) when the value equals the stored one.</summary>
-        protected bool SetProperty<T>(ref T storage, T value, string propertyName)
+        protected void RaisePropertiesChanged(params string[] propertyNames)
+        {
+            foreach (string propertyName in propertyNames)
+                RaisePropertyChanged(propertyName);
+        }
+
+        /// <summary>False (and nothing raised) when the value equals the stored one; the name defaults to the caller's.</summary>
+        protected bool SetProperty<T>(ref T storage, T value, [CallerMemberName] string propertyName = null)
         {
             return SetProperty(ref storage, value, propertyName, null);
         }

@@ -121,7 +121,7 @@ Public Class FileHandler
         If Not response.ServerErrorCode = 0 Then Throw New Exception("Server error " & response.ServerErrorCode.ToString & vbCrLf & response.ServerExceptionInfo)
         Dim data As DataSet = response.GetFirstDataOf(ObjectTypeId.P6.DOVE)
 
-        Dim file As ResourceProvider = Connector.Connection.GetResourceProvider(ObjectTypeId.P6.DOVE, id).Success
+        Dim file As ResourceProvider = Connector.Connection.GetResourceProvider(ObjectTypeId.P6.DOVE, id, Nothing, Nothing).Success
 
         ' Content can only be replaced after a successful checkout. The order checkout, set
         ' content, check-in, update record must hold. If the final update fails, the new content

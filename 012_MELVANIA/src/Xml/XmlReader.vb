@@ -4,8 +4,8 @@ Imports System.Xml
 Imports System.Xml.Serialization
 
 Namespace Xml
-    Public Class XmlReader
-        Public Shared Function GetAttribute(Of T)(reader As System.Xml.XmlReader, name As String, nullValue As T, Optional convertFunc As Func(Of String, T) = Nothing) As T
+    Public Module XmlReader
+        Public Function GetAttribute(Of T)(reader As System.Xml.XmlReader, name As String, nullValue As T, Optional convertFunc As Func(Of String, T) = Nothing) As T
             Dim value As T = Nothing
             ' Only a missing attribute yields nullValue; an empty one still goes through
             ' conversion, which can throw.
@@ -21,7 +21,7 @@ Namespace Xml
             End If
             Return value
         End Function
-        Public Shared Sub ReadElements(reader As System.Xml.XmlReader, startElementName As String, elementCallback As Func(Of System.Xml.XmlReader, Boolean))
+        Public Sub ReadElements(reader As System.Xml.XmlReader, startElementName As String, elementCallback As Func(Of System.Xml.XmlReader, Boolean))
             ' If no such element follows, the reader ends at end of file and nothing is read.
             If reader.Name <> startElementName Then
                 reader.ReadToFollowing(startElementName)
@@ -42,7 +42,7 @@ Namespace Xml
                 reader.ReadEndElement()
             End If
         End Sub
-        Public Shared Function GetElementItemCollection(Of T As {New, IXmlSerializable})(reader As System.Xml.XmlReader) As IEnumerable(Of T)
+        Public Function GetElementItemCollection(Of T As {New, IXmlSerializable})(reader As System.Xml.XmlReader) As IEnumerable(Of T)
             ' An empty element returns no items and leaves the reader where it was.
             If Not reader.IsEmptyElement Then
                 Dim results As New Queue(Of T)
@@ -61,7 +61,7 @@ Namespace Xml
                 Return Enumerable.Empty(Of T)()
             End If
         End Function
-        Public Shared Function GetElementItemCollection(reader As System.Xml.XmlReader, itemName As String) As IEnumerable(Of String)
+        <Global.System.Runtime.CompilerServices.Extension> Public Function GetElementItemCollection(reader As System.Xml.XmlReader, itemName As String) As IEnumerable(Of String)
             If Not reader.IsEmptyElement Then
                 Dim results As New Queue(Of String)
                 If reader.Read Then
@@ -77,5 +77,5 @@ Namespace Xml
                 Return Enumerable.Empty(Of String)()
             End If
         End Function
-    End Class
+    End Module
 End Namespace

@@ -4,19 +4,19 @@ Imports System.Xml
 Imports System.Xml.Serialization
 
 Namespace Xml
-    Public Class XmlWriter
-        Public Shared Sub WriteXmlIfNotNullOrEmpty(writer As System.Xml.XmlWriter, elementName As String, value As String)
+    Public Module XmlWriter
+        <Global.System.Runtime.CompilerServices.Extension> Public Sub WriteXmlIfNotNullOrEmpty(writer As System.Xml.XmlWriter, elementName As String, value As String)
             ' Null or empty values write no element, so a reader sees the element as absent.
             If Not String.IsNullOrEmpty(value) Then
                 writer.WriteElementString(elementName, value)
             End If
         End Sub
-        Public Shared Sub WriteXml(writer As System.Xml.XmlWriter, elementName As String, value As Boolean)
+        <Global.System.Runtime.CompilerServices.Extension> Public Sub WriteXml(writer As System.Xml.XmlWriter, elementName As String, value As Boolean)
             ' Lowercase matches the XML Schema boolean form; Boolean.ToString would give "True".
             Dim boolStr As String = If(value, "true", "false")
             writer.WriteElementString(elementName, boolStr)
         End Sub
-        Public Shared Sub WriteElementCollection(Of T As IXmlSerializable)(writer As System.Xml.XmlWriter, items As IEnumerable(Of T), name As String)
+        Public Sub WriteElementCollection(Of T As IXmlSerializable)(writer As System.Xml.XmlWriter, items As IEnumerable(Of T), name As String)
             ' Count enumerates a plain sequence once more before the loop; nothing is written, not
             ' even an empty element, for Nothing or no items.
             If items IsNot Nothing AndAlso items.Count > 0 Then
@@ -29,7 +29,7 @@ Namespace Xml
                 writer.WriteEndElement()
             End If
         End Sub
-        Public Shared Sub WriteElementCollection(writer As System.Xml.XmlWriter, items As IEnumerable(Of String),
+        <Global.System.Runtime.CompilerServices.Extension> Public Sub WriteElementCollection(writer As System.Xml.XmlWriter, items As IEnumerable(Of String),
                                                  collectionName As String, itemName As String)
             If items IsNot Nothing AndAlso items.Count > 0 Then
                 writer.WriteStartElement(collectionName)
@@ -39,5 +39,5 @@ Namespace Xml
                 writer.WriteEndElement()
             End If
         End Sub
-    End Class
+    End Module
 End Namespace

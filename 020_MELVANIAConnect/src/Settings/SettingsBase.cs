@@ -7,7 +7,7 @@ namespace MELVANIA.Connect.Settings
     /// Shared id, references and description for settings entries. Every setter raises change
     /// notification through SetProperty.
     /// </summary>
-    public abstract partial class SettingsBase : BindableBase, ISettingsId, ISettingsReferences, ISettingsDescription
+    public abstract class SettingsBase : BindableBase, ISettingsId, ISettingsReferences, ISettingsDescription
     {
         private string _id;
         private IList<string> _references;

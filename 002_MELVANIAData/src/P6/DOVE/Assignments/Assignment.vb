@@ -69,6 +69,15 @@ Namespace P6.DOVE.Assignments
       End Set
     End Property
 
+    ''' <summary>
+    ''' The assignment's value: the same as <see cref="Id"/>, under the name its change is raised with.
+    ''' </summary>
+    Public ReadOnly Property Value As String
+      Get
+        Return Me.Id
+      End Get
+    End Property
+
     Private _description As String
     ''' <summary>
     ''' Ruft die Zuornung fest.
