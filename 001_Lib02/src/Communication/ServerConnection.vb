@@ -828,7 +828,8 @@ Namespace Communication
                         ' stream then becomes the destination, and its length is the next offset.
                         If dest Is Nothing Then
                             dest = ret.ContentToMemoryStream()
-                            If dest IsNot Nothing Then offset = dest.Length
+                            ' The next chunks are appended, so the destination is left at its end.
+                            If dest IsNot Nothing Then offset = dest.Length : dest.Position = offset
                         Else
                             ' add the content to the dest stream and reset the content property 
                             ' of the ret object to avoid misuse (to have an empty object with data

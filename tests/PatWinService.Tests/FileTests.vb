@@ -1,0 +1,41 @@
+Imports System.IO
+Imports Lib02.Communication
+Imports Lib02.Communication.IO
+Imports Lib02.Security
+Imports Xunit
+
+<Collection("PatWinService")>
+Public Class FileTests
+
+  Private ReadOnly _server As ServerFixture
+
+  Public Sub New(server As ServerFixture)
+    _server = server
+  End Sub
+
+  <Fact>
+  Public Sub ServerFileContentGoesUpAndDownInChunks()
+    If BaseSecuritySetting.AppSecuritySetting Is Nothing Then BaseSecuritySetting.AppSecuritySetting = New SecuritySetting()
+    Dim connection = ServerConnectionWCF.Shared.OpenConnection(New Identity(ServerFixture.Firm, ServerFixture.User, ServerFixture.Password), _server.Url, New SecuritySetting(), "de-DE", Nothing)
+    Try
+      Dim content(150000 - 1) As Byte
+      Dim random As New Random(7)
+      random.NextBytes(content)
+      Assert.True(content.Length > 2 * connection.GetMaxChunkSize())
+
+      Dim uploaded = connection.File.SetContentStream(ObjectTypeId.Template, "letter.bin", New MemoryStream(content))
+      Assert.Null(uploaded.Failure)
+      Assert.Equal(content.Length, uploaded.StreamLength)
+
+      Dim downloaded = connection.File.GetContentStream(Of MemoryStream)(ObjectTypeId.Template, "letter.bin", Nothing)
+      Assert.Null(downloaded.Failure)
+      Assert.Equal(content, downloaded.ContentToMemoryStream().ToArray())
+
+      Assert.Null(connection.File.Delete(ObjectTypeId.Template, "letter.bin"))
+      Assert.NotNull(connection.File.GetContentStream(Of MemoryStream)(ObjectTypeId.Template, "letter.bin", Nothing).Failure)
+    Finally
+      connection.CloseConnection()
+    End Try
+  End Sub
+
+End Class
