@@ -32,15 +32,15 @@ Namespace Common
             Inherits GenericFactory
 
             Overrides Function CreateColumn(column As DataColumn, Optional defaultValue As Object = Nothing, Optional isPKey As Boolean = False) As ModelColumn
-                Return New Data.Generic.ModelColumn(Of TProperty)(column.ColumnName, column.Caption, CType(defaultValue, TProperty)) With {.IsPKey = isPKey}
+                Return New Data.Generic.ModelColumn(Of TProperty)(column.ColumnName, column.Caption, CType(defaultValue, TProperty), Nothing) With {.IsPKey = isPKey}
             End Function
 
             Overrides Function CreateColumn(column As Data.DataSource.JSONProvider.Column, Optional defaultValue As Object = Nothing, Optional isPKey As Boolean = False) As ModelColumn
-                Return New Data.Generic.ModelColumn(Of TProperty)(column.ColumnName, column.Caption, CType(defaultValue, TProperty)) With {.IsPKey = isPKey}
+                Return New Data.Generic.ModelColumn(Of TProperty)(column.ColumnName, column.Caption, CType(defaultValue, TProperty), Nothing) With {.IsPKey = isPKey}
             End Function
 
             Overrides Function CreateColumn(columnName As String, displayName As String, Optional defaultValue As Object = Nothing, Optional isPKey As Boolean = False) As ModelColumn
-                Return New Data.Generic.ModelColumn(Of TProperty)(columnName, displayName, CType(defaultValue, TProperty)) With {.IsPKey = isPKey}
+                Return New Data.Generic.ModelColumn(Of TProperty)(columnName, displayName, CType(defaultValue, TProperty), Nothing) With {.IsPKey = isPKey}
             End Function
 
             Overrides Function CreateColumn(columnName As String, innerColumn As ModelColumn, converter As Interfaces.IValueConverter, defaultValue As Object) As ModelColumn

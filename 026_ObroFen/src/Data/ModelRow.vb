@@ -2254,6 +2254,10 @@ Namespace Data
             Return childTable
         End Function
 
+        Protected Function GetSafeChildTableProperties(Of TTable As ModelTable)(childTableName As String) As TTable
+            Return CType(GetSafeChildTableProperties(childTableName), TTable)
+        End Function
+
         Private Function GetSafeChildTablePropertiesHelper(
                                                           fallback As PeerToPeerDictionary(Of String, ModelTable).PeerToPeerMappedList,
                                                           ByRef tablesCount As Integer) _

@@ -6,6 +6,30 @@ Namespace Data
     Partial Public MustInherit Class ModelRowBase
 
     ''' <summary>
+    ''' The row's key: its value in the container's column PKEY.
+    ''' </summary>
+    Public Property PKEY As String
+        Get
+            Return CStr(Me("PKEY"))
+        End Get
+        Set(value As String)
+            Me("PKEY") = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' The key of the parent row: the value in the container's column REFPKEY.
+    ''' </summary>
+    Public Property REFPKEY As String
+        Get
+            Return CStr(Me("REFPKEY"))
+        End Get
+        Set(value As String)
+            Me("REFPKEY") = value
+        End Set
+    End Property
+
+    ''' <summary>
     ''' Told when a row is disposed or its row state changes.
     ''' </summary>
     Public Interface IObserver

@@ -455,6 +455,12 @@ Namespace Data
       End If
     End Sub
 
+    Public ReadOnly Property Document As Specialized.ModelDocument
+        Get
+            Return DataEnvironment?.Document
+        End Get
+    End Property
+
     Public Overrides Function BasedOn() As ModelTable
       Return _logicalParent
     End Function

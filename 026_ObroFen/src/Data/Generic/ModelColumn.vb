@@ -14,14 +14,14 @@ Namespace Data.Generic
     Public Class ModelColumn(Of TProperty)
         Inherits Data.ModelColumn
 
-        Public Sub New(ByVal name As String, ByVal defaultValue As TProperty, ByVal ParamArray filters() As ModelColumnFilter)
+        Public Sub New(ByVal name As String, Optional ByVal defaultValue As TProperty = Nothing, Optional ByVal filters() As ModelColumnFilter = Nothing)
             MyBase.New(name, filters)
             _defaultValue = defaultValue
             ' Storage is created with the default value, so _defaultValue must be assigned first.
             InitStorage()
         End Sub
 
-        Public Sub New(ByVal name As String, ByVal displayName As String, ByVal defaultValue As TProperty, ByVal ParamArray filters() As ModelColumnFilter)
+        Public Sub New(ByVal name As String, ByVal displayName As String, ByVal defaultValue As TProperty, ByVal filters() As ModelColumnFilter)
             MyBase.New(name, displayName, filters)
             _defaultValue = defaultValue
             InitStorage()

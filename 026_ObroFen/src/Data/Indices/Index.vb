@@ -9,6 +9,14 @@ Namespace Data.Indices
 
     Public Class Index
         Inherits Index(Of Collections.ModelRowCollection)
+        Implements Data.Indexes.ModelIndex
+
+        ''' <summary>
+        ''' The rows stored under a single key.
+        ''' </summary>
+        Public Overloads Function GetRows(Of TKey)(key As TKey) As Collections.ModelRowCollection Implements Data.Indexes.ModelIndex.GetRows
+            Return Rows(key)
+        End Function
 
 
 #Region "Initialization"
@@ -26,7 +34,7 @@ Namespace Data.Indices
         ''' <summary>
         ''' Keys are normalised by GetKeys first, so lookups and stored paths use the same form.
         ''' </summary>
-        Public Overloads ReadOnly Property Rows(ParamArray keys As Object()) As Collections.ModelRowCollection
+        Public Overloads ReadOnly Property Rows(ParamArray keys As Object()) As Collections.ModelRowCollection Implements ModelIndex.Rows
             Get
                 keys = GetKeys(keys)
 

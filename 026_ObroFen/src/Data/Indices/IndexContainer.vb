@@ -95,6 +95,11 @@ Partial Public Class IndexContainer
         Return GetIndex(DataViewRowState.CurrentRows, columns)
     End Function
 
+    ''' <summary>Adds the Index on the given columns (an Index already there is kept) and returns it.</summary>
+    Public Function Add(ByVal ParamArray columns() As ModelColumn) As Index
+        Return GetIndex(columns)
+    End Function
+
     ''' <summary>Gets a safe row Index collection. If it does not exist, it is created.</summary>
     Public Function GetIndex(ByVal rowState As DataViewRowState, ByVal ParamArray columns() As ModelColumn) As Index
         Dim normalizedColumns() As ModelColumn = IndexBase.NormalizeColumns(columns)

@@ -505,9 +505,16 @@ Namespace Data.Specialized
             End Get
         End Property
 
-        Public Overridable Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+        Public Overridable Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment Implements Interfaces.IDataEnvironment.CreateMetadataEnvironment
             Return New MetadataEnvironment(Me)
         End Function
+
+        ' A document without UI has no Dispatcher: GUI documents implement IGUIDataEnvironment.Dispatcher.
+        Private ReadOnly Property IDataEnvironment_Dispatcher As System.Windows.Threading.Dispatcher Implements Interfaces.IDataEnvironment.Dispatcher
+            Get
+                Return Nothing
+            End Get
+        End Property
 
         Protected Overridable Sub CreateMetadataTable(dt As DataTable, metadataEnvironment As IDataEnvironment)
             Dim _smt = New Runtime.ModelTable(dt.TableName, metadataEnvironment)
@@ -1457,7 +1464,7 @@ Namespace Data.Specialized
 #End Region
 
 #Region "INDEXING"
-        Public Overridable ReadOnly Property IsGUICompatible As Boolean
+        Public Overridable ReadOnly Property IsGUICompatible As Boolean Implements Interfaces.IDataEnvironment.IsGUICompatible
             Get
                 Return False
             End Get
@@ -2084,6 +2091,23 @@ Namespace Data.Specialized
             Public Sub New(owner As ModelDocument)
                 _owner = owner
             End Sub
+
+            Private ReadOnly Property IDispatcher As System.Windows.Threading.Dispatcher Implements Interfaces.IDataEnvironment.Dispatcher
+                Get
+                    Return Nothing
+                End Get
+            End Property
+
+            Private ReadOnly Property IIsGUICompatible As Boolean Implements Interfaces.IDataEnvironment.IsGUICompatible
+                Get
+                    Return _owner.IsGUICompatible
+                End Get
+            End Property
+
+            ' Its tables already are the owner's metadata tables.
+            Private Function ICreateMetadataEnvironment() As Interfaces.IDataEnvironment Implements Interfaces.IDataEnvironment.CreateMetadataEnvironment
+                Return Me
+            End Function
 
             Private ReadOnly Property IApartmentState As ObroFen.Common.Generic.ModelProperty(Of System.Threading.ApartmentState) Implements IDataEnvironment.ApartmentState
                 Get

@@ -23,6 +23,23 @@ Namespace Data.Specialized
 
         Private _statusView As StatusView
 
+        ' The table's environment is its document's.
+        Private ReadOnly Property IDataEnvironment_Dispatcher As System.Windows.Threading.Dispatcher Implements IDataEnvironment.Dispatcher
+            Get
+                Return CType(Document, IDataEnvironment)?.Dispatcher
+            End Get
+        End Property
+
+        Private ReadOnly Property IDataEnvironment_IsGUICompatible As Boolean Implements IDataEnvironment.IsGUICompatible
+            Get
+                Return Document IsNot Nothing AndAlso Document.IsGUICompatible
+            End Get
+        End Property
+
+        Private Function IDataEnvironment_CreateMetadataEnvironment() As IDataEnvironment Implements IDataEnvironment.CreateMetadataEnvironment
+            Return Document?.CreateMetadataEnvironment()
+        End Function
+
         Public ReadOnly Property StatusView As StatusView Implements ObroFen.Interfaces.IStatusViewProvider.StatusView
             Get
                 Return _statusView
@@ -167,6 +184,19 @@ Namespace Data.Specialized
         End Function
 
         ''' <summary>
+        ''' The table's name, as Column(TableName, columnName) takes it.
+        ''' </summary>
+        Public ReadOnly Property TableName As String
+            Get
+                Return Me.Name
+            End Get
+        End Property
+
+        Public Const RowIdentifierColumnName As String = ModelColumn.RowIdentifierColumnName
+        Public Const ParentRowIdentifierColumnName As String = ModelColumn.ParentRowIdentifierColumnName
+        Public Const RowIndexColumnName As String = ModelColumn.RowIndexColumnName
+
+        ''' <summary>
         ''' Returns Nothing when no table has that name.
         ''' </summary>
         Default Public ReadOnly Property Column(tableName As String, columnName As String) As ModelColumn
@@ -180,7 +210,7 @@ Namespace Data.Specialized
         ''' When either column is Nothing, no relation is created or added, and the result is
         ''' Nothing.
         ''' </summary>
-        Protected Function CreateRelation(ByVal name As String, ByVal parentColumn As ModelColumn, ByVal childColumn As ModelColumn, ByVal nested As Boolean) As ModelRelation
+        Protected Function CreateRelation(ByVal name As String, ByVal parentColumn As ModelColumn, ByVal childColumn As ModelColumn, Optional ByVal nested As Boolean = False) As ModelRelation
             Dim result As ModelRelation
             If parentColumn IsNot Nothing AndAlso childColumn IsNot Nothing Then
                 result = New ModelRelation(name, parentColumn, childColumn, nested)

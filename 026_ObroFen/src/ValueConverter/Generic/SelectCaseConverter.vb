@@ -145,3 +145,16 @@ Namespace ValueConverter.Generic
     End Property
   End Class
 End Namespace
+
+Namespace ValueConverter.Generic
+  ''' <summary>
+  ''' A SelectCaseConverter whose selected columns may be of different types: the value comes as Object.
+  ''' </summary>
+  Public Class SelectCaseConverter(Of TCase)
+    Inherits SelectCaseConverter(Of TCase, Object)
+
+    Public Sub New(caseElseColumn As ModelColumn, ParamArray cases As KeyValuePair(Of ModelColumn, TCase)())
+      MyBase.New(caseElseColumn, cases)
+    End Sub
+  End Class
+End Namespace

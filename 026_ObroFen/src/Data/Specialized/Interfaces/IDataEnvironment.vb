@@ -5,5 +5,9 @@ Namespace Data.Specialized.Interfaces
   ''' </summary>
   Public Interface IDataEnvironment
     Inherits Global.ObroFen.Interfaces.IDataEnvironment
+    ''' <summary>The Dispatcher of the environment's UI thread; Nothing where there is no UI.</summary>
+    ReadOnly Property Dispatcher As System.Windows.Threading.Dispatcher
+    ReadOnly Property IsGUICompatible As Boolean
+    Function CreateMetadataEnvironment() As IDataEnvironment
   End Interface
 End Namespace

@@ -8,8 +8,7 @@ Namespace Data.Specialized.Interfaces
   ''' </summary>
   Public Interface IGUIDataEnvironment
     Inherits IDataEnvironment
-
-    ReadOnly Property Dispatcher As Dispatcher
+    ' Dispatcher: declared by IDataEnvironment.
 
 
   End Interface
