@@ -21,14 +21,14 @@ Public Class ColorDefHelper
 
     Private _listRow As ModelRowBase
     Private _colName As String
-    Private _colorTable As ModelTable
+    Private _colorTable As ObroFen.Data.ModelTable
     Private _colNames As List(Of String)
 
     ''' <summary>
     ''' The table is built once and cached. If the column is null or empty, this returns Nothing
     ''' and nothing is cached, so a later call builds the table once the column has a value.
     ''' </summary>
-    Public Function GetTable() As ModelTable
+    Public Function GetTable() As ObroFen.Data.ModelTable
 
         If _colorTable Is Nothing Then
             Dim fcd As String = CStr(_listRow(_colName))

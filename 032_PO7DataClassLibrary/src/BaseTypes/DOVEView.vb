@@ -11,7 +11,7 @@ Namespace P6
 Namespace DOVE
 
 Partial Public Class DOVEView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "DOVEView.vb"
 

@@ -9,7 +9,7 @@ Namespace BaseTypes
     Namespace RGPO
 
       Partial Public Class RGPOView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class RGPORowView
           Inherits ModelRowView

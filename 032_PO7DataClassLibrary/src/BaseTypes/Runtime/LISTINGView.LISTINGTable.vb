@@ -165,7 +165,7 @@ Partial Public Class LISTINGView
     Public Overloads Overrides Function [CreateView](
       parentRelation As ModelRelation,
       parentRow As ModelRowBase
-    ) As ModelView
+    ) As ObroFen.Data.ModelView
       ' Other row types get a view of the whole table, and the relation is ignored.
       If TypeOf (parentRow) Is LISTINGTable.LISTINGRow Then
         Return New LISTINGView(CType(parentRow, LISTINGTable.LISTINGRow), parentRelation)

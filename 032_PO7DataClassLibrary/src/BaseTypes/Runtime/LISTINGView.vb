@@ -7,7 +7,7 @@ Imports PatConstants
 Namespace BaseTypes.Runtime
 
 Partial Public Class LISTINGView
-	Inherits ModelView
+	Inherits ObroFen.Data.Specialized.ModelView
 
 	Private _pKeyColumn As ModelColumn(Of String, String)
 

@@ -87,7 +87,7 @@ Namespace G6.FRMN
             ''' Both arguments are ignored. Every call returns a new view over this table that is
             ''' not bound to any parent row.
             ''' </summary>
-            Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New FRMNView(Me)
             End Function
 

@@ -132,7 +132,7 @@ Namespace G6.WOST
             ''' parentRelation and parentRow are ignored. The result is always a new view over this
             ''' table.
             ''' </summary>
-            Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New WOSTView(Me)
             End Function
 

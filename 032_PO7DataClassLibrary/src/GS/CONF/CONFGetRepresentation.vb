@@ -115,7 +115,7 @@ Namespace GS.CONF
                 Dim confIdTable As New CONFIDView.CONFIDTable(Me)
             End Sub
 
-            Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' Both arguments are ignored. Every call returns a new view over this table.
                 Return New CONFView(Me)
             End Function

@@ -81,7 +81,7 @@ Namespace GS.FNBD
             ''' matching constructors, and anything else falls back to the base class. A new parent
             ''' type needs both a constructor and a branch here.
             ''' </summary>
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New FNBDST01View(Me)
 

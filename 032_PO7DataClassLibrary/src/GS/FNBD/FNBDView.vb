@@ -87,7 +87,7 @@ Namespace GS.FNBD
             ''' Both arguments are ignored. This is the document's top table, so every request gets
             ''' a view over the whole table.
             ''' </summary>
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New FNBDView(Me)
             End Function
 

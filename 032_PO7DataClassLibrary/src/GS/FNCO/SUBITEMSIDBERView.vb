@@ -80,7 +80,7 @@ Namespace GS.FNCO
             ''' The parameterless constructor gives a shell with no parent table, which InitClone
             ''' receives and returns.
             ''' </summary>
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Return MyBase.InitClone(New SUBITEMSIDBERTable())
             End Function
 
@@ -88,7 +88,7 @@ Namespace GS.FNCO
             ''' Nothing gives a view over the whole table. The four known parent types give a view
             ''' tied to parentRelation. Any other type falls through to the base implementation.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
                 If parentRow Is Nothing Then
                     Return New SUBITEMSIDBERView(Me)

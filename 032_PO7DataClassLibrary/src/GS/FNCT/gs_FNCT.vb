@@ -124,7 +124,7 @@ Namespace GS.FNCT
             ''' Uses the parameterless constructor, whose shell has no document, and returns
             ''' whatever InitClone makes of it.
             ''' </summary>
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Return MyBase.InitClone(New FNCTTable())
             End Function
 
@@ -143,7 +143,7 @@ Namespace GS.FNCT
             ''' As the root table, it ignores both arguments and always returns a view over the
             ''' whole table.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New FNCTView(Me)
             End Function
 
@@ -251,7 +251,7 @@ Namespace GS.FNCT
 
 #End Region
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Return MyBase.InitClone(New FNBDBERTable())
             End Function
 
@@ -259,7 +259,7 @@ Namespace GS.FNCT
             ''' Nothing gives a view over the whole table. Wrapped and bare parent rows are tested
             ''' as separate types. Any unlisted type goes to the base implementation.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
                 If parentRow Is Nothing Then
                     Return New FNBDBERView(Me)
@@ -374,7 +374,7 @@ Namespace GS.FNCT
 
 #End Region
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Return MyBase.InitClone(New FNCOBERTable())
             End Function
 
@@ -382,7 +382,7 @@ Namespace GS.FNCT
             ''' Same dispatch as FNBDBERTable.CreateView: Nothing means the whole table, known
             ''' parents are tied to parentRelation, and anything else goes to the base.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
                 If parentRow Is Nothing Then
                     Return New FNCOBERView(Me)

@@ -120,7 +120,7 @@ Namespace GS.GALBETO
                 Dim neroWithTable As New PO7DataClassLibrary.BaseTypes.GS.GALBETO.GALBETOView.NEROWITHTable(Me)
             End Sub
 
-            Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' The arguments are ignored. Only the child tables below build views bound to a
                 ' parent row.
                 Return New GALBETOView(Me)
@@ -235,11 +235,11 @@ Namespace GS.GALBETO
                 Dim feGruIdTable As New PO7DataClassLibrary.BaseTypes.GS.GALBETO.CNTXST01View.FEGRUIDTable(Me)
             End Sub
 
-            Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' Chooses the view constructor by the runtime type of parentRow. The checks run in
                 ' order and the first match wins, so keep row views ahead of raw rows. Each
                 ' DirectCast follows a matching TypeOf test and cannot fail.
-                Dim result As ModelView
+                Dim result As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     ' No parent row gives a view over the whole table.
                     result = New CNTXST01View(Me)
@@ -355,11 +355,11 @@ Namespace GS.GALBETO
                 Return InitClone(New SPECCLASSIDBERTable())
             End Function
 
-            Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' Same dispatch as CNTXST01Table.CreateView: first matching runtime type wins, no
                 ' parent row gives a view over the whole table, and unknown parent types go to the
                 ' base implementation.
-                Dim result As ModelView
+                Dim result As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     result = New SPECCLASSIDBERView(Me)
                 ElseIf TypeOf parentRow Is GALBETOView.GALBETORowView Then

@@ -84,7 +84,7 @@ Namespace GS.NERO
             ''' constructors, and all others fall back to the base class. Adding a parent type needs
             ''' both a constructor and a branch here.
             ''' </summary>
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New CONTENTIDBERView(Me)
 

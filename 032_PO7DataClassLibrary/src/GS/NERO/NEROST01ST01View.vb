@@ -90,7 +90,7 @@ Namespace GS.NERO
             ''' its own constructor, and any other type is left to the base class. A new parent type
             ''' needs both a constructor and a branch here.
             ''' </summary>
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New NEROST01ST01View(Me)
 

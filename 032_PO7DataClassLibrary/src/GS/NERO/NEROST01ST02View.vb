@@ -81,7 +81,7 @@ Namespace GS.NERO
             ''' their own constructor, and anything else goes to the base class. A new parent type
             ''' needs a constructor and a branch here.
             ''' </summary>
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New NEROST01ST02View(Me)
 

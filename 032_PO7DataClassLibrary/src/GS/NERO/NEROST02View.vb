@@ -77,7 +77,7 @@ Namespace GS.NERO
             ''' Nothing as parent gives an unfiltered view. NERO and NEROST02 rows reach their
             ''' matching constructors, and any other type goes to the base class.
             ''' </summary>
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New NEROST02View(Me)
 

@@ -116,7 +116,7 @@ Namespace GS.NERO
 
 #End Region
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Return MyBase.InitClone(New NEROTable())
             End Function
 
@@ -135,7 +135,7 @@ Namespace GS.NERO
             ''' As the root table, it ignores both arguments and always returns a view over the
             ''' whole table.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New NEROView(Me)
             End Function
 
@@ -235,7 +235,7 @@ Namespace GS.NERO
 
 #End Region
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Return MyBase.InitClone(New NEROST01Table())
             End Function
 
@@ -254,7 +254,7 @@ Namespace GS.NERO
             ''' wrapped or bare, give a view tied to parentRelation. Other types go to the base
             ''' implementation.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
                 If parentRow Is Nothing Then
                     Return New NEROST01View(Me)

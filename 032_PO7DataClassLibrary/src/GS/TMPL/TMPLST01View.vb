@@ -89,7 +89,7 @@ Namespace GS.TMPL
       ''' <summary>
       ''' The protected parameterless constructor supplies the empty instance passed to InitClone.
       ''' </summary>
-      Public Overrides Function Clone() As ModelTable
+      Public Overrides Function Clone() As ObroFen.Data.ModelTable
         Return MyBase.InitClone(New TMPLST01Table())
       End Function
 
@@ -97,7 +97,7 @@ Namespace GS.TMPL
       ''' Picks the constructor overload that matches the runtime type of parentRow. Nothing gives a
       ''' view over the whole table. Any other parent type falls through to the base implementation.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         If parentRow Is Nothing Then
           Return New TMPLST01View(Me)
         ElseIf TypeOf parentRow Is TMPLView.TMPLRowView Then

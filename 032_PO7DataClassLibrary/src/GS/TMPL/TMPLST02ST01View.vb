@@ -89,7 +89,7 @@ Namespace GS.TMPL
       ''' <summary>
       ''' The protected parameterless constructor supplies the empty instance passed to InitClone.
       ''' </summary>
-      Public Overrides Function Clone() As ModelTable
+      Public Overrides Function Clone() As ObroFen.Data.ModelTable
         Return MyBase.InitClone(New TMPLST02ST01Table())
       End Function
 
@@ -98,7 +98,7 @@ Namespace GS.TMPL
       ''' are accepted as outside parents. Nothing yields a view over the whole table, and other
       ''' types go to the base implementation.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         If parentRow Is Nothing Then
           Return New TMPLST02ST01View(Me)
         ElseIf TypeOf parentRow Is TMPLST02View.TMPLST02RowView Then

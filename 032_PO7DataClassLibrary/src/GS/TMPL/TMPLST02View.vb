@@ -89,7 +89,7 @@ Namespace GS.TMPL
       ''' <summary>
       ''' The protected parameterless constructor supplies the empty instance passed to InitClone.
       ''' </summary>
-      Public Overrides Function Clone() As ModelTable
+      Public Overrides Function Clone() As ObroFen.Data.ModelTable
         Return MyBase.InitClone(New TMPLST02Table())
       End Function
 
@@ -105,7 +105,7 @@ Namespace GS.TMPL
       ''' Selects the overload by the runtime type of parentRow. Nothing yields a view over the
       ''' whole table, and unmatched types go to the base implementation.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         If parentRow Is Nothing Then
           Return New TMPLST02View(Me)
         ElseIf TypeOf parentRow Is TMPLView.TMPLRowView Then

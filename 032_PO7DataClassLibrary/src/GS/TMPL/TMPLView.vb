@@ -83,7 +83,7 @@ Namespace GS.TMPL
 
 #Region "Overrides"
 
-      Public Overrides Function Clone() As ModelTable
+      Public Overrides Function Clone() As ObroFen.Data.ModelTable
         ' The protected parameterless constructor supplies the empty instance that InitClone
         ' receives.
         Return MyBase.InitClone(New TMPLTable())
@@ -101,7 +101,7 @@ Namespace GS.TMPL
       ''' <summary>
       ''' Both arguments are ignored. The result is always a view over this whole table.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         Return New TMPLView(DirectCast(Me, TMPLTable))
       End Function
 

@@ -9,7 +9,7 @@ Namespace P6.ABFR
     <ModelDocument("P6.ABFR")>
     Public Class ABFRDocument
         Inherits BaseTypes.P6.ABFR.ABFRDocument
-        Implements Interfaces.IGUIDataEnvironment
+        Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment
 
         ''' <summary>
         ''' Hält den dem Datencontainer zugeordneten Dispatcher
@@ -38,7 +38,7 @@ Namespace P6.ABFR
         '''
         ''' <returns>Die neu erstellte Umgebung</returns>
         ''' ----------------------------------------------------------------------------------------------------
-        Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+        Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
             ' Each call builds a new environment bound to this document, and nothing is cached
             ' here.
             Return New GUIMetadataEnvironment(Me)
@@ -55,7 +55,7 @@ Namespace P6.ABFR
         ''' Liefert den dem Datencontainer zugeordneten Dispatcher
         ''' </summary>
         ''' ----------------------------------------------------------------------------------------------------
-        Public ReadOnly Property Dispatcher() As System.Windows.Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+        Public ReadOnly Property Dispatcher() As System.Windows.Threading.Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
             Get
                 Return _Dispatcher
             End Get

@@ -63,7 +63,7 @@ Namespace P6.ABFR
                 MyBase.New(document)
             End Sub
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Return InitClone(New ABFRTable())
             End Function
 
@@ -80,7 +80,7 @@ Namespace P6.ABFR
 
             End Sub
 
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
                 ' This always returns a new view over this whole table, whatever parentRelation
                 ' and parentRow are. The child tables' CreateView behaves differently.

@@ -77,7 +77,7 @@ Namespace P6.ABFR
                 MyBase.New(parentTable)
             End Sub
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Return InitClone(New BV_FLTFLDBERTable())
             End Function
 
@@ -95,7 +95,7 @@ Namespace P6.ABFR
 
             End Sub
 
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
                 ' Nothing yields a view over the whole table. Any parent row type not matched
                 ' below goes to the base implementation.

@@ -77,11 +77,11 @@ Namespace P6.ABFR
                 MyBase.New(parentTable)
             End Sub
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Return InitClone(New SORTOPTBERTable())
             End Function
 
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' A parent of Nothing gives a view over the whole table. Parent row types not
                 ' listed here go to the base implementation.
                 If (parentRow Is Nothing) Then

@@ -16,7 +16,7 @@ Public Class ADRSDocument
     ''' The dispatcher is taken once, when the document is constructed.
     ''' </summary>
     Private _Dispatcher As Dispatcher = ModelDocument.GetDispatcher()
-    Public ReadOnly Property Dispatcher() As Dispatcher Implements Interfaces.IDataEnvironment.Dispatcher
+    Public ReadOnly Property Dispatcher() As Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment.Dispatcher
         Get
             Return _Dispatcher
         End Get
@@ -24,7 +24,7 @@ Public Class ADRSDocument
 #End Region
     Public MdK096Akte As ModelDocument
     Public DefaultHeaderBrush As Brush
-    Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+    Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
         Return New ModelDocument.GUIMetadataEnvironment(Me)
     End Function
     Protected Overrides Function CreateMainRowContainer() As ModelRowContainer

@@ -99,7 +99,7 @@ Namespace P6.ADRS
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
 
-                Call New PO7DataClassLibrary.BaseTypes.P6.ADRS.ADRSST04View.MUFUIDTable(Me)
+                Dim child102 As New PO7DataClassLibrary.BaseTypes.P6.ADRS.ADRSST04View.MUFUIDTable(Me)
 
             End Sub
 

@@ -63,7 +63,7 @@ End Property
         MyBase.New(parentTable)
 
     End Sub
-        Public Overrides Function Clone() As ModelTable
+        Public Overrides Function Clone() As ObroFen.Data.ModelTable
 
             ' Uses the protected parameterless constructor, so the clone is built without a parent
             ' table before InitClone receives it.
@@ -74,15 +74,15 @@ End Property
 
             ' Neither child table is stored here; each is kept only through whatever its
             ' constructor does with Me.
-            Call New BTRIDTable(Me)
-            Call New BTRWSLTable(Me)
+            Dim child77 As New BTRIDTable(Me)
+            Dim child78 As New BTRWSLTable(Me)
 
         End Sub
     ''' <summary>
     ''' Picks the constructor that matches the runtime type of parentRow. The checks run in order
     ''' and the first match wins; any other row type goes to the base implementation.
     ''' </summary>
-    Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+    Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
         ' With no parent row the view covers this table alone and parentRelation is ignored.
         If parentRow Is Nothing Then
             Return New AKTEST13View(Me)

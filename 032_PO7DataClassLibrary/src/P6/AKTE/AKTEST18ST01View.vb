@@ -71,7 +71,7 @@ Public Class AKTEST18ST01View
             MyBase.New(parentTable)
         End Sub
 
-        Public Overrides Function Clone() As ModelTable
+        Public Overrides Function Clone() As ObroFen.Data.ModelTable
             Return InitClone(New AKTEST18ST01Table)
         End Function
 
@@ -87,7 +87,7 @@ Public Class AKTEST18ST01View
         ''' type get a view bound to them through the relation. Any other parent type goes to the
         ''' base implementation.
         ''' </summary>
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
             If parentRow Is Nothing Then
                 Return New AKTEST18ST01View(Me)
             ElseIf TypeOf (parentRow) Is AKTEST18View.AKTEST18RowView Then

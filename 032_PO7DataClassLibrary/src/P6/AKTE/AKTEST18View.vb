@@ -64,7 +64,7 @@ Public Class AKTEST18View
             MyBase.New(parentTable)
         End Sub
 
-        Public Overrides Function Clone() As ModelTable
+        Public Overrides Function Clone() As ObroFen.Data.ModelTable
             Return InitClone(New AKTEST18Table)
         End Function
 
@@ -82,7 +82,7 @@ Public Class AKTEST18View
         ''' view bound to it through the relation. Any other parent type goes to the base
         ''' implementation.
         ''' </summary>
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
             If parentRow Is Nothing Then
                 Return New AKTEST18View(Me)
             ElseIf TypeOf (parentRow) Is AKTEView.AKTERowView Then

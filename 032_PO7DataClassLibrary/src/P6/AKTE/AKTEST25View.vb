@@ -103,7 +103,7 @@ Namespace P6.AKTE
       End Sub
 
       Public Overrides Function CreateView(ByVal parentRelation As ModelRelation,
-                                            ByVal parentRow As ModelRowBase) As ModelView
+                                            ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         ' No parent row gives the master view over the whole table.
         If parentRow Is Nothing Then
           Return New AKTEST25View(Me)

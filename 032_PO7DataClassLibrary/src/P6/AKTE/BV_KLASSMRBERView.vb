@@ -105,7 +105,7 @@ Namespace P6.AKTE
       End Function
 
       Public Overrides Function CreateView(ByVal parentRelation As ModelRelation,
-                                            ByVal parentRow As ModelRowBase) As ModelView
+                                            ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         ' No parent row gives the master view over the whole table.
         If parentRow Is Nothing Then
           Return New BV_KLASSMRBERView(Me)

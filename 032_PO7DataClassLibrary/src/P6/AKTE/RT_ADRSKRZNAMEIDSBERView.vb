@@ -70,11 +70,11 @@ Namespace P6.AKTE
       End Sub
 #End Region
 
-      Public Overrides Function Clone() As ModelTable
+      Public Overrides Function Clone() As ObroFen.Data.ModelTable
         Return InitClone(New RT_ADRSKRZNAMEIDSBERTable)
       End Function
 
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         If parentRow Is Nothing Then
           Return New RT_ADRSKRZNAMEIDSBERView(Me)
         ElseIf TypeOf (parentRow) Is AKTEView.AKTERowView Then

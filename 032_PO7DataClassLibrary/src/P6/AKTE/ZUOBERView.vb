@@ -87,7 +87,7 @@ Namespace P6.AKTE
       ''' over this table. AKTE and ZUOBER parents, each as row view or raw row, get their own
       ''' overload. Any other row type goes to the base class.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         If parentRow Is Nothing Then
           Return New ZUOBERView(Me)
         ElseIf TypeOf parentRow Is AKTEView.AKTERowView Then

@@ -83,7 +83,7 @@ Namespace P6.B003
             ''' whatever parent is given.
             ''' </summary>
             Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, _
-                                                    ByVal parentRow As ModelRowBase) As ModelView
+                                                    ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New B003View(Me)
             End Function
             '
@@ -205,7 +205,7 @@ Namespace P6.B003
             ''' parentRelation.
             ''' </summary>
             Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, _
-                                                    ByVal parentRow As ModelRowBase) As ModelView
+                                                    ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New VGARTBERView(Me)
                 ElseIf TypeOf parentRow Is B003View.B003RowView Then

@@ -46,7 +46,7 @@ Namespace P6.BAHW
       Return New BAHWView(Me)
     End Function
 
-    Public ReadOnly Property Dispatcher() As System.Windows.Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+    Public ReadOnly Property Dispatcher() As System.Windows.Threading.Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
       Get
         Return _Dispatcher
       End Get
@@ -167,7 +167,7 @@ Namespace P6.BAHW
       ''' Ignores both arguments. Every call returns a new unparented BAHWView over this table, even
       ''' when a parent row is passed.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         Return New BAHWView(Me)
       End Function
 
@@ -296,7 +296,7 @@ Namespace P6.BAHW
       ''' A Nothing parent gives an unparented view. BAHW and BAHWST01 parents, as row view or raw
       ''' row, pick the matching constructor. Any other row type is left to the base class.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         If parentRow Is Nothing Then
           Return New BAHWST01View(Me)
         ElseIf TypeOf parentRow Is BAHWView.BAHWRowView Then

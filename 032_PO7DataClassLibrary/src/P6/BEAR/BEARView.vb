@@ -74,7 +74,7 @@ Namespace P6.BEAR
             ''' Both arguments are ignored. The result is always a top-level view over this table.
             ''' </summary>
             Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, _
-                                                    ByVal parentRow As ModelRowBase) As ModelView
+                                                    ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New BEARView(Me)
             End Function
             '

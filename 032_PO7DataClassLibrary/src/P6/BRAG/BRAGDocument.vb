@@ -45,7 +45,7 @@ Namespace P6.BRAG
       Return New BRAGView(Me)
     End Function
 
-    Public ReadOnly Property Dispatcher() As System.Windows.Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+    Public ReadOnly Property Dispatcher() As System.Windows.Threading.Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
       Get
         Return _Dispatcher
       End Get
@@ -163,7 +163,7 @@ Namespace P6.BRAG
       ''' Both arguments are ignored. The result is always a new unparented BRAGView over this
       ''' table, whatever parent row is given.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         Return New BRAGView(Me)
       End Function
 
@@ -295,7 +295,7 @@ Namespace P6.BRAG
       ''' A Nothing parent gives an unparented view. BRAG and BRAGST01 parents pick their matching
       ''' constructor. Any other row type falls through to the base class.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         If parentRow Is Nothing Then
           Return New BRAGST01View(Me)
         ElseIf TypeOf parentRow Is BRAGView.BRAGRowView Then

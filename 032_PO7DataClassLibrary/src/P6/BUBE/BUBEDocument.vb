@@ -44,7 +44,7 @@ Namespace P6.BUBE
       Return New BUBEView(Me)
     End Function
 
-    Public ReadOnly Property Dispatcher() As System.Windows.Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+    Public ReadOnly Property Dispatcher() As System.Windows.Threading.Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
       Get
         Return _Dispatcher
       End Get
@@ -175,7 +175,7 @@ Namespace P6.BUBE
       ''' <summary>
       ''' Ignores both arguments. Every call yields a new unparented BUBEView over this table.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         Return New BUBEView(Me)
       End Function
 

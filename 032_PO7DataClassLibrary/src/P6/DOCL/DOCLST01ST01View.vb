@@ -89,7 +89,7 @@ Namespace P6.DOCL
       ''' The path subtable receives Me as its parent table; the instance is not kept here.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Call New DOCLST01ST01View.PATHTable(Me)
+        Dim child92 As New DOCLST01ST01View.PATHTable(Me)
       End Sub
 
       Public Overrides Function CreateView(ByVal parentRelation As ModelRelation,
@@ -198,7 +198,7 @@ Namespace P6.DOCL
                                                         _fileExists = parentRow.FileExists(Me)
                                                       End SyncLock
                                                     End Sub
-          Threading.ThreadPool.QueueUserWorkItem(operation)
+          Global.System.Threading.ThreadPool.QueueUserWorkItem(operation)
         End If
       End Sub
 

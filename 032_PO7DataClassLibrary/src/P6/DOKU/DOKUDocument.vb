@@ -124,21 +124,21 @@ Namespace P6.DOKU
       ''' or removing a line here changes which subtables exist under a document row.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Call New BEMERLIDBERView.BEMERLIDBERTable(Me)
-        Call New DATUMERLIDBERView.DATUMERLIDBERTable(Me)
-        Call New DOKERLIDBERView.DOKERLIDBERTable(Me)
-        Call New UIDERLIDBERView.UIDERLIDBERTable(Me)
-        Call New DOKUView.SACHGEBTable(Me)
-        Call New DOKUView.UIDBEATable(Me)
-        Call New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Call New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim child127 As New BEMERLIDBERView.BEMERLIDBERTable(Me)
+        Dim child128 As New DATUMERLIDBERView.DATUMERLIDBERTable(Me)
+        Dim child129 As New DOKERLIDBERView.DOKERLIDBERTable(Me)
+        Dim child130 As New UIDERLIDBERView.UIDERLIDBERTable(Me)
+        Dim child131 As New DOKUView.SACHGEBTable(Me)
+        Dim child132 As New DOKUView.UIDBEATable(Me)
+        Dim child133 As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim child134 As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
       End Sub
 
       ''' <summary>
       ''' Both arguments are ignored, so the root table always yields a view over all of its rows.
       ''' </summary>
       Public Overrides Function CreateView(ByVal parentRelation As ModelRelation,
-                                           ByVal parentRow As ModelRowBase) As ModelView
+                                           ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         Return New DOKUView(Me)
       End Function
 
@@ -246,7 +246,7 @@ Namespace P6.DOKU
       ''' and a parent of any other type is passed to the base class.
       ''' </summary>
       Public Overrides Function CreateView(ByVal parentRelation As ModelRelation,
-                                           ByVal parentRow As ModelRowBase) As ModelView
+                                           ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         If parentRow Is Nothing Then
           Return New BEMERLIDBERView(Me)
 
@@ -369,7 +369,7 @@ Namespace P6.DOKU
       ''' view, and unknown parent types go to the base.
       ''' </summary>
       Public Overrides Function CreateView(ByVal parentRelation As ModelRelation,
-                                           ByVal parentRow As ModelRowBase) As ModelView
+                                           ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         If parentRow Is Nothing Then
           Return New DATUMERLIDBERView(Me)
 
@@ -492,7 +492,7 @@ Namespace P6.DOKU
       ''' view, and unknown parent types go to the base.
       ''' </summary>
       Public Overrides Function CreateView(ByVal parentRelation As ModelRelation,
-                                           ByVal parentRow As ModelRowBase) As ModelView
+                                           ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         If parentRow Is Nothing Then
           Return New DOKERLIDBERView(Me)
 

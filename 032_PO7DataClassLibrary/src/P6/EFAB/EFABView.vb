@@ -109,7 +109,7 @@ Public Class EFABView
 #Region "Methods"
 #Region "Clone"
         ''' <summary>Create a clone of this Table</summary>
-        Public Overrides Function Clone() As ModelTable
+        Public Overrides Function Clone() As ObroFen.Data.ModelTable
             ' Building a new EFABTable here keeps the clone the derived type rather than the base
             ' type.
             Return Me.InitClone(New EFABTable)
@@ -152,7 +152,7 @@ Public Class EFABView
         ''' Both arguments are ignored. This top-level table always yields a view over itself,
         ''' whatever relation or parent row is passed.
         ''' </summary>
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
             Return New EFABView(Me)
 
@@ -298,7 +298,7 @@ Public Class BV_MANUELLView
 #Region "Methods"
 #Region "Clone"
         ''' <summary>Create a clone of this Table</summary>
-        Public Overrides Function Clone() As ModelTable
+        Public Overrides Function Clone() As ObroFen.Data.ModelTable
             Return Me.InitClone(New BV_MANUELLTable)
         End Function
 #End Region
@@ -321,7 +321,7 @@ Public Class BV_MANUELLView
         ''' over the whole table with no parent. Any type not listed here goes to the base
         ''' implementation unchanged.
         ''' </summary>
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
             ' A missing parent row gives an unparented view over this table.
             If parentRow Is Nothing Then
@@ -458,7 +458,7 @@ Public Class BV_UMSATZView
 #Region "Methods"
 #Region "Clone"
         ''' <summary>Create a clone of this Table</summary>
-        Public Overrides Function Clone() As ModelTable
+        Public Overrides Function Clone() As ObroFen.Data.ModelTable
             Return Me.InitClone(New BV_UMSATZTable)
         End Function
 #End Region
@@ -484,7 +484,7 @@ Public Class BV_UMSATZView
         ''' Same dispatch as BV_MANUELLTable.CreateView. Keep the type tests in step with the view
         ''' constructors above.
         ''' </summary>
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
             If parentRow Is Nothing Then
                 Return New BV_UMSATZView(Me)
@@ -615,7 +615,7 @@ Public Class BV_VERGUETUNGView
 #Region "Methods"
 #Region "Clone"
         ''' <summary>Create a clone of this Table</summary>
-        Public Overrides Function Clone() As ModelTable
+        Public Overrides Function Clone() As ObroFen.Data.ModelTable
             Return Me.InitClone(New BV_VERGUETUNGTable)
         End Function
 #End Region
@@ -643,7 +643,7 @@ Public Class BV_VERGUETUNGView
         ''' Same dispatch as BV_MANUELLTable.CreateView. Keep the type tests in step with the view
         ''' constructors above.
         ''' </summary>
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
             If parentRow Is Nothing Then
                 Return New BV_VERGUETUNGView(Me)
@@ -778,7 +778,7 @@ Public Class CHECKPOINTIDBERView
 #Region "Methods"
 #Region "Clone"
         ''' <summary>Create a clone of this Table</summary>
-        Public Overrides Function Clone() As ModelTable
+        Public Overrides Function Clone() As ObroFen.Data.ModelTable
             Return Me.InitClone(New CHECKPOINTIDBERTable)
         End Function
 #End Region
@@ -787,7 +787,7 @@ Public Class CHECKPOINTIDBERView
         ''' Same dispatch as BV_MANUELLTable.CreateView. Keep the type tests in step with the view
         ''' constructors above.
         ''' </summary>
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
             If parentRow Is Nothing Then
                 Return New CHECKPOINTIDBERView(Me)

@@ -77,7 +77,7 @@ Namespace P6.FIPA
             ''' whatever parent is given.
             ''' </summary>
             Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, _
-                                                    ByVal parentRow As ModelRowBase) As ModelView
+                                                    ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New FIPAView(Me)
             End Function
             '
@@ -192,7 +192,7 @@ Namespace P6.FIPA
             ''' parentRelation.
             ''' </summary>
             Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, _
-                                                    ByVal parentRow As ModelRowBase) As ModelView
+                                                    ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New FIPAST02View(Me)
                 ElseIf TypeOf parentRow Is FIPAView.FIPARowView Then
@@ -320,7 +320,7 @@ Namespace P6.FIPA
             ''' parentRelation.
             ''' </summary>
             Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, _
-                                                    ByVal parentRow As ModelRowBase) As ModelView
+                                                    ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New PERSFKTIDBERView(Me)
                 ElseIf TypeOf parentRow Is FIPAView.FIPARowView Then

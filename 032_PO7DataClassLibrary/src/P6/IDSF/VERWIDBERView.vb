@@ -118,7 +118,7 @@ Namespace P6.IDSF
             ''' Clones table wothout data (structure only)
             ''' </summary>
             ''' <returns>Cloned table without data</returns>
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 ' Structure-only copy. The new table has no parent table and no rows, and
                 ' InitClone copies the structure onto it.
                 Return MyBase.InitClone(New VERWIDBERTable())
@@ -130,7 +130,7 @@ Namespace P6.IDSF
             ''' gives an unfiltered view over this table, and a type not listed falls through to the
             ''' base implementation.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New VERWIDBERView(Me)
                 ElseIf TypeOf parentRow Is IDSF.IDSFView.IDSFRowView Then

@@ -119,7 +119,7 @@ Namespace P6.IDSF
             ''' Clones table wothout data (structure only)
             ''' </summary>
             ''' <returns>Cloned table without data</returns>
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 ' Structure-only copy. The fresh table has no parent and no rows, and InitClone
                 ' copies the structure onto it.
                 Return MyBase.InitClone(New VUZTERBERTable())
@@ -130,7 +130,7 @@ Namespace P6.IDSF
             ''' Dispatches on the runtime type of parentRow. A null parent row yields an unfiltered
             ''' view over this table, and unlisted types go to the base implementation.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New VUZTERBERView(Me)
                 ElseIf TypeOf parentRow Is IDSF.IDSFView.IDSFRowView Then

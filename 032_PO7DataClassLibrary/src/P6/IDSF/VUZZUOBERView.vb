@@ -118,7 +118,7 @@ Namespace P6.IDSF
             ''' Clones table wothout data (structure only)
             ''' </summary>
             ''' <returns>Cloned table without data</returns>
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 ' Structure-only copy. The new table starts without a parent or rows, and
                 ' InitClone copies the structure onto it.
                 Return MyBase.InitClone(New VUZZUOBERTable())
@@ -129,7 +129,7 @@ Namespace P6.IDSF
             ''' Chooses the constructor by the runtime type of parentRow. Null gives an unfiltered
             ''' view over this table, and any other type goes to the base implementation.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New VUZZUOBERView(Me)
                 ElseIf TypeOf parentRow Is IDSF.IDSFView.IDSFRowView Then

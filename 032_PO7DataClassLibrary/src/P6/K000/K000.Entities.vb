@@ -76,7 +76,7 @@ Public Class K000View
         End Function
 
 
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
             ' Both arguments are ignored, so any view of K000 is an unfiltered top-level view over
             ' this table.
             Return New K000View(Me)
@@ -93,12 +93,12 @@ Public Class K000View
         Protected Overrides Sub CreateChildTables()
             ' No reference to these instances is kept here. Each child table only gets this table
             ' through its constructor. Removing a line leaves that child table uncreated.
-            Call New ADRSFKTBERView.ADRSFKTBERTable(Me)
-            Call New FEGRUView.FEGRUTable(Me)
-            Call New SEKTIONBERView.SEKTIONBERTable(Me)
-            Call New TAXSTANDORTBERView.TAXSTANDORTBERTable(Me)
-            Call New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Call New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim child96 As New ADRSFKTBERView.ADRSFKTBERTable(Me)
+            Dim child97 As New FEGRUView.FEGRUTable(Me)
+            Dim child98 As New SEKTIONBERView.SEKTIONBERTable(Me)
+            Dim child99 As New TAXSTANDORTBERView.TAXSTANDORTBERTable(Me)
+            Dim child100 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim child101 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
         End Sub
 
         ''' <summary>

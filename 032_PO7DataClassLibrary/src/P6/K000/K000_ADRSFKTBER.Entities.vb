@@ -58,7 +58,7 @@ Public Class ADRSFKTBERView
             Return InitClone(New ADRSFKTBERTable())
         End Function
 
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
             ' A missing parent row gives an unfiltered view over the whole table, and
             ' parentRelation is ignored.
             If parentRow Is Nothing Then

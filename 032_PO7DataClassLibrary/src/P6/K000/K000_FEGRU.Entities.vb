@@ -58,7 +58,7 @@ Public Class FEGRUView
             Return InitClone(New FEGRUTable())
         End Function
 
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
             ' Without a parent row, parentRelation plays no part and the view covers every row.
             If parentRow Is Nothing Then
                 Return New FEGRUView(Me)

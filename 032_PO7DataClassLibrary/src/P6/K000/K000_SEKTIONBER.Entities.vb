@@ -59,7 +59,7 @@ Public Class SEKTIONBERView
             Return InitClone(New SEKTIONBERTable())
         End Function
 
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
             ' A parent row of Nothing gives a view over all rows, and parentRelation is then
             ' unused.
             If parentRow Is Nothing Then

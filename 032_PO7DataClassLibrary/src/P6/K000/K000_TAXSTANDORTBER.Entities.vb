@@ -58,7 +58,7 @@ Public Class TAXSTANDORTBERView
             Return InitClone(New TAXSTANDORTBERTable())
         End Function
 
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
             ' When there is no parent row, parentRelation is not used and the view spans the whole
             ' table.
             If parentRow Is Nothing Then

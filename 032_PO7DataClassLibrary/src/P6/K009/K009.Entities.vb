@@ -120,7 +120,7 @@ Public Class K009View
         End Function
 
 
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
             ' Both parameters are ignored, and every view is unfiltered over this table.
             Return New K009View(Me)
         End Function

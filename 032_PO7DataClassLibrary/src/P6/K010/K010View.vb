@@ -111,7 +111,7 @@ Namespace P6.K010
             ''' Clones table wothout data (structure only)
             ''' </summary>
             ''' <returns>Cloned table without data</returns>
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 ' Structure-only copy. The new table has no document and no rows, and InitClone
                 ' copies the structure onto it.
                 Return MyBase.InitClone(New K010Table())
@@ -122,7 +122,7 @@ Namespace P6.K010
             ''' Both arguments are ignored. The result is always an unfiltered view over this table,
             ''' even when a parent row is passed.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
                 Return New K010View(Me)
 

@@ -122,7 +122,7 @@ Namespace P6.K011
             ''' Clones table wothout data (structure only)
             ''' </summary>
             ''' <returns>Cloned table without data</returns>
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 ' Structure-only copy. The new table has no parent and no rows, and InitClone
                 ' copies the structure onto it.
                 Return MyBase.InitClone(New K011ST01Table())
@@ -133,7 +133,7 @@ Namespace P6.K011
             ''' Chooses the constructor by the runtime type of parentRow. Null yields an unfiltered
             ''' view over this table, and types not listed go to the base implementation.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New K011ST01View(Me)
                 ElseIf TypeOf parentRow Is K011View.K011RowView Then

@@ -110,7 +110,7 @@ Namespace P6.K011
             ''' Clones table wothout data (structure only)
             ''' </summary>
             ''' <returns>Cloned table without data</returns>
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 ' Structure-only copy. The new table has no document and no rows, and InitClone
                 ' copies the structure onto it.
                 Return MyBase.InitClone(New K011Table())
@@ -120,7 +120,7 @@ Namespace P6.K011
             ''' <summary>
             ''' Ignores both arguments and always returns an unfiltered view over this table.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
                 Return New K011View(Me)
 

@@ -121,7 +121,7 @@ Public Class K013View
         End Function
 
 
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
             ' parentRelation and parentRow are ignored, so every K013 view is a top-level view
             ' over the whole table.
             Return New K013View(Me)
@@ -138,8 +138,8 @@ Public Class K013View
         Protected Overrides Sub CreateChildTables()
             ' Only the two user-data tables are children of K013. No references to them are kept
             ' here, and each gets this table through its constructor.
-            Call New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Call New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim child141 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim child142 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
         End Sub
 
         ''' <summary>

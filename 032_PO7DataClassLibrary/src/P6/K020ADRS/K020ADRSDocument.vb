@@ -166,8 +166,8 @@ Public Class K020ADRSView : Inherits PO7DataClassLibrary.BaseTypes.P6.K020ADRS.K
         ''' Built on the first read of K020ADRS_Exec and reused after that. Every read on this row
         ''' view returns the same collection instance.
         ''' </summary>
-        Private _k020adrs_Executeid As Collections.ObjectModel.ObservableCollection(Of EXECIDItem)
-        Public ReadOnly Property K020ADRS_Exec As Collections.ObjectModel.ObservableCollection(Of EXECIDItem)
+        Private _k020adrs_Executeid As Global.System.Collections.ObjectModel.ObservableCollection(Of EXECIDItem)
+        Public ReadOnly Property K020ADRS_Exec As Global.System.Collections.ObjectModel.ObservableCollection(Of EXECIDItem)
             Get
                 If _k020adrs_Executeid Is Nothing Then
                     _k020adrs_Executeid = New Collections.ObjectModel.ObservableCollection(Of EXECIDItem)

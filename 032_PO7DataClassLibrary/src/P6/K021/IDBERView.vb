@@ -80,7 +80,7 @@ Namespace P6.K021
             ''' branch picks the matching constructor overload, because VB chooses overloads at
             ''' compile time from the static type.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
                 If parentRow Is Nothing Then
                     Return New IDBERView(Me)

@@ -21,7 +21,7 @@ Namespace P6.K033
         ''' Read once per instance, when the field initializers run, and never reassigned.
         ''' </summary>
         Private _Dispatcher As System.Windows.Threading.Dispatcher = Data.Specialized.ModelDocument.GetDispatcher
-        Public ReadOnly Property Dispatcher As Windows.Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+        Public ReadOnly Property Dispatcher As Global.System.Windows.Threading.Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
             Get
                 Return _Dispatcher
             End Get
@@ -35,7 +35,7 @@ Namespace P6.K033
 
 #End Region
 #Region "overloaded"
-        Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+        Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
             Return New GUIMetadataEnvironment(Me)
         End Function
 

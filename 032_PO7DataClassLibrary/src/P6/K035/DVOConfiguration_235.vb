@@ -9,7 +9,7 @@ Namespace P6.K035
     <ObroFen.ComponentModel.ModelDocument("P6.K035")>
     Public Class K035Document
         Inherits BaseTypes.P6.K035.K035Document
-        Implements Interfaces.IGUIDataEnvironment
+        Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment
 
         ''' <summary>
         ''' VB runs this initializer after the base constructor returns, so the field is still
@@ -31,7 +31,7 @@ Namespace P6.K035
             Return New K035View(Me)
         End Function
 
-        Public ReadOnly Property Dispatcher As System.Windows.Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+        Public ReadOnly Property Dispatcher As System.Windows.Threading.Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
             Get
                 Return _Dispatcher
             End Get
@@ -116,7 +116,7 @@ Namespace P6.K035
             ''' <summary>
             ''' Both arguments are ignored. The result always spans this whole table.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New K035View(Me)
             End Function
 

@@ -118,7 +118,7 @@ Namespace P6.K046
       ''' The first matching type wins. A missing parent row gives an unfiltered view of the whole
       ''' table. Any unlisted row type goes to the base.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
         If parentRow Is Nothing Then
           Return New K046ST01View(Me)

@@ -127,7 +127,7 @@ Namespace P6.K046
       ''' Both arguments are ignored. The result always covers the whole table, unlike the child
       ''' tables, which filter by parent row.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
         Return New K046View(Me)
 

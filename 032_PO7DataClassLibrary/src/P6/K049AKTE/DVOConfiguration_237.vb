@@ -9,7 +9,7 @@ Namespace P6.K049AKTE
     <ObroFen.ComponentModel.ModelDocument("P6.K049AKTE")>
     Public Class K049AKTEDocument
         Inherits BaseTypes.P6.K049AKTE.K049AKTEDocument
-        Implements Interfaces.IGUIDataEnvironment
+        Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment
 
         ''' <summary>
         ''' VB runs this initializer only after the base constructor has returned, so the field is
@@ -21,7 +21,7 @@ Namespace P6.K049AKTE
         ''' <summary>
         ''' The environment receives this document, which also implements IGUIDataEnvironment.
         ''' </summary>
-        Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+        Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
             Return New GUIMetadataEnvironment(Me)
         End Function
 
@@ -32,7 +32,7 @@ Namespace P6.K049AKTE
             Return New K049AKTEView(Me)
         End Function
 
-        Public ReadOnly Property Dispatcher As System.Windows.Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+        Public ReadOnly Property Dispatcher As System.Windows.Threading.Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
             Get
                 Return _Dispatcher
             End Get
@@ -118,7 +118,7 @@ Namespace P6.K049AKTE
             ''' The relation and parent row are not used. Every view returned covers the whole
             ''' table.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New K049AKTEView(Me)
             End Function
 

@@ -9,7 +9,7 @@ Namespace P6.K062
     <ObroFen.ComponentModel.ModelDocument("P6.K062")>
     Public Class K062Document
         Inherits BaseTypes.P6.K062.K062Document
-        Implements Interfaces.IGUIDataEnvironment
+        Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment
 
         ''' <summary>
         ''' VB runs this initializer after the base constructor returns, so the field is Nothing
@@ -20,7 +20,7 @@ Namespace P6.K062
         ''' <summary>
         ''' The environment receives this document, which also implements IGUIDataEnvironment.
         ''' </summary>
-        Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+        Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
             Return New GUIMetadataEnvironment(Me)
         End Function
 
@@ -31,7 +31,7 @@ Namespace P6.K062
             Return New K062View(Me)
         End Function
 
-        Public ReadOnly Property Dispatcher As System.Windows.Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+        Public ReadOnly Property Dispatcher As System.Windows.Threading.Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
             Get
                 Return _Dispatcher
             End Get
@@ -116,7 +116,7 @@ Namespace P6.K062
             ''' <summary>
             ''' Both arguments are ignored. The returned view always spans this whole table.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New K062View(Me)
             End Function
 

@@ -108,7 +108,7 @@ Namespace P6.K067
       ''' The checks run in order and the first match wins. With no parent row, the view covers the
       ''' whole table. Unlisted row types are passed to the base.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
         If parentRow Is Nothing Then
           Return New FREIDEFBERView(Me)

@@ -118,7 +118,7 @@ Namespace P6.K067
       ''' <summary>
       ''' Both arguments are ignored. The view always spans the whole table.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
         Return New K067View(Me)
 

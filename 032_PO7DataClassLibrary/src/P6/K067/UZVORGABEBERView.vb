@@ -108,7 +108,7 @@ Namespace P6.K067
       ''' Types are tested in order and the first match decides. A missing parent row yields an
       ''' unfiltered view. Any other row type falls through to the base.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
         If parentRow Is Nothing Then
           Return New UZVORGABEBERView(Me)

@@ -34,7 +34,7 @@ Namespace P6.K183
             Return New K183View(Me)
         End Function
 
-        ReadOnly Property Dispatcher() As Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+        ReadOnly Property Dispatcher() As Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
             Get
                 Return _Dispatcher
             End Get

@@ -9,9 +9,9 @@ Namespace P6.K260
     <ObroFen.ComponentModel.ModelDocument("P6.K260")>
     Public Class K260Document
         Inherits BaseTypes.P6.K260.K260Document
-        Implements Interfaces.IGUIDataEnvironment
+        Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment
 
-        Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+        Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
             Return New ModelDocument.GUIMetadataEnvironment(Me)
         End Function
         Protected Overrides Function CreateMainRowContainer() As ModelRowContainer
@@ -24,7 +24,7 @@ Namespace P6.K260
         ''' </summary>
         Private ReadOnly _Dispatcher As Windows.Threading.Dispatcher = GetDispatcher()
 
-        Public ReadOnly Property Dispatcher As Windows.Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+        Public ReadOnly Property Dispatcher As Windows.Threading.Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
             Get
                 Return _Dispatcher
             End Get
@@ -93,10 +93,10 @@ Namespace P6.K260
             Protected Overrides Sub CreateChildTables()
                 ' The references are dropped at once. Only the effect of constructing each child
                 ' table with Me as its parent is used.
-                Call New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Call New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim child96 As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim child97 As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
             End Sub
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' Both arguments are ignored, so this always gives a top-level K260View over this
                 ' table.
                 Return New K260View(Me)

@@ -9,9 +9,9 @@ Namespace P6.K270AKTE
     <ObroFen.ComponentModel.ModelDocument("P6.K270AKTE")>
     Public Class K270AKTEDocument
         Inherits BaseTypes.P6.K270AKTE.K270AKTEDocument
-        Implements Interfaces.IGUIDataEnvironment
+        Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment
 
-        Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+        Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
             Return New ModelDocument.GUIMetadataEnvironment(Me)
         End Function
         Protected Overrides Function CreateMainRowContainer() As ModelRowContainer
@@ -24,7 +24,7 @@ Namespace P6.K270AKTE
         ''' </summary>
         Private ReadOnly _Dispatcher As Windows.Threading.Dispatcher = GetDispatcher()
 
-        Public ReadOnly Property Dispatcher As Windows.Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+        Public ReadOnly Property Dispatcher As Windows.Threading.Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
             Get
                 Return _Dispatcher
             End Get
@@ -92,11 +92,11 @@ Namespace P6.K270AKTE
             Protected Overrides Sub CreateChildTables()
                 ' Three child tables are attached: the BV_BEZFEGRUBER table first, then the two
                 ' user-data tables. Each takes Me as parent, and none is stored here.
-                Call New BV_BEZFEGRUBERView.BV_BEZFEGRUBERTable(Me)
-                Call New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Call New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim child95 As New BV_BEZFEGRUBERView.BV_BEZFEGRUBERTable(Me)
+                Dim child96 As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim child97 As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
             End Sub
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' parentRelation and parentRow are not used, so the view is always top-level over
                 ' this table.
                 Return New K270AKTEView(Me)
@@ -204,11 +204,11 @@ Namespace P6.K270AKTE
             Protected Overrides Sub CreateChildTables()
                 ' Both children are built straight from the BaseTypes classes, each with Me as
                 ' parent. The references are discarded.
-                Call New BaseTypes.P6.K270AKTE.BV_BEZFEGRUBERView.BEZFEGRUBERTable(Me)
-                Call New BaseTypes.P6.K270AKTE.BV_BEZFEGRUBERView.FARBEBERTable(Me)
+                Dim child207 As New BaseTypes.P6.K270AKTE.BV_BEZFEGRUBERView.BEZFEGRUBERTable(Me)
+                Dim child208 As New BaseTypes.P6.K270AKTE.BV_BEZFEGRUBERView.FARBEBERTable(Me)
             End Sub
 
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' Nothing means there is no parent row, and the view is then built on the table
                 ' itself.
                 If parentRow Is Nothing Then

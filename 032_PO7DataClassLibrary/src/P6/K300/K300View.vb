@@ -9,9 +9,9 @@ Namespace P6.K300
     <ObroFen.ComponentModel.ModelDocument("P6.K300")>
     Public Class K300Document
         Inherits BaseTypes.P6.K300.K300Document
-        Implements Interfaces.IGUIDataEnvironment
+        Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment
 
-        Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+        Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
             Return New ModelDocument.GUIMetadataEnvironment(Me)
         End Function
         Protected Overrides Function CreateMainRowContainer() As ModelRowContainer
@@ -24,7 +24,7 @@ Namespace P6.K300
         ''' </summary>
         Private ReadOnly _Dispatcher As Windows.Threading.Dispatcher = GetDispatcher()
 
-        Public ReadOnly Property Dispatcher As Windows.Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+        Public ReadOnly Property Dispatcher As Windows.Threading.Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
             Get
                 Return _Dispatcher
             End Get
@@ -93,10 +93,10 @@ Namespace P6.K300
             Protected Overrides Sub CreateChildTables()
                 ' The user-data tables are created in the reverse order of the other record types.
                 ' Each is built with Me as parent and not stored.
-                Call New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                Call New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim child96 As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim child97 As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
             End Sub
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' The arguments are ignored, so the result is always a top-level K300View over
                 ' this table.
                 Return New K300View(Me)

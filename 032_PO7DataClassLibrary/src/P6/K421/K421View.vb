@@ -9,9 +9,9 @@ Namespace P6.K421
     <ObroFen.ComponentModel.ModelDocument("P6.K421")>
     Public Class K421Document
         Inherits BaseTypes.P6.K421.K421Document
-        Implements Interfaces.IGUIDataEnvironment
+        Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment
 
-        Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+        Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
             Return New ModelDocument.GUIMetadataEnvironment(Me)
         End Function
         Protected Overrides Function CreateMainRowContainer() As ModelRowContainer
@@ -24,7 +24,7 @@ Namespace P6.K421
         ''' </summary>
         Private ReadOnly _Dispatcher As Windows.Threading.Dispatcher = GetDispatcher()
 
-        Public ReadOnly Property Dispatcher As Windows.Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+        Public ReadOnly Property Dispatcher As Windows.Threading.Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
             Get
                 Return _Dispatcher
             End Get
@@ -93,10 +93,10 @@ Namespace P6.K421
             Protected Overrides Sub CreateChildTables()
                 ' The child tables are constructed with Me as parent and immediately discarded.
                 ' Only their construction matters here.
-                Call New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Call New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim child96 As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim child97 As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
             End Sub
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' parentRelation and parentRow are ignored, and a top-level view over this table
                 ' is returned.
                 Return New K421View(Me)

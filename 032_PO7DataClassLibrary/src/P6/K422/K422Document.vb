@@ -9,9 +9,9 @@ Namespace P6.K422
     <ObroFen.ComponentModel.ModelDocument("P6.K422")>
     Public Class K422Document
         Inherits BaseTypes.P6.K422.K422Document
-        Implements Interfaces.IGUIDataEnvironment
+        Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment
 
-        Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+        Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
             Return New ModelDocument.GUIMetadataEnvironment(Me)
         End Function
         Protected Overrides Function CreateMainRowContainer() As ModelRowContainer
@@ -23,7 +23,7 @@ Namespace P6.K422
         ''' </summary>
         Private ReadOnly _Dispatcher As Windows.Threading.Dispatcher = GetDispatcher()
 
-        Public ReadOnly Property Dispatcher As Windows.Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+        Public ReadOnly Property Dispatcher As Windows.Threading.Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
             Get
                 Return _Dispatcher
             End Get

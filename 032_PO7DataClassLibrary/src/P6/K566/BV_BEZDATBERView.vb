@@ -68,14 +68,14 @@ Namespace P6.K566
                 MyBase.New(parentTable)
             End Sub
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 ' Clone starts from the protected parameterless constructor and leaves the copying
                 ' to InitClone.
                 Return InitClone(New BV_BEZDATBERTable())
             End Function
 
             Protected Overrides Sub CreateChildTables()
-                Dim t As ModelTable
+                Dim t As ObroFen.Data.ModelTable
 
                 ' Six child tables, created in this order, each with this table as parent.
                 t = New BaseTypes.P6.K566.BV_BEZDATBERView.BEZDATBERTable(Me)
@@ -88,8 +88,8 @@ Namespace P6.K566
             End Sub
 
             ' Overriden to make sure that our GUI row view is returned instead of the original row view
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
-                Dim result As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
+                Dim result As ObroFen.Data.ModelView
                 ' A missing parent gives a view over the whole table. A parent of any type not
                 ' listed below goes to the base implementation instead of one of these GUI views.
                 If parentRow Is Nothing Then

@@ -20,7 +20,7 @@ Namespace P6.KAFF
         End Sub
 
 
-        Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+        Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
             ' The GUI metadata environment is handed this document.
             Return New ModelDocument.GUIMetadataEnvironment(Me)
         End Function

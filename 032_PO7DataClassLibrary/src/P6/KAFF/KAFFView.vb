@@ -51,12 +51,12 @@ Namespace P6.KAFF
                 MyBase.New(document)
             End Sub
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Return InitClone(New KAFFTable())
             End Function
 
             Protected Overrides Sub CreateChildTables()
-                Dim t As ModelTable
+                Dim t As ObroFen.Data.ModelTable
 
                 t = New PRGERLTable(Me)
                 t = New UIDERLTable(Me)
@@ -65,7 +65,7 @@ Namespace P6.KAFF
 
             End Sub
 
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' Both arguments are ignored. Every view made here is built from the table alone,
                 ' with no parent row or relation.
                 Return New KAFFView(Me)

@@ -58,14 +58,14 @@ Namespace P6.KOMU
 			End Sub
 
 
-			Public Overrides Function Clone() as ModelTable
+			Public Overrides Function Clone() as ObroFen.Data.ModelTable
 				' Clone starts from the protected parameterless constructor and leaves the copying
 				' to InitClone.
 				Return InitClone(New KOMUTable())
 			End Function
   
 			Protected Overrides Sub CreateChildTables()
-				Dim t As ModelTable
+				Dim t As ObroFen.Data.ModelTable
 
 				' Child tables are created in this order, each with this table as parent.
 				' BV_ADRSSEEBER and BESCHRIDBER use the GUI table types declared below.
@@ -84,7 +84,7 @@ Namespace P6.KOMU
 
 			End Sub
 
-			Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+			Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 				' Both arguments are ignored. Every view made here is built from the table alone,
 				' with no parent row or relation.
 				Return New KOMUView(Me)
@@ -181,15 +181,15 @@ Namespace P6.KOMU
 				MyBase.new(parentTable)
 			End Sub
 
-			Public Overrides Function Clone() as ModelTable
+			Public Overrides Function Clone() as ObroFen.Data.ModelTable
 				' This uses the same clone pattern: the protected parameterless constructor, then
 				' InitClone.
 				Return InitClone(New BESCHRIDBERTable())
 			End Function
 
 			' Overriden to make sure that our GUI row view is returned instead of the original row view
-			Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
-				Dim result As ModelView
+			Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
+				Dim result As ObroFen.Data.ModelView
 				' No parent gives a view over the whole table. Each parent type listed here needs
 				' its own constructor above. Any other type goes to the base implementation and
 				' does not get this GUI view.
@@ -299,12 +299,12 @@ Namespace P6.KOMU
 				MyBase.new(parentTable)
 			End Sub
 
-			Public Overrides Function Clone() as ModelTable
+			Public Overrides Function Clone() as ObroFen.Data.ModelTable
 				Return InitClone(New BV_ADRSSEEBERTable())
 			End Function
 
 			Protected Overrides Sub CreateChildTables()
-				Dim t As ModelTable
+				Dim t As ObroFen.Data.ModelTable
 
 				' Three child tables, created in this order with this table as parent.
 				t = New ADRSSEEBERTable (Me)
@@ -315,8 +315,8 @@ Namespace P6.KOMU
 			End Sub
 
 			' Overriden to make sure that our GUI row view is returned instead of the original row view
-			Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
-				Dim result As ModelView
+			Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
+				Dim result As ObroFen.Data.ModelView
 				' A null parent means the whole table. Unlisted parent types go to the base
 				' implementation rather than this GUI view.
 				If parentRow Is Nothing Then

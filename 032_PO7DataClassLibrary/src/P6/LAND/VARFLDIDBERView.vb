@@ -126,7 +126,7 @@ Namespace P6.LAND
             ''' Creates a copy of this table.
             ''' </summary>
             ''' <returns>A ModelTable instance that represents a copy of this table.</returns>
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
 
                 ' The copy starts from the parameterless constructor, so it gets its state only
                 ' through InitClone.
@@ -152,7 +152,7 @@ Namespace P6.LAND
             '  between all model tables at all levels which they are based related on.
             '- This is neccessary because a view have to "know" which data changes have to be applied on
             '  which underlying relation and their corresponding tables.
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
                 'Is this the top table which has no parent? 
                 If parentRow Is Nothing Then

@@ -107,7 +107,7 @@ Namespace P6.LKOS
             ''' Creates a copy of this table.
             ''' </summary>
             ''' <returns>A ModelTable instance that represents a copy of this table.</returns>
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
 
                 Return InitClone(New LKOSST01Table())
 
@@ -125,7 +125,7 @@ Namespace P6.LKOS
             ''' </remarks>
             Protected Overrides Sub CreateChildTables()
 
-                Dim _table As ModelTable
+                Dim _table As ObroFen.Data.ModelTable
 
                 '-- Forward Related Tables -----------------------------------------------------------------------------------------
 
@@ -151,7 +151,7 @@ Namespace P6.LKOS
             '  between all model tables at all levels which they are based related on.
             '- This is neccessary because a view have to "know" which data changes have to be applied on
             '  which underlying relation and their corresponding tables.
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
                 'Is this the top table which has no parent? 
                 If parentRow Is Nothing Then

@@ -108,7 +108,7 @@ Namespace P6.LKOS
             ''' Creates a copy of this table.
             ''' </summary>
             ''' <returns>A ModelTable instance that represents a copy of this table.</returns>
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
 
                 Return InitClone(New LKOSTable())
 
@@ -128,7 +128,7 @@ Namespace P6.LKOS
 
                 ' Only the constructor calls below matter. Each table is created with Me as its
                 ' parent, and the variable is overwritten on every line.
-                Dim _table As ModelTable
+                Dim _table As ObroFen.Data.ModelTable
 
                 '-- Forward Related Tables -----------------------------------------------------------------------------------------
 
@@ -187,7 +187,7 @@ Namespace P6.LKOS
             '  between all model tables at all levels which they are based related on.
             '- This is neccessary because a view have to "know" which data changes have to be applied on
             '  which underlying relation and their corresponding tables.
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
                 'This was the top table which is now replaced with it's current view table.
                 Return New LKOSView(Me)

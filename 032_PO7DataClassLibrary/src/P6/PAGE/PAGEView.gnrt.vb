@@ -82,7 +82,7 @@ Namespace P6.PAGE
 
 #End Region
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Return InitClone(New BV_PREISBERTable())
             End Function
 
@@ -94,9 +94,9 @@ Namespace P6.PAGE
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
                 ' Hint -  build child tables
-                Call New BaseTypes.P6.PAGE.BV_PREISBERView.PREISBERTable(Me)
+                Dim child97 As New BaseTypes.P6.PAGE.BV_PREISBERView.PREISBERTable(Me)
                 ' Hint -  build child tables
-                Call New BaseTypes.P6.PAGE.BV_PREISBERView.TAXANLASSBERTable(Me)
+                Dim child99 As New BaseTypes.P6.PAGE.BV_PREISBERView.TAXANLASSBERTable(Me)
             End Sub
 
 #End Region
@@ -109,8 +109,8 @@ Namespace P6.PAGE
             ''' fixed order. The first match wins, and a Nothing parent gives an unparented view
             ''' over this table.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
-                Dim view As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
+                Dim view As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     view = New BV_PREISBERView(Me)
                 Else

@@ -82,7 +82,7 @@ Namespace P6.PAGE
 
 #End Region
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Return InitClone(New PAGETable())
             End Function
 
@@ -94,13 +94,13 @@ Namespace P6.PAGE
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
                 ' Hint -  build child tables
-                Call New BV_PREISBERView.BV_PREISBERTable(Me)
+                Dim child97 As New BV_PREISBERView.BV_PREISBERTable(Me)
                 ' Hint -  build child tables
-                Call New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim child99 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
                 ' Hint -  build child tables
-                Call New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim child101 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
                 ' Hint -  build child tables
-                Call New WSLView.WSLTable(Me)
+                Dim child103 As New WSLView.WSLTable(Me)
             End Sub
 
 #End Region
@@ -111,7 +111,7 @@ Namespace P6.PAGE
             ''' Both arguments are ignored, and the result is always a top-level view over this
             ''' table.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New PAGEView(Me)
             End Function
 

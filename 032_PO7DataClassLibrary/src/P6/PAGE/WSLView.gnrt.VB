@@ -70,14 +70,14 @@ Namespace P6.PAGE
 
 #End Region
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Return InitClone(New WSLTable())
             End Function
 
 #Region "Create view"
 
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
-                Dim view As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
+                Dim view As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     view = New WSLView(Me)
                 Else

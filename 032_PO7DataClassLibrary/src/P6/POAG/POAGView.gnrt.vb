@@ -82,7 +82,7 @@ Namespace P6.POAG
 
 #End Region
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Return InitClone(New BEZEICHNUNGBERTable())
             End Function
 
@@ -94,8 +94,8 @@ Namespace P6.POAG
             ''' fixed order. The first match wins, and a Nothing parent gives an unparented view
             ''' over this table.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
-                Dim view As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
+                Dim view As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     view = New BEZEICHNUNGBERView(Me)
                 Else

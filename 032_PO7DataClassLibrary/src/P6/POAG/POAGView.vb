@@ -99,7 +99,7 @@ Namespace P6.POAG
 
 #End Region
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Return InitClone(New POAGTable())
             End Function
 
@@ -107,19 +107,19 @@ Namespace P6.POAG
 
             Protected Overrides Sub CreateChildTables()
                 ' Hint -  build child tables
-                Call New BV_DATNAMBERView.BV_DATNAMBERTable(Me)
+                Dim child110 As New BV_DATNAMBERView.BV_DATNAMBERTable(Me)
                 ' Hint -  build child tables
-                Call New BEZEICHNUNGBERView.BEZEICHNUNGBERTable(Me)
+                Dim child112 As New BEZEICHNUNGBERView.BEZEICHNUNGBERTable(Me)
                 ' Hint -  build child tables
-                Call New FRSTANLBERView.FRSTANLBERTable(Me)
+                Dim child114 As New FRSTANLBERView.FRSTANLBERTable(Me)
                 ' Hint -  build child tables
-                Call New FRSTTYPBERView.FRSTTYPBERTable(Me)
+                Dim child116 As New FRSTTYPBERView.FRSTTYPBERTable(Me)
                 ' Hint -  build child tables
-                Call New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim child118 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
                 ' Hint -  build child tables
-                Call New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim child120 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
                 ' Hint -  build child tables
-                Call New UZTable(Me)
+                Dim child122 As New UZTable(Me)
             End Sub
 
 #End Region
@@ -127,7 +127,7 @@ Namespace P6.POAG
 
 #Region "Create view"
 
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New POAGView(Me)
             End Function
 

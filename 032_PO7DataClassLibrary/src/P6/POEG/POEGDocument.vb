@@ -13,7 +13,7 @@ Namespace P6.POEG
             MyBase.New()
         End Sub
 
-        Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+        Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
             Return New ModelDocument.GUIMetadataEnvironment(Me)
         End Function
 
@@ -31,7 +31,7 @@ Namespace P6.POEG
         ''' replaces it.
         ''' </summary>
         Private ReadOnly _Dispatcher As System.Windows.Threading.Dispatcher = Specialized.ModelDocument.GetDispatcher
-        Public ReadOnly Property Dispatcher As System.Windows.Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+        Public ReadOnly Property Dispatcher As System.Windows.Threading.Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
             Get
                 Return _Dispatcher
             End Get
@@ -40,7 +40,7 @@ Namespace P6.POEG
 
 #End Region
 
-        Public Overrides ReadOnly Property IsGUICompatible As Boolean Implements Interfaces.IGUIDataEnvironment.IsGUICompatible
+        Public Overrides ReadOnly Property IsGUICompatible As Boolean Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.IsGUICompatible
             Get
                 Return True
             End Get

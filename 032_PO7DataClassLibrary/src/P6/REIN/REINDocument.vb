@@ -13,7 +13,7 @@ Public Class REINDocument
 
     End Sub
 
-    Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+    Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
         Return New ModelDocument.GUIMetadataEnvironment(Me)
     End Function
 
@@ -25,9 +25,9 @@ Public Class REINDocument
     ''' Resolved once when the document is constructed; the Dispatcher property returns this same
     ''' instance every time rather than asking again.
     ''' </summary>
-    Private _Dispatcher As Threading.Dispatcher = GetDispatcher()
+    Private _Dispatcher As Global.System.Windows.Threading.Dispatcher = GetDispatcher()
 
-    Public ReadOnly Property Dispatcher As Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+    Public ReadOnly Property Dispatcher As Global.System.Windows.Threading.Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
         Get
             Return _Dispatcher
         End Get

@@ -91,7 +91,7 @@ Namespace P6.RENNETO
             ''' parent selects the constructor, and any other row type falls through to the base
             ''' implementation.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New BV_BETRAEGEView(Me)
                 ElseIf TypeOf parentRow Is RENNETOView.RENNETORowView Then

@@ -76,7 +76,7 @@ Namespace P6.RENNETO
             ''' the parent picks the constructor, and unknown row types go to the base
             ''' implementation.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New FEGRUView(Me)
                 ElseIf TypeOf parentRow Is RENNETOView.RENNETORowView Then

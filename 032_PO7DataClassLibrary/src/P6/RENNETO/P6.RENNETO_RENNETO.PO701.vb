@@ -28,7 +28,7 @@ Namespace P6.RENNETO
       _Dispatcher = GetDispatcher()
     End Sub
 
-    Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+    Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
       Return New GUIMetadataEnvironment(Me)
     End Function
 
@@ -39,7 +39,7 @@ Namespace P6.RENNETO
       Return New RENNETOView(Me)
     End Function
 
-    Public ReadOnly Property Dispatcher As Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+    Public ReadOnly Property Dispatcher As Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
       Get
         Return _Dispatcher
       End Get

@@ -78,7 +78,7 @@ Namespace P6.RENNETO
             ''' table, each typed parent gets its matching constructor, and any other row is left to
             ''' the base implementation.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New VIELZWIDBERView(Me)
                 ElseIf TypeOf parentRow Is RENNETOView.RENNETORowView Then

@@ -173,7 +173,7 @@ Public Class RGKOView
         ''' Both arguments are ignored. Whatever the relation or parent row, the result is a view
         ''' over this whole table.
         ''' </summary>
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
             Return New RGKOView(Me)
         End Function
 
@@ -353,7 +353,7 @@ Public Class RGKOST01View
         ''' type to reach the matching constructor. Nothing gives a view over the whole table, and
         ''' an unknown parent type goes to the base implementation.
         ''' </summary>
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
             If parentRow Is Nothing Then
                 Return New RGKOST01View(Me)
             ElseIf TypeOf parentRow Is RGKOView.RGKORowView Then
@@ -469,7 +469,7 @@ Public Class RGKOST02View
         ''' known parent type gets a view tied to that row and relation, and anything else goes to
         ''' the base.
         ''' </summary>
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
             If parentRow Is Nothing Then
                 Return New RGKOST02View(Me)
             ElseIf TypeOf parentRow Is RGKOView.RGKORowView Then
@@ -583,7 +583,7 @@ Public Class SEKTIONBERView
         ''' Casts the parent to its runtime type so the matching constructor is chosen. Nothing
         ''' means no parent, and any other type is left to the base.
         ''' </summary>
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
             If parentRow Is Nothing Then
                 Return New SEKTIONBERView(Me)
             ElseIf TypeOf parentRow Is RGKOView.RGKORowView Then

@@ -163,7 +163,7 @@ Public Class BV_BMERKIDBERView
         ''' Picks the view constructor from the runtime type of parentRow. The first matching branch
         ''' wins, so a type placed after one it derives from never reaches its own branch.
         ''' </summary>
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
             ' With no parent row, the view covers this table alone and parentRelation is not used.
             If parentRow Is Nothing Then
                 Return New BV_BMERKIDBERView(Me)

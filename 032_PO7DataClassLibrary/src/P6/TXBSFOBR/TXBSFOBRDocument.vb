@@ -11,7 +11,7 @@ Namespace P6.TXBSFOBR
     <ModelDocument("P6.TXBSFOBR")> _
     Public Class TXBSFOBRDocument
         Inherits BaseTypes.P6.TXBSFOBR.TXBSFOBRDocument
-        Implements Interfaces.IGUIDataEnvironment
+        Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment
 
 #Region "Private fields"
 
@@ -31,7 +31,7 @@ Namespace P6.TXBSFOBR
 
 #End Region
 
-        Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+        Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
             Return New ModelDocument.GUIMetadataEnvironment(Me)
         End Function
 
@@ -49,7 +49,7 @@ Namespace P6.TXBSFOBR
 
 #Region "IGUIDataEnvironment"
 
-        Public ReadOnly Property Dispatcher As System.Windows.Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+        Public ReadOnly Property Dispatcher As System.Windows.Threading.Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
             Get
                 Return _Dispatcher
             End Get
@@ -58,7 +58,7 @@ Namespace P6.TXBSFOBR
         ''' <summary>
         ''' Always reports true, which marks this document for use in the WPF interface.
         ''' </summary>
-        Public Overrides ReadOnly Property IsGUICompatible As Boolean Implements Interfaces.IGUIDataEnvironment.IsGUICompatible
+        Public Overrides ReadOnly Property IsGUICompatible As Boolean Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.IsGUICompatible
             Get
                 Return True
             End Get

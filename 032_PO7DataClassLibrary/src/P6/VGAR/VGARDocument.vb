@@ -6,7 +6,7 @@ Namespace P6.VGAR
     <ModelDocument("P6.VGAR")> _
     Public Class VGARDocument
         Inherits BaseTypes.P6.VGAR.VGARDocument
-        Implements Interfaces.IGUIDataEnvironment
+        Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment
 
 
 #Region "Private fields"
@@ -27,7 +27,7 @@ Namespace P6.VGAR
         End Sub
 
 #End Region
-        Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+        Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
             Return New ModelDocument.GUIMetadataEnvironment(Me)
         End Function
 
@@ -44,13 +44,13 @@ Namespace P6.VGAR
 
 #Region "IGUIDataEnvironment"
 
-        Public ReadOnly Property Dispatcher As System.Windows.Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+        Public ReadOnly Property Dispatcher As System.Windows.Threading.Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
             Get
                 Return _Dispatcher
             End Get
         End Property
 
-        Public Overrides ReadOnly Property IsGUICompatible As Boolean Implements Interfaces.IGUIDataEnvironment.IsGUICompatible
+        Public Overrides ReadOnly Property IsGUICompatible As Boolean Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.IsGUICompatible
             Get
                 Return True
             End Get

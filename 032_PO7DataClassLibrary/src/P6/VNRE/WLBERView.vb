@@ -78,11 +78,11 @@ Namespace P6.VNRE
                 MyBase.New(parentTable)
             End Sub
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Return InitClone(New WLBERTable())
             End Function
 
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' A missing parent row gives a view over the whole table. Parent rows of any type
                 ' not listed fall through to the base implementation.
                 If (parentRow Is Nothing) Then

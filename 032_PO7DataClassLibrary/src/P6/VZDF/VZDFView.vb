@@ -11,7 +11,7 @@ Namespace P6.VZDF
 		Inherits BaseTypes.P6.VZDF.VZDFDocument
 		Implements Specialized.Interfaces.IGUIDataEnvironment
 
-		Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+		Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
 			Return New Specialized.ModelDocument.GUIMetadataEnvironment(Me)
 		End Function
 
@@ -24,7 +24,7 @@ Namespace P6.VZDF
 		''' whole life, and the property never looks it up again.
 		''' </summary>
 		Private _Dispatcher As Dispatcher = Specialized.ModelDocument.GetDispatcher()
-		Public ReadOnly Property Dispatcher As Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+		Public ReadOnly Property Dispatcher As Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
 			Get
 				Return _Dispatcher
 			End Get

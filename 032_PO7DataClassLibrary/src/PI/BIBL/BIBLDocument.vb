@@ -11,7 +11,7 @@ Namespace PI.BIBL
   <ModelDocumentAttribute("PI.BIBL")> _
   Public Class BIBLDocument
     Inherits BaseTypes.PI.BIBL.BIBLDocument
-    Implements Interfaces.IGUIDataEnvironment
+    Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment
 #Region "Constructors"
 
     Public Sub New()
@@ -22,7 +22,7 @@ Namespace PI.BIBL
 
 #Region "Overrides"
 
-    Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+    Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
       Return New ModelDocument.GUIMetadataEnvironment(Me)
     End Function
 
@@ -34,7 +34,7 @@ Namespace PI.BIBL
 
 #Region "Properties"
 
-    Public ReadOnly Property Dispatcher() As System.Windows.Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+    Public ReadOnly Property Dispatcher() As System.Windows.Threading.Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
       Get
         Return _Dispatcher
       End Get

@@ -75,7 +75,7 @@ Namespace PI.BIBL
         Dim result As DataTable = New DataTable()
         result.Columns.Add("Country")
 
-        Dim mvFams As ModelView = Me.MainRow.DetailView("BIBL_BIBLST09")
+        Dim mvFams As ObroFen.Data.ModelView = Me.MainRow.DetailView("BIBL_BIBLST09")
         If Not (mvFams Is Nothing) Then
           For Each fam As ModelRowBase In mvFams.Rows
             Dim nd As DataRow
@@ -106,7 +106,7 @@ Namespace PI.BIBL
     ''' </summary>
     Public ReadOnly Property FamPrios() As DataView
       Get
-        Dim tb As ModelTable = CType(Me.Table, ModelRowContainer).Tables.Value("BIBLST09ST02")
+        Dim tb As ObroFen.Data.ModelTable = CType(Me.Table, ModelRowContainer).Tables.Value("BIBLST09ST02")
         If Not (tb Is Nothing) Then
           Dim result As DataTable = New DataTable()
           ' Date is typed DateTime so the sort is chronological rather than textual. Number
@@ -163,7 +163,7 @@ Namespace PI.BIBL
 
 #Region "Overrides"
 
-      Public Overrides Function Clone() As ModelTable
+      Public Overrides Function Clone() As ObroFen.Data.ModelTable
         Return MyBase.InitClone(New BIBLTable())
       End Function
 
@@ -193,7 +193,7 @@ Namespace PI.BIBL
       ''' <summary>
       ''' Both arguments are ignored. The result is always a view over this whole table.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         Return New BIBLView(DirectCast(Me, BIBLTable))
       End Function
 

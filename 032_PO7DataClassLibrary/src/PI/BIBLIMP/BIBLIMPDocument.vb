@@ -38,7 +38,7 @@ Namespace PI.BIBLIMP
 
 #Region "Methods"
 
-    Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+    Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
         Return New GUIMetadataEnvironment(Me)
     End Function
 
@@ -54,7 +54,7 @@ Namespace PI.BIBLIMP
 
 #Region "IGUIDataEnvironment implementation"
 
-    Public ReadOnly Property Dispatcher() As Windows.Threading.Dispatcher Implements IGUIDataEnvironment.Dispatcher
+    Public ReadOnly Property Dispatcher() As Global.System.Windows.Threading.Dispatcher Implements IGUIDataEnvironment.Dispatcher
         Get
             Return Me._Dispatcher
         End Get
@@ -252,7 +252,7 @@ Public Class BIBLIMPOView
         End Sub
 
         'View erzeugen mit dieser Table als struktureller Basis
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
             ' parentRelation and parentRow are ignored; the result is always a view over this
             ' whole table.
             Return New BIBLIMPOView(Me)

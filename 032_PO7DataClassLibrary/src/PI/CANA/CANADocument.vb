@@ -14,7 +14,7 @@ Namespace PI.CANA
             _Dispatcher = ObroFen.Data.Specialized.ModelDocument.GetDispatcher
         End Sub
 
-        Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+        Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
             Return New ObroFen.Data.Specialized.ModelDocument.GUIMetadataEnvironment(Me)
         End Function
 

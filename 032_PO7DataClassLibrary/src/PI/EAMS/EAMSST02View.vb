@@ -164,7 +164,7 @@ Namespace PI.EAMS
             ''' <param name="parentRelation">The parent relation.</param>
             ''' <param name="parentRow">The parent row.</param>
             ''' <returns>The requested view instance.</returns>
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' Branches are tried in order. Row views and table rows are separate types, so
                 ' each parent kind needs its own test.
                 If (parentRow Is Nothing) Then

@@ -14,7 +14,7 @@ Namespace PI.IPFD
 <ObroFen.ComponentModel.ModelDocument("PI.IPFD")>
 Public Class IPFDDocument
     Inherits BaseTypes.PI.IPFD.IPFDDocument
-    Implements Interfaces.IGUIDataEnvironment
+    Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment
 
 #Region "Custom code"
 
@@ -34,7 +34,7 @@ Public Class IPFDDocument
         _Dispatcher = GetDispatcher()
     End Sub
 
-    Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+    Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
         Return New ModelDocument.GUIMetadataEnvironment(Me)
     End Function
 
@@ -47,7 +47,7 @@ Public Class IPFDDocument
 
 #Region "IGUIDataEnvironment Members"
 
-    Public ReadOnly Property Dispatcher() As System.Windows.Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+    Public ReadOnly Property Dispatcher() As System.Windows.Threading.Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
         Get
             Return _Dispatcher
         End Get

@@ -31,7 +31,7 @@ Public Class PFAMDocument
 
 #End Region
 
-    Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+    Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
         Return New ModelDocument.GUIMetadataEnvironment(Me)
     End Function
 
@@ -46,7 +46,7 @@ Public Class PFAMDocument
 
 #Region " IGUIDataEnvironment "
 
-    Public ReadOnly Property Dispatcher() As System.Windows.Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+    Public ReadOnly Property Dispatcher() As System.Windows.Threading.Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
         Get
             Return Me._Dispatcher
         End Get

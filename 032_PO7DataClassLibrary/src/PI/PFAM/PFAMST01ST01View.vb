@@ -98,7 +98,7 @@ Public Class PFAMST01ST01View
 
 #End Region
 
-        Public Overrides Function Clone() As ModelTable
+        Public Overrides Function Clone() As ObroFen.Data.ModelTable
             Return Me.InitClone(New PFAMST01ST01Table)
         End Function 'Clone
 
@@ -106,7 +106,7 @@ Public Class PFAMST01ST01View
         ''' A null parentRow yields the whole-table view. Any parent type not tested here is passed
         ''' on to the base implementation.
         ''' </summary>
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
             If parentRow Is Nothing Then
                 Return New PFAMST01ST01View(Me)

@@ -92,7 +92,7 @@ Public Class PFAMST01View
 
 #End Region
 
-        Public Overrides Function Clone() As ModelTable
+        Public Overrides Function Clone() As ObroFen.Data.ModelTable
             Return Me.InitClone(New PFAMST01Table)
         End Function 'Clone
 
@@ -115,7 +115,7 @@ Public Class PFAMST01View
         ''' A null parentRow gives the whole-table view. Unlisted parent types go to the base
         ''' implementation.
         ''' </summary>
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
             If parentRow Is Nothing Then
                 Return New PFAMST01View(Me)

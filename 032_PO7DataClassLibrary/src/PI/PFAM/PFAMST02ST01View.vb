@@ -93,7 +93,7 @@ Public Class PFAMST02ST01View
 
 #End Region
 
-        Public Overrides Function Clone() As ModelTable
+        Public Overrides Function Clone() As ObroFen.Data.ModelTable
             Return Me.InitClone(New PFAMST02ST01Table)
         End Function 'Clone
 
@@ -116,7 +116,7 @@ Public Class PFAMST02ST01View
         ''' A null parentRow yields the whole-table view. Any other parent type falls through to the
         ''' base implementation.
         ''' </summary>
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
             If parentRow Is Nothing Then
                 Return New PFAMST02ST01View(Me)

@@ -86,7 +86,7 @@ Public Class PFAMView
 
 #End Region
 
-        Public Overrides Function Clone() As ModelTable
+        Public Overrides Function Clone() As ObroFen.Data.ModelTable
             Return Me.InitClone(New PFAMTable)
         End Function 'Clone
 
@@ -121,7 +121,7 @@ Public Class PFAMView
         ''' parentRelation and parentRow are ignored: this table has no parent, so every view covers
         ''' all of its rows.
         ''' </summary>
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
             Return New PFAMView(Me)
         End Function 'CreateView

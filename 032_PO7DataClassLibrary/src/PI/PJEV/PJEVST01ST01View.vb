@@ -79,7 +79,7 @@ Public Class PJEVST01ST01View
             MyBase.New(parentTable)
         End Sub
 
-        Public Overrides Function Clone() As ModelTable
+        Public Overrides Function Clone() As ObroFen.Data.ModelTable
             Return InitClone(New PJEVST01ST01Table())
         End Function
 

@@ -75,7 +75,7 @@ Public Class PJEVST02View
             MyBase.New(parentTable)
         End Sub
 
-        Public Overrides Function Clone() As ModelTable
+        Public Overrides Function Clone() As ObroFen.Data.ModelTable
             Return InitClone(New PJEVST02Table())
         End Function
 

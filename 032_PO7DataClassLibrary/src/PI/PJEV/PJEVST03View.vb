@@ -75,7 +75,7 @@ Public Class PJEVST03View
             MyBase.New(parentTable)
         End Sub
 
-        Public Overrides Function Clone() As ModelTable
+        Public Overrides Function Clone() As ObroFen.Data.ModelTable
             Return InitClone(New PJEVST03Table())
         End Function
 

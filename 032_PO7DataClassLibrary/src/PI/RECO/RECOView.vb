@@ -106,7 +106,7 @@ Public Class RECOView
             MyBase.New(document)
         End Sub
 
-        Public Overrides Function Clone() As ModelTable
+        Public Overrides Function Clone() As ObroFen.Data.ModelTable
             Return InitClone(New RECOTable())
         End Function
 

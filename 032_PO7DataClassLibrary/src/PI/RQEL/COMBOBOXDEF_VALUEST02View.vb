@@ -112,7 +112,7 @@ Namespace PI.RQEL
             ''' A null parentRow yields a view over the whole table. Parent types not listed here
             ''' fall through to the base class.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New COMBOBOXDEF_VALUEST02View(Me)
                 ElseIf TypeOf parentRow Is COMBOBOXDEFView.COMBOBOXDEFRowView Then

@@ -101,7 +101,7 @@ Namespace PI.STPJ
             ''' Both arguments are ignored. The root table always yields a view over itself,
             ''' whatever relation or row is passed.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New STPJView(Me)
             End Function
 
@@ -229,7 +229,7 @@ Namespace PI.STPJ
             ''' constructor overload. Any other row type goes to the base implementation. TypeOf
             ''' also matches subclasses, so a derived row takes the first branch its type satisfies.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New STPJST01View(Me)
                 ElseIf TypeOf parentRow Is STPJView.STPJRowView Then
@@ -344,7 +344,7 @@ Namespace PI.STPJ
             ''' <summary>
             ''' Same dispatch as STPJST01Table.CreateView, using STPJST02 types.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New STPJST02View(Me)
                 ElseIf TypeOf parentRow Is STPJView.STPJRowView Then
@@ -458,7 +458,7 @@ Namespace PI.STPJ
             ''' <summary>
             ''' Same dispatch as STPJST01Table.CreateView, using STPJST03 types.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New STPJST03View(Me)
                 ElseIf TypeOf parentRow Is STPJView.STPJRowView Then
@@ -579,7 +579,7 @@ Namespace PI.STPJ
             ''' The parent types here are STPJST03 rows, not STPJ rows, because this table is
             ''' created under STPJST03Table. An STPJ row falls through to the base implementation.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New COMBOBOXDEFView(Me)
                 ElseIf TypeOf parentRow Is STPJST03View.STPJST03RowView Then
@@ -692,7 +692,7 @@ Namespace PI.STPJ
             ''' The parent types are COMBOBOXDEF rows. A row of STPJST03 or of the root goes to the
             ''' base implementation.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New COMBOBOXDEF_VALUEST00View(Me)
                 ElseIf TypeOf parentRow Is COMBOBOXDEFView.COMBOBOXDEFRowView Then

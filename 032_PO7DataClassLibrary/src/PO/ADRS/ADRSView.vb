@@ -104,7 +104,7 @@ Namespace PO.ADRS
       ''' <summary>
       ''' Both arguments are ignored, so the result is always a view over this whole table.
       ''' </summary>
-      Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
         Return New ADRSView(Me)
       End Function
 

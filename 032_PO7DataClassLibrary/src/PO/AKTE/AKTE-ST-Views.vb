@@ -94,7 +94,7 @@ Namespace PO.AKTE
       ''' record row, as a row view or as a raw row, or a row of this same record set in either
       ''' form. The relation is passed on unchanged.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As Data.ModelRelation, ByVal parentRow As Data.ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As Data.ModelRelation, ByVal parentRow As Data.ModelRowBase) As ObroFen.Data.ModelView
         ' With no parent row the view covers this whole table, and parentRelation is not used.
         If parentRow Is Nothing Then
           Return New AKTEST08View(Me)
@@ -236,7 +236,7 @@ Namespace PO.AKTE
       ''' Same dispatch as for AKTEST08: case record rows or AKTEST09 rows, each accepted as row
       ''' view or raw row, and anything else goes to the base class.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As Data.ModelRelation, ByVal parentRow As Data.ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As Data.ModelRelation, ByVal parentRow As Data.ModelRowBase) As ObroFen.Data.ModelView
         If parentRow Is Nothing Then
           Return New AKTEST09View(Me)
         ElseIf TypeOf parentRow Is AKTEView.AKTERowView Then
@@ -354,7 +354,7 @@ Namespace PO.AKTE
       ''' Parents here are AKTEST09 rows, not case record rows, which matches the constructor that
       ''' takes an AKTEST09Table as parent table.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As Data.ModelRelation, ByVal parentRow As Data.ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As Data.ModelRelation, ByVal parentRow As Data.ModelRowBase) As ObroFen.Data.ModelView
         ' With no parent row the view covers the whole AKTEST09ST01 table.
         If parentRow Is Nothing Then
           Return New AKTEST09ST01View(Me)
@@ -477,7 +477,7 @@ Namespace PO.AKTE
       ''' Like AKTEST09ST01, this set hangs under AKTEST09, so AKTEST09 rows or AKTEST09ST02 rows
       ''' are the accepted parents.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As Data.ModelRelation, ByVal parentRow As Data.ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As Data.ModelRelation, ByVal parentRow As Data.ModelRowBase) As ObroFen.Data.ModelView
         If parentRow Is Nothing Then
           Return New AKTEST09ST02View(Me)
         ElseIf TypeOf parentRow Is AKTEST09View.AKTEST09RowView Then
@@ -600,7 +600,7 @@ Namespace PO.AKTE
       ''' Same dispatch as the other sets under the case record, with AKTEST10 rows as the second
       ''' parent kind.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As Data.ModelRelation, ByVal parentRow As Data.ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As Data.ModelRelation, ByVal parentRow As Data.ModelRowBase) As ObroFen.Data.ModelView
         If parentRow Is Nothing Then
           Return New AKTEST10View(Me)
         ElseIf TypeOf parentRow Is AKTEView.AKTERowView Then
@@ -721,7 +721,7 @@ Namespace PO.AKTE
       ''' Same dispatch as the other sets under the case record, with AKTEST11 rows as the second
       ''' parent kind.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As Data.ModelRelation, ByVal parentRow As Data.ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As Data.ModelRelation, ByVal parentRow As Data.ModelRowBase) As ObroFen.Data.ModelView
         If parentRow Is Nothing Then
           Return New AKTEST11View(Me)
         ElseIf TypeOf parentRow Is AKTEView.AKTERowView Then

@@ -68,7 +68,7 @@ Namespace PO.AKTE
             '''<Summary>
             ''' Clones the table.
             '''</Summary>
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 ' Built through the protected parameterless constructor, so no parent table is
                 ' passed in; the result of InitClone is what the caller gets.
                 Return InitClone(New AKTEST05Table)

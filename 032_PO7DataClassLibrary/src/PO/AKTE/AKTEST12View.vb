@@ -103,7 +103,7 @@ Namespace PO.AKTE
       End Sub
 
 
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         ' With no parent row, the view covers this table alone. Row views are tested before rows.
         ' Any unmatched type falls through to the base CreateView.
         If parentRow Is Nothing Then

@@ -115,7 +115,7 @@ Namespace PO.AKTE
       End Sub
 
 
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         ' A missing parent row gives a view over this table alone. Row views are tested before
         ' rows, and anything unmatched goes to the base CreateView.
         If parentRow Is Nothing Then

@@ -103,7 +103,7 @@ Namespace PO.AKTE
       End Sub
 
 
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         ' No parent row means a view over this table alone. Row views are tested before rows, and
         ' any other type goes to the base CreateView.
         If parentRow Is Nothing Then

@@ -97,7 +97,7 @@ Namespace PO.AKTE
         Return InitClone(New AKTEST15ST01Table())
       End Function
 
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         ' No parent row gives a view over this table alone. AKTEST15 types are tested first, then
         ' this view's own. Anything else falls through to the base CreateView.
         If parentRow Is Nothing Then

@@ -105,7 +105,7 @@ Namespace PO.AKTE
 
       End Sub
 
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         ' A missing parent row yields a view over this table alone. Row views are tested before
         ' rows, and unmatched types reach the base CreateView.
         If parentRow Is Nothing Then

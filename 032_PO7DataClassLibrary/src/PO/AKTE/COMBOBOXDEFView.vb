@@ -69,7 +69,7 @@ Namespace PO.AKTE
             '''<Summary>
             ''' Clones the table.
             '''</Summary>
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 ' The clone comes from the protected parameterless constructor, so it is created
                 ' without a parent table before InitClone runs.
                 Return InitClone(New COMBOBOXDEFTable)

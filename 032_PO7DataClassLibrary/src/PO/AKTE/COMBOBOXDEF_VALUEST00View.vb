@@ -69,7 +69,7 @@ Namespace PO.AKTE
             '''<Summary>
             ''' Clones the table.
             '''</Summary>
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 ' The protected parameterless constructor gives a clone with no parent table, and
                 ' the clone is returned after InitClone.
                 Return InitClone(New COMBOBOXDEF_VALUEST00Table)

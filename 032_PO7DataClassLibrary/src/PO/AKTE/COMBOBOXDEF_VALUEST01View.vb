@@ -69,7 +69,7 @@ Namespace PO.AKTE
             '''<Summary>
             ''' Clones the table.
             '''</Summary>
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 ' Uses the protected parameterless constructor, so the clone starts with no parent
                 ' table; InitClone's result is returned.
                 Return InitClone(New COMBOBOXDEF_VALUEST01Table)

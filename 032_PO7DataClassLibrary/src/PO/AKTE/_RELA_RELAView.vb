@@ -73,13 +73,13 @@ Namespace PO.AKTE
       ''' added to the model needs a line here.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Call New _RELA_USERDATZUIDBERTable(Me)
-        Call New _RELA_USERDATAENIDBERTable(Me)
-        Call New _RELA_LEFTCONTEXTTable(Me)
-        Call New _RELA_LEFTPKEYTable(Me)
-        Call New _RELA_RIGHTCONTEXTTable(Me)
-        Call New _RELA_RIGHTPKEYTable(Me)
-        Call New _RELA_RELATIONTable(Me)
+        Dim child76 As New _RELA_USERDATZUIDBERTable(Me)
+        Dim child77 As New _RELA_USERDATAENIDBERTable(Me)
+        Dim child78 As New _RELA_LEFTCONTEXTTable(Me)
+        Dim child79 As New _RELA_LEFTPKEYTable(Me)
+        Dim child80 As New _RELA_RIGHTCONTEXTTable(Me)
+        Dim child81 As New _RELA_RIGHTPKEYTable(Me)
+        Dim child82 As New _RELA_RELATIONTable(Me)
       End Sub
 
       ''' <summary>

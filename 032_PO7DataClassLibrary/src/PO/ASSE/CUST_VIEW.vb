@@ -89,7 +89,7 @@ Namespace PO.ASSE
             ''' Any type not listed here goes to the base implementation, so a new parent row type
             ''' needs its own branch here.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New COMBOBOXDEF_VALUEST02View(Me)
                 ElseIf TypeOf parentRow Is COMBOBOXDEFView.COMBOBOXDEFRowView Then
@@ -212,7 +212,7 @@ Namespace PO.ASSE
             ''' Same dispatch as the other views: Nothing gives a view over the whole table, known
             ''' parent types get a filtered view, and other types go to the base.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New ASSEST04View(Me)
                 ElseIf TypeOf parentRow Is ASSEView.ASSERowView Then
@@ -329,7 +329,7 @@ Namespace PO.ASSE
             ''' Dispatch on parentRow's runtime type. A parent of an unlisted type is handled by the
             ''' base CreateView, not by this class.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New ASSEST05View(Me)
                 ElseIf TypeOf parentRow Is ASSEView.ASSERowView Then
@@ -451,7 +451,7 @@ Namespace PO.ASSE
             ''' Dispatch on parentRow's runtime type. parentRelation is passed on for every
             ''' non-Nothing parent it handles.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New _RELA_RELAView(Me)
                 ElseIf TypeOf parentRow Is ASSEView.ASSERowView Then

@@ -17,7 +17,7 @@ Namespace PO.CASC
 
     Private _Dispatcher As Dispatcher = ModelDocument.GetDispatcher
 
-    Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+    Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
       Return New GUIMetadataEnvironment(Me)
     End Function
 
@@ -113,7 +113,7 @@ Namespace PO.CASC
       ''' dropped here.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Call New CASCST01View.CASCST01Table(Me)
+        Dim child116 As New CASCST01View.CASCST01Table(Me)
         Call New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
         Call New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
       End Sub

@@ -118,7 +118,7 @@ Namespace PO.COMU
             ''' Both arguments are ignored. Every call returns a new root view over this table,
             ''' whatever parent is passed in.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New COMUView(Me)
             End Function
 

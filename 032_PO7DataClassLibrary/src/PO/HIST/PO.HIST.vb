@@ -127,7 +127,7 @@ Namespace PO.HIST
             ''' <summary>
             ''' Ignores both arguments and always returns a root view over this table.
             ''' </summary>
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New HISTView(Me)
             End Function
 
@@ -282,7 +282,7 @@ Namespace PO.HIST
             ''' A null parent gives a root view. Otherwise row views are tested before raw rows,
             ''' with the base implementation as fallback.
             ''' </summary>
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New HISTST01View(Me)
                 End If

@@ -174,7 +174,7 @@ Namespace PO.MCHO
                 Dim rel02 As New USERDATAENIDBERView.USERDATAENIDBERTable(Me) 'Data table for subtable USERDATAENIDBER.
             End Sub
 
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' Both arguments are ignored. This table always returns a new root MCHOView over
                 ' itself, whatever the parent relation or row.
                 Return New MCHOView(Me)
@@ -340,7 +340,7 @@ Namespace PO.LAND
 
             End Sub
 
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' The parent relation and row are ignored. The result is always a new root
                 ' LANDView over this table.
                 Return New LANDView(Me)
@@ -485,7 +485,7 @@ Namespace PO.LAND
                 Return InitClone(New LANDST01Table)
             End Function
 
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' Branch order: Nothing gives the root view over this table. After that come
                 ' LANDTable row views and rows, then row views and rows of this table.
                 If parentRow Is Nothing Then
@@ -720,7 +720,7 @@ Namespace PO.MCHO
                 Return InitClone(New MCHOST01Table)
             End Function
 
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' Branch order: Nothing gives the root view. After that come MCHOTable row views
                 ' and rows, then those of this table.
                 If parentRow Is Nothing Then
@@ -890,7 +890,7 @@ Namespace PO.HIST
 
             End Sub
 
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' Branch order: Nothing gives the root view. After that come HISTST01 row views
                 ' and rows, then those of this table.
                 If parentRow Is Nothing Then
@@ -1051,7 +1051,7 @@ Namespace PO.HIST
                 Return InitClone(New HISTST02Table)
             End Function
 
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' Branch order: Nothing gives the root view. After that come HIST row views and
                 ' rows, then those of this table.
                 If parentRow Is Nothing Then

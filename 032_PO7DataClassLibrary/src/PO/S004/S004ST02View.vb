@@ -94,7 +94,7 @@ Public Class S004ST02View
             Dim fegruidChild As New BaseTypes.PO.S004.S004ST02View.FEGRUIDTable(Me)
         End Sub
 
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
             ' With no parent row, the view covers the whole table. Any other parent is matched by
             ' its runtime type, and an unmatched type is passed to the base class.
             If parentRow Is Nothing Then

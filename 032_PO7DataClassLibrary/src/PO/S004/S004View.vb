@@ -162,7 +162,7 @@ Namespace PO.S004
             ''' Erstellt eine neue und unabhängige dataview basierend auf dieser Tabelle
             ''' </summary>
             ''' <returns></returns>
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' Both arguments are ignored. The result is always a view over this whole table.
                 Return New S004View(Me)
             End Function

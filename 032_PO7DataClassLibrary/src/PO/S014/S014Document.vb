@@ -16,7 +16,7 @@ Namespace PO.S014
 
     Private _Dispatcher As Dispatcher = ModelDocument.GetDispatcher
 
-    Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+    Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
       Return New GUIMetadataEnvironment(Me)
     End Function
 

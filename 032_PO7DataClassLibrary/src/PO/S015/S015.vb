@@ -147,7 +147,7 @@ Namespace PO.S015
             ''' Both arguments are ignored. Whatever parent is given, the result is a view over this
             ''' whole table.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New S015View(Me)
             End Function
 
@@ -272,7 +272,7 @@ Namespace PO.S015
                 Dim relapKeyChild As New BaseTypes.PO.S015.S015ST01View.RELAPKEYTable(Me)
             End Sub
 
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' Nothing gives a view over the whole table. Other parents are matched by runtime
                 ' type, and an unmatched type goes to the base class.
                 If parentRow Is Nothing Then

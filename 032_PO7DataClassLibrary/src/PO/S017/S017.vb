@@ -138,7 +138,7 @@ Namespace PO.S017
             ''' <summary>
             ''' Parent relation and parent row are ignored. The view always covers this whole table.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New S017View(Me)
             End Function
 

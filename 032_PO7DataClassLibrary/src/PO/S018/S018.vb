@@ -151,7 +151,7 @@ Namespace PO.S018
             ''' Both arguments are ignored. The result is always a view over this whole table, even
             ''' when a parent row is given.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New S018View(Me)
             End Function
 
@@ -279,7 +279,7 @@ Namespace PO.S018
                 Dim fegruidChild As New BaseTypes.PO.S018.S018ST01View.FEGRUIDTable(Me)
             End Sub
 
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' Nothing gives a view over the whole table. Other parents are matched by their
                 ' runtime type, and an unmatched type is handed to the base class.
                 If parentRow Is Nothing Then

@@ -200,7 +200,7 @@ Public Class S018ST02View : Inherits BaseTypes.PO.S018.S018ST02View
         ''' <returns>The new view.</returns>
         ''' <remarks>Specialized documents can override this method to create
         ''' specialized view objects as for example "Partial" views.</remarks>
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
             ' A missing parent gives a view over this table alone. parentRelation is not used in
             ' this branch.
             If parentRow Is Nothing Then

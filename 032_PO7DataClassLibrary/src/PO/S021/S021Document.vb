@@ -222,25 +222,25 @@ End Class 'S021Document
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
                 ' ST03
-                Call New S021ST03View.S021ST03Table(Me)
+                Dim child225 As New S021ST03View.S021ST03Table(Me)
 
                 ' ST04
-                Call New S021ST04View.S021ST04Table(Me)
+                Dim child228 As New S021ST04View.S021ST04Table(Me)
 
                 ' ST05
-                Call New S021ST05View.S021ST05Table(Me)
+                Dim child231 As New S021ST05View.S021ST05Table(Me)
 
                 ' ST01
-                Call New S021ST01View.S021ST01Table(Me)
+                Dim child234 As New S021ST01View.S021ST01Table(Me)
 
                 ' ST02
-                Call New S021ST02View.S021ST02Table(Me)
+                Dim child237 As New S021ST02View.S021ST02Table(Me)
 
                 ' USERDATZUIDBER - Pseudotable code related to S021View table
-                Call New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim child240 As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
 
                 ' USERDATAENIDBER - Pseudotable code related to S021View table
-                Call New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim child243 As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
 
             End Sub
 
@@ -254,7 +254,7 @@ End Class 'S021Document
             ''' Specialized documents can override this method to create "Partial"
             ''' specialized views.
             ''' </remarks>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' Both arguments are ignored, so this always returns a root view over this table
                 ' and any parent row passed in is dropped.
                 Return New S021View(Me)

@@ -178,7 +178,7 @@ Public Class S021ST01View : Inherits BaseTypes.PO.S021.S021ST01View
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
             ' LNDCODE Embedded Table
-            Call New BaseTypes.PO.S021.S021ST01View.LNDCODETable(Me)
+            Dim child181 As New BaseTypes.PO.S021.S021ST01View.LNDCODETable(Me)
 
         End Sub
 
@@ -190,7 +190,7 @@ Public Class S021ST01View : Inherits BaseTypes.PO.S021.S021ST01View
         ''' <returns>The new view.</returns>
         ''' <remarks>Specialized documents can override this method to create
         ''' specialized view objects as for example "Partial" views.</remarks>
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
             If parentRow Is Nothing Then
                 ' A missing parent gives a view over this table alone. parentRelation is not used
                 ' in this branch.

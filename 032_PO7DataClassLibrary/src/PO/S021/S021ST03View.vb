@@ -179,7 +179,7 @@ Public Class S021ST03View : Inherits BaseTypes.PO.S021.S021ST03View
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
             ' LNDCODE1 Embedded Table
-            Call New BaseTypes.PO.S021.S021ST03View.LNDCODE1Table(Me)
+            Dim child182 As New BaseTypes.PO.S021.S021ST03View.LNDCODE1Table(Me)
 
         End Sub
 
@@ -191,7 +191,7 @@ Public Class S021ST03View : Inherits BaseTypes.PO.S021.S021ST03View
         ''' <returns>The new view.</returns>
         ''' <remarks>Specialized documents can override this method to create
         ''' specialized view objects as for example "Partial" views.</remarks>
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
             If parentRow Is Nothing Then
                 ' A missing parent gives a view over this table alone. parentRelation is not used
                 ' in this branch.

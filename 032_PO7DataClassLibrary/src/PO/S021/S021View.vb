@@ -74,14 +74,14 @@ Namespace PO.S021
             ''' The copy is built through the protected parameterless constructor, which passes no
             ''' parent table. InitClone is left to fill it.
             ''' </summary>
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Return InitClone(New S021ST04Table)
             End Function
             ''' <summary>
             ''' A null parentRow gives a view over the whole table, and parentRelation is not used
             ''' then. Any parent type not listed falls through to the base implementation.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New S021ST04View(Me)
                 ElseIf TypeOf parentRow Is S021View.S021RowView Then
@@ -181,7 +181,7 @@ Namespace PO.S021
                 MyBase.New(parentTable)
             End Sub
 #End Region
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Return InitClone(New S021ST05Table)
             End Function
             ''' <summary>
@@ -195,7 +195,7 @@ Namespace PO.S021
             ''' Same dispatch as in S021ST04Table: null means the whole table, and row types not
             ''' listed go to the base.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New S021ST05View(Me)
                 ElseIf TypeOf parentRow Is S021View.S021RowView Then

@@ -33,7 +33,7 @@ Namespace PO.S026
     ''' <summary>
     ''' Each call returns a new GUIMetadataEnvironment that wraps this document.
     ''' </summary>
-    Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+    Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
       Return New ModelDocument.GUIMetadataEnvironment(Me)
     End Function
 
@@ -47,7 +47,7 @@ Namespace PO.S026
     End Function
 
     Private _Dispatcher As Dispatcher
-    Public ReadOnly Property Dispatcher As Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+    Public ReadOnly Property Dispatcher As Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
       Get
         Return _Dispatcher
       End Get
@@ -217,7 +217,7 @@ Namespace PO.S027
     ''' <summary>
     ''' Each call returns a new GUIMetadataEnvironment that wraps this document.
     ''' </summary>
-    Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+    Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
       Return New ModelDocument.GUIMetadataEnvironment(Me)
     End Function
 #End Region
@@ -236,7 +236,7 @@ Namespace PO.S027
     End Property
 
     Private _Dispatcher As System.Windows.Threading.Dispatcher
-    Public ReadOnly Property Dispatcher As System.Windows.Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+    Public ReadOnly Property Dispatcher As System.Windows.Threading.Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
       Get
         Return _Dispatcher
       End Get
@@ -381,7 +381,7 @@ Namespace PO.VZDF
 #End Region
 
 #Region "Create Data Environments"
-    Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+    Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
       Return New ModelDocument.GUIMetadataEnvironment(Me)
     End Function
 #End Region
@@ -399,7 +399,7 @@ Namespace PO.VZDF
     End Property
 
     Private _Dispatcher As Dispatcher
-    Public ReadOnly Property Dispatcher As Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+    Public ReadOnly Property Dispatcher As Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
       Get
         Return _Dispatcher
       End Get

@@ -11,12 +11,12 @@ Namespace PO.S039
     ''' </summary>
     <ModelDocument("PO.S039")> Public Class S039Document
         Inherits PO7DataClassLibrary.BaseTypes.PO.S039.S039Document
-        Implements Interfaces.IGUIDataEnvironment
+        Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment
 
         ''' <summary>
         ''' Read-only auto property, so only a constructor can assign its backing field _Dispatcher.
         ''' </summary>
-        Public ReadOnly Property Dispatcher As System.Windows.Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+        Public ReadOnly Property Dispatcher As System.Windows.Threading.Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
         Public Sub New()
             MyBase.New()
             ' This runs after MyBase.New returns, so anything the base constructor does that reads
@@ -98,7 +98,7 @@ Namespace PO.S039
             ''' The copy starts from the parameterless constructor, without a document. InitClone is
             ''' left to fill it.
             ''' </summary>
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Return InitClone(New S039Table)
             End Function
             ''' <summary>
@@ -115,7 +115,7 @@ Namespace PO.S039
             ''' Both arguments are ignored. Every request gets an unfiltered view over this whole
             ''' table, unlike the child tables, which can filter by parent row.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New S039View(Me)
             End Function
             Public Overrides Function NewRow() As ModelRowBase
@@ -195,7 +195,7 @@ Namespace PO.S039
                 MyBase.New(parentTable)
             End Sub
 #End Region
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Return InitClone(New S039ST01Table)
             End Function
             ''' <summary>
@@ -209,7 +209,7 @@ Namespace PO.S039
             ''' A null parentRow gives the whole table. Parent types not listed below are handed to
             ''' the base implementation.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New S039ST01View(Me)
                 ElseIf TypeOf parentRow Is S039View.S039RowView Then

@@ -7,13 +7,13 @@ Namespace PO.TODO
 
     <ModelDocument("PO.TODO")> Public Class TODODocument
         Inherits PO7DataClassLibrary.BaseTypes.PO.TODO.TODODocument
-        Implements Interfaces.IGUIDataEnvironment
+        Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment
 
         ''' <summary>
         ''' Read-only auto property, so its backing field _Dispatcher can only be set in a
         ''' constructor.
         ''' </summary>
-        Public ReadOnly Property Dispatcher As System.Windows.Threading.Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+        Public ReadOnly Property Dispatcher As System.Windows.Threading.Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
         Public Sub New()
             MyBase.New()
             ' This is set only after the base constructor has finished. Until then Dispatcher is
@@ -77,7 +77,7 @@ Namespace PO.TODO
                 MyBase.New(document)
             End Sub
 #End Region
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 ' The copy is built without a document through the protected constructor.
                 ' InitClone is left to fill it.
                 Return InitClone(New TODOTable)
@@ -118,7 +118,7 @@ Namespace PO.TODO
             ''' Both arguments are ignored. The root table always yields an unfiltered view over all
             ''' of its rows.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New TODOView(Me)
             End Function
             Public Overrides Function NewRow() As ModelRowBase
@@ -197,7 +197,7 @@ Namespace PO.TODO
                 MyBase.New(parentTable)
             End Sub
 #End Region
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 ' The copy is built through the protected parameterless constructor, with no
                 ' parent table passed. InitClone is left to fill it.
                 Return InitClone(New TODOST01Table)
@@ -215,7 +215,7 @@ Namespace PO.TODO
             ''' A null parentRow gives a view over the whole table, and the relation is then not
             ''' used. Parent types not listed fall through to the base implementation.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New TODOST01View(Me)
                 ElseIf TypeOf parentRow Is TODOView.TODORowView Then

@@ -68,7 +68,7 @@ Namespace PO.TODO
 			''' The copy is made with no parent table passed in. Anything else it carries has to
 			''' come from InitClone.
 			''' </summary>
-			Public Overrides Function Clone() As ModelTable
+			Public Overrides Function Clone() As ObroFen.Data.ModelTable
 				Return InitClone(New TODOST07View.TODOST07Table)
 			End Function
 
@@ -86,7 +86,7 @@ Namespace PO.TODO
 			''' over the whole table. Each TypeOf test is paired with the overload for that exact
 			''' type, so the DirectCast after it cannot fail.
 			''' </summary>
-			Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+			Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
 				If parentRow Is Nothing Then
 					Return New TODOST07View(Me)
 				ElseIf TypeOf parentRow Is TODOView.TODORowView Then
@@ -194,11 +194,11 @@ Namespace PO.TODO
 			Public Sub New(ByVal parentTable As TODOView.TODOTable)
 				MyBase.New(parentTable)
 			End Sub
-			Public Overrides Function Clone() As ModelTable
+			Public Overrides Function Clone() As ObroFen.Data.ModelTable
 				Return InitClone(New FEGRUBERView.FEGRUBERTable)
 			End Function
 
-			Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+			Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
 				If parentRow Is Nothing Then
 					Return New FEGRUBERView(Me)
 				ElseIf TypeOf parentRow Is TODOView.TODORowView Then
@@ -300,7 +300,7 @@ Namespace PO.TODO
 			Public Sub New(ByVal parentTable As TODOView.TODOTable)
 				MyBase.New(parentTable)
 			End Sub
-			Public Overrides Function Clone() As ModelTable
+			Public Overrides Function Clone() As ObroFen.Data.ModelTable
 				Return InitClone(New _RELA_RELAView._RELA_RELATable)
 			End Function
 
@@ -323,7 +323,7 @@ Namespace PO.TODO
 			''' Same dispatch as the other CreateView overrides. Nothing gives an unfiltered view,
 			''' and unknown parent types fall through to the base class.
 			''' </summary>
-			Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+			Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
 				If parentRow Is Nothing Then
 					Return New _RELA_RELAView(Me)
 				ElseIf TypeOf parentRow Is TODOView.TODORowView Then
@@ -425,7 +425,7 @@ Namespace PO.TODO
 			Public Sub New(ByVal parentTable As TODOView.TODOTable)
 				MyBase.New(parentTable)
 			End Sub
-			Public Overrides Function Clone() As ModelTable
+			Public Overrides Function Clone() As ObroFen.Data.ModelTable
 				Return InitClone(New _TAGS_TAGSView._TAGS_TAGSTable)
 			End Function
 
@@ -445,7 +445,7 @@ Namespace PO.TODO
 			''' Same dispatch as the other CreateView overrides. Each cast follows a matching TypeOf
 			''' test, so it cannot fail.
 			''' </summary>
-			Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+			Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
 				If parentRow Is Nothing Then
 					Return New _TAGS_TAGSView(Me)
 				ElseIf TypeOf parentRow Is TODOView.TODORowView Then

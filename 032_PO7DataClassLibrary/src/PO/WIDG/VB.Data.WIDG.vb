@@ -28,7 +28,7 @@ Namespace PO.WIDG
 		''' </summary>
 		Private _Dispatcher As Dispatcher = ModelDocument.GetDispatcher()
 
-		Public ReadOnly Property Dispatcher() As Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+		Public ReadOnly Property Dispatcher() As Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
 			Get
 				Return Me._Dispatcher
 			End Get
@@ -90,7 +90,7 @@ Namespace PO.WIDG
 			Public Sub New(ByVal document As WIDGDocument)
 				MyBase.New(document)
 			End Sub
-			Public Overrides Function Clone() As ModelTable
+			Public Overrides Function Clone() As ObroFen.Data.ModelTable
 				Return InitClone(New WIDGView.WIDGTable)
 			End Function
 
@@ -109,7 +109,7 @@ Namespace PO.WIDG
 			''' Both arguments are ignored. The result is always a view over this whole table, even
 			''' when a parent row is passed.
 			''' </summary>
-			Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+			Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
 				Return New WIDGView(Me)
 			End Function
 

@@ -113,7 +113,7 @@ Namespace PO.XDOC
             ''' wins, with row views tested before raw rows. Any other parent type falls through to
             ''' the base implementation.
             ''' </summary>
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New _PAIN_PAINView(Me)
                 End If
@@ -253,7 +253,7 @@ Namespace PO.XDOC
             ''' Uses the same order as the parent view: null first, then row views before raw rows,
             ''' then the base as fallback.
             ''' </summary>
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New _PAIN_PAINST01View(Me)
                 End If
@@ -396,7 +396,7 @@ Namespace PO.XDOC
             ''' A null parent gives a root view; unmatched parent types go to the base
             ''' implementation.
             ''' </summary>
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New _RELA_RELAView(Me)
                 End If

@@ -33,7 +33,7 @@ Public Class APDFDocument
     ''' <summary>
     ''' Each call returns a new environment wrapping this document; nothing is cached.
     ''' </summary>
-    Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+    Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
         Return New ObroFen.Data.Specialized.ModelDocument.GUIMetadataEnvironment(Me)
     End Function ' CreateMetadataEnvironment
 
@@ -47,7 +47,7 @@ Public Class APDFDocument
         Return New APDFView(Me)
     End Function
 
-    Public ReadOnly Property Dispatcher() As Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+    Public ReadOnly Property Dispatcher() As Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
         Get
             Return Me._Dispatcher
         End Get

@@ -86,14 +86,14 @@ Namespace PS.CMIS
 
 #End Region
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Dim newClone = InitClone(New CMISST01ST01Table())
                 Return newClone
             End Function
 
 
 
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' This is tested before the TypeOf branches, since TypeOf Nothing is False. A null
                 ' parent yields a view over the whole table.
                 If parentRow Is Nothing Then

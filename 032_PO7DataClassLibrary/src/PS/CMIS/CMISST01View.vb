@@ -83,7 +83,7 @@ Namespace PS.CMIS
 
 #End Region
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Dim newClone = InitClone(New CMISST01Table())
                 Return newClone
             End Function
@@ -100,7 +100,7 @@ Namespace PS.CMIS
             End Sub
 
 
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' This test comes first because TypeOf on Nothing is False. Without it, a missing
                 ' parent would fall through to the base call instead of yielding a view over the
                 ' whole table.

@@ -101,9 +101,9 @@ Namespace PS.CNST
             Protected Overrides Sub CreateChildTables()
                 ' The new tables are not stored. The two user data tables are the same types
                 ' WOFLTable creates, here created in the opposite order.
-                Call New CNSTST01View.CNSTST01Table(Me)
-                Call New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                Call New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim child104 As New CNSTST01View.CNSTST01Table(Me)
+                Dim child105 As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim child106 As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
 				
             End Sub
 

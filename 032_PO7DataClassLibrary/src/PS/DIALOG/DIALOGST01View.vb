@@ -135,7 +135,7 @@ Namespace PS.DIALOG
 
       End Sub
 
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
         ' Nothing means top-level. Otherwise the parent's runtime type picks the matching
         ' constructor overload, and any other parent type goes to the base implementation.

@@ -123,7 +123,7 @@ Namespace PS.EXECWOFL
 
 #End Region
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Dim newClone = InitClone(New EXECWOFLTable())
                 Return newClone
             End Function
@@ -144,7 +144,7 @@ Namespace PS.EXECWOFL
             End Sub
 
 
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' Both arguments are ignored. This root table always yields a view over all its
                 ' rows, even when a parent row is passed.
                 Return New EXECWOFLView(Me)

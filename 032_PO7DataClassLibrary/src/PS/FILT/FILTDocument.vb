@@ -117,7 +117,7 @@ Namespace PS.FILT
 
 #End Region
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Dim newClone = InitClone(New FILTTable())
                 Return newClone
             End Function
@@ -137,7 +137,7 @@ Namespace PS.FILT
             End Sub
 
 
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' This is a root table, so the parent relation and parent row are ignored and
                 ' every call returns a view over all filter rows.
                 Return New FILTView(Me)
@@ -250,14 +250,14 @@ Namespace PS.FILT
 
 #End Region
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Dim newClone = InitClone(New CAPTIONIDBERTable())
                 Return newClone
             End Function
 
 
 
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' Nothing is checked first because TypeOf Nothing is always False. Without this
                 ' branch, a missing parent would reach the base call.
                 If parentRow Is Nothing Then
@@ -379,14 +379,14 @@ Namespace PS.FILT
 
 #End Region
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Dim newClone = InitClone(New FILTCTRLTable())
                 Return newClone
             End Function
 
 
 
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' A null parent gives a view over the whole table. This test must precede the
                 ' TypeOf tests, which are False for Nothing.
                 If parentRow Is Nothing Then

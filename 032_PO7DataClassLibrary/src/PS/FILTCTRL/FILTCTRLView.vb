@@ -123,7 +123,7 @@ Namespace PS.FILTCTRL
       ''' Both arguments are ignored: the result is always a new top-level view over this table,
       ''' even when a parent row is given.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
         'top-level
         Return New FILTCTRLView(Me)

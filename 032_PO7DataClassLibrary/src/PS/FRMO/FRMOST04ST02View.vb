@@ -68,7 +68,7 @@ Namespace PS.FRMO
             ''' The copy is built with the protected parameterless constructor, so no parent table
             ''' is passed to it.
             ''' </summary>
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Return InitClone(New FRMOST04ST02Table())
             End Function
 
@@ -77,7 +77,7 @@ Namespace PS.FRMO
             ''' a row or a row view, goes to its own constructor, and any other type is left to the
             ''' base class.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New FRMOST04ST02View(Me)
                 End If

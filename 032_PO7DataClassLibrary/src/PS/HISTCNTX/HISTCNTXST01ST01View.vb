@@ -64,7 +64,7 @@ Namespace PS.HISTCNTX
                 MyBase.New(parentTable)
             End Sub
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 ' The parameterless constructor is protected and takes no parent table, so the
                 ' copy starts without one.
                 Return InitClone(New HISTCNTXST01ST01Table())
@@ -82,7 +82,7 @@ Namespace PS.HISTCNTX
             ''' parent and of this type each get a matching constructor, and unknown types go to the
             ''' base class.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New HISTCNTXST01ST01View(Me)
                 End If

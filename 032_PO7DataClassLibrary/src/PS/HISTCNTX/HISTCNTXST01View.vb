@@ -64,7 +64,7 @@ Namespace PS.HISTCNTX
                 MyBase.New(parentTable)
             End Sub
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 ' The protected parameterless constructor creates the copy without a parent table.
                 Return InitClone(New HISTCNTXST01Table())
             End Function
@@ -82,7 +82,7 @@ Namespace PS.HISTCNTX
             ''' Null means no parent, so the view covers every row. Known parent types map to their
             ''' own constructors, and others are passed to the base class.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New HISTCNTXST01View(Me)
                 End If

@@ -64,7 +64,7 @@ Namespace PS.HISTCNTX
                 MyBase.New(parentTable)
             End Sub
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 ' The copy comes from the protected parameterless constructor, so it gets no
                 ' parent table.
                 Return InitClone(New HISTCNTXST02Table())
@@ -83,7 +83,7 @@ Namespace PS.HISTCNTX
             ''' row or row view, has its own constructor, and any other type falls to the base
             ''' class.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New HISTCNTXST02View(Me)
                 End If

@@ -58,7 +58,7 @@ Namespace PS.HISTCNTX
                 MyBase.New(document)
             End Sub
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 Return InitClone(New HISTCNTXTable())
             End Function
 
@@ -77,7 +77,7 @@ Namespace PS.HISTCNTX
             ''' <summary>
             ''' Both arguments are ignored, and the result is always a view over the whole table.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New HISTCNTXView(Me)
             End Function
 

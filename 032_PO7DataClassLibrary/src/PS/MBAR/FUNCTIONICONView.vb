@@ -59,7 +59,7 @@ Namespace PS.MBAR
         MyBase.New(parentTable)
       End Sub
 
-      Public Overrides Function Clone() As ModelTable
+      Public Overrides Function Clone() As ObroFen.Data.ModelTable
         ' The copy starts from the protected constructor, which links no parent table.
         Return InitClone(New FUNCTIONICONTable())
       End Function
@@ -70,7 +70,7 @@ Namespace PS.MBAR
       ''' derived types included. A null parentRow gives a view over every row, and unmatched types
       ''' go to the base class.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         If parentRow Is Nothing Then Return New FUNCTIONICONView(Me)
         Dim t As Type = parentRow.GetType()
         If GetType(MBARST01ST01ST01View.MBARST01ST01ST01RowView).IsAssignableFrom(t) Then

@@ -59,7 +59,7 @@ Namespace PS.MBAR
         MyBase.New(parentTable)
       End Sub
 
-      Public Overrides Function Clone() As ModelTable
+      Public Overrides Function Clone() As ObroFen.Data.ModelTable
         ' The protected constructor builds the copy without linking a parent table.
         Return InitClone(New FUNCTIONTable())
       End Function
@@ -69,7 +69,7 @@ Namespace PS.MBAR
       ''' IsAssignableFrom also accepts subclasses of each type. A null parentRow yields a view over
       ''' the whole table, and any other type is handed to the base class.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         If parentRow Is Nothing Then Return New FUNCTIONView(Me)
         Dim t As Type = parentRow.GetType()
         If GetType(MBARST01ST01ST01View.MBARST01ST01ST01RowView).IsAssignableFrom(t) Then

@@ -58,7 +58,7 @@ Namespace PS.MBAR
         MyBase.New(parentTable)
       End Sub
 
-      Public Overrides Function Clone() As ModelTable
+      Public Overrides Function Clone() As ObroFen.Data.ModelTable
         ' The parameterless constructor leaves the copy without a parent table.
         Return InitClone(New MBARST02Table())
       End Function
@@ -68,7 +68,7 @@ Namespace PS.MBAR
       ''' MBAR rows and row views place the view under an MBAR parent. MBARST02 rows and row views
       ''' nest it under one of its own rows. Any other type goes to the base class.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         If parentRow Is Nothing Then Return New MBARST02View(Me)
         Dim t As Type = parentRow.GetType()
         If GetType(MBARView.MBARRowView).IsAssignableFrom(t) Then

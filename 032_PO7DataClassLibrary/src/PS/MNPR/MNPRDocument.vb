@@ -161,7 +161,7 @@ Namespace PS.MNPR
         MyBase.New(document)
       End Sub
 
-      Public Overrides Function Clone() As ModelTable
+      Public Overrides Function Clone() As ObroFen.Data.ModelTable
         Return InitClone(New MNPRTable())
       End Function
 
@@ -176,7 +176,7 @@ Namespace PS.MNPR
       ''' <summary>
       ''' Both arguments are ignored, so the result is always a view over the whole table.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         Return New MNPRView(Me)
       End Function
 
@@ -197,7 +197,7 @@ Namespace PS.MNPR
           MyBase.New(table)
         End Sub
 
-        Protected Overrides Function CreateSelfRelationView(ByVal selfRelation As ModelRelation) As ModelView
+        Protected Overrides Function CreateSelfRelationView(ByVal selfRelation As ModelRelation) As ObroFen.Data.ModelView
           ' Select Case True takes the first true case, so a null relation returns before its
           ' ChildTable is read.
           Select Case True

@@ -286,7 +286,7 @@ Namespace PS.MNPR
                 ''' creates nothing, so a caller can inspect the view without side effects.
                 ''' </summary>
                 <Obsolete>
-                Default Friend ReadOnly Property ChildMNPRST01View(ByVal ensureInstance As Boolean) As MNPRST01View
+                Friend ReadOnly Property ChildMNPRST01View(ByVal ensureInstance As Boolean) As MNPRST01View
                     Get
                         If ensureInstance = False Then Return _childMNPRST01View
                         Return ChildMNPRST01View
@@ -582,7 +582,7 @@ Namespace PS.MNPR
             End Property
 
             <Obsolete>
-            Default Friend Shadows ReadOnly Property ChildMNPRST01View(ByVal ensureInstance As Boolean) As MNPRST01View
+            Friend Shadows ReadOnly Property ChildMNPRST01View(ByVal ensureInstance As Boolean) As MNPRST01View
                 Get
                     Dim LInnerRow As MNPRST01Table.MNPRST01Row _
                     = TryCast(_innerRow, MNPRST01Table.MNPRST01Row)

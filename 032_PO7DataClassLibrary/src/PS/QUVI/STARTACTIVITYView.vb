@@ -66,7 +66,7 @@ Namespace PS.QUVI
                  MyBase.New(parentTable)
             End Sub
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 ' The clone is built with the parameterless constructor, which passes no parent
                 ' table.
                 Return InitClone(New STARTACTIVITYTable())
@@ -78,7 +78,7 @@ Namespace PS.QUVI
             ''' gives a view over this table and leaves parentRelation unused. Types not matched
             ''' here go to the base.
             ''' </summary>
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New STARTACTIVITYView(Me)
                 ElseIf TypeOf parentRow Is QUVIView.QUVIRowView Then

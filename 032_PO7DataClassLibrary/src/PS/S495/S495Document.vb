@@ -29,7 +29,7 @@ Public Class S495Document
 
 #End Region ' Constructor
 
-    Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+    Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
         Return New ObroFen.Data.Specialized.ModelDocument.GUIMetadataEnvironment(Me)
     End Function ' CreateMetadataEnvironment
 
@@ -42,7 +42,7 @@ Public Class S495Document
         Return New S495View(Me)
     End Function
 
-    Public ReadOnly Property Dispatcher() As Dispatcher Implements Interfaces.IGUIDataEnvironment.Dispatcher
+    Public ReadOnly Property Dispatcher() As Dispatcher Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
         Get
             Return Me._Dispatcher
         End Get

@@ -104,7 +104,7 @@ End Class
             MyBase.New(document)
         End Sub
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 ' The clone is built with the parameterless constructor, which passes no document.
                 Return Me.InitClone(New STORTable())
             End Function
@@ -121,7 +121,7 @@ End Class
 
         End Sub
 
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' This table is the root, so both arguments are ignored. Every call returns a new
                 ' view over this table, and the base CreateView is never reached.
                 Return New STORView(Me)
@@ -224,7 +224,7 @@ End Class
                 MyBase.New(parentTable)
             End Sub
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 ' The clone is built with the parameterless constructor, which passes no parent
                 ' table.
                 Return InitClone(New STORST01Table())
@@ -243,7 +243,7 @@ End Class
             ''' Chooses the constructor from the runtime type of parentRow. No parent row gives a
             ''' view over this table without parentRelation. Other types go to the base.
             ''' </summary>
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New STORST01View(Me)
                 ElseIf TypeOf parentRow Is STORView.STORRowView Then

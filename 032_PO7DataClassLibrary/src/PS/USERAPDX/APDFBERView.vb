@@ -66,7 +66,7 @@ Namespace PS.USERAPDX
                 MyBase.New(parentTable)
             End Sub
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 ' The clone comes from the parameterless constructor, which passes no parent
                 ' table.
                 Return Me.InitClone(New APDFBERTable())
@@ -77,7 +77,7 @@ Namespace PS.USERAPDX
             ''' view spans this table and parentRelation is not used. Any type not listed here falls
             ''' through to the base.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     Return New APDFBERView(Me)
                 ElseIf TypeOf parentRow Is USERAPDXView.USERAPDXRowView Then

@@ -102,7 +102,7 @@ End Class
             MyBase.New(document)
         End Sub
 
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
                 ' The clone is built with the parameterless constructor, which passes no document.
                 Return Me.InitClone(New USERAPDXTable())
             End Function
@@ -118,7 +118,7 @@ End Class
 
         End Sub
 
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' This table is the root, so both arguments are ignored. Every call returns a new
                 ' view over this table, and the base CreateView is never reached.
                 Return New USERAPDXView(Me)

@@ -73,14 +73,14 @@ Namespace PS.USERPATH
          ''' here. Each one receives this table as its parent.
          ''' </summary>
          Protected Overrides Sub CreateChildTables()
-				Call New PATHBERView.PATHBERTable(Me)
+				Dim child76 As New PATHBERView.PATHBERTable(Me)
 
-				Call New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Call New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim child78 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+				Dim child79 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
 
-				Call New PO7DataClassLibrary.BaseTypes.PS.USERPATH.USERPATHView.LANCLIENTTable(Me)
-				Call New PO7DataClassLibrary.BaseTypes.PS.USERPATH.USERPATHView.LANDOCUMENTTable(Me)
-				Call New PO7DataClassLibrary.BaseTypes.PS.USERPATH.USERPATHView.STORAGEIDTable(Me)
+				Dim child81 As New PO7DataClassLibrary.BaseTypes.PS.USERPATH.USERPATHView.LANCLIENTTable(Me)
+				Dim child82 As New PO7DataClassLibrary.BaseTypes.PS.USERPATH.USERPATHView.LANDOCUMENTTable(Me)
+				Dim child83 As New PO7DataClassLibrary.BaseTypes.PS.USERPATH.USERPATHView.STORAGEIDTable(Me)
 
 			End Sub
 
@@ -88,7 +88,7 @@ Namespace PS.USERPATH
 			''' Both arguments are ignored; this table always yields a view over all its rows, with
 			''' no parent filter.
 			''' </summary>
-			Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+			Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
 				Return New USERPATHView(Me)
 			End Function
 
@@ -189,7 +189,7 @@ Namespace PS.USERPATH
          ''' plain rows. Nothing gives a view over the whole table, and any other type is handed to
          ''' the base implementation.
          ''' </summary>
-         Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+         Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
 				If parentRow Is Nothing Then
 					Return New PATHBERView(Me)
 				ElseIf TypeOf (parentRow) Is USERPATHView.USERPATHRowView Then

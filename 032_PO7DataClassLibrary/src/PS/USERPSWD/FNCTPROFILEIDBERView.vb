@@ -92,7 +92,7 @@ Public Class FNCTPROFILEIDBERView
             Return InitClone(New FNCTPROFILEIDBERTable)
         End Function
 
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
             ' With no parent row, the view spans every row of this table and parentRelation is not
             ' used.
             If (parentRow Is Nothing) Then

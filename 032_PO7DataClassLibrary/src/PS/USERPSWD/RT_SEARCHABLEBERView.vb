@@ -92,7 +92,7 @@ Public Class RT_SEARCHABLEBERView
             Return InitClone(New RT_SEARCHABLEBERTable)
         End Function
 
-        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
             ' With no parent row, the view spans every row of this table and parentRelation is not
             ' used.
             If (parentRow Is Nothing) Then

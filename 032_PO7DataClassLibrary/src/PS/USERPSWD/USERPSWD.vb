@@ -215,36 +215,36 @@ HasPasswords:
          ''' its parent. CHANGEPASSWORDTable is the table that ToDataSet may remove again.
          ''' </summary>
          Protected Overrides Sub CreateChildTables()
-				Call New USERPSWDST01View.USERPSWDST01Table(Me)
-				Call New USERPSWDST02View.USERPSWDST02Table(Me)
-				Call New USERPSWDST03View.USERPSWDST03Table(Me)
-				Call New USERPSWDST04View.USERPSWDST04Table(Me)
-				Call New USERPSWDST06View.USERPSWDST06Table(Me)
-				Call New USERPSWDST07View.USERPSWDST07Table(Me)
-				Call New USERPSWDST08View.USERPSWDST08Table(Me)
-				Call New USERPSWDST09View.USERPSWDST09Table(Me)
-				Call New USERPSWDST10View.USERPSWDST10Table(Me)
-				Call New USERPSWDST11View.USERPSWDST11Table(Me)
-				Call New USERPSWDST12View.USERPSWDST12Table(Me)
+				Dim child218 As New USERPSWDST01View.USERPSWDST01Table(Me)
+				Dim child219 As New USERPSWDST02View.USERPSWDST02Table(Me)
+				Dim child220 As New USERPSWDST03View.USERPSWDST03Table(Me)
+				Dim child221 As New USERPSWDST04View.USERPSWDST04Table(Me)
+				Dim child222 As New USERPSWDST06View.USERPSWDST06Table(Me)
+				Dim child223 As New USERPSWDST07View.USERPSWDST07Table(Me)
+				Dim child224 As New USERPSWDST08View.USERPSWDST08Table(Me)
+				Dim child225 As New USERPSWDST09View.USERPSWDST09Table(Me)
+				Dim child226 As New USERPSWDST10View.USERPSWDST10Table(Me)
+				Dim child227 As New USERPSWDST11View.USERPSWDST11Table(Me)
+				Dim child228 As New USERPSWDST12View.USERPSWDST12Table(Me)
 
 
-				Call New CNSTPROFILEBERView.CNSTPROFILEBERTable(Me)
-				Call New EXCLCNSTPROFILEBERView.EXCLCNSTPROFILEBERTable(Me)
-				Call New FNCTPROFILEIDBERView.FNCTPROFILEIDBERTable(Me)
-				Call New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Call New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-				Call New RT_SEARCHABLEBERView.RT_SEARCHABLEBERTable(Me)
+				Dim child231 As New CNSTPROFILEBERView.CNSTPROFILEBERTable(Me)
+				Dim child232 As New EXCLCNSTPROFILEBERView.EXCLCNSTPROFILEBERTable(Me)
+				Dim child233 As New FNCTPROFILEIDBERView.FNCTPROFILEIDBERTable(Me)
+				Dim child234 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+				Dim child235 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim child236 As New RT_SEARCHABLEBERView.RT_SEARCHABLEBERTable(Me)
 
-				Call New PO7DataClassLibrary.BaseTypes.PS.USERPSWD.USERPSWDView.ADRSIDTable(Me)
-				Call New PO7DataClassLibrary.BaseTypes.PS.USERPSWD.USERPSWDView.STANDORTTable(Me)
-            Call New PO7DataClassLibrary.BaseTypes.PS.USERPSWD.USERPSWDView.CHANGEPASSWORDTable(Me)
+				Dim child238 As New PO7DataClassLibrary.BaseTypes.PS.USERPSWD.USERPSWDView.ADRSIDTable(Me)
+				Dim child239 As New PO7DataClassLibrary.BaseTypes.PS.USERPSWD.USERPSWDView.STANDORTTable(Me)
+            Dim child240 As New PO7DataClassLibrary.BaseTypes.PS.USERPSWD.USERPSWDView.CHANGEPASSWORDTable(Me)
 
          End Sub
 
          ''' <summary>
          ''' Both arguments are ignored; the view always covers the whole table.
          ''' </summary>
-         Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+         Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
             Return New USERPSWDView(Me)
          End Function
 
@@ -370,7 +370,7 @@ HasPasswords:
          ''' Chooses the constructor by the runtime type of parentRow. Nothing gives an unparented
          ''' view, and unknown types go to the base implementation.
          ''' </summary>
-         Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+         Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
 				If parentRow Is Nothing Then
 					Return New CNSTPROFILEBERView(Me)
 				ElseIf TypeOf (parentRow) Is USERPSWDView.USERPSWDRowView Then

@@ -103,12 +103,12 @@ Namespace PS.WOFL
             Protected Overrides Sub CreateChildTables()
                 ' The new tables are not stored. Each child stays reachable only through what its
                 ' constructor does with the Me it receives.
-                Call New WOFLST01View.WOFLST01Table(Me)
-                Call New WOFLST02View.WOFLST02Table(Me)
-                Call New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Call New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim child106 As New WOFLST01View.WOFLST01Table(Me)
+                Dim child107 As New WOFLST02View.WOFLST02Table(Me)
+                Dim child108 As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim child109 As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
 				
-                Call New WOFLView.CONTEXTTable(Me)
+                Dim child111 As New WOFLView.CONTEXTTable(Me)
             End Sub
 
             ''' <summary>

@@ -79,7 +79,7 @@ Namespace PW.ADRS
       ''' The copy is built with the parameterless constructor, so it has no parent table. Only
       ''' Expressions and ExtendedProperties are carried over here.
       ''' </summary>
-      Public Overrides Function Clone() As ModelTable
+      Public Overrides Function Clone() As ObroFen.Data.ModelTable
         Dim newTable As New VIELZWIDBERTable()
         Expressions.CopyTo(newTable.Expressions)
         ExtendedProperties.CopyTo(newTable.ExtendedProperties)
@@ -90,8 +90,8 @@ Namespace PW.ADRS
       ''' A Nothing parent gives an unfiltered view of this table. The checks match the exact parent
       ''' types of the constructors above, and any other parent row goes to the base implementation.
       ''' </summary>
-      Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
-        Dim modelView As ModelView
+      Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
+        Dim modelView As ObroFen.Data.ModelView
         If parentRow Is Nothing Then
           modelView = New VIELZWIDBERView(Me)
         ElseIf TypeOf parentRow Is P5ADRSView.P5ADRSRowView Then
@@ -203,7 +203,7 @@ Namespace PW.ADRS
       ''' <summary>
       ''' Copies only Expressions and ExtendedProperties into a new table that has no parent.
       ''' </summary>
-      Public Overrides Function Clone() As ModelTable
+      Public Overrides Function Clone() As ObroFen.Data.ModelTable
         Dim newTable As New VOLLMIDBERTable()
         Expressions.CopyTo(newTable.Expressions)
         ExtendedProperties.CopyTo(newTable.ExtendedProperties)
@@ -214,8 +214,8 @@ Namespace PW.ADRS
       ''' Nothing yields an unfiltered view. Parent types not listed here go to the base
       ''' implementation.
       ''' </summary>
-      Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
-        Dim modelView As ModelView
+      Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
+        Dim modelView As ObroFen.Data.ModelView
         If parentRow Is Nothing Then
           modelView = New VOLLMIDBERView(Me)
         ElseIf TypeOf parentRow Is P5ADRSView.P5ADRSRowView Then

@@ -78,7 +78,7 @@ Public Class P5AKTEView
 		''' Only Expressions and ExtendedProperties are copied. The clone has no document, and no
 		''' rows are copied here.
 		''' </summary>
-		Public Overrides Function Clone() As ModelTable
+		Public Overrides Function Clone() As ObroFen.Data.ModelTable
 			Dim insT As New P5AKTEView.P5AKTETable
 
 			Me.Expressions.CopyTo(insT.Expressions)

@@ -35,7 +35,7 @@ Namespace PW.AKTEFHG
       ''' Erzeugt eine explizite Erweiterung der FeldMetaInfo-Konfiguration um weitere UI-Elemente
       ''' </summary>
       ''' <returns>Eine Instanz einer realen MetaInfo- Anpassung/Erweiterung</returns>
-      Public Overrides Function CreateMetadataEnvironment() As Interfaces.IDataEnvironment
+      Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
          ' Each call returns a new environment bound to this document; nothing is cached.
          Return New GUIMetadataEnvironment(Me)
       End Function

@@ -120,9 +120,9 @@ Namespace PW.AKTEFHGIIS
             ''' Only expressions and extended properties reach the clone. Rows, child tables and the
             ''' document link do not.
             ''' </summary>
-            Public Overrides Function Clone() As ModelTable
+            Public Overrides Function Clone() As ObroFen.Data.ModelTable
 
-            Dim cln As ModelTable = New P5AKTEView.P5AKTETable()
+            Dim cln As ObroFen.Data.ModelTable = New P5AKTEView.P5AKTETable()
                 MyBase.Expressions.CopyTo(cln.Expressions)
                 MyBase.ExtendedProperties.CopyTo(CType(cln, ModelRowContainer).ExtendedProperties)
 
@@ -290,7 +290,7 @@ Namespace PW.AKTEFHGIIS
             ''' extended properties are copied.
             ''' </summary>
             Public Overrides Function Clone() As ObroFen.Data.ModelTable
-                Dim cln As ModelTable = New ADRSIDBERView.ADRSIDBERTable()
+                Dim cln As ObroFen.Data.ModelTable = New ADRSIDBERView.ADRSIDBERTable()
                 MyBase.Expressions.CopyTo(cln.Expressions)
                 MyBase.ExtendedProperties.CopyTo(CType(cln, ModelRowContainer).ExtendedProperties)
                 Return cln
@@ -300,8 +300,8 @@ Namespace PW.AKTEFHGIIS
             ''' Chooses the constructor from the runtime type of parentRow, casting to the exact
             ''' type tested. A parent type with no branch here is handed to the base CreateView.
             ''' </summary>
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
-                Dim view As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
+                Dim view As ObroFen.Data.ModelView
                 ' Without a parent row, the view spans the whole address table.
                 If parentRow Is Nothing Then
                     view = New ADRSIDBERView(Me)
@@ -428,7 +428,7 @@ Namespace PW.AKTEFHGIIS
             ''' are copied.
             ''' </summary>
             Public Overrides Function Clone() As ObroFen.Data.ModelTable
-                Dim cln As ModelTable = New BMERKIDBERView.BMERKIDBERTable()
+                Dim cln As ObroFen.Data.ModelTable = New BMERKIDBERView.BMERKIDBERTable()
                 MyBase.Expressions.CopyTo(cln.Expressions)
                 MyBase.ExtendedProperties.CopyTo(CType(cln, ModelRowContainer).ExtendedProperties)
                 Return cln
@@ -438,8 +438,8 @@ Namespace PW.AKTEFHGIIS
             ''' Same dispatch as ADRSIDBERTable.CreateView. BMERKIDBER rows can be parents of their
             ''' own view, and unmatched types go to the base.
             ''' </summary>
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
-                Dim view As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
+                Dim view As ObroFen.Data.ModelView
                 ' Without a parent row, the view spans the whole table.
                 If parentRow Is Nothing Then
                     view = New BMERKIDBERView(Me)

@@ -44,7 +44,7 @@ Namespace PW.RENNETO
     End Function
 
     Public ReadOnly Property Dispatcher As Dispatcher _
-    Implements Interfaces.IGUIDataEnvironment.Dispatcher
+    Implements Global.ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
       Get
         Return _Dispatcher
       End Get
@@ -123,7 +123,7 @@ Namespace PW.RENNETO
       ''' The copy uses the parameterless constructor, so it is not tied to a document. Only
       ''' Expressions and ExtendedProperties are copied here.
       ''' </summary>
-      Public Overrides Function Clone() As ModelTable
+      Public Overrides Function Clone() As ObroFen.Data.ModelTable
         Dim MyClone As New P5RENNETOTable()
         Expressions.CopyTo(MyClone.Expressions)
         ExtendedProperties.CopyTo(MyClone.ExtendedProperties)
@@ -182,7 +182,7 @@ Namespace PW.RENNETO
       ''' Both arguments are ignored here. The result is always an unfiltered view over the whole
       ''' table, unlike the child tables, whose CreateView dispatches on the parent row.
       ''' </summary>
-      Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
         Return New P5RENNETOView(Me)
       End Function
 
@@ -292,7 +292,7 @@ Namespace PW.RENNETO
       ''' Built through the parameterless constructor, so the copy has no parent table. Only
       ''' Expressions and ExtendedProperties are carried over here.
       ''' </summary>
-      Public Overrides Function Clone() As ModelTable
+      Public Overrides Function Clone() As ObroFen.Data.ModelTable
         Dim newTable As New BV_AUFTTable()
         Expressions.CopyTo(newTable.Expressions)
         ExtendedProperties.CopyTo(newTable.ExtendedProperties)
@@ -323,8 +323,8 @@ Namespace PW.RENNETO
       ''' A Nothing parent gives an unfiltered view. The four listed parent types map to the
       ''' matching constructors, and every other row type goes to the base implementation.
       ''' </summary>
-      Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
-        Dim modelView As ModelView
+      Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
+        Dim modelView As ObroFen.Data.ModelView
         If parentRow Is Nothing Then
           modelView = New BV_AUFTView(Me)
         ElseIf TypeOf parentRow Is P5RENNETOView.P5RENNETORowView Then

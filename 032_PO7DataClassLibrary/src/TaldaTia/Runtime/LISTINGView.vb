@@ -2,14 +2,14 @@ Imports PO7DataClassLibrary
 Imports ObroFen.Data
 Imports ObroFen.Data.Collections
 Imports ObroFen.Data.DataSource
-Imports TaldaTia.PS.LIST
+Imports PO7DataClassLibrary.PS.LIST
 Imports ObroFen.Data.Specialized, ObroFen.Common.Enums
-Imports TaldaTia.BaseTypes
+Imports PO7DataClassLibrary.BaseTypes
 
-Namespace Global.TaldaTia.Runtime
+Namespace Runtime
 
     Public Class ListDocument
-        Inherits TaldaTia.BaseTypes.Runtime.ListDocument
+        Inherits PO7DataClassLibrary.BaseTypes.Runtime.ListDocument
         Implements ObroFen.Data.Specialized.Interfaces.IGUIDataEnvironment
 
         ''' <summary>
@@ -53,7 +53,7 @@ Namespace Global.TaldaTia.Runtime
     End Class
 
     Public Class LISTINGVIEW
-        Inherits TaldaTia.BaseTypes.Runtime.LISTINGView
+        Inherits PO7DataClassLibrary.BaseTypes.Runtime.LISTINGView
 
         Public Sub New(document As ListDocument)
             ' Each call builds a new LISTINGTable for the document.
@@ -96,7 +96,7 @@ Namespace Global.TaldaTia.Runtime
         End Sub
 
         Public Class LISTINGTable
-            Inherits TaldaTia.BaseTypes.Runtime.LISTINGView.LISTINGTable
+            Inherits PO7DataClassLibrary.BaseTypes.Runtime.LISTINGView.LISTINGTable
 
             ''' <summary>
             ''' Empty constructor for clone.
@@ -224,14 +224,14 @@ Namespace Global.TaldaTia.Runtime
                         ' row's REFPKEYMAIN equals the ListPKey of the column's own container.
                         ' Only the first match is used.
                         Dim rows = (From st01row In ListDefinition.DetailView("LIST_LISTST01").Rows
-                                Let thest01row = DirectCast(st01row, TaldaTia.PS.LIST.LISTST01View.LISTST01RowView)
+                                Let thest01row = DirectCast(st01row, PO7DataClassLibrary.PS.LIST.LISTST01View.LISTST01RowView)
                                 Where thest01row.LISTST01_CAPTION IsNot Nothing AndAlso thest01row.LISTST01_CAPTION.ToLowerInvariant = cname.ToLowerInvariant AndAlso thest01row.BasedOn!REFPKEYMAIN = CType(c.Container, ListHelper.ModelTable).ListPKey
                                 Select thest01row).FirstOrDefault
                         ' With no match, or a column that is not an IModelColumn, the column keeps
                         ' whatever definition it had.
                         If rows IsNot Nothing Then
                             If TypeOf c Is Interfaces.IModelColumn Then
-                                CType(c, TaldaTia.Interfaces.IModelColumn).ListDefinition = rows
+                                CType(c, PO7DataClassLibrary.Interfaces.IModelColumn).ListDefinition = rows
                             End If
                         End If
                     Next
@@ -276,7 +276,7 @@ Namespace Global.TaldaTia.Runtime
             End Sub
 
             Public Class LISTINGRow
-                Inherits TaldaTia.BaseTypes.Runtime.LISTINGView.LISTINGTable.LISTINGRow
+                Inherits PO7DataClassLibrary.BaseTypes.Runtime.LISTINGView.LISTINGTable.LISTINGRow
 
                 Public Sub New(ByVal table As LISTINGTable)
                     MyBase.New(table)
@@ -330,7 +330,7 @@ Namespace Global.TaldaTia.Runtime
         End Class
 
         Public Class LISTINGRowView
-            Inherits TaldaTia.BaseTypes.Runtime.LISTINGView.LISTINGRowView
+            Inherits PO7DataClassLibrary.BaseTypes.Runtime.LISTINGView.LISTINGRowView
 
             Public Sub New(ByVal container As LISTINGVIEW, ByVal innerRow As LISTINGTable.LISTINGRow)
                 MyBase.New(container, innerRow)
@@ -340,7 +340,7 @@ Namespace Global.TaldaTia.Runtime
     End Class
 
     Public Class LISTINFOVIEW
-        Inherits TaldaTia.BaseTypes.Runtime.LISTINFOView
+        Inherits PO7DataClassLibrary.BaseTypes.Runtime.LISTINFOView
 
         Public Sub New(document As ListDocument)
             Me.New(New LISTINFOTable(document))
@@ -375,7 +375,7 @@ Namespace Global.TaldaTia.Runtime
 
 
         Public Class LISTINFOTable
-            Inherits TaldaTia.BaseTypes.Runtime.LISTINFOView.LISTINFOTable
+            Inherits PO7DataClassLibrary.BaseTypes.Runtime.LISTINFOView.LISTINFOTable
 
             ''' <summary>
             ''' Empty constructor for clone.
@@ -407,7 +407,7 @@ Namespace Global.TaldaTia.Runtime
             End Property
 
             Public Class LISTINFORow
-                Inherits TaldaTia.BaseTypes.Runtime.LISTINFOView.LISTINFOTable.LISTINFORow
+                Inherits PO7DataClassLibrary.BaseTypes.Runtime.LISTINFOView.LISTINFOTable.LISTINFORow
 
                 Public Sub New(ByVal table As LISTINFOTable)
                     MyBase.New(table)
@@ -417,7 +417,7 @@ Namespace Global.TaldaTia.Runtime
         End Class
 
         Public Class LISTINFORowView
-            Inherits TaldaTia.BaseTypes.Runtime.LISTINFOView.LISTINFORowView
+            Inherits PO7DataClassLibrary.BaseTypes.Runtime.LISTINFOView.LISTINFORowView
 
             Public Sub New(ByVal container As LISTINFOVIEW, ByVal innerRow As LISTINFOTable.LISTINFORow)
                 MyBase.New(container, innerRow)

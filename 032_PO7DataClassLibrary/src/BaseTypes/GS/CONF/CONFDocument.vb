@@ -10,7 +10,7 @@ Imports PO7DataClassLibrary.BaseTypes.GS.CONF
 
 Namespace BaseTypes.GS.CONF
 
-  <ModelDocument("GS.CONF")>
+  <ObroFen.ComponentModel.Server.ModelDocument("GS.CONF")>
   Public Class CONFDocument : Inherits ModelDocument
 
     ''' <summary>

@@ -934,7 +934,7 @@ Namespace BaseTypes.GS.FNBD
       ''' <summary>
       ''' DisplayName drops the FNBD_ prefix, so data binding shows the plain table column name.
       ''' </summary>
-      <ComponentModel.DisplayName("BARDOCKSTYLE")>
+      <Global.System.ComponentModel.DisplayName("BARDOCKSTYLE")>
       Public Property FNBD_BARDOCKSTYLE As Integer
         Get
           Return Me.Get(DirectCast(Me._container, FNBDView).FNBD_BARDOCKSTYLEColumn)
@@ -943,7 +943,7 @@ Namespace BaseTypes.GS.FNBD
           Me.Set(DirectCast(Me._container, FNBDView).FNBD_BARDOCKSTYLEColumn, Value)
         End Set
       End Property
-      <ComponentModel.DisplayName("BEZEICHNUNG")>
+      <Global.System.ComponentModel.DisplayName("BEZEICHNUNG")>
       Public Property FNBD_BEZEICHNUNG As String
         Get
           Return Me.Get(DirectCast(Me._container, FNBDView).FNBD_BEZEICHNUNGColumn)
@@ -952,7 +952,7 @@ Namespace BaseTypes.GS.FNBD
           Me.Set(DirectCast(Me._container, FNBDView).FNBD_BEZEICHNUNGColumn, Value)
         End Set
       End Property
-      <ComponentModel.DisplayName("FIXED")>
+      <Global.System.ComponentModel.DisplayName("FIXED")>
       Public Property FNBD_FIXED As Integer
         Get
           Return Me.Get(DirectCast(Me._container, FNBDView).FNBD_FIXEDColumn)
@@ -961,7 +961,7 @@ Namespace BaseTypes.GS.FNBD
           Me.Set(DirectCast(Me._container, FNBDView).FNBD_FIXEDColumn, Value)
         End Set
       End Property
-      <ComponentModel.DisplayName("ICONINDEX")>
+      <Global.System.ComponentModel.DisplayName("ICONINDEX")>
       Public Property FNBD_ICONINDEX As Double
         Get
           Return Me.Get(DirectCast(Me._container, FNBDView).FNBD_ICONINDEXColumn)
@@ -970,7 +970,7 @@ Namespace BaseTypes.GS.FNBD
           Me.Set(DirectCast(Me._container, FNBDView).FNBD_ICONINDEXColumn, Value)
         End Set
       End Property
-      <ComponentModel.DisplayName("ICONSOURCE")>
+      <Global.System.ComponentModel.DisplayName("ICONSOURCE")>
       Public Property FNBD_ICONSOURCE As Double
         Get
           Return Me.Get(DirectCast(Me._container, FNBDView).FNBD_ICONSOURCEColumn)
@@ -979,7 +979,7 @@ Namespace BaseTypes.GS.FNBD
           Me.Set(DirectCast(Me._container, FNBDView).FNBD_ICONSOURCEColumn, Value)
         End Set
       End Property
-      <ComponentModel.DisplayName("PKEY")>
+      <Global.System.ComponentModel.DisplayName("PKEY")>
       Public Property FNBD_PKEY As String
         Get
           Return Me.Get(DirectCast(Me._container, FNBDView).FNBD_PKEYColumn)
@@ -988,7 +988,7 @@ Namespace BaseTypes.GS.FNBD
           Me.Set(DirectCast(Me._container, FNBDView).FNBD_PKEYColumn, Value)
         End Set
       End Property
-      <ComponentModel.DisplayName("RIBBONDISPLAYTEXT")>
+      <Global.System.ComponentModel.DisplayName("RIBBONDISPLAYTEXT")>
       Public Property FNBD_RIBBONDISPLAYTEXT As String
         Get
           Return Me.Get(DirectCast(Me._container, FNBDView).FNBD_RIBBONDISPLAYTEXTColumn)
@@ -997,7 +997,7 @@ Namespace BaseTypes.GS.FNBD
           Me.Set(DirectCast(Me._container, FNBDView).FNBD_RIBBONDISPLAYTEXTColumn, Value)
         End Set
       End Property
-      <ComponentModel.DisplayName("RIBBONPAGECAPTION")>
+      <Global.System.ComponentModel.DisplayName("RIBBONPAGECAPTION")>
       Public Property FNBD_RIBBONPAGECAPTION As String
         Get
           Return Me.Get(DirectCast(Me._container, FNBDView).FNBD_RIBBONPAGECAPTIONColumn)
@@ -1006,7 +1006,7 @@ Namespace BaseTypes.GS.FNBD
           Me.Set(DirectCast(Me._container, FNBDView).FNBD_RIBBONPAGECAPTIONColumn, Value)
         End Set
       End Property
-      <ComponentModel.DisplayName("USEWHOLEROW")>
+      <Global.System.ComponentModel.DisplayName("USEWHOLEROW")>
       Public Property FNBD_USEWHOLEROW As Integer
         Get
           Return Me.Get(DirectCast(Me._container, FNBDView).FNBD_USEWHOLEROWColumn)

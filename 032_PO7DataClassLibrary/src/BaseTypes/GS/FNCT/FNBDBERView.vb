@@ -8,7 +8,7 @@ Imports ObroFen.Data.Generic
 
 Namespace BaseTypes.GS.FNCT
   Partial Public Class FNBDBERView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     Protected _FNBDBER_VALUEColumn As ModelColumn(Of String, String)
     Protected _FNBDBER_VALUEFICColumn As ModelColumn(Of String, String)
@@ -161,7 +161,7 @@ Namespace BaseTypes.GS.FNCT
       ''' A Nothing parent gives a view over the whole table. Each known parent type goes to its
       ''' matching constructor. Any other type falls through to the base class.
       ''' </summary>
-      Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
         If parentRow Is Nothing Then
           Return New FNBDBERView(Me)
         End If

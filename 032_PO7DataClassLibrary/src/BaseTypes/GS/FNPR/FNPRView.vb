@@ -18,7 +18,7 @@ Imports Ctx = ObroFen.Data.Specialized
 
 Namespace BaseTypes.GS.FNPR
 	Partial Public Class FNPRView
-		Inherits ModelView
+		Inherits ObroFen.Data.Specialized.ModelView
 
 
 #Region "COLUMNS"
@@ -171,7 +171,7 @@ Namespace BaseTypes.GS.FNPR
 				Dim zuidberTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
 			End Sub
 
-			Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+			Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
 				' Both arguments are ignored; the returned view always spans this whole table.
 				Return New FNPRView(Me)
 			End Function

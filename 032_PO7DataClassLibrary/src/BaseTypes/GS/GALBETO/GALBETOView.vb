@@ -5,7 +5,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.GS.GALBETO
 
     Partial Public Class GALBETOView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Protected _GALBETO_BEZEICHNUNGColumn As Generic.ModelColumn(Of String, String)
         Protected _GALBETO_BEZEICHNUNGPLURALColumn As Generic.ModelColumn(Of String, String)
@@ -374,7 +374,7 @@ Namespace BaseTypes.GS.GALBETO
             ''' Both arguments are ignored. The view is always built over this whole table through
             ''' the GALBETOTable constructor, without parentRow or parentRelation.
             ''' </summary>
-            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New GALBETOView(Me)
 
             End Function

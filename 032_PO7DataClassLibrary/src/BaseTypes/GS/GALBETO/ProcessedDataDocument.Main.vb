@@ -22,7 +22,7 @@ Imports PO7DataClassLibrary.Bridges
 Imports PR = PatConstants.ProcessingDefaults
 
 Namespace BaseTypes.GS.GALBETO
-<ModelDocument("GS.GALBETO")>
+<ObroFen.ComponentModel.Server.ModelDocument("GS.GALBETO")>
 Public Class GALBETODocument
     Inherits ModelDocument
 

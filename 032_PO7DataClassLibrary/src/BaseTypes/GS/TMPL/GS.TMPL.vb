@@ -28,7 +28,7 @@ Namespace BaseTypes.GS.TMPL
 
 #Region "document"
 
-    <ModelDocumentAttribute("GS.TMPL")>
+    <ObroFen.ComponentModel.Server.ModelDocumentAttribute("GS.TMPL")>
     Public Class TMPLDocument
         Inherits ObroFen.Data.Specialized.ModelDocument
         ''' <summary>
@@ -61,7 +61,7 @@ Namespace BaseTypes.GS.TMPL
 
 #Region "view"
     Partial Public Class TMPLView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 
 #Region "View columns"
@@ -355,7 +355,7 @@ Namespace BaseTypes.GS.TMPL
 
             End Sub
 
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' parentRelation and parentRow are ignored, so the returned view always covers
                 ' this table.
                 Return New TMPLView(Me)

@@ -9,7 +9,7 @@ Namespace BaseTypes.GS.TMPL
   ''' parent row overloads take the relation used to reach this table from that parent.
   ''' </summary>
   Public Class TMPLST01View
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     Public Sub New(ByVal mt As TMPLST01Table)
       MyBase.New("TMPL_TMPLST01", mt)
@@ -97,7 +97,7 @@ Namespace BaseTypes.GS.TMPL
       ''' gives an unfiltered view over the whole table. Any other parent type falls through to the
       ''' base implementation.
       ''' </summary>
-      Public Overrides Function [CreateView](ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function [CreateView](ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         If (parentRow Is Nothing) Then
           Return New TMPLST01View(Me)
         Else

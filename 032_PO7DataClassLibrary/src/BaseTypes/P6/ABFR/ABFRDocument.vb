@@ -8,7 +8,7 @@ Imports ObroFen.ComponentModel
 
 Namespace BaseTypes.P6.ABFR
 
-<ModelDocument("P6.ABFR")>
+<ObroFen.ComponentModel.Server.ModelDocument("P6.ABFR")>
 Public Class ABFRDocument
     Inherits ModelDocument
 

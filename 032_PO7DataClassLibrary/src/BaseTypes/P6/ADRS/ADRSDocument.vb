@@ -12,7 +12,7 @@ Imports System.Extensions.TranslateExtensions
 
 Namespace BaseTypes.P6.ADRS
 
-    <ModelDocument("P6.ADRS")>
+    <ObroFen.ComponentModel.Server.ModelDocument("P6.ADRS")>
     Public Class ADRSDocument : Inherits ModelDocument
         ''' <summary>
         ''' Forces the shared column definitions to load once, when the type is initialised and

@@ -6,7 +6,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.ADRS
 Partial Public Class ADRSView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     Partial Public Class ADRSRowView
         Inherits ModelRowView

@@ -14,7 +14,7 @@ Imports StringHlp
 Namespace BaseTypes.P6.ADRS
 
     Partial Public Class ADRSView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class ADRSRowView
             Inherits ModelRowView

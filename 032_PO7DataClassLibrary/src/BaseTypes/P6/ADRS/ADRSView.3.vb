@@ -4,7 +4,7 @@ Imports ObroFen.Data.Generic
 
 Namespace BaseTypes.P6.ADRS
 Partial Public Class ADRSView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Column Properties"
     ''' <summary>

@@ -8,7 +8,7 @@ Namespace BaseTypes.P6.ADRS
 
 	Partial Public Class ADRSView
 
-		Inherits ModelView
+		Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Class-Level Declarations"
 

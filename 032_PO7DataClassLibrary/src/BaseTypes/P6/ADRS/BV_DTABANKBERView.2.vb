@@ -5,7 +5,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.ADRS
 Partial Public Class BV_DTABANKBERView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     ''' <summary>
     ''' Builds the view's 60 columns from twelve source tables. Each table contributes VALUE,
@@ -20,18 +20,18 @@ Partial Public Class BV_DTABANKBERView
     ' this line. CType throws InvalidCastException if _Tables, or the entry found under the key,
     ' is of another type. An entry that comes back as Nothing casts to Nothing without error, and
     ' the first VALUEColumn access on it then throws NullReferenceException.
-    Dim ts_DTABANKBEZBER As BV_DTABANKBERView.DTABANKBEZBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ModelTable)).Value("DTABANKBEZBER"),BV_DTABANKBERView.DTABANKBEZBERTable)
-    Dim ts_DTABANKSTRBER As BV_DTABANKBERView.DTABANKSTRBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ModelTable)).Value("DTABANKSTRBER"),BV_DTABANKBERView.DTABANKSTRBERTable)
-    Dim ts_DTABANKORTBER As BV_DTABANKBERView.DTABANKORTBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ModelTable)).Value("DTABANKORTBER"),BV_DTABANKBERView.DTABANKORTBERTable)
-    Dim ts_DTABANKLANDBER As BV_DTABANKBERView.DTABANKLANDBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ModelTable)).Value("DTABANKLANDBER"),BV_DTABANKBERView.DTABANKLANDBERTable)
-    Dim ts_DTABANKBLZBER As BV_DTABANKBERView.DTABANKBLZBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ModelTable)).Value("DTABANKBLZBER"),BV_DTABANKBERView.DTABANKBLZBERTable)
-    Dim ts_DTABANKKTONRBER As BV_DTABANKBERView.DTABANKKTONRBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ModelTable)).Value("DTABANKKTONRBER"),BV_DTABANKBERView.DTABANKKTONRBERTable)
-    Dim ts_DTABANKWSLBER As BV_DTABANKBERView.DTABANKWSLBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ModelTable)).Value("DTABANKWSLBER"),BV_DTABANKBERView.DTABANKWSLBERTable)
-    Dim ts_DTAZAHLARTBER As BV_DTABANKBERView.DTAZAHLARTBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ModelTable)).Value("DTAZAHLARTBER"),BV_DTABANKBERView.DTAZAHLARTBERTable)
-    Dim ts_DTAWEISUNGBER As BV_DTABANKBERView.DTAWEISUNGBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ModelTable)).Value("DTAWEISUNGBER"),BV_DTABANKBERView.DTAWEISUNGBERTable)
-    Dim ts_DTAKOSTVERBER As BV_DTABANKBERView.DTAKOSTVERBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ModelTable)).Value("DTAKOSTVERBER"),BV_DTABANKBERView.DTAKOSTVERBERTable)
-    Dim ts_DTAMNDNRBER As BV_DTABANKBERView.DTAMNDNRBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ModelTable)).Value("DTAMNDNRBER"),BV_DTABANKBERView.DTAMNDNRBERTable)
-    Dim ts_DTAMNDDTBER As BV_DTABANKBERView.DTAMNDDTBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ModelTable)).Value("DTAMNDDTBER"),BV_DTABANKBERView.DTAMNDDTBERTable)
+    Dim ts_DTABANKBEZBER As BV_DTABANKBERView.DTABANKBEZBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("DTABANKBEZBER"),BV_DTABANKBERView.DTABANKBEZBERTable)
+    Dim ts_DTABANKSTRBER As BV_DTABANKBERView.DTABANKSTRBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("DTABANKSTRBER"),BV_DTABANKBERView.DTABANKSTRBERTable)
+    Dim ts_DTABANKORTBER As BV_DTABANKBERView.DTABANKORTBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("DTABANKORTBER"),BV_DTABANKBERView.DTABANKORTBERTable)
+    Dim ts_DTABANKLANDBER As BV_DTABANKBERView.DTABANKLANDBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("DTABANKLANDBER"),BV_DTABANKBERView.DTABANKLANDBERTable)
+    Dim ts_DTABANKBLZBER As BV_DTABANKBERView.DTABANKBLZBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("DTABANKBLZBER"),BV_DTABANKBERView.DTABANKBLZBERTable)
+    Dim ts_DTABANKKTONRBER As BV_DTABANKBERView.DTABANKKTONRBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("DTABANKKTONRBER"),BV_DTABANKBERView.DTABANKKTONRBERTable)
+    Dim ts_DTABANKWSLBER As BV_DTABANKBERView.DTABANKWSLBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("DTABANKWSLBER"),BV_DTABANKBERView.DTABANKWSLBERTable)
+    Dim ts_DTAZAHLARTBER As BV_DTABANKBERView.DTAZAHLARTBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("DTAZAHLARTBER"),BV_DTABANKBERView.DTAZAHLARTBERTable)
+    Dim ts_DTAWEISUNGBER As BV_DTABANKBERView.DTAWEISUNGBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("DTAWEISUNGBER"),BV_DTABANKBERView.DTAWEISUNGBERTable)
+    Dim ts_DTAKOSTVERBER As BV_DTABANKBERView.DTAKOSTVERBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("DTAKOSTVERBER"),BV_DTABANKBERView.DTAKOSTVERBERTable)
+    Dim ts_DTAMNDNRBER As BV_DTABANKBERView.DTAMNDNRBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("DTAMNDNRBER"),BV_DTABANKBERView.DTAMNDNRBERTable)
+    Dim ts_DTAMNDDTBER As BV_DTABANKBERView.DTAMNDDTBERTable = CType(CType(_Tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("DTAMNDDTBER"),BV_DTABANKBERView.DTAMNDDTBERTable)
 
 			' Each view column name is the table key, an underscore and the source column name.
 			' For example, "DTABANKBEZBER" & "_" & "VALUEQMODE" gives "DTABANKBEZBER_VALUEQMODE".

@@ -5,7 +5,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.P6.ADRS
 
     Partial Public Class BV_DTABANKBERView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         ''' <summary>
         ''' Each bank or payment field below has five columns in the same suffix order: the plain

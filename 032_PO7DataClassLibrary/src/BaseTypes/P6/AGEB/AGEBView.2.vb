@@ -8,7 +8,7 @@ Imports ObroFen.Interfaces
 
 Namespace BaseTypes.P6.AGEB
 Partial Public Class AGEBView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
 #Region " Implementation "
 

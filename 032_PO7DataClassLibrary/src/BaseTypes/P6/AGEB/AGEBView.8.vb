@@ -8,7 +8,7 @@ Imports ObroFen.Data.Validation
 
 Namespace BaseTypes.P6.AGEB
     Partial Public Class AGEBView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class AGEBRowView
             Inherits ModelRowView

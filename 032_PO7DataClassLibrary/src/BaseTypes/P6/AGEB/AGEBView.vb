@@ -14,7 +14,7 @@ Imports ObroFen.Utils
 Namespace BaseTypes.P6.AGEB
 
   Partial Public Class AGEBView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Constructors"
 

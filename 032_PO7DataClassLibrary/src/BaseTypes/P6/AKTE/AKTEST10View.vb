@@ -319,7 +319,7 @@ Protected _ID_VALUEDBColumn As ModelColumn(Of String, String)
         Protected Overridable Sub CreateChildTables()
             ' The new table is not stored in a variable. Later code reaches it through the parent
             ' under the name "ID".
-            Call New IDTable(Me)
+            Dim child322 As New IDTable(Me)
         End Sub
 #End Region
 
@@ -571,7 +571,7 @@ Protected _ID_VALUEDBColumn As ModelColumn(Of String, String)
         ''' <summary>
         ''' The raw value column is displayed under the description name "AKTEST10_DESC".
         ''' </summary>
-        <ComponentModel.DisplayName("AKTEST10_DESC")> _
+        <Global.System.ComponentModel.DisplayName("AKTEST10_DESC")> _
         Public Property AKTEST10_VALUE() As String
             Get
                 Return [Get](Of String)(CType(_container, AKTEST10View).AKTEST10_VALUEColumn)
@@ -585,7 +585,7 @@ Protected _ID_VALUEDBColumn As ModelColumn(Of String, String)
         ''' Displayed as "ID_DESC" because this column holds the description half of the pair that
         ''' the ID setter writes.
         ''' </summary>
-        <ComponentModel.DisplayName("ID_DESC")> _
+        <Global.System.ComponentModel.DisplayName("ID_DESC")> _
         Public Property ID_VALUE() As String
             Get
                 Return [Get](Of String)(CType(_container, AKTEST10View).ID_VALUEColumn)
@@ -595,7 +595,7 @@ Protected _ID_VALUEDBColumn As ModelColumn(Of String, String)
             End Set
         End Property
 
-        <ComponentModel.DisplayName("ID_VALUEFIC")> _
+        <Global.System.ComponentModel.DisplayName("ID_VALUEFIC")> _
         Public Property ID_VALUEFIC() As String
             Get
                 Return [Get](Of String)(CType(_container, AKTEST10View).ID_VALUEFICColumn)
@@ -605,7 +605,7 @@ Protected _ID_VALUEDBColumn As ModelColumn(Of String, String)
             End Set
         End Property
 
-        <ComponentModel.DisplayName("ID_VALUEQMODE")> _
+        <Global.System.ComponentModel.DisplayName("ID_VALUEQMODE")> _
         Public Property ID_VALUEQMODE() As String
             Get
                 Return [Get](Of String)(CType(_container, AKTEST10View).ID_VALUEQMODEColumn)
@@ -615,7 +615,7 @@ Protected _ID_VALUEDBColumn As ModelColumn(Of String, String)
             End Set
         End Property
 
-        <ComponentModel.DisplayName("ID_VALUEINFOCONDPARAM")> _
+        <Global.System.ComponentModel.DisplayName("ID_VALUEINFOCONDPARAM")> _
         Public Property ID_VALUEINFOCONDPARAM() As String
             Get
                 Return [Get](Of String)(CType(_container, AKTEST10View).ID_VALUEINFOCONDPARAMColumn)
@@ -628,7 +628,7 @@ Protected _ID_VALUEDBColumn As ModelColumn(Of String, String)
         ''' <summary>
         ''' Displayed as "ID" because VALUEDB is the column the row property ID reads and writes.
         ''' </summary>
-        <ComponentModel.DisplayName("ID")> _
+        <Global.System.ComponentModel.DisplayName("ID")> _
         Public Property ID_VALUEDB() As String
             Get
                 Return [Get](Of String)(CType(_container, AKTEST10View).ID_VALUEDBColumn)

@@ -450,13 +450,13 @@ Namespace BaseTypes.P6.AKTE
             ''' body and cannot rely on its fields.
             ''' </summary>
             Protected overridable Sub CreateChildTables()
-                Call New ERFIDTable(ME)
+                Dim child453 As New ERFIDTable(ME)
 
-                Call New ERFVIELZW1Table(ME)
+                Dim child455 As New ERFVIELZW1Table(ME)
 
-                Call New ERFVIELZW2Table(ME)
+                Dim child457 As New ERFVIELZW2Table(ME)
 
-                Call New ERFVIELZW3Table(ME)
+                Dim child459 As New ERFVIELZW3Table(ME)
             End Sub
 
             ''' <summary>

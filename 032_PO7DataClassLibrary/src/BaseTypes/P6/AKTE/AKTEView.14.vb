@@ -541,14 +541,6 @@ Namespace BaseTypes.P6.AKTE
             ''' </summary>
             Friend Const TABLE_NAME As String = "STANDORT"
 
-            Public ReadOnly PKEYColumn As New Data.Generic.ModelColumn(Of String)("PKEY") With {.IsPKey = True}
-            Public ReadOnly REFPKEYColumn As New Data.Generic.ModelColumn(Of String)("REFPKEY")
-            Public ReadOnly IDXColumn As New Data.Generic.ModelColumn(Of Integer)("IDX")
-            Public ReadOnly VALUEColumn As New Data.Generic.ModelColumn(Of String)("VALUE")
-            Public ReadOnly VALUEFICColumn As New Data.Generic.ModelColumn(Of String)("VALUEFIC")
-            Public ReadOnly VALUEQMODEColumn As New Data.Generic.ModelColumn(Of String)("VALUEQMODE")
-            Public ReadOnly VALUEINFOCONDPARAMColumn As New Data.Generic.ModelColumn(Of String)("VALUEINFOCONDPARAM")
-            Public ReadOnly VALUEDBColumn As New Data.Generic.ModelColumn(Of String)("VALUEDB")
 
             ''' <summary>
             ''' Same step order as the other sub-tables: base with table name, then columns, then

@@ -4,7 +4,7 @@ Imports ObroFen.Data.Specialized
 Imports RW = PO7DataClassLibrary.BaseTypes.P6.AKTE
 Namespace BaseTypes.P6.AKTE
     Partial Public Class AKTEView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
         Partial Public Class AKTERowView
             Inherits ModelRowView
 

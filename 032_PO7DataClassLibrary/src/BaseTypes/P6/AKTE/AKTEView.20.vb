@@ -8,7 +8,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.P6.AKTE
 
     Partial Public Class AKTEView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class AKTERowView
             Inherits ModelRowView

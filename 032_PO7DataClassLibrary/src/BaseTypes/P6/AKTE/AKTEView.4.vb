@@ -13,7 +13,7 @@ Imports PO7DataClassLibrary.BaseTypes.P6
 
 Namespace BaseTypes.P6.AKTE
 Partial Public Class AKTEView
-	Inherits ModelView
+	Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "New Constructors"
 	''' <summary>

@@ -618,19 +618,6 @@ Partial Public Class AKTEView
                 End Set
             End Property
 
-            ''' <summary>
-            ''' Read-only, and there is no position overload for this field, so it never adds rows.
-            ''' </summary>
-            Public ReadOnly Property RT_LZBASSTGEl(ByVal id As String, Optional ByVal skipRows As Integer = 0) As String
-                Get
-                    Dim row As BV_RT_FABASMANBERView.BV_RT_FABASMANBERTable.BV_RT_FABASMANBERRow = Me.BV_RT_FABASMANBER_Row(id, skipRows:=skipRows)
-                    If row IsNot Nothing Then
-                        Return row.RT_LZBASSTG
-                    Else
-                        Return Nothing
-                    End If
-                End Get
-            End Property
 
         End Class
 

@@ -6,7 +6,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.P6.AKTE
 
   Partial Public Class BV_RT_FABASMANBERView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     ''' <summary>
     ''' Table RT_ZHLUEBERBER
@@ -23,17 +23,6 @@ Namespace BaseTypes.P6.AKTE
         InitClass()
       End Sub
 
-      ''' <summary>
-      ''' PKEY is the only column marked IsPKey in this table.
-      ''' </summary>
-      Public ReadOnly PKEYColumn As New ModelColumn(Of String)("PKEY", Nothing) With {.IsPKey = True}
-      Public ReadOnly REFPKEYColumn As New ModelColumn(Of String)("REFPKEY", Nothing)
-      Public ReadOnly IDXColumn As New ModelColumn(Of Integer)("IDX", 0)
-      Public ReadOnly VALUEColumn As New ModelColumn(Of String)("VALUE", Nothing)
-      Public ReadOnly VALUEFICColumn As New ModelColumn(Of String)("VALUEFIC", Nothing)
-      Public ReadOnly VALUEQMODEColumn As New ModelColumn(Of String)("VALUEQMODE", Nothing)
-      Public ReadOnly VALUEINFOCONDPARAMColumn As New ModelColumn(Of String)("VALUEINFOCONDPARAM", Nothing)
-      Public ReadOnly VALUEDBColumn As New ModelColumn(Of String)("VALUEDB", Nothing)
 
       Public Overrides Function Clone() As ObroFen.Data.ModelTable
         ' Creating the concrete table type keeps the typed column fields, NewRow and RowType on

@@ -5,7 +5,7 @@ Namespace BaseTypes.P6.AKTE
 #Region "View"
 
 Partial Public Class BV_RT_FABASMANBERView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     ''' <summary>
     ''' Builds this view's column set from thirteen tables fetched by name: one BV_ table, then

@@ -13,7 +13,7 @@ Imports ObroFen.Collections.Generic
 
 Namespace BaseTypes.P6.BUBE
     Partial Public Class BUBEView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Implementation of the abstract methods of ModelView"
 

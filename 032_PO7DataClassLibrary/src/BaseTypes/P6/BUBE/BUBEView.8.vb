@@ -8,7 +8,7 @@ Imports ObroFen.Data.Validation
 
 Namespace BaseTypes.P6.BUBE
 Partial Public Class BUBEView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Table/Row UZ"
 

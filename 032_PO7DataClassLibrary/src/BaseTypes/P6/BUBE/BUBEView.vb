@@ -8,7 +8,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.P6.BUBE
 
     Partial Public Class BUBEView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 
 #Region "View-Columns"

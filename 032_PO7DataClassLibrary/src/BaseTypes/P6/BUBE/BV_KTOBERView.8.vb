@@ -4,7 +4,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.BUBE
     Partial Public Class BV_KTOBERView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class BV_KTOBERRowView
             Inherits ModelRowView

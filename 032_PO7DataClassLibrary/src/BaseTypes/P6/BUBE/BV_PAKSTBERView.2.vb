@@ -16,7 +16,7 @@ Imports ObroFen.Enums
 Namespace BaseTypes.P6.BUBE
 
 Partial Public Class BV_PAKSTBERView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
 #Region " Methods "
 

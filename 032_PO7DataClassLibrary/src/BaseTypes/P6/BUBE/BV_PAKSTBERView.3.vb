@@ -417,16 +417,16 @@ Partial Public Class BV_PAKSTBERView
       ' Each result is discarded here, so every child table has to register itself with the parent
       ' passed as Me. The relations in the constructor find them by name only through that
       ' registration.
-      Call New PAKTOSOLLBERTable(Me)
-      Call New PAKTOHABENBERTable(Me)
-      Call New PABUBRUTTOBERTable(Me)
-      Call New PAUSTSLBERTable(Me)
-      Call New PAUSTBETRAGBERTable(Me)
-      Call New PAUSTKENSHBERTable(Me)
-      Call New PAUSTKTONRBERTable(Me)
-      Call New PAKSTSOLLBERTable(Me)
-      Call New PAKSTHABENBERTable(Me)
-      Call New PABUNETTOBERTable(Me)
+      Dim child420 As New PAKTOSOLLBERTable(Me)
+      Dim child421 As New PAKTOHABENBERTable(Me)
+      Dim child422 As New PABUBRUTTOBERTable(Me)
+      Dim child423 As New PAUSTSLBERTable(Me)
+      Dim child424 As New PAUSTBETRAGBERTable(Me)
+      Dim child425 As New PAUSTKENSHBERTable(Me)
+      Dim child426 As New PAUSTKTONRBERTable(Me)
+      Dim child427 As New PAKSTSOLLBERTable(Me)
+      Dim child428 As New PAKSTHABENBERTable(Me)
+      Dim child429 As New PABUNETTOBERTable(Me)
 
     End Sub
 

@@ -7,7 +7,7 @@ Namespace BaseTypes.P6.BUBE
 
 
    Partial Public Class BV_PAKSTBERView
-      Inherits ModelView
+      Inherits ObroFen.Data.Specialized.ModelView
 
 
       Partial Public Class PABUBRUTTOBERTable

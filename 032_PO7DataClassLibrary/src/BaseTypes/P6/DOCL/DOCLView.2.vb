@@ -15,7 +15,7 @@ Imports PO7DataClassLibrary.BaseTypes.P6.PG
 
 Namespace BaseTypes.P6.DOCL
     Partial Public Class DOCLView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         ''' <summary>
         ''' Builds one typed column per source field and registers it with the view. Each column is

@@ -6,7 +6,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.DOCL
 	Partial Public Class DOCLView
-		Inherits ModelView
+		Inherits ObroFen.Data.Specialized.ModelView
 		Partial Public Class DOCLRowView
 			Inherits ModelRowView
 

@@ -9,7 +9,7 @@ Imports PatConstants
 #End Region
 Namespace BaseTypes.P6.DOCL
 Partial Public Class DOCLView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "column fields"
     ''' <summary>

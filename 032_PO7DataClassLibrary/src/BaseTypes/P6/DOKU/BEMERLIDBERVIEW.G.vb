@@ -260,7 +260,7 @@ Namespace BaseTypes.P6.DOKU
 
         Partial Public Class BEMERLIDBERRowView : Inherits ModelRowView
 
-            <ComponentModel.DisplayName("BEMERLIDBER_DESC")>
+            <Global.System.ComponentModel.DisplayName("BEMERLIDBER_DESC")>
             Public Property BEMERLIDBER_VALUE As String
                 Get
                     Return [Get](CType(_container, BEMERLIDBERView).BEMERLIDBER_VALUEColumn)
@@ -270,7 +270,7 @@ Namespace BaseTypes.P6.DOKU
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("VALUEFIC")>
+            <Global.System.ComponentModel.DisplayName("VALUEFIC")>
             Public Property BEMERLIDBER_VALUEFIC As String
                 Get
                     Return [Get](CType(_container, BEMERLIDBERView).BEMERLIDBER_VALUEFICColumn)
@@ -280,7 +280,7 @@ Namespace BaseTypes.P6.DOKU
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("VALUEQMODE")>
+            <Global.System.ComponentModel.DisplayName("VALUEQMODE")>
             Public Property BEMERLIDBER_VALUEQMODE As String
                 Get
                     Return [Get](CType(_container, BEMERLIDBERView).BEMERLIDBER_VALUEQMODEColumn)
@@ -290,7 +290,7 @@ Namespace BaseTypes.P6.DOKU
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("VALUEINFOCONDPARAM")>
+            <Global.System.ComponentModel.DisplayName("VALUEINFOCONDPARAM")>
             Public Property BEMERLIDBER_VALUEINFOCONDPARAM As String
                 Get
                     Return [Get](CType(_container, BEMERLIDBERView).BEMERLIDBER_VALUEINFOCONDPARAMColumn)
@@ -300,7 +300,7 @@ Namespace BaseTypes.P6.DOKU
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("BEMERLIDBER")>
+            <Global.System.ComponentModel.DisplayName("BEMERLIDBER")>
             Public Property BEMERLIDBER_VALUEDB As String
                 Get
                     Return [Get](CType(_container, BEMERLIDBERView).BEMERLIDBER_VALUEDBColumn)

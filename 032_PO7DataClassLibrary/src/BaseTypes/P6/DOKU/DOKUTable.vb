@@ -518,15 +518,15 @@ Namespace BaseTypes.P6.DOKU
          ''' </summary>
          Protected Overridable Sub CreateChildTables()
 
-            Call New BEMERLIDBERView.BEMERLIDBERTable(Me)
-            Call New DATUMERLIDBERView.DATUMERLIDBERTable(Me)
-            Call New DOKERLIDBERView.DOKERLIDBERTable(Me)
-            Call New UIDERLIDBERView.UIDERLIDBERTable(Me)
-            Call New SACHGEBTable(Me)
-            Call New UIDBEATable(Me)
+            Dim child521 As New BEMERLIDBERView.BEMERLIDBERTable(Me)
+            Dim child522 As New DATUMERLIDBERView.DATUMERLIDBERTable(Me)
+            Dim child523 As New DOKERLIDBERView.DOKERLIDBERTable(Me)
+            Dim child524 As New UIDERLIDBERView.UIDERLIDBERTable(Me)
+            Dim child525 As New SACHGEBTable(Me)
+            Dim child526 As New UIDBEATable(Me)
 
-            Call New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Call New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim child528 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim child529 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
 
          End Sub
 

@@ -15,7 +15,7 @@ Namespace BaseTypes.P6.DOVE
     ''' <summary>
     ''' Registers this document type under the key "P6.DOVE".
     ''' </summary>
-    <ModelDocument("P6.DOVE")>
+    <ObroFen.ComponentModel.Server.ModelDocument("P6.DOVE")>
     Public Class DOVEDocument
         Inherits Global.ObroFen.Data.Specialized.ModelDocument
         ''' <summary>

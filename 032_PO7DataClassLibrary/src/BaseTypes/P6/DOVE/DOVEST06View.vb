@@ -525,7 +525,7 @@ Namespace BaseTypes.P6.DOVE
             ''' to fields of DOVEST06 and BDMERKID. DisplayName sets the name shown in bound
             ''' controls, which is why some differ from the property names.
             ''' </summary>
-            <ComponentModel.DisplayName("BDMERKVALUE")> _
+            <Global.System.ComponentModel.DisplayName("BDMERKVALUE")> _
             Public Property DOVEST06_BDMERKVALUE() As Boolean?
                 Get
                     Return Me.Get(DirectCast(_container, DOVEST06View).DOVEST06_BDMERKVALUEColumn)
@@ -534,7 +534,7 @@ Namespace BaseTypes.P6.DOVE
                     Me.Set(DirectCast(Me._container, DOVEST06View).DOVEST06_BDMERKVALUEColumn, value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("BDMERKDT")> _
+            <Global.System.ComponentModel.DisplayName("BDMERKDT")> _
             Public Property DOVEST06_BDMERKDT() As Date
                 Get
                     Return Me.Get(DirectCast(_container, DOVEST06View).DOVEST06_BDMERKDTColumn)
@@ -543,7 +543,7 @@ Namespace BaseTypes.P6.DOVE
                     Me.Set(DirectCast(Me._container, DOVEST06View).DOVEST06_BDMERKDTColumn, value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("BDMERKPERSID")> _
+            <Global.System.ComponentModel.DisplayName("BDMERKPERSID")> _
             Public Property DOVEST06_BDMERKPERSID() As String
                 Get
                     Return Me.Get(DirectCast(_container, DOVEST06View).DOVEST06_BDMERKPERSIDColumn)
@@ -558,7 +558,7 @@ Namespace BaseTypes.P6.DOVE
             ''' Shown under the name BDMERKID_DESC, matching the table row property that returns
             ''' VALUE as the description.
             ''' </summary>
-            <ComponentModel.DisplayName("BDMERKID_DESC")> _
+            <Global.System.ComponentModel.DisplayName("BDMERKID_DESC")> _
             Public Property BDMERKID_VALUE() As String
                 Get
                     Return Me.Get(DirectCast(_container, DOVEST06View).BDMERKID_VALUEColumn)
@@ -569,7 +569,7 @@ Namespace BaseTypes.P6.DOVE
                     Me.Set(DirectCast(Me._container, DOVEST06View).BDMERKID_VALUEColumn, value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("BDMERKID_VALUEFIC")> _
+            <Global.System.ComponentModel.DisplayName("BDMERKID_VALUEFIC")> _
             Public Property BDMERKID_VALUEFIC() As String
                 Get
                     Return Me.Get(DirectCast(_container, DOVEST06View).BDMERKID_VALUEFICColumn)
@@ -578,7 +578,7 @@ Namespace BaseTypes.P6.DOVE
                     Me.Set(DirectCast(Me._container, DOVEST06View).BDMERKID_VALUEFICColumn, value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("BDMERKID_VALUEQMODE")> _
+            <Global.System.ComponentModel.DisplayName("BDMERKID_VALUEQMODE")> _
             Public Property BDMERKID_VALUEQMODE() As String
                 Get
                     Return Me.Get(DirectCast(_container, DOVEST06View).BDMERKID_VALUEQMODEColumn)
@@ -587,7 +587,7 @@ Namespace BaseTypes.P6.DOVE
                     Me.Set(DirectCast(Me._container, DOVEST06View).BDMERKID_VALUEQMODEColumn, value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("BDMERKID_VALUEINFOCONDPARAM")> _
+            <Global.System.ComponentModel.DisplayName("BDMERKID_VALUEINFOCONDPARAM")> _
             Public Property BDMERKID_VALUEINFOCONDPARAM() As String
                 Get
                     Return Me.Get(DirectCast(_container, DOVEST06View).BDMERKID_VALUEINFOCONDPARAMColumn)
@@ -599,7 +599,7 @@ Namespace BaseTypes.P6.DOVE
             ''' <summary>
             ''' Shown as BDMERKID, matching the table row property that returns VALUEDB as the code.
             ''' </summary>
-            <ComponentModel.DisplayName("BDMERKID")> _
+            <Global.System.ComponentModel.DisplayName("BDMERKID")> _
             Public Property BDMERKID_VALUEDB() As String
                 Get
                     Return Me.Get(DirectCast(_container, DOVEST06View).BDMERKID_VALUEDBColumn)

@@ -4,7 +4,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.DOVE
 	Partial Public Class DOVEView
-		Inherits ModelView
+		Inherits ObroFen.Data.Specialized.ModelView
 
 		Partial Public Class MAPOWNERTable
 			Inherits ObroFen.Data.Specialized.ModelTable

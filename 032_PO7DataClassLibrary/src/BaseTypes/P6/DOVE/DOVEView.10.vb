@@ -3,7 +3,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.DOVE
 Partial Public Class DOVEView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
     Partial Public Class DOVETable
         Inherits ObroFen.Data.Specialized.ModelTable
         Partial Public Class DOVERow

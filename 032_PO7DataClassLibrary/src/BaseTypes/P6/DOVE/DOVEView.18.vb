@@ -5,7 +5,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.P6.DOVE
 
     Partial Public Class DOVEView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         ''' <summary>
         ''' Mapping table with a string primary key PKEY, a string REFPKEY, an Int32 IDX and six
@@ -587,19 +587,6 @@ Namespace BaseTypes.P6.DOVE
         Partial Public Class MAPZRKTable
             Inherits ObroFen.Data.Specialized.ModelTable
 
-            ''' <summary>
-            ''' MAPZRKTable declares the same nine columns as MAPSTAPTable, with PKEY as the key
-            ''' column.
-            ''' </summary>
-            Public ReadOnly PKEYColumn As New ModelColumn(Of String)("PKEY") With {.IsPKey = True}
-            Public ReadOnly REFPKEYColumn As New ModelColumn(Of String)("REFPKEY")
-            Public ReadOnly IDXColumn As New ModelColumn(Of Int32)("IDX")
-            Public ReadOnly VALUEColumn As New ModelColumn(Of String)("VALUE")
-            Public ReadOnly VALUEFICColumn As New ModelColumn(Of String)("VALUEFIC")
-            Public ReadOnly VALUEQMODEColumn As New ModelColumn(Of String)("VALUEQMODE")
-            Public ReadOnly VALUEINFOCONDPARAMColumn As New ModelColumn(Of String)("VALUEINFOCONDPARAM")
-            Public ReadOnly VALUEDBColumn As New ModelColumn(Of String)("VALUEDB")
-            Public ReadOnly VALUE1Column As New ModelColumn(Of String)("VALUE1")
 
 
             ''' <summary>

@@ -8,7 +8,7 @@ Namespace BaseTypes.P6.DOVE
 ''' </summary>
 ''' <remarks>Defines the table, rows, fields and their relationships for the DOVE data.
 ''' </remarks>
-Partial Public Class DOVEView : Inherits ModelView
+Partial Public Class DOVEView : Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Construction"
 

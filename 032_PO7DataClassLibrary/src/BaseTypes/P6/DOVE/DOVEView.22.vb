@@ -5,7 +5,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.DOVE
 Partial Public Class DOVEView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "DOVERowView"
 

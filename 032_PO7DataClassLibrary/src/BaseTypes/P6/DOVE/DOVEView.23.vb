@@ -7,7 +7,7 @@ Imports PO7DataClassLibrary.BaseTypes
 
 Namespace BaseTypes.P6.DOVE
     Partial Public Class DOVEView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "  -=< Partial Row >="
 

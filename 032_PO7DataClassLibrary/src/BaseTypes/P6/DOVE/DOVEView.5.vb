@@ -11,7 +11,7 @@ Imports System.ComponentModel
 
 Namespace BaseTypes.P6.DOVE
 Partial Public Class DOVEView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
 #Region " Properties "
     ''' <summary>

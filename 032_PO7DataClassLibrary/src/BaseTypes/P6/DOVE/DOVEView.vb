@@ -7,7 +7,7 @@ Namespace BaseTypes.P6.DOVE
 ''' A strongly typed <see cref="DataView"/> class for DOVE Informaion
 ''' </summary>
 Partial Public Class DOVEView
-Inherits ModelView
+Inherits ObroFen.Data.Specialized.ModelView
 
 	''' <summary>
 	''' Each column of the view has one protected field. Both type arguments of ModelColumn are the

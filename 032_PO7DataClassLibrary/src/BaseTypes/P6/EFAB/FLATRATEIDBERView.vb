@@ -387,7 +387,7 @@ Namespace BaseTypes.P6.EFAB
             ''' The display name differs from the property name: this value is shown as
             ''' "FLATRATEIDBER_DESC".
             ''' </summary>
-            <ComponentModel.DisplayNameAttribute("FLATRATEIDBER_DESC")> _
+            <Global.System.ComponentModel.DisplayNameAttribute("FLATRATEIDBER_DESC")> _
             Public Property FLATRATEIDBER_VALUE() As String
                 Get
                     ' View accessors cast _container to FLATRATEIDBERView and read through the
@@ -399,7 +399,7 @@ Namespace BaseTypes.P6.EFAB
                 End Set
             End Property
 
-            <ComponentModel.DisplayNameAttribute("VALUEFIC")> _
+            <Global.System.ComponentModel.DisplayNameAttribute("VALUEFIC")> _
             Public Property FLATRATEIDBER_VALUEFIC() As String
                 Get
                     Return Me.Get(CType(_container, FLATRATEIDBERView).FLATRATEIDBER_VALUEFICColumn)
@@ -409,7 +409,7 @@ Namespace BaseTypes.P6.EFAB
                 End Set
             End Property
 
-            <ComponentModel.DisplayNameAttribute("VALUEQMODE")> _
+            <Global.System.ComponentModel.DisplayNameAttribute("VALUEQMODE")> _
             Public Property FLATRATEIDBER_VALUEQMODE() As String
                 Get
                     Return Me.Get(CType(_container, FLATRATEIDBERView).FLATRATEIDBER_VALUEQMODEColumn)
@@ -419,7 +419,7 @@ Namespace BaseTypes.P6.EFAB
                 End Set
             End Property
 
-            <ComponentModel.DisplayNameAttribute("VALUEINFOCONDPARAM")> _
+            <Global.System.ComponentModel.DisplayNameAttribute("VALUEINFOCONDPARAM")> _
             Public Property FLATRATEIDBER_VALUEINFOCONDPARAM() As String
                 Get
                     Return Me.Get(CType(_container, FLATRATEIDBERView).FLATRATEIDBER_VALUEINFOCONDPARAMColumn)
@@ -432,7 +432,7 @@ Namespace BaseTypes.P6.EFAB
             ''' <summary>
             ''' VALUEDB is displayed as "FLATRATEIDBER", not under its own name.
             ''' </summary>
-            <ComponentModel.DisplayNameAttribute("FLATRATEIDBER")> _
+            <Global.System.ComponentModel.DisplayNameAttribute("FLATRATEIDBER")> _
             Public Property FLATRATEIDBER_VALUEDB() As String
                 Get
                     Return Me.Get(CType(_container, FLATRATEIDBERView).FLATRATEIDBER_VALUEDBColumn)

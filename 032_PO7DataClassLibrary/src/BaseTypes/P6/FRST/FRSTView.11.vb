@@ -15,39 +15,6 @@ Namespace BaseTypes.P6.FRST
 
             'Spalten
 #Region "Columns"
-            ''' <summary>
-            ''' PKEY is the only column flagged IsPKey; InitRow fills it with the row identifier.
-            ''' </summary>
-            Public ReadOnly PKEYColumn As ModelColumn(Of String) =
-                    New ModelColumn(Of String)("PKEY", Nothing) With {.IsPKey = True}
-            Public ReadOnly REFPKEYColumn As ModelColumn(Of String) =
-                    New ModelColumn(Of String)("REFPKEY", Nothing)
-            ''' <summary>
-            ''' IDX is the only Integer column; it is created with 0 where the string columns pass
-            ''' Nothing.
-            ''' </summary>
-            Public ReadOnly IDXColumn As ModelColumn(Of Integer) =
-                    New ModelColumn(Of Integer)("IDX", 0)
-            Public ReadOnly IDColumn As ModelColumn(Of String) =
-                    New ModelColumn(Of String)("ID", Nothing)
-            Public ReadOnly IDFICColumn As ModelColumn(Of String) =
-                    New ModelColumn(Of String)("IDFIC", Nothing)
-            Public ReadOnly IDQMODEColumn As ModelColumn(Of String) =
-                    New ModelColumn(Of String)("IDQMODE", Nothing)
-            Public ReadOnly IDINFOCONDPARAMColumn As ModelColumn(Of String) =
-                    New ModelColumn(Of String)("IDINFOCONDPARAM", Nothing)
-            Public ReadOnly IDDBColumn As ModelColumn(Of String) =
-                    New ModelColumn(Of String)("IDDB", Nothing)
-            Public ReadOnly VALUEColumn As ModelColumn(Of String) =
-                    New ModelColumn(Of String)("VALUE", Nothing)
-            Public ReadOnly VALUEFICColumn As ModelColumn(Of String) =
-                    New ModelColumn(Of String)("VALUEFIC", Nothing)
-            Public ReadOnly VALUEQMODEColumn As ModelColumn(Of String) =
-                    New ModelColumn(Of String)("VALUEQMODE", Nothing)
-            Public ReadOnly VALUEINFOCONDPARAMColumn As ModelColumn(Of String) =
-                    New ModelColumn(Of String)("VALUEINFOCONDPARAM", Nothing)
-            Public ReadOnly VALUEDBColumn As ModelColumn(Of String) =
-                    New ModelColumn(Of String)("VALUEDB", Nothing)
 
             'New Init
             Public Sub New(ByVal parentTable As FRSTView.FRSTTable)

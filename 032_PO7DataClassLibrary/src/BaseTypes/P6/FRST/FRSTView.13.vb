@@ -10,7 +10,7 @@ Imports ObroFen.DML.Extension
 Namespace BaseTypes.P6.FRST
 
   Partial Public Class FRSTView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     Partial Public Class FRSTRowView
       Inherits ModelRowView

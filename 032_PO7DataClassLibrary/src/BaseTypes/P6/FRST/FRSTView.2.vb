@@ -5,7 +5,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.FRST
     Partial Public Class FRSTView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         ''' <summary>
         ''' Builds every column of the view in one pass: first the fields of FRST, then the fields

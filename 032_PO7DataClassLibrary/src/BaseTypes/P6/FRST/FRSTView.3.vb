@@ -9,7 +9,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.FRST
 Partial Public Class FRSTView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     ''' <summary>
     ''' Every property in this class returns its backing field unchanged and has no setter, so

@@ -14,7 +14,7 @@ Imports PatConstants
 Namespace BaseTypes.P6.FRST
 
     Partial Public Class FRSTView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class FRSTTable
             Inherits ObroFen.Data.Specialized.ModelTable

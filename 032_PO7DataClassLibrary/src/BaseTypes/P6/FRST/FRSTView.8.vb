@@ -5,7 +5,7 @@ Imports PatConstants
 
 Namespace BaseTypes.P6.FRST
     Partial Public Class FRSTView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Class BEZPRSNRTable"
 

@@ -11,7 +11,7 @@ Imports System.xml
 Namespace BaseTypes.P6.FRST
 
 Partial Public Class FRSTView
-  Inherits ModelView
+  Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Field definitions"
 

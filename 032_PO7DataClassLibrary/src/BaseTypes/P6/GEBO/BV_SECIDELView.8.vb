@@ -12,7 +12,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.P6.GEBO
 
     Partial Public Class BV_SECIDELView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "BV_SECIDELRowView"
         Partial Public Class BV_SECIDELRowView

@@ -4,7 +4,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.GEBO
 Partial Public Class GEBOView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
 
     Partial Public Class GEBORowView

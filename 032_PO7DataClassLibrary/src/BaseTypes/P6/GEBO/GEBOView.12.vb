@@ -12,7 +12,7 @@ Imports PO7DataClassLibrary.BaseTypes.P6.GEBO.GEBOView
 Namespace BaseTypes.P6.GEBO
 
     Partial Public Class GEBOView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class GEBORowView
             Inherits ModelRowView

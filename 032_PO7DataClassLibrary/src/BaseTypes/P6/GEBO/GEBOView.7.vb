@@ -9,7 +9,7 @@ Imports ObroFen.Data.Generic
 
 Namespace BaseTypes.P6.GEBO
 Partial Public Class GEBOView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     Partial Public Class GEMIDTable
         Inherits ObroFen.Data.Specialized.ModelTable

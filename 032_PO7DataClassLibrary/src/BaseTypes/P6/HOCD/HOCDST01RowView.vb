@@ -15,7 +15,7 @@ Partial Public Class HOCDST01View
         ''' The display names are the bare column names without the HOCDST01_ prefix. The two ID
         ''' columns are the exception: they show the names of the row's ID and ID_DESC properties.
         ''' </summary>
-        <ComponentModel.DisplayName("WSL")>
+        <Global.System.ComponentModel.DisplayName("WSL")>
         Public Property HOCDST01_WSL As String
             Get
                 ' Every accessor casts _container to HOCDST01View, so this row view works only
@@ -27,7 +27,7 @@ Partial Public Class HOCDST01View
             End Set
         End Property
 
-        <ComponentModel.DisplayName("PREIS")>
+        <Global.System.ComponentModel.DisplayName("PREIS")>
         Public Property HOCDST01_PREIS As Decimal
             Get
                 ' PREIS is a Decimal and so never empty. A missing value reads as the column
@@ -39,7 +39,7 @@ Partial Public Class HOCDST01View
             End Set
         End Property
 
-        <ComponentModel.DisplayName("BEMERKUNG")>
+        <Global.System.ComponentModel.DisplayName("BEMERKUNG")>
         Public Property HOCDST01_BEMERKUNG As String
             Get
                 Return [Get](Of String)(DirectCast(_container, HOCDST01View).HOCDST01_BEMERKUNGColumn)
@@ -49,7 +49,7 @@ Partial Public Class HOCDST01View
             End Set
         End Property
 
-        <ComponentModel.DisplayName("RT_FIPASPRID1")>
+        <Global.System.ComponentModel.DisplayName("RT_FIPASPRID1")>
         Public Property HOCDST01_RT_FIPASPRID1 As String
             Get
                 Return [Get](Of String)(DirectCast(_container, HOCDST01View).HOCDST01_RT_FIPASPRID1Column)
@@ -59,7 +59,7 @@ Partial Public Class HOCDST01View
             End Set
         End Property
 
-        <ComponentModel.DisplayName("RT_FIPASPRBEZEICHNUNG1")>
+        <Global.System.ComponentModel.DisplayName("RT_FIPASPRBEZEICHNUNG1")>
         Public Property HOCDST01_RT_FIPASPRBEZEICHNUNG1 As String
             Get
                 Return [Get](Of String)(DirectCast(_container, HOCDST01View).HOCDST01_RT_FIPASPRBEZEICHNUNG1Column)
@@ -69,7 +69,7 @@ Partial Public Class HOCDST01View
             End Set
         End Property
 
-        <ComponentModel.DisplayName("RT_FIPASPRID2")>
+        <Global.System.ComponentModel.DisplayName("RT_FIPASPRID2")>
         Public Property HOCDST01_RT_FIPASPRID2 As String
             Get
                 Return [Get](Of String)(DirectCast(_container, HOCDST01View).HOCDST01_RT_FIPASPRID2Column)
@@ -79,7 +79,7 @@ Partial Public Class HOCDST01View
             End Set
         End Property
 
-        <ComponentModel.DisplayName("RT_FIPASPRBEZEICHNUNG2")>
+        <Global.System.ComponentModel.DisplayName("RT_FIPASPRBEZEICHNUNG2")>
         Public Property HOCDST01_RT_FIPASPRBEZEICHNUNG2 As String
             Get
                 Return [Get](Of String)(DirectCast(_container, HOCDST01View).HOCDST01_RT_FIPASPRBEZEICHNUNG2Column)
@@ -89,7 +89,7 @@ Partial Public Class HOCDST01View
             End Set
         End Property
 
-        <ComponentModel.DisplayName("RT_FIPASPRID3")>
+        <Global.System.ComponentModel.DisplayName("RT_FIPASPRID3")>
         Public Property HOCDST01_RT_FIPASPRID3 As String
             Get
                 Return [Get](Of String)(DirectCast(_container, HOCDST01View).HOCDST01_RT_FIPASPRID3Column)
@@ -99,7 +99,7 @@ Partial Public Class HOCDST01View
             End Set
         End Property
 
-        <ComponentModel.DisplayName("RT_FIPASPRBEZEICHNUNG3")>
+        <Global.System.ComponentModel.DisplayName("RT_FIPASPRBEZEICHNUNG3")>
         Public Property HOCDST01_RT_FIPASPRBEZEICHNUNG3 As String
             Get
                 Return [Get](Of String)(DirectCast(_container, HOCDST01View).HOCDST01_RT_FIPASPRBEZEICHNUNG3Column)
@@ -109,7 +109,7 @@ Partial Public Class HOCDST01View
             End Set
         End Property
 
-        <ComponentModel.DisplayName("RT_FIPASPRID4")>
+        <Global.System.ComponentModel.DisplayName("RT_FIPASPRID4")>
         Public Property HOCDST01_RT_FIPASPRID4 As String
             Get
                 Return [Get](Of String)(DirectCast(_container, HOCDST01View).HOCDST01_RT_FIPASPRID4Column)
@@ -119,7 +119,7 @@ Partial Public Class HOCDST01View
             End Set
         End Property
 
-        <ComponentModel.DisplayName("RT_FIPASPRBEZEICHNUNG4")>
+        <Global.System.ComponentModel.DisplayName("RT_FIPASPRBEZEICHNUNG4")>
         Public Property HOCDST01_RT_FIPASPRBEZEICHNUNG4 As String
             Get
                 Return [Get](Of String)(DirectCast(_container, HOCDST01View).HOCDST01_RT_FIPASPRBEZEICHNUNG4Column)
@@ -133,7 +133,7 @@ Partial Public Class HOCDST01View
         ''' This is displayed as "ID_DESC", the name HOCDST01Row gives to VALUE. The property name
         ''' itself follows the view column ID_VALUE.
         ''' </summary>
-        <ComponentModel.DisplayName("ID_DESC")>
+        <Global.System.ComponentModel.DisplayName("ID_DESC")>
         Public Property ID_VALUE As String
             Get
                 Return [Get](Of String)(DirectCast(_container, HOCDST01View).ID_VALUEColumn)
@@ -143,7 +143,7 @@ Partial Public Class HOCDST01View
             End Set
         End Property
 
-        <ComponentModel.DisplayName("ID_VALUEFIC")>
+        <Global.System.ComponentModel.DisplayName("ID_VALUEFIC")>
         Public Property ID_VALUEFIC As String
             Get
                 Return [Get](Of String)(DirectCast(_container, HOCDST01View).ID_VALUEFICColumn)
@@ -153,7 +153,7 @@ Partial Public Class HOCDST01View
             End Set
         End Property
 
-        <ComponentModel.DisplayName("ID_VALUEQMODE")>
+        <Global.System.ComponentModel.DisplayName("ID_VALUEQMODE")>
         Public Property ID_VALUEQMODE As String
             Get
                 Return [Get](Of String)(DirectCast(_container, HOCDST01View).ID_VALUEQMODEColumn)
@@ -163,7 +163,7 @@ Partial Public Class HOCDST01View
             End Set
         End Property
 
-        <ComponentModel.DisplayName("ID_VALUEINFOCONDPARAM")>
+        <Global.System.ComponentModel.DisplayName("ID_VALUEINFOCONDPARAM")>
         Public Property ID_VALUEINFOCONDPARAM As String
             Get
                 Return [Get](Of String)(DirectCast(_container, HOCDST01View).ID_VALUEINFOCONDPARAMColumn)
@@ -178,7 +178,7 @@ Partial Public Class HOCDST01View
         ''' that property, this setter writes only the ID_VALUEDB column and does not also set
         ''' ID_VALUE.
         ''' </summary>
-        <ComponentModel.DisplayName("ID")>
+        <Global.System.ComponentModel.DisplayName("ID")>
         Public Property ID_VALUEDB As String
             Get
                 Return [Get](Of String)(DirectCast(_container, HOCDST01View).ID_VALUEDBColumn)

@@ -4,7 +4,7 @@ Imports ObroFen.Data.Generic
 Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.K000
-Partial Public Class K000View : Inherits ModelView
+Partial Public Class K000View : Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Nested Classes"
 

@@ -11,7 +11,7 @@ Imports StringHlp
 Namespace BaseTypes.P6.K000
 
 Partial Public Class K000View
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
 
 	Partial Public Class K000RowView

@@ -5,7 +5,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.P6.K000
 
   Partial Public Class K000View
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Factory"
 

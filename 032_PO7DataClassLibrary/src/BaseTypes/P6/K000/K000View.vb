@@ -5,7 +5,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.K000
 Partial Public Class K000View
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
     ''' <summary>
     ''' Each field is a typed handle on one column of the K000 table. Both type arguments of
     ''' ModelColumn name the same .NET type, and values are read and written as that type. The

@@ -8,7 +8,7 @@ Imports ObroFen.Data
 Namespace BaseTypes.P6.K021
 
 Partial Public Class GRBEZPLURS1BERView
-  Inherits ModelView
+  Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Table"
   Public Class GRBEZPLURS1BERTable
@@ -65,7 +65,7 @@ Partial Public Class GRBEZPLURS1BERView
       Columns.Add([VALUEDBColumn])
     End Sub
 
-    Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+    Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
 
       ' With no parent row, the view covers the whole table instead of one parent's entries.

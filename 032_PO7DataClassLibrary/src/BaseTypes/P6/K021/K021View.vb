@@ -427,19 +427,19 @@ Namespace BaseTypes.P6.K021
 			''' CreateRelation calls, because those run immediately after this method.
 			''' </summary>
 			Protected Overridable Sub CreateChildTables()
-				Call New GRBEZPLURS1BERView.GRBEZPLURS1BERTable(Me)
-				Call New GRBEZPLURS2BERView.GRBEZPLURS2BERTable(Me)
-				Call New GRBEZPLURS3BERView.GRBEZPLURS3BERTable(Me)
-				Call New GRBEZPLURS4BERView.GRBEZPLURS4BERTable(Me)
-				Call New GRBEZPLURS5BERView.GRBEZPLURS5BERTable(Me)
-				Call New GRBEZSINGS1BERView.GRBEZSINGS1BERTable(Me)
-				Call New GRBEZSINGS2BERView.GRBEZSINGS2BERTable(Me)
-				Call New GRBEZSINGS3BERView.GRBEZSINGS3BERTable(Me)
-				Call New GRBEZSINGS4BERView.GRBEZSINGS4BERTable(Me)
-				Call New GRBEZSINGS5BERView.GRBEZSINGS5BERTable(Me)
-				Call New IDBERView.IDBERTable(Me)
-				Call New Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Call New Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim child430 As New GRBEZPLURS1BERView.GRBEZPLURS1BERTable(Me)
+				Dim child431 As New GRBEZPLURS2BERView.GRBEZPLURS2BERTable(Me)
+				Dim child432 As New GRBEZPLURS3BERView.GRBEZPLURS3BERTable(Me)
+				Dim child433 As New GRBEZPLURS4BERView.GRBEZPLURS4BERTable(Me)
+				Dim child434 As New GRBEZPLURS5BERView.GRBEZPLURS5BERTable(Me)
+				Dim child435 As New GRBEZSINGS1BERView.GRBEZSINGS1BERTable(Me)
+				Dim child436 As New GRBEZSINGS2BERView.GRBEZSINGS2BERTable(Me)
+				Dim child437 As New GRBEZSINGS3BERView.GRBEZSINGS3BERTable(Me)
+				Dim child438 As New GRBEZSINGS4BERView.GRBEZSINGS4BERTable(Me)
+				Dim child439 As New GRBEZSINGS5BERView.GRBEZSINGS5BERTable(Me)
+				Dim child440 As New IDBERView.IDBERTable(Me)
+				Dim child441 As New Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+				Dim child442 As New Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
 
 			End Sub
 

@@ -261,7 +261,7 @@ Namespace BaseTypes.P6.K024
             ''' "REAKTBER_DESC", REAKTBER_VALUEDB shows as "REAKTBER", and the others drop the
             ''' prefix.
             ''' </summary>
-            <ComponentModel.DisplayName("REAKTBER_DESC")>
+            <Global.System.ComponentModel.DisplayName("REAKTBER_DESC")>
             Public Property REAKTBER_VALUE As String
                 Get
                     ' These accessors need the container to be a REAKTBERView; rows of any other
@@ -272,7 +272,7 @@ Namespace BaseTypes.P6.K024
                     [Set](DirectCast(_container, REAKTBERView).REAKTBER_VALUEColumn, Value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("VALUEFIC")>
+            <Global.System.ComponentModel.DisplayName("VALUEFIC")>
             Public Property REAKTBER_VALUEFIC As String
                 Get
                     Return [Get](DirectCast(_container, REAKTBERView).REAKTBER_VALUEFICColumn)
@@ -281,7 +281,7 @@ Namespace BaseTypes.P6.K024
                     [Set](DirectCast(_container, REAKTBERView).REAKTBER_VALUEFICColumn, Value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("VALUEQMODE")>
+            <Global.System.ComponentModel.DisplayName("VALUEQMODE")>
             Public Property REAKTBER_VALUEQMODE As String
                 Get
                     Return [Get](DirectCast(_container, REAKTBERView).REAKTBER_VALUEQMODEColumn)
@@ -290,7 +290,7 @@ Namespace BaseTypes.P6.K024
                     [Set](DirectCast(_container, REAKTBERView).REAKTBER_VALUEQMODEColumn, Value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("VALUEINFOCONDPARAM")>
+            <Global.System.ComponentModel.DisplayName("VALUEINFOCONDPARAM")>
             Public Property REAKTBER_VALUEINFOCONDPARAM As String
                 Get
                     Return [Get](DirectCast(_container, REAKTBERView).REAKTBER_VALUEINFOCONDPARAMColumn)
@@ -299,7 +299,7 @@ Namespace BaseTypes.P6.K024
                     [Set](DirectCast(_container, REAKTBERView).REAKTBER_VALUEINFOCONDPARAMColumn, Value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("REAKTBER")>
+            <Global.System.ComponentModel.DisplayName("REAKTBER")>
             Public Property REAKTBER_VALUEDB As String
                 Get
                     Return [Get](DirectCast(_container, REAKTBERView).REAKTBER_VALUEDBColumn)

@@ -8,7 +8,7 @@ Imports ObroFen
 
 Namespace BaseTypes.P6.K033
 Partial Public Class BV_STORTRGAUSBERView
-    Inherits Data.Specialized.ModelView
+    Inherits Global.ObroFen.Data.Specialized.ModelView
 
 #Region " Columns "
     ''' <summary>
@@ -406,7 +406,7 @@ Partial Public Class BV_STORTRGAUSBERView
     ''' the five child tables, whose REFPKEY holds that key.
     ''' </summary>
     Public Class BV_STORTRGAUSBERTable
-        Inherits Data.Specialized.ModelTable
+        Inherits Global.ObroFen.Data.Specialized.ModelTable
 
 #Region " Columns "
 
@@ -868,7 +868,7 @@ Partial Public Class BV_STORTRGAUSBERView
     ''' the owning parent's PKEY.
     ''' </summary>
     Public Class STORTRGAUSBERTable
-        Inherits Data.Specialized.ModelTable
+        Inherits Global.ObroFen.Data.Specialized.ModelTable
 
 #Region " Columns "
 
@@ -1035,7 +1035,7 @@ Partial Public Class BV_STORTRGAUSBERView
 
     End Class
     Public Class VGRU12RGAUSBERTable
-        Inherits Data.Specialized.ModelTable
+        Inherits Global.ObroFen.Data.Specialized.ModelTable
 
 #Region " Columns "
 
@@ -1189,7 +1189,7 @@ Partial Public Class BV_STORTRGAUSBERView
 
     End Class
     Public Class KTOIDRGAUSBERTable
-        Inherits Data.Specialized.ModelTable
+        Inherits Global.ObroFen.Data.Specialized.ModelTable
 
 #Region " Columns "
 
@@ -1343,7 +1343,7 @@ Partial Public Class BV_STORTRGAUSBERView
 
     End Class
     Public Class KTONRRGAUSBERTable
-        Inherits Data.Specialized.ModelTable
+        Inherits Global.ObroFen.Data.Specialized.ModelTable
 
 #Region " Columns "
 

@@ -11,7 +11,7 @@ Imports ObroFen.DataRelations
 Imports ObroFen.Data.Converter
 
 Namespace BaseTypes.P6.K045
-    <ModelDocument("P6.K045")>
+    <ObroFen.ComponentModel.Server.ModelDocument("P6.K045")>
     Public Class K045Document
         Inherits ModelDocument
         ''' <summary>

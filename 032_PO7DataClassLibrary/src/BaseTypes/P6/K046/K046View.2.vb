@@ -8,7 +8,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.K046
     Partial Public Class K046View
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         ''' <summary>
         ''' Builds the view's column set: each source-table column is wrapped in a ModelColumn under

@@ -12,7 +12,7 @@ Imports ObroFen.Common
 Namespace BaseTypes.P6.K046
 
     Partial Public Class K046View
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class K046Table
             Inherits ObroFen.Data.Specialized.ModelTable

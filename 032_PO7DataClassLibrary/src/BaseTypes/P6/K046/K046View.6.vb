@@ -7,7 +7,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.P6.K046
 
    Partial Public Class K046View
-      Inherits ModelView
+      Inherits ObroFen.Data.Specialized.ModelView
 
 
       Partial Public Class BEAZUOEL04Table
@@ -596,7 +596,6 @@ Namespace BaseTypes.P6.K046
          ''' </summary>
          Public ReadOnly PKEYColumn As ModelColumn(Of String) = New ModelColumn(Of String)("PKEY", Nothing) With {.IsPKey = True}
          Public ReadOnly REFPKEYColumn As ModelColumn(Of String) = New ModelColumn(Of String)("REFPKEY", Nothing)
-         Public ReadOnly IDXColumn As ModelColumn(Of Integer) = New ModelColumn(Of Integer)("IDX", Nothing)
          Public ReadOnly VALUEColumn As ModelColumn(Of String) = New ModelColumn(Of String)("VALUE", Nothing)
          Public ReadOnly VALUEFICColumn As ModelColumn(Of String) = New ModelColumn(Of String)("VALUEFIC", Nothing)
          Public ReadOnly VALUEQMODEColumn As ModelColumn(Of String) = New ModelColumn(Of String)("VALUEQMODE", Nothing)

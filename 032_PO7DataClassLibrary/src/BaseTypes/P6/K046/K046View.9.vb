@@ -5,7 +5,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.P6.K046
 
     Partial Public Class K046View
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class K046RowView : Inherits ModelRowView
 

@@ -522,14 +522,6 @@ Partial Public Class K046View
     Partial Public Class ZTDIFFEINHTable
         Inherits ObroFen.Data.Specialized.ModelTable
 
-        Public ReadOnly PKEYColumn As New ModelColumn(Of String)("PKEY", Nothing) With {.IsPKey = True}
-        Public ReadOnly REFPKEYColumn As New ModelColumn(Of String)("REFPKEY", Nothing)
-        Public ReadOnly IDXColumn As New ModelColumn(Of Integer)("IDX", 0)
-        Public ReadOnly VALUEColumn As New ModelColumn(Of String)("VALUE", Nothing)
-        Public ReadOnly VALUEFICColumn As New ModelColumn(Of String)("VALUEFIC", Nothing)
-        Public ReadOnly VALUEQMODEColumn As New ModelColumn(Of String)("VALUEQMODE", Nothing)
-        Public ReadOnly VALUEINFOCONDPARAMColumn As New ModelColumn(Of String)("VALUEINFOCONDPARAM", Nothing)
-        Public ReadOnly VALUEDBColumn As New ModelColumn(Of String)("VALUEDB", Nothing)
 
         Protected Sub New()
             MyBase.New("ZTDIFFEINH")

@@ -421,7 +421,7 @@ Partial Public Class FREIDEFBERView
         ''' Most display names here are the property name without the "FREIDEFBER_" prefix. Grids
         ''' and property editors that read DisplayName show these labels as headers.
         ''' </summary>
-        <ComponentModel.DisplayName("ID")> Public Property FREIDEFBER_ID As String
+        <Global.System.ComponentModel.DisplayName("ID")> Public Property FREIDEFBER_ID As String
             Get
                 ' Row views read and write through the view's columns, so _container must be a
                 ' FREIDEFBERView. Each view column forwards to the table column of the same
@@ -433,7 +433,7 @@ Partial Public Class FREIDEFBERView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("IDFIC")> Public Property FREIDEFBER_IDFIC As String
+        <Global.System.ComponentModel.DisplayName("IDFIC")> Public Property FREIDEFBER_IDFIC As String
             Get
                 Return [Get](DirectCast(_container, FREIDEFBERView).FREIDEFBER_IDFICColumn)
             End Get
@@ -442,7 +442,7 @@ Partial Public Class FREIDEFBERView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("IDQMODE")> Public Property FREIDEFBER_IDQMODE As String
+        <Global.System.ComponentModel.DisplayName("IDQMODE")> Public Property FREIDEFBER_IDQMODE As String
             Get
                 Return [Get](DirectCast(_container, FREIDEFBERView).FREIDEFBER_IDQMODEColumn)
             End Get
@@ -451,7 +451,7 @@ Partial Public Class FREIDEFBERView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("IDINFOCONDPARAM")> Public Property FREIDEFBER_IDINFOCONDPARAM As String
+        <Global.System.ComponentModel.DisplayName("IDINFOCONDPARAM")> Public Property FREIDEFBER_IDINFOCONDPARAM As String
             Get
                 Return [Get](DirectCast(_container, FREIDEFBERView).FREIDEFBER_IDINFOCONDPARAMColumn)
             End Get
@@ -460,7 +460,7 @@ Partial Public Class FREIDEFBERView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("IDDB")> Public Property FREIDEFBER_IDDB As String
+        <Global.System.ComponentModel.DisplayName("IDDB")> Public Property FREIDEFBER_IDDB As String
             Get
                 Return [Get](DirectCast(_container, FREIDEFBERView).FREIDEFBER_IDDBColumn)
             End Get
@@ -473,7 +473,7 @@ Partial Public Class FREIDEFBERView
         ''' The display label "FREIDEFBER_DESC" does not follow the prefix-stripping pattern. Bound
         ''' controls show that label for the VALUE column.
         ''' </summary>
-        <ComponentModel.DisplayName("FREIDEFBER_DESC")> Public Property FREIDEFBER_VALUE As String
+        <Global.System.ComponentModel.DisplayName("FREIDEFBER_DESC")> Public Property FREIDEFBER_VALUE As String
             Get
                 Return [Get](DirectCast(_container, FREIDEFBERView).FREIDEFBER_VALUEColumn)
             End Get
@@ -482,7 +482,7 @@ Partial Public Class FREIDEFBERView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("VALUEFIC")> Public Property FREIDEFBER_VALUEFIC As String
+        <Global.System.ComponentModel.DisplayName("VALUEFIC")> Public Property FREIDEFBER_VALUEFIC As String
             Get
                 Return [Get](DirectCast(_container, FREIDEFBERView).FREIDEFBER_VALUEFICColumn)
             End Get
@@ -491,7 +491,7 @@ Partial Public Class FREIDEFBERView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("VALUEQMODE")> Public Property FREIDEFBER_VALUEQMODE As String
+        <Global.System.ComponentModel.DisplayName("VALUEQMODE")> Public Property FREIDEFBER_VALUEQMODE As String
             Get
                 Return [Get](DirectCast(_container, FREIDEFBERView).FREIDEFBER_VALUEQMODEColumn)
             End Get
@@ -500,7 +500,7 @@ Partial Public Class FREIDEFBERView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("VALUEINFOCONDPARAM")> Public Property FREIDEFBER_VALUEINFOCONDPARAM As String
+        <Global.System.ComponentModel.DisplayName("VALUEINFOCONDPARAM")> Public Property FREIDEFBER_VALUEINFOCONDPARAM As String
             Get
                 Return [Get](DirectCast(_container, FREIDEFBERView).FREIDEFBER_VALUEINFOCONDPARAMColumn)
             End Get
@@ -513,7 +513,7 @@ Partial Public Class FREIDEFBERView
         ''' The display label here is "FREIDEFBER", not "VALUEDB". Bound controls show that label
         ''' for this column.
         ''' </summary>
-        <ComponentModel.DisplayName("FREIDEFBER")> Public Property FREIDEFBER_VALUEDB As String
+        <Global.System.ComponentModel.DisplayName("FREIDEFBER")> Public Property FREIDEFBER_VALUEDB As String
             Get
                 Return [Get](DirectCast(_container, FREIDEFBERView).FREIDEFBER_VALUEDBColumn)
             End Get

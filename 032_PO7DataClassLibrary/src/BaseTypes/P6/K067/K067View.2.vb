@@ -5,7 +5,7 @@ Imports ObroFen.Interfaces
 
 Namespace BaseTypes.P6.K067
 Partial Public Class K067View
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     ''' <summary>
     ''' Builds every column of the view from seven source tables held in _tables. Each field is

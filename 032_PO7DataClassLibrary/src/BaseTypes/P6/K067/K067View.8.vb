@@ -6,7 +6,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.P6.K067
 
     Partial Public Class K067View
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class K067RowView
             Inherits ModelRowView

@@ -13,7 +13,7 @@ Imports ObroFen.SharedConstants.K067
 Namespace BaseTypes.P6.K067
 
     Partial Public Class K067View
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Fields for Columns"
         ''' <summary>

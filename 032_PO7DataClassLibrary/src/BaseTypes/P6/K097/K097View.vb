@@ -1039,7 +1039,7 @@ Namespace BaseTypes.P6.K097
             ''' DisplayName drops the K097_ prefix, so grids and property editors that use it show
             ''' the table column name instead of the property name.
             ''' </summary>
-            <ComponentModel.DisplayName("BEZEICHNUNG")>
+            <Global.System.ComponentModel.DisplayName("BEZEICHNUNG")>
             Public Property K097_BEZEICHNUNG As String
                 Get
                     Return Me.Get(DirectCast(_container, K097View).K097_BEZEICHNUNGColumn)
@@ -1049,7 +1049,7 @@ Namespace BaseTypes.P6.K097
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("DATUMÄN1")>
+            <Global.System.ComponentModel.DisplayName("DATUMÄN1")>
             Public Property K097_DATUMÄN1 As DateTime
                 Get
                     Return Me.Get(DirectCast(_container, K097View).K097_DATUMÄN1Column)
@@ -1059,7 +1059,7 @@ Namespace BaseTypes.P6.K097
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("DATUMÄN2")>
+            <Global.System.ComponentModel.DisplayName("DATUMÄN2")>
             Public Property K097_DATUMÄN2 As DateTime
                 Get
                     Return Me.Get(DirectCast(_container, K097View).K097_DATUMÄN2Column)
@@ -1069,7 +1069,7 @@ Namespace BaseTypes.P6.K097
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("DATUMÄN3")>
+            <Global.System.ComponentModel.DisplayName("DATUMÄN3")>
             Public Property K097_DATUMÄN3 As DateTime
                 Get
                     Return Me.Get(DirectCast(_container, K097View).K097_DATUMÄN3Column)
@@ -1079,7 +1079,7 @@ Namespace BaseTypes.P6.K097
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("DATUMZU")>
+            <Global.System.ComponentModel.DisplayName("DATUMZU")>
             Public Property K097_DATUMZU As DateTime
                 Get
                     Return Me.Get(DirectCast(_container, K097View).K097_DATUMZUColumn)
@@ -1089,7 +1089,7 @@ Namespace BaseTypes.P6.K097
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("PKEY")>
+            <Global.System.ComponentModel.DisplayName("PKEY")>
             Public Property K097_PKEY As String
                 Get
                     Return Me.Get(DirectCast(_container, K097View).K097_PKEYColumn)
@@ -1099,7 +1099,7 @@ Namespace BaseTypes.P6.K097
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("USERÄN1")>
+            <Global.System.ComponentModel.DisplayName("USERÄN1")>
             Public Property K097_USERÄN1 As String
                 Get
                     Return Me.Get(DirectCast(_container, K097View).K097_USERÄN1Column)
@@ -1109,7 +1109,7 @@ Namespace BaseTypes.P6.K097
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("USERÄN2")>
+            <Global.System.ComponentModel.DisplayName("USERÄN2")>
             Public Property K097_USERÄN2 As String
                 Get
                     Return Me.Get(DirectCast(_container, K097View).K097_USERÄN2Column)
@@ -1119,7 +1119,7 @@ Namespace BaseTypes.P6.K097
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("USERÄN3")>
+            <Global.System.ComponentModel.DisplayName("USERÄN3")>
             Public Property K097_USERÄN3 As String
                 Get
                     Return Me.Get(DirectCast(_container, K097View).K097_USERÄN3Column)
@@ -1129,7 +1129,7 @@ Namespace BaseTypes.P6.K097
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("USERZU")>
+            <Global.System.ComponentModel.DisplayName("USERZU")>
             Public Property K097_USERZU As String
                 Get
                     Return Me.Get(DirectCast(_container, K097View).K097_USERZUColumn)

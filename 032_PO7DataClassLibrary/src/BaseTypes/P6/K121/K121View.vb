@@ -15,7 +15,7 @@ Namespace BaseTypes.P6.K121
     ''' and rows are served as K121RowView.
     ''' </summary>
     Public Class K121View
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Column fields"
         Protected _K121_BESCHREIBUNGEL01Column As ModelColumn(Of String, String)
@@ -340,7 +340,7 @@ Namespace BaseTypes.P6.K121
             ''' <summary>
             ''' Returns a view bound to this table through the K121Table constructor of K121View.
             ''' </summary>
-            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+            Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 Return New K121View(Me)
             End Function
 

@@ -123,10 +123,10 @@ Namespace BaseTypes.P6.K174
             ''' </summary>
             Protected Overridable Sub CreateChildTables()
 
-                Call New EWSTAFFELTable(Me)
+                Dim child126 As New EWSTAFFELTable(Me)
 
-                Call New Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                Call New Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim child128 As New Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim child129 As New Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
 
             End Sub
 

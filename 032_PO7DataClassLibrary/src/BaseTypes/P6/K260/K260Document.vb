@@ -11,7 +11,7 @@ Imports ObroFen.ComponentModel.Server
 Imports PO7DataClassLibrary.ValidationSupport
 
 Namespace BaseTypes.P6.K260
-    <ModelDocumentAttribute("P6.K260")> Public Class K260Document
+    <ObroFen.ComponentModel.Server.ModelDocumentAttribute("P6.K260")> Public Class K260Document
         Inherits ModelDocument
         ''' <summary>
         ''' This shared field initializer runs LoadDefinitions once per AppDomain, before the first

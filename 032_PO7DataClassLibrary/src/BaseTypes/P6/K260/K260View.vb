@@ -1666,7 +1666,7 @@ Namespace BaseTypes.P6.K260
       ''' Each DisplayName drops the K260_ prefix, so bound controls show the bare table column
       ''' name.
       ''' </summary>
-      <ComponentModel.DisplayName("ANZZEICH")>
+      <Global.System.ComponentModel.DisplayName("ANZZEICH")>
       Public Property K260_ANZZEICH As Integer
         Get
           ' Every accessor casts the container to K260View and throws InvalidCastException if the
@@ -1678,7 +1678,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("ANZZEICHID")>
+      <Global.System.ComponentModel.DisplayName("ANZZEICHID")>
       Public Property K260_ANZZEICHID As Integer
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_ANZZEICHIDColumn)
@@ -1688,7 +1688,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("BEZ")>
+      <Global.System.ComponentModel.DisplayName("BEZ")>
       Public Property K260_BEZ As String
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_BEZColumn)
@@ -1698,7 +1698,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("BEZEICHNUNG")>
+      <Global.System.ComponentModel.DisplayName("BEZEICHNUNG")>
       Public Property K260_BEZEICHNUNG As String
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_BEZEICHNUNGColumn)
@@ -1708,7 +1708,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("BEZID")>
+      <Global.System.ComponentModel.DisplayName("BEZID")>
       Public Property K260_BEZID As String
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_BEZIDColumn)
@@ -1718,7 +1718,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("DATUMÄN1")>
+      <Global.System.ComponentModel.DisplayName("DATUMÄN1")>
       Public Property K260_DATUMÄN1 As Date
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_DATUMÄN1Column)
@@ -1728,7 +1728,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("DATUMÄN2")>
+      <Global.System.ComponentModel.DisplayName("DATUMÄN2")>
       Public Property K260_DATUMÄN2 As Date
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_DATUMÄN2Column)
@@ -1738,7 +1738,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("DATUMÄN3")>
+      <Global.System.ComponentModel.DisplayName("DATUMÄN3")>
       Public Property K260_DATUMÄN3 As Date
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_DATUMÄN3Column)
@@ -1748,7 +1748,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("DATUMZU")>
+      <Global.System.ComponentModel.DisplayName("DATUMZU")>
       Public Property K260_DATUMZU As Date
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_DATUMZUColumn)
@@ -1758,7 +1758,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("FELDNAMEDB")>
+      <Global.System.ComponentModel.DisplayName("FELDNAMEDB")>
       Public Property K260_FELDNAMEDB As String
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_FELDNAMEDBColumn)
@@ -1768,7 +1768,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("FELDTYP")>
+      <Global.System.ComponentModel.DisplayName("FELDTYP")>
       Public Property K260_FELDTYP As Integer
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_FELDTYPColumn)
@@ -1778,7 +1778,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("FITABFLD")>
+      <Global.System.ComponentModel.DisplayName("FITABFLD")>
       Public Property K260_FITABFLD As String
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_FITABFLDColumn)
@@ -1788,7 +1788,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("FITABID")>
+      <Global.System.ComponentModel.DisplayName("FITABID")>
       Public Property K260_FITABID As String
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_FITABIDColumn)
@@ -1798,7 +1798,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("LISTUNG")>
+      <Global.System.ComponentModel.DisplayName("LISTUNG")>
       Public Property K260_LISTUNG As Integer
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_LISTUNGColumn)
@@ -1808,7 +1808,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("MITID")>
+      <Global.System.ComponentModel.DisplayName("MITID")>
       Public Property K260_MITID As Integer
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_MITIDColumn)
@@ -1818,7 +1818,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("PKEY")>
+      <Global.System.ComponentModel.DisplayName("PKEY")>
       Public Property K260_PKEY As String
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_PKEYColumn)
@@ -1828,7 +1828,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("UCASEFLD")>
+      <Global.System.ComponentModel.DisplayName("UCASEFLD")>
       Public Property K260_UCASEFLD As Integer
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_UCASEFLDColumn)
@@ -1838,7 +1838,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("UCASEID")>
+      <Global.System.ComponentModel.DisplayName("UCASEID")>
       Public Property K260_UCASEID As Integer
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_UCASEIDColumn)
@@ -1848,7 +1848,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("UPDATYP")>
+      <Global.System.ComponentModel.DisplayName("UPDATYP")>
       Public Property K260_UPDATYP As Integer
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_UPDATYPColumn)
@@ -1858,7 +1858,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("USERÄN1")>
+      <Global.System.ComponentModel.DisplayName("USERÄN1")>
       Public Property K260_USERÄN1 As String
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_USERÄN1Column)
@@ -1868,7 +1868,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("USERÄN2")>
+      <Global.System.ComponentModel.DisplayName("USERÄN2")>
       Public Property K260_USERÄN2 As String
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_USERÄN2Column)
@@ -1878,7 +1878,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("USERÄN3")>
+      <Global.System.ComponentModel.DisplayName("USERÄN3")>
       Public Property K260_USERÄN3 As String
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_USERÄN3Column)
@@ -1888,7 +1888,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("USERZU")>
+      <Global.System.ComponentModel.DisplayName("USERZU")>
       Public Property K260_USERZU As String
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_USERZUColumn)
@@ -1898,7 +1898,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("WIDTH")>
+      <Global.System.ComponentModel.DisplayName("WIDTH")>
       Public Property K260_WIDTH As Integer
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_WIDTHColumn)
@@ -1908,7 +1908,7 @@ Namespace BaseTypes.P6.K260
         End Set
       End Property
 
-      <ComponentModel.DisplayName("WIDTHID")>
+      <Global.System.ComponentModel.DisplayName("WIDTHID")>
       Public Property K260_WIDTHID As Integer
         Get
           Return Me.Get(DirectCast(Me._container, K260View).K260_WIDTHIDColumn)

@@ -6,7 +6,7 @@ Imports ObroFen.Data.Validation
 Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.K422
-<ModelDocumentAttribute("P6.K422")>
+<ObroFen.ComponentModel.Server.ModelDocumentAttribute("P6.K422")>
 Partial Public Class K422Document
 Inherits ModelDocument
     ''' <summary>

@@ -99,11 +99,11 @@ Namespace BaseTypes.P6.LAND
                 '
                 'ADRSTable
                 '
-                Call New ADRSTable(Me)
+                Dim child102 As New ADRSTable(Me)
                 '
                 'VGARTTable
                 '
-                Call New VGARTTable(Me)
+                Dim child106 As New VGARTTable(Me)
                 '
             End Sub
 

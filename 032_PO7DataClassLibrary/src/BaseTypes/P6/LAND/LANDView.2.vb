@@ -6,7 +6,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.LAND
     Partial Public Class LANDView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         ''' <summary>
         ''' Builds every view column from five tables taken out of _tables: the LAND master table
@@ -19,13 +19,13 @@ Namespace BaseTypes.P6.LAND
             ' CType fails at run time unless _tables is a PeerToPeerDictionary(Of String,
             ' ModelTable). DirectCast throws InvalidCastException if the entry stored under "LAND"
             ' is not a LANDTable. Each key string must match the key its table is stored under.
-            Dim t As LANDTable = DirectCast(CType(_tables, PeerToPeerDictionary(Of String, ModelTable)).Value("LAND"), LANDTable)
+            Dim t As LANDTable = DirectCast(CType(_tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("LAND"), LANDTable)
             ' t1 to t4 are read only by the lookup columns at the end. Every LAND_ column takes
             ' its source from t alone.
-            Dim t1 As ADRSALGOTable = DirectCast(CType(_tables, PeerToPeerDictionary(Of String, ModelTable)).Value("ADRSALGO"), ADRSALGOTable)
-            Dim t2 As AUSLFAKTTable = DirectCast(CType(_tables, PeerToPeerDictionary(Of String, ModelTable)).Value("AUSLFAKT"), AUSLFAKTTable)
-            Dim t3 As ERDTEILTable = DirectCast(CType(_tables, PeerToPeerDictionary(Of String, ModelTable)).Value("ERDTEIL"), ERDTEILTable)
-            Dim t4 As PORTOTable = DirectCast(CType(_tables, PeerToPeerDictionary(Of String, ModelTable)).Value("PORTO"), PORTOTable)
+            Dim t1 As ADRSALGOTable = DirectCast(CType(_tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("ADRSALGO"), ADRSALGOTable)
+            Dim t2 As AUSLFAKTTable = DirectCast(CType(_tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("AUSLFAKT"), AUSLFAKTTable)
+            Dim t3 As ERDTEILTable = DirectCast(CType(_tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("ERDTEIL"), ERDTEILTable)
+            Dim t4 As PORTOTable = DirectCast(CType(_tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("PORTO"), PORTOTable)
 
             ' Each view column name is the table key, an underscore and the source column name
             ' without its Column suffix, so t.ALPHA3CDColumn becomes "LAND_ALPHA3CD". The name is

@@ -460,7 +460,7 @@ Partial Public Class LANDView
         ''' DisplayName shows the bare column name without the LAND_ prefix that the property name
         ''' carries. The same pattern holds for every property of this row view.
         ''' </summary>
-        <ComponentModel.DisplayName("ALPHA3CD")>
+        <Global.System.ComponentModel.DisplayName("ALPHA3CD")>
         Public Property LAND_ALPHA3CD() As String
             Get
                 ' The column comes from the owning LANDView and is cast to ModelColumn(Of String).
@@ -472,7 +472,7 @@ Partial Public Class LANDView
                 [Set](CType(CType(_container, LANDView).LAND_ALPHA3CDColumn, ModelColumn(Of String)), value)
             End Set
         End Property
-        <ComponentModel.DisplayName("AMTSPR")>
+        <Global.System.ComponentModel.DisplayName("AMTSPR")>
         Public Property LAND_AMTSPR() As String
             Get
                 Return [Get](CType(CType(_container, LANDView).LAND_AMTSPRColumn, ModelColumn(Of String)))
@@ -485,7 +485,7 @@ Partial Public Class LANDView
         ''' Integer column. The cast target must stay ModelColumn(Of Integer) to match the type of
         ''' the column on LANDView.
         ''' </summary>
-        <ComponentModel.DisplayName("BRENGL")>
+        <Global.System.ComponentModel.DisplayName("BRENGL")>
         Public Property LAND_BRENGL() As Integer
             Get
                 Return [Get](CType(CType(_container, LANDView).LAND_BRENGLColumn, ModelColumn(Of Integer)))
@@ -499,7 +499,7 @@ Partial Public Class LANDView
         ''' keeping the umlaut consistent across the property, the column field and the display
         ''' name.
         ''' </summary>
-        <ComponentModel.DisplayName("DATUMÄN1")>
+        <Global.System.ComponentModel.DisplayName("DATUMÄN1")>
         Public Property LAND_DATUMÄN1() As Date
             Get
                 Return [Get](CType(CType(_container, LANDView).LAND_DATUMÄN1Column, ModelColumn(Of Date)))
@@ -508,7 +508,7 @@ Partial Public Class LANDView
                 [Set](CType(CType(_container, LANDView).LAND_DATUMÄN1Column, ModelColumn(Of Date)), value)
             End Set
         End Property
-        <ComponentModel.DisplayName("DATUMÄN2")>
+        <Global.System.ComponentModel.DisplayName("DATUMÄN2")>
         Public Property LAND_DATUMÄN2() As Date
             Get
                 Return [Get](CType(CType(_container, LANDView).LAND_DATUMÄN2Column, ModelColumn(Of Date)))
@@ -517,7 +517,7 @@ Partial Public Class LANDView
                 [Set](CType(CType(_container, LANDView).LAND_DATUMÄN2Column, ModelColumn(Of Date)), value)
             End Set
         End Property
-        <ComponentModel.DisplayName("DATUMÄN3")>
+        <Global.System.ComponentModel.DisplayName("DATUMÄN3")>
         Public Property LAND_DATUMÄN3() As Date
             Get
                 Return [Get](CType(CType(_container, LANDView).LAND_DATUMÄN3Column, ModelColumn(Of Date)))
@@ -526,7 +526,7 @@ Partial Public Class LANDView
                 [Set](CType(CType(_container, LANDView).LAND_DATUMÄN3Column, ModelColumn(Of Date)), value)
             End Set
         End Property
-        <ComponentModel.DisplayName("DATUMZU")>
+        <Global.System.ComponentModel.DisplayName("DATUMZU")>
         Public Property LAND_DATUMZU() As Date
             Get
                 Return [Get](CType(CType(_container, LANDView).LAND_DATUMZUColumn, ModelColumn(Of Date)))
@@ -535,7 +535,7 @@ Partial Public Class LANDView
                 [Set](CType(CType(_container, LANDView).LAND_DATUMZUColumn, ModelColumn(Of Date)), value)
             End Set
         End Property
-        <ComponentModel.DisplayName("DTASL")>
+        <Global.System.ComponentModel.DisplayName("DTASL")>
         Public Property LAND_DTASL() As String
             Get
                 Return [Get](CType(CType(_container, LANDView).LAND_DTASLColumn, ModelColumn(Of String)))
@@ -544,7 +544,7 @@ Partial Public Class LANDView
                 [Set](CType(CType(_container, LANDView).LAND_DTASLColumn, ModelColumn(Of String)), value)
             End Set
         End Property
-        <ComponentModel.DisplayName("DTATXT")>
+        <Global.System.ComponentModel.DisplayName("DTATXT")>
         Public Property LAND_DTATXT() As String
             Get
                 Return [Get](CType(CType(_container, LANDView).LAND_DTATXTColumn, ModelColumn(Of String)))
@@ -557,7 +557,7 @@ Partial Public Class LANDView
         ''' Integer column. Like BRENGL, its cast target must match the Integer column declared on
         ''' LANDView.
         ''' </summary>
-        <ComponentModel.DisplayName("EGLAND")>
+        <Global.System.ComponentModel.DisplayName("EGLAND")>
         Public Property LAND_EGLAND() As Integer
             Get
                 Return [Get](CType(CType(_container, LANDView).LAND_EGLANDColumn, ModelColumn(Of Integer)))
@@ -570,7 +570,7 @@ Partial Public Class LANDView
         ''' The flag image is stored as a byte array. Get and Set hand the array through to the
         ''' column without any conversion in this class.
         ''' </summary>
-        <ComponentModel.DisplayName("FLAG")>
+        <Global.System.ComponentModel.DisplayName("FLAG")>
         Public Property LAND_FLAG() As Byte()
             Get
                 Return [Get](CType(CType(_container, LANDView).LAND_FLAGColumn, ModelColumn(Of Byte())))

@@ -5,7 +5,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.LAND
     Partial Public Class LANDView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
         Partial Public Class LANDRowView
             Inherits ModelRowView
 

@@ -6,7 +6,7 @@ Imports PO7DataClassLibrary.BaseTypes.P6.LAND.LANDView
 Namespace BaseTypes.P6.LAND
 
 	Partial Public Class LANDView
-		Inherits ModelView
+		Inherits ObroFen.Data.Specialized.ModelView
 
 		Public Sub New(document As LANDDocument)
 			' Wraps the document in a new LANDTable and hands it to the table constructor, so

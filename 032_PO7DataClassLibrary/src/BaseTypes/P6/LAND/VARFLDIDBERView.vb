@@ -452,7 +452,7 @@ Public Class VARFLDIDBERView
         ''' that view. The DisplayName attribute sets the label shown for a property, independent of
         ''' the property name.
         ''' </summary>
-        <ComponentModel.DisplayName("ID")>
+        <Global.System.ComponentModel.DisplayName("ID")>
         Public Property VARFLDIDBER_ID As String
             Get
                 Return [Get](CType(_container, VARFLDIDBERView).VARFLDIDBER_IDColumn)
@@ -461,7 +461,7 @@ Public Class VARFLDIDBERView
                 [Set](CType(_container, VARFLDIDBERView).VARFLDIDBER_IDColumn, value)
             End Set
         End Property
-        <ComponentModel.DisplayName("IDFIC")>
+        <Global.System.ComponentModel.DisplayName("IDFIC")>
         Public Property VARFLDIDBER_IDFIC As String
             Get
                 Return [Get](CType(_container, VARFLDIDBERView).VARFLDIDBER_IDFICColumn)
@@ -470,7 +470,7 @@ Public Class VARFLDIDBERView
                 [Set](CType(_container, VARFLDIDBERView).VARFLDIDBER_IDFICColumn, value)
             End Set
         End Property
-        <ComponentModel.DisplayName("IDQMODE")>
+        <Global.System.ComponentModel.DisplayName("IDQMODE")>
         Public Property VARFLDIDBER_IDQMODE As String
             Get
                 Return [Get](CType(_container, VARFLDIDBERView).VARFLDIDBER_IDQMODEColumn)
@@ -479,7 +479,7 @@ Public Class VARFLDIDBERView
                 [Set](CType(_container, VARFLDIDBERView).VARFLDIDBER_IDQMODEColumn, value)
             End Set
         End Property
-        <ComponentModel.DisplayName("IDINFOCONDPARAM")>
+        <Global.System.ComponentModel.DisplayName("IDINFOCONDPARAM")>
         Public Property VARFLDIDBER_IDINFOCONDPARAM As String
             Get
                 Return [Get](CType(_container, VARFLDIDBERView).VARFLDIDBER_IDINFOCONDPARAMColumn)
@@ -488,7 +488,7 @@ Public Class VARFLDIDBERView
                 [Set](CType(_container, VARFLDIDBERView).VARFLDIDBER_IDINFOCONDPARAMColumn, value)
             End Set
         End Property
-        <ComponentModel.DisplayName("IDDB")>
+        <Global.System.ComponentModel.DisplayName("IDDB")>
         Public Property VARFLDIDBER_IDDB As String
             Get
                 Return [Get](CType(_container, VARFLDIDBERView).VARFLDIDBER_IDDBColumn)
@@ -502,7 +502,7 @@ Public Class VARFLDIDBERView
         ''' The label here is "VARFLDIDBER_DESC", not the property name, so renaming the property
         ''' leaves the displayed label unchanged.
         ''' </summary>
-        <ComponentModel.DisplayName("VARFLDIDBER_DESC")>
+        <Global.System.ComponentModel.DisplayName("VARFLDIDBER_DESC")>
         Public Property VARFLDIDBER_VALUE As String
             Get
                 Return [Get](CType(_container, VARFLDIDBERView).VARFLDIDBER_VALUEColumn)
@@ -511,7 +511,7 @@ Public Class VARFLDIDBERView
                 [Set](CType(_container, VARFLDIDBERView).VARFLDIDBER_VALUEColumn, value)
             End Set
         End Property
-        <ComponentModel.DisplayName("VALUEFIC")>
+        <Global.System.ComponentModel.DisplayName("VALUEFIC")>
         Public Property VARFLDIDBER_VALUEFIC As String
             Get
                 Return [Get](CType(_container, VARFLDIDBERView).VARFLDIDBER_VALUEFICColumn)
@@ -520,7 +520,7 @@ Public Class VARFLDIDBERView
                 [Set](CType(_container, VARFLDIDBERView).VARFLDIDBER_VALUEFICColumn, value)
             End Set
         End Property
-        <ComponentModel.DisplayName("VALUEQMODE")>
+        <Global.System.ComponentModel.DisplayName("VALUEQMODE")>
         Public Property VARFLDIDBER_VALUEQMODE As String
             Get
                 Return [Get](CType(_container, VARFLDIDBERView).VARFLDIDBER_VALUEQMODEColumn)
@@ -529,7 +529,7 @@ Public Class VARFLDIDBERView
                 [Set](CType(_container, VARFLDIDBERView).VARFLDIDBER_VALUEQMODEColumn, value)
             End Set
         End Property
-        <ComponentModel.DisplayName("VALUEINFOCONDPARAM")>
+        <Global.System.ComponentModel.DisplayName("VALUEINFOCONDPARAM")>
         Public Property VARFLDIDBER_VALUEINFOCONDPARAM As String
             Get
                 Return [Get](CType(_container, VARFLDIDBERView).VARFLDIDBER_VALUEINFOCONDPARAMColumn)
@@ -542,7 +542,7 @@ Public Class VARFLDIDBERView
         ''' The label "VARFLDIDBER" does not follow the pattern of the other labels; changing it
         ''' changes what is displayed for VALUEDB.
         ''' </summary>
-        <ComponentModel.DisplayName("VARFLDIDBER")>
+        <Global.System.ComponentModel.DisplayName("VARFLDIDBER")>
         Public Property VARFLDIDBER_VALUEDB As String
             Get
                 Return [Get](CType(_container, VARFLDIDBERView).VARFLDIDBER_VALUEDBColumn)

@@ -20,7 +20,7 @@ Namespace BaseTypes.P6.LKOS
 
 #Region "LKOSDocument..."
 
-    <ModelDocument("P6.LKOS")> _
+    <ObroFen.ComponentModel.Server.ModelDocument("P6.LKOS")> _
     Public Class LKOSDocument : Inherits ModelDocument
 
         ''' <summary>

@@ -8,7 +8,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.LKOS
 Partial Public Class LKOSView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     ''' <summary>
     ''' Builds every column of this view from the typed tables registered in _tables. Columns are

@@ -7,7 +7,7 @@ Imports ObroFen.Persistence
 
 Namespace BaseTypes.P6.LKOS
 Partial Public Class LKOSView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     #Region "Columns"
     ''' <summary>

@@ -45,19 +45,19 @@ Namespace BaseTypes.P6.LKOS
         OPWÄHRSLColumn = New ModelColumn(Of [String])("OPWÄHRSL", Nothing, New ModelColumnFilter() {})
         OPPOSBETRAGColumn = New ModelColumn(Of [Decimal])("OPPOSBETRAG", Decimal.Zero, New ModelColumnFilter() {})
         ' Integer columns default to 0. A flag column that was never set therefore reads as 0.
-        ISMUSTERMASKEColumn = New ModelColumn(Of [Integer])("ISMUSTERMASKE", 0, New ModelColumnFilter() {})
+        ISMUSTERMASKEColumn = New ModelColumn(Of Integer)("ISMUSTERMASKE", 0, New ModelColumnFilter() {})
         ISTZEITColumn = New ModelColumn(Of [Decimal])("ISTZEIT", Decimal.Zero, New ModelColumnFilter() {})
         ISTLEISTUNGColumn = New ModelColumn(Of [String])("ISTLEISTUNG", Nothing, New ModelColumnFilter() {})
-        ANSICHTV23LANGColumn = New ModelColumn(Of [Integer])("ANSICHTV23LANG", 0, New ModelColumnFilter() {})
+        ANSICHTV23LANGColumn = New ModelColumn(Of Integer)("ANSICHTV23LANG", 0, New ModelColumnFilter() {})
         OPKOKYColumn = New ModelColumn(Of [String])("OPKOKY", Nothing, New ModelColumnFilter() {})
         ZEITMESSUNGPKEYColumn = New ModelColumn(Of [String])("ZEITMESSUNGPKEY", Nothing, New ModelColumnFilter() {})
-        NULLABRColumn = New ModelColumn(Of [Integer])("NULLABR", 0, New ModelColumnFilter() {})
-        ANSICHTV20LANGColumn = New ModelColumn(Of [Integer])("ANSICHTV20LANG", 0, New ModelColumnFilter() {})
+        NULLABRColumn = New ModelColumn(Of Integer)("NULLABR", 0, New ModelColumnFilter() {})
+        ANSICHTV20LANGColumn = New ModelColumn(Of Integer)("ANSICHTV20LANG", 0, New ModelColumnFilter() {})
         REDATUMColumn = New ModelColumn(Of [DateTime])("REDATUM", DateTime.MinValue, New ModelColumnFilter() {})
         RENRColumn = New ModelColumn(Of [String])("RENR", Nothing, New ModelColumnFilter() {})
         COSTINDEXColumn = New ModelColumn(Of [String])("COSTINDEX", Nothing, New ModelColumnFilter() {})
         HINTXTColumn = New ModelColumn(Of [String])("HINTXT", Nothing, New ModelColumnFilter() {})
-        ISTZEITBEZOGENColumn = New ModelColumn(Of [Integer])("ISTZEITBEZOGEN", 0, New ModelColumnFilter() {})
+        ISTZEITBEZOGENColumn = New ModelColumn(Of Integer)("ISTZEITBEZOGEN", 0, New ModelColumnFilter() {})
         ' Column order in the table follows the order in AddColumns, not the order of the
         ' assignments above.
         Call AddColumns()
@@ -130,19 +130,19 @@ Namespace BaseTypes.P6.LKOS
       ''' constructor still look up every table named there by name.
       ''' </summary>
       Protected Overridable Sub CreateChildTables()
-        Call New LKOSST01View.LKOSST01Table(Me)
-        Call New LKOSST02View.LKOSST02Table(Me)
-        Call New LKOSST03View.LKOSST03Table(Me)
-        Call New MNGIDBERView.MNGIDBERTable(Me)
-        Call New ADRSNRTable(Me)
-        Call New GEBONRTable(Me)
-        Call New GRUIDTable(Me)
-        Call New PROJECTTable(Me)
-        Call New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Call New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        Call New UZTable(Me)
-        Call New ZTRGICDTable(Me)
-        Call New _RELA_RELAView._RELA_RELATable(Me)
+        Dim child133 As New LKOSST01View.LKOSST01Table(Me)
+        Dim child134 As New LKOSST02View.LKOSST02Table(Me)
+        Dim child135 As New LKOSST03View.LKOSST03Table(Me)
+        Dim child136 As New MNGIDBERView.MNGIDBERTable(Me)
+        Dim child137 As New ADRSNRTable(Me)
+        Dim child138 As New GEBONRTable(Me)
+        Dim child139 As New GRUIDTable(Me)
+        Dim child140 As New PROJECTTable(Me)
+        Dim child141 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim child142 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim child143 As New UZTable(Me)
+        Dim child144 As New ZTRGICDTable(Me)
+        Dim child145 As New _RELA_RELAView._RELA_RELATable(Me)
       End Sub
       Public Overloads Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
         ' The view is always built on this table; parentRelation and parentRow are not used here.
@@ -369,12 +369,12 @@ Namespace BaseTypes.P6.LKOS
           End Set
         End Property
 
-        Public Property [ISMUSTERMASKE]() As [Integer]
+        Public Property [ISMUSTERMASKE]() As Integer
           Get
-            Return Me.[Get](Of [Integer])(DirectCast(_container, LKOSTable).[ISMUSTERMASKEColumn])
+            Return Me.[Get](Of Integer)(DirectCast(_container, LKOSTable).[ISMUSTERMASKEColumn])
           End Get
-          Set(ByVal value As [Integer])
-            Me.[Set](Of [Integer])(DirectCast(_container, LKOSTable).[ISMUSTERMASKEColumn], value)
+          Set(ByVal value As Integer)
+            Me.[Set](Of Integer)(DirectCast(_container, LKOSTable).[ISMUSTERMASKEColumn], value)
           End Set
         End Property
 
@@ -396,12 +396,12 @@ Namespace BaseTypes.P6.LKOS
           End Set
         End Property
 
-        Public Property [ANSICHTV23LANG]() As [Integer]
+        Public Property [ANSICHTV23LANG]() As Integer
           Get
-            Return Me.[Get](Of [Integer])(DirectCast(_container, LKOSTable).[ANSICHTV23LANGColumn])
+            Return Me.[Get](Of Integer)(DirectCast(_container, LKOSTable).[ANSICHTV23LANGColumn])
           End Get
-          Set(ByVal value As [Integer])
-            Me.[Set](Of [Integer])(DirectCast(_container, LKOSTable).[ANSICHTV23LANGColumn], value)
+          Set(ByVal value As Integer)
+            Me.[Set](Of Integer)(DirectCast(_container, LKOSTable).[ANSICHTV23LANGColumn], value)
           End Set
         End Property
 
@@ -423,21 +423,21 @@ Namespace BaseTypes.P6.LKOS
           End Set
         End Property
 
-        Public Property [NULLABR]() As [Integer]
+        Public Property [NULLABR]() As Integer
           Get
-            Return Me.[Get](Of [Integer])(DirectCast(_container, LKOSTable).[NULLABRColumn])
+            Return Me.[Get](Of Integer)(DirectCast(_container, LKOSTable).[NULLABRColumn])
           End Get
-          Set(ByVal value As [Integer])
-            Me.[Set](Of [Integer])(DirectCast(_container, LKOSTable).[NULLABRColumn], value)
+          Set(ByVal value As Integer)
+            Me.[Set](Of Integer)(DirectCast(_container, LKOSTable).[NULLABRColumn], value)
           End Set
         End Property
 
-        Public Property [ANSICHTV20LANG]() As [Integer]
+        Public Property [ANSICHTV20LANG]() As Integer
           Get
-            Return Me.[Get](Of [Integer])(DirectCast(_container, LKOSTable).[ANSICHTV20LANGColumn])
+            Return Me.[Get](Of Integer)(DirectCast(_container, LKOSTable).[ANSICHTV20LANGColumn])
           End Get
-          Set(ByVal value As [Integer])
-            Me.[Set](Of [Integer])(DirectCast(_container, LKOSTable).[ANSICHTV20LANGColumn], value)
+          Set(ByVal value As Integer)
+            Me.[Set](Of Integer)(DirectCast(_container, LKOSTable).[ANSICHTV20LANGColumn], value)
           End Set
         End Property
 
@@ -477,12 +477,12 @@ Namespace BaseTypes.P6.LKOS
           End Set
         End Property
 
-        Public Property [ISTZEITBEZOGEN]() As [Integer]
+        Public Property [ISTZEITBEZOGEN]() As Integer
           Get
-            Return Me.[Get](Of [Integer])(DirectCast(_container, LKOSTable).[ISTZEITBEZOGENColumn])
+            Return Me.[Get](Of Integer)(DirectCast(_container, LKOSTable).[ISTZEITBEZOGENColumn])
           End Get
-          Set(ByVal value As [Integer])
-            Me.[Set](Of [Integer])(DirectCast(_container, LKOSTable).[ISTZEITBEZOGENColumn], value)
+          Set(ByVal value As Integer)
+            Me.[Set](Of Integer)(DirectCast(_container, LKOSTable).[ISTZEITBEZOGENColumn], value)
           End Set
         End Property
 

@@ -490,23 +490,6 @@ Namespace BaseTypes.P6.LKOS
 
     Partial Public Class USERDATAENIDBERTable : Inherits ObroFen.Data.Specialized.ModelTable
 
-      ''' <summary>
-      ''' This table adds an ID group, with the same four companion columns as VALUE, between IDX
-      ''' and the VALUE group, for thirteen columns in all.
-      ''' </summary>
-      Public ReadOnly PKEYColumn As New ModelColumn(Of String)("PKEY") With {.IsPKey = True}
-      Public ReadOnly REFPKEYColumn As New ModelColumn(Of String)("REFPKEY")
-      Public ReadOnly IDXColumn As New ModelColumn(Of Integer)("IDX")
-      Public ReadOnly IDColumn As New ModelColumn(Of String)("ID")
-      Public ReadOnly IDFICColumn As New ModelColumn(Of String)("IDFIC")
-      Public ReadOnly IDQMODEColumn As New ModelColumn(Of String)("IDQMODE")
-      Public ReadOnly IDINFOCONDPARAMColumn As New ModelColumn(Of String)("IDINFOCONDPARAM")
-      Public ReadOnly IDDBColumn As New ModelColumn(Of String)("IDDB")
-      Public ReadOnly VALUEColumn As New ModelColumn(Of String)("VALUE")
-      Public ReadOnly VALUEFICColumn As New ModelColumn(Of String)("VALUEFIC")
-      Public ReadOnly VALUEQMODEColumn As New ModelColumn(Of String)("VALUEQMODE")
-      Public ReadOnly VALUEINFOCONDPARAMColumn As New ModelColumn(Of String)("VALUEINFOCONDPARAM")
-      Public ReadOnly VALUEDBColumn As New ModelColumn(Of String)("VALUEDB")
 
       ''' <summary>
       ''' This form names the table USERDATAENIDBER without a parent. It calls AddColumns before

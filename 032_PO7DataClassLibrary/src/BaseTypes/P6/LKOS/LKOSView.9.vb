@@ -7,7 +7,7 @@ Imports System.ComponentModel
 Namespace BaseTypes.P6.LKOS
 
   Partial Public Class LKOSView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
 
 #Region "RowViewDeclaration"

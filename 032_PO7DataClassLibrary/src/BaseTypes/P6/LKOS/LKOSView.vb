@@ -9,7 +9,7 @@ Namespace BaseTypes.P6.LKOS
     ''' Represents a view on basetype LKOS.
     ''' </summary>
     Partial Public Class LKOSView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Columns"
 

@@ -605,19 +605,6 @@ Partial Public Class MAGEView
     Partial Public Class AMTQUIUIDTable
         Inherits ObroFen.Data.Specialized.ModelTable
 
-        ''' <summary>
-        ''' This has the same columns as AMTIDTable plus VALUE1, the extra column that the AMTQUIUID
-        ''' setter clears.
-        ''' </summary>
-        Public ReadOnly PKEYColumn As New Generic.ModelColumn(Of String)("PKEY", Nothing) With {.IsPKey = True}
-        Public ReadOnly REFPKEYColumn As New Generic.ModelColumn(Of String)("REFPKEY", Nothing)
-        Public ReadOnly IDXColumn As New Generic.ModelColumn(Of Integer)("IDX", Nothing)
-        Public ReadOnly VALUEColumn As New Generic.ModelColumn(Of String)("VALUE", Nothing)
-        Public ReadOnly VALUEFICColumn As New Generic.ModelColumn(Of String)("VALUEFIC", Nothing)
-        Public ReadOnly VALUEQMODEColumn As New Generic.ModelColumn(Of String)("VALUEQMODE", Nothing)
-        Public ReadOnly VALUEINFOCONDPARAMColumn As New Generic.ModelColumn(Of String)("VALUEINFOCONDPARAM", Nothing)
-        Public ReadOnly VALUEDBColumn As New Generic.ModelColumn(Of String)("VALUEDB", Nothing)
-        Public ReadOnly VALUE1Column As New Generic.ModelColumn(Of String)("VALUE1", Nothing)
 
         ''' <summary>
         ''' This constructor has no parent table and matches the one AMTIDTable.Clone uses.

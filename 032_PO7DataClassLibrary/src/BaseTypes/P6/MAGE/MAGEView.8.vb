@@ -9,7 +9,7 @@ Imports PO7DataClassLibrary.Calculations
 Namespace BaseTypes.P6.MAGE
 
     Partial Public Class MAGEView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class MAGERowView
             Inherits ModelRowView

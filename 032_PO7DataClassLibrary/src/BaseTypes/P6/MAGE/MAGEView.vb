@@ -10,7 +10,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.P6.MAGE
 
     Partial Public Class MAGEView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Fields..."
         ''' <summary>

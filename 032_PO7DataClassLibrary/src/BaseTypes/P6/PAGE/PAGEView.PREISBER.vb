@@ -699,7 +699,7 @@ Namespace BaseTypes.P6.PAGE
       ''' The VALUE column is displayed as PREISBER_DESC, matching PREIS_DESC on the table row.
       ''' VALUEDB further down is displayed under the bare name PREISBER.
       ''' </summary>
-      <ComponentModel.DisplayName("PREISBER_DESC")>
+      <Global.System.ComponentModel.DisplayName("PREISBER_DESC")>
       Public Property PREISBER_VALUE As String
         Get
           Return Me.Get(CType(_container, BV_PREISBERView).PREISBER_VALUEColumn)
@@ -708,7 +708,7 @@ Namespace BaseTypes.P6.PAGE
           Me.Set(CType(_container, BV_PREISBERView).PREISBER_VALUEColumn, value)
         End Set
       End Property
-      <ComponentModel.DisplayName("PREISBER_VALUEFIC")>
+      <Global.System.ComponentModel.DisplayName("PREISBER_VALUEFIC")>
       Public Property PREISBER_VALUEFIC As String
         Get
           Return Me.Get(CType(_container, BV_PREISBERView).PREISBER_VALUEFICColumn)
@@ -717,7 +717,7 @@ Namespace BaseTypes.P6.PAGE
           Me.Set(CType(_container, BV_PREISBERView).PREISBER_VALUEFICColumn, value)
         End Set
       End Property
-      <ComponentModel.DisplayName("PREISBER_VALUEQMODE")>
+      <Global.System.ComponentModel.DisplayName("PREISBER_VALUEQMODE")>
       Public Property PREISBER_VALUEQMODE As String
         Get
           Return Me.Get(CType(_container, BV_PREISBERView).PREISBER_VALUEQMODEColumn)
@@ -726,7 +726,7 @@ Namespace BaseTypes.P6.PAGE
           Me.Set(CType(_container, BV_PREISBERView).PREISBER_VALUEQMODEColumn, value)
         End Set
       End Property
-      <ComponentModel.DisplayName("PREISBER_VALUEINFOCONDPARAM")>
+      <Global.System.ComponentModel.DisplayName("PREISBER_VALUEINFOCONDPARAM")>
       Public Property PREISBER_VALUEINFOCONDPARAM As String
         Get
           Return Me.Get(CType(_container, BV_PREISBERView).PREISBER_VALUEINFOCONDPARAMColumn)
@@ -735,7 +735,7 @@ Namespace BaseTypes.P6.PAGE
           Me.Set(CType(_container, BV_PREISBERView).PREISBER_VALUEINFOCONDPARAMColumn, value)
         End Set
       End Property
-      <ComponentModel.DisplayName("PREISBER")>
+      <Global.System.ComponentModel.DisplayName("PREISBER")>
       Public Property PREISBER_VALUEDB As String
         Get
           Return Me.Get(CType(_container, BV_PREISBERView).PREISBER_VALUEDBColumn)
@@ -745,7 +745,7 @@ Namespace BaseTypes.P6.PAGE
         End Set
       End Property
 
-      <ComponentModel.DisplayName("TAXANLASSBER_DESC")>
+      <Global.System.ComponentModel.DisplayName("TAXANLASSBER_DESC")>
       Public Property TAXANLASSBER_VALUE As String
         Get
           Return Me.Get(CType(_container, BV_PREISBERView).TAXANLASSBER_VALUEColumn)
@@ -754,7 +754,7 @@ Namespace BaseTypes.P6.PAGE
           Me.Set(CType(_container, BV_PREISBERView).TAXANLASSBER_VALUEColumn, value)
         End Set
       End Property
-      <ComponentModel.DisplayName("TAXANLASSBER_VALUEFIC")>
+      <Global.System.ComponentModel.DisplayName("TAXANLASSBER_VALUEFIC")>
       Public Property TAXANLASSBER_VALUEFIC As String
         Get
           Return Me.Get(CType(_container, BV_PREISBERView).TAXANLASSBER_VALUEFICColumn)
@@ -763,7 +763,7 @@ Namespace BaseTypes.P6.PAGE
           Me.Set(CType(_container, BV_PREISBERView).TAXANLASSBER_VALUEFICColumn, value)
         End Set
       End Property
-      <ComponentModel.DisplayName("TAXANLASSBER_VALUEQMODE")>
+      <Global.System.ComponentModel.DisplayName("TAXANLASSBER_VALUEQMODE")>
       Public Property TAXANLASSBER_VALUEQMODE As String
         Get
           Return Me.Get(CType(_container, BV_PREISBERView).TAXANLASSBER_VALUEQMODEColumn)
@@ -772,7 +772,7 @@ Namespace BaseTypes.P6.PAGE
           Me.Set(CType(_container, BV_PREISBERView).TAXANLASSBER_VALUEQMODEColumn, value)
         End Set
       End Property
-      <ComponentModel.DisplayName("TAXANLASSBER_VALUEINFOCONDPARAM")>
+      <Global.System.ComponentModel.DisplayName("TAXANLASSBER_VALUEINFOCONDPARAM")>
       Public Property TAXANLASSBER_VALUEINFOCONDPARAM As String
         Get
           Return Me.Get(CType(_container, BV_PREISBERView).TAXANLASSBER_VALUEINFOCONDPARAMColumn)
@@ -781,7 +781,7 @@ Namespace BaseTypes.P6.PAGE
           Me.Set(CType(_container, BV_PREISBERView).TAXANLASSBER_VALUEINFOCONDPARAMColumn, value)
         End Set
       End Property
-      <ComponentModel.DisplayName("TAXANLASSBER")>
+      <Global.System.ComponentModel.DisplayName("TAXANLASSBER")>
       Public Property TAXANLASSBER_VALUEDB As String
         Get
           Return Me.Get(CType(_container, BV_PREISBERView).TAXANLASSBER_VALUEDBColumn)

@@ -193,7 +193,7 @@ Namespace BaseTypes.P6.PAGE
 		''' <summary>
 		''' The WSL table is hooked too, because five view columns come from it.
 		''' </summary>
-		Protected Overrides Sub AddLoadedHandler([loadable] As Interfaces.ILoadable)
+		Protected Overrides Sub AddLoadedHandler([loadable] As Global.ObroFen.Interfaces.ILoadable)
 			MyBase.AddLoadedHandler([loadable])
 			AddLoadedHandler(Me, Me.Tables("WSL"))
 		End Sub

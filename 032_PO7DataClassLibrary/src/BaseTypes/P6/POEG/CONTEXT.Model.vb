@@ -281,7 +281,7 @@ Namespace BaseTypes.P6.POEG
       ''' <summary>
       ''' The caption shown for this property is CONTEXT_DESC, not its own name.
       ''' </summary>
-      <ComponentModel.DisplayName("CONTEXT_DESC")>
+      <Global.System.ComponentModel.DisplayName("CONTEXT_DESC")>
       Public Property CONTEXT_VALUE As String
         Get
           ' The container is cast to CONTEXTView, so this row view only works inside a
@@ -292,7 +292,7 @@ Namespace BaseTypes.P6.POEG
           [Set](Of String)(CType(_container, CONTEXTView).CONTEXT_VALUEColumn, value)
         End Set
       End Property
-      <ComponentModel.DisplayName("VALUEFIC")>
+      <Global.System.ComponentModel.DisplayName("VALUEFIC")>
       Public Property CONTEXT_VALUEFIC As String
         Get
           Return [Get](Of String)(CType(_container, CONTEXTView).CONTEXT_VALUEFICColumn)
@@ -301,7 +301,7 @@ Namespace BaseTypes.P6.POEG
           [Set](Of String)(CType(_container, CONTEXTView).CONTEXT_VALUEFICColumn, value)
         End Set
       End Property
-      <ComponentModel.DisplayName("VALUEQMODE")>
+      <Global.System.ComponentModel.DisplayName("VALUEQMODE")>
       Public Property CONTEXT_VALUEQMODE As String
         Get
           Return [Get](Of String)(CType(_container, CONTEXTView).CONTEXT_VALUEQMODEColumn)
@@ -310,7 +310,7 @@ Namespace BaseTypes.P6.POEG
           [Set](Of String)(CType(_container, CONTEXTView).CONTEXT_VALUEQMODEColumn, value)
         End Set
       End Property
-      <ComponentModel.DisplayName("VALUEINFOCONDPARAM")>
+      <Global.System.ComponentModel.DisplayName("VALUEINFOCONDPARAM")>
       Public Property CONTEXT_VALUEINFOCONDPARAM As String
         Get
           Return [Get](Of String)(CType(_container, CONTEXTView).CONTEXT_VALUEINFOCONDPARAMColumn)
@@ -322,7 +322,7 @@ Namespace BaseTypes.P6.POEG
       ''' <summary>
       ''' The caption for VALUEDB is simply CONTEXT.
       ''' </summary>
-      <ComponentModel.DisplayName("CONTEXT")>
+      <Global.System.ComponentModel.DisplayName("CONTEXT")>
       Public Property CONTEXT_VALUEDB As String
         Get
           Return [Get](Of String)(CType(_container, CONTEXTView).CONTEXT_VALUEDBColumn)

@@ -341,10 +341,10 @@ Namespace BaseTypes.P6.PRDK
                 ' found later only by its name: "UZBER", "PROZBER", "UZBENBEGINNBER" or
                 ' "UZBENENDEBER". CreateColumns, the relations and the *_Row properties all use
                 ' these names.
-                Call New UZBERTable(Me)
-                Call New PROZBERTable(Me)
-                Call New UZBENBEGINNBERTable(Me)
-                Call New UZBENENDEBERTable(Me)
+                Dim child344 As New UZBERTable(Me)
+                Dim child345 As New PROZBERTable(Me)
+                Dim child346 As New UZBENBEGINNBERTable(Me)
+                Dim child347 As New UZBENENDEBERTable(Me)
             End Sub
 
 

@@ -10,7 +10,7 @@ Imports PO7DataClassLibrary.BaseTypes.Interfaces.TransactionHandling
 
 Namespace BaseTypes.P6.RENNETO
 Partial Public Class RENNETOView
-	Inherits ModelView
+	Inherits ObroFen.Data.Specialized.ModelView
 
 	Partial Public Class RENNETORowView
 		Inherits ModelRowView

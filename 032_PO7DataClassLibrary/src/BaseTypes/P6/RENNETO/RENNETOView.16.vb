@@ -4,7 +4,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.RENNETO
 Partial Public Class RENNETOView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Rows"
 

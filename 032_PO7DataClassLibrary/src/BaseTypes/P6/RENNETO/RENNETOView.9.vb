@@ -9,18 +9,6 @@ Namespace BaseTypes.P6.RENNETO
         Partial Public Class EWSLTable
             Inherits ObroFen.Data.Specialized.ModelTable
 
-            Public ReadOnly PKEYColumn As New ModelColumn(Of String)("PKEY", Nothing) With {.IsPKey = True}   'Zeiger nach oben
-            Public ReadOnly REFPKEYColumn As New ModelColumn(Of String)("REFPKEY", Nothing)
-            ''' <summary>
-            ''' IDX is the only Integer column. Its declared default is 0, while every string column
-            ''' here defaults to Nothing.
-            ''' </summary>
-            Public ReadOnly IDXColumn As New ModelColumn(Of Integer)("IDX", 0)
-            Public ReadOnly VALUEColumn As New ModelColumn(Of String)("VALUE", Nothing)   'zB 00000
-            Public ReadOnly VALUEFICColumn As New ModelColumn(Of String)("VALUEFIC", Nothing) 'zB 00000-i
-            Public ReadOnly VALUEQMODEColumn As New ModelColumn(Of String)("VALUEQMODE", Nothing) 'Modus DVx
-            Public ReadOnly VALUEINFOCONDPARAMColumn As New ModelColumn(Of String)("VALUEINFOCONDPARAM", Nothing) 'Detailinfo
-            Public ReadOnly VALUEDBColumn As New ModelColumn(Of String)("VALUEDB", Nothing) 'Datenbit Position
             ''' <summary>
             ''' VB runs MyBase.New first, then the field initializers above, then the rest of this
             ''' body. The columns therefore exist by the time AddColumns adds them. Code reached

@@ -11,7 +11,7 @@ Namespace BaseTypes.P6.RENNETO
 	''' RENNETO-Status etc. bei der HPs
 	''' </remarks> 
 	Partial Public Class RENNETOView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         ''' <summary>
         ''' Column fields of the RENNETO record itself, one per data column, and the two type arguments

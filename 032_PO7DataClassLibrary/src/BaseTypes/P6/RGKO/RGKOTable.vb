@@ -6,7 +6,7 @@ Imports ObroFen.DataProviders
 
 Namespace BaseTypes.P6.RGKO
 Partial Public Class RGKOView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     Partial Public Class RGKOTable
         Inherits ObroFen.Data.Specialized.ModelTable
@@ -300,17 +300,6 @@ Partial Public Class RGKOView
                 End Set
             End Property
 
-            ''' <summary>
-            ''' Read-only and never creates rows; returns Nothing when fewer than skipRows + 1 rows
-            ''' carry this id.
-            ''' </summary>
-            Public ReadOnly Property VARFLDEl(id As String, Optional skipRows As Integer = 0) As String
-                Get
-                    Dim row = Me.VARFLDIDBER_Row(id, False, skipRows)
-                    If Not row Is Nothing Then Return row.VALUEDB
-                    Return Nothing
-                End Get
-            End Property
 
 #End Region
 

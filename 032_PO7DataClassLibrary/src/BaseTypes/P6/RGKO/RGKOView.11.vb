@@ -5,7 +5,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.RGKO
 	Partial Public Class RGKOView
-		Inherits ModelView
+		Inherits ObroFen.Data.Specialized.ModelView
 
 		Partial Public Class SPRSLTable
 			Inherits ObroFen.Data.Specialized.ModelTable

@@ -505,7 +505,7 @@ Namespace BaseTypes.P6.RGKO
             ''' compiles but throws InvalidCastException at run time. DisplayName drops the RGKO_
             ''' prefix, so grids and property editors show the bare field name.
             ''' </summary>
-            <ComponentModel.DisplayName("ADRSSZ")>
+            <Global.System.ComponentModel.DisplayName("ADRSSZ")>
             Public Property RGKO_ADRSSZ As String
                 Get
                     Return [Get](DirectCast(DirectCast(_container, RGKOView).RGKO_ADRSSZColumn, ModelColumn(Of String)))
@@ -519,7 +519,7 @@ Namespace BaseTypes.P6.RGKO
             ''' ANTEIL is held as Decimal, so arithmetic with the Double rate properties follows the
             ''' conversion rule noted at EXTRGFAKTNACHEURO.
             ''' </summary>
-            <ComponentModel.DisplayName("ANTEIL")>
+            <Global.System.ComponentModel.DisplayName("ANTEIL")>
             Public Property RGKO_ANTEIL As Decimal
                 Get
                     Return [Get](DirectCast(DirectCast(_container, RGKOView).RGKO_ANTEILColumn, ModelColumn(Of Decimal)))
@@ -529,7 +529,7 @@ Namespace BaseTypes.P6.RGKO
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("BEZDATSEG")>
+            <Global.System.ComponentModel.DisplayName("BEZDATSEG")>
             Public Property RGKO_BEZDATSEG As String
                 Get
                     Return [Get](DirectCast(DirectCast(_container, RGKOView).RGKO_BEZDATSEGColumn, ModelColumn(Of String)))
@@ -544,7 +544,7 @@ Namespace BaseTypes.P6.RGKO
             ''' to it in VB stores DateTime.MinValue. The same holds for the DATUMÄN and DATUMZU
             ''' properties below.
             ''' </summary>
-            <ComponentModel.DisplayName("BUPER")>
+            <Global.System.ComponentModel.DisplayName("BUPER")>
             Public Property RGKO_BUPER As DateTime
                 Get
                     Return [Get](DirectCast(DirectCast(_container, RGKOView).RGKO_BUPERColumn, ModelColumn(Of DateTime)))
@@ -558,7 +558,7 @@ Namespace BaseTypes.P6.RGKO
             ''' The three DATUMÄN properties share one pattern. Changing the type of one column
             ''' means changing its property type and both casts together.
             ''' </summary>
-            <ComponentModel.DisplayName("DATUMÄN1")>
+            <Global.System.ComponentModel.DisplayName("DATUMÄN1")>
             Public Property RGKO_DATUMÄN1 As DateTime
                 Get
                     Return [Get](DirectCast(DirectCast(_container, RGKOView).RGKO_DATUMÄN1Column, ModelColumn(Of DateTime)))
@@ -568,7 +568,7 @@ Namespace BaseTypes.P6.RGKO
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("DATUMÄN2")>
+            <Global.System.ComponentModel.DisplayName("DATUMÄN2")>
             Public Property RGKO_DATUMÄN2 As DateTime
                 Get
                     Return [Get](DirectCast(DirectCast(_container, RGKOView).RGKO_DATUMÄN2Column, ModelColumn(Of DateTime)))
@@ -578,7 +578,7 @@ Namespace BaseTypes.P6.RGKO
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("DATUMÄN3")>
+            <Global.System.ComponentModel.DisplayName("DATUMÄN3")>
             Public Property RGKO_DATUMÄN3 As DateTime
                 Get
                     Return [Get](DirectCast(DirectCast(_container, RGKOView).RGKO_DATUMÄN3Column, ModelColumn(Of DateTime)))
@@ -588,7 +588,7 @@ Namespace BaseTypes.P6.RGKO
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("DATUMZU")>
+            <Global.System.ComponentModel.DisplayName("DATUMZU")>
             Public Property RGKO_DATUMZU As DateTime
                 Get
                     Return [Get](DirectCast(DirectCast(_container, RGKOView).RGKO_DATUMZUColumn, ModelColumn(Of DateTime)))
@@ -602,7 +602,7 @@ Namespace BaseTypes.P6.RGKO
             ''' EXTRGBETRAG is Decimal. Results computed with the Double factors and rates must be
             ''' converted with CDec before they are assigned here.
             ''' </summary>
-            <ComponentModel.DisplayName("EXTRGBETRAG")>
+            <Global.System.ComponentModel.DisplayName("EXTRGBETRAG")>
             Public Property RGKO_EXTRGBETRAG As Decimal
                 Get
                     Return [Get](DirectCast(DirectCast(_container, RGKOView).RGKO_EXTRGBETRAGColumn, ModelColumn(Of Decimal)))
@@ -618,7 +618,7 @@ Namespace BaseTypes.P6.RGKO
             ''' That result needs CDec before it can be stored back into a Decimal property; for
             ''' example, CDec(RGKO_EXTRGBETRAG * RGKO_EXTRGFAKTNACHEURO).
             ''' </summary>
-            <ComponentModel.DisplayName("EXTRGFAKTNACHEURO")>
+            <Global.System.ComponentModel.DisplayName("EXTRGFAKTNACHEURO")>
             Public Property RGKO_EXTRGFAKTNACHEURO As Double
                 Get
                     Return [Get](DirectCast(DirectCast(_container, RGKOView).RGKO_EXTRGFAKTNACHEUROColumn, ModelColumn(Of Double)))
@@ -628,7 +628,7 @@ Namespace BaseTypes.P6.RGKO
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("EXTRGFAKTVONEURO")>
+            <Global.System.ComponentModel.DisplayName("EXTRGFAKTVONEURO")>
             Public Property RGKO_EXTRGFAKTVONEURO As Double
                 Get
                     Return [Get](DirectCast(DirectCast(_container, RGKOView).RGKO_EXTRGFAKTVONEUROColumn, ModelColumn(Of Double)))
@@ -638,7 +638,7 @@ Namespace BaseTypes.P6.RGKO
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("EXTRGKURSNACHEURO")>
+            <Global.System.ComponentModel.DisplayName("EXTRGKURSNACHEURO")>
             Public Property RGKO_EXTRGKURSNACHEURO As Double
                 Get
                     Return [Get](DirectCast(DirectCast(_container, RGKOView).RGKO_EXTRGKURSNACHEUROColumn, ModelColumn(Of Double)))
@@ -648,7 +648,7 @@ Namespace BaseTypes.P6.RGKO
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("EXTRGKURSVONEURO")>
+            <Global.System.ComponentModel.DisplayName("EXTRGKURSVONEURO")>
             Public Property RGKO_EXTRGKURSVONEURO As Double
                 Get
                     Return [Get](DirectCast(DirectCast(_container, RGKOView).RGKO_EXTRGKURSVONEUROColumn, ModelColumn(Of Double)))
@@ -662,7 +662,7 @@ Namespace BaseTypes.P6.RGKO
             ''' EXTRGWÄHRSL is a String. The casts in its accessors must keep ModelColumn(Of String)
             ''' as long as the property type stays String.
             ''' </summary>
-            <ComponentModel.DisplayName("EXTRGWÄHRSL")>
+            <Global.System.ComponentModel.DisplayName("EXTRGWÄHRSL")>
             Public Property RGKO_EXTRGWÄHRSL As String
                 Get
                     Return [Get](DirectCast(DirectCast(_container, RGKOView).RGKO_EXTRGWÄHRSLColumn, ModelColumn(Of String)))
@@ -676,7 +676,7 @@ Namespace BaseTypes.P6.RGKO
             ''' FAKTNR is held as a String, so comparisons and sorting on it are textual; "10"
             ''' orders before "9".
             ''' </summary>
-            <ComponentModel.DisplayName("FAKTNR")>
+            <Global.System.ComponentModel.DisplayName("FAKTNR")>
             Public Property RGKO_FAKTNR As String
                 Get
                     Return [Get](DirectCast(DirectCast(_container, RGKOView).RGKO_FAKTNRColumn, ModelColumn(Of String)))
@@ -690,7 +690,7 @@ Namespace BaseTypes.P6.RGKO
             ''' GUTGESCHRIEBEN and the IST properties below are Integer. Tests on them compare
             ''' numbers, not Boolean values.
             ''' </summary>
-            <ComponentModel.DisplayName("GUTGESCHRIEBEN")>
+            <Global.System.ComponentModel.DisplayName("GUTGESCHRIEBEN")>
             Public Property RGKO_GUTGESCHRIEBEN As Integer
                 Get
                     Return [Get](DirectCast(DirectCast(_container, RGKOView).RGKO_GUTGESCHRIEBENColumn, ModelColumn(Of Integer)))
@@ -700,7 +700,7 @@ Namespace BaseTypes.P6.RGKO
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("ISTKNDCDRG")>
+            <Global.System.ComponentModel.DisplayName("ISTKNDCDRG")>
             Public Property RGKO_ISTKNDCDRG As Integer
                 Get
                     Return [Get](DirectCast(DirectCast(_container, RGKOView).RGKO_ISTKNDCDRGColumn, ModelColumn(Of Integer)))
@@ -710,7 +710,7 @@ Namespace BaseTypes.P6.RGKO
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("ISTTAX")>
+            <Global.System.ComponentModel.DisplayName("ISTTAX")>
             Public Property RGKO_ISTTAX As Integer
                 Get
                     Return [Get](DirectCast(DirectCast(_container, RGKOView).RGKO_ISTTAXColumn, ModelColumn(Of Integer)))
@@ -720,7 +720,7 @@ Namespace BaseTypes.P6.RGKO
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("ISTUEBW")>
+            <Global.System.ComponentModel.DisplayName("ISTUEBW")>
             Public Property RGKO_ISTUEBW As Integer
                 Get
                     Return [Get](DirectCast(DirectCast(_container, RGKOView).RGKO_ISTUEBWColumn, ModelColumn(Of Integer)))

@@ -14,7 +14,7 @@ Imports PO7DataClassLibrary.Enums.PO7GlobalEnums
 
 Namespace BaseTypes.P6.RGKO
   Partial Public Class RGKOView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     Partial Public Class RGKORowView
       Inherits ModelRowView

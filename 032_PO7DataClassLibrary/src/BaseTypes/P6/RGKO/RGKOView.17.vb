@@ -10,7 +10,7 @@ Namespace BaseTypes.P6.RGKO
     ''' <summary>Model view class for the [RGKO] table. </summary>
     '''-------------------------------------------------------------------------------------------------
     Partial Public Class RGKOView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         '''-------------------------------------------------------------------------------------------------
         ''' <summary>Model row view class for the [RGKO] table. </summary>

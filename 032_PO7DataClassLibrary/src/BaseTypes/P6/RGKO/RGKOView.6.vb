@@ -6,7 +6,7 @@ Imports ObroFen.DataProviders
 
 Namespace BaseTypes.P6.RGKO
 Partial Public Class RGKOView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     Partial Public Class RGKOTable
         Inherits ObroFen.Data.Specialized.ModelTable

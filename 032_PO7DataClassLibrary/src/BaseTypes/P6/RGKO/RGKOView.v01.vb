@@ -7,12 +7,18 @@ Namespace BaseTypes.P6.RGKO
                 Inherits ObroFen.Data.ModelRow
 
                 ''' <summary>
-                ''' Write-only overload with no getter. The id, the True flag and skipRows go
+                ''' Setting passes the id, the True flag and skipRows
                 ''' unchanged to VARFLDIDBER_Row. VALUEDB is then written without comparing it to
                 ''' the old value, unlike the coded field setters below, and VALUE is left as it
                 ''' was.
                 ''' </summary>
-                Public WriteOnly Property VARFLDEl(ByVal id As String, Optional ByVal skipRows As Integer = 0) As String
+                Public Property VARFLDEl(ByVal id As String, Optional ByVal skipRows As Integer = 0) As String
+                    Get
+                        ' Reading never creates rows; Nothing when fewer than skipRows + 1 rows carry this id.
+                        Dim row = Me.VARFLDIDBER_Row(id, False, skipRows)
+                        If Not row Is Nothing Then Return row.VALUEDB
+                        Return Nothing
+                    End Get
                     Set(ByVal value As String)
                         Me.VARFLDIDBER_Row(id, True, skipRows).VALUEDB = value
 

@@ -7,7 +7,7 @@ Imports ObroFen.Interfaces
 Namespace BaseTypes.P6.RGPO
 
     Partial Public Class RGPOST02View
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "  CreateColumns  "
 

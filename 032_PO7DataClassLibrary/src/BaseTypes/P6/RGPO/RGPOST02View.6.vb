@@ -4,7 +4,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.RGPO
 Partial Public Class RGPOST02View
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     Partial Public Class KNDAKTIVCDTable
         Inherits ObroFen.Data.Specialized.ModelTable

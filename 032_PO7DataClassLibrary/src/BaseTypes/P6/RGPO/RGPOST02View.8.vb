@@ -9,7 +9,7 @@ Imports ObroFen.ComponentModel
 
 Namespace BaseTypes.P6.RGPO
 Partial Public Class RGPOST02View
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     Partial Public Class RGPOST02RowView
         Inherits ModelRowView

@@ -7,7 +7,7 @@ Imports PO7DataClassLibrary.Utils
 Namespace BaseTypes.P6.RGPO
   
   Partial Public Class RGPOST02View
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     #Region "Columns"
     Protected _RGPOST02_FAKTORColumn As ModelColumn(Of Decimal, Decimal)

@@ -5,7 +5,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.RGPO
 Partial Public Class RGPOView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     ''' <summary>
     ''' Key-value table whose rows link an entry to a MAGE__MAGE master record.

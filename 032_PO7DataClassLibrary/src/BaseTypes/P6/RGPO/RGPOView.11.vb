@@ -9,7 +9,7 @@ Imports PatConstants
 
 Namespace BaseTypes.P6.RGPO
     Partial Public Class RGPOView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class MAGE__MAGETable
             Inherits ObroFen.Data.Specialized.ModelTable

@@ -6,7 +6,7 @@ Imports ObroFen.Data.Generic
 Namespace BaseTypes.P6.RGPO
 
     Partial Public Class RGPOView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class USERDATZUIDBERTable
             Inherits ObroFen.Data.Specialized.ModelTable

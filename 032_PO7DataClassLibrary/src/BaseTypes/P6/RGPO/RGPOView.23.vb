@@ -5,7 +5,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.RGPO
     Partial Public Class RGPOView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class RGKO__VARFLDIDBERTable
             Inherits ObroFen.Data.Specialized.ModelTable

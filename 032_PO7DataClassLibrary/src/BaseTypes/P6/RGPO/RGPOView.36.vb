@@ -12,7 +12,7 @@ Imports System.ComponentModel
 Namespace BaseTypes.P6.RGPO
 
     Partial Public Class RGPOView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class RGPORowView
             Inherits ModelRowView

@@ -862,7 +862,7 @@ Namespace BaseTypes.P6.RTYP
       ''' name and VALUEDB under the bare table name, just as GEBONR returns VALUEDB and GEBONR_DESC
       ''' returns VALUE.
       ''' </summary>
-      <ComponentModel.DisplayName("GEBONRBER_DESC")>
+      <Global.System.ComponentModel.DisplayName("GEBONRBER_DESC")>
       Public Property GEBONRBER_VALUE() As String
         Get
           ' The cast assumes this row view belongs to a BV_GEBONRBERView. The protected field is
@@ -874,7 +874,7 @@ Namespace BaseTypes.P6.RTYP
         End Set
       End Property
 
-      <ComponentModel.DisplayName("GEBONRBER_VALUEFIC")>
+      <Global.System.ComponentModel.DisplayName("GEBONRBER_VALUEFIC")>
       Public Property GEBONRBER_VALUEFIC() As String
         Get
           Return Me.Get(Of String)(DirectCast(_container, BV_GEBONRBERView)._GEBONRBER_VALUEFICColumn)
@@ -884,7 +884,7 @@ Namespace BaseTypes.P6.RTYP
         End Set
       End Property
 
-      <ComponentModel.DisplayName("GEBONRBER_VALUEQMODE")>
+      <Global.System.ComponentModel.DisplayName("GEBONRBER_VALUEQMODE")>
       Public Property GEBONRBER_VALUEQMODE() As String
         Get
           Return Me.Get(Of String)(DirectCast(_container, BV_GEBONRBERView)._GEBONRBER_VALUEQMODEColumn)
@@ -894,7 +894,7 @@ Namespace BaseTypes.P6.RTYP
         End Set
       End Property
 
-      <ComponentModel.DisplayName("GEBONRBER_VALUEINFOCONDPARAM")>
+      <Global.System.ComponentModel.DisplayName("GEBONRBER_VALUEINFOCONDPARAM")>
       Public Property GEBONRBER_VALUEINFOCONDPARAM() As String
         Get
           Return Me.Get(Of String)(DirectCast(_container, BV_GEBONRBERView)._GEBONRBER_VALUEINFOCONDPARAMColumn)
@@ -904,7 +904,7 @@ Namespace BaseTypes.P6.RTYP
         End Set
       End Property
 
-      <ComponentModel.DisplayName("GEBONRBER")>
+      <Global.System.ComponentModel.DisplayName("GEBONRBER")>
       Public Property GEBONRBER_VALUEDB() As String
         Get
           Return Me.Get(Of String)(DirectCast(_container, BV_GEBONRBERView)._GEBONRBER_VALUEDBColumn)
@@ -914,7 +914,7 @@ Namespace BaseTypes.P6.RTYP
         End Set
       End Property
 
-      <ComponentModel.DisplayName("GRUIDBER_DESC")>
+      <Global.System.ComponentModel.DisplayName("GRUIDBER_DESC")>
       Public Property GRUIDBER_VALUE() As String
         Get
           Return Me.Get(Of String)(DirectCast(_container, BV_GEBONRBERView)._GRUIDBER_VALUEColumn)
@@ -924,7 +924,7 @@ Namespace BaseTypes.P6.RTYP
         End Set
       End Property
 
-      <ComponentModel.DisplayName("GRUIDBER_VALUEFIC")>
+      <Global.System.ComponentModel.DisplayName("GRUIDBER_VALUEFIC")>
       Public Property GRUIDBER_VALUEFIC() As String
         Get
           Return Me.Get(Of String)(DirectCast(_container, BV_GEBONRBERView)._GRUIDBER_VALUEFICColumn)
@@ -934,7 +934,7 @@ Namespace BaseTypes.P6.RTYP
         End Set
       End Property
 
-      <ComponentModel.DisplayName("GRUIDBER_VALUEQMODE")>
+      <Global.System.ComponentModel.DisplayName("GRUIDBER_VALUEQMODE")>
       Public Property GRUIDBER_VALUEQMODE() As String
         Get
           Return Me.Get(Of String)(DirectCast(_container, BV_GEBONRBERView)._GRUIDBER_VALUEQMODEColumn)
@@ -944,7 +944,7 @@ Namespace BaseTypes.P6.RTYP
         End Set
       End Property
 
-      <ComponentModel.DisplayName("GRUIDBER_VALUEINFOCONDPARAM")>
+      <Global.System.ComponentModel.DisplayName("GRUIDBER_VALUEINFOCONDPARAM")>
       Public Property GRUIDBER_VALUEINFOCONDPARAM() As String
         Get
           Return Me.Get(Of String)(DirectCast(_container, BV_GEBONRBERView)._GRUIDBER_VALUEINFOCONDPARAMColumn)
@@ -954,7 +954,7 @@ Namespace BaseTypes.P6.RTYP
         End Set
       End Property
 
-      <ComponentModel.DisplayName("GRUIDBER")>
+      <Global.System.ComponentModel.DisplayName("GRUIDBER")>
       Public Property GRUIDBER_VALUEDB() As String
         Get
           Return Me.Get(Of String)(DirectCast(_container, BV_GEBONRBERView)._GRUIDBER_VALUEDBColumn)

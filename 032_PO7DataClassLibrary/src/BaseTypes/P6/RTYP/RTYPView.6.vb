@@ -8,7 +8,7 @@ Imports System.ComponentModel
 
 Namespace BaseTypes.P6.RTYP
     Partial Public Class RTYPView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         'vvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvvv'Table 'RTYP'
 

@@ -8,7 +8,7 @@ Imports Lib04.ExternalCollections.ExternalDataTypes.ExternalFieldValues
 
 Namespace BaseTypes.P6.RTYP
     Partial Public Class RTYPView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Property bound column accessors"
         Partial Public Class RTYPRowView

@@ -12,7 +12,7 @@ Namespace BaseTypes.P6.RTYP
     ''' </summary>
     ''' <remarks></remarks>
     Partial Public Class RTYPView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Columns"
 

@@ -5,7 +5,7 @@ Imports ObroFen.Collections
 
 Namespace BaseTypes.P6.RTYP
 Partial Public Class RTYPView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Members of type ModelColumn"
 

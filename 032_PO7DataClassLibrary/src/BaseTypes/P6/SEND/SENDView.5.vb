@@ -4,7 +4,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.SEND
     Partial Public Class SENDView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class PARENTTable
             Inherits ObroFen.Data.Specialized.ModelTable

@@ -11,7 +11,7 @@ Imports PatConstants
 Imports PatConstants.Helper
 Namespace BaseTypes.P6.SKTO
   Partial Public Class SKTOView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     Partial Public Class WÄHRBEZTable
       Inherits ObroFen.Data.Specialized.ModelTable

@@ -6,7 +6,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.P6.SKTO
 
     Partial Public Class SKTOView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class SKTORowView
             Inherits ModelRowView

@@ -7,7 +7,7 @@ Imports PO7DataClassLibrary.BaseTypes.P6
 
 Namespace BaseTypes.P6.SKTO
     Partial Public Class SKTOView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 
 #Region "Columns"

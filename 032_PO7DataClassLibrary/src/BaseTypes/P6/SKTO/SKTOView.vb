@@ -6,7 +6,7 @@ Namespace BaseTypes.P6.SKTO
 
 Partial Public Class SKTOView
 
-	Inherits ModelView
+	Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Columns Definition Block"
 

@@ -1092,7 +1092,7 @@ Namespace BaseTypes.P6.STAF
             ''' DisplayName shows the bare table column name, without the "STAF_" prefix, wherever
             ''' System.ComponentModel display attributes are honoured, such as a PropertyGrid.
             ''' </summary>
-            <ComponentModel.DisplayName("BEZEICHNUNG")>
+            <Global.System.ComponentModel.DisplayName("BEZEICHNUNG")>
             Public Property STAF_BEZEICHNUNG As String
                 Get
                     Return Me.Get(DirectCast(_container, STAFView).STAF_BEZEICHNUNGColumn)
@@ -1102,7 +1102,7 @@ Namespace BaseTypes.P6.STAF
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("DATUMÄN1")>
+            <Global.System.ComponentModel.DisplayName("DATUMÄN1")>
             Public Property STAF_DATUMÄN1 As DateTime
                 Get
                     Return Me.Get(DirectCast(_container, STAFView).STAF_DATUMÄN1Column)
@@ -1112,7 +1112,7 @@ Namespace BaseTypes.P6.STAF
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("DATUMÄN2")>
+            <Global.System.ComponentModel.DisplayName("DATUMÄN2")>
             Public Property STAF_DATUMÄN2 As DateTime
                 Get
                     Return Me.Get(DirectCast(_container, STAFView).STAF_DATUMÄN2Column)
@@ -1122,7 +1122,7 @@ Namespace BaseTypes.P6.STAF
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("DATUMÄN3")>
+            <Global.System.ComponentModel.DisplayName("DATUMÄN3")>
             Public Property STAF_DATUMÄN3 As DateTime
                 Get
                     Return Me.Get(DirectCast(_container, STAFView).STAF_DATUMÄN3Column)
@@ -1132,7 +1132,7 @@ Namespace BaseTypes.P6.STAF
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("DATUMBIS")>
+            <Global.System.ComponentModel.DisplayName("DATUMBIS")>
             Public Property STAF_DATUMBIS As DateTime
                 Get
                     Return Me.Get(DirectCast(_container, STAFView).STAF_DATUMBISColumn)
@@ -1142,7 +1142,7 @@ Namespace BaseTypes.P6.STAF
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("DATUMZU")>
+            <Global.System.ComponentModel.DisplayName("DATUMZU")>
             Public Property STAF_DATUMZU As DateTime
                 Get
                     Return Me.Get(DirectCast(_container, STAFView).STAF_DATUMZUColumn)
@@ -1152,7 +1152,7 @@ Namespace BaseTypes.P6.STAF
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("PKEY")>
+            <Global.System.ComponentModel.DisplayName("PKEY")>
             Public Property STAF_PKEY As String
                 Get
                     Return Me.Get(DirectCast(_container, STAFView).STAF_PKEYColumn)
@@ -1162,7 +1162,7 @@ Namespace BaseTypes.P6.STAF
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("USERÄN1")>
+            <Global.System.ComponentModel.DisplayName("USERÄN1")>
             Public Property STAF_USERÄN1 As String
                 Get
                     Return Me.Get(DirectCast(_container, STAFView).STAF_USERÄN1Column)
@@ -1172,7 +1172,7 @@ Namespace BaseTypes.P6.STAF
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("USERÄN2")>
+            <Global.System.ComponentModel.DisplayName("USERÄN2")>
             Public Property STAF_USERÄN2 As String
                 Get
                     Return Me.Get(DirectCast(_container, STAFView).STAF_USERÄN2Column)
@@ -1182,7 +1182,7 @@ Namespace BaseTypes.P6.STAF
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("USERÄN3")>
+            <Global.System.ComponentModel.DisplayName("USERÄN3")>
             Public Property STAF_USERÄN3 As String
                 Get
                     Return Me.Get(DirectCast(_container, STAFView).STAF_USERÄN3Column)
@@ -1192,7 +1192,7 @@ Namespace BaseTypes.P6.STAF
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("USERZU")>
+            <Global.System.ComponentModel.DisplayName("USERZU")>
             Public Property STAF_USERZU As String
                 Get
                     Return Me.Get(DirectCast(_container, STAFView).STAF_USERZUColumn)

@@ -18,7 +18,7 @@ Namespace BaseTypes.P6.TALA
       ''' like PRIOOP_DESC, and VALUEDB as PRIOOPBER, like PRIOOP. Bound grids and property editors
       ''' show these names rather than the property names.
       ''' </summary>
-      <ComponentModel.DisplayName("PRIOOPBER_DESC")>
+      <Global.System.ComponentModel.DisplayName("PRIOOPBER_DESC")>
       Public Property PRIOOPBER_VALUE As String
          Get
             ' Every accessor here casts the container to BV_PRIODTBERView, so this row view only
@@ -33,7 +33,7 @@ Namespace BaseTypes.P6.TALA
          End Set
       End Property
 
-      <ComponentModel.DisplayName("PRIOOPBER_VALUEFIC")>
+      <Global.System.ComponentModel.DisplayName("PRIOOPBER_VALUEFIC")>
       Public Property PRIOOPBER_VALUEFIC As String
          Get
             Return Me.Get(DirectCast(Me._container, BV_PRIODTBERView).PRIOOPBER_VALUEFICColumn)
@@ -43,7 +43,7 @@ Namespace BaseTypes.P6.TALA
          End Set
       End Property
 
-      <ComponentModel.DisplayName("PRIOOPBER_VALUEQMODE")>
+      <Global.System.ComponentModel.DisplayName("PRIOOPBER_VALUEQMODE")>
       Public Property PRIOOPBER_VALUEQMODE As String
          Get
             Return Me.Get(DirectCast(Me._container, BV_PRIODTBERView).PRIOOPBER_VALUEQMODEColumn)
@@ -53,7 +53,7 @@ Namespace BaseTypes.P6.TALA
          End Set
       End Property
 
-      <ComponentModel.DisplayName("PRIOOPBER_VALUEINFOCONDPARAM")>
+      <Global.System.ComponentModel.DisplayName("PRIOOPBER_VALUEINFOCONDPARAM")>
       Public Property PRIOOPBER_VALUEINFOCONDPARAM As String
          Get
             Return Me.Get(DirectCast(Me._container, BV_PRIODTBERView).PRIOOPBER_VALUEINFOCONDPARAMColumn)
@@ -67,7 +67,7 @@ Namespace BaseTypes.P6.TALA
       ''' Displayed as plain PRIOOPBER. The date block below follows the same rule, where VALUEDB
       ''' shows as PRIODTBER and VALUE as PRIODTBER_DESC.
       ''' </summary>
-      <ComponentModel.DisplayName("PRIOOPBER")>
+      <Global.System.ComponentModel.DisplayName("PRIOOPBER")>
       Public Property PRIOOPBER_VALUEDB As String
          Get
             Return Me.Get(DirectCast(Me._container, BV_PRIODTBERView).PRIOOPBER_VALUEDBColumn)
@@ -79,7 +79,7 @@ Namespace BaseTypes.P6.TALA
 
       '#################################################################################################
 
-      <ComponentModel.DisplayName("PRIODTBER_DESC")>
+      <Global.System.ComponentModel.DisplayName("PRIODTBER_DESC")>
       Public Property PRIODTBER_VALUE As String
          Get
             Return Me.Get(DirectCast(Me._container, BV_PRIODTBERView).PRIODTBER_VALUEColumn)
@@ -89,7 +89,7 @@ Namespace BaseTypes.P6.TALA
          End Set
       End Property
 
-      <ComponentModel.DisplayName("PRIODTBER_VALUEFIC")>
+      <Global.System.ComponentModel.DisplayName("PRIODTBER_VALUEFIC")>
       Public Property PRIODTBER_VALUEFIC As String
          Get
             Return Me.Get(DirectCast(Me._container, BV_PRIODTBERView).PRIODTBER_VALUEFICColumn)
@@ -99,7 +99,7 @@ Namespace BaseTypes.P6.TALA
          End Set
       End Property
 
-      <ComponentModel.DisplayName("PRIODTBER_VALUEQMODE")>
+      <Global.System.ComponentModel.DisplayName("PRIODTBER_VALUEQMODE")>
       Public Property PRIODTBER_VALUEQMODE As String
          Get
             Return Me.Get(DirectCast(Me._container, BV_PRIODTBERView).PRIODTBER_VALUEQMODEColumn)
@@ -109,7 +109,7 @@ Namespace BaseTypes.P6.TALA
          End Set
       End Property
 
-      <ComponentModel.DisplayName("PRIODTBER_VALUEINFOCONDPARAM")>
+      <Global.System.ComponentModel.DisplayName("PRIODTBER_VALUEINFOCONDPARAM")>
       Public Property PRIODTBER_VALUEINFOCONDPARAM As String
          Get
             Return Me.Get(DirectCast(Me._container, BV_PRIODTBERView).PRIODTBER_VALUEINFOCONDPARAMColumn)
@@ -119,7 +119,7 @@ Namespace BaseTypes.P6.TALA
          End Set
       End Property
 
-      <ComponentModel.DisplayName("PRIODTBER")>
+      <Global.System.ComponentModel.DisplayName("PRIODTBER")>
       Public Property PRIODTBER_VALUEDB As String
          Get
             Return Me.Get(DirectCast(Me._container, BV_PRIODTBERView).PRIODTBER_VALUEDBColumn)

@@ -8,7 +8,7 @@ Namespace BaseTypes.P6.TALA
 Partial Public Class TALAView
 
 
-	Inherits ModelView
+	Inherits ObroFen.Data.Specialized.ModelView
 
 
 #Region "Nested type: USERDATAENIDBERTable"

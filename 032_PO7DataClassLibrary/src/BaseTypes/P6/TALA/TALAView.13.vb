@@ -11,7 +11,7 @@ Namespace BaseTypes.P6.TALA
 
 	Partial Public Class TALAView
 
-		Inherits ModelView
+		Inherits ObroFen.Data.Specialized.ModelView
 
 		Partial Public Class TALARowView
 

@@ -10,7 +10,6 @@ Partial Public Class TALAView
         Partial Public Class TALARow
             Inherits ObroFen.Data.ModelRow
 
-            Public Property PKEY As String
 
 #Region "Children"
 

@@ -18,16 +18,6 @@ Namespace BaseTypes.P6.TALA
             Partial Public Class TALARow
                 Inherits ObroFen.Data.ModelRow
 
-                ''' <summary>
-                ''' Write-only. Assigning at an index creates any missing BV_CMERKIDBER rows up to
-                ''' that index. Writing index 3 on an empty list leaves four rows, and only the last
-                ''' one gets CMERKOP.
-                ''' </summary>
-                Public WriteOnly Property CMERKOPEl(index As Integer) As String
-                    Set(value As String)
-                        Me.BV_CMERKIDBER_Row(index, True).CMERKOP = value
-                    End Set
-                End Property
 
 
 #Region "Child relations BV_FÄIDBER"

@@ -359,10 +359,7 @@ Partial Public Class TALAView
                 End Get
             End Property
             
-            ''' <summary>
-            ''' Default property, so a TALARow can be indexed directly with row(i).
-            ''' </summary>
-            Default Public Property TAXZHLÜEl(ByVal index As Integer) As String
+            Public Property TAXZHLÜEl(ByVal index As Integer) As String
                 Get
                     ' Reading uses ensureRow False, so reading an index past the end returns
                     ' Nothing and never adds rows.

@@ -5,7 +5,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.P6.TALA
 #Region "Views"
 Partial Public Class TALAView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 #Region "ModelTables"
     Partial Public Class AUFGBLM02Table
         Inherits ObroFen.Data.Specialized.ModelTable

@@ -300,7 +300,7 @@ Namespace BaseTypes.P6.TALA
             ''' <summary>
             ''' Shown with the label "FEGRU_DESC", not the property name.
             ''' </summary>
-            <ComponentModel.DisplayName("FEGRU_DESC")>
+            <Global.System.ComponentModel.DisplayName("FEGRU_DESC")>
             Public Property FEGRU_VALUE() As String
                 Get
                     ' Works only while _container is a FEGRUView. The view column is used through
@@ -312,7 +312,7 @@ Namespace BaseTypes.P6.TALA
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("VALUEFIC")>
+            <Global.System.ComponentModel.DisplayName("VALUEFIC")>
             Public Property FEGRU_VALUEFIC() As String
                 Get
                     Return Me.Get(CType(CType(_container, FEGRUView).FEGRU_VALUEFICColumn, ModelColumn(Of String)))
@@ -322,7 +322,7 @@ Namespace BaseTypes.P6.TALA
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("VALUEQMODE")>
+            <Global.System.ComponentModel.DisplayName("VALUEQMODE")>
             Public Property FEGRU_VALUEQMODE() As String
                 Get
                     Return Me.Get(CType(CType(_container, FEGRUView).FEGRU_VALUEQMODEColumn, ModelColumn(Of String)))
@@ -332,7 +332,7 @@ Namespace BaseTypes.P6.TALA
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("VALUEINFOCONDPARAM")>
+            <Global.System.ComponentModel.DisplayName("VALUEINFOCONDPARAM")>
             Public Property FEGRU_VALUEINFOCONDPARAM() As String
                 Get
                     Return Me.Get(CType(CType(_container, FEGRUView).FEGRU_VALUEINFOCONDPARAMColumn, ModelColumn(Of String)))
@@ -345,7 +345,7 @@ Namespace BaseTypes.P6.TALA
             ''' <summary>
             ''' Shown with the label "FEGRU", although it holds VALUEDB.
             ''' </summary>
-            <ComponentModel.DisplayName("FEGRU")>
+            <Global.System.ComponentModel.DisplayName("FEGRU")>
             Public Property FEGRU_VALUEDB() As String
                 Get
                     Return Me.Get(CType(CType(_container, FEGRUView).FEGRU_VALUEDBColumn, ModelColumn(Of String)))

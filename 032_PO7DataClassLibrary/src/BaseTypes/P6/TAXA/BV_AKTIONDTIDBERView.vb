@@ -811,7 +811,7 @@ Namespace BaseTypes.P6.TAXA
     Partial Public Class BV_AKTIONDTIDBERRowView
       Inherits ModelRowView
 
-      <ComponentModel.DisplayName("ID")>
+      <Global.System.ComponentModel.DisplayName("ID")>
       Public Property BV_AKTIONDTIDBER_ID As String
         Get
           Return Me.Get(CType(_container, BV_AKTIONDTIDBERView).BV_AKTIONDTIDBER_IDColumn)
@@ -820,7 +820,7 @@ Namespace BaseTypes.P6.TAXA
           Me.Set(CType(_container, BV_AKTIONDTIDBERView).BV_AKTIONDTIDBER_IDColumn, value)
         End Set
       End Property
-      <ComponentModel.DisplayName("IDFIC")>
+      <Global.System.ComponentModel.DisplayName("IDFIC")>
       Public Property BV_AKTIONDTIDBER_IDFIC As String
         Get
           Return Me.Get(CType(_container, BV_AKTIONDTIDBERView).BV_AKTIONDTIDBER_IDFICColumn)
@@ -829,7 +829,7 @@ Namespace BaseTypes.P6.TAXA
           Me.Set(CType(_container, BV_AKTIONDTIDBERView).BV_AKTIONDTIDBER_IDFICColumn, value)
         End Set
       End Property
-      <ComponentModel.DisplayName("IDQMODE")>
+      <Global.System.ComponentModel.DisplayName("IDQMODE")>
       Public Property BV_AKTIONDTIDBER_IDQMODE As String
         Get
           Return Me.Get(CType(_container, BV_AKTIONDTIDBERView).BV_AKTIONDTIDBER_IDQMODEColumn)
@@ -838,7 +838,7 @@ Namespace BaseTypes.P6.TAXA
           Me.Set(CType(_container, BV_AKTIONDTIDBERView).BV_AKTIONDTIDBER_IDQMODEColumn, value)
         End Set
       End Property
-      <ComponentModel.DisplayName("IDINFOCONDPARAM")>
+      <Global.System.ComponentModel.DisplayName("IDINFOCONDPARAM")>
       Public Property BV_AKTIONDTIDBER_IDINFOCONDPARAM As String
         Get
           Return Me.Get(CType(_container, BV_AKTIONDTIDBERView).BV_AKTIONDTIDBER_IDINFOCONDPARAMColumn)
@@ -847,7 +847,7 @@ Namespace BaseTypes.P6.TAXA
           Me.Set(CType(_container, BV_AKTIONDTIDBERView).BV_AKTIONDTIDBER_IDINFOCONDPARAMColumn, value)
         End Set
       End Property
-      <ComponentModel.DisplayName("IDDB")>
+      <Global.System.ComponentModel.DisplayName("IDDB")>
       Public Property BV_AKTIONDTIDBER_IDDB As String
         Get
           Return Me.Get(CType(_container, BV_AKTIONDTIDBERView).BV_AKTIONDTIDBER_IDDBColumn)
@@ -860,7 +860,7 @@ Namespace BaseTypes.P6.TAXA
       ''' Display names follow meaning rather than column name. VALUE is shown as
       ''' AKTIONDTIDBER_DESC, and VALUEDB is shown under the bare table name.
       ''' </summary>
-      <ComponentModel.DisplayName("AKTIONDTIDBER_DESC")>
+      <Global.System.ComponentModel.DisplayName("AKTIONDTIDBER_DESC")>
       Public Property AKTIONDTIDBER_VALUE As String
         Get
           Return Me.Get(CType(_container, BV_AKTIONDTIDBERView).AKTIONDTIDBER_VALUEColumn)
@@ -869,7 +869,7 @@ Namespace BaseTypes.P6.TAXA
           Me.Set(CType(_container, BV_AKTIONDTIDBERView).AKTIONDTIDBER_VALUEColumn, value)
         End Set
       End Property
-      <ComponentModel.DisplayName("AKTIONDTIDBER_VALUEFIC")>
+      <Global.System.ComponentModel.DisplayName("AKTIONDTIDBER_VALUEFIC")>
       Public Property AKTIONDTIDBER_VALUEFIC As String
         Get
           Return Me.Get(CType(_container, BV_AKTIONDTIDBERView).AKTIONDTIDBER_VALUEFICColumn)
@@ -878,7 +878,7 @@ Namespace BaseTypes.P6.TAXA
           Me.Set(CType(_container, BV_AKTIONDTIDBERView).AKTIONDTIDBER_VALUEFICColumn, value)
         End Set
       End Property
-      <ComponentModel.DisplayName("AKTIONDTIDBER_VALUEQMODE")>
+      <Global.System.ComponentModel.DisplayName("AKTIONDTIDBER_VALUEQMODE")>
       Public Property AKTIONDTIDBER_VALUEQMODE As String
         Get
           Return Me.Get(CType(_container, BV_AKTIONDTIDBERView).AKTIONDTIDBER_VALUEQMODEColumn)
@@ -887,7 +887,7 @@ Namespace BaseTypes.P6.TAXA
           Me.Set(CType(_container, BV_AKTIONDTIDBERView).AKTIONDTIDBER_VALUEQMODEColumn, value)
         End Set
       End Property
-      <ComponentModel.DisplayName("AKTIONDTIDBER_VALUEINFOCONDPARAM")>
+      <Global.System.ComponentModel.DisplayName("AKTIONDTIDBER_VALUEINFOCONDPARAM")>
       Public Property AKTIONDTIDBER_VALUEINFOCONDPARAM As String
         Get
           Return Me.Get(CType(_container, BV_AKTIONDTIDBERView).AKTIONDTIDBER_VALUEINFOCONDPARAMColumn)
@@ -899,7 +899,7 @@ Namespace BaseTypes.P6.TAXA
       ''' <summary>
       ''' VALUEDB holds the stored value, so it is shown under the plain name AKTIONDTIDBER.
       ''' </summary>
-      <ComponentModel.DisplayName("AKTIONDTIDBER")>
+      <Global.System.ComponentModel.DisplayName("AKTIONDTIDBER")>
       Public Property AKTIONDTIDBER_VALUEDB As String
         Get
           Return Me.Get(CType(_container, BV_AKTIONDTIDBERView).AKTIONDTIDBER_VALUEDBColumn)
@@ -911,7 +911,7 @@ Namespace BaseTypes.P6.TAXA
       ''' <summary>
       ''' VALUE is the description text, so it is shown as AKTIONUIDIDBER_DESC.
       ''' </summary>
-      <ComponentModel.DisplayName("AKTIONUIDIDBER_DESC")>
+      <Global.System.ComponentModel.DisplayName("AKTIONUIDIDBER_DESC")>
       Public Property AKTIONUIDIDBER_VALUE As String
         Get
           Return Me.Get(CType(_container, BV_AKTIONDTIDBERView).AKTIONUIDIDBER_VALUEColumn)
@@ -920,7 +920,7 @@ Namespace BaseTypes.P6.TAXA
           Me.Set(CType(_container, BV_AKTIONDTIDBERView).AKTIONUIDIDBER_VALUEColumn, value)
         End Set
       End Property
-      <ComponentModel.DisplayName("AKTIONUIDIDBER_VALUEFIC")>
+      <Global.System.ComponentModel.DisplayName("AKTIONUIDIDBER_VALUEFIC")>
       Public Property AKTIONUIDIDBER_VALUEFIC As String
         Get
           Return Me.Get(CType(_container, BV_AKTIONDTIDBERView).AKTIONUIDIDBER_VALUEFICColumn)
@@ -929,7 +929,7 @@ Namespace BaseTypes.P6.TAXA
           Me.Set(CType(_container, BV_AKTIONDTIDBERView).AKTIONUIDIDBER_VALUEFICColumn, value)
         End Set
       End Property
-      <ComponentModel.DisplayName("AKTIONUIDIDBER_VALUEQMODE")>
+      <Global.System.ComponentModel.DisplayName("AKTIONUIDIDBER_VALUEQMODE")>
       Public Property AKTIONUIDIDBER_VALUEQMODE As String
         Get
           Return Me.Get(CType(_container, BV_AKTIONDTIDBERView).AKTIONUIDIDBER_VALUEQMODEColumn)
@@ -938,7 +938,7 @@ Namespace BaseTypes.P6.TAXA
           Me.Set(CType(_container, BV_AKTIONDTIDBERView).AKTIONUIDIDBER_VALUEQMODEColumn, value)
         End Set
       End Property
-      <ComponentModel.DisplayName("AKTIONUIDIDBER_VALUEINFOCONDPARAM")>
+      <Global.System.ComponentModel.DisplayName("AKTIONUIDIDBER_VALUEINFOCONDPARAM")>
       Public Property AKTIONUIDIDBER_VALUEINFOCONDPARAM As String
         Get
           Return Me.Get(CType(_container, BV_AKTIONDTIDBERView).AKTIONUIDIDBER_VALUEINFOCONDPARAMColumn)
@@ -950,7 +950,7 @@ Namespace BaseTypes.P6.TAXA
       ''' <summary>
       ''' VALUEDB holds the stored value, so it is shown under the plain name AKTIONUIDIDBER.
       ''' </summary>
-      <ComponentModel.DisplayName("AKTIONUIDIDBER")>
+      <Global.System.ComponentModel.DisplayName("AKTIONUIDIDBER")>
       Public Property AKTIONUIDIDBER_VALUEDB As String
         Get
           Return Me.Get(CType(_container, BV_AKTIONDTIDBERView).AKTIONUIDIDBER_VALUEDBColumn)
@@ -963,7 +963,7 @@ Namespace BaseTypes.P6.TAXA
       ''' Writing this column directly is not undone here. Only the AKTIONUID setter on the table
       ''' row clears VALUE1.
       ''' </summary>
-      <ComponentModel.DisplayName("AKTIONUIDIDBER_VALUE1")>
+      <Global.System.ComponentModel.DisplayName("AKTIONUIDIDBER_VALUE1")>
       Public Property AKTIONUIDIDBER_VALUE1 As String
         Get
           Return Me.Get(CType(_container, BV_AKTIONDTIDBERView).AKTIONUIDIDBER_VALUE1Column)

@@ -6,7 +6,7 @@ Imports PO7DataClassLibrary.BaseTypes.P6.TAXA
 Namespace BaseTypes.P6.TAXA
 
     Partial Public Class BV_BTRCODEIDBERView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 #Region " Model definition "
         ''' <summary>

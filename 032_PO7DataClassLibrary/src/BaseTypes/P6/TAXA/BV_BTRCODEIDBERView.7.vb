@@ -5,7 +5,7 @@ Imports PatConstants
 
 Namespace BaseTypes.P6.TAXA
     Partial Public Class BV_BTRCODEIDBERView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "TableDefinitions"
 

@@ -8,7 +8,7 @@ Imports PO7DataClassLibrary.BaseTypes.DataContracts
 
 Namespace BaseTypes.P6.TAXA
 Partial Public Class BV_BTRCODEIDBERView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     Partial Public Class BV_BTRCODEIDBERRowView
         Inherits ModelRowView

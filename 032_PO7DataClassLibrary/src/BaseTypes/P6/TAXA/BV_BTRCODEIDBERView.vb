@@ -4,7 +4,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.P6.TAXA
     Partial Public Class BV_BTRCODEIDBERView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         ''' <summary>
         ''' Every column here is a ModelColumn(Of String, String), including the factor, amount and

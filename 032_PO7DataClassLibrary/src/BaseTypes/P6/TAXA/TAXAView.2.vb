@@ -24,7 +24,7 @@ Imports ObroFen.Extensions.Data
 
 Namespace BaseTypes.P6.TAXA
 Partial Public Class TAXAView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     ''' <summary>
     ''' Builds one ModelColumn for each TAXA field, then one for each field of the lookup tables

@@ -548,18 +548,6 @@ Partial Public Class TAXAView
     Partial Public Class LZTREAKTIONUIDTable
         Inherits ObroFen.Data.Specialized.ModelTable
 
-        ''' <summary>
-        ''' Column set matches LZTAKTIONUIDTable, including the extra VALUE1.
-        ''' </summary>
-        Public ReadOnly PKEYColumn As New ModelColumn(Of String)("PKEY") With {.IsPKey = True}
-        Public ReadOnly REFPKEYColumn As New ModelColumn(Of String)("REFPKEY")
-        Public ReadOnly IDXColumn As New ModelColumn(Of Integer)("IDX")
-        Public ReadOnly VALUEColumn As New ModelColumn(Of String)("VALUE")
-        Public ReadOnly VALUEFICColumn As New ModelColumn(Of String)("VALUEFIC")
-        Public ReadOnly VALUEQMODEColumn As New ModelColumn(Of String)("VALUEQMODE")
-        Public ReadOnly VALUEINFOCONDPARAMColumn As New ModelColumn(Of String)("VALUEINFOCONDPARAM")
-        Public ReadOnly VALUEDBColumn As New ModelColumn(Of String)("VALUEDB")
-        Public ReadOnly VALUE1Column As New ModelColumn(Of String)("VALUE1")
 
 
         ''' <summary>

@@ -13,7 +13,7 @@ Imports System.Runtime.InteropServices
 Namespace BaseTypes.P6.TAXA
 
     Partial Public Class TAXAView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Alle Columns deklarieren"
 

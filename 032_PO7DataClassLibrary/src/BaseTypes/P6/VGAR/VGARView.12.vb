@@ -7,7 +7,7 @@ Imports ObroFen.Data.Generic
 Imports ObroFen.Data.Specialized
 Namespace BaseTypes.P6.VGAR
 Partial Public Class VGARView
-  Inherits ModelView
+  Inherits ObroFen.Data.Specialized.ModelView
 
   Partial Public Class PAVISVGARTTable
 	Inherits ObroFen.Data.Specialized.ModelTable

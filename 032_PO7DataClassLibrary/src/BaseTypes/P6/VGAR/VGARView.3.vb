@@ -6,7 +6,7 @@ Namespace BaseTypes.P6.VGAR
 
 
 Partial Public Class VGARView
-  Inherits ModelView
+  Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Column properties"
 

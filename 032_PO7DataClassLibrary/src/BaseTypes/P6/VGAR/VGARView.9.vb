@@ -19,24 +19,8 @@ Namespace BaseTypes.P6.VGAR
             Inherits ObroFen.Data.Specialized.ModelTable
 
 
-            ''' <summary>
-            ''' IsPKey marks this column as the key. InitRow fills the primary key from
-            ''' RowIdentifier for every new row.
-            ''' </summary>
-            Public ReadOnly PKEYColumn As New ModelColumn(Of String)("PKEY") With {.IsPKey = True}
-            Public ReadOnly REFPKEYColumn As New ModelColumn(Of String)("REFPKEY")
-            Public ReadOnly IDXColumn As New ModelColumn(Of Integer)("IDX")
-            Public ReadOnly VALUEColumn As New ModelColumn(Of String)("VALUE") ' BETERMART
-            Public ReadOnly VALUEFICColumn As New ModelColumn(Of String)("VALUEFIC") ' FIC (Fallklasse)
-            Public ReadOnly VALUEQMODEColumn As New ModelColumn(Of String)("VALUEQMODE") ' QMODE (Qualifikation)
-            Public ReadOnly VALUEINFOCONDPARAMColumn As New ModelColumn(Of String)("VALUEINFOCONDPARAM")
-            Public ReadOnly VALUEDBColumn As New ModelColumn(Of String)("VALUEDB")
 
             ' => Kontexteinträge (Ausschluss, wenn Kontext in Tabelle steht)
-            Public ReadOnly VALUE1Column As New ModelColumn(Of String)("VALUE1") ' CONTEXT
-            Public ReadOnly VALUE2Column As New ModelColumn(Of String)("VALUE2") ' QMODE
-            Public ReadOnly VALUE3Column As New ModelColumn(Of String)("VALUE3") ' COND
-            Public ReadOnly VALUE4Column As New ModelColumn(Of String)("VALUE4") ' - zur Verfügung
 
             Public Sub New(ByVal parentTable As VGARTable)
                 ' MyBase.New has to be the first statement. The column fields are initialized

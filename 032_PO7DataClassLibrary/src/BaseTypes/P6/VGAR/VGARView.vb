@@ -8,7 +8,7 @@ Imports ObroFen.Data
 Namespace BaseTypes.P6.VGAR
 
     Partial Public Class VGARView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 
         ''' <summary>

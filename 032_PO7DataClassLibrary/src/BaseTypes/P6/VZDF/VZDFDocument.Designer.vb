@@ -8,7 +8,7 @@ Imports ObroFen.ComponentModel.Server
 #End Region
 
 Namespace BaseTypes.P6.VZDF
-<ModelDocumentAttribute("P6.VZDF")>
+<ObroFen.ComponentModel.Server.ModelDocumentAttribute("P6.VZDF")>
 Public Class VZDFDocument
 	Inherits ModelDocument
 #Region " Class static constructor "

@@ -435,7 +435,7 @@ Namespace BaseTypes.PI.BIBL
       ''' keeps the parent row and relation, and they match the four related-row constructors of the
       ''' view. Any other row type is handed to the base class.
       ''' </summary>
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         If parentRow Is Nothing Then
           Return New _RELA_RELAView(Me)
         ElseIf TypeOf parentRow Is BIBLView.BIBLRowView Then

@@ -14,7 +14,7 @@ Namespace BaseTypes.PI.CANA
 ''' <summary>
 ''' Document for area PI.CANA. Its main row container is the CANA table.
 ''' </summary>
-<ModelDocumentAttribute("PI.CANA")> _
+<ObroFen.ComponentModel.Server.ModelDocumentAttribute("PI.CANA")> _
 Public Class CANADocument
 	Inherits ModelDocument
     

@@ -13,7 +13,7 @@ Imports PO7DataClassLibrary.BaseTypes.PI.CANA
 
 Namespace BaseTypes.PI.CANA
     Partial Public Class CANAST01View
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 
         ''' <summary>
@@ -243,9 +243,9 @@ Namespace BaseTypes.PI.CANA
             ''' </summary>
             Public Overrides Function CreateView( _
                  ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase _
-                ) As ModelView
+                ) As ObroFen.Data.ModelView
 
-                Dim result As ModelView
+                Dim result As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
                     result = New CANAST01View(Me)
                 ElseIf TypeOf parentRow Is CANAView.CANARowView Then

@@ -378,7 +378,7 @@ Partial Public Class EAMSST02View
   ''' </summary>
   Protected Overrides Sub AddLoadedHandler(ByVal loadable As ObroFen.Interfaces.ILoadable)
     MyBase.AddLoadedHandler(loadable)
-    MyBase.AddLoadedHandler(DirectCast(Me.Tables.Value("COMBOBOXDEF"), Interfaces.ILoadable))
+    MyBase.AddLoadedHandler(DirectCast(Me.Tables.Value("COMBOBOXDEF"), Global.ObroFen.Interfaces.ILoadable))
   End Sub
 
   ''' <summary>

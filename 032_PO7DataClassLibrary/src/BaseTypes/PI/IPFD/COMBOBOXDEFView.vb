@@ -670,11 +670,11 @@ Namespace BaseTypes.PI.IPFD
 
         ' The new table is not stored here. Its constructor receives Me, and that is the only way
         ' this table gets hold of it.
-        Call New COMBOBOXDEF_VALUEST00View.COMBOBOXDEF_VALUEST00Table(Me)
+        Dim child673 As New COMBOBOXDEF_VALUEST00View.COMBOBOXDEF_VALUEST00Table(Me)
 
-        Call New COMBOBOXDEF_VALUEST01View.COMBOBOXDEF_VALUEST01Table(Me)
+        Dim child675 As New COMBOBOXDEF_VALUEST01View.COMBOBOXDEF_VALUEST01Table(Me)
 
-        Call New COMBOBOXDEF_VALUEST02View.COMBOBOXDEF_VALUEST02Table(Me)
+        Dim child677 As New COMBOBOXDEF_VALUEST02View.COMBOBOXDEF_VALUEST02Table(Me)
 
       End Sub
 

@@ -108,11 +108,11 @@ Partial Public Class LETTST02View
             '
             'Create table "LETTST02ST01"
             '
-            Call New LETTST02ST01View.LETTST02ST01Table(Me)
+            Dim child111 As New LETTST02ST01View.LETTST02ST01Table(Me)
             '
             'Create table "CLASSID"
             '
-            Call New LETTST02View.CLASSIDTable(Me)
+            Dim child115 As New LETTST02View.CLASSIDTable(Me)
         End Sub
 
         '

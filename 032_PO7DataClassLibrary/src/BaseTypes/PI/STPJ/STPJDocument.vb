@@ -51,7 +51,7 @@ Namespace BaseTypes.PI.STPJ
   ''' <summary>
   ''' The document is registered under the key "PI.STPJ".
   ''' </summary>
-  <ModelDocumentAttribute("PI." & "STPJ")>
+  <ObroFen.ComponentModel.Server.ModelDocumentAttribute("PI." & "STPJ")>
   Public Class STPJDocument
     Inherits ObroFen.Data.Specialized.ModelDocument
 

@@ -412,7 +412,7 @@ Namespace BaseTypes.PI.STPJ
     ''' After the base registration, this view is also attached to the COMBOBOXDEF table, which
     ''' feeds most of the view columns. COMBOVARFIELD gets no such hook here.
     ''' </summary>
-    Protected Overrides Sub AddLoadedHandler(ByVal loadable As Interfaces.ILoadable)
+    Protected Overrides Sub AddLoadedHandler(ByVal loadable As Global.ObroFen.Interfaces.ILoadable)
       MyBase.AddLoadedHandler(loadable)
 
       'Ladefolge festlegen

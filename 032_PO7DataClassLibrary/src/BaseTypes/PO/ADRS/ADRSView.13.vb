@@ -6,7 +6,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.PO.ADRS
     Partial Public Class ADRSView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class KREWAEHRSLTable
             Inherits ObroFen.Data.Specialized.ModelTable

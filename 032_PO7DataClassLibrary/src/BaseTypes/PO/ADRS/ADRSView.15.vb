@@ -11,7 +11,7 @@ Namespace BaseTypes.PO.ADRS
 
 Partial Public Class ADRSView
 
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "ModelRowView"
 

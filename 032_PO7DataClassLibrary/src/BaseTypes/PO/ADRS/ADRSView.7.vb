@@ -10,7 +10,7 @@ Imports System.ComponentModel
 
 Namespace BaseTypes.PO.ADRS
 Partial Public Class ADRSView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
 
 #Region "ADRSTable Class"

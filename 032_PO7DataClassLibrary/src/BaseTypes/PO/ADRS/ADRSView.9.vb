@@ -803,25 +803,8 @@ Namespace BaseTypes.PO.ADRS
 
 #Region "Fields"
 
-            ''' <summary>
-            ''' These ReadOnly fields have no initializer, so each stays Nothing until a constructor
-            ''' of this class assigns it; the language allows no assignment outside a constructor.
-            ''' </summary>
-            Public ReadOnly PKEYColumn As ObroFen.Data.Generic.ModelColumn(Of String)
-            Public ReadOnly REFPKEYColumn As ObroFen.Data.Generic.ModelColumn(Of String)
-            Public ReadOnly IDXColumn As ObroFen.Data.Generic.ModelColumn(Of Integer)
 
-            Public ReadOnly IDColumn As ObroFen.Data.Generic.ModelColumn(Of String)
-            Public ReadOnly IDFICColumn As ObroFen.Data.Generic.ModelColumn(Of String)
-            Public ReadOnly IDQMODEColumn As ObroFen.Data.Generic.ModelColumn(Of String)
-            Public ReadOnly IDINFOCONDPARAMColumn As ObroFen.Data.Generic.ModelColumn(Of String)
-            Public ReadOnly IDDBColumn As ObroFen.Data.Generic.ModelColumn(Of String)
 
-            Public ReadOnly VALUEColumn As ObroFen.Data.Generic.ModelColumn(Of String)
-            Public ReadOnly VALUEFICColumn As ObroFen.Data.Generic.ModelColumn(Of String)
-            Public ReadOnly VALUEQMODEColumn As ObroFen.Data.Generic.ModelColumn(Of String)
-            Public ReadOnly VALUEINFOCONDPARAMColumn As ObroFen.Data.Generic.ModelColumn(Of String)
-            Public ReadOnly VALUEDBColumn As ObroFen.Data.Generic.ModelColumn(Of String)
 
 #End Region
 

@@ -8,7 +8,7 @@ Namespace BaseTypes.PO.ADRS
     ''' Represents a set of views on the rows of the ADRS table. Each view corresponds to a predefined or user-defined filter, allowing the current table content to be viewed and edited using different criteria.
     ''' </summary>
     Partial Public Class ADRSView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Column fields"
 

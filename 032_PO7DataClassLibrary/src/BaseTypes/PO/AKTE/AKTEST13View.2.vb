@@ -12,7 +12,7 @@ Imports PO7DataClassLibrary.BaseTypes.PO.ERFID
 Namespace BaseTypes.PO.AKTE
 
 	Partial Class AKTEST13View
-		Inherits ModelView
+		Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Column Creation"
 

@@ -9,7 +9,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.PO.AKTE
 
     Partial Public Class AKTEST13View
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class ERFVIELZW4INFCPARTable
             Inherits ObroFen.Data.Specialized.ModelTable

@@ -3,7 +3,7 @@ Imports ObroFen.Data.Specialized
 Imports ObroFen.Data.Generic
 
 Namespace BaseTypes.PO.AKTE
-    Partial Public Class AKTEST13View : Inherits ModelView
+    Partial Public Class AKTEST13View : Inherits ObroFen.Data.Specialized.ModelView
         ''' <summary>
         ''' The five amount columns here are the only Decimal columns; all seventy columns below are
         ''' String.

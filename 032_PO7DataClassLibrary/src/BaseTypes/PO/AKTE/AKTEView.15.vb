@@ -9,7 +9,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.PO.AKTE
     Partial Public Class AKTEView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "_PAIN_PAINST01 Tabelle"
 

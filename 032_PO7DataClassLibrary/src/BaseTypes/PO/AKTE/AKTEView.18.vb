@@ -5,7 +5,7 @@ Imports System.ComponentModel
 
 Namespace BaseTypes.PO.AKTE
 Partial Public Class AKTEView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     Partial Public Class AKTERowView
         Inherits ModelRowView

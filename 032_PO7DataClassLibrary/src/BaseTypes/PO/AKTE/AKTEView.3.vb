@@ -5,7 +5,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.PO.AKTE
 
     Partial Public Class AKTEView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 
 #Region "Columns"

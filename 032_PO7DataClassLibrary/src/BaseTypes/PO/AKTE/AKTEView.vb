@@ -6,7 +6,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.PO.AKTE
 
     Partial Public Class AKTEView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         ''' <summary>
         ''' Each call wraps the document in a new AKTETable, so two views built from the same
@@ -21,7 +21,7 @@ Namespace BaseTypes.PO.AKTE
             ' Every constructor passes the same view name "AKTE" to the base, so views made from a
             ' document, a table or a parent row are named alike. The cast is only an upcast to
             ' pick the table overload of the base constructor.
-            MyBase.New("AKTE", CType(mt, ModelTable))
+            MyBase.New("AKTE", CType(mt, ObroFen.Data.ModelTable))
 
         End Sub
 

@@ -360,7 +360,7 @@ Namespace BaseTypes.PO.COMU
         End Property
 #End Region
 
-        Protected Overrides Sub AddLoadedHandler(ByVal loadable As Interfaces.ILoadable)
+        Protected Overrides Sub AddLoadedHandler(ByVal loadable As Global.ObroFen.Interfaces.ILoadable)
             MyBase.AddLoadedHandler(loadable)
             ' The view also registers with the COMBOBOXDEF table, because most of its columns are
             ' read from that table rather than from the loadable passed in.

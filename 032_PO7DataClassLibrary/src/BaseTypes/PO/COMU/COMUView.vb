@@ -108,15 +108,15 @@ Namespace BaseTypes.PO.COMU
         ' The tables are reached later only by name, through GetSafeChildTableProperties and
         ' MyBase.Column. The names the child tables register under must therefore match those used
         ' in CreateRelation and in the COMURow accessors.
-        Call New COMUST04View.COMUST04Table(Me)
-        Call New COMUST01View.COMUST01Table(Me)
-        Call New COMUST02View.COMUST02Table(Me)
+        Dim child111 As New COMUST04View.COMUST04Table(Me)
+        Dim child112 As New COMUST01View.COMUST01Table(Me)
+        Dim child113 As New COMUST02View.COMUST02Table(Me)
 
-        Call New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        Call New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Call New STATUSTable(Me)
-        Call New SENDERTable(Me)
-        Call New BASEIDTable(Me)
+        Dim child115 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim child116 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim child117 As New STATUSTable(Me)
+        Dim child118 As New SENDERTable(Me)
+        Dim child119 As New BASEIDTable(Me)
       End Sub
 
       Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView

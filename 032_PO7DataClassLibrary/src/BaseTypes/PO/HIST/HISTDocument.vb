@@ -12,7 +12,7 @@ Imports ETWLogging
 
 Namespace BaseTypes.PO.HIST
 
-  <ModelDocument("PO.HIST")>
+  <ObroFen.ComponentModel.Server.ModelDocument("PO.HIST")>
   Partial Public Class HISTDocument
     Inherits ModelDocument
 

@@ -8,7 +8,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.PO.S009
   Partial Public Class S009View
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     Protected _S009_BEZEICHNUNGColumn As ModelColumn(Of String, String)
     Protected _S009_IDSHORTColumn As ModelColumn(Of String, String)
@@ -182,7 +182,7 @@ Namespace BaseTypes.PO.S009
         table = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
       End Sub
 
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
         ' Both arguments are ignored. The view always covers this whole table.
         Return New S009View(Me)
       End Function

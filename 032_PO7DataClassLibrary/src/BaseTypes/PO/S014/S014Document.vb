@@ -11,7 +11,7 @@ Imports PO7DataClassLibrary.ValidationSupport
 
 
 Namespace BaseTypes.PO.S014
-<ModelDocument("PO.S014")>
+<ObroFen.ComponentModel.Server.ModelDocument("PO.S014")>
 Public Class S014Document
     Inherits ModelDocument
     ''' <summary>

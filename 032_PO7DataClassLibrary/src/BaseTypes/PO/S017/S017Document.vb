@@ -20,7 +20,7 @@ Namespace BaseTypes.PO.S017
 
    #Region "Type S017Document struttura locale del tipo"
 
-   <ModelDocument("PO.S017")>
+   <ObroFen.ComponentModel.Server.ModelDocument("PO.S017")>
    Public Class S017Document : Inherits ModelDocument
 
       #Region "void attribute (per il caricamento delle definizioni)"

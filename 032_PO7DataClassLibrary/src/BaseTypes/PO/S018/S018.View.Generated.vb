@@ -10,7 +10,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.PO.S018
 Partial Public Class S018View
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     Partial Public Class S018RowView
         Inherits ModelRowView

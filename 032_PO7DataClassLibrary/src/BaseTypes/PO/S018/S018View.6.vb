@@ -9,7 +9,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.PO.S018
 Partial Public Class S018View
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Table VZDFID"
 

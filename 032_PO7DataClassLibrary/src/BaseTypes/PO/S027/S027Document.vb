@@ -10,7 +10,7 @@ Imports ObroFen.ComponentModel.Server
 
 Namespace BaseTypes.PO.S027
 
-	<ModelDocument("PO.S027")>
+	<ObroFen.ComponentModel.Server.ModelDocument("PO.S027")>
 	Public Class S027Document
 		Inherits ModelDocument
 

@@ -7,7 +7,7 @@ Imports ObroFen.ComponentModel.Server
 
 Namespace BaseTypes.PO.S039
 ''' <summary>Beschreibt ein H-S-T-Dokument. </summary>
-<ModelDocument("PO.S039")>
+<ObroFen.ComponentModel.Server.ModelDocument("PO.S039")>
 Public Class S039Document
 	Inherits ObroFen.Data.Specialized.ModelDocument
 	''' <summary>

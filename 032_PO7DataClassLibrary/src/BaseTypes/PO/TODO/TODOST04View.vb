@@ -383,7 +383,7 @@ Namespace BaseTypes.PO.TODO
             End Get
         End Property
 
-        Protected Overrides Sub AddLoadedHandler(ByVal loadable As Interfaces.ILoadable)
+        Protected Overrides Sub AddLoadedHandler(ByVal loadable As Global.ObroFen.Interfaces.ILoadable)
 
             MyBase.AddLoadedHandler(loadable)
 

@@ -7,7 +7,7 @@ Imports PO7DataClassLibrary.Common
 
 Namespace BaseTypes.PO.TODO
 	Partial Public Class TODOView
-		Inherits ModelView
+		Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Abgeleitete Datenspalten"
 

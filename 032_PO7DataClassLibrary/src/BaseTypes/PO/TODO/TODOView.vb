@@ -5,7 +5,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.PO.TODO
 
   Partial Public Class TODOView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     ''' <summary>
     ''' All column fields are Protected, so subclasses can reach them. Here each one pairs the same
@@ -76,7 +76,7 @@ Namespace BaseTypes.PO.TODO
     End Sub
 
     Public Sub New(mt As TODOTable)
-      MyBase.New("TODO", CType(mt, ModelTable))
+      MyBase.New("TODO", CType(mt, ObroFen.Data.ModelTable))
     End Sub
 
     Public Sub New(parentRow As TODORowView, relation As ModelRelation)

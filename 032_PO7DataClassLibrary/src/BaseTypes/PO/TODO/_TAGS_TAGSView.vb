@@ -1438,7 +1438,7 @@ Namespace BaseTypes.PO.TODO
 		Partial Public Class _TAGS_TAGSRowView
 			Inherits ModelRowView
 
-			<ComponentModel.DisplayName("BEZEICHNUNG")> _
+			<Global.System.ComponentModel.DisplayName("BEZEICHNUNG")> _
 			Public Property _TAGS_TAGS_BEZEICHNUNG() As String
 				Get
 					Dim tbl As _TAGS_TAGSView = _container
@@ -1450,7 +1450,7 @@ Namespace BaseTypes.PO.TODO
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("PKEY")> _
+			<Global.System.ComponentModel.DisplayName("PKEY")> _
 			Public Property _TAGS_TAGS_PKEY() As String
 				Get
 					Dim tbl As _TAGS_TAGSView = _container
@@ -1462,7 +1462,7 @@ Namespace BaseTypes.PO.TODO
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("TAGPKEY")> _
+			<Global.System.ComponentModel.DisplayName("TAGPKEY")> _
 			Public Property _TAGS_TAGS_TAGPKEY() As String
 				Get
 					Dim tbl As _TAGS_TAGSView = _container
@@ -1479,7 +1479,7 @@ Namespace BaseTypes.PO.TODO
 			''' property shows the tag child's VALUE, while the other shows the BEZEICHNUNG column
 			''' of _TAGS_TAGS.
 			''' </summary>
-			<ComponentModel.DisplayName("Bezeichnung")> _
+			<Global.System.ComponentModel.DisplayName("Bezeichnung")> _
 			Public Property Bezeichnung() As String
 				Get
 					Dim tbl As _TAGS_TAGSView = _container
@@ -1494,7 +1494,7 @@ Namespace BaseTypes.PO.TODO
 			''' <summary>
 			''' This is the tag child's VALUE1, not the ToolTip column of _TAGS_TAGS.
 			''' </summary>
-			<ComponentModel.DisplayName("ToolTip")> _
+			<Global.System.ComponentModel.DisplayName("ToolTip")> _
 			Public Property ToolTip() As String
 				Get
 					Dim tbl As _TAGS_TAGSView = _container
@@ -1509,7 +1509,7 @@ Namespace BaseTypes.PO.TODO
 			''' <summary>
 			''' This is the tag child's VALUEDB, not TAGPKEY of _TAGS_TAGS.
 			''' </summary>
-			<ComponentModel.DisplayName("_TagId")> _
+			<Global.System.ComponentModel.DisplayName("_TagId")> _
 			Public Property _TagId() As String
 				Get
 					Dim tbl As _TAGS_TAGSView = _container
@@ -1525,7 +1525,7 @@ Namespace BaseTypes.PO.TODO
 			''' The display name matches the row's _TAGS_TAGCONTEXT_DESC, because both read VALUE of
 			''' the context child.
 			''' </summary>
-			<ComponentModel.DisplayName("_TAGS_TAGCONTEXT_DESC")> _
+			<Global.System.ComponentModel.DisplayName("_TAGS_TAGCONTEXT_DESC")> _
 			Public Property _TAGS_TAGCONTEXT_VALUE() As String
 				Get
 					Dim tbl As _TAGS_TAGSView = _container
@@ -1541,7 +1541,7 @@ Namespace BaseTypes.PO.TODO
 			''' This is shown under the name of the row's _TAGS_TAGCONTEXT property, which also
 			''' reads VALUEDB of the context child.
 			''' </summary>
-			<ComponentModel.DisplayName("_TAGS_TAGCONTEXT")> _
+			<Global.System.ComponentModel.DisplayName("_TAGS_TAGCONTEXT")> _
 			Public Property _TAGS_TAGCONTEXT_VALUEDB() As String
 				Get
 					Dim tbl As _TAGS_TAGSView = _container

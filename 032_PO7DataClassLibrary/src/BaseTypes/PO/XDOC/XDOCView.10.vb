@@ -7,7 +7,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.PO.XDOC
 
     Partial Public Class XDOCView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class XDOCRowView
             Inherits ModelRowView

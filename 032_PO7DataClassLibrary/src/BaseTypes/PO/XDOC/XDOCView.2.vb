@@ -6,7 +6,7 @@ Imports ObroFen.Interfaces
 
 Namespace BaseTypes.PO.XDOC
     Partial Public Class XDOCView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Methods"
 

@@ -5,7 +5,7 @@ Imports ObroFen.Data.Generic
 Namespace BaseTypes.PO.XDOC
 
     Partial Public Class XDOCView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "Columns (XDOCTable)"
         Partial Public Class XDOCTable

@@ -5,7 +5,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.PO.XDOC
 	Partial Public Class XDOCView
-		Inherits ModelView
+		Inherits ObroFen.Data.Specialized.ModelView
 #Region "Tables"
 
 		Partial Public Class USERDATZUIDBERTable

@@ -9,7 +9,7 @@ Imports ObroFen.ValueConverter
 Namespace BaseTypes.PS.APDF
 
 Partial Public Class APDFView
-  Inherits ModelView
+  Inherits ObroFen.Data.Specialized.ModelView
 
 
   ''' <summary>

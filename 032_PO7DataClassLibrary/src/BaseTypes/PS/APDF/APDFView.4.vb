@@ -13,7 +13,7 @@ Namespace BaseTypes.PS.APDF
     ' Le ModelView est un object de données (persistant ou pas) qui est un agrégat de plusieurs ModelTable.
     ' Plus précisément il a un ModelTable racine, mais qui peut avoir des ModelTable enfants, et ainsi de suite...
     Partial Public Class APDFView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 
         Partial Public Class APDFTable

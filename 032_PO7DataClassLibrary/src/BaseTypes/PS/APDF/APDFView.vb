@@ -10,7 +10,7 @@ Imports PO7DataClassLibrary.Data.SQL
 Namespace BaseTypes.PS.APDF
 
     Partial Public Class APDFView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "View Columns delaration"
         ''' <summary>

@@ -14,7 +14,7 @@ Imports PO7DataClassLibrary.BaseTypes.PSView.ARTSView
 
 Namespace BaseTypes.PS.FILT
 
-	<ModelDocument("PS.FILT")>
+	<ObroFen.ComponentModel.Server.ModelDocument("PS.FILT")>
 	Public Class FILTDocument
 		Inherits ModelDocument
 

@@ -15,7 +15,7 @@ Imports PO7DataClassLibrary.Framework.WindowsBase.Core
 Namespace BaseTypes.PS.FRMO
 
 Partial Public Class FRMOST02View
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
 
 #Region "Initialization"

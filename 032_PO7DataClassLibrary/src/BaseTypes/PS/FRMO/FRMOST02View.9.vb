@@ -8,7 +8,7 @@ Imports ObroFen.Data.Generic
 Namespace BaseTypes.PS.FRMO
 
 Partial Public Class FRMOST02View
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
     Partial Public Class FRMOST02RowView
         Inherits ModelRowView
 

@@ -5,7 +5,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.PS.FRMO
     Partial Public Class FRMOST02View
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 #Region " Column accessors for master table "
         ''' <summary>

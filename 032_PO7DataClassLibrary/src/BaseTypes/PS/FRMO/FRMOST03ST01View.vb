@@ -94,6 +94,11 @@ Namespace BaseTypes.PS.FRMO
     '-----------------------------------------------------------------------------------------------------------
 
 #Region "CreateColumns"
+    ''' <summary>
+    ''' Put before each view column name; the names carry no prefix, as in the other generated views.
+    ''' </summary>
+    Protected Const ColumnNamePrefix As String = ""
+
     Protected Overrides Sub CreateColumns()
       ' The keys used here must match the names given to the child table constructors. A different
       ' name would fail the lookup before any column is built.

@@ -301,7 +301,7 @@ Partial Public Class FRMOST03View
     ''' leaves the other unchanged. Every accessor in this view casts _container to FRMOST03View and
     ''' reads that view's column of the same name plus "Column".
     ''' </summary>
-    <ComponentModel.DisplayName("DCSIGNTARGETDATE")>
+    <Global.System.ComponentModel.DisplayName("DCSIGNTARGETDATE")>
     Public Property FRMOST03_DCSIGNTARGETDATE As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).FRMOST03_DCSIGNTARGETDATEColumn, Data.Generic.ModelColumn(Of String)))
@@ -315,7 +315,7 @@ Partial Public Class FRMOST03View
     ''' The shown name is CHECKIDAREA_DESC, although the property and its column are
     ''' CHECKIDAREA_VALUE.
     ''' </summary>
-    <ComponentModel.DisplayName("CHECKIDAREA_DESC")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_DESC")>
     Public Property CHECKIDAREA_VALUE As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUEColumn, Data.Generic.ModelColumn(Of String)))
@@ -325,7 +325,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUEFIC")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUEFIC")>
     Public Property CHECKIDAREA_VALUEFIC As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUEFICColumn, Data.Generic.ModelColumn(Of String)))
@@ -335,7 +335,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUEQMODE")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUEQMODE")>
     Public Property CHECKIDAREA_VALUEQMODE As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUEQMODEColumn, Data.Generic.ModelColumn(Of String)))
@@ -345,7 +345,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUEINFOCONDPARAM")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUEINFOCONDPARAM")>
     Public Property CHECKIDAREA_VALUEINFOCONDPARAM As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUEINFOCONDPARAMColumn, Data.Generic.ModelColumn(Of String)))
@@ -358,7 +358,7 @@ Partial Public Class FRMOST03View
     ''' <summary>
     ''' The plain name CHECKIDAREA is shown for the VALUEDB column, not for VALUE.
     ''' </summary>
-    <ComponentModel.DisplayName("CHECKIDAREA")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA")>
     Public Property CHECKIDAREA_VALUEDB As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUEDBColumn, Data.Generic.ModelColumn(Of String)))
@@ -372,7 +372,7 @@ Partial Public Class FRMOST03View
     ''' The area check exposes numbered slots 1 through 23. Each slot reads its own numbered column
     ''' on FRMOST03View, so adding a slot needs that column there as well.
     ''' </summary>
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUE1")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUE1")>
     Public Property CHECKIDAREA_VALUE1 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUE1Column, Data.Generic.ModelColumn(Of String)))
@@ -382,7 +382,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUE2")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUE2")>
     Public Property CHECKIDAREA_VALUE2 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUE2Column, Data.Generic.ModelColumn(Of String)))
@@ -392,7 +392,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUE3")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUE3")>
     Public Property CHECKIDAREA_VALUE3 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUE3Column, Data.Generic.ModelColumn(Of String)))
@@ -402,7 +402,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUE4")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUE4")>
     Public Property CHECKIDAREA_VALUE4 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUE4Column, Data.Generic.ModelColumn(Of String)))
@@ -412,7 +412,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUE5")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUE5")>
     Public Property CHECKIDAREA_VALUE5 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUE5Column, Data.Generic.ModelColumn(Of String)))
@@ -422,7 +422,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUE6")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUE6")>
     Public Property CHECKIDAREA_VALUE6 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUE6Column, Data.Generic.ModelColumn(Of String)))
@@ -432,7 +432,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUE7")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUE7")>
     Public Property CHECKIDAREA_VALUE7 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUE7Column, Data.Generic.ModelColumn(Of String)))
@@ -442,7 +442,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUE8")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUE8")>
     Public Property CHECKIDAREA_VALUE8 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUE8Column, Data.Generic.ModelColumn(Of String)))
@@ -452,7 +452,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUE9")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUE9")>
     Public Property CHECKIDAREA_VALUE9 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUE9Column, Data.Generic.ModelColumn(Of String)))
@@ -462,7 +462,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUE10")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUE10")>
     Public Property CHECKIDAREA_VALUE10 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUE10Column, Data.Generic.ModelColumn(Of String)))
@@ -472,7 +472,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUE11")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUE11")>
     Public Property CHECKIDAREA_VALUE11 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUE11Column, Data.Generic.ModelColumn(Of String)))
@@ -482,7 +482,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUE12")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUE12")>
     Public Property CHECKIDAREA_VALUE12 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUE12Column, Data.Generic.ModelColumn(Of String)))
@@ -492,7 +492,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUE13")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUE13")>
     Public Property CHECKIDAREA_VALUE13 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUE13Column, Data.Generic.ModelColumn(Of String)))
@@ -502,7 +502,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUE14")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUE14")>
     Public Property CHECKIDAREA_VALUE14 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUE14Column, Data.Generic.ModelColumn(Of String)))
@@ -512,7 +512,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUE15")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUE15")>
     Public Property CHECKIDAREA_VALUE15 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUE15Column, Data.Generic.ModelColumn(Of String)))
@@ -522,7 +522,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUE16")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUE16")>
     Public Property CHECKIDAREA_VALUE16 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUE16Column, Data.Generic.ModelColumn(Of String)))
@@ -532,7 +532,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUE17")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUE17")>
     Public Property CHECKIDAREA_VALUE17 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUE17Column, Data.Generic.ModelColumn(Of String)))
@@ -542,7 +542,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUE18")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUE18")>
     Public Property CHECKIDAREA_VALUE18 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUE18Column, Data.Generic.ModelColumn(Of String)))
@@ -552,7 +552,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUE19")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUE19")>
     Public Property CHECKIDAREA_VALUE19 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUE19Column, Data.Generic.ModelColumn(Of String)))
@@ -562,7 +562,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUE20")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUE20")>
     Public Property CHECKIDAREA_VALUE20 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUE20Column, Data.Generic.ModelColumn(Of String)))
@@ -572,7 +572,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUE21")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUE21")>
     Public Property CHECKIDAREA_VALUE21 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUE21Column, Data.Generic.ModelColumn(Of String)))
@@ -582,7 +582,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUE22")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUE22")>
     Public Property CHECKIDAREA_VALUE22 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUE22Column, Data.Generic.ModelColumn(Of String)))
@@ -592,7 +592,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDAREA_VALUE23")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDAREA_VALUE23")>
     Public Property CHECKIDAREA_VALUE23 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDAREA_VALUE23Column, Data.Generic.ModelColumn(Of String)))
@@ -605,7 +605,7 @@ Partial Public Class FRMOST03View
     ''' <summary>
     ''' Like the area check, the VALUE property is shown under the _DESC name.
     ''' </summary>
-    <ComponentModel.DisplayName("CHECKIDBUSINESSUNIT_DESC")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDBUSINESSUNIT_DESC")>
     Public Property CHECKIDBUSINESSUNIT_VALUE As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDBUSINESSUNIT_VALUEColumn, Data.Generic.ModelColumn(Of String)))
@@ -615,7 +615,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDBUSINESSUNIT_VALUEFIC")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDBUSINESSUNIT_VALUEFIC")>
     Public Property CHECKIDBUSINESSUNIT_VALUEFIC As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDBUSINESSUNIT_VALUEFICColumn, Data.Generic.ModelColumn(Of String)))
@@ -625,7 +625,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDBUSINESSUNIT_VALUEQMODE")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDBUSINESSUNIT_VALUEQMODE")>
     Public Property CHECKIDBUSINESSUNIT_VALUEQMODE As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDBUSINESSUNIT_VALUEQMODEColumn, Data.Generic.ModelColumn(Of String)))
@@ -635,7 +635,7 @@ Partial Public Class FRMOST03View
       End Set
     End Property
 
-    <ComponentModel.DisplayName("CHECKIDBUSINESSUNIT_VALUEINFOCONDPARAM")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDBUSINESSUNIT_VALUEINFOCONDPARAM")>
     Public Property CHECKIDBUSINESSUNIT_VALUEINFOCONDPARAM As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDBUSINESSUNIT_VALUEINFOCONDPARAMColumn, Data.Generic.ModelColumn(Of String)))
@@ -648,7 +648,7 @@ Partial Public Class FRMOST03View
     ''' <summary>
     ''' As with the area check, the plain name CHECKIDBUSINESSUNIT is shown for the VALUEDB column.
     ''' </summary>
-    <ComponentModel.DisplayName("CHECKIDBUSINESSUNIT")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDBUSINESSUNIT")>
     Public Property CHECKIDBUSINESSUNIT_VALUEDB As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDBUSINESSUNIT_VALUEDBColumn, Data.Generic.ModelColumn(Of String)))
@@ -662,7 +662,7 @@ Partial Public Class FRMOST03View
     ''' The business unit check exposes only slot 1 in this view, against 23 slots for the area
     ''' check.
     ''' </summary>
-    <ComponentModel.DisplayName("CHECKIDBUSINESSUNIT_VALUE1")>
+    <Global.System.ComponentModel.DisplayName("CHECKIDBUSINESSUNIT_VALUE1")>
     Public Property CHECKIDBUSINESSUNIT_VALUE1 As String
       Get
         Return Me.Get(DirectCast(CType(_container, FRMOST03View).CHECKIDBUSINESSUNIT_VALUE1Column, Data.Generic.ModelColumn(Of String)))

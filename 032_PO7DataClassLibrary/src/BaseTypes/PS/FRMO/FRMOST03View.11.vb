@@ -6,7 +6,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.PS.FRMO
 Partial Public Class FRMOST03View
 
-  Inherits ModelView
+  Inherits ObroFen.Data.Specialized.ModelView
 
   Partial Public Class FRMOST03RowView
 

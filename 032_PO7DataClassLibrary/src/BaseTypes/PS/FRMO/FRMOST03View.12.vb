@@ -5,7 +5,7 @@ Imports ObroFen.Data.Generic
 Namespace BaseTypes.PS.FRMO
 Partial Public Class FRMOST03View
 
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     Partial Public Class FRMOST03RowView
 

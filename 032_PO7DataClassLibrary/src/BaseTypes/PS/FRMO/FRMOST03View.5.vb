@@ -7,7 +7,7 @@ Namespace BaseTypes.PS.FRMO
 
 
     Partial Public Class FRMOST03View
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class CHECKIDAREATable
             Inherits ObroFen.Data.Specialized.ModelTable

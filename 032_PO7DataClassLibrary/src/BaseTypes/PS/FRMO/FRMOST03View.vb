@@ -10,7 +10,7 @@ Imports PO7DataClassLibrary.BaseTypes.PS.FRMO
 Namespace BaseTypes.PS.FRMO
 
     Partial Public Class FRMOST03View
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         ''' <summary>
         ''' All columns in this class are declared as ModelColumn(Of String, String), the

@@ -739,7 +739,7 @@ Namespace BaseTypes.PS.HISTCNTX
             ''' Row views read and write through the view's columns. Boolean properties convert to
             ''' and from the Int16 stored in the table.
             ''' </summary>
-            <ComponentModel.DisplayName("ABBREVIATION")>
+            <Global.System.ComponentModel.DisplayName("ABBREVIATION")>
             Public Property [HISTCNTXST01_ABBREVIATION]() As Boolean
                 Get
                     Return [Get](CType(_container, HISTCNTXST01View).HISTCNTXST01_ABBREVIATIONColumn)
@@ -749,7 +749,7 @@ Namespace BaseTypes.PS.HISTCNTX
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("COMMENTREQUIRED")>
+            <Global.System.ComponentModel.DisplayName("COMMENTREQUIRED")>
             Public Property [HISTCNTXST01_COMMENTREQUIRED]() As Boolean
                 Get
                     Return [Get](CType(_container, HISTCNTXST01View).HISTCNTXST01_COMMENTREQUIREDColumn)
@@ -759,7 +759,7 @@ Namespace BaseTypes.PS.HISTCNTX
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("LFLDPARAM")>
+            <Global.System.ComponentModel.DisplayName("LFLDPARAM")>
             Public Property [HISTCNTXST01_LFLDPARAM]() As String
                 Get
                     Return [Get](CType(_container, HISTCNTXST01View).HISTCNTXST01_LFLDPARAMColumn)
@@ -769,7 +769,7 @@ Namespace BaseTypes.PS.HISTCNTX
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("ST01LEVEL")>
+            <Global.System.ComponentModel.DisplayName("ST01LEVEL")>
             Public Property [HISTCNTXST01_ST01LEVEL]() As Int64
                 Get
                     Return [Get](CType(_container, HISTCNTXST01View).HISTCNTXST01_ST01LEVELColumn)
@@ -782,7 +782,7 @@ Namespace BaseTypes.PS.HISTCNTX
             ''' <summary>
             ''' The display name matches the row property LFLD_DESC, which also reads VALUE.
             ''' </summary>
-            <ComponentModel.DisplayName("LFLD_DESC")>
+            <Global.System.ComponentModel.DisplayName("LFLD_DESC")>
             Public Property [LFLD_VALUE]() As String
                 Get
                     Return [Get](CType(_container, HISTCNTXST01View).LFLD_VALUEColumn)
@@ -792,7 +792,7 @@ Namespace BaseTypes.PS.HISTCNTX
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("LFLD_VALUE1")>
+            <Global.System.ComponentModel.DisplayName("LFLD_VALUE1")>
             Public Property [LFLD_VALUE1]() As String
                 Get
                     Return [Get](CType(_container, HISTCNTXST01View).LFLD_VALUE1Column)
@@ -807,7 +807,7 @@ Namespace BaseTypes.PS.HISTCNTX
             ''' Writing here sets only VALUEDB, without the VALUE and VALUE1 updates the LFLD setter
             ''' makes.
             ''' </summary>
-            <ComponentModel.DisplayName("LFLD")>
+            <Global.System.ComponentModel.DisplayName("LFLD")>
             Public Property [LFLD_VALUEDB]() As String
                 Get
                     Return [Get](CType(_container, HISTCNTXST01View).LFLD_VALUEDBColumn)
@@ -817,7 +817,7 @@ Namespace BaseTypes.PS.HISTCNTX
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("LFLD_VALUEFIC")>
+            <Global.System.ComponentModel.DisplayName("LFLD_VALUEFIC")>
             Public Property [LFLD_VALUEFIC]() As String
                 Get
                     Return [Get](CType(_container, HISTCNTXST01View).LFLD_VALUEFICColumn)
@@ -827,7 +827,7 @@ Namespace BaseTypes.PS.HISTCNTX
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("LFLD_VALUEINFOCONDPARAM")>
+            <Global.System.ComponentModel.DisplayName("LFLD_VALUEINFOCONDPARAM")>
             Public Property [LFLD_VALUEINFOCONDPARAM]() As String
                 Get
                     Return [Get](CType(_container, HISTCNTXST01View).LFLD_VALUEINFOCONDPARAMColumn)
@@ -837,7 +837,7 @@ Namespace BaseTypes.PS.HISTCNTX
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("LFLD_VALUEQMODE")>
+            <Global.System.ComponentModel.DisplayName("LFLD_VALUEQMODE")>
             Public Property [LFLD_VALUEQMODE]() As String
                 Get
                     Return [Get](CType(_container, HISTCNTXST01View).LFLD_VALUEQMODEColumn)

@@ -1257,7 +1257,7 @@ Namespace BaseTypes.PS.HISTCNTX
             ''' The display name is the source column name without the table prefix. The property
             ''' name keeps the prefix so it matches the view column.
             ''' </summary>
-            <ComponentModel.DisplayName("BEZEICHNUNG")> _
+            <Global.System.ComponentModel.DisplayName("BEZEICHNUNG")> _
             Public Property HISTCNTX_BEZEICHNUNG() As String
                 Get
                     Return Me.Get(Of String)(CType(_container, HISTCNTXView).HISTCNTX_BEZEICHNUNGColumn)
@@ -1267,7 +1267,7 @@ Namespace BaseTypes.PS.HISTCNTX
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("PKEY")> _
+            <Global.System.ComponentModel.DisplayName("PKEY")> _
             Public Property HISTCNTX_PKEY() As String
                 Get
                     Return Me.Get(Of String)(CType(_container, HISTCNTXView).HISTCNTX_PKEYColumn)
@@ -1281,7 +1281,7 @@ Namespace BaseTypes.PS.HISTCNTX
             ''' The display names mirror HISTCNTXRow. CONTEXT_VALUE reads the VALUE column and is
             ''' shown as "CONTEXT_DESC", the name of the row property that returns VALUE.
             ''' </summary>
-            <ComponentModel.DisplayName("CONTEXT_DESC")> _
+            <Global.System.ComponentModel.DisplayName("CONTEXT_DESC")> _
             Public Property CONTEXT_VALUE() As String
                 Get
                     Return Me.Get(Of String)(CType(_container, HISTCNTXView).CONTEXT_VALUEColumn)
@@ -1291,7 +1291,7 @@ Namespace BaseTypes.PS.HISTCNTX
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("CONTEXT_VALUE1")> _
+            <Global.System.ComponentModel.DisplayName("CONTEXT_VALUE1")> _
             Public Property CONTEXT_VALUE1() As String
                 Get
                     Return Me.Get(Of String)(CType(_container, HISTCNTXView).CONTEXT_VALUE1Column)
@@ -1301,7 +1301,7 @@ Namespace BaseTypes.PS.HISTCNTX
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("CONTEXT_VALUE2")> _
+            <Global.System.ComponentModel.DisplayName("CONTEXT_VALUE2")> _
             Public Property CONTEXT_VALUE2() As String
                 Get
                     Return Me.Get(Of String)(CType(_container, HISTCNTXView).CONTEXT_VALUE2Column)
@@ -1314,7 +1314,7 @@ Namespace BaseTypes.PS.HISTCNTX
             ''' <summary>
             ''' Shown as "CONTEXT" because VALUEDB is what HISTCNTXRow.CONTEXT reads and writes.
             ''' </summary>
-            <ComponentModel.DisplayName("CONTEXT")> _
+            <Global.System.ComponentModel.DisplayName("CONTEXT")> _
             Public Property CONTEXT_VALUEDB() As String
                 Get
                     Return Me.Get(Of String)(CType(_container, HISTCNTXView).CONTEXT_VALUEDBColumn)
@@ -1326,7 +1326,7 @@ Namespace BaseTypes.PS.HISTCNTX
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("CONTEXT_VALUEFIC")> _
+            <Global.System.ComponentModel.DisplayName("CONTEXT_VALUEFIC")> _
             Public Property CONTEXT_VALUEFIC() As String
                 Get
                     Return Me.Get(Of String)(CType(_container, HISTCNTXView).CONTEXT_VALUEFICColumn)
@@ -1336,7 +1336,7 @@ Namespace BaseTypes.PS.HISTCNTX
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("CONTEXT_VALUEINFOCONDPARAM")> _
+            <Global.System.ComponentModel.DisplayName("CONTEXT_VALUEINFOCONDPARAM")> _
             Public Property CONTEXT_VALUEINFOCONDPARAM() As String
                 Get
                     Return Me.Get(Of String)(CType(_container, HISTCNTXView).CONTEXT_VALUEINFOCONDPARAMColumn)
@@ -1346,7 +1346,7 @@ Namespace BaseTypes.PS.HISTCNTX
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("CONTEXT_VALUEQMODE")> _
+            <Global.System.ComponentModel.DisplayName("CONTEXT_VALUEQMODE")> _
             Public Property CONTEXT_VALUEQMODE() As String
                 Get
                     Return Me.Get(Of String)(CType(_container, HISTCNTXView).CONTEXT_VALUEQMODEColumn)

@@ -290,7 +290,7 @@ Namespace BaseTypes.PS.LFLD
             ''' <summary>
             ''' The display name drops the "LFLDST01_" prefix that the property name carries.
             ''' </summary>
-            <ComponentModel.DisplayName("FIELDEXPRESSION")>
+            <Global.System.ComponentModel.DisplayName("FIELDEXPRESSION")>
             Public Property LFLDST01_FIELDEXPRESSION As String
                 Get
                     ' The container must be an LFLDST01View, or the cast throws
@@ -302,7 +302,7 @@ Namespace BaseTypes.PS.LFLD
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("VALUEEXPRESSION")>
+            <Global.System.ComponentModel.DisplayName("VALUEEXPRESSION")>
             Public Property LFLDST01_VALUEEXPRESSION As String
                 Get
                     Return Me.Get(Of String)(CType(_container, LFLDST01View).LFLDST01_VALUEEXPRESSIONColumn)

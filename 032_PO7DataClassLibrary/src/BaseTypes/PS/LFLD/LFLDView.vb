@@ -2424,7 +2424,7 @@ Namespace BaseTypes.PS.LFLD
             ''' Display names of the main columns drop the "LFLD_" prefix that the property names
             ''' carry.
             ''' </summary>
-            <ComponentModel.DisplayName("BEZEICHNUNG")>
+            <Global.System.ComponentModel.DisplayName("BEZEICHNUNG")>
             Public Property LFLD_BEZEICHNUNG As String
                 Get
 
@@ -2443,7 +2443,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("CAPTION")>
+            <Global.System.ComponentModel.DisplayName("CAPTION")>
             Public Property LFLD_CAPTION As String
                 Get
 
@@ -2459,7 +2459,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("COLNAME")>
+            <Global.System.ComponentModel.DisplayName("COLNAME")>
             Public Property LFLD_COLNAME As String
                 Get
 
@@ -2475,7 +2475,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("COLWIDTH")>
+            <Global.System.ComponentModel.DisplayName("COLWIDTH")>
             Public Property LFLD_COLWIDTH As Integer
                 Get
 
@@ -2491,7 +2491,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("COPYMODE")>
+            <Global.System.ComponentModel.DisplayName("COPYMODE")>
             Public Property LFLD_COPYMODE As Integer
                 Get
 
@@ -2507,7 +2507,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("DBCOLUMNTYPE")>
+            <Global.System.ComponentModel.DisplayName("DBCOLUMNTYPE")>
             Public Property LFLD_DBCOLUMNTYPE As Integer
                 Get
 
@@ -2523,7 +2523,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("DESCLFLDTABLESELECTOR")>
+            <Global.System.ComponentModel.DisplayName("DESCLFLDTABLESELECTOR")>
             Public Property LFLD_DESCLFLDTABLESELECTOR As String
                 Get
 
@@ -2539,7 +2539,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("DOMAINRESTRICTION")>
+            <Global.System.ComponentModel.DisplayName("DOMAINRESTRICTION")>
             Public Property LFLD_DOMAINRESTRICTION As Integer
                 Get
 
@@ -2555,7 +2555,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("GROUP_ID")>
+            <Global.System.ComponentModel.DisplayName("GROUP_ID")>
             Public Property LFLD_GROUP_ID As String
                 Get
 
@@ -2571,7 +2571,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("INCOMBOBOX")>
+            <Global.System.ComponentModel.DisplayName("INCOMBOBOX")>
             Public Property LFLD_INCOMBOBOX As Integer
                 Get
 
@@ -2587,7 +2587,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("INFOCONDPARAM")>
+            <Global.System.ComponentModel.DisplayName("INFOCONDPARAM")>
             Public Property LFLD_INFOCONDPARAM As String
                 Get
 
@@ -2603,7 +2603,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("PARAMETERS")>
+            <Global.System.ComponentModel.DisplayName("PARAMETERS")>
             Public Property LFLD_PARAMETERS As String
                 Get
 
@@ -2619,7 +2619,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("PKEY")>
+            <Global.System.ComponentModel.DisplayName("PKEY")>
             Public Property LFLD_PKEY As String
                 Get
 
@@ -2635,7 +2635,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("QMODE")>
+            <Global.System.ComponentModel.DisplayName("QMODE")>
             Public Property LFLD_QMODE As String
                 Get
 
@@ -2656,7 +2656,7 @@ Namespace BaseTypes.PS.LFLD
             ''' table name. This follows LFLDRow.Author, where VALUEDB is the stored value and VALUE
             ''' its description.
             ''' </summary>
-            <ComponentModel.DisplayName("DESCLFLDPKEY_DESC")>
+            <Global.System.ComponentModel.DisplayName("DESCLFLDPKEY_DESC")>
             Public Property DESCLFLDPKEY_VALUE As String
                 Get
 
@@ -2672,7 +2672,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("DESCLFLDPKEY_VALUE1")>
+            <Global.System.ComponentModel.DisplayName("DESCLFLDPKEY_VALUE1")>
             Public Property DESCLFLDPKEY_VALUE1 As String
                 Get
 
@@ -2692,7 +2692,7 @@ Namespace BaseTypes.PS.LFLD
             ''' VALUEDB is the column displayed under the plain table name, so a grid caption
             ''' "DESCLFLDPKEY" refers to this property, not to DESCLFLDPKEY_VALUE.
             ''' </summary>
-            <ComponentModel.DisplayName("DESCLFLDPKEY")>
+            <Global.System.ComponentModel.DisplayName("DESCLFLDPKEY")>
             Public Property DESCLFLDPKEY_VALUEDB As String
                 Get
 
@@ -2708,7 +2708,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("DESCLFLDPKEY_VALUEFIC")>
+            <Global.System.ComponentModel.DisplayName("DESCLFLDPKEY_VALUEFIC")>
             Public Property DESCLFLDPKEY_VALUEFIC As String
                 Get
 
@@ -2724,7 +2724,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("DESCLFLDPKEY_VALUEINFOCONDPARAM")>
+            <Global.System.ComponentModel.DisplayName("DESCLFLDPKEY_VALUEINFOCONDPARAM")>
             Public Property DESCLFLDPKEY_VALUEINFOCONDPARAM As String
                 Get
 
@@ -2740,7 +2740,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("DESCLFLDPKEY_VALUEQMODE")>
+            <Global.System.ComponentModel.DisplayName("DESCLFLDPKEY_VALUEQMODE")>
             Public Property DESCLFLDPKEY_VALUEQMODE As String
                 Get
 
@@ -2760,7 +2760,7 @@ Namespace BaseTypes.PS.LFLD
             ''' This follows the same display rule as DESCLFLDPKEY_VALUE: VALUE appears as the _DESC
             ''' column.
             ''' </summary>
-            <ComponentModel.DisplayName("FICONTEXT_DESC")>
+            <Global.System.ComponentModel.DisplayName("FICONTEXT_DESC")>
             Public Property FICONTEXT_VALUE As String
                 Get
 
@@ -2776,7 +2776,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("FICONTEXT_VALUE1")>
+            <Global.System.ComponentModel.DisplayName("FICONTEXT_VALUE1")>
             Public Property FICONTEXT_VALUE1 As String
                 Get
 
@@ -2792,7 +2792,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("FICONTEXT_VALUE2")>
+            <Global.System.ComponentModel.DisplayName("FICONTEXT_VALUE2")>
             Public Property FICONTEXT_VALUE2 As String
                 Get
 
@@ -2812,7 +2812,7 @@ Namespace BaseTypes.PS.LFLD
             ''' This follows the same display rule as DESCLFLDPKEY_VALUEDB: VALUEDB appears under
             ''' the bare table name.
             ''' </summary>
-            <ComponentModel.DisplayName("FICONTEXT")>
+            <Global.System.ComponentModel.DisplayName("FICONTEXT")>
             Public Property FICONTEXT_VALUEDB As String
                 Get
 
@@ -2828,7 +2828,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("FICONTEXT_VALUEFIC")>
+            <Global.System.ComponentModel.DisplayName("FICONTEXT_VALUEFIC")>
             Public Property FICONTEXT_VALUEFIC As String
                 Get
 
@@ -2844,7 +2844,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("FICONTEXT_VALUEINFOCONDPARAM")>
+            <Global.System.ComponentModel.DisplayName("FICONTEXT_VALUEINFOCONDPARAM")>
             Public Property FICONTEXT_VALUEINFOCONDPARAM As String
                 Get
 
@@ -2860,7 +2860,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("FICONTEXT_VALUEQMODE")>
+            <Global.System.ComponentModel.DisplayName("FICONTEXT_VALUEQMODE")>
             Public Property FICONTEXT_VALUEQMODE As String
                 Get
 
@@ -2879,7 +2879,7 @@ Namespace BaseTypes.PS.LFLD
             ''' <summary>
             ''' VALUE appears as the _DESC column, as for the other two joined tables.
             ''' </summary>
-            <ComponentModel.DisplayName("LFLD4VALUEDB_DESC")>
+            <Global.System.ComponentModel.DisplayName("LFLD4VALUEDB_DESC")>
             Public Property LFLD4VALUEDB_VALUE As String
                 Get
 
@@ -2895,7 +2895,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("LFLD4VALUEDB_VALUE1")>
+            <Global.System.ComponentModel.DisplayName("LFLD4VALUEDB_VALUE1")>
             Public Property LFLD4VALUEDB_VALUE1 As String
                 Get
 
@@ -2914,7 +2914,7 @@ Namespace BaseTypes.PS.LFLD
             ''' <summary>
             ''' VALUEDB appears under the bare table name, as for the other two joined tables.
             ''' </summary>
-            <ComponentModel.DisplayName("LFLD4VALUEDB")>
+            <Global.System.ComponentModel.DisplayName("LFLD4VALUEDB")>
             Public Property LFLD4VALUEDB_VALUEDB As String
                 Get
 
@@ -2930,7 +2930,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("LFLD4VALUEDB_VALUEFIC")>
+            <Global.System.ComponentModel.DisplayName("LFLD4VALUEDB_VALUEFIC")>
             Public Property LFLD4VALUEDB_VALUEFIC As String
                 Get
 
@@ -2946,7 +2946,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("LFLD4VALUEDB_VALUEINFOCONDPARAM")>
+            <Global.System.ComponentModel.DisplayName("LFLD4VALUEDB_VALUEINFOCONDPARAM")>
             Public Property LFLD4VALUEDB_VALUEINFOCONDPARAM As String
                 Get
 
@@ -2962,7 +2962,7 @@ Namespace BaseTypes.PS.LFLD
 
             End Property
 
-            <ComponentModel.DisplayName("LFLD4VALUEDB_VALUEQMODE")>
+            <Global.System.ComponentModel.DisplayName("LFLD4VALUEDB_VALUEQMODE")>
             Public Property LFLD4VALUEDB_VALUEQMODE As String
                 Get
 

@@ -1509,7 +1509,7 @@ Namespace BaseTypes.PS.QERY
 		Partial Public Class QERYRowView
 			Inherits ModelRowView
 
-			<ComponentModel.DisplayName("AllowListDefinition")>
+			<Global.System.ComponentModel.DisplayName("AllowListDefinition")>
 			Public Property AllowListDefinition() As Integer
 				Get
 					Return [Get](CType(Me._container, QERYView).AllowListDefinitionColumn)
@@ -1519,7 +1519,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("BEZEICHNUNG")>
+			<Global.System.ComponentModel.DisplayName("BEZEICHNUNG")>
 			Public Property QERY_BEZEICHNUNG() As String
 				Get
 					Return [Get](CType(Me._container, QERYView).QERY_BEZEICHNUNGColumn)
@@ -1529,7 +1529,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("BROWSABLE")>
+			<Global.System.ComponentModel.DisplayName("BROWSABLE")>
 			Public Property QERY_BROWSABLE() As Integer
 				Get
 					Return [Get](CType(Me._container, QERYView).QERY_BROWSABLEColumn)
@@ -1539,7 +1539,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("COPYMODE")>
+			<Global.System.ComponentModel.DisplayName("COPYMODE")>
 			Public Property QERY_COPYMODE() As Integer
 				Get
 					Return [Get](CType(Me._container, QERYView).QERY_COPYMODEColumn)
@@ -1549,7 +1549,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("DOMAINRESTRICTION")>
+			<Global.System.ComponentModel.DisplayName("DOMAINRESTRICTION")>
 			Public Property QERY_DOMAINRESTRICTION() As Integer
 				Get
 					Return [Get](CType(Me._container, QERYView).QERY_DOMAINRESTRICTIONColumn)
@@ -1559,7 +1559,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("GETALLPOSSROWS")>
+			<Global.System.ComponentModel.DisplayName("GETALLPOSSROWS")>
 			Public Property QERY_GETALLPOSSROWS() As Integer
 				Get
 					Return [Get](CType(Me._container, QERYView).QERY_GETALLPOSSROWSColumn)
@@ -1569,7 +1569,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("HIDEFILTLISTSELECTION")>
+			<Global.System.ComponentModel.DisplayName("HIDEFILTLISTSELECTION")>
 			Public Property QERY_HIDEFILTLISTSELECTION() As Integer
 				Get
 					Return [Get](CType(Me._container, QERYView).QERY_HIDEFILTLISTSELECTIONColumn)
@@ -1579,7 +1579,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("PKEY")>
+			<Global.System.ComponentModel.DisplayName("PKEY")>
 			Public Property QERY_PKEY() As String
 				Get
 					Return [Get](CType(Me._container, QERYView).QERY_PKEYColumn)
@@ -1589,7 +1589,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("PRECONDITION")>
+			<Global.System.ComponentModel.DisplayName("PRECONDITION")>
 			Public Property QERY_PRECONDITION() As String
 				Get
 					Return [Get](CType(Me._container, QERYView).QERY_PRECONDITIONColumn)
@@ -1599,7 +1599,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("FixBoolOp")>
+			<Global.System.ComponentModel.DisplayName("FixBoolOp")>
 			Public Property FixBoolOp() As String
 				Get
 					Return [Get](CType(Me._container, QERYView).FixBoolOpColumn)
@@ -1609,7 +1609,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("BoolOp")>
+			<Global.System.ComponentModel.DisplayName("BoolOp")>
 			Public Property BoolOp() As String
 				Get
 					Return [Get](CType(Me._container, QERYView).BoolOpColumn)
@@ -1619,7 +1619,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("QMODE")>
+			<Global.System.ComponentModel.DisplayName("QMODE")>
 			Public Property QERY_QMODE() As String
 				Get
 					Return [Get](CType(Me._container, QERYView).QERY_QMODEColumn)
@@ -1629,7 +1629,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("USAGECNST")>
+			<Global.System.ComponentModel.DisplayName("USAGECNST")>
 			Public Property QERY_USAGECNST() As Integer
 				Get
 					Return [Get](CType(Me._container, QERYView).QERY_USAGECNSTColumn)
@@ -1643,7 +1643,7 @@ Namespace BaseTypes.PS.QERY
 			''' The display name follows QERYRow, where CONTEXT_DESC reads VALUE. The label
 			''' therefore differs from the property name.
 			''' </summary>
-			<ComponentModel.DisplayName("CONTEXT_DESC")>
+			<Global.System.ComponentModel.DisplayName("CONTEXT_DESC")>
 			Public Property CONTEXT_VALUE() As String
 				Get
 					Return [Get](CType(Me._container, QERYView).CONTEXT_VALUEColumn)
@@ -1653,7 +1653,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("CONTEXT_VALUE1")>
+			<Global.System.ComponentModel.DisplayName("CONTEXT_VALUE1")>
 			Public Property CONTEXT_VALUE1() As String
 				Get
 					Return [Get](CType(Me._container, QERYView).CONTEXT_VALUE1Column)
@@ -1663,7 +1663,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("CONTEXT_VALUE2")>
+			<Global.System.ComponentModel.DisplayName("CONTEXT_VALUE2")>
 			Public Property CONTEXT_VALUE2() As String
 				Get
 					Return [Get](CType(Me._container, QERYView).CONTEXT_VALUE2Column)
@@ -1676,7 +1676,7 @@ Namespace BaseTypes.PS.QERY
 			''' <summary>
 			''' The code column is shown as CONTEXT, matching QERYRow.CONTEXT, which reads VALUEDB.
 			''' </summary>
-			<ComponentModel.DisplayName("CONTEXT")>
+			<Global.System.ComponentModel.DisplayName("CONTEXT")>
 			Public Property CONTEXT_VALUEDB() As String
 				Get
 					Return [Get](CType(Me._container, QERYView).CONTEXT_VALUEDBColumn)
@@ -1686,7 +1686,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("CONTEXT_VALUEFIC")>
+			<Global.System.ComponentModel.DisplayName("CONTEXT_VALUEFIC")>
 			Public Property CONTEXT_VALUEFIC() As String
 				Get
 					Return [Get](CType(Me._container, QERYView).CONTEXT_VALUEFICColumn)
@@ -1696,7 +1696,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("CONTEXT_VALUEINFOCONDPARAM")>
+			<Global.System.ComponentModel.DisplayName("CONTEXT_VALUEINFOCONDPARAM")>
 			Public Property CONTEXT_VALUEINFOCONDPARAM() As String
 				Get
 					Return [Get](CType(Me._container, QERYView).CONTEXT_VALUEINFOCONDPARAMColumn)
@@ -1706,7 +1706,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("CONTEXT_VALUEQMODE")>
+			<Global.System.ComponentModel.DisplayName("CONTEXT_VALUEQMODE")>
 			Public Property CONTEXT_VALUEQMODE() As String
 				Get
 					Return [Get](CType(Me._container, QERYView).CONTEXT_VALUEQMODEColumn)
@@ -1720,7 +1720,7 @@ Namespace BaseTypes.PS.QERY
 			''' Same naming as for CONTEXT: VALUE is shown as the description and VALUEDB as
 			''' LISTBILD.
 			''' </summary>
-			<ComponentModel.DisplayName("LISTBILD_DESC")>
+			<Global.System.ComponentModel.DisplayName("LISTBILD_DESC")>
 			Public Property LISTBILD_VALUE() As String
 				Get
 					Return [Get](CType(Me._container, QERYView).LISTBILD_VALUEColumn)
@@ -1730,7 +1730,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("LISTBILD")>
+			<Global.System.ComponentModel.DisplayName("LISTBILD")>
 			Public Property LISTBILD_VALUEDB() As String
 				Get
 					Return [Get](CType(Me._container, QERYView).LISTBILD_VALUEDBColumn)
@@ -1740,7 +1740,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("LISTBILD_VALUEFIC")>
+			<Global.System.ComponentModel.DisplayName("LISTBILD_VALUEFIC")>
 			Public Property LISTBILD_VALUEFIC() As String
 				Get
 					Return [Get](CType(Me._container, QERYView).LISTBILD_VALUEFICColumn)
@@ -1750,7 +1750,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("LISTBILD_VALUEINFOCONDPARAM")>
+			<Global.System.ComponentModel.DisplayName("LISTBILD_VALUEINFOCONDPARAM")>
 			Public Property LISTBILD_VALUEINFOCONDPARAM() As String
 				Get
 					Return [Get](CType(Me._container, QERYView).LISTBILD_VALUEINFOCONDPARAMColumn)
@@ -1760,7 +1760,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("LISTBILD_VALUEQMODE")>
+			<Global.System.ComponentModel.DisplayName("LISTBILD_VALUEQMODE")>
 			Public Property LISTBILD_VALUEQMODE() As String
 				Get
 					Return [Get](CType(Me._container, QERYView).LISTBILD_VALUEQMODEColumn)
@@ -1773,7 +1773,7 @@ Namespace BaseTypes.PS.QERY
 			''' <summary>
 			''' Same naming as for CONTEXT: VALUE is shown as the description and VALUEDB as USERID.
 			''' </summary>
-			<ComponentModel.DisplayName("USERID_DESC")>
+			<Global.System.ComponentModel.DisplayName("USERID_DESC")>
 			Public Property USERID_VALUE() As String
 				Get
 					Return [Get](CType(Me._container, QERYView).USERID_VALUEColumn)
@@ -1783,7 +1783,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("USERID")>
+			<Global.System.ComponentModel.DisplayName("USERID")>
 			Public Property USERID_VALUEDB() As String
 				Get
 					Return [Get](CType(Me._container, QERYView).USERID_VALUEDBColumn)
@@ -1793,7 +1793,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("USERID_VALUEFIC")>
+			<Global.System.ComponentModel.DisplayName("USERID_VALUEFIC")>
 			Public Property USERID_VALUEFIC() As String
 				Get
 					Return [Get](CType(Me._container, QERYView).USERID_VALUEFICColumn)
@@ -1803,7 +1803,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("USERID_VALUEINFOCONDPARAM")>
+			<Global.System.ComponentModel.DisplayName("USERID_VALUEINFOCONDPARAM")>
 			Public Property USERID_VALUEINFOCONDPARAM() As String
 				Get
 					Return [Get](CType(Me._container, QERYView).USERID_VALUEINFOCONDPARAMColumn)
@@ -1813,7 +1813,7 @@ Namespace BaseTypes.PS.QERY
 				End Set
 			End Property
 
-			<ComponentModel.DisplayName("USERID_VALUEQMODE")>
+			<Global.System.ComponentModel.DisplayName("USERID_VALUEQMODE")>
 			Public Property USERID_VALUEQMODE() As String
 				Get
 					Return [Get](CType(Me._container, QERYView).USERID_VALUEQMODEColumn)

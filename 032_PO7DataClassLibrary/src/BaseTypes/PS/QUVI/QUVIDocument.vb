@@ -15,7 +15,7 @@ Imports PatConstants.NumberTables
 Imports PO7DataClassLibrary.Ext
 
 Namespace BaseTypes.PS.QUVI
-    <ModelDocument("PS.QUVI")>
+    <ObroFen.ComponentModel.Server.ModelDocument("PS.QUVI")>
     Public Class QUVIDocument : Inherits ModelDocument
         ''' <summary>
         ''' The shared initializer runs LoadDefinitions once, before first use of this class, so

@@ -12,7 +12,7 @@ Namespace BaseTypes.PS.SCED
     Public Class SCEDDocument
         Inherits ModelDocument
 
-        Protected _jobs As UniversalDocument
+        Protected _jobs As ObroFen.Data.Specialized.Server.UniversalDocument
         Private Shared ReadOnly _void As SystemHelper.Void = ValidationSupport.ColumnInfoCollectionDefinition.LoadDefinitions()
 
         Public Sub New()
@@ -45,11 +45,11 @@ Namespace BaseTypes.PS.SCED
 
         End Sub
 
-        Protected Overridable Function CreateJobsCore(ByVal jobs As DataSet) As UniversalDocument
-            Return New UniversalDocument(jobs, "JOBS")
+        Protected Overridable Function CreateJobsCore(ByVal jobs As DataSet) As ObroFen.Data.Specialized.Server.UniversalDocument
+            Return New ObroFen.Data.Specialized.Server.UniversalDocument(jobs, "JOBS")
         End Function
 
-        Public ReadOnly Property Jobs() As UniversalDocument
+        Public ReadOnly Property Jobs() As ObroFen.Data.Specialized.Server.UniversalDocument
             Get
                 Return _jobs
             End Get

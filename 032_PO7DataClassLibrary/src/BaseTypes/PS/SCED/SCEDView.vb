@@ -1174,7 +1174,7 @@ Namespace BaseTypes.PS.SCED
             ''' The display name drops the SCED_ prefix and shows the bare table column name. Each
             ''' property below follows the same pattern.
             ''' </summary>
-            <ComponentModel.DisplayName("ACTIVE")> _
+            <Global.System.ComponentModel.DisplayName("ACTIVE")> _
             Public Overloads Property SCED_ACTIVE() As Integer
                 Get
                     ' The container must be a SCEDView, otherwise the DirectCast throws
@@ -1185,7 +1185,7 @@ Namespace BaseTypes.PS.SCED
                     Me.Set(Of Integer)(DirectCast(Me._container, SCEDView).SCED_ACTIVEColumn, Value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("APPTYPE")> _
+            <Global.System.ComponentModel.DisplayName("APPTYPE")> _
             Public Overloads Property SCED_APPTYPE() As Integer
                 Get
                     Return Me.Get(Of Integer)(DirectCast(Me._container, SCEDView).SCED_APPTYPEColumn)
@@ -1194,7 +1194,7 @@ Namespace BaseTypes.PS.SCED
                     Me.Set(Of Integer)(DirectCast(Me._container, SCEDView).SCED_APPTYPEColumn, Value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("BEZEICHNUNG")> _
+            <Global.System.ComponentModel.DisplayName("BEZEICHNUNG")> _
             Public Overloads Property SCED_BEZEICHNUNG() As String
                 Get
                     Return Me.Get(Of String)(DirectCast(Me._container, SCEDView).SCED_BEZEICHNUNGColumn)
@@ -1203,7 +1203,7 @@ Namespace BaseTypes.PS.SCED
                     Me.Set(Of String)(DirectCast(Me._container, SCEDView).SCED_BEZEICHNUNGColumn, Value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("CONTEXT")> _
+            <Global.System.ComponentModel.DisplayName("CONTEXT")> _
             Public Overloads Property SCED_CONTEXT() As String
                 Get
                     Return Me.Get(Of String)(DirectCast(Me._container, SCEDView).SCED_CONTEXTColumn)
@@ -1216,7 +1216,7 @@ Namespace BaseTypes.PS.SCED
             ''' The default is Date.MinValue rather than an empty value, the same as the table
             ''' column's default, and STARTTIME works the same way.
             ''' </summary>
-            <ComponentModel.DisplayName("ENDTIME")> _
+            <Global.System.ComponentModel.DisplayName("ENDTIME")> _
             Public Overloads Property SCED_ENDTIME() As Date
                 Get
                     Return Me.Get(Of Date)(DirectCast(Me._container, SCEDView).SCED_ENDTIMEColumn)
@@ -1225,7 +1225,7 @@ Namespace BaseTypes.PS.SCED
                     Me.Set(Of Date)(DirectCast(Me._container, SCEDView).SCED_ENDTIMEColumn, Value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("METHOD")> _
+            <Global.System.ComponentModel.DisplayName("METHOD")> _
             Public Overloads Property SCED_METHOD() As String
                 Get
                     Return Me.Get(Of String)(DirectCast(Me._container, SCEDView).SCED_METHODColumn)
@@ -1234,7 +1234,7 @@ Namespace BaseTypes.PS.SCED
                     Me.Set(Of String)(DirectCast(Me._container, SCEDView).SCED_METHODColumn, Value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("PARAMS")> _
+            <Global.System.ComponentModel.DisplayName("PARAMS")> _
             Public Overloads Property SCED_PARAMS() As String
                 Get
                     Return Me.Get(Of String)(DirectCast(Me._container, SCEDView).SCED_PARAMSColumn)
@@ -1247,7 +1247,7 @@ Namespace BaseTypes.PS.SCED
             ''' The key can be written through the view. Child rows keep the REFPKEY they were
             ''' created with, so they do not follow a changed key.
             ''' </summary>
-            <ComponentModel.DisplayName("PKEY")> _
+            <Global.System.ComponentModel.DisplayName("PKEY")> _
             Public Overloads Property SCED_PKEY() As String
                 Get
                     Return Me.Get(Of String)(DirectCast(Me._container, SCEDView).SCED_PKEYColumn)
@@ -1256,7 +1256,7 @@ Namespace BaseTypes.PS.SCED
                     Me.Set(Of String)(DirectCast(Me._container, SCEDView).SCED_PKEYColumn, Value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("RECURRENCEINFO")> _
+            <Global.System.ComponentModel.DisplayName("RECURRENCEINFO")> _
             Public Overloads Property SCED_RECURRENCEINFO() As String
                 Get
                     Return Me.Get(Of String)(DirectCast(Me._container, SCEDView).SCED_RECURRENCEINFOColumn)
@@ -1265,7 +1265,7 @@ Namespace BaseTypes.PS.SCED
                     Me.Set(Of String)(DirectCast(Me._container, SCEDView).SCED_RECURRENCEINFOColumn, Value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("REMARK")> _
+            <Global.System.ComponentModel.DisplayName("REMARK")> _
             Public Overloads Property SCED_REMARK() As String
                 Get
                     Return Me.Get(Of String)(DirectCast(Me._container, SCEDView).SCED_REMARKColumn)
@@ -1274,7 +1274,7 @@ Namespace BaseTypes.PS.SCED
                     Me.Set(Of String)(DirectCast(Me._container, SCEDView).SCED_REMARKColumn, Value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("STARTTIME")> _
+            <Global.System.ComponentModel.DisplayName("STARTTIME")> _
             Public Overloads Property SCED_STARTTIME() As Date
                 Get
                     Return Me.Get(Of Date)(DirectCast(Me._container, SCEDView).SCED_STARTTIMEColumn)

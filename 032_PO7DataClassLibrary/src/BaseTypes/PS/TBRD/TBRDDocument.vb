@@ -11,7 +11,7 @@ Namespace BaseTypes.PS.TBRD
     ''' <summary>
     ''' Defines a TBRD document.
     ''' </summary>
-    <ModelDocument("PS.TBRD")>
+    <ObroFen.ComponentModel.Server.ModelDocument("PS.TBRD")>
     Public Class TBRDDocument
         Inherits ObroFen.Data.Specialized.ModelDocument
         ''' <summary>

@@ -13,7 +13,7 @@ Partial Public Class USERAPDXView
         ''' works while its container is that view type; any other container fails the cast on first
         ''' access.
         ''' </summary>
-        <ComponentModel.DisplayName("BEZEICHNUNG")>
+        <Global.System.ComponentModel.DisplayName("BEZEICHNUNG")>
         Public Property USERAPDX_BEZEICHNUNG As String
             Get
                 Return [Get](CType(CType(_container, USERAPDXView).USERAPDX_BEZEICHNUNGColumn, Data.Generic.ModelColumn(Of String)))
@@ -23,7 +23,7 @@ Partial Public Class USERAPDXView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("CONTEXT")>
+        <Global.System.ComponentModel.DisplayName("CONTEXT")>
         Public Property USERAPDX_CONTEXT As String
             Get
                 Return [Get](CType(CType(_container, USERAPDXView).USERAPDX_CONTEXTColumn, Data.Generic.ModelColumn(Of String)))
@@ -37,7 +37,7 @@ Partial Public Class USERAPDXView
         ''' The underlying table column is declared with a default of 0. The same applies to
         ''' DOMAINRESTRICTION.
         ''' </summary>
-        <ComponentModel.DisplayName("COPYMODE")>
+        <Global.System.ComponentModel.DisplayName("COPYMODE")>
         Public Property USERAPDX_COPYMODE As Integer
             Get
                 Return [Get](CType(CType(_container, USERAPDXView).USERAPDX_COPYMODEColumn, Data.Generic.ModelColumn(Of Integer)))
@@ -47,7 +47,7 @@ Partial Public Class USERAPDXView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("DOMAINRESTRICTION")>
+        <Global.System.ComponentModel.DisplayName("DOMAINRESTRICTION")>
         Public Property USERAPDX_DOMAINRESTRICTION As Integer
             Get
                 Return [Get](CType(CType(_container, USERAPDXView).USERAPDX_DOMAINRESTRICTIONColumn, Data.Generic.ModelColumn(Of Integer)))
@@ -62,7 +62,7 @@ Partial Public Class USERAPDXView
         ''' already has children means the child accessors no longer find rows whose REFPKEY still
         ''' holds the old value.
         ''' </summary>
-        <ComponentModel.DisplayName("PKEY")>
+        <Global.System.ComponentModel.DisplayName("PKEY")>
         Public Property USERAPDX_PKEY As String
             Get
                 Return [Get](CType(CType(_container, USERAPDXView).USERAPDX_PKEYColumn, Data.Generic.ModelColumn(Of String)))
@@ -72,7 +72,7 @@ Partial Public Class USERAPDXView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("USERID")>
+        <Global.System.ComponentModel.DisplayName("USERID")>
         Public Property USERAPDX_USERID As String
             Get
                 Return [Get](CType(CType(_container, USERAPDXView).USERAPDX_USERIDColumn, Data.Generic.ModelColumn(Of String)))
@@ -87,7 +87,7 @@ Partial Public Class USERAPDXView
         ''' shown as DASB_DESC and DASB_VALUEDB as DASB, the same way USERAPDXRow exposes VALUE as
         ''' DASB_DESC and VALUEDB as DASB.
         ''' </summary>
-        <ComponentModel.DisplayName("DASB_DESC")>
+        <Global.System.ComponentModel.DisplayName("DASB_DESC")>
         Public Property DASB_VALUE As String
             Get
                 Return [Get](CType(CType(_container, USERAPDXView).DASB_VALUEColumn, Data.Generic.ModelColumn(Of String)))
@@ -97,7 +97,7 @@ Partial Public Class USERAPDXView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("DASB")>
+        <Global.System.ComponentModel.DisplayName("DASB")>
         Public Property DASB_VALUEDB As String
             Get
                 Return [Get](CType(CType(_container, USERAPDXView).DASB_VALUEDBColumn, Data.Generic.ModelColumn(Of String)))
@@ -107,7 +107,7 @@ Partial Public Class USERAPDXView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("DASB_VALUEFIC")>
+        <Global.System.ComponentModel.DisplayName("DASB_VALUEFIC")>
         Public Property DASB_VALUEFIC As String
             Get
                 Return [Get](CType(CType(_container, USERAPDXView).DASB_VALUEFICColumn, Data.Generic.ModelColumn(Of String)))
@@ -117,7 +117,7 @@ Partial Public Class USERAPDXView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("DASB_VALUEINFOCONDPARAM")>
+        <Global.System.ComponentModel.DisplayName("DASB_VALUEINFOCONDPARAM")>
         Public Property DASB_VALUEINFOCONDPARAM As String
             Get
                 Return [Get](CType(CType(_container, USERAPDXView).DASB_VALUEINFOCONDPARAMColumn, Data.Generic.ModelColumn(Of String)))
@@ -127,7 +127,7 @@ Partial Public Class USERAPDXView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("DASB_VALUEQMODE")>
+        <Global.System.ComponentModel.DisplayName("DASB_VALUEQMODE")>
         Public Property DASB_VALUEQMODE As String
             Get
                 Return [Get](CType(CType(_container, USERAPDXView).DASB_VALUEQMODEColumn, Data.Generic.ModelColumn(Of String)))

@@ -8,7 +8,7 @@ Imports ObroFen.Common
 Imports PO7DataClassLibrary.ValidationSupport
 
 Namespace BaseTypes.PS.USERPSWD
-    <ModelDocument("PS.USERPSWD")>
+    <ObroFen.ComponentModel.Server.ModelDocument("PS.USERPSWD")>
     Public Class USERPSWDDocument
         Inherits ModelDocument
 

@@ -47,13 +47,13 @@ Partial Public Class PV07ST01View
         Dim t As PV07ST01Table = DirectCast(_tables.Value("PV07ST01"), PV07ST01Table)
         ' TryCast(Nothing, ...) passes a typed Nothing with no converter, so values pass through
         ' unchanged as Double.
-        _PV07ST01_VONColumn = New Generic.ModelColumn(Of Double, Double)("PV07ST01_VON", t.VONColumn, TryCast(Nothing, Interfaces.IValueConverter(Of Double, Double)), Nothing)
+        _PV07ST01_VONColumn = New Generic.ModelColumn(Of Double, Double)("PV07ST01_VON", t.VONColumn, TryCast(Nothing, Global.ObroFen.Interfaces.IValueConverter(Of Double, Double)), Nothing)
         ' Only VON, BIS and WERT are exposed here; the key, user, reference and IDX columns stay
         ' table-only.
         Columns.Add(_PV07ST01_VONColumn)
-        _PV07ST01_BISColumn = New Generic.ModelColumn(Of Double, Double)("PV07ST01_BIS", t.BISColumn, TryCast(Nothing, Interfaces.IValueConverter(Of Double, Double)), Nothing)
+        _PV07ST01_BISColumn = New Generic.ModelColumn(Of Double, Double)("PV07ST01_BIS", t.BISColumn, TryCast(Nothing, Global.ObroFen.Interfaces.IValueConverter(Of Double, Double)), Nothing)
         Columns.Add(_PV07ST01_BISColumn)
-        _PV07ST01_WERTColumn = New Generic.ModelColumn(Of Double, Double)("PV07ST01_WERT", t.WERTColumn, TryCast(Nothing, Interfaces.IValueConverter(Of Double, Double)), Nothing)
+        _PV07ST01_WERTColumn = New Generic.ModelColumn(Of Double, Double)("PV07ST01_WERT", t.WERTColumn, TryCast(Nothing, Global.ObroFen.Interfaces.IValueConverter(Of Double, Double)), Nothing)
         Columns.Add(_PV07ST01_WERTColumn)
     End Sub
 

@@ -327,7 +327,7 @@ Namespace BaseTypes.PW.ADRS
             ''' AKTIONBER. The other three take the unprefixed table column names VALUEFIC,
             ''' VALUEQMODE and VALUEINFOCONDPARAM as display names.
             ''' </summary>
-            <ComponentModel.DisplayName("AKTIONBER_DESC")> _
+            <Global.System.ComponentModel.DisplayName("AKTIONBER_DESC")> _
             Public Property AKTIONBER_VALUE() As String
                 Get
                     ' The container must be an AKTIONBERView, or CType throws
@@ -340,7 +340,7 @@ Namespace BaseTypes.PW.ADRS
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("VALUEFIC")> _
+            <Global.System.ComponentModel.DisplayName("VALUEFIC")> _
             Public Property AKTIONBER_VALUEFIC() As String
                 Get
                     Return Me.Get(Of String)(CType(Me._container, AKTIONBERView).AKTIONBER_VALUEFICColumn)
@@ -350,7 +350,7 @@ Namespace BaseTypes.PW.ADRS
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("VALUEQMODE")> _
+            <Global.System.ComponentModel.DisplayName("VALUEQMODE")> _
             Public Property AKTIONBER_VALUEQMODE() As String
                 Get
                     Return Me.Get(Of String)(CType(Me._container, AKTIONBERView).AKTIONBER_VALUEQMODEColumn)
@@ -360,7 +360,7 @@ Namespace BaseTypes.PW.ADRS
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("VALUEINFOCONDPARAM")> _
+            <Global.System.ComponentModel.DisplayName("VALUEINFOCONDPARAM")> _
             Public Property AKTIONBER_VALUEINFOCONDPARAM() As String
                 Get
                     Return Me.Get(Of String)(CType(Me._container, AKTIONBERView).AKTIONBER_VALUEINFOCONDPARAMColumn)
@@ -370,7 +370,7 @@ Namespace BaseTypes.PW.ADRS
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("AKTIONBER")> _
+            <Global.System.ComponentModel.DisplayName("AKTIONBER")> _
             Public Property AKTIONBER_VALUEDB() As String
                 Get
                     Return Me.Get(Of String)(CType(Me._container, AKTIONBERView).AKTIONBER_VALUEDBColumn)

@@ -1119,7 +1119,7 @@ Public Class BV_CMERKIDBERView
         Inherits ObroFen.Data.ModelRowView
 
 #Region "CMERKIDBER"
-        <ComponentModel.DisplayName("CMERKIDBER_ID")>
+        <Global.System.ComponentModel.DisplayName("CMERKIDBER_ID")>
         Public Overloads Property CMERKIDBER_ID As String
             Get
                 ' _container must be a BV_CMERKIDBERView whose CreateColumns has already run.
@@ -1131,7 +1131,7 @@ Public Class BV_CMERKIDBERView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("CMERKIDBER_IDFIC")>
+        <Global.System.ComponentModel.DisplayName("CMERKIDBER_IDFIC")>
         Public Overloads Property CMERKIDBER_IDFIC As String
             Get
                 Return Me.Get(DirectCast(_container, BV_CMERKIDBERView).CMERKIDBER_IDFICColumn)
@@ -1141,7 +1141,7 @@ Public Class BV_CMERKIDBERView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("CMERKIDBER_IDQMODE")>
+        <Global.System.ComponentModel.DisplayName("CMERKIDBER_IDQMODE")>
         Public Overloads Property CMERKIDBER_IDQMODE As String
             Get
                 Return Me.Get(DirectCast(_container, BV_CMERKIDBERView).CMERKIDBER_IDQMODEColumn)
@@ -1151,7 +1151,7 @@ Public Class BV_CMERKIDBERView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("CMERKIDBER_IDINFOCONDPARAM")>
+        <Global.System.ComponentModel.DisplayName("CMERKIDBER_IDINFOCONDPARAM")>
         Public Overloads Property CMERKIDBER_IDINFOCONDPARAM As String
             Get
                 Return Me.Get(DirectCast(_container, BV_CMERKIDBERView).CMERKIDBER_IDINFOCONDPARAMColumn)
@@ -1161,7 +1161,7 @@ Public Class BV_CMERKIDBERView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("CMERKIDBER_IDDB")>
+        <Global.System.ComponentModel.DisplayName("CMERKIDBER_IDDB")>
         Public Overloads Property CMERKIDBER_IDDB As String
             Get
                 Return Me.Get(DirectCast(_container, BV_CMERKIDBERView).CMERKIDBER_IDDBColumn)
@@ -1176,7 +1176,7 @@ Public Class BV_CMERKIDBERView
         ''' property CMERK_DESC, which also returns VALUE. Anything bound by display name depends on
         ''' this pairing.
         ''' </summary>
-        <ComponentModel.DisplayName("CMERKIDBER_DESC")>
+        <Global.System.ComponentModel.DisplayName("CMERKIDBER_DESC")>
         Public Overloads Property CMERKIDBER_VALUE As String
             Get
                 Return Me.Get(DirectCast(_container, BV_CMERKIDBERView).CMERKIDBER_VALUEColumn)
@@ -1186,7 +1186,7 @@ Public Class BV_CMERKIDBERView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("CMERKIDBER_VALUEFIC")>
+        <Global.System.ComponentModel.DisplayName("CMERKIDBER_VALUEFIC")>
         Public Overloads Property CMERKIDBER_VALUEFIC As String
             Get
                 Return Me.Get(DirectCast(_container, BV_CMERKIDBERView).CMERKIDBER_VALUEFICColumn)
@@ -1196,7 +1196,7 @@ Public Class BV_CMERKIDBERView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("CMERKIDBER_VALUEQMODE")>
+        <Global.System.ComponentModel.DisplayName("CMERKIDBER_VALUEQMODE")>
         Public Overloads Property CMERKIDBER_VALUEQMODE As String
             Get
                 Return Me.Get(DirectCast(_container, BV_CMERKIDBERView).CMERKIDBER_VALUEQMODEColumn)
@@ -1206,7 +1206,7 @@ Public Class BV_CMERKIDBERView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("CMERKIDBER_VALUEINFOCONDPARAM")>
+        <Global.System.ComponentModel.DisplayName("CMERKIDBER_VALUEINFOCONDPARAM")>
         Public Overloads Property CMERKIDBER_VALUEINFOCONDPARAM As String
             Get
                 Return Me.Get(DirectCast(_container, BV_CMERKIDBERView).CMERKIDBER_VALUEINFOCONDPARAMColumn)
@@ -1221,7 +1221,7 @@ Public Class BV_CMERKIDBERView
         ''' reads and writes VALUEDB. Swapping this with the _DESC name would make the raw value and
         ''' its description change places in the UI.
         ''' </summary>
-        <ComponentModel.DisplayName("CMERKIDBER")>
+        <Global.System.ComponentModel.DisplayName("CMERKIDBER")>
         Public Overloads Property CMERKIDBER_VALUEDB As String
             Get
                 Return Me.Get(DirectCast(_container, BV_CMERKIDBERView).CMERKIDBER_VALUEDBColumn)
@@ -1234,7 +1234,7 @@ Public Class BV_CMERKIDBERView
 #End Region
 
 #Region "CMERKDTIDBER"
-        <ComponentModel.DisplayName("CMERKDTIDBER_ID")>
+        <Global.System.ComponentModel.DisplayName("CMERKDTIDBER_ID")>
         Public Overloads Property CMERKDTIDBER_ID As String
             Get
                 Return Me.Get(DirectCast(_container, BV_CMERKIDBERView).CMERKDTIDBER_IDColumn)
@@ -1244,7 +1244,7 @@ Public Class BV_CMERKIDBERView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("CMERKDTIDBER_IDFIC")>
+        <Global.System.ComponentModel.DisplayName("CMERKDTIDBER_IDFIC")>
         Public Overloads Property CMERKDTIDBER_IDFIC As String
             Get
                 Return Me.Get(DirectCast(_container, BV_CMERKIDBERView).CMERKDTIDBER_IDFICColumn)
@@ -1254,7 +1254,7 @@ Public Class BV_CMERKIDBERView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("CMERKDTIDBER_IDQMODE")>
+        <Global.System.ComponentModel.DisplayName("CMERKDTIDBER_IDQMODE")>
         Public Overloads Property CMERKDTIDBER_IDQMODE As String
             Get
                 Return Me.Get(DirectCast(_container, BV_CMERKIDBERView).CMERKDTIDBER_IDQMODEColumn)
@@ -1264,7 +1264,7 @@ Public Class BV_CMERKIDBERView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("CMERKDTIDBER_IDINFOCONDPARAM")>
+        <Global.System.ComponentModel.DisplayName("CMERKDTIDBER_IDINFOCONDPARAM")>
         Public Overloads Property CMERKDTIDBER_IDINFOCONDPARAM As String
             Get
                 Return Me.Get(DirectCast(_container, BV_CMERKIDBERView).CMERKDTIDBER_IDINFOCONDPARAMColumn)
@@ -1274,7 +1274,7 @@ Public Class BV_CMERKIDBERView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("CMERKDTIDBER_IDDB")>
+        <Global.System.ComponentModel.DisplayName("CMERKDTIDBER_IDDB")>
         Public Overloads Property CMERKDTIDBER_IDDB As String
             Get
                 Return Me.Get(DirectCast(_container, BV_CMERKIDBERView).CMERKDTIDBER_IDDBColumn)
@@ -1287,7 +1287,7 @@ Public Class BV_CMERKIDBERView
         ''' <summary>
         ''' The _DESC display name maps to VALUE, in line with CMERKDT_DESC on the table row.
         ''' </summary>
-        <ComponentModel.DisplayName("CMERKDTIDBER_DESC")>
+        <Global.System.ComponentModel.DisplayName("CMERKDTIDBER_DESC")>
         Public Overloads Property CMERKDTIDBER_VALUE As String
             Get
                 Return Me.Get(DirectCast(_container, BV_CMERKIDBERView).CMERKDTIDBER_VALUEColumn)
@@ -1297,7 +1297,7 @@ Public Class BV_CMERKIDBERView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("CMERKDTIDBER_VALUEFIC")>
+        <Global.System.ComponentModel.DisplayName("CMERKDTIDBER_VALUEFIC")>
         Public Overloads Property CMERKDTIDBER_VALUEFIC As String
             Get
                 Return Me.Get(DirectCast(_container, BV_CMERKIDBERView).CMERKDTIDBER_VALUEFICColumn)
@@ -1307,7 +1307,7 @@ Public Class BV_CMERKIDBERView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("CMERKDTIDBER_VALUEQMODE")>
+        <Global.System.ComponentModel.DisplayName("CMERKDTIDBER_VALUEQMODE")>
         Public Overloads Property CMERKDTIDBER_VALUEQMODE As String
             Get
                 Return Me.Get(DirectCast(_container, BV_CMERKIDBERView).CMERKDTIDBER_VALUEQMODEColumn)
@@ -1317,7 +1317,7 @@ Public Class BV_CMERKIDBERView
             End Set
         End Property
 
-        <ComponentModel.DisplayName("CMERKDTIDBER_VALUEINFOCONDPARAM")>
+        <Global.System.ComponentModel.DisplayName("CMERKDTIDBER_VALUEINFOCONDPARAM")>
         Public Overloads Property CMERKDTIDBER_VALUEINFOCONDPARAM As String
             Get
                 Return Me.Get(DirectCast(_container, BV_CMERKIDBERView).CMERKDTIDBER_VALUEINFOCONDPARAMColumn)
@@ -1331,7 +1331,7 @@ Public Class BV_CMERKIDBERView
         ''' VALUEDB carries the bare name CMERKDTIDBER, in line with CMERKDT, which reads and writes
         ''' VALUEDB.
         ''' </summary>
-        <ComponentModel.DisplayName("CMERKDTIDBER")>
+        <Global.System.ComponentModel.DisplayName("CMERKDTIDBER")>
         Public Overloads Property CMERKDTIDBER_VALUEDB As String
             Get
                 Return Me.Get(DirectCast(_container, BV_CMERKIDBERView).CMERKDTIDBER_VALUEDBColumn)

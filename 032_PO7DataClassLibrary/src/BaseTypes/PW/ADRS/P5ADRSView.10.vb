@@ -699,10 +699,10 @@ Partial Public Class P5ADRSView
 
 #Region "Functional Support:  ''' Returns the Child-Row with the specified Index for element 'VIELZW' ;  ok"
             ''' <summary>
-            ''' This property is read-only, unlike the other index-based El properties. Write values
-            ''' through VIELZWEl(id) or VIELZWIDBER_Row(index, True).
+            ''' Reading never adds rows; writing sets VALUEDB on the row at index, asking for it with
+            ''' ensureRow True.
             ''' </summary>
-            Public ReadOnly Property VIELZWEl(ByVal index As Integer) As String
+            Public Property VIELZWEl(ByVal index As Integer) As String
                 Get
                     Dim row = VIELZWIDBER_Row(index)
                     If row IsNot Nothing Then
@@ -710,6 +710,9 @@ Partial Public Class P5ADRSView
                     End If
                     Return Nothing
                 End Get
+                Set(value As String)
+                    Me.VIELZWIDBER_Row(index, True).VALUEDB = value
+                End Set
             End Property
 #End Region
 

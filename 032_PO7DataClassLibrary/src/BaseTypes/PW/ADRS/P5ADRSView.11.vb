@@ -13,17 +13,6 @@ Partial Public Class P5ADRSView
         Partial Public Class P5ADRSRow
             Inherits ObroFen.Data.ModelRow
 
-            ''' <summary>
-            ''' Write-only, with no getter. It sets VALUEDB on the row at index and asks for that
-            ''' row with ensureRow True.
-            ''' </summary>
-            Public WriteOnly Property VIELZWEl(index As Integer) As String
-
-                Set(value As String)
-                    Me.VIELZWIDBER_Row(index, True).VALUEDB = value
-                End Set
-
-            End Property
 
             ''' <summary>
             ''' Returns this record's HOCDGRBER row at position rowIndex, counting from 0. When that
@@ -599,53 +588,13 @@ Partial Public Class P5ADRSView
     Partial Public Class BABREDETable
         Inherits ObroFen.Data.Specialized.ModelTable
 
-        ''' <summary>
-        ''' PKEY is the only column marked as key. REFPKEY holds the parent record's PKEY.
-        ''' </summary>
-        Public ReadOnly PKEYColumn As New ModelColumn(Of String)(
-                "PKEY",
-                Nothing
-            ) With {
-                    .IsPKey = True
-                }
 
-        Public ReadOnly REFPKEYColumn As New ModelColumn(Of String)(
-                "REFPKEY",
-                Nothing
-            )
 
-        ''' <summary>
-        ''' IDX defaults to 0, and BABREDE_Row never sets it, so single rows keep 0.
-        ''' </summary>
-        Public ReadOnly IDXColumn As New ModelColumn(Of Integer)(
-                "IDX",
-                0
-            )
 
-        Public ReadOnly VALUEColumn As New ModelColumn(Of String)(
-                "VALUE",
-                Nothing
-            )
 
-        Public ReadOnly VALUEFICColumn As New ModelColumn(Of String)(
-                "VALUEFIC",
-                Nothing
-            )
 
-        Public ReadOnly VALUEQMODEColumn As New ModelColumn(Of String)(
-                "VALUEQMODE",
-                Nothing
-            )
 
-        Public ReadOnly VALUEINFOCONDPARAMColumn As New ModelColumn(Of String)(
-                "VALUEINFOCONDPARAM",
-                Nothing
-            )
 
-        Public ReadOnly VALUEDBColumn As New ModelColumn(Of String)(
-                "VALUEDB",
-                Nothing
-            )
 
         ''' <summary>
         ''' Column field initializers run right after MyBase.New, so AddColumns already sees every

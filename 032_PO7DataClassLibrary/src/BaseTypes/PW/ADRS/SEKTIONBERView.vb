@@ -159,7 +159,7 @@ Namespace BaseTypes.PW.ADRS
         MyBase.Columns.Add(VALUEDBColumn)
       End Sub
 
-      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
 
         ' With no parent row the view covers the whole table. Address rows and other section
         ' entries, as row or row view, get a view filtered through the given relation. Any other
@@ -291,7 +291,7 @@ Namespace BaseTypes.PW.ADRS
       ''' <summary>
       ''' Data binding shows this property as "SEKTIONBER_DESC", not under its property name.
       ''' </summary>
-      <ComponentModel.DisplayName("SEKTIONBER_DESC")>
+      <Global.System.ComponentModel.DisplayName("SEKTIONBER_DESC")>
       Public Property SEKTIONBER_VALUE() As String
         Get
           ' Each accessor casts the container to SEKTIONBERView, so a row view only works inside a
@@ -302,7 +302,7 @@ Namespace BaseTypes.PW.ADRS
           Me.[Set](Of String)(CType(_container, SEKTIONBERView).SEKTIONBER_VALUEColumn, Value)
         End Set
       End Property
-      <ComponentModel.DisplayName("VALUEFIC")>
+      <Global.System.ComponentModel.DisplayName("VALUEFIC")>
       Public Property SEKTIONBER_VALUEFIC() As String
         Get
           Return Me.[Get](Of String)(CType(_container, SEKTIONBERView).SEKTIONBER_VALUEFICColumn)
@@ -311,7 +311,7 @@ Namespace BaseTypes.PW.ADRS
           Me.[Set](Of String)(CType(_container, SEKTIONBERView).SEKTIONBER_VALUEFICColumn, Value)
         End Set
       End Property
-      <ComponentModel.DisplayName("VALUEQMODE")>
+      <Global.System.ComponentModel.DisplayName("VALUEQMODE")>
       Public Property SEKTIONBER_VALUEQMODE() As String
         Get
           Return Me.[Get](Of String)(CType(_container, SEKTIONBERView).SEKTIONBER_VALUEQMODEColumn)
@@ -320,7 +320,7 @@ Namespace BaseTypes.PW.ADRS
           Me.[Set](Of String)(CType(_container, SEKTIONBERView).SEKTIONBER_VALUEQMODEColumn, Value)
         End Set
       End Property
-      <ComponentModel.DisplayName("VALUEINFOCONDPARAM")>
+      <Global.System.ComponentModel.DisplayName("VALUEINFOCONDPARAM")>
       Public Property SEKTIONBER_VALUEINFOCONDPARAM() As String
         Get
           Return Me.[Get](Of String)(CType(_container, SEKTIONBERView).SEKTIONBER_VALUEINFOCONDPARAMColumn)
@@ -333,7 +333,7 @@ Namespace BaseTypes.PW.ADRS
       ''' Data binding shows this property as "SEKTIONBER", while the value property above is
       ''' labelled "SEKTIONBER_DESC".
       ''' </summary>
-      <ComponentModel.DisplayName("SEKTIONBER")>
+      <Global.System.ComponentModel.DisplayName("SEKTIONBER")>
       Public Property SEKTIONBER_VALUEDB() As String
         Get
           Return Me.[Get](Of String)(CType(_container, SEKTIONBERView).SEKTIONBER_VALUEDBColumn)

@@ -356,7 +356,7 @@ Namespace BaseTypes.PW.ADRS
             ''' under "UIDBEABER_DESC", so editing this attribute changes the visible header, not
             ''' the column.
             ''' </summary>
-            <ComponentModel.DisplayName("UIDBEABER_DESC")> _
+            <Global.System.ComponentModel.DisplayName("UIDBEABER_DESC")> _
             Public Property UIDBEABER_VALUE As String
                 Get
                     ' Row view accessors cast the container to UIDBEABERView. They reach the inner
@@ -369,7 +369,7 @@ Namespace BaseTypes.PW.ADRS
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("VALUEFIC")> _
+            <Global.System.ComponentModel.DisplayName("VALUEFIC")> _
             Public Property UIDBEABER_VALUEFIC As String
                 Get
                     Return Me.Get(Of String)(DirectCast(_container, UIDBEABERView).UIDBEABER_VALUEFICColumn)
@@ -379,7 +379,7 @@ Namespace BaseTypes.PW.ADRS
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("VALUEQMODE")> _
+            <Global.System.ComponentModel.DisplayName("VALUEQMODE")> _
             Public Property UIDBEABER_VALUEQMODE As String
                 Get
                     Return Me.Get(Of String)(DirectCast(_container, UIDBEABERView).UIDBEABER_VALUEQMODEColumn)
@@ -389,7 +389,7 @@ Namespace BaseTypes.PW.ADRS
                 End Set
             End Property
 
-            <ComponentModel.DisplayName("VALUEINFOCONDPARAM")> _
+            <Global.System.ComponentModel.DisplayName("VALUEINFOCONDPARAM")> _
             Public Property UIDBEABER_VALUEINFOCONDPARAM As String
                 Get
                     Return Me.Get(Of String)(DirectCast(_container, UIDBEABERView).UIDBEABER_VALUEINFOCONDPARAMColumn)
@@ -403,7 +403,7 @@ Namespace BaseTypes.PW.ADRS
             ''' UIDBEABER_VALUEDB is shown under the header "UIDBEABER", not under its own column
             ''' name.
             ''' </summary>
-            <ComponentModel.DisplayName("UIDBEABER")> _
+            <Global.System.ComponentModel.DisplayName("UIDBEABER")> _
             Public Property UIDBEABER_VALUEDB As String
                 Get
                     Return Me.Get(Of String)(DirectCast(_container, UIDBEABERView).UIDBEABER_VALUEDBColumn)

@@ -471,7 +471,7 @@ Namespace BaseTypes.PW.ADRS
             ''' The DisplayName sets the label shown by bound controls. Here it drops the
             ''' "VOLLMIDBER_" prefix of the property name.
             ''' </summary>
-            <ComponentModel.DisplayName("ID")>
+            <Global.System.ComponentModel.DisplayName("ID")>
             Public Property VOLLMIDBER_ID As String
                 Get
                     ' Each accessor casts _container to VOLLMIDBERView and goes through the view
@@ -483,7 +483,7 @@ Namespace BaseTypes.PW.ADRS
                     [Set](Of String)(DirectCast(Me._container, VOLLMIDBERView).VOLLMIDBER_IDColumn, value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("IDFIC")>
+            <Global.System.ComponentModel.DisplayName("IDFIC")>
             Public Property VOLLMIDBER_IDFIC As String
                 Get
                     Return [Get](Of String)(DirectCast(Me._container, VOLLMIDBERView).VOLLMIDBER_IDFICColumn)
@@ -492,7 +492,7 @@ Namespace BaseTypes.PW.ADRS
                     [Set](Of String)(DirectCast(Me._container, VOLLMIDBERView).VOLLMIDBER_IDFICColumn, value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("IDQMODE")>
+            <Global.System.ComponentModel.DisplayName("IDQMODE")>
             Public Property VOLLMIDBER_IDQMODE As String
                 Get
                     Return [Get](Of String)(DirectCast(Me._container, VOLLMIDBERView).VOLLMIDBER_IDQMODEColumn)
@@ -501,7 +501,7 @@ Namespace BaseTypes.PW.ADRS
                     [Set](Of String)(DirectCast(Me._container, VOLLMIDBERView).VOLLMIDBER_IDQMODEColumn, value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("IDINFOCONDPARAM")>
+            <Global.System.ComponentModel.DisplayName("IDINFOCONDPARAM")>
             Public Property VOLLMIDBER_IDINFOCONDPARAM As String
                 Get
                     Return [Get](Of String)(DirectCast(Me._container, VOLLMIDBERView).VOLLMIDBER_IDINFOCONDPARAMColumn)
@@ -510,7 +510,7 @@ Namespace BaseTypes.PW.ADRS
                     [Set](Of String)(DirectCast(Me._container, VOLLMIDBERView).VOLLMIDBER_IDINFOCONDPARAMColumn, value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("IDDB")>
+            <Global.System.ComponentModel.DisplayName("IDDB")>
             Public Property VOLLMIDBER_IDDB As String
                 Get
                     Return [Get](Of String)(DirectCast(Me._container, VOLLMIDBERView).VOLLMIDBER_IDDBColumn)
@@ -522,7 +522,7 @@ Namespace BaseTypes.PW.ADRS
             ''' <summary>
             ''' Bound controls show this property under the label "VOLLMIDBER_DESC", not VALUE.
             ''' </summary>
-            <ComponentModel.DisplayName("VOLLMIDBER_DESC")>
+            <Global.System.ComponentModel.DisplayName("VOLLMIDBER_DESC")>
             Public Property VOLLMIDBER_VALUE As String
                 Get
                     Return [Get](Of String)(DirectCast(Me._container, VOLLMIDBERView).VOLLMIDBER_VALUEColumn)
@@ -531,7 +531,7 @@ Namespace BaseTypes.PW.ADRS
                     [Set](Of String)(DirectCast(Me._container, VOLLMIDBERView).VOLLMIDBER_VALUEColumn, value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("VALUEFIC")>
+            <Global.System.ComponentModel.DisplayName("VALUEFIC")>
             Public Property VOLLMIDBER_VALUEFIC As String
                 Get
                     Return [Get](Of String)(DirectCast(Me._container, VOLLMIDBERView).VOLLMIDBER_VALUEFICColumn)
@@ -540,7 +540,7 @@ Namespace BaseTypes.PW.ADRS
                     [Set](Of String)(DirectCast(Me._container, VOLLMIDBERView).VOLLMIDBER_VALUEFICColumn, value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("VALUEQMODE")>
+            <Global.System.ComponentModel.DisplayName("VALUEQMODE")>
             Public Property VOLLMIDBER_VALUEQMODE As String
                 Get
                     Return [Get](Of String)(DirectCast(Me._container, VOLLMIDBERView).VOLLMIDBER_VALUEQMODEColumn)
@@ -549,7 +549,7 @@ Namespace BaseTypes.PW.ADRS
                     [Set](Of String)(DirectCast(Me._container, VOLLMIDBERView).VOLLMIDBER_VALUEQMODEColumn, value)
                 End Set
             End Property
-            <ComponentModel.DisplayName("VALUEINFOCONDPARAM")>
+            <Global.System.ComponentModel.DisplayName("VALUEINFOCONDPARAM")>
             Public Property VOLLMIDBER_VALUEINFOCONDPARAM As String
                 Get
                     Return [Get](Of String)(DirectCast(Me._container, VOLLMIDBERView).VOLLMIDBER_VALUEINFOCONDPARAMColumn)
@@ -561,7 +561,7 @@ Namespace BaseTypes.PW.ADRS
             ''' <summary>
             ''' Bound controls show this property under the label "VOLLMIDBER", not VALUEDB.
             ''' </summary>
-            <ComponentModel.DisplayName("VOLLMIDBER")>
+            <Global.System.ComponentModel.DisplayName("VOLLMIDBER")>
             Public Property VOLLMIDBER_VALUEDB As String
                 Get
                     Return [Get](Of String)(DirectCast(Me._container, VOLLMIDBERView).VOLLMIDBER_VALUEDBColumn)

@@ -5,7 +5,7 @@ Imports ObroFen.Common.CommonFunctions
 
 Namespace BaseTypes.PW.AKTE
 
-  Partial Class BV_ERFBERView
+  Partial Public Class BV_ERFBERView
     Inherits ObroFen.Data.Specialized.ModelView
 
     'These variables are totally unnecessary since they are just an in-memory

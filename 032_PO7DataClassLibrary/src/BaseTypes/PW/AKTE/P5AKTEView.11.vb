@@ -5,7 +5,7 @@ Imports PatConstants
 
 Namespace BaseTypes.PW.AKTE
     Partial Public Class P5AKTEView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class FEGRUCAPTIONIDBERTable
             Inherits ObroFen.Data.Specialized.ModelTable

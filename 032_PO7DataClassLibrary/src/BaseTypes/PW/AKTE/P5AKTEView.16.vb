@@ -3,7 +3,7 @@ Imports ObroFen.Data
 Imports ObroFen.Data.Specialized
 Namespace BaseTypes.PW.AKTE
 Partial Public Class P5AKTEView
- Inherits ModelView
+ Inherits ObroFen.Data.Specialized.ModelView
 
     Partial Public Class P5AKTERowView
         Inherits ModelRowView

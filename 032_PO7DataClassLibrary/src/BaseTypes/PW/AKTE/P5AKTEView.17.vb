@@ -2,7 +2,7 @@ Imports ObroFen.Data
 Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.PW.AKTE
-    Partial Public Class P5AKTEView : Inherits ModelView
+    Partial Public Class P5AKTEView : Inherits ObroFen.Data.Specialized.ModelView
         'Klassen Datenmodell als Objekte laden
         Partial Public Class P5AKTERowView : Inherits ModelRowView
 

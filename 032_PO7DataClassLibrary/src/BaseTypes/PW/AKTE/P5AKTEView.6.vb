@@ -653,11 +653,10 @@ Partial Public Class P5AKTEView
       End Property
 
       ''' <summary>
-      ''' Read-only, with no setter, so ERFBETEIL can never create BV_ERFBER rows. Reading past the
-      ''' end gives Nothing, and a value appears here only once another setter or caller has created
-      ''' the row.
+      ''' Reading never creates BV_ERFBER rows: past the end it gives Nothing. Writing creates the
+      ''' missing rows up to index.
       ''' </summary>
-      Public ReadOnly Property ERFBETEILEl(index As Integer) As String
+      Public Property ERFBETEILEl(index As Integer) As String
         Get
           Dim row As BV_ERFBERView.BV_ERFBERTable.BV_ERFBERRow = BV_ERFBER_Row(index, False)
           If row IsNot Nothing Then
@@ -665,6 +664,9 @@ Partial Public Class P5AKTEView
           End If
           Return Nothing
         End Get
+        Set
+          Me.[BV_ERFBER_Row](index, True).ERFBETEIL = value
+        End Set
       End Property
     End Class
   End Class

@@ -12,21 +12,8 @@ Namespace BaseTypes.PW.AKTE
             Partial Public Class P5AKTERow
                 Inherits ObroFen.Data.ModelRow
 
-                ''' <summary>
-                ''' New children copy this value into REFPKEY when they are created, so it must be
-                ''' set before any indexed write.
-                ''' </summary>
-                Public Property PKEY As String
 
 
-                Public Property ERFBETEILEl(index As Integer) As String
-                    Get
-                        Return Me.[BV_ERFBER_Row](index, False).ERFBETEIL
-                    End Get
-                    Set
-                        Me.[BV_ERFBER_Row](index, True).ERFBETEIL = value
-                    End Set
-                End Property
 
                 ''' <summary>
                 ''' Returns the BV_ERGGERICHTBER child at position rowIndex. With ensureRow True,

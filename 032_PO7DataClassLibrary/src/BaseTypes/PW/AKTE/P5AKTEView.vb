@@ -8,7 +8,7 @@ Imports ObroFen.Data.Specialized
 
 Namespace BaseTypes.PW.AKTE
     Partial Public Class P5AKTEView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         ''' <summary>
         ''' CreateColumns registers 138 view columns from the twelve tables held in _tables. That is
@@ -23,36 +23,36 @@ Namespace BaseTypes.PW.AKTE
             ' Otherwise an InvalidCastException is raised here, before any column has been added.
             ' If the lookup yields Nothing, DirectCast lets it through, and the failure only shows
             ' up later as a NullReferenceException at the first column built from this table.
-            Dim p5akte As P5AKTEView.P5AKTETable = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ModelTable)).Value("P5AKTE"), P5AKTEView.P5AKTETable)
+            Dim p5akte As P5AKTEView.P5AKTETable = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("P5AKTE"), P5AKTEView.P5AKTETable)
 
             ' The twelve tables are all fetched before any column is created. A wrong type under
             ' any key therefore fails here, with Columns still empty, rather than partway through
             ' the list.
-            Dim akteex01 As P5AKTEView.AKTEEX01Table = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ModelTable)).Value("AKTEEX01"), P5AKTEView.AKTEEX01Table)
+            Dim akteex01 As P5AKTEView.AKTEEX01Table = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("AKTEEX01"), P5AKTEView.AKTEEX01Table)
 
             ' The remaining lookups follow the same cast pattern as P5AKTE. Each key string must
             ' match both the key under which the table was stored and the nested table type named
             ' in the cast. A mismatch in either fails with InvalidCastException or, if the lookup
             ' yields Nothing, with a NullReferenceException at that table's first column.
-            Dim fegrucaptionidber As P5AKTEView.FEGRUCAPTIONIDBERTable = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ModelTable)).Value("FEGRUCAPTIONIDBER"), P5AKTEView.FEGRUCAPTIONIDBERTable)
+            Dim fegrucaptionidber As P5AKTEView.FEGRUCAPTIONIDBERTable = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("FEGRUCAPTIONIDBER"), P5AKTEView.FEGRUCAPTIONIDBERTable)
 
-            Dim erfvielzw1id As P5AKTEView.ERFVIELZW1IDTable = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ModelTable)).Value("ERFVIELZW1ID"), P5AKTEView.ERFVIELZW1IDTable)
+            Dim erfvielzw1id As P5AKTEView.ERFVIELZW1IDTable = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("ERFVIELZW1ID"), P5AKTEView.ERFVIELZW1IDTable)
 
-            Dim erfvielzw2id As P5AKTEView.ERFVIELZW2IDTable = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ModelTable)).Value("ERFVIELZW2ID"), P5AKTEView.ERFVIELZW2IDTable)
+            Dim erfvielzw2id As P5AKTEView.ERFVIELZW2IDTable = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("ERFVIELZW2ID"), P5AKTEView.ERFVIELZW2IDTable)
 
-            Dim landsl As P5AKTEView.LANDSLTable = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ModelTable)).Value("LANDSL"), P5AKTEView.LANDSLTable)
+            Dim landsl As P5AKTEView.LANDSLTable = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("LANDSL"), P5AKTEView.LANDSLTable)
 
-            Dim nameaganid As P5AKTEView.NAMEAGANIDTable = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ModelTable)).Value("NAMEAGANID"), P5AKTEView.NAMEAGANIDTable)
+            Dim nameaganid As P5AKTEView.NAMEAGANIDTable = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("NAMEAGANID"), P5AKTEView.NAMEAGANIDTable)
 
-            Dim statusakt As P5AKTEView.STATUSAKTTable = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ModelTable)).Value("STATUSAKT"), P5AKTEView.STATUSAKTTable)
+            Dim statusakt As P5AKTEView.STATUSAKTTable = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("STATUSAKT"), P5AKTEView.STATUSAKTTable)
 
-            Dim statussach As P5AKTEView.STATUSSACHTable = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ModelTable)).Value("STATUSSACH"), P5AKTEView.STATUSSACHTable)
+            Dim statussach As P5AKTEView.STATUSSACHTable = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("STATUSSACH"), P5AKTEView.STATUSSACHTable)
 
-            Dim statustx As P5AKTEView.STATUSTXTable = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ModelTable)).Value("STATUSTX"), P5AKTEView.STATUSTXTable)
+            Dim statustx As P5AKTEView.STATUSTXTable = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("STATUSTX"), P5AKTEView.STATUSTXTable)
 
-            Dim statustxid As P5AKTEView.STATUSTXIDTable = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ModelTable)).Value("STATUSTXID"), P5AKTEView.STATUSTXIDTable)
+            Dim statustxid As P5AKTEView.STATUSTXIDTable = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("STATUSTXID"), P5AKTEView.STATUSTXIDTable)
 
-            Dim vgart As P5AKTEView.VGARTTable = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ModelTable)).Value("VGART"), P5AKTEView.VGARTTable)
+            Dim vgart As P5AKTEView.VGARTTable = DirectCast(DirectCast(_tables, PeerToPeerDictionary(Of String, ObroFen.Data.ModelTable)).Value("VGART"), P5AKTEView.VGARTTable)
 
             ' Every registration follows one pattern. The name is the table key, an underscore and
             ' the source column name. The source is the matching column of the fetched table. The

@@ -9,23 +9,10 @@ Imports ObroFen.Data.Filtering
 Imports ObroFen.Data.Specialized
 Namespace BaseTypes.PW.AKTEFHG
 Partial Public Class BV_ADRSBERView
-    Inherits ModelView
+    Inherits ObroFen.Data.Specialized.ModelView
 
     Partial Public Class RT_ADRSKRZNAMEIDSBERTable
         Inherits ObroFen.Data.Specialized.ModelTable
-        ''' <summary>
-        ''' Lookup table of short address-name entries. Each column is a ReadOnly field set in both
-        ''' constructors, so a new column needs an entry in each constructor and in AddColumns;
-        ''' otherwise it stays Nothing or is never registered.
-        ''' </summary>
-        Public ReadOnly PKEYColumn As ModelColumn(Of String)
-        Public ReadOnly REFPKEYColumn As ModelColumn(Of String)
-        Public ReadOnly IDXColumn As ModelColumn(Of Integer)
-        Public ReadOnly VALUEColumn As ModelColumn(Of String)
-        Public ReadOnly VALUEFICColumn As ModelColumn(Of String)
-        Public ReadOnly VALUEQMODEColumn As ModelColumn(Of String)
-        Public ReadOnly VALUEINFOCONDPARAMColumn As ModelColumn(Of String)
-        Public ReadOnly VALUEDBColumn As ModelColumn(Of String)
 
         ''' <summary>
         ''' Clone uses this parameterless form. It builds the same columns as the parent constructor

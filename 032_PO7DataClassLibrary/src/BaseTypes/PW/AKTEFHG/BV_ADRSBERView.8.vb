@@ -6,7 +6,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.PW.AKTEFHG
 
     Partial Public Class BV_ADRSBERView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class BV_ADRSBERRowView
             Inherits ModelRowView

@@ -7,7 +7,7 @@ Imports ObroFen.ComponentModel
 Imports ObroFen.ComponentModel.Server
 
 Namespace BaseTypes.PW.AKTEFHG
-    <ModelDocument("PW.AKTE")>
+    <ObroFen.ComponentModel.Server.ModelDocument("PW.AKTE")>
     Public Class P5AKTEDocument
         Inherits ModelDocument
 

@@ -8,7 +8,7 @@ Imports PatConstants.lib04
 Namespace BaseTypes.PW.AKTEFHG
 
     Partial Public Class P5AKTEView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class P5AKTERowView
             Inherits ModelRowView
@@ -21,7 +21,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_NAMEAGANID_VALUEFIC
             ''' </summary>
-            <ComponentModel.DisplayName("NAMEAGANID_VALUEFIC")>
+            <Global.System.ComponentModel.DisplayName("NAMEAGANID_VALUEFIC")>
             Public Property NAMEAGANID_VALUEFIC As String
                 Get
                     ' The row reaches its columns through its container. CType throws
@@ -42,7 +42,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_NAMEAGANID_VALUEINFOCONDPARAM
             ''' </summary>
-            <ComponentModel.DisplayName("NAMEAGANID_VALUEINFOCONDPARAM")>
+            <Global.System.ComponentModel.DisplayName("NAMEAGANID_VALUEINFOCONDPARAM")>
             Public Property NAMEAGANID_VALUEINFOCONDPARAM As String
                 Get
                     ' Every column here is a ModelColumn(Of String), so the compiler cannot catch
@@ -59,7 +59,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_NAMEAGANID_VALUEQMODE
             ''' </summary>
-            <ComponentModel.DisplayName("NAMEAGANID_VALUEQMODE")>
+            <Global.System.ComponentModel.DisplayName("NAMEAGANID_VALUEQMODE")>
             Public Property NAMEAGANID_VALUEQMODE As String
                 Get
                     ' The property type must stay String to match the ModelColumn(Of String) cast.
@@ -76,7 +76,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_STATUSAKT_VALUE
             ''' </summary>
-            <ComponentModel.DisplayName("STATUSAKT_DESC")>
+            <Global.System.ComponentModel.DisplayName("STATUSAKT_DESC")>
             Public Property STATUSAKT_VALUE As String
                 Get
                     ' Bound screens show this display value under STATUSAKT_DESC, not under its
@@ -93,7 +93,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_STATUSAKT_VALUEDB
             ''' </summary>
-            <ComponentModel.DisplayName("STATUSAKT")>
+            <Global.System.ComponentModel.DisplayName("STATUSAKT")>
             Public Property STATUSAKT_VALUEDB As String
                 Get
                     ' The stored value gets the plain field name as its display name. A screen
@@ -109,7 +109,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_STATUSAKT_VALUEFIC
             ''' </summary>
-            <ComponentModel.DisplayName("STATUSAKT_VALUEFIC")>
+            <Global.System.ComponentModel.DisplayName("STATUSAKT_VALUEFIC")>
             Public Property STATUSAKT_VALUEFIC As String
                 Get
                     ' The FIC, INFOCONDPARAM and QMODE variants keep their property name as their
@@ -125,7 +125,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_STATUSAKT_VALUEINFOCONDPARAM
             ''' </summary>
-            <ComponentModel.DisplayName("STATUSAKT_VALUEINFOCONDPARAM")>
+            <Global.System.ComponentModel.DisplayName("STATUSAKT_VALUEINFOCONDPARAM")>
             Public Property STATUSAKT_VALUEINFOCONDPARAM As String
                 Get
                     Return Me.Get(CType(CType(_container, P5AKTEView).STATUSAKT_VALUEINFOCONDPARAMColumn, Generic.ModelColumn(Of String)))
@@ -139,7 +139,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_STATUSAKT_VALUEQMODE
             ''' </summary>
-            <ComponentModel.DisplayName("STATUSAKT_VALUEQMODE")>
+            <Global.System.ComponentModel.DisplayName("STATUSAKT_VALUEQMODE")>
             Public Property STATUSAKT_VALUEQMODE As String
                 Get
                     Return Me.Get(CType(CType(_container, P5AKTEView).STATUSAKT_VALUEQMODEColumn, Generic.ModelColumn(Of String)))
@@ -153,7 +153,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_STATUSSACH_VALUE
             ''' </summary>
-            <ComponentModel.DisplayName("STATUSSACH_DESC")>
+            <Global.System.ComponentModel.DisplayName("STATUSSACH_DESC")>
             Public Property STATUSSACH_VALUE As String
                 Get
                     ' STATUSSACH follows the same split as STATUSAKT. The display value is
@@ -169,7 +169,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_STATUSSACH_VALUEDB
             ''' </summary>
-            <ComponentModel.DisplayName("STATUSSACH")>
+            <Global.System.ComponentModel.DisplayName("STATUSSACH")>
             Public Property STATUSSACH_VALUEDB As String
                 Get
                     ' This stored value is the one labelled with the bare field name STATUSSACH.
@@ -186,7 +186,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_STATUSSACH_VALUEFIC
             ''' </summary>
-            <ComponentModel.DisplayName("STATUSSACH_VALUEFIC")>
+            <Global.System.ComponentModel.DisplayName("STATUSSACH_VALUEFIC")>
             Public Property STATUSSACH_VALUEFIC As String
                 Get
                     Return Me.Get(CType(CType(_container, P5AKTEView).STATUSSACH_VALUEFICColumn, Generic.ModelColumn(Of String)))
@@ -200,7 +200,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_STATUSSACH_VALUEINFOCONDPARAM
             ''' </summary>
-            <ComponentModel.DisplayName("STATUSSACH_VALUEINFOCONDPARAM")>
+            <Global.System.ComponentModel.DisplayName("STATUSSACH_VALUEINFOCONDPARAM")>
             Public Property STATUSSACH_VALUEINFOCONDPARAM As String
                 Get
                     Return Me.Get(CType(CType(_container, P5AKTEView).STATUSSACH_VALUEINFOCONDPARAMColumn, Generic.ModelColumn(Of String)))
@@ -214,7 +214,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_STATUSSACH_VALUEQMODE
             ''' </summary>
-            <ComponentModel.DisplayName("STATUSSACH_VALUEQMODE")>
+            <Global.System.ComponentModel.DisplayName("STATUSSACH_VALUEQMODE")>
             Public Property STATUSSACH_VALUEQMODE As String
                 Get
                     Return Me.Get(CType(CType(_container, P5AKTEView).STATUSSACH_VALUEQMODEColumn, Generic.ModelColumn(Of String)))
@@ -228,7 +228,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_STATUSTX_VALUE
             ''' </summary>
-            <ComponentModel.DisplayName("STATUSTX_DESC")>
+            <Global.System.ComponentModel.DisplayName("STATUSTX_DESC")>
             Public Property STATUSTX_VALUE As String
                 Get
                     ' STATUSTX and STATUSTXID differ only by the ID suffix and are both String
@@ -245,7 +245,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_STATUSTX_VALUEDB
             ''' </summary>
-            <ComponentModel.DisplayName("STATUSTX")>
+            <Global.System.ComponentModel.DisplayName("STATUSTX")>
             Public Property STATUSTX_VALUEDB As String
                 Get
                     ' This stored value is labelled STATUSTX, and the display value above is
@@ -261,7 +261,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_STATUSTX_VALUEFIC
             ''' </summary>
-            <ComponentModel.DisplayName("STATUSTX_VALUEFIC")>
+            <Global.System.ComponentModel.DisplayName("STATUSTX_VALUEFIC")>
             Public Property STATUSTX_VALUEFIC As String
                 Get
                     Return Me.Get(CType(CType(_container, P5AKTEView).STATUSTX_VALUEFICColumn, Generic.ModelColumn(Of String)))
@@ -275,7 +275,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_STATUSTX_VALUEINFOCONDPARAM
             ''' </summary>
-            <ComponentModel.DisplayName("STATUSTX_VALUEINFOCONDPARAM")>
+            <Global.System.ComponentModel.DisplayName("STATUSTX_VALUEINFOCONDPARAM")>
             Public Property STATUSTX_VALUEINFOCONDPARAM As String
                 Get
                     Return Me.Get(CType(CType(_container, P5AKTEView).STATUSTX_VALUEINFOCONDPARAMColumn, Generic.ModelColumn(Of String)))
@@ -289,7 +289,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_STATUSTX_VALUEQMODE
             ''' </summary>
-            <ComponentModel.DisplayName("STATUSTX_VALUEQMODE")>
+            <Global.System.ComponentModel.DisplayName("STATUSTX_VALUEQMODE")>
             Public Property STATUSTX_VALUEQMODE As String
                 Get
                     Return Me.Get(CType(CType(_container, P5AKTEView).STATUSTX_VALUEQMODEColumn, Generic.ModelColumn(Of String)))
@@ -303,7 +303,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_STATUSTXID_VALUE
             ''' </summary>
-            <ComponentModel.DisplayName("STATUSTXID_DESC")>
+            <Global.System.ComponentModel.DisplayName("STATUSTXID_DESC")>
             Public Property STATUSTXID_VALUE As String
                 Get
                     ' The display value of STATUSTXID is labelled STATUSTXID_DESC. It must not
@@ -319,7 +319,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_STATUSTXID_VALUEDB
             ''' </summary>
-            <ComponentModel.DisplayName("STATUSTXID")>
+            <Global.System.ComponentModel.DisplayName("STATUSTXID")>
             Public Property STATUSTXID_VALUEDB As String
                 Get
                     ' This stored value of STATUSTXID is labelled STATUSTXID, with the same split
@@ -335,7 +335,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_STATUSTXID_VALUEFIC
             ''' </summary>
-            <ComponentModel.DisplayName("STATUSTXID_VALUEFIC")>
+            <Global.System.ComponentModel.DisplayName("STATUSTXID_VALUEFIC")>
             Public Property STATUSTXID_VALUEFIC As String
                 Get
                     Return Me.Get(CType(CType(_container, P5AKTEView).STATUSTXID_VALUEFICColumn, Generic.ModelColumn(Of String)))
@@ -349,7 +349,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_STATUSTXID_VALUEINFOCONDPARAM
             ''' </summary>
-            <ComponentModel.DisplayName("STATUSTXID_VALUEINFOCONDPARAM")>
+            <Global.System.ComponentModel.DisplayName("STATUSTXID_VALUEINFOCONDPARAM")>
             Public Property STATUSTXID_VALUEINFOCONDPARAM As String
                 Get
                     Return Me.Get(CType(CType(_container, P5AKTEView).STATUSTXID_VALUEINFOCONDPARAMColumn, Generic.ModelColumn(Of String)))
@@ -363,7 +363,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_STATUSTXID_VALUEQMODE
             ''' </summary>
-            <ComponentModel.DisplayName("STATUSTXID_VALUEQMODE")>
+            <Global.System.ComponentModel.DisplayName("STATUSTXID_VALUEQMODE")>
             Public Property STATUSTXID_VALUEQMODE As String
                 Get
                     Return Me.Get(CType(CType(_container, P5AKTEView).STATUSTXID_VALUEQMODEColumn, Generic.ModelColumn(Of String)))
@@ -377,7 +377,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_VGART_VALUE
             ''' </summary>
-            <ComponentModel.DisplayName("VGART_DESC")>
+            <Global.System.ComponentModel.DisplayName("VGART_DESC")>
             Public Property VGART_VALUE As String
                 Get
                     ' VGART uses the same split: the display value is labelled VGART_DESC and the
@@ -393,7 +393,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_VGART_VALUEDB
             ''' </summary>
-            <ComponentModel.DisplayName("VGART")>
+            <Global.System.ComponentModel.DisplayName("VGART")>
             Public Property VGART_VALUEDB As String
                 Get
                     ' This stored value is labelled with the bare name VGART. A screen that binds
@@ -409,7 +409,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_VGART_VALUEFIC
             ''' </summary>
-            <ComponentModel.DisplayName("VGART_VALUEFIC")>
+            <Global.System.ComponentModel.DisplayName("VGART_VALUEFIC")>
             Public Property VGART_VALUEFIC As String
                 Get
                     Return Me.Get(CType(CType(_container, P5AKTEView).VGART_VALUEFICColumn, Generic.ModelColumn(Of String)))
@@ -423,7 +423,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_VGART_VALUEINFOCONDPARAM
             ''' </summary>
-            <ComponentModel.DisplayName("VGART_VALUEINFOCONDPARAM")>
+            <Global.System.ComponentModel.DisplayName("VGART_VALUEINFOCONDPARAM")>
             Public Property VGART_VALUEINFOCONDPARAM As String
                 Get
                     Return Me.Get(CType(CType(_container, P5AKTEView).VGART_VALUEINFOCONDPARAMColumn, Generic.ModelColumn(Of String)))
@@ -437,7 +437,7 @@ Namespace BaseTypes.PW.AKTEFHG
             ''' <summary>
             ''' P5AKTE:P5AKTE_VGART_VALUEQMODE
             ''' </summary>
-            <ComponentModel.DisplayName("VGART_VALUEQMODE")>
+            <Global.System.ComponentModel.DisplayName("VGART_VALUEQMODE")>
             Public Property VGART_VALUEQMODE As String
                 Get
                     Return Me.Get(CType(CType(_container, P5AKTEView).VGART_VALUEQMODEColumn, Generic.ModelColumn(Of String)))

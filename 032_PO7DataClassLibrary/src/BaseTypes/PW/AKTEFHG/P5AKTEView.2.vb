@@ -8,7 +8,7 @@ Imports ObroFen.Reflection
 Namespace BaseTypes.PW.AKTEFHG
 
     Partial Public Class P5AKTEView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 
         ''' <summary>Creates the table columns.</summary>

@@ -751,10 +751,10 @@ Namespace BaseTypes.PW.AKTEFHG
 
 
                 ''' <summary>
-                ''' This property has no setter, so it can never add a row. It returns Nothing until
-                ''' some other write has created the row at index.
+                ''' Reading never adds a row: it returns Nothing until a write has created the row at
+                ''' index. Writing passes True to BV_ERFBER_Row, as the other setters here do.
                 ''' </summary>
-                Public ReadOnly Property ERFBETEILEl(ByVal index As Integer) As String
+                Public Property ERFBETEILEl(ByVal index As Integer) As String
                     Get
                         Dim st As BV_ERFBERView.BV_ERFBERTable.BV_ERFBERRow = Me.BV_ERFBER_Row(index)
                         If st IsNot Nothing Then
@@ -762,6 +762,9 @@ Namespace BaseTypes.PW.AKTEFHG
                         End If
                         Return Nothing
                     End Get
+                    Set(value As String)
+                        Me.BV_ERFBER_Row(index, True).ERFBETEIL = value
+                    End Set
                 End Property
 
 

@@ -21,17 +21,6 @@ Partial Public Class P5AKTEView
 
 
 #Region "FHSMHG IO.P5AKTE.ERFBETEIL"
-      ''' <summary>
-      ''' This member has no getter. The value goes through BV_ERFBER_Row with True as the second
-      ''' argument, as the other setters here pass it.
-      ''' </summary>
-      Public WriteOnly Property ERFBETEILEl(index As Integer) As String
-        Set(value As String)
-          ' Unlike the other members of this class, the row accessor used here is not declared in
-          ' this file.
-          Me.BV_ERFBER_Row(index, True).ERFBETEIL = value
-        End Set
-      End Property
 
 #End Region
 

@@ -818,32 +818,33 @@ Namespace BaseTypes.PW.AKTEFHG
             Inherits ObroFen.Data.Specialized.ModelTable
 
             ''' <summary>
-            ''' Shadows hides same-named members of ModelTable, so code that holds this table as a
+            ''' Set by CreateUserColumns, which both constructors call. Shadows hides same-named members of
+            ''' ModelTable, so code that holds this table as a
             ''' ModelTable reaches the base members, not these fields.
             ''' </summary>
-            Public Shadows ReadOnly PKEYColumn As ModelColumn(Of String)
-            Public Shadows ReadOnly APNAMEColumn As ModelColumn(Of String)
-            Public Shadows ReadOnly APTELColumn As ModelColumn(Of String)
-            Public Shadows ReadOnly APEMAILColumn As ModelColumn(Of String)
-            Public Shadows ReadOnly APBEMColumn As ModelColumn(Of String)
-            Public Shadows ReadOnly TECHNOColumn As ModelColumn(Of String)
-            Public Shadows ReadOnly DESCRIPTIONColumn As ModelColumn(Of String)
+            Public Shadows PKEYColumn As ModelColumn(Of String)
+            Public Shadows APNAMEColumn As ModelColumn(Of String)
+            Public Shadows APTELColumn As ModelColumn(Of String)
+            Public Shadows APEMAILColumn As ModelColumn(Of String)
+            Public Shadows APBEMColumn As ModelColumn(Of String)
+            Public Shadows TECHNOColumn As ModelColumn(Of String)
+            Public Shadows DESCRIPTIONColumn As ModelColumn(Of String)
             ''' <summary>
             ''' With Option Strict On, a Double from VALUEColumn cannot be stored in the Integer
             ''' columns WEIGHT or FACTOR without an explicit conversion.
             ''' </summary>
-            Public Shadows ReadOnly WEIGHTColumn As ModelColumn(Of Integer)
-            Public Shadows ReadOnly FACTORColumn As ModelColumn(Of Integer)
-            Public Shadows ReadOnly VALUEColumn As ModelColumn(Of Double)
-            Public Shadows ReadOnly INTNRColumn As ModelColumn(Of String)
-            Public Shadows ReadOnly FACHGColumn As ModelColumn(Of String)
-            Public Shadows ReadOnly ABLGColumn As ModelColumn(Of String)
-            Public Shadows ReadOnly BEMColumn As ModelColumn(Of String)
-            Public Shadows ReadOnly LIPROColumn As ModelColumn(Of String)
-            Public Shadows ReadOnly INHRIGHTSColumn As ModelColumn(Of String)
-            Public Shadows ReadOnly VTRGINFColumn As ModelColumn(Of String)
-            Public Shadows ReadOnly LIZBEMColumn As ModelColumn(Of String)
-            Public Shadows ReadOnly FEGRUBERColumn As ModelColumn(Of String)
+            Public Shadows WEIGHTColumn As ModelColumn(Of Integer)
+            Public Shadows FACTORColumn As ModelColumn(Of Integer)
+            Public Shadows VALUEColumn As ModelColumn(Of Double)
+            Public Shadows INTNRColumn As ModelColumn(Of String)
+            Public Shadows FACHGColumn As ModelColumn(Of String)
+            Public Shadows ABLGColumn As ModelColumn(Of String)
+            Public Shadows BEMColumn As ModelColumn(Of String)
+            Public Shadows LIPROColumn As ModelColumn(Of String)
+            Public Shadows INHRIGHTSColumn As ModelColumn(Of String)
+            Public Shadows VTRGINFColumn As ModelColumn(Of String)
+            Public Shadows LIZBEMColumn As ModelColumn(Of String)
+            Public Shadows FEGRUBERColumn As ModelColumn(Of String)
 
         End Class
 

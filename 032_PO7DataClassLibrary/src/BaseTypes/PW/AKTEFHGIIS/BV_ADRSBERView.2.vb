@@ -19,7 +19,7 @@ Imports ColumnInfosDump
 Namespace BaseTypes.PW.AKTEFHGIIS
 
     Partial Public Class BV_ADRSBERView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 
 #Region "Constructors"

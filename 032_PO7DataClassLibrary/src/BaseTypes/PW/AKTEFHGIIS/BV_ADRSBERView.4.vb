@@ -8,7 +8,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.PW.AKTEFHGIIS
 
     Partial Public Class BV_ADRSBERView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
         Partial Public Class BV_ADRSBERTable
             Inherits ObroFen.Data.Specialized.ModelTable
             Partial Public Class BV_ADRSBERRow
@@ -176,7 +176,7 @@ Namespace BaseTypes.PW.AKTEFHGIIS
     End Class
 
     Partial Public Class BV_ADRSBERView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
         ''' <summary>
         ''' This child table of BV_ADRSBERTable has a fixed set of eight columns. Each row is linked
         ''' to its parent through REFPKEY.
@@ -372,7 +372,7 @@ Namespace BaseTypes.PW.AKTEFHGIIS
     End Class
 
     Partial Public Class BV_ADRSBERView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
         ''' <summary>
         ''' This has the same layout as ADRSANGBERTable: the same eight columns, with key and link
         ''' set up the same way, under the name ADRSAPBER.
@@ -558,7 +558,7 @@ Namespace BaseTypes.PW.AKTEFHGIIS
     End Class
 
     Partial Public Class BV_ADRSBERView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
         Partial Public Class ADRSBERTable
             Inherits ObroFen.Data.Specialized.ModelTable
 

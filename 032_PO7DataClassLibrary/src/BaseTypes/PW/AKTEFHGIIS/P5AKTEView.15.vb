@@ -10,7 +10,7 @@ Namespace BaseTypes.PW.AKTEFHGIIS
 #Region "View AKTE - Erweiterung"
 
 	Partial Public Class P5AKTEView
-		Inherits ModelView
+		Inherits ObroFen.Data.Specialized.ModelView
 
 #Region "P5AKTERowView - Erweiterung"
 

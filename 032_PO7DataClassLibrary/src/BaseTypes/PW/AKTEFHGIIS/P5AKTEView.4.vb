@@ -664,10 +664,10 @@ Partial Public Class P5AKTEView
                 End Set
             End Property
             ''' <summary>
-            ''' There is no setter, so this property never creates a BV_ERFBER row. It returns
-            ''' Nothing for any index past the end of this record's rows.
+            ''' Reading never creates a BV_ERFBER row: it returns Nothing for any index past the end
+            ''' of this record's rows. Writing creates any missing rows up to the index first.
             ''' </summary>
-            Public ReadOnly Property ERFBETEILEl(ByVal index As Integer) As String
+            Public Property ERFBETEILEl(ByVal index As Integer) As String
                 Get
                     Dim row = BV_ERFBER_Row(index)
                     If Not row Is Nothing Then
@@ -675,6 +675,9 @@ Partial Public Class P5AKTEView
                     End If
                     Return Nothing
                 End Get
+                Set(value As String)
+                    BV_ERFBER_Row(index, True).ERFBETEIL = value
+                End Set
             End Property
         End Class
 

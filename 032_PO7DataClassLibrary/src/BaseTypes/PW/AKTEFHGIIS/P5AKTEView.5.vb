@@ -18,21 +18,6 @@ Namespace BaseTypes.PW.AKTEFHGIIS
 #End Region
 
 
-        ''' <summary>
-        ''' Unlike every other indexed value in this class, the getter also passes True. Merely
-        ''' reading a position past the existing BV_ERFBER rows appends empty rows up to that index,
-        ''' so code that only inspects this value still changes the child table.
-        ''' </summary>
-        Public Property ERFBETEILEl(index As Integer) As String
-          Get
-            Return BV_ERFBER_Row(index, True).ERFBETEIL
-          End Get
-          Set(value As String)
-            ' Writing creates any missing BV_ERFBER rows up to the index first. This is the same
-            ' rule the other setters follow.
-            BV_ERFBER_Row(index, True).ERFBETEIL = value
-          End Set
-        End Property
 
 #Region "BV_ERGGERICHTBER_Row"
 

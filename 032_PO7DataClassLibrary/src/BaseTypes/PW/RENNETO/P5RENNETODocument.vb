@@ -17,7 +17,7 @@ Imports PO7DataClassLibrary.ValidationSupport
 
 Namespace BaseTypes.PW.RENNETO
 
-    <ModelDocument("PW.RENNETO")>
+    <ObroFen.ComponentModel.Server.ModelDocument("PW.RENNETO")>
     Partial Public Class P5RENNETODocument
         Inherits ModelDocument
         ''' <summary>

@@ -7,7 +7,7 @@ Imports MOH = PatConstants.Constants.Meldungen.P5
 
 Namespace BaseTypes.PW.RENNETO
     Partial Public Class P5RENNETOView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class WBELSTSLTable
             Inherits ObroFen.Data.Specialized.ModelTable

@@ -5,7 +5,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.PW.RENNETO
 
     Partial Public Class P5RENNETOView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
         Partial Public Class P5RENNETORowView
             Inherits ModelRowView

@@ -7,7 +7,7 @@ Imports ObroFen.Data
 Namespace BaseTypes.PW.RENNETO
 
     Partial Public Class P5RENNETOView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 
         ''' <summary>

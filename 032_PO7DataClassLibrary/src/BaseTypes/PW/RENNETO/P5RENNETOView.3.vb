@@ -9,7 +9,7 @@ Namespace BaseTypes.PW.RENNETO
 	''' </summary>
 	Partial Public Class P5RENNETOView
 
-		Inherits ModelView
+		Inherits ObroFen.Data.Specialized.ModelView
 
 
 		Partial Public Class P5RENNETOTable

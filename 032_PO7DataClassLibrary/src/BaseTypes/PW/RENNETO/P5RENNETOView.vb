@@ -6,7 +6,7 @@ Imports ObroFen.Data.Specialized
 Namespace BaseTypes.PW.RENNETO
 
     Partial Public Class P5RENNETOView
-        Inherits ModelView
+        Inherits ObroFen.Data.Specialized.ModelView
 
 
         ''' <summary>

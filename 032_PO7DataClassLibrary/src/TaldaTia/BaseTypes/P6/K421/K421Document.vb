@@ -10,13 +10,13 @@ Imports ObroFen.Data
 Imports ObroFen.Data.Specialized
 Imports ObroFen.Data.Validation
 
-Imports TaldaTia.BaseTypes.P6.K421.K421View
+Imports PO7DataClassLibrary.BaseTypes.P6.K421.K421View
 Imports TaldaTia.Constants.Patterns
 Imports TaldaTia.Constants.Patterns.Settings
 Imports TaldaTia.Constants.Patterns.WBMgmnt
 Imports Jalnevel.Common
 
-Namespace Global.TaldaTia.BaseTypes.P6.K421
+Namespace BaseTypes.P6.K421
 
     <ModelDocument("P6.K421")>
     Public Class K421Document

@@ -4,7 +4,7 @@ Imports ObroFen.Data
 Imports ObroFen.Data.Generic
 Imports ObroFen.Data.Collections
 
-Namespace Global.TaldaTia.BaseTypes.PS.FRMO
+Namespace BaseTypes.PS.FRMO
 Partial Public Class FRMOView
     Inherits ObroFen.Data.Specialized.ModelView
 

@@ -1,0 +1,27 @@
+' The constructors that the views' NewRow calls as New XRowView(view, innerRow): the generated
+' row-view classes below declare none of their own. As ObroFen's own row views do, every row view
+' of a view gets the view's parent row.
+
+Namespace BaseTypes.P6.K499
+    Partial Class K499View
+        Partial Class K499RowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
+    Partial Class LDSLBERView
+        Partial Class LDSLBERRowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
+    Partial Class VG02BERView
+        Partial Class VG02BERRowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
+End Namespace

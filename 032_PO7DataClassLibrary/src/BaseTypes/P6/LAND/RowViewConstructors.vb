@@ -1,0 +1,41 @@
+' The constructors that the views' NewRow calls as New XRowView(view, innerRow): the generated
+' row-view classes below declare none of their own. As ObroFen's own row views do, every row view
+' of a view gets the view's parent row.
+
+Namespace BaseTypes.P6.LAND
+    Partial Class BMERKIDBERView
+        Partial Class BMERKIDBERRowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
+    Partial Class LANDST01View
+        Partial Class LANDST01RowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
+    Partial Class LANDST02View
+        Partial Class LANDST02RowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
+    Partial Class LANDView
+        Partial Class LANDRowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
+    Partial Class VARFLDIDBERView
+        Partial Class VARFLDIDBERRowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
+End Namespace

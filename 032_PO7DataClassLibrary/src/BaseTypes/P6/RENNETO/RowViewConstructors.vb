@@ -1,0 +1,41 @@
+' The constructors that the views' NewRow calls as New XRowView(view, innerRow): the generated
+' row-view classes below declare none of their own. As ObroFen's own row views do, every row view
+' of a view gets the view's parent row.
+
+Namespace BaseTypes.P6.RENNETO
+    Partial Class BV_AUFTView
+        Partial Class BV_AUFTRowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
+    Partial Class BV_BETRAEGEView
+        Partial Class BV_BETRAEGERowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
+    Partial Class FEGRUView
+        Partial Class FEGRURowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
+    Partial Class RENNETOView
+        Partial Class RENNETORowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
+    Partial Class VIELZWIDBERView
+        Partial Class VIELZWIDBERRowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
+End Namespace

@@ -1,0 +1,27 @@
+' The constructors that the views' NewRow calls as New XRowView(view, innerRow): the generated
+' row-view classes below declare none of their own. As ObroFen's own row views do, every row view
+' of a view gets the view's parent row.
+
+Namespace BaseTypes.P6.RGRE
+    Partial Class BV_ANWEISUNGENBERView
+        Partial Class BV_ANWEISUNGENBERRowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
+    Partial Class BV_POSZUBERView
+        Partial Class BV_POSZUBERRowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
+    Partial Class RGREView
+        Partial Class RGRERowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
+End Namespace

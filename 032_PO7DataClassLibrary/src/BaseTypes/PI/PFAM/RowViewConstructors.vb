@@ -1,0 +1,41 @@
+' The constructors that the views' NewRow calls as New XRowView(view, innerRow): the generated
+' row-view classes below declare none of their own. As ObroFen's own row views do, every row view
+' of a view gets the view's parent row.
+
+Namespace BaseTypes.PI.PFAM
+    Partial Class PFAMST01ST01View
+        Partial Class PFAMST01ST01RowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
+    Partial Class PFAMST01View
+        Partial Class PFAMST01RowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
+    Partial Class PFAMST02ST01View
+        Partial Class PFAMST02ST01RowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
+    Partial Class PFAMST02View
+        Partial Class PFAMST02RowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
+    Partial Class PFAMView
+        Partial Class PFAMRowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
+End Namespace

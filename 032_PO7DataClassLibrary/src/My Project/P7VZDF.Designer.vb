@@ -1,0 +1,73 @@
+'------------------------------------------------------------------------------
+' Strongly typed access to P7VZDF.resx (written in the form the resource designer gives).
+'------------------------------------------------------------------------------
+
+Option Strict On
+Option Explicit On
+
+Namespace My.Resources
+
+    '''<summary>
+    '''  A strongly-typed resource class, for looking up localized strings, etc.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>
+    Friend Class P7VZDF
+
+        Private Shared resourceMan As Global.System.Resources.ResourceManager
+
+        Private Shared resourceCulture As Global.System.Globalization.CultureInfo
+
+        Friend Sub New()
+            MyBase.New()
+        End Sub
+
+        '''<summary>
+        '''  Returns the cached ResourceManager instance used by this class.
+        '''</summary>
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>
+        Friend Shared ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If Object.ReferenceEquals(resourceMan, Nothing) Then
+                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("PO7DataClassLibrary.P7VZDF", GetType(P7VZDF).Assembly)
+                    resourceMan = temp
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Overrides the current thread's CurrentUICulture property for all
+        '''  resource lookups using this strongly typed resource class.
+        '''</summary>
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>
+        Friend Shared Property Culture() As Global.System.Globalization.CultureInfo
+            Get
+                Return resourceCulture
+            End Get
+            Set(value As Global.System.Globalization.CultureInfo)
+                resourceCulture = value
+            End Set
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Der ID-Schlüssel ist nicht eindeutig.
+        '''</summary>
+        Friend Shared ReadOnly Property errVZDFST01PrimaryKey() As String
+            Get
+                Return ResourceManager.GetString("errVZDFST01PrimaryKey", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Ein Verzeichnis mit Datenquellen hat keinen Wertebereich: Wertebereiche werden als VTxx-Dokument abgelegt.
+        '''</summary>
+        Friend Shared ReadOnly Property errVZDFValuelistAndValueContext() As String
+            Get
+                Return ResourceManager.GetString("errVZDFValuelistAndValueContext", resourceCulture)
+            End Get
+        End Property
+
+    End Class
+
+End Namespace
