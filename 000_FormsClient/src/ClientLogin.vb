@@ -1,0 +1,58 @@
+Imports System.IO
+Imports System.Security
+Imports MELVANIA.Connect
+Imports MELVANIA.Connect.Settings
+
+''' <summary>
+''' The login of the program: the connection settings saved through MELVANIA.Connect's settings storage
+''' (ServerAddress.xml and ServerCredentials.xml in one folder), and a Connector made from them by the ConnectorFactory.
+''' </summary>
+Public Class ClientLogin
+
+    Private ReadOnly _folder As String
+
+    Public Sub New(folder As String)
+        _folder = folder
+        Directory.CreateDirectory(folder)
+    End Sub
+
+    Private Function CreateStorage() As ConnectionSettingsCollectionStorage
+        Return New ConnectionSettingsCollectionStorage() With {
+            .AddressSettingsCollectionStorageFactory = New DelegateAddressSettingsCollectionStorageFactory(Of XmlAddressSettingsCollectionStorage)(
+                Function() New XmlAddressSettingsCollectionStorage(Path.Combine(_folder, XmlAddressSettingsCollectionStorage.DefaultFileName)) With {.IsSaveWatcherEnabled = False}),
+            .CredentialSettingsCollectionStorageFactory = New DelegateCredentialSettingsCollectionStorageFactory(Of XmlCredentialSettingsCollectionStorage)(
+                Function() New XmlCredentialSettingsCollectionStorage(Path.Combine(_folder, XmlCredentialSettingsCollectionStorage.DefaultFileName)) With {.IsSaveWatcherEnabled = False})
+        }
+    End Function
+
+    ''' <summary>The saved default settings, or Nothing when none are saved.</summary>
+    Public Function LoadSettings() As IConnectionSettings
+        Using storage = CreateStorage()
+            Return storage.Load().GetDefaultConnectionSettings()
+        End Using
+    End Function
+
+    Public Sub SaveSettings(host As String, port As Integer, firm As String, user As String, password As String)
+        Dim secure As New SecureString()
+        For Each c In password
+            secure.AppendChar(c)
+        Next
+        Using storage = CreateStorage()
+            storage.UpdateAndSaveConnectionSettings(New ConnectionData(host, port, New Identity(user, secure, firm, "de-DE")).ToConnectionSettings())
+        End Using
+    End Sub
+
+    ''' <summary>Creates the Connector from the saved settings and connects it; the callback hears the connection state.</summary>
+    Public Function Connect(callback As IConnectionStateChangedCallback) As Connector
+        Dim connector = ConnectorFactory.CreateBySettings(LoadSettings())
+        connector.ConnectionStateChangedCallback = callback
+        Try
+            connector.Connect()
+        Catch
+            connector.Dispose()
+            Throw
+        End Try
+        Return connector
+    End Function
+
+End Class
