@@ -50,7 +50,7 @@ namespace SelriRa
         /// The request object goes in a POST body. The RequestFormat is left at its default, so the
         /// JSON requests rely on the default format.
         /// </summary>
-        [OperationContract, WebInvoke(Method = "POST", ResponseFormat = WebMessageFormat.Json)]
+        [OperationContract, WebInvoke(Method = "POST", UriTemplate = "GenQuery", ResponseFormat = WebMessageFormat.Json)]
         [DisplayName("General query")]
         [Description("Actions DoQuery, GetRecord, InitQuery, GetFieldInfo, CancelUpdate, GetRecordForUpdate, RequestInsert, RequestUpdate, RequestDelete, GetCopyForUpdate, NewRecord, BeginTransaction, EndTransaction, ResetCache, GetServerInfo, ExecWorkflow, CopyIntoFirm, RemoveDBLocks, DispatchEvent, GetPatternSearchServiceResult, GetAutosuggestServiceResult, getMiningServiceInfo, ...")]
         PResponse GenQuery([Description("Query request")] PQueryRequest request);
@@ -89,7 +89,7 @@ namespace SelriRa
         [Description("Action NewRecord or GetCopyForUpdate")]
         PResponse New([Description("Firm (GS.FIMN)")] String firm, [Description("Context (GS.GALBETO)")] String context, [Description("Pattern id")] String pattern);
 
-        [OperationContract, WebInvoke(Method = "POST", ResponseFormat = WebMessageFormat.Json)]
+        [OperationContract, WebInvoke(Method = "POST", UriTemplate = "Create", ResponseFormat = WebMessageFormat.Json)]
         [Category("Records"), DisplayName("Write new document")]
         [Description("Action RequestInsert")]
         PResponse Create([Description("Document request")] PDocumentRequest request);
@@ -112,7 +112,7 @@ namespace SelriRa
         /// Per its description this also removes the lock, so no separate Unlock is needed after a
         /// successful update.
         /// </summary>
-        [OperationContract, WebInvoke(Method = "POST", ResponseFormat = WebMessageFormat.Json)]
+        [OperationContract, WebInvoke(Method = "POST", UriTemplate = "Update", ResponseFormat = WebMessageFormat.Json)]
         [Category("Records"), DisplayName("Update record and remove lock")]
         [Description("Action RequestUpdate")]
         PResponse Update([Description("Document request")] PDocumentRequest request);
@@ -135,7 +135,7 @@ namespace SelriRa
         /// A Stream parameter makes the entire POST body the raw multipart form data. No other
         /// parameter can be added without changing how the body is read.
         /// </summary>
-        [OperationContract, WebInvoke(Method = "POST", ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract, WebInvoke(Method = "POST", UriTemplate = "Upload", ResponseFormat=WebMessageFormat.Json)]
         [Category("File"), DisplayName("Upload file")]
         [Description("ResourceProvider.SetContentStream")]
         PResponse Upload([Description("Multipart Form Data")] Stream stream);
@@ -153,7 +153,7 @@ namespace SelriRa
         /// <summary>
         /// Inputs gives the parameter definition that the workflow request is expected to match.
         /// </summary>
-        [OperationContract, WebInvoke(Method = "POST", ResponseFormat = WebMessageFormat.Json)]
+        [OperationContract, WebInvoke(Method = "POST", UriTemplate = "Execute", ResponseFormat = WebMessageFormat.Json)]
         [Category("Workflow"), DisplayName("Execute workflow and get output parameter")]
         [Description("Action ExecWorkflow")]
         PWorkflowResponse Execute([Description("Workflow request")] PWorkflowRequest request);

@@ -30,7 +30,13 @@ namespace SelriRa.Client
             /// Stays null until the first reply that carries Set-Cookie, so the request that logs
             /// in goes out with no session cookie.
             /// </summary>
-            string cookie = null;
+            internal string cookie = null;
+
+            /// <summary>The endpoint whose client credentials go up front as a Basic header under Mono.</summary>
+            ServiceEndpoint endpoint;
+
+            /// <summary>The inspector this behavior registered, whose cookie Upload and Download need under Mono.</summary>
+            internal CookieManager inspector;
 
             #region IClientMessageInspector Members:
 
@@ -57,6 +63,16 @@ namespace SelriRa.Client
                 // This works only inside an OperationContextScope. Without one,
                 // WebOperationContext.Current has no outgoing request to write to.
                 WebOperationContext.Current.OutgoingRequest.Headers[HttpRequestHeader.Cookie] = cookie;
+                // Mono's WCF client sends only the headers of the message's own HTTP request
+                // property and never answers the server's 401 Basic challenge, so there the
+                // cookie and the credentials go into that property up front.
+                var credentials = endpoint?.Behaviors.Find<ClientCredentials>()?.UserName;
+                if (Type.GetType("Mono.Runtime") != null && request.Properties.TryGetValue(HttpRequestMessageProperty.Name, out var property) && credentials?.UserName != null)
+                {
+                    var headers = ((HttpRequestMessageProperty)property).Headers;
+                    if (cookie != null) headers[HttpRequestHeader.Cookie] = cookie;
+                    headers[HttpRequestHeader.Authorization] = "Basic " + Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(credentials.UserName + ":" + credentials.Password));
+                }
                 // No correlation state is needed, because the reply handler does not depend on the
                 // request.
                 return null;
@@ -72,7 +88,7 @@ namespace SelriRa.Client
             /// </summary>
             public void ApplyClientBehavior(ServiceEndpoint endpoint, ClientRuntime clientRuntime)
             {
-                clientRuntime.MessageInspectors.Add(new CookieManager());
+                clientRuntime.MessageInspectors.Add(inspector = new CookieManager { endpoint = endpoint });
             }
 
             public void ApplyDispatchBehavior(ServiceEndpoint endpoint, EndpointDispatcher endpointDispatcher)
@@ -228,8 +244,23 @@ namespace SelriRa.Client
             }
         }
 
+        /// <summary>
+        /// Under Mono, for the raw bodies its WCF client cannot send or read: a WebClient with the
+        /// Basic credentials and the session cookie.
+        /// </summary>
+        WebClient MonoWebClient()
+        {
+            var web = new WebClient();
+            web.Headers[HttpRequestHeader.Authorization] = "Basic " + Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(ClientCredentials.UserName.UserName + ":" + ClientCredentials.UserName.Password));
+            web.Headers[HttpRequestHeader.Cookie] = Endpoint.Behaviors.Find<CookieManager>().inspector?.cookie;
+            return web;
+        }
+
         public Stream Download(string firm, string context, string id)
         {
+            if (Type.GetType("Mono.Runtime") != null)
+                using (var web = MonoWebClient())
+                    return new MemoryStream(web.DownloadData(Endpoint.Address.Uri.ToString().TrimEnd('/') + "/Download?firm=" + Uri.EscapeDataString(firm) + "&context=" + Uri.EscapeDataString(context) + "&id=" + Uri.EscapeDataString(id)));
             using (new OperationContextScope(this.InnerChannel))
             {
                 // The returned stream belongs to the caller, who must read and close it.
@@ -239,6 +270,16 @@ namespace SelriRa.Client
 
         public PResponse Upload(Stream multipartBodyStream)
         {
+            // Mono's WCF client sends every body as application/xml (a Stream as XML of its
+            // fields), so there the form goes out by WebClient as the raw body it is.
+            if (Type.GetType("Mono.Runtime") != null)
+                using (var web = MonoWebClient())
+                using (var body = new MemoryStream())
+                {
+                    web.Headers[HttpRequestHeader.ContentType] = "application/octet-stream";
+                    multipartBodyStream.CopyTo(body);
+                    return JsonConvert.DeserializeObject<PResponse>(System.Text.Encoding.UTF8.GetString(web.UploadData(Endpoint.Address.Uri.ToString().TrimEnd('/') + "/Upload", body.ToArray())));
+                }
             using (new OperationContextScope(this.InnerChannel))
             {
                 return this.Channel.Upload(multipartBodyStream);
@@ -251,6 +292,8 @@ namespace SelriRa.Client
             // filename and mimeType before comment, which differs from this method's parameter
             // order.
             var body = PConverter.ToMultipartFormBody4upload(firm, context, id, filename, mimeType, comment, fileStream);
+            if (Type.GetType("Mono.Runtime") != null)
+                return Upload(body);
             using (new OperationContextScope(this.InnerChannel))
             {
                 return this.Channel.Upload(body);
