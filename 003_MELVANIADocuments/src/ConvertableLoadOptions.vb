@@ -1,5 +1,7 @@
 Imports System.Security
 
+Namespace Loading
+
 Public Class StaticConvertableLoadOptions
     Inherits ConvertableLoadOptions(Of ILoadOptions)
 
@@ -37,3 +39,5 @@ Public MustInherit Class ConvertableLoadOptions(Of T)
     Protected MustOverride Function Convert() As T Implements IConvertableLoadOptions(Of T).Convert
 
 End Class
+
+End Namespace

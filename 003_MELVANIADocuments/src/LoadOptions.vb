@@ -1,5 +1,7 @@
 Imports System.Security
 
+Namespace Loading
+
 Public Class LoadOptions
     Implements ILoadOptions
 
@@ -48,3 +50,5 @@ Public Class LoadOptions
     End Sub
 
 End Class
+
+End Namespace

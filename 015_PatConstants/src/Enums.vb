@@ -33,10 +33,10 @@ Public Enum enumReturnCode
     SessionNotEstablished = 24
     DatenFehler = 25
     ObjectNotFound = 26
-    Normal = 27
+    Normal = OK
     UnknonwError = 28
-    SERVER_SKEYNOTFOUND = 29
-    SERVER_OK = 30
+    SERVER_SKEYNOTFOUND = ObjectNotFound
+    SERVER_OK = OK
     ThinClientVersionMismatchNoError = 31
     ThinClientVersionMismatch = 32
 End Enum

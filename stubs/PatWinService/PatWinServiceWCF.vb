@@ -249,8 +249,28 @@ Public Class PatWinServiceWCF
         rr.Response.AddMessage(session.Firm, "NONE", enumMessageType.Information, "PatWinService stand-in " & ServerVersion & " (" & _serverIdentifier & ")")
 
       Case "DoQuery", "GetRecordForUpdate"
-        Dim dt = _store.Query(transId, firm, targetContext, Filters(query))
+        Dim filterList = Filters(query, targetContext)
+        ' NONE.SEARCHAUTOSUGGESTATTACHMENT is a search for records with a field holding its text;
+        ' it is answered as a LISTING of key and description.
+        Dim search = filterList.FirstOrDefault(Function(f) f.Key = "SEARCHAUTOSUGGESTATTACHMENT")
+        If search.Key IsNot Nothing Then
+          Dim listing = _store.Search(transId, firm, targetContext, search.Value)
+          listing.TableName = "LISTING"
+          listing.Columns("PKEY").ExtendedProperties("ColFunction") = "KEY"
+          listing.Columns("VALUE").ExtendedProperties("ColFunction") = "DESC"
+          Dim dsList As New DataSet()
+          dsList.Tables.Add(listing)
+          rr.Response.AddDocuments(firm, "PS.LIST", enumDocMode.NoChange, enumDocCloseEvents.AllTargetsClosed, dsList, "LISTING")
+          Exit Select
+        End If
+        Dim dt = _store.Query(transId, firm, targetContext, filterList)
         AddRecordDocument(rr, firm, targetContext, dt, transId)
+        ' A query naming a list definition (FILTER's ListKey) is also answered as the list PS.LIST.
+        If query IsNot Nothing AndAlso query.Tables.Contains(CN_FILTER) AndAlso query.Tables(CN_FILTER).ExtendedProperties.ContainsKey("ListKey") Then
+          Dim ds As New DataSet()
+          ds.Tables.Add(dt.Copy())
+          rr.Response.AddDocuments(firm, "PS.LIST", enumDocMode.NoChange, enumDocCloseEvents.AllTargetsClosed, ds, dt.TableName)
+        End If
 
       Case "GetTargetRecord", "GetTargetRecordForUpdate"
         Dim pKey = Filters(query).Where(Function(f) f.Key = "PKEY").Select(Function(f) f.Value).FirstOrDefault()
@@ -333,18 +353,25 @@ Public Class PatWinServiceWCF
 
   ''' <summary>
   ''' The request's filters as (field, value): a filter named "X.PKEYEXACT" or "X.PKEY" stands for
-  ''' the key, any other "X.FIELD" for that field of the record.
+  ''' the key, any other "X.FIELD" for that field of the record; "P6_DOVEUZ_EXACT" names field UZ of context P6.DOVE.
   ''' </summary>
-  Private Shared Function Filters(query As DataSet) As List(Of KeyValuePair(Of String, String))
+  Private Shared Function Filters(query As DataSet, Optional context As String = Nothing) As List(Of KeyValuePair(Of String, String))
     Dim result As New List(Of KeyValuePair(Of String, String))
     Dim dt = If(query Is Nothing, Nothing, query.Tables(CN_FILTER))
     If dt Is Nothing Then Return result
     For Each row As DataRow In dt.Rows
       Dim name = CStr(row(0))
+      Dim prefix = If(context, "").Replace("."c, "_"c)
+      If prefix <> "" AndAlso name.StartsWith(prefix, StringComparison.OrdinalIgnoreCase) AndAlso name.EndsWith("_EXACT", StringComparison.OrdinalIgnoreCase) Then
+        name = name.Substring(prefix.Length, name.Length - prefix.Length - "_EXACT".Length)
+      End If
       name = name.Substring(name.LastIndexOf("."c) + 1)
+      ' NONE.MAXROWCOUNT and NONE.SQL steer the query and name no field.
+      If {"MAXROWCOUNT", "SQL"}.Contains(name.ToUpperInvariant()) Then Continue For
       If name.StartsWith("PKEY", StringComparison.OrdinalIgnoreCase) Then name = "PKEY"
       Dim raw = If(row.IsNull(2), "", CStr(row(2)))
-      Dim value = If(raw.StartsWith("<"), (New StringHlp.StringNode(raw)).InnerValue(XN_VALUE), raw)
+      ' A search filter holds its text in node Value.
+      Dim value = If(raw.StartsWith("<"), If((New StringHlp.StringNode(raw)).InnerValue(XN_VALUE), (New StringHlp.StringNode(raw)).InnerValue("Value")), raw)
       result.Add(New KeyValuePair(Of String, String)(name, value))
     Next
     Return result

@@ -207,6 +207,20 @@ Public Class Store
       End Function)
   End Function
 
+  ''' <summary>Key and first matching field value of the context's records whose key or a field contains the text.</summary>
+  Public Function Search(transactionId As String, firm As String, context As String, text As String) As DataTable
+    Return Run(transactionId,
+      Function(cn, tx)
+        Dim dt As New DataTable()
+        Using cmd = Command(cn, tx, "SELECT r.pkey AS PKEY, (SELECT f.value FROM fields f WHERE f.firm = r.firm AND f.context = r.context AND f.pkey = r.pkey AND instr(lower(f.value), lower(@p2)) > 0 LIMIT 1) AS VALUE " &
+                                    "FROM records r WHERE r.firm = @p0 AND r.context = @p1 AND (instr(lower(r.pkey), lower(@p2)) > 0 OR EXISTS (SELECT 1 FROM fields f WHERE f.firm = r.firm AND f.context = r.context AND f.pkey = r.pkey AND instr(lower(f.value), lower(@p2)) > 0)) ORDER BY r.pkey",
+                            firm, context, text), rd = cmd.ExecuteReader()
+          dt.Load(rd)
+        End Using
+        Return dt
+      End Function)
+  End Function
+
   Public Function Insert(transactionId As String, firm As String, context As String, row As DataRow) As Boolean
     Dim pKey = CStr(row("PKEY"))
     Return Run(transactionId,

@@ -10,6 +10,8 @@ Namespace Pdf
     Property CropBox As IRectangle
     Property ArtBox As IRectangle
 
+    ReadOnly Property Annotations As ICollection(Of Annotations.IAnnotation)
+
     Function GetRectangle(considerRotation As Boolean) As IRectangle
 
   End Interface

@@ -7,6 +7,11 @@ Namespace Pdf
     Property UpperRightX As Double
     Property UpperRightY As Double
 
+    ReadOnly Property Width As Double
+    ReadOnly Property Height As Double
+    ReadOnly Property IsEmpty As Boolean
+    ReadOnly Property IsPoint As Boolean
+
   End Interface
 
 End Namespace

@@ -18,7 +18,7 @@ Namespace Pdf
         ''' <summary>
         ''' Gets or sets the annotations.
         ''' </summary>
-        Public Overridable Property Annotations As ICollection(Of Pdf.Annotations.IAnnotation)
+        Public Overridable Property Annotations As ICollection(Of Pdf.Annotations.IAnnotation) Implements IPage.Annotations
 
         ''' <inheritdoc/>
         Public Overridable Property Rectangle As IRectangle Implements IPage.Rectangle

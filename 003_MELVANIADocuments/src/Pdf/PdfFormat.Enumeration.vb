@@ -51,9 +51,11 @@ End Namespace
 Namespace Pdf
 
   Public Interface IDocument
-    Inherits Documents.IDocument
+    Inherits Documents.IDocument, IPdfDocumentMetadataProvider
 
     Function ConvertToFormat(pdfFormat As PdfFormat) As Boolean
+
+    ReadOnly Property PdfFormat As PdfFormat
 
     ReadOnly Property Pages As ICollection(Of IPage)
 

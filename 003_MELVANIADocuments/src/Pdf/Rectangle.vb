@@ -73,7 +73,7 @@ Namespace Pdf
         ''' <summary>
         ''' Gets the width.
         ''' </summary>
-        Public ReadOnly Property Width As Double
+        Public ReadOnly Property Width As Double Implements IRectangle.Width
             Get
                 Return _Width
             End Get
@@ -83,7 +83,7 @@ Namespace Pdf
         ''' <summary>
         ''' Gets the height.
         ''' </summary>
-        Public ReadOnly Property Height As Double
+        Public ReadOnly Property Height As Double Implements IRectangle.Height
             Get
                 Return _Height
             End Get
@@ -93,9 +93,18 @@ Namespace Pdf
         ''' <summary>
         ''' Gets a value indicating whether this instance is a point.
         ''' </summary>
-        Public ReadOnly Property IsPoint As Boolean
+        Public ReadOnly Property IsPoint As Boolean Implements IRectangle.IsPoint
             Get
                 Return _IsPoint
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' Gets a value indicating whether this instance has no area.
+        ''' </summary>
+        Public ReadOnly Property IsEmpty As Boolean Implements IRectangle.IsEmpty
+            Get
+                Return Width = 0 OrElse Height = 0
             End Get
         End Property
 

@@ -266,6 +266,14 @@ Namespace Mails
             Return MyBase.Remove(CType(item, MailAddress))
         End Function
 
+        Private Sub IMailAddressCollection_Clear() Implements ICollection(Of IMailAddress).Clear
+            MyBase.Clear()
+        End Sub
+
+        Private Sub IList_RemoveAt(index As Integer) Implements IList(Of IMailAddress).RemoveAt
+            MyBase.RemoveAt(index)
+        End Sub
+
         Protected Overrides Sub ClearItems()
             SyncLock CType(Me, ICollection).SyncRoot
                 Try

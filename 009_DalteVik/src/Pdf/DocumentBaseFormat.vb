@@ -9,12 +9,12 @@ Namespace Pdf
 
 #Region " Public Methods "
 
-		Public Function ConvertToFormat(format As PdfFormat) As Boolean _
+		Public Function ConvertToFormat(format As MELVANIA.Documents.Pdf.PdfFormat) As Boolean _
 		Implements IStandardPdfDocument.ConvertToFormat
 			Return Invoker.Invoke(Function() Me.ConvertToFormatCore(format))
 		End Function
 
-		Friend Function ConvertToFormatCore(format As PdfFormat) As Boolean _
+		Friend Function ConvertToFormatCore(format As MELVANIA.Documents.Pdf.PdfFormat) As Boolean _
 		Implements IStandardPdfDocument.ConvertToFormatCore
 			' PDF/A-1e is rejected before any conversion work starts.
 			If format = PdfFormat.PDF_A_1_E Then
@@ -38,11 +38,11 @@ Namespace Pdf
 			End Try
 		End Function
 
-		Public Function ConvertToFormat(format As PdfFormat, logStream As Stream) As Boolean
+		Public Function ConvertToFormat(format As MELVANIA.Documents.Pdf.PdfFormat, logStream As Stream) As Boolean
 			Return Invoker.Invoke(Function() Me.ConvertToFormatCore(format, logStream))
 		End Function
 
-		Public Function ConvertToFormatCore(format As PdfFormat, logStream As Stream) As Boolean
+		Public Function ConvertToFormatCore(format As MELVANIA.Documents.Pdf.PdfFormat, logStream As Stream) As Boolean
 			' Repeats the PDF/A-1e check because this overload can be called directly.
 			If format = PdfFormat.PDF_A_1_E Then
 				Throw New NotSupportedException

@@ -76,7 +76,7 @@ Namespace Pdf.Annotations
             End Set
         End Property
 
-        Public Overridable Property Content As String Implements IAnnotation.Content
+        Public Overridable Property Content As String Implements IAnnotation.Content, IAnnotation.Contents
             Get
                 Return _content
             End Get

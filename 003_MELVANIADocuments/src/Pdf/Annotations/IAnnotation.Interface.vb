@@ -7,6 +7,7 @@ Namespace Pdf.Annotations
     Property AnnotationType As AnnotationType
     Property Name As String
     Property Content As String
+    Property Contents As String
 
 #Region "Page"
 

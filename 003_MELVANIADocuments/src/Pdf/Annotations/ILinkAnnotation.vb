@@ -8,6 +8,8 @@ Namespace Pdf.Annotations
 
         Property UriAction As Actions.IUriAction
 
+        ReadOnly Property Link As String
+
     End Interface
 
 End Namespace

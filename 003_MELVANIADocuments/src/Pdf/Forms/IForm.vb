@@ -11,6 +11,18 @@ Namespace Pdf.Forms
 
         ReadOnly Property Fields As ICollection(Of IField)
 
+        Function GetFieldValue(fieldName As String) As String
+
+        Function GetCheckBoxValue(fieldName As String) As Boolean
+
+        Sub SetFieldValue(fieldName As String, fieldValue As String)
+
+        Sub SetCheckBoxValue(fieldName As String, checked As Boolean)
+
+        Sub Clear(fieldName As String)
+
+        Sub Clear()
+
     End Interface
 
 End Namespace

@@ -34,7 +34,7 @@ Namespace Words.Saving
         }
     End Function
 
-    Public Property ExportImagesAsBase64 As Boolean Implements MELVANIA.Documents.Saving.IImageSaveOptions.ExportImagesAsBase64
-    Public Property ImageFolder As String Implements MELVANIA.Documents.Saving.IImageSaveOptions.ImageFolder
+    Public Property ExportImagesAsBase64 As Boolean Implements MELVANIA.Documents.Saving.IHtmlSaveOptions.ExportImagesAsBase64
+    Public Property ImageFolder As String Implements MELVANIA.Documents.Saving.IHtmlSaveOptions.ImageFolder
   End Class
 End Namespace
