@@ -51,7 +51,7 @@ Namespace Data
         ''' Purge drops it.
         ''' </summary>
         Private _count As Integer
-        Friend _rows As ModelRowCollection
+        Protected Friend _rows As ModelRowCollection
         Friend _valueLists As ValueLists
         Friend _valueList As DefaultReadOnlyProperty(Of String, ModelRowCollection)
         Friend _detailViews As DetailViewTrie

@@ -21,7 +21,7 @@ Namespace Data
 
 #Region "Private Fields"
 
-        Private _innerRow As ModelRow = Nothing
+        Protected Friend _innerRow As ModelRow = Nothing
         Private _isRowValid As Boolean = True
         Private _parent As ModelRowBase = Nothing
 
@@ -40,6 +40,13 @@ Namespace Data
             ' Registers as observer of the inner row. Dispose and RefreshCore remove this
             ' registration.
             innerRow.AddObserver(Me, True)
+        End Sub
+
+        ''' <summary>
+        ''' A row view without a parent row.
+        ''' </summary>
+        Public Sub New(container As ModelView, innerRow As ModelRow)
+            Me.New(container, Nothing, innerRow)
         End Sub
 
         ''' <summary>

@@ -333,6 +333,17 @@ Namespace Data.Collections
             End Get
         End Property
 
+        ''' <summary>
+        ''' Me(relationName) with a String returns the relation of that name (Nothing when none).
+        ''' </summary>
+        Default Public Overloads ReadOnly Property ChildColumns(ByVal relationName As String) As ModelRelation
+            Get
+                SyncLock SyncObject
+                    Return Me.Item(relationName)
+                End SyncLock
+            End Get
+        End Property
+
         Public Overloads ReadOnly Property ChildContainer(ByVal relationName As String) As ModelRowContainer
             Get
                 SyncLock SyncObject

@@ -95,6 +95,15 @@ Partial Public Class IndexContainer
         Return GetIndex(DataViewRowState.CurrentRows, columns)
     End Function
 
+    ''' <summary>Gets a safe row Index collection on one column or a column list (callers name the argument list:=).</summary>
+    Public Function GetIndex(ByVal list As ModelColumn) As Index
+        Return GetIndex(DataViewRowState.CurrentRows, list)
+    End Function
+
+    Public Function GetIndex(ByVal list As IEnumerable(Of ModelColumn)) As Index
+        Return GetIndex(DataViewRowState.CurrentRows, list.ToArray())
+    End Function
+
     ''' <summary>Adds the Index on the given columns (an Index already there is kept) and returns it.</summary>
     Public Function Add(ByVal ParamArray columns() As ModelColumn) As Index
         Return GetIndex(columns)
