@@ -11,14 +11,6 @@ Public Class ServerConnectorTests
         _server = server
     End Sub
 
-    ''' <summary>Declines a retry (the default callback's message text needs WPF, absent under Mono).</summary>
-    Private Class NoRetry
-        Implements IOpenConnectionErrorCallback
-        Public Function [Error](connector As Connector, result As PatConstants.enumReturnCode) As Boolean Implements IOpenConnectionErrorCallback.Error
-            Return False
-        End Function
-    End Class
-
     Private Shared Function NewK000(connector As Connector, id As String, text As String) As MELVANIA.Data.IDataDocument
         Dim doc = connector.NewDocument("P6.K000")
         Dim table = doc.Data.MainTable
@@ -35,7 +27,7 @@ Public Class ServerConnectorTests
             connector.Disconnect()
             Assert.Throws(Of InvalidOperationException)(Function() connector.Connection)
         End Using
-        Using refused As New Connector(_server.Data("wrong")) With {.OpenConnectionErrorCallback = New NoRetry()}
+        Using refused As New Connector(_server.Data("wrong"))
             Assert.Equal(PatConstants.enumReturnCode.AuthenticationFailed, Assert.Throws(Of ResponseException)(Sub() refused.Connect()).ReturnCode)
             Assert.Throws(Of InvalidOperationException)(Function() refused.Connection)
         End Using
