@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Security
 Imports MELVANIA.Connect
 Imports MELVANIA.Connect.Settings
 
@@ -33,10 +32,7 @@ Public Class ClientLogin
     End Function
 
     Public Sub SaveSettings(host As String, port As Integer, firm As String, user As String, password As String)
-        Dim secure As New SecureString()
-        For Each c In password
-            secure.AppendChar(c)
-        Next
+        Dim secure = MELVANIA.Security.SecureString.ConvertToSecureString(password)
         Using storage = CreateStorage()
             storage.UpdateAndSaveConnectionSettings(New ConnectionData(host, port, New Identity(user, secure, firm, "de-DE")).ToConnectionSettings())
         End Using
