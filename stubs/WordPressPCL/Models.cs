@@ -64,8 +64,31 @@ namespace WordPressPCL.Models
         public DateTime Modified { get; set; }
         public DateTime ModifiedGmt { get; set; }
         public Title Title { get; set; }
+        /// <summary>The item's meta fields, read back as a dictionary of key and value.</summary>
+        [Newtonsoft.Json.JsonConverter(typeof(MetaConverter))]
         public dynamic Meta { get; set; }
         public string Link { get; set; }
+    }
+
+    /// <summary>Reads the REST API's meta object ({} or [] when empty) into a Dictionary(Of String, Object).</summary>
+    internal class MetaConverter : Newtonsoft.Json.JsonConverter
+    {
+        public override bool CanConvert(Type objectType) => true;
+
+        public override bool CanWrite => false;
+
+        public override object ReadJson(Newtonsoft.Json.JsonReader reader, Type objectType, object existingValue, Newtonsoft.Json.JsonSerializer serializer)
+        {
+            var token = Newtonsoft.Json.Linq.JToken.Load(reader);
+            if (token.Type == Newtonsoft.Json.Linq.JTokenType.Null) return null;
+            var meta = new System.Collections.Generic.Dictionary<string, object>();
+            if (token is Newtonsoft.Json.Linq.JObject obj)
+                foreach (var property in obj.Properties())
+                    meta[property.Name] = property.Value is Newtonsoft.Json.Linq.JValue value ? value.Value : property.Value.ToObject<object>();
+            return meta;
+        }
+
+        public override void WriteJson(Newtonsoft.Json.JsonWriter writer, object value, Newtonsoft.Json.JsonSerializer serializer) => throw new NotSupportedException();
     }
 
     public class Post : Base

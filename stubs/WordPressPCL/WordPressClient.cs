@@ -67,6 +67,12 @@ namespace WordPressPCL.Client
     /// <summary>The site's items, one JSON file each, in folders per collection (media, posts, ...).</summary>
     internal class Site
     {
+        /// <summary>
+        /// The meta keys the site registers for the REST API (single string values, as the
+        /// telteria plugin's callers read and write them). A registered key always comes back in
+        /// an item's meta, "" where the item has no value; a key not registered is not stored.
+        /// </summary>
+        private static readonly string[] _registeredMeta = { "telteria_id", "telteria_type", "clientid", "expirationdate", "keyreferences", "datareferences" };
         private static readonly object _sync = new object();
         private readonly string _root;
 
@@ -95,6 +101,20 @@ namespace WordPressPCL.Client
                 }
                 return user;
             }
+        }
+
+        /// <summary>The item's meta as the REST API answers it: every registered key, "" where unset.</summary>
+        public static JObject WithMeta(JObject item)
+        {
+            var stored = item["Meta"] as JObject;
+            var meta = new JObject();
+            foreach (var key in _registeredMeta)
+            {
+                var value = stored?[key];
+                meta[key] = value == null || value.Type == JTokenType.Null ? "" : value;
+            }
+            item["Meta"] = meta;
+            return item;
         }
 
         public int NextId()
@@ -233,7 +253,7 @@ namespace WordPressPCL.Client
         {
             if (useAuth) _client.Authorize();
             var (collection, id, query) = Parse(route);
-            var items = _client.Site.Read<JObject>(collection).Where(item =>
+            var items = _client.Site.Read<JObject>(collection).Select(Site.WithMeta).Where(item =>
                 (!id.HasValue || (int)item["Id"] == id.Value) &&
                 (!query.TryGetValue("meta_key", out var key) || (string)item["Meta"]?[key] == (query.TryGetValue("meta_value", out var value) ? value : null)));
             var array = new JArray(items);
@@ -245,7 +265,7 @@ namespace WordPressPCL.Client
         {
             if (useAuth) _client.Authorize();
             var (collection, _, _) = Parse(route);
-            var item = JObject.FromObject(postObject);
+            var item = Site.WithMeta(JObject.FromObject(postObject));
             var id = _client.Site.NextId();
             var now = DateTime.UtcNow;
             item["Id"] = id;
@@ -262,7 +282,7 @@ namespace WordPressPCL.Client
             var (collection, id, _) = Parse(route);
             var existing = id.HasValue ? _client.Site.Read<JObject>(collection, id.Value) : null;
             if (existing == null) throw new FileNotFoundException("No item at " + route);
-            var item = JObject.FromObject(postObject);
+            var item = Site.WithMeta(JObject.FromObject(postObject));
             item["Id"] = id.Value;
             item["Author"] = existing["Author"];
             item["Date"] = existing["Date"]; item["DateGmt"] = existing["DateGmt"];

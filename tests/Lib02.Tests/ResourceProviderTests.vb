@@ -23,7 +23,7 @@ Public Class ResourceProviderTests
     End Function
 
     ''' <summary>A firm with one storage item of the protocol and the user's credentials for it.</summary>
-    Private Shared Function Setup(protocol As String, server As String, drive As String, path As String) As Tuple(Of StorageInfo.StorageItem, String)
+    Private Shared Function Setup(protocol As String, server As String, drive As String, path As String, Optional login As String = "john") As Tuple(Of StorageInfo.StorageItem, String)
         ResourceProvider.ApplicationType = enumApplicationType.Client
         Dim firm = "F" & Guid.NewGuid().ToString("N")
         Dim stor = Table("STOR", {"PKEY", "BEZEICHNUNG", "LANDOCUMENTS"}, New Object() {"S1", "Archive", "INT"})
@@ -34,7 +34,7 @@ Public Class ResourceProviderTests
         ds.Tables.Add(Table("USERPSWD", {"PKEY", "BEZEICHNUNG", "PASSWORDHASH", "CNSTPROFILEBER"},
                             New Object() {"jdoe", "John Doe", Nothing, Nothing}))
         ds.Tables.Add(Table("USERPSWDST06", {"REFPKEY", "SERVER", "PROTOCOL", "PATH", "USERNAME", "PASSWORD"},
-                            New Object() {"jdoe", server, protocol, If(protocol = "wordPress", Nothing, drive), "john", "pw"}))
+                            New Object() {"jdoe", server, protocol, If(protocol = "wordPress", Nothing, drive), login, "pw"}))
         UserPasswordInfo.Service.Singleton.UpdateUserPasswordInfos(firm, ds)
         Return Tuple.Create(StorageInfo.Service.Singleton.StorageInfo(firm, "S1").Item("A1"), firm)
     End Function
@@ -143,25 +143,50 @@ Public Class ResourceProviderTests
         Assert.NotNull(Provider(su, freshId, isNew:=False).GetContentStream().Failure)
     End Sub
 
+    Private Shared Function ReadPost(provider As ResourceProvider) As String
+        Dim cs = provider.GetContentStream()
+        Assert.Null(cs.Failure)
+        Return DirectCast(Lib04.WordPress.WordPressEntities.Deserialize(cs.Content), Lib04.WordPress.WordPressEntities.Post).Content
+    End Function
+
     <Fact>
     Public Sub WordPressKeepsAPostAndItsWorkingCopyOnTheSite()
         Dim su = Setup("wordPress", "wp-" & Guid.NewGuid().ToString("N") & ".local", Nothing, Nothing)
         Dim rp = Provider(su, "a.txt")
-        ' Without a post in the stream a draft letter is created.
+        ' Without a post in the stream a draft letter is created, as the user's working copy.
         Assert.Null(Message(rp.CreateDocument()))
+        Assert.True(rp.IsCheckedOut)
         Dim id = rp.Detail.OriginalObjectId
+        ' Opened again, the document finds its working copy on the site; check-in makes the post of it.
         Dim stored = Provider(su, id, isNew:=False)
-        Dim post = DirectCast(Lib04.WordPress.WordPressEntities.Deserialize(stored.GetContentStream().Content), Lib04.WordPress.WordPressEntities.Post)
-        Assert.Equal("NewContent", post.Content)
+        Assert.Equal("NewContent", ReadPost(stored))
+        Assert.Null(Message(stored.CheckIn(True, "v1")))
+        Assert.False(stored.IsCheckedOut)
+        Assert.Equal("NewContent", ReadPost(stored))
         Assert.True(stored.CheckOut())
+        ' Another login does not take the working copy for its own and cannot check the post out.
+        Dim other = Provider(Setup("wordPress", su.Item1.ServerName, Nothing, Nothing, login:="jane"), id, isNew:=False)
+        Assert.False(other.IsCheckedOut)
+        Assert.Equal("Not checked out by you.", other.QualifiedCheckOut().Failure.Message)
         ' Only a serialized post is taken.
         Assert.Equal("Unsupported stream.", Message(stored.SetContentStream(Content("plain"))))
-        Dim edited As New Lib04.WordPress.WordPressEntities.Post(id, "Letter", "Title2", "second", Lib04.WordPress.WordPressEntities.enumStatus.Draft)
+        Dim edited As New Lib04.WordPress.WordPressEntities.Post(id, "Letter", "Title2", "second", Lib04.WordPress.WordPressEntities.enumStatus.Draft,
+                                                                 keyReferences:=New Dictionary(Of String, String) From {{"ADRS", "A1"}})
         Assert.Null(Message(stored.SetContentStream(edited.Serialize())))
-        ' Checked out, the version series reads the working copy.
-        Dim reread = DirectCast(Lib04.WordPress.WordPressEntities.Deserialize(stored.GetContentStream().Content), Lib04.WordPress.WordPressEntities.Post)
-        Assert.Equal("second", reread.Content)
+        ' Checked out, the version series reads the working copy; the list holds it and the post.
+        Assert.Equal("second", ReadPost(stored))
         Assert.Equal(2, stored.GetAllVersions().AllVersions.Length)
+        Assert.Null(Message(stored.CancelCheckOut()))
+        Assert.Equal("NewContent", ReadPost(stored))
+        Assert.True(stored.CheckOut())
+        Assert.Null(Message(stored.SetContentStream(edited.Serialize())))
+        Assert.Null(Message(stored.CheckIn(True, "v2")))
+        Assert.Equal("second", ReadPost(stored))
+        Assert.Single(stored.GetAllVersions().AllVersions)
+        ' A post has no file name to change.
+        Assert.False(stored.RenameResource("renamed.txt"))
+        Assert.Null(stored.DeleteDocument(True))
+        Assert.Null(stored.GetContentStream().Content)
     End Sub
 
     <Fact>

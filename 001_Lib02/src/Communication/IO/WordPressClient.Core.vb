@@ -23,23 +23,15 @@ Namespace Communication.IO
 		End Sub
 
 		''' <summary>
-		''' The value stored under key in the metadata of a media or post item (a dictionary, or
-		''' the JSON object it was read back as), converted to TResult; defaultValue where it is missing.
+		''' The value stored under key in the metadata dictionary of a media or post item, converted
+		''' to TResult; defaultValue where it is missing (or, for a non-string, empty: the REST API
+		''' answers every registered meta key, "" where the item has none).
 		''' </summary>
 		Private Shared Function GetTelteRiaMetadata(Of TResult)(metadata As Object, key As String, defaultValue As TResult) As TResult
 			Dim value As Object = Nothing
 			Dim dictionary = TryCast(metadata, IDictionary(Of String, Object))
-			Dim json = TryCast(metadata, Newtonsoft.Json.Linq.JObject)
-			If dictionary IsNot Nothing Then
-				If Not dictionary.TryGetValue(key, value) Then Return defaultValue
-			ElseIf json IsNot Nothing Then
-				Dim token As Newtonsoft.Json.Linq.JToken = json(key)
-				If token Is Nothing OrElse token.Type = Newtonsoft.Json.Linq.JTokenType.Null Then Return defaultValue
-				Return token.ToObject(Of TResult)()
-			Else
-				Return defaultValue
-			End If
-			If value Is Nothing Then Return defaultValue
+			If dictionary Is Nothing OrElse Not dictionary.TryGetValue(key, value) OrElse value Is Nothing Then Return defaultValue
+			If GetType(TResult) IsNot GetType(String) AndAlso "".Equals(value) Then Return defaultValue
 			Return CType(Convert.ChangeType(value, GetType(TResult), Globalization.CultureInfo.InvariantCulture), TResult)
 		End Function
 
