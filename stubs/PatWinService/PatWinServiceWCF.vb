@@ -135,9 +135,7 @@ Public Class PatWinServiceWCF
   Public Function GetRecordStructure(request As Protocol) As Protocol Implements IPatWinServiceWCF.GetRecordStructure
     Return Answer(request, Function(session, rr)
                              Dim context = rr.Request.Context(0)
-                             Dim ds As New DataSet()
-                             ds.Tables.Add(_store.EmptyTable(rr.Request.Firm(0), context))
-                             rr.Response.AddDocuments(rr.Request.Firm(0), context, enumDocMode.NoChange, enumDocCloseEvents.AllTargetsClosed, ds, Store.MainTableName(context))
+                             rr.Response.AddDocuments(rr.Request.Firm(0), context, enumDocMode.NoChange, enumDocCloseEvents.AllTargetsClosed, _store.EmptyRecord(rr.Request.Firm(0), context), Store.MainTableName(context))
                              Return enumReturnCode.OK
                            End Function)
   End Function
@@ -188,14 +186,42 @@ Public Class PatWinServiceWCF
   End Function
 
   Public Function GenQuery(request As Protocol) As Protocol Implements IPatWinServiceWCF.GenQuery
-    Return Answer(request, Function(session, rr)
-                             Dim result = enumReturnCode.OK
-                             For i As Integer = 0 To rr.Request.Count - 1
-                               result = RunQuery(session, rr, i)
-                               If result <> enumReturnCode.OK Then Exit For
-                             Next
-                             Return result
-                           End Function)
+    Dim initFirmContexts As Boolean = False
+    Dim response = Answer(request, Function(session, rr)
+                                     Dim result = enumReturnCode.OK
+                                     For i As Integer = 0 To rr.Request.Count - 1
+                                       initFirmContexts = initFirmContexts OrElse rr.Request.Method(i) = "InitFirmContexts"
+                                       result = RunQuery(session, rr, i)
+                                       If result <> enumReturnCode.OK Then Exit For
+                                     Next
+                                     Return result
+                                   End Function)
+    If initFirmContexts AndAlso response.Headers.ErrorCode = enumReturnCode.OK Then AddUserInfos(response)
+    Return response
+  End Function
+
+  ''' <summary>
+  ''' The user's password data (record PS.USERPSWD with its variables) and the paths of the firm
+  ''' (records PS.USERPATH), as the headers the client imports after InitFirmContexts.
+  ''' </summary>
+  Private Sub AddUserInfos(response As Protocol)
+    Dim session = SessionManager.SessionSetting(response.Headers.SessionId)
+    Dim userPswd = _store.GetRecord(Nothing, session.Firm, "PS.USERPSWD", session.User)
+    If userPswd IsNot Nothing Then
+      IO.UserPasswordInfo.Service.Singleton.UpdateUserPasswordInfos(session.Firm, userPswd)
+      response.Headers.UserPasswordInfo = IO.UserPasswordInfo.Service.Singleton.Export(session.Firm, session.User, session.SessionId)
+    End If
+    IO.UserPathInfo.Service.Singleton.Remove(session.Firm)
+    IO.UserPathInfo.Service.Singleton.UpdateUserPathInfos(session.Firm, _store.Query(Nothing, session.Firm, "PS.USERPATH", New List(Of KeyValuePair(Of String, String()))).Tables("USERPATH"))
+    response.Headers.UserPathInfos = IO.UserPathInfo.Service.Singleton.Export(session.Firm, session.User, IO.UserPathInfo.csUnspecificCriteria, IO.UserPathInfo.csUnspecificCriteria, session.SessionId)
+  End Sub
+
+  ''' <summary>The storage of new documents: the first storage of the firm's first user path (PATHBER, ids of 3 characters).</summary>
+  Private Function DefaultStorageId(firm As String) As String
+    Dim paths = _store.Query(Nothing, firm, "PS.USERPATH", New List(Of KeyValuePair(Of String, String()))).Tables("USERPATH")
+    Dim pathBer = If(paths.Rows.Count = 0 OrElse Not paths.Columns.Contains("PATHBER"), Nothing, TryCast(paths.Rows(0)("PATHBER"), String))
+    Dim storages As New StringHlp.Bereich(3, pathBer)
+    Return If(storages.Count = 0, Nothing, storages.ItemId(0))
   End Function
 
   Private Function RunQuery(session As SessionSetting, rr As ReqRes, index As Integer) As enumReturnCode
@@ -249,42 +275,67 @@ Public Class PatWinServiceWCF
         rr.Response.AddMessage(session.Firm, "NONE", enumMessageType.Information, "PatWinService stand-in " & ServerVersion & " (" & _serverIdentifier & ")")
 
       Case "DoQuery", "GetRecordForUpdate"
-        Dim filterList = Filters(query, targetContext)
-        ' NONE.SEARCHAUTOSUGGESTATTACHMENT is a search for records with a field holding its text;
-        ' it is answered as a LISTING of key and description.
-        Dim search = filterList.FirstOrDefault(Function(f) f.Key = "SEARCHAUTOSUGGESTATTACHMENT")
+        Dim filterList As List(Of KeyValuePair(Of String, String()))
+        Try
+          filterList = Filters(query, targetContext)
+        Catch ex As NotSupportedException
+          rr.Response.AddMessage(firm, targetContext, enumMessageType.ErrorMsg, ex.Message)
+          Return enumReturnCode.SrvErrNoMatch
+        End Try
+        ' NONE.SEARCHAUTOSUGGESTATTACHMENT and NONE.MININGSERVICE search for records with a field
+        ' holding their text; they are answered as a LISTING of key and description.
+        Dim search = filterList.FirstOrDefault(Function(f) f.Key = "SEARCHAUTOSUGGESTATTACHMENT" OrElse f.Key = "MININGSERVICE")
         If search.Key IsNot Nothing Then
-          Dim listing = _store.Search(transId, firm, targetContext, search.Value)
+          Dim listing = _store.Search(transId, firm, targetContext, search.Value(0))
           listing.TableName = "LISTING"
           listing.Columns("PKEY").ExtendedProperties("ColFunction") = "KEY"
           listing.Columns("VALUE").ExtendedProperties("ColFunction") = "DESC"
-          Dim dsList As New DataSet()
-          dsList.Tables.Add(listing)
-          rr.Response.AddDocuments(firm, "PS.LIST", enumDocMode.NoChange, enumDocCloseEvents.AllTargetsClosed, dsList, "LISTING")
+          AddList(rr, firm, targetContext, listing)
           Exit Select
         End If
-        Dim dt = _store.Query(transId, firm, targetContext, filterList)
-        AddRecordDocument(rr, firm, targetContext, dt, transId)
-        ' A query naming a list definition (FILTER's ListKey) is also answered as the list PS.LIST.
-        If query IsNot Nothing AndAlso query.Tables.Contains(CN_FILTER) AndAlso query.Tables(CN_FILTER).ExtendedProperties.ContainsKey("ListKey") Then
-          Dim ds As New DataSet()
-          ds.Tables.Add(dt.Copy())
-          rr.Response.AddDocuments(firm, "PS.LIST", enumDocMode.NoChange, enumDocCloseEvents.AllTargetsClosed, ds, dt.TableName)
+        Dim ds = _store.Query(transId, firm, targetContext, filterList)
+        ' A query with its own list fields (FILTER's ListDef) is answered with the list only.
+        Dim listDef = If(query IsNot Nothing AndAlso query.Tables.Contains(CN_FILTER), TryCast(query.Tables(CN_FILTER).ExtendedProperties("ListDef"), String), Nothing)
+        If listDef IsNot Nothing Then
+          Using ms As New MemoryStream(Convert.FromBase64String(listDef))
+            AddList(rr, firm, targetContext, Listing(ds.Tables(Store.MainTableName(targetContext)), CType(Lib02.Security.DataProtector.Inflate(ms), Lib04.Query.QueryDescriptor)))
+          End Using
+          Exit Select
         End If
+        ' Otherwise with the records and their list PS.LIST in the context's default list: the
+        ' fields of the main table, the key also as ID.
+        AddRecordDocument(rr, firm, targetContext, ds, transId)
+        Dim defaultListing = ds.Tables(Store.MainTableName(targetContext)).Copy()
+        defaultListing.TableName = "LISTING"
+        defaultListing.Columns("PKEY").ExtendedProperties("ColFunction") = "KEY"
+        If Not defaultListing.Columns.Contains("ID") Then
+          defaultListing.Columns.Add("ID", GetType(String))
+          For Each row As DataRow In defaultListing.Rows
+            row("ID") = row("PKEY")
+          Next
+        End If
+        AddList(rr, firm, targetContext, defaultListing)
 
       Case "GetTargetRecord", "GetTargetRecordForUpdate"
-        Dim pKey = Filters(query).Where(Function(f) f.Key = "PKEY").Select(Function(f) f.Value).FirstOrDefault()
-        Dim dt = _store.GetRecord(transId, firm, targetContext, pKey)
-        If dt Is Nothing Then Return enumReturnCode.ObjectNotFound
+        Dim pKey = Filters(query).Where(Function(f) f.Key = "PKEY").Select(Function(f) f.Value(0)).FirstOrDefault()
+        Dim ds = _store.GetRecord(transId, firm, targetContext, pKey)
+        If ds Is Nothing Then Return enumReturnCode.ObjectNotFound
         If rr.Request.Method(index) = "GetTargetRecordForUpdate" AndAlso Not _store.Lock(transId, firm, targetContext, pKey, session.SessionId) Then Return enumReturnCode.DatenFehler
-        AddRecordDocument(rr, firm, targetContext, dt, transId)
+        AddRecordDocument(rr, firm, targetContext, ds, transId)
 
       Case "NewRecord"
-        Dim dt = _store.EmptyTable(firm, targetContext)
-        Dim row = dt.NewRow()
+        Dim ds = _store.EmptyRecord(firm, targetContext)
+        Dim row = ds.Tables(Store.MainTableName(targetContext)).NewRow()
         row("PKEY") = String.Empty
-        dt.Rows.Add(row)
-        AddRecordDocument(rr, firm, targetContext, dt, transId)
+        ' A new document gets its file name on the server's storage (VERBDATEI), kept with the extension of its original name.
+        If row.Table.Columns.Contains("VERBDATEI") AndAlso row.Table.Columns.Contains("VERZID") Then
+          Dim originalFileName = CStr(Param(query, "OriginalFileName", ""))
+          row("VERBDATEI") = Guid.NewGuid().ToString("N") & Path.GetExtension(originalFileName)
+          row("VERZID") = DefaultStorageId(firm)
+          If originalFileName <> "" AndAlso row.Table.Columns.Contains("ORIGINALFILENAME") Then row("ORIGINALFILENAME") = originalFileName
+        End If
+        ds.Tables(Store.MainTableName(targetContext)).Rows.Add(row)
+        AddRecordDocument(rr, firm, targetContext, ds, transId)
 
       Case "RequestInsert", "RequestUpdate"
         Dim dt = MainTable(query, targetContext)
@@ -296,25 +347,31 @@ Public Class PatWinServiceWCF
           If code = enumReturnCode.ObjectNotFound AndAlso (rr.Request.Method(index) = "RequestInsert" OrElse row.RowState = DataRowState.Added) Then
             If row.IsNull("PKEY") OrElse CStr(row("PKEY")) = "" Then row("PKEY") = Guid.NewGuid().ToString("N")
             If Not _store.Insert(transId, firm, targetContext, row) Then Return enumReturnCode.SrvErrNoUniqueMatch
-            Notify(firm, targetContext, CStr(row("PKEY")), enumEventBusAction.created)
+            Notify(firm, targetContext, CStr(row("PKEY")), enumEventBusAction.CreateDocument)
           ElseIf code = enumReturnCode.OK Then
-            Notify(firm, targetContext, CStr(row("PKEY")), enumEventBusAction.saved)
+            Notify(firm, targetContext, CStr(row("PKEY")), enumEventBusAction.UpdateDocument)
           Else
             Return code
           End If
         Next
         dt.AcceptChanges()
-        AddRecordDocument(rr, firm, targetContext, dt, transId)
+        ' The answer holds the records as stored.
+        Dim answer As DataSet = Nothing
+        For Each row As DataRow In dt.Rows
+          Dim stored = _store.GetRecord(transId, firm, targetContext, CStr(row("PKEY")))
+          If answer Is Nothing Then answer = stored Else answer.Merge(stored, False, MissingSchemaAction.Add)
+        Next
+        AddRecordDocument(rr, firm, targetContext, If(answer, _store.EmptyRecord(firm, targetContext)), transId)
 
       Case "RequestDelete"
         For Each f In Filters(query).Where(Function(x) x.Key = "PKEY")
-          If Not _store.Delete(transId, firm, targetContext, f.Value) Then Return enumReturnCode.ObjectNotFound
-          Notify(firm, targetContext, f.Value, enumEventBusAction.deleted)
+          If Not _store.Delete(transId, firm, targetContext, f.Value(0)) Then Return enumReturnCode.ObjectNotFound
+          Notify(firm, targetContext, f.Value(0), enumEventBusAction.DocumentDeleted)
         Next
 
       Case "RemoveDBLock"
         For Each f In Filters(query).Where(Function(x) x.Key = "PKEY")
-          _store.Unlock(firm, targetContext, f.Value, session.SessionId)
+          _store.Unlock(firm, targetContext, f.Value(0), session.SessionId)
         Next
 
       Case "BeginTransaction"
@@ -331,13 +388,53 @@ Public Class PatWinServiceWCF
     Return enumReturnCode.OK
   End Function
 
-  Private Shared Sub AddRecordDocument(rr As ReqRes, firm As String, context As String, dt As DataTable, transId As String)
-    Dim ds As New DataSet()
-    If dt.DataSet IsNot Nothing Then dt = dt.Copy()
-    dt.TableName = Store.MainTableName(context)
-    ds.Tables.Add(dt)
-    rr.Response.AddDocuments(firm, context, enumDocMode.NoChange, enumDocCloseEvents.AllTargetsClosed, ds, dt.TableName, "PKEY", If(transId, ""))
+  Private Shared Sub AddRecordDocument(rr As ReqRes, firm As String, context As String, ds As DataSet, transId As String)
+    rr.Response.AddDocuments(firm, context, enumDocMode.NoChange, enumDocCloseEvents.AllTargetsClosed, ds, Store.MainTableName(context), "PKEY", If(transId, ""))
   End Sub
+
+  ''' <summary>
+  ''' Answers the list PS.LIST: one document whose main row is the TARGETINFO naming firm and
+  ''' context, with the table LISTING (so that an empty list is a document too).
+  ''' </summary>
+  Private Shared Sub AddList(rr As ReqRes, firm As String, context As String, listing As DataTable)
+    Dim ds As New DataSet()
+    ds.Tables.Add(listing)
+    DataFacade.AddTargetInfo(ds, firm, context)
+    rr.Response.AddDocuments(firm, "PS.LIST", enumDocMode.NoChange, enumDocCloseEvents.AllTargetsClosed, ds, "TARGETINFO")
+  End Sub
+
+  ''' <summary>
+  ''' The list of the records in the list fields of a query descriptor: a field's column is named by
+  ''' its caption, else by its FieldName; it holds its Constant, else the record's FieldName field,
+  ''' else the record's key. A field's function (KEY, DESC, ...) goes into the column's ColFunction.
+  ''' </summary>
+  Private Shared Function Listing(records As DataTable, descriptor As Lib04.Query.QueryDescriptor) As DataTable
+    Dim listingTable As New DataTable("LISTING")
+    Dim fields As New List(Of Tuple(Of DataColumn, Dictionary(Of String, String)))
+    For Each item In descriptor.ListItems
+      Dim params = XElement.Parse(If(item.LfldParams, "<main />")).Elements().Where(Function(e) String.Equals(e.Name.LocalName, "Item", StringComparison.OrdinalIgnoreCase)).ToDictionary(Function(e) CStr(e.Element("Identifier")), Function(e) CStr(e.Element("Value")))
+      Dim name = If(Not String.IsNullOrEmpty(item.Caption), item.Caption, If(params.ContainsKey("FieldName"), params("FieldName"), "PKEY"))
+      If listingTable.Columns.Contains(name) Then Continue For
+      Dim column = listingTable.Columns.Add(name, GetType(String))
+      If Not String.IsNullOrEmpty(item.Function) Then column.ExtendedProperties("ColFunction") = item.Function
+      fields.Add(Tuple.Create(column, params))
+    Next
+    For Each record As DataRow In records.Rows
+      Dim row = listingTable.NewRow()
+      For Each field In fields
+        Dim params = field.Item2
+        If params.ContainsKey("Constant") Then
+          row(field.Item1) = params("Constant")
+        ElseIf params.ContainsKey("FieldName") Then
+          If records.Columns.Contains(params("FieldName")) Then row(field.Item1) = Convert.ToString(record(params("FieldName")), Globalization.CultureInfo.InvariantCulture)
+        Else
+          row(field.Item1) = record("PKEY")
+        End If
+      Next
+      listingTable.Rows.Add(row)
+    Next
+    Return listingTable
+  End Function
 
   Private Shared Sub AddParams(rr As ReqRes, firm As String, name As String, type As Type, value As Object)
     Dim ds As New DataSet()
@@ -352,11 +449,13 @@ Public Class PatWinServiceWCF
   End Function
 
   ''' <summary>
-  ''' The request's filters as (field, value): a filter named "X.PKEYEXACT" or "X.PKEY" stands for
-  ''' the key, any other "X.FIELD" for that field of the record; "P6_DOVEUZ_EXACT" names field UZ of context P6.DOVE.
+  ''' The request's filters as (field, values matched by any): a filter named "X.PKEYEXACT" or "X.PKEY"
+  ''' stands for the key, "NONE.PKEYS" for a list of keys, "NONE.SQL" for conditions
+  ''' "{A:context}.FIELD = 'value'" joined by AND, any other "X.FIELD" for that field of the record;
+  ''' "P6_DOVEUZ_EXACT" names field UZ of context P6.DOVE. Other SQL is not served (NotSupportedException).
   ''' </summary>
-  Private Shared Function Filters(query As DataSet, Optional context As String = Nothing) As List(Of KeyValuePair(Of String, String))
-    Dim result As New List(Of KeyValuePair(Of String, String))
+  Private Shared Function Filters(query As DataSet, Optional context As String = Nothing) As List(Of KeyValuePair(Of String, String()))
+    Dim result As New List(Of KeyValuePair(Of String, String()))
     Dim dt = If(query Is Nothing, Nothing, query.Tables(CN_FILTER))
     If dt Is Nothing Then Return result
     For Each row As DataRow In dt.Rows
@@ -366,13 +465,25 @@ Public Class PatWinServiceWCF
         name = name.Substring(prefix.Length, name.Length - prefix.Length - "_EXACT".Length)
       End If
       name = name.Substring(name.LastIndexOf("."c) + 1)
-      ' NONE.MAXROWCOUNT and NONE.SQL steer the query and name no field.
-      If {"MAXROWCOUNT", "SQL"}.Contains(name.ToUpperInvariant()) Then Continue For
-      If name.StartsWith("PKEY", StringComparison.OrdinalIgnoreCase) Then name = "PKEY"
+      ' NONE.MAXROWCOUNT steers the query and names no field.
+      If name.ToUpperInvariant() = "MAXROWCOUNT" Then Continue For
       Dim raw = If(row.IsNull(2), "", CStr(row(2)))
       ' A search filter holds its text in node Value.
       Dim value = If(raw.StartsWith("<"), If((New StringHlp.StringNode(raw)).InnerValue(XN_VALUE), (New StringHlp.StringNode(raw)).InnerValue("Value")), raw)
-      result.Add(New KeyValuePair(Of String, String)(name, value))
+      Select Case name.ToUpperInvariant()
+        Case "PKEYS"
+          result.Add(New KeyValuePair(Of String, String())("PKEY", ContextSpecific.Filter.StaticFilters.XmlToPKeys(value)))
+        Case "SQL"
+          If String.IsNullOrWhiteSpace(value) Then Continue For
+          For Each condition In Text.RegularExpressions.Regex.Split(value.Trim(), "\s+AND\s+", Text.RegularExpressions.RegexOptions.IgnoreCase)
+            Dim m = Text.RegularExpressions.Regex.Match(condition, "^\{A:[^}]+\}\.(\w+)\s*=\s*'((?:[^']|'')*)'$")
+            If Not m.Success Then Throw New NotSupportedException("SQL filter not served: " & value)
+            result.Add(New KeyValuePair(Of String, String())(m.Groups(1).Value, {m.Groups(2).Value.Replace("''", "'")}))
+          Next
+        Case Else
+          If name.StartsWith("PKEY", StringComparison.OrdinalIgnoreCase) Then name = "PKEY"
+          result.Add(New KeyValuePair(Of String, String())(name, {value}))
+      End Select
     Next
     Return result
   End Function
@@ -414,21 +525,61 @@ Public Class PatWinServiceWCF
 
 #Region "Files"
 
+  ''' <summary>The keys (type_id) of the files checked out, with the session that holds each.</summary>
+  Private ReadOnly _checkedOut As New Dictionary(Of String, String)
+
   ''' <summary>
-  ''' Server-side files ("svrFile"): kept under the store's files folder by object type and id,
-  ''' sent and received in chunks of at most GetMaxChunkSize bytes.
+  ''' Server-side files ("svrFile"): kept under the store's files folder by object type and id (or
+  ''' by a document's context and file name, its Detail), sent and received in chunks of at most
+  ''' GetMaxChunkSize bytes. A document is checked out to one session until it is checked in.
   ''' </summary>
   Public Function GenContentStreamRequest(action As IO.enumContentStreamAction, request As IO.ContentStream) As IO.ContentStream Implements IPatWinServiceWCF.GenContentStreamRequest
-    If SessionManager.SessionSetting(request.SessionId) Is Nothing Then Return New IO.ContentStream(enumReturnCode.SessionNotEstablished, "No session.")
+    Dim session = SessionManager.SessionSetting(request.SessionId)
+    If session Is Nothing Then Return New IO.ContentStream(enumReturnCode.SessionNotEstablished, "No session.")
+    Dim detail = request.Detail
     Dim response As New IO.ContentStream(request.SessionId, request.CultureInfo) With {
-      .ObjectId = request.ObjectId, .ObjectTypeId = request.ObjectTypeId, .Name = request.Name, .TransferTicket = request.TransferTicket}
-    Dim fullPath = Path.Combine(_store.FilesFolder, Path.GetFileName(If(request.ObjectTypeId, "")) & "_" & Path.GetFileName(If(request.ObjectId, "")))
+      .ObjectId = request.ObjectId, .ObjectTypeId = request.ObjectTypeId, .Name = If(request.Name, detail?.Name), .TransferTicket = request.TransferTicket, .Detail = detail}
+    Dim typeId = If(detail Is Nothing, request.ObjectTypeId, detail.Context)
+    Dim objectId = If(detail Is Nothing, request.ObjectId, detail.ObjectId)
+    ' A record named by type and key stands for its file (VERBDATEI).
+    Dim record = If(detail Is Nothing AndAlso Not String.IsNullOrEmpty(typeId) AndAlso Not String.IsNullOrEmpty(objectId), _store.GetRecord(Nothing, session.Firm, typeId, objectId), Nothing)
+    Dim mainRow = If(record Is Nothing, Nothing, record.Tables(Store.MainTableName(typeId)).AsEnumerable().FirstOrDefault())
+    If mainRow IsNot Nothing AndAlso mainRow.Table.Columns.Contains("VERBDATEI") AndAlso Not mainRow.IsNull("VERBDATEI") Then objectId = CStr(mainRow("VERBDATEI"))
+    Dim key = Path.GetFileName(If(typeId, "")) & "_" & Path.GetFileName(If(objectId, ""))
+    Dim fullPath = Path.Combine(_store.FilesFolder, key)
     Dim partPath = fullPath & "." & Path.GetFileName(If(request.TransferTicket, "")) & ".part"
     Select Case action
       Case IO.enumContentStreamAction.createDocument
         Using fs = File.Create(fullPath)
           If request.Content IsNot Nothing Then request.Content.CopyTo(fs)
         End Using
+        response.StreamLength = New FileInfo(fullPath).Length
+        response.CreationDate = Date.Now
+      Case IO.enumContentStreamAction.checkOut, IO.enumContentStreamAction.checkIn, IO.enumContentStreamAction.cancelCheckOut,
+           IO.enumContentStreamAction.isPrivateWorkingCopy, IO.enumContentStreamAction.refreshIsPrivateWorkingCopy
+        If Not File.Exists(fullPath) Then Return New IO.ContentStream(enumReturnCode.ObjectNotFound, "File not found: " & key)
+        SyncLock _checkedOut
+          Dim holder As String = Nothing
+          Dim isCheckedOut = _checkedOut.TryGetValue(key, holder)
+          Select Case action
+            Case IO.enumContentStreamAction.checkOut
+              If isCheckedOut AndAlso holder <> request.SessionId Then Return New IO.ContentStream(enumReturnCode.DatenFehler, "Checked out by another session: " & key)
+              _checkedOut(key) = request.SessionId
+            Case IO.enumContentStreamAction.checkIn, IO.enumContentStreamAction.cancelCheckOut
+              If isCheckedOut AndAlso holder <> request.SessionId Then Return New IO.ContentStream(enumReturnCode.DatenFehler, "Checked out by another session: " & key)
+              _checkedOut.Remove(key)
+            Case Else
+              If Not isCheckedOut OrElse holder <> request.SessionId Then Return New IO.ContentStream(enumReturnCode.ObjectNotFound, "Not checked out: " & key)
+          End Select
+        End SyncLock
+        response.StreamLength = New FileInfo(fullPath).Length
+        response.LastModificationDate = File.GetLastWriteTime(fullPath)
+      Case IO.enumContentStreamAction.getObject
+        If Not File.Exists(fullPath) Then Return New IO.ContentStream(enumReturnCode.ObjectNotFound, "File not found: " & key)
+        response.StreamLength = New FileInfo(fullPath).Length
+        response.CreationDate = File.GetCreationTime(fullPath)
+        response.LastModificationDate = File.GetLastWriteTime(fullPath)
+        If response.Name Is Nothing Then response.Name = If(detail?.ObjectId, request.ObjectId)
       Case IO.enumContentStreamAction.setContentStream
         Using fs As New FileStream(partPath, If(request.ChunkOffset = 0, FileMode.Create, FileMode.Open), FileAccess.Write)
           fs.Position = request.ChunkOffset
@@ -440,7 +591,7 @@ Public Class PatWinServiceWCF
         End If
         response.StreamLength = request.StreamLength
       Case IO.enumContentStreamAction.getContentStream
-        If Not File.Exists(fullPath) Then Return New IO.ContentStream(enumReturnCode.ObjectNotFound, "File not found: " & request.ObjectId)
+        If Not File.Exists(fullPath) Then Return New IO.ContentStream(enumReturnCode.ObjectNotFound, "File not found: " & key)
         Dim chunkSize = If(request.StreamLength > 0, Math.Min(request.StreamLength, ciMaxChunkSize), ciMaxChunkSize)
         Using fs = File.OpenRead(fullPath)
           Dim length = fs.Length
@@ -455,7 +606,7 @@ Public Class PatWinServiceWCF
           response.Content = New MemoryStream(buffer)
         End Using
       Case IO.enumContentStreamAction.deleteDocument
-        If Not File.Exists(fullPath) Then Return New IO.ContentStream(enumReturnCode.ObjectNotFound, "File not found: " & request.ObjectId)
+        If Not File.Exists(fullPath) Then Return New IO.ContentStream(enumReturnCode.ObjectNotFound, "File not found: " & key)
         File.Delete(fullPath)
       Case Else
         Return New IO.ContentStream(New NotSupportedException("Content stream action " & action.ToString() & " is not served."))
@@ -463,21 +614,58 @@ Public Class PatWinServiceWCF
     Return response
   End Function
 
+  ''' <summary>
+  ''' The stored name of an external resource: "ext_", the name of the first table of its DataSet
+  ''' and the key (PKEY) of that table's first row.
+  ''' </summary>
+  Private Shared Function ExternalResourceName(ds As DataSet) As String
+    Dim table = If(ds Is Nothing OrElse ds.Tables.Count = 0, Nothing, ds.Tables(0))
+    If table Is Nothing OrElse table.Rows.Count = 0 OrElse Not table.Columns.Contains("PKEY") Then Return Nothing
+    Return "ext_" & Path.GetFileName(table.TableName) & "_" & Path.GetFileName(CStr(table.Rows(0)("PKEY")))
+  End Function
+
+  ''' <summary>
+  ''' A file of the files folder (by Filename) or an uploaded external resource (by dsExtRes), sent
+  ''' in parts of GetMaxChunkSize bytes: Part 0 or 1 is the first.
+  ''' </summary>
   Public Function DownloadFile(dlReq As DownloadRequest) As DownloadStream Implements IPatWinServiceWCF.DownloadFile
-    Dim result As New DownloadStream With {.Filename = dlReq.Filename}
-    Dim fullPath = Path.Combine(_store.FilesFolder, Path.GetFileName(dlReq.Filename))
-    If SessionManager.SessionSetting(dlReq.sessionId) Is Nothing Then
+    Dim name = If(dlReq.dsExtRes Is Nothing, Path.GetFileName(If(dlReq.Filename, "")), ExternalResourceName(dlReq.dsExtRes))
+    Dim result As New DownloadStream With {.Filename = name}
+    Dim fullPath = Path.Combine(_store.FilesFolder, If(name, ""))
+    If dlReq.dsExtRes IsNot Nothing AndAlso SessionManager.SessionSetting(dlReq.sessionId) Is Nothing Then
       result.Result = enumReturnCode.SessionNotEstablished
-    ElseIf Not File.Exists(fullPath) Then
+    ElseIf String.IsNullOrEmpty(name) OrElse Not File.Exists(fullPath) Then
       result.Result = enumReturnCode.ObjectNotFound
     Else
-      result.DataStream = New MemoryStream(File.ReadAllBytes(fullPath))
+      Using fs = File.OpenRead(fullPath)
+        result.Parts = CInt(Math.Max(1, (fs.Length + ciMaxChunkSize - 1) \ ciMaxChunkSize))
+        result.CurrentPart = Math.Min(Math.Max(1, dlReq.Part), result.Parts)
+        fs.Position = (result.CurrentPart - 1) * ciMaxChunkSize
+        Dim buffer(CInt(Math.Min(ciMaxChunkSize, fs.Length - fs.Position)) - 1) As Byte
+        fs.Read(buffer, 0, buffer.Length)
+        result.DataStream = New MemoryStream(buffer)
+      End Using
     End If
     Return result
   End Function
 
+  ''' <summary>
+  ''' Receives an external resource in its parts (UploadGuid ties them together); after the last
+  ''' part it is stored under its ExternalResourceName.
+  ''' </summary>
   Public Sub UploadFile(filestream As UploadStream) Implements IPatWinServiceWCF.UploadFile
-    Throw New NotSupportedException()
+    If SessionManager.SessionSetting(filestream.SessionId) Is Nothing Then Throw New FaultException("No session.")
+    Dim name = ExternalResourceName(filestream.ExternalResourceInfo)
+    If name Is Nothing Then Throw New FaultException("The external resource names no record (table with PKEY).")
+    Dim partPath = Path.Combine(_store.FilesFolder, "upload_" & Path.GetFileName(If(filestream.UploadGuid, "")) & ".part")
+    Using fs As New FileStream(partPath, If(filestream.CurrentPart <= 1, FileMode.Create, FileMode.Append), FileAccess.Write)
+      If filestream.DataStream IsNot Nothing Then filestream.DataStream.CopyTo(fs)
+    End Using
+    If filestream.CurrentPart >= filestream.Parts Then
+      Dim fullPath = Path.Combine(_store.FilesFolder, name)
+      If File.Exists(fullPath) Then File.Delete(fullPath)
+      File.Move(partPath, fullPath)
+    End If
   End Sub
 
 #End Region

@@ -4,9 +4,11 @@ Imports System.IO
 Imports Mono.Data.Sqlite
 
 ''' <summary>
-''' Records are kept per firm, context and PKEY; each record is its one-row table written as XML
-''' with its schema, and its column values are also kept as fields for queries. Changes inside a
-''' transaction go through that transaction's own connection until it is committed or rolled back.
+''' Records are kept per firm, context and PKEY; each record is its DataSet (the main table's row and
+''' the rows of its child tables, named main table + "ST..") written as XML with its schema, and the
+''' main row's column values are also kept as fields for queries. Changes inside a transaction go
+''' through that transaction's own connection until it is committed or rolled back. The tables of a
+''' context that has no record yet come from the seed file Structures.xsd.
 ''' </summary>
 Public Class Store
 
@@ -15,11 +17,14 @@ Public Class Store
   Private ReadOnly _sync As New Object
 
   Public ReadOnly Property FilesFolder As String
+  Private ReadOnly _structures As New DataSet()
 
   Public Sub New(folder As String)
     Directory.CreateDirectory(folder)
     FilesFolder = Path.Combine(folder, "files")
     Directory.CreateDirectory(FilesFolder)
+    Dim structuresFile = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Structures.xsd")
+    If File.Exists(structuresFile) Then _structures.ReadXmlSchema(structuresFile)
     _connectionString = "Data Source=" & Path.Combine(folder, "store.db") & ";Version=3;BusyTimeout=10000"
     Using cn = Open()
       Execute(cn, Nothing, "CREATE TABLE IF NOT EXISTS firms (firm TEXT PRIMARY KEY, name TEXT, mulchars TEXT)")
@@ -72,16 +77,27 @@ Public Class Store
   Public Sub Seed(firm As String, firmName As String, user As String, password As String)
     Run(Of Integer)(Nothing,
       Function(cn, tx)
-        Execute(cn, tx, "INSERT OR IGNORE INTO firms (firm, name, mulchars) VALUES (@p0, @p1, @p2)", firm, firmName, "*?")
+        Execute(cn, tx, "INSERT OR IGNORE INTO firms (firm, name, mulchars) VALUES (@p0, @p1, @p2)", firm, firmName, "DE")
         Execute(cn, tx, "INSERT OR IGNORE INTO users (firm, user, password) VALUES (@p0, @p1, @p2)", firm, user, password)
         Return 0
       End Function)
-    If GetRecord(Nothing, firm, "P6.K000", "pt") Is Nothing Then
-      Dim dt = NewTable("P6.K000")
-      dt.Columns.Add("BEZ", GetType(String))
-      dt.Rows.Add("pt", "Patent")
-      Insert(Nothing, firm, "P6.K000", dt.Rows(0))
-    End If
+    SeedRecord(firm, "P6.K000", "pt", "BEZ", "Patent")
+    SeedRecord(firm, "PS.USERPSWD", user, "BEZEICHNUNG", user)
+    ' One path for every user and place: storage 001 of P6.DOVE, served by this server (svrFile).
+    SeedRecord(firm, "PS.USERPATH", "1", "USERID", "~", "LANCLIENT", "~", "LANDOCUMENT", "~", "WORKSTATION", "~", "PO5DOCDIRECT", False, "PATHBER", "001C:\PatWinService")
+  End Sub
+
+  ''' <summary>Adds the record (key, then field name and value pairs) unless it is there.</summary>
+  Private Sub SeedRecord(firm As String, context As String, pKey As String, ParamArray fieldValues As Object())
+    If GetRecord(Nothing, firm, context, pKey) IsNot Nothing Then Return
+    Dim row = EmptyRecord(firm, context).Tables(MainTableName(context)).NewRow()
+    row("PKEY") = pKey
+    For i As Integer = 0 To fieldValues.Length - 2 Step 2
+      If Not row.Table.Columns.Contains(CStr(fieldValues(i))) Then row.Table.Columns.Add(CStr(fieldValues(i)), fieldValues(i + 1).GetType())
+      row(CStr(fieldValues(i))) = fieldValues(i + 1)
+    Next
+    row.Table.Rows.Add(row)
+    Insert(Nothing, firm, context, row)
   End Sub
 
   Public Function GetPassword(firm As String, user As String) As String
@@ -126,45 +142,93 @@ Public Class Store
     Return context.Substring(context.IndexOf("."c) + 1)
   End Function
 
-  Private Shared Function NewTable(context As String) As DataTable
-    Dim dt As New DataTable(MainTableName(context))
-    dt.Columns.Add("PKEY", GetType(String))
-    Return dt
+  ''' <summary>True for the main table and the child tables (main table + "ST..") of a context.</summary>
+  Private Shared Function IsRecordTable(table As DataTable, mainTable As String) As Boolean
+    Return table.TableName = mainTable OrElse (table.TableName.StartsWith(mainTable & "ST") AndAlso table.TableName.Length > mainTable.Length + 2 AndAlso Char.IsDigit(table.TableName(mainTable.Length + 2)))
   End Function
 
-  Private Shared Function ToXml(row As DataRow) As String
-    Dim dt = row.Table.Clone()
-    dt.ImportRow(row)
-    dt.AcceptChanges()
+  ''' <summary>
+  ''' The record of the main row: the row and the live rows of the child tables of its DataSet,
+  ''' with the columns of the context's structure that they lack.
+  ''' </summary>
+  Private Function ToXml(row As DataRow) As String
+    Dim ds As New DataSet()
+    Dim mainTable = row.Table.Clone()
+    mainTable.ImportRow(row)
+    ds.Tables.Add(mainTable)
+    If row.Table.DataSet IsNot Nothing Then
+      For Each child As DataTable In row.Table.DataSet.Tables
+        If child IsNot row.Table AndAlso IsRecordTable(child, row.Table.TableName) Then
+          Dim copy = child.Clone()
+          copy.Constraints.Clear()
+          For Each childRow As DataRow In child.Rows
+            If childRow.RowState <> DataRowState.Deleted Then copy.ImportRow(childRow)
+          Next
+          ds.Tables.Add(copy)
+        End If
+      Next
+    End If
+    For Each table As DataTable In ds.Tables
+      If _structures.Tables.Contains(table.TableName) Then
+        For Each column As DataColumn In _structures.Tables(table.TableName).Columns
+          If Not table.Columns.Contains(column.ColumnName) Then table.Columns.Add(column.ColumnName, column.DataType)
+        Next
+      End If
+    Next
+    ' As in the database of the real server, an empty text is kept as no value.
+    For Each table As DataTable In ds.Tables
+      For Each column As DataColumn In table.Columns
+        If column.DataType Is GetType(String) Then
+          For Each r As DataRow In table.Rows
+            If Not r.IsNull(column) AndAlso CStr(r(column)) = "" AndAlso column.ColumnName <> "PKEY" Then r(column) = DBNull.Value
+          Next
+        End If
+      Next
+    Next
+    ds.AcceptChanges()
     Using sw As New StringWriter()
-      dt.WriteXml(sw, XmlWriteMode.WriteSchema)
+      ds.WriteXml(sw, XmlWriteMode.WriteSchema)
       Return sw.ToString()
     End Using
   End Function
 
-  Private Shared Function FromXml(xml As String) As DataTable
-    Dim dt As New DataTable()
+  Private Shared Function FromXml(xml As String) As DataSet
+    Dim ds As New DataSet()
     Using sr As New StringReader(xml)
-      dt.ReadXml(sr)
+      ds.ReadXml(sr, XmlReadMode.ReadSchema)
     End Using
-    Return dt
+    Return ds
   End Function
 
-  ''' <summary>An empty table of the context with the columns its stored records have.</summary>
-  Public Function EmptyTable(firm As String, context As String) As DataTable
+  ''' <summary>
+  ''' An empty record of the context: the tables of Structures.xsd, else those of a stored record,
+  ''' else a main table with the key only.
+  ''' </summary>
+  Public Function EmptyRecord(firm As String, context As String) As DataSet
+    Dim mainTable = MainTableName(context)
+    Dim ds As New DataSet()
+    If _structures.Tables.Contains(mainTable) Then
+      For Each table As DataTable In _structures.Tables
+        If IsRecordTable(table, mainTable) Then ds.Tables.Add(table.Clone())
+      Next
+      Return ds
+    End If
     Dim xml = Run(Nothing,
       Function(cn, tx)
         Using cmd = Command(cn, tx, "SELECT data FROM records WHERE firm = @p0 AND context = @p1 LIMIT 1", firm, context)
           Return TryCast(cmd.ExecuteScalar(), String)
         End Using
       End Function)
-    If xml Is Nothing Then Return NewTable(context)
-    Dim dt = FromXml(xml)
-    dt.Rows.Clear()
-    Return dt
+    If xml IsNot Nothing Then
+      ds = FromXml(xml)
+      ds.Clear()
+    Else
+      ds.Tables.Add(mainTable).Columns.Add("PKEY", GetType(String))
+    End If
+    Return ds
   End Function
 
-  Public Function GetRecord(transactionId As String, firm As String, context As String, pKey As String) As DataTable
+  Public Function GetRecord(transactionId As String, firm As String, context As String, pKey As String) As DataSet
     Dim xml = Run(transactionId,
       Function(cn, tx)
         Using cmd = Command(cn, tx, "SELECT data FROM records WHERE firm = @p0 AND context = @p1 AND pkey = @p2", firm, context, pKey)
@@ -178,32 +242,37 @@ Public Class Store
   ''' The records of the context whose fields match every filter (name, value); a value with * or ?
   ''' matches as a pattern, PKEY matches the key.
   ''' </summary>
-  Public Function Query(transactionId As String, firm As String, context As String, filters As List(Of KeyValuePair(Of String, String))) As DataTable
+  Public Function Query(transactionId As String, firm As String, context As String, filters As List(Of KeyValuePair(Of String, String()))) As DataSet
     Return Run(transactionId,
       Function(cn, tx)
         Dim sql As New Text.StringBuilder("SELECT r.data FROM records r WHERE r.firm = @p0 AND r.context = @p1")
         Dim values As New List(Of Object) From {firm, context}
         For Each f In filters
-          Dim op = If(f.Value.IndexOfAny({"*"c, "?"c}) >= 0, "GLOB", "=")
-          If String.Equals(f.Key, "PKEY", StringComparison.OrdinalIgnoreCase) Then
-            sql.AppendFormat(" AND r.pkey {0} @p{1}", op, values.Count)
-            values.Add(f.Value)
-          Else
-            sql.AppendFormat(" AND EXISTS (SELECT 1 FROM fields f WHERE f.firm = r.firm AND f.context = r.context AND f.pkey = r.pkey AND f.name = @p{0} AND f.value {1} @p{2})", values.Count, op, values.Count + 1)
-            values.Add(f.Key.ToUpperInvariant())
-            values.Add(f.Value)
-          End If
+          ' A filter matches any of its values.
+          Dim conditions As New List(Of String)
+          For Each value In f.Value
+            Dim op = If(value.IndexOfAny({"*"c, "?"c}) >= 0, "GLOB", "=")
+            If String.Equals(f.Key, "PKEY", StringComparison.OrdinalIgnoreCase) Then
+              conditions.Add(String.Format("r.pkey {0} @p{1}", op, values.Count))
+              values.Add(value)
+            Else
+              conditions.Add(String.Format("EXISTS (SELECT 1 FROM fields f WHERE f.firm = r.firm AND f.context = r.context AND f.pkey = r.pkey AND f.name = @p{0} AND f.value {1} @p{2})", values.Count, op, values.Count + 1))
+              values.Add(f.Key.ToUpperInvariant())
+              values.Add(value)
+            End If
+          Next
+          sql.Append(" AND (" & If(conditions.Count = 0, "0", String.Join(" OR ", conditions)) & ")")
         Next
         sql.Append(" ORDER BY r.pkey")
-        Dim result As DataTable = Nothing
+        Dim result As DataSet = Nothing
         Using cmd = Command(cn, tx, sql.ToString(), values.ToArray()), rd = cmd.ExecuteReader()
           While rd.Read()
-            Dim dt = FromXml(rd.GetString(0))
-            If result Is Nothing Then result = dt.Clone()
-            result.Merge(dt, False, MissingSchemaAction.Add)
+            Dim ds = FromXml(rd.GetString(0))
+            If result Is Nothing Then result = ds.Clone()
+            result.Merge(ds, False, MissingSchemaAction.Add)
           End While
         End Using
-        Return If(result, NewTable(context))
+        Return If(result, EmptyRecord(firm, context))
       End Function)
   End Function
 

@@ -83,12 +83,9 @@ Public Class WebApi
 
   Public Function Read(firm As String, context As String, id As String) As PResponse Implements IWebApi.Read
     If Session() Is Nothing Then Return Result(enumReturnCode.SessionNotEstablished, "No session.")
-    Dim dt = _store.GetRecord(Nothing, firm, context, id)
-    If dt Is Nothing Then Return Result(enumReturnCode.ObjectNotFound, "Not found: " & id)
-    Dim ds As New DataSet()
-    dt.TableName = Store.MainTableName(context)
-    ds.Tables.Add(dt)
-    Return Result(enumReturnCode.OK, Nothing, PConverter.ToPDocument(ds, firm, context, maintablename:=dt.TableName))
+    Dim ds = _store.GetRecord(Nothing, firm, context, id)
+    If ds Is Nothing Then Return Result(enumReturnCode.ObjectNotFound, "Not found: " & id)
+    Return Result(enumReturnCode.OK, Nothing, PConverter.ToPDocument(ds, firm, context, maintablename:=Store.MainTableName(context)))
   End Function
 
   Public Function Update(request As PDocumentRequest) As PResponse Implements IWebApi.Update

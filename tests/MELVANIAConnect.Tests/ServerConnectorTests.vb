@@ -43,6 +43,13 @@ Public Class ServerConnectorTests
     End Function
 
     <Fact>
+    Public Async Function ThePublicSourceInformationTellsTheFirmsLanguages() As Task
+        Dim info = Await New PublicSourceInformationFactory().CreateAsync("127.0.0.1", _server.Port, ServerFixture.Firm)
+        Assert.Equal({"de", "en"}, info.CultureNames)
+        Assert.False(info.IsRetypePasswordRecommended)
+    End Function
+
+    <Fact>
     Public Sub ARolledBackTransactionLeavesNoRecord()
         Using connector = _server.Connected()
             Dim id = "T" & Guid.NewGuid().ToString("N").Substring(0, 8)
@@ -69,8 +76,8 @@ Public Class ServerConnectorTests
             k015.Data.MainTable.Rows(0)("PKEY") = "K1"
             connector.CreateDocument(k015, String.Empty)
             Assert.Equal({"K1"}, (Await connector.GetAllK015ItemsAsync()).Tables(0).AsEnumerable().Select(Function(r) CStr(r("PKEY"))))
-            ' A catalogue without items answers no list.
-            Assert.Null(Await connector.GetAllK495ItemsAsync())
+            ' A catalogue without items answers an empty list.
+            Assert.Empty((Await connector.GetAllK495ItemsAsync()).Tables("LISTING").Rows)
         End Using
     End Function
 

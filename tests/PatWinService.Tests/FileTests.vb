@@ -38,4 +38,30 @@ Public Class FileTests
     End Try
   End Sub
 
+  <Fact>
+  Public Sub AnExternalResourceIsUploadedAndDownloadedInParts()
+    If BaseSecuritySetting.AppSecuritySetting Is Nothing Then BaseSecuritySetting.AppSecuritySetting = New SecuritySetting()
+    Dim connection = ServerConnectionWCF.Shared.OpenConnection(New Identity(ServerFixture.Firm, ServerFixture.User, ServerFixture.Password), _server.Url, New SecuritySetting(), "de-DE", Nothing)
+    Dim folder = Path.Combine(_server.DataFolder, "client")
+    Directory.CreateDirectory(folder)
+    Try
+      Dim content(100000 - 1) As Byte
+      Call New Random(11).NextBytes(content)
+      Dim source = Path.Combine(folder, "scan.bin")
+      File.WriteAllBytes(source, content)
+      Dim resource As New DataSet()
+      resource.Tables.Add("XDOC").Columns.Add("PKEY")
+      resource.Tables("XDOC").Rows.Add("X1")
+
+      Dim uploadError As Exception = Nothing
+      connection.Uploadfile(source, resource, False, uploadError)
+      Assert.Null(uploadError)
+
+      Dim downloaded = connection.DownloadFile(resource, folder, "back.bin")
+      Assert.Equal(content, File.ReadAllBytes(downloaded))
+    Finally
+      connection.CloseConnection()
+    End Try
+  End Sub
+
 End Class

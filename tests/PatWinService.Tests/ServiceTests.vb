@@ -54,7 +54,7 @@ Public Class ServiceTests
         If e.PKey = "pt" Then received.Set()
         Return enumEventBusListenerResult.ContinueListening
       End Function
-    Dim listener = WeakListener.CreateInstance(callback, ServerFixture.Firm, "P6.K000", enumEventBusAction.saved)
+    Dim listener = WeakListener.CreateInstance(callback, ServerFixture.Firm, "P6.K000", enumEventBusAction.UpdateDocument)
     Try
       Dim sr = client.GetDocument("P6.K000", "pt")
       Dim row = sr.FirstDocument.Data.Tables(sr.FirstDocument.MainTablename).Rows(0)
