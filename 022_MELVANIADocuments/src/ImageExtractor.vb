@@ -89,7 +89,7 @@ Public Class ImageExtractor
 
         ' The page index is passed as the state object and read back with Convert.ToInt32. The
         ' token cancels the task only if it has not started yet.
-        Dim pageImageFromPage = Await Task.Factory.StartNew(Function(x) document.Pages(Convert.ToInt32(x)).GetResourceImages(), pageIndex, cancellationToken)
+        Dim pageImageFromPage = Await Task.Factory.StartNew(Function(x) document.Pages(Global.System.Convert.ToInt32(x)).GetResourceImages(), pageIndex, cancellationToken)
         For Each image As ResourceImage In pageImageFromPage
           cancellationToken.ThrowIfCancellationRequested()
           Dim stream = New MELVANIA.IO.MemoryStream("image/png")

@@ -70,7 +70,7 @@ Namespace All2Pdf
                         Logger.Log("Setting DoNotShowAgain Dialog ConvertProbablyFails is set to True. Documents are not validated for possible format issues", LogLevel.Info, Nothing)
                     Else
                         ' Nur die mit dem Converter Aspose zu prüfen und auch nicht die mit einem Status
-                        Dim asposeDocs = Documents.Items.Where(Function(doc) doc.Status = Attribute.None AndAlso Mapping.FileTypes.Types.GetGenericTypeByFilePath(doc.Source) = GenericType.Word).ToList()
+                        Dim asposeDocs = Documents.Items.Where(Function(doc) doc.Status = MELVANIA.Documents.Convert.Status.Attribute.None AndAlso Mapping.FileTypes.Types.GetGenericTypeByFilePath(doc.Source) = GenericType.Word).ToList()
                         ' Only items still at status None and recognised as Word by their path are
                         ' checked. Items already given a status by Append are skipped, just as
                         ' ConvertMainCore skips them.
@@ -89,7 +89,7 @@ Namespace All2Pdf
                             Else
                                 ' Caught below, so the Aborted status is written to the collection
                                 ' instead of leaving the method.
-                                Throw New Printing.PrintingException(Attribute.Aborted)
+                                Throw New Printing.PrintingException(MELVANIA.Documents.Convert.Status.Attribute.Aborted)
                             End If
                         End If
                     End If
@@ -98,7 +98,7 @@ Namespace All2Pdf
             Catch ex As PrintingException
                 Return Documents.Modify(ex)
             Catch ex As Exception
-                Return Documents.Modify(Attribute.UnhandledException, ex.Message)
+                Return Documents.Modify(MELVANIA.Documents.Convert.Status.Attribute.UnhandledException, ex.Message)
             End Try
         End Function
 
@@ -164,7 +164,7 @@ Namespace All2Pdf
             Catch ex As PrintingException
                 Return Documents.Modify(ex)
             Catch ex As Exception
-                Return Documents.Modify(Attribute.UnhandledException, ex.Message)
+                Return Documents.Modify(MELVANIA.Documents.Convert.Status.Attribute.UnhandledException, ex.Message)
             End Try
         End Function
 
@@ -184,7 +184,7 @@ Namespace All2Pdf
             Try
                 ' Only items still at status None are converted. ToList takes a fixed list before
                 ' the loop changes item statuses.
-                For Each itm In Documents.Items.Where(Function(item) item.Status = Attribute.None).ToList()
+                For Each itm In Documents.Items.Where(Function(item) item.Status = MELVANIA.Documents.Convert.Status.Attribute.None).ToList()
                     Try
                         ' A failure on one item is logged and stored on that item, and the loop
                         ' moves on to the next one.
@@ -196,7 +196,7 @@ Namespace All2Pdf
                         End Using
                         ' Reached only when Load and Save both completed and the document was
                         ' disposed.
-                        itm.Modify(Attribute.Ok)
+                        itm.Modify(MELVANIA.Documents.Convert.Status.Attribute.Ok)
                     Catch ex As PrintingException
                         ex.Log("Converting")
                         itm.Modify(ex)
@@ -208,7 +208,7 @@ Namespace All2Pdf
             Catch ex As PrintingException
                 Return Documents.Modify(ex.Status)
             Catch
-                Return Documents.Modify(Attribute.UnhandledException)
+                Return Documents.Modify(MELVANIA.Documents.Convert.Status.Attribute.UnhandledException)
             Finally
                 ' Runs once after the whole batch, also on failure, and is skipped only when the
                 ' converter is Aspose.

@@ -59,7 +59,7 @@ Namespace AsposeHlp
         End Function
 
         <Obsolete("23.10.2017 xyz: GetMD5DoVeHash(stream, mimeType) verwenden")>
-        Public Shared Function GetMD5DoVeHash(stream As IO.Stream, format As AHlp.Mails.LoadFormat) As PO6.DoVeHash
+        Public Shared Function GetMD5DoVeHash(stream As Global.System.IO.Stream, format As AHlp.Mails.LoadFormat) As PO6.DoVeHash
 
             Using mailItem As New AHlp.Mails.MailMessage(stream, format)
                 GetMD5DoVeHash = GetMD5DoVeHash(mailItem)
@@ -67,7 +67,7 @@ Namespace AsposeHlp
 
         End Function
 
-        Public Shared Function GetMD5DoVeHash(stream As IO.Stream, mimeType As String) As PO6.DoVeHash
+        Public Shared Function GetMD5DoVeHash(stream As Global.System.IO.Stream, mimeType As String) As PO6.DoVeHash
 
             Using mailItem As New AHlp.Mails.MailMessage(stream, mimeType)
                 GetMD5DoVeHash = GetMD5DoVeHash(mailItem)
@@ -189,7 +189,7 @@ Namespace AsposeHlp
 
         End Function
 
-        Public Shared Async Function GetMD5DoVeHashAsync(stream As IO.Stream, mimeType As String, ct As Global.System.Threading.CancellationToken) As Task(Of PO6.DoVeHash)
+        Public Shared Async Function GetMD5DoVeHashAsync(stream As Global.System.IO.Stream, mimeType As String, ct As Global.System.Threading.CancellationToken) As Task(Of PO6.DoVeHash)
 
             Using mailItem As New AHlp.Mails.MailMessage()
                 Await mailItem.LoadAsync(stream, mimeType, ct)

@@ -4,7 +4,7 @@ Namespace Common
     ''' </summary>
     <Obsolete("2022-02-18 xyz: Use MELVANIA.Documents.Xml.XmlStylesheet (MELVANIA.Documents.Core.dll) instead!")>
     Public Class XmlStylesheet
-        Inherits Xml.XmlStylesheet
+        Inherits Global.MELVANIA.Documents.Xml.XmlStylesheet
 
         Sub New(type As String, href As String)
             MyBase.New(type, href)

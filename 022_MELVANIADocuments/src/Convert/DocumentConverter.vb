@@ -83,7 +83,7 @@ Public Class DocumentConverter
     End Function
 
     Public Shared Function ConvertFromString(ByVal input As String, ByVal inputMimeType As String, ByVal outputMimeType As String) As String
-        Return ConvertFromString(input, Text.Encoding.UTF8, inputMimeType, outputMimeType)
+        Return ConvertFromString(input, Global.System.Text.Encoding.UTF8, inputMimeType, outputMimeType)
     End Function
 
     Public Shared Function ConvertFromString(ByVal input As String, ByVal inputEncoding As Global.System.Text.Encoding, ByVal inputMimeType As String, ByVal outputMimeType As String) As String

@@ -26,7 +26,7 @@ Public Class SaveFormatConverter
     Public Shared Function ConvertFromGenericType(ByVal genericType As GenericType) As SaveFormat
         Select Case genericType
             Case MELVANIA.Documents.Mapping.FileTypes.GenericType.Text
-                Return Documents.Saving.SaveFormat.Txt
+                Return Documents.Saving.SaveFormat.Text
             Case MELVANIA.Documents.Mapping.FileTypes.GenericType.Rtf
                 Return Documents.Saving.SaveFormat.Rtf
             Case MELVANIA.Documents.Mapping.FileTypes.GenericType.Pdf

@@ -7,13 +7,13 @@ Public Class StationeryFactory
     ''' Only the path-based loader is registered, so the result comes from the two given paths and
     ''' the requested mode alone.
     ''' </summary>
-    Public Shared Function Create(ByVal stationeryFirst As String, ByVal stationeryOther As String, ByVal stationeryMode As StationeryMode) As IStationery
+    Public Shared Function Create(ByVal stationeryFirst As String, ByVal stationeryOther As String, ByVal stationeryMode As Stationeries.StationeryMode) As IStationery
         Dim stationerySelector As StationerySelector = New StationerySelector
         stationerySelector.StationeryLoaders.Add(New PathStationeryLoader(stationeryFirst, stationeryOther))
         Return stationerySelector.SelectStationery(stationeryMode)
     End Function
 
-    Public Shared Function Create(ByVal stationeryFirst As String, ByVal stationeryOther As String, ByVal stationeryMode As StationeryMode, ByVal tryUseTelteRiaStationeryIfNecessary As Boolean) As IStationery
+    Public Shared Function Create(ByVal stationeryFirst As String, ByVal stationeryOther As String, ByVal stationeryMode As Stationeries.StationeryMode, ByVal tryUseTelteRiaStationeryIfNecessary As Boolean) As IStationery
         Dim stationerySelector As StationerySelector = New StationerySelector
         stationerySelector.StationeryLoaders.Add(New PathStationeryLoader(stationeryFirst, stationeryOther))
 
@@ -26,20 +26,20 @@ Public Class StationeryFactory
     End Function
 
     Public Shared Function CreateFromCombinedSource(ByVal path As String) As Stationery
-        Return CreateFromCombinedSource(path, StationeryMode.Full)
+        Return CreateFromCombinedSource(path, Stationeries.StationeryMode.Full)
     End Function
 
-    Public Shared Function CreateFromCombinedSource(ByVal path As String, ByVal stationeryMode As StationeryMode) As Stationery
+    Public Shared Function CreateFromCombinedSource(ByVal path As String, ByVal stationeryMode As Stationeries.StationeryMode) As Stationery
         ' Passes an empty other-stationery path. DirectCast throws InvalidCastException if the
         ' selector returns an IStationery that is not a Stationery.
         Return DirectCast(Create(path, String.Empty, stationeryMode), Stationery)
     End Function
 
     Public Shared Function CreateTelteRiaStationery() As Stationery
-        Return CreateTelteRiaStationery(StationeryMode.Full)
+        Return CreateTelteRiaStationery(Stationeries.StationeryMode.Full)
     End Function
 
-    Public Shared Function CreateTelteRiaStationery(ByVal stationeryMode As StationeryMode) As Stationery
+    Public Shared Function CreateTelteRiaStationery(ByVal stationeryMode As Stationeries.StationeryMode) As Stationery
         Dim defaultRegistryStationeryLoader As DefaultRegistryStationeryLoader = New DefaultRegistryStationeryLoader
 
         ' Reads both paths from the registry loader, then goes through the path-only overload, so

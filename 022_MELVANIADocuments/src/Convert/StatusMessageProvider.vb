@@ -9,7 +9,7 @@ Public NotInheritable Class StatusMessageProvider
     ''' name. With args, UnhandledException returns e.g. "(UnhandledException) a; b".
     ''' </summary>
     Public Shared Function GetMessage(ByVal status As Status.Attribute, ByVal ParamArray args As String()) As String
-        If status <> MELVANIA.Documents.Status.Attribute.UnhandledException Then
+        If status <> MELVANIA.Documents.Convert.Status.Attribute.UnhandledException Then
             Dim resourceString As String = My.Resources.ResourceManager.GetString(status.ToString)
 
             If String.IsNullOrEmpty(resourceString) = False Then

@@ -68,6 +68,7 @@ Namespace Convert
    Failed
    None
    UnhandledException
+   CoverTargetNotValid
   End Enum
 #End Region
 

@@ -29,7 +29,7 @@ Namespace ModiHlp
     ''' Declared as Object, so all member calls on it are resolved at run time.
     ''' </summary>
     Private _modi As Object = Nothing
-    Private _document As Document = Nothing
+    Private _document As Collection.Document = Nothing
 
     <TALDENOThreadSafe("XYZ")>
     Private Shared _instance As DocumentImaging = Nothing
@@ -128,14 +128,14 @@ Namespace ModiHlp
     ''' Stellt die Information der gerade verarbeiteten Dokumente dar.
     ''' </summary>
     ''' <returns>Liefert eine Instant des Objektes <see cref="Document"/>.</returns>
-    Public ReadOnly Property Documents() As Document
+    Public ReadOnly Property Documents() As Collection.Document
 
       Get
 
         If _document Is Nothing Then
 
           ' Built lazily with the supported suffixes, which are read only once per instance.
-          _document = New Document(SupportedFiles)
+          _document = New Collection.Document(SupportedFiles)
 
         End If
         Return _document

@@ -113,7 +113,7 @@ Public MustInherit Class BaseClass 'Helper class
         Dim tmp As String = String.Empty
         ' The target is the source folder and base name plus the extension of the current text
         ' export format.
-        tmp = NET.Path.Combine(item.FileInfo.Directory.FullName, NET.Path.GetFileNameWithoutExtension(item.FileInfo.Name)) & CType(OmniPage.OPCore.Process.ExportTextFormat, Omnipage17.ExportTextFormat).Extension
+        tmp = Global.System.IO.Path.Combine(item.FileInfo.Directory.FullName, Global.System.IO.Path.GetFileNameWithoutExtension(item.FileInfo.Name)) & CType(OmniPage.OPCore.Process.ExportTextFormat, Omnipage17.ExportTextFormat).Extension
         Return tmp
     End Function
 
@@ -134,7 +134,7 @@ Public MustInherit Class BaseClass 'Helper class
         End If
 
         ' The temporary file is removed whether or not export or copy succeeded.
-        MELVANIA.Core.Invoker.TryInvoke(Sub() NET.File.Delete(tmpfn), 5, TimeSpan.FromMilliseconds(500))
+        MELVANIA.Core.Invoker.TryInvoke(Sub() Global.System.IO.File.Delete(tmpfn), 5, TimeSpan.FromMilliseconds(500))
 
         Return success
     End Function

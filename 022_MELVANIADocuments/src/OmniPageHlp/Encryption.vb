@@ -35,7 +35,7 @@ Class Encryption
         If String.IsNullOrEmpty(s) Then Return String.Empty
         ' Input that is not Base64 throws FormatException. Data with a wrong key or damage fails
         ' in the decryptor.
-        Dim b() As Byte = Convert.FromBase64String(s)
+        Dim b() As Byte = Global.System.Convert.FromBase64String(s)
         Dim oPw As New Rfc2898DeriveBytes(_password, New Byte() {&H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0})
         Dim bDecrypted() As Byte = Decrypt(b, oPw.GetBytes(32), oPw.GetBytes(16))
         Return System.Text.Encoding.Unicode.GetString(bDecrypted)

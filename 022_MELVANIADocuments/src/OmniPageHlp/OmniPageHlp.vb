@@ -402,7 +402,7 @@ Namespace OmniPageHlp
 
                 'we need to load all processes
                 'to detect the new one, which have to be ours!
-                Dim loadedProcessIds As New Collections.Generic.List(Of Integer)
+                Dim loadedProcessIds As New Global.System.Collections.Generic.List(Of Integer)
 
                 'check if we have omnipages already running!
                 For Each proc As Process In Process.GetProcessesByName(CNST_OMNI_PROCESS)

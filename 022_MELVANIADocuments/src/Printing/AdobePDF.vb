@@ -40,7 +40,7 @@ Public Class AdobePDF
             })
 
         'Check key subkeys of Acrobat Distiller for supported version
-        Using distillerKey As RegistryKey = Registry.CurrentUser.OpenSubKey(DistillerRegistryRoot)
+        Using distillerKey As RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(DistillerRegistryRoot)
             If distillerKey IsNot Nothing AndAlso distillerKey.SubKeyCount > 0 Then
                 'Now - check if SubKey is listed as available version
                 Dim subKeys As String() = distillerKey.GetSubKeyNames()
@@ -374,11 +374,11 @@ Public Class AdobePDF
                 Dim distillerOutputKey As RegistryKey = Nothing
                 Try
                     'Check if the PDFOutputFolder key is enabled.
-                    distillerOutputKey = Registry.CurrentUser.OpenSubKey(_acrobatPdfVersion.DistillerPDFOutputPath(), True)
+                    distillerOutputKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(_acrobatPdfVersion.DistillerPDFOutputPath(), True)
 
                     'If Subfolder for PDF is disabled - create specific registry key
                     If distillerOutputKey Is Nothing Then
-                        distillerOutputKey = Registry.CurrentUser.CreateSubKey(_acrobatPdfVersion.DistillerPDFOutputPath(), True)
+                        distillerOutputKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(_acrobatPdfVersion.DistillerPDFOutputPath(), True)
                         distillerOutputKey.SetValue(String.Empty, "0", RegistryValueKind.DWord)
                     End If
 
@@ -440,9 +440,9 @@ Public Class AdobePDF
                 If _adobeOutputFolder Is Nothing Then
                     ' DeleteSubKey throws when the key is absent, and that error lands in errors
                     ' like any other restore failure.
-                    Registry.CurrentUser.DeleteSubKey(_acrobatPdfVersion.DistillerPDFOutputPath())
+                    Microsoft.Win32.Registry.CurrentUser.DeleteSubKey(_acrobatPdfVersion.DistillerPDFOutputPath())
                 Else
-                    Using distillerOutputKey As RegistryKey = Registry.CurrentUser.OpenSubKey(distillerKey, True)
+                    Using distillerOutputKey As RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(distillerKey, True)
                         If distillerOutputKey IsNot Nothing Then
                             distillerOutputKey.SetValue(String.Empty, _adobeOutputFolder.Item2, RegistryValueKind.DWord)
                             If String.IsNullOrWhiteSpace(CStr(_adobeOutputFolder.Item1)) Then
@@ -474,7 +474,7 @@ Public Class AdobePDF
             Const printerJobControlKey As String = "SOFTWARE\Adobe\Acrobat Distiller\PrinterJobControl"
 
             Try
-                Using jobControlKey As RegistryKey = Registry.CurrentUser.OpenSubKey(printerJobControlKey, True)
+                Using jobControlKey As RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(printerJobControlKey, True)
                     If jobControlKey IsNot Nothing Then
                         Dim targetPath As String = printerFile.WorkingTargetPath
                         Dim actualPrinterJobValueNames = jobControlKey.GetValueNames()

@@ -98,11 +98,11 @@ Public MustInherit Class AdobePdfSettings
     ''' The same bytes go to both DevModePerUser and DevModes2.
     ''' </summary>
     Public Shared Sub Save(settings() As Byte)
-        Using key = Registry.CurrentUser.OpenSubKey("Printers\DevModePerUser", True)
+        Using key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Printers\DevModePerUser", True)
             key.SetValue("Adobe PDF", settings, RegistryValueKind.Binary)
         End Using
 
-        Using key = Registry.CurrentUser.OpenSubKey("Printers\DevModes2", True)
+        Using key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Printers\DevModes2", True)
             key.SetValue("Adobe PDF", settings, RegistryValueKind.Binary)
         End Using
     End Sub

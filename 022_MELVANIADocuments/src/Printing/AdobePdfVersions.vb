@@ -27,7 +27,7 @@ Public MustInherit Class AdobePdfVersion
     Friend Function DistillerPDFOutputPath() As String
         ' Guards against a subclass that reports no installation. None of the classes here return
         ' None.
-        If Version = AdobeVersion.None Then Throw New NotSupportedException("Unable to find a valid adobe installation.")
+        If Version = AdobeVersion.NotSupported Then Throw New NotSupportedException("Unable to find a valid adobe installation.")
         ' For AdobePdfVersion10 this gives "Software\Adobe\Acrobat
         ' Distiller\10.0\AdobePDFOutputFolder".
         Return $"Software\Adobe\Acrobat Distiller\{DistillerRegistryName}\AdobePDFOutputFolder"

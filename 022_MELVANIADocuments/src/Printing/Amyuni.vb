@@ -275,7 +275,7 @@ Namespace Printing
         ''' Select Case True takes the first matching case, so a type listed in several sets uses
         ''' the earliest branch. Every branch throws PrintingException on failure.
         ''' </summary>
-        Protected Overloads Sub Print(ByVal printerFile As IPrinterFile)
+        Protected Overrides Sub Print(ByVal printerFile As IPrinterFile)
             Dim extension As String = String.Empty
             extension = Path.GetExtension(printerFile.WorkingSourcePath).ToLowerInvariant
 

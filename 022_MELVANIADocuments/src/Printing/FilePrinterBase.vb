@@ -18,6 +18,7 @@ Public MustInherit Class FilePrinterBase
     Public MustOverride Sub StoreSettings() Implements IFilePrinter.StoreSettings
     Public MustOverride Sub WriteSettings(printerFile As IPrinterFile) Implements IFilePrinter.WriteSettings
     Public MustOverride Sub RestoreSettings(printerFile As IPrinterFile) Implements IFilePrinter.RestoreSettings
+    Protected MustOverride Sub Print(printerFile As IPrinterFile) Implements IFilePrinter.Print
 
     Public Overridable Function CreatePrinterFile(sourcePath As String, targetPath As String, saveOptions As Saving.ISaveOptions) As IPrinterFile Implements IFilePrinter.CreatePrinterFile
         Return New PrinterFile(sourcePath, targetPath, saveOptions)
@@ -32,7 +33,7 @@ Public MustInherit Class FilePrinterBase
             ' If no output file exists at the working target, the printer produced nothing, and
             ' this is reported as Failed.
             If Not File.Exists(printerFile.WorkingTargetPath) Then
-                Throw New PrintingException(Attribute.Failed)
+                Throw New PrintingException(MELVANIA.Documents.Convert.Status.Attribute.Failed)
             End If
 
             ' Required if a PDF creator writes the final PDF file with a delay
@@ -133,7 +134,7 @@ Public MustInherit Class FilePrinterBase
             Dim stationeryHandler = [Pdf]?.StationeryHandler
             stationeryHandler?.ApplyStationery(stationery)
         Catch ex As Exception
-            Throw New PrintingException(Attribute.ErrorCantCreateStationery, ex)
+            Throw New PrintingException(MELVANIA.Documents.Convert.Status.Attribute.ErrorCantCreateStationery, ex)
         End Try
     End Sub
 End Class

@@ -3,6 +3,7 @@ Imports MELVANIA.Documents.Converting
 Namespace Printing
 Public Module FilePrinterExtensions
 
+    <System.Runtime.CompilerServices.Extension>
     Public Sub PrintFile(filePrinter As IFilePrinter, sourcePath As String, targetPath As String, saveOptions As Saving.ISaveOptions, converter As Converter)
         Using queue = New VirtualPrinterQueue(converter)
             ' When WaitOne returns False the file is skipped without printing and without an

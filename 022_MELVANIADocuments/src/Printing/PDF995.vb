@@ -258,7 +258,7 @@ Namespace Printing
 		''' <param name="items">The PDF files.</param>
 		''' <param name="saveOptions">The save options.</param>
 		''' <param name="printingPageSize">The printing page size.</param>
-		Friend Sub Print(items As DocumentCollection,
+		Friend Overloads Sub Print(items As DocumentCollection,
 		                 saveOptions As ISaveOptions,
 		                 Optional printingPageSize As String = Nothing)
 
@@ -280,14 +280,14 @@ Namespace Printing
 		''' <param name="item">The document item.</param>
 		''' <param name="saveOptions">The save options.</param>
 		''' <param name="printingPageSize">The printing page size.</param>
-		Private Sub Print(item As Document,
+		Private Overloads Sub Print(item As Collection.Document,
 		                  saveOptions As ISaveOptions,
 		                  Optional printingPageSize As String = Nothing)
 
 			Using ppq = New VirtualPrinterQueue(Converting.Converter.PDF995)
 				If Not ppq.WaitOne Then Return
 
-				PrintFile(Me, item.Source, item.Destination, saveOptions, Converting.Converter.PDF995)
+				FilePrinterExtensions.PrintFile(Me, item.Source, item.Destination, saveOptions, Converting.Converter.PDF995)
 				item.Modify(Status.Attribute.Ok)
 
 				' Get Omni
@@ -309,7 +309,7 @@ Namespace Printing
 		''' </summary>
 		''' <param name="printerFile">The printer file to print.</param>
 		''' <exception cref="PrintingException"></exception>
-		Protected Sub Print(printerFile As IPrinterFile)
+		Protected Overrides Sub Print(printerFile As IPrinterFile)
 			Dim extension As String = Path.GetExtension(printerFile.WorkingSourcePath).ToLowerInvariant
 
 			' The first Case that evaluates True wins, so the order of these cases decides which

@@ -256,7 +256,7 @@ Namespace Printing
         ''' Acts only on documents whose status is None. A document that ends with no status set is
         ''' marked Ok. Pass checkAccess False to skip the ini directory check.
         ''' </summary>
-        Public Shared Sub Run(documentItem As Document, saveOptions As MELVANIA.Documents.Saving.ISaveOptions, Optional checkAccess As Boolean = True)
+        Public Shared Sub Run(documentItem As Collection.Document, saveOptions As MELVANIA.Documents.Saving.ISaveOptions, Optional checkAccess As Boolean = True)
             ' A null document, or one that already has a status, is left untouched.
             If (documentItem Is Nothing OrElse (documentItem.Status <> Status.Attribute.None)) Then Return
             Try
@@ -303,7 +303,7 @@ Namespace Printing
         ''' <summary>
         ''' Overwrites the PDF995 ini file at _pdf995.IniPath for this document.
         ''' </summary>
-        Friend Shared Sub WriteIniOmniFormat(documentItem As Document, saveOptions As Saving.ISaveOptions)
+        Friend Shared Sub WriteIniOmniFormat(documentItem As Collection.Document, saveOptions As Saving.ISaveOptions)
             ' A destination that is not a valid file path is treated as a folder. The trailing
             ' separator makes the copy step place the PDF inside it.
             If Not MELVANIA.Documents.Utils.IO.File.Valid(documentItem.Destination) AndAlso Not documentItem.Destination.EndsWith(Path.DirectorySeparatorChar) Then

@@ -347,7 +347,7 @@ Namespace Printing
             'Die Zeichenfläche beginnt bei Punkt (10,125) und endet bei (830, 975)
 
             ' pageArea - top left corner of the area on the page on which the image is drawn
-            Dim pageArea As New Point(10, 125)
+            Dim pageArea As New Global.System.Drawing.Point(10, 125)
 
             ' Resize the image to fit the pageArea
             Dim SheetSize As Integer = 805
@@ -376,7 +376,7 @@ Namespace Printing
             ' For example, a 400 x 300 image gets x = CInt(202.5 + 15) = 218 and is drawn at 400 x
             ' 300.
             If img.Width <= SheetSize Then
-                pageArea = New Point(CInt(((SheetSize - img.Width) / 2) + 15), 125)
+                pageArea = New Global.System.Drawing.Point(CInt(((SheetSize - img.Width) / 2) + 15), 125)
                 If img.Height <= SizePageHeight Then
                     desiredSize.Height = img.Height
                 End If

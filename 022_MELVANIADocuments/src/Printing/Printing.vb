@@ -38,6 +38,7 @@ Namespace Printing
         Function CreatePrinterFile(ByVal sourcePath As String, ByVal targetPath As String, ByVal saveOptions As Saving.ISaveOptions) As IPrinterFile
 
         Sub PrePrint(ByVal printerFile As IPrinterFile)
+        Sub Print(ByVal printerFile As IPrinterFile)
         Sub PostPrint(ByVal printerFile As IPrinterFile)
 
         Sub StoreSettings()

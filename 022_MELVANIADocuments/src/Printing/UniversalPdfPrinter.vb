@@ -43,7 +43,7 @@ Namespace Printing
 
 #Region " Main Methods "
 
-    Friend Function Print(documentItem As Printing.Collection.Document) As MELVANIA.Documents.Convert.Status.Attribute
+    Friend Overloads Function Print(documentItem As Printing.Collection.Document) As MELVANIA.Documents.Convert.Status.Attribute
 
       Using vpp As New VirtualPrinterQueue(Converting.Converter.UniversalPdfPrinter)
         If vpp.WaitOne() Then
@@ -311,7 +311,7 @@ Namespace Printing
 
     End Sub
 
-    Protected Sub Print(printerFile As IPrinterFile)
+    Protected Overrides Sub Print(printerFile As IPrinterFile)
 
       PrintCore(printerFile.WorkingSourcePath, printerFile.WorkingTargetPath)
 

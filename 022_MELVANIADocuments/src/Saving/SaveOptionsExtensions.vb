@@ -40,7 +40,7 @@ Namespace Saving
                 Case SaveFormat.Jpeg : Return "image/jpeg"
                 Case SaveFormat.Png : Return "image/png"
                 Case SaveFormat.Doc : Return "application/msword"
-                Case SaveFormat.OpenXmlWordprocessingMl : Return "application/vnd.openxmlformats-officedocument.wordprocessingml.document"
+                Case SaveFormat.Docx : Return "application/vnd.openxmlformats-officedocument.wordprocessingml.document"
                 Case SaveFormat.Rtf : Return "text/rtf"
                 ' Formats not listed throw NotSupportedException rather than falling back to a
                 ' generic MIME type.

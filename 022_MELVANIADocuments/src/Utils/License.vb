@@ -97,7 +97,7 @@ Friend Class License
                     Return False
                 End If
                 
-                Dim ass = Reflection.Assembly.GetEntryAssembly()
+                Dim ass = Global.System.Reflection.Assembly.GetEntryAssembly()
 
                 ' GetEntryAssembly returns Nothing when the process was not started from a managed
                 ' executable, so such hosts never pass.

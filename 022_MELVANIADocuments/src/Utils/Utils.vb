@@ -27,7 +27,7 @@ Namespace Utils
             Dim detector As New Ude.CharsetDetector()
 
             Try
-                IO.Stream.TryResetPosition(stream)
+                MELVANIA.IO.Stream.TryResetPosition(stream)
 
                 detector.Feed(stream)
                 detector.DataEnd()
@@ -286,7 +286,7 @@ Namespace Utils
         Public Shared Function GetUrlFromShortcut(stream As System.IO.Stream) _
                                                   As String
 
-            Return IO.ShortcutFile.GetUrl(stream)
+            Return MELVANIA.IO.ShortcutFile.GetUrl(stream)
 
         End Function
 

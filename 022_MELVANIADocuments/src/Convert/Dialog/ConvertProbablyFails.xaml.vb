@@ -156,7 +156,7 @@ Partial Public Class ConvertProbablyFails
         ' For Success no description is built, and the text block stays empty.
         If s <> DalteVik.Words.CheckPreConditionsForConvertResult.Success Then
 
-            Dim descriptionBuilder = New Text.StringBuilder
+            Dim descriptionBuilder = New Global.System.Text.StringBuilder
 
             ' Only enum values greater than 1 are listed. HasFlag also matches a combined member
             ' whose bits are all set in s. Each match adds a line from the resource named

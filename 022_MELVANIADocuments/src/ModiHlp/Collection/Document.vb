@@ -119,7 +119,7 @@ Namespace ModiHlp.Collection
 
             If Not items Is Nothing Then
 
-                For Each item In items
+                For Each item As Object In items
 
                     If TypeOf item Is String Then
 

@@ -32,9 +32,9 @@ Namespace Utils.FileType
             Friend Shared Function OpenOnFile(path As String, Optional mode As FileMode = FileMode.Open, Optional access As FileAccess = FileAccess.Read, Optional share As FileShare = FileShare.Read, Optional streaming As Boolean = False) As MELVANIA.Documents.Utils.FileType.ZIP.ZipFile
                 ' The archive reader is found by name in the assembly that holds Package and
                 ' called by reflection. The argument array must match its parameter order: path,
-                ' mode, access, share, streaming. If the type is not found, GetType returns
-                ' Nothing and the GetMethod call throws.
-                Dim zipArchiveMethod = GetType(Package).Assembly.GetType("MS.Internal.IO.Zip.ZipArchive").GetMethod("OpenOnFile", BindingFlags.[Static] Or BindingFlags.[Public] Or BindingFlags.NonPublic)
+                ' mode, access, share, streaming. Where WindowsBase lacks it (Mono), ZipArchiveReader
+                ' offers the same members.
+                Dim zipArchiveMethod = If(GetType(Package).Assembly.GetType("MS.Internal.IO.Zip.ZipArchive"), GetType(ZipArchiveReader)).GetMethod("OpenOnFile", BindingFlags.[Static] Or BindingFlags.[Public] Or BindingFlags.NonPublic)
                 Dim tmp As MELVANIA.Documents.Utils.FileType.ZIP.ZipFile = New MELVANIA.Documents.Utils.FileType.ZIP.ZipFile()
                 tmp.external = zipArchiveMethod.Invoke(Nothing, {path, mode, access, share, streaming})
                 Return tmp
@@ -43,7 +43,7 @@ Namespace Utils.FileType
             Friend Shared Function OpenOnStream(stream As System.IO.Stream, Optional mode As FileMode = FileMode.OpenOrCreate, Optional access As FileAccess = FileAccess.Read, Optional streaming As Boolean = False) As MELVANIA.Documents.Utils.FileType.ZIP.ZipFile
                 ' This overload takes four arguments (stream, mode, access, streaming) and has no
                 ' share argument.
-                Dim zipArchiveMethod = GetType(Package).Assembly.GetType("MS.Internal.IO.Zip.ZipArchive").GetMethod("OpenOnStream", BindingFlags.[Static] Or BindingFlags.[Public] Or BindingFlags.NonPublic)
+                Dim zipArchiveMethod = If(GetType(Package).Assembly.GetType("MS.Internal.IO.Zip.ZipArchive"), GetType(ZipArchiveReader)).GetMethod("OpenOnStream", BindingFlags.[Static] Or BindingFlags.[Public] Or BindingFlags.NonPublic)
                 Dim tmp As MELVANIA.Documents.Utils.FileType.ZIP.ZipFile = New MELVANIA.Documents.Utils.FileType.ZIP.ZipFile() With {
                     .external = zipArchiveMethod.Invoke(Nothing, {stream, mode, access, streaming})
                 }

@@ -150,10 +150,10 @@ Partial Public Class File
 
     <Obsolete("abc 24.08.2017: Will be removed soon. Use MELVANIA.IO.File.ReadFile instead!")>
     Public Shared Function Read(ByVal fp As String) As Global.System.IO.Stream
-        Dim s As Stream = Nothing
+        Dim s As Global.System.IO.Stream = Nothing
         Dim bytes() As Byte = ReadBytes(fp)
         If bytes Is Nothing Then Return s
-        s = New MemoryStream(bytes)
+        s = New Global.System.IO.MemoryStream(bytes)
         If s IsNot Nothing AndAlso s.Position <> 0 Then s.Position = 0
         Return s
     End Function
