@@ -208,7 +208,7 @@ Public Class DocumentProperties
     ''' <param name="propertyName">Name der Property</param>
     ''' <returns>Wert als Object (Dynmisch ist mglich zu casting)</returns>
     ''' <remarks></remarks>
-    Private Function [Get](propertyName As String) As Object
+    Private Function [Get](propertyName As String) As Object Implements MELVANIA.Documents.IDocumentMetadata.Get, MELVANIA.Documents.IDocumentMetadata.GetProperty
         ' Returns Nothing when the name is missing.
         Return Me(propertyName)?.Value
     End Function
@@ -304,7 +304,7 @@ Public Class DocumentProperties
     ''' <value></value>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Property [Date]() As Date? Implements MELVANIA.Documents.IDocumentMetadata.Created
+    Public Property [Date]() As Date? Implements MELVANIA.Documents.IDocumentMetadata.Date
         Get
             Return GetPropertyValueDate("Date")
         End Get

@@ -59,7 +59,7 @@ Public Class SaveFormatConverter
 				Return Aspose.Words.SaveFormat.Doc
 			Case MELVANIA.Documents.Saving.SaveFormat.Docx
 				Return Aspose.Words.SaveFormat.Docx
-			Case MELVANIA.Documents.Saving.SaveFormat.OpenDocument
+			Case MELVANIA.Documents.Saving.SaveFormat.Odt
 				Return Aspose.Words.SaveFormat.Odt
 			Case MELVANIA.Documents.Saving.SaveFormat.Html
 				Return Aspose.Words.SaveFormat.Html
@@ -212,7 +212,7 @@ Public Class SaveFormatConverter
 				saveFormat = MELVANIA.Documents.Saving.SaveFormat.Docx
 				Return True
 			Case Aspose.Words.SaveFormat.Odt
-				saveFormat = MELVANIA.Documents.Saving.SaveFormat.OpenDocument
+				saveFormat = MELVANIA.Documents.Saving.SaveFormat.Odt
 				Return True
 			Case Aspose.Words.SaveFormat.Html
 				saveFormat = MELVANIA.Documents.Saving.SaveFormat.Html
@@ -318,7 +318,7 @@ Public Class SaveFormatConverter
 			Case mimeType.Equals("application/msword", StringComparison.OrdinalIgnoreCase)
 				Return MELVANIA.Documents.Saving.SaveFormat.Docx
 			Case mimeType.Equals("application/vnd.oasis.opendocument.text", StringComparison.OrdinalIgnoreCase)
-				Return MELVANIA.Documents.Saving.SaveFormat.OpenDocument
+				Return MELVANIA.Documents.Saving.SaveFormat.Odt
 			Case mimeType.Equals("text/plain", StringComparison.OrdinalIgnoreCase)
 				Return MELVANIA.Documents.Saving.SaveFormat.Text
 			Case mimeType.Equals("image/jpeg", StringComparison.OrdinalIgnoreCase)

@@ -28,7 +28,7 @@ Public Class MailTests
     Public Sub BuildsAndSavesAMail()
         Dim mail = DalteVik.Mails.MailMessageFactory.Create("a@example.org", "b@example.org", "Subject line", "Body text", True)
         Assert.True(mail.IsDraft)
-        Assert.Equal("b@example.org", mail.To.Single().Address)
+        Assert.Equal("b@example.org", mail.To(0).Address)
         Using ms As New MemoryStream()
             mail.Save(ms)
             Dim eml = Encoding.UTF8.GetString(ms.ToArray())

@@ -40,7 +40,7 @@ Namespace Mails
 
 #Region "InsertItem / RemoveItem / ClearItems"
         Protected Overrides Sub InsertItem(index As Integer, item As Attachment)
-            SyncLock Me.SyncRoot
+            SyncLock CType(Me, ICollection).SyncRoot
                 If _mailItem IsNot Nothing Then
                     ' The message receives a new library attachment built from the wrapper's
                     ' stream, name and MIME type. It is always appended, whatever the index.
@@ -50,7 +50,7 @@ Namespace Mails
             End SyncLock
         End Sub
         Protected Overrides Sub RemoveItem(index As Integer)
-            SyncLock Me.SyncRoot
+            SyncLock CType(Me, ICollection).SyncRoot
                 ' Notes: Use Me.Items!
                 Dim obj = Me.Items.Item(index)
                 If obj IsNot Nothing Then
@@ -66,7 +66,7 @@ Namespace Mails
             End SyncLock
         End Sub
         Protected Overrides Sub ClearItems()
-            SyncLock Me.SyncRoot
+            SyncLock CType(Me, ICollection).SyncRoot
                 If _mailItem IsNot Nothing Then
                     ' Going backwards keeps the remaining indices valid while each removal also
                     ' shortens the message's list.
@@ -82,7 +82,7 @@ Namespace Mails
         ''' Drops the wrappers without disposing them or touching the message.
         ''' </summary>
         Friend Sub ShallowClearItems()
-            SyncLock Me.SyncRoot
+            SyncLock CType(Me, ICollection).SyncRoot
                 MyBase.ClearItems()
             End SyncLock
         End Sub
@@ -127,7 +127,7 @@ Namespace Mails
             Return MyBase.Contains(item)
         End Function
         Private Sub ICopyToMap(array() As MELVANIA.Documents.IAttachment, arrayIndex As Integer) Implements System.Collections.Generic.ICollection(Of MELVANIA.Documents.IAttachment).CopyTo
-            MyBase.CopyTo(array, arrayIndex)
+            Me.Items.Cast(Of MELVANIA.Documents.IAttachment)().ToArray().CopyTo(array, arrayIndex)
         End Sub
         Private Function IRemoveMap(item As MELVANIA.Documents.IAttachment) As Boolean Implements System.Collections.Generic.ICollection(Of MELVANIA.Documents.IAttachment).Remove
             Return MyBase.Remove(item)

@@ -67,7 +67,7 @@ Namespace Mails
                 End If
             End Get
         End Property
-        Public ReadOnly Property ContentStream As System.IO.MemoryStream Implements MELVANIA.Documents.Mails.ILinkedResource.ContentStream
+        Public ReadOnly Property ContentStream As System.IO.MemoryStream
             Get
                 If Me.LinkedResourceObject IsNot Nothing Then
                     ' CType throws InvalidCastException when the library stream is not a

@@ -42,7 +42,7 @@ Namespace Mails
 
 #Region "InsertItem / RemoveItem / ClearItems"
         Protected Overrides Sub InsertItem(index As Integer, item As MELVANIA.Documents.Mails.ILinkedResource)
-            SyncLock Me.SyncRoot
+            SyncLock CType(Me, ICollection).SyncRoot
                 ' Only LinkedResource wrappers are mirrored, appended regardless of index. Other
                 ' ILinkedResource types live only in this list.
                 Dim attach As LinkedResource = TryCast(item, LinkedResource)
@@ -53,7 +53,7 @@ Namespace Mails
             End SyncLock
         End Sub
         Protected Overrides Sub RemoveItem(index As Integer)
-            SyncLock Me.SyncRoot
+            SyncLock CType(Me, ICollection).SyncRoot
                 Dim item As MELVANIA.Documents.Mails.ILinkedResource = Me.Items(index)
                 If item IsNot Nothing Then
                     Dim attach As LinkedResource = TryCast(item, LinkedResource)
@@ -70,7 +70,7 @@ Namespace Mails
             End SyncLock
         End Sub
         Protected Overrides Sub ClearItems()
-            SyncLock Me.SyncRoot
+            SyncLock CType(Me, ICollection).SyncRoot
                 Try
                     ' An already-disposed library collection is ignored, so the local list still
                     ' clears. The wrappers are not disposed.
@@ -85,7 +85,7 @@ Namespace Mails
         ''' Drops the wrappers without touching the library collection.
         ''' </summary>
         Friend Sub ShallowClearItems()
-            SyncLock Me.SyncRoot
+            SyncLock CType(Me, ICollection).SyncRoot
                 Try
                     MyBase.ClearItems()
                 Catch ex As Exception
@@ -98,7 +98,7 @@ Namespace Mails
         ''' A replacement is made only locally. The library collection keeps its old entry.
         ''' </summary>
         Protected Overrides Sub SetItem(index As Integer, item As MELVANIA.Documents.Mails.ILinkedResource)
-            SyncLock Me.SyncRoot
+            SyncLock CType(Me, ICollection).SyncRoot
                 MyBase.SetItem(index, item)
             End SyncLock
         End Sub

@@ -152,7 +152,7 @@ Namespace Mails
 				Return
 			End If
 
-			Dim builder As Text.StringBuilder = New Text.StringBuilder()
+			Dim builder As Global.System.Text.StringBuilder = New Global.System.Text.StringBuilder()
 			builder.AppendLine("Header pattern:")
 			builder.AppendLine(pattern)
 			builder.AppendLine()

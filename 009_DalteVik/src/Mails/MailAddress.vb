@@ -337,7 +337,7 @@ Namespace Mails
         End Function
 
         Private Function IMailAddressCollection_Contains(item As IMailAddress) As Boolean Implements ICollection(Of IMailAddress).Contains
-            Return Not Me.IMailAddressListIndexOf(item) = -1
+            Return Not Me.IMailAddressList_IndexOf(item) = -1
         End Function
 
         Private Sub IMailAddressCollection_CopyTo(array() As IMailAddress,

@@ -15,7 +15,7 @@ Imports System.IO
 Imports System.Runtime.CompilerServices
 Imports System.Threading
 Imports LicenseSetter = DalteVik.License
-Imports PdfFactory = Aspose.Pdf.DocumentFactory
+Imports PdfFactory = DalteVik.Pdf.DocumentFactory
 Imports OutlineCollection = DalteVik.Pdf.Outlines.OutlineCollection
 
 Namespace Pdf
@@ -555,7 +555,7 @@ Namespace Pdf
 
         Private Sub PreSavePdfSaveOptions(ByVal saveOptions As IPdfSaveOptions)
             ' Convert if needed
-            If Not (MELVANIA.Documents.Saving.PdfFormat.Default = saveOptions.PdfFormat) AndAlso saveOptions.PdfFormat <> MyBase.Document.PdfFormat.ToPdfFormat Then
+            If Not (MELVANIA.Documents.Pdf.PdfFormat.Default = saveOptions.PdfFormat) AndAlso saveOptions.PdfFormat <> MyBase.Document.PdfFormat.ToPdfFormat Then
                 ConvertToFormatCore(saveOptions.PdfFormat)
             End If
         End Sub

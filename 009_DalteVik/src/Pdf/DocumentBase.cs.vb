@@ -20,6 +20,7 @@ Imports MELVANIA.Xml
 
 Namespace Pdf
 
+	<Serializable>
 	Partial Public Class DocumentBase
 		Inherits DocumentBase(Of Aspose.Pdf.Document, LoadOptions, LoadOptions)
 		Implements MELVANIA.Documents.Pdf.IDocument, IStandardPdfDocument, IMetadataProvider(Of DocumentProperties), MELVANIA.Documents.Pdf.IPdfDocumentMetadataProvider

@@ -16,10 +16,6 @@ Namespace Pdf
 
 		Friend Function ConvertToFormatCore(format As MELVANIA.Documents.Pdf.PdfFormat) As Boolean _
 		Implements IStandardPdfDocument.ConvertToFormatCore
-			' PDF/A-1e is rejected before any conversion work starts.
-			If format = PdfFormat.PDF_A_1_E Then
-				Throw New NotSupportedException
-			End If
 			Dim stream As Stream = Nothing
 			Try
 				' The conversion log is gathered in memory and disposed in Finally, even when the
@@ -43,10 +39,6 @@ Namespace Pdf
 		End Function
 
 		Public Function ConvertToFormatCore(format As MELVANIA.Documents.Pdf.PdfFormat, logStream As Stream) As Boolean
-			' Repeats the PDF/A-1e check because this overload can be called directly.
-			If format = PdfFormat.PDF_A_1_E Then
-				Throw New NotSupportedException
-			End If
 			Dim asposePdfFormat As Aspose.Pdf.PdfFormat = format.ToPdfFormat
 			' Conversion findings are written to logStream. The caller supplies it and must keep
 			' it open for the call.

@@ -23,7 +23,7 @@ Namespace Pdf
 						  ' receive the library document in PostSave.
 						  Dim s = TryCast(saveOptions, Saving.SaveOptions)
 						  If s IsNot Nothing Then
-							  s.PostSave([out], Me.Document)
+							  s.PostSave([out], New Document(Me.Document))
 						  Else
 							  x.PostSave([out])
 						  End If
@@ -47,7 +47,7 @@ Namespace Pdf
 						  Document.Save(path, x.ConvertSaveOptions)
 						  Dim s = TryCast(saveOptions, Saving.SaveOptions)
 						  If s IsNot Nothing Then
-							  s.PostSave(path, Me.Document)
+							  s.PostSave(path, New Document(Me.Document))
 						  Else
 							  x.PostSave(path)
 						  End If
@@ -78,7 +78,7 @@ Namespace Pdf
 		Protected Overrides Function VerifySaveOptions(saveOptions As ISaveOptions) As ISaveOptions
 			Dim saveOptionsOk = MyBase.VerifySaveOptions(saveOptions)
 			' Requires the base to return options, because SaveFormat is read without a check.
-			If saveOptionsOk.SaveFormat = SaveFormat.Unknown Then
+			If saveOptionsOk.SaveFormat = SaveFormat.Original Then
 				' With an unknown format, options of another type are replaced by default
 				' PdfSaveOptions, and their settings are dropped.
 				If Not TypeOf saveOptionsOk Is Saving.SaveOptions Then

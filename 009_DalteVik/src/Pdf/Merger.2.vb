@@ -133,7 +133,7 @@ Namespace Pdf
     ''' rethrown, which leaves the remaining items unprocessed.
     ''' </summary>
     Private Sub PreProcessCore()
-      For Each item In Me
+      For Each item As T In Me
         Try
           Using pdf = GetOrCreatePdfItem(item)
             Using pdfDocument As New Document(pdf.Item)
@@ -187,7 +187,7 @@ Namespace Pdf
       If MELVANIA.Documents.Mapping.FileTypes.MimeTypes.IsCompressed(attachment.MimeType) Then
         files.AddRange(ProcessZipArchiveAttachment(attachment))
       ElseIf MELVANIA.Documents.Mapping.FileTypes.MimeTypes.IsPortableDocumentFormat(attachment.MimeType) = False Then
-        Using tmp = New MELVANIA.IO.FileReferenceFactory().Create(attachment)
+        Using tmp = IFileFactoryExtensions.Create(New MELVANIA.IO.FileReferenceFactory(), attachment)
           files.Add(ConvertItem(tmp))
         End Using
       Else
@@ -197,7 +197,7 @@ Namespace Pdf
       End If
 
       If files IsNot Nothing Then
-        For Each pdf In files
+        For Each pdf As MELVANIA.IO.IFile In files
           ProcessAttachment(pdf, attachment.Name)
         Next
       End If

@@ -11,6 +11,7 @@ Namespace Pdf
         ''' Converts the Aspose format to the library's own enum. Every Aspose value without a case
         ''' here is rejected.
         ''' </summary>
+        <Runtime.CompilerServices.Extension>
         Friend Function ToPdfFormat(format As Aspose.Pdf.PdfFormat) As MELVANIA.Documents.Pdf.PdfFormat
             Select Case format
                 Case Aspose.Pdf.PdfFormat.PDF_A_1A
@@ -36,15 +37,15 @@ Namespace Pdf
                 Case Aspose.Pdf.PdfFormat.PDF_X_3
                     Return MELVANIA.Documents.Pdf.PdfFormat.PDF_X_3
                 Case Aspose.Pdf.PdfFormat.v_1_3
-                    Return MELVANIA.Documents.Pdf.PdfFormat.v_1_3
+                    Return MELVANIA.Documents.Pdf.PdfFormat.PDF_1_3
                 Case Aspose.Pdf.PdfFormat.v_1_4
-                    Return MELVANIA.Documents.Pdf.PdfFormat.v_1_4
+                    Return MELVANIA.Documents.Pdf.PdfFormat.PDF_1_4
                 Case Aspose.Pdf.PdfFormat.v_1_5
-                    Return MELVANIA.Documents.Pdf.PdfFormat.v_1_5
+                    Return MELVANIA.Documents.Pdf.PdfFormat.PDF_1_5
                 Case Aspose.Pdf.PdfFormat.v_1_6
-                    Return MELVANIA.Documents.Pdf.PdfFormat.v_1_6
+                    Return MELVANIA.Documents.Pdf.PdfFormat.PDF_1_6
                 Case Aspose.Pdf.PdfFormat.v_1_7
-                    Return MELVANIA.Documents.Pdf.PdfFormat.v_1_7
+                    Return MELVANIA.Documents.Pdf.PdfFormat.PDF_1_7
                 Case Aspose.Pdf.PdfFormat.ZUGFeRD
                     Return MELVANIA.Documents.Pdf.PdfFormat.ZUGFeRD
                 ' An unmapped format throws instead of falling back to a default, so a document is
@@ -58,6 +59,7 @@ Namespace Pdf
         ''' Converts the library's format back to Aspose. It must cover exactly the same members as
         ''' the overload above so that a round trip returns the starting value.
         ''' </summary>
+        <Runtime.CompilerServices.Extension>
         Friend Function ToPdfFormat(format As MELVANIA.Documents.Pdf.PdfFormat) As Aspose.Pdf.PdfFormat
             Select Case format
                 Case MELVANIA.Documents.Pdf.PdfFormat.PDF_A_1A
@@ -82,15 +84,15 @@ Namespace Pdf
                     Return Aspose.Pdf.PdfFormat.PDF_X_1A
                 Case MELVANIA.Documents.Pdf.PdfFormat.PDF_X_3
                     Return Aspose.Pdf.PdfFormat.PDF_X_3
-                Case MELVANIA.Documents.Pdf.PdfFormat.v_1_3
+                Case MELVANIA.Documents.Pdf.PdfFormat.PDF_1_3
                     Return Aspose.Pdf.PdfFormat.v_1_3
-                Case MELVANIA.Documents.Pdf.PdfFormat.v_1_4
+                Case MELVANIA.Documents.Pdf.PdfFormat.PDF_1_4
                     Return Aspose.Pdf.PdfFormat.v_1_4
-                Case MELVANIA.Documents.Pdf.PdfFormat.v_1_5
+                Case MELVANIA.Documents.Pdf.PdfFormat.PDF_1_5
                     Return Aspose.Pdf.PdfFormat.v_1_5
-                Case MELVANIA.Documents.Pdf.PdfFormat.v_1_6
+                Case MELVANIA.Documents.Pdf.PdfFormat.PDF_1_6
                     Return Aspose.Pdf.PdfFormat.v_1_6
-                Case MELVANIA.Documents.Pdf.PdfFormat.v_1_7
+                Case MELVANIA.Documents.Pdf.PdfFormat.PDF_1_7
                     Return Aspose.Pdf.PdfFormat.v_1_7
                 Case MELVANIA.Documents.Pdf.PdfFormat.ZUGFeRD
                     Return Aspose.Pdf.PdfFormat.ZUGFeRD

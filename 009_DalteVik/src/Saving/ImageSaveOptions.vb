@@ -17,11 +17,11 @@ Namespace Saving
 		Shared Sub New()
 			' Assigns the backing field of the read-only property. Jpg and Png are the only
 			' formats listed.
-			_SupportedSaveFormats = {SaveFormat.Jpg, SaveFormat.Png}
+			_SupportedSaveFormats = {SaveFormat.Jpeg, SaveFormat.Png}
 		End Sub
 
 		Private Sub New()
-			MyBase.New(SaveFormat.Jpg)
+			MyBase.New(SaveFormat.Jpeg)
 		End Sub
 
 		Private Sub New(saveFormat As SaveFormat)

@@ -43,7 +43,7 @@ Public Class Document
         ' Stream input is tagged text/plain whatever its content; loadOptions is ignored by both
         ' overloads.
         Dim fileFactory As IFileFactory = New MemoryStreamFactory
-        Return fileFactory.Create(stream, "text/plain")
+        Return fileFactory.Create(stream, "text/plain", Nothing)
 
     End Function
 
@@ -88,7 +88,7 @@ Public Class Document
             CreatePdfDocument(text, stream, Sub(targetArg, pdfDocumentArg) pdfDocumentArg.Save(targetArg, saveOptions))
 
         ElseIf TypeOf saveOptions Is IHtmlSaveOptions Then
-            WriteHtmlDocument(text, stream, Sub(targetArg As IO.Stream, html As String)
+            WriteHtmlDocument(text, stream, Sub(targetArg As Global.System.IO.Stream, html As String)
                                                 Using sw = StreamWriterFactory.CreateUnboundStreamWriter(targetArg)
                                                     sw.Write(html)
                                                 End Using

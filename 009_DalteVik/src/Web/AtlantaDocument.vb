@@ -83,7 +83,7 @@ Public Class AtlantaDocument
 #Region " Methods "
 
     Public Sub Save(path As String)
-        Using sr = New IO.StreamWriter(path)
+        Using sr = New Global.System.IO.StreamWriter(path)
             ' Only the root element's inner markup is written, the same text HTMLText returns.
             sr.Write(_HtmlDocument.DocumentElement.InnerHTML)
             sr.Close()

@@ -6,7 +6,7 @@ Namespace Words
 	''' A Word document (DOC, DOCX, RTF, HTML, ...) loaded through Aspose.Words. Bookmarks,
 	''' variables, the text range and the properties read and write the loaded document directly.
 	''' </summary>
-	Public NotInheritable Class Document
+	Public Class Document
 		Inherits DocumentBase(Of Aspose.Words.Document, Aspose.Words.Loading.LoadOptions, LoadOptions)
 
 		Shared Sub New()
@@ -20,6 +20,12 @@ Namespace Words
 		Public Sub New(path As String)
 			Me.New()
 			Load(path)
+		End Sub
+
+		''' <summary>Wraps a toolkit document made elsewhere (e.g. by the document builder).</summary>
+		Protected Sub New(document As Aspose.Words.Document)
+			Me.New()
+			SetDocument(document)
 		End Sub
 
 		Public Sub New(stream As System.IO.Stream)
@@ -59,7 +65,7 @@ Namespace Words
 		Protected Overrides Sub SetDocument(document As Aspose.Words.Document)
 			MyBase.SetDocument(document)
 			If document IsNot Nothing Then
-				SetMetadata(New DocumentMetadata(document))
+				SetMetadata(New Properties(document))
 			End If
 		End Sub
 
@@ -115,7 +121,7 @@ Namespace Words
 				If result.SaveFormat = 0 Then
 					result = Saving.SaveOptionsFactory.CreateByLoadFormat(Me.Document.OriginalLoadFormat)
 				Else
-					result = Saving.SaveOptions.ToWordSaveOptions(result)
+					result = Saving.SaveOptionsConverter.ToWordSaveOptions(result)
 				End If
 			End If
 			Return result

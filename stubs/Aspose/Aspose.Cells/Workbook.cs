@@ -210,6 +210,21 @@ namespace Aspose.Cells
         public string Author { get; set; }
         public string Title { get; set; }
         public DateTime CreatedTime { get; set; } = DateTime.Now;
+
+        /// <summary>A property by its name (Author, Title, CreatedTime); null for another name.</summary>
+        public object this[string name]
+        {
+            get
+            {
+                switch ((name ?? string.Empty).ToLowerInvariant())
+                {
+                    case "author": return Author;
+                    case "title": return Title;
+                    case "createdtime": return CreatedTime;
+                    default: return null;
+                }
+            }
+        }
     }
 
     public class CustomDocumentPropertyCollection : IEnumerable<KeyValuePair<string, object>>
@@ -223,6 +238,8 @@ namespace Aspose.Cells
         public void Add(string name, bool value) => _properties[name] = value;
 
         public int Count => _properties.Count;
+
+        public object this[string name] => _properties.TryGetValue(name, out object value) ? value : null;
 
         public IEnumerator<KeyValuePair<string, object>> GetEnumerator() => _properties.GetEnumerator();
         IEnumerator IEnumerable.GetEnumerator() => GetEnumerator();

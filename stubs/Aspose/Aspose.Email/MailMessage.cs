@@ -186,6 +186,8 @@ namespace Aspose.Email
 
         public MailAddressCollection Bcc { get; set; } = new MailAddressCollection();
 
+        public MailAddressCollection ReplyToList { get; set; } = new MailAddressCollection();
+
         public DateTime Date { get; set; } = DateTime.Now;
 
         public HeaderCollection Headers { get; } = new HeaderCollection();
@@ -252,6 +254,7 @@ namespace Aspose.Email
             result.To.AddRange(message.To.Mailboxes.Select(m => new MailAddress(m.Address, m.Name, true)));
             result.CC.AddRange(message.Cc.Mailboxes.Select(m => new MailAddress(m.Address, m.Name, true)));
             result.Bcc.AddRange(message.Bcc.Mailboxes.Select(m => new MailAddress(m.Address, m.Name, true)));
+            result.ReplyToList.AddRange(message.ReplyTo.Mailboxes.Select(m => new MailAddress(m.Address, m.Name, true)));
             foreach (Header header in message.Headers)
                 result.Headers.Add(header.Field, header.Value);
             foreach (MimeEntity entity in message.Attachments)
@@ -285,6 +288,7 @@ namespace Aspose.Email
             message.To.AddRange(To.Select(a => new MailboxAddress(a.DisplayName, a.Address)));
             message.Cc.AddRange(CC.Select(a => new MailboxAddress(a.DisplayName, a.Address)));
             message.Bcc.AddRange(Bcc.Select(a => new MailboxAddress(a.DisplayName, a.Address)));
+            message.ReplyTo.AddRange(ReplyToList.Select(a => new MailboxAddress(a.DisplayName, a.Address)));
             foreach (string key in Headers.AllKeys)
             {
                 if (message.Headers.Contains(key) || key.Equals("Content-Type", StringComparison.OrdinalIgnoreCase) || key.Equals("MIME-Version", StringComparison.OrdinalIgnoreCase)

@@ -262,5 +262,6 @@ namespace Aspose.Pdf.Annotations
         public override AnnotationType AnnotationType => AnnotationType.Widget;
         public AnnotationActionCollection Actions { get; } = new AnnotationActionCollection();
         public virtual string FullName { get; set; }
+        public bool ReadOnly { get; set; }
     }
 }

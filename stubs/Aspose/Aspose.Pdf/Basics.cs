@@ -81,6 +81,10 @@ namespace Aspose.Pdf
         public System.Drawing.Rectangle ToRect() => new System.Drawing.Rectangle((int)LLX, (int)LLY, (int)Width, (int)Height);
 
         public static Rectangle Trivial => new Rectangle(0, 0, 0, 0);
+
+        public bool IsEmpty => Width == 0 || Height == 0;
+
+        public bool IsPoint => LLX == URX && LLY == URY;
     }
 
     public class Point
@@ -247,7 +251,7 @@ namespace Aspose.Pdf
             Height = height;
         }
 
-        public string Name { get; }
+        public string Name { get; set; }
         public int Width { get; }
         public int Height { get; }
 
@@ -264,6 +268,52 @@ namespace Aspose.Pdf
         {
             File.WriteAllBytes(path, _data);
         }
+
+        /// <summary>Written as PNG with the given resolution (dots per inch) recorded.</summary>
+        public void Save(Stream stream, int resolution) => Save(stream, System.Drawing.Imaging.ImageFormat.Png, resolution);
+
+        public void Save(Stream stream, System.Drawing.Imaging.ImageFormat format, int resolution)
+        {
+            using (System.Drawing.Bitmap image = new System.Drawing.Bitmap(new MemoryStream(_data)))
+            {
+                image.SetResolution(resolution, resolution);
+                image.Save(stream, format);
+            }
+        }
+
+        /// <summary>Two images are the same object when they hold the same data.</summary>
+        public bool IsTheSameObject(XImage other) => other != null && (ReferenceEquals(this, other) || _data.SequenceEqual(other._data));
+
+        public bool ContainsTransparency
+        {
+            get
+            {
+                using (System.Drawing.Image image = System.Drawing.Image.FromStream(new MemoryStream(_data)))
+                    return System.Drawing.Image.IsAlphaPixelFormat(image.PixelFormat);
+            }
+        }
+
+        /// <summary>The image in shades of grey (luminance of each pixel).</summary>
+        public System.Drawing.Image Grayscaled
+        {
+            get
+            {
+                using (System.Drawing.Bitmap source = new System.Drawing.Bitmap(new MemoryStream(_data)))
+                {
+                    System.Drawing.Bitmap result = new System.Drawing.Bitmap(source.Width, source.Height);
+                    for (int y = 0; y < source.Height; y++)
+                        for (int x = 0; x < source.Width; x++)
+                        {
+                            System.Drawing.Color c = source.GetPixel(x, y);
+                            int l = (int)(0.299 * c.R + 0.587 * c.G + 0.114 * c.B);
+                            result.SetPixel(x, y, System.Drawing.Color.FromArgb(c.A, l, l, l));
+                        }
+                    return result;
+                }
+            }
+        }
+
+        public string GetNameInCollection() => Name;
     }
 
     public class XImageCollection : IEnumerable<XImage>
@@ -351,14 +401,17 @@ namespace Aspose.Pdf
         public Page PdfPage { get; set; }
     }
 
-    public class OutlineItemCollection : IEnumerable<OutlineItemCollection>
+    public class OutlineItemCollection : ICollection<OutlineItemCollection>
     {
         internal readonly List<OutlineItemCollection> Items = new List<OutlineItemCollection>();
 
         public OutlineItemCollection(OutlineCollection outlines) { }
 
         public string Title { get; set; }
-        public Color Color { get; set; }
+        public System.Drawing.Color Color { get; set; } = System.Drawing.Color.Black;
+
+        /// <summary>1 for a top-level item, one more for each level below.</summary>
+        public int Level { get; internal set; } = 1;
         public bool Open { get; set; }
         public bool Bold { get; set; }
         public bool Italic { get; set; }
@@ -366,18 +419,38 @@ namespace Aspose.Pdf
         public object Destination { get; set; }
         public int Count => Items.Count;
 
-        public void Add(OutlineItemCollection outline) => Items.Add(outline);
+        public void Add(OutlineItemCollection outline)
+        {
+            outline.SetLevel(Level + 1);
+            Items.Add(outline);
+        }
+
+        internal void SetLevel(int level)
+        {
+            Level = level;
+            foreach (OutlineItemCollection child in Items) child.SetLevel(level + 1);
+        }
 
         public void Delete() => Items.Clear();
 
         public void Delete(string title) => Items.RemoveAll(i => i.Title == title);
+
+        public bool IsReadOnly => false;
+
+        public void Clear() => Items.Clear();
+
+        public bool Contains(OutlineItemCollection item) => Items.Contains(item);
+
+        public void CopyTo(OutlineItemCollection[] array, int arrayIndex) => Items.CopyTo(array, arrayIndex);
+
+        public bool Remove(OutlineItemCollection item) => Items.Remove(item);
 
         public IEnumerator<OutlineItemCollection> GetEnumerator() => Items.GetEnumerator();
 
         IEnumerator IEnumerable.GetEnumerator() => GetEnumerator();
     }
 
-    public class OutlineCollection : IEnumerable<OutlineItemCollection>
+    public class OutlineCollection : ICollection<OutlineItemCollection>
     {
         internal readonly List<OutlineItemCollection> Items = new List<OutlineItemCollection>();
 
@@ -390,6 +463,16 @@ namespace Aspose.Pdf
         public void Delete() => Items.Clear();
 
         public void Delete(string title) => Items.RemoveAll(i => i.Title == title);
+
+        public bool IsReadOnly => false;
+
+        public void Clear() => Items.Clear();
+
+        public bool Contains(OutlineItemCollection item) => Items.Contains(item);
+
+        public void CopyTo(OutlineItemCollection[] array, int arrayIndex) => Items.CopyTo(array, arrayIndex);
+
+        public bool Remove(OutlineItemCollection item) => Items.Remove(item);
 
         public IEnumerator<OutlineItemCollection> GetEnumerator() => Items.GetEnumerator();
 

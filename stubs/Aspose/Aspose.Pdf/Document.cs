@@ -21,6 +21,11 @@ namespace Aspose.Pdf
         internal SharpPdf.PdfDocument Pdf;
         private byte[] _text;
 
+        static Document()
+        {
+            SystemFontResolver.Install();
+        }
+
         public Document()
         {
             Pdf = new SharpPdf.PdfDocument();
@@ -29,7 +34,7 @@ namespace Aspose.Pdf
 
         public Document(string filename) : this(filename, (string)null) { }
 
-        public Document(string filename, string password) : this(File.ReadAllBytes(filename), password) { }
+        public Document(string filename, string password) : this(File.ReadAllBytes(filename), password) { FileName = filename; }
 
         public Document(string filename, LoadOptions options) : this(filename) { }
 
@@ -62,6 +67,7 @@ namespace Aspose.Pdf
             IsEncrypted = !string.IsNullOrEmpty(password) || Encoding.ASCII.GetString(data).Contains("/Encrypt");
             _text = data;
             Init();
+            ReadEmbeddedFiles(data, password);
         }
 
         private static byte[] ReadAll(Stream input)
@@ -117,6 +123,12 @@ namespace Aspose.Pdf
         public Annotations.PdfAction OpenAction { get; set; }
 
         public PdfFormat PdfFormat { get; private set; }
+
+        /// <summary>The path the document was loaded from; empty for a stream or a new document.</summary>
+        public string FileName { get; private set; } = string.Empty;
+
+        /// <summary>Document-level JavaScript by name (the names tree of the catalog).</summary>
+        public JavaScriptCollection JavaScript { get; } = new JavaScriptCollection();
 
         public bool IsEncrypted { get; }
 
@@ -178,6 +190,19 @@ namespace Aspose.Pdf
 
         public void Save(string outputFileName, SaveFormat format) => Save(outputFileName, format == SaveFormat.Html ? (SaveOptions)new HtmlSaveOptions() : new PdfSaveOptions());
 
+        /// <summary>Options given as an object (as converted save options are): SaveOptions or a SaveFormat.</summary>
+        public void Save(Stream outputStream, object options)
+        {
+            if (options is SaveFormat format) Save(outputStream, format);
+            else Save(outputStream, options as SaveOptions ?? new PdfSaveOptions());
+        }
+
+        public void Save(string outputFileName, object options)
+        {
+            if (options is SaveFormat format) Save(outputFileName, format);
+            else Save(outputFileName, options as SaveOptions ?? new PdfSaveOptions());
+        }
+
         public void Save(Stream outputStream, SaveFormat format) => Save(outputStream, format == SaveFormat.Html ? (SaveOptions)new HtmlSaveOptions() : new PdfSaveOptions());
 
         public void Save(Stream outputStream, SaveOptions options)
@@ -208,8 +233,12 @@ namespace Aspose.Pdf
             foreach (FileSpecification file in EmbeddedFiles.Files.Where(f => f.Contents != null && !Pdf.Internals.Catalog.Elements.ContainsKey("/Names")))
             {
                 if (file.Contents.CanSeek) file.Contents.Position = 0;
-                Pdf.AddEmbeddedFile(file.Name ?? "attachment", file.Contents);
+                // PDFsharp closes the stream it is given: it gets a copy, the specification keeps its content.
+                Pdf.AddEmbeddedFile(file.Name ?? "attachment", new MemoryStream(ReadAll(file.Contents)));
+                if (file.Contents.CanSeek) file.Contents.Position = 0;
             }
+            Pdf.Outlines.Clear();
+            foreach (OutlineItemCollection item in Outlines.Items) WriteOutline(Pdf.Outlines, item);
             if (Pdf.PageCount == 0) Pdf.AddPage();
             MemoryStream memory = new MemoryStream();
             Pdf.Save(memory, false);
@@ -217,6 +246,34 @@ namespace Aspose.Pdf
             memory.CopyTo(outputStream);
             // PDFsharp cannot save a document twice: go on with the written copy.
             Reopen(memory.ToArray());
+        }
+
+        /// <summary>An outline item and its children, each pointing at the first page.</summary>
+        private void WriteOutline(SharpPdf.PdfOutlineCollection target, OutlineItemCollection item)
+        {
+            if (Pdf.PageCount == 0) return;
+            SharpPdf.PdfOutline outline = target.Add(item.Title ?? string.Empty, Pdf.Pages[0], item.Open);
+            foreach (OutlineItemCollection child in item.Items) WriteOutline(outline.Outlines, child);
+        }
+
+        /// <summary>The files a loaded PDF embeds (its EmbeddedFiles name tree), read through PdfPig.</summary>
+        private void ReadEmbeddedFiles(byte[] data, string password)
+        {
+            try
+            {
+                UglyToad.PdfPig.ParsingOptions options = new UglyToad.PdfPig.ParsingOptions();
+                if (!string.IsNullOrEmpty(password)) options.Password = password;
+                using (UglyToad.PdfPig.PdfDocument document = UglyToad.PdfPig.PdfDocument.Open(data, options))
+                {
+                    if (!document.Advanced.TryGetEmbeddedFiles(out IReadOnlyList<UglyToad.PdfPig.Content.EmbeddedFile> files)) return;
+                    foreach (UglyToad.PdfPig.Content.EmbeddedFile file in files)
+                        EmbeddedFiles.Files.Add(new FileSpecification(new MemoryStream(file.Bytes.ToArray()), file.FileSpecification ?? file.Name));
+                }
+            }
+            catch (Exception)
+            {
+                // A PDF PdfPig cannot read still opens through PDFsharp; it just shows no attachments.
+            }
         }
 
         private void Reopen(byte[] data)
@@ -327,6 +384,9 @@ namespace Aspose.Pdf
 
         public void Add(Annotations.Annotation annotation) => Items.Add(annotation);
 
+        /// <summary>The rectangle is kept in page space as given; considerRotation only matters for how a viewer turns it.</summary>
+        public void Add(Annotations.Annotation annotation, bool considerRotation) => Items.Add(annotation);
+
         public void Delete(Annotations.Annotation annotation) => Items.Remove(annotation);
 
         public void Delete(int index) => Items.RemoveAt(index - 1);
@@ -377,6 +437,56 @@ namespace Aspose.Pdf
         public Rectangle Rect => new Rectangle(0, 0, _page.Width.Point, _page.Height.Point);
 
         public Rectangle MediaBox => Rect;
+
+        public Rectangle CropBox
+        {
+            get => ToRectangle(_page.CropBox);
+            set => _page.CropBox = ToPdfRectangle(value);
+        }
+
+        public Rectangle BleedBox
+        {
+            get => ToRectangle(_page.BleedBox);
+            set => _page.BleedBox = ToPdfRectangle(value);
+        }
+
+        public Rectangle ArtBox
+        {
+            get => ToRectangle(_page.ArtBox);
+            set => _page.ArtBox = ToPdfRectangle(value);
+        }
+
+        private Rectangle ToRectangle(SharpPdf.PdfRectangle box) => box.IsEmpty ? Rect : new Rectangle(box.X1, box.Y1, box.X2, box.Y2);
+
+        private static SharpPdf.PdfRectangle ToPdfRectangle(Rectangle rect) => new SharpPdf.PdfRectangle(new XPoint(rect.LLX, rect.LLY), new XPoint(rect.URX, rect.URY));
+
+        public void SetPageSize(double width, double height)
+        {
+            _page.Width = XUnit.FromPoint(width);
+            _page.Height = XUnit.FromPoint(height);
+            PageInfo.Width = width;
+            PageInfo.Height = height;
+            Owner.Pages.Dirty = true;
+        }
+
+        /// <summary>The page's box; with considerRotation width and height swap on pages turned by 90 or 270 degrees.</summary>
+        public Rectangle GetPageRect(bool considerRotation)
+        {
+            Rectangle rect = Rect;
+            if (considerRotation && (Rotate == Rotation.on90 || Rotate == Rotation.on270))
+                return new Rectangle(rect.LLY, rect.LLX, rect.URY, rect.URX);
+            return rect;
+        }
+
+        /// <summary>Draws the image into the rectangle (PDF coordinates, origin bottom left).</summary>
+        public void AddImage(Stream imageStream, Rectangle rect)
+        {
+            if (imageStream.CanSeek) imageStream.Position = 0;
+            using (PdfSharp.Drawing.XImage image = PdfSharp.Drawing.XImage.FromStream(imageStream))
+            using (XGraphics graphics = XGraphics.FromPdfPage(_page, XGraphicsPdfPageOptions.Append))
+                graphics.DrawImage(image, rect.LLX, _page.Height.Point - rect.URY, rect.Width, rect.Height);
+            Owner.Pages.Dirty = true;
+        }
 
         public Rotation Rotate
         {
@@ -516,6 +626,9 @@ namespace Aspose.Pdf
 
         public void Delete(Forms.Field field) => Fields.Remove(field);
 
+        /// <summary>The fields' values become page content: the fields themselves are dropped.</summary>
+        public void Flatten() => Fields.Clear();
+
         public bool HasField(string fieldName) => this[fieldName] != null;
 
         public IEnumerator<Forms.Field> GetEnumerator() => Fields.GetEnumerator();
@@ -537,5 +650,24 @@ namespace Aspose.Pdf
         public string GetNamespaceUriByPrefix(string prefix) => _namespaces.TryGetValue(prefix, out string uri) ? uri : null;
 
         public string GetPrefixByNamespaceUri(string namespaceUri) => _namespaces.FirstOrDefault(n => n.Value == namespaceUri).Key;
+    }
+}
+
+namespace Aspose.Pdf
+{
+    /// <summary>Document-level scripts by name; kept with the document object.</summary>
+    public class JavaScriptCollection
+    {
+        private readonly Dictionary<string, string> _scripts = new Dictionary<string, string>(StringComparer.Ordinal);
+
+        public IList<string> Keys => _scripts.Keys.ToList();
+
+        public string this[string key]
+        {
+            get => _scripts.TryGetValue(key, out string script) ? script : null;
+            set => _scripts[key] = value;
+        }
+
+        public bool Remove(string key) => _scripts.Remove(key);
     }
 }

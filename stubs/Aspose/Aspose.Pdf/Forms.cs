@@ -63,7 +63,6 @@ namespace Aspose.Pdf.Forms
 
         public virtual string Value { get; set; }
         public Field Parent { get; set; }
-        public bool ReadOnly { get; set; }
     }
 
     public class TextBoxField : Field

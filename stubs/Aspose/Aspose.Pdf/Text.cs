@@ -39,8 +39,8 @@ namespace Aspose.Pdf.Text
             YIndent = yIndent;
         }
 
-        public double XIndent { get; }
-        public double YIndent { get; }
+        public double XIndent { get; set; }
+        public double YIndent { get; set; }
     }
 
     public class TextFragment : BaseParagraph

@@ -53,6 +53,9 @@ namespace Aspose.Pdf
         }
 
         public string Schema { get; }
+
+        /// <summary>The schema's description: its name (pdfaSchema:schema).</summary>
+        public string Description => Schema;
         public string NamespaceUri { get; }
         public string Prefix { get; }
     }
@@ -71,6 +74,14 @@ namespace Aspose.Pdf
         public string Description { get; }
 
         public abstract string GetXml();
+
+        /// <summary>The object's XML as elements of the given document (rdf, pdfaField and pdfaProperty namespaces).</summary>
+        public List<System.Xml.XmlElement> GetXml(System.Xml.XmlDocument xmlDocument)
+        {
+            System.Xml.XmlDocument fragment = new System.Xml.XmlDocument();
+            fragment.LoadXml("<root xmlns:rdf=\"http://www.w3.org/1999/02/22-rdf-syntax-ns#\" xmlns:pdfaField=\"http://www.aiim.org/pdfa/ns/field#\" xmlns:pdfaProperty=\"http://www.aiim.org/pdfa/ns/property#\">" + GetXml() + "</root>");
+            return fragment.DocumentElement.ChildNodes.OfType<System.Xml.XmlElement>().Select(e => (System.Xml.XmlElement)xmlDocument.ImportNode(e, true)).ToList();
+        }
 
         protected static string Escape(string text) => SecurityElement.Escape(text ?? string.Empty);
     }
@@ -126,6 +137,21 @@ namespace Aspose.Pdf
                + $"<pdfaSchema:prefix>{SecurityElement.Escape(Description.Prefix)}</pdfaSchema:prefix>"
                + "<pdfaSchema:property><rdf:Seq>" + string.Concat(Objects.OfType<XmpPdfAExtensionProperty>().Select(o => o.GetXml())) + "</rdf:Seq></pdfaSchema:property>"
                + "</rdf:li>";
+
+        private const string Namespaces = "xmlns:rdf=\"http://www.w3.org/1999/02/22-rdf-syntax-ns#\" xmlns:pdfaSchema=\"http://www.aiim.org/pdfa/ns/schema#\" xmlns:pdfaProperty=\"http://www.aiim.org/pdfa/ns/property#\" xmlns:pdfaField=\"http://www.aiim.org/pdfa/ns/field#\"";
+
+        private static System.Xml.XmlElement Import(System.Xml.XmlDocument xmlDocument, string xml)
+        {
+            System.Xml.XmlDocument fragment = new System.Xml.XmlDocument();
+            fragment.LoadXml("<root " + Namespaces + ">" + xml + "</root>");
+            return (System.Xml.XmlElement)xmlDocument.ImportNode(fragment.DocumentElement.FirstChild, true);
+        }
+
+        /// <summary>The schema's entry as an element of the given document.</summary>
+        public System.Xml.XmlElement GetSchemaXml(System.Xml.XmlDocument xmlDocument) => Import(xmlDocument, GetSchemaXml());
+
+        /// <summary>Appends the rdf:Description with the schema's values to rootElement.</summary>
+        public void GetValuesXml(System.Xml.XmlDocument xmlDocument, System.Xml.XmlElement rootElement) => rootElement.AppendChild(Import(xmlDocument, GetValuesXml()));
 
         /// <summary>The values of the schema's properties, as an rdf:Description.</summary>
         public string GetValuesXml()

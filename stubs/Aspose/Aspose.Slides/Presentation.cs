@@ -46,6 +46,21 @@ namespace Aspose.Slides
         public string Author { get; set; }
         public string Title { get; set; }
         public DateTime CreatedTime { get; set; }
+
+        /// <summary>A property by its name (Author, Title, CreatedTime); null for another name.</summary>
+        public object this[string name]
+        {
+            get
+            {
+                switch ((name ?? string.Empty).ToLowerInvariant())
+                {
+                    case "author": return Author;
+                    case "title": return Title;
+                    case "createdtime": return CreatedTime;
+                    default: return null;
+                }
+            }
+        }
     }
 
     public class Presentation : IDisposable

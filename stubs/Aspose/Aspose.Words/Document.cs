@@ -248,6 +248,12 @@ namespace Aspose.Words
 
         public void Write(string text) => _current.AppendChild(new Run(Document, text));
 
+        /// <summary>Starts a bookmark at the builder's position.</summary>
+        public BookmarkStart StartBookmark(string bookmarkName) => (BookmarkStart)_current.AppendChild(new BookmarkStart(Document, bookmarkName));
+
+        /// <summary>Ends the bookmark of that name at the builder's position.</summary>
+        public BookmarkEnd EndBookmark(string bookmarkName) => (BookmarkEnd)_current.AppendChild(new BookmarkEnd(Document, bookmarkName));
+
         public void Writeln() => Writeln(string.Empty);
 
         /// <summary>Writes the text and ends the paragraph.</summary>
@@ -291,6 +297,26 @@ namespace Aspose.Words
         public override NodeType NodeType => NodeType.Document;
 
         public string OriginalFileName { get; }
+
+        public Settings.CompatibilityOptions CompatibilityOptions { get; } = new Settings.CompatibilityOptions();
+
+        /// <summary>Counts the words of the text into BuiltInDocumentProperties.Words.</summary>
+        public void UpdateWordCount()
+        {
+            BuiltInDocumentProperties.Words = GetText().Split(new[] { ' ', '\r', '\n', '\t', '\a', '\f' }, StringSplitOptions.RemoveEmptyEntries).Length;
+        }
+
+        public string ToString(SaveFormat saveFormat) => ToString(SaveOptions.CreateSaveOptions(saveFormat));
+
+        /// <summary>The document written with the options (e.g. HTML, text) as a string.</summary>
+        public string ToString(SaveOptions saveOptions)
+        {
+            using (MemoryStream stream = new MemoryStream())
+            {
+                Save(stream, saveOptions);
+                return System.Text.Encoding.UTF8.GetString(stream.ToArray());
+            }
+        }
 
         public LoadFormat OriginalLoadFormat { get; private set; } = LoadFormat.Docx;
 
@@ -482,6 +508,9 @@ namespace Aspose.Words.Properties
         public DateTime CreatedTime { get; set; }
         public DateTime LastSavedTime { get; set; }
 
+        /// <summary>The number of words, as counted by Document.UpdateWordCount.</summary>
+        public int Words { get; set; }
+
         internal BuiltInDocumentProperties Copy() => (BuiltInDocumentProperties)MemberwiseClone();
     }
 
@@ -583,4 +612,12 @@ namespace Aspose.Words.Loading
 namespace Aspose.Words.Settings
 {
     public enum MsWordVersion { Word2000, Word2002, Word2003, Word2007, Word2010, Word2013, Word2016, Word2019 }
+
+    /// <summary>The Word version the document is written for (kept; the writer emits one DOCX dialect).</summary>
+    public class CompatibilityOptions
+    {
+        public MsWordVersion OptimizedFor { get; private set; } = MsWordVersion.Word2019;
+
+        public void OptimizeFor(MsWordVersion version) => OptimizedFor = version;
+    }
 }

@@ -392,6 +392,15 @@ namespace Aspose.Words
 
         public Bookmark this[string name] => _bookmarks.FirstOrDefault(b => string.Equals(b.Name, name, StringComparison.OrdinalIgnoreCase));
 
+        /// <summary>Removes the bookmark (its start and end) from the document; the text stays.</summary>
+        public void Remove(string bookmarkName)
+        {
+            Bookmark bookmark = this[bookmarkName];
+            if (bookmark == null) return;
+            bookmark.Remove();
+            _bookmarks.Remove(bookmark);
+        }
+
         public IEnumerator<Bookmark> GetEnumerator() => _bookmarks.GetEnumerator();
 
         IEnumerator IEnumerable.GetEnumerator() => GetEnumerator();

@@ -28,9 +28,9 @@ Namespace Cells.Saving
     ''' </summary>
     Private Function GetCompilance() As Aspose.Cells.Rendering.PdfCompliance
       Select Case Me.PdfFormat
-        Case PdfFormat.PdfA_2b
+        Case PdfFormat.PDF_A_2B
           Return Aspose.Cells.Rendering.PdfCompliance.PdfA1a
-        Case PdfFormat.PdfA_1b
+        Case PdfFormat.PDF_A_1B
           Return Aspose.Cells.Rendering.PdfCompliance.PdfA1b
         Case Else
           Return Aspose.Cells.Rendering.PdfCompliance.None

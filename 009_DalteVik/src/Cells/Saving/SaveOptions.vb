@@ -7,7 +7,7 @@ Namespace Cells.Saving
     ''' <summary>
     ''' Shadows the base list. VerifySaveFormat in this class checks against this list.
     ''' </summary>
-    Public Shared Shadows ReadOnly Property SupportedSaveFormats As SaveFormat()
+    Public Shared Shadows ReadOnly Property SupportedSaveFormats As SaveFormat() = {SaveFormat.Original, SaveFormat.Pdf, SaveFormat.Html, SaveFormat.Mhtml, SaveFormat.Text}
     Public Sub New(saveFormat As SaveFormat)
       MyBase.New(saveFormat)
     End Sub

@@ -24,7 +24,7 @@ Namespace Imaging.Saving
             Return DalteVik.Imaging.Saving.SaveOptionsFactory.Create(MyBase.SaveFormat).ConvertSaveOptions()
         End Function
 
-        Private Shared _SupportedSaveFormats As MELVANIA.Documents.Saving.SaveFormat()
+        Private Shared _SupportedSaveFormats As MELVANIA.Documents.Saving.SaveFormat() = {MELVANIA.Documents.Saving.SaveFormat.Original, MELVANIA.Documents.Saving.SaveFormat.Pdf, MELVANIA.Documents.Saving.SaveFormat.Jpeg, MELVANIA.Documents.Saving.SaveFormat.Png}
         Public Shared ReadOnly Property SupportedSaveFormats() As MELVANIA.Documents.Saving.SaveFormat()
             Get
                 Return _SupportedSaveFormats

@@ -19,7 +19,7 @@ Namespace Mails.Saving
             MyBase.New(saveFormat)
         End Sub
 
-        Public Shared ReadOnly Property SupportedSaveFormats As MELVANIA.Documents.Saving.SaveFormat()
+        Public Shared ReadOnly Property SupportedSaveFormats As MELVANIA.Documents.Saving.SaveFormat() = {SaveFormat.Original, SaveFormat.Pdf, SaveFormat.Html, SaveFormat.Mhtml}
 
         Protected Overrides Sub VerifySaveFormat(ByVal saveFormat As SaveFormat)
             ' Formats are checked against SupportedSaveFormats.

@@ -30,7 +30,9 @@ Namespace Pdf.Annotations
         Private _Page As MELVANIA.Documents.Pdf.IPage
         Private _rectangle As MELVANIA.Documents.Pdf.IRectangle
         Private _modified As DateTimeOffset?
-        Private _color As System.Windows.Media.Color
+        ' A System.Windows.Media.Color made on first use: PresentationCore (WPF) is not in Mono, so no
+        ' field or constructor of a non-WPF job may touch the type.
+        Private _color As Object
 
         Friend Sub New(ByVal annotation As Aspose.Pdf.Annotations.Annotation, ByVal page As MELVANIA.Documents.Pdf.IPage)
             MyBase.New()
@@ -42,8 +44,6 @@ Namespace Pdf.Annotations
             ' An unset date (the DateTime default) becomes the default DateTimeOffset rather than
             ' Nothing, so Modified is never Nothing right after construction.
             _modified = If(Me.Adapter.Modified = Nothing, New DateTimeOffset(), New DateTimeOffset(Me.Adapter.Modified))
-            Dim c = Adapter.Color.ToRgb()
-            _color = System.Windows.Media.Color.FromArgb(c.A, c.R, c.G, c.B)
         End Sub
 
         ''' <summary>
@@ -136,10 +136,14 @@ Namespace Pdf.Annotations
 
         Public Property Color As System.Windows.Media.Color Implements MELVANIA.Documents.Pdf.Annotations.IAnnotation.Color
             Get
+                If _color Is Nothing Then
+                    Dim c = Adapter.Color.ToRgb()
+                    _color = System.Windows.Media.Color.FromArgb(c.A, c.R, c.G, c.B)
+                End If
                 Return _color
             End Get
             Set
-                If SetProperty(_color, Value) Then
+                If SetProperty(_color, CObj(Value)) Then
                     Adapter.Color = Aspose.Pdf.Color.FromArgb(Value.A, Value.R, Value.G, Value.B)
                 End If
             End Set

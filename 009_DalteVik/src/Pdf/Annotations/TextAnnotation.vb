@@ -39,7 +39,7 @@ Namespace Pdf.Annotations
       End Set
     End Property
 
-    Public Shadows Property State As Documents.Pdf.Annotations.AnnotationState
+    Public Shadows Property State As Documents.Pdf.Annotations.AnnotationState Implements Documents.Pdf.Annotations.ITextAnnotation.State
       Get
         Return Me._state
       End Get

@@ -34,6 +34,12 @@ Namespace Pdf.Forms
             Return True
         End Function
 
+        Protected Overrides Sub ClearItems()
+            For Each field In Document.GetInternalAsposeDocument.Form.Fields.ToList()
+                Document.GetInternalAsposeDocument.Form.Delete(field)
+            Next
+        End Sub
+
     End Class
 
 End Namespace

@@ -23,7 +23,7 @@ Namespace Pdf.Saving
 #Region "PreviousStationeryProperties"
 
     <Obsolete("2022-04-12 jdo: Use Stationery As BS.Documents.IStationery instead!")>
-    Public Overridable Property StationeryFirst As System.IO.Stream Implements IPdfSaveOptions.StationeryFirst
+    Public Overridable Property StationeryFirst As System.IO.Stream
       Get
         Return Stationery?.First?.Stream
       End Get
@@ -35,7 +35,7 @@ Namespace Pdf.Saving
     End Property
 
     <Obsolete("2022-04-12 jdo: Use Stationery As BS.Documents.IStationery instead!")>
-    Public Overridable Property StationeryOther As System.IO.Stream Implements IPdfSaveOptions.StationeryOther
+    Public Overridable Property StationeryOther As System.IO.Stream
       Get
         Return Stationery?.Other?.Stream
       End Get
@@ -45,7 +45,7 @@ Namespace Pdf.Saving
     End Property
 
     <Obsolete("2022-04-12 jdo: Use Stationery As BS.Documents.IStationery instead!")>
-    Public Property IsStationeryInBackground As Boolean Implements IPdfSaveOptions.IsStationeryInBackground
+    Public Property IsStationeryInBackground As Boolean
       Get
         Return Stationery?.IsBackground
       End Get
@@ -77,7 +77,7 @@ Namespace Pdf.Saving
     ''' Unknown is accepted as well. The same list drives format verification and the message of
     ''' SaveFormatNotSupportedException.
     ''' </summary>
-    Public Shared ReadOnly Property SupportedSaveFormats As MELVANIA.Documents.Saving.SaveFormat() = {SaveFormat.Unknown, SaveFormat.Pdf, SaveFormat.PdfaV1b}
+    Public Shared ReadOnly Property SupportedSaveFormats As MELVANIA.Documents.Saving.SaveFormat() = {SaveFormat.Original, SaveFormat.Pdf}
 
     Public Sub New()
       MyBase.New(SaveFormat.Pdf)

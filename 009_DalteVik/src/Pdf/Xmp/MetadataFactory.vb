@@ -10,7 +10,7 @@ Namespace Pdf.Xmp
     Friend Shared Function Create(document As AsposePdf.Document, xmpValuePair As KeyValuePair(Of String, AsposePdf.XmpValue)) As MELVANIA.Documents.Pdf.Xmp.IXmpValue
       Dim xmpValue As MELVANIA.Documents.Pdf.Xmp.IXmpValue = Nothing
       Try
-        Dim _xmpValue = XmpValueFactory.Create(xmpValuePair)
+        Dim _xmpValue As MELVANIA.Documents.Pdf.Xmp.IXmpValue = XmpValueFactory.Create(xmpValuePair)
         If Not _xmpValue?.Name Is Nothing Then
           xmpValue = _xmpValue
         Else

@@ -27,7 +27,7 @@ Namespace Slides.Saving
 			' PdfA1a is the only format given a PDF/A compliance level. Every other value,
 			' including None, yields PDF 1.5.
 			Select Case Me.PdfFormat
-				Case PdfFormat.PdfA1a : Return Aspose.Slides.Export.PdfCompliance.PdfA1b
+				Case PdfFormat.PDF_A_1A : Return Aspose.Slides.Export.PdfCompliance.PdfA1b
 				Case Else : Return Aspose.Slides.Export.PdfCompliance.Pdf15
 			End Select
 		End Function

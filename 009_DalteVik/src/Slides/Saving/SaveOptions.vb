@@ -6,7 +6,7 @@ Namespace Slides.Saving
 	Public Class SaveOptions
 		Inherits DalteVik.SaveOptions
 
-		Public Shared ReadOnly Property SupportedSaveFormats As SaveFormat()
+		Public Shared ReadOnly Property SupportedSaveFormats As SaveFormat() = {SaveFormat.Original, SaveFormat.Pdf, SaveFormat.Html, SaveFormat.Mhtml}
 
 		''' <summary>
 		''' Friend, so only format classes in this assembly derive from it.

@@ -27,11 +27,11 @@ Public Class SaveOptions
 
     Protected Overrides Function ConvertSaveOptions() As Object
 
-        With New SaveOptionsFactory
+        With CType(New SaveOptionsFactory, ISaveOptionsFactory)
 
             ' Conversion goes through the factory by MIME type, so the result depends on the
             ' factory's PDF or HTML options.
-            Return .Create(SaveFormatConverter.ConvertToMimeType(SaveFormat)).ConvertSaveOptions
+            Return .Create(MELVANIA.Documents.Saving.SaveFormatConverter.ConvertToMimeType(SaveFormat)).ConvertSaveOptions
 
         End With
 

@@ -22,7 +22,7 @@ Namespace Words.Saving
 		Public Property Stationery As IStationery Implements IStationeryProvider.Stationery
 
 		<Obsolete("2022-04-12 jdo: Use Stationery As BS.Documents.IStationery instead!")> _
-		Public Overridable Property StationeryFirst() As System.IO.Stream Implements IStationeryProvider.StationeryFirst
+		Public Overridable Property StationeryFirst() As System.IO.Stream
 			Get
 				' Returns Nothing when there is no stationery or no first-page file.
 				Return Stationery?.First?.Stream
@@ -34,7 +34,7 @@ Namespace Words.Saving
 		End Property
 
 		<Obsolete("2022-04-12 jdo: Use Stationery As BS.Documents.IStationery instead!")> _
-		Public Overridable Property StationeryOther() As System.IO.Stream Implements IStationeryProvider.StationeryOther
+		Public Overridable Property StationeryOther() As System.IO.Stream
 			Get
 				Return Stationery?.Other?.Stream
 			End Get
@@ -45,7 +45,7 @@ Namespace Words.Saving
 		End Property
 
 		<Obsolete("2022-04-12 jdo: Use Stationery As BS.Documents.IStationery instead!")> _
-		Public Property IsStationeryInBackground As Boolean Implements IStationeryProvider.IsStationeryInBackground
+		Public Property IsStationeryInBackground As Boolean
 			Get
 				' Throws InvalidOperationException when Stationery is Nothing, because the empty
 				' nullable is read with Value.

@@ -4,6 +4,7 @@ Namespace Words.Saving
     ''' <summary>
     ''' Only PDF/A-1a and PDF/A-1b map one to one; any other value becomes Pdf15.
     ''' </summary>
+    <Runtime.CompilerServices.Extension>
     Friend Function ToAsposePdfCompliance(pdfCompliance As PdfCompliance) As Aspose.Words.Saving.PdfCompliance
       Select Case pdfCompliance
         Case PdfCompliance.PdfA1a
@@ -18,6 +19,7 @@ Namespace Words.Saving
     ''' <summary>
     ''' Same rule in reverse, so other Aspose levels read back as Pdf15 and do not round-trip.
     ''' </summary>
+    <Runtime.CompilerServices.Extension>
     Friend Function ToPdfCompliance(pdfCompliance As Aspose.Words.Saving.PdfCompliance) As PdfCompliance
       Select Case pdfCompliance
         Case Aspose.Words.Saving.PdfCompliance.PdfA1a

@@ -38,7 +38,7 @@ Namespace Words.Saving
 			UpdateFields = True
 		End Sub
 
-		Public Shared ReadOnly Property SupportedSaveFormats As MELVANIA.Documents.Saving.SaveFormat()
+		Public Shared ReadOnly Property SupportedSaveFormats As MELVANIA.Documents.Saving.SaveFormat() = {MELVANIA.Documents.Saving.SaveFormat.Original, MELVANIA.Documents.Saving.SaveFormat.Pdf, MELVANIA.Documents.Saving.SaveFormat.Doc, MELVANIA.Documents.Saving.SaveFormat.Docx, MELVANIA.Documents.Saving.SaveFormat.Html, MELVANIA.Documents.Saving.SaveFormat.Mhtml, MELVANIA.Documents.Saving.SaveFormat.Text, MELVANIA.Documents.Saving.SaveFormat.Odt, MELVANIA.Documents.Saving.SaveFormat.Jpeg, MELVANIA.Documents.Saving.SaveFormat.Rtf}
 
 		Public Property UpdateFields As Boolean
 

@@ -37,7 +37,7 @@ Namespace Words.Saving
 					' Doc and Odt have no dedicated class. The generic wrapper creates the Aspose
 					' options type by reflection.
 					saveOptions = New SaveOptionsGeneric(Of Aspose.Words.Saving.DocSaveOptions)(MELVANIA.Documents.Saving.SaveFormat.Doc)
-				Case MELVANIA.Documents.Saving.SaveFormat.OOXML
+				Case MELVANIA.Documents.Saving.SaveFormat.Docx
 					saveOptions = New DalteVik.Words.Saving.OoxmlSaveOptions()
 				Case MELVANIA.Documents.Saving.SaveFormat.Html, MELVANIA.Documents.Saving.SaveFormat.MHtml
 					' Html and MHtml share one class; the requested format is passed through.
@@ -46,7 +46,7 @@ Namespace Words.Saving
 					saveOptions = New DalteVik.Words.Saving.TextSaveOptions()
 				Case MELVANIA.Documents.Saving.SaveFormat.Odt
 					saveOptions = New SaveOptionsGeneric(Of Aspose.Words.Saving.OdtSaveOptions)(MELVANIA.Documents.Saving.SaveFormat.Odt)
-				Case MELVANIA.Documents.Saving.SaveFormat.Image, MELVANIA.Documents.Saving.SaveFormat.Jpeg
+				Case MELVANIA.Documents.Saving.SaveFormat.Jpeg
 					' Image and Jpeg share one class in the same way.
 					saveOptions = New DalteVik.Words.Saving.ImageSaveOptions(saveFormat)
 				Case MELVANIA.Documents.Saving.SaveFormat.Rtf

@@ -33,7 +33,7 @@ Namespace Pdf.Xmp.PdfA
                 End If
             End Set
         End Property
-        Public Function GetXml(xmlDocument As Xml.XmlDocument) As List(Of Xml.XmlElement) Implements IExtension.GetXml
+        Public Function GetXml(xmlDocument As Xml.XmlDocument) As List(Of Xml.XmlElement)
             Return Invoker.InvokeIfNotNothing(Of AsposeObject, List(Of Xml.XmlElement))(Me.AsposeObject, Function(x) x.GetXml(xmlDocument))
         End Function
     End Class

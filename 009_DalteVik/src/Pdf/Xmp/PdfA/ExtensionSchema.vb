@@ -52,11 +52,11 @@ Namespace Pdf.Xmp.PdfA
             For Each extension_ As AsposeObject In extensionSchema.Objects
                 Dim asposeProperty As Aspose.Pdf.XmpPdfAExtensionProperty = TryCast(extension_, Aspose.Pdf.XmpPdfAExtensionProperty)
                 If asposeProperty IsNot Nothing Then
-                    Me.Items.Add(New ExtensionProperty(asposeProperty))
+                    MyBase.InsertItem(Me.Count, New ExtensionProperty(asposeProperty))
                 Else
                     Dim asposeField As Aspose.Pdf.XmpPdfAExtensionField = TryCast(extension_, Aspose.Pdf.XmpPdfAExtensionField)
                     If asposeField IsNot Nothing Then
-                        Me.Items.Add(New ExtensionField(asposeField))
+                        MyBase.InsertItem(Me.Count, New ExtensionField(asposeField))
                     End If
                 End If
             Next

@@ -29,7 +29,7 @@ Namespace Pdf.Xmp.PdfA
 
     Friend Sub New(document As Aspose.Pdf.Document)
       Me.Document = document
-      For Each item In document.Metadata.ExtensionFields
+      For Each item As KeyValuePair(Of String, Aspose.Pdf.XmpPdfAExtensionSchema) In document.Metadata.ExtensionFields
         MyBase.Add(item.Key, New ExtensionSchema(item.Value))
       Next
     End Sub

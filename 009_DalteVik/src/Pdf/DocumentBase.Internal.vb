@@ -1,0 +1,24 @@
+Namespace Pdf
+	Partial Public Class DocumentBase
+
+		''' <summary>
+		''' True when the toolkit document was made elsewhere and only wrapped here: Close then
+		''' leaves it to its owner.
+		''' </summary>
+		Friend Property IsInternalDocument As Boolean
+
+	End Class
+End Namespace
+
+Namespace Pdf
+	Partial Public Class DocumentBase
+
+		''' <summary>The document-level scripts of the toolkit document.</summary>
+		Friend ReadOnly Property JavaScript As Aspose.Pdf.JavaScriptCollection
+			Get
+				Return Document?.JavaScript
+			End Get
+		End Property
+
+	End Class
+End Namespace
