@@ -39,4 +39,9 @@ Public Class StreamWriter
         MyBase.New(stream, encoding, 1024, True)
     End Sub
 
+    Public Overloads Function WriteAsync(value As String, cancellationToken As Global.System.Threading.CancellationToken) As Task
+        cancellationToken.ThrowIfCancellationRequested()
+        Return MyBase.WriteAsync(value)
+    End Function
+
 End Class

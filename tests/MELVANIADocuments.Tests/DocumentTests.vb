@@ -58,4 +58,12 @@ Public Class DocumentTests
         Dim ex = Assert.Throws(Of MimeTypeNotSupportedException)(Function() mappings.CreateDocument("image/png"))
         Assert.Equal("image/png", ex.MimeType)
     End Sub
+
+    <Fact>
+    Public Sub MappingFromCreator_IsFoundByTheMimeTypesOfItsDocumentType()
+        Dim mappings As IDocumentMapping() = {New DocumentMapping(Of Plain.PlainDocument)(Function() New Plain.PlainDocument())}
+
+        Assert.IsType(Of Plain.PlainDocument)(mappings.CreateDocument("text/plain"))
+        Assert.False(mappings.IsSupported("application/pdf"))
+    End Sub
 End Class

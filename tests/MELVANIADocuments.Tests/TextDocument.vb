@@ -38,3 +38,12 @@ End Class
 Public Class OtherDocument
     Inherits TextDocument
 End Class
+
+Namespace Plain
+    ''' <summary>
+    ''' A document whose namespace names the generic type Plain, as DalteVik's documents name theirs.
+    ''' </summary>
+    Public Class PlainDocument
+        Inherits TextDocument
+    End Class
+End Namespace

@@ -15,10 +15,18 @@ Partial Public Class DocumentMapping(Of TDocument As {New, IDocument})
     End Sub
 
     ''' <summary>
-    ''' A mapping that names no MIME types of its own: it is found by document type only.
+    ''' A mapping that names no MIME types of its own takes those of the generic type that the
+    ''' last part of TDocument's namespace names (DalteVik.Pdf, .Words, .Mails, .Text, ...).
     ''' </summary>
     Public Sub New(documentCreator As DocumentCreator)
-        MyBase.New(Enumerable.Empty(Of String)(), documentCreator)
+        MyBase.New(GetMimeTypesOfDocumentType(), documentCreator)
     End Sub
+
+    Private Shared Function GetMimeTypesOfDocumentType() As IEnumerable(Of String)
+        Dim genericType As Mapping.FileTypes.GenericType
+        Dim name As String = If(GetType(TDocument).Namespace, String.Empty).Split("."c).Last()
+        If Not Char.IsLetter(name.FirstOrDefault()) OrElse Not [Enum].TryParse(name, genericType) Then Return Enumerable.Empty(Of String)()
+        Return Mapping.FileTypes.Types.GetMimeTypes(genericType).ToArray()
+    End Function
 
 End Class

@@ -68,6 +68,12 @@ Namespace Saving
             Me._ExpectedSaveFormats = If(expectedSaveFormats, New SaveFormat() {})
         End Sub
 
+        Public Sub New(mimeType As String, innerException As Exception, ParamArray expectedSaveFormats As SaveFormat())
+            MyBase.New(CreateMessage(mimeType, expectedSaveFormats), innerException)
+            Me.MimeType = mimeType
+            Me._ExpectedSaveFormats = If(expectedSaveFormats, New SaveFormat() {})
+        End Sub
+
         Public Sub New(saveOptions As ISaveOptions)
             Me.New(saveOptions.SaveFormat)
         End Sub
