@@ -48,6 +48,10 @@ Public Class ClientLogin
             connector.Dispose()
             Throw
         End Try
+        ' The client state of Int01Clt (FileActions and the settings) works on the logged-in firm and identity.
+        Dim identity = connector.Connection.Identity
+        Int01Clt.AlgCls.Identity(identity.Firm) = identity
+        If Int01Clt.AlgCls.allSettings IsNot Nothing Then Int01Clt.AlgCls.allSettings.Firm = identity.Firm
         Return connector
     End Function
 

@@ -1231,6 +1231,8 @@ End Enum
 
 Public Enum enumDialogResult
     YES = 0
+    NO = 1
+    OK = 2
 End Enum
 
 Public Enum enumColumnConstraints

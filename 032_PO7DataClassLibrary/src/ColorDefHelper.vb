@@ -66,7 +66,7 @@ Public Class ColorDefHelper
                 _colorTable = TableBuilder.Convert(t.Tables(csListColorDef), True)
                 _colNames = _colorTable.Columns.Select(Function(mc) mc.Name).ToList
                 ' Only changes to known column names trigger a write back.
-                _colorTable.AddHandler(AddressOf FieldColorDefPropertyChangedHandler, Nothing, Nothing)
+                _colorTable.AddHandler(AddressOf FieldColorDefPropertyChangedHandler)
                 AddHandler _colorTable.Rows.CollectionChanged, AddressOf FieldColorDefRowsChangedHandler
             End If
         End If

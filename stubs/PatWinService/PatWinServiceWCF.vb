@@ -324,17 +324,20 @@ Public Class PatWinServiceWCF
         AddRecordDocument(rr, firm, targetContext, ds, transId)
 
       Case "NewRecord"
+        ' A blank record: the context's tables without rows, the client adds the main row. Only
+        ' where the server fills in values does the main row come with them: a new document gets
+        ' its file name on the server's storage (VERBDATEI), kept with the extension of its original name.
         Dim ds = _store.EmptyRecord(firm, targetContext)
-        Dim row = ds.Tables(Store.MainTableName(targetContext)).NewRow()
-        row("PKEY") = String.Empty
-        ' A new document gets its file name on the server's storage (VERBDATEI), kept with the extension of its original name.
-        If row.Table.Columns.Contains("VERBDATEI") AndAlso row.Table.Columns.Contains("VERZID") Then
+        Dim table = ds.Tables(Store.MainTableName(targetContext))
+        If table.Columns.Contains("VERBDATEI") AndAlso table.Columns.Contains("VERZID") Then
+          Dim row = table.NewRow()
+          row("PKEY") = String.Empty
           Dim originalFileName = CStr(Param(query, "OriginalFileName", ""))
           row("VERBDATEI") = Guid.NewGuid().ToString("N") & Path.GetExtension(originalFileName)
           row("VERZID") = DefaultStorageId(firm)
           If originalFileName <> "" AndAlso row.Table.Columns.Contains("ORIGINALFILENAME") Then row("ORIGINALFILENAME") = originalFileName
+          table.Rows.Add(row)
         End If
-        ds.Tables(Store.MainTableName(targetContext)).Rows.Add(row)
         AddRecordDocument(rr, firm, targetContext, ds, transId)
 
       Case "RequestInsert", "RequestUpdate"
@@ -605,6 +608,26 @@ Public Class PatWinServiceWCF
           response.StreamLength = length
           response.Content = New MemoryStream(buffer)
         End Using
+      Case IO.enumContentStreamAction.getAllVersions
+        If Not File.Exists(fullPath) Then Return New IO.ContentStream(enumReturnCode.ObjectNotFound, "File not found: " & key)
+        ' As the server's file provider: the latest version, and while the document is checked out
+        ' its private working copy (the version series) first, each with its detail.
+        Dim isCheckedOut As Boolean
+        SyncLock _checkedOut
+          isCheckedOut = _checkedOut.ContainsKey(key)
+        End SyncLock
+        Dim versions As New List(Of IO.ContentStream)
+        For Each isVersionSeriesId In If(isCheckedOut, {True, False}, {False})
+          Dim version As New IO.ContentStream(request.SessionId, request.CultureInfo) With {
+            .ObjectId = request.ObjectId, .ObjectTypeId = request.ObjectTypeId, .Name = response.Name, .IsVersionSeriesId = isVersionSeriesId}
+          If detail IsNot Nothing Then version.Detail = detail.Copy(New Dictionary(Of String, Object) From {{"isVersionSeriesId", isVersionSeriesId}})
+          version.StreamLength = New FileInfo(fullPath).Length
+          version.CreationDate = File.GetCreationTime(fullPath)
+          version.LastModificationDate = File.GetLastWriteTime(fullPath)
+          versions.Add(version)
+        Next
+        response.StreamLength = New FileInfo(fullPath).Length
+        response.AllVersions = versions.ToArray()
       Case IO.enumContentStreamAction.deleteDocument
         If Not File.Exists(fullPath) Then Return New IO.ContentStream(enumReturnCode.ObjectNotFound, "File not found: " & key)
         File.Delete(fullPath)

@@ -46,6 +46,8 @@ Public Class FileActionsTests
       Dim ar = fa.BeginCheckOut(detail, Sub(r) done.Set())
       Assert.True(done.Wait(30000))
       Assert.True(fa.EndCheckOut(ar).Success)
+      ' While checked out, the versions are the private working copy and the latest version.
+      Assert.Equal({True, False}, fa.GetAllVersions(detail).AllVersions.Select(Function(v) v.Detail.IsVersionSeriesId))
       Assert.Null(fa.SetContentStream(detail, Content("second")).Failure)
       Assert.Null(fa.CheckIn(detail, True, "v2").Failure)
       Assert.Equal("second", Text(fa.GetContentStream(detail)))

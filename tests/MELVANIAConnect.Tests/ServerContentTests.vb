@@ -51,8 +51,8 @@ Public Class ServerContentTests
             Dim doveHash = connector.File.DoveHash
             Assert.False(doveHash.Exists(New PO6DoVeHash.DoVeHash With {.HashValue = hashValue}))
             ' The hashes of a stored file and of the logo inside it.
-            Create(connector, "P6.DOVEHASH", "PKEY", "H" & hashValue, "HASHVALUE", hashValue, "FILENAMEBASE", "letter", "FILENAMEEXT", ".pdf", "DOVEPKEY", "D7")
-            Create(connector, "P6.DOVEHASH", "PKEY", "I" & hashValue, "PARENTPKEY", "H" & hashValue, "HASHVALUE", "inner" & hashValue, "FILENAMEBASE", "logo", "FILENAMEEXT", ".png", "DOVEPKEY", "D7")
+            Dim logo As New PO6DoVeHash.DoVeHash With {.HashValue = "inner" & hashValue, .FileNameBase = "logo", .FileNameExt = ".png", .DoVeId = "D7"}
+            Assert.True(doveHash.Add(New PO6DoVeHash.DoVeHash With {.HashValue = hashValue, .FileNameBase = "letter", .FileNameExt = ".pdf", .DoVeId = "D7", .Items = New List(Of PO6DoVeHash.DoVeHash) From {logo}}))
 
             Assert.True(doveHash.Exists(New PO6DoVeHash.DoVeHash With {.HashValue = hashValue}))
             ' A hash found inside another file is reported under the file it belongs to.
@@ -81,9 +81,6 @@ Public Class ServerContentTests
 
     <Fact>
     Public Sub UserVariablesAreSavedAndReadAfterTheNextLogin()
-        ' Lib02's UserPasswordInfo.Service.Import fills only a user entry the client holds already
-        ' (UserPasswordInfos(firm)(user)); until it makes the entry, it is made here first.
-        Lib02.Communication.IO.UserPasswordInfo.Service.Singleton.UserPasswordInfo(ServerFixture.Firm, ServerFixture.User).ToString()
         Using connector = _server.Connected()
             Dim variables As New DocumentImportVariables(connector)
             variables.MiningSources = {"P6.AKTE", "P6.ADRS"}

@@ -45,15 +45,14 @@ Public Class DocumentTests
 
   <Fact>
   Public Sub ADocumentIsCreatedUpdatedAndDeleted()
-    Dim sr = _client.NewDocument("P6.K000")
-    Assert.Equal(enumReturnCode.OK, sr.ServerErrorCode)
-    Dim row = sr.FirstDocument.Data.Tables(sr.FirstDocument.MainTablename).Rows(0)
-    row("PKEY") = "crud"
+    ' The server's blank record holds no main row: the client adds it with the key.
+    Dim doc = _client.NewDocument("P6.K000", "crud", Nothing, Nothing)
+    Dim row = doc.Data.Tables(doc.MainTablename).Rows(0)
     row("BEZ") = "Utility model"
     Dim created = _client.CreateDocument("P6.K000", row, Nothing)
     Assert.True(created.ServerErrorCode = enumReturnCode.OK, created.GetErrorMessage())
 
-    sr = _client.GetDocument("P6.K000", "crud")
+    Dim sr = _client.GetDocument("P6.K000", "crud")
     row = sr.FirstDocument.Data.Tables(sr.FirstDocument.MainTablename).Rows(0)
     Assert.Equal("Utility model", row("BEZ"))
     row("BEZ") = "Design"
@@ -68,9 +67,8 @@ Public Class DocumentTests
   Public Sub ARolledBackTransactionLeavesNoRecord()
     Dim transactionId = Guid.NewGuid().ToString("N")
     Assert.True(_client.BeginTransaction(transactionId))
-    Dim sr = _client.NewDocument("P6.K000")
-    Dim row = sr.FirstDocument.Data.Tables(sr.FirstDocument.MainTablename).Rows(0)
-    row("PKEY") = "rolledback"
+    Dim doc = _client.NewDocument("P6.K000", "rolledback", Nothing, Nothing)
+    Dim row = doc.Data.Tables(doc.MainTablename).Rows(0)
     Assert.Equal(enumReturnCode.OK, _client.CreateDocument("P6.K000", row, transactionId).ServerErrorCode)
     Assert.Equal(enumReturnCode.OK, _client.GetDocument("P6.K000", "rolledback", transactionId).ServerErrorCode)
 

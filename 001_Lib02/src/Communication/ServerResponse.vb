@@ -230,11 +230,11 @@ Namespace Communication
             Dim targetIdx As Integer = orderedDocument.OrderValue
             ' Gives an empty array when no TARGETS row has this index.
             Dim targetsRows As DataRow() = targetRowsIndex(targetIdx)
-            ' With single cardinality and more than one set, only DocumentSet(targetIdx) is used,
-            ' so one document is made.
+            ' With single cardinality and other than one set (none or several main rows), only
+            ' DocumentSet(targetIdx) is used, so one document is made.
             Dim numberOfDocumentSets As Integer = rowsHandler.Response.DocCount(targetIdx)
             ' Wenn nur ein DataSet übergeben wurde, darf nur ein Dokument erzeugt werden!
-            Dim correspondingDocuments As DataSet() = If(numberOfDocumentSets > 1 AndAlso Me.MainRowCardinality <> enumCardinality.multi,
+            Dim correspondingDocuments As DataSet() = If(numberOfDocumentSets <> 1 AndAlso Me.MainRowCardinality <> enumCardinality.multi,
             {rowsHandler.Response.DocumentSet(targetIdx)},
             rowsHandler.Response.Documents(targetIdx))
             ' When Documents gives Nothing, no document is created for this row.

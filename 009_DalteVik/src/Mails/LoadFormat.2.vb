@@ -4,6 +4,7 @@ Namespace Mails
 		''' None is 0, the value of an unset field.
 		''' </summary>
 		[None]
+		Unknown = [None]
 		EML
 		EMLX
 		MSG

@@ -50,6 +50,7 @@ Namespace Mails
 		Private _BCC As MailAddressCollection
 		Private _ReplyTo As MailAddressCollection
 		Private _Attachments As AttachmentCollection
+		Private _FileName As String
 
 		''' <summary>The format the mail was loaded from; a new mail is EML.</summary>
 		Public ReadOnly Property LoadFormat As LoadFormat
@@ -108,6 +109,56 @@ Namespace Mails
 		End Function
 
 
+		Public Overrides Sub Load(path As String, loadOptions As MELVANIA.Documents.Loading.ILoadOptions)
+			MyBase.Load(path, loadOptions)
+			_FileName = System.IO.Path.GetFileNameWithoutExtension(path)
+		End Sub
+
+		Public Overrides Async Function LoadAsync(path As String, loadOptions As MELVANIA.Documents.Loading.ILoadOptions, cancellationToken As Global.System.Threading.CancellationToken) As Task
+			Await MyBase.LoadAsync(path, loadOptions, cancellationToken)
+			_FileName = System.IO.Path.GetFileNameWithoutExtension(path)
+		End Function
+
+		Public Overrides Sub Load(stream As System.IO.Stream, loadOptions As MELVANIA.Documents.Loading.ILoadOptions)
+			MyBase.Load(stream, loadOptions)
+			_FileName = Nothing
+		End Sub
+
+		Public Overrides Async Function LoadAsync(stream As System.IO.Stream, loadOptions As MELVANIA.Documents.Loading.ILoadOptions, cancellationToken As Global.System.Threading.CancellationToken) As Task
+			Await MyBase.LoadAsync(stream, loadOptions, cancellationToken)
+			_FileName = Nothing
+		End Function
+
+		''' <summary>
+		''' Prints the header lines and the text body on the default printer, one page after the other.
+		''' </summary>
+		Public Sub Print()
+			Dim lines As New List(Of String) From {
+				$"From: {From?.Address}",
+				$"To: {String.Join("; ", CType([To], IEnumerable(Of MailAddress)).Select(Function(x) x.Address))}",
+				$"Subject: {Subject}",
+				$"Date: {[Date]}",
+				String.Empty}
+			lines.AddRange(If(TextBody, String.Empty).Replace(vbCrLf, vbLf).Split(ChrW(10)))
+			Dim index = 0
+			Using document As New System.Drawing.Printing.PrintDocument()
+				document.DocumentName = If(Subject, String.Empty)
+				AddHandler document.PrintPage,
+					Sub(sender, e)
+						Using font As New System.Drawing.Font(System.Drawing.FontFamily.GenericSansSerif, 10)
+							Dim y As Single = e.MarginBounds.Top
+							While index < lines.Count AndAlso y + font.GetHeight(e.Graphics) <= e.MarginBounds.Bottom
+								e.Graphics.DrawString(lines(index), font, System.Drawing.Brushes.Black, e.MarginBounds.Left, y)
+								y += font.GetHeight(e.Graphics)
+								index += 1
+							End While
+						End Using
+						e.HasMorePages = index < lines.Count
+					End Sub
+				document.Print()
+			End Using
+		End Sub
+
 #Region "Message"
 		Public Property From As MailAddress
 			Get
@@ -140,6 +191,20 @@ Namespace Mails
 		Public ReadOnly Property ReplyTo As MailAddressCollection
 			Get
 				Return _ReplyTo
+			End Get
+		End Property
+
+		''' <summary>The reply-to addresses (the same collection as ReplyTo).</summary>
+		Public ReadOnly Property ReplyToList As MailAddressCollection
+			Get
+				Return _ReplyTo
+			End Get
+		End Property
+
+		''' <summary>The name (without extension) of the file the mail was loaded from; Nothing for a stream or a new mail.</summary>
+		Public ReadOnly Property FileName As String
+			Get
+				Return _FileName
 			End Get
 		End Property
 

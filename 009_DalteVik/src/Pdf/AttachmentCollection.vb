@@ -81,6 +81,10 @@ Namespace Pdf
             MyBase.Add(New FileSpecification([file]))
         End Sub
 
+        Public Sub Add(item As IAttachment)
+            MyBase.Add(item)
+        End Sub
+
 
         Protected Overrides Sub InsertItem(index As Integer, item As IAttachment)
             ' Every IAttachment is turned into a FileSpecification so there is an Aspose

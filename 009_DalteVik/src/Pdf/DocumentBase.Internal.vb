@@ -22,3 +22,16 @@ Namespace Pdf
 
 	End Class
 End Namespace
+
+Namespace Pdf
+	Partial Public Class DocumentBase
+
+		''' <summary>The XMP metadata of the PDF (the same dictionary as DocumentMetadata).</summary>
+		Public ReadOnly Property PdfMetadata As MELVANIA.Documents.Pdf.IDocumentMetadata
+			Get
+				Return _PdfMetadata
+			End Get
+		End Property
+
+	End Class
+End Namespace

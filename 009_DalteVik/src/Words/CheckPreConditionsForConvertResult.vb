@@ -6,6 +6,8 @@ Namespace Words
 		''' Powers of two so flags combine, for example Passed Or Hyphenation = 3.
 		''' </summary>
 		Passed = 1 << 0
+		OK = Passed
+		Success = Passed
 		Hyphenation = 1 << 1
 		LineNumbers = 1 << 2
 		TrackingChanges = 1 << 3

@@ -58,6 +58,45 @@ Namespace Words
 			End Get
 		End Property
 
+#Region "CheckPreConditionsForConvert"
+		''' <summary>
+		''' Passed, together with what the rendering to PDF may not keep: automatic hyphenation,
+		''' line numbers, tracked changes. None when the document cannot be read.
+		''' </summary>
+		Public Shared Function CheckPreConditionsForConvert(path As String) As CheckPreConditionsForConvertResult
+			Return CheckPreConditionsForConvert(Function() New Document(path))
+		End Function
+
+		Public Shared Function CheckPreConditionsForConvert(stream As System.IO.Stream) As CheckPreConditionsForConvertResult
+			Return CheckPreConditionsForConvert(Function() New Document(stream))
+		End Function
+
+		''' <summary>One result per distinct path.</summary>
+		Public Shared Function CheckPreConditionsForConvert(paths As List(Of String)) As Dictionary(Of String, CheckPreConditionsForConvertResult)
+			Dim result As New Dictionary(Of String, CheckPreConditionsForConvertResult)
+			For Each path In paths.Distinct()
+				result(path) = CheckPreConditionsForConvert(path)
+			Next
+			Return result
+		End Function
+
+		Private Shared Function CheckPreConditionsForConvert(load As Func(Of Document)) As CheckPreConditionsForConvertResult
+			Try
+				Using document = load()
+					Dim aspose = document.Document
+					Dim result = CheckPreConditionsForConvertResult.Passed
+					If aspose.HyphenationOptions.AutoHyphenation Then result = result Or CheckPreConditionsForConvertResult.Hyphenation
+					If aspose.Sections.Any(Function(x) x.PageSetup.LineNumberCountBy > 0) Then result = result Or CheckPreConditionsForConvertResult.LineNumbers
+					If aspose.TrackRevisions OrElse aspose.HasRevisions Then result = result Or CheckPreConditionsForConvertResult.TrackingChanges
+					Return result
+				End Using
+			Catch ex As Exception
+				Logger.Log(ex)
+				Return CheckPreConditionsForConvertResult.None
+			End Try
+		End Function
+#End Region
+
 		Protected Overrides Function CreateDocumentLoader() As MELVANIA.Documents.Loading.IDocumentLoader(Of Aspose.Words.Loading.LoadOptions, Aspose.Words.Document)
 			Return New WordsDocumentLoader()
 		End Function

@@ -33,13 +33,13 @@ Namespace All2Pdf
         ''' </summary>
         Private Shared Function CheckPreConditionsForAspose(path As String) As AsposeCheckPreConditionsResult
             If Not [String].IsNullOrWhiteSpace(path) AndAlso System.IO.File.Exists(path) AndAlso Global.MELVANIA.Documents.Convert.Supported.Word.Contains(System.IO.Path.GetExtension(path).ToLowerInvariant()) Then
-                Return Document.CheckPreConditionsForConvert(path)
+                Return DalteVik.Words.Document.CheckPreConditionsForConvert(path)
             End If
             Return Nothing
         End Function
 
         Private Shared Function CheckPreConditionsForAspose(stream As System.IO.Stream) As AsposeCheckPreConditionsResult
-            Return Document.CheckPreConditionsForConvert(stream)
+            Return DalteVik.Words.Document.CheckPreConditionsForConvert(stream)
         End Function
 
         Private Shared Function ShowConvertProbablyFailsDialog(preConditionResults As IEnumerable(Of AsposeCheckPreConditionsResult)) As Converter

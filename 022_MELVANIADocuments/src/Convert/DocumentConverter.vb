@@ -44,8 +44,8 @@ Public Class DocumentConverter
     Public Function Convert(ByVal file As IFile, ByVal destination As String) As Boolean
         Try
             ' FileMode.Create truncates an existing file. The save format comes from the
-            ' destination extension.
-            Using destinationStream As New System.IO.FileStream(destination, System.IO.FileMode.Create, System.IO.FileAccess.Write)
+            ' destination extension. Read access too: a PDF is read back after saving (post-save).
+            Using destinationStream As New System.IO.FileStream(destination, System.IO.FileMode.Create, System.IO.FileAccess.ReadWrite)
                 Convert(file, Saving.SaveFormatConverter.ConvertFromPath(destination), destinationStream)
             End Using
         Catch ex As Exception

@@ -85,6 +85,11 @@ Namespace Common
     Public Enum enumRowFilterVersion
       original = 0
       optimized = 1
+      ' The names PO7DataClassLibrary's views set their RowFilter under; a filter set under any
+      ' version reads back under original.
+      Version_1 = 2
+      Extended = 3
+      Current = 4
     End Enum
 
     ''' <summary>

@@ -2258,6 +2258,17 @@ Namespace Data
             Return CType(GetSafeChildTableProperties(childTableName), TTable)
         End Function
 
+        ''' <summary>
+        ''' The child table of type TTable (the first of the container's tables of that type), as
+        ''' the overload taking its name gives it; Nothing when there is none.
+        ''' </summary>
+        Protected Function GetSafeChildTableProperties(Of TTable As ModelTable)() As TTable
+            For Each table As ModelTable In _container.Tables.Values
+                If TypeOf table Is TTable Then Return GetSafeChildTableProperties(Of TTable)(table.Name)
+            Next
+            Return Nothing
+        End Function
+
         Private Function GetSafeChildTablePropertiesHelper(
                                                           fallback As PeerToPeerDictionary(Of String, ModelTable).PeerToPeerMappedList,
                                                           ByRef tablesCount As Integer) _

@@ -30,6 +30,29 @@ Namespace Data
     End Property
 
     ''' <summary>
+    ''' Stores value in column for a column whose type is known only at run time (through the
+    ''' untyped Item).
+    ''' </summary>
+    Public Sub [Set](column As ModelColumn, value As Object)
+        Me(column) = value
+    End Sub
+
+    ''' <summary>
+    ''' Runs initializer on the new row (Nothing: no initialisation), adds the row to table and
+    ''' returns it.
+    ''' </summary>
+    Protected Function AddChildRow(Of TRow As ModelRowBase)(table As ModelRowContainer, row As TRow, initializer As Action(Of TRow)) As TRow
+        If initializer IsNot Nothing Then initializer(row)
+        table.AddRow(row)
+        Return row
+    End Function
+
+    ''' <summary>
+    ''' While True, the row raises no PropertyChanged.
+    ''' </summary>
+    Protected _SuppressEvents As Boolean
+
+    ''' <summary>
     ''' Told when a row is disposed or its row state changes.
     ''' </summary>
     Public Interface IObserver

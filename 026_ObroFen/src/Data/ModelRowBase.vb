@@ -170,6 +170,7 @@ Partial Public MustInherit Class ModelRowBase
             _container.[RemoveHandler](value, Me, Nothing)
         End RemoveHandler
         RaiseEvent(ByVal sender As Object, ByVal e As System.ComponentModel.PropertyChangedEventArgs)
+            If _SuppressEvents Then Return
             ' Data change args go to the column-aware overload so the parent-key handling runs;
             ' plain args go straight out.
             If TypeOf e Is ObroFen.Data.ComponentModel.PropertyChangedEventArgs Then
@@ -181,7 +182,7 @@ Partial Public MustInherit Class ModelRowBase
     End Event
 
 
-    Protected Overloads Sub OnPropertyChanged(Of TValue)(ByVal propertyName As String, ByVal oldValue As TValue, ByVal newValue As TValue)
+    Protected Overloads Sub OnPropertyChanged(Of TValue)(ByVal propertyName As String, Optional ByVal oldValue As TValue = Nothing, Optional ByVal newValue As TValue = Nothing)
         OnPropertyChanged(Me, New ObroFen.ComponentModel.PropertyChangedEventArgs(Of TValue)(propertyName, oldValue, newValue))
     End Sub
 

@@ -13,6 +13,13 @@ Namespace Data
     Public MustOverride ReadOnly Property RowType As Type
     Public MustOverride ReadOnly Property TableConstraints As PatConstants.enumConstraints
 
+    ''' <summary>
+    ''' The tables of the container's data environment, by name.
+    ''' </summary>
+    Protected Function GetModelTables() As ObroFen.Collections.Generic.PeerToPeerDictionary(Of String, ModelTable).PeerToPeerMappedList
+        Return _tables
+    End Function
+
     End Class
 
     Partial Public MustInherit Class ModelRowContainerBase

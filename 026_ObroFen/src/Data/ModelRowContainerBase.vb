@@ -1107,7 +1107,7 @@ Namespace Data
 
 #Region " IsDisposed "
 
-            Friend _isDisposed As Boolean = False
+            Protected Friend _isDisposed As Boolean = False
             Friend _isDisposing As Boolean = False
 
             Public ReadOnly Property IsDisposed() As Boolean Implements ObroFen.Interfaces.IDisposable.IsDisposed

@@ -33,7 +33,7 @@ Partial Public MustInherit Class ModelRowBase
     ''' Nothing, one observer or an Object() of them; an observer added weakly is kept behind a
     ''' System.WeakReference (see GetObserver).
     ''' </summary>
-    Friend _observers As Object
+    Protected Friend _observers As Object
 
     ''' <summary>
     ''' The value of the column at index in this row (as the default property Item(index)).
@@ -130,7 +130,7 @@ Partial Public Class ModelRowView
     ''' <summary>
     ''' A refresh action that still runs in the second pass of ExecutePendingRefreshActions.
     ''' </summary>
-    Private Delegate Sub OnSecondChanceCall()
+    Protected Friend Delegate Sub OnSecondChanceCall()
 End Class
 
 End Namespace

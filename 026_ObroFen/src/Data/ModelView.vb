@@ -1281,7 +1281,7 @@ Namespace Data
       Return True
     End Function
 
-    Protected Function ToDataTable(columnMap As Dictionary(Of String, String)) As DataTable
+    Protected Overloads Function ToDataTable(columnMap As Dictionary(Of String, String)) As DataTable
       ' während copyOperation werden alle defaultwerte, alle constraints gelöscht.
       '   auch fieldType wird überschrieben.
       Dim mt As ModelTable = BasedOn()
@@ -1407,7 +1407,7 @@ Namespace Data
       Return newTable
     End Function
 
-    Protected Function ToDataTable(ds As DataSet, mv As ModelView, columnMap As Dictionary(Of String, String)) As DataTable
+    Protected Overloads Function ToDataTable(ds As DataSet, mv As ModelView, columnMap As Dictionary(Of String, String)) As DataTable
       Dim targetTable As DataTable = mv.ToDataTable(columnMap)
       ds.Tables.Add(targetTable)
       ' Nested relations recurse into a child table built from a detail view without a parent row,

@@ -251,7 +251,7 @@ Public Class ListHelper
     ''' </summary>
     Public ReadOnly Property DescColumn As ModelColumn
       Get
-        For Each column In MyBase.Columns
+        For Each column As ModelColumn In MyBase.Columns
           If column.ExtendedProperties.ContainsKey("ColFunction") AndAlso
              (column.ExtendedProperties("ColFunction") = "DESC") Then
             Return column
@@ -556,7 +556,7 @@ Public Class ListHelper
     ''' </summary>
     Public ReadOnly Property ValueList As IEnumerable Implements IModelColumn.ValueList
       Get
-        If _valueList Is Nothing Then _valueList = GetValueList(Me)
+        If _valueList Is Nothing Then _valueList = ListHelper.GetValueList(Me)
         Return _valueList
       End Get
     End Property
@@ -1282,7 +1282,7 @@ Public Class ListHelper
     Public Overrides Sub LoadDataRow(ByVal source As DataRow, Optional ByVal keyColumnName As String = Nothing)
       If source IsNot Nothing Then
         If keyColumnName IsNot Nothing Then
-          Dim columns As New ObroFen.Collections.Generic.PeerToPeerDictionary(Of String, ModelColumn).PeerToPeerDictionary(StringComparer.OrdinalIgnoreCase)
+          Dim columns As New ObroFen.Collections.Generic.PeerToPeerDictionary(Of String, ModelColumn)(StringComparer.OrdinalIgnoreCase)
           For Each col As ModelColumn In MyBase.Container.Columns
             columns.Add(CommonFunctions.GetColumnFunction(col.GetEffectiveColumn(Me), keyColumnName), col)
           Next

@@ -55,7 +55,7 @@ Public Class ModelDocumentTypeProvider
         Return If(forServer, GetType(BaseTypes.Runtime.ListDocument), GetType(ListDocument))
       Case Else
         Dim documentAttributeType As Type = If(forServer, GetType(ObroFen.ComponentModel.Server.ModelDocumentAttribute), GetType(ObroFen.ComponentModel.ModelDocumentAttribute))
-        For Each inputType In System.Reflection.Assembly.GetExecutingAssembly.GetTypes
+        For Each inputType In LoadableTypes()
           If GetType(ObroFen.Data.Specialized.ModelDocument).IsAssignableFrom(inputType) Then
             ' Passing False means an attribute declared only on a base class does not match.
             Dim attributes() As Object = inputType.GetCustomAttributes(documentAttributeType, False)
@@ -69,6 +69,18 @@ Public Class ModelDocumentTypeProvider
         Next
         Return Nothing
     End Select
+  End Function
+
+  ''' <summary>
+  ''' The assembly's types that load; where some cannot (a field of a WPF type where there is no
+  ''' WPF, as on Mono), the others.
+  ''' </summary>
+  Private Shared Function LoadableTypes() As IEnumerable(Of Type)
+    Try
+      Return System.Reflection.Assembly.GetExecutingAssembly.GetTypes
+    Catch ex As System.Reflection.ReflectionTypeLoadException
+      Return ex.Types.Where(Function(t) t IsNot Nothing)
+    End Try
   End Function
 #End Region
 

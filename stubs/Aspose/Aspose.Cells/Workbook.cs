@@ -93,7 +93,7 @@ namespace Aspose.Cells
                     Worksheet worksheet = Worksheets.Add(sheet.Name);
                     worksheet.IsVisible = sheet.Visibility == XLWorksheetVisibility.Visible;
                     foreach (IXLCell cell in sheet.CellsUsed())
-                        worksheet.Cells[cell.Address.RowNumber - 1, cell.Address.ColumnNumber - 1].Value = ToObject(cell.Value);
+                        worksheet.Cells[cell.Address.RowNumber - 1, cell.Address.ColumnNumber - 1].Value = ToObject(cell);
                     foreach (ClosedXML.Excel.Drawings.IXLPicture picture in sheet.Pictures)
                     {
                         using (MemoryStream data = new MemoryStream())
@@ -108,17 +108,16 @@ namespace Aspose.Cells
             }
         }
 
-        private static object ToObject(XLCellValue value)
+        private static object ToObject(IXLCell cell)
         {
-            switch (value.Type)
+            if (cell.IsEmpty()) return null;
+            switch (cell.DataType)
             {
-                case XLDataType.Number: return value.GetNumber();
-                case XLDataType.Boolean: return value.GetBoolean();
-                case XLDataType.DateTime: return value.GetDateTime();
-                case XLDataType.TimeSpan: return value.GetTimeSpan();
-                case XLDataType.Text: return value.GetText();
-                case XLDataType.Blank: return null;
-                default: return value.ToString();
+                case XLDataType.Number: return cell.GetDouble();
+                case XLDataType.Boolean: return cell.GetBoolean();
+                case XLDataType.DateTime: return cell.GetDateTime();
+                case XLDataType.TimeSpan: return cell.GetTimeSpan();
+                default: return cell.GetString();
             }
         }
 
@@ -189,11 +188,11 @@ namespace Aspose.Cells
             }
         }
 
-        private static XLCellValue ToCellValue(object value)
+        private static object ToCellValue(object value)
         {
             switch (value)
             {
-                case null: return Blank.Value;
+                case null: return string.Empty;
                 case bool b: return b;
                 case DateTime d: return d;
                 case TimeSpan t: return t;

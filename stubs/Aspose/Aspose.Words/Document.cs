@@ -334,6 +334,14 @@ namespace Aspose.Words
 
         public VariableCollection Variables { get; private set; } = new VariableCollection();
 
+        public HyphenationOptions HyphenationOptions { get; } = new HyphenationOptions();
+
+        /// <summary>Whether changes are tracked (DOCX settings w:trackRevisions).</summary>
+        public bool TrackRevisions { get; set; }
+
+        /// <summary>Whether the read document holds tracked insertions or deletions.</summary>
+        public bool HasRevisions { get; internal set; }
+
         public Document Clone()
         {
             Document copy = new Document();
@@ -392,6 +400,12 @@ namespace Aspose.Words
                     break;
             }
         }
+    }
+
+    public class HyphenationOptions
+    {
+        /// <summary>Whether the text is hyphenated automatically (DOCX settings w:autoHyphenation).</summary>
+        public bool AutoHyphenation { get; set; }
     }
 
     public class SectionCollection : IEnumerable<Section>

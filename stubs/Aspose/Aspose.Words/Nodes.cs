@@ -177,6 +177,8 @@ namespace Aspose.Words
 
         public Body Body => Children.OfType<Body>().FirstOrDefault();
 
+        public PageSetup PageSetup { get; } = new PageSetup();
+
         /// <summary>Moves the content of the other section's body to the start of this one.</summary>
         public void PrependContent(Section sourceSection)
         {
@@ -191,6 +193,12 @@ namespace Aspose.Words
         }
 
         internal override Node CloneTo(DocumentBase document, bool deep) => CloneChildrenTo(new Section(document), deep);
+    }
+
+    public class PageSetup
+    {
+        /// <summary>Every how many lines a line number is shown; 0 when lines are not numbered (DOCX w:lnNumType).</summary>
+        public int LineNumberCountBy { get; set; }
     }
 
     public class Body : CompositeNode

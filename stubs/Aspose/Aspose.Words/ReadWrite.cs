@@ -64,6 +64,14 @@ namespace Aspose.Words
                     ReadBlock(document, body, element);
                 if (!body.HasChildNodes) body.AppendChild(new Paragraph(document));
 
+                W.Settings settings = word.MainDocumentPart.DocumentSettingsPart?.Settings;
+                document.HyphenationOptions.AutoHyphenation = IsOn(settings?.GetFirstChild<W.AutoHyphenation>());
+                document.TrackRevisions = IsOn(settings?.GetFirstChild<W.TrackRevisions>());
+                W.Body wordBody = word.MainDocumentPart.Document.Body;
+                document.HasRevisions = wordBody.Descendants<W.InsertedRun>().Any() || wordBody.Descendants<W.DeletedRun>().Any();
+                W.LineNumberType lineNumbers = wordBody.Descendants<W.SectionProperties>().Select(p => p.GetFirstChild<W.LineNumberType>()).FirstOrDefault(l => l != null);
+                if (lineNumbers != null) document.FirstSection.PageSetup.LineNumberCountBy = lineNumbers.CountBy?.Value ?? 1;
+
                 W.DocumentVariables variables = word.MainDocumentPart.DocumentSettingsPart?.Settings?.GetFirstChild<W.DocumentVariables>();
                 if (variables != null)
                     foreach (W.DocumentVariable variable in variables.Elements<W.DocumentVariable>())
@@ -91,6 +99,8 @@ namespace Aspose.Words
                     }
             }
         }
+
+        private static bool IsOn(W.OnOffType value) => value != null && (value.Val == null || value.Val.Value);
 
         private static void ReadBlock(Document document, CompositeNode parent, OpenXmlElement element)
         {

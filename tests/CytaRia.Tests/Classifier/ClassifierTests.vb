@@ -13,6 +13,15 @@ Public Class ClassifierTests
         New String() {"Patent", "Prüfungsbescheid zur Patentanmeldung: der Anspruch zur Erfindung ist neu, das Gewinde der Schraube erfinderisch."}
     }
 
+    Shared Sub New()
+        ' MELVANIA.Documents' DocumentMapping(Of TDocument)(creator) names no MIME types yet, so DalteVik's
+        ' default mappings answer none; until it does, the text mapping the classifier reads through is named here.
+        If Not DalteVik.Document.IsSupported("text/plain") Then
+            DalteVik.Document.DocumentMappings = DalteVik.Document.DocumentMappings.Concat(
+                New MELVANIA.Documents.IDocumentMapping() {New MELVANIA.Documents.DocumentMapping(Of DalteVik.Text.Document)("text/plain")}).ToList()
+        End If
+    End Sub
+
     Private Shared Function TextStream(text As String) As Stream
         Return New MemoryStream(Encoding.UTF8.GetBytes(text))
     End Function

@@ -1110,7 +1110,7 @@ Public Class UserPasswordInfo
               formatter.Binder = New ImportTypeBinder()
               Dim upiImported As UserPasswordInfo = DirectCast(formatter.Deserialize(ms), UserPasswordInfo)
               If Not upiImported Is Nothing Then
-                Dim upiCurrent As UserPasswordInfo = UserPasswordInfos(upiImported.Firm)(upiImported.UserName)
+                Dim upiCurrent As UserPasswordInfo = UserPasswordInfo(upiImported.Firm, upiImported.UserName)
                 upiCurrent._isAdmin = upiImported._isAdmin
                 upiCurrent._credentials.Clear()
                 For Each llc As LoginCredentials In upiImported.GetLoginCredentials

@@ -10,7 +10,6 @@ Imports System.Security.Cryptography
 Imports Accord
 Imports MELVANIA.Documents.Core
 Imports MELVANIA.Core
-Imports Lib04.Common
 Imports RabbitMQClient
 
 Namespace P6.DOCL

@@ -18,7 +18,7 @@ Namespace Utils.FileType
                     Get
                         Dim itemName = Name
                         If _rank = -1 Then
-                            _rank = If(itemName Is Nothing, 0, itemName.Count(Function(ch) ch = System.IO.Path.AltDirectorySeparatorChar))
+                            _rank = If(itemName Is Nothing, 0, itemName.Count(Function(ch) ch = "/"c))
                         End If
                         Return _rank
                     End Get

@@ -121,17 +121,17 @@ Namespace Utils.FileType
                 Dim folders = New List(Of MELVANIA.Documents.Utils.FileType.ZIP.ZipFile.ZipFolder)()
                 ' This keeps each file's directory part without the trailing slash, so "a/b/c.txt"
                 ' gives "a/b". ZIP names use '/', which is AltDirectorySeparatorChar on Windows.
-                Dim lst = From itm In zipFiles Where itm.Name.Contains(System.IO.Path.AltDirectorySeparatorChar) Select itm.Name.Substring(0, itm.Name.LastIndexOf(System.IO.Path.AltDirectorySeparatorChar))
+                Dim lst = From itm In zipFiles Where itm.Name.Contains("/"c) Select itm.Name.Substring(0, itm.Name.LastIndexOf("/"c))
                 Dim lst2 = lst.Distinct().ToList()
 
                 For Each itm In lst2
-                    Dim parts = itm.Split({System.IO.Path.AltDirectorySeparatorChar}).ToList()
+                    Dim parts = itm.Split({"/"c}).ToList()
                     Dim name As New System.Text.StringBuilder()
 
                     ' Each ancestor prefix is added once, with a trailing slash. For example,
                     ' "a/b" adds "a/" and "a/b/", whose slash counts are 1 and 2.
                     For i = 0 To parts.Count - 1
-                        name.Append(parts(i) & System.IO.Path.AltDirectorySeparatorChar)
+                        name.Append(parts(i) & "/"c)
                         If Not folders.Exists(Function(itm1) itm1.Name = name.ToString()) Then
                             folders.Add(New ZipFolder() With {._name = name.ToString()})
                         End If
@@ -172,7 +172,7 @@ Namespace Utils.FileType
 
                 For Each itm In lst
                     Dim name As String = itm.Name.Substring(len)
-                    Dim parts = name.Count(Function(ch) ch = System.IO.Path.AltDirectorySeparatorChar)
+                    Dim parts = name.Count(Function(ch) ch = "/"c)
 
                     If parts = 0 Then
                         result.Add(itm)
@@ -262,7 +262,7 @@ Namespace Utils.FileType
                         ' gives 2 and the root gives 0. _name must be final before that first
                         ' read, or the cached rank goes stale.
                         If _rank = -1 Then
-                            _rank = _name.Count(Function(ch) ch = System.IO.Path.AltDirectorySeparatorChar)
+                            _rank = _name.Count(Function(ch) ch = "/"c)
                         End If
 
                         Return _name

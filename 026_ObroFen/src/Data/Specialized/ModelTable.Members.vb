@@ -24,6 +24,49 @@ Namespace Data.Specialized
             End Get
         End Property
 
+        ''' <summary>
+        ''' The rowIndex-th (zero-based) row whose REFPKEY is refpkey, found through the REFPKEY
+        ''' index. With ensureRow, rows are added up to that position (PKEY a new 32-digit Guid,
+        ''' REFPKEY refpkey, IDX the position where the table has one) and the last one returned;
+        ''' without, Nothing when there are fewer rows.
+        ''' </summary>
+        Public Function I_REFPKEY(ByVal refpkey As String, ByVal rowIndex As Integer, ByVal ensureRow As Boolean) As ModelRow
+            Dim rows = IndexContainer.GetIndex(Columns.Column("REFPKEY")).Rows(refpkey)
+            Dim count As Integer = rows.Count
+            If count > rowIndex Then Return DirectCast(rows(rowIndex), ModelRow)
+            If Not ensureRow Then Return Nothing
+            Dim idxColumn As ModelColumn = Columns.Column("IDX")
+            Dim result As ModelRow = Nothing
+            For position As Integer = count To rowIndex
+                result = DirectCast(NewRow(), ModelRow)
+                result.PKEY = Guid.NewGuid().ToString("N")
+                result.REFPKEY = refpkey
+                If idxColumn IsNot Nothing Then result(idxColumn) = position
+                AddRow(result)
+            Next
+            Return result
+        End Function
+
+        ''' <summary>
+        ''' The single row whose REFPKEY is refpkey, added when there is none yet.
+        ''' </summary>
+        Public Function I_REFPKEY(ByVal refpkey As String) As ModelRow
+            Return I_REFPKEY(refpkey, 0, True)
+        End Function
+
+        ''' <summary>
+        ''' The rows whose REFPKEY is refpkey, in index order, as an array of the table's RowType
+        ''' (so that it serves as an IEnumerable of the typed row).
+        ''' </summary>
+        Public Function I_REFPKEY_List(ByVal refpkey As String) As IEnumerable(Of ModelRowBase)
+            Dim rows = IndexContainer.GetIndex(Columns.Column("REFPKEY")).Rows(refpkey)
+            Dim result As Array = Array.CreateInstance(RowType, rows.Count)
+            For position As Integer = 0 To rows.Count - 1
+                result.SetValue(rows(position), position)
+            Next
+            Return DirectCast(result, IEnumerable(Of ModelRowBase))
+        End Function
+
     End Class
 
 End Namespace

@@ -252,7 +252,7 @@ Namespace BaseTypes.Runtime
                     Return
             End Select
         End Sub
-        Public ReadOnly Property FNCOView As FNCOView
+        Public ReadOnly Property FNCOView As PO7DataClassLibrary.BaseTypes.GS.FNCO.FNCOView
             Get
                 If _fncoTable Is Nothing Then Return Nothing
 
@@ -331,7 +331,7 @@ Namespace BaseTypes.Runtime
                 ' enumeration order.
                 If _listDefs.Count = 0 Then Return Nothing
 
-                Dim ld As LISTDocument = _listDefs.First.Value
+                Dim ld As PO7DataClassLibrary.PS.LIST.LISTDocument = _listDefs.First.Value
                 If ld Is Nothing Then Return Nothing
                 ' Blocks until that document reports loaded, with no time limit.
                 Do While Not ld.IsLoaded : Loop

@@ -433,7 +433,7 @@ Namespace BaseTypes.Runtime
         Public Shared Sub AddServerParam(ByRef md As ObroFen.Data.Specialized.ModelDocument, ByVal paramName As String, ByVal paramType As Type, ByVal paramValue As Object)
 
             Dim pt As ParamsView.ParamsTable
-            If Not md.Tables.Contains("Params") Then
+            If Not md.Tables.ContainsKey("Params") Then
                 pt = New ParamsView.ParamsTable(md)
                 md.Tables.Add(pt)
             Else

@@ -73,7 +73,7 @@ Partial Public Class LISTINGView
     ''' Late bound, so DataTable and JSON Table are read through the same member names:
     ''' ExtendedProperties, Columns and ChildRelations.
     ''' </summary>
-    Private Sub InitClass(
+    Private Overloads Sub InitClass(
       dtTemplate As Object,
       isMainTable As Boolean
     )

@@ -82,4 +82,13 @@ Namespace BaseTypes.Runtime
             End Sub
         End Class
     End Class
+    Partial Class LISTINGView
+        ' The typed row view that NewRow and RowType name; the generated code declares none for this view.
+        Partial Public Class LISTINGRowView
+            Inherits ObroFen.Data.ModelRowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
 End Namespace

@@ -218,13 +218,16 @@ Namespace GS.FNCO
 			''' Only replacing the whole list raises a notification. Adding to or removing from it
 			''' in place does not.
 			''' </summary>
-			Private _images As New List(Of System.Windows.Media.ImageSource)
+			' Held as Object and made on first use, so that the row view's type loads and its rows are
+			' made where there is no WPF (Mono).
+			Private _images As Object
 			Public Property Images As List(Of System.Windows.Media.ImageSource)
 				Get
-					Return _images
+					If _images Is Nothing Then _images = New List(Of System.Windows.Media.ImageSource)
+					Return CType(_images, List(Of System.Windows.Media.ImageSource))
 				End Get
 				Set(value As List(Of System.Windows.Media.ImageSource))
-					Dim Old As List(Of System.Windows.Media.ImageSource) = _images
+					Dim Old As List(Of System.Windows.Media.ImageSource) = Images
 					_images = value
 					MyBase.OnPropertyChanged(Of List(Of System.Windows.Media.ImageSource))("Images", Old, _images)
 				End Set

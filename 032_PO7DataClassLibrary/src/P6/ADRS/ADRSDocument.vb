@@ -23,7 +23,16 @@ Public Class ADRSDocument
     End Property
 #End Region
     Public MdK096Akte As ModelDocument
-    Public DefaultHeaderBrush As Brush
+    ' Held as Object, so that the document's type loads where there is no WPF (Mono).
+    Private _defaultHeaderBrush As Object
+    Public Property DefaultHeaderBrush As Brush
+        Get
+            Return CType(_defaultHeaderBrush, Brush)
+        End Get
+        Set(value As Brush)
+            _defaultHeaderBrush = value
+        End Set
+    End Property
     Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
         Return New ModelDocument.GUIMetadataEnvironment(Me)
     End Function

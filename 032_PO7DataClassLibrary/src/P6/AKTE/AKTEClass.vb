@@ -425,13 +425,16 @@ Inherits BaseTypes.P6.AKTE.AKTEView
 
 
 
-		Private ReadOnly _FeGruHeaderBrush As New ObservableCollection(Of System.Windows.Media.Brush)
+		' Held as Object and made on first use, so that the row's type loads and its rows are made
+		' where there is no WPF (Mono).
+		Private _FeGruHeaderBrush As Object
 		''' <summary>
 		''' Brushes mit Farbdaten
 		''' </summary>
 		Public ReadOnly Property FeGruHeaderBrush As ObservableCollection(Of System.Windows.Media.Brush)
 			Get
-				Return _FeGruHeaderBrush
+				If _FeGruHeaderBrush Is Nothing Then _FeGruHeaderBrush = New ObservableCollection(Of System.Windows.Media.Brush)
+				Return CType(_FeGruHeaderBrush, ObservableCollection(Of System.Windows.Media.Brush))
 			End Get
 		End Property
 

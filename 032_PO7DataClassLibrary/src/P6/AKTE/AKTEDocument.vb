@@ -21,7 +21,16 @@ Namespace P6.AKTE
         Private _Dispatcher As System.Windows.Threading.Dispatcher
 
         Public MdK270Akte As ModelDocument
-        Public DefaultHeaderBrush As System.Windows.Media.Brush
+        ' Held as Object, so that the document's type loads where there is no WPF (Mono).
+        Private _defaultHeaderBrush As Object
+        Public Property DefaultHeaderBrush As System.Windows.Media.Brush
+            Get
+                Return CType(_defaultHeaderBrush, System.Windows.Media.Brush)
+            End Get
+            Set(value As System.Windows.Media.Brush)
+                _defaultHeaderBrush = value
+            End Set
+        End Property
 
         Public Event FremdTabNeeded(ByVal DataContext As String, ByVal setter As Action(Of ModelDocument))
 

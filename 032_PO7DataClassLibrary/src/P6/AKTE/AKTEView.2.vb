@@ -248,7 +248,8 @@ Namespace P6.AKTE
             ''' </summary>
             Private _ComboValues As ObjectModel.ObservableCollection(Of KeyValuePair(Of String, String)) = New ObjectModel.ObservableCollection(Of KeyValuePair(Of String, String))
             Private _ListData As ObjectModel.ObservableCollection(Of DataRow)
-            Private dgListData As System.Windows.Controls.DataGrid
+            ' (a System.Windows.Controls.DataGrid; held as Object, so that the row view's type loads where there is no WPF, as on Mono)
+            Private dgListData As Object
 
             Public Sub New(ByVal container As AKTEST20View, ByVal innerRow As AKTEST20Table.AKTEST20Row)
                 MyBase.New(container, innerRow)
@@ -276,13 +277,13 @@ Namespace P6.AKTE
 
                 MyBase.OnPropertyChanged(e)
 
-                If e.Column Is View.CMERKID_VALUEDBColumn _
-                    OrElse e.Column Is View.CMERKID_VALUE1Column _
-                    OrElse e.Column Is View.CMERKID_VALUE2Column _
-                    OrElse e.Column Is View.CMERKID_VALUE3Column _
-                    OrElse e.Column Is View.CMERKID_VALUE4Column _
-                    OrElse e.Column Is View.CMERKID_VALUE5Column _
-                    OrElse e.Column Is View.CMERKID_VALUE6Column Then
+                If e.Column Is DirectCast(View, AKTEST20View).CMERKID_VALUEDBColumn _
+                    OrElse e.Column Is DirectCast(View, AKTEST20View).CMERKID_VALUE1Column _
+                    OrElse e.Column Is DirectCast(View, AKTEST20View).CMERKID_VALUE2Column _
+                    OrElse e.Column Is DirectCast(View, AKTEST20View).CMERKID_VALUE3Column _
+                    OrElse e.Column Is DirectCast(View, AKTEST20View).CMERKID_VALUE4Column _
+                    OrElse e.Column Is DirectCast(View, AKTEST20View).CMERKID_VALUE5Column _
+                    OrElse e.Column Is DirectCast(View, AKTEST20View).CMERKID_VALUE6Column Then
                     UpdateComboValues()
                 End If
 

@@ -170,7 +170,7 @@ Public Class K020ADRSView : Inherits PO7DataClassLibrary.BaseTypes.P6.K020ADRS.K
         Public ReadOnly Property K020ADRS_Exec As Global.System.Collections.ObjectModel.ObservableCollection(Of EXECIDItem)
             Get
                 If _k020adrs_Executeid Is Nothing Then
-                    _k020adrs_Executeid = New Collections.ObjectModel.ObservableCollection(Of EXECIDItem)
+                    _k020adrs_Executeid = New Global.System.Collections.ObjectModel.ObservableCollection(Of EXECIDItem)
 
                     ' Five single-letter action codes, added in this fixed order. Enumeration
                     ' follows this insertion order, so reordering these lines reorders the

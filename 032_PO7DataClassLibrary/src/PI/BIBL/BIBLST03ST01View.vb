@@ -17,11 +17,11 @@ Public Class BIBLST03ST01View
         MyBase.New(mt)
     End Sub
     'View erzeugt Tabelle mit int. View
-    Public Sub New(ByVal parentRow As BIBLST03View.BIBLST03RowView, ByVal relation As ModelRelation)
+    Public Sub New(ByVal parentRow As BaseTypes.PI.BIBL.BIBLST03View.BIBLST03RowView, ByVal relation As ModelRelation)
         MyBase.New(parentRow, relation)
     End Sub
     'View erzeugt Tabelle mit int. View
-    Public Sub New(ByVal parentRow As BIBLST03View.BIBLST03Table.BIBLST03Row, ByVal relation As ModelRelation)
+    Public Sub New(ByVal parentRow As BaseTypes.PI.BIBL.BIBLST03View.BIBLST03Table.BIBLST03Row, ByVal relation As ModelRelation)
         MyBase.New(parentRow, relation)
     End Sub
     'View erzeugt Tabelle mit dieser View
@@ -70,7 +70,7 @@ Public Class BIBLST03ST01View
         ''' </summary>
         Protected Sub New()
         End Sub
-        Public Sub New(ByVal parentTable As BIBLST03View.BIBLST03Table)
+        Public Sub New(ByVal parentTable As BaseTypes.PI.BIBL.BIBLST03View.BIBLST03Table)
             MyBase.New(parentTable)
         End Sub
 #End Region 'Constructors
@@ -96,10 +96,10 @@ Public Class BIBLST03ST01View
             ' matching constructor.
             If (parentRow Is Nothing) Then
                 Return New BIBLST03ST01View(Me)
-            ElseIf (TypeOf (parentRow) Is BIBLST03View.BIBLST03RowView) Then
-                Return New BIBLST03ST01View(DirectCast(parentRow, BIBLST03View.BIBLST03RowView), parentRelation)
-            ElseIf (TypeOf (parentRow) Is BIBLST03View.BIBLST03Table.BIBLST03Row) Then
-                Return New BIBLST03ST01View(DirectCast(parentRow, BIBLST03View.BIBLST03Table.BIBLST03Row), parentRelation)
+            ElseIf (TypeOf (parentRow) Is BaseTypes.PI.BIBL.BIBLST03View.BIBLST03RowView) Then
+                Return New BIBLST03ST01View(DirectCast(parentRow, BaseTypes.PI.BIBL.BIBLST03View.BIBLST03RowView), parentRelation)
+            ElseIf (TypeOf (parentRow) Is BaseTypes.PI.BIBL.BIBLST03View.BIBLST03Table.BIBLST03Row) Then
+                Return New BIBLST03ST01View(DirectCast(parentRow, BaseTypes.PI.BIBL.BIBLST03View.BIBLST03Table.BIBLST03Row), parentRelation)
             ElseIf (TypeOf (parentRow) Is BIBLST03ST01View.BIBLST03ST01RowView) Then
                 Return New BIBLST03ST01View(DirectCast(parentRow, BIBLST03ST01View.BIBLST03ST01RowView), parentRelation)
             ElseIf (TypeOf (parentRow) Is BIBLST03ST01View.BIBLST03ST01Table.BIBLST03ST01Row) Then

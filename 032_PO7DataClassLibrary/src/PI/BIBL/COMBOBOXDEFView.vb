@@ -66,10 +66,10 @@ Namespace PI.BIBL
 
             Protected Overrides Sub CreateChildTables()
                 ' Creates the three value child tables with Me as parent, and the locals are never
-                ' read again. Their derived types come from this namespace.
-                Dim COMBOBOXDEF_VALUEST00Table As New COMBOBOXDEF_VALUEST00View.COMBOBOXDEF_VALUEST00Table(Me)
-                Dim COMBOBOXDEF_VALUEST01Table As New COMBOBOXDEF_VALUEST01View.COMBOBOXDEF_VALUEST01Table(Me)
-                Dim COMBOBOXDEF_VALUEST02Table As New COMBOBOXDEF_VALUEST02View.COMBOBOXDEF_VALUEST02Table(Me)
+                ' read again. Their types are those of BaseTypes.PI.BIBL.
+                Dim COMBOBOXDEF_VALUEST00Table As New BaseTypes.PI.BIBL.COMBOBOXDEF_VALUEST00View.COMBOBOXDEF_VALUEST00Table(Me)
+                Dim COMBOBOXDEF_VALUEST01Table As New BaseTypes.PI.BIBL.COMBOBOXDEF_VALUEST01View.COMBOBOXDEF_VALUEST01Table(Me)
+                Dim COMBOBOXDEF_VALUEST02Table As New BaseTypes.PI.BIBL.COMBOBOXDEF_VALUEST02View.COMBOBOXDEF_VALUEST02Table(Me)
             End Sub
 
             Public Overrides Function CreateView(ByVal parentRelation As ObroFen.Data.ModelRelation, ByVal parentRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelView

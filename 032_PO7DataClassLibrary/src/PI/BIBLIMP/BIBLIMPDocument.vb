@@ -60,7 +60,7 @@ Namespace PI.BIBLIMP
         End Get
     End Property
 
-    Public Overrides ReadOnly Property IsGUICompatible() As Boolean Implements Interfaces.IGUIModelObject.IsGUICompatible
+    Public Overrides ReadOnly Property IsGUICompatible() As Boolean
         Get
             Return True
         End Get
@@ -184,11 +184,7 @@ Public Class BIBLIMPOView
 #End Region 'Methods
 
 #Region "IGUIModelObject implementation"
-    Public Overrides ReadOnly Property IsGUICompatible() As Boolean
-        Get
-            Return True
-        End Get
-    End Property
+    ' IsGUICompatible: the one copy stands with the IGUIDataEnvironment members above.
 #End Region 'IGUIModelObject implementation
 
 #Region "Abstract interface implementierungen"

@@ -15,7 +15,7 @@ Namespace PO.CASC
 
     '#$CONDITIONAL_HOOKS
 
-    Private _Dispatcher As Dispatcher = ModelDocument.GetDispatcher
+    Private _Dispatcher As Dispatcher = ObroFen.Data.Specialized.ModelDocument.GetDispatcher
 
     Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
       Return New GUIMetadataEnvironment(Me)
@@ -114,8 +114,8 @@ Namespace PO.CASC
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
         Dim child116 As New CASCST01View.CASCST01Table(Me)
-        Call New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        Call New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim zuidberTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim enidberTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
       End Sub
 
       ''' <summary>

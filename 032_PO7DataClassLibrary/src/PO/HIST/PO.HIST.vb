@@ -30,7 +30,7 @@ Namespace PO.HIST
         End Function
 
         Protected Overrides Function CreateMainRowContainer() As ModelRowContainer
-            Return New HISTView(Me)
+            Return New PO.HIST.HISTView(Me)
         End Function
 
         ''' <summary>

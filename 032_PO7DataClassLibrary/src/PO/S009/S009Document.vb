@@ -14,7 +14,7 @@ Namespace PO.S009
 
     '#$CONDITIONAL_HOOKS
 
-    Private _Dispatcher As Dispatcher = ModelDocument.GetDispatcher
+    Private _Dispatcher As Dispatcher = ObroFen.Data.Specialized.ModelDocument.GetDispatcher
 
     Public Overrides Function CreateMetadataEnvironment() As Global.ObroFen.Data.Specialized.Interfaces.IDataEnvironment
       Return New GUIMetadataEnvironment(Me)
@@ -109,8 +109,8 @@ Namespace PO.S009
       ''' dropped here.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Call New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        Call New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim zuidberTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim enidberTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
       End Sub
 
       ''' <summary>

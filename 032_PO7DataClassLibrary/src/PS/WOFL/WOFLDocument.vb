@@ -27,7 +27,7 @@ Public Class WOFLDocument : Inherits BaseTypes.PS.WOFL.WOFLDocument : Implements
       Return New WOFLView(Me)
    End Function
 
-   Public ReadOnly Property Dispatcher() As Dispatcher Implements Specialized.Interfaces.IDataEnvironment.Dispatcher, Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
+   Public ReadOnly Property Dispatcher() As Dispatcher Implements Specialized.Interfaces.IGUIDataEnvironment.Dispatcher
       Get
          Return _Dispatcher
       End Get

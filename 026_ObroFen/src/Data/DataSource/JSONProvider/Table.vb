@@ -110,6 +110,20 @@ Namespace Data.DataSource.JSONProvider
       End Function
     End Class
 
+    ''' <summary>
+    ''' The key column, as GetPKeyColumn finds it in a DataTable: the column whose ColFunction is
+    ''' KEY; in a LISTING table the ¤RowIdentifier; else PKEY, ID or ¤RowIdentifier, whichever
+    ''' comes first in that order; Nothing where there is none.
+    ''' </summary>
+    Public Function GetPKeyColumn() As Column
+      Dim result = Columns.FirstOrDefault(Function(c) c.ExtendedProperties IsNot Nothing AndAlso String.Equals(TryCast(c.ExtendedProperties("ColFunction"), String), "KEY"))
+      If result Is Nothing AndAlso (String.Equals(TableName, "LISTING", StringComparison.OrdinalIgnoreCase) OrElse TableName.StartsWith("LISTINGST", StringComparison.OrdinalIgnoreCase)) Then
+        result = Item("¤RowIdentifier")
+      End If
+      If result Is Nothing Then result = If(Item("PKEY"), If(Item("ID"), Item("¤RowIdentifier")))
+      Return result
+    End Function
+
     Public ReadOnly Property PrimaryKey As Column
       Get
         Dim name = _jsonSource("PrimaryKey")

@@ -18,7 +18,7 @@ Namespace BaseTypes.P6.ADRS
         ''' Forces the shared column definitions to load once, when the type is initialised and
         ''' before any instance builds its table; the value itself is never read.
         ''' </summary>
-        Shared ReadOnly _void As Void = ColumnInfoCollectionDefinition.LoadDefinitions()
+        Shared ReadOnly _void As ObroFen.Common.SystemHelper.Void = ColumnInfoCollectionDefinition.LoadDefinitions()
 
         Public Sub New()
         End Sub

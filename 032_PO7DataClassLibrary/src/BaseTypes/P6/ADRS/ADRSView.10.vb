@@ -13,9 +13,9 @@ Partial Public Class ADRSView
         Partial Public Class ADRSRow
             Inherits ObroFen.Data.ModelRow
 
-            Public ReadOnly Property ARTKENNZANZIDBER_Row(ByVal id As String, Optional ensureRow As Boolean = False, Optional skipRows As Integer = 0) As BaseTypes.P6.ARTKENNZANZ.ARTKENNZANZIDBERView.ARTKENNZANZIDBERTable.ARTKENNZANZIDBERRow
+            Public ReadOnly Property ARTKENNZANZIDBER_Row(ByVal id As String, Optional ensureRow As Boolean = False, Optional skipRows As Integer = 0) As ARTKENNZANZIDBERView.ARTKENNZANZIDBERTable.ARTKENNZANZIDBERRow
                 Get
-                    Dim tblARTKENNZANZIDBER = CType(GetSafeChildTableProperties("ARTKENNZANZIDBER"), ARTKENNZANZ.ARTKENNZANZIDBERView.ARTKENNZANZIDBERTable)
+                    Dim tblARTKENNZANZIDBER = CType(GetSafeChildTableProperties("ARTKENNZANZIDBER"), ARTKENNZANZIDBERView.ARTKENNZANZIDBERTable)
                     ' The index is keyed on the parent key and the id together, so skipRows counts
                     ' only rows carrying this id. A second entry with the same id is reached with
                     ' skipRows = 1.
@@ -55,20 +55,20 @@ Partial Public Class ADRSView
                 End Get
             End Property
 
-            Public ReadOnly Property ARTKENNZANZIDBER_Rows As IEnumerable(Of BaseTypes.P6.ARTKENNZANZ.ARTKENNZANZIDBERView.ARTKENNZANZIDBERTable.ARTKENNZANZIDBERRow)
+            Public ReadOnly Property ARTKENNZANZIDBER_Rows As IEnumerable(Of ARTKENNZANZIDBERView.ARTKENNZANZIDBERTable.ARTKENNZANZIDBERRow)
                 Get
-                    Dim tblARTKENNZANZIDBER = CType(GetSafeChildTableProperties("ARTKENNZANZIDBER"), ARTKENNZANZ.ARTKENNZANZIDBERView.ARTKENNZANZIDBERTable)
+                    Dim tblARTKENNZANZIDBER = CType(GetSafeChildTableProperties("ARTKENNZANZIDBER"), ARTKENNZANZIDBERView.ARTKENNZANZIDBERTable)
                     ' This returns every child of this address whatever its id, using the index on
                     ' the parent key alone.
-                    Return DirectCast(tblARTKENNZANZIDBER, ModelRowContainer).IndexContainer.GetIndex(tblARTKENNZANZIDBER.REFPKEYColumn).Rows(PKEY).AsEnumerable(Of ARTKENNZANZ.ARTKENNZANZIDBERView.ARTKENNZANZIDBERTable.ARTKENNZANZIDBERRow)
+                    Return DirectCast(tblARTKENNZANZIDBER, ModelRowContainer).IndexContainer.GetIndex(tblARTKENNZANZIDBER.REFPKEYColumn).Rows(PKEY).AsEnumerable(Of ARTKENNZANZIDBERView.ARTKENNZANZIDBERTable.ARTKENNZANZIDBERRow)
                 End Get
             End Property
 
-            Public ReadOnly Property ARTKENNZANZIDBER_Rows(ByVal id As String) As IEnumerable(Of BaseTypes.P6.ARTKENNZANZ.ARTKENNZANZIDBERView.ARTKENNZANZIDBERTable.ARTKENNZANZIDBERRow)
+            Public ReadOnly Property ARTKENNZANZIDBER_Rows(ByVal id As String) As IEnumerable(Of ARTKENNZANZIDBERView.ARTKENNZANZIDBERTable.ARTKENNZANZIDBERRow)
                 Get
-                    Dim tblARTKENNZANZIDBER = CType(GetSafeChildTableProperties("ARTKENNZANZIDBER"), ARTKENNZANZ.ARTKENNZANZIDBERView.ARTKENNZANZIDBERTable)
+                    Dim tblARTKENNZANZIDBER = CType(GetSafeChildTableProperties("ARTKENNZANZIDBER"), ARTKENNZANZIDBERView.ARTKENNZANZIDBERTable)
                     ' This returns only the children of this address whose IDDB equals id.
-                    Return DirectCast(tblARTKENNZANZIDBER, ModelRowContainer).IndexContainer.GetIndex(tblARTKENNZANZIDBER.REFPKEYColumn, tblARTKENNZANZIDBER.IDDBColumn).Rows(PKEY, id).AsEnumerable(Of ARTKENNZANZ.ARTKENNZANZIDBERView.ARTKENNZANZIDBERTable.ARTKENNZANZIDBERRow)
+                    Return DirectCast(tblARTKENNZANZIDBER, ModelRowContainer).IndexContainer.GetIndex(tblARTKENNZANZIDBER.REFPKEYColumn, tblARTKENNZANZIDBER.IDDBColumn).Rows(PKEY, id).AsEnumerable(Of ARTKENNZANZIDBERView.ARTKENNZANZIDBERTable.ARTKENNZANZIDBERRow)
                 End Get
             End Property
 
@@ -114,9 +114,9 @@ Partial Public Class ADRSView
             End Property
 
 
-            Public ReadOnly Property ARTKENNZANZUAKTEIDBER_Row(ByVal rowIndex As Integer, Optional ensureRow As Boolean = False) As BaseTypes.P6.ARTKENNZANZUAKTE.ARTKENNZANZUAKTEIDBERView.ARTKENNZANZUAKTEIDBERTable.ARTKENNZANZUAKTEIDBERRow
+            Public ReadOnly Property ARTKENNZANZUAKTEIDBER_Row(ByVal rowIndex As Integer, Optional ensureRow As Boolean = False) As ARTKENNZANZUAKTEIDBERView.ARTKENNZANZUAKTEIDBERTable.ARTKENNZANZUAKTEIDBERRow
                 Get
-                    Dim tblARTKENNZANZUAKTEIDBER = CType(GetSafeChildTableProperties("ARTKENNZANZUAKTEIDBER"), ARTKENNZANZUAKTE.ARTKENNZANZUAKTEIDBERView.ARTKENNZANZUAKTEIDBERTable)
+                    Dim tblARTKENNZANZUAKTEIDBER = CType(GetSafeChildTableProperties("ARTKENNZANZUAKTEIDBER"), ARTKENNZANZUAKTEIDBERView.ARTKENNZANZUAKTEIDBERTable)
                     ' Positions count all children of this address in the order the parent-key
                     ' index returns them, starting at 0.
                     With DirectCast(tblARTKENNZANZUAKTEIDBER, ModelRowContainer).IndexContainer.GetIndex(tblARTKENNZANZUAKTEIDBER.REFPKEYColumn).Rows(PKEY)
@@ -143,9 +143,9 @@ Partial Public Class ADRSView
             End Property
 
 
-            Public ReadOnly Property ARTKENNZANZUAKTEIDBER_Row(ByVal id As String, Optional ensureRow As Boolean = False, Optional skipRows As Integer = 0) As BaseTypes.P6.ARTKENNZANZUAKTE.ARTKENNZANZUAKTEIDBERView.ARTKENNZANZUAKTEIDBERTable.ARTKENNZANZUAKTEIDBERRow
+            Public ReadOnly Property ARTKENNZANZUAKTEIDBER_Row(ByVal id As String, Optional ensureRow As Boolean = False, Optional skipRows As Integer = 0) As ARTKENNZANZUAKTEIDBERView.ARTKENNZANZUAKTEIDBERTable.ARTKENNZANZUAKTEIDBERRow
                 Get
-                    Dim tblARTKENNZANZUAKTEIDBER = CType(GetSafeChildTableProperties("ARTKENNZANZUAKTEIDBER"), ARTKENNZANZUAKTE.ARTKENNZANZUAKTEIDBERView.ARTKENNZANZUAKTEIDBERTable)
+                    Dim tblARTKENNZANZUAKTEIDBER = CType(GetSafeChildTableProperties("ARTKENNZANZUAKTEIDBER"), ARTKENNZANZUAKTEIDBERView.ARTKENNZANZUAKTEIDBERTable)
                     ' As with the other keyed lookups, skipRows counts only rows of this address
                     ' that carry this id.
                     With DirectCast(tblARTKENNZANZUAKTEIDBER, ModelRowContainer).IndexContainer.GetIndex(tblARTKENNZANZUAKTEIDBER.REFPKEYColumn, tblARTKENNZANZUAKTEIDBER.IDDBColumn).Rows(PKEY, id)
@@ -169,17 +169,17 @@ Partial Public Class ADRSView
                 End Get
             End Property
 
-            Public ReadOnly Property ARTKENNZANZUAKTEIDBER_Rows As IEnumerable(Of BaseTypes.P6.ARTKENNZANZUAKTE.ARTKENNZANZUAKTEIDBERView.ARTKENNZANZUAKTEIDBERTable.ARTKENNZANZUAKTEIDBERRow)
+            Public ReadOnly Property ARTKENNZANZUAKTEIDBER_Rows As IEnumerable(Of ARTKENNZANZUAKTEIDBERView.ARTKENNZANZUAKTEIDBERTable.ARTKENNZANZUAKTEIDBERRow)
                 Get
-                    Dim tblARTKENNZANZUAKTEIDBER = CType(GetSafeChildTableProperties("ARTKENNZANZUAKTEIDBER"), ARTKENNZANZUAKTE.ARTKENNZANZUAKTEIDBERView.ARTKENNZANZUAKTEIDBERTable)
-                    Return DirectCast(tblARTKENNZANZUAKTEIDBER, ModelRowContainer).IndexContainer.GetIndex(tblARTKENNZANZUAKTEIDBER.REFPKEYColumn).Rows(PKEY).AsEnumerable(Of ARTKENNZANZUAKTE.ARTKENNZANZUAKTEIDBERView.ARTKENNZANZUAKTEIDBERTable.ARTKENNZANZUAKTEIDBERRow)
+                    Dim tblARTKENNZANZUAKTEIDBER = CType(GetSafeChildTableProperties("ARTKENNZANZUAKTEIDBER"), ARTKENNZANZUAKTEIDBERView.ARTKENNZANZUAKTEIDBERTable)
+                    Return DirectCast(tblARTKENNZANZUAKTEIDBER, ModelRowContainer).IndexContainer.GetIndex(tblARTKENNZANZUAKTEIDBER.REFPKEYColumn).Rows(PKEY).AsEnumerable(Of ARTKENNZANZUAKTEIDBERView.ARTKENNZANZUAKTEIDBERTable.ARTKENNZANZUAKTEIDBERRow)
                 End Get
             End Property
 
-            Public ReadOnly Property ARTKENNZANZUAKTEIDBER_Rows(ByVal id As String) As IEnumerable(Of BaseTypes.P6.ARTKENNZANZUAKTE.ARTKENNZANZUAKTEIDBERView.ARTKENNZANZUAKTEIDBERTable.ARTKENNZANZUAKTEIDBERRow)
+            Public ReadOnly Property ARTKENNZANZUAKTEIDBER_Rows(ByVal id As String) As IEnumerable(Of ARTKENNZANZUAKTEIDBERView.ARTKENNZANZUAKTEIDBERTable.ARTKENNZANZUAKTEIDBERRow)
                 Get
-                    Dim tblARTKENNZANZUAKTEIDBER = CType(GetSafeChildTableProperties("ARTKENNZANZUAKTEIDBER"), ARTKENNZANZUAKTE.ARTKENNZANZUAKTEIDBERView.ARTKENNZANZUAKTEIDBERTable)
-                    Return DirectCast(tblARTKENNZANZUAKTEIDBER, ModelRowContainer).IndexContainer.GetIndex(tblARTKENNZANZUAKTEIDBER.REFPKEYColumn, tblARTKENNZANZUAKTEIDBER.IDDBColumn).Rows(PKEY, id).AsEnumerable(Of ARTKENNZANZUAKTE.ARTKENNZANZUAKTEIDBERView.ARTKENNZANZUAKTEIDBERTable.ARTKENNZANZUAKTEIDBERRow)
+                    Dim tblARTKENNZANZUAKTEIDBER = CType(GetSafeChildTableProperties("ARTKENNZANZUAKTEIDBER"), ARTKENNZANZUAKTEIDBERView.ARTKENNZANZUAKTEIDBERTable)
+                    Return DirectCast(tblARTKENNZANZUAKTEIDBER, ModelRowContainer).IndexContainer.GetIndex(tblARTKENNZANZUAKTEIDBER.REFPKEYColumn, tblARTKENNZANZUAKTEIDBER.IDDBColumn).Rows(PKEY, id).AsEnumerable(Of ARTKENNZANZUAKTEIDBERView.ARTKENNZANZUAKTEIDBERTable.ARTKENNZANZUAKTEIDBERRow)
                 End Get
             End Property
 
@@ -223,9 +223,9 @@ Partial Public Class ADRSView
             End Property
 
 
-            Public ReadOnly Property BETRGRBER_Row(ByVal rowIndex As Integer, Optional ensureRow As Boolean = False) As BaseTypes.P6.CommonXtra.BETRGRBERView.BETRGRBERTable.BETRGRBERRow
+            Public ReadOnly Property BETRGRBER_Row(ByVal rowIndex As Integer, Optional ensureRow As Boolean = False) As BETRGRBERView.BETRGRBERTable.BETRGRBERRow
                 Get
-                    Dim tblBETRGRBER = CType(GetSafeChildTableProperties("BETRGRBER"), CommonXtra.BETRGRBERView.BETRGRBERTable)
+                    Dim tblBETRGRBER = CType(GetSafeChildTableProperties("BETRGRBER"), BETRGRBERView.BETRGRBERTable)
                     ' This list is reached by position only here. New rows get a parent key, a key
                     ' and IDX, but no IDDB.
                     With DirectCast(tblBETRGRBER, ModelRowContainer).IndexContainer.GetIndex(tblBETRGRBER.REFPKEYColumn).Rows(PKEY)
@@ -248,12 +248,12 @@ Partial Public Class ADRSView
                 End Get
             End Property
 
-            Public ReadOnly Property BETRGRBER_Rows As IEnumerable(Of BaseTypes.P6.CommonXtra.BETRGRBERView.BETRGRBERTable.BETRGRBERRow)
+            Public ReadOnly Property BETRGRBER_Rows As IEnumerable(Of BETRGRBERView.BETRGRBERTable.BETRGRBERRow)
                 Get
-                    Dim tblBETRGRBER = CType(GetSafeChildTableProperties("BETRGRBER"), CommonXtra.BETRGRBERView.BETRGRBERTable)
+                    Dim tblBETRGRBER = CType(GetSafeChildTableProperties("BETRGRBER"), BETRGRBERView.BETRGRBERTable)
                     ' This returns all children of this address in the order the parent-key index
                     ' gives them.
-                    Return DirectCast(tblBETRGRBER, ModelRowContainer).IndexContainer.GetIndex(tblBETRGRBER.REFPKEYColumn).Rows(PKEY).AsEnumerable(Of CommonXtra.BETRGRBERView.BETRGRBERTable.BETRGRBERRow)
+                    Return DirectCast(tblBETRGRBER, ModelRowContainer).IndexContainer.GetIndex(tblBETRGRBER.REFPKEYColumn).Rows(PKEY).AsEnumerable(Of BETRGRBERView.BETRGRBERTable.BETRGRBERRow)
                 End Get
             End Property
 
@@ -273,9 +273,9 @@ Partial Public Class ADRSView
             End Property
 
 
-            Public ReadOnly Property BMERKIDBER_Row(ByVal rowIndex As Integer, Optional ensureRow As Boolean = False) As BaseTypes.P6.BMERK.BMERKIDBERView.BMERKIDBERTable.BMERKIDBERRow
+            Public ReadOnly Property BMERKIDBER_Row(ByVal rowIndex As Integer, Optional ensureRow As Boolean = False) As BMERKIDBERView.BMERKIDBERTable.BMERKIDBERRow
                 Get
-                    Dim tblBMERKIDBER = CType(GetSafeChildTableProperties("BMERKIDBER"), BMERK.BMERKIDBERView.BMERKIDBERTable)
+                    Dim tblBMERKIDBER = CType(GetSafeChildTableProperties("BMERKIDBER"), BMERKIDBERView.BMERKIDBERTable)
                     With DirectCast(tblBMERKIDBER, ModelRowContainer).IndexContainer.GetIndex(tblBMERKIDBER.REFPKEYColumn).Rows(PKEY)
                         If .Count > rowIndex Then
                             Return .Item(rowIndex)
@@ -297,9 +297,9 @@ Partial Public Class ADRSView
             End Property
 
 
-            Public ReadOnly Property BMERKIDBER_Row(ByVal id As String, Optional ensureRow As Boolean = False, Optional skipRows As Integer = 0) As BaseTypes.P6.BMERK.BMERKIDBERView.BMERKIDBERTable.BMERKIDBERRow
+            Public ReadOnly Property BMERKIDBER_Row(ByVal id As String, Optional ensureRow As Boolean = False, Optional skipRows As Integer = 0) As BMERKIDBERView.BMERKIDBERTable.BMERKIDBERRow
                 Get
-                    Dim tblBMERKIDBER = CType(GetSafeChildTableProperties("BMERKIDBER"), BMERK.BMERKIDBERView.BMERKIDBERTable)
+                    Dim tblBMERKIDBER = CType(GetSafeChildTableProperties("BMERKIDBER"), BMERKIDBERView.BMERKIDBERTable)
                     ' Rows are matched on this address and this id together, and skipRows picks
                     ' among duplicates of the same id.
                     With DirectCast(tblBMERKIDBER, ModelRowContainer).IndexContainer.GetIndex(tblBMERKIDBER.REFPKEYColumn, tblBMERKIDBER.IDDBColumn).Rows(PKEY, id)
@@ -321,17 +321,17 @@ Partial Public Class ADRSView
                 End Get
             End Property
 
-            Public ReadOnly Property BMERKIDBER_Rows As IEnumerable(Of BaseTypes.P6.BMERK.BMERKIDBERView.BMERKIDBERTable.BMERKIDBERRow)
+            Public ReadOnly Property BMERKIDBER_Rows As IEnumerable(Of BMERKIDBERView.BMERKIDBERTable.BMERKIDBERRow)
                 Get
-                    Dim tblBMERKIDBER = CType(GetSafeChildTableProperties("BMERKIDBER"), BMERK.BMERKIDBERView.BMERKIDBERTable)
-                    Return DirectCast(tblBMERKIDBER, ModelRowContainer).IndexContainer.GetIndex(tblBMERKIDBER.REFPKEYColumn).Rows(PKEY).AsEnumerable(Of BMERK.BMERKIDBERView.BMERKIDBERTable.BMERKIDBERRow)
+                    Dim tblBMERKIDBER = CType(GetSafeChildTableProperties("BMERKIDBER"), BMERKIDBERView.BMERKIDBERTable)
+                    Return DirectCast(tblBMERKIDBER, ModelRowContainer).IndexContainer.GetIndex(tblBMERKIDBER.REFPKEYColumn).Rows(PKEY).AsEnumerable(Of BMERKIDBERView.BMERKIDBERTable.BMERKIDBERRow)
                 End Get
             End Property
 
-            Public ReadOnly Property BMERKIDBER_Rows(ByVal id As String) As IEnumerable(Of BaseTypes.P6.BMERK.BMERKIDBERView.BMERKIDBERTable.BMERKIDBERRow)
+            Public ReadOnly Property BMERKIDBER_Rows(ByVal id As String) As IEnumerable(Of BMERKIDBERView.BMERKIDBERTable.BMERKIDBERRow)
                 Get
-                    Dim tblBMERKIDBER = CType(GetSafeChildTableProperties("BMERKIDBER"), BMERK.BMERKIDBERView.BMERKIDBERTable)
-                    Return DirectCast(tblBMERKIDBER, ModelRowContainer).IndexContainer.GetIndex(tblBMERKIDBER.REFPKEYColumn, tblBMERKIDBER.IDDBColumn).Rows(PKEY, id).AsEnumerable(Of BMERK.BMERKIDBERView.BMERKIDBERTable.BMERKIDBERRow)
+                    Dim tblBMERKIDBER = CType(GetSafeChildTableProperties("BMERKIDBER"), BMERKIDBERView.BMERKIDBERTable)
+                    Return DirectCast(tblBMERKIDBER, ModelRowContainer).IndexContainer.GetIndex(tblBMERKIDBER.REFPKEYColumn, tblBMERKIDBER.IDDBColumn).Rows(PKEY, id).AsEnumerable(Of BMERKIDBERView.BMERKIDBERTable.BMERKIDBERRow)
                 End Get
             End Property
 
@@ -370,9 +370,9 @@ Partial Public Class ADRSView
             End Property
 
 
-            Public ReadOnly Property FEGRU_Row(ByVal rowIndex As Integer, Optional ensureRow As Boolean = False) As BaseTypes.P6.FEGRU.FEGRUView.FEGRUTable.FEGRURow
+            Public ReadOnly Property FEGRU_Row(ByVal rowIndex As Integer, Optional ensureRow As Boolean = False) As FEGRUView.FEGRUTable.FEGRURow
                 Get
-                    Dim tblFEGRU = CType(GetSafeChildTableProperties("FEGRU"), FEGRU.FEGRUView.FEGRUTable)
+                    Dim tblFEGRU = CType(GetSafeChildTableProperties("FEGRU"), FEGRUView.FEGRUTable)
                     ' Positions are zero-based over all children of this address.
                     With DirectCast(tblFEGRU, ModelRowContainer).IndexContainer.GetIndex(tblFEGRU.REFPKEYColumn).Rows(PKEY)
                         If .Count > rowIndex Then
@@ -394,17 +394,17 @@ Partial Public Class ADRSView
                 End Get
             End Property
 
-            Public ReadOnly Property FEGRU_Rows As IEnumerable(Of BaseTypes.P6.FEGRU.FEGRUView.FEGRUTable.FEGRURow)
+            Public ReadOnly Property FEGRU_Rows As IEnumerable(Of FEGRUView.FEGRUTable.FEGRURow)
                 Get
-                    Dim tblFEGRU = CType(GetSafeChildTableProperties("FEGRU"), FEGRU.FEGRUView.FEGRUTable)
-                    Return DirectCast(tblFEGRU, ModelRowContainer).IndexContainer.GetIndex(tblFEGRU.REFPKEYColumn).Rows(PKEY).AsEnumerable(Of FEGRU.FEGRUView.FEGRUTable.FEGRURow)
+                    Dim tblFEGRU = CType(GetSafeChildTableProperties("FEGRU"), FEGRUView.FEGRUTable)
+                    Return DirectCast(tblFEGRU, ModelRowContainer).IndexContainer.GetIndex(tblFEGRU.REFPKEYColumn).Rows(PKEY).AsEnumerable(Of FEGRUView.FEGRUTable.FEGRURow)
                 End Get
             End Property
 
 
-            Public ReadOnly Property GRUPPEIDBER_Row(ByVal rowIndex As Integer, Optional ensureRow As Boolean = False) As BaseTypes.P6.GRUPPE.GRUPPEIDBERView.GRUPPEIDBERTable.GRUPPEIDBERRow
+            Public ReadOnly Property GRUPPEIDBER_Row(ByVal rowIndex As Integer, Optional ensureRow As Boolean = False) As GRUPPEIDBERView.GRUPPEIDBERTable.GRUPPEIDBERRow
                 Get
-                    Dim tblGRUPPEIDBER = CType(GetSafeChildTableProperties("GRUPPEIDBER"), GRUPPE.GRUPPEIDBERView.GRUPPEIDBERTable)
+                    Dim tblGRUPPEIDBER = CType(GetSafeChildTableProperties("GRUPPEIDBER"), GRUPPEIDBERView.GRUPPEIDBERTable)
                     With DirectCast(tblGRUPPEIDBER, ModelRowContainer).IndexContainer.GetIndex(tblGRUPPEIDBER.REFPKEYColumn).Rows(PKEY)
                         If .Count > rowIndex Then
                             Return .Item(rowIndex)
@@ -424,9 +424,9 @@ Partial Public Class ADRSView
             End Property
 
 
-            Public ReadOnly Property GRUPPEIDBER_Row(ByVal id As String, Optional ensureRow As Boolean = False, Optional skipRows As Integer = 0) As BaseTypes.P6.GRUPPE.GRUPPEIDBERView.GRUPPEIDBERTable.GRUPPEIDBERRow
+            Public ReadOnly Property GRUPPEIDBER_Row(ByVal id As String, Optional ensureRow As Boolean = False, Optional skipRows As Integer = 0) As GRUPPEIDBERView.GRUPPEIDBERTable.GRUPPEIDBERRow
                 Get
-                    Dim tblGRUPPEIDBER = CType(GetSafeChildTableProperties("GRUPPEIDBER"), GRUPPE.GRUPPEIDBERView.GRUPPEIDBERTable)
+                    Dim tblGRUPPEIDBER = CType(GetSafeChildTableProperties("GRUPPEIDBER"), GRUPPEIDBERView.GRUPPEIDBERTable)
                     ' The lookup uses the parent key together with the id, so other ids of this
                     ' address do not count toward skipRows.
                     With DirectCast(tblGRUPPEIDBER, ModelRowContainer).IndexContainer.GetIndex(tblGRUPPEIDBER.REFPKEYColumn, tblGRUPPEIDBER.IDDBColumn).Rows(PKEY, id)
@@ -450,17 +450,17 @@ Partial Public Class ADRSView
                 End Get
             End Property
 
-            Public ReadOnly Property GRUPPEIDBER_Rows As IEnumerable(Of BaseTypes.P6.GRUPPE.GRUPPEIDBERView.GRUPPEIDBERTable.GRUPPEIDBERRow)
+            Public ReadOnly Property GRUPPEIDBER_Rows As IEnumerable(Of GRUPPEIDBERView.GRUPPEIDBERTable.GRUPPEIDBERRow)
                 Get
-                    Dim tblGRUPPEIDBER = CType(GetSafeChildTableProperties("GRUPPEIDBER"), GRUPPE.GRUPPEIDBERView.GRUPPEIDBERTable)
-                    Return DirectCast(tblGRUPPEIDBER, ModelRowContainer).IndexContainer.GetIndex(tblGRUPPEIDBER.REFPKEYColumn).Rows(PKEY).AsEnumerable(Of GRUPPE.GRUPPEIDBERView.GRUPPEIDBERTable.GRUPPEIDBERRow)
+                    Dim tblGRUPPEIDBER = CType(GetSafeChildTableProperties("GRUPPEIDBER"), GRUPPEIDBERView.GRUPPEIDBERTable)
+                    Return DirectCast(tblGRUPPEIDBER, ModelRowContainer).IndexContainer.GetIndex(tblGRUPPEIDBER.REFPKEYColumn).Rows(PKEY).AsEnumerable(Of GRUPPEIDBERView.GRUPPEIDBERTable.GRUPPEIDBERRow)
                 End Get
             End Property
 
-            Public ReadOnly Property GRUPPEIDBER_Rows(ByVal id As String) As IEnumerable(Of BaseTypes.P6.GRUPPE.GRUPPEIDBERView.GRUPPEIDBERTable.GRUPPEIDBERRow)
+            Public ReadOnly Property GRUPPEIDBER_Rows(ByVal id As String) As IEnumerable(Of GRUPPEIDBERView.GRUPPEIDBERTable.GRUPPEIDBERRow)
                 Get
-                    Dim tblGRUPPEIDBER = CType(GetSafeChildTableProperties("GRUPPEIDBER"), GRUPPE.GRUPPEIDBERView.GRUPPEIDBERTable)
-                    Return DirectCast(tblGRUPPEIDBER, ModelRowContainer).IndexContainer.GetIndex(tblGRUPPEIDBER.REFPKEYColumn, tblGRUPPEIDBER.IDDBColumn).Rows(PKEY, id).AsEnumerable(Of GRUPPE.GRUPPEIDBERView.GRUPPEIDBERTable.GRUPPEIDBERRow)
+                    Dim tblGRUPPEIDBER = CType(GetSafeChildTableProperties("GRUPPEIDBER"), GRUPPEIDBERView.GRUPPEIDBERTable)
+                    Return DirectCast(tblGRUPPEIDBER, ModelRowContainer).IndexContainer.GetIndex(tblGRUPPEIDBER.REFPKEYColumn, tblGRUPPEIDBER.IDDBColumn).Rows(PKEY, id).AsEnumerable(Of GRUPPEIDBERView.GRUPPEIDBERTable.GRUPPEIDBERRow)
                 End Get
             End Property
 

@@ -262,4 +262,13 @@ Namespace BaseTypes.P6.ADRS
             End Sub
         End Class
     End Class
+    Partial Class BV_KALANDBERView
+        ' The typed row view that NewRow and RowType name; the generated code declares none for this view.
+        Partial Public Class BV_KALANDBERRowView
+            Inherits ObroFen.Data.ModelRowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
 End Namespace

@@ -325,7 +325,7 @@ Namespace BaseTypes.P6.AKTE
             ' When several detail rows share the same REFPKEY, only the first one in the index is
             ' used. The others are never read or written through this property.
             If rlo.Count > 0 Then
-              Return DirectCast(rlo.Rows(0), AKTEST12View.AMTIDTable.AMTIDRow)
+              Return DirectCast(rlo(0), AKTEST12View.AMTIDTable.AMTIDRow)
             Else
               Dim R As AKTEST12View.AMTIDTable.AMTIDRow = DirectCast(AMTIDT.NewRow(), AKTEST12View.AMTIDTable.AMTIDRow)
               ' This replaces the RowIdentifier key that InitRow assigned. Format "N" gives 32 hex

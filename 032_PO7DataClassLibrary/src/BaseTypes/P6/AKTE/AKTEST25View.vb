@@ -220,7 +220,7 @@ Partial Public Class AKTEST25View
         Protected Overrides Function InitRow(result As ObroFen.Data.ModelRow) As ObroFen.Data.ModelRow
             ' The primary key starts out as the row identifier before the base initialisation
             ' runs.
-            result( _PrimaryKeyColumn ) = result.RowIdentifier
+            result( PrimaryKeyColumn ) = result.RowIdentifier
             Return MyBase.InitRow(result)
         End Function
 
@@ -456,7 +456,7 @@ Partial Public Class AKTEST25View
         Protected Overrides Function InitRow(result As ObroFen.Data.ModelRow) As ObroFen.Data.ModelRow
             ' The primary key starts out as the row identifier before the base initialisation
             ' runs. A detail row created by TRAPOVALUE_Row then gets its own GUID key.
-            result( _PrimaryKeyColumn ) = result.RowIdentifier
+            result( PrimaryKeyColumn ) = result.RowIdentifier
             Return MyBase.InitRow(result)
         End Function
 

@@ -325,4 +325,22 @@ Namespace BaseTypes.P6.AKTE
             End Sub
         End Class
     End Class
+    Partial Class BV_CMERKIDBERView
+        ' The typed row view that NewRow and RowType name; the generated code declares none for this view.
+        Partial Public Class BV_CMERKIDBERRowView
+            Inherits ObroFen.Data.ModelRowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
+    Partial Class BV_KLASSMRBERView
+        ' The typed row view that NewRow and RowType name; the generated code declares none for this view.
+        Partial Public Class BV_KLASSMRBERRowView
+            Inherits ObroFen.Data.ModelRowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
 End Namespace

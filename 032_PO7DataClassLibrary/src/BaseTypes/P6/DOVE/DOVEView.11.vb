@@ -24,18 +24,18 @@ Namespace BaseTypes.P6.DOVE
 				''' rows and rowIndex 4, three rows with IDX 2, 3 and 4 are added and the IDX 4 row
 				''' is returned.
 				''' </summary>
-				Public ReadOnly Property VIELZWIDBER_Row(rowIndex As Integer, Optional ensureRow As Boolean = False) As VIELZWIDBERTable.VIELZWIDBERRow
+				Public ReadOnly Property VIELZWIDBER_Row(rowIndex As Integer, Optional ensureRow As Boolean = False) As VIELZWIDBERView.VIELZWIDBERTable.VIELZWIDBERRow
 					Get
-						Dim table = CType(MyBase.GetSafeChildTableProperties("VIELZWIDBER"), VIELZWIDBERTable)
+						Dim table = CType(MyBase.GetSafeChildTableProperties("VIELZWIDBER"), VIELZWIDBERView.VIELZWIDBERTable)
 						Dim childRows = table.IndexContainer.GetIndex(table.REFPKEYColumn).Rows(PKEY)
-						If childRows.Count > rowIndex Then Return CType(childRows(rowIndex), VIELZWIDBERTable.VIELZWIDBERRow)
+						If childRows.Count > rowIndex Then Return CType(childRows(rowIndex), VIELZWIDBERView.VIELZWIDBERTable.VIELZWIDBERRow)
 						If ensureRow Then
-							Dim row As VIELZWIDBERTable.VIELZWIDBERRow
+							Dim row As VIELZWIDBERView.VIELZWIDBERTable.VIELZWIDBERRow
 							' The loop ends only because childRows grows as each row is added.
 							' Each IDX is the row count before that row was added, so the padding
 							' rows get consecutive IDX values.
 							Do
-								row = CType(table.NewRow, VIELZWIDBERTable.VIELZWIDBERRow)
+								row = CType(table.NewRow, VIELZWIDBERView.VIELZWIDBERTable.VIELZWIDBERRow)
 								' Format "N" gives 32 hex digits with no hyphens.
 								row.PKEY = System.Guid.NewGuid.ToString("N")
 								' The child lookups find rows only by REFPKEY, so it must equal
@@ -59,15 +59,15 @@ Namespace BaseTypes.P6.DOVE
 				''' id and skipRows 1, two rows with IDX 0 and 1 are added and the second is
 				''' returned.
 				''' </summary>
-				Public ReadOnly Property VIELZWIDBER_Row(id As String, Optional ensureRow As Boolean = False, Optional skipRows As Integer = 0) As VIELZWIDBERTable.VIELZWIDBERRow
+				Public ReadOnly Property VIELZWIDBER_Row(id As String, Optional ensureRow As Boolean = False, Optional skipRows As Integer = 0) As VIELZWIDBERView.VIELZWIDBERTable.VIELZWIDBERRow
 					Get
-						Dim table = CType(MyBase.GetSafeChildTableProperties("VIELZWIDBER"), VIELZWIDBERTable)
+						Dim table = CType(MyBase.GetSafeChildTableProperties("VIELZWIDBER"), VIELZWIDBERView.VIELZWIDBERTable)
 						Dim childRows = table.IndexContainer.GetIndex(table.REFPKEYColumn, table.IDDBColumn).Rows(PKEY, id)
-						If childRows.Count > skipRows Then Return CType(childRows(skipRows), VIELZWIDBERTable.VIELZWIDBERRow)
+						If childRows.Count > skipRows Then Return CType(childRows(skipRows), VIELZWIDBERView.VIELZWIDBERTable.VIELZWIDBERRow)
 						If ensureRow Then
-							Dim row As VIELZWIDBERTable.VIELZWIDBERRow
+							Dim row As VIELZWIDBERView.VIELZWIDBERTable.VIELZWIDBERRow
 							Do
-								row = CType(table.NewRow, VIELZWIDBERTable.VIELZWIDBERRow)
+								row = CType(table.NewRow, VIELZWIDBERView.VIELZWIDBERTable.VIELZWIDBERRow)
 								row.PKEY = System.Guid.NewGuid.ToString("N")
 								row.REFPKEY = PKEY
 								' Here IDX counts only the rows that share this id, not all child
@@ -86,20 +86,20 @@ Namespace BaseTypes.P6.DOVE
 				''' <summary>
 				''' Lists the existing rows only and never creates one.
 				''' </summary>
-				Public ReadOnly Property VIELZWIDBER_Rows() As IEnumerable(Of VIELZWIDBERTable.VIELZWIDBERRow)
+				Public ReadOnly Property VIELZWIDBER_Rows() As IEnumerable(Of VIELZWIDBERView.VIELZWIDBERTable.VIELZWIDBERRow)
 					Get
-						Dim table = CType(MyBase.GetSafeChildTableProperties("VIELZWIDBER"), VIELZWIDBERTable)
-						Return table.IndexContainer.GetIndex(table.REFPKEYColumn).Rows(PKEY).AsEnumerable(Of VIELZWIDBERTable.VIELZWIDBERRow)()
+						Dim table = CType(MyBase.GetSafeChildTableProperties("VIELZWIDBER"), VIELZWIDBERView.VIELZWIDBERTable)
+						Return table.IndexContainer.GetIndex(table.REFPKEYColumn).Rows(PKEY).AsEnumerable(Of VIELZWIDBERView.VIELZWIDBERTable.VIELZWIDBERRow)()
 					End Get
 				End Property
 
 				''' <summary>
 				''' Lists the existing rows with IDDB equal to id only and never creates one.
 				''' </summary>
-				Public ReadOnly Property VIELZWIDBER_Rows(id As String) As IEnumerable(Of VIELZWIDBERTable.VIELZWIDBERRow)
+				Public ReadOnly Property VIELZWIDBER_Rows(id As String) As IEnumerable(Of VIELZWIDBERView.VIELZWIDBERTable.VIELZWIDBERRow)
 					Get
-						Dim table = CType(MyBase.GetSafeChildTableProperties("VIELZWIDBER"), VIELZWIDBERTable)
-						Return table.IndexContainer.GetIndex(table.REFPKEYColumn, table.IDDBColumn).Rows(PKEY, id).AsEnumerable(Of VIELZWIDBERTable.VIELZWIDBERRow)()
+						Dim table = CType(MyBase.GetSafeChildTableProperties("VIELZWIDBER"), VIELZWIDBERView.VIELZWIDBERTable)
+						Return table.IndexContainer.GetIndex(table.REFPKEYColumn, table.IDDBColumn).Rows(PKEY, id).AsEnumerable(Of VIELZWIDBERView.VIELZWIDBERTable.VIELZWIDBERRow)()
 					End Get
 				End Property
 

@@ -126,7 +126,7 @@ Namespace BaseTypes.P6.DOVE
             ''' the constructors run.
             ''' </summary>
             Protected Overridable Sub CreateChildTables()
-                Dim aChildTable As ObroFen.Data.ChildModelTable
+                Dim aChildTable As ObroFen.Data.ModelTable
                 ' The nine numbered DOVEST detail tables and the BER tables after them come from
                 ' their own view classes, resolved from this namespace or from the imported
                 ' ObroFen.Data.

@@ -129,4 +129,15 @@ Namespace BaseTypes.P6.DOVE
             End Sub
         End Class
     End Class
+    Partial Class DOVEView
+        Partial Class DOVERowView
+            ' The row's container as the DOVEView it is: DOVEView.24.vb reads the view's columns
+            ' through _container.
+            Private Shadows ReadOnly Property _container As DOVEView
+                Get
+                    Return DirectCast(MyBase._container, DOVEView)
+                End Get
+            End Property
+        End Class
+    End Class
 End Namespace

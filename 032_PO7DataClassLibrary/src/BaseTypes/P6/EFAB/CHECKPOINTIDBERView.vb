@@ -228,15 +228,15 @@ Namespace BaseTypes.P6.EFAB
 			Dim von As CHECKPOINTIDBERTable = DirectCast(Me._tables("CHECKPOINTIDBER"), CHECKPOINTIDBERTable)
 			' The view exposes only the five value columns; PKEY, REFPKEY and IDX stay on the
 			' table row and are not shown or edited through this view.
-			Me._CHECKPOINTIDBER_VALUEColumn = New ModelColumn(Of String, String)(Me, "CHECKPOINTIDBER_VALUE", von.VALUEColumn)
+			Me._CHECKPOINTIDBER_VALUEColumn = New ModelColumn(Of String, String)("CHECKPOINTIDBER_VALUE", von.VALUEColumn)
 			Columns.Add(Me._CHECKPOINTIDBER_VALUEColumn)
-			Me._CHECKPOINTIDBER_VALUEFICColumn = New ModelColumn(Of String, String)(Me, "CHECKPOINTIDBER_VALUEFIC", von.VALUEFICColumn)
+			Me._CHECKPOINTIDBER_VALUEFICColumn = New ModelColumn(Of String, String)("CHECKPOINTIDBER_VALUEFIC", von.VALUEFICColumn)
 			Columns.Add(Me._CHECKPOINTIDBER_VALUEFICColumn)
-			Me._CHECKPOINTIDBER_VALUEQMODEColumn = New ModelColumn(Of String, String)(Me, "CHECKPOINTIDBER_VALUEQMODE", von.VALUEQMODEColumn)
+			Me._CHECKPOINTIDBER_VALUEQMODEColumn = New ModelColumn(Of String, String)("CHECKPOINTIDBER_VALUEQMODE", von.VALUEQMODEColumn)
 			Columns.Add(Me._CHECKPOINTIDBER_VALUEQMODEColumn)
-			Me._CHECKPOINTIDBER_VALUEINFOCONDPARAMColumn = New ModelColumn(Of String, String)(Me, "CHECKPOINTIDBER_VALUEINFOCONDPARAM", von.VALUEINFOCONDPARAMColumn)
+			Me._CHECKPOINTIDBER_VALUEINFOCONDPARAMColumn = New ModelColumn(Of String, String)("CHECKPOINTIDBER_VALUEINFOCONDPARAM", von.VALUEINFOCONDPARAMColumn)
 			Columns.Add(Me._CHECKPOINTIDBER_VALUEINFOCONDPARAMColumn)
-			Me._CHECKPOINTIDBER_VALUEDBColumn = New ModelColumn(Of String, String)(Me, "CHECKPOINTIDBER_VALUEDB", von.VALUEDBColumn)
+			Me._CHECKPOINTIDBER_VALUEDBColumn = New ModelColumn(Of String, String)("CHECKPOINTIDBER_VALUEDB", von.VALUEDBColumn)
 			Columns.Add(Me._CHECKPOINTIDBER_VALUEDBColumn)
 		End Sub
 		Public ReadOnly Property CHECKPOINTIDBER_VALUEColumn() As ModelColumn(Of String, String)

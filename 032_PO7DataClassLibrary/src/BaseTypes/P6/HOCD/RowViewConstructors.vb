@@ -17,4 +17,13 @@ Namespace BaseTypes.P6.HOCD
             End Sub
         End Class
     End Class
+    Partial Class BV_NRPREISBERView
+        ' The typed row view that NewRow and RowType name; the generated code declares none for this view.
+        Partial Public Class BV_NRPREISBERRowView
+            Inherits ObroFen.Data.ModelRowView
+            Public Sub New(ByVal container As ObroFen.Data.ModelView, ByVal innerRow As ObroFen.Data.ModelRowBase)
+                MyBase.New(container, container.ParentRow, innerRow)
+            End Sub
+        End Class
+    End Class
 End Namespace

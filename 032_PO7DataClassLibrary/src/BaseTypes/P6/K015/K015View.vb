@@ -587,15 +587,15 @@ Public Class K015View
         ' Each relation is named K015_ plus the child table name and links K015.PKEY to the
         ' child's REFPKEY. This is the same pair of columns the K015Row accessors query through
         ' the REFPKEY index.
-        CreateRelation("K015_K015ST01", Columns.Column("PKEY"), Me.Column(Of String)("K015ST01", "REFPKEY"), True)
+        CreateRelation("K015_K015ST01", Columns.Column("PKEY"), Me.Column("K015ST01", "REFPKEY"), True)
 
-        CreateRelation("K015_ADRSFKT", Columns.Column("PKEY"), Me.Column(Of String)("ADRSFKT", "REFPKEY"), True)
+        CreateRelation("K015_ADRSFKT", Columns.Column("PKEY"), Me.Column("ADRSFKT", "REFPKEY"), True)
 
-        CreateRelation("K015_BEREICH", Columns.Column("PKEY"), Me.Column(Of String)("BEREICH", "REFPKEY"), True)
+        CreateRelation("K015_BEREICH", Columns.Column("PKEY"), Me.Column("BEREICH", "REFPKEY"), True)
 
-        CreateRelation("K015_USERDATAENIDBER", Columns.Column("PKEY"), Me.Column(Of String)("USERDATAENIDBER", "REFPKEY"), True)
+        CreateRelation("K015_USERDATAENIDBER", Columns.Column("PKEY"), Me.Column("USERDATAENIDBER", "REFPKEY"), True)
 
-        CreateRelation("K015_USERDATZUIDBER", Columns.Column("PKEY"), Me.Column(Of String)("USERDATZUIDBER", "REFPKEY"), True)
+        CreateRelation("K015_USERDATZUIDBER", Columns.Column("PKEY"), Me.Column("USERDATZUIDBER", "REFPKEY"), True)
 
 
         ' Runs last, after columns, child tables and relations are all in place.

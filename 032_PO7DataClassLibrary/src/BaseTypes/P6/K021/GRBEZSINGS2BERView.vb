@@ -47,7 +47,7 @@ Partial Public Class GRBEZSINGS2BERView
         MyBase.New("K021_GRBEZSINGS2BER", parentRow, relation)
     End Sub
 
-    Public Sub New(ByVal parentRow As K021Table.K021Row, ByVal relation As ModelRelation)
+    Public Sub New(ByVal parentRow As K021View.K021Table.K021Row, ByVal relation As ModelRelation)
         MyBase.New("K021_GRBEZSINGS2BER", parentRow, relation)
     End Sub
 

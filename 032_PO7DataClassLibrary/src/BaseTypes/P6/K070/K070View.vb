@@ -1507,7 +1507,7 @@ Public Class K070View
                         ' RemoveEmptyEntries drops the empty pieces left by leading, trailing or
                         ' doubled spaces, so "AB  CD " yields only AB and CD. The pieces are not
                         ' trimmed of other characters.
-                        For Each Land In bLand.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+                        For Each Land As String In bLand.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
                             ' Codes from bLand start without a value. The second list may later
                             ' attach one under the same key.
                             AllLand.Add(Land, Nothing)
@@ -1518,7 +1518,7 @@ Public Class K070View
                     If Not String.IsNullOrEmpty(landSlDtBer) Then
                         ' "¤" is the only separator here. Spaces inside an entry stay part of it,
                         ' and only the key part is trimmed.
-                        For Each Land In landSlDtBer.Split({"¤"c}, StringSplitOptions.RemoveEmptyEntries)
+                        For Each Land As String In landSlDtBer.Split({"¤"c}, StringSplitOptions.RemoveEmptyEntries)
                             ' Entries longer than two characters carry a value. Characters 0 and 1
                             ' form the key, trimmed at the end, so "A xyz" is keyed as "A".
                             ' Everything from index 2 on is the value and is not trimmed. Example:

@@ -16,7 +16,7 @@ Namespace BaseTypes.P6.K083
         Private Shared ReadOnly _void As Void = LoadDefinitions()
 
         Protected Overrides Function CreateMainRowContainer() As ModelRowContainer
-            Return New K083Table(Me)
+            Return New K083View.K083Table(Me)
         End Function
 
         ''' <summary>

@@ -145,7 +145,7 @@ Namespace BaseTypes.P6.PRDK
       Public Overrides Function NewRow() As ModelRowBase
         ' NewRow always goes through InitRow, so no row from here is left without a primary key
         ' value.
-        Return InitRow(NewBaseRow(Of VIELZWIDBERRow)())
+        Return InitRow(New VIELZWIDBERRow(Me))
       End Function
 
       Public Overrides ReadOnly Property RowType As Type

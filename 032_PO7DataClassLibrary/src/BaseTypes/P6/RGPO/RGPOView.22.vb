@@ -43,9 +43,8 @@ Namespace BaseTypes.P6.RGPO
                 MyBase.New("RGKO__RGKOST01", parentTable)
                 AddColumns()
                 CreateChildTables()
-                ' The index is built on the parent table's REFPKEY column, not on a column of this
-                ' table.
-                CreateIndex(parentTable.REFPKEYColumn)
+                ' The index on this table's REFPKEY column, which the RGKOST01 row lookups read.
+                IndexContainer.GetIndex(REFPKEYColumn)
                 ' The relation named RGKOST01_ID pairs this table's PKEY with REFPKEY in RGKO__ID.
                 ' The RGKO__ID_Row property matches rows on the same pair.
                 CreateRelation("RGKOST01_ID", Columns.Column("PKEY"), Column("RGKO__ID", "REFPKEY"), True)

@@ -496,8 +496,8 @@ Namespace BaseTypes.PI.BIBL
 
         ' Both relations join this PKEY to the child's REFPKEY. The child accessors on BIBLST08Row
         ' read the matching REFPKEY index.
-        CreateRelation("COMBOBOXDEF", Columns.Item("PKEY"), [Get](Of COMBOBOXDEFView.COMBOBOXDEFTable)("COMBOBOXDEF").REFPKEYColumn, True)
-        CreateRelation("BIBLST08_COMBOVARFIELD", Columns.Item("PKEY"), [Get](Of COMBOVARFIELDTable)("COMBOVARFIELD").REFPKEYColumn, True)
+        CreateRelation("COMBOBOXDEF", Columns.Item("PKEY"), CType(Tables("COMBOBOXDEF"), COMBOBOXDEFView.COMBOBOXDEFTable).REFPKEYColumn, True)
+        CreateRelation("BIBLST08_COMBOVARFIELD", Columns.Item("PKEY"), CType(Tables("COMBOVARFIELD"), COMBOVARFIELDTable).REFPKEYColumn, True)
 
 
         InitClass()

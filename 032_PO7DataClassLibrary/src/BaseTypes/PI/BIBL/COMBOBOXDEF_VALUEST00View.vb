@@ -154,7 +154,7 @@ Namespace BaseTypes.PI.BIBL
                 Me.Columns.Add(Me.PKEYColumn)
                 Me.PKEYColumn.ExtendedProperties.Add("ColFunction", "KEY")
                 ' The hidden ¤RowIdentifier GUID column is the primary key, not PKEY.
-                Dim rowIdentifierColumn As ObroFen.Data.Generic.ModelColumn(Of System.Guid) = New ObroFen.Data.GuidColumn("¤RowIdentifier")
+                Dim rowIdentifierColumn As ObroFen.Data.Generic.ModelColumn(Of System.String) = New ObroFen.Data.GuidColumn("¤RowIdentifier")
                 rowIdentifierColumn.IsPKey = True
                 Me.Columns.Add(rowIdentifierColumn)
                 ' Looking a column up by name works only after it has been added to Columns.

@@ -203,7 +203,7 @@ Namespace BaseTypes.PI.CANA
                 MyBase.CreateRelation( _
                      "CANAST01_CUBEID", _
                      Me.Columns.Item("PKEY"), _
-                     Me.Item("CUBEID", "REFPKEY"), _
+                     Me.Column("CUBEID", "REFPKEY"), _
                      True)
 
                 InitClass()

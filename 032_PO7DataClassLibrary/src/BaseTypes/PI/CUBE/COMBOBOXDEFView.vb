@@ -464,13 +464,13 @@ Partial Public Class COMBOBOXDEFView
             ' its relation if relations are renamed, reordered or added.
             CreateRelation("COMBOBOXDEF_COMBOBOXDEF_VALUEST00",
                 Columns.Column("¤RowIdentifier"),
-                [get]("COMBOBOXDEF_VALUEST00", "¤ParentRowIdentifier")).ExtendedProperties("Key") = ""
+                Column("COMBOBOXDEF_VALUEST00", "¤ParentRowIdentifier")).ExtendedProperties("Key") = ""
             CreateRelation("COMBOBOXDEF_COMBOBOXDEF_VALUEST01",
                 Columns.Column("¤RowIdentifier"),
-                [get]("COMBOBOXDEF_VALUEST01", "¤ParentRowIdentifier")).ExtendedProperties("Key") = "2290ae00d97a47ab9aff52b7e2fdee8d"
+                Column("COMBOBOXDEF_VALUEST01", "¤ParentRowIdentifier")).ExtendedProperties("Key") = "2290ae00d97a47ab9aff52b7e2fdee8d"
             CreateRelation("COMBOBOXDEF_COMBOBOXDEF_VALUEST02",
                 Columns.Column("¤RowIdentifier"),
-                [get]("COMBOBOXDEF_VALUEST02", "¤ParentRowIdentifier")).ExtendedProperties("Key") = "c27286a9c05549628451c778c3007c69"
+                Column("COMBOBOXDEF_VALUEST02", "¤ParentRowIdentifier")).ExtendedProperties("Key") = "c27286a9c05549628451c778c3007c69"
 
             InitClass()
         End Sub
@@ -528,7 +528,7 @@ Partial Public Class COMBOBOXDEFView
             ' The identifier column is flagged through its extended properties. It is looked up by
             ' table and column name, so "COMBOBOXDEF" here must match the name this table was
             ' created with.
-            [get]("COMBOBOXDEF", "¤RowIdentifier").ExtendedProperties("IsGuidColumn") = True
+            Column("COMBOBOXDEF", "¤RowIdentifier").ExtendedProperties("IsGuidColumn") = True
         End Sub
         ''' <summary>
         ''' Creates the three child value tables with this table as their parent. The public

@@ -156,7 +156,7 @@ Namespace BaseTypes.PI.RQEL
 				Columns.Add(New GuidColumn("¤ParentRowIdentifier"))
 				Me.Column(TableName, "¤ParentRowIdentifier").ExtendedProperties("IsGuidColumn") = True
 				' ¤RowIndex starts at 0 for a new row.
-				Columns.Add(New ModelColumn(Of Integer)("¤RowIndex") With {.DefaultValue = 0})
+				Columns.Add(New ModelColumn(Of Integer)("¤RowIndex", 0))
 
 			End Sub
 

@@ -115,9 +115,9 @@ Namespace BaseTypes.PI.RQEL
         Columns.Add(FarbeColumn)
         ' ColFunction tags the column's role: colour here, item text below. The key and values are
         ' plain strings, so a typo is not caught at compile time.
-        CType(FarbeColumn, IModelColumn).ExtendedProperties("ColFunction") = "COMBOBOXITEMCOLOR"
+        FarbeColumn.ExtendedProperties("ColFunction") = "COMBOBOXITEMCOLOR"
         Columns.Add(EintragColumn)
-        CType(EintragColumn, IModelColumn).ExtendedProperties("ColFunction") = "COMBOBOXITEM"
+        EintragColumn.ExtendedProperties("ColFunction") = "COMBOBOXITEM"
         Columns.Add(New GuidColumn("¤RowIdentifier") With {.IsPKey = True})
         Column("COMBOBOXDEF_VALUEST02", "¤RowIdentifier").ExtendedProperties("IsGuidColumn") = True
         Columns.Add(New GuidColumn("¤ParentRowIdentifier"))

@@ -154,9 +154,9 @@ Partial Public Class ADRSST07View
             ' CreateChildTables has created ADRSST07ST01, ADRSST07ST02 and KANWADRSID. Each
             ' relation links this table's PKEY to the child's REFPKEY, which is the same pairing
             ' the row accessors use to find children.
-            MyBase.CreateRelation("ADRSST07_ADRSST07ST01", MyBase.Columns("PKEY"), MyBase.Columns("ADRSST07ST01", "REFPKEY"), True)
-            MyBase.CreateRelation("ADRSST07_ADRSST07ST02", MyBase.Columns("PKEY"), MyBase.Columns("ADRSST07ST02", "REFPKEY"), True)
-            MyBase.CreateRelation("ADRSST07_KANWADRSID", MyBase.Columns("PKEY"), MyBase.Columns("KANWADRSID", "REFPKEY"), True)
+            MyBase.CreateRelation("ADRSST07_ADRSST07ST01", MyBase.Columns("PKEY"), MyBase.Column("ADRSST07ST01", "REFPKEY"), True)
+            MyBase.CreateRelation("ADRSST07_ADRSST07ST02", MyBase.Columns("PKEY"), MyBase.Column("ADRSST07ST02", "REFPKEY"), True)
+            MyBase.CreateRelation("ADRSST07_KANWADRSID", MyBase.Columns("PKEY"), MyBase.Column("KANWADRSID", "REFPKEY"), True)
             InitClass()
         End Sub
 

@@ -70,51 +70,51 @@ Namespace BaseTypes.PO.AKTE
 
 
             'AKTEST04_FILEREFERENCEColumn
-            Me._AKTEST04_FILEREFERENCEColumn = New ModelColumn(Of String, String)("AKTEST04_FILEREFERENCE", AKTEST04Table.FILEREFERENCEColumn, New ModelColumnFilter() {})
+            Me._AKTEST04_FILEREFERENCEColumn = New ModelColumn(Of String, String)("AKTEST04_FILEREFERENCE", AKTEST04Table.FILEREFERENCEColumn, Nothing, Nothing, New ModelColumnFilter() {})
             Me.Columns.Add(Me._AKTEST04_FILEREFERENCEColumn)
 
             'AKTEST04_FILEREFDATEColumn
-            Me._AKTEST04_FILEREFDATEColumn = New ModelColumn(Of Date, Date)("AKTEST04_FILEREFDATE", AKTEST04Table.FILEREFDATEColumn, New ModelColumnFilter() {})
+            Me._AKTEST04_FILEREFDATEColumn = New ModelColumn(Of Date, Date)("AKTEST04_FILEREFDATE", AKTEST04Table.FILEREFDATEColumn, Nothing, Nothing, New ModelColumnFilter() {})
             Me.Columns.Add(Me._AKTEST04_FILEREFDATEColumn)
 
             'FILEREFTYPE_VALUEColumn
-            Me._FILEREFTYPE_VALUEColumn = New ModelColumn(Of String, String)("FILEREFTYPE_VALUE", FILEREFTYPETable.VALUEColumn, New ModelColumnFilter() {})
+            Me._FILEREFTYPE_VALUEColumn = New ModelColumn(Of String, String)("FILEREFTYPE_VALUE", FILEREFTYPETable.VALUEColumn, Nothing, Nothing, New ModelColumnFilter() {})
             Me.Columns.Add(Me._FILEREFTYPE_VALUEColumn)
 
             'FILEREFTYPE_VALUEFICColumn
-            Me._FILEREFTYPE_VALUEFICColumn = New ModelColumn(Of String, String)("FILEREFTYPE_VALUEFIC", FILEREFTYPETable.VALUEFICColumn, New ModelColumnFilter() {})
+            Me._FILEREFTYPE_VALUEFICColumn = New ModelColumn(Of String, String)("FILEREFTYPE_VALUEFIC", FILEREFTYPETable.VALUEFICColumn, Nothing, Nothing, New ModelColumnFilter() {})
             Me.Columns.Add(Me._FILEREFTYPE_VALUEFICColumn)
 
             'FILEREFTYPE_VALUEQMODEColumn
-            Me._FILEREFTYPE_VALUEQMODEColumn = New ModelColumn(Of String, String)("FILEREFTYPE_VALUEQMODE", FILEREFTYPETable.VALUEQMODEColumn, New ModelColumnFilter() {})
+            Me._FILEREFTYPE_VALUEQMODEColumn = New ModelColumn(Of String, String)("FILEREFTYPE_VALUEQMODE", FILEREFTYPETable.VALUEQMODEColumn, Nothing, Nothing, New ModelColumnFilter() {})
             Me.Columns.Add(Me._FILEREFTYPE_VALUEQMODEColumn)
 
             'FILEREFTYPE_VALUEINFOCONDPARAMColumn
-            Me._FILEREFTYPE_VALUEINFOCONDPARAMColumn = New ModelColumn(Of String, String)("FILEREFTYPE_VALUEINFOCONDPARAM", FILEREFTYPETable.VALUEINFOCONDPARAMColumn, New ModelColumnFilter() {})
+            Me._FILEREFTYPE_VALUEINFOCONDPARAMColumn = New ModelColumn(Of String, String)("FILEREFTYPE_VALUEINFOCONDPARAM", FILEREFTYPETable.VALUEINFOCONDPARAMColumn, Nothing, Nothing, New ModelColumnFilter() {})
             Me.Columns.Add(Me._FILEREFTYPE_VALUEINFOCONDPARAMColumn)
 
             'FILEREFTYPE_VALUEDBColumn
-            Me._FILEREFTYPE_VALUEDBColumn = New ModelColumn(Of String, String)("FILEREFTYPE_VALUEDB", FILEREFTYPETable.VALUEDBColumn, New ModelColumnFilter() {})
+            Me._FILEREFTYPE_VALUEDBColumn = New ModelColumn(Of String, String)("FILEREFTYPE_VALUEDB", FILEREFTYPETable.VALUEDBColumn, Nothing, Nothing, New ModelColumnFilter() {})
             Me.Columns.Add(Me._FILEREFTYPE_VALUEDBColumn)
 
             'FILEREFTYPE_VALUE1Column
-            Me._FILEREFTYPE_VALUE1Column = New ModelColumn(Of String, String)("FILEREFTYPE_VALUE1", FILEREFTYPETable.VALUE1Column, New ModelColumnFilter() {})
+            Me._FILEREFTYPE_VALUE1Column = New ModelColumn(Of String, String)("FILEREFTYPE_VALUE1", FILEREFTYPETable.VALUE1Column, Nothing, Nothing, New ModelColumnFilter() {})
             Me.Columns.Add(Me._FILEREFTYPE_VALUE1Column)
 
             'FILEREFTYPE_VALUE2Column
-            Me._FILEREFTYPE_VALUE2Column = New ModelColumn(Of String, String)("FILEREFTYPE_VALUE2", FILEREFTYPETable.VALUE2Column, New ModelColumnFilter() {})
+            Me._FILEREFTYPE_VALUE2Column = New ModelColumn(Of String, String)("FILEREFTYPE_VALUE2", FILEREFTYPETable.VALUE2Column, Nothing, Nothing, New ModelColumnFilter() {})
             Me.Columns.Add(Me._FILEREFTYPE_VALUE2Column)
 
             'FILEREFTYPE_VALUE3Column
-            Me._FILEREFTYPE_VALUE3Column = New ModelColumn(Of String, String)("FILEREFTYPE_VALUE3", FILEREFTYPETable.VALUE3Column, New ModelColumnFilter() {})
+            Me._FILEREFTYPE_VALUE3Column = New ModelColumn(Of String, String)("FILEREFTYPE_VALUE3", FILEREFTYPETable.VALUE3Column, Nothing, Nothing, New ModelColumnFilter() {})
             Me.Columns.Add(Me._FILEREFTYPE_VALUE3Column)
 
             'FILEREFTYPE_VALUE4Column
-            Me._FILEREFTYPE_VALUE4Column = New ModelColumn(Of String, String)("FILEREFTYPE_VALUE4", FILEREFTYPETable.VALUE4Column, New ModelColumnFilter() {})
+            Me._FILEREFTYPE_VALUE4Column = New ModelColumn(Of String, String)("FILEREFTYPE_VALUE4", FILEREFTYPETable.VALUE4Column, Nothing, Nothing, New ModelColumnFilter() {})
             Me.Columns.Add(Me._FILEREFTYPE_VALUE4Column)
 
             'FILEREFTYPE_VALUE5Column
-            Me._FILEREFTYPE_VALUE5Column = New ModelColumn(Of String, String)("FILEREFTYPE_VALUE5", FILEREFTYPETable.VALUE5Column, New ModelColumnFilter() {})
+            Me._FILEREFTYPE_VALUE5Column = New ModelColumn(Of String, String)("FILEREFTYPE_VALUE5", FILEREFTYPETable.VALUE5Column, Nothing, Nothing, New ModelColumnFilter() {})
             Me.Columns.Add(Me._FILEREFTYPE_VALUE5Column)
 
         End Sub

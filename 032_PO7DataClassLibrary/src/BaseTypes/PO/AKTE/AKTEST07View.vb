@@ -1,6 +1,6 @@
 Imports ObroFen.Common.CommonFunctions
 Imports ObroFen.Data
-Imports PatConstants = PO.PatDaten.PO7DataClassLibrary.PO7Constants.PatConstants
+' PatConstants here is the PatConstants library (the alias to PO.PatDaten.PO7DataClassLibrary.PO7Constants.PatConstants named a namespace declared nowhere).
 
 Namespace BaseTypes.PO.AKTE
 

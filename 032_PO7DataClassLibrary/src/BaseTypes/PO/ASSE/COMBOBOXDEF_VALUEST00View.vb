@@ -118,14 +118,14 @@ Partial Public Class COMBOBOXDEF_VALUEST00View
             ' The row identifier column is the table's primary key. InitRow fills it for every new
             ' row.
             Me.Columns.Add(New ObroFen.Data.GuidColumn(PatConstants.GCH_RowIdentifier) With {.IsPKey = True})
-            ' After adding the column, looks it up again by table and column name to set the GUID
+            ' After adding the column, looks it up again by column name to set the GUID
             ' flag on it.
-            Me.Columns("COMBOBOXDEF_VALUEST00", PatConstants.GCH_RowIdentifier).ExtendedProperties.Item(PatConstants.ExtendedProperty_IsGuidColumn) = True
+            Me.Columns(PatConstants.GCH_RowIdentifier).ExtendedProperties.Item(PatConstants.ExtendedProperty_IsGuidColumn) = True
 
             ' The bookkeeping columns come after the data columns. The view's CreateColumns
             ' exposes only BEZEICHNUNG and PKEY, so bound views do not show these columns.
             Me.Columns.Add(New ObroFen.Data.GuidColumn(PatConstants.GCH_ParentRowIdentifier))
-            Me.Columns("COMBOBOXDEF_VALUEST00", PatConstants.GCH_ParentRowIdentifier).ExtendedProperties.Item(PatConstants.ExtendedProperty_IsGuidColumn) = True
+            Me.Columns(PatConstants.GCH_ParentRowIdentifier).ExtendedProperties.Item(PatConstants.ExtendedProperty_IsGuidColumn) = True
 
             Me.Columns.Add(New ObroFen.Data.Generic.ModelColumn(Of Integer)(PatConstants.GCH_RowIndex))
         End Sub

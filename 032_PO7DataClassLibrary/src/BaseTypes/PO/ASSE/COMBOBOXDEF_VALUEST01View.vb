@@ -109,13 +109,13 @@ Partial Public Class COMBOBOXDEF_VALUEST01View
 
             ' The identifier GUID column is the primary key that InitRow fills for each new row.
             Me.Columns.Add(New ObroFen.Data.GuidColumn(PatConstants.GCH_RowIdentifier) With {.IsPKey = True})
-            ' Looks the column up again by table and column name to mark it as a GUID column.
-            Me.Columns("COMBOBOXDEF_VALUEST01", PatConstants.GCH_RowIdentifier).ExtendedProperties.Item(PatConstants.ExtendedProperty_IsGuidColumn) = True
+            ' Looks the column up again by name to mark it as a GUID column.
+            Me.Columns(PatConstants.GCH_RowIdentifier).ExtendedProperties.Item(PatConstants.ExtendedProperty_IsGuidColumn) = True
 
             ' These bookkeeping columns are not wrapped by the view's CreateColumns, so only Farbe
             ' and ID appear in bound views.
             Me.Columns.Add(New ObroFen.Data.GuidColumn(PatConstants.GCH_ParentRowIdentifier))
-            Me.Columns("COMBOBOXDEF_VALUEST01", PatConstants.GCH_ParentRowIdentifier).ExtendedProperties.Item(PatConstants.ExtendedProperty_IsGuidColumn) = True
+            Me.Columns(PatConstants.GCH_ParentRowIdentifier).ExtendedProperties.Item(PatConstants.ExtendedProperty_IsGuidColumn) = True
 
             Me.Columns.Add(New ObroFen.Data.Generic.ModelColumn(Of Integer)(PatConstants.GCH_RowIndex))
         End Sub

@@ -20,7 +20,7 @@ Namespace BaseTypes.PO.HIST
     ''' Each document builds its own HISTTable, bound to itself, as the main row container.
     ''' </summary>
     Protected Overrides Function CreateMainRowContainer() As ModelRowContainer
-      Return New HISTView.HISTTable(Me)
+      Return New BaseTypes.PO.HIST.HISTView.HISTTable(Me)
     End Function
 
     ''' <summary>

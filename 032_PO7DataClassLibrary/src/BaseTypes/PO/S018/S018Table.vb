@@ -127,7 +127,7 @@ Partial Public Class S018View
         ''' Keep RowType in step with the row type created here.
         ''' </summary>
         Public Overrides Function NewRow() As ModelRowBase
-            Return MyBase.NewRow(New S018Row(Me))
+            Return InitRow(New S018Row(Me))
         End Function
 
         Public Overrides ReadOnly Property RowType As Type

@@ -73,7 +73,7 @@ Namespace BaseTypes.PO.TODO
             ' The keys are the table names used by the table constructors and relations. Renaming
             ' a table there breaks these lookups.
             Dim TODOST04Table As PO7DataClassLibrary.BaseTypes.PO.TODO.TODOST04View.TODOST04Table = Me._tables.Value("TODOST04")
-            Dim COMBOBOXDEFTable As PO7DataClassLibrary.BaseTypes.PO.COMBOBOXDEFView.COMBOBOXDEFTable = Me._tables.Value("COMBOBOXDEF")
+            Dim COMBOBOXDEFTable As PO7DataClassLibrary.BaseTypes.PO.TODO.COMBOBOXDEFView.COMBOBOXDEFTable = Me._tables.Value("COMBOBOXDEF")
             Dim COMBOVARFIELDTable As PO7DataClassLibrary.BaseTypes.PO.TODO.TODOST04View.COMBOVARFIELDTable = Me._tables.Value("COMBOVARFIELD")
 
             _COMBOBOXVALUEColumn = New Data.Generic.ModelColumn(Of String, String)("COMBOBOXVALUE", TODOST04Table.COMBOBOXVALUEColumn)
@@ -494,7 +494,7 @@ Namespace BaseTypes.PO.TODO
             ''' </summary>
             Protected Overridable Sub CreateChildTables()
                 ' Both tables are built with Me as parent table. The locals are not read again.
-                Dim BaseTypesCOMBOBOXDEFTable As PO7DataClassLibrary.BaseTypes.PO.COMBOBOXDEFView.COMBOBOXDEFTable = New PO7DataClassLibrary.BaseTypes.PO.COMBOBOXDEFView.COMBOBOXDEFTable(Me)
+                Dim BaseTypesCOMBOBOXDEFTable As PO7DataClassLibrary.BaseTypes.PO.TODO.COMBOBOXDEFView.COMBOBOXDEFTable = New PO7DataClassLibrary.BaseTypes.PO.TODO.COMBOBOXDEFView.COMBOBOXDEFTable(Me)
                 Dim BaseTypesCOMBOVARFIELDTable As PO7DataClassLibrary.BaseTypes.PO.TODO.TODOST04View.COMBOVARFIELDTable = New PO7DataClassLibrary.BaseTypes.PO.TODO.TODOST04View.COMBOVARFIELDTable(Me)
             End Sub
 
@@ -653,9 +653,9 @@ Namespace BaseTypes.PO.TODO
                 ''' returns Nothing unless ensureRow is True; then rows are created until the index
                 ''' exists.
                 ''' </summary>
-                Default Public ReadOnly Property COMBOBOXDEF_Row(ByVal rowIndex As Integer, Optional ByVal ensureRow As Boolean = False) As PO7DataClassLibrary.BaseTypes.PO.COMBOBOXDEFView.COMBOBOXDEFTable.COMBOBOXDEFRow
+                Default Public ReadOnly Property COMBOBOXDEF_Row(ByVal rowIndex As Integer, Optional ByVal ensureRow As Boolean = False) As PO7DataClassLibrary.BaseTypes.PO.TODO.COMBOBOXDEFView.COMBOBOXDEFTable.COMBOBOXDEFRow
                     Get
-                        Dim reChildTable As PO7DataClassLibrary.BaseTypes.PO.COMBOBOXDEFView.COMBOBOXDEFTable = GetSafeChildTableProperties("COMBOBOXDEF")
+                        Dim reChildTable As PO7DataClassLibrary.BaseTypes.PO.TODO.COMBOBOXDEFView.COMBOBOXDEFTable = GetSafeChildTableProperties("COMBOBOXDEF")
                         Dim reChildRows As Data.Collections.ModelRowCollection = reChildTable.IndexContainer.GetIndex(reChildTable.REFPKEYColumn).Rows(PKEY)
                         If reChildRows.Count > rowIndex Then
                             Return reChildRows(rowIndex)
@@ -664,7 +664,7 @@ Namespace BaseTypes.PO.TODO
                             ' must be the live index result, not a copy, or Count never passes
                             ' rowIndex.
                             While reChildRows.Count <= rowIndex
-                                Dim reChildRow As PO7DataClassLibrary.BaseTypes.PO.COMBOBOXDEFView.COMBOBOXDEFTable.COMBOBOXDEFRow = reChildTable.NewRow
+                                Dim reChildRow As PO7DataClassLibrary.BaseTypes.PO.TODO.COMBOBOXDEFView.COMBOBOXDEFTable.COMBOBOXDEFRow = reChildTable.NewRow
                                 ' "N" gives 32 hex digits without hyphens. This replaces whatever
                                 ' key NewRow put into PKEY.
                                 reChildRow.PKEY = System.Guid.NewGuid.ToString("N")
@@ -693,9 +693,9 @@ Namespace BaseTypes.PO.TODO
                 ''' Read-only enumeration of the definition rows whose REFPKEY equals PKEY. It
                 ''' creates nothing and is empty when the entry has no definition rows.
                 ''' </summary>
-                Public ReadOnly Property COMBOBOXDEF_Rows() As IEnumerable(Of PO7DataClassLibrary.BaseTypes.PO.COMBOBOXDEFView.COMBOBOXDEFTable.COMBOBOXDEFRow)
+                Public ReadOnly Property COMBOBOXDEF_Rows() As IEnumerable(Of PO7DataClassLibrary.BaseTypes.PO.TODO.COMBOBOXDEFView.COMBOBOXDEFTable.COMBOBOXDEFRow)
                     Get
-                        Dim childTable As PO7DataClassLibrary.BaseTypes.PO.COMBOBOXDEFView.COMBOBOXDEFTable = GetSafeChildTableProperties("COMBOBOXDEF")
+                        Dim childTable As PO7DataClassLibrary.BaseTypes.PO.TODO.COMBOBOXDEFView.COMBOBOXDEFTable = GetSafeChildTableProperties("COMBOBOXDEF")
                         Return childTable.IndexContainer.GetIndex(childTable.REFPKEYColumn).Rows(PKEY).AsEnumerable(Of COMBOBOXDEFView.COMBOBOXDEFTable.COMBOBOXDEFRow)
                     End Get
                 End Property

@@ -42,7 +42,7 @@ Public Class VZDFDocument
 
         ' The error always marks the context field, even when only the parameter or mode field is
         ' set.
-        VlHlp.AddError(vc.ValidationResults, My.Resources.P7VZDF.errVZDFValuelistAndValueContext, rVZDF.VALUELISTCONTEXT_Row.RowIdentifier, rVZDF.VALUELISTCONTEXT_Row.Table.VALUEDBColumn)
+        VlHlp.AddError(vc.ValidationResults, My.Resources.P7VZDF.errVZDFValuelistAndValueContext, rVZDF.VALUELISTCONTEXT_Row.RowIdentifier, rVZDF.VALUELISTCONTEXT_Row.Table.Columns.Column("VALUEDB"))
       End If
     End If
   End Sub
@@ -53,11 +53,11 @@ Public Class VZDFDocument
 
     For Each r As VZDFST01View.VZDFST01Table.VZDFST01Row In rVZDF.VZDFST01_Rows
       ' KEY-Felder sind immer editierbar
-      If VlHlp.EditAllowed(r, r.Table.IDKEYColumn) Then
+      If VlHlp.EditAllowed(r, r.Table.Columns.Column("IDKEY")) Then
         ' Only later rows repeating an already seen key are flagged, not the first. The comparison
         ' is case-sensitive, so "A" and "a" count as distinct.
         If l.Contains(r.IDKEY) Then
-          VlHlp.AddError(vc.ValidationResults, My.Resources.P7VZDF.errVZDFST01PrimaryKey, r.RowIdentifier, r.Table.IDKEYColumn)
+          VlHlp.AddError(vc.ValidationResults, My.Resources.P7VZDF.errVZDFST01PrimaryKey, r.RowIdentifier, r.Table.Columns.Column("IDKEY"))
         End If
         l.Add(r.IDKEY)
       End If

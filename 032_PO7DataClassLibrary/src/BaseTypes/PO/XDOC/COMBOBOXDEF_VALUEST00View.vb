@@ -121,10 +121,10 @@ Namespace BaseTypes.PO.XDOC
                 ' The ColFunction entry marks BEZEICHNUNG as the description and PKEY as the key
                 ' of each choice.
                 Columns.Add(BEZEICHNUNGColumn)
-                BEZEICHNUNGColumn.ExtendedProperties("ColFunction") = ColFunctionConstants.ColFunctionDescription
+                BEZEICHNUNGColumn.ExtendedProperties("ColFunction") = PatConstants.ColFunc_Desc
 
                 Columns.Add(PKEYColumn)
-                PKEYColumn.ExtendedProperties("ColFunction") = ColFunctionConstants.ColFunctionKey
+                PKEYColumn.ExtendedProperties("ColFunction") = PatConstants.ColFunc_Key
 
                 ' The row identifier GUID is the primary key. The parent identifier column holds
                 ' the parent row's identifier, and RowIdx defaults to -1.

@@ -120,10 +120,10 @@ Namespace BaseTypes.PO.XDOC
 
                 ' The ColFunction entry tags Farbe as the colour column and ID as the key.
                 Columns.Add(FarbeColumn)
-                FarbeColumn.ExtendedProperties("ColFunction") = ColFunctionConstants.ColFunctionColor
+                FarbeColumn.ExtendedProperties("ColFunction") = PatConstants.ColFunc_Color
 
                 Columns.Add(IDColumn)
-                IDColumn.ExtendedProperties("ColFunction") = ColFunctionConstants.ColFunctionKey
+                IDColumn.ExtendedProperties("ColFunction") = PatConstants.ColFunc_Key
 
                 ' The row identifier GUID serves as primary key. The parent identifier column
                 ' stores the parent row's identifier, and RowIdx starts at -1.

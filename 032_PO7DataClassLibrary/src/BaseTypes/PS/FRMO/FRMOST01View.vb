@@ -1,5 +1,5 @@
 Imports PO7DataClassLibrary.ObroFen.Data
-Imports PO7DataClassLibrary.ObroFen.Data.Specialized
+Imports ObroFen.Data.Specialized
 Imports PO7DataClassLibrary.ObroFen.Data.Generic
 
 Imports PO7IdentifierLibrary
@@ -86,7 +86,7 @@ Namespace BaseTypes.PS.FRMO
       End Sub
 
 #Region "View construction"
-      Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
+      Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
         ' The order of checks matters. No parent row gives an unbound root view, and any parent
         ' type not listed falls through to the base implementation. Rows and row views of this
         ' same table are accepted as parents, so views of FRMOST01 can nest under themselves.

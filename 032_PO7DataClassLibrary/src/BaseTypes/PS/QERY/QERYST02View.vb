@@ -343,7 +343,7 @@ Partial Public Class QERYST02View
         ''' through to the base implementation. parentRelation is passed on as given and may be
         ''' Nothing.
         ''' </summary>
-        Public Overrides Function CreateView(Optional ByVal parentRelation As ModelRelation = Nothing, Optional ByVal parentRow As ModelRowBase = Nothing) As ObroFen.Data.ModelView
+        Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
             'DTO-axis: !!
             If parentRow Is Nothing Then
                 Return New QERYST02View(Me)

@@ -205,7 +205,7 @@ Namespace BaseTypes.PS.STORAGE
       ''' table added here also needs a matching CreateRelation there.
       ''' </summary>
       Protected Overridable Sub CreateChildTables()
-        Dim storst01Child As New STORST01Table(Me)
+        Dim storst01Child As New STORST01View.STORST01Table(Me)
         Dim authorChild As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
         Dim lastModifiedByChild As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
         Dim documentsChild As New LANDOCUMENTSTable(Me)
@@ -282,13 +282,13 @@ Namespace BaseTypes.PS.STORAGE
         ''' PKEY. When there are too few rows and ensureRow is False, it returns Nothing and adds
         ''' nothing.
         ''' </summary>
-        Default Public ReadOnly Property STORST01_Row(ByVal rowIndex As Integer, Optional ByVal ensureRow As Boolean = False) As STORST01Table.STORST01Row
+        Default Public ReadOnly Property STORST01_Row(ByVal rowIndex As Integer, Optional ByVal ensureRow As Boolean = False) As STORST01View.STORST01Table.STORST01Row
           Get
-            Dim row As STORST01Table.STORST01Row
-            Dim childTable As STORST01Table = CType(GetSafeChildTableProperties("STORST01"), STORST01Table)
+            Dim row As STORST01View.STORST01Table.STORST01Row
+            Dim childTable As STORST01View.STORST01Table = CType(GetSafeChildTableProperties("STORST01"), STORST01View.STORST01Table)
             Dim rows As ObroFen.Data.Collections.ModelRowCollection = childTable.IndexContainer.GetIndex(New ModelColumn() {childTable.REFPKEYColumn}).Rows(New Object() {PKEY})
             If rows.Count > rowIndex Then
-              row = CType(rows(rowIndex), STORST01Table.STORST01Row)
+              row = CType(rows(rowIndex), STORST01View.STORST01Table.STORST01Row)
             ElseIf ensureRow Then
               ' Appends rows until the collection holds rowIndex + 1 entries, so any gap below the
               ' requested index is filled as well. The exit test re-reads rows.Count, and the only
@@ -296,7 +296,7 @@ Namespace BaseTypes.PS.STORAGE
               ' Example: with 2 existing rows and rowIndex 4, rows with IDX 2, 3 and 4 are added,
               ' and the one with IDX 4 is returned.
               Do
-                row = CType(childTable.NewRow(), STORST01Table.STORST01Row)
+                row = CType(childTable.NewRow(), STORST01View.STORST01Table.STORST01Row)
                 ' The "N" format gives 32 hex digits with no hyphens. This replaces the key that
                 ' InitRow took from RowIdentifier, and it must be set before AddRow.
                 row.PKEY = Guid.NewGuid().ToString("N")
@@ -319,10 +319,10 @@ Namespace BaseTypes.PS.STORAGE
         ''' Unlike the indexer, this only reads. It yields nothing when no child row refers to PKEY
         ''' and never adds rows.
         ''' </summary>
-        Public ReadOnly Property STORST01_Rows() As IEnumerable(Of STORST01Table.STORST01Row)
+        Public ReadOnly Property STORST01_Rows() As IEnumerable(Of STORST01View.STORST01Table.STORST01Row)
           Get
-            Dim childTable As STORST01Table = CType(GetSafeChildTableProperties("STORST01"), STORST01Table)
-            Return childTable.IndexContainer.GetIndex(New ModelColumn() {childTable.REFPKEYColumn}).Rows(New Object() {PKEY}).AsEnumerable(Of STORST01Table.STORST01Row)()
+            Dim childTable As STORST01View.STORST01Table = CType(GetSafeChildTableProperties("STORST01"), STORST01View.STORST01Table)
+            Return childTable.IndexContainer.GetIndex(New ModelColumn() {childTable.REFPKEYColumn}).Rows(New Object() {PKEY}).AsEnumerable(Of STORST01View.STORST01Table.STORST01Row)()
           End Get
         End Property
 

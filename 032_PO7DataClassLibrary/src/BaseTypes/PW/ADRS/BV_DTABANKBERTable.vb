@@ -103,7 +103,7 @@ Partial Public Class BV_DTABANKBERView
     ''' With no parent row, the view is bound to this table. Otherwise the parent's runtime type
     ''' picks the matching BV_DTABANKBERView constructor.
     ''' </summary>
-    Public Overrides Function CreateView(parentRelation As ObroFen.Data.ModelRelation, Optional parentRow As ObroFen.Data.ModelRowBase = Nothing) As ObroFen.Data.ModelView
+    Public Overrides Function CreateView(parentRelation As ObroFen.Data.ModelRelation, parentRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelView
       If parentRow Is Nothing Then
         Return New BV_DTABANKBERView(Me)
       Else
@@ -127,7 +127,7 @@ Partial Public Class BV_DTABANKBERView
     ''' returns it.
     ''' </summary>
     Protected Overrides Function InitRow(result As ObroFen.Data.ModelRow) As ObroFen.Data.ModelRow
-      result(mPrimaryKeyColumn) = result.RowIdentifier
+      result(PrimaryKeyColumn) = result.RowIdentifier
       Return result
     End Function
 
@@ -575,7 +575,7 @@ Partial Public Class BV_DTABANKBERView
     ''' PKEY with a GUID on the rows it creates.
     ''' </summary>
     Protected Overrides Function InitRow(result As ObroFen.Data.ModelRow) As ObroFen.Data.ModelRow
-      result(mPrimaryKeyColumn) = result.RowIdentifier
+      result(PrimaryKeyColumn) = result.RowIdentifier
       Return result
     End Function
 
@@ -771,7 +771,7 @@ Partial Public Class BV_DTABANKBERView
     End Sub
 
     Protected Overrides Function InitRow(result As ObroFen.Data.ModelRow) As ObroFen.Data.ModelRow
-      result(mPrimaryKeyColumn) = result.RowIdentifier
+      result(PrimaryKeyColumn) = result.RowIdentifier
       Return result
     End Function
 
@@ -955,7 +955,7 @@ Partial Public Class BV_DTABANKBERView
     End Sub
 
     Protected Overrides Function InitRow(result As ObroFen.Data.ModelRow) As ObroFen.Data.ModelRow
-      result(mPrimaryKeyColumn) = result.RowIdentifier
+      result(PrimaryKeyColumn) = result.RowIdentifier
       Return result
     End Function
 
@@ -1139,7 +1139,7 @@ Partial Public Class BV_DTABANKBERView
     End Sub
 
     Protected Overrides Function InitRow(result As ObroFen.Data.ModelRow) As ObroFen.Data.ModelRow
-      result(mPrimaryKeyColumn) = result.RowIdentifier
+      result(PrimaryKeyColumn) = result.RowIdentifier
       Return result
     End Function
 
@@ -1323,7 +1323,7 @@ Partial Public Class BV_DTABANKBERView
     End Sub
 
     Protected Overrides Function InitRow(result As ObroFen.Data.ModelRow) As ObroFen.Data.ModelRow
-      result(mPrimaryKeyColumn) = result.RowIdentifier
+      result(PrimaryKeyColumn) = result.RowIdentifier
       Return result
     End Function
 
@@ -1507,7 +1507,7 @@ Partial Public Class BV_DTABANKBERView
     End Sub
 
     Protected Overrides Function InitRow(result As ObroFen.Data.ModelRow) As ObroFen.Data.ModelRow
-      result(mPrimaryKeyColumn) = result.RowIdentifier
+      result(PrimaryKeyColumn) = result.RowIdentifier
       Return result
     End Function
 

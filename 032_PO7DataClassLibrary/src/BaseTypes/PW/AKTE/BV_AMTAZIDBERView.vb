@@ -291,8 +291,8 @@ Namespace BaseTypes.PW.AKTE
         CreateChildTables()
         ' Each child row points back to a BV_AMTAZIDBER row by holding that row's PKEY in its
         ' REFPKEY. This is the same link AMTAZIDBER_Row and AMTAZDTIDBER_Row follow.
-        CreateRelation("BV_AMTAZIDBER_AMTAZIDBER", Columns("PKEY"), Me("AMTAZIDBER").Columns("REFPKEY"), True)
-        CreateRelation("BV_AMTAZIDBER_AMTAZDTIDBER", Columns("PKEY"), Me("AMTAZDTIDBER").Columns("REFPKEY"), True)
+        CreateRelation("BV_AMTAZIDBER_AMTAZIDBER", Columns("PKEY"), Me.Column("AMTAZIDBER", "REFPKEY"), True)
+        CreateRelation("BV_AMTAZIDBER_AMTAZDTIDBER", Columns("PKEY"), Me.Column("AMTAZDTIDBER", "REFPKEY"), True)
         InitClass()
       End Sub
 
@@ -436,7 +436,7 @@ Namespace BaseTypes.PW.AKTE
         Public ReadOnly Property AMTAZIDBER_Row As AMTAZIDBERTable.AMTAZIDBERRow
           Get
             Dim tbl As AMTAZIDBERTable = GetSafeChildTableProperties("AMTAZIDBER")
-            Dim idx As Data.Collections.ModelRowIndex =
+            Dim idx As ObroFen.Data.ModelRowIndex =
               tbl.IndexContainer.GetIndex(tbl.REFPKEYColumn)
             Dim rows As Data.Collections.ModelRowCollection = idx.Rows(PKEY)
             ' Count is an Integer used as a condition. Any nonzero count takes the existing row;
@@ -503,7 +503,7 @@ Namespace BaseTypes.PW.AKTE
         Public ReadOnly Property AMTAZDTIDBER_Row As AMTAZDTIDBERTable.AMTAZDTIDBERRow
           Get
             Dim tbl As AMTAZDTIDBERTable = GetSafeChildTableProperties("AMTAZDTIDBER")
-            Dim idx As Data.Collections.ModelRowIndex =
+            Dim idx As ObroFen.Data.ModelRowIndex =
               tbl.IndexContainer.GetIndex(tbl.REFPKEYColumn)
             Dim rows As Data.Collections.ModelRowCollection = idx.Rows(PKEY)
             If rows.Count Then

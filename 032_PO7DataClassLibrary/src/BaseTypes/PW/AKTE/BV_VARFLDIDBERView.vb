@@ -387,7 +387,7 @@ Namespace BaseTypes.PW.AKTE
 
                         ' The lookup uses an index on the child table's REFPKEY column and matches
                         ' child rows purely by that key value.
-                        Dim rowIndex As Index = val.IndexContainer.GetIndex((New ObroFen.Data.ModelColumn() _
+                        Dim rowIndex As ObroFen.Data.Indices.Index = val.IndexContainer.GetIndex((New ObroFen.Data.ModelColumn() _
                                    {val.REFPKEYColumn}))
                         ' The key looked up is this row's own PKEY.
                         Dim filteredTargetRows As ObroFen.Data.Collections.ModelRowCollection = rowIndex.Rows(PKEY)

@@ -316,7 +316,7 @@ Namespace BaseTypes.PW.AKTE
                 AddColumns()
 
                 ' Child tables have to exist before the relations below are created, because
-                ' Item("HISTIDBER", "REFPKEY") looks each one up by name. The locals in
+                ' Column("HISTIDBER", "REFPKEY") looks each one up by name. The locals in
                 ' CreateChildTables are not kept, and each table is reached later only by that
                 ' name.
                 CreateChildTables()
@@ -324,10 +324,10 @@ Namespace BaseTypes.PW.AKTE
                 ' Each relation joins this table's PKEY to the child's REFPKEY. The *_Row getters
                 ' on BV_HISTIDBERRow use the same pair of columns for lookup and creation, so both
                 ' must change together.
-                CreateRelation("BV_HISTIDBER_HISTIDBER", Columns.Item("PKEY"), Item("HISTIDBER", "REFPKEY"))
-                CreateRelation("BV_HISTIDBER_HISTDTBER", Columns.Item("PKEY"), Item("HISTDTBER", "REFPKEY"))
-                CreateRelation("BV_HISTIDBER_HISTUSIDBER", Columns.Item("PKEY"), Item("HISTUSIDBER", "REFPKEY"))
-                CreateRelation("BV_HISTIDBER_HISTINFOBER", Columns.Item("PKEY"), Item("HISTINFOBER", "REFPKEY"))
+                CreateRelation("BV_HISTIDBER_HISTIDBER", Columns.Item("PKEY"), Column("HISTIDBER", "REFPKEY"))
+                CreateRelation("BV_HISTIDBER_HISTDTBER", Columns.Item("PKEY"), Column("HISTDTBER", "REFPKEY"))
+                CreateRelation("BV_HISTIDBER_HISTUSIDBER", Columns.Item("PKEY"), Column("HISTUSIDBER", "REFPKEY"))
+                CreateRelation("BV_HISTIDBER_HISTINFOBER", Columns.Item("PKEY"), Column("HISTINFOBER", "REFPKEY"))
 
                 InitClass()
             End Sub

@@ -264,12 +264,12 @@ Namespace BaseTypes.PW.AKTEFHGIIS
 
     Me.AddColumns()
     Me.CreateChildTables()
-    ' Relations are created only after CreateChildTables, because Me.Table looks the child tables
+    ' Relations are created only after CreateChildTables, because Me.Column looks the child tables
     ' up by name. These names must match the ones passed to the child table constructors. Each
     ' relation links this table's PKEY to a child's REFPKEY, the same pair the row properties use
     ' for their lookups.
-    CreateRelation("BV_AMTAZIDBER_AMTAZIDBER", Me.Columns("PKEY"), Me.Table("AMTAZIDBER").Column("REFPKEY"), True)
-    CreateRelation("BV_AMTAZIDBER_AMTAZDTIDBER", Me.Columns("PKEY"), Me.Table("AMTAZDTIDBER").Column("REFPKEY"), True)
+    CreateRelation("BV_AMTAZIDBER_AMTAZIDBER", Me.Columns("PKEY"), Me.Column("AMTAZIDBER", "REFPKEY"), True)
+    CreateRelation("BV_AMTAZIDBER_AMTAZDTIDBER", Me.Columns("PKEY"), Me.Column("AMTAZDTIDBER", "REFPKEY"), True)
     Me.InitClass()
    End Sub
 

@@ -1,0 +1,109 @@
+Imports System.IO
+Imports ClosedXML.Excel
+Imports Xunit
+
+''' <summary>The menu's jobs through the program's ClientJobs against the PatWinService stand-in.</summary>
+<Collection("PatWinService")>
+Public Class JobTests
+
+    Private ReadOnly _server As ServerFixture
+
+    Public Sub New(server As ServerFixture)
+        _server = server
+    End Sub
+
+    Private Function TempFile(name As String, text As String) As String
+        Dim folder = Path.Combine(_server.DataFolder, Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim file = Path.Combine(folder, name)
+        IO.File.WriteAllText(file, text)
+        Return file
+    End Function
+
+    <Fact>
+    Public Sub ARecordIsCreatedSavedAndDeleted()
+        Using connector = _server.Login()
+            Dim jobs As New ClientJobs(connector)
+            Dim record = jobs.NewRecord("P6.K000")
+            record.Data.MainTable.Rows(0)("PKEY") = "J1"
+            record.Data.MainTable.Rows(0)("BEZ") = "new"
+            record = jobs.SaveRecord(record)
+            record.Data.MainTable.Rows(0)("BEZ") = "changed"
+            record = jobs.SaveRecord(record)
+            Assert.Equal("changed", CStr(connector.GetDocument("P6.K000", "J1").Tables(0).Rows(0)("BEZ")))
+            jobs.DeleteRecord(record)
+            Assert.False(connector.ExistsDocument("P6.K000", "J1"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnImportedFileGivesItsContentBack()
+        Using connector = _server.Login()
+            Dim jobs As New ClientJobs(connector)
+            Dim id = jobs.ImportFile(TempFile("letter.txt", "Dear Sir"))
+            Dim content = jobs.GetContent(id, Path.GetDirectoryName(TempFile("x", "")))
+            Assert.EndsWith("letter.txt", content)
+            Assert.Equal("Dear Sir", File.ReadAllText(content))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ACheckedOutDocumentIsCheckedInWithItsNewContent()
+        Using connector = _server.Login(), jobs As New ClientJobs(connector)
+            Dim id = jobs.ImportFile(TempFile("memo.txt", "first"))
+            Dim work = Path.GetDirectoryName(TempFile("x", ""))
+            Dim edited = jobs.CheckOut(id, work)
+            Assert.Equal("first", File.ReadAllText(edited))
+            File.WriteAllText(edited, "second")
+            jobs.CheckIn(id, edited)
+            Assert.Equal("second", File.ReadAllText(jobs.GetContent(id, Path.GetDirectoryName(TempFile("y", "")))))
+        End Using
+    End Sub
+
+    <Fact(Skip:="ClosedXML: LibExport (008) is built on 0.95.4, the Aspose.Cells stand-in on 0.105.1, and the program gets 0.105.1 (IXLCell.Value changed); waits for one version")>
+    Public Sub TheListIsExportedToExcel()
+        Dim list As New DataTable("LIST")
+        list.Columns.Add("PKEY")
+        list.Columns.Add("BEZ")
+        list.Rows.Add("pt", "Patent")
+        list.Rows.Add("tm", "Marke")
+        Dim file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xlsx")
+        Try
+            ClientJobs.ExportList(list, file)
+            Using wb As New XLWorkbook(file)
+                Dim sheet = wb.Worksheet("Listing")
+                Assert.Equal({"PKEY", "BEZ"}, {sheet.Cell(1, 1).GetString(), sheet.Cell(1, 2).GetString()})
+                Assert.Equal("Marke", sheet.Cell(3, 2).GetString().TrimStart("'"c))
+                Assert.True(sheet.Cell(1, 3).IsEmpty())
+            End Using
+        Finally
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
+    Private Function Pdf(pages As Integer) As String
+        Dim file = TempFile(Guid.NewGuid().ToString("N") & ".pdf", "")
+        Using doc As New PdfSharp.Pdf.PdfDocument()
+            For i = 1 To pages
+                doc.AddPage()
+            Next
+            doc.Save(file)
+        End Using
+        Return file
+    End Function
+
+    <Fact>
+    Public Sub PdfsAreMergedIntoOneFile()
+        Dim target = TempFile("merged.pdf", "")
+        ClientJobs.MergePdfs({Pdf(2), Pdf(3)}, target)
+        Assert.Equal(5, PdfSharp.Pdf.IO.PdfReader.Open(target, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import).PageCount)
+    End Sub
+
+    <Fact(Skip:="DalteVik's DocumentMappings (009) are made by DocumentMapping(Of T)(creator), which names no MIME type (003), so DocumentConverter finds no document type for any file")>
+    Public Sub ATextIsConvertedToPdf()
+        Dim target = TempFile("note.pdf", "")
+        ClientJobs.ConvertToPdf(TempFile("note.txt", "A short note."), target)
+        Assert.True(PdfSharp.Pdf.IO.PdfReader.Open(target, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import).PageCount >= 1)
+    End Sub
+
+End Class

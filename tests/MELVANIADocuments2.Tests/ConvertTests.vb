@@ -1,0 +1,55 @@
+Imports System.IO
+Imports DocumentFormat.OpenXml.Packaging
+Imports MELVANIA.Documents.Convert
+Imports Xunit
+Imports W = DocumentFormat.OpenXml.Wordprocessing
+
+Public Class ConvertTests
+    Implements IDisposable
+
+    Private ReadOnly _folder As String = Path.Combine(Path.GetTempPath(), "022-convert-" & Guid.NewGuid().ToString("N"))
+
+    Public Sub New()
+        Directory.CreateDirectory(_folder)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Directory.Delete(_folder, True)
+    End Sub
+
+    ''' <summary>A DOCX with one paragraph; with automatic hyphenation switched on when hyphenate.</summary>
+    Private Function MakeDocx(name As String, text As String, Optional hyphenate As Boolean = False) As String
+        Dim target = Path.Combine(_folder, name)
+        Using word = WordprocessingDocument.Create(target, DocumentFormat.OpenXml.WordprocessingDocumentType.Document)
+            Dim main = word.AddMainDocumentPart()
+            main.Document = New W.Document(New W.Body(New W.Paragraph(New W.Run(New W.Text(text)))))
+            If hyphenate Then
+                main.AddNewPart(Of DocumentSettingsPart)().Settings = New W.Settings(New W.AutoHyphenation())
+            End If
+        End Using
+        Return target
+    End Function
+
+    <Fact>
+    Public Sub WordFileBecomesPdf()
+        Dim source = MakeDocx("letter.docx", "Sehr geehrte Damen und Herren")
+        Dim target = Path.Combine(_folder, "letter.pdf")
+        Using converter As New DocumentConverter()
+            converter.Convert(source, target)
+        End Using
+        Using pdf As New DalteVik.Pdf.Document(target)
+            Assert.Equal(1, pdf.Pages.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WordFileBecomesPlainText()
+        Dim source = MakeDocx("note.docx", "Zweite Zeile")
+        Dim target = Path.Combine(_folder, "note.txt")
+        Using converter As New DocumentConverter()
+            converter.Convert(source, target)
+        End Using
+        Assert.Equal("Zweite Zeile", File.ReadAllText(target).Trim())
+    End Sub
+
+End Class
