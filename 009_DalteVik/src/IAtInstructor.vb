@@ -23,6 +23,7 @@ Public Interface IAtInstructor
 	''' </summary>
 	Enum InstructionType
 		NoInstruction
+		[Nothing] = NoInstruction
 		RegularInstruction
 		ConditionStart
 		ConditionEnd

@@ -1235,10 +1235,11 @@ Public Enum enumDialogResult
     OK = 2
 End Enum
 
+''' <summary>Masks over a column's enumConstraints: a column may be edited where (constraints And AllowEdit) = None.</summary>
 Public Enum enumColumnConstraints
-    AllowEdit = 0
-    None = 1
-    [Protected] = 2
+    None = 0
+    [Protected] = enumConstraints.noEdit
+    AllowEdit = enumConstraints.ReadOnly Or enumConstraints.noEdit
 End Enum
 
 Public Enum enumTargetMode

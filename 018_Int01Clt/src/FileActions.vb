@@ -165,7 +165,7 @@ Public Class FileActions
       ' WPF is tested before Windows Forms, so a process that has both a WPF Application and open
       ' forms gets the WPF helper. The Windows Forms helper is used only when no WPF Application
       ' exists.
-      If IsWpfApplication() Then
+      If Lib02.Communication.IO.ResourceProvider.ExecutableTypeSelector.IsWpfApplication() Then
         Return WPFHelper.GetInstance
       ElseIf (System.Windows.Forms.Application.OpenForms.Count > 0) Then
         Return WinFormsHelper.GetInstance

@@ -22,7 +22,7 @@ Public Class HostTests
         End Using
     End Sub
 
-    <Fact(Skip:="PO7's ModelDocumentTypeProvider scans its assembly's types, and ADRSDocument.DefaultHeaderBrush (a WPF type) fails to load under Mono: waits for 032")>
+    <Fact>
     Public Sub RecordsComeAsTheirContextsModelDocumentsOrNone()
         Using connector = _server.Login()
             Dim provider As CytaRia.Contracts.IGeneralDataProvider = New ClientHost(connector)

@@ -60,7 +60,7 @@ Public Class JobTests
         End Using
     End Sub
 
-    <Fact(Skip:="ClosedXML: LibExport (008) is built on 0.95.4, the Aspose.Cells stand-in on 0.105.1, and the program gets 0.105.1 (IXLCell.Value changed); waits for one version")>
+    <Fact>
     Public Sub TheListIsExportedToExcel()
         Dim list As New DataTable("LIST")
         list.Columns.Add("PKEY")
@@ -99,7 +99,7 @@ Public Class JobTests
         Assert.Equal(5, PdfSharp.Pdf.IO.PdfReader.Open(target, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import).PageCount)
     End Sub
 
-    <Fact(Skip:="DalteVik's DocumentMappings (009) are made by DocumentMapping(Of T)(creator), which names no MIME type (003), so DocumentConverter finds no document type for any file")>
+    <Fact>
     Public Sub ATextIsConvertedToPdf()
         Dim target = TempFile("note.pdf", "")
         ClientJobs.ConvertToPdf(TempFile("note.txt", "A short note."), target)

@@ -42,8 +42,10 @@ Public Class DocumentTests
 
     <Fact>
     Public Sub DocumentIsCreatedByMimeType()
-        ' The mappings of the CAD part (016) name their MIME types.
-        Assert.IsType(Of MELVANIA.Documents.CAD.Atlanta.Document)(DocumentFactory.CreateDocumentByMimeType("image/svg+xml"))
+        ' DalteVik's mappings come before those of the CAD part (016), so they win for SVG too.
+        Assert.IsType(Of DalteVik.Pdf.Document)(DocumentFactory.CreateDocumentByMimeType("application/pdf"))
+        Assert.IsType(Of DalteVik.Words.Document)(DocumentFactory.CreateDocumentByMimeType("application/vnd.openxmlformats-officedocument.wordprocessingml.document"))
+        Assert.IsType(Of DalteVik.Imaging.Image)(DocumentFactory.CreateDocumentByMimeType("image/svg+xml"))
         Dim document As IDocument = Nothing
         Assert.False(DocumentFactory.TryCreateDocumentByMimeType("application/x-unknown-022", document))
         Assert.Null(document)

@@ -506,7 +506,7 @@ Namespace Web
         Private Sub InsertDocumentBodyBeforeNode(documentBody As Aspose.Html.HTMLElement, node As Node)
             If Not documentBody Is Nothing AndAlso Not (documentBody.Children Is Nothing) Then
                 For Each domElement In documentBody.Children
-                    Dim element As HTMLElement = DirectCast(domElement, HTMLElement)
+                    Dim element As Html.HTMLElement = DirectCast(domElement, Html.HTMLElement)
                     node.ParentNode.InsertBefore(element.CloneNode(True), node)
                 Next
             End If
@@ -518,7 +518,7 @@ Namespace Web
         ''' </summary>
         Private Sub CheckForCrLfReplacementAndAdd(node As Node)
             If node.GetType Is GetType(Dom.Text) Then
-                Dim domText As Text = DirectCast(node, Text)
+                Dim domText As Dom.Text = DirectCast(node, Dom.Text)
                 Dim textContent As String = domText.TextContent
                 If Not String.IsNullOrEmpty(textContent) AndAlso textContent.IndexOf(crLfReplacementTag) > -1 Then
                     crLfDomTexts.Add(domText)
@@ -534,14 +534,14 @@ Namespace Web
             If domText IsNot Nothing Then
                 Dim domDocument As Dom.Document = domText.OwnerDocument
                 If domDocument IsNot Nothing Then
-                    Dim workText As Text = domText
+                    Dim workText As Dom.Text = domText
                     Dim observeString As String = workText.TextContent
                     Do
                         Dim insertIndex As Integer = observeString.IndexOf(crLfReplacementTag)
                         If insertIndex > -1 Then
-                            Dim secondText As Text = workText.SplitText(insertIndex)
+                            Dim secondText As Dom.Text = workText.SplitText(insertIndex)
                             observeString = secondText.WholeText.Substring(crLfReplacementTag.Length)
-                            workText = DirectCast(secondText.ReplaceWholeText(observeString), Text)
+                            workText = DirectCast(secondText.ReplaceWholeText(observeString), Dom.Text)
                             If workText IsNot Nothing Then
                                 Dim brElement As HTMLBRElement = CreateBRElement(domDocument)
                                 If workText.ParentElement IsNot Nothing Then

@@ -24,6 +24,8 @@ namespace Aspose.Html.Dom
         internal Node(HtmlNode inner)
         {
             Inner = inner;
+            // A document made by its constructor is the view of its root, so OwnerDocument finds it.
+            if (inner.NodeType == HtmlNodeType.Document && !Views.TryGetValue(inner, out _)) Views.Add(inner, this);
         }
 
         /// <summary>The one view of an HtmlAgilityPack node, typed by its tag.</summary>
@@ -70,6 +72,10 @@ namespace Aspose.Html.Dom
         }
 
         public Node ParentNode => Wrap(Inner.ParentNode);
+
+        public Element ParentElement => Wrap(Inner.ParentNode) as Element;
+
+        public Document OwnerDocument => Inner.NodeType == HtmlNodeType.Document ? null : (Document)Wrap(Inner.OwnerDocument.DocumentNode);
 
         public Node FirstChild => Wrap(Inner.FirstChild);
 
@@ -202,6 +208,38 @@ namespace Aspose.Html.Dom
             get => TextContent;
             set => TextContent = value;
         }
+
+        /// <summary>This node and the text nodes that follow it, without an element in between.</summary>
+        IEnumerable<HtmlNode> Logical()
+        {
+            for (HtmlNode n = Inner; n != null && n.NodeType == HtmlNodeType.Text; n = n.NextSibling) yield return n;
+        }
+
+        public string WholeText => string.Concat(Logical().Select(n => HtmlEntity.DeEntitize(n.InnerText)));
+
+        /// <summary>Keeps the text before offset here; the rest becomes a new text node right after it.</summary>
+        public Text SplitText(int offset)
+        {
+            string data = Data;
+            if (offset < 0 || offset > data.Length) throw new ArgumentOutOfRangeException(nameof(offset));
+            Data = data.Substring(0, offset);
+            HtmlNode rest = Inner.OwnerDocument.CreateTextNode(HtmlEntity.Entitize(data.Substring(offset)));
+            Inner.ParentNode.InsertAfter(rest, Inner);
+            return (Text)Wrap(rest);
+        }
+
+        /// <summary>Replaces this text and the text nodes that follow it by content; null (node removed) when content is empty.</summary>
+        public Text ReplaceWholeText(string content)
+        {
+            foreach (HtmlNode n in Logical().Where(n => n != Inner).ToList()) n.Remove();
+            if (string.IsNullOrEmpty(content))
+            {
+                Inner.Remove();
+                return null;
+            }
+            Data = content;
+            return this;
+        }
     }
 
     public class Comment : Node
@@ -214,6 +252,8 @@ namespace Aspose.Html.Dom
         internal Element(HtmlNode inner) : base(inner) { }
 
         public string TagName => NodeName;
+
+        public Collections.HTMLCollection Children => new Collections.HTMLCollection(Inner.ChildNodes.Where(n => n.NodeType == HtmlNodeType.Element));
 
         public string Id
         {

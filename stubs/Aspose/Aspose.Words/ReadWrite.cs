@@ -208,7 +208,7 @@ namespace Aspose.Words
                 case SaveFormat.Html:
                 case SaveFormat.Mhtml:
                 case SaveFormat.Epub:
-                    WriteBytes(stream, Encoding.UTF8.GetBytes(Html(document)));
+                    WriteBytes(stream, ((saveOptions as HtmlSaveOptions)?.Encoding ?? Encoding.UTF8).GetBytes(Html(document)));
                     break;
                 case SaveFormat.Rtf:
                     WriteBytes(stream, Encoding.ASCII.GetBytes(Rtf(document)));

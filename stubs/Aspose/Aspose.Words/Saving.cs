@@ -126,6 +126,8 @@ namespace Aspose.Words.Saving
         public override SaveFormat SaveFormat { get; set; }
         public bool ExportImagesAsBase64 { get; set; }
         public string ImagesFolder { get; set; }
+        /// <summary>The encoding of the written HTML (UTF-8 when not set).</summary>
+        public System.Text.Encoding Encoding { get; set; }
     }
 
     public class ImageSaveOptions : SaveOptions

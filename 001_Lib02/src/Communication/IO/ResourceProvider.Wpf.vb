@@ -9,7 +9,7 @@ Partial Public Class ResourceProvider
     ''' True when a WPF application runs; False also where WPF (PresentationFramework) is absent,
     ''' as under Mono, so that the type initialisers that ask do not fail.
     ''' </summary>
-    Friend Shared Function IsWpfApplication() As Boolean
+    Public Shared Function IsWpfApplication() As Boolean
       Try
         Return CurrentWpfApplication() IsNot Nothing
       Catch ex As System.IO.FileNotFoundException

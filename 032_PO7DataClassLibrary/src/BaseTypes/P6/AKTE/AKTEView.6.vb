@@ -493,7 +493,7 @@ Partial Public Class AKTEView
             ''' positions up to rowIndex are created. Otherwise an out-of-range position gives
             ''' Nothing.
             ''' </summary>
-            Default Public ReadOnly Property AKTEST01_Row(
+            <Obsolete("PROBE")> Default Public ReadOnly Property AKTEST01_Row(
                     ByVal rowIndex As Integer,
                     Optional ByVal ensureRow As Boolean = False) As AKTEST01View.AKTEST01Table.AKTEST01Row
                 Get

@@ -1,0 +1,60 @@
+Imports System.Text
+Imports DalteVik
+Imports Xunit
+
+Public Class AtlantaTests
+
+    ''' <summary>Instructions of a letter: @Name@ and @Lines@ are values, @Cx@ conditions, @E@ their end.</summary>
+    Private Class Instructor
+        Implements IAtInstructor
+
+        Public Property WebDocument As Web.AtlantaDocument Implements IAtInstructor.WebDocument
+        Public Property MailMessage As Mails.MailMessage Implements IAtInstructor.MailMessage
+
+        Public Function IsValidInstruction(ByRef atExpression As String) As IAtInstructor.InstructionType Implements IAtInstructor.IsValidInstruction
+            Select Case atExpression
+                Case "@Name@", "@Lines@", "@Bad@" : Return IAtInstructor.InstructionType.RegularInstruction
+                Case "@CTrue@", "@CFalse@" : Return IAtInstructor.InstructionType.ConditionStart
+                Case "@E@" : Return IAtInstructor.InstructionType.ConditionEnd
+                Case Else : Return IAtInstructor.InstructionType.NoInstruction
+            End Select
+        End Function
+
+        Public Function EvaluateKAff(kAffExpression As String) As Object Implements IAtInstructor.EvaluateKAff
+            Select Case kAffExpression
+                Case "@Name@" : Return "Müller"
+                Case "@Lines@" : Return "Zeile 1" & vbCrLf & "Zeile 2"
+                Case "@CTrue@" : Return True
+                Case "@CFalse@" : Return False
+                Case Else : Return New InvalidOperationException("unbekannt")
+            End Select
+        End Function
+
+        Public Function InitLoop(workflowTableIdentifier As String) As Boolean Implements IAtInstructor.InitLoop
+            Return False
+        End Function
+
+        Public Function MoveNext(workflowTableIdentifier As String) As Boolean Implements IAtInstructor.MoveNext
+            Return False
+        End Function
+
+        Public Function ReadVariable(variableName As String) As Object Implements IAtInstructor.ReadVariable
+            Return Nothing
+        End Function
+    End Class
+
+    <Fact>
+    Public Sub TemplateValuesConditionsAndLineBreaksAreResolved()
+        Dim errors As New StringBuilder()
+        Dim html As String
+        Using builder As New Web.AtlantaDocumentBuilder(New Instructor())
+            html = builder.ExecuteHtmlString("<html><body><p>Sehr geehrter @Name@, @x@</p><p>@CFalse@weg@E@@CTrue@bleibt@E@</p><p>@Lines@</p><p>@Bad@</p></body></html>", errors)
+        End Using
+        Assert.Contains("Sehr geehrter Müller, @x@", html)
+        Assert.DoesNotContain("weg", html)
+        Assert.Contains("bleibt", html)
+        Assert.Matches("Zeile 1<br\s*/?>Zeile 2", html)
+        Assert.Contains("@Bad@", errors.ToString())
+    End Sub
+
+End Class
