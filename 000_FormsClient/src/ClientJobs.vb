@@ -39,6 +39,17 @@ Public Class ClientJobs
         Return _fileActions
     End Function
 
+    ''' <summary>
+    ''' Opens the record as its context's model document (the host's ReadDocument, PO7's ModelDocumentTypeProvider) and gives
+    ''' the document's data as the record Save and Delete act on; Nothing when there is none.
+    ''' </summary>
+    Public Function OpenRecord(host As ClientHost, context As String, pKey As String) As IDataDocument
+        Using document = host.ReadDocument(context, pKey)
+            If document Is Nothing Then Return Nothing
+            Return New DataDocument(context, pKey, New DocumentDataSet(document.ToDataSet()))
+        End Using
+    End Function
+
     ''' <summary>A new record of the context as the server prepares it (not stored yet).</summary>
     Public Function NewRecord(context As String) As IDataDocument
         Return _connector.NewDocument(context)
@@ -106,6 +117,40 @@ Public Class ClientJobs
         ' The converter logs a failure and removes the damaged target: no target, no PDF.
         If Not File.Exists(target) OrElse New FileInfo(target).Length = 0 Then Throw New InvalidOperationException("The document could not be converted to PDF: " & source)
     End Sub
+
+    ''' <summary>
+    ''' Validates the case with CytaRia's case rules (BusinessLogic.P6.Akte): the host reads the reference records and asks
+    ''' the user where a rule asks; gives the messages of the rules, each as "column: text".
+    ''' </summary>
+    Public Shared Function ValidateCase(host As ClientHost, firm As String, language As String, caseRow As PO7DataClassLibrary.P6.AKTE.AKTEView.AKTETable.AKTERow) As List(Of String)
+        Dim messages As New CaseFeedBack()
+        Dim rules As New CytaRia.BusinessLogic.P6.Akte(firm, "P6.AKTE", Guid.NewGuid().ToString(), language, host, host)
+        rules.Validate(caseRow, messages)
+        Return messages.Entries
+    End Function
+
+    ''' <summary>Collects the messages the case rules add.</summary>
+    Private Class CaseFeedBack
+        Implements Int02.IFeedBack
+
+        Public ReadOnly Entries As New List(Of String)
+
+        Public ReadOnly Property CultureInfo As Globalization.CultureInfo Implements Int02.IFeedBack.CultureInfo
+            Get
+                Return Globalization.CultureInfo.CurrentCulture
+            End Get
+        End Property
+
+        Public Function AddFeedBack(iFirm As String, context As String, refPKey As String, TransactionID As String, RowIdentifier As String, columnname As String, type As PatConstants.enumMessageType, description As String) As PatConstants.TableDefs.FEEDBACKST01Row Implements Int02.IFeedBack.AddFeedBack
+            Entries.Add(columnname & ": " & description)
+            Return Nothing
+        End Function
+
+        Public Function AddMessage(iFirm As String, context As String, mt As PatConstants.enumMessageType, msg As String, Optional targetPnl As PatConstants.enumToolWndPnl = PatConstants.enumToolWndPnl.NoTarget, Optional targetName As String = "", Optional Opt As Boolean = False, Optional hidden As Boolean = False, Optional exceptioninfo As String = "") As Integer Implements Int02.IFeedBack.AddMessage
+            Entries.Add(msg)
+            Return Entries.Count
+        End Function
+    End Class
 
     ''' <summary>Merges the PDF files, in their order, into the target file (DalteVik's Pdf.Merger).</summary>
     Public Shared Sub MergePdfs(files As IEnumerable(Of String), target As String)

@@ -33,6 +33,7 @@ Public Class MainForm
         jobsMenu.DropDownItems.Add("&New record...", Nothing, AddressOf NewRecordClick)
         jobsMenu.DropDownItems.Add("S&ave record", Nothing, AddressOf SaveRecordClick)
         jobsMenu.DropDownItems.Add("&Delete record", Nothing, AddressOf DeleteRecordClick)
+        jobsMenu.DropDownItems.Add("&Validate case...", Nothing, AddressOf ValidateCaseClick)
         jobsMenu.DropDownItems.Add(New ToolStripSeparator())
         jobsMenu.DropDownItems.Add("&Import file...", Nothing, AddressOf ImportFileClick)
         jobsMenu.DropDownItems.Add("Check &out document...", Nothing, AddressOf CheckOutClick)
@@ -127,7 +128,9 @@ Public Class MainForm
         If context = "" Then Return
         Dim key = Ask("Open record", "Key", "")
         Try
-            ShowRecord(_connector.GetDataDocument(context, key, String.Empty))
+            Dim record = _jobs.OpenRecord(_host, context, key)
+            If record Is Nothing Then Throw New InvalidOperationException("There is no record " & context & " " & key & ".")
+            ShowRecord(record)
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message, "Open record")
         End Try
@@ -171,6 +174,19 @@ Public Class MainForm
                                  If MessageBox.Show(Me, "Delete " & _record.Context & " " & _record.Id & "?", "Delete record", MessageBoxButtons.YesNo) <> DialogResult.Yes Then Return
                                  _jobs.DeleteRecord(_record)
                                  ShowRecord(Nothing)
+                             End Sub)
+    End Sub
+
+    ''' <summary>Validates the P6.AKTE record with the case rules and tells their messages through the host (IUserInteractionProvider).</summary>
+    Private Sub ValidateCaseClick(sender As Object, e As EventArgs)
+        Run("Validate case", Sub()
+                                 Dim key = Ask("Validate case", "P6.AKTE key", If(_record IsNot Nothing AndAlso _record.Context = "P6.AKTE", _record.Id, ""))
+                                 If key = "" Then Return
+                                 Using document = _host.ReadDocument("P6.AKTE", key)
+                                     If document Is Nothing Then Throw New InvalidOperationException("There is no case " & key & ".")
+                                     Dim messages = ClientJobs.ValidateCase(_host, _connector.ConnectionData.Identity.Source, Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName, DirectCast(document.MainTable.GetRow(0), PO7DataClassLibrary.P6.AKTE.AKTEView.AKTETable.AKTERow))
+                                     DirectCast(_host, CytaRia.Contracts.IUserInteractionProvider).MessageBox(If(messages.Count = 0, "The case is valid.", String.Join(Environment.NewLine, messages)), "Validate case " & key)
+                                 End Using
                              End Sub)
     End Sub
 

@@ -28,6 +28,8 @@ Public Class JobTests
             record.Data.MainTable.Rows(0)("PKEY") = "J1"
             record.Data.MainTable.Rows(0)("BEZ") = "new"
             record = jobs.SaveRecord(record)
+            record = jobs.OpenRecord(New ClientHost(connector), "P6.K000", "J1")
+            Assert.Equal("new", CStr(record.Data.MainTable.Rows(0)("BEZ")))
             record.Data.MainTable.Rows(0)("BEZ") = "changed"
             record = jobs.SaveRecord(record)
             Assert.Equal("changed", CStr(connector.GetDocument("P6.K000", "J1").Tables(0).Rows(0)("BEZ")))
@@ -81,6 +83,40 @@ Public Class JobTests
         End Try
     End Sub
 
+    ''' <summary>A case of the country landSl, as a P6.AKTE document with the child tables the case rules read.</summary>
+    Private Shared Function CaseRow(landSl As String) As PO7DataClassLibrary.P6.AKTE.AKTEView.AKTETable.AKTERow
+        Dim ds As New DataSet("P6.AKTE")
+        Dim akte = ds.Tables.Add("AKTE")
+        For Each c In {"PKEY", "LANDSL", "VGART"}
+            akte.Columns.Add(c, GetType(String))
+        Next
+        akte.Rows.Add("AB".PadRight(20) & "0001", landSl, Nothing)
+        For Each child In {"AKTE/UIDBEABER", "AKTE/AKTEST03", "AKTE/BMERKIDBER", "AKTE/BV_AMTAZIDBER", "AKTE/BV_BDMERKIDBER", "AKTE/BV_BETRAGIDBER", "AKTE/BV_CMERKIDBER", "AKTE/BV_ERFBER",
+                           "AKTE/C01TEXTEIDBER", "AKTE/FEGRU", "AKTE/GJBER", "AKTE/KLASSPATENTBER", "AKTE/MENGEIDBER", "AKTE/UZBER", "AKTE/VARFLDIDBER", "AKTEST03/AKTEST03ST01"}
+            Dim names = child.Split("/"c)
+            Dim t = ds.Tables.Add(names(1))
+            t.Columns.Add("PKEY", GetType(String))
+            t.Columns.Add("REFPKEY", GetType(String))
+            t.Columns.Add("IDX", GetType(Integer))
+            t.Columns.Add("VALUEDB", GetType(String))
+            ds.Relations.Add(names(0) & "_" & names(1), ds.Tables(names(0)).Columns("PKEY"), t.Columns("REFPKEY")).Nested = True
+        Next
+        ds.AcceptChanges()
+        Dim doc As New PO7DataClassLibrary.P6.AKTE.AKTEDocument()
+        doc.Load(ds)
+        doc.WaitUntilLoaded()
+        Return DirectCast(doc.MainTable.Rows(0), PO7DataClassLibrary.P6.AKTE.AKTEView.AKTETable.AKTERow)
+    End Function
+
+    ' The firm has no P6.LAND "XX": the case rule C01 reports the case's country.
+    <Fact>
+    Public Sub ACaseOfAnUnknownCountryIsReported()
+        Using connector = _server.Login()
+            Dim messages = ClientJobs.ValidateCase(New ClientHost(connector), ServerFixture.Firm, "de", CaseRow("XX"))
+            Assert.Contains(messages, Function(m) m.StartsWith("LANDSL: "))
+        End Using
+    End Sub
+
     Private Function Pdf(pages As Integer) As String
         Dim file = TempFile(Guid.NewGuid().ToString("N") & ".pdf", "")
         Using doc As New PdfSharp.Pdf.PdfDocument()
@@ -100,9 +136,9 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub ATextIsConvertedToPdf()
+    Public Sub ALetterIsConvertedToPdf()
         Dim target = TempFile("note.pdf", "")
-        ClientJobs.ConvertToPdf(TempFile("note.txt", "A short note."), target)
+        ClientJobs.ConvertToPdf(TempFile("note.rtf", "{\rtf1\ansi A short note.\par}"), target)
         Assert.True(PdfSharp.Pdf.IO.PdfReader.Open(target, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import).PageCount >= 1)
     End Sub
 

@@ -115,6 +115,26 @@ Public Class BatchTests
     End Sub
 
     <Fact>
+    Public Sub DoVeHashOfAMailCoversItsAttachments()
+        Dim eml = Path.Combine(_folder, "brief.eml")
+        Using mail = DalteVik.Mails.MailMessageFactory.Create("a@example.org", "b@example.org", "Akte 4711", "Anbei die Anlage", False)
+            Using note As New MemoryStream(Text.Encoding.UTF8.GetBytes("Anlage"))
+                mail.Attachments.Add(note, "note.txt", "text/plain")
+                mail.Save(eml)
+            End Using
+        End Using
+
+        Dim hash As PO6DoVeHash.DoVeHash
+        Using file As New MELVANIA.IO.File(eml)
+            hash = Cryptography.GetDoVeHash(file)
+        End Using
+        Assert.Equal("brief", hash.FileNameBase)
+        Assert.Equal(".EML", hash.FileNameExt)
+        Assert.False(String.IsNullOrEmpty(hash.HashValue))
+        Assert.Equal("note", Assert.Single(hash.Items).FileNameBase)
+    End Sub
+
+    <Fact>
     Public Sub DoVeHashCoversTheEntriesOfAZip()
         Dim zip = Path.Combine(_folder, "akte.zip")
         Using archive = ZipFile.Open(zip, ZipArchiveMode.Create)

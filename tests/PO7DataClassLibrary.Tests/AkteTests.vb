@@ -2,7 +2,14 @@ Imports System.Data
 Imports PatConstants
 Imports Xunit
 
+<Collection("PatWinService")>
 Public Class AkteTests
+
+    Private ReadOnly _server As ServerFixture
+
+    Public Sub New(server As ServerFixture)
+        _server = server
+    End Sub
 
     Private Shared Function AkteDataSet(ParamArray shares As Decimal()) As DataSet
         Dim ds As New DataSet("P6.AKTE")
@@ -24,7 +31,7 @@ Public Class AkteTests
     End Function
 
     Private Shared Function Load(ds As DataSet) As PO7DataClassLibrary.P6.AKTE.AKTEDocument
-        Dim doc As New PO7DataClassLibrary.P6.AKTE.AKTEDocument()
+        Dim doc As New PO7DataClassLibrary.P6.AKTE.AKTEDocument() With {.Firm = ServerFixture.Firm}
         doc.Load(ds)
         doc.WaitUntilLoaded()
         Return doc
@@ -44,6 +51,10 @@ Public Class AkteTests
     ' C21: the invoice shares of a case must add up to 100 %.
     <Fact>
     Public Sub Validate_C21_ReportsSharesBelowHundredAndPassesFullShares()
+        ' The rules ask the program's host (firm record K000, messages), registered as the program does after the login.
+        Dim connector = _server.Login()
+        Dim host As New Global.FormsClient.ClientHost(connector)
+        host.Register()
         Assert.Contains(Load(AkteDataSet(50D, 30D)).Validate(), Function(r) r.MessageType = enumMessageType.Error AndAlso r.Message.Contains("80"))
         Assert.DoesNotContain(Load(AkteDataSet(60D, 40D)).Validate(), Function(r) r.Message IsNot Nothing AndAlso r.Message.Contains("100"))
     End Sub

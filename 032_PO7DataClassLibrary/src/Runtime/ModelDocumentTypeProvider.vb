@@ -77,9 +77,18 @@ Public Class ModelDocumentTypeProvider
   ''' </summary>
   Private Shared Function LoadableTypes() As IEnumerable(Of Type)
     Try
-      Return System.Reflection.Assembly.GetExecutingAssembly.GetTypes
+      Return System.Reflection.Assembly.GetExecutingAssembly.GetTypes.Where(AddressOf Loads)
     Catch ex As System.Reflection.ReflectionTypeLoadException
       Return ex.Types.Where(Function(t) t IsNot Nothing)
+    End Try
+  End Function
+
+  ''' <summary>Mono hands such types out from GetTypes and fails only when one is first set up.</summary>
+  Private Shared Function Loads(ByVal t As Type) As Boolean
+    Try
+      Return t.IsAssignableFrom(t)
+    Catch ex As TypeLoadException
+      Return False
     End Try
   End Function
 #End Region

@@ -25,7 +25,7 @@ namespace Aspose.Html.Dom
         {
             Inner = inner;
             // A document made by its constructor is the view of its root, so OwnerDocument finds it.
-            if (inner.NodeType == HtmlNodeType.Document && !Views.TryGetValue(inner, out _)) Views.Add(inner, this);
+            if (inner?.NodeType == HtmlNodeType.Document && !Views.TryGetValue(inner, out _)) Views.Add(inner, this);
         }
 
         /// <summary>The one view of an HtmlAgilityPack node, typed by its tag.</summary>
@@ -54,6 +54,9 @@ namespace Aspose.Html.Dom
                 default: return new HTMLElement(n);
             }
         }
+
+        /// <summary>Text as HTML source: only &amp;, &lt; and &gt; are escaped (other characters stay as they are).</summary>
+        internal static string Escape(string text) => text.Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;");
 
         public virtual string NodeName => Inner.NodeType == HtmlNodeType.Text ? "#text" : Inner.Name.ToUpperInvariant();
 
@@ -96,12 +99,12 @@ namespace Aspose.Html.Dom
             {
                 if (Inner.NodeType == HtmlNodeType.Text)
                 {
-                    ((HtmlTextNode)Inner).Text = HtmlEntity.Entitize(value ?? string.Empty);
+                    ((HtmlTextNode)Inner).Text = Escape(value ?? string.Empty);
                 }
                 else
                 {
                     Inner.RemoveAllChildren();
-                    Inner.AppendChild(Inner.OwnerDocument.CreateTextNode(HtmlEntity.Entitize(value ?? string.Empty)));
+                    Inner.AppendChild(Inner.OwnerDocument.CreateTextNode(Escape(value ?? string.Empty)));
                 }
             }
         }
@@ -223,7 +226,7 @@ namespace Aspose.Html.Dom
             string data = Data;
             if (offset < 0 || offset > data.Length) throw new ArgumentOutOfRangeException(nameof(offset));
             Data = data.Substring(0, offset);
-            HtmlNode rest = Inner.OwnerDocument.CreateTextNode(HtmlEntity.Entitize(data.Substring(offset)));
+            HtmlNode rest = Inner.OwnerDocument.CreateTextNode(Escape(data.Substring(offset)));
             Inner.ParentNode.InsertAfter(rest, Inner);
             return (Text)Wrap(rest);
         }
@@ -289,7 +292,7 @@ namespace Aspose.Html.Dom
 
         public Element CreateElement(string localName) => (Element)Wrap(HtmlDocument.CreateElement(localName));
 
-        public Text CreateTextNode(string data) => (Text)Wrap(HtmlDocument.CreateTextNode(HtmlEntity.Entitize(data ?? string.Empty)));
+        public Text CreateTextNode(string data) => (Text)Wrap(HtmlDocument.CreateTextNode(Escape(data ?? string.Empty)));
 
         public Collections.HTMLCollection GetElementsByTagName(string tagName)
             => new Collections.HTMLCollection(Inner.Descendants().Where(n => n.NodeType == HtmlNodeType.Element && (tagName == "*" || string.Equals(n.Name, tagName, StringComparison.OrdinalIgnoreCase))));

@@ -487,13 +487,12 @@ Partial Public Class AKTEView
             End Property
 
             ''' <summary>
-            ''' This is the default property, so indexing a row directly, as row(i), reads AKTEST01
-            ''' children rather than a column. It returns the child at position rowIndex among the
+            ''' Returns the child at position rowIndex among the
             ''' AKTEST01 rows whose REFPKEY equals this row's PKEY. With ensureRow True, missing
             ''' positions up to rowIndex are created. Otherwise an out-of-range position gives
             ''' Nothing.
             ''' </summary>
-            <Obsolete("PROBE")> Default Public ReadOnly Property AKTEST01_Row(
+            Public ReadOnly Property AKTEST01_Row(
                     ByVal rowIndex As Integer,
                     Optional ByVal ensureRow As Boolean = False) As AKTEST01View.AKTEST01Table.AKTEST01Row
                 Get
