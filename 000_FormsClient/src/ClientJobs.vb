@@ -39,17 +39,6 @@ Public Class ClientJobs
         Return _fileActions
     End Function
 
-    ''' <summary>
-    ''' Opens the record as its context's model document (the host's ReadDocument, PO7's ModelDocumentTypeProvider) and gives
-    ''' the document's data as the record Save and Delete act on; Nothing when there is none.
-    ''' </summary>
-    Public Function OpenRecord(host As ClientHost, context As String, pKey As String) As IDataDocument
-        Using document = host.ReadDocument(context, pKey)
-            If document Is Nothing Then Return Nothing
-            Return New DataDocument(context, pKey, New DocumentDataSet(document.ToDataSet()))
-        End Using
-    End Function
-
     ''' <summary>A new record of the context as the server prepares it (not stored yet).</summary>
     Public Function NewRecord(context As String) As IDataDocument
         Return _connector.NewDocument(context)

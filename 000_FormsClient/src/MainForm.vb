@@ -128,9 +128,7 @@ Public Class MainForm
         If context = "" Then Return
         Dim key = Ask("Open record", "Key", "")
         Try
-            Dim record = _jobs.OpenRecord(_host, context, key)
-            If record Is Nothing Then Throw New InvalidOperationException("There is no record " & context & " " & key & ".")
-            ShowRecord(record)
+            ShowRecord(_connector.GetDataDocument(context, key, String.Empty))
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message, "Open record")
         End Try
