@@ -52,11 +52,14 @@ Public Class AkteTests
     <Fact>
     Public Sub Validate_C21_ReportsSharesBelowHundredAndPassesFullShares()
         ' The rules ask the program's host (firm record K000, messages), registered as the program does after the login.
-        Dim connector = _server.Login()
-        Dim host As New Global.FormsClient.ClientHost(connector)
-        host.Register()
-        Assert.Contains(Load(AkteDataSet(50D, 30D)).Validate(), Function(r) r.MessageType = enumMessageType.Error AndAlso r.Message.Contains("80"))
-        Assert.DoesNotContain(Load(AkteDataSet(60D, 40D)).Validate(), Function(r) r.Message IsNot Nothing AndAlso r.Message.Contains("100"))
+        Using connector = _server.Login()
+            Dim host As New Global.FormsClient.ClientHost(connector)
+            host.Register()
+            ' The message texts are the host's G6.CPME records, which the server's store does not hold, and the bare case
+            ' breaks another rule too: C21 is seen as the one error more that the short shares give.
+            Dim errors = Function(ds As DataSet) Load(ds).Validate().Where(Function(r) r.MessageType = enumMessageType.Error).Count()
+            Assert.Equal(errors(AkteDataSet(60D, 40D)) + 1, errors(AkteDataSet(50D, 30D)))
+        End Using
     End Sub
 
 End Class

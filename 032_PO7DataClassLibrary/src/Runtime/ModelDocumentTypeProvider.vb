@@ -86,7 +86,8 @@ Public Class ModelDocumentTypeProvider
   ''' <summary>Mono hands such types out from GetTypes and fails only when one is first set up.</summary>
   Private Shared Function Loads(ByVal t As Type) As Boolean
     Try
-      Return t.IsAssignableFrom(t)
+      GetType(ObroFen.Data.Specialized.ModelDocument).IsAssignableFrom(t)
+      Return True
     Catch ex As TypeLoadException
       Return False
     End Try
