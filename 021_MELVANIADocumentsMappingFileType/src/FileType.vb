@@ -27,6 +27,7 @@ Public Enum FileType
     WordDot
     WordDocx
     WordDotx
+    <FileTypeInfo("text/rtf", ".rtf", True)>
     WordRtf
     WordWbk
     WordOdt
@@ -232,6 +233,7 @@ Public Enum FileType
     Pdf = PdfPdf
     Doc = WordDoc
     DocX = WordDocx
+    <FileTypeInfo("text/rtf", ".rtf", True)>
     Rtf = WordRtf
     <FileTypeInfo("text/html", ".html", True)>
     Html = WebHtml

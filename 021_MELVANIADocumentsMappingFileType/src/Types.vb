@@ -50,7 +50,11 @@ Public Class Types
                 ' ".docx". A FileType named exactly like its GenericType gets no extension and
                 ' the single MIME type String.Empty.
                 Dim ext = _ftm.Key.Substring(_gtm.Key.Length).ToLowerInvariant
-                gt.AddSubType(_ftm.Value, If(Not String.IsNullOrWhiteSpace(ext), "." + ext, Nothing), GetMimeTypesByExtensionForInitialization(ext))
+                ' The MIME type a FileType declares (FileTypeInfo) is the name the callers use: it goes first.
+                Dim declared = If(String.IsNullOrEmpty(ext), Nothing, GetEnumValueAttributes(Of FileType, FileTypeInfoAttribute)(_ftm.Value).FirstOrDefault?.MimeType)
+                Dim mimeTypes = GetMimeTypesByExtensionForInitialization(ext)
+                If Not String.IsNullOrEmpty(declared) Then mimeTypes = {declared}.Concat(If(mimeTypes, {})).Distinct(StringComparer.OrdinalIgnoreCase).ToList
+                gt.AddSubType(_ftm.Value, If(Not String.IsNullOrWhiteSpace(ext), "." + ext, Nothing), mimeTypes)
             Next
 
             _library.Add(gt)

@@ -40,9 +40,18 @@ Public Class PdfDocumentTests
     End Sub
 
     <Fact>
-    Public Sub AnEncryptedPdfWithoutItsPasswordIsRefused()
-        Using pdf = BlankPdf(1, "secret")
+    Public Sub AnEncryptedPdfOpensOnlyWithItsPassword()
+        Using pdf = BlankPdf(2, "secret")
             Assert.Throws(Of DalteVik.Exceptions.IncorrectPasswordException)(Sub() Call New DalteVik.Pdf.Document(pdf).Dispose())
+            Dim password As New Global.System.Security.SecureString()
+            For Each c In "secret"
+                password.AppendChar(c)
+            Next
+            pdf.Position = 0
+            Using doc As New DalteVik.Pdf.Document(), options As New MELVANIA.Documents.Loading.LoadOptions("application/pdf", password)
+                doc.Load(pdf, options)
+                Assert.Equal(2, doc.Pages.Count)
+            End Using
         End Using
     End Sub
 

@@ -40,16 +40,33 @@ Public Class ConvertTests
         Using pdf As New DalteVik.Pdf.Document(target)
             Assert.Equal(1, pdf.Pages.Count)
         End Using
+        ' Plain text: the generic PDF options become the text document's PDF options.
+        Dim note = Path.Combine(_folder, "note.txt")
+        File.WriteAllText(note, "Aktenzeichen 4711")
+        Using converter As New DocumentConverter()
+            converter.Convert(note, Path.Combine(_folder, "note.pdf"))
+        End Using
+        Using pdf As New DalteVik.Pdf.Document(Path.Combine(_folder, "note.pdf"))
+            Assert.Contains("Aktenzeichen 4711", pdf.GetContent())
+        End Using
     End Sub
 
     <Fact>
     Public Sub WordFileBecomesPlainText()
-        Dim source = MakeDocx("note.docx", "Zweite Zeile")
+        Dim source = MakeDocx("note.docx", "Zweite Zeile für")
         Dim target = Path.Combine(_folder, "note.txt")
         Using converter As New DocumentConverter()
             converter.Convert(source, target)
         End Using
-        Assert.Equal("Zweite Zeile", File.ReadAllText(target).Trim())
+        Assert.Equal("Zweite Zeile für", File.ReadAllText(target).Trim())
+        ' Saving to *.rtf and RTF.Convert, which tags its source text/rtf.
+        Dim rtfFile = Path.Combine(_folder, "note.rtf")
+        Using converter As New DocumentConverter()
+            converter.Convert(source, rtfFile)
+        End Using
+        Dim back = Path.Combine(_folder, "back.txt")
+        Call New RTF().Convert(rtfFile, back)
+        Assert.Equal("Zweite Zeile für", File.ReadAllText(back).Trim())
     End Sub
 
 End Class

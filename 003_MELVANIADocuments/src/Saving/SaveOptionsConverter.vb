@@ -31,8 +31,7 @@ Public Class SaveOptionsConverter
            Not TryConvert(Of IHtmlSaveOptions)(saveOptions, AddressOf ConvertToHtmlSaveOptions, resultSaveOptions) AndAlso
            Not TryConvert(Of ISaveOptions)(saveOptions, AddressOf Convert, resultSaveOptions) Then
 
-            ' The base Convert hook returns Nothing, so options that are neither PDF nor HTML
-            ' throw unless a derived class handles them.
+            ' Reached only when a derived Convert hook returns Nothing.
             Throw New SaveFormatNotSupportedException(saveOptions)
 
         End If
@@ -87,11 +86,12 @@ Public Class SaveOptionsConverter
     End Function
 
     ''' <summary>
-    ''' Hook for other options types. Nothing means the type is not supported.
+    ''' Hook for other options types: generic options become the factory's options for their
+    ''' format; the factory throws for a format it does not support.
     ''' </summary>
     Protected Overridable Function Convert(saveOptions As ISaveOptions) As ISaveOptions
 
-        Return Nothing
+        Return SaveOptionsFactory.Create(SaveFormatConverter.ConvertToMimeType(saveOptions.SaveFormat))
 
     End Function
 

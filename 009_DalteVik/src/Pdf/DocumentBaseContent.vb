@@ -90,10 +90,10 @@ Namespace Pdf
 
 		Protected Overrides Function VerifyLoadOptions(loadOptions As ILoadOptions) As ILoadOptions
 			Dim loadOptionsOk As ILoadOptions = MyBase.VerifyLoadOptions(loadOptions)
-			' A Nothing result from the base becomes default LoadOptions, so the loaders never
-			' receive Nothing.
+			' A Nothing result from the base becomes PDF LoadOptions (with the password of options of
+			' another type), so the loaders never receive Nothing.
 			If loadOptionsOk Is Nothing Then
-				loadOptionsOk = New LoadOptions
+				loadOptionsOk = If(loadOptions Is Nothing, New LoadOptions, New LoadOptions(loadOptions))
 			End If
 			Return loadOptionsOk
 		End Function

@@ -25,6 +25,13 @@ Namespace Pdf
         End Sub
 
         ''' <summary>
+        ''' PDF options from other load options: their password is copied.
+        ''' </summary>
+        Public Sub New(loadOptions As ILoadOptions)
+            MyBase.New(loadOptions)
+        End Sub
+
+        ''' <summary>
         ''' Each access returns a new instance, so setting a password on it affects no other caller.
         ''' </summary>
         Public Shared ReadOnly Property [Default] As LoadOptions

@@ -25,6 +25,7 @@ Public Class Plain
             End Using
         End Using
 
+        out.Position = 0
         Return out
     End Function
 
@@ -37,6 +38,7 @@ Public Class Plain
             End Using
         End Using
 
+        out.Position = 0
         Return out
     End Function
 

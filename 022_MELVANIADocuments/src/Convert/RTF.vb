@@ -26,6 +26,7 @@ Public Class RTF
             End Using
         End Using
 
+        out.Position = 0
         Return out
     End Function
 
@@ -38,6 +39,7 @@ Public Class RTF
             End Using
         End Using
 
+        out.Position = 0
         Return out
     End Function
 End Class

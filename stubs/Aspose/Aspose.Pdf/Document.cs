@@ -1,6 +1,6 @@
 // Stand-in for Aspose.PDF's Document (the real library is not served). The PDF is read, changed
 // and written through PDFsharp: pages (add, delete, import), document info, embedded files,
-// outlines, form field values, web links and page stamps (letterheads). Text and images are read
+// outlines, form field values, web links, page stamps (letterheads) and text paragraphs. Text and images are read
 // through PdfPig. Conversion to PDF/A and optimisation are not available: the format is recorded
 // and the file written as PDFsharp writes it.
 using System;
@@ -567,8 +567,32 @@ namespace Aspose.Pdf
             Owner.Pages.Dirty = true;
         }
 
+        private int _paragraphsWritten;
+
+        /// <summary>Lays out the text paragraphs added since the last save, top to bottom, inside a 36 point margin.</summary>
+        private void WriteTextParagraphs()
+        {
+            List<Text.TextFragment> fragments = Paragraphs.Items.Skip(_paragraphsWritten).OfType<Text.TextFragment>().ToList();
+            _paragraphsWritten = Paragraphs.Count;
+            if (fragments.Count == 0) return;
+            using (XGraphics graphics = XGraphics.FromPdfPage(_page, XGraphicsPdfPageOptions.Append))
+            {
+                double top = 36;
+                foreach (Text.TextFragment fragment in fragments)
+                {
+                    XFont font = new XFont(fragment.TextState.Font?.FontName ?? "Arial", fragment.TextState.FontSize);
+                    string text = (fragment.Text ?? string.Empty).Replace("\r\n", "\n");
+                    new PdfSharp.Drawing.Layout.XTextFormatter(graphics).DrawString(text, font, XBrushes.Black,
+                        new XRect(36, top, _page.Width.Point - 72, _page.Height.Point - top - 36), XStringFormats.TopLeft);
+                    top += font.GetHeight() * (text.Split('\n').Length + 1);
+                }
+            }
+            Owner.Pages.Dirty = true;
+        }
+
         internal void WriteAnnotations()
         {
+            WriteTextParagraphs();
             if (_written) return;
             foreach (Annotations.LinkAnnotation link in Annotations.Items.OfType<Annotations.LinkAnnotation>())
             {

@@ -44,6 +44,8 @@ namespace Aspose.Words
             else if (format == LoadFormat.Rtf)
             {
                 text = Regex.Replace(text, @"\\par[d]?\b ?", "\n");
+                text = Regex.Replace(text, @"\{\\(fonttbl|colortbl|stylesheet|info)(?:[^{}]|\{[^{}]*\})*\}", string.Empty);
+                text = Regex.Replace(text, @"\\u(-?\d+)\??", m => ((char)short.Parse(m.Groups[1].Value)).ToString());
                 text = Regex.Replace(text, @"\\'([0-9a-fA-F]{2})", m => ((char)Convert.ToInt32(m.Groups[1].Value, 16)).ToString());
                 text = Regex.Replace(text, @"\{\\\*[^{}]*\}|\\[a-z]+-?\d* ?|[{}]", string.Empty);
             }
