@@ -616,17 +616,18 @@ Public Class PatWinServiceWCF
         SyncLock _checkedOut
           isCheckedOut = _checkedOut.ContainsKey(key)
         End SyncLock
+        Dim info As New FileInfo(fullPath)
         Dim versions As New List(Of IO.ContentStream)
         For Each isVersionSeriesId In If(isCheckedOut, {True, False}, {False})
           Dim version As New IO.ContentStream(request.SessionId, request.CultureInfo) With {
             .ObjectId = request.ObjectId, .ObjectTypeId = request.ObjectTypeId, .Name = response.Name, .IsVersionSeriesId = isVersionSeriesId}
           If detail IsNot Nothing Then version.Detail = detail.Copy(New Dictionary(Of String, Object) From {{"isVersionSeriesId", isVersionSeriesId}})
-          version.StreamLength = New FileInfo(fullPath).Length
-          version.CreationDate = File.GetCreationTime(fullPath)
-          version.LastModificationDate = File.GetLastWriteTime(fullPath)
+          version.StreamLength = info.Length
+          version.CreationDate = info.CreationTime
+          version.LastModificationDate = info.LastWriteTime
           versions.Add(version)
         Next
-        response.StreamLength = New FileInfo(fullPath).Length
+        response.StreamLength = info.Length
         response.AllVersions = versions.ToArray()
       Case IO.enumContentStreamAction.deleteDocument
         If Not File.Exists(fullPath) Then Return New IO.ContentStream(enumReturnCode.ObjectNotFound, "File not found: " & key)
