@@ -55,12 +55,15 @@ Public Class ClientHost
         Return _connector.GetDocument(context, pKey)
     End Function
 
-    ''' <summary>The record as the document of its context's model class (PO7's ModelDocumentTypeProvider); Nothing when there is none.</summary>
-    Public Function ReadDocument(context As String, pKey As String) As ModelDocument
+    ''' <summary>
+    ''' The record as the document of its context's model class (PO7's ModelDocumentTypeProvider), or as stored (raw, a
+    ''' UniversalDocument of the server's data); Nothing when there is none.
+    ''' </summary>
+    Public Function ReadDocument(context As String, pKey As String, Optional asRawData As Boolean = False) As ModelDocument
         Dim data = ReadData(context, pKey)
         If data Is Nothing Then Return Nothing
         Dim type = PO7DataClassLibrary.Runtime.ModelDocumentTypeProvider.GetType(context)
-        If type Is GetType(UniversalDocument) Then Return New UniversalDocument(data, data.Tables(0).TableName)
+        If asRawData OrElse type Is GetType(UniversalDocument) Then Return New UniversalDocument(data, data.Tables(0).TableName)
         Dim document = DirectCast(Activator.CreateInstance(type), ModelDocument)
         document.Firm = _connector.ConnectionData.Identity.Source
         document.Context = context
@@ -69,7 +72,7 @@ Public Class ClientHost
     End Function
 
     Public Function ReadRecord(context As String, pKey As String, ByRef messages As List(Of Lib04.Interfaces.IMessage), Optional asRawData As Boolean = False) As ModelRow Implements CytaRia.Contracts.IGeneralDataProvider.ReadRecord
-        Return DirectCast(ReadDocument(context, pKey)?.MainTable.GetRow(0), ModelRow)
+        Return DirectCast(ReadDocument(context, pKey, asRawData)?.MainTable.GetRow(0), ModelRow)
     End Function
 
     ''' <summary>This host keeps no cache: the record is read from the server.</summary>

@@ -82,6 +82,9 @@ Public Class Store
         Return 0
       End Function)
     SeedRecord(firm, "P6.K000", "pt", "BEZ", "Patent")
+    ' The firm's further parameter records, with the fields the case rules read (CytaRia's P6 environment).
+    SeedRecord(firm, "P6.FIPA", "pt", "PERSFKTIDBER", "01ANT")
+    SeedRecord(firm, "P6.FIBU", "pt", "KRELIMITBER", "0/0/0", "EZBREFKURS", False, "EZBARCHIV", False)
     SeedRecord(firm, "PS.USERPSWD", user, "BEZEICHNUNG", user)
     ' One path for every user and place: storage 001 of P6.DOVE, served by this server (svrFile).
     SeedRecord(firm, "PS.USERPATH", "1", "USERID", "~", "LANCLIENT", "~", "LANDOCUMENT", "~", "WORKSTATION", "~", "PO5DOCDIRECT", False, "PATHBER", "001C:\PatWinService")

@@ -81,24 +81,20 @@ Public Class JobTests
         End Try
     End Sub
 
-    ''' <summary>A case of the country landSl, as a P6.AKTE document with the child tables the case rules read.</summary>
-    Private Shared Function CaseRow(landSl As String) As PO7DataClassLibrary.P6.AKTE.AKTEView.AKTETable.AKTERow
+    ''' <summary>A case of the country landSl with its person in charge, as a P6.AKTE document.</summary>
+    Private Shared Function CaseRow(landSl As String, personInCharge As String) As PO7DataClassLibrary.P6.AKTE.AKTEView.AKTETable.AKTERow
         Dim ds As New DataSet("P6.AKTE")
         Dim akte = ds.Tables.Add("AKTE")
-        For Each c In {"PKEY", "LANDSL", "VGART"}
-            akte.Columns.Add(c, GetType(String))
-        Next
-        akte.Rows.Add("AB".PadRight(20) & "0001", landSl, Nothing)
-        For Each child In {"AKTE/UIDBEABER", "AKTE/AKTEST03", "AKTE/BMERKIDBER", "AKTE/BV_AMTAZIDBER", "AKTE/BV_BDMERKIDBER", "AKTE/BV_BETRAGIDBER", "AKTE/BV_CMERKIDBER", "AKTE/BV_ERFBER",
-                           "AKTE/C01TEXTEIDBER", "AKTE/FEGRU", "AKTE/GJBER", "AKTE/KLASSPATENTBER", "AKTE/MENGEIDBER", "AKTE/UZBER", "AKTE/VARFLDIDBER", "AKTEST03/AKTEST03ST01"}
-            Dim names = child.Split("/"c)
-            Dim t = ds.Tables.Add(names(1))
-            t.Columns.Add("PKEY", GetType(String))
-            t.Columns.Add("REFPKEY", GetType(String))
-            t.Columns.Add("IDX", GetType(Integer))
-            t.Columns.Add("VALUEDB", GetType(String))
-            ds.Relations.Add(names(0) & "_" & names(1), ds.Tables(names(0)).Columns("PKEY"), t.Columns("REFPKEY")).Nested = True
-            If names(0) = "AKTE" Then t.Rows.Add(names(1) & "0", akte.Rows(0)("PKEY"), 0, Nothing)
+        akte.Columns.Add("PKEY", GetType(String))
+        akte.Rows.Add("AB".PadRight(20) & "0001")
+        ' The country and the persons in charge are child tables of the case, each value in VALUEDB.
+        For Each child In {({"LANDSL", landSl}), ({"UIDBEABER", personInCharge})}
+            Dim t = ds.Tables.Add(child(0))
+            For Each c In {"PKEY", "REFPKEY", "VALUEDB"}
+                t.Columns.Add(c, GetType(String))
+            Next
+            t.Rows.Add(child(0), akte.Rows(0)("PKEY"), child(1))
+            ds.Relations.Add("AKTE_" & child(0), akte.Columns("PKEY"), t.Columns("REFPKEY")).Nested = True
         Next
         ds.AcceptChanges()
         Dim doc As New PO7DataClassLibrary.P6.AKTE.AKTEDocument()
@@ -107,12 +103,36 @@ Public Class JobTests
         Return DirectCast(doc.MainTable.Rows(0), PO7DataClassLibrary.P6.AKTE.AKTEView.AKTETable.AKTERow)
     End Function
 
-    ' The firm has no P6.LAND "XX": the case rule C01 reports the case's country.
-    <Fact(Skip:="CytaRia's Akte.Validate (005): rule C01 reads Entities.Akte.UidBeaCount, whose relation AKTE_UIDBEABER the P6.AKTE model (032) no longer has (NullReferenceException): waits for 005")>
+    Private Shared Function ValidateCase(connector As MELVANIA.Connect.Connector, caseRow As PO7DataClassLibrary.P6.AKTE.AKTEView.AKTETable.AKTERow) As List(Of String)
+        Dim host As New ClientHost(connector)
+        host.Register()
+        Return ClientJobs.ValidateCase(host, ServerFixture.Firm, "de", caseRow)
+    End Function
+
+    ' The firm has no P6.LAND "XX" and no person in charge "NN": rule C01 reports both.
+    <Fact>
     Public Sub ACaseOfAnUnknownCountryIsReported()
         Using connector = _server.Login()
-            Dim messages = ClientJobs.ValidateCase(New ClientHost(connector), ServerFixture.Firm, "de", CaseRow("XX"))
+            Dim messages = ValidateCase(connector, CaseRow("XX", "NN"))
             Assert.Contains(messages, Function(m) m.StartsWith("LANDSL: "))
+        End Using
+    End Sub
+
+    ' With the country and an allowed person in charge on file, the rules have nothing to report.
+    <Fact>
+    Public Sub AGoodCaseGivesNoMessages()
+        Using connector = _server.Login()
+            Dim jobs As New ClientJobs(connector)
+            For Each record In {({"P6.LAND", "DE", Nothing}), ({"P6.K067", "ADM", "ERLAUBTINC01"})}
+                Dim doc = jobs.NewRecord(record(0))
+                doc.Data.MainTable.Rows(0)("PKEY") = record(1)
+                If record(2) IsNot Nothing Then
+                    doc.Data.MainTable.Columns.Add(record(2), GetType(Boolean))
+                    doc.Data.MainTable.Rows(0)(record(2)) = True
+                End If
+                jobs.SaveRecord(doc)
+            Next
+            Assert.Empty(ValidateCase(connector, CaseRow("DE", "ADM")))
         End Using
     End Sub
 

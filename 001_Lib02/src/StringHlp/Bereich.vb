@@ -62,10 +62,10 @@ Namespace Global.StringHlp
       End Get
     End Property
 
-    ''' <summary>The value of the entry at index.</summary>
+    ''' <summary>The value of the entry at index (Nothing where there is none).</summary>
     Public ReadOnly Property Item(index As Integer) As String
       Get
-        Return _values(index)
+        Return If(index >= 0 AndAlso index < _values.Count, _values(index), Nothing)
       End Get
     End Property
 

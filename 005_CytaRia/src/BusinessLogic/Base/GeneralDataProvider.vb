@@ -18,27 +18,32 @@ Namespace BusinessLogic.Base
     End Sub
 
     ''' <summary>
-    ''' The record of the context with the key, or Nothing when there is none.
+    ''' The record of the context with the key (raw: as stored), or Nothing when there is none.
     ''' </summary>
-    Public Function ReadRecord(context As String, pKey As String) As ModelRow
+    Public Function ReadRecord(context As String, pKey As String, Optional asRawData As Boolean = False) As ModelRow
       If String.IsNullOrEmpty(pKey) Then Return Nothing
       Dim messages As New List(Of Lib04.Interfaces.IMessage)
-      Return _generalDataProvider.ReadRecord(context, pKey, messages)
+      Return _generalDataProvider.ReadRecord(context, pKey, messages, asRawData)
     End Function
 
     ''' <summary>
     ''' The translated message of a key made of the eight-character class name, the message type
-    ''' and the message id (e.g. "~~~~~~~~" "M" "FNAID"), formatted with args in this object's
-    ''' language; the key itself when there is no translation.
+    ''' and the message id (e.g. "~~~~~~~~" "M" "FNAID"): its G6.CPME record, formatted with args
+    ''' in this object's language; the key itself when there is no such record.
     ''' </summary>
     Public Function GetTransMessage(key As String, ParamArray args As Object()) As String
       If key Is Nothing OrElse key.Length < 10 Then Return key
-      Dim gt As G6.CPME.GlobalTranslation = Common.CommonFunctions.DataProvider?.GetGlobalTranslation(key.Substring(0, 8), key.Substring(8, 1), key.Substring(9))
-      Return If(gt?.FormatIIF(_twoLetterIsoLanguageName, args), key)
+      Dim row As ModelRow = ReadRecord("G6.CPME", key)
+      Return If(row Is Nothing, key, New G6.CPME.GlobalTranslation(row).FormatIIF(_twoLetterIsoLanguageName, args))
     End Function
 
+    ''' <summary>
+    ''' The firm's P6 environment, made from its parameter records K000, FIPA and FIBU (each the
+    ''' record "pt"). FIPA and FIBU are read as stored: the environment takes FIPA's PERSFKTIDBER
+    ''' in its stored form, the entries joined by "¤".
+    ''' </summary>
     Public Function GetP6Environment() As CytaRia.P6.P6Environment
-      Return CytaRia.P6.P6Environment.GetP6Environment(_firm)
+      Return New CytaRia.P6.P6Environment(_firm, ReadRecord(PatConstants.DataContext.P6.dcK000, "pt"), ReadRecord(PatConstants.DataContext.P6.dcFIPA, "pt", True), ReadRecord(PatConstants.DataContext.P6.dcFIBU, "pt", True))
     End Function
   End Class
 End Namespace

@@ -152,6 +152,7 @@ Inherits ObroFen.Data.Specialized.ModelView
             CreateRelation("AKTE_USERDATAENIDBER", Columns.Column("PKEY"), Me.Column("USERDATAENIDBER", "REFPKEY"), True)
             CreateRelation("AKTE_USERDATZUIDBER", Columns.Column("PKEY"), Me.Column("USERDATZUIDBER", "REFPKEY"), True)
             CreateRelation("AKTE_VGART", Columns.Column("PKEY"), Me.Column("VGART", "REFPKEY"), True)
+            CreateValueTables()
 
             ' Runs last, once every column, child table and relation exists, so it works on the
             ' complete schema.
