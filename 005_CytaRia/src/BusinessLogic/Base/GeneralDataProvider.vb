@@ -10,6 +10,7 @@ Namespace BusinessLogic.Base
     Private ReadOnly _generalDataProvider As Contracts.IGeneralDataProvider
     Private ReadOnly _twoLetterIsoLanguageName As String
     Private ReadOnly _firm As String
+    Private _p6Environment As CytaRia.P6.P6Environment
 
     Public Sub New(generalDataProvider As Contracts.IGeneralDataProvider, twoLetterIsoLanguageName As String, firm As String)
       _generalDataProvider = generalDataProvider
@@ -40,10 +41,13 @@ Namespace BusinessLogic.Base
     ''' <summary>
     ''' The firm's P6 environment, made from its parameter records K000, FIPA and FIBU (each the
     ''' record "pt"). FIPA and FIBU are read as stored: the environment takes FIPA's PERSFKTIDBER
-    ''' in its stored form, the entries joined by "¤".
+    ''' in its stored form, the entries joined by "¤". Read once, on first use.
     ''' </summary>
     Public Function GetP6Environment() As CytaRia.P6.P6Environment
-      Return New CytaRia.P6.P6Environment(_firm, ReadRecord(PatConstants.DataContext.P6.dcK000, "pt"), ReadRecord(PatConstants.DataContext.P6.dcFIPA, "pt", True), ReadRecord(PatConstants.DataContext.P6.dcFIBU, "pt", True))
+      If _p6Environment Is Nothing Then
+        _p6Environment = New CytaRia.P6.P6Environment(_firm, ReadRecord(PatConstants.DataContext.P6.dcK000, "pt"), ReadRecord(PatConstants.DataContext.P6.dcFIPA, "pt", True), ReadRecord(PatConstants.DataContext.P6.dcFIBU, "pt", True))
+      End If
+      Return _p6Environment
     End Function
   End Class
 End Namespace
