@@ -547,7 +547,7 @@ Public MustInherit Class DocumentBase(Of TDocument,
     '''<remarks>Deprecated.</remarks>
     <Obsolete("2022-02-24 jdo: Use TextExtractionHandler instead!")>
     Public Overridable Function GetContent(range As IRange) As String Implements IDocument.GetContent
-        Return If(Me.TextExtractionHandler?.ExtractText(New Handlers.TextExtractionOptions(Pages.Total)),
+        Return If(Me.TextExtractionHandler?.ExtractText(New Handlers.TextExtractionOptions(range)),
                   String.Empty)
     End Function
 

@@ -454,11 +454,16 @@ Public Class Document
         ' the fallback, so GetTitle on such a path returns the name derived from the URL and
         ' GetContent returns String.Empty.
         If Not Types.IsHttp(path) Then
-            Using document As IDocument = Nothing
+            ' A Using variable cannot be passed ByRef (only a copy would be filled): the
+            ' document is disposed in Finally instead.
+            Dim document As IDocument = Nothing
+            Try
                 If TryLoadDocumentByPath(path, document) Then
                     Return documentAction.Invoke(document)
                 End If
-            End Using
+            Finally
+                document?.Dispose()
+            End Try
         End If
 
         Return fallbackAction.Invoke()
@@ -474,11 +479,14 @@ Public Class Document
         ' LoadDocument(Stream, String).
         If stream Is Nothing Then Return fallbackAction.Invoke()
 
-        Using document As IDocument = Nothing
+        Dim document As IDocument = Nothing
+        Try
             If TryLoadDocumentByStream(stream, mimeType, document) Then
                 Return documentAction.Invoke(document)
             End If
-        End Using
+        Finally
+            document?.Dispose()
+        End Try
 
         Return fallbackAction.Invoke()
     End Function
@@ -708,12 +716,15 @@ Public Class Document
         ' String.Empty.
         If String.IsNullOrWhiteSpace(path) Then Return fallbackAction.Invoke()
         If Not Types.IsHttp(path) Then
-            Using document As IDocument = Nothing
+            Dim document As IDocument = Nothing
+            Try
                 If DocumentFactory.TryCreateDocumentByPath(path, document) Then
                     Await document.LoadAsync(path, cancellationToken)
                     Return documentAction.Invoke(document)
                 End If
-            End Using
+            Finally
+                document?.Dispose()
+            End Try
         End If
 
         Return fallbackAction.Invoke()
@@ -730,12 +741,15 @@ Public Class Document
         ' alone decides whether it is usable.
         If stream Is Nothing Then Return fallbackAction.Invoke()
 
-        Using document As IDocument = Nothing
+        Dim document As IDocument = Nothing
+        Try
             If DocumentFactory.TryCreateDocumentByMimeType(mimeType, document) Then
                 Await document.LoadAsync(stream, mimeType, cancellationToken)
                 Return documentAction.Invoke(document)
             End If
-        End Using
+        Finally
+            document?.Dispose()
+        End Try
 
         Return fallbackAction.Invoke()
     End Function

@@ -7,7 +7,7 @@ Imports P = DocumentFormat.OpenXml.Presentation
 ''' <summary>PowerPoint job of DalteVik.Slides.Document on a one-slide PPTX the test makes.</summary>
 Public Class SlidesTests
 
-    Private Shared Function MakePptx(text As String) As MemoryStream
+    Friend Shared Function MakePptx(text As String) As MemoryStream
         Dim ms As New MemoryStream()
         Using package = PresentationDocument.Create(ms, DocumentFormat.OpenXml.PresentationDocumentType.Presentation)
             Dim presentationPart = package.AddPresentationPart()

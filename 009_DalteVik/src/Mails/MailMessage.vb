@@ -90,6 +90,7 @@ Namespace Mails
 			_Attachments = New AttachmentCollection(document, MapiDocument)
 			SetAttachments(_Attachments)
 			SetMetadata(New MailMessageMetadata(Me))
+			SetTextExtractionHandler(New TextExtractionHandler(Me))
 		End Sub
 
 		Protected Overrides Function VerifyLoadOptions(loadOptions As MELVANIA.Documents.Loading.ILoadOptions) As MELVANIA.Documents.Loading.ILoadOptions

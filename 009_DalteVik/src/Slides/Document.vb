@@ -34,6 +34,7 @@ Namespace Slides
 			MyBase.SetDocument(document)
 			If document IsNot Nothing Then
 				SetMetadata(New DocumentMetadata(document))
+				SetTextExtractionHandler(New TextExtractionHandler(Me))
 			End If
 		End Sub
 

@@ -105,6 +105,7 @@ Namespace Words
 			MyBase.SetDocument(document)
 			If document IsNot Nothing Then
 				SetMetadata(New Properties(document))
+				SetTextExtractionHandler(New TextExtractionHandler(Me))
 			End If
 		End Sub
 

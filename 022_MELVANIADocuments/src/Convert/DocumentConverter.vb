@@ -29,7 +29,8 @@ Public Class DocumentConverter
     End Sub
 #End Region
 
-    Public Shared ReadOnly Property SupportedMimeTypes As IEnumerable(Of String)
+    ''' <summary>What Convert can load: the MIME types of the document mappings.</summary>
+    Public Shared ReadOnly Property SupportedMimeTypes As IEnumerable(Of String) = Document.GetSupportedMimeTypes()
     Public Shared Function CanConvert(ByVal mimeType As String) As Boolean
         ' Comparison ignores case, so "TEXT/RTF" matches "text/rtf".
         Return SupportedMimeTypes.Contains(mimeType, StringComparer.OrdinalIgnoreCase)
@@ -48,6 +49,7 @@ Public Class DocumentConverter
             Using destinationStream As New System.IO.FileStream(destination, System.IO.FileMode.Create, System.IO.FileAccess.ReadWrite)
                 Convert(file, Saving.SaveFormatConverter.ConvertFromPath(destination), destinationStream)
             End Using
+            Return True
         Catch ex As Exception
             ' Any failure is logged and swallowed, and the partly written destination file is then
             ' deleted.

@@ -46,11 +46,14 @@ namespace Aspose.Pdf
 
         private Document(byte[] data, string password)
         {
+            IsEncrypted = !string.IsNullOrEmpty(password) || Encoding.ASCII.GetString(data).Contains("/Encrypt");
             try
             {
-                Pdf = string.IsNullOrEmpty(password)
-                    ? PdfReader.Open(new MemoryStream(data), PdfDocumentOpenMode.Modify)
-                    : PdfReader.Open(new MemoryStream(data), password, PdfDocumentOpenMode.Modify);
+                // PDFsharp changes a protected PDF only when it is opened with the owner password: pdfium
+                // (Docnet) opens it with the user or the owner password and writes it without its protection,
+                // and the document goes on from that copy, which PDFsharp and PdfPig open without a password.
+                if (IsEncrypted) data = Docnet.Core.DocLib.Instance.Unlock(data, password ?? string.Empty);
+                Pdf = PdfReader.Open(new MemoryStream(data), PdfDocumentOpenMode.Modify);
             }
             catch (PdfReaderException ex) when (ex.Message.IndexOf("password", StringComparison.OrdinalIgnoreCase) >= 0)
             {
@@ -64,10 +67,9 @@ namespace Aspose.Pdf
             {
                 throw new PdfException("Cannot open the PDF: " + ex.Message, ex);
             }
-            IsEncrypted = !string.IsNullOrEmpty(password) || Encoding.ASCII.GetString(data).Contains("/Encrypt");
             _text = data;
             Init();
-            ReadEmbeddedFiles(data, password);
+            ReadEmbeddedFiles(data);
         }
 
         private static byte[] ReadAll(Stream input)
@@ -161,8 +163,21 @@ namespace Aspose.Pdf
 
         public bool Convert(Stream outputLog, PdfFormat format, ConvertErrorAction action) => Convert(new PdfFormatConversionOptions(format) { LogStream = outputLog, ErrorAction = action });
 
-        /// <summary>OCR callback form: nothing recognises text here, so the document stays as it is.</summary>
-        public bool Convert(Func<System.Drawing.Image, string> callback) => false;
+        /// <summary>
+        /// OCR callback form: each page, rendered at 300 dpi, goes to the callback, which gives the page's
+        /// hOCR (or null); the words it names are laid on the page as invisible text in their boxes.
+        /// </summary>
+        public bool Convert(Func<System.Drawing.Image, string> callback)
+        {
+            List<Page> pages = Pages.ToList();
+            List<(string Hocr, int Width, int Height)> results = new List<(string, int, int)>();
+            foreach (Page page in pages)
+                using (System.Drawing.Bitmap image = Devices.JpegDevice.Render(page, 300))
+                    results.Add((callback(image), image.Width, image.Height));
+            for (int i = 0; i < pages.Count; i++)
+                if (!string.IsNullOrEmpty(results[i].Hocr)) pages[i].AddHocrText(results[i].Hocr, results[i].Width, results[i].Height);
+            return true;
+        }
 
         public void Optimize() { }
 
@@ -230,7 +245,9 @@ namespace Aspose.Pdf
             if (Info.CreationDate != DateTime.MinValue) info.CreationDate = Info.CreationDate;
             Form.WriteValues();
             foreach (Page page in Pages) page.WriteAnnotations();
-            foreach (FileSpecification file in EmbeddedFiles.Files.Where(f => f.Contents != null && !Pdf.Internals.Catalog.Elements.ContainsKey("/Names")))
+            // The embedded files are written anew from the collection each time (PDFsharp starts a new
+            // EmbeddedFiles name tree with the first one): those loaded and those added alike.
+            foreach (FileSpecification file in EmbeddedFiles.Files.Where(f => f.Contents != null))
             {
                 if (file.Contents.CanSeek) file.Contents.Position = 0;
                 // PDFsharp closes the stream it is given: it gets a copy, the specification keeps its content.
@@ -257,13 +274,11 @@ namespace Aspose.Pdf
         }
 
         /// <summary>The files a loaded PDF embeds (its EmbeddedFiles name tree), read through PdfPig.</summary>
-        private void ReadEmbeddedFiles(byte[] data, string password)
+        private void ReadEmbeddedFiles(byte[] data)
         {
             try
             {
-                UglyToad.PdfPig.ParsingOptions options = new UglyToad.PdfPig.ParsingOptions();
-                if (!string.IsNullOrEmpty(password)) options.Password = password;
-                using (UglyToad.PdfPig.PdfDocument document = UglyToad.PdfPig.PdfDocument.Open(data, options))
+                using (UglyToad.PdfPig.PdfDocument document = UglyToad.PdfPig.PdfDocument.Open(data))
                 {
                     if (!document.Advanced.TryGetEmbeddedFiles(out IReadOnlyList<UglyToad.PdfPig.Content.EmbeddedFile> files)) return;
                     foreach (UglyToad.PdfPig.Content.EmbeddedFile file in files)
@@ -544,6 +559,44 @@ namespace Aspose.Pdf
         {
             using (UglyToad.PdfPig.PdfDocument document = UglyToad.PdfPig.PdfDocument.Open(Owner.CurrentBytes()))
                 return UglyToad.PdfPig.DocumentLayoutAnalysis.TextExtractor.ContentOrderTextExtractor.GetText(document.GetPage(Number));
+        }
+
+        /// <summary>
+        /// Draws the hOCR's words (ocrx_word) transparent, each stretched into its box; the boxes are in the
+        /// pixels of the ocr_page's box, or of the image (width x height) where the page names none.
+        /// </summary>
+        internal void AddHocrText(string hocr, double width, double height)
+        {
+            System.Xml.Linq.XDocument html;
+            using (System.Xml.XmlReader reader = System.Xml.XmlReader.Create(new StringReader(hocr), new System.Xml.XmlReaderSettings { DtdProcessing = System.Xml.DtdProcessing.Ignore }))
+                html = System.Xml.Linq.XDocument.Load(reader);
+            double[] Box(System.Xml.Linq.XElement element)
+            {
+                System.Text.RegularExpressions.Match match = System.Text.RegularExpressions.Regex.Match((string)element.Attribute("title") ?? string.Empty, @"bbox\s+(-?\d+)\s+(-?\d+)\s+(-?\d+)\s+(-?\d+)");
+                return match.Success ? Enumerable.Range(1, 4).Select(i => double.Parse(match.Groups[i].Value, System.Globalization.CultureInfo.InvariantCulture)).ToArray() : null;
+            }
+            IEnumerable<System.Xml.Linq.XElement> Classed(string name) => html.Descendants().Where(e => ((string)e.Attribute("class") ?? string.Empty).Split(' ').Contains(name));
+            double[] pageBox = Classed("ocr_page").Select(Box).FirstOrDefault(b => b != null && b[2] > b[0] && b[3] > b[1]);
+            double scaleX = _page.Width.Point / (pageBox == null ? width : pageBox[2] - pageBox[0]);
+            double scaleY = _page.Height.Point / (pageBox == null ? height : pageBox[3] - pageBox[1]);
+            XSolidBrush invisible = new XSolidBrush(XColor.FromArgb(0, 0, 0, 0));
+            using (XGraphics graphics = XGraphics.FromPdfPage(_page, XGraphicsPdfPageOptions.Append))
+            {
+                foreach (System.Xml.Linq.XElement word in Classed("ocrx_word"))
+                {
+                    double[] box = Box(word);
+                    string text = word.Value.Trim();
+                    if (box == null || text.Length == 0 || box[3] <= box[1]) continue;
+                    XFont font = new XFont("Arial", Math.Max(1, (box[3] - box[1]) * scaleY));
+                    XSize size = graphics.MeasureString(text, font);
+                    XGraphicsState state = graphics.Save();
+                    graphics.TranslateTransform((box[0] - (pageBox?[0] ?? 0)) * scaleX, (box[1] - (pageBox?[1] ?? 0)) * scaleY);
+                    if (size.Width > 0 && box[2] > box[0]) graphics.ScaleTransform((box[2] - box[0]) * scaleX / size.Width, 1);
+                    graphics.DrawString(text, font, invisible, 0, 0, XStringFormats.TopLeft);
+                    graphics.Restore(state);
+                }
+            }
+            Owner.Pages.Dirty = true;
         }
 
         public void Accept(Text.TextFragmentAbsorber absorber) => absorber.Visit(this);

@@ -221,22 +221,29 @@ namespace Aspose.Pdf.Devices
 
         public void Process(Page page, Stream output)
         {
-            double scale = _resolution.X / 72.0;
+            using (System.Drawing.Bitmap bitmap = Render(page, _resolution.X))
+            {
+                System.Drawing.Imaging.ImageCodecInfo jpeg = System.Drawing.Imaging.ImageCodecInfo.GetImageEncoders().First(c => c.FormatID == System.Drawing.Imaging.ImageFormat.Jpeg.Guid);
+                System.Drawing.Imaging.EncoderParameters parameters = new System.Drawing.Imaging.EncoderParameters(1);
+                parameters.Param[0] = new System.Drawing.Imaging.EncoderParameter(System.Drawing.Imaging.Encoder.Quality, _quality);
+                bitmap.Save(output, jpeg, parameters);
+            }
+        }
+
+        /// <summary>The page as a bitmap at the resolution (dots per inch).</summary>
+        internal static System.Drawing.Bitmap Render(Page page, int resolution)
+        {
+            double scale = resolution / 72.0;
             using (Docnet.Core.Readers.IDocReader reader = Docnet.Core.DocLib.Instance.GetDocReader(page.Owner.CurrentBytes(), new Docnet.Core.Models.PageDimensions(scale)))
             using (Docnet.Core.Readers.IPageReader pageReader = reader.GetPageReader(page.Number - 1))
             {
                 int width = pageReader.GetPageWidth(), height = pageReader.GetPageHeight();
                 byte[] bgra = pageReader.GetImage(new Docnet.Core.Converters.NaiveTransparencyRemover(), Docnet.Core.Models.RenderFlags.RenderAnnotations);
-                using (System.Drawing.Bitmap bitmap = new System.Drawing.Bitmap(width, height, System.Drawing.Imaging.PixelFormat.Format32bppArgb))
-                {
-                    System.Drawing.Imaging.BitmapData data = bitmap.LockBits(new System.Drawing.Rectangle(0, 0, width, height), System.Drawing.Imaging.ImageLockMode.WriteOnly, bitmap.PixelFormat);
-                    System.Runtime.InteropServices.Marshal.Copy(bgra, 0, data.Scan0, Math.Min(bgra.Length, data.Stride * height));
-                    bitmap.UnlockBits(data);
-                    System.Drawing.Imaging.ImageCodecInfo jpeg = System.Drawing.Imaging.ImageCodecInfo.GetImageEncoders().First(c => c.FormatID == System.Drawing.Imaging.ImageFormat.Jpeg.Guid);
-                    System.Drawing.Imaging.EncoderParameters parameters = new System.Drawing.Imaging.EncoderParameters(1);
-                    parameters.Param[0] = new System.Drawing.Imaging.EncoderParameter(System.Drawing.Imaging.Encoder.Quality, _quality);
-                    bitmap.Save(output, jpeg, parameters);
-                }
+                System.Drawing.Bitmap bitmap = new System.Drawing.Bitmap(width, height, System.Drawing.Imaging.PixelFormat.Format32bppArgb);
+                System.Drawing.Imaging.BitmapData data = bitmap.LockBits(new System.Drawing.Rectangle(0, 0, width, height), System.Drawing.Imaging.ImageLockMode.WriteOnly, bitmap.PixelFormat);
+                System.Runtime.InteropServices.Marshal.Copy(bgra, 0, data.Scan0, Math.Min(bgra.Length, data.Stride * height));
+                bitmap.UnlockBits(data);
+                return bitmap;
             }
         }
 

@@ -67,6 +67,7 @@ namespace Aspose.Slides
     {
         private readonly byte[] _data;
         private readonly List<string> _slideTexts = new List<string>();
+        internal readonly List<string> TextFrames = new List<string>();
 
         public Presentation() : this(new MemoryStream(), new LoadOptions()) { }
 
@@ -100,7 +101,11 @@ namespace Aspose.Slides
                 foreach (string id in ids)
                 {
                     SlidePart slide = (SlidePart)presentation.GetPartById(id);
-                    _slideTexts.Add(string.Join(Environment.NewLine, slide.Slide.Descendants<DocumentFormat.OpenXml.Drawing.Paragraph>().Select(p => string.Concat(p.Descendants<DocumentFormat.OpenXml.Drawing.Text>().Select(t => t.Text)))));
+                    // The paragraphs of one text body (a shape's or a table cell's) make a text frame.
+                    List<string> frames = slide.Slide.Descendants<DocumentFormat.OpenXml.Drawing.Paragraph>().GroupBy(p => p.Parent)
+                        .Select(g => string.Join(Environment.NewLine, g.Select(p => string.Concat(p.Descendants<DocumentFormat.OpenXml.Drawing.Text>().Select(t => t.Text))))).ToList();
+                    TextFrames.AddRange(frames);
+                    _slideTexts.Add(string.Join(Environment.NewLine, frames));
                 }
             }
         }
@@ -140,6 +145,29 @@ namespace Aspose.Slides
         }
 
         public void Dispose() { }
+    }
+}
+
+namespace Aspose.Slides
+{
+    public interface ITextFrame
+    {
+        string Text { get; }
+    }
+
+    internal class TextFrame : ITextFrame
+    {
+        public TextFrame(string text) => Text = text;
+        public string Text { get; }
+    }
+}
+
+namespace Aspose.Slides.Util
+{
+    public static class SlideUtil
+    {
+        /// <summary>The text frames of the slides, in slide order; the stand-in reads no master slides.</summary>
+        public static ITextFrame[] GetAllTextFrames(Presentation pres, bool withMasters) => pres.TextFrames.Select(t => (ITextFrame)new TextFrame(t)).ToArray();
     }
 }
 

@@ -21,12 +21,12 @@ Namespace Core.Collections
 
         ''' <summary>
         ''' Disposes the items through Disposable.TryDispose (failures are logged, not thrown), then
-        ''' empties the collection.
+        ''' empties the collection unless it is read-only.
         ''' </summary>
         Public Sub TryDisposeAndClear(Of T)(collection As ICollection(Of T))
             If collection Is Nothing Then Return
             TryDispose(collection)
-            collection.Clear()
+            If Not collection.IsReadOnly Then collection.Clear()
         End Sub
 
         ''' <summary>
