@@ -24,12 +24,14 @@ Public Class HostTests
 
     <Fact>
     Public Sub RecordsComeAsTheirContextsModelDocumentsOrNone()
-        Using connector = _server.Login()
-            Dim provider As CytaRia.Contracts.IGeneralDataProvider = New ClientHost(connector)
-            Dim messages As New List(Of Lib04.Interfaces.IMessage)
-            Assert.IsType(Of PO7DataClassLibrary.P6.K000.K000View.K000Table.K000Row)(provider.ReadRecord("P6.K000", "pt", messages))
-            Assert.Null(provider.ReadRecord("P6.K000", "none", messages))
-        End Using
+        UiThread.Run(Sub()
+                         Using connector = _server.Login()
+                             Dim provider As CytaRia.Contracts.IGeneralDataProvider = New ClientHost(connector)
+                             Dim messages As New List(Of Lib04.Interfaces.IMessage)
+                             Assert.IsType(Of PO7DataClassLibrary.P6.K000.K000View.K000Table.K000Row)(provider.ReadRecord("P6.K000", "pt", messages))
+                             Assert.Null(provider.ReadRecord("P6.K000", "none", messages))
+                         End Using
+                     End Sub)
     End Sub
 
     <Fact>

@@ -112,28 +112,32 @@ Public Class JobTests
     ' The firm has no P6.LAND "XX" and no person in charge "NN": rule C01 reports both.
     <Fact>
     Public Sub ACaseOfAnUnknownCountryIsReported()
-        Using connector = _server.Login()
-            Dim messages = ValidateCase(connector, CaseRow("XX", "NN"))
-            Assert.Contains(messages, Function(m) m.StartsWith("LANDSL: "))
-        End Using
+        UiThread.Run(Sub()
+                         Using connector = _server.Login()
+                             Dim messages = ValidateCase(connector, CaseRow("XX", "NN"))
+                             Assert.Contains(messages, Function(m) m.StartsWith("LANDSL: "))
+                         End Using
+                     End Sub)
     End Sub
 
     ' With the country and an allowed person in charge on file, the rules have nothing to report.
     <Fact>
     Public Sub AGoodCaseGivesNoMessages()
-        Using connector = _server.Login()
-            Dim jobs As New ClientJobs(connector)
-            For Each record In {({"P6.LAND", "DE", Nothing}), ({"P6.K067", "ADM", "ERLAUBTINC01"})}
-                Dim doc = jobs.NewRecord(record(0))
-                doc.Data.MainTable.Rows(0)("PKEY") = record(1)
-                If record(2) IsNot Nothing Then
-                    doc.Data.MainTable.Columns.Add(record(2), GetType(Boolean))
-                    doc.Data.MainTable.Rows(0)(record(2)) = True
-                End If
-                jobs.SaveRecord(doc)
-            Next
-            Assert.Empty(ValidateCase(connector, CaseRow("DE", "ADM")))
-        End Using
+        UiThread.Run(Sub()
+                         Using connector = _server.Login()
+                             Dim jobs As New ClientJobs(connector)
+                             For Each record In {({"P6.LAND", "DE", Nothing}), ({"P6.K067", "ADM", "ERLAUBTINC01"})}
+                                 Dim doc = jobs.NewRecord(record(0))
+                                 doc.Data.MainTable.Rows(0)("PKEY") = record(1)
+                                 If record(2) IsNot Nothing Then
+                                     doc.Data.MainTable.Columns.Add(record(2), GetType(Boolean))
+                                     doc.Data.MainTable.Rows(0)(record(2)) = True
+                                 End If
+                                 jobs.SaveRecord(doc)
+                             Next
+                             Assert.Empty(ValidateCase(connector, CaseRow("DE", "ADM")))
+                         End Using
+                     End Sub)
     End Sub
 
     Private Function Pdf(pages As Integer) As String

@@ -1205,9 +1205,13 @@ Namespace Threading
         ''' <summary>
         ''' The Dispatcher is captured on the constructing thread. Dispatcher.CurrentDispatcher
         ''' creates one for that thread if it has none, so an STA constructor always yields a
-        ''' Dispatcher bound to itself.
+        ''' Dispatcher bound to itself. Where WPF is absent (Mono), WindowsBase's Dispatcher has no
+        ''' Invoke(Action) and no message loop runs its queue, so an STA thread takes none and runs
+        ''' its main-thread jobs as an MTA thread does.
         ''' </summary>
-        Private _dispatcher As Dispatcher = If(System.Threading.Thread.CurrentThread.GetApartmentState = System.Threading.ApartmentState.STA, System.Windows.Threading.Dispatcher.CurrentDispatcher, Nothing)
+        Private _dispatcher As Dispatcher = If(System.Threading.Thread.CurrentThread.GetApartmentState = System.Threading.ApartmentState.STA AndAlso _wpfPresent, System.Windows.Threading.Dispatcher.CurrentDispatcher, Nothing)
+
+        Private Shared ReadOnly _wpfPresent As Boolean = Type.GetType("System.Windows.Media.Visual, PresentationCore, Version=4.0.0.0, Culture=neutral, PublicKeyToken=31bf3856ad364e35") IsNot Nothing
 
         Private _maxThreadsIndex As Integer
 

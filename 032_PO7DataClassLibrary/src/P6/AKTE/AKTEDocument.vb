@@ -114,18 +114,28 @@ Namespace P6.AKTE
 
                 akteMainView = CType(MainView, AKTEView)
                 If akteMainView IsNot Nothing Then
-                    For Each akteRow As AKTEView.AKTERowView In akteMainView.Rows
-                        ' Pads each header brush list to 26 entries, indexes 0 to 25. A list
-                        ' holding 10 gets 16 more, and one holding 26 or more gets none.
-                        For index As Integer = akteRow.FeGruHeaderBrush.Count To 25
-                            akteRow.FeGruHeaderBrush.Add(CType(Document, AKTEDocument).DefaultHeaderBrush)
-                        Next
-                    Next
+                    Try
+                        PadFeGruHeaderBrushes(akteMainView)
+                    Catch ex As Exception When TypeOf ex Is IO.FileNotFoundException OrElse TypeOf ex Is TypeLoadException
+                        ' WPF (PresentationCore) is absent (Mono): the rows get no header brushes.
+                    End Try
                 End If
             End If
 
             ' Runs after the defaults above are in place.
             MyBase.OnLoaded(sender, e)
+        End Sub
+
+        ''' <summary>Kept apart so that only this method needs WPF's Brush when compiled.</summary>
+        <System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)>
+        Private Sub PadFeGruHeaderBrushes(akteMainView As AKTEView)
+            For Each akteRow As AKTEView.AKTERowView In akteMainView.Rows
+                ' Pads each header brush list to 26 entries, indexes 0 to 25. A list
+                ' holding 10 gets 16 more, and one holding 26 or more gets none.
+                For index As Integer = akteRow.FeGruHeaderBrush.Count To 25
+                    akteRow.FeGruHeaderBrush.Add(CType(Document, AKTEDocument).DefaultHeaderBrush)
+                Next
+            Next
         End Sub
 
     End Class
