@@ -80,8 +80,13 @@ Public Class MemoryAllocationValidator
 		' Nothing.
 		If (sizeInMegaByte <= 0) Then Return Nothing
 		' MemoryFailPoint throws InsufficientMemoryException when it cannot reserve the size.
-		' The reservation is held until the Using block ends.
-		Return New MemoryFailPoint(sizeInMegaByte)
+		' The reservation is held until the Using block ends. Mono has no MemoryFailPoint
+		' (NotImplementedException): there nothing is reserved.
+		Try
+			Return New MemoryFailPoint(sizeInMegaByte)
+		Catch ex As NotImplementedException
+			Return Nothing
+		End Try
 	End Function
 
 	Protected Overridable Sub ReleaseMemory()

@@ -32,15 +32,26 @@ Public Class FormTests
         End Using
     End Function
 
-    ''' <summary>
-    ''' Names and values are read. (Setting a value names the Field wrapper, an annotation whose
-    ''' IAnnotation.Color is a WPF type that Mono cannot load.)
-    ''' </summary>
+    ''' <summary>Names and values are read.</summary>
     <Fact>
     Public Sub FieldsAreRead()
         Using pdf = FormPdf(), form As New DalteVik.Pdf.Forms.Form(pdf)
             Assert.Equal({"Applicant"}, form.GetFieldNames().ToArray())
             Assert.Equal("Smith", form.GetFieldValue("Applicant"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AFieldSetIsSavedWithTheDocument()
+        Using pdf = FormPdf(), saved As New MemoryStream()
+            Using form As New DalteVik.Pdf.Forms.Form(pdf)
+                form.SetFieldValue("Applicant", "Jones")
+                form.Save(saved, MELVANIA.Documents.Saving.SaveFormat.Pdf)
+            End Using
+            saved.Position = 0
+            Using form As New DalteVik.Pdf.Forms.Form(saved)
+                Assert.Equal("Jones", form.GetFieldValue("Applicant"))
+            End Using
         End Using
     End Sub
 

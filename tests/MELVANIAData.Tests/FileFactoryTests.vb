@@ -13,7 +13,7 @@ Public Class FileFactoryTests
 
     <Fact>
     Public Sub SmallFileIsKeptInMemoryAndLargeOneInATemporaryFile()
-        Dim smallPath = WriteTempFile(1024)
+        Dim smallPath = WriteTempFile(100 * 1024)
         Dim largePath = WriteTempFile(2 * 1024 * 1024 + 10)
         Try
             Using small = FileFactory.Create(New File(smallPath, "application/pdf"), 1)

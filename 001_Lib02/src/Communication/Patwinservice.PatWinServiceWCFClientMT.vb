@@ -595,8 +595,8 @@ Namespace Communication
         Catch
         Finally
           ' Any exception ends this thread, and a new purge thread is started unless the owner is
-          ' disposed.
-          If Not _owner._isDisposed Then
+          ' disposed or the process ends (its background threads are then stopped).
+          If Not _owner._isDisposed AndAlso Not Environment.HasShutdownStarted Then
             StartPurgeThread()
           End If
         End Try
@@ -653,7 +653,8 @@ Namespace Communication
         ' Close runs on a separate highest-priority thread. The caller waits first for that thread
         ' to start, then up to the clamped timeout for Close to finish. A Close that fails or does
         ' not finish in time is followed by Abort. The outcome is counted in
-        ' _closedConnectionCount or _abortedConnectionCount.
+        ' _closedConnectionCount or _abortedConnectionCount. The thread is a background one, so a
+        ' Close still waiting (Mono's duplex channel close) does not keep the process alive.
         Using ewhShutdownRequest As New Threading.EventWaitHandle(initialState:=False, mode:=Threading.EventResetMode.AutoReset)
 
           Dim closeRequest As Boolean = False
@@ -680,7 +681,8 @@ Namespace Communication
               End Try
             End Sub
           ) With {
-              .Priority = Threading.ThreadPriority.Highest
+              .Priority = Threading.ThreadPriority.Highest,
+              .IsBackground = True
             }
 
           If incrementCurrentShutdownConnectionCount Then

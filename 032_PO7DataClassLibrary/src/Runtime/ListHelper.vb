@@ -1695,7 +1695,7 @@ Public Class ListHelper
                 End If
               End If
             End Sub,
-            System.Windows.Threading.DispatcherPriority.Render, _background, _foreground, _fontStyle, _fontWeight, _underline, _strikethrough, _row, _col)
+            System.Windows.Threading.DispatcherPriority.Render, Background, Foreground, FontStyle, FontWeight, _underline, _strikethrough, _row, _col)
         End SyncLock
       End If
 
@@ -1737,19 +1737,21 @@ Public Class ListHelper
 
     ''' <summary>
     ''' Both brushes start transparent. AppendColors defaults a missing fore colour to black
-    ''' instead.
+    ''' instead. The WPF values are held as Object and made on first use, so that the type loads
+    ''' and is made where there is no WPF (Mono).
     ''' </summary>
-    Protected _background As Brush = System.Windows.Media.Brushes.Transparent
+    Protected _background As Object
     Public Property Background As Brush
       Get
-        Return _background
+        If _background Is Nothing Then _background = System.Windows.Media.Brushes.Transparent
+        Return CType(_background, Brush)
       End Get
       Set(value As Brush)
-        If value IsNot _background Then
+        If value IsNot Background Then
           _background = value
           ' Brushes are frozen so they can be read from other threads. Background and Foreground
           ' therefore must not be set to Nothing.
-          _background.Freeze()
+          value.Freeze()
           OnPropertyChanged(NameOf(Background))
         End If
       End Set
@@ -1768,40 +1770,43 @@ Public Class ListHelper
       End Set
     End Property
 
-    Protected _foreground As Brush = System.Windows.Media.Brushes.Transparent
+    Protected _foreground As Object
     Public Property Foreground As Brush
       Get
-        Return _foreground
+        If _foreground Is Nothing Then _foreground = System.Windows.Media.Brushes.Transparent
+        Return CType(_foreground, Brush)
       End Get
       Set(value As Brush)
-        If Not value Is _foreground Then
+        If Not value Is Foreground Then
           _foreground = value
-          _foreground.Freeze()
+          value.Freeze()
           OnPropertyChanged(NameOf(Foreground))
         End If
       End Set
     End Property
 
-    Protected _fontWeight As FontWeight = FontWeights.Normal
+    Protected _fontWeight As Object
     Public Property FontWeight As FontWeight
       Get
-        Return _fontWeight
+        If _fontWeight Is Nothing Then _fontWeight = FontWeights.Normal
+        Return CType(_fontWeight, FontWeight)
       End Get
       Set(value As FontWeight)
-        If value <> _fontWeight Then
+        If value <> FontWeight Then
           _fontWeight = value
           OnPropertyChanged(NameOf(FontWeight))
         End If
       End Set
     End Property
 
-    Protected _fontStyle As FontStyle = FontStyles.Normal
+    Protected _fontStyle As Object
     Public Property FontStyle As FontStyle
       Get
-        Return _fontStyle
+        If _fontStyle Is Nothing Then _fontStyle = FontStyles.Normal
+        Return CType(_fontStyle, FontStyle)
       End Get
       Set(value As FontStyle)
-        If value <> _fontStyle Then
+        If value <> FontStyle Then
           _fontStyle = value
           OnPropertyChanged(NameOf(FontStyle))
         End If

@@ -47,7 +47,8 @@ Namespace Pdf.Annotations
         Private _Page As IPage
         Private _rectangle As IRectangle
         Private _modified As DateTimeOffset?
-        Private _color As Color
+        ' A WPF Color made on first use, so that the type loads where WPF is absent (Mono).
+        Private _color As Object
 
         Public Property AnnotationType As AnnotationType Implements IAnnotation.AnnotationType
             Get
@@ -111,12 +112,14 @@ Namespace Pdf.Annotations
             End Set
         End Property
 
-        Public Overridable Property Color As Color Implements IAnnotation.Color
+        Public Overridable Property Color As Color
             Get
-                Return _color
+                If _color Is Nothing Then _color = New Color()
+                Return CType(_color, Color)
             End Get
             Set(value As Color)
-                SetProperty(_color, value, NameOf(Me.Color))
+                If _color Is Nothing Then _color = New Color()
+                SetProperty(_color, CObj(value), NameOf(Me.Color))
             End Set
         End Property
 

@@ -17,7 +17,8 @@ Namespace Pdf.Annotations
 
     Property Rectangle As IRectangle
     Property Modified As DateTimeOffset?
-    Property Color As Color
+    ' The colour (a WPF Color) is a property of the annotation classes, not of this interface: no class
+    ' that implements a member typed with WPF loads where WPF is absent (Mono).
 
   End Interface
 

@@ -134,7 +134,7 @@ Namespace Pdf.Annotations
             End Set
         End Property
 
-        Public Property Color As System.Windows.Media.Color Implements MELVANIA.Documents.Pdf.Annotations.IAnnotation.Color
+        Public Property Color As System.Windows.Media.Color
             Get
                 If _color Is Nothing Then
                     Dim c = Adapter.Color.ToRgb()

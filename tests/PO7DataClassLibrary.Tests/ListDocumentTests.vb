@@ -1,0 +1,23 @@
+Imports System.Data
+Imports Xunit
+
+Public Class ListDocumentTests
+
+    ' A list (the LISTING a query gives) loads into the list document the type provider names for PS.LIST.
+    <Fact>
+    Public Sub AListLoadsIntoTheListDocument()
+        Dim ds As New DataSet()
+        Dim listing = ds.Tables.Add("LISTING")
+        listing.Columns.Add("PKEY", GetType(String))
+        listing.Columns.Add("BEZ", GetType(String))
+        For Each key In {"pt", "tm", "gm"}
+            listing.Rows.Add(key, "list " & key)
+        Next
+        ds.AcceptChanges()
+        Dim doc = DirectCast(Activator.CreateInstance(PO7DataClassLibrary.Runtime.ModelDocumentTypeProvider.GetType("PS.LIST")), PO7DataClassLibrary.Runtime.ListDocument)
+        doc.Load(listing)
+        doc.WaitUntilLoaded()
+        Assert.Equal({"list pt", "list tm", "list gm"}, doc.MainTable.Rows.Cast(Of ObroFen.Data.ModelRowBase).Select(Function(r) CStr(r.Item("BEZ"))))
+    End Sub
+
+End Class
