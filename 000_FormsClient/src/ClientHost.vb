@@ -50,7 +50,7 @@ Public Class ClientHost
         Return document
     End Function
 
-    Private Function ReadData(context As String, pKey As String) As DataSet
+    Friend Function ReadData(context As String, pKey As String) As DataSet
         If Not _connector.ExistsDocument(context, pKey) Then Return Nothing
         Return _connector.GetDocument(context, pKey)
     End Function

@@ -87,6 +87,7 @@ Public Class MainForm
             _jobs = New ClientJobs(_connector)
             _host = New ClientHost(_connector)
             _host.Register()
+            CytaRia.Common.CommonFunctions.DataProvider = New ClientDataProvider(_host)
         Catch ex As Exception
             _statusLabel.Text = "Not connected: " & ex.Message
         End Try

@@ -85,6 +85,11 @@ Public Class Store
     ' The firm's further parameter records, with the fields the case rules read (CytaRia's P6 environment).
     SeedRecord(firm, "P6.FIPA", "pt", "PERSFKTIDBER", "01ANT")
     SeedRecord(firm, "P6.FIBU", "pt", "KRELIMITBER", "0/0/0", "EZBREFKURS", False, "EZBARCHIV", False)
+    ' The firm's calendar of this year and two due-date types that shift a deadline off its non-working days (CytaRia's K505, K045).
+    Dim year = Date.Today.Year
+    SeedCalendar(firm, year, New Date(year, 1, 1), New Date(year, 5, 1), New Date(year, 12, 25), New Date(year, 12, 26))
+    SeedRecord(firm, "P6.K045", "AUF", "BEZEICHNUNG", "Auf den nächsten Werktag", "AUFFEI", 1, "AUFSAM", 1, "AUFSON", 1)
+    SeedRecord(firm, "P6.K045", "VOR", "BEZEICHNUNG", "Auf den vorigen Werktag", "VORFEI", 1, "VORSAM", 1, "VORSON", 1)
     SeedRecord(firm, "PS.USERPSWD", user, "BEZEICHNUNG", user)
     ' One path for every user and place: storage 001 of P6.DOVE, served by this server (svrFile).
     SeedRecord(firm, "PS.USERPATH", "1", "USERID", "~", "LANCLIENT", "~", "LANDOCUMENT", "~", "WORKSTATION", "~", "PO5DOCDIRECT", False, "PATHBER", "001C:\PatWinService")
@@ -101,6 +106,19 @@ Public Class Store
     Next
     row.Table.Rows.Add(row)
     Insert(Nothing, firm, context, row)
+  End Sub
+
+  ''' <summary>Adds the K505 calendar of the year unless it is there: a row for each day off, SA and SO on weekends, FE on the holidays.</summary>
+  Private Sub SeedCalendar(firm As String, year As Integer, ParamArray holidays As Date())
+    If GetRecord(Nothing, firm, "P6.K505", CStr(year)) IsNot Nothing Then Return
+    Dim ds = EmptyRecord(firm, "P6.K505")
+    Dim row = ds.Tables("K505").Rows.Add(CStr(year), "Kalender " & year)
+    For i = 0 To If(Date.IsLeapYear(year), 365, 364)
+      Dim d = New Date(year, 1, 1).AddDays(i)
+      Dim type = If(holidays.Contains(d), "FE", If(d.DayOfWeek = DayOfWeek.Saturday, "SA", If(d.DayOfWeek = DayOfWeek.Sunday, "SO", Nothing)))
+      If type IsNot Nothing Then ds.Tables("K505ST01").Rows.Add(d.ToString("yyyyMMdd"), CStr(year), d, type)
+    Next
+    Insert(Nothing, firm, "P6.K505", row)
   End Sub
 
   Public Function GetPassword(firm As String, user As String) As String
@@ -145,9 +163,14 @@ Public Class Store
     Return context.Substring(context.IndexOf("."c) + 1)
   End Function
 
-  ''' <summary>True for the main table and the child tables (main table + "ST..") of a context.</summary>
-  Private Shared Function IsRecordTable(table As DataTable, mainTable As String) As Boolean
-    Return table.TableName = mainTable OrElse (table.TableName.StartsWith(mainTable & "ST") AndAlso table.TableName.Length > mainTable.Length + 2 AndAlso Char.IsDigit(table.TableName(mainTable.Length + 2)))
+  ''' <summary>True for the main table, the child tables (main table + "ST..") and the value tables (related to the main table in Structures.xsd) of a context.</summary>
+  Private Function IsRecordTable(table As DataTable, mainTable As String) As Boolean
+    Return table.TableName = mainTable OrElse (table.TableName.StartsWith(mainTable & "ST") AndAlso table.TableName.Length > mainTable.Length + 2 AndAlso Char.IsDigit(table.TableName(mainTable.Length + 2))) OrElse
+      ValueTables(mainTable).Contains(table.TableName)
+  End Function
+
+  Private Function ValueTables(mainTable As String) As IEnumerable(Of String)
+    Return From r In _structures.Relations.Cast(Of DataRelation)() Where r.ParentTable.TableName = mainTable Select r.ChildTable.TableName
   End Function
 
   ''' <summary>
@@ -171,6 +194,14 @@ Public Class Store
         End If
       Next
     End If
+    ' Each value table holds a row of the record, as the values of its main row (VALUEDB empty where none is set).
+    For Each name In ValueTables(mainTable.TableName)
+      If Not ds.Tables.Contains(name) Then
+        ds.Tables.Add(_structures.Tables(name).Clone())
+        ds.Tables(name).Constraints.Clear()
+      End If
+      If ds.Tables(name).Rows.Count = 0 Then ds.Tables(name).Rows.Add(row("PKEY") & name, row("PKEY"))
+    Next
     For Each table As DataTable In ds.Tables
       If _structures.Tables.Contains(table.TableName) Then
         For Each column As DataColumn In _structures.Tables(table.TableName).Columns

@@ -127,7 +127,7 @@ Public Class JobTests
                 Dim doc = jobs.NewRecord(record(0))
                 doc.Data.MainTable.Rows(0)("PKEY") = record(1)
                 If record(2) IsNot Nothing Then
-                    doc.Data.MainTable.Columns.Add(record(2), GetType(Boolean))
+                    If Not doc.Data.MainTable.Columns.Contains(record(2)) Then doc.Data.MainTable.Columns.Add(record(2), GetType(Boolean))
                     doc.Data.MainTable.Rows(0)(record(2)) = True
                 End If
                 jobs.SaveRecord(doc)

@@ -1017,7 +1017,6 @@ Namespace Data
         End Get
       End Property
 
-      ' Kept apart from Content so that Content runs where System.Activities is missing (Mono).
       Private Function ReadDataDocument(provider As CytaRia.Contracts.IDataProvider, manager As DataAccessManager) As CytaRia.Interop.WFDataDocument
         Return provider.ReadDataDocument(manager.Activity, Firm, Context, PKey, False, "", manager.UId)
       End Function
