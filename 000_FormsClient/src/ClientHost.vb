@@ -93,10 +93,10 @@ Public Class ClientHost
         Return If(document Is Nothing, Nothing, DirectCast(document.MainTable.GetRow(0), K000View.K000Table.K000Row))
     End Function
 
-    ''' <summary>The message text (BEZEICHNUNG) of the G6.CPME record msgId; Nothing when there is none.</summary>
+    ''' <summary>The message text (BEZEICHNUNG) of the G6.CPME record msgId; the key itself when there is none.</summary>
     Public Function GetCPME_(language As String, msgId As String) As String Implements PO7DataClassLibrary.IHost.GetCPME_
         Dim data = ReadData("G6.CPME", msgId)
-        If data Is Nothing OrElse Not data.Tables(0).Columns.Contains("BEZEICHNUNG") Then Return Nothing
+        If data Is Nothing OrElse Not data.Tables(0).Columns.Contains("BEZEICHNUNG") Then Return msgId
         Return Convert.ToString(data.Tables(0).Rows(0)("BEZEICHNUNG"))
     End Function
 

@@ -141,13 +141,17 @@ Public Class ClientJobs
         End Function
     End Class
 
-    ''' <summary>Merges the PDF files, in their order, into the target file (DalteVik's Pdf.Merger).</summary>
-    Public Shared Sub MergePdfs(files As IEnumerable(Of String), target As String)
+    ''' <summary>
+    ''' Merges the PDF files, in their order, into the target file (DalteVik's Pdf.Merger); gives the files its error
+    ''' handler left out, each with the reason.
+    ''' </summary>
+    Public Shared Function MergePdfs(files As IEnumerable(Of String), target As String) As List(Of String)
         Using merger As New DalteVik.Pdf.Merger()
             merger.Add(files)
             merger.Merge(target)
+            Return merger.MergeItemErrorHandler.GetExceptions().Select(Function(ex) CStr(ex.Data("MergeItem.Path")) & ": " & ex.Message).ToList()
         End Using
-    End Sub
+    End Function
 
     ''' <summary>
     ''' Classifies the document file with CytaRia's Classifier on a trained model: the model file "DOCLKEY.model"

@@ -31,10 +31,12 @@ Public Class ClientLogin
         End Using
     End Function
 
+    ''' <summary>Saves the settings, in place of the saved ones (under their ids) where some are saved.</summary>
     Public Sub SaveSettings(host As String, port As Integer, firm As String, user As String, password As String)
         Dim secure = MELVANIA.Security.SecureString.ConvertToSecureString(password)
+        Dim saved = LoadSettings()
         Using storage = CreateStorage()
-            storage.UpdateAndSaveConnectionSettings(New ConnectionData(host, port, New Identity(user, secure, firm, "de-DE")).ToConnectionSettings())
+            storage.UpdateAndSaveConnectionSettings(New ConnectionData(host, port, New Identity(user, secure, firm, "de-DE")) With {.ConnectionSettingsRelation = saved?.ToConnectionSettingsRelation()}.ToConnectionSettings())
         End Using
     End Sub
 

@@ -1,3 +1,5 @@
+Imports MELVANIA.Connect.Settings
+
 ''' <summary>
 ''' The login window: server host, port, firm, user and password. OK saves them through the ClientLogin.
 ''' </summary>
@@ -13,6 +15,16 @@ Public Class LoginForm
 
     Public Sub New(login As ClientLogin)
         _login = login
+        ' The saved settings, where there are some.
+        Dim saved = login.LoadSettings()?.ToConnectionData()
+        If saved IsNot Nothing Then
+            _host.Text = saved.Host
+            _port.Text = CStr(saved.Port)
+            _firm.Text = saved.Identity.Source
+            _user.Text = saved.Identity.User
+            _password.Text = MELVANIA.Security.SecureString.ConvertToString(saved.Identity.Password)
+        End If
+
         Text = "Login"
         FormBorderStyle = FormBorderStyle.FixedDialog
         StartPosition = FormStartPosition.CenterParent

@@ -12,7 +12,9 @@ Public Class MainForm
     Private ReadOnly _menu As New MenuStrip()
     Private ReadOnly _status As New StatusStrip()
     Private ReadOnly _statusLabel As New ToolStripStatusLabel("Not connected")
-    Private ReadOnly _grid As New DataGridView() With {.Dock = DockStyle.Fill, .ReadOnly = True}
+    Private ReadOnly _grid As New RecordGrid() With {.Dock = DockStyle.Fill, .ReadOnly = True}
+    ''' <summary>The tables of the record shown; the one chosen is shown in the grid.</summary>
+    Private ReadOnly _tables As New ToolStripComboBox() With {.DropDownStyle = ComboBoxStyle.DropDownList, .AutoSize = False, .Width = 250}
     Private ReadOnly _login As New ClientLogin(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "FormsClient"))
     Private _connector As Connector
     Private _jobs As ClientJobs
@@ -49,6 +51,10 @@ Public Class MainForm
         _menu.Items.Add(jobsMenu)
         _status.Items.Add(_statusLabel)
         Controls.Add(_grid)
+        Dim tableBar As New ToolStrip()
+        tableBar.Items.AddRange({New ToolStripLabel("Table"), _tables, New ToolStripButton("Add row", Nothing, AddressOf AddRowClick)})
+        Controls.Add(tableBar)
+        AddHandler _tables.ComboBox.SelectionChangeCommitted, AddressOf TableChosen
         Controls.Add(_status)
         Controls.Add(_menu)
         MainMenuStrip = _menu
@@ -136,9 +142,25 @@ Public Class MainForm
 
     Private Sub ShowRecord(record As MELVANIA.Data.IDataDocument)
         _record = record
-        _grid.ReadOnly = record Is Nothing
-        _grid.DataSource = record?.Data.MainTable
+        _grid.ShowRecord(record)
+        _tables.Items.Clear()
+        If record IsNot Nothing Then
+            _tables.Items.AddRange(record.Data.Tables.Cast(Of DataTable)().Select(Function(t) t.TableName).ToArray())
+            _tables.SelectedItem = record.Data.MainTableName
+        End If
         Text = "Enterprise" & If(record Is Nothing, "", " - " & record.Context & " " & record.Id)
+    End Sub
+
+    ''' <summary>Shows the table chosen in the bar; the grid takes the keys again after the click in the bar.</summary>
+    Private Sub TableChosen(sender As Object, e As EventArgs)
+        _grid.CommitEdit()
+        _grid.ShowTable(_record.Data.Tables(CStr(_tables.SelectedItem)))
+        _grid.Focus()
+    End Sub
+
+    Private Sub AddRowClick(sender As Object, e As EventArgs)
+        Run("Add row", AddressOf _grid.AddRow)
+        _grid.Focus()
     End Sub
 
     ''' <summary>Runs a job and tells its failure in a message box.</summary>
@@ -161,7 +183,7 @@ Public Class MainForm
     Private Sub SaveRecordClick(sender As Object, e As EventArgs)
         Run("Save record", Sub()
                                If _record Is Nothing Then Throw New InvalidOperationException("No record is open.")
-                               _grid.EndEdit()
+                               _grid.CommitEdit()
                                ShowRecord(_jobs.SaveRecord(_record))
                            End Sub)
     End Sub
@@ -282,7 +304,8 @@ Public Class MainForm
               save As New SaveFileDialog() With {.Filter = "PDF (*.pdf)|*.pdf", .FileName = "Merged.pdf"}
             If open.ShowDialog(Me) <> DialogResult.OK OrElse save.ShowDialog(Me) <> DialogResult.OK Then Return
             Try
-                ClientJobs.MergePdfs(open.FileNames, save.FileName)
+                Dim leftOut = ClientJobs.MergePdfs(open.FileNames, save.FileName)
+                If leftOut.Count > 0 Then MessageBox.Show(Me, "Left out:" & Environment.NewLine & String.Join(Environment.NewLine, leftOut), "Merge PDFs")
                 OpenFile("Merge PDFs", save.FileName)
             Catch ex As Exception
                 MessageBox.Show(Me, ex.Message, "Merge PDFs")

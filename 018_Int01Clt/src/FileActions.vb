@@ -179,33 +179,42 @@ Public Class FileActions
 
     ''' <summary>
     ''' The calling thread does not return until action has ended on the pool thread. The Finally
-    ''' sets the handle even when action throws, so the waiting loop is always released.
+    ''' sets the handle even when action throws, so the waiting loop is always released, and what
+    ''' action throws is thrown again on the calling thread.
     ''' </summary>
     Public Sub AsyncAwait(ByVal action As Action)
+      Dim failure As System.Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
       Dim ewh As New EventWaitHandle(False, EventResetMode.ManualReset)
       ThreadPool.QueueUserWorkItem(Sub(state)
                                      Try
                                        action()
+                                     Catch ex As Exception
+                                       failure = System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
                                      Finally
                                        ewh.Set()
                                      End Try
                                    End Sub)
       [Await](ewh)
+      failure?.Throw()
     End Sub
 
     Public Function AsyncAwait(Of TResult)(ByVal fnInvoke As Func(Of TResult)) As TResult
       Dim result As TResult = Nothing
+      Dim failure As System.Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
       Dim ewh As New EventWaitHandle(False, EventResetMode.ManualReset)
       ' result is written on the pool thread and read after the wait. Setting and waiting on the
       ' handle order that write before the read, so no extra locking is needed.
       ThreadPool.QueueUserWorkItem(Sub(state)
                                      Try
                                        result = fnInvoke()
+                                     Catch ex As Exception
+                                       failure = System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
                                      Finally
                                        ewh.Set()
                                      End Try
                                    End Sub)
       [Await](ewh)
+      failure?.Throw()
       Return result
     End Function
 
@@ -2576,8 +2585,10 @@ Public Class FileActions
 
           Dim reqResult As New Communication.ServerResponse(prt, ds, respProt, CType(0, Communication.ServerResponse.enumCardinality))
           ' The record is read from the response under the same type string pCet that named the
-          ' target.
-          Return New Lib02.Communication.IO.ResourceInfo(pCy, pCet, reqResult.GetFirstDataOf(pCet))
+          ' target; an answer without it (the record is not there) is the failure.
+          Dim data = reqResult.GetFirstDataOf(pCet)
+          If reqResult.ServerErrorCode <> PatConstants.enumReturnCode.OK OrElse data Is Nothing Then Return New Lib02.Communication.IO.ContentStream.ContentStreamException(String.Format("There is no {0} record '{1}' ({2}).", pCet, objectId, reqResult.ServerErrorCode), reqResult.ServerErrorCode)
+          Return New Lib02.Communication.IO.ResourceInfo(pCy, pCet, data)
 
         End Using
 

@@ -5,7 +5,7 @@ Imports Mono.Data.Sqlite
 
 ''' <summary>
 ''' Records are kept per firm, context and PKEY; each record is its DataSet (the main table's row and
-''' the rows of its child tables, named main table + "ST..") written as XML with its schema, and the
+''' the rows of its other tables) written as XML with its schema, and the
 ''' main row's column values are also kept as fields for queries. Changes inside a transaction go
 ''' through that transaction's own connection until it is committed or rolled back. The tables of a
 ''' context that has no record yet come from the seed file Structures.xsd.
@@ -145,14 +145,21 @@ Public Class Store
     Return context.Substring(context.IndexOf("."c) + 1)
   End Function
 
-  ''' <summary>True for the main table and the child tables (main table + "ST..") of a context.</summary>
+  ''' <summary>
+  ''' True for the tables of a context's structure: the main table, the child tables (main table + "ST..")
+  ''' and the tables related to one of them as their children (such as a case's value tables LANDSL, UIDBEABER).
+  ''' </summary>
   Private Shared Function IsRecordTable(table As DataTable, mainTable As String) As Boolean
-    Return table.TableName = mainTable OrElse (table.TableName.StartsWith(mainTable & "ST") AndAlso table.TableName.Length > mainTable.Length + 2 AndAlso Char.IsDigit(table.TableName(mainTable.Length + 2)))
+    Return table.TableName = mainTable OrElse (table.TableName.StartsWith(mainTable & "ST") AndAlso table.TableName.Length > mainTable.Length + 2 AndAlso Char.IsDigit(table.TableName(mainTable.Length + 2))) OrElse
+      table.ParentRelations.Cast(Of DataRelation)().Any(Function(r) r.ParentTable IsNot table AndAlso IsRecordTable(r.ParentTable, mainTable))
   End Function
 
+  ''' <summary>The tables a request adds to the record it sends (key filter, server parameters, target): no part of the record.</summary>
+  Private Shared ReadOnly RequestTables As String() = {CN_FILTER, CN_PARAMS, "TARGETINFO"}
+
   ''' <summary>
-  ''' The record of the main row: the row and the live rows of the child tables of its DataSet,
-  ''' with the columns of the context's structure that they lack.
+  ''' The record of the main row: the row and the live rows of the other tables of its DataSet (all
+  ''' but the request's own), with the columns of the context's structure that they lack.
   ''' </summary>
   Private Function ToXml(row As DataRow) As String
     Dim ds As New DataSet()
@@ -161,7 +168,7 @@ Public Class Store
     ds.Tables.Add(mainTable)
     If row.Table.DataSet IsNot Nothing Then
       For Each child As DataTable In row.Table.DataSet.Tables
-        If child IsNot row.Table AndAlso IsRecordTable(child, row.Table.TableName) Then
+        If child IsNot row.Table AndAlso Not RequestTables.Contains(child.TableName) Then
           Dim copy = child.Clone()
           copy.Constraints.Clear()
           For Each childRow As DataRow In child.Rows
