@@ -316,6 +316,31 @@ Public Class PatWinServiceWCF
         End If
         AddList(rr, firm, targetContext, defaultListing)
 
+      Case "GetPatternSearchServiceResult"
+        ' The records of the context holding the pattern (case ignored; * stands for any
+        ' characters of a word, ? for one), as where it is found: the key, start and length of each
+        ' hit in the first field that holds it, for at most maxCount records (0: all).
+        Dim pattern As New Text.RegularExpressions.Regex(Text.RegularExpressions.Regex.Escape(CStr(Param(query, "textfield", ""))).Replace("\*", "\S*").Replace("\?", "\S"), Text.RegularExpressions.RegexOptions.IgnoreCase)
+        Dim maxCount = CInt(Param(query, "maxCount", 0))
+        Dim searchResult As New DataTable("SEARCHRESULT")
+        searchResult.Columns.Add("PKEY", GetType(String))
+        searchResult.Columns.Add("STARTINDEX", GetType(Integer))
+        searchResult.Columns.Add("LENGTH", GetType(Integer))
+        Dim records = _store.Query(transId, firm, targetContext, New List(Of KeyValuePair(Of String, String()))).Tables(Store.MainTableName(targetContext))
+        Dim found = 0
+        For Each record As DataRow In records.Rows
+          If maxCount > 0 AndAlso found >= maxCount Then Exit For
+          Dim hits = records.Columns.Cast(Of DataColumn)().Select(Function(c) pattern.Matches(Convert.ToString(record(c), Globalization.CultureInfo.InvariantCulture))).FirstOrDefault(Function(m) m.Count > 0)
+          If hits Is Nothing Then Continue For
+          found += 1
+          For Each hit As Text.RegularExpressions.Match In hits
+            searchResult.Rows.Add(record("PKEY"), hit.Index, hit.Length)
+          Next
+        Next
+        Dim dsSearch As New DataSet()
+        dsSearch.Tables.Add(searchResult)
+        rr.Response.AddDocuments(firm, targetContext, enumDocMode.NoChange, enumDocCloseEvents.AllTargetsClosed, dsSearch, "SEARCHRESULT")
+
       Case "GetTargetRecord", "GetTargetRecordForUpdate"
         Dim pKey = Filters(query).Where(Function(f) f.Key = "PKEY").Select(Function(f) f.Value(0)).FirstOrDefault()
         Dim ds = _store.GetRecord(transId, firm, targetContext, pKey)
@@ -528,13 +553,16 @@ Public Class PatWinServiceWCF
 
 #Region "Files"
 
-  ''' <summary>The keys (type_id) of the files checked out, with the session that holds each.</summary>
+  ''' <summary>The keys (type_id) of the documents checked out, with the user (firm\user) that holds each.</summary>
   Private ReadOnly _checkedOut As New Dictionary(Of String, String)
 
   ''' <summary>
   ''' Server-side files ("svrFile"): kept under the store's files folder by object type and id (or
   ''' by a document's context and file name, its Detail), sent and received in chunks of at most
-  ''' GetMaxChunkSize bytes. A document is checked out to one session until it is checked in.
+  ''' GetMaxChunkSize bytes. The file is the latest checked-in version, "file;1", "file;2", ... the
+  ''' earlier ones. A check-out copies the latest version into the user's working copy "file;pwc",
+  ''' which the user's writes change and reads see; a check-in makes it the latest version, a cancel
+  ''' drops it. No other user writes a document while it is checked out.
   ''' </summary>
   Public Function GenContentStreamRequest(action As IO.enumContentStreamAction, request As IO.ContentStream) As IO.ContentStream Implements IPatWinServiceWCF.GenContentStreamRequest
     Dim session = SessionManager.SessionSetting(request.SessionId)
@@ -551,91 +579,152 @@ Public Class PatWinServiceWCF
     Dim key = Path.GetFileName(If(typeId, "")) & "_" & Path.GetFileName(If(objectId, ""))
     Dim fullPath = Path.Combine(_store.FilesFolder, key)
     Dim partPath = fullPath & "." & Path.GetFileName(If(request.TransferTicket, "")) & ".part"
-    Select Case action
-      Case IO.enumContentStreamAction.createDocument
-        Using fs = File.Create(fullPath)
-          If request.Content IsNot Nothing Then request.Content.CopyTo(fs)
-        End Using
-        response.StreamLength = New FileInfo(fullPath).Length
-        response.CreationDate = Date.Now
-      Case IO.enumContentStreamAction.checkOut, IO.enumContentStreamAction.checkIn, IO.enumContentStreamAction.cancelCheckOut,
-           IO.enumContentStreamAction.isPrivateWorkingCopy, IO.enumContentStreamAction.refreshIsPrivateWorkingCopy
-        If Not File.Exists(fullPath) Then Return New IO.ContentStream(enumReturnCode.ObjectNotFound, "File not found: " & key)
-        SyncLock _checkedOut
-          Dim holder As String = Nothing
-          Dim isCheckedOut = _checkedOut.TryGetValue(key, holder)
-          Select Case action
-            Case IO.enumContentStreamAction.checkOut
-              If isCheckedOut AndAlso holder <> request.SessionId Then Return New IO.ContentStream(enumReturnCode.DatenFehler, "Checked out by another session: " & key)
-              _checkedOut(key) = request.SessionId
-            Case IO.enumContentStreamAction.checkIn, IO.enumContentStreamAction.cancelCheckOut
-              If isCheckedOut AndAlso holder <> request.SessionId Then Return New IO.ContentStream(enumReturnCode.DatenFehler, "Checked out by another session: " & key)
-              _checkedOut.Remove(key)
-            Case Else
-              If Not isCheckedOut OrElse holder <> request.SessionId Then Return New IO.ContentStream(enumReturnCode.ObjectNotFound, "Not checked out: " & key)
-          End Select
-        End SyncLock
-        response.StreamLength = New FileInfo(fullPath).Length
-        response.LastModificationDate = File.GetLastWriteTime(fullPath)
-      Case IO.enumContentStreamAction.getObject
-        If Not File.Exists(fullPath) Then Return New IO.ContentStream(enumReturnCode.ObjectNotFound, "File not found: " & key)
-        response.StreamLength = New FileInfo(fullPath).Length
-        response.CreationDate = File.GetCreationTime(fullPath)
-        response.LastModificationDate = File.GetLastWriteTime(fullPath)
-        If response.Name Is Nothing Then response.Name = If(detail?.ObjectId, request.ObjectId)
-      Case IO.enumContentStreamAction.setContentStream
-        Using fs As New FileStream(partPath, If(request.ChunkOffset = 0, FileMode.Create, FileMode.Open), FileAccess.Write)
-          fs.Position = request.ChunkOffset
-          If request.Content IsNot Nothing Then request.Content.CopyTo(fs)
-        End Using
-        If request.ChunkPosition = enumChunkPosition.whole OrElse request.ChunkPosition = enumChunkPosition.last Then
-          If File.Exists(fullPath) Then File.Delete(fullPath)
-          File.Move(partPath, fullPath)
-        End If
-        response.StreamLength = request.StreamLength
-      Case IO.enumContentStreamAction.getContentStream
-        If Not File.Exists(fullPath) Then Return New IO.ContentStream(enumReturnCode.ObjectNotFound, "File not found: " & key)
-        Dim chunkSize = If(request.StreamLength > 0, Math.Min(request.StreamLength, ciMaxChunkSize), ciMaxChunkSize)
-        Using fs = File.OpenRead(fullPath)
-          Dim length = fs.Length
-          Dim count = CInt(Math.Max(0, Math.Min(chunkSize, length - request.ChunkOffset)))
-          Dim buffer(count - 1) As Byte
-          fs.Position = request.ChunkOffset
-          fs.Read(buffer, 0, count)
-          Dim isLast = request.ChunkOffset + count >= length
-          response.ChunkOffset = request.ChunkOffset
-          response.ChunkPosition = If(request.ChunkOffset = 0, If(isLast, enumChunkPosition.whole, enumChunkPosition.first), If(isLast, enumChunkPosition.last, enumChunkPosition.middle))
-          response.StreamLength = length
-          response.Content = New MemoryStream(buffer)
-        End Using
-      Case IO.enumContentStreamAction.getAllVersions
-        If Not File.Exists(fullPath) Then Return New IO.ContentStream(enumReturnCode.ObjectNotFound, "File not found: " & key)
-        ' As the server's file provider: the latest version, and while the document is checked out
-        ' its private working copy (the version series) first, each with its detail.
-        Dim isCheckedOut As Boolean
-        SyncLock _checkedOut
-          isCheckedOut = _checkedOut.ContainsKey(key)
-        End SyncLock
-        Dim info As New FileInfo(fullPath)
-        Dim versions As New List(Of IO.ContentStream)
-        For Each isVersionSeriesId In If(isCheckedOut, {True, False}, {False})
-          Dim version As New IO.ContentStream(request.SessionId, request.CultureInfo) With {
-            .ObjectId = request.ObjectId, .ObjectTypeId = request.ObjectTypeId, .Name = response.Name, .IsVersionSeriesId = isVersionSeriesId}
-          If detail IsNot Nothing Then version.Detail = detail.Copy(New Dictionary(Of String, Object) From {{"isVersionSeriesId", isVersionSeriesId}})
-          version.StreamLength = info.Length
-          version.CreationDate = info.CreationTime
-          version.LastModificationDate = info.LastWriteTime
-          versions.Add(version)
-        Next
-        response.StreamLength = info.Length
-        response.AllVersions = versions.ToArray()
-      Case IO.enumContentStreamAction.deleteDocument
-        If Not File.Exists(fullPath) Then Return New IO.ContentStream(enumReturnCode.ObjectNotFound, "File not found: " & key)
-        File.Delete(fullPath)
-      Case Else
-        Return New IO.ContentStream(New NotSupportedException("Content stream action " & action.ToString() & " is not served."))
-    End Select
+    Dim pwcPath = fullPath & ";pwc"
+    Dim user = session.Firm & "\" & session.User
+    SyncLock _checkedOut
+      Dim holder As String = Nothing
+      _checkedOut.TryGetValue(key, holder)
+      If holder IsNot Nothing AndAlso holder <> user AndAlso action <> IO.enumContentStreamAction.getAllVersions AndAlso action <> IO.enumContentStreamAction.getContentStream AndAlso
+         action <> IO.enumContentStreamAction.getObject AndAlso action <> IO.enumContentStreamAction.getRenditions AndAlso action <> IO.enumContentStreamAction.isPrivateWorkingCopy AndAlso
+         action <> IO.enumContentStreamAction.refreshIsPrivateWorkingCopy Then
+        Return New IO.ContentStream(enumReturnCode.DatenFehler, "Checked out by " & holder & ": " & key)
+      End If
+      ' The holder's reads of the document (its version series) see the working copy.
+      Dim readPath = If(holder = user AndAlso (detail Is Nothing OrElse detail.IsVersionSeriesId) AndAlso File.Exists(pwcPath), pwcPath, fullPath)
+      If action <> IO.enumContentStreamAction.createDocument AndAlso action <> IO.enumContentStreamAction.setContentStream AndAlso Not File.Exists(fullPath) Then
+        Return New IO.ContentStream(enumReturnCode.ObjectNotFound, "File not found: " & key)
+      End If
+      Select Case action
+        Case IO.enumContentStreamAction.createDocument
+          Using fs = File.Create(fullPath)
+            If request.Content IsNot Nothing Then request.Content.CopyTo(fs)
+          End Using
+          response.StreamLength = New FileInfo(fullPath).Length
+          response.CreationDate = Date.Now
+        Case IO.enumContentStreamAction.checkOut
+          ' A new check-out starts from the latest version; the holder's own keeps its working copy.
+          If holder Is Nothing OrElse Not File.Exists(pwcPath) Then File.Copy(fullPath, pwcPath, True)
+          _checkedOut(key) = user
+          response.StreamLength = New FileInfo(pwcPath).Length
+          response.LastModificationDate = File.GetLastWriteTime(pwcPath)
+        Case IO.enumContentStreamAction.checkIn, IO.enumContentStreamAction.cancelCheckOut, IO.enumContentStreamAction.finalizeMovement
+          ' A move ends as a check-in when it succeeded, else as a cancel.
+          Dim keep = action = IO.enumContentStreamAction.checkIn OrElse (action = IO.enumContentStreamAction.finalizeMovement AndAlso CBool(If(request.ExtendedProperty("success"), False)))
+          If holder = user AndAlso File.Exists(pwcPath) Then
+            If keep Then
+              Dim earlier = EarlierVersions(fullPath)
+              File.Move(fullPath, fullPath & ";" & (If(earlier.Count = 0, 0, VersionNumber(fullPath, earlier.Last())) + 1))
+              File.Move(pwcPath, fullPath)
+            Else
+              File.Delete(pwcPath)
+            End If
+          End If
+          _checkedOut.Remove(key)
+          response.StreamLength = New FileInfo(fullPath).Length
+          response.LastModificationDate = File.GetLastWriteTime(fullPath)
+        Case IO.enumContentStreamAction.isPrivateWorkingCopy, IO.enumContentStreamAction.refreshIsPrivateWorkingCopy
+          If holder <> user Then Return New IO.ContentStream(enumReturnCode.ObjectNotFound, "Not checked out: " & key)
+        Case IO.enumContentStreamAction.getObject
+          response.StreamLength = New FileInfo(readPath).Length
+          response.CreationDate = File.GetCreationTime(fullPath)
+          response.LastModificationDate = File.GetLastWriteTime(readPath)
+          If response.Name Is Nothing Then response.Name = If(detail?.ObjectId, request.ObjectId)
+        Case IO.enumContentStreamAction.setContentStream
+          Using fs As New FileStream(partPath, If(request.ChunkOffset = 0, FileMode.Create, FileMode.Open), FileAccess.Write)
+            fs.Position = request.ChunkOffset
+            If request.Content IsNot Nothing Then request.Content.CopyTo(fs)
+          End Using
+          If request.ChunkPosition = enumChunkPosition.whole OrElse request.ChunkPosition = enumChunkPosition.last Then
+            ' The holder writes the working copy; a document nobody holds is written as it is stored.
+            Dim target = If(holder = user, pwcPath, fullPath)
+            If File.Exists(target) Then File.Delete(target)
+            File.Move(partPath, target)
+          End If
+          response.StreamLength = request.StreamLength
+        Case IO.enumContentStreamAction.getContentStream
+          ' The server keeps no renditions (further streams of a document).
+          If request.ExtendedProperty("streamId") IsNot Nothing Then Return New IO.ContentStream(enumReturnCode.ObjectNotFound, "Rendition not found: " & CStr(request.ExtendedProperty("streamId")))
+          Dim chunkSize = If(request.StreamLength > 0, Math.Min(request.StreamLength, ciMaxChunkSize), ciMaxChunkSize)
+          Using fs = File.OpenRead(readPath)
+            Dim length = fs.Length
+            Dim count = CInt(Math.Max(0, Math.Min(chunkSize, length - request.ChunkOffset)))
+            Dim buffer(count - 1) As Byte
+            fs.Position = request.ChunkOffset
+            fs.Read(buffer, 0, count)
+            Dim isLast = request.ChunkOffset + count >= length
+            response.ChunkOffset = request.ChunkOffset
+            response.ChunkPosition = If(request.ChunkOffset = 0, If(isLast, enumChunkPosition.whole, enumChunkPosition.first), If(isLast, enumChunkPosition.last, enumChunkPosition.middle))
+            response.StreamLength = length
+            response.Content = New MemoryStream(buffer)
+          End Using
+        Case IO.enumContentStreamAction.getRenditions
+          response.Renditions = {}
+        Case IO.enumContentStreamAction.getAllVersions
+          ' While the document is checked out its working copy (the version series) first, then
+          ' the latest version and the earlier ones, newest first, each named by its own id.
+          Dim paths = EarlierVersions(fullPath)
+          paths.Add(fullPath)
+          If holder IsNot Nothing AndAlso File.Exists(pwcPath) Then paths.Add(pwcPath)
+          paths.Reverse()
+          Dim versions As New List(Of IO.ContentStream)
+          For Each versionPath In paths
+            Dim isVersionSeriesId = versionPath = pwcPath
+            Dim isEarlier = Not isVersionSeriesId AndAlso versionPath <> fullPath
+            Dim version As New IO.ContentStream(request.SessionId, request.CultureInfo) With {
+              .ObjectId = If(isEarlier, objectId & versionPath.Substring(fullPath.Length), request.ObjectId), .ObjectTypeId = request.ObjectTypeId, .Name = response.Name, .IsVersionSeriesId = isVersionSeriesId}
+            If detail IsNot Nothing Then version.Detail = detail.Copy(New Dictionary(Of String, Object) From {{"isVersionSeriesId", isVersionSeriesId}, {"ObjectId", If(isEarlier, version.ObjectId, detail.ObjectId)}})
+            Dim info As New FileInfo(versionPath)
+            version.StreamLength = info.Length
+            version.CreationDate = info.CreationTime
+            version.LastModificationDate = info.LastWriteTime
+            versions.Add(version)
+          Next
+          response.StreamLength = New FileInfo(readPath).Length
+          response.AllVersions = versions.ToArray()
+        Case IO.enumContentStreamAction.deleteDocument
+          If CBool(If(request.ExtendedProperty("allVersions"), True)) Then
+            For Each versionPath In EarlierVersions(fullPath).Concat({pwcPath, fullPath})
+              If File.Exists(versionPath) Then File.Delete(versionPath)
+            Next
+            _checkedOut.Remove(key)
+          ElseIf readPath = pwcPath Then
+            File.Delete(pwcPath)
+            _checkedOut.Remove(key)
+          Else
+            File.Delete(fullPath)
+          End If
+        Case IO.enumContentStreamAction.renameResource
+          ' The document keeps its versions, working copy and check-out under the new name.
+          Dim name = CStr(request.ExtendedProperty("name"))
+          Dim newKey = Path.GetFileName(If(typeId, "")) & "_" & Path.GetFileName(If(name, ""))
+          Dim newPath = Path.Combine(_store.FilesFolder, newKey)
+          If newPath <> fullPath Then
+            If String.IsNullOrEmpty(name) OrElse File.Exists(newPath) Then Return New IO.ContentStream(enumReturnCode.DatenFehler, "Cannot rename " & key & " to " & newKey & ".")
+            For Each versionPath In EarlierVersions(fullPath).Concat({pwcPath, fullPath})
+              If File.Exists(versionPath) Then File.Move(versionPath, newPath & versionPath.Substring(fullPath.Length))
+            Next
+            If _checkedOut.Remove(key) Then _checkedOut(newKey) = holder
+          End If
+          response.ObjectId = name
+          response.Name = name
+          If detail IsNot Nothing Then response.Detail = detail.Copy(New Dictionary(Of String, Object) From {{"ObjectId", name}, {"OriginalObjectId", name}, {"Name", name}})
+        Case Else
+          Return New IO.ContentStream(New NotSupportedException("Content stream action " & action.ToString() & " is not served."))
+      End Select
+    End SyncLock
     Return response
+  End Function
+
+  ''' <summary>The earlier versions of a stored file ("file;1", "file;2", ...), oldest first.</summary>
+  Private Shared Function EarlierVersions(fullPath As String) As List(Of String)
+    Dim number As Integer
+    Return Directory.GetFiles(Path.GetDirectoryName(fullPath), Path.GetFileName(fullPath) & ";*").
+      Where(Function(p) Integer.TryParse(p.Substring(fullPath.Length + 1), number)).
+      OrderBy(Function(p) VersionNumber(fullPath, p)).ToList()
+  End Function
+
+  Private Shared Function VersionNumber(fullPath As String, versionPath As String) As Integer
+    Return Integer.Parse(versionPath.Substring(fullPath.Length + 1))
   End Function
 
   ''' <summary>

@@ -44,6 +44,25 @@ Public Class ServiceTests
     Assert.False(connection.Ping())
   End Sub
 
+  ''' <summary>A client in an application domain of its own, with its own event bus.</summary>
+  Public Class OtherClient
+    Inherits MarshalByRefObject
+
+    Public Function Rename(url As String, pKey As String, text As String) As enumReturnCode
+      Dim client = ThinClient.CreateInstance(url, New Identity(ServerFixture.Firm, ServerFixture.User, ServerFixture.Password), "de-DE", pingInterval:=0)
+      client.OpenConnection()
+      Try
+        Dim sr = client.GetDocument("P6.K000", pKey)
+        Dim row = sr.FirstDocument.Data.Tables(sr.FirstDocument.MainTablename).Rows(0)
+        row("BEZ") = text
+        Return client.UpdateDocument("P6.K000", row, Nothing).ServerErrorCode
+      Finally
+        client.CloseConnection()
+      End Try
+    End Function
+
+  End Class
+
   <Fact>
   Public Sub AChangeOnTheServerReachesAnEventBusListener()
     Dim client = _server.NewClient()
@@ -55,11 +74,12 @@ Public Class ServiceTests
         Return enumEventBusListenerResult.ContinueListening
       End Function
     Dim listener = WeakListener.CreateInstance(callback, ServerFixture.Firm, "P6.K000", enumEventBusAction.UpdateDocument)
+    ' The change comes from a second connection whose own events stay in its application domain:
+    ' only the server's callback brings it here.
+    Dim domain = AppDomain.CreateDomain("other client", Nothing, AppDomain.CurrentDomain.SetupInformation)
     Try
-      Dim sr = client.GetDocument("P6.K000", "pt")
-      Dim row = sr.FirstDocument.Data.Tables(sr.FirstDocument.MainTablename).Rows(0)
-      row("BEZ") = "Patent"
-      Assert.Equal(enumReturnCode.OK, client.UpdateDocument("P6.K000", row, Nothing).ServerErrorCode)
+      Dim other = CType(domain.CreateInstanceAndUnwrap(GetType(OtherClient).Assembly.FullName, GetType(OtherClient).FullName), OtherClient)
+      Assert.Equal(enumReturnCode.OK, other.Rename(_server.Url, "pt", "Patent"))
 
       Assert.True(received.Wait(10000))
     Finally

@@ -213,7 +213,10 @@ Partial Public Class ResourceProvider
     End Function
 
     Public Overrides Function RenameResource(name As String) As Boolean
-      Return _serverConnection.File.RenameResource(_detail, name)
+      If Not _serverConnection.File.RenameResource(_detail, name) Then Return False
+      ' From now on the provider's document is the renamed one, as with the "file" storage.
+      _detail = _detail.Copy(New Dictionary(Of String, Object) From {{"ObjectId", name}, {"OriginalObjectId", name}, {"Name", name}})
+      Return True
     End Function
 
 #End Region
