@@ -39,6 +39,15 @@ Public Class ServerFileVersionTests
     Return Encoding.UTF8.GetString(cs.ContentToMemoryStream().ToArray())
   End Function
 
+  ''' <summary>A new document holding "Fassung 1", checked out by the client with "Fassung 2" in its working copy.</summary>
+  Private Shared Function CheckedOutDocument(client As ThinClient) As ResourceInfo
+    Dim detail = Document()
+    Assert.Null(client.File.Create(detail, Content("Fassung 1")).Failure)
+    Assert.True(client.File.CheckOut(detail).Success)
+    Assert.Null(client.File.SetContentStream(detail, Content("Fassung 2")).Failure)
+    Return detail
+  End Function
+
   <Fact>
   Public Sub ADocumentIsRenamedWithItsContent()
     Dim client = Login()
@@ -47,9 +56,13 @@ Public Class ServerFileVersionTests
       Assert.Null(client.File.Create(detail, Content("Anmeldung")).Failure)
       Dim newName = Guid.NewGuid().ToString("N") & ".txt"
 
-      Assert.True(client.File.RenameResource(detail, newName))
+      Dim provider = client.GetResourceProvider(detail).Success
 
-      Assert.Equal("Anmeldung", Text(client, Document(newName)))
+      Assert.True(provider.RenameResource(newName))
+
+      ' The provider goes on with the renamed document; the old name holds none.
+      Assert.Equal(newName, provider.Detail.ObjectId)
+      Assert.Equal("Anmeldung", Text(client, provider.Detail))
       Assert.NotNull(client.File.GetContentStream(detail).Failure)
       ' A name that another document holds is refused.
       Dim other = Document()
@@ -64,10 +77,7 @@ Public Class ServerFileVersionTests
   Public Sub ACancelledCheckOutKeepsTheCheckedInContent()
     Dim client = Login()
     Try
-      Dim detail = Document()
-      Assert.Null(client.File.Create(detail, Content("Fassung 1")).Failure)
-      Assert.True(client.File.CheckOut(detail).Success)
-      Assert.Null(client.File.SetContentStream(detail, Content("Fassung 2")).Failure)
+      Dim detail = CheckedOutDocument(client)
       Assert.Equal("Fassung 2", Text(client, detail))
 
       Assert.Null(client.File.CancelCheckOut(detail).Failure)
@@ -83,10 +93,7 @@ Public Class ServerFileVersionTests
   Public Sub ACheckInMakesASecondVersion()
     Dim client = Login()
     Try
-      Dim detail = Document()
-      Assert.Null(client.File.Create(detail, Content("Fassung 1")).Failure)
-      Assert.True(client.File.CheckOut(detail).Success)
-      Assert.Null(client.File.SetContentStream(detail, Content("Fassung 2")).Failure)
+      Dim detail = CheckedOutDocument(client)
 
       Assert.Null(client.File.CheckIn(detail, True, "zweite Fassung").Failure)
 
@@ -110,10 +117,7 @@ Public Class ServerFileVersionTests
     Dim admin = Login()
     Dim clerk = Login("clerk", "clerk")
     Try
-      Dim detail = Document()
-      Assert.Null(admin.File.Create(detail, Content("Fassung 1")).Failure)
-      Assert.True(admin.File.CheckOut(detail).Success)
-      Assert.Null(admin.File.SetContentStream(detail, Content("Fassung 2")).Failure)
+      Dim detail = CheckedOutDocument(admin)
 
       Assert.NotNull(clerk.File.SetContentStream(detail, Content("Fremd")).Failure)
       Assert.False(clerk.File.CheckOut(detail).Success)
