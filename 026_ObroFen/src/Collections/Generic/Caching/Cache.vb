@@ -930,7 +930,8 @@ Namespace Collections.Generic.Caching
             ' A match needs the same hash, the same parent and equal keys, so a key exists at most
             ' once under each parent.
             If Me._entries(entryIndex).HashCode = hashCode AndAlso Me._entries(entryIndex).ParentEntryIndex = parentEntryIndex AndAlso Me.Equals(key, Me._entries(entryIndex).Key) Then
-               If renewLeasetime Then Me.RenewLeaseTimeCore(entryIndex)
+               ' Through the overridable renewal, so a derived cache keeps the leases it does not renew.
+               If renewLeasetime Then Me.RenewLeaseTime(entryIndex)
                Return entryIndex
             End If
             entryIndex = Me._entries(entryIndex).NextEntryIndex

@@ -9,7 +9,7 @@ Namespace Data.DataSource.JSONProvider
   ''' </summary>
   Public Class Source
     Private _jsonSource As JToken
-    Private _tables As List(Of Table)
+    Private _tables As NamedList(Of Table)
     Private _relations As List(Of Relation)
     Private _extendedProperties As Hashtable
 
@@ -17,10 +17,10 @@ Namespace Data.DataSource.JSONProvider
       _jsonSource = jsonSource
     End Sub
 
-    Public ReadOnly Property Tables As List(Of Table)
+    Public ReadOnly Property Tables As NamedList(Of Table)
       Get
         If _tables Is Nothing Then
-          Dim result As New List(Of Table)
+          Dim result As New NamedList(Of Table)(Function(t) t.TableName)
           Dim jsonTables = _jsonSource("Tables")
           If jsonTables IsNot Nothing Then
             For Each jsonTable In jsonTables
@@ -38,7 +38,7 @@ Namespace Data.DataSource.JSONProvider
     ''' </summary>
     Default Public ReadOnly Property Item(tableName As String) As Table
       Get
-        Return Tables.FirstOrDefault(Function(t) String.Equals(t.TableName, tableName, StringComparison.OrdinalIgnoreCase))
+        Return Tables(tableName)
       End Get
     End Property
 
@@ -91,6 +91,26 @@ Namespace Data.DataSource.JSONProvider
     Public ReadOnly Property MainTableName As String
       Get
         Return _jsonSource("Maintablename")?.ToString
+      End Get
+    End Property
+  End Class
+
+  ''' <summary>
+  ''' Tables or columns by position, or by name (case-insensitive; Nothing where there is none), as a DataSet's
+  ''' tables and a DataTable's columns are read: UniversalDocument and UniversalTable read either kind late bound.
+  ''' </summary>
+  Public Class NamedList(Of T)
+    Inherits List(Of T)
+
+    Private ReadOnly _name As Func(Of T, String)
+
+    Friend Sub New(name As Func(Of T, String))
+      _name = name
+    End Sub
+
+    Default Public Overloads ReadOnly Property Item(name As String) As T
+      Get
+        Return Me.FirstOrDefault(Function(x) String.Equals(_name(x), name, StringComparison.OrdinalIgnoreCase))
       End Get
     End Property
   End Class

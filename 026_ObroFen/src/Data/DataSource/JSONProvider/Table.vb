@@ -10,7 +10,7 @@ Namespace Data.DataSource.JSONProvider
   Public Class Table
     Private _src As Source
     Private _jsonSource As JToken
-    Private _columns As List(Of Column)
+    Private _columns As NamedList(Of Column)
     Private _extendedProperties As Hashtable
 
     Friend Sub New(src As Source, jsonSource As JToken)
@@ -30,10 +30,10 @@ Namespace Data.DataSource.JSONProvider
       End Get
     End Property
 
-    Public ReadOnly Property Columns As List(Of Column)
+    Public ReadOnly Property Columns As NamedList(Of Column)
       Get
         If _columns Is Nothing Then
-          Dim result As New List(Of Column)
+          Dim result As New NamedList(Of Column)(Function(c) c.ColumnName)
           Dim jsonColumns = _jsonSource("Columns")
           If jsonColumns IsNot Nothing Then
             For Each jsonColumn In jsonColumns
@@ -51,7 +51,7 @@ Namespace Data.DataSource.JSONProvider
     ''' </summary>
     Default Public ReadOnly Property Item(columnName As String) As Column
       Get
-        Return Columns.FirstOrDefault(Function(c) String.Equals(c.ColumnName, columnName, StringComparison.OrdinalIgnoreCase))
+        Return Columns(columnName)
       End Get
     End Property
 
