@@ -1,5 +1,6 @@
 Imports MELVANIA.Connect
 Imports ObroFen.Data
+Imports ObroFen.Common.Enums
 Imports ObroFen.Data.Specialized
 Imports PatConstants
 Imports PO7DataClassLibrary.BaseTypes.P6.K000
@@ -84,18 +85,28 @@ Public Class ClientHost
         Return _connector.Connection.DoQuery(qd, CType(Nothing, Lib02.Communication.ThinClient.RequestToken))?.FirstDocument?.Data?.Tables(0)
     End Function
 
+    ''' <summary>
+    ''' The host the model documents ask now: 032's rules (VlHlp) keep the first host they are given, the program registers
+    ''' a new one at each login.
+    ''' </summary>
+    Private ReadOnly Property Current As ClientHost
+        Get
+            Return If(ModelDocument.GeneralServiceProvider?.GetService(Of ClientHost)(), Me)
+        End Get
+    End Property
+
     Private Function GetListOfSession(sessionId As String, qd As Lib04.Query.QueryDescriptor) As DataTable Implements PO7DataClassLibrary.IHost.GetList
-        Return GetList(qd.Firm, qd)
+        Return Current.GetList(qd.Firm, qd)
     End Function
 
     Public Function GetK000(firm As String) As K000View.K000Table.K000Row Implements PO7DataClassLibrary.IHost.GetK000
-        Dim document = LoadDocument(Of K000Document)("P6.K000", "pt")
+        Dim document = Current.LoadDocument(Of K000Document)("P6.K000", "pt")
         Return If(document Is Nothing, Nothing, DirectCast(document.MainTable.GetRow(0), K000View.K000Table.K000Row))
     End Function
 
     ''' <summary>The message text (BEZEICHNUNG) of the G6.CPME record msgId; Nothing when there is none.</summary>
     Public Function GetCPME_(language As String, msgId As String) As String Implements PO7DataClassLibrary.IHost.GetCPME_
-        Dim data = ReadData("G6.CPME", msgId)
+        Dim data = Current.ReadData("G6.CPME", msgId)
         If data Is Nothing OrElse Not data.Tables(0).Columns.Contains("BEZEICHNUNG") Then Return Nothing
         Return Convert.ToString(data.Tables(0).Rows(0)("BEZEICHNUNG"))
     End Function
@@ -132,12 +143,46 @@ Public Class ClientHost
 
 #Region "Validation factories"
 
+    ''' <summary>
+    ''' The lookups (KNNN requests) of a model document's validation: once the document has added them and the collector is
+    ''' sealed, they go to the server, which reads them from its records, and come back with what it read.
+    ''' </summary>
     Public Function GetKNNNRequestCollectorFactory() As ObroFen.Data.Validation.KNNNRequestCollectorFactory Implements ObroFen.Interfaces.IHost.GetKNNNRequestCollectorFactory
-        Return AddressOf ObroFen.Data.KNNN.KNNNRequestCollectorFactory.CreateRequestCollector
+        Return Function(firm, identifier)
+                   Dim collector = ObroFen.Data.KNNN.KNNNRequestCollectorFactory.CreateRequestCollector(firm, identifier)
+                   AddHandler collector.Sealed, Sub(sender, e)
+                                                    If collector.GetUnionExpressions().Any() Then collector.StreamIn(AnswerRequests("knnnRequestCollector", collector.StreamOut(enumContentType.metadata Or enumContentType.data)), True)
+                                                End Sub
+                   Return collector
+               End Function
     End Function
 
+    ''' <summary>
+    ''' The references of a model document's validation (does the record exist?): sealed when the validation first asks,
+    ''' they go to the server and come back answered.
+    ''' </summary>
     Public Function GetRequestCollectorFactory() As ObroFen.Data.Validation.RequestCollectorFactory Implements ObroFen.Interfaces.IHost.GetRequestCollectorFactory
-        Return AddressOf ObroFen.Data.KNNN.RequestCollectorFactory.CreateRequestCollector
+        Return Function(firm, context)
+                   Dim collector = ObroFen.Data.KNNN.RequestCollectorFactory.CreateRequestCollector(firm, context)
+                   AddHandler collector.Sealead, Sub(sender, e) collector.StreamIn(AnswerRequests("requestCollector", collector.StreamOut(enumContentType.metadata Or enumContentType.data)))
+                   Return collector
+               End Function
+    End Function
+
+    ''' <summary>
+    ''' Has the server answer the streamed requests (GenQuery "AnswerValidationRequests") through the connection of the host
+    ''' the model documents ask now: ObroFen keeps the first factories it is given.
+    ''' </summary>
+    Private Shared Function AnswerRequests(name As String, requests As Byte()) As Byte()
+        Dim host = ModelDocument.GeneralServiceProvider?.GetService(Of ClientHost)()
+        If host Is Nothing Then Throw New InvalidOperationException("No program host is registered.")
+        Dim data As DataSet = Nothing
+        Lib02.DataFacadeRequest.AddServerParam(data, name, GetType(Byte()), requests)
+        Dim response = host._connector.Connection.GenQuery("AnswerValidationRequests", "NONE", data)
+        If response Is Nothing OrElse response.ServerErrorCode <> enumReturnCode.NoError OrElse response.FirstDocument?.Data Is Nothing Then
+            Throw New InvalidOperationException("The server did not answer the validation's requests: " & response?.GetErrorMessage())
+        End If
+        Return DirectCast(response.FirstDocument.Data.Tables(CN_PARAMS).Rows(0)(name), Byte())
     End Function
 
 #End Region

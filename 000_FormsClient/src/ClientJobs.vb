@@ -108,13 +108,19 @@ Public Class ClientJobs
     End Sub
 
     ''' <summary>
-    ''' Validates the case with CytaRia's case rules (BusinessLogic.P6.Akte): the host reads the reference records and asks
-    ''' the user where a rule asks; gives the messages of the rules, each as "column: text".
+    ''' Validates the case with CytaRia's case rules (BusinessLogic.P6.Akte), then with its own model's rules (032
+    ''' AKTEDocument.Validate: references and lookups answered by the server through the host's collectors): the host reads
+    ''' the reference records and asks the user where a rule asks; gives the messages of both, each as "column: text".
     ''' </summary>
     Public Shared Function ValidateCase(host As ClientHost, firm As String, language As String, caseRow As PO7DataClassLibrary.P6.AKTE.AKTEView.AKTETable.AKTERow) As List(Of String)
         Dim messages As New CaseFeedBack()
         Dim rules As New CytaRia.BusinessLogic.P6.Akte(firm, "P6.AKTE", Guid.NewGuid().ToString(), language, host, host)
         rules.Validate(caseRow, messages)
+        Dim document = DirectCast(caseRow.Table, ObroFen.Data.Specialized.ModelTable).Document
+        If String.IsNullOrEmpty(document.Firm) Then document.Firm = firm
+        For Each result In document.Validate()
+            messages.Entries.Add(If(result.Column Is Nothing, "", result.Column.Name & ": ") & result.Message)
+        Next
         Return messages.Entries
     End Function
 

@@ -377,6 +377,17 @@ Public Class PatWinServiceWCF
           _store.Unlock(firm, targetContext, f.Value(0), session.SessionId)
         Next
 
+      Case "AnswerValidationRequests"
+        ' The requests a model document's validation collects (the client's IHost hands its collectors on): its references
+        ' and its lookups, as ObroFen streams them out, go back with their answers.
+        Dim answers As New DataSet()
+        For Each name In {"requestCollector", "knnnRequestCollector"}
+          Dim requests = TryCast(Param(query, name, Nothing), Byte())
+          If requests Is Nothing Then Continue For
+          DataFacadeRequest.AddServerParam(answers, name, GetType(Byte()), If(name = "requestCollector", ValidationRequests.AnswerReferences(_store, firm, requests), ValidationRequests.AnswerLookups(_store, firm, requests)))
+        Next
+        rr.Response.AddDocuments(firm, "NONE", enumDocMode.NoChange, enumDocCloseEvents.AllTargetsClosed, answers, CN_PARAMS)
+
       Case "BeginTransaction"
         AddParams(rr, firm, "TransactionResult", GetType(Boolean), _store.BeginTransaction(CStr(Param(query, "TransId", transId))))
 

@@ -10,7 +10,7 @@ Imports Mono.Data.Sqlite
 ''' through that transaction's own connection until it is committed or rolled back. The tables of a
 ''' context that has no record yet come from the seed file Structures.xsd.
 ''' </summary>
-Public Class Store
+Partial Public Class Store
 
   Private ReadOnly _connectionString As String
   Private ReadOnly _transactions As New Dictionary(Of String, SqliteTransaction)

@@ -96,6 +96,18 @@ Public Class JobTests
             t.Rows.Add(child(0), akte.Rows(0)("PKEY"), child(1))
             ds.Relations.Add("AKTE_" & child(0), akte.Columns("PKEY"), t.Columns("REFPKEY")).Nested = True
         Next
+        ' The case's model names the person in charge in K067ID below a row of AKTEST04.
+        Dim st04 = ds.Tables.Add("AKTEST04")
+        st04.Columns.Add("PKEY", GetType(String))
+        st04.Columns.Add("REFPKEY", GetType(String))
+        st04.Rows.Add("B", akte.Rows(0)("PKEY"))
+        ds.Relations.Add("AKTE_AKTEST04", akte.Columns("PKEY"), st04.Columns("REFPKEY")).Nested = True
+        Dim k067Id = ds.Tables.Add("K067ID")
+        For Each c In {"PKEY", "REFPKEY", "VALUEDB"}
+            k067Id.Columns.Add(c, GetType(String))
+        Next
+        k067Id.Rows.Add("K", "B", personInCharge)
+        ds.Relations.Add("AKTEST04_K067ID", st04.Columns("PKEY"), k067Id.Columns("REFPKEY")).Nested = True
         ds.AcceptChanges()
         Dim doc As New PO7DataClassLibrary.P6.AKTE.AKTEDocument()
         doc.Load(ds)

@@ -82,7 +82,7 @@ Namespace BaseTypes
       Public Shared Sub InitializeRCImpl(ByVal knnnRC As IKNNNRequestCollector)
         _tiVGAR = knnnRC.AddTable("P6.VGAR", Nothing, Nothing, False,
                                   Fld("PKEY"), Fld("SSTWENNNURDATUM", enumDatabaseDataTypes.pnumber), Fld("BEZEICHNUNG"), Fld("TEXTERM"),
-                                  Fld("SSTVERKN"), Fld("SSTIDBER"), Fld("VGARTKZ"), Fld("VERWEISTYP"), Fld("PRUEFALGO"))
+                                  Fld("SSTVERKN"), Fld("SSTIDBER"), Fld("AUSWGR"), Fld("GRAFIKPRALGO"), Fld("PRÜFALGO"))
         _tiVGARST01 = knnnRC.AddTable("P6.VGAR", "{T:P6.VGAR.VGARST01}", Nothing, True,
                                       Fld("REFPKEY"), Fld("IDX", enumDatabaseDataTypes.pnumber), Fld("PKEY"), Fld("BEZEICHNUNG"), Fld("BEAROLLENID"), Fld("BEAROLLENBEZ"))
         _tiK493 = knnnRC.AddTable("P6.K493", Nothing, Nothing, False,

@@ -19,12 +19,14 @@ Namespace BusinessLogic.Base
     End Sub
 
     ''' <summary>
-    ''' The record of the context with the key (raw: as stored), or Nothing when there is none.
+    ''' The record of the context with the key (raw: as stored), or Nothing when there is none. A procedure kind (P6.VGAR)
+    ''' is read as stored: the rules read its fields AUSWGR, SSTIDBER, GRAFIKPRALGO and PRÜFALGO by name, which its model
+    ''' keeps in value tables of their own.
     ''' </summary>
     Public Function ReadRecord(context As String, pKey As String, Optional asRawData As Boolean = False) As ModelRow
       If String.IsNullOrEmpty(pKey) Then Return Nothing
       Dim messages As New List(Of Lib04.Interfaces.IMessage)
-      Return _generalDataProvider.ReadRecord(context, pKey, messages, asRawData)
+      Return _generalDataProvider.ReadRecord(context, pKey, messages, asRawData OrElse context = PatConstants.DataContext.P6.dcVGAR)
     End Function
 
     ''' <summary>

@@ -1,0 +1,93 @@
+Imports Xunit
+
+''' <summary>
+''' The case's model validation in the program's Validate case job: its lookups and references go through the program's
+''' host to the PatWinService stand-in, which answers them from its records.
+''' </summary>
+<Collection("PatWinService")>
+Public Class ValidationRequestTests
+
+    Private ReadOnly _server As ServerFixture
+
+    Public Sub New(server As ServerFixture)
+        _server = server
+    End Sub
+
+    ''' <summary>A table of the case's data set below parent (by REFPKEY), with the columns PKEY, REFPKEY and the given ones.</summary>
+    Private Shared Function Child(ds As DataSet, parent As DataTable, name As String, ParamArray columns As String()) As DataTable
+        Dim table = ds.Tables.Add(name)
+        For Each c In {"PKEY", "REFPKEY"}.Concat(columns)
+            table.Columns.Add(c, GetType(String))
+        Next
+        ds.Relations.Add(parent.TableName & "_" & name, parent.Columns("PKEY"), table.Columns("REFPKEY")).Nested = True
+        Return table
+    End Function
+
+    ''' <summary>A case of the procedure kind vgart and family key, with the person in charge ADM and amounts in the currencies.</summary>
+    Private Shared Function CaseRow(vgart As String, familyKey As String, ParamArray currencies As String()) As PO7DataClassLibrary.P6.AKTE.AKTEView.AKTETable.AKTERow
+        Dim ds As New DataSet("P6.AKTE")
+        Dim akte = ds.Tables.Add("AKTE")
+        akte.Columns.Add("PKEY", GetType(String))
+        akte.Columns.Add("AKFAMSLUEBW", GetType(String))
+        Dim pKey = "AB".PadRight(20) & "0002"
+        akte.Rows.Add(pKey, familyKey)
+        Child(ds, akte, "VGART", "VALUEDB").Rows.Add("V", pKey, vgart)
+        Child(ds, akte, "UIDBEABER", "VALUEDB").Rows.Add("U", pKey, "ADM")
+        Dim st04 = Child(ds, akte, "AKTEST04")
+        st04.Rows.Add("B", pKey)
+        Child(ds, st04, "K067ID", "VALUEDB").Rows.Add("K", "B", "ADM")
+        Dim st13 = Child(ds, akte, "AKTEST13")
+        Dim btrWsl = Child(ds, st13, "BTRWSL", "VALUEDB")
+        For i As Integer = 0 To currencies.Length - 1
+            st13.Rows.Add("W" & i, pKey)
+            btrWsl.Rows.Add("C" & i, "W" & i, currencies(i))
+        Next
+        ds.AcceptChanges()
+        Dim doc As New PO7DataClassLibrary.P6.AKTE.AKTEDocument()
+        doc.Load(ds)
+        doc.WaitUntilLoaded()
+        Return DirectCast(doc.MainTable.Rows(0), PO7DataClassLibrary.P6.AKTE.AKTEView.AKTETable.AKTERow)
+    End Function
+
+    ''' <summary>Stores the record of the context with the given fields, as the program's New record and Save record do.</summary>
+    Private Shared Sub Store(jobs As ClientJobs, context As String, pKey As String, ParamArray fields As String())
+        Dim record = jobs.NewRecord(context)
+        record.Data.MainTable.Rows(0)("PKEY") = pKey
+        For i As Integer = 0 To fields.Length - 2 Step 2
+            If Not record.Data.MainTable.Columns.Contains(fields(i)) Then record.Data.MainTable.Columns.Add(fields(i), GetType(String))
+            record.Data.MainTable.Rows(0)(fields(i)) = fields(i + 1)
+        Next
+        jobs.SaveRecord(record)
+    End Sub
+
+    Private Shared Function ValidateCase(connector As MELVANIA.Connect.Connector, caseRow As PO7DataClassLibrary.P6.AKTE.AKTEView.AKTETable.AKTERow) As List(Of String)
+        Dim host As New ClientHost(connector)
+        host.Register()
+        Return ClientJobs.ValidateCase(host, ServerFixture.Firm, "de", caseRow)
+    End Function
+
+    ' C20: a case of a procedure kind UG (the lookup of its P6.VGAR record) must name its family.
+    <Fact>
+    Public Sub AFamilyCaseWithoutFamilyKeyIsReported()
+        Using connector = _server.Login(), jobs As New ClientJobs(connector)
+            Store(jobs, "P6.VGAR", "UGF", "AUSWGR", "UG", "SSTIDBER", Nothing, "GRAFIKPRALGO", Nothing, "PRÜFALGO", Nothing)
+            Store(jobs, "G6.CPME", "~~~~~~~~MFNAKTE_045", "BEZEICHNUNG", "The family key is missing.")
+            Assert.Contains("AKFAMSLUEBW: The family key is missing.", ValidateCase(connector, CaseRow("UGF", Nothing)))
+            Assert.DoesNotContain("AKFAMSLUEBW: The family key is missing.", ValidateCase(connector, CaseRow("UGF", "AB".PadRight(20) & "0001")))
+        End Using
+    End Sub
+
+    ' C06: an amount's currency must be a P6.K016 record; the server tells which of them it has.
+    <Fact>
+    Public Sub AnAmountInAnUnknownCurrencyIsReported()
+        Using connector = _server.Login(), jobs As New ClientJobs(connector)
+            Store(jobs, "P6.K016", "EUR")
+            Store(jobs, "G6.CPME", "~~~~~~~~MFNAID", "BEZEICHNUNG", "There is no {2} {0}.")
+            Store(jobs, "G6.CPME", "~~~~~~~~M~~~K016", "BEZEICHNUNG", "currency")
+            Dim messages = ValidateCase(connector, CaseRow(Nothing, Nothing, "EUR", "XYZ"))
+            Assert.Contains("There is no currency XYZ.", messages)
+            Assert.DoesNotContain(messages, Function(m) m.Contains("EUR"))
+        End Using
+    End Sub
+
+End Class
