@@ -97,17 +97,9 @@ Public Class JobTests
             ds.Relations.Add("AKTE_" & child(0), akte.Columns("PKEY"), t.Columns("REFPKEY")).Nested = True
         Next
         ' The case's model names the person in charge in K067ID below a row of AKTEST04.
-        Dim st04 = ds.Tables.Add("AKTEST04")
-        st04.Columns.Add("PKEY", GetType(String))
-        st04.Columns.Add("REFPKEY", GetType(String))
+        Dim st04 = ValidationRequestTests.Child(ds, akte, "AKTEST04")
         st04.Rows.Add("B", akte.Rows(0)("PKEY"))
-        ds.Relations.Add("AKTE_AKTEST04", akte.Columns("PKEY"), st04.Columns("REFPKEY")).Nested = True
-        Dim k067Id = ds.Tables.Add("K067ID")
-        For Each c In {"PKEY", "REFPKEY", "VALUEDB"}
-            k067Id.Columns.Add(c, GetType(String))
-        Next
-        k067Id.Rows.Add("K", "B", personInCharge)
-        ds.Relations.Add("AKTEST04_K067ID", st04.Columns("PKEY"), k067Id.Columns("REFPKEY")).Nested = True
+        ValidationRequestTests.Child(ds, st04, "K067ID", "VALUEDB").Rows.Add("K", "B", personInCharge)
         ds.AcceptChanges()
         Dim doc As New PO7DataClassLibrary.P6.AKTE.AKTEDocument()
         doc.Load(ds)
@@ -115,7 +107,7 @@ Public Class JobTests
         Return DirectCast(doc.MainTable.Rows(0), PO7DataClassLibrary.P6.AKTE.AKTEView.AKTETable.AKTERow)
     End Function
 
-    Private Shared Function ValidateCase(connector As MELVANIA.Connect.Connector, caseRow As PO7DataClassLibrary.P6.AKTE.AKTEView.AKTETable.AKTERow) As List(Of String)
+    Friend Shared Function ValidateCase(connector As MELVANIA.Connect.Connector, caseRow As PO7DataClassLibrary.P6.AKTE.AKTEView.AKTETable.AKTERow) As List(Of String)
         Dim host As New ClientHost(connector)
         host.Register()
         Return ClientJobs.ValidateCase(host, ServerFixture.Firm, "de", caseRow)

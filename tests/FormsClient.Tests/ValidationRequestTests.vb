@@ -1,8 +1,8 @@
 Imports Xunit
 
 ''' <summary>
-''' The case's model validation in the program's Validate case job: its lookups and references go through the program's
-''' host to the PatWinService stand-in, which answers them from its records.
+''' The case's model validation in the program's Validate case job, on the program's UI thread: its lookups and
+''' references go through the program's host to the PatWinService stand-in, which answers them from its records.
 ''' </summary>
 <Collection("PatWinService")>
 Public Class ValidationRequestTests
@@ -14,7 +14,7 @@ Public Class ValidationRequestTests
     End Sub
 
     ''' <summary>A table of the case's data set below parent (by REFPKEY), with the columns PKEY, REFPKEY and the given ones.</summary>
-    Private Shared Function Child(ds As DataSet, parent As DataTable, name As String, ParamArray columns As String()) As DataTable
+    Friend Shared Function Child(ds As DataSet, parent As DataTable, name As String, ParamArray columns As String()) As DataTable
         Dim table = ds.Tables.Add(name)
         For Each c In {"PKEY", "REFPKEY"}.Concat(columns)
             table.Columns.Add(c, GetType(String))
@@ -60,34 +60,32 @@ Public Class ValidationRequestTests
         jobs.SaveRecord(record)
     End Sub
 
-    Private Shared Function ValidateCase(connector As MELVANIA.Connect.Connector, caseRow As PO7DataClassLibrary.P6.AKTE.AKTEView.AKTETable.AKTERow) As List(Of String)
-        Dim host As New ClientHost(connector)
-        host.Register()
-        Return ClientJobs.ValidateCase(host, ServerFixture.Firm, "de", caseRow)
-    End Function
-
     ' C20: a case of a procedure kind UG (the lookup of its P6.VGAR record) must name its family.
     <Fact>
     Public Sub AFamilyCaseWithoutFamilyKeyIsReported()
-        Using connector = _server.Login(), jobs As New ClientJobs(connector)
-            Store(jobs, "P6.VGAR", "UGF", "AUSWGR", "UG", "SSTIDBER", Nothing, "GRAFIKPRALGO", Nothing, "PRÜFALGO", Nothing)
-            Store(jobs, "G6.CPME", "~~~~~~~~MFNAKTE_045", "BEZEICHNUNG", "The family key is missing.")
-            Assert.Contains("AKFAMSLUEBW: The family key is missing.", ValidateCase(connector, CaseRow("UGF", Nothing)))
-            Assert.DoesNotContain("AKFAMSLUEBW: The family key is missing.", ValidateCase(connector, CaseRow("UGF", "AB".PadRight(20) & "0001")))
-        End Using
+        UiThread.Run(Sub()
+                         Using connector = _server.Login(), jobs As New ClientJobs(connector)
+                             Store(jobs, "P6.VGAR", "UGF", "AUSWGR", "UG", "SSTIDBER", Nothing, "GRAFIKPRALGO", Nothing, "PRÜFALGO", Nothing)
+                             Store(jobs, "G6.CPME", "~~~~~~~~MFNAKTE_045", "BEZEICHNUNG", "The family key is missing.")
+                             Assert.Contains("AKFAMSLUEBW: The family key is missing.", JobTests.ValidateCase(connector, CaseRow("UGF", Nothing)))
+                             Assert.DoesNotContain("AKFAMSLUEBW: The family key is missing.", JobTests.ValidateCase(connector, CaseRow("UGF", "AB".PadRight(20) & "0001")))
+                         End Using
+                     End Sub)
     End Sub
 
     ' C06: an amount's currency must be a P6.K016 record; the server tells which of them it has.
     <Fact>
     Public Sub AnAmountInAnUnknownCurrencyIsReported()
-        Using connector = _server.Login(), jobs As New ClientJobs(connector)
-            Store(jobs, "P6.K016", "EUR")
-            Store(jobs, "G6.CPME", "~~~~~~~~MFNAID", "BEZEICHNUNG", "There is no {2} {0}.")
-            Store(jobs, "G6.CPME", "~~~~~~~~M~~~K016", "BEZEICHNUNG", "currency")
-            Dim messages = ValidateCase(connector, CaseRow(Nothing, Nothing, "EUR", "XYZ"))
-            Assert.Contains("There is no currency XYZ.", messages)
-            Assert.DoesNotContain(messages, Function(m) m.Contains("EUR"))
-        End Using
+        UiThread.Run(Sub()
+                         Using connector = _server.Login(), jobs As New ClientJobs(connector)
+                             Store(jobs, "P6.K016", "EUR")
+                             Store(jobs, "G6.CPME", "~~~~~~~~MFNAID", "BEZEICHNUNG", "There is no {2} {0}.")
+                             Store(jobs, "G6.CPME", "~~~~~~~~M~~~K016", "BEZEICHNUNG", "currency")
+                             Dim messages = JobTests.ValidateCase(connector, CaseRow(Nothing, Nothing, "EUR", "XYZ"))
+                             Assert.Contains("There is no currency XYZ.", messages)
+                             Assert.DoesNotContain(messages, Function(m) m.Contains("EUR"))
+                         End Using
+                     End Sub)
     End Sub
 
 End Class
