@@ -6,6 +6,7 @@ Partial Public Class Store
 
   Private Shared ReadOnly _sqlWords As New HashSet(Of String) From {"SELECT", "FROM", "WHERE", "AND", "OR", "NOT", "IN", "IS", "NULL", "UNION", "ALL", "AS", "LIKE", "BETWEEN", "CASE", "WHEN", "THEN", "ELSE", "END", "DISTINCT"}
 
+  ''' <summary>Whether the firm has the record of the context with the key.</summary>
   Public Function Exists(firm As String, context As String, pKey As String) As Boolean
     Return Run(Nothing,
       Function(cn, tx)
