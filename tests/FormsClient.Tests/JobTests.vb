@@ -96,6 +96,10 @@ Public Class JobTests
             t.Rows.Add(child(0), akte.Rows(0)("PKEY"), child(1))
             ds.Relations.Add("AKTE_" & child(0), akte.Columns("PKEY"), t.Columns("REFPKEY")).Nested = True
         Next
+        ' The case's model names the person in charge in K067ID below a row of AKTEST04.
+        Dim st04 = ValidationRequestTests.Child(ds, akte, "AKTEST04")
+        st04.Rows.Add("B", akte.Rows(0)("PKEY"))
+        ValidationRequestTests.Child(ds, st04, "K067ID", "VALUEDB").Rows.Add("K", "B", personInCharge)
         ds.AcceptChanges()
         Dim doc As New PO7DataClassLibrary.P6.AKTE.AKTEDocument()
         doc.Load(ds)
@@ -103,7 +107,7 @@ Public Class JobTests
         Return DirectCast(doc.MainTable.Rows(0), PO7DataClassLibrary.P6.AKTE.AKTEView.AKTETable.AKTERow)
     End Function
 
-    Private Shared Function ValidateCase(connector As MELVANIA.Connect.Connector, caseRow As PO7DataClassLibrary.P6.AKTE.AKTEView.AKTETable.AKTERow) As List(Of String)
+    Friend Shared Function ValidateCase(connector As MELVANIA.Connect.Connector, caseRow As PO7DataClassLibrary.P6.AKTE.AKTEView.AKTETable.AKTERow) As List(Of String)
         Dim host As New ClientHost(connector)
         host.Register()
         Return ClientJobs.ValidateCase(host, ServerFixture.Firm, "de", caseRow)
