@@ -153,7 +153,9 @@ Public Class RecordTests
     <Fact>
     Public Sub ARuleMessageWithoutTextIsItsKey()
         Using connector = _server.Login()
-            Assert.Equal("C21NOTEXT", New ClientHost(connector).GetCPME_("D", "C21NOTEXT"))
+            Dim host As New ClientHost(connector)
+            host.Register()
+            Assert.Equal("C21NOTEXT", host.GetCPME_("D", "C21NOTEXT"))
         End Using
     End Sub
 
