@@ -153,7 +153,10 @@ Public Class RecordTests
     <Fact>
     Public Sub ARuleMessageWithoutTextIsItsKey()
         Using connector = _server.Login()
-            Assert.Equal("C21NOTEXT", New ClientHost(connector).GetCPME_("D", "C21NOTEXT"))
+            ' As after the program's login, the host asked is the one registered last.
+            Dim host As New ClientHost(connector)
+            host.Register()
+            Assert.Equal("C21NOTEXT", host.GetCPME_("D", "C21NOTEXT"))
         End Using
     End Sub
 
