@@ -153,6 +153,7 @@ Public Class RecordTests
     <Fact>
     Public Sub ARuleMessageWithoutTextIsItsKey()
         Using connector = _server.Login()
+            ' As after the program's login, the host asked is the one registered last.
             Dim host As New ClientHost(connector)
             host.Register()
             Assert.Equal("C21NOTEXT", host.GetCPME_("D", "C21NOTEXT"))
