@@ -28,25 +28,9 @@ Public Class RecordTests
         _server = server
     End Sub
 
-    ''' <summary>Runs the body on an STA thread, as the program's UI thread runs its menu jobs.</summary>
-    Private Shared Sub RunOnSta(body As Action)
-        Dim failure As Exception = Nothing
-        Dim thread As New Threading.Thread(Sub()
-                                               Try
-                                                   body()
-                                               Catch ex As Exception
-                                                   failure = ex
-                                               End Try
-                                           End Sub)
-        thread.SetApartmentState(Threading.ApartmentState.STA)
-        thread.Start()
-        thread.Join()
-        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
-    End Sub
-
     ''' <summary>The main window's grid on a form of its own: the body gets it with the record's jobs.</summary>
     Private Sub WithGrid(body As Action(Of RecordGrid, ClientJobs))
-        RunOnSta(Sub()
+        UiThread.Run(Sub()
                      Using connector = _server.Login(), jobs As New ClientJobs(connector), form As New Form(), grid As New RecordGrid()
                          form.Controls.Add(grid)
                          form.CreateControl()
@@ -114,7 +98,7 @@ Public Class RecordTests
     ' File > Login... with the right password after a wrong one was saved.
     <Fact>
     Public Sub AChangedLoginReplacesTheSavedOne()
-        RunOnSta(Sub()
+        UiThread.Run(Sub()
                      Dim login As New ClientLogin(Path.Combine(_server.DataFolder, Guid.NewGuid().ToString("N")))
                      login.SaveSettings("127.0.0.1", _server.Port, ServerFixture.Firm, ServerFixture.User, "wrong")
                      Assert.ThrowsAny(Of Exception)(Sub() login.Connect(Nothing).Dispose())
@@ -127,7 +111,7 @@ Public Class RecordTests
 
     <Fact>
     Public Sub CheckingOutAnUnknownDocumentIsRefused()
-        RunOnSta(Sub()
+        UiThread.Run(Sub()
                      Using connector = _server.Login(), jobs As New ClientJobs(connector)
                          Dim refused = Assert.ThrowsAny(Of Exception)(Sub() jobs.CheckOut("nosuchdocument", _server.DataFolder))
                          Assert.Contains("nosuchdocument", refused.Message)
