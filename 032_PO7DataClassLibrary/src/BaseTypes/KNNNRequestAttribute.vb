@@ -86,23 +86,23 @@ Namespace BaseTypes
         _tiVGARST01 = knnnRC.AddTable("P6.VGAR", "{T:P6.VGAR.VGARST01}", Nothing, True,
                                       Fld("REFPKEY"), Fld("IDX", enumDatabaseDataTypes.pnumber), Fld("PKEY"), Fld("BEZEICHNUNG"), Fld("BEAROLLENID"), Fld("BEAROLLENBEZ"))
         _tiK493 = knnnRC.AddTable("P6.K493", Nothing, Nothing, False,
-                                  Fld("PKEY"), Fld("AKTEGESCHLOSSEN", enumDatabaseDataTypes.pnumber))
+                                  Fld("PKEY"), Fld("GILTALSGESCHL", enumDatabaseDataTypes.pnumber))
         _tiLANDST02 = knnnRC.AddTable("P6.LAND", "{T:P6.LAND.LANDST02}", Nothing, True,
-                                      Fld("REFPKEY"), Fld("IDX", enumDatabaseDataTypes.pnumber), Fld("GUELTIGVON", enumDatabaseDataTypes.pdate), Fld("GUELTIGBIS", enumDatabaseDataTypes.pdate),
-                                      Fld("AMTID"), Fld("AZMASKE"), Fld("AZBEISPIEL"), Fld("AZHINWEIS"))
+                                      Fld("REFPKEY"), Fld("IDX", enumDatabaseDataTypes.pnumber), Fld("ZEITSTART", enumDatabaseDataTypes.pdate), Fld("ZEITENDE", enumDatabaseDataTypes.pdate),
+                                      Fld("AMTAZID"), Fld("PRUEFALGO"), Fld("MASKE"), Fld("FNMASKE"))
         _tiK049AKTE = knnnRC.AddTable("P6.K049AKTE", Nothing, Nothing, False,
-                                      Fld("PKEY"), Fld("EINWERT", enumDatabaseDataTypes.pnumber), Fld("BEZEICHNUNG"), Fld("KENNWORT"), Fld("CONTEXT"))
+                                      Fld("PKEY"), Fld("ONEITEM", enumDatabaseDataTypes.pnumber), Fld("BEZEICHNUNG"), Fld("KENNWORT"), Fld("VALIDID"))
         _tiK067 = knnnRC.AddTable("P6.K067", Nothing, Nothing, False,
                                   Fld("PKEY"), Fld("ERLAUBTINC01", enumDatabaseDataTypes.pnumber))
         _tiK095AKTE = knnnRC.AddTable("P6.K095AKTE", Nothing, Nothing, False,
-                                      Fld("PKEY"), Fld("AUTOCHECKED + 2 * ACTVALUENOTDELETE + 4 * MITADRS + 8 * OHNEDATUM + 16 * MITDATUM", enumDatabaseDataTypes.pnumber),
+                                      Fld("PKEY"), Fld("AUTOCHECKED + 2 * ACTVALUENOTDELETE + 4 * MITVIELZ + 8 * OHNEDATUM + 16 * MITDATUM", enumDatabaseDataTypes.pnumber),
                                       Fld("BEZEICHNUNG"), Fld("KENNWORT"), Fld("AUTOWENNGESETZT", enumDatabaseDataTypes.pnumber), Fld("AUTOWENNEMPTY", enumDatabaseDataTypes.pnumber))
         _tiK096AKTE = knnnRC.AddTable("P6.K096AKTE", Nothing, Nothing, False, Fld("PKEY"))
         _tiK070 = knnnRC.AddTable("P6.K070", Nothing, Nothing, False,
                                   Fld("PKEY"), Fld("PRÜFNOTANMDAT + 2 * ANMDATVRHENTF", enumDatabaseDataTypes.pnumber), Fld("BEZEICHNUNG"), Fld("ABKDATUM", enumDatabaseDataTypes.pdate),
-                                  Fld("LANDSLBER"), Fld("LNDKOMBI"), Fld("LNDKOMBI2"), Fld("LANDSLDTBER"), Fld("LANDSLDTAUSBER"))
+                                  Fld("BLAND"), Fld("LNDKOMBI"), Fld("LNDKOMBI2"), Fld("LANDSLDTBER"), Fld("LANDSLDTAUSBER"))
         _tiADRS = knnnRC.AddTable("P6.ADRS", Nothing, Nothing, False,
-                                  Fld("PKEY"), Fld("SATZTYP"), Fld("KRZNAME"), Fld("STATUS"), Fld("ADSSTA"), Fld("ANSP"), Fld("ANSPGRLFDNRBER"), Fld("CMERKIDBER"), Fld("CMERKDTIDBER"))
+                                  Fld("PKEY"), Fld("SATZTYP"), Fld("KRZNAME"), Fld("STATUS"), Fld("STATUS"), Fld("ANSP"), Fld("ANSPGRLFDNRBER"), Fld("CMERKIDBER"), Fld("CMERKDTIDBER"))
         _tiK035 = knnnRC.AddTable("P6.K035", Nothing, Nothing, False,
                                   Fld("PKEY"), Fld("KEINEZUODEAKTADRS", enumDatabaseDataTypes.pnumber))
       End Sub
