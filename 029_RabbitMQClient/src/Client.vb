@@ -519,6 +519,9 @@ Public Class Client
 
                     If Not completed Then
                         _result = value
+                        ' The request's own connection served only its publish.
+                        _connection?.Abort()
+                        _connection = Nothing
                         _asyncWaitHandle?.Set()
                     End If
                 End SyncLock

@@ -715,6 +715,13 @@ Public Class PatWinServiceWCF
               If File.Exists(versionPath) Then File.Move(versionPath, newPath & versionPath.Substring(fullPath.Length))
             Next
             If _checkedOut.Remove(key) Then _checkedOut(newKey) = holder
+            ' The records that name the file (VERBDATEI) name it by its new name.
+            Dim mainTable = Store.MainTableName(typeId)
+            For Each named As DataRow In _store.Query(Nothing, session.Firm, typeId, New List(Of KeyValuePair(Of String, String())) From {New KeyValuePair(Of String, String())("VERBDATEI", {objectId})}).Tables(mainTable).Rows
+              Dim stored = _store.GetRecord(Nothing, session.Firm, typeId, CStr(named("PKEY"))).Tables(mainTable).Rows(0)
+              stored("VERBDATEI") = name
+              _store.Update(Nothing, session.Firm, typeId, stored, request.SessionId)
+            Next
           End If
           response.ObjectId = name
           response.Name = name

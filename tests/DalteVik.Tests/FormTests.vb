@@ -13,7 +13,7 @@ Public Class FormTests
             field.Elements.SetName("/Subtype", "/Widget")
             field.Elements.SetName("/FT", "/Tx")
             field.Elements.SetString("/T", "Applicant")
-            field.Elements.SetString("/V", "Smith")
+            field.Elements.SetString("/V", "Smith (Ltd)")
             field.Elements.SetRectangle("/Rect", New PdfRectangle(New PdfSharp.Drawing.XRect(50, 50, 200, 20)))
             doc.Internals.AddObject(field)
             Dim fields As New PdfArray(doc)
@@ -32,12 +32,15 @@ Public Class FormTests
         End Using
     End Function
 
-    ''' <summary>Names and values are read.</summary>
+    ''' <summary>Names and values are read, a value's parentheses as they are; Fields lists each field on its page.</summary>
     <Fact>
     Public Sub FieldsAreRead()
         Using pdf = FormPdf(), form As New DalteVik.Pdf.Forms.Form(pdf)
             Assert.Equal({"Applicant"}, form.GetFieldNames().ToArray())
-            Assert.Equal("Smith", form.GetFieldValue("Applicant"))
+            Assert.Equal("Smith (Ltd)", form.GetFieldValue("Applicant"))
+            Dim field = DirectCast(Assert.Single(form.Fields), DalteVik.Pdf.Forms.Field)
+            Assert.Equal("Applicant", field.FullName)
+            Assert.Equal("Smith (Ltd)", field.Value)
         End Using
     End Sub
 
@@ -45,12 +48,12 @@ Public Class FormTests
     Public Sub AFieldSetIsSavedWithTheDocument()
         Using pdf = FormPdf(), saved As New MemoryStream()
             Using form As New DalteVik.Pdf.Forms.Form(pdf)
-                form.SetFieldValue("Applicant", "Jones")
+                form.SetFieldValue("Applicant", "Nowak AG (Wien)")
                 form.Save(saved, MELVANIA.Documents.Saving.SaveFormat.Pdf)
             End Using
             saved.Position = 0
             Using form As New DalteVik.Pdf.Forms.Form(saved)
-                Assert.Equal("Jones", form.GetFieldValue("Applicant"))
+                Assert.Equal("Nowak AG (Wien)", form.GetFieldValue("Applicant"))
             End Using
         End Using
     End Sub

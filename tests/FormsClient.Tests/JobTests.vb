@@ -60,6 +60,19 @@ Public Class JobTests
         End Using
     End Sub
 
+    ' A document renamed through 018's provider is still read through its record by type and key.
+    <Fact>
+    Public Sub ARenamedDocumentIsReadThroughItsRecord()
+        Using connector = _server.Login(), jobs As New ClientJobs(connector)
+            Dim id = jobs.ImportFile(TempFile("deed.txt", "signed"))
+            Dim work = Path.GetDirectoryName(TempFile("x", ""))
+            jobs.CheckIn(id, jobs.CheckOut(id, work))
+            Dim provider = New Int01Clt.FileActions().GetResourceProvider("P6.DOVE", id).Success
+            Assert.True(provider.RenameResource(Guid.NewGuid().ToString("N") & ".txt"))
+            Assert.Equal("signed", File.ReadAllText(jobs.GetContent(id, work)))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub TheListIsExportedToExcel()
         Dim list As New DataTable("LIST")

@@ -28,4 +28,19 @@ Public Class CacheAndJsonSourceTests
         Assert.Equal("First", row("NAME"))
     End Sub
 
+    ' A client document that does not load (its JSON has no such main table) gives up at its timeout on an STA thread, the program's UI thread.
+    <Fact>
+    Public Sub WaitUntilLoadedOnAnStaThreadEndsAtTheTimeout()
+        Dim written As New OrderDocument()
+        written.Load(LoadTests.OrderDataSet())
+        written.WaitUntilLoaded()
+        Dim source As New ObroFen.Data.DataSource.JSONProvider.Source(Newtonsoft.Json.Linq.JToken.Parse(written.ToJSON()))
+        Dim loaded As Boolean? = Nothing
+        Dim thread As New System.Threading.Thread(Sub() loaded = New ObroFen.Data.Specialized.UniversalDocument(source, "NOSUCH").WaitUntilLoaded(500)) With {.IsBackground = True}
+        thread.SetApartmentState(System.Threading.ApartmentState.STA)
+        thread.Start()
+        Assert.True(thread.Join(10000))
+        Assert.False(loaded)
+    End Sub
+
 End Class

@@ -1211,7 +1211,7 @@ Namespace Threading
         ''' </summary>
         Private _dispatcher As Dispatcher = If(System.Threading.Thread.CurrentThread.GetApartmentState = System.Threading.ApartmentState.STA AndAlso _wpfPresent, System.Windows.Threading.Dispatcher.CurrentDispatcher, Nothing)
 
-        Private Shared ReadOnly _wpfPresent As Boolean = Type.GetType("System.Windows.Media.Visual, PresentationCore, Version=4.0.0.0, Culture=neutral, PublicKeyToken=31bf3856ad364e35") IsNot Nothing
+        Friend Shared ReadOnly _wpfPresent As Boolean = Type.GetType("System.Windows.Media.Visual, PresentationCore, Version=4.0.0.0, Culture=neutral, PublicKeyToken=31bf3856ad364e35") IsNot Nothing
 
         Private _maxThreadsIndex As Integer
 

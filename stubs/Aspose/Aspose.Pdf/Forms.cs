@@ -42,7 +42,11 @@ namespace Aspose.Pdf.Forms
             field._source = source;
             field._partialName = source.Name;
             field.FullName = source.Name;
-            if (!(field is CheckboxField)) field.Value = source.Value?.ToString()?.Trim('(', ')');
+            if (!(field is CheckboxField)) field.Value = source.Value is PdfSharp.Pdf.PdfString text ? text.Value : source.Value?.ToString()?.Trim('(', ')');
+            // The 1-based number of the page whose annotations hold the field's widget (the field itself or its first kid).
+            PdfSharp.Pdf.PdfItem widget = source.Elements.GetArray("/Kids")?.Elements.GetObject(0) ?? source;
+            field.PageIndex = document.Pdf.Pages.Cast<PdfSharp.Pdf.PdfPage>().ToList().FindIndex(page =>
+                page.Elements.GetArray("/Annots")?.Elements.Any(a => (a as PdfSharp.Pdf.Advanced.PdfReference)?.Value == widget) == true) + 1;
             return field;
         }
 

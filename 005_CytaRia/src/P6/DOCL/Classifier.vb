@@ -36,7 +36,7 @@ Namespace P6.DOCL
                     End If
                 End If
 
-                Dim rabbitClient = New RabbitMQClient.Client(rabbitUser, rabbitPassword, server, CType(port, Int32))
+                Using rabbitClient = New RabbitMQClient.Client(rabbitUser, rabbitPassword, server, CType(port, Int32))
 
                 ' Checking for a registered handler first gives the caller a readable message
                 ' instead of an RPC with nobody listening.
@@ -73,6 +73,7 @@ Namespace P6.DOCL
                 Else
                     Return New ClassifyResult() With {.Text = String.Format("Fehler bei Aufruf des Dienstes '{0}'. Keine Anwendung hat sich zurzeit für diesen Dienst registiert. Bitte überprüfen Sie, ob mindestens eine 'ClassifyRPCServer'-Anwendung ausgeführt wird.", "DoClassify")}
                 End If
+                End Using
             Catch ex As Exception
                 ' Failures come back as Text, so callers never see an exception from this method.
                 Return New ClassifyResult() With {.Text = ex.Message & vbCr & ex.StackTrace}

@@ -1418,10 +1418,11 @@ Namespace Data.Specialized
                 Return True
             End If
             If IsGUICompatible Then
-                ' On an STA thread the current thread's dispatcher is pumped, otherwise the one
-                ' supplied through IGUIDataEnvironment.
+                ' On an STA thread the current thread's dispatcher is pumped (none where WPF is absent, as
+                ' under Mono, whose Dispatcher never returns from Invoke), otherwise the one supplied
+                ' through IGUIDataEnvironment.
                 Dim dispatcher = If(System.Threading.Thread.CurrentThread.GetApartmentState = System.Threading.ApartmentState.STA,
-                                    System.Windows.Threading.Dispatcher.CurrentDispatcher,
+                                    If(Threading.Parallel._wpfPresent, System.Windows.Threading.Dispatcher.CurrentDispatcher, Nothing),
                                     TryCast(Me, Interfaces.IGUIDataEnvironment)?.Dispatcher)
                 If dispatcher IsNot Nothing Then
                     Dim timeout = If(millisecondsTimeout >= 0, DateTime.UtcNow.AddMilliseconds(millisecondsTimeout), DateTime.MaxValue)
