@@ -671,16 +671,19 @@ namespace Aspose.Pdf
 
         internal void Rebind()
         {
+            Forms.Field[] previous = Fields.ToArray();
             Fields.Clear();
             if (!_document.Pdf.Internals.Catalog.Elements.ContainsKey("/AcroForm")) return;
             PdfAcroForm acroForm = _document.Pdf.AcroForm;
             for (int i = 0; i < acroForm.Fields.Count; i++)
-                Fields.Add(Forms.Field.FromPdfSharp(_document, acroForm.Fields[i]));
+                Fields.Add(Forms.Field.FromPdfSharp(_document, acroForm.Fields[i], previous.FirstOrDefault(f => f.FullName == acroForm.Fields[i].Name)));
         }
 
+        /// <summary>A changed text value makes the saved form ask the viewer to draw its fields anew.</summary>
         internal void WriteValues()
         {
-            foreach (Forms.Field field in Fields) field.WriteBack();
+            if (Fields.Select(field => field.WriteBack()).ToList().Contains(true))
+                _document.Pdf.AcroForm.Elements.SetBoolean(PdfAcroForm.Keys.NeedAppearances, true);
         }
 
         public List<Forms.Field> Fields { get; } = new List<Forms.Field>();

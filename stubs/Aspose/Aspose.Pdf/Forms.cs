@@ -1,5 +1,5 @@
 // Stand-in for Aspose.PDF's form fields (the real library is not served): fields read from the
-// PDF's AcroForm through PDFsharp; text and check box values are written back on save.
+// PDF's AcroForm through PDFsharp; text and check box values and read-only flags are written back on save.
 using System;
 using System.Collections.Generic;
 using System.Collections.ObjectModel;
@@ -27,8 +27,14 @@ namespace Aspose.Pdf.Forms
 
         public Field(Document document, Rectangle rect) : this((Page)null, rect) { }
 
-        internal static Field FromPdfSharp(Document document, PdfAcroField source)
+        /// <summary>A field read before (a save reopens the PDF) keeps its object, now on the new source.</summary>
+        internal static Field FromPdfSharp(Document document, PdfAcroField source, Field previous = null)
         {
+            if (previous != null)
+            {
+                previous._source = source;
+                return previous;
+            }
             Field field;
             switch (source)
             {
@@ -42,7 +48,8 @@ namespace Aspose.Pdf.Forms
             field._source = source;
             field._partialName = source.Name;
             field.FullName = source.Name;
-            if (!(field is CheckboxField)) field.Value = source.Value is PdfSharp.Pdf.PdfString text ? text.Value : source.Value?.ToString()?.Trim('(', ')');
+            if (!(field is CheckboxField)) field.Value = TextOf(source);
+            field.ReadOnly = source.ReadOnly;
             // The 1-based number of the page whose annotations hold the field's widget (the field itself or its first kid).
             PdfSharp.Pdf.PdfItem widget = source.Elements.GetArray("/Kids")?.Elements.GetObject(0) ?? source;
             field.PageIndex = document.Pdf.Pages.Cast<PdfSharp.Pdf.PdfPage>().ToList().FindIndex(page =>
@@ -50,13 +57,22 @@ namespace Aspose.Pdf.Forms
             return field;
         }
 
-        internal void WriteBack()
+        private static string TextOf(PdfAcroField source) => source.Value is PdfSharp.Pdf.PdfString text ? text.Value : source.Value?.ToString()?.Trim('(', ')');
+
+        /// <summary>Writes the read-only flag and a changed value (a cleared one without /V); True when a text value changed.</summary>
+        internal bool WriteBack()
         {
+            if (_source == null) return false;
+            if (_source.ReadOnly != ReadOnly) _source.ReadOnly = ReadOnly;
             switch (_source)
             {
                 case PdfCheckBoxField checkBox when this is CheckboxField box: checkBox.Checked = box.Checked; break;
-                case PdfTextField text when Value != null: text.Value = new PdfSharp.Pdf.PdfString(Value); break;
+                case PdfTextField text when Value != TextOf(text):
+                    if (Value == null) text.Elements.Remove(PdfAcroField.Keys.V);
+                    else text.Elements.SetString(PdfAcroField.Keys.V, Value);
+                    return true;
             }
+            return false;
         }
 
         public string PartialName
