@@ -676,7 +676,7 @@ namespace Aspose.Pdf
             if (!_document.Pdf.Internals.Catalog.Elements.ContainsKey("/AcroForm")) return;
             PdfAcroForm acroForm = _document.Pdf.AcroForm;
             for (int i = 0; i < acroForm.Fields.Count; i++)
-                Fields.Add(Forms.Field.FromPdfSharp(_document, acroForm.Fields[i], previous.FirstOrDefault(f => f.FullName == acroForm.Fields[i].Name)));
+                Fields.Add(Forms.Field.FromPdfSharp(_document, acroForm.Fields[i], previous.ElementAtOrDefault(i)?.FullName == acroForm.Fields[i].Name ? previous[i] : null));
         }
 
         /// <summary>A changed text value makes the saved form ask the viewer to draw its fields anew.</summary>
