@@ -173,12 +173,10 @@ Public Class ClientHost
     ''' Has the server answer the streamed requests (GenQuery "AnswerValidationRequests") through the connection of the host
     ''' the model documents ask now: ObroFen keeps the first factories it is given.
     ''' </summary>
-    Private Shared Function AnswerRequests(name As String, requests As Byte()) As Byte()
-        Dim host = ModelDocument.GeneralServiceProvider?.GetService(Of ClientHost)()
-        If host Is Nothing Then Throw New InvalidOperationException("No program host is registered.")
+    Private Function AnswerRequests(name As String, requests As Byte()) As Byte()
         Dim data As DataSet = Nothing
         Lib02.DataFacadeRequest.AddServerParam(data, name, GetType(Byte()), requests)
-        Dim response = host._connector.Connection.GenQuery("AnswerValidationRequests", "NONE", data)
+        Dim response = Current._connector.Connection.GenQuery("AnswerValidationRequests", "NONE", data)
         If response Is Nothing OrElse response.ServerErrorCode <> enumReturnCode.NoError OrElse response.FirstDocument?.Data Is Nothing Then
             Throw New InvalidOperationException("The server did not answer the validation's requests: " & response?.GetErrorMessage())
         End If

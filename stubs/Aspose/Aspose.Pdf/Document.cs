@@ -682,8 +682,9 @@ namespace Aspose.Pdf
         /// <summary>A changed text value makes the saved form ask the viewer to draw its fields anew.</summary>
         internal void WriteValues()
         {
-            if (Fields.Select(field => field.WriteBack()).ToList().Contains(true))
-                _document.Pdf.AcroForm.Elements.SetBoolean(PdfAcroForm.Keys.NeedAppearances, true);
+            bool changed = false;
+            foreach (Forms.Field field in Fields) changed |= field.WriteBack();
+            if (changed) _document.Pdf.AcroForm.Elements.SetBoolean(PdfAcroForm.Keys.NeedAppearances, true);
         }
 
         public List<Forms.Field> Fields { get; } = new List<Forms.Field>();
