@@ -12,13 +12,12 @@ using System.Text;
 using PdfSharp.Drawing;
 using PdfSharp.Pdf.AcroForms;
 using PdfSharp.Pdf.IO;
-using SharpPdf = PdfSharp.Pdf;
 
 namespace Aspose.Pdf
 {
     public class Document : IDisposable
     {
-        internal SharpPdf.PdfDocument Pdf;
+        internal PdfSharp.Pdf.PdfDocument Pdf;
         private byte[] _text;
 
         static Document()
@@ -28,7 +27,7 @@ namespace Aspose.Pdf
 
         public Document()
         {
-            Pdf = new SharpPdf.PdfDocument();
+            Pdf = new PdfSharp.Pdf.PdfDocument();
             Init();
         }
 
@@ -85,7 +84,7 @@ namespace Aspose.Pdf
         private void Init()
         {
             Pages = new PageCollection(this);
-            SharpPdf.PdfDocumentInformation info = Pdf.Info;
+            PdfSharp.Pdf.PdfDocumentInformation info = Pdf.Info;
             Info.Author = info.Author;
             Info.Title = info.Title;
             Info.Subject = info.Subject;
@@ -96,14 +95,14 @@ namespace Aspose.Pdf
             Info.ModDate = info.ModificationDate;
             PdfFormat = Pdf.Version >= 17 ? PdfFormat.v_1_7 : Pdf.Version == 16 ? PdfFormat.v_1_6 : Pdf.Version == 15 ? PdfFormat.v_1_5 : Pdf.Version == 13 ? PdfFormat.v_1_3 : PdfFormat.v_1_4;
             Form = new Form(this);
-            foreach (SharpPdf.PdfOutline outline in Pdf.Outlines)
+            foreach (PdfSharp.Pdf.PdfOutline outline in Pdf.Outlines)
                 Outlines.Add(ReadOutline(outline));
         }
 
-        private OutlineItemCollection ReadOutline(SharpPdf.PdfOutline outline)
+        private OutlineItemCollection ReadOutline(PdfSharp.Pdf.PdfOutline outline)
         {
             OutlineItemCollection item = new OutlineItemCollection(Outlines) { Title = outline.Title, Open = outline.Opened };
-            foreach (SharpPdf.PdfOutline child in outline.Outlines) item.Add(ReadOutline(child));
+            foreach (PdfSharp.Pdf.PdfOutline child in outline.Outlines) item.Add(ReadOutline(child));
             return item;
         }
 
@@ -236,7 +235,7 @@ namespace Aspose.Pdf
 
         private void WritePdf(Stream outputStream)
         {
-            SharpPdf.PdfDocumentInformation info = Pdf.Info;
+            PdfSharp.Pdf.PdfDocumentInformation info = Pdf.Info;
             if (Info.Author != null) info.Author = Info.Author;
             if (Info.Title != null) info.Title = Info.Title;
             if (Info.Subject != null) info.Subject = Info.Subject;
@@ -266,10 +265,10 @@ namespace Aspose.Pdf
         }
 
         /// <summary>An outline item and its children, each pointing at the first page.</summary>
-        private void WriteOutline(SharpPdf.PdfOutlineCollection target, OutlineItemCollection item)
+        private void WriteOutline(PdfSharp.Pdf.PdfOutlineCollection target, OutlineItemCollection item)
         {
             if (Pdf.PageCount == 0) return;
-            SharpPdf.PdfOutline outline = target.Add(item.Title ?? string.Empty, Pdf.Pages[0], item.Open);
+            PdfSharp.Pdf.PdfOutline outline = target.Add(item.Title ?? string.Empty, Pdf.Pages[0], item.Open);
             foreach (OutlineItemCollection child in item.Items) WriteOutline(outline.Outlines, child);
         }
 
@@ -293,17 +292,17 @@ namespace Aspose.Pdf
 
         private void Reopen(byte[] data)
         {
-            SharpPdf.PdfDocument reopened = PdfReader.Open(new MemoryStream(data), PdfDocumentOpenMode.Modify);
+            PdfSharp.Pdf.PdfDocument reopened = PdfReader.Open(new MemoryStream(data), PdfDocumentOpenMode.Modify);
             Pdf = reopened;
             Pages.Rebind();
             Form.Rebind();
             _text = data;
         }
 
-        internal static byte[] Import(SharpPdf.PdfDocument target, Document source, IEnumerable<int> pageNumbers)
+        internal static byte[] Import(PdfSharp.Pdf.PdfDocument target, Document source, IEnumerable<int> pageNumbers)
         {
             byte[] bytes = source.CurrentBytes();
-            SharpPdf.PdfDocument import = PdfReader.Open(new MemoryStream(bytes), PdfDocumentOpenMode.Import);
+            PdfSharp.Pdf.PdfDocument import = PdfReader.Open(new MemoryStream(bytes), PdfDocumentOpenMode.Import);
             foreach (int number in pageNumbers)
                 target.AddPage(import.Pages[number - 1]);
             return bytes;
@@ -343,7 +342,7 @@ namespace Aspose.Pdf
 
         public Page Add()
         {
-            SharpPdf.PdfPage added = _document.Pdf.AddPage();
+            PdfSharp.Pdf.PdfPage added = _document.Pdf.AddPage();
             Page page = new Page(_document, added);
             _pages.Add(page);
             Dirty = true;
@@ -426,17 +425,17 @@ namespace Aspose.Pdf
 
     public class Page
     {
-        private SharpPdf.PdfPage _page;
+        private PdfSharp.Pdf.PdfPage _page;
         private readonly List<Stamp> _stamps = new List<Stamp>();
         private bool _written;
 
-        internal Page(Document owner, SharpPdf.PdfPage page)
+        internal Page(Document owner, PdfSharp.Pdf.PdfPage page)
         {
             Owner = owner;
             Bind(page);
         }
 
-        internal void Bind(SharpPdf.PdfPage page)
+        internal void Bind(PdfSharp.Pdf.PdfPage page)
         {
             _page = page;
             PageInfo.Width = page.Width.Point;
@@ -471,9 +470,9 @@ namespace Aspose.Pdf
             set => _page.ArtBox = ToPdfRectangle(value);
         }
 
-        private Rectangle ToRectangle(SharpPdf.PdfRectangle box) => box.IsEmpty ? Rect : new Rectangle(box.X1, box.Y1, box.X2, box.Y2);
+        private Rectangle ToRectangle(PdfSharp.Pdf.PdfRectangle box) => box.IsEmpty ? Rect : new Rectangle(box.X1, box.Y1, box.X2, box.Y2);
 
-        private static SharpPdf.PdfRectangle ToPdfRectangle(Rectangle rect) => new SharpPdf.PdfRectangle(new XPoint(rect.LLX, rect.LLY), new XPoint(rect.URX, rect.URY));
+        private static PdfSharp.Pdf.PdfRectangle ToPdfRectangle(Rectangle rect) => new PdfSharp.Pdf.PdfRectangle(new XPoint(rect.LLX, rect.LLY), new XPoint(rect.URX, rect.URY));
 
         public void SetPageSize(double width, double height)
         {
@@ -650,7 +649,7 @@ namespace Aspose.Pdf
             foreach (Annotations.LinkAnnotation link in Annotations.Items.OfType<Annotations.LinkAnnotation>())
             {
                 if (link.Action is Annotations.GoToURIAction uri && link.Rect != null)
-                    _page.AddWebLink(new SharpPdf.PdfRectangle(new XPoint(link.Rect.LLX, link.Rect.LLY), new XPoint(link.Rect.URX, link.Rect.URY)), uri.URI);
+                    _page.AddWebLink(new PdfSharp.Pdf.PdfRectangle(new XPoint(link.Rect.LLX, link.Rect.LLY), new XPoint(link.Rect.URX, link.Rect.URY)), uri.URI);
             }
             _written = Annotations.Items.Count > 0;
         }

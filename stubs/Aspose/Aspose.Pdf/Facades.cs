@@ -10,7 +10,6 @@ using System.Linq;
 using System.Text;
 using System.Xml.Linq;
 using PdfSharp.Pdf.IO;
-using SharpPdf = PdfSharp.Pdf;
 
 namespace Aspose.Pdf.Facades
 {
@@ -145,15 +144,15 @@ namespace Aspose.Pdf.Facades
 
         public bool Concatenate(Stream[] inputStream, Stream outputStream)
         {
-            using (SharpPdf.PdfDocument target = new SharpPdf.PdfDocument())
+            using (PdfSharp.Pdf.PdfDocument target = new PdfSharp.Pdf.PdfDocument())
             {
                 foreach (Stream input in inputStream)
                 {
                     try
                     {
                         if (input.CanSeek) input.Position = 0;
-                        SharpPdf.PdfDocument source = PdfReader.Open(input, PdfDocumentOpenMode.Import);
-                        foreach (SharpPdf.PdfPage page in source.Pages) target.AddPage(page);
+                        PdfSharp.Pdf.PdfDocument source = PdfReader.Open(input, PdfDocumentOpenMode.Import);
+                        foreach (PdfSharp.Pdf.PdfPage page in source.Pages) target.AddPage(page);
                     }
                     catch (Exception ex)
                     {
@@ -214,8 +213,8 @@ namespace Aspose.Pdf.Facades
             List<MemoryStream> result = new List<MemoryStream>();
             foreach (int[] pages in numberOfPage)
             {
-                SharpPdf.PdfDocument source = PdfReader.Open(new MemoryStream(data), PdfDocumentOpenMode.Import);
-                using (SharpPdf.PdfDocument part = new SharpPdf.PdfDocument())
+                PdfSharp.Pdf.PdfDocument source = PdfReader.Open(new MemoryStream(data), PdfDocumentOpenMode.Import);
+                using (PdfSharp.Pdf.PdfDocument part = new PdfSharp.Pdf.PdfDocument())
                 {
                     foreach (int page in pages) part.AddPage(source.Pages[page - 1]);
                     MemoryStream output = new MemoryStream();
@@ -309,7 +308,7 @@ namespace Aspose.Pdf.Facades
         /// <summary>The permissions as PDFsharp reads them.</summary>
         public DocumentPrivilege GetDocumentPrivilege()
         {
-            SharpPdf.Security.PdfSecuritySettings settings = Document.Pdf.SecuritySettings;
+            PdfSharp.Pdf.Security.PdfSecuritySettings settings = Document.Pdf.SecuritySettings;
             return new DocumentPrivilege
             {
                 AllowPrint = settings.PermitPrint,
@@ -335,7 +334,7 @@ namespace Aspose.Pdf.Facades
 
         public bool SetPrivilege(string userPassword, string ownerPassword, DocumentPrivilege privilege)
         {
-            SharpPdf.Security.PdfSecuritySettings settings = Document.Pdf.SecuritySettings;
+            PdfSharp.Pdf.Security.PdfSecuritySettings settings = Document.Pdf.SecuritySettings;
             if (privilege.AllowPrint && privilege.AllowCopy && privilege.AllowModifyContents && privilege.AllowModifyAnnotations && privilege.AllowFillIn && privilege.AllowAssembly)
                 return true;
             settings.OwnerPassword = ownerPassword;
