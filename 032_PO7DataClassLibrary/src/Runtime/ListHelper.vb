@@ -638,8 +638,8 @@ Public Class ListHelper
 
                 'Bedingung und evtl. Vergleichswert auswerten
                 Dim operand As PatConstants.enumFieldColorOperands = CType(.OPERAND, PatConstants.enumFieldColorOperands)
-                Dim BackColor As Brush = If(.IsBACKCOLORNull, Brushes.Transparent, GetColor(CType(.BACKCOLOR, String)))
-                Dim foreColor As Brush = If(.IsFORECOLORNull, Brushes.Black, GetColor(CType(.FORECOLOR, String)))
+                Dim BackColor As Brush = If(.IsBACKCOLORNull, Brushes.Transparent, GetColor(.BACKCOLOR))
+                Dim foreColor As Brush = If(.IsFORECOLORNull, Brushes.Black, GetColor(.FORECOLOR))
                 Dim fontStyleValue As FontStyle = If(Not .IsITALICNull AndAlso CBool(.ITALIC), FontStyles.Italic, FontStyles.Normal)
                 Dim fontWeightValue As FontWeight = If(Not .IsBOLDNull AndAlso CBool(.BOLD), FontWeights.Bold, FontWeights.Normal)
                 Dim source As String = If(.IsSOURCENull, Nothing, .SOURCE)
@@ -683,8 +683,8 @@ Public Class ListHelper
                 ' Names holding any character other than letters, digits, umlauts or ß are
                 ' bracketed. Example: "Amount" stays as it is, while "Due Date" becomes "[Due
                 ' Date]".
-                Dim FieldIsIdentifier = New Text.RegularExpressions.Regex("[^A-Z0-9ÄÖÜß]", Text.RegularExpressions.RegexOptions.IgnoreCase).Match(m_SOURCE)
-                If FieldIsIdentifier.Success Then
+                Dim nonIdentifierChar = New Text.RegularExpressions.Regex("[^A-Z0-9ÄÖÜß]", Text.RegularExpressions.RegexOptions.IgnoreCase).Match(m_SOURCE)
+                If nonIdentifierChar.Success Then
                   m_SOURCE = "[" & m_SOURCE & "]"
                 End If
                 Dim rowFilter As String = ""

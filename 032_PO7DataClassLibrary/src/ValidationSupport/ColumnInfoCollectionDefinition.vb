@@ -324,7 +324,7 @@ Public Class ColumnInfoCollectionDefinition
         ' If CreateDomain throws, the exception leaves this function directly. Each call to
         ' GetDump creates and unloads a fresh domain and reads the resource again. Only
         ' LoadDefinitions is guarded by the flag.
-        Dim cId = AppDomain.CreateDomain("")
+        Dim tempDomain = AppDomain.CreateDomain("")
         ' The return variable is set to Nothing explicitly before it is handed to MemConvert. It
         ' is also the value returned if MemConvert leaves it unassigned.
         GetDump = Nothing
@@ -340,7 +340,7 @@ Public Class ColumnInfoCollectionDefinition
             ' proxy rather than a copy, and the CType cast succeeds on that proxy. If the base
             ' class were removed, Unwrap would try to serialize the instance, and this class is
             ' not marked serializable.
-            Dim c = CType(Activator.CreateInstanceFrom(cId, t.Assembly.ManifestModule.FullyQualifiedName, t.FullName).Unwrap, ColumnInfoCollectionDefinition)
+            Dim c = CType(Activator.CreateInstanceFrom(tempDomain, t.Assembly.ManifestModule.FullyQualifiedName, t.FullName).Unwrap, ColumnInfoCollectionDefinition)
             ' GetDumpCore runs in the temporary domain. Its Byte array crosses the domain boundary
             ' by value, so this domain holds its own array, and that array stays valid after the
             ' domain is unloaded. MemConvert receives the return variable of this function
@@ -352,7 +352,7 @@ Public Class ColumnInfoCollectionDefinition
             ' runs even when creating the instance or reading the resource throws. If Unload
             ' itself throws, for example with CannotUnloadAppDomainException, that exception
             ' replaces any exception raised inside Try.
-            AppDomain.Unload(cId)
+            AppDomain.Unload(tempDomain)
         End Try
     End Function
 

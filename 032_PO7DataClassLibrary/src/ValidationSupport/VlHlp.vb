@@ -533,8 +533,7 @@ Namespace ValidationSupport
 
                         'Eval
                         Dim value = If(_args IsNot Nothing AndAlso _argIndex < _args.Length, _args(_argIndex), Nothing)
-                        Dim replacement As String
-                        Dim b As Boolean
+                        Dim useFirstPart As Boolean
                         ' -1 means a bare {n}. When set, the index lies past the opening brace, so
                         ' > 0 tells the two apart.
                         If _formatStartCharIndex > 0 Then
@@ -550,16 +549,16 @@ Namespace ValidationSupport
                                 Case 0
                                     ' Empty means Nothing, an empty string, False or a numeric
                                     ' zero, so the text "0" also counts as empty.
-                                    b = value Is Nothing OrElse (TypeOf value Is String AndAlso String.IsNullOrEmpty(CStr(value))) OrElse (TypeOf value Is Boolean AndAlso Not CBool(value)) OrElse (IsNumeric(value) AndAlso CDbl(value) = 0)
+                                    useFirstPart = value Is Nothing OrElse (TypeOf value Is String AndAlso String.IsNullOrEmpty(CStr(value))) OrElse (TypeOf value Is Boolean AndAlso Not CBool(value)) OrElse (IsNumeric(value) AndAlso CDbl(value) = 0)
                                 Case 1
                                     ' True only for a value numerically equal to 1, such as 1 or
                                     ' "1".
-                                    b = value IsNot Nothing AndAlso IsNumeric(value) AndAlso CDbl(value) = 1
+                                    useFirstPart = value IsNot Nothing AndAlso IsNumeric(value) AndAlso CDbl(value) = 1
                             End Select
                             ' True takes the text before '|', or all of it without '|'. False
                             ' takes the text after '|', or removes the placeholder. Example: args
                             ' {"1"} turn "{0:IIFONE item|items}" into "item".
-                            If b Then
+                            If useFirstPart Then
                                 'Use first part
                                 If _verticalLineCharIndex > 0 Then
                                     CleanUp(New String(_buffer, _formatStartCharIndex, _verticalLineCharIndex - _formatStartCharIndex))
@@ -575,8 +574,7 @@ Namespace ValidationSupport
                             End If
                         Else
 
-                            replacement = value?.ToString()
-                            CleanUp(replacement)
+                            CleanUp(value?.ToString())
                         End If
 
                 End Select

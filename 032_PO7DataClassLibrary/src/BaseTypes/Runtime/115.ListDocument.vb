@@ -188,11 +188,11 @@ Namespace BaseTypes.Runtime
                     If dt.Columns.Contains("LISTDEF") Then
                         For Each row As DataRow In dt.Rows
                             Dim pkey As String = CStr(row(dt.Columns("LISTPKEY")))
-                            Dim mlast As New NeedModelDocumentEventArgs("PS.LISTADMIN", pkey)
+                            Dim needDocArgs As New NeedModelDocumentEventArgs("PS.LISTADMIN", pkey)
 
-                            RaiseEvent NeedModelDocument(Me, mlast)
+                            RaiseEvent NeedModelDocument(Me, needDocArgs)
 
-                            Dim m As ModelDocument = mlast.Result
+                            Dim m As ModelDocument = needDocArgs.Result
                             If m Is Nothing Then
                                 Dim ds As DataSet = DirectCast(row(dt.Columns("LISTDEF")), DataSet)
                                 If ds IsNot Nothing Then
@@ -227,11 +227,11 @@ Namespace BaseTypes.Runtime
                     If tab.ContainsColumn("LISTDEF") Then
                         For Each jsonRow As Row In tab.Rows
                             Dim pkey As String = CStr(jsonRow(tab.Columns("LISTPKEY")))
-                            Dim mlast As New NeedModelDocumentEventArgs("PS.LISTADMIN", pkey)
+                            Dim needDocArgs As New NeedModelDocumentEventArgs("PS.LISTADMIN", pkey)
 
-                            RaiseEvent NeedModelDocument(Me, mlast)
+                            RaiseEvent NeedModelDocument(Me, needDocArgs)
 
-                            Dim m As ModelDocument = mlast.Result
+                            Dim m As ModelDocument = needDocArgs.Result
                             If m Is Nothing Then
                                 ' In JSON data the LISTDEF cell holds the definition as a string.
                                 ' An empty string skips the row.
