@@ -1,4 +1,4 @@
-' Own code the first commit names but does not hold: the constructors of the typed document
+' The constructors of the typed document
 ' mapping, which creates a new TDocument (or what the creator gives) for each request.
 Partial Public Class DocumentMapping(Of TDocument As {New, IDocument})
 

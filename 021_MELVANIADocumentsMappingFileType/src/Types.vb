@@ -172,8 +172,7 @@ Public Class Types
         Dim _result = _library.FirstOrDefault(Function(item)
                                                   ' If ft sits in more than one group, the first in
                                                   ' GenericType enum order wins.
-                                                  Dim stItem = item.FileItems.ToList.Exists(Function(_item) _item.FileType = ft)
-                                                  Return stItem
+                                                  Return item.FileItems.ToList.Exists(Function(_item) _item.FileType = ft)
                                               End Function)
 
         If _result IsNot Nothing Then

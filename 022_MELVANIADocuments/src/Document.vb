@@ -274,9 +274,7 @@ Public Class Document
         Dim mimeTypes As IEnumerable(Of String) = Document.GetSupportedMimeTypes()
         ' The comparison ignores case to match the Distinct above. The supported list is
         ' rebuilt from DocumentMappings on every call.
-        Dim exists As Boolean = mimeTypes.Contains(mimeType, StringComparer.OrdinalIgnoreCase)
-
-        Return exists
+        Return mimeTypes.Contains(mimeType, StringComparer.OrdinalIgnoreCase)
     End Function
 
     Public Shared Function IsSupported([file] As IFile) As Boolean

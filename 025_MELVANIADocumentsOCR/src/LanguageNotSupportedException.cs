@@ -26,9 +26,7 @@ namespace MELVANIA.Documents.OCR
 
 			// The pattern's first slot takes the display name and the second the culture name, for
 			// example "English" and "en".
-			var exceptionMessage = string.Format(Properties.Resources.strLanguageNotSupportedExceptionMessagePattern, cultureInfo.DisplayName, cultureInfo.Name);
-
-			return exceptionMessage;
+			return string.Format(Properties.Resources.strLanguageNotSupportedExceptionMessagePattern, cultureInfo.DisplayName, cultureInfo.Name);
 		}
 
 		#endregion

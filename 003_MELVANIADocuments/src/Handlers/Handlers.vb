@@ -1,4 +1,4 @@
-' Own code the first commit names but does not hold: text-extraction options and factory base,
+' Text-extraction options and factory base,
 ' culture-detection contracts.
 Imports System.Threading
 

@@ -1,4 +1,4 @@
-' Own code the first commit names but does not hold: load-option and document contracts.
+' Load-option and document contracts.
 Imports System.Security
 
 Namespace Loading

@@ -1,4 +1,4 @@
-' Own code the first commit names but does not hold: PDF contracts (embedded files, annotations,
+' PDF contracts (embedded files, annotations,
 ' PDF metadata with XMP).
 Namespace Pdf
 

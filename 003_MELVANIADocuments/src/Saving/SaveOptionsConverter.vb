@@ -50,10 +50,10 @@ Public Class SaveOptionsConverter
 
         Dim originalSaveOptions As TSaveOptions = TryCast(saveOptions, TSaveOptions)
         If originalSaveOptions IsNot Nothing Then
-            Dim tmp As TSaveOptions = factory(originalSaveOptions)
+            Dim convertedSaveOptions As TSaveOptions = factory(originalSaveOptions)
 
-            If tmp IsNot Nothing Then
-                resultSaveOptions = tmp
+            If convertedSaveOptions IsNot Nothing Then
+                resultSaveOptions = convertedSaveOptions
                 Return True
             End If
         End If

@@ -1,4 +1,4 @@
-' Own code the first commit names but does not hold: save-option contracts and their exception.
+' Save-option contracts and their exception.
 Imports MELVANIA.Documents.Converting
 Imports MELVANIA.Documents.Stationeries
 

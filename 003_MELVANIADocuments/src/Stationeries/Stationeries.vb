@@ -1,4 +1,4 @@
-' Own code the first commit names but does not hold: the letterhead ("stationery") itself.
+' The letterhead ("stationery") itself.
 Imports MELVANIA.IO
 
 Namespace Stationeries

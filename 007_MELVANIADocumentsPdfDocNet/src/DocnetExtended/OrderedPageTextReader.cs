@@ -1,4 +1,4 @@
-// Own code the first commit names but does not hold: reads a page's characters through Docnet
+// Reads a page's characters through Docnet
 // (pdfium) and puts them in reading order, top to bottom, left to right.
 using System;
 using System.Collections.Generic;

@@ -100,8 +100,8 @@ Namespace Mails
                 ' A missing or default media type is replaced by a guess from the file name. If
                 ' the guess yields nothing, the original value stays.
                 If MELVANIA.Documents.Mapping.FileTypes.MimeTypes.IsDefault(result) Then
-                    Dim test As String = MELVANIA.Documents.Mapping.FileTypes.Types.GetMimeTypeByFileName(Me.GetContentFileName, False)
-                    If Not String.IsNullOrWhiteSpace(test) Then result = test
+                    Dim guessedMimeType As String = MELVANIA.Documents.Mapping.FileTypes.Types.GetMimeTypeByFileName(Me.GetContentFileName, False)
+                    If Not String.IsNullOrWhiteSpace(guessedMimeType) Then result = guessedMimeType
                 End If
                 Return result
             End Get

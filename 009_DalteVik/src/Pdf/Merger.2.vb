@@ -321,11 +321,11 @@ Namespace Pdf
           MergeCore(stream)
         End Using
       Catch ex As Exception
-        Dim exd As Exception = Nothing
+        Dim deleteException As Exception = Nothing
 
-        If MELVANIA.IO.File.TryDelete(path, exd) Then Throw
+        If MELVANIA.IO.File.TryDelete(path, deleteException) Then Throw
 
-        Throw New AggregateException(ex.Message, ex, exd)
+        Throw New AggregateException(ex.Message, ex, deleteException)
       End Try
     End Sub
 

@@ -572,7 +572,7 @@ Namespace Web
                     If content.Length > index + rtfHeader.Length Then
                         ' Starts at 1 to count the header's own '{', which workIndex skips by
                         ' starting at index + 1.
-                        Dim pe As Integer = 1
+                        Dim braceDepth As Integer = 1
                         Dim workIndex As Integer = index + 1
                         Dim curChar As Char
                         ' The last character is never inspected. If the braces never balance, the
@@ -581,11 +581,11 @@ Namespace Web
                             curChar = content.Substring(workIndex, 1)
                             Select Case curChar
                                 Case openingBrace
-                                    pe += 1
+                                    braceDepth += 1
                                 Case closingBrace
-                                    pe -= 1
+                                    braceDepth -= 1
                             End Select
-                            If pe = 0 Then
+                            If braceDepth = 0 Then
                                 Exit Do
                             End If
                             workIndex += 1

@@ -45,13 +45,13 @@ Namespace Words
             RemoveEmptyLines(doc)
             For Each node As Node In doc.GetInternalAsposeDocument().GetChildNodes(NodeType.Section, False)
                 Dim sec = TryCast(node, Aspose.Words.Section)
-                For Each node2 As Node In sec.GetChildNodes(NodeType.Body, False)
-                    Dim body = TryCast(node2, Aspose.Words.Body)
-                    For Each node3 As Node In body.GetChildNodes(NodeType.Paragraph, False)
-                        Dim par = TryCast(node3, Aspose.Words.Paragraph)
+                For Each bodyNode As Node In sec.GetChildNodes(NodeType.Body, False)
+                    Dim body = TryCast(bodyNode, Aspose.Words.Body)
+                    For Each paragraphNode As Node In body.GetChildNodes(NodeType.Paragraph, False)
+                        Dim par = TryCast(paragraphNode, Aspose.Words.Paragraph)
                         ' Each paragraph is merged into the next one; the last paragraph, having
                         ' no next sibling, merges backwards into the previous one.
-                        Merge(par, Not node3.NextSibling Is Nothing)
+                        Merge(par, Not paragraphNode.NextSibling Is Nothing)
                     Next
                 Next
             Next

@@ -30,9 +30,7 @@ namespace MELVANIA.Documents.CAD.Atlanta.Saving
         {
             var cadRasterizationOptions = new Aspose.CAD.ImageOptions.CadRasterizationOptions();
 
-            var options = new Aspose.CAD.ImageOptions.PdfOptions();
-           
-            return options;
+            return new Aspose.CAD.ImageOptions.PdfOptions();
         }
     }
 }

@@ -43,8 +43,8 @@ Public Class Web
 
     Private Shared Sub ListAttributes(iNode As HtmlNode, iAttributeNameList As List(Of String), ByRef oAttrList As List(Of HtmlAttribute))
         For Each _name As String In iAttributeNameList
-            Dim _An As String = _name
-            oAttrList.AddRange(iNode.Attributes.Where(Function(n) n.Name = _An))
+            Dim _attributeName As String = _name
+            oAttrList.AddRange(iNode.Attributes.Where(Function(n) n.Name = _attributeName))
         Next
 
         For Each _node As HtmlNode In iNode.ChildNodes

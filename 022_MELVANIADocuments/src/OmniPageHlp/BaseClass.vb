@@ -91,9 +91,9 @@ Public MustInherit Class BaseClass 'Helper class
         Dim list = iDocuments.Items
         ' No items gives Ok, and one shared status gives that status, e.g. all ErrorFileNotExists.
         ' Any mix gives Incomplete, including Ok mixed with None.
-        Dim fsdc As Integer = list.Select(Function(item) item.FileStatus).Distinct.Count
+        Dim distinctStatusCount As Integer = list.Select(Function(item) item.FileStatus).Distinct.Count
         Dim fs As Status.Attribute
-        Select Case fsdc
+        Select Case distinctStatusCount
             Case 0
                 fs = Status.Attribute.Ok
             Case 1
@@ -110,11 +110,11 @@ Public MustInherit Class BaseClass 'Helper class
     ''' </summary>
     ''' <param name="item">Documentitem omnipagehlp.collection</param>
     Friend Function ExportTextTarget(ByVal item As MELVANIA.Documents.OmniPageHlp.Collection.DocumentItem) As String
-        Dim tmp As String = String.Empty
+        Dim targetPath As String = String.Empty
         ' The target is the source folder and base name plus the extension of the current text
         ' export format.
-        tmp = Global.System.IO.Path.Combine(item.FileInfo.Directory.FullName, Global.System.IO.Path.GetFileNameWithoutExtension(item.FileInfo.Name)) & CType(OmniPage.OPCore.Process.ExportTextFormat, Omnipage17.ExportTextFormat).Extension
-        Return tmp
+        targetPath = Global.System.IO.Path.Combine(item.FileInfo.Directory.FullName, Global.System.IO.Path.GetFileNameWithoutExtension(item.FileInfo.Name)) & CType(OmniPage.OPCore.Process.ExportTextFormat, Omnipage17.ExportTextFormat).Extension
+        Return targetPath
     End Function
 
     Friend Function [Export](ByVal item As MELVANIA.Documents.OmniPageHlp.Collection.DocumentItem) As Boolean
@@ -123,9 +123,9 @@ Public MustInherit Class BaseClass 'Helper class
         ' skips the copy, and the copy overwrites an existing target.
         Dim tmpfn As String = MELVANIA.IO.Path.GetTempFilePath(".PDF")
 
-        Dim tmpr As Integer = OmniPage.OPCore.Process.ExportDocument(tmpfn)
+        Dim exportResult As Integer = OmniPage.OPCore.Process.ExportDocument(tmpfn)
 
-        If (tmpr <> 0) Then
+        If (exportResult <> 0) Then
             success = False
         End If
 

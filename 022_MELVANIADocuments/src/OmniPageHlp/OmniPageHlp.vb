@@ -181,7 +181,7 @@ Namespace OmniPageHlp
                                        As String
             Get
                 'return the current sts-File selected
-                Return If(CBool(String.IsNullOrEmpty(_settingsFile)),
+                Return If(String.IsNullOrEmpty(_settingsFile),
                           My.Settings.OmniPageSetting,
                           _settingsFile)
             End Get

@@ -8,7 +8,7 @@ Namespace Pdf.Annotations
 			' among the annotation's quadrilaterals.
 			Return If(annotation.Page.PageNumber > -1,
 			   annotation.Page.PageNumber,
-			   CType(TryCast(annotation, IQuadrilateralAnnotation), IQuadrilateralAnnotation)?.GetPageNumber())
+			   TryCast(annotation, IQuadrilateralAnnotation)?.GetPageNumber())
 		End Function
 	End Module
 End Namespace

@@ -20,8 +20,7 @@ Namespace Mails.Saving
         End Sub
 
         Protected Overrides Function ConvertSaveOptions() As Object
-            Dim result As Object = Me.SaveOptions.ConvertSaveOptions()
-            Return result
+            Return Me.SaveOptions.ConvertSaveOptions()
         End Function
 
     End Class

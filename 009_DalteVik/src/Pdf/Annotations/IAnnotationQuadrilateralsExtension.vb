@@ -15,13 +15,13 @@ Namespace Pdf.Annotations
 			Dim result As New List(Of IQuadrilateral)(quadCount)
 			Dim lst As New List(Of Aspose.Pdf.Point)(quadPoints)
 			For i = 0 To quadCount - 1
-				Dim lst2 = lst.GetRange(i * pointsPerQuad, pointsPerQuad)
+				Dim corners = lst.GetRange(i * pointsPerQuad, pointsPerQuad)
 				' Each corner keeps the page index, which the toolkit point lacks.
 				result.Add(QuadrilateralFactory.CreateDefaultQuadrial(
-							   New Core.Point(pageIndex, lst2(0)),
-							   New Core.Point(pageIndex, lst2(1)),
-							   New Core.Point(pageIndex, lst2(2)),
-							   New Core.Point(pageIndex, lst2(3))))
+							   New Core.Point(pageIndex, corners(0)),
+							   New Core.Point(pageIndex, corners(1)),
+							   New Core.Point(pageIndex, corners(2)),
+							   New Core.Point(pageIndex, corners(3))))
 			Next
 			Return result
 		End Function

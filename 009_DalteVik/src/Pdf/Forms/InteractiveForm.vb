@@ -252,8 +252,8 @@ Namespace Pdf.Forms
                         ' CreateSumbitButtonFromShape, and replaces their scripts. Finalize
                         ' buttons do not match.
                         If pdfField.FullName.StartsWith("TALDENOSubmit", StringComparison.OrdinalIgnoreCase) Then
-                            Dim arg2 As New StringBuilder
-                            With arg2
+                            Dim submitScript As New StringBuilder
+                            With submitScript
                                 .Append("var cToAddr = """ & EncodeJavaScriptString(fieldSubmitTo) & """;")
                                 .Append("var cCCAddr = """ & EncodeJavaScriptString(fieldSubmitCC) & """;")
                                 .Append("var cSubLine = """ & EncodeJavaScriptString(fieldSubmitSubject) & """;")
@@ -267,7 +267,7 @@ Namespace Pdf.Forms
                                 .Append("cMsg:       cBody")
                                 .Append("});")
                             End With
-                            formEditor.SetFieldScript(pdfField.FullName, arg2.ToString())
+                            formEditor.SetFieldScript(pdfField.FullName, submitScript.ToString())
                         End If
                     End If
                 Next

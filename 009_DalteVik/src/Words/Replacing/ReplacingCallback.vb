@@ -56,20 +56,20 @@ Namespace Words.Replacing
 
 			' Names are the prefix plus a running index, e.g. prefix & "0", then prefix & "1"; the
 			' index never resets, so names stay unique.
-			Dim bookmarkName = AsposeWorkaroundTicket10633Prefix & _bookmarkIndex
+			Dim bookmarkName = PageBreakBookmarkPrefix & _bookmarkIndex
 			_documentBuilder.MoveTo(row.FirstCell.FirstParagraph)
 			_documentBuilder.StartBookmark(bookmarkName)
 			_documentBuilder.EndBookmark(bookmarkName)
 			_bookmarkIndex += 1
 		End Sub
 
-		Private Const AsposeWorkaroundTicket10633Prefix As String = "AsposeWorkaroundTicket10647Entry"
+		Private Const PageBreakBookmarkPrefix As String = "AsposeWorkaroundTicket10647Entry"
 
 		Friend Sub ReplaceBookmarkWithPageBreak(document As Aspose.Words.Document)
 			Invoker.Invoke(New Action(Sub()
 										  Dim processedBookmarks As New Queue(Of String)
 										  ' ToArray takes a snapshot before tables are changed.
-										  Dim bookmarks As IEnumerable(Of Aspose.Words.Bookmark) = document.Range.Bookmarks.Where(Function(x) x.Name.StartsWith(AsposeWorkaroundTicket10633Prefix, StringComparison.Ordinal)).ToArray()
+										  Dim bookmarks As IEnumerable(Of Aspose.Words.Bookmark) = document.Range.Bookmarks.Where(Function(x) x.Name.StartsWith(PageBreakBookmarkPrefix, StringComparison.Ordinal)).ToArray()
 										  ' Last bookmark first: splitting keeps earlier rows in
 										  ' the original table, so earlier bookmarks still find
 										  ' their table.

@@ -122,9 +122,9 @@ Namespace Utils.FileType
                 ' This keeps each file's directory part without the trailing slash, so "a/b/c.txt"
                 ' gives "a/b". ZIP names use '/', which is AltDirectorySeparatorChar on Windows.
                 Dim lst = From itm In zipFiles Where itm.Name.Contains("/"c) Select itm.Name.Substring(0, itm.Name.LastIndexOf("/"c))
-                Dim lst2 = lst.Distinct().ToList()
+                Dim folderPaths = lst.Distinct().ToList()
 
-                For Each itm In lst2
+                For Each itm In folderPaths
                     Dim parts = itm.Split({"/"c}).ToList()
                     Dim name As New System.Text.StringBuilder()
 
