@@ -857,9 +857,9 @@ Public Class ApplicationSettings
                 If _config.FilePath.Contains("vshost.") Then
                     ' For "App.vshost.exe.config" this also writes "App.exe.config", but only when
                     ' that file is missing.
-                    Dim st1 As String = _config.FilePath.Replace("vshost.", "")
-                    If Not IO.File.Exists(st1) Then
-                        _config.SaveAs(st1, ConfigurationSaveMode.Minimal)
+                    Dim exeConfigPath As String = _config.FilePath.Replace("vshost.", "")
+                    If Not IO.File.Exists(exeConfigPath) Then
+                        _config.SaveAs(exeConfigPath, ConfigurationSaveMode.Minimal)
                     End If
                 End If
             Catch ex As Exception

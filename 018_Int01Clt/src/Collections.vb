@@ -463,7 +463,7 @@ Public Class DocumentList
 
 End Class
 
-#Region "Liste zu Stricheln ab Ticket #4700: Kommandos in die Methodenliste des Element aufnahmen"
+#Region "Liste zu Stricheln: Kommandos in die Methodenliste des Element aufnahmen"
 Public Class MethodList
     Implements IMethodList
 

@@ -26,7 +26,7 @@ Public MustInherit Class _ViewGroup
     Public MustOverride Function MaxClientSize() As System.Drawing.Size Implements IViewGroup.MaxClientSize
     Public MustOverride Function ActiveViewPanel() As IViewPanel Implements IViewGroup.ActiveViewPanel
     ''' <summary>
-    ''' Not bound to IViewGroup.Contains here. Interface calls go through Contains_1 and then
+    ''' Not bound to IViewGroup.Contains here. Interface calls go through IViewGroup_Contains and then
     ''' ContainsImpl, and both end in this override.
     ''' </summary>
     Public MustOverride Function Contains(ByVal twp As IViewPanel) As Boolean
@@ -48,7 +48,7 @@ Public MustInherit Class _ViewGroup
     ''' </summary>
     Public Shadows Property ImageIndex() As Integer Implements IViewGroup.ImageIndex
         Get
-            Return CType(MyBase.ImageIndex, Integer)
+            Return MyBase.ImageIndex
         End Get
         Set(ByVal Value As Integer)
             MyBase.ImageIndex = Value
@@ -56,7 +56,7 @@ Public MustInherit Class _ViewGroup
     End Property
     Public Shadows Property Selected() As Boolean Implements IViewGroup.Selected
         Get
-            Return CType(MyBase.Selected, Boolean)
+            Return MyBase.Selected
         End Get
         Set(ByVal Value As Boolean)
             MyBase.Selected = Value
@@ -64,7 +64,7 @@ Public MustInherit Class _ViewGroup
     End Property
     Public Shadows Property Visible() As Boolean Implements IViewGroup.Visible
         Get
-            Return CType(MyBase.Visible, Boolean)
+            Return MyBase.Visible
         End Get
         Set(ByVal Value As Boolean)
             MyBase.Visible = Value
@@ -127,7 +127,7 @@ Public MustInherit Class _ViewGroup
     ''' Private, so it can only be reached through the IViewGroup interface. It routes to
     ''' ContainsImpl and from there to the MustOverride Contains.
     ''' </summary>
-    Private Function Contains_1(ByVal twp As IViewPanel) As Boolean Implements IViewGroup.Contains
+    Private Function IViewGroup_Contains(ByVal twp As IViewPanel) As Boolean Implements IViewGroup.Contains
         Return Me.ContainsImpl(twp)
     End Function
 #End Region

@@ -473,13 +473,11 @@ namespace SelriRa
 
 			if (type == typeof(DateTime))
 			{
-				var date = JsonConvert.DeserializeObject<DateTime>((string)item);
-				return date;
+				return JsonConvert.DeserializeObject<DateTime>((string)item);
 			}
 			else if (type == typeof(DataSet))
 			{
-				var ds = ToDataSet(JsonConvert.DeserializeObject<PDocument>((string)item));
-				return ds;
+				return ToDataSet(JsonConvert.DeserializeObject<PDocument>((string)item));
 			}
 			else if (type == typeof(byte[]))
 			{
@@ -513,8 +511,7 @@ namespace SelriRa
 			switch (type?.Name)
 			{
 				case "DataSet":
-					var ds = ToDataSet(JsonConvert.DeserializeObject<PDocument>(item));
-					return ds;
+					return ToDataSet(JsonConvert.DeserializeObject<PDocument>(item));
 				default:
 					return JsonConvert.DeserializeObject(item, type);
 			}

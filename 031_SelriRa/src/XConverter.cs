@@ -118,8 +118,7 @@ namespace SelriRa
                     docs.Add(xdoc);
                 }
 
-            var result = docs.Count == 0 ? null : docs.ToArray();
-            return result;
+            return docs.Count == 0 ? null : docs.ToArray();
         }
 
         /// <summary>

@@ -417,8 +417,7 @@ Public MessagesResourceManager As Resources.ResourceManager
       Dim zValue As enumTableKind
       If [Enum].TryParse(Of enumTableKind)(CStr(table.ExtendedProperties(zName)), True, zValue) = True Then Return zValue
     End If
-    Dim zKind As enumTableKind = enumTableKind.View
-    Return zKind
+    Return enumTableKind.View
   End Function
 
   Public Function TableKind(view As DataView) As enumTableKind

@@ -45,8 +45,7 @@ namespace MELVANIA.Connect.Settings
 
         public static IIdentity ToIdentity(this IConnectionSettings connectionSettings)
         {
-            var result = connectionSettings.CredentialSettings.ToIdentity();
-            return result;
+            return connectionSettings.CredentialSettings.ToIdentity();
         }
 
         /// <summary>

@@ -38,8 +38,7 @@ namespace MELVANIA.Connect.Settings
             if (credentialSettings == null)
                 return null;
 
-            var result = new Identity(credentialSettings.Name, credentialSettings.Password, credentialSettings.Source, credentialSettings.CultureName);
-            return result;
+            return new Identity(credentialSettings.Name, credentialSettings.Password, credentialSettings.Source, credentialSettings.CultureName);
         }
 
         public static bool IsValid(this ICredentialSettings credentialSettings)

@@ -24,8 +24,7 @@ Public Class CommentRequirementInfo
         Try
             Dim ser As New JavaScriptSerializer
             ' Any serialization failure is swallowed, and the caller gets Nothing.
-            Dim result As String = ser.Serialize(Me)
-            Return result
+            Return ser.Serialize(Me)
         Catch ex As Exception
             Return Nothing
         End Try
@@ -43,8 +42,7 @@ Public Class CommentRequirementInfo
             For Each crl As KeyValuePair(Of String, List(Of CommentRequirementInfo)) In commentRequirements
                 list.AddRange(crl.Value)
             Next
-            Dim result As String = ser.Serialize(list.ToArray)
-            Return result
+            Return ser.Serialize(list.ToArray)
         Catch ex As Exception
             Return Nothing
         End Try
@@ -60,8 +58,7 @@ Public Class CommentRequirementInfo
 
         Try
             Dim ser As New JavaScriptSerializer
-            Dim result As CommentRequirementInfo = ser.Deserialize(Of CommentRequirementInfo)(value)
-            Return result
+            Return ser.Deserialize(Of CommentRequirementInfo)(value)
         Catch ex As Exception
             Return Nothing
         End Try

@@ -155,8 +155,7 @@ Namespace Common
           ElseIf arg2 Is Nothing OrElse arg2 Is DBNull.Value Then
             Return _comparer(CType(arg1, T), _emptyValue)
           Else
-            Dim Result As Boolean = _comparer(CType(arg1, T), CType(arg2, T))
-            Return Result
+            Return _comparer(CType(arg1, T), CType(arg2, T))
           End If
         Catch ex As Exception
           Return False
@@ -188,8 +187,7 @@ Namespace Common
           ElseIf arg2 Is Nothing OrElse arg2 Is DBNull.Value Then
             Return Double.IsNaN(CDbl(arg1))
           Else
-            Dim Result As Boolean = _comparer(CDbl(arg1), CDbl(arg2))
-            Return Result
+            Return _comparer(CDbl(arg1), CDbl(arg2))
           End If
         Catch ex As Exception
           Return False
@@ -220,8 +218,7 @@ Namespace Common
           ElseIf arg2 Is Nothing OrElse arg2 Is DBNull.Value Then
             Return Single.IsNaN(CSng(arg1))
           Else
-            Dim Result As Boolean = _comparer(CSng(arg1), CSng(arg2))
-            Return Result
+            Return _comparer(CSng(arg1), CSng(arg2))
           End If
         Catch ex As Exception
           Return False

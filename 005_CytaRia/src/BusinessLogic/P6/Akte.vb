@@ -492,10 +492,10 @@ Namespace BusinessLogic.P6
           benLandEl = akte(New KeyValuePair(Of String, Integer)("AKTE_BV_BENLNDBER", i), New KeyValuePair(Of String, Integer)("BV_BENLNDBER_BENLNDBER", 0))
           If akte.AllowEditColumn("VALUEDB", benLandEl) Then
             Dim abkommen As K070Entity = K070Entity.GetInstance(_gdp, akte.BenAbkommBer(i))
-            Dim c4 As New BenLndGroup(akte.BenLndBer(i), akte.BenStatBer(i), abkommen, i, akte)
+            Dim benLandGroup As New BenLndGroup(akte.BenLndBer(i), akte.BenStatBer(i), abkommen, i, akte)
             'Länge prüfen
-            If c4.ErrLndLength.Count > 0 Then
-              For Each item As String In c4.ErrLndLength
+            If benLandGroup.ErrLndLength.Count > 0 Then
+              For Each item As String In benLandGroup.ErrLndLength
                 message = _gdp.GetTransMessage("~~~~~~~~MFNAKTE_013", item)
                 _blP6Akte.AddFeedback(feedBack, akte.MainRow.PKEY(), benLandEl, "VALUEDB", message, enumMessageType.Fehler)
                 returnValue = enumReturnCode.DatenFehler
@@ -504,8 +504,8 @@ Namespace BusinessLogic.P6
               ' The entry is written back normalised: parsed codes joined by single spaces, with
               ' duplicates dropped by the HashSet. Only rows that parsed without error enter the
               ' duplicate and agreement checks below.
-              akte.BenLndBer(i) = c4.toString
-              benLndGroupList.Add(c4)
+              akte.BenLndBer(i) = benLandGroup.toString
+              benLndGroupList.Add(benLandGroup)
             End If
           End If
         Next

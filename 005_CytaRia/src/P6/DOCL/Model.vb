@@ -101,8 +101,7 @@ Public Class Model
     ''' A type not found in the table yields Nothing, which CInt turns into 0.
     ''' </summary>
     Private Function GetClassIndexByType(type As String, hashTable As Hashtable) As Integer
-        Dim iClass As Integer = CInt(hashTable(type))
-        Return iClass
+        Return CInt(hashTable(type))
 
     End Function
     ''' <summary>

@@ -30,7 +30,7 @@ Namespace BusinessLogic.P6.Entities
     Public Const csAPHauptsatz As String = "00A"
     Public Const csAPManuell As String = "000" ' Applikationsnummer, wenn Akte manuell angelegt wurde
 
-    ' 25.02.2021 #899 - AKTE_BV_ADRSBER.ADRSANG
+    ' 25.02.2021 - AKTE_BV_ADRSBER.ADRSANG
     Public Const csAkteAdrsAng_A As String = "A"            ' Anmelder
     Public Const csAkteAdrsAng_V As String = "V"            ' Vertreter
 
@@ -1979,9 +1979,9 @@ Namespace BusinessLogic.P6.Entities
             retRow = rc(subIdx)
           End If
           If (retRow IsNot Nothing) Then
-            Dim x2 As Integer = idx Mod 5
+            Dim valueColumnIdx As Integer = idx Mod 5
             ' A remainder of 0 maps to the plain VALUE column, not VALUE0.
-            Dim fieldName As String = "VALUE" & If(x2 = 0, "", CStr(x2))
+            Dim fieldName As String = "VALUE" & If(valueColumnIdx = 0, "", CStr(valueColumnIdx))
             Return retRow(fieldName)
           End If
         End If
@@ -2012,8 +2012,8 @@ Namespace BusinessLogic.P6.Entities
           End If
 
           If (retRow IsNot Nothing) Then
-            Dim x2 As Integer = idx Mod 5
-            Dim fieldName As String = "VALUE" & If(x2 = 0, "", CStr(x2))
+            Dim valueColumnIdx As Integer = idx Mod 5
+            Dim fieldName As String = "VALUE" & If(valueColumnIdx = 0, "", CStr(valueColumnIdx))
             retRow(fieldName) = Value
           End If
 
