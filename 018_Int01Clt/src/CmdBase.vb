@@ -1,5 +1,5 @@
-' CmdBase: the client's command base and document marker, declared nowhere in the first commit
-' (own code; only the members the contracts of this part use).
+' CmdBase: the client's command base and document marker (only the members the contracts of this
+' part use).
 Namespace Global.CmdBase
 
     ''' <summary>

@@ -1,5 +1,5 @@
-' EventArgsInterfaces: the event argument contracts of the command events, declared nowhere in the
-' first commit (own code; only what IDataDocument names).
+' EventArgsInterfaces: the event argument contracts of the command events (only what IDataDocument
+' names).
 Namespace Global.EventArgsInterfaces
 
     ''' <summary>Arguments of IDataDocument.CommandExecuting and CommandExecuted.</summary>

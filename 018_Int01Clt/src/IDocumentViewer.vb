@@ -1,5 +1,5 @@
 ' MELVANIA.Controls.IDocumentViewer: the document viewer contract that IFileViewerPnl.FileViewer
-' returns, declared nowhere in the first commit (own code; no member of it is called here).
+' returns (no member of it is called here).
 Namespace Global.MELVANIA.Controls
 
     ''' <summary>A control that shows a document file (successor of Int01Clt.IFileViewer).</summary>

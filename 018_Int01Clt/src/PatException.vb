@@ -1,6 +1,5 @@
 ''' <summary>
 ''' An error of the client's own making, with an optional detail text (kept in Data("Detail")).
-''' (Declared nowhere in the first commit.)
 ''' </summary>
 Public Class PatException
     Inherits Exception

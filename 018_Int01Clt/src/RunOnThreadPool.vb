@@ -1,7 +1,7 @@
 Imports System.Threading
 
-' ObroFen.PO7Utility.RunOnThreadPool, which AdminCollection.GetOrCreateAdmin calls, is declared
-' nowhere in the first commit (own code; only the member called here).
+' ObroFen.PO7Utility.RunOnThreadPool, which AdminCollection.GetOrCreateAdmin calls (only the member
+' called here).
 Namespace Global.ObroFen.PO7Utility
 
     Friend Module PO7Utility

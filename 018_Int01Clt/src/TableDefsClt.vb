@@ -1,8 +1,7 @@
 Option Strict On
 Option Explicit On
 
-' PatConstants.TableDefsClt: the client's typed tables, declared nowhere in the first commit
-' (own code; only the table IAdrsContainer returns).
+' PatConstants.TableDefsClt: the client's typed tables (only the table IAdrsContainer returns).
 Namespace Global.PatConstants
 
     Partial Public Class TableDefsClt : Inherits DataSet

@@ -1,7 +1,6 @@
 Namespace PatWebService
 
-    ' The delegates of the PatWebService proxy's ...Completed events (the generated file that held
-    ' them is not in the first commit).
+    ' The delegates of the PatWebService proxy's ...Completed events.
     Public Delegate Sub InitServiceCompletedEventHandler(ByVal sender As Object, ByVal e As InitServiceCompletedEventArgs)
     Public Delegate Sub ExitServiceCompletedEventHandler(ByVal sender As Object, ByVal e As ExitServiceCompletedEventArgs)
     Public Delegate Sub GenContentStreamRequestCompletedEventHandler(ByVal sender As Object, ByVal e As GenContentStreamRequestCompletedEventArgs)
