@@ -68,9 +68,7 @@ Partial Public Class Connector
         ' missing document.
         If Me.DocumentPreValidation(context, id) = False Then Return False
 
-        Dim response = Await Me.ExistsDocumentCoreAsync(context, id, ct)
-
-        Return response
+        Return Await Me.ExistsDocumentCoreAsync(context, id, ct)
 
     End Function
 

@@ -136,9 +136,7 @@ Partial Public Class Connector
 
    Public Async Function GetAllKabsItemsAsync() As Task(Of DataSet)
 
-      Dim result = Await GetAllItemsAsync("P6.KABS")
-
-      Return result
+      Return Await GetAllItemsAsync("P6.KABS")
    End Function
 
    Public Delegate Function SearchResultFactory(Of T As ISearchResult)(context As String, key As String, value As String) As T
@@ -150,8 +148,7 @@ Public NotInheritable Class ConnectorFactory
 
 
    Public Function Create() As IConnector Implements IConnectorFactory.Create
-      Dim connection = New Connector
-      Return connection
+      Return New Connector
    End Function
 
    Public Shared Function CreateDefaultConnector() As Connector

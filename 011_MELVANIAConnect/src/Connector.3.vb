@@ -603,7 +603,7 @@ Partial Public Class Connector
             Throw New ResponseException(response)
         End If
 
-        If response.ServerErrorCode <> 0 Then Return
+        If response.ServerErrorCode <> PatConstants.enumReturnCode.Normal Then Return
         Dim serverErrorMessage = response.GetErrorMessage
         If Not String.IsNullOrWhiteSpace(serverErrorMessage) Then
             ' Error text on a response with code 0 is logged as a warning, not thrown.

@@ -85,11 +85,11 @@ Partial Public Class Connector
 
     Protected Async Function GetDocumentCoreAsync(context As String, pkey As String, transactionId As String, cancellationToken As CancellationToken) As Task(Of ServerResponse)
 
-        Using rr As New RequestCancellationToken(Connection, cancellationToken)
+        Using requestToken As New RequestCancellationToken(Connection, cancellationToken)
 
-            ' The Await stays inside the Using so rr lives until apc_Query finishes; returning
-            ' the task without awaiting would dispose rr while the query still runs.
-            Return Await Task.Factory.StartNew(Function() apc_Query(context, pkey, transactionId))
+            ' The Await stays inside the Using so requestToken lives until QueryDocumentCore finishes; returning
+            ' the task without awaiting would dispose requestToken while the query still runs.
+            Return Await Task.Factory.StartNew(Function() QueryDocumentCore(context, pkey, transactionId))
 
         End Using
 

@@ -52,8 +52,7 @@ Partial Public Class Connector
 		Dim serverResponse = Await Me.GetDocumentCoreAsync(context, pkey, transactionId, cancellationToken)
 		Connector.CheckServerResponse(serverResponse)
 
-		Dim result = Connector.TryCreateDataDocument(serverResponse, context)
-		Return result
+		Return Connector.TryCreateDataDocument(serverResponse, context)
 
 	End Function
 

@@ -6,7 +6,7 @@ Partial Public Class Connector
     ''' The document query behind <see cref="GetDocumentCoreAsync"/>: reads the record with all its
     ''' main rows from the server.
     ''' </summary>
-    Private Function apc_Query(context As String, pkey As String, transactionId As String) As ServerResponse
+    Private Function QueryDocumentCore(context As String, pkey As String, transactionId As String) As ServerResponse
         Return GetDocumentCore(context, pkey, transactionId)
     End Function
 

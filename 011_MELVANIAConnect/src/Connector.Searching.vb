@@ -107,8 +107,7 @@ Partial Public Class Connector
   ''' </summary>
   Public Async Function GetTextMiningResultsAsync(ByVal request As MiningRequest) As Task(Of MiningResultCollection)
     ' This overload cannot be cancelled.
-    Dim dc As MiningResultCollection = Await Me.GetTextMiningResultsAsync(request, CancellationToken.None)
-    Return dc
+    Return Await Me.GetTextMiningResultsAsync(request, CancellationToken.None)
   End Function
 
   ''' <summary>
@@ -117,8 +116,7 @@ Partial Public Class Connector
   ''' <param name="context">The context</param>
   ''' <returns>The new document</returns>
   Public Async Function NewDocumentAsync(ByVal context As String) As Task(Of IDataDocument)
-    Dim document As IDataDocument = Await Me.NewDocumentAsync(context, CancellationToken.None)
-    Return document
+    Return Await Me.NewDocumentAsync(context, CancellationToken.None)
   End Function
 
   ''' <summary>

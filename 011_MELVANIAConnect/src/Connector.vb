@@ -125,7 +125,7 @@ Partial Public Class Connector
         Dim startIndexColumn = extendedResult.Columns("STARTINDEX")
         Dim lengthColumn = extendedResult.Columns("LENGTH")
 
-        Return extendedResult?.AsEnumerable.Where(Function(row) CBool(id = row.Field(Of String)(keyColumn))).Select(Function(row) MELVANIA.Range.CreateByLength(Convert.ToInt32(row(startIndexColumn)), Convert.ToInt32(row(lengthColumn)))).ToList.AsReadOnly
+        Return extendedResult?.AsEnumerable.Where(Function(row) id = row.Field(Of String)(keyColumn)).Select(Function(row) MELVANIA.Range.CreateByLength(Convert.ToInt32(row(startIndexColumn)), Convert.ToInt32(row(lengthColumn)))).ToList.AsReadOnly
     End Function
 
     ''' <summary>

@@ -236,7 +236,7 @@ Partial Public Class Connector
         Dim newDataDocument As Data.IDataDocument = CreateDataDocument(serverResponse)
 
         If Not String.IsNullOrEmpty(path) Then
-            NewDocumentWorkaround6195(newDataDocument, System.IO.Path.GetFileName(path))
+            SetCmisVerbDateiFromFileName(newDataDocument, System.IO.Path.GetFileName(path))
         End If
 
         MergeDataSet(inputData, newDataDocument.Data)
@@ -250,7 +250,7 @@ Partial Public Class Connector
     ''' Applies only to CMIS documents: VERBDATEI of row 0 is overwritten with the file name. A CMIS
     ''' document without a main row throws ImportException listing which parts were present.
     ''' </summary>
-    Private Sub NewDocumentWorkaround6195(dataDocument As Data.IDataDocument, fileName As String)
+    Private Sub SetCmisVerbDateiFromFileName(dataDocument As Data.IDataDocument, fileName As String)
         If MELVANIA.Connect.File.FileHandler.IsCmisDocument(dataDocument.Data) Then
             Dim cmisData = dataDocument.Data.MainTable
 
@@ -260,8 +260,8 @@ Partial Public Class Connector
             Else
                 Dim innerException As New System.Text.StringBuilder
 
-                innerException.AppendLine($"DataSet valid: {CBool(dataDocument IsNot Nothing).ToString}")
-                innerException.AppendLine($"DataTable valid: {CBool(cmisData IsNot Nothing).ToString}")
+                innerException.AppendLine($"DataSet valid: {(dataDocument IsNot Nothing).ToString}")
+                innerException.AppendLine($"DataTable valid: {(cmisData IsNot Nothing).ToString}")
                 innerException.AppendLine($"DataRow valid: {(cmisData?.Rows?.Count > 0).ToString}")
                 innerException.AppendLine($"Contains {NameOf(Data.DocumentViewTable.VERBDATEI)}: {(cmisData?.Columns?.Contains(NameOf(Data.DocumentViewTable.VERBDATEI))).ToString}")
                 Throw New ImportException(innerException.ToString)
@@ -270,8 +270,8 @@ Partial Public Class Connector
         End If
     End Sub
 
-    Private Sub NewDocumentWorkaround6195(response As Lib02.Communication.ServerResponse, fileName As String)
-        NewDocumentWorkaround6195(CreateDataDocument(response), fileName)
+    Private Sub SetCmisVerbDateiFromFileName(response As Lib02.Communication.ServerResponse, fileName As String)
+        SetCmisVerbDateiFromFileName(CreateDataDocument(response), fileName)
     End Sub
 
     Public Function NewDocument(context As String) As Data.IDataDocument Implements IExportConnector.NewDocument

@@ -5,7 +5,7 @@ Public Class Util
             Return Nothing
         End If
 
-        Dim d(inp.Count - 1) As SByte
+        Dim result(inp.Count - 1) As SByte
 
         For i As Integer = 0 To inp.Count - 1
             Dim k As Integer = inp(i)
@@ -13,10 +13,10 @@ Public Class Util
             If k > 127 Then
                 k = k - 256
             End If
-            d(i) = Convert.ToSByte(k)
+            result(i) = Convert.ToSByte(k)
         Next
 
-        Return d
+        Return result
 
     End Function
 

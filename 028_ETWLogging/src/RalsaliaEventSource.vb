@@ -922,38 +922,38 @@ Public NotInheritable Class RalsaliaEventSource
     Public Const csVerbose As Integer = 4
     Public Const csTestList As Integer = 5
 
-    <[Event](1, Level:=EventLevel.Error, Keywords:=Keywords.Allg, Version:=2)>
+    <[Event](RalsaliaEventSource.csError, Level:=EventLevel.Error, Keywords:=Keywords.Allg, Version:=2)>
     Public Sub [Error](ByVal errmsg As String)
         If (Me.IsEnabled) Then
-            Me.WriteEvent(1, errmsg)
+            Me.WriteEvent(csError, errmsg)
         End If
     End Sub
 
-    <[Event](2, Level:=EventLevel.Warning, Keywords:=Keywords.Allg, Version:=2)>
+    <[Event](RalsaliaEventSource.csWarning, Level:=EventLevel.Warning, Keywords:=Keywords.Allg, Version:=2)>
     Public Sub Warning(ByVal msg As String)
         If (Me.IsEnabled) Then
-            Me.WriteEvent(2, msg)
+            Me.WriteEvent(csWarning, msg)
         End If
     End Sub
 
-    <[Event](3, Level:=EventLevel.Informational, Keywords:=Keywords.Allg, Version:=2)>
+    <[Event](RalsaliaEventSource.csInfo, Level:=EventLevel.Informational, Keywords:=Keywords.Allg, Version:=2)>
     Public Sub Info(ByVal msg As String)
         If (Me.IsEnabled) Then
-            Me.WriteEvent(3, msg)
+            Me.WriteEvent(csInfo, msg)
         End If
     End Sub
 
-    <[Event](4, Level:=EventLevel.Verbose, Keywords:=Keywords.Allg, Version:=2)>
+    <[Event](RalsaliaEventSource.csVerbose, Level:=EventLevel.Verbose, Keywords:=Keywords.Allg, Version:=2)>
     Public Sub Verbose(ByVal msg As String)
         If (Me.IsEnabled) Then
-            Me.WriteEvent(4, msg)
+            Me.WriteEvent(csVerbose, msg)
         End If
     End Sub
 
-    <[Event](5, Level:=EventLevel.Informational, Keywords:=Keywords.Allg, Version:=2)>
+    <[Event](RalsaliaEventSource.csTestList, Level:=EventLevel.Informational, Keywords:=Keywords.Allg, Version:=2)>
     Public Sub TesttList(ByVal msg As String)
         If (Me.IsEnabled) Then
-            Me.WriteEvent(5, msg)
+            Me.WriteEvent(csTestList, msg)
         End If
     End Sub
 #Enable Warning CA2205 ' Methoden nicht sperren.

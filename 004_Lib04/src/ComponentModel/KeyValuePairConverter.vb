@@ -9,9 +9,9 @@ Public Class KeyValuePairConverter : Inherits TypeConverterBase
     MyBase.New(GetType(Interfaces.IKeyValuePair))
   End Sub
   Public Overrides Function GetInstanceDescriptor(ByVal context As ITypeDescriptorContext, ByVal culture As CultureInfo, ByVal value As Object) As Object
-    Dim __kvp As Interfaces.IKeyValuePair = CType(value, Interfaces.IKeyValuePair)
+    Dim pair As Interfaces.IKeyValuePair = CType(value, Interfaces.IKeyValuePair)
     ' The pair supplies its own constructor description.
-    Return __kvp.GetInstanceDescriptor
+    Return pair.GetInstanceDescriptor
   End Function
   Public Overrides Function GetProperties(ByVal context As ITypeDescriptorContext, ByVal value As Object, ByVal attributes() As Attribute) As PropertyDescriptorCollection
     Dim list As New List(Of PropertyDescriptor)

@@ -51,7 +51,7 @@ Namespace Convert
 
     Public Overrides Function ConvertFrom(value As String) As DateTime
       ' -------------------------------------------------------------------------
-      Dim dafo As DateTime = DateTime.MinValue
+      Dim result As DateTime = DateTime.MinValue
       Dim nodeName As String = _dynamicProperties(csNodeName).PropertyValue
       ' A missing value or an empty node name gives MinValue.
       If value IsNot Nothing AndAlso nodeName <> "" Then
@@ -72,10 +72,10 @@ Namespace Convert
         If xmlNode IsNot Nothing AndAlso String.IsNullOrEmpty(xmlNode.InnerText) = False Then
           ' Parse uses the current culture, matching ToShortDateString in ConvertTo. Text written
           ' under another culture can fail to parse or be read differently.
-          dafo = DateTime.Parse(xmlNode.InnerText)
+          result = DateTime.Parse(xmlNode.InnerText)
         End If
       End If
-      Return dafo
+      Return result
     End Function
 
     Public Overrides Function ConvertTo(value As DateTime,

@@ -71,8 +71,7 @@ Namespace Serialization
     End Function
 
     Public Function GetDecimal(ByVal name As String) As Decimal
-      Dim value As Decimal = CDec(If(_entries.ContainsKey(name), _info.GetDecimal(name), 0.0))
-      Return value
+      Return CDec(If(_entries.ContainsKey(name), _info.GetDecimal(name), 0.0))
     End Function
 
     Public Function GetDateTime(ByVal name As String) As Date

@@ -171,17 +171,17 @@ Public Module Html
         End If
 
         ' Navigation
-        Dim temp1 As String = Nothing
+        Dim navigationHtml As String = Nothing
         If navigation IsNot Nothing Then
             For Each kvp As KeyValuePair(Of String, String) In navigation
                 If String.IsNullOrEmpty(kvp.Value) Then
                     ' Just add HTML
-                    temp1 &= kvp.Key
+                    navigationHtml &= kvp.Key
                 ElseIf String.IsNullOrEmpty(kvp.Key) Then
                     ' Just add HTML
-                    temp1 &= String.Format("<div><p class=""blue-app-toggle-page blue-app-sidebar-btn btn""><span class=""bi-home""></span><span class=""blue-app-sidebar-label""><b>{0}</b></span></p></div>", kvp.Value)
+                    navigationHtml &= String.Format("<div><p class=""blue-app-toggle-page blue-app-sidebar-btn btn""><span class=""bi-home""></span><span class=""blue-app-sidebar-label""><b>{0}</b></span></p></div>", kvp.Value)
                 Else
-                    temp1 &= String.Format("<div><a href=""{0}"" class=""blue-app-toggle-page blue-app-sidebar-btn btn active""><span class=""bi-home""></span><span class=""blue-app-sidebar-label"">{1}</span></a></div>", kvp.Key, kvp.Value)
+                    navigationHtml &= String.Format("<div><a href=""{0}"" class=""blue-app-toggle-page blue-app-sidebar-btn btn active""><span class=""bi-home""></span><span class=""blue-app-sidebar-label"">{1}</span></a></div>", kvp.Key, kvp.Value)
                 End If
             Next
         End If
@@ -304,9 +304,7 @@ Public Module Html
             Dim idx As Integer = title.LastIndexOf(">")
             title = title.Substring(idx + 1)
         End If
-        Dim finalResult As String = String.Format(My.Resources.template, title, titleHtml, My.Resources.blue, temp1, result, Global.System.Convert.ToBase64String(My.Resources.taldeno_jpg), HomeLink, serviceName)
-
-        Return finalResult
+        Return String.Format(My.Resources.template, title, titleHtml, My.Resources.blue, navigationHtml, result, Global.System.Convert.ToBase64String(My.Resources.taldeno_jpg), HomeLink, serviceName)
 
     End Function
 

@@ -148,7 +148,7 @@ Public Class FileHandler
         ContentStreamValidation(contentStream)
         ' Validation runs first, so a failed check-in throws before any identifier is copied into
         ' the record or anything is logged.
-        CheckInPostProcessingWorkaround6195(contentStream, data)
+        SetCmisVerbDateiAfterCheckIn(contentStream, data)
         ' Logging is skipped when Confirm yields Nothing.
         Logger.GetOrCreateLogger().Confirm()?.Log(Connector.CreateLogTitle(contentStream.ErrorCode, "CheckInPostProcessing"), CreateContentStreamLogMessage(contentStream))
         Return contentStream
@@ -174,7 +174,7 @@ Public Class FileHandler
         ' Validation runs first, so a failed create throws before any identifier is copied into
         ' the record or anything is logged.
         ContentStreamValidation(contentStream)
-        CreatePostProcessingWorkaround6195(contentStream, data)
+        SetCmisVerbDateiAfterCreate(contentStream, data)
         Logger.GetOrCreateLogger().Confirm()?.Log(Connector.CreateLogTitle(contentStream.ErrorCode, "CreatePostProcessing"), CreateContentStreamLogMessage(contentStream))
     End Sub
 
@@ -214,13 +214,13 @@ Public Class FileHandler
         Dim row As DataRow = dataSet?.Tables?.Cast(Of DataTable)()?.FirstOrDefault()?.AsEnumerable()?.FirstOrDefault()
         Return If(row?.Table?.Columns?.Contains("REINPKEY") = True, Not row.IsNull("REINPKEY") AndAlso Not String.IsNullOrWhiteSpace(CStr(row("REINPKEY"))), False)
     End Function
-#Region "Workaround for Bug-6195 - ITS-Date >= 12.02.2019"
+#Region "Workaround for CMIS documents - ITS-Date >= 12.02.2019"
     ''' <summary>
     ''' For such records, the first row's VERBDATEI receives the server's cmis:ObjectId. If that
     ''' column is absent, this throws an ImportException listing which part of the DataSet was
     ''' present. A null stream leaves the data unchanged.
     ''' </summary>
-    Private Shared Sub CreatePostProcessingWorkaround6195(cs As ContentStream, ds As DataSet)
+    Private Shared Sub SetCmisVerbDateiAfterCreate(cs As ContentStream, ds As DataSet)
         If cs Is Nothing Then Return
         If IsCmisDocument(ds) Then
             Dim row As DataRow = ds?.Tables?.Cast(Of DataTable)()?.FirstOrDefault()?.AsEnumerable()?.FirstOrDefault()
@@ -240,7 +240,7 @@ Public Class FileHandler
     ''' <summary>
     ''' After a check-in, VERBDATEI receives cmis:versionseriesid instead of the object id.
     ''' </summary>
-    Private Shared Sub CheckInPostProcessingWorkaround6195(cs As ContentStream, ds As DataSet)
+    Private Shared Sub SetCmisVerbDateiAfterCheckIn(cs As ContentStream, ds As DataSet)
         If cs Is Nothing Then Return
         If IsCmisDocument(ds) Then
             If ds?.Tables?.Cast(Of DataTable)()?.FirstOrDefault()?.Rows?.Count > 0 Then

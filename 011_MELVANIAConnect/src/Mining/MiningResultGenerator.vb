@@ -32,8 +32,7 @@ Friend Class MiningResultGenerator
       ColumnFunctions.LogColumnFunctionNotFound(row, "KEY", _connectionData)
       Return String.Empty
     End If
-    Dim id = row.TryGetStringValue(idColumn)
-    Return id
+    Return row.TryGetStringValue(idColumn)
   End Function
 
   Friend Function GetDescription(row As DataRow) As String
@@ -42,8 +41,7 @@ Friend Class MiningResultGenerator
       ColumnFunctions.LogColumnFunctionNotFound(row, "DESC", _connectionData)
       Return String.Empty
     End If
-    Dim value = row.TryGetStringValue(valueColumn)
-    Return value
+    Return row.TryGetStringValue(valueColumn)
   End Function
 
   Friend Function GetCaseDescription(row As DataRow) As String
@@ -69,8 +67,7 @@ Friend Class MiningResultGenerator
                                                 callerMemberName, callerFilePath, callerLineNumber)
       Return String.Empty
     End If
-    Dim value = row.TryGetStringValue(column)
-    Return value
+    Return row.TryGetStringValue(column)
   End Function
 
 End Class

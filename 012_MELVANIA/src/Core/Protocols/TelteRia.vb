@@ -141,8 +141,7 @@ Namespace Core.Protocols
       End Function
 
       Private Shared Function CreateCore(context As String, source As String, id As String) As String
-         Dim url As String = String.Format(ProtocolPattern, context, id.Replace("'", "''"), source)
-         Return url
+         Return String.Format(ProtocolPattern, context, id.Replace("'", "''"), source)
       End Function
    End Class
 End Namespace
