@@ -537,7 +537,7 @@ Partial Public Class Connector
         ' For a Nothing response the comparison yields Nothing, which If treats as False, so
         ' Nothing is returned without an exception. Cancellation is checked only after the error
         ' code.
-        If response?.ServerErrorCode <> 0 Then
+        If response?.ServerErrorCode <> PatConstants.enumReturnCode.Normal Then
             Throw New ResponseException(response)
         End If
         ct.ThrowIfCancellationRequested()

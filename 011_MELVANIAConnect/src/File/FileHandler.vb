@@ -118,7 +118,7 @@ Public Class FileHandler
         ' The record is read under the same transaction id that the closing update uses, so the
         ' file details can be written back into it.
         Dim response As ServerResponse = Connector.Connection.GetDocument(ObjectTypeId.P6.DOVE, id, transactionID)
-        If Not response.ServerErrorCode = 0 Then Throw New Exception("Server error " & response.ServerErrorCode.ToString & vbCrLf & response.ServerExceptionInfo)
+        If Not response.ServerErrorCode = PatConstants.enumReturnCode.OK Then Throw New Exception("Server error " & response.ServerErrorCode.ToString & vbCrLf & response.ServerExceptionInfo)
         Dim data As DataSet = response.GetFirstDataOf(ObjectTypeId.P6.DOVE)
 
         Dim file As ResourceProvider = Connector.Connection.GetResourceProvider(ObjectTypeId.P6.DOVE, id, Nothing, Nothing).Success
@@ -141,7 +141,7 @@ Public Class FileHandler
         ' Only the first row of the first table is sent back.
         response = Connector.Connection.UpdateDocument(ObjectTypeId.P6.DOVE, data.Tables(0).Rows(0), transactionID, False)
 
-        If Not response.ServerErrorCode = 0 Then Throw New Exception("Server error " & response.ServerErrorCode.ToString & vbCrLf & response.ServerExceptionInfo)
+        If Not response.ServerErrorCode = PatConstants.enumReturnCode.OK Then Throw New Exception("Server error " & response.ServerErrorCode.ToString & vbCrLf & response.ServerExceptionInfo)
     End Sub
 
     Private Function CheckInPostProcessing(contentStream As ContentStream, data As DataSet) As ContentStream

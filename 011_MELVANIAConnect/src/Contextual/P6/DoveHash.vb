@@ -48,7 +48,7 @@ Namespace Contextual.P6
             If item Is Nothing Then Throw New ArgumentNullException(NameOf(item))
             If String.IsNullOrWhiteSpace(item.DoVeId) Then Throw New InvalidOperationException("DoveId of parameter item may not be empty")
             Dim currentResponse As ServerResponse = Connection.NewDocument("P6.DOVEHASH")
-            If currentResponse.ServerErrorCode <> 0 Then
+            If currentResponse.ServerErrorCode <> PatConstants.enumReturnCode.OK Then
                 Logger.Log("AddDoveHash: NewDocument failed. " & currentResponse.GetErrorMessage())
                 Return False
             End If
@@ -63,7 +63,7 @@ Namespace Contextual.P6
             ' created in separate transactions. Documents created before a failing child are not
             ' removed by this method.
             currentResponse = Connection.CreateDocument("P6.DOVEHASH", dsDoveHash.Tables("DOVEHASH").Rows(0), Guid.NewGuid.ToString("N"), False)
-            If currentResponse.ServerErrorCode <> 0 Then
+            If currentResponse.ServerErrorCode <> PatConstants.enumReturnCode.OK Then
                 Logger.Log("AddDoveHash: CreateDocument failed " & currentResponse.GetErrorMessage())
                 Return False
             End If
@@ -84,7 +84,7 @@ Namespace Contextual.P6
             If item Is Nothing Then Throw New ArgumentNullException(NameOf(item))
             If String.IsNullOrWhiteSpace(item.DoVeId) Then Throw New InvalidOperationException("DoveId of parameter item may not be empty")
             Dim currentResponse As ServerResponse = Connection.NewDocument("P6.DOVEHASH")
-            If currentResponse.ServerErrorCode <> 0 Then
+            If currentResponse.ServerErrorCode <> PatConstants.enumReturnCode.OK Then
                 Logger.Log("AddDoveHash: NewDocument failed " & currentResponse.GetErrorMessage())
                 Return False
             End If
@@ -92,7 +92,7 @@ Namespace Contextual.P6
             AddDoveHashRow(dsDoveHash, item, parentPkey)
 
             currentResponse = Connection.CreateDocument("P6.DOVEHASH", dsDoveHash.Tables("DOVEHASH").Rows(0), transactionId, False)
-            If currentResponse.ServerErrorCode <> 0 Then
+            If currentResponse.ServerErrorCode <> PatConstants.enumReturnCode.OK Then
                 Logger.Log("AddDoveHash: CreateDocument failed " & currentResponse.GetErrorMessage())
                 Return False
             End If
@@ -240,7 +240,7 @@ Namespace Contextual.P6
             If String.IsNullOrWhiteSpace(item.DoVeId) Then Throw New InvalidOperationException("DoveId of parameter item may not be empty")
             ' Task.Run moves the blocking server call off the caller's thread.
             Dim currentResponse As ServerResponse = Await Task.Run(Function() Connection.NewDocument("P6.DOVEHASH"))
-            If currentResponse.ServerErrorCode <> 0 Then
+            If currentResponse.ServerErrorCode <> PatConstants.enumReturnCode.OK Then
                 Logger.Log("AddDoveHash: NewDocument failed " & currentResponse.GetErrorMessage())
                 Return False
             End If
@@ -248,7 +248,7 @@ Namespace Contextual.P6
             AddDoveHashRow(dsDoveHash, item, parentPkey)
 
             currentResponse = Await Task.Run(Function() Connection.CreateDocument("P6.DOVEHASH", dsDoveHash.Tables("DOVEHASH").Rows(0), transactionId, False))
-            If currentResponse.ServerErrorCode <> 0 Then
+            If currentResponse.ServerErrorCode <> PatConstants.enumReturnCode.OK Then
                 Logger.Log("AddDoveHash: CreateDocument failed " & currentResponse.GetErrorMessage())
                 Return False
             End If
