@@ -751,11 +751,11 @@ Partial Public MustInherit Class ModelRowBase
     Public Overloads ReadOnly Property ItemArray(ByVal ParamArray modelColumns() As ModelColumn) As Object()
         Get
             Dim parent = Me.BasedOn
-            Dim c1 = Me._container._columns
+            Dim ownColumns = Me._container._columns
             If modelColumns Is Nothing Then Return Me.ItemArray
             ' Columns that do not belong to this container are read from the row this one is based
             ' on.
-            Return (From column In modelColumns Select If(c1.Contains(column), Me.Item(column), parent.Item(column))).ToArray
+            Return (From column In modelColumns Select If(ownColumns.Contains(column), Me.Item(column), parent.Item(column))).ToArray
         End Get
     End Property
 
@@ -763,12 +763,12 @@ Partial Public MustInherit Class ModelRowBase
     Public Overloads Property ItemArray(ByVal ParamArray columnNames() As String) As Object()
         Get
             Dim parent = Me.BasedOn
-            Dim c1 = Me._container._columns
-            Dim c2 = parent._container._columns
+            Dim ownColumns = Me._container._columns
+            Dim parentColumns = parent._container._columns
             ' Each name is looked up first in this container, then in the based-on row's
             ' container. Unknown names are dropped, so 3 names with one unknown return 2 values.
-            Dim ca = From columnName In columnNames Select columnName, column = If(c1(columnName), c2(columnName)) Where column IsNot Nothing Select column
-            Return Me.ItemArray(ca.ToArray)
+            Dim selectedColumns = From columnName In columnNames Select columnName, column = If(ownColumns(columnName), parentColumns(columnName)) Where column IsNot Nothing Select column
+            Return Me.ItemArray(selectedColumns.ToArray)
         End Get
         Set(ByVal value() As Object)
             Dim columns = Me._container._columns
@@ -794,8 +794,8 @@ Partial Public MustInherit Class ModelRowBase
         Get
             If modelColumns Is Nothing Then Return Me.ItemArray(rowVersion)
             Dim parent = Me.BasedOn
-            Dim c1 = Me._container._columns
-            Return (From column In modelColumns Select If(c1.Contains(column), Me.Item(column, rowVersion), parent.Item(column, rowVersion))).ToArray
+            Dim ownColumns = Me._container._columns
+            Return (From column In modelColumns Select If(ownColumns.Contains(column), Me.Item(column, rowVersion), parent.Item(column, rowVersion))).ToArray
         End Get
     End Property
 
@@ -811,7 +811,7 @@ Partial Public MustInherit Class ModelRowBase
     End Sub
 
     Friend Sub StreamIn(ByVal values() As Object, ByVal ParamArray modelColumns() As ModelColumn)
-        Dim c1 = Me._container._columns
+        Dim ownColumns = Me._container._columns
 
         For i As Integer = 0 To Math.Min(If(values Is Nothing, 0, values.Length), modelColumns.Length) - 1
             Try
@@ -825,11 +825,11 @@ Partial Public MustInherit Class ModelRowBase
     End Sub
 
     Friend Sub StreamIn(ByVal values() As Object, ByVal ParamArray columnNames() As String)
-        Dim c1 = Me._container._columns
+        Dim ownColumns = Me._container._columns
 
         For i As Integer = 0 To Math.Min(If(values Is Nothing, 0, values.Length), columnNames.Length) - 1
             Try
-                Dim c = c1(columnNames(i))
+                Dim c = ownColumns(columnNames(i))
                 If c IsNot Nothing Then
                     StreamIn(c, values(i))
                 End If
@@ -847,19 +847,19 @@ Partial Public MustInherit Class ModelRowBase
 
     Friend Function StreamOut(ByVal ParamArray modelColumns() As ModelColumn) As Object()
         Dim parent = Me.BasedOn
-        Dim c1 = Me._container._columns
+        Dim ownColumns = Me._container._columns
         If modelColumns Is Nothing Then Return Me.StreamOut
         ' Columns outside this container are streamed from the based-on row, as in ItemArray.
-        Return (From column In modelColumns Select If(c1.Contains(column), Me.StreamOut(column), parent.StreamOut(column))).ToArray
+        Return (From column In modelColumns Select If(ownColumns.Contains(column), Me.StreamOut(column), parent.StreamOut(column))).ToArray
     End Function
 
 
     Friend Function StreamOut(ByVal ParamArray columnNames() As String) As Object()
         Dim parent = Me.BasedOn
-        Dim c1 = Me._container._columns
-        Dim c2 = parent._container._columns
-        Dim ca = From columnName In columnNames Select columnName, column = If(c1(columnName), c2(columnName)) Where column IsNot Nothing Select column
-        Return Me.StreamOut(ca.ToArray)
+        Dim ownColumns = Me._container._columns
+        Dim parentColumns = parent._container._columns
+        Dim selectedColumns = From columnName In columnNames Select columnName, column = If(ownColumns(columnName), parentColumns(columnName)) Where column IsNot Nothing Select column
+        Return Me.StreamOut(selectedColumns.ToArray)
     End Function
 
 
@@ -870,8 +870,8 @@ Partial Public MustInherit Class ModelRowBase
     Friend Function StreamOut(ByVal rowVersion As DataRowVersion, ByVal ParamArray modelColumns() As ModelColumn) As Object()
         If modelColumns Is Nothing Then Return Me.StreamOut(rowVersion)
         Dim parent = Me.BasedOn
-        Dim c1 = Me._container._columns
-        Return (From column In modelColumns Select If(c1.Contains(column), Me.StreamOut(column, rowVersion), parent.StreamOut(column, rowVersion))).ToArray
+        Dim ownColumns = Me._container._columns
+        Return (From column In modelColumns Select If(ownColumns.Contains(column), Me.StreamOut(column, rowVersion), parent.StreamOut(column, rowVersion))).ToArray
     End Function
 
 #End Region
@@ -1117,18 +1117,18 @@ Partial Public MustInherit Class ModelRowBase
         If row IsNot Nothing AndAlso Me._container._columns.Count = row._container._columns.Count Then
             Dim result = True
             For i = 0 To Me._container._columns.Count - 1
-                Dim c1 = Me._container._columns.ColumnBuffer(i)
-                Dim c2 = row._container._columns.ColumnBuffer(i)
-                result = c1.Name = c2.Name AndAlso c1.PropertyType.Equals(c2.PropertyType)
+                Dim ownColumn = Me._container._columns.ColumnBuffer(i)
+                Dim otherColumn = row._container._columns.ColumnBuffer(i)
+                result = ownColumn.Name = otherColumn.Name AndAlso ownColumn.PropertyType.Equals(otherColumn.PropertyType)
                 If Not result Then Return False
                 ' Primitive values are compared with the VB = operator. Other values use Equals,
                 ' and two Nothing values count as equal.
-                If c1.PropertyType.IsPrimitive Then
-                    result = Me.Item(c1) = row.Item(c2)
-                ElseIf Me.Item(c1) IsNot Nothing Then
-                    result = Me.Item(c1).Equals(row.Item(c2))
+                If ownColumn.PropertyType.IsPrimitive Then
+                    result = Me.Item(ownColumn) = row.Item(otherColumn)
+                ElseIf Me.Item(ownColumn) IsNot Nothing Then
+                    result = Me.Item(ownColumn).Equals(row.Item(otherColumn))
                 Else
-                    result = row.Item(c2) Is Nothing
+                    result = row.Item(otherColumn) Is Nothing
                 End If
                 If Not result Then Return False
             Next
