@@ -31,8 +31,7 @@ Namespace Communication
 
             Dim resInfo As New ResourceInfo(Identity.Firm, "PO.XDOC", Nothing, filename, filename, False, resource, Nothing, "SETUP", Nothing, "application/octet-stream")
             Dim fo = GetResourceProvider(resInfo, Nothing, Nothing)
-            Dim cs = fo.Success.GetContentStream
-            Return cs
+            Return fo.Success.GetContentStream
         End Function
         Private Function GetSetupFileExtension(product As enumTelteriaClientProgram) As String
             Return "msi"
@@ -553,8 +552,7 @@ Namespace Communication
         End Function
         Public Function UpdateList(queryDescriptor As Lib04.Query.QueryDescriptor, data As DataSet, transactionId As String, Optional requestToken As RequestToken = Nothing) As ServerResponse
             Dim cmd = Command.UpdateListCommand(Me, queryDescriptor, data, transactionId, requestToken)
-            Dim res = cmd.Invoke()
-            Return res
+            Return cmd.Invoke()
         End Function
         Public Function UpdateList(targetContext As String, listPKey As String, data As DataSet, transactionId As String, Optional requestToken As RequestToken = Nothing) As ServerResponse
             Return UpdateList(New Lib04.Query.QueryDescriptor(_identity.Firm, targetContext, Nothing, Nothing, True, listPKey, Nothing, Nothing, Nothing, False), data, transactionId, requestToken)

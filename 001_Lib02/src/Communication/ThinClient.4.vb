@@ -65,13 +65,13 @@ Partial Public Class ThinClient
             Dim userResponse As ServerResponse = GetDocument("PS.USERPSWD", _identity.User, Nothing, False, ServerResponse.enumCardinality.single, True, False, True, Nothing)
             ' Unlike the second read below, a failed read of the user's own record throws, with
             ' the server code and the server message in the text.
-            If userResponse.ServerErrorCode <> 0 Then Throw New Exception("error in UserPswdData: Code " & userResponse.ServerErrorCode.ToString() & vbCrLf & userResponse.GetErrorMessage())
+            If userResponse.ServerErrorCode <> PatConstants.enumReturnCode.OK Then Throw New Exception("error in UserPswdData: Code " & userResponse.ServerErrorCode.ToString() & vbCrLf & userResponse.GetErrorMessage())
             Dim userData As DataSet = userResponse.GetFirstDataOf("PS.USERPSWD")
             ' The record keyed "~~~" is read as well and merged into the user's own data. A
             ' failure or an empty result here is not an error: the user's data is then returned
             ' without the merge.
             Dim commonResponse As ServerResponse = GetDocument("PS.USERPSWD", "~~~", Nothing, False, ServerResponse.enumCardinality.single, True, False, True, Nothing)
-            If commonResponse.ServerErrorCode = 0 Then
+            If commonResponse.ServerErrorCode = PatConstants.enumReturnCode.OK Then
                 Dim commonData As DataSet = commonResponse.GetFirstDataOf("PS.USERPSWD")
                 If commonData IsNot Nothing Then userData.Merge(commonData)
             End If
@@ -102,7 +102,7 @@ Partial Public Class ThinClient
             ' A missing response or any nonzero error code gives Nothing. A successful query with
             ' no LISTING table, or with an empty one, still gives a ResourceInfo, built with a
             ' Nothing row.
-            If queryResponse IsNot Nothing AndAlso queryResponse.ServerErrorCode = 0 Then
+            If queryResponse IsNot Nothing AndAlso queryResponse.ServerErrorCode = PatConstants.enumReturnCode.OK Then
                 Dim document As ServerDocument = queryResponse.FirstDocument
                 Dim data As DataSet = document?.Data
                 Dim listing As DataTable = data?.Tables("LISTING")

@@ -337,7 +337,7 @@ Partial Public Class ThinClient
                                      Nothing,
                                      False)
         Dim sr = _owner.DoQuery(q, CType(Nothing, RequestToken))
-        If sr.ServerErrorCode = 0 Then
+        If sr.ServerErrorCode = PatConstants.enumReturnCode.OK Then
           Dim ds = sr.GetFirstDataOf("PS.LIST")
           Dim dt = If(ds Is Nothing, Nothing, ds.Tables("LISTING"))
           If dt IsNot Nothing Then
@@ -666,7 +666,7 @@ Partial Public Class ThinClient
 
           If requestToken IsNot Nothing Then
 
-            '--- #1399 - don't abort lookups and list updates
+            '--- don't abort lookups and list updates
             requestToken.SuppressAbort()
 
           End If

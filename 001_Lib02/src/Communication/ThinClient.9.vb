@@ -678,7 +678,7 @@ Partial Public Class ThinClient
                 _duration = DateTime.UtcNow.Subtract(StartTimeUtc.Value)
             End If
             RaiseEvent Requested(Me,
-            New RequestedEventArgs(response, remainingRequests <= 0 OrElse response.ServerErrorCode <> -10055, response.ServerErrorCode))
+            New RequestedEventArgs(response, remainingRequests <= 0 OrElse response.ServerErrorCode <> PatConstants.enumReturnCode.NotConnected, response.ServerErrorCode))
             _requestId = Nothing
             _requestThread = Nothing
             ' Abort support is switched back on after every request, so SuppressAbort only affects

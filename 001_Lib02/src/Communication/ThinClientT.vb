@@ -711,7 +711,7 @@ Namespace Communication
                 ' Each call runs in a fresh transaction id, a GUID in "N" format (32 hex digits,
                 ' no hyphens).
                 Dim result = CreateDocument(newDocument.Context, docDefaultRow, Guid.NewGuid.ToString("N"), False, ServerResponse.enumCardinality.single, Nothing)
-                If result.ServerErrorCode = 0 Then
+                If result.ServerErrorCode = enumReturnCode.OK Then
                     newDocument = result.FirstDocument
                     ' The response may hold a chain of documents. The first one whose context
                     ' equals the requested context is returned, or Nothing when none matches or an
@@ -783,7 +783,7 @@ Namespace Communication
 
             Dim _newDocumentResponse As ServerResponse = NewDocument(context, parameter, Nothing)
 
-            If (_newDocumentResponse.ServerErrorCode = 0) Then
+            If (_newDocumentResponse.ServerErrorCode = enumReturnCode.OK) Then
 
                 Try
                     Dim _newDocument = _newDocumentResponse.GetFirstDocumentOf(context, False)
@@ -864,10 +864,10 @@ Namespace Communication
             If provider IsNot Nothing Then
                 Dim result = provider.CreateDocument(fileStream)
                 If result.Failure Is Nothing Then
-                    Dim result2 = provider.CheckIn(CType(Nothing, String))
+                    Dim checkInResult = provider.CheckIn(CType(Nothing, String))
                     ' When CheckIn succeeds its result replaces the create result, so the
                     ' checked-in file information is what gets written into ds.
-                    If result2.Failure Is Nothing Then result = result2
+                    If checkInResult.Failure Is Nothing Then result = checkInResult
                     ' File information is written into the data only after a successful create.
                     result.SetFileInfosInData(ds, Identity.User, True)
                 End If

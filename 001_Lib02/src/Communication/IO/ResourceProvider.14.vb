@@ -285,8 +285,7 @@ Partial Public Class ResourceProvider
       ' when the protocol is excluded.
       Dim segments = {If(includeProtocol, UrlPrefix, Nothing), _storageItem.ServerName, _storageItem.Path, _detail.Container, _detail.ObjectId}
       Dim parts = segments.Where(Function(ByVal segment As String) Not String.IsNullOrEmpty(segment)).Select(Function(ByVal segment As String) If(segment.EndsWith("/"), segment.Substring(0, segment.Length - 1), segment))
-      Dim result = String.Join("/", parts)
-      Return result
+      Return String.Join("/", parts)
     End Function
 
   End Class

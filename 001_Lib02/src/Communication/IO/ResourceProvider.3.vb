@@ -324,8 +324,8 @@ Namespace Communication.IO
             Return synchronization
           End If
           Dim document = Me.GetDocument(detail)
-          Dim flag As Boolean = document IsNot Nothing AndAlso document.IsPrivateWorkingCopy.HasValue AndAlso document.IsPrivateWorkingCopy.Value
-          If Not flag Then
+          Dim documentIsPwc As Boolean = document IsNot Nothing AndAlso document.IsPrivateWorkingCopy.HasValue AndAlso document.IsPrivateWorkingCopy.Value
+          If Not documentIsPwc Then
             Return synchronization
           End If
           MyBase.IsPrivateWorkingCopy(detail) = ResourceProvider._applicationType
@@ -413,28 +413,28 @@ Namespace Communication.IO
       ''' field passed by the overload above.
       ''' </summary>
       Private Sub RefreshResourceInfo(ByRef detail As ResourceInfo, ByVal document As CmisObjectModel.Client.CmisDocument, ByVal includeVersionSeriesIdComparison As Boolean)
-        Dim flag As Boolean = ResourceInfo.ResourceInfoCollectionImpl.Contains(detail)
+        Dim wasTracked As Boolean = ResourceInfo.ResourceInfoCollectionImpl.Contains(detail)
         ' The id kept matches how the detail addresses the document: the object id normally, the
         ' version series id when IsVersionSeriesId is set.
-        Dim value = If(document Is Nothing, Nothing, If(Not detail.IsVersionSeriesId, document.ObjectId.Value, document.VersionSeriesId.Value))
+        Dim newObjectId = If(document Is Nothing, Nothing, If(Not detail.IsVersionSeriesId, document.ObjectId.Value, document.VersionSeriesId.Value))
         Dim contentStreamFileName = If(document Is Nothing, New CmisObjectModel.Common.Generic.Nullable(Of String)(), document.ContentStreamFileName)
-        Dim value1 = CStr(contentStreamFileName)
+        Dim newName = CStr(contentStreamFileName)
         ' The content stream file name wins; the document name is used when it is empty.
-        If String.IsNullOrEmpty(value1) AndAlso document IsNot Nothing Then
-          value1 = CStr(document.Name)
+        If String.IsNullOrEmpty(newName) AndAlso document IsNot Nothing Then
+          newName = CStr(document.Name)
         End If
         ' With includeVersionSeriesIdComparison False, a detail addressed by version series id is
         ' never rewritten. Otherwise it is replaced only when the object id or the name changed. A
         ' Nothing document yields Nothing for both, so an existing id and name are cleared.
-        If (includeVersionSeriesIdComparison OrElse Not detail.IsVersionSeriesId) AndAlso (String.Compare(value, detail.ObjectId) <> 0 OrElse String.Compare(value1, detail.Name) <> 0) Then
+        If (includeVersionSeriesIdComparison OrElse Not detail.IsVersionSeriesId) AndAlso (String.Compare(newObjectId, detail.ObjectId) <> 0 OrElse String.Compare(newName, detail.Name) <> 0) Then
           detail = detail.Copy(New Dictionary(Of String, Object) From
           {
-            {"ObjectId", value},
-            {"Name", value1}
+            {"ObjectId", newObjectId},
+            {"Name", newName}
           })
           ' The copy is registered only if the original detail was in the collection; an untracked
           ' detail stays untracked.
-          If flag Then
+          If wasTracked Then
             ResourceInfo.ResourceInfoCollectionImpl.Add(detail)
           End If
         End If
@@ -445,7 +445,7 @@ Namespace Communication.IO
       ''' An unchanged name succeeds without contacting the repository.
       ''' </summary>
       Public Overrides Function RenameResource(ByVal name As String) As Boolean
-        Dim flag As Boolean
+        Dim updated As Boolean
         If String.Equals(MyBase._detail.Name, name) Then
           Return True
         End If
@@ -461,11 +461,11 @@ Namespace Communication.IO
               Dim propertiesType = New CmisObjectModel.Core.Collections.cmisPropertiesType(New CmisObjectModel.Core.Properties.cmisProperty() {item})
               item.Value = name
               If pwcState.HasValue AndAlso pwcState.GetValueOrDefault() Then
-                flag = DirectCast(document, CmisObjectModel.Client.CmisObject).UpdateProperties(propertiesType)
+                updated = DirectCast(document, CmisObjectModel.Client.CmisObject).UpdateProperties(propertiesType)
               Else
-                flag = document.CheckIn(True, propertiesType, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+                updated = document.CheckIn(True, propertiesType, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
               End If
-              If flag Then
+              If updated Then
                 Me.RefreshResourceInfo(document, True)
                 Return True
               End If

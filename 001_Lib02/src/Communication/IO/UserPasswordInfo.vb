@@ -1248,31 +1248,31 @@ Public Class UserPasswordInfo
             Next
 
             ' Settings of the administration users (names starting with "~") are passed on to the other users
-            Dim tmp As IEnumerable(Of UserPasswordInfo) = From upi As KeyValuePair(Of String, UserPasswordInfo) In userPasswordInfos
+            Dim adminUsers As IEnumerable(Of UserPasswordInfo) = From upi As KeyValuePair(Of String, UserPasswordInfo) In userPasswordInfos
                                                           Where CBool(upi.Value.UserName.StartsWith("~"))
                                                           Select upi.Value
 
-            Dim tmp03 As IEnumerable(Of UserPasswordInfo) = Nothing
+            Dim targetUsers As IEnumerable(Of UserPasswordInfo) = Nothing
 
             Dim bIsSingleSessionUser As Boolean = tblUserPswd.Rows.Count = 1
             If bIsSingleSessionUser Then
               Dim sessionUserName = CStr(DataFacade.ColValue(tblUserPswd.Rows(0), "PKEY", Nothing, DataRowVersion.Current))
-              tmp03 = From upi As KeyValuePair(Of String, UserPasswordInfo) In userPasswordInfos
+              targetUsers = From upi As KeyValuePair(Of String, UserPasswordInfo) In userPasswordInfos
                       Where upi.Value.UserName.Equals(sessionUserName)
                       Select upi.Value
             Else
-              tmp03 = From upi As KeyValuePair(Of String, UserPasswordInfo) In userPasswordInfos
+              targetUsers = From upi As KeyValuePair(Of String, UserPasswordInfo) In userPasswordInfos
                       Where CBool(Not upi.Value.UserName.StartsWith("~"))
                       Select upi.Value
             End If
 
-            Dim tmp01 As IEnumerable(Of List(Of LoginCredentials)) = From us In tmp Select us._credentials.GetLoginCredentials
-            Dim tmp11 As New HashSet(Of LoginCredentials)
-            For Each l In tmp01
-              tmp11.UnionWith(l)
+            Dim adminCredentialLists As IEnumerable(Of List(Of LoginCredentials)) = From us In adminUsers Select us._credentials.GetLoginCredentials
+            Dim adminCredentials As New HashSet(Of LoginCredentials)
+            For Each l In adminCredentialLists
+              adminCredentials.UnionWith(l)
             Next l
-            For Each upi As UserPasswordInfo In tmp03
-              For Each cred As LoginCredentials In tmp11
+            For Each upi As UserPasswordInfo In targetUsers
+              For Each cred As LoginCredentials In adminCredentials
                 Dim allowTakeOver As Boolean = PatConstants.ContextSpecific.PRTC.CompareProtocolOnlyProtocolls.Contains(cred.Protocol)
                 If (allowTakeOver AndAlso upi.Credentials("*", cred.Protocol, "*", "*") Is Nothing) OrElse
                    (Not allowTakeOver AndAlso upi.Credentials(cred.Server, cred.Protocol, cred.Path) Is Nothing) Then
@@ -1281,24 +1281,24 @@ Public Class UserPasswordInfo
               Next cred
             Next upi
 
-            Dim tmp02 As New HashSet(Of UserVariable)
-            For Each us In tmp
-              tmp02.UnionWith(us._variables.ToList)
+            Dim adminVariables As New HashSet(Of UserVariable)
+            For Each us In adminUsers
+              adminVariables.UnionWith(us._variables.ToList)
             Next
-            For Each upi As UserPasswordInfo In tmp03
-              For Each var As UserVariable In tmp02
-                If upi._variables.Contains(var.Key) = False Then upi._variables.AddAll((From uvar As UserVariable In tmp02
+            For Each upi As UserPasswordInfo In targetUsers
+              For Each var As UserVariable In adminVariables
+                If upi._variables.Contains(var.Key) = False Then upi._variables.AddAll((From uvar As UserVariable In adminVariables
                                                                                         Where uvar.Key.Equals(var.Key)
                                                                                         Select uvar).ToList)
               Next var
             Next upi
 
-            Dim emailSettings As UserEmailSettings = (From u As UserPasswordInfo In tmp
+            Dim emailSettings As UserEmailSettings = (From u As UserPasswordInfo In adminUsers
                                                       Where Not String.IsNullOrEmpty(u._emailSettings.Protocol)
                                                       Select u._emailSettings)?.FirstOrDefault
 
             If Not emailSettings Is Nothing Then
-              For Each u As UserPasswordInfo In tmp03
+              For Each u As UserPasswordInfo In targetUsers
                 If String.IsNullOrEmpty(u._emailSettings.Protocol) Then u._emailSettings = emailSettings
               Next u
             End If

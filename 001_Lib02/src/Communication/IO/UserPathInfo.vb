@@ -94,8 +94,7 @@ Namespace Communication.IO
                                                 Where(Function(c) Not String.IsNullOrEmpty(c.value) AndAlso c.fi.DeclaringType Is Me.GetType()).
                                                 Select(Function(c) New With {c, .item = c.fi.Name & " = '" & c.value & "'"}).
                                                 Select(Function(c) c.item)
-        Dim result = String.Join(crlf, nonEmptyCriteriaStrings.OrderBy(Function(item) item))
-        Return result
+        Return String.Join(crlf, nonEmptyCriteriaStrings.OrderBy(Function(item) item))
       End Get
     End Property
     Protected Function Find(userId As String, lanClient As String, lanDocument As String, workstation As String) As UserPathInfo

@@ -236,8 +236,7 @@ Namespace Communication.IO
 		''' </summary>
 		Public Shared Function GetKeyReferences(metadata As Object) As Dictionary(Of String, String)
 			Dim stringValue As String = GetTelteRiaMetadata(Of String)(metadata, csKeyReferences, Nothing)
-			Dim value As Dictionary(Of String, String) = Newtonsoft.Json.JsonConvert.DeserializeObject(Of Dictionary(Of String, String))(value:=stringValue)
-			Return value
+			Return Newtonsoft.Json.JsonConvert.DeserializeObject(Of Dictionary(Of String, String))(value:=stringValue)
 		End Function
 
 		Public Shared Sub SetKeyReferences(ByRef metadata As Object, value As Dictionary(Of String, String))
@@ -255,8 +254,7 @@ Namespace Communication.IO
 		''' </summary>
 		Public Shared Function GetDataReferences(metadata As Object) As Dictionary(Of String, List(Of System.Data.DataSet))
 			Dim stringValue As String = GetTelteRiaMetadata(Of String)(metadata, csDataReferences, Nothing)
-			Dim value As Dictionary(Of String, List(Of System.Data.DataSet)) = Newtonsoft.Json.JsonConvert.DeserializeObject(Of Dictionary(Of String, List(Of System.Data.DataSet)))(value:=stringValue)
-			Return value
+			Return Newtonsoft.Json.JsonConvert.DeserializeObject(Of Dictionary(Of String, List(Of System.Data.DataSet)))(value:=stringValue)
 		End Function
 
 		Public Shared Sub SetDataReferences(ByRef metadata As Object, value As Dictionary(Of String, List(Of System.Data.DataSet)))
