@@ -39,18 +39,18 @@ Public Module DataSetExtensions
 	Public Function _
 		ToDictionary(data As DataSet, tableName As String, addEmptyPlaceholder As Boolean) _
 		As Dictionary(Of String, String)
-		Dim t = New Dictionary(Of String, String)
+		Dim result = New Dictionary(Of String, String)
 		If addEmptyPlaceholder Then
 			' The placeholder takes the empty key, which is why empty keys from the table are
 			' skipped below rather than colliding with it.
-			t.Add(String.Empty, String.Empty)
+			result.Add(String.Empty, String.Empty)
 		End If
 		For Each entry In data.ToDictionary(tableName)
 			If Not String.IsNullOrEmpty(entry.Key) Then
-				t.Add(entry.Key, entry.Value)
+				result.Add(entry.Key, entry.Value)
 			End If
 		Next
-		Return t
+		Return result
 	End Function
 
 	<Extension>

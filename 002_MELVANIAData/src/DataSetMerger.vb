@@ -187,8 +187,7 @@ Public Module DataSetMerger
         End Function
 
         Private Function CanMergeTable(propertyInfo As PropertyInfo) As Boolean
-            Dim mergeTable As Boolean = propertyInfo.IsDefined(GetType(System.Data.Linq.Mapping.TableAttribute))
-            Return mergeTable
+            Return propertyInfo.IsDefined(GetType(System.Data.Linq.Mapping.TableAttribute))
         End Function
 
         ''' <summary>

@@ -123,19 +123,19 @@ Public Module DataTableExtensions
     End Function
 
     <Extension> Friend Function TryGetStringValuesCore(ByVal table As DataTable, ByVal column As DataColumn, ByVal ignoreNullOrEmpty As Boolean) As ReadOnlyCollection(Of String)
-        Dim a As List(Of String) = New List(Of String)()
+        Dim values As List(Of String) = New List(Of String)()
 
         For Each emrDataRow As DataRow In table.Rows
-            Dim v As String = DataRowExtensions.GetStringValue(emrDataRow, column)
+            Dim value As String = DataRowExtensions.GetStringValue(emrDataRow, column)
 
             ' When ignoreNullOrEmpty is False there is one entry per row, in row order. When it is
             ' True, Nothing and "" are dropped, but whitespace-only strings are kept.
-            If Not ignoreNullOrEmpty OrElse String.IsNullOrEmpty(v) = False Then
-                a.Add(v)
+            If Not ignoreNullOrEmpty OrElse String.IsNullOrEmpty(value) = False Then
+                values.Add(value)
             End If
         Next
 
-        Return a.AsReadOnly()
+        Return values.AsReadOnly()
     End Function
 #End Region
 #End Region

@@ -74,7 +74,7 @@ Public Class StringHelper
     Public Shared Function DivideParams(ByRef paramStr As String, ByVal trennZeichen As Char, ByRef bracketpairs As String()) As String()
         ' Bracketed parts of a copy are overwritten with spaces of the same length. Separators
         ' inside them are then not split on, and every position still lines up with paramStr.
-        Dim b2 As String = paramStr
+        Dim maskedStr As String = paramStr
         Dim i As Integer
         'Klammern anonymisieren
         If bracketpairs IsNot Nothing Then
@@ -85,13 +85,13 @@ Public Class StringHelper
                 ' The search restarts at 0 after each masking. Masked brackets are spaces now, so
                 ' the next call finds the next pair.
                 i = 0
-                Do While FindBracketLevel(b2, bracketpairs(ib), bracketpairs(ib + 1), i, end1)
-                    b2 = b2.Substring(0, i) & Space(end1 - i) & b2.Substring(end1)
+                Do While FindBracketLevel(maskedStr, bracketpairs(ib), bracketpairs(ib + 1), i, end1)
+                    maskedStr = maskedStr.Substring(0, i) & Space(end1 - i) & maskedStr.Substring(end1)
                 Loop
                 ib += 2
             Loop
         End If
-        Dim params As String() = b2.Split(trennZeichen)
+        Dim params As String() = maskedStr.Split(trennZeichen)
         'in params stehen die getrennten Parameter zusammen mit Verzerrungen
         Dim pPos As Integer = 0
         ' Each part is cut from the unmasked paramStr by its length, skipping the one-character
@@ -261,11 +261,11 @@ Public Class StringHelper
                         ' March 28 or 29. A week is 7 days and a quarter is 3 months.
                         Select Case unit
                             Case "w"c, "d"c, "t"c
-                                dt = dt.AddDays(CInt(If(trendZeichen = "-"c, -1, 1) * If(unit = "w"c, 7, 1) * cnt))
+                                dt = dt.AddDays(If(trendZeichen = "-"c, -1, 1) * If(unit = "w"c, 7, 1) * cnt)
                             Case "m"c, "q"c
-                                dt = dt.AddMonths(CInt(If(trendZeichen = "-"c, -1, 1) * If(unit = "q"c, 3, 1) * cnt))
+                                dt = dt.AddMonths(If(trendZeichen = "-"c, -1, 1) * If(unit = "q"c, 3, 1) * cnt)
                             Case "y"c, "j"c
-                                dt = dt.AddYears(CInt(If(trendZeichen = "-"c, -1, 1) * cnt))
+                                dt = dt.AddYears(If(trendZeichen = "-"c, -1, 1) * cnt)
                         End Select
                     Next
                 End If

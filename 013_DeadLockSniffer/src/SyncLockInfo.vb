@@ -31,8 +31,8 @@ Public Class SyncLockInfo
         Dim syncObjHash = connection.SyncObjectHashCode
         ' callStack must hold at least one entry, or indexing throws. With a single entry, both
         ' keys are the same method.
-        Dim mb_1 = callStack(0) ' first MethodBase in the call Stack register as the entering method
-        Dim mb_2 = callStack(callStack.Count - 1) ' last MethodBase in the call Stack register as the exiting method
+        Dim firstMethod = callStack(0) ' first MethodBase in the call Stack register as the entering method
+        Dim lastMethod = callStack(callStack.Count - 1) ' last MethodBase in the call Stack register as the exiting method
         ' Every level of the nested dictionaries is changed and read only under this one lock.
         SyncLock _connectedWith
             Dim firstCollection As Dictionary(Of MethodBase, Dictionary(Of MethodBase, List(Of MethodBase)))
@@ -43,23 +43,23 @@ Public Class SyncLockInfo
                 _connectedWith.Add(syncObjHash, firstCollection)
             End If
             Dim secondCollection As Dictionary(Of MethodBase, List(Of MethodBase))
-            If firstCollection.ContainsKey(mb_1) Then
-                secondCollection = firstCollection(mb_1)
+            If firstCollection.ContainsKey(firstMethod) Then
+                secondCollection = firstCollection(firstMethod)
             Else
                 secondCollection = New Dictionary(Of MethodBase, List(Of MethodBase))
-                firstCollection.Add(mb_1, secondCollection)
+                firstCollection.Add(firstMethod, secondCollection)
             End If
-            If Not secondCollection.ContainsKey(mb_2) Then
+            If Not secondCollection.ContainsKey(lastMethod) Then
                 ' The caller's list itself is stored, not a copy, so it must not be changed
                 ' afterwards.
-                secondCollection.Add(mb_2, callStack)
+                secondCollection.Add(lastMethod, callStack)
                 Return True
             Else
-                Dim explisitStackTrace = secondCollection(mb_2)
+                Dim storedCallStack = secondCollection(lastMethod)
                 ' Only a strictly shorter stack replaces the stored one. An equal or longer stack
                 ' leaves it in place and returns False.
-                If explisitStackTrace.Count > callStack.Count Then
-                    secondCollection(mb_2) = callStack
+                If storedCallStack.Count > callStack.Count Then
+                    secondCollection(lastMethod) = callStack
                     Return True
                 Else
                     Return False

@@ -201,8 +201,7 @@ Public Class Thread
                                                          ByVal arg As T,
                                                          ByVal ct As CancellationToken) As Task(Of TResult)
 
-        Dim result As TResult = Await RunAsync(Of TResult)(New ThreadArguments(func, arg), ct)
-        Return result
+        Return Await RunAsync(Of TResult)(New ThreadArguments(func, arg), ct)
     End Function
 
     Public Shared Async Function RunAsync(Of T1, T2, TResult)(ByVal func As [Delegate],
@@ -210,8 +209,7 @@ Public Class Thread
                                                               ByVal arg2 As T2,
                                                               ByVal ct As CancellationToken) As Task(Of TResult)
 
-        Dim result As TResult = Await RunAsync(Of TResult)(New ThreadArguments(func, arg1, arg2), ct)
-        Return result
+        Return Await RunAsync(Of TResult)(New ThreadArguments(func, arg1, arg2), ct)
     End Function
 
     Public Shared Async Function RunAsync(Of T1, T2, T3, TResult)(ByVal func As [Delegate],
@@ -220,8 +218,7 @@ Public Class Thread
                                                                   ByVal arg3 As T3,
                                                                   ByVal ct As CancellationToken) As Task(Of TResult)
 
-        Dim result As TResult = Await RunAsync(Of TResult)(New ThreadArguments(func, arg1, arg2, arg3), ct)
-        Return result
+        Return Await RunAsync(Of TResult)(New ThreadArguments(func, arg1, arg2, arg3), ct)
     End Function
 
     Public Shared Async Function RunAsync(Of TResult)(ByVal func As Func(Of TResult),
@@ -233,8 +230,7 @@ Public Class Thread
                                                          ByVal arg1 As T,
                                                          ByVal ct As CancellationToken) As Task(Of TResult)
 
-        Dim result As TResult = Await RunAsync(Of TResult)(New ThreadArguments(func, arg1), ct)
-        Return result
+        Return Await RunAsync(Of TResult)(New ThreadArguments(func, arg1), ct)
     End Function
 
     Public Shared Async Function RunAsync(Of T1, T2, TResult)(ByVal func As Func(Of T1, T2, TResult),
@@ -242,8 +238,7 @@ Public Class Thread
                                                               ByVal arg2 As T2,
                                                               ByVal ct As CancellationToken) As Task(Of TResult)
 
-        Dim result As TResult = Await RunAsync(Of TResult)(New ThreadArguments(func, arg1, arg2), ct)
-        Return result
+        Return Await RunAsync(Of TResult)(New ThreadArguments(func, arg1, arg2), ct)
     End Function
 
     Public Shared Async Function RunAsync(Of T1, T2, T3, TResult)(ByVal func As Func(Of T1, T2, T3, TResult),
@@ -252,8 +247,7 @@ Public Class Thread
                                                                   ByVal arg3 As T3,
                                                                   ByVal ct As CancellationToken) As Task(Of TResult)
 
-        Dim result As TResult = Await RunAsync(Of TResult)(New ThreadArguments(func, arg1, arg2, arg3), ct)
-        Return result
+        Return Await RunAsync(Of TResult)(New ThreadArguments(func, arg1, arg2, arg3), ct)
     End Function
 
     ''' <summary>

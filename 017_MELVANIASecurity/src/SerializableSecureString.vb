@@ -98,8 +98,7 @@ Public NotInheritable Class SerializableSecureString
     End Sub
 
     Public Function Copy() As SerializableSecureString
-        Dim result = New SerializableSecureString With {.CryptoProvider = Me.CryptoProvider, ._SecureString = Me.SecureString.Copy()}
-        Return result
+        Return New SerializableSecureString With {.CryptoProvider = Me.CryptoProvider, ._SecureString = Me.SecureString.Copy()}
     End Function
 
     Public Function IsReadOnly() As Boolean

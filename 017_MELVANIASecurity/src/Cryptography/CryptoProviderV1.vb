@@ -61,13 +61,13 @@ Namespace Cryptography
 
         End Function
 
-        Public Function Decrypt(decryptedValue As String) As String Implements ICryptoProvider(Of String, String).Decrypt
+        Public Function Decrypt(encryptedValue As String) As String Implements ICryptoProvider(Of String, String).Decrypt
 
-            If String.IsNullOrEmpty(decryptedValue) Then
+            If String.IsNullOrEmpty(encryptedValue) Then
                 Return String.Empty
             End If
 
-            Dim DataToDecrypt() As Byte = Convert.FromBase64String(decryptedValue)
+            Dim DataToDecrypt() As Byte = Convert.FromBase64String(encryptedValue)
 
             Dim decryptedByteData() As Byte
             Using derivedPasswordAndIV = New Rfc2898DeriveBytes(CNST_CRYPTER, Encoding.ASCII.GetBytes("SALT_PLACEHOLDER"))

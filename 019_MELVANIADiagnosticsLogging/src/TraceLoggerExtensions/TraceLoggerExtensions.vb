@@ -33,7 +33,7 @@ Public Module TraceLoggerExtensions
     ''' + NewLine + "B". extendedMessageCallback must not be Nothing, and any exception it throws
     ''' reaches the caller.
     ''' </summary>
-    Private Function CreateExtendedMessageCallback(extendedMessageCallback As Func(Of String)) As String
+    Private Function CreateExtendedMessage(extendedMessageCallback As Func(Of String)) As String
         Dim baseMessage = CreateDefaultExtendedMessage()
         Dim extendedMessage = extendedMessageCallback.Invoke()
 
@@ -78,7 +78,7 @@ Public Module TraceLoggerExtensions
     <Extension>
     Public Sub LogCallerInformation(logger As ILogger, extendedMessageCallback As Func(Of String), Optional callerClassName As String = Nothing, <CallerMemberName> Optional callerMemberName As String = Nothing, <CallerFilePath> Optional callerFilePath As String = Nothing, <CallerLineNumber> Optional callerLineNumber As Integer = Nothing)
         ' Wrapped in a lambda so the user callback runs only when the entry is actually logged.
-        LogCallerInformationCore(logger, Function() CreateExtendedMessageCallback(extendedMessageCallback), callerClassName, callerMemberName, callerFilePath, callerLineNumber)
+        LogCallerInformationCore(logger, Function() CreateExtendedMessage(extendedMessageCallback), callerClassName, callerMemberName, callerFilePath, callerLineNumber)
     End Sub
 
     ''' <summary>
@@ -121,7 +121,7 @@ Public Module TraceLoggerExtensions
     Public Sub LogEventHandlerInformation(logger As ILogger, eventName As String, extendedMessageCallback As Func(Of String), Optional callerClassName As String = Nothing, <CallerMemberName> Optional callerMemberName As String = Nothing, <CallerFilePath> Optional callerFilePath As String = Nothing, <CallerLineNumber> Optional callerLineNumber As Integer = Nothing)
         ' Same deferral as the caller overloads: the user callback runs only if the entry is
         ' logged.
-        LogEventHandlerInformationCore(logger, eventName, Function() CreateExtendedMessageCallback(extendedMessageCallback), callerClassName, callerMemberName, callerFilePath, callerLineNumber)
+        LogEventHandlerInformationCore(logger, eventName, Function() CreateExtendedMessage(extendedMessageCallback), callerClassName, callerMemberName, callerFilePath, callerLineNumber)
     End Sub
 
     <Extension>
