@@ -537,7 +537,7 @@ Partial Public Class Connector
         ' For a Nothing response the comparison yields Nothing, which If treats as False, so
         ' Nothing is returned without an exception. Cancellation is checked only after the error
         ' code.
-        If response?.ServerErrorCode <> 0 Then
+        If response?.ServerErrorCode <> PatConstants.enumReturnCode.Normal Then
             Throw New ResponseException(response)
         End If
         ct.ThrowIfCancellationRequested()
@@ -603,7 +603,7 @@ Partial Public Class Connector
             Throw New ResponseException(response)
         End If
 
-        If response.ServerErrorCode <> 0 Then Return
+        If response.ServerErrorCode <> PatConstants.enumReturnCode.Normal Then Return
         Dim serverErrorMessage = response.GetErrorMessage
         If Not String.IsNullOrWhiteSpace(serverErrorMessage) Then
             ' Error text on a response with code 0 is logged as a warning, not thrown.

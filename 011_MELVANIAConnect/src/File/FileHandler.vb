@@ -118,7 +118,7 @@ Public Class FileHandler
         ' The record is read under the same transaction id that the closing update uses, so the
         ' file details can be written back into it.
         Dim response As ServerResponse = Connector.Connection.GetDocument(ObjectTypeId.P6.DOVE, id, transactionID)
-        If Not response.ServerErrorCode = 0 Then Throw New Exception("Server error " & response.ServerErrorCode.ToString & vbCrLf & response.ServerExceptionInfo)
+        If Not response.ServerErrorCode = PatConstants.enumReturnCode.OK Then Throw New Exception("Server error " & response.ServerErrorCode.ToString & vbCrLf & response.ServerExceptionInfo)
         Dim data As DataSet = response.GetFirstDataOf(ObjectTypeId.P6.DOVE)
 
         Dim file As ResourceProvider = Connector.Connection.GetResourceProvider(ObjectTypeId.P6.DOVE, id, Nothing, Nothing).Success
@@ -141,14 +141,14 @@ Public Class FileHandler
         ' Only the first row of the first table is sent back.
         response = Connector.Connection.UpdateDocument(ObjectTypeId.P6.DOVE, data.Tables(0).Rows(0), transactionID, False)
 
-        If Not response.ServerErrorCode = 0 Then Throw New Exception("Server error " & response.ServerErrorCode.ToString & vbCrLf & response.ServerExceptionInfo)
+        If Not response.ServerErrorCode = PatConstants.enumReturnCode.OK Then Throw New Exception("Server error " & response.ServerErrorCode.ToString & vbCrLf & response.ServerExceptionInfo)
     End Sub
 
     Private Function CheckInPostProcessing(contentStream As ContentStream, data As DataSet) As ContentStream
         ContentStreamValidation(contentStream)
         ' Validation runs first, so a failed check-in throws before any identifier is copied into
         ' the record or anything is logged.
-        CheckInPostProcessingWorkaround6195(contentStream, data)
+        SetCmisVerbDateiAfterCheckIn(contentStream, data)
         ' Logging is skipped when Confirm yields Nothing.
         Logger.GetOrCreateLogger().Confirm()?.Log(Connector.CreateLogTitle(contentStream.ErrorCode, "CheckInPostProcessing"), CreateContentStreamLogMessage(contentStream))
         Return contentStream
@@ -174,7 +174,7 @@ Public Class FileHandler
         ' Validation runs first, so a failed create throws before any identifier is copied into
         ' the record or anything is logged.
         ContentStreamValidation(contentStream)
-        CreatePostProcessingWorkaround6195(contentStream, data)
+        SetCmisVerbDateiAfterCreate(contentStream, data)
         Logger.GetOrCreateLogger().Confirm()?.Log(Connector.CreateLogTitle(contentStream.ErrorCode, "CreatePostProcessing"), CreateContentStreamLogMessage(contentStream))
     End Sub
 
@@ -214,13 +214,13 @@ Public Class FileHandler
         Dim row As DataRow = dataSet?.Tables?.Cast(Of DataTable)()?.FirstOrDefault()?.AsEnumerable()?.FirstOrDefault()
         Return If(row?.Table?.Columns?.Contains("REINPKEY") = True, Not row.IsNull("REINPKEY") AndAlso Not String.IsNullOrWhiteSpace(CStr(row("REINPKEY"))), False)
     End Function
-#Region "Workaround for Bug-6195 - ITS-Date >= 12.02.2019"
+#Region "Workaround for CMIS documents - ITS-Date >= 12.02.2019"
     ''' <summary>
     ''' For such records, the first row's VERBDATEI receives the server's cmis:ObjectId. If that
     ''' column is absent, this throws an ImportException listing which part of the DataSet was
     ''' present. A null stream leaves the data unchanged.
     ''' </summary>
-    Private Shared Sub CreatePostProcessingWorkaround6195(cs As ContentStream, ds As DataSet)
+    Private Shared Sub SetCmisVerbDateiAfterCreate(cs As ContentStream, ds As DataSet)
         If cs Is Nothing Then Return
         If IsCmisDocument(ds) Then
             Dim row As DataRow = ds?.Tables?.Cast(Of DataTable)()?.FirstOrDefault()?.AsEnumerable()?.FirstOrDefault()
@@ -240,7 +240,7 @@ Public Class FileHandler
     ''' <summary>
     ''' After a check-in, VERBDATEI receives cmis:versionseriesid instead of the object id.
     ''' </summary>
-    Private Shared Sub CheckInPostProcessingWorkaround6195(cs As ContentStream, ds As DataSet)
+    Private Shared Sub SetCmisVerbDateiAfterCheckIn(cs As ContentStream, ds As DataSet)
         If cs Is Nothing Then Return
         If IsCmisDocument(ds) Then
             If ds?.Tables?.Cast(Of DataTable)()?.FirstOrDefault()?.Rows?.Count > 0 Then
