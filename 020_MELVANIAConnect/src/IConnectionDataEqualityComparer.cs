@@ -47,7 +47,7 @@ namespace MELVANIA.Connect
 
             // Port is left out of the hash, which stays consistent because equal objects still
             // share address and identity.
-            return (obj.ServiceAddress?.GetHashCode() ?? 0) ^ IdentityEqualityComparer.GetHashCode(obj.Identity);
+            return (obj.ServiceAddress == null ? 0 : StringComparer.OrdinalIgnoreCase.GetHashCode(obj.ServiceAddress)) ^ IdentityEqualityComparer.GetHashCode(obj.Identity);
         }
     }
 }
