@@ -57,9 +57,9 @@ namespace MELVANIA.Connect
             string password = MELVANIA.Security.SecureString.ConvertToString(obj.Password);
             try
             {
-                // String hashes are case-sensitive while Equals ignores case, so identities
-                // differing only in case can be equal yet hash differently.
-                var hashCode = (obj.User?.GetHashCode() ?? 0) ^ (obj.Source?.GetHashCode() ?? 0) ^ (obj.CultureName?.GetHashCode() ?? 0);
+                // Strings are hashed ignoring case, as Equals compares them, so identities
+                // differing only in case hash alike.
+                var hashCode = (obj.User == null ? 0 : StringComparer.OrdinalIgnoreCase.GetHashCode(obj.User)) ^ (obj.Source == null ? 0 : StringComparer.OrdinalIgnoreCase.GetHashCode(obj.Source)) ^ (obj.CultureName == null ? 0 : StringComparer.OrdinalIgnoreCase.GetHashCode(obj.CultureName));
                 // An empty or null password adds nothing, so the two hash alike.
                 if (!IgnorePassword && !string.IsNullOrEmpty(password))
                 {
