@@ -17,9 +17,9 @@ namespace MELVANIA.Connect.Searching.ISearchResultExtensions
 
         public static bool TryGetExtensionField( this ISearchResult searchResult, string key, ref ExtendedSearchResultProperty result, bool checkIsNullOrEmpty = false )
         {
-            // Returns true without setting the result when the result or its properties are null.
+            // Returns false without setting the result when the result or its properties are null.
             if (searchResult?.ExtendedProperties == null)
-                return true;
+                return false;
 
             return searchResult.ExtendedProperties.TryGetExtensionField( key, ref result, checkIsNullOrEmpty );
         }
