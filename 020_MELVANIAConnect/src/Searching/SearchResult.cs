@@ -91,12 +91,12 @@ namespace MELVANIA.Connect.Searching
         }
 
         /// <summary>
-        /// Hashes the concatenation case-sensitively, so results equal only by case may get
-        /// different hashes.
+        /// Hashes the concatenation ignoring case, so results equal only by case get the same
+        /// hash.
         /// </summary>
         public int GetHashCode( ISearchResult obj )
         {
-            return (obj.Id + obj.Value).GetHashCode();
+            return StringComparer.OrdinalIgnoreCase.GetHashCode( obj.Id + obj.Value );
         }
     }
 }
