@@ -70,6 +70,7 @@ namespace MELVANIA.Connect.Settings
 
                 }
             }
+            reader.ReadEndElement();
         }
 
         public void ReadXmlAddressSettings(XmlReader reader, string referenceElementName)
