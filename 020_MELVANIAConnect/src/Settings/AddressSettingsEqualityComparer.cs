@@ -18,9 +18,8 @@ namespace MELVANIA.Connect.Settings
 
         public int GetHashCode( IAddressSettings obj )
         {
-            // Hash is case-sensitive while Equals is not, so addresses differing only by case may
-            // hash apart.
-            return obj?.Address?.GetHashCode() ?? 0;
+            // Hash ignores case, matching Equals.
+            return obj?.Address is null ? 0 : StringComparer.OrdinalIgnoreCase.GetHashCode( obj.Address );
         }
     }
 }
