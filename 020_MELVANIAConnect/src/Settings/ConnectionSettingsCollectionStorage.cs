@@ -37,8 +37,8 @@ namespace MELVANIA.Connect.Settings
             {
                 if (disposing)
                 {
-                    AddressSettingsCollectionStorage?.Dispose();
-                    CredentialSettingsCollectionStorage?.Dispose();
+                    _addressSettingsCollectionStorage?.Dispose();
+                    _credentialSettingsCollectionStorage?.Dispose();
                     ((IDisposable)((IConnectionSettingsCollectionProvider)this).ConnectionSettingsItems)?.Dispose();
                 }
                 _addressSettingsCollectionStorage = null;
