@@ -115,6 +115,7 @@ namespace MELVANIA.Connect.Settings
 
                 }
             }
+            reader.ReadEndElement();
         }
 
         private void ReadXmlCredentialSettings(XmlReader reader, string referenceElementName, XmlSerializer secureStringSerializer)
