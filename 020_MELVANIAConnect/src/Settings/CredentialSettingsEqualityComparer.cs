@@ -71,8 +71,7 @@ namespace MELVANIA.Connect.Settings
                 return 0;
 
             int result =
-                (obj.Name?.GetHashCode() ?? 0)
-                    ^ (obj.Password?.GetHashCode() ?? 0)
+                (obj.Name == null ? 0 : StringComparer.OrdinalIgnoreCase.GetHashCode(obj.Name))
                     ^ (obj.Source?.GetHashCode() ?? 0)
                     ^ (obj.CultureName?.GetHashCode() ?? 0)
                     ^ (obj.ServiceName?.GetHashCode() ?? 0);
