@@ -47,7 +47,7 @@ namespace MELVANIA.Connect.Settings
                 return false;
             if (string.IsNullOrWhiteSpace(credentialSettings.Name))
                 return false;
-            if ((credentialSettings.Password?.Length ?? 0) != 0)
+            if ((credentialSettings.Password?.Length ?? 0) == 0)
                 return false;
 
             return !string.IsNullOrWhiteSpace(credentialSettings.Source);
