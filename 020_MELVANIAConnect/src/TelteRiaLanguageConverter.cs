@@ -52,7 +52,7 @@ namespace MELVANIA.Connect
                         "en-US")
                 },
                 {"F", new LanguageNameInfo(cultures, "fr")},
-                {"J", new LanguageNameInfo(cultures, "ja")}
+                {"J", new LanguageNameInfo(cultures, "ja", defaultLanguageName: "ja-JP")}
             });
         }
 
