@@ -64,7 +64,7 @@ namespace Lib03
 
                         if (cmisObj != null && fileExistHandling == enumFileExistHandling.ErrorIfAlreadyExist)
                             throw new Exception("Document already exists in CMIS-System.");
-                        else if (cmisObj == null || fileExistHandling != enumFileExistHandling.ReturnExistingIfAlreadyExist)
+                        else if (cmisObj == null || (fileExistHandling != enumFileExistHandling.ReturnExistingIfAlreadyExist && fileExistHandling != enumFileExistHandling.CreateNewVersionIfAlreadyExist))
                         {
                             // An empty or null container yields null here and so raises the
                             // folder-id exception.
@@ -126,9 +126,10 @@ namespace Lib03
                                     break;
 
                                 case enumFileExistHandling.ErrorIfAlreadyExist:
-                                    // Rejects the write whenever the object id still resolves,
-                                    // which includes the document CreateResource has just made.
-                                    if (GetObject(objectId) != null)
+                                    // Rejects the write when the object id resolves to anything other
+                                    // than the private working copy CreateResource has just made.
+                                    var existingObj = GetObject(objectId);
+                                    if (existingObj != null && (string)existingObj.VersionSeriesCheckedOutId != objectId)
                                         exc = new Exception("Document already exists in CMIS-System.");
                                     else if (exc == null)
                                         _client.SetContentStream(objectId, readFileStream, resourceName, false, isLastChunk, ref exc);
