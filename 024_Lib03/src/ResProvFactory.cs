@@ -66,7 +66,14 @@ namespace Lib03
                 else
                 {
                     RalsaliaEventSource.Instance.Error(ex.Message);
-                    System.Diagnostics.EventLog.WriteEntry(System.Diagnostics.Process.GetCurrentProcess().ProcessName, ex.Message, System.Diagnostics.EventLogEntryType.Error);
+                    try
+                    {
+                        System.Diagnostics.EventLog.WriteEntry(System.Diagnostics.Process.GetCurrentProcess().ProcessName, ex.Message, System.Diagnostics.EventLogEntryType.Error);
+                    }
+                    catch (Exception)
+                    {
+                        // The error has already been written to ETW.
+                    }
                 }
             }
             return null;
