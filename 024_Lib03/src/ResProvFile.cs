@@ -260,8 +260,8 @@ namespace Lib03
         }
 
         /// <summary>
-        /// Stream-based store. After the mode switch it returns false, even when overwrite or
-        /// append succeeded; only RenameIfExists returns its own result. Copy errors are reported
+        /// Stream-based store. Overwrite and append return true unless exc was set, RenameIfExists
+        /// returns its own result, and any other mode returns false. Copy errors are reported
         /// only through exc.
         /// </summary>
         public override bool Store(int idxResource, Stream readFileStream, string readFileStreamName, string clientId, bool isLastChunk, ref string ObjectId, ref string container, ref string resourceName, enumFileExistHandling fileExistHandling, ref Exception exc)
@@ -277,11 +277,15 @@ namespace Lib03
                 if (Path.GetFullPath(readFileStreamName).Equals(targetPath))
                     return true; // *** nothing to do - the resource has been previously assigned
 
+                // *** Make sure the directory is available
+                if (!AssertDirectoryExists(Path.GetDirectoryName(targetPath), ref exc))
+                    return false;
+
                 switch (fileExistHandling)
                 {
                     case enumFileExistHandling.OverwriteIfExists:
                         this.CopyFileByStream(readFileStream, targetPath, true, ref exc);
-                        break;
+                        return exc == null;
 
                     case enumFileExistHandling.RenameIfExists:
                         // *** Make sure the directory is available
@@ -293,7 +297,7 @@ namespace Lib03
 
                     case enumFileExistHandling.AppendIfExists:
                         AppendStream(readFileStream, targetPath, true, ref exc);
-                        break;
+                        return exc == null;
 
                     case enumFileExistHandling.ErrorIfExists:
                         break;
@@ -304,7 +308,7 @@ namespace Lib03
 
         /// <summary>
         /// Same flow as the stream overload above, limited to a FileStream and without the append
-        /// mode. It also returns false after an overwrite.
+        /// mode. An overwrite returns true unless exc was set.
         /// </summary>
         public override bool Store(int idxResource, FileStream readFileStream, ref string container, ref string resourceName, enumFileExistHandling fileExistHandling, ref Exception exc)
         {
@@ -317,11 +321,15 @@ namespace Lib03
                 if (Path.GetFullPath(readFileStream.Name).Equals(targetPath))
                     return true; // *** nothing to do - the resource has been previously assigned
 
+                // *** Make sure the directory is available
+                if (!AssertDirectoryExists(Path.GetDirectoryName(targetPath), ref exc))
+                    return false;
+
                 switch (fileExistHandling)
                 {
                     case enumFileExistHandling.OverwriteIfExists:
                         this.CopyFileByStream(readFileStream, targetPath, true, ref exc);
-                        break;
+                        return exc == null;
 
                     case enumFileExistHandling.RenameIfExists:
                         // *** Make sure the directory is available
