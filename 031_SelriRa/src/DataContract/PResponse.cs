@@ -11,6 +11,7 @@ namespace SelriRa.DataContract {
 	/// <summary>
 	/// the object containing an action outcome. Upon successfully performing a query, the return code will be 1 and a single document containing the requested information will be returned. On a failed query the return code, and the message provide information as what went wrong.
 	/// </summary>
+	[DataContract]
 	[KnownType (typeof (char[]))]
 	public class PResponse {
 
