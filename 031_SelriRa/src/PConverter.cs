@@ -314,16 +314,15 @@ namespace SelriRa
 				string.Format(contentType, "comment", comment) +
 				string.Format(contentFileType, filename, mimeType); ;
 
-			using (StreamReader sr = new StreamReader(fileStream, Encoding.UTF8))
-			{
-				var file = sr.ReadToEnd();
-				httpBody += file + "\r\n" + delimiter + "\r\n";
-			}
-
 			var contentStream = new MemoryStream();
-			var writer = new StreamWriter(contentStream);
-			writer.Write(httpBody);
-			writer.Flush();
+			var header = Encoding.UTF8.GetBytes(httpBody);
+			contentStream.Write(header, 0, header.Length);
+			using (fileStream)
+			{
+				fileStream.CopyTo(contentStream);
+			}
+			var footer = Encoding.UTF8.GetBytes("\r\n" + delimiter + "\r\n");
+			contentStream.Write(footer, 0, footer.Length);
 
 			contentStream.Position = 0;
 
@@ -387,8 +386,21 @@ namespace SelriRa
 			else
 			{
 				var t = Type.GetType(pProp.Type);
+				if (!IsSafePropertyType(t))
+					t = null;
 				properties.Add(pProp.Key, ValueFromDeserializeFromString(pProp.Value, t));
 			}
+		}
+
+		private static bool IsSafePropertyType(Type t)
+		{
+			if (t == null)
+				return false;
+			if (t.IsArray)
+				return IsSafePropertyType(t.GetElementType());
+			return t.IsPrimitive || t.IsEnum || t == typeof(string) || t == typeof(decimal) ||
+				t == typeof(DateTime) || t == typeof(DateTimeOffset) || t == typeof(TimeSpan) ||
+				t == typeof(Guid) || t == typeof(DataSet);
 		}
 
 		private static object ValueForSerialize(object item, Type valueType = null)
