@@ -53,9 +53,8 @@ namespace SelriRa.Tools {
 							category = attr.ConstructorArguments.First ().Value.ToString ();
 						}
 						else if (attr.AttributeType == typeof (WebInvokeAttribute)) {
-							// Single throws if WebInvoke has no named Method argument, and the
-							// catch then drops the whole operation.
-							httpmethod = attr.NamedArguments.Where (arg => "Method".Equals (arg.MemberName)).Select (arg => arg.TypedValue.Value).Single ().ToString ();
+							// WebInvoke without a named Method argument uses POST.
+							httpmethod = attr.NamedArguments.Where (arg => "Method".Equals (arg.MemberName)).Select (arg => arg.TypedValue.Value).SingleOrDefault ()?.ToString () ?? "POST";
 						}
 						else if (attr.AttributeType == typeof (DisplayNameAttribute)) {
 							displayname = attr.ConstructorArguments.First ().Value.ToString ();
