@@ -51,9 +51,8 @@ Namespace Communication
         ''' <remarks></remarks>
         Public ReadOnly DescriptionPluralForm As String
         ''' <summary>
-        ''' Set only by the private constructor, from the table "QERY" of QueryData. The constructor
-        ''' taking ServerResponse objects leaves it Nothing, so PossibleFilter, StandardFilterID and
-        ''' PossibleListings then return Nothing.
+        ''' Set by the constructors from the table "QERY" of QueryData. Without such a table it stays
+        ''' Nothing, so PossibleFilter, StandardFilterID and PossibleListings then return Nothing.
         ''' </summary>
         Private ReadOnly _dtQery As DataTable
         ''' <summary>
@@ -110,6 +109,7 @@ Namespace Communication
             ' The base query is always looked up under the fixed name "PS.QERY", not under the
             ' context.
             EvaluateServerResponse(srQuery, "PS.QERY", QueryData, QueryErrorMessage)
+            If QueryData IsNot Nothing Then _dtQery = QueryData.Tables("QERY")
         End Sub
 
         ''' <summary>
