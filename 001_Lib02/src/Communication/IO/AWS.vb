@@ -103,7 +103,8 @@ Namespace Communication.IO
 					Try
 						' Object lock can only be set when a bucket is created, which is why it is
 						' requested here and not on an existing bucket.
-						Me.Wait(Client.MakeBucketAsync(New MakeBucketArgs().WithBucket(bucketId).WithObjectLock(), ct), cts, 5000)
+						Dim makeError = Me.Wait(Client.MakeBucketAsync(New MakeBucketArgs().WithBucket(bucketId).WithObjectLock(), ct), cts, 5000)
+						If makeError IsNot Nothing Then Throw makeError
 					Catch ex As Exception
 						If loopy <> 0 Then
 							If throwException Then Throw
@@ -115,7 +116,10 @@ Namespace Communication.IO
 				versionStatus = Me.Wait(Client.GetVersioningAsync(New GetVersioningArgs().WithBucket(bucketId), ct), cts, 5000).Success
 				' Any status other than Enabled, including unset or Suspended, is switched to
 				' Enabled.
-				If Not String.Equals("Enabled", versionStatus.Status, StringComparison.OrdinalIgnoreCase) Then Me.Wait(Client.SetVersioningAsync(New SetVersioningArgs().WithBucket(bucketId).WithVersioningEnabled(), ct), cts, 5000)
+				If Not String.Equals("Enabled", versionStatus.Status, StringComparison.OrdinalIgnoreCase) Then
+					Dim setError = Me.Wait(Client.SetVersioningAsync(New SetVersioningArgs().WithBucket(bucketId).WithVersioningEnabled(), ct), cts, 5000)
+					If setError IsNot Nothing Then Throw setError
+				End If
 
 				' The working-copy bucket name is a hash of the main bucket id, so every instance
 				' for the same bucket finds the same bucket. It is lowercased because S3 bucket
@@ -126,7 +130,8 @@ Namespace Communication.IO
 					Dim exists = Me.Wait(Client.BucketExistsAsync(New BucketExistsArgs().WithBucket(Me.PWCBucketId), ct), cts, 5000)
 					If exists.Success Then Exit For
 					Try
-						Me.Wait(Client.MakeBucketAsync(New MakeBucketArgs().WithBucket(Me.PWCBucketId), ct), cts, 5000)
+						Dim makePwcError = Me.Wait(Client.MakeBucketAsync(New MakeBucketArgs().WithBucket(Me.PWCBucketId), ct), cts, 5000)
+						If makePwcError IsNot Nothing Then Throw makePwcError
 					Catch ex As Exception
 						If loopy <> 0 Then
 							If throwException Then Throw New Exception("Unable to create pwc-bucket.", ex)
@@ -182,6 +187,7 @@ Namespace Communication.IO
 			' Locks are taken as _instances, then _sessionIds, then the handler table, the same
 			' order used by GetInstance and Free.
 			SyncLock _instances
+				If _sessionIds Is Nothing Then Return
 				SyncLock _sessionIds
 					For Each sessionId In _sessionIds
 						RemoveSessionRemovedHandler(sessionId, _free)
