@@ -171,13 +171,15 @@ Namespace Communication.IO
       ' Same lock order as DisjoinSession, _instances then _sessionIds, so the two cannot deadlock
       ' each other.
       SyncLock _instances
+        If _sessionIds Is Nothing Then Return
         SyncLock _sessionIds
           For Each sessionId As String In _sessionIds
             RemoveSessionRemovedHandler(sessionId, AddressOf DisjoinSession)
           Next
           ' Nothing marks the instance as disposed; IsDisposed tests exactly this.
           _sessionIds = Nothing
-          _instances.Remove(_key)
+          Dim cached As CmisRepository = Nothing
+          If _instances.TryGetValue(_key, cached) AndAlso cached Is Me Then _instances.Remove(_key)
         End SyncLock
       End SyncLock
     End Sub
