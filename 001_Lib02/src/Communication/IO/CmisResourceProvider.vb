@@ -146,18 +146,18 @@ Namespace Communication.IO
 						Dim result As New ContentStream With {
 							.ChunkOffset = 0,
 							.ChunkPosition = enumChunkPosition.SingleChunk,
-							.CreatedBy = cmisDocument.CreatedBy,
-							.CreationDate = If(cmisDocument.CreationDate.HasValue, cmisDocument.CreationDate.Value.UtcDateTime, Date.MinValue)
+							.CreatedBy = cmisDocument?.CreatedBy,
+							.CreationDate = If(If(cmisDocument?.CreationDate.HasValue, False), cmisDocument.CreationDate.Value.UtcDateTime, Date.MinValue)
 						}
 
 						result.Detail = Me._detail
-						result.LastModificationDate = If(cmisDocument.LastModificationDate.HasValue, cmisDocument.LastModificationDate.Value.UtcDateTime, Date.MinValue)
-						result.LastModifiedBy = cmisDocument.LastModifiedBy
+						result.LastModificationDate = If(If(cmisDocument?.LastModificationDate.HasValue, False), cmisDocument.LastModificationDate.Value.UtcDateTime, Date.MinValue)
+						result.LastModifiedBy = cmisDocument?.LastModifiedBy
 						' A length the server does not report becomes 0.
-						result.StreamLength = If(cmisDocument.ContentStreamLength, 0)
+						result.StreamLength = If(cmisDocument?.ContentStreamLength, 0)
 						result.TransferTicket = Guid.NewGuid.ToString("N")
 
-						CopyProperties(result, cmisDocument)
+						If cmisDocument IsNot Nothing Then CopyProperties(result, cmisDocument)
 
 						Return result
 					Else
@@ -282,7 +282,7 @@ Namespace Communication.IO
 						Return cmisDocument.LastException
 					Else
 						If wasPrivateWorkingCopy Then
-							Me.IsPrivateWorkingCopy = enumPrivateWorkingCopy.notCheckedOut
+							Me.IsPrivateWorkingCopy(resourceDetail) = enumPrivateWorkingCopy.notCheckedOut
 						End If
 
 						Return Nothing
@@ -355,8 +355,8 @@ Namespace Communication.IO
 						Dim streamLength As Long = 0
 						' The server's mime type and file name are used; the detail's values apply
 						' only when these are empty.
-						Dim mimeType As String = If(String.IsNullOrEmpty(cmisStream.MimeType), Me._detail.MimeType, cmisStream.MimeType)
-						Dim name As String = If(String.IsNullOrEmpty(cmisStream.Filename), Me._detail.Name, cmisStream.Filename)
+						Dim mimeType As String = If(String.IsNullOrEmpty(cmisStream?.MimeType), Me._detail.MimeType, cmisStream.MimeType)
+						Dim name As String = If(String.IsNullOrEmpty(cmisStream?.Filename), Me._detail.Name, cmisStream.Filename)
 						Dim content As System.IO.Stream
 
 						'' Initialize stream.
