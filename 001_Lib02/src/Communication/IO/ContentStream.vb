@@ -269,7 +269,7 @@ Namespace Communication.IO
             Get
                 Dim v As Date = Me.GetValue(Of Date)("CREATIONDATE", Nothing)
                 Try
-                    Return v.ToLocalTime
+                    Return If(v = Nothing, v, v.ToLocalTime)
                 Catch ex As Exception
                     Return v
                 End Try
@@ -802,7 +802,7 @@ Namespace Communication.IO
             Get
                 Dim v As Date = Me.GetValue(Of Date)("LASTMODIFICATIONDATE", Nothing)
                 Try
-                    Return v.ToLocalTime
+                    Return If(v = Nothing, v, v.ToLocalTime)
                 Catch ex As Exception
                     Return v
                 End Try
@@ -926,10 +926,7 @@ Namespace Communication.IO
                             ms.Position = 0
                             ms = Me.DeflateAndEncrypt(ms, False)
                         Catch ex As Exception
-                            ms = New MemoryStream
-                            bf.Serialize(ms, New Exception(Me.ErrorText))
-                            ms.Position = 0
-                            ms = Me.DeflateAndEncrypt(ms, False)
+                            ms = Nothing
                         End Try
                     End If
                     Me._processedDetail = If(ms Is Nothing, Nothing, ms.ToArray)
