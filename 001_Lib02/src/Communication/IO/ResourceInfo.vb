@@ -300,15 +300,17 @@ Namespace Communication.IO
       ''' Siehe auch <see cref="Remove(ResourceInfo)"/> 
       ''' </remarks>
       Public Shared Sub Remove(ByVal firm As String, ByVal context As String, ByVal pkey As String)
-        If _resourceInfos.ContainsKey(firm) Then
-          Dim contextDict As Dictionary(Of String, Dictionary(Of String, ResourceInfo)) = _resourceInfos(firm)
-          If contextDict.ContainsKey(context) Then
-            Dim pKeyDict As Dictionary(Of String, ResourceInfo) = contextDict(context)
-            If pKeyDict.ContainsKey(pkey) Then
-              pKeyDict.Remove(pkey)
+        SyncLock _resourceInfos
+          If _resourceInfos.ContainsKey(firm) Then
+            Dim contextDict As Dictionary(Of String, Dictionary(Of String, ResourceInfo)) = _resourceInfos(firm)
+            If contextDict.ContainsKey(context) Then
+              Dim pKeyDict As Dictionary(Of String, ResourceInfo) = contextDict(context)
+              If pKeyDict.ContainsKey(pkey) Then
+                RemoveCore(pKeyDict(pkey))
+              End If
             End If
           End If
-        End If
+        End SyncLock
       End Sub
 
       ''' <summary>
@@ -385,7 +387,7 @@ Namespace Communication.IO
 
           SyncLock _resourceInfos
 
-            If objectNeedsToGetAdded Then
+            If objectNeedsToGetAdded OrElse Not ContainsCore(ri) Then
               ri = ResourceInfoCore(firm, context, pKey, gcProtectionBag)
             End If
 
@@ -413,7 +415,7 @@ Namespace Communication.IO
 
           SyncLock _resourceInfos
 
-            If objectNeedsToGetAdded Then
+            If objectNeedsToGetAdded OrElse Not ContainsCore(ri) Then
               ri = ResourceInfoCore(firm, CType(objectTypeId, ObjectTypeId), objectId, gcProtectionBag)
             End If
 
@@ -711,6 +713,7 @@ Namespace Communication.IO
         dt.AcceptChanges()
 
         Dim context As String = NVL(row, "Context", "PO.XDOC")
+        row(If(dt.Columns.Item("Context"), dt.Columns.Add("Context"))) = context
         Dim mappingDict As Dictionary(Of String, String)
 
         ' The short synopsis keys are renamed to the column names ReadFromLIST reads. The mapping
