@@ -58,11 +58,14 @@ Namespace Communication.IO
             End Function
 
             Private Async Function SetContentStreamAsync(media As WIS.MediaItem) As Task(Of ContentStream)
-                ' Any null result from the lookup, whatever caused it, sends the item down the
-                ' create path, not the update path.
-                Dim mediaItem As WordPressPCL.Models.MediaItem = (Await _wordPressClient.GetMediaAsync(_detail.OriginalObjectId)).GetSuccess(Nothing)
+                ' A null result from the lookup whose only failure is "not found" sends the item
+                ' down the create path, not the update path.
+                Dim mediaResp As Response(Of WordPressPCL.Models.MediaItem) = Await _wordPressClient.GetMediaAsync(_detail.OriginalObjectId)
+                Dim mediaItem As WordPressPCL.Models.MediaItem = mediaResp.GetSuccess(Nothing)
 
                 If mediaItem Is Nothing Then
+
+                    If mediaResp.Failure IsNot Nothing AndAlso Not TypeOf mediaResp.Failure Is System.IO.FileNotFoundException Then Return mediaResp.Failure
 
                     Return Await CreateDocumentCoreAsync(media)
 
@@ -107,6 +110,8 @@ Namespace Communication.IO
                 Dim postResp As Response(Of WordPressPCL.Models.Post) = Await _wordPressClient.GetPostAsync(GetPrivateWorkingCopyId(post.TelteRiaId))
 
                 If postResp.GetSuccess(Nothing) Is Nothing Then
+
+                    If postResp.Failure IsNot Nothing AndAlso Not TypeOf postResp.Failure Is System.IO.FileNotFoundException Then Return postResp.Failure
 
                     Return Await CreateDocumentCoreAsync(post)
 
