@@ -99,7 +99,7 @@ Namespace Communication.IO
         ' A missing document is created first, without content, and the writer below sends the
         ' content.
         If document Is Nothing Then
-          document = Me.CreateCmisDocument()
+          document = Me.CreateCmisDocument(checkedOut:=True)
         End If
         If document IsNot Nothing Then
           ' Content is only written to a private working copy; any other document yields "Not
@@ -175,10 +175,11 @@ Namespace Communication.IO
 
       ''' <summary>
       ''' Returns Nothing, and leaves IsNewDocument False, when no folder, document type or
-      ''' objectTypeId/name definition is available. Documents are created as a major version.
+      ''' objectTypeId/name definition is available. Documents are created as a major version, or
+      ''' as a private working copy when checkedOut is True.
       ''' Listeners are registered so the detail is refreshed when the working copy is removed.
       ''' </summary>
-      Private Function CreateCmisDocument(Optional ByVal content As System.IO.Stream = Nothing) As CmisObjectModel.Client.CmisDocument
+      Private Function CreateCmisDocument(Optional ByVal content As System.IO.Stream = Nothing, Optional ByVal checkedOut As Boolean = False) As CmisObjectModel.Client.CmisDocument
         Dim document As CmisObjectModel.Client.CmisDocument = Nothing
         Dim folder = Me.GetFolder(Me.GetParentFolderPaths())
         Dim documentType = If(folder Is Nothing, Nothing, Me.NewDocumentType)
@@ -195,7 +196,7 @@ Namespace Communication.IO
           End If
           document = Me.RepositoryRequest(Of CmisObjectModel.Client.CmisDocument)(
                       Function(repository As CmisRepository)
-                        Return folder.CreateDocument(propertiesType, streamType, CmisObjectModel.Common.enumVersioningState.major, Nothing, Nothing, Nothing, Nothing, Nothing)
+                        Return folder.CreateDocument(propertiesType, streamType, If(checkedOut, CmisObjectModel.Common.enumVersioningState.checkedout, CmisObjectModel.Common.enumVersioningState.major), Nothing, Nothing, Nothing, Nothing, Nothing)
                       End Function)
         End If
         If document IsNot Nothing Then
@@ -245,7 +246,7 @@ Namespace Communication.IO
       ''' </summary>
       Private Function GetFolder(ByVal parentFolderPaths As Stack(Of ResourceProvider.FolderInfo)) As CmisObjectModel.Client.CmisFolder
         Dim current = parentFolderPaths.Pop()
-        Dim cmisObject = Me.RepositoryRequest(Of CmisObjectModel.Client.CmisObject)(Function(repository As CmisRepository) repository.GetFolder(CStr(current.Name)))
+        Dim cmisObject = Me.RepositoryRequest(Of CmisObjectModel.Client.CmisObject)(Function(repository As CmisRepository) repository.GetFolder(CStr(current.Path)))
         If cmisObject Is Nothing Then
           Dim folderType = Me.NewFolderType
           Dim item = If(folderType Is Nothing, Nothing, folderType.PropertyDefinitionsAsReadOnly("cmis:objectTypeId"))
