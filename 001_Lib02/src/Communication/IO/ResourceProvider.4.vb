@@ -240,9 +240,15 @@ Partial Public Class ResourceProvider
 
       ElseIf (length <= Integer.MaxValue) Then
 
-        ' The array is sized from Length and filled from the stream's current position.
+        ' The array is sized from Length and filled from the start of the stream.
         Dim value = CType(Array.CreateInstance(GetType(Byte), length), Byte())
-        content.Read(value, 0, CInt(length))
+        content.Position = 0
+        Dim offset = 0
+        Do While offset < CInt(length)
+          Dim nRead = content.Read(value, offset, CInt(length) - offset)
+          If (nRead <= 0) Then Exit Do
+          offset += nRead
+        Loop
         _setter.Invoke(value)
 
       Else
