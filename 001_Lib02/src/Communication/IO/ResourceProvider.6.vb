@@ -361,6 +361,8 @@ Namespace Communication.IO
 							failed = True
 						End Try
 					End If
+				Catch ex As Exception
+					failed = True
 				Finally
 					If Not failed Then
 						_detail = target
