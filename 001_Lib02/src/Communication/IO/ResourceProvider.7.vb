@@ -68,8 +68,8 @@ Partial Public Class ResourceProvider
                 result = _innerTarget.SetContentStream(buffer)
                 If result Is Nothing OrElse result.Failure IsNot Nothing Then
 
-                    ' The content could not be written, so the target's checkout is ended.
-                    _innerTarget.CancelCheckOut()
+                    ' The content could not be written, so a checkout made by this call is ended.
+                    If checkedOutResponse IsNot Nothing Then _innerTarget.CancelCheckOut()
                     Return If(result Is Nothing, New Exception("Unable to set contentstream of target."), result)
 
                 End If
@@ -110,7 +110,10 @@ Partial Public Class ResourceProvider
                 End If
 
                 ' -> delete source
-                _innerSource.DeleteDocument()
+                Dim deleteFailure As Exception = _innerSource.DeleteDocument()
+                If deleteFailure IsNot Nothing Then
+                    Return deleteFailure
+                End If
 
                 ' -> update source to target
                 source._innerResourceProvider = _innerTarget
@@ -869,19 +872,27 @@ Partial Public Class ResourceProvider
                 Dim isCompleted As Boolean = False
                 Dim result As TResult = Nothing
 
+                Dim failure As Exception = Nothing
                 Dim fn As System.Threading.WaitCallback =
                         Sub()
-                            result = fnAsync(_innerResourceProvider)
-                            isCompleted = True
+                            Try
+                                result = fnAsync(_innerResourceProvider)
+                            Catch ex As Exception
+                                failure = ex
+                            Finally
+                                isCompleted = True
+                            End Try
                         End Sub
                 System.Threading.ThreadPool.QueueUserWorkItem(fn)
 
-                ' The loop ends only when isCompleted is set, and the worker sets it after it has
-                ' stored the result.
+                ' The loop ends only when isCompleted is set, and the worker sets it after the call
+                ' has returned or thrown.
                 Do Until (isCompleted)
                     System.Threading.Thread.Sleep(1)
                     DoEvents()
                 Loop
+
+                If failure IsNot Nothing Then System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
 
                 Return result
 
@@ -901,10 +912,16 @@ Partial Public Class ResourceProvider
                 Dim isCompleted As Boolean = False
                 Dim result As TResult = Nothing
 
+                Dim failure As Exception = Nothing
                 Dim fn As System.Threading.WaitCallback =
                         Sub()
-                            result = fnAsync(_innerResourceProvider, args)
-                            isCompleted = True
+                            Try
+                                result = fnAsync(_innerResourceProvider, args)
+                            Catch ex As Exception
+                                failure = ex
+                            Finally
+                                isCompleted = True
+                            End Try
                         End Sub
                 System.Threading.ThreadPool.QueueUserWorkItem(fn)
 
@@ -912,6 +929,8 @@ Partial Public Class ResourceProvider
                     System.Threading.Thread.Sleep(1)
                     DoEvents()
                 Loop
+
+                If failure IsNot Nothing Then System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
 
                 Return result
 
@@ -929,10 +948,16 @@ Partial Public Class ResourceProvider
 
                 Dim isCompleted As Boolean = False
 
+                Dim failure As Exception = Nothing
                 Dim fn As System.Threading.WaitCallback =
                         Sub()
-                            fnAsync(_innerResourceProvider)
-                            isCompleted = True
+                            Try
+                                fnAsync(_innerResourceProvider)
+                            Catch ex As Exception
+                                failure = ex
+                            Finally
+                                isCompleted = True
+                            End Try
                         End Sub
                 System.Threading.ThreadPool.QueueUserWorkItem(fn)
 
@@ -940,6 +965,8 @@ Partial Public Class ResourceProvider
                     System.Threading.Thread.Sleep(1)
                     DoEvents()
                 Loop
+
+                If failure IsNot Nothing Then System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
 
             Else
 
@@ -956,10 +983,16 @@ Partial Public Class ResourceProvider
 
                 Dim isCompleted As Boolean = False
 
+                Dim failure As Exception = Nothing
                 Dim fn As System.Threading.WaitCallback =
                         Sub()
-                            fnAsync(_innerResourceProvider, args)
-                            isCompleted = True
+                            Try
+                                fnAsync(_innerResourceProvider, args)
+                            Catch ex As Exception
+                                failure = ex
+                            Finally
+                                isCompleted = True
+                            End Try
                         End Sub
                 System.Threading.ThreadPool.QueueUserWorkItem(fn)
 
@@ -967,6 +1000,8 @@ Partial Public Class ResourceProvider
                     System.Threading.Thread.Sleep(1)
                     DoEvents()
                 Loop
+
+                If failure IsNot Nothing Then System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
 
             Else
 
@@ -1036,10 +1071,16 @@ Partial Public Class ResourceProvider
                 Dim isCompleted As Boolean = False
                 Dim result As (detail As ResourceInfo, ex As Exception) = (detail, Nothing)
 
+                Dim failure As Exception = Nothing
                 Dim fn As System.Threading.WaitCallback =
                         Sub()
-                            result.ex = _innerResourceProvider.DeleteDocument(result.detail)
-                            isCompleted = True
+                            Try
+                                result.ex = _innerResourceProvider.DeleteDocument(result.detail)
+                            Catch ex As Exception
+                                failure = ex
+                            Finally
+                                isCompleted = True
+                            End Try
                         End Sub
                 System.Threading.ThreadPool.QueueUserWorkItem(fn)
 
@@ -1047,6 +1088,8 @@ Partial Public Class ResourceProvider
                     System.Threading.Thread.Sleep(1)
                     DoEvents()
                 Loop
+
+                If failure IsNot Nothing Then System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
 
                 ' Copies any change the inner call made to detail back to the caller's variable.
                 detail = result.detail
@@ -1087,10 +1130,16 @@ Partial Public Class ResourceProvider
 
                 Dim isCompleted As Boolean = False
                 Dim result As ContentStream = Nothing
+                Dim failure As Exception = Nothing
                 Dim fn As System.Threading.WaitCallback =
                         Sub()
-                            result = _innerResourceProvider.GetContentStream(Of TStream)(streamFactory)
-                            isCompleted = True
+                            Try
+                                result = _innerResourceProvider.GetContentStream(Of TStream)(streamFactory)
+                            Catch ex As Exception
+                                failure = ex
+                            Finally
+                                isCompleted = True
+                            End Try
                         End Sub
                 System.Threading.ThreadPool.QueueUserWorkItem(fn)
 
@@ -1098,6 +1147,8 @@ Partial Public Class ResourceProvider
                     System.Threading.Thread.Sleep(1)
                     DoEvents()
                 Loop
+
+                If failure IsNot Nothing Then System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
 
                 Return result
 
