@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Runtime.ExceptionServices
 
 Imports System.Threading
 Imports Lib02.Common.Generic
@@ -23,13 +24,15 @@ Partial Public Class ResourceProvider
             If Threading.Thread.CurrentThread.ManagedThreadId = 1 Then
                 Dim result As ContentStream = Nothing
                 Dim workerBusy As Boolean = False
-                ' The worker's exceptions are swallowed. If the inner call throws, the caller gets
-                ' Nothing and no error.
+                Dim workerError As Exception = Nothing
+                ' The worker's exception is kept and rethrown on this thread once the wait ends,
+                ' as it would be on any other thread.
                 Threading.ThreadPool.QueueUserWorkItem(
                     Sub()
                         Try
                             result = _innerResourceProvider.GetRendition(streamId, streamFactory)
-                        Catch
+                        Catch ex As Exception
+                            workerError = ex
                         Finally
                             ' Set in Finally, so the flag becomes True when the worker ends,
                             ' whether it returned or threw. Without that the loop below would
@@ -44,6 +47,9 @@ Partial Public Class ResourceProvider
                     Threading.Thread.Sleep(1)
                     DoEvents()
                 End While
+                If workerError IsNot Nothing Then
+                    ExceptionDispatchInfo.Capture(workerError).Throw()
+                End If
                 Return result
             End If
             Return _innerResourceProvider.GetRendition(streamId, streamFactory)
