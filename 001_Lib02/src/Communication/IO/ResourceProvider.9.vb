@@ -158,11 +158,15 @@ Partial Public Class ResourceProvider
 
 							' A new entry is created under the post type derived from the original
 							' id; an existing one is updated in place.
+							Dim saveResponse As Response(Of Boolean)
 							If pwcToUpdateWasNothing Then
 								'  create post
-								Await _wordPressClient.CreatePostAsync(WordPressEntities.Post.GetPostTypeFromTelteRiaId(_detail.OriginalObjectId), pwcToUpdate)
+								saveResponse = Await _wordPressClient.CreatePostAsync(WordPressEntities.Post.GetPostTypeFromTelteRiaId(_detail.OriginalObjectId), pwcToUpdate)
 							Else
-								Await _wordPressClient.UpdatePostAsync(pwcToUpdate)
+								saveResponse = Await _wordPressClient.UpdatePostAsync(pwcToUpdate)
+							End If
+							If Not saveResponse.Failure Is Nothing Then
+								Return saveResponse.Failure
 							End If
 
 
