@@ -474,6 +474,7 @@ Partial Public Class ResourceProvider
     ' Each Assembly.Load of a byte array yields a separate assembly with its own types, so the
     ' loaded assembly is cached per index and handed out again. Index 0 to 2 must stay in step
     ' with the three-element array and the three names in OnAssemblyResolve.
+    SyncLock _thirdPartyAssemblies
     If _thirdPartyAssemblies(index) Is Nothing Then
       Using stream As Stream = GetType(ResourceProvider).Assembly.GetManifestResourceStream(name)
 
@@ -488,6 +489,7 @@ Partial Public Class ResourceProvider
     End If
 
     Return (_thirdPartyAssemblies(index))
+    End SyncLock
 
   End Function
 
