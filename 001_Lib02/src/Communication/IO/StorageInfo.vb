@@ -865,7 +865,7 @@ Namespace Communication.IO
 			info.AddValue("PKey", Me.PKey)
 			info.AddValue("Description", Me.Description)
 			info.AddValue("LanDocuments", Me.LanDocuments)
-			AddValue(info, "Items", _items.Items)
+			AddValue(info, "Items", Me.Items)
 		End Sub
 
 		''' <summary>
@@ -901,7 +901,13 @@ Namespace Communication.IO
 		End Function
 
 		Public Sub ClearItems()
-			_items.Clear()
+			Dim hasLock As Boolean = False
+			Try
+				_service.BeginCriticalSection(hasLock)
+				_items.Clear()
+			Finally
+				If hasLock Then _service.EndCriticalSection()
+			End Try
 		End Sub
 #End Region
 
@@ -946,7 +952,13 @@ Namespace Communication.IO
 
 		Public ReadOnly Property Items As StorageItem()
 			Get
-				Return _items.Items
+				Dim hasLock As Boolean = False
+				Try
+					_service.BeginCriticalSection(hasLock)
+					Return _items.Items
+				Finally
+					If hasLock Then _service.EndCriticalSection()
+				End Try
 			End Get
 		End Property
 
@@ -959,7 +971,13 @@ Namespace Communication.IO
 		''' <remarks></remarks>
 		Public ReadOnly Property Keys(Optional ByVal ordered As Boolean = False) As String()
 			Get
-				Return _items.Keys(ordered)
+				Dim hasLock As Boolean = False
+				Try
+					_service.BeginCriticalSection(hasLock)
+					Return _items.Keys(ordered)
+				Finally
+					If hasLock Then _service.EndCriticalSection()
+				End Try
 			End Get
 		End Property
 
@@ -972,7 +990,13 @@ Namespace Communication.IO
 		''' <param name="path">Specifies a path of a file or directory.</param>
 		''' <remarks>This setup is practical and useful only where the composite path is whole.</remarks>
 		Public Function SplitPath(ByVal serverName As String, ByVal driveOrRepositoryId As String, ByVal path As String, Optional ByVal fnGetRank As Func(Of StorageItem, Integer) = Nothing) As Tuple(Of StorageItem, String)
-			Return _items.SplitPath(serverName, driveOrRepositoryId, path, fnGetRank)
+			Dim hasLock As Boolean = False
+			Try
+				_service.BeginCriticalSection(hasLock)
+				Return _items.SplitPath(serverName, driveOrRepositoryId, path, fnGetRank)
+			Finally
+				If hasLock Then _service.EndCriticalSection()
+			End Try
 		End Function
 
 #End Region
