@@ -168,6 +168,7 @@ Namespace Communication.IO
       If keys Is Nothing OrElse keys.Count = 0 Then
         _storageDOVE = Nothing
         _storageIdXDOC = Nothing
+        _storageXDOC = Nothing
       Else
         Dim key = keys.Pop()
         Dim lockTaken As Boolean = False
@@ -188,14 +189,15 @@ Namespace Communication.IO
     Public Function SplitPath(serverName As String, driveOrRepositoryId As String, path As String,
                               Optional context As String = Nothing,
                               Optional fnGetRank As Func(Of StorageInfo.StorageItem, Integer) = Nothing) As Tuple(Of StorageInfo.StorageItem, String)
+      Dim sixDocumentDove = Me.StorageXDOC
       Select Case context
         Case "P6.DOVE", "P6.DOVEMASK", "PW.DOVE"
           Return If(_storageDOVE.SplitPath(serverName, driveOrRepositoryId, path, fnGetRank),
-                    Me.StorageXDOC.SplitPath(serverName, driveOrRepositoryId, path, fnGetRank))
+                    If(sixDocumentDove Is Nothing, Nothing, sixDocumentDove.SplitPath(serverName, driveOrRepositoryId, path, fnGetRank)))
         Case "PO.XDOC"
-          Return Me.StorageXDOC.SplitPath(serverName, driveOrRepositoryId, path, fnGetRank)
+          Return If(sixDocumentDove Is Nothing, Nothing, sixDocumentDove.SplitPath(serverName, driveOrRepositoryId, path, fnGetRank))
         Case Else
-          Return If(Me.StorageXDOC.SplitPath(serverName, driveOrRepositoryId, path, fnGetRank),
+          Return If(If(sixDocumentDove Is Nothing, Nothing, sixDocumentDove.SplitPath(serverName, driveOrRepositoryId, path, fnGetRank)),
                     _storageDOVE.SplitPath(serverName, driveOrRepositoryId, path, fnGetRank))
       End Select
     End Function
