@@ -83,8 +83,11 @@ Namespace Communication.IO
 							WordPressClient.RemoveSessionRemovedHandler(sessionId, AddressOf Me.DisjoinSession)
 						Next
 						Me._sessionIds = Nothing
-						WordPressClient._instances.Remove(Me._key)
-						MyBase.Logout()
+						Dim cached As WordPressClient = Nothing
+						If WordPressClient._instances.TryGetValue(Me._key, cached) AndAlso cached Is Me Then
+							WordPressClient._instances.Remove(Me._key)
+							MyBase.Logout()
+						End If
 					End If
 				Finally
 					Me._syncObject.Release()
@@ -236,6 +239,9 @@ Namespace Communication.IO
 		''' </summary>
 		Public Shared Function GetKeyReferences(metadata As Object) As Dictionary(Of String, String)
 			Dim stringValue As String = GetTelteRiaMetadata(Of String)(metadata, csKeyReferences, Nothing)
+			If stringValue Is Nothing Then
+				Return Nothing
+			End If
 			Return Newtonsoft.Json.JsonConvert.DeserializeObject(Of Dictionary(Of String, String))(value:=stringValue)
 		End Function
 
@@ -254,6 +260,9 @@ Namespace Communication.IO
 		''' </summary>
 		Public Shared Function GetDataReferences(metadata As Object) As Dictionary(Of String, List(Of System.Data.DataSet))
 			Dim stringValue As String = GetTelteRiaMetadata(Of String)(metadata, csDataReferences, Nothing)
+			If stringValue Is Nothing Then
+				Return Nothing
+			End If
 			Return Newtonsoft.Json.JsonConvert.DeserializeObject(Of Dictionary(Of String, List(Of System.Data.DataSet)))(value:=stringValue)
 		End Function
 
@@ -661,7 +670,7 @@ Namespace Communication.IO
 
 			Try
 				httpClient.DefaultRequestHeaders.Add("Authorization", "Bearer " & Me.GetToken())
-				result = Await httpClient.GetStringAsync(Me.WordPressUri & "links/telteria_publish_savelink?Firm=" & firm & "&AdrsId=" & clientId & "&TelteRiaId=" & telteriaId & "&ExpiryHours=" & expiryHours)
+				result = Await httpClient.GetStringAsync(Me.WordPressUri & "links/telteria_publish_savelink?Firm=" & System.Net.WebUtility.UrlEncode(firm) & "&AdrsId=" & System.Net.WebUtility.UrlEncode(clientId) & "&TelteRiaId=" & System.Net.WebUtility.UrlEncode(telteriaId) & "&ExpiryHours=" & expiryHours)
 
 				If Not String.IsNullOrEmpty(result) Then
 					Dim arr = Newtonsoft.Json.JsonConvert.DeserializeObject(result)
@@ -689,6 +698,8 @@ Namespace Communication.IO
 				End If
 			Catch ex As Exception
 				Me._lastException = ex
+			Finally
+				httpClient.Dispose()
 			End Try
 
 			Return result
@@ -713,7 +724,7 @@ Namespace Communication.IO
 
 			Try
 				httpClient.DefaultRequestHeaders.Add("Authorization", "Bearer " & Me.GetToken())
-				Dim response As String = Await httpClient.GetStringAsync(Me.WordPressUri & "links/telteria_publish_savelink?Delete=true&SaveLinkId=" & saveLinkId)
+				Dim response As String = Await httpClient.GetStringAsync(Me.WordPressUri & "links/telteria_publish_savelink?Delete=true&SaveLinkId=" & System.Net.WebUtility.UrlEncode(saveLinkId))
 				If Not String.IsNullOrEmpty(response) Then
 					Dim arr = Newtonsoft.Json.JsonConvert.DeserializeObject(response)
 					If arr IsNot Nothing AndAlso arr.count > 1 Then
@@ -722,13 +733,15 @@ Namespace Communication.IO
 						If arr.first.Value = "Ok" Then
 							result = True
 						Else
-							Me._lastException = CType(arr.last.Value, Exception)
+							Me._lastException = New Exception(Convert.ToString(arr.last.Value))
 							result = False
 						End If
 					End If
 				End If
 			Catch ex As Exception
 				Me._lastException = ex
+			Finally
+				httpClient.Dispose()
 			End Try
 
 			Return result
