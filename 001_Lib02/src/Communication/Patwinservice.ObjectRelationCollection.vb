@@ -4,7 +4,7 @@ Namespace Communication
     ''' Tracks which thread uses which connection and channel, and the request id of each call.
     ''' Nested calls push onto stacks and Remove pops one level; the last level drops every entry of
     ''' the connection. Add, Remove, GetRequestId and GetCurrentThreads lock
-    ''' _connectionThreadCollection; the Contains and TryGetValue members read without it.
+    ''' _connectionThreadCollection; the Contains and TryGetValue members read under the same lock.
     ''' </summary>
     Private Class ObjectRelationCollection
       Private _channelConnectionCollection As New Dictionary(Of ServiceModel.IClientChannel, PatWinServiceWCFClient)
@@ -37,11 +37,15 @@ Namespace Communication
       End Sub
 
       Public Function ContainsChannel(channel As ServiceModel.IClientChannel) As Boolean
-        Return channel IsNot Nothing AndAlso _channelConnectionCollection.ContainsKey(channel)
+        SyncLock _connectionThreadCollection
+          Return channel IsNot Nothing AndAlso _channelConnectionCollection.ContainsKey(channel)
+        End SyncLock
       End Function
 
       Public Function ContainsConnection(connection As PatWinServiceWCFClient) As Boolean
-        Return connection IsNot Nothing AndAlso _connectionThreadCollection.ContainsKey(connection)
+        SyncLock _connectionThreadCollection
+          Return connection IsNot Nothing AndAlso _connectionThreadCollection.ContainsKey(connection)
+        End SyncLock
       End Function
 
       Public Function GetRequestId(connection As PatWinServiceWCFClient) As String
@@ -81,7 +85,13 @@ Namespace Communication
               ' One remaining level means this was the outermost call, so every mapping of the
               ' connection goes.
               If connectedThreads.Count = 1 Then
-                _threadConnectionCollection.Remove(connectedThreads.Pop)
+                Dim lastThread As Threading.Thread = connectedThreads.Pop
+                With _threadConnectionCollection(lastThread)
+                  .Pop()
+                  If .Count = 0 Then
+                    _threadConnectionCollection.Remove(lastThread)
+                  End If
+                End With
                 _connectionThreadCollection.Remove(connection)
                 _connectionRequestIdCollection.Remove(connection)
                 If channel IsNot Nothing Then
@@ -111,7 +121,9 @@ Namespace Communication
 
       Public Function TryGetValue(key As ServiceModel.IClientChannel,
                                   ByRef value As PatWinServiceWCFClient) As Boolean
-        Return key IsNot Nothing AndAlso _channelConnectionCollection.TryGetValue(key, value)
+        SyncLock _connectionThreadCollection
+          Return key IsNot Nothing AndAlso _channelConnectionCollection.TryGetValue(key, value)
+        End SyncLock
       End Function
 
       Public Function TryGetValue(key As ServiceModel.IClientChannel,
@@ -123,25 +135,29 @@ Namespace Communication
 
       Public Function TryGetValue(key As PatWinServiceWCFClient,
                                   ByRef value As Threading.Thread) As Boolean
-        Dim result As Stack(Of Threading.Thread) = Nothing
-        If key IsNot Nothing AndAlso _connectionThreadCollection.TryGetValue(key, result) Then
-          ' Peek gives the thread of the innermost call on the connection.
-          value = result.Peek
-          Return True
-        Else
-          Return False
-        End If
+        SyncLock _connectionThreadCollection
+          Dim result As Stack(Of Threading.Thread) = Nothing
+          If key IsNot Nothing AndAlso _connectionThreadCollection.TryGetValue(key, result) Then
+            ' Peek gives the thread of the innermost call on the connection.
+            value = result.Peek
+            Return True
+          Else
+            Return False
+          End If
+        End SyncLock
       End Function
 
       Public Function TryGetValue(key As Threading.Thread,
                                   ByRef value As PatWinServiceWCFClient) As Boolean
-        Dim result As Stack(Of PatWinServiceWCFClient) = Nothing
-        If key IsNot Nothing AndAlso _threadConnectionCollection.TryGetValue(key, result) Then
-          value = result.Peek
-          Return True
-        Else
-          Return False
-        End If
+        SyncLock _connectionThreadCollection
+          Dim result As Stack(Of PatWinServiceWCFClient) = Nothing
+          If key IsNot Nothing AndAlso _threadConnectionCollection.TryGetValue(key, result) Then
+            value = result.Peek
+            Return True
+          Else
+            Return False
+          End If
+        End SyncLock
       End Function
     End Class
   End Class
