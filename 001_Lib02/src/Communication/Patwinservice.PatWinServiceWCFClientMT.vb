@@ -259,9 +259,12 @@ Namespace Communication
           SyncLock _currentConnections
             _connectionInitializer = value
             ' When an initializer is set on an empty pool, one connection is created with it at
-            ' once and parked idle, so the first request finds it ready.
+            ' once and, if creation succeeds, parked idle, so the first request finds it ready.
             If value IsNot Nothing AndAlso _currentConnections.Count = 0 Then
-              _notInUseConnections.Add(CreateConnection(value) + _lifetimePeriod)
+              Dim newConnection As PatWinServiceWCFClient = CreateConnection(value)
+              If newConnection IsNot Nothing Then
+                _notInUseConnections.Add(newConnection + _lifetimePeriod)
+              End If
             End If
           End SyncLock
         End Set
