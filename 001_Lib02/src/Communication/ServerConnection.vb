@@ -456,6 +456,8 @@ Namespace Communication
 
             Catch ex As InvalidOperationException
                 Throw New InitServiceException(Url, ex)
+            Finally
+                rsa.Dispose()
             End Try
 
         End Function
@@ -828,6 +830,8 @@ Namespace Communication
                         ' stream then becomes the destination, and its length is the next offset.
                         If dest Is Nothing Then
                             dest = ret.ContentToMemoryStream()
+                            ' The response lets go of the destination so that disposing it keeps dest open.
+                            If ret.Content Is dest Then ret.Content(False) = Nothing
                             ' The next chunks are appended, so the destination is left at its end.
                             If dest IsNot Nothing Then offset = dest.Length : dest.Position = offset
                         Else
@@ -855,6 +859,8 @@ Namespace Communication
                             Exit Do
                         End If
                         request.TransferTicket = ret.TransferTicket
+                        ret.Dispose()
+                        ret = Nothing
 
                     Catch ex As System.Exception
                         ' Dispose errors are swallowed so the original exception is the one
@@ -1052,8 +1058,9 @@ Namespace Communication
                             ' start of the next chunk.
                             offset += remainingBytes
                             Do While remainingBytes > 0
-                                Dim read As Integer = CType(Math.Min(&H14000, remainingBytes), Integer)
-                                buffer.Write(bytesBuffer, 0, content.Read(bytesBuffer, 0, read))
+                                Dim read As Integer = content.Read(bytesBuffer, 0, CType(Math.Min(&H14000, remainingBytes), Integer))
+                                If read = 0 Then Exit Do
+                                buffer.Write(bytesBuffer, 0, read)
                                 remainingBytes -= read
                             Loop
 
@@ -1067,8 +1074,11 @@ Namespace Communication
                                 ' The final result is a new object carrying only the metadata of
                                 ' the last reply. It has no content and its chunk position is
                                 ' unknown.
-                                Return New ContentStream(nmOwner._session.SessionId, nmOwner._cultureInfo) With {.ChunkOffset = 0, .ChunkPosition = enumChunkPosition.unknown, .Content = Nothing, .CreatedBy = ret.CreatedBy, .CreationDate = ret.CreationDate, .Detail = ret.Detail, .LastModificationDate = ret.LastModificationDate, .LastModifiedBy = ret.LastModifiedBy, .MimeType = ret.MimeType, .StreamLength = streamLength, .TransferTicket = transferTicket}
+                                Dim result As New ContentStream(nmOwner._session.SessionId, nmOwner._cultureInfo) With {.ChunkOffset = 0, .ChunkPosition = enumChunkPosition.unknown, .Content = Nothing, .CreatedBy = ret.CreatedBy, .CreationDate = ret.CreationDate, .Detail = ret.Detail, .LastModificationDate = ret.LastModificationDate, .LastModifiedBy = ret.LastModifiedBy, .MimeType = ret.MimeType, .StreamLength = streamLength, .TransferTicket = transferTicket}
+                                ret.Dispose()
+                                Return result
                             End If
+                            ret.Dispose()
 
                         End Using
 
