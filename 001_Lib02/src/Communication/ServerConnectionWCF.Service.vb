@@ -111,6 +111,7 @@ Namespace Communication
       Do
         Dim request As New DownloadRequest() With {.sessionId = Session.SessionId, .dsExtRes = dsExtRes, .Part = part}
         response = DownloadFile(request)
+        If response Is Nothing Then Exit Do
         If Not String.IsNullOrEmpty(response.FilePath) Then Return response.FilePath
         If String.IsNullOrEmpty(filePath) Then
           If String.IsNullOrEmpty(destFolder) Then destFolder = System.IO.Path.GetTempPath()
@@ -215,7 +216,7 @@ Namespace Communication
       Dim client As PatWinServiceWCFClientMT = Service
       If result = enumReturnCode.OK AndAlso client IsNot Nothing Then
         client.CallbackClientInitializer = AddressOf ClientInitializer
-      Else
+      ElseIf client IsNot Nothing Then
         client.CallbackClientInitializer = Nothing
       End If
 
@@ -275,6 +276,10 @@ Namespace Communication
               queryResult.Result = Me.GenQuery(request)
               If completedCallback IsNot Nothing Then completedCallback.Invoke(queryResult)
             Catch innerEx As Exception
+              Try
+                If completedCallback IsNot Nothing Then completedCallback.Invoke(queryResult)
+              Catch
+              End Try
             End Try
           End Try
         End Sub
