@@ -72,7 +72,8 @@ Namespace Communication
                 If e IsNot Nothing Then
                   Backbone.Singleton.DispatchEvent(e, enumEventBusRunAt.CurrentThread)
                 End If
-              Catch
+              Catch ex As Exception
+                System.Diagnostics.Trace.TraceError(ex.ToString())
               End Try
             Finally
               done.Set()
@@ -80,6 +81,7 @@ Namespace Communication
           End Sub)
 
         done.WaitOne()
+        done.Dispose()
 
       End Sub
 
@@ -102,13 +104,16 @@ Namespace Communication
                 Else
                   ep(0, Nothing) = Nothing
                 End If
-              Catch
+              Catch ex As Exception
+                ' The failure goes back in the reply's error header.
+                If ep IsNot Nothing Then ep.Headers.ErrorText = ex.Message
               End Try
             Finally
               done.Set()
             End Try
           End Sub)
         done.WaitOne()
+        done.Dispose()
         Return ep
       End Function
 
