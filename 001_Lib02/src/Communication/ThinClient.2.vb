@@ -40,9 +40,10 @@ Partial Public Class ThinClient : Implements IDisposable
 	End Function
 
 	Private Function EndDeleteDocuments(sr As ServerResponse, commit As Boolean, transactionId As String) As ServerResponse
-		' The transaction is committed (rollback False) whatever the delete returned. The commit
+		' The transaction is committed only when the delete returned without error, otherwise it
+		' is rolled back. The commit
 		' result is dropped and the delete response is passed on unchanged.
-		If commit AndAlso Not String.IsNullOrEmpty(transactionId) Then EndTransaction(transactionId, False)
+		If commit AndAlso Not String.IsNullOrEmpty(transactionId) Then EndTransaction(transactionId, sr Is Nothing OrElse sr.ServerErrorCode <> enumReturnCode.NoError)
 
 		Return sr
 	End Function
@@ -379,7 +380,7 @@ Partial Public Class ThinClient : Implements IDisposable
 						clientProtocol.Parameters("Request") = DataProtector.Protect(clientProtocol, serRequest)
 
 						Using serviceProtocol As Protocol = _serverConnection.GenQuery(clientProtocol)
-							sr = New ServerResponse(clientProtocol, serRequest, serviceProtocol, mainRowCardinality) With {.Reconnected = _enableAutoReconnect AndAlso x < 1}
+							sr = New ServerResponse(clientProtocol, serRequest, serviceProtocol, mainRowCardinality) With {.Reconnected = _enableAutoReconnect AndAlso x < 2}
 
 							x -= 1
 
@@ -691,6 +692,8 @@ Partial Public Class ThinClient : Implements IDisposable
 	End Function
 
 	Private Function GetNGen(sr As ServerResponse) As Response(Of String)
+		If sr Is Nothing Then Return New Global.System.Exception("Serverresponse does not contain requested NGen-Value.")
+
 		' An empty error message means success. Any other message is treated as failure.
 		Dim msg As String = sr.GetErrorMessage()
 
