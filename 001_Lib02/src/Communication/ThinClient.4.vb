@@ -107,7 +107,7 @@ Partial Public Class ThinClient
                 Dim data As DataSet = document?.Data
                 Dim listing As DataTable = data?.Tables("LISTING")
                 Dim row As DataRow = If(listing IsNot Nothing AndAlso listing.Rows.Count <> 0, listing.Rows(0), Nothing)
-                Return New ResourceInfo(_identity.Firm, row)
+                Return New ResourceInfo(currentFirm, row)
             Else
                 Return Nothing
             End If
