@@ -91,6 +91,10 @@ Partial Public Class ThinClient
           ' The server-supplied name is only used when it resolves inside the target directory.
           ' Otherwise the file keeps the requested name.
           If IsWithinDirectory(targetDirectoryName, realTargetFileName) Then
+            ' A copy left by an earlier download is replaced, unless the names differ only by case.
+            If System.IO.File.Exists(realTargetFileName) AndAlso Not String.Equals(System.IO.Path.GetFullPath(realTargetFileName), fileInfo.FullName, StringComparison.OrdinalIgnoreCase) Then
+              System.IO.File.Delete(realTargetFileName)
+            End If
             fileInfo.MoveTo(realTargetFileName)
           End If
         End If
