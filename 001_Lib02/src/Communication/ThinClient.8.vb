@@ -227,18 +227,18 @@ Partial Public Class ThinClient
                                        Optional dataReferences() As Lib04.Common.DataReference = Nothing) As ServerResponse
 
       ' The wrapper always writes processingCode, including the default empty string, into the
-      ' first DOVE row before the caller's appendData runs. Any exception is swallowed, so if the
-      ' DOVE table or its first row is missing, appendData is not called and no error from this
-      ' step reaches the caller.
+      ' first DOVE row before the caller's appendData runs. If the DOVE table or its first row is
+      ' missing, the processing code is skipped, but appendData is still called and its errors
+      ' reach the caller.
       Dim _appendData = Sub(ds As System.Data.DataSet)
                           Try
                             Dim dt = ds.Tables("DOVE")
                             Dim row = dt.Rows(0)
 
                             row.Item("PROCESSINGCODE") = processingCode
-                            If appendData IsNot Nothing Then appendData(ds)
                           Catch
                           End Try
+                          If appendData IsNot Nothing Then appendData(ds)
                         End Sub
 
       ' With the pattern selector, the overload without templateSelector is used, so any
@@ -261,7 +261,7 @@ Partial Public Class ThinClient
 
       ' FileMode.Open requires the file to exist. The stream is closed as soon as the call
       ' returns, so the document must be read fully within it.
-      Using fs As Stream = New FileStream(path, FileMode.Open)
+      Using fs As Stream = New FileStream(path, FileMode.Open, FileAccess.Read)
         Return CreateDoveDocument(fs, path, usePatternSelector, pKey, appendData, templateSelector, processingCode, dataReferences)
       End Using
 
