@@ -69,16 +69,21 @@ Namespace Communication
             ' With cacheable FALSE the cache is neither read nor keyed here.
             If cacheable Then
                 cacheableKey = GetCacheableKey(context, pKey)
+                Dim cachedResult As AsyncGenQueryResult = Nothing
                 SyncLock (_cacheableDocuments)
                     ' The lookup and the read happen in one locked step. On a hit no command is
                     ' created and the returned result is already complete; the caller's callback
-                    ' is not invoked on this path.
+                    ' is invoked synchronously after the lock is released.
                     If _cacheableDocuments.ContainsKey(cacheableKey) Then
                         ' create a successful result and set it at once
-                        Return New AsyncGenQueryResult(asyncState, True) With {
+                        cachedResult = New AsyncGenQueryResult(asyncState, True) With {
                             .Result = CType(_cacheableDocuments(cacheableKey), ServerResponse)}
                     End If
                 End SyncLock
+                If cachedResult IsNot Nothing Then
+                    If callback IsNot Nothing Then callback(cachedResult)
+                    Return cachedResult
+                End If
             End If
             ' wrap call to synchronous variant
             Dim action As Command = Command.GetDocumentCommand(Me, context, pKey, transactionId, serverParameters, mainRowCardinality, requestToken)
@@ -670,24 +675,26 @@ Namespace Communication
             ' get dataset
             If mainRow Is Nothing Then Return Nothing
             'set override value to fake the original flag
-            mainRow.Table.ExtendedProperties.Add("suppressSetChangeDate", True)
-            ' The suppressSetChangeDate flag is already on the table at this point, even when the
-            ' row is then rejected. ExtendedProperties is a Hashtable, and Add throws when the key
-            ' already exists, so a table whose flag is still set cannot pass through CloneDocument
-            ' again.
-            If mainRow.RowState = DataRowState.Added Then
-                ' An empty id is replaced with a GUID in "D" format (36 characters with hyphens),
-                ' not the "N" format used by the other creates in this class.
-                If String.IsNullOrEmpty(transactionId) Then transactionId = Guid.NewGuid.ToString
-                ' Only Added rows are cloned, and the clone is sent as a create of that row.
-                Return CreateDocument(context, mainRow, transactionId, serverParameters, mainRowCardinality, requestToken)
-            ElseIf mainRow.RowState = DataRowState.Modified OrElse mainRow.RowState = DataRowState.Unchanged Then
-                ' Modified, Unchanged, Deleted and Detached rows all get the same
-                ' invalid-row-state response.
-                Return New ServerResponse(My.Resources.Helper_.errInvalidRowState)
-            Else
-                Return New ServerResponse(My.Resources.Helper_.errInvalidRowState)
-            End If
+            mainRow.Table.ExtendedProperties("suppressSetChangeDate") = True
+            ' The suppressSetChangeDate flag is on the table for the duration of this call, even
+            ' when the row is then rejected, and is removed again before returning.
+            Try
+                If mainRow.RowState = DataRowState.Added Then
+                    ' An empty id is replaced with a GUID in "D" format (36 characters with hyphens),
+                    ' not the "N" format used by the other creates in this class.
+                    If String.IsNullOrEmpty(transactionId) Then transactionId = Guid.NewGuid.ToString
+                    ' Only Added rows are cloned, and the clone is sent as a create of that row.
+                    Return CreateDocument(context, mainRow, transactionId, serverParameters, mainRowCardinality, requestToken)
+                ElseIf mainRow.RowState = DataRowState.Modified OrElse mainRow.RowState = DataRowState.Unchanged Then
+                    ' Modified, Unchanged, Deleted and Detached rows all get the same
+                    ' invalid-row-state response.
+                    Return New ServerResponse(My.Resources.Helper_.errInvalidRowState)
+                Else
+                    Return New ServerResponse(My.Resources.Helper_.errInvalidRowState)
+                End If
+            Finally
+                mainRow.Table.ExtendedProperties.Remove("suppressSetChangeDate")
+            End Try
         End Function
 
         ''' <summary>
