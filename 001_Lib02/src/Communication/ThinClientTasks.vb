@@ -177,8 +177,7 @@ Namespace Communication
             End Function
 
             Public NotOverridable Overrides Function CancelCheckOut(objectTypeId As ObjectTypeId, objectId As String) As IO.ContentStream
-                ' Calls CancelCheckOutCore directly instead of going through the token overload.
-                Return CancelCheckOutCore(objectTypeId, objectId, Nothing)
+                Return CancelCheckOut(objectTypeId, objectId, Nothing)
             End Function
 
             Public Overridable Overloads Function CancelCheckOut(objectTypeId As ObjectTypeId, objectId As String, requestToken As RequestToken) As IO.ContentStream
