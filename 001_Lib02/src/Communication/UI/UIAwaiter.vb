@@ -33,12 +33,12 @@ Public Class UIAwaiter
     End Sub
 
     ''' <summary>
-    ''' Two paths exist. When pumping is allowed, an exception from fnAsync is discarded and the
-    ''' default value of TResult is returned. Otherwise it propagates to the caller.
+    ''' Two paths exist. On both of them an exception from fnAsync propagates to the caller.
     ''' </summary>
     Public Function Await(Of TResult)(ByVal fnAsync As Func(Of TResult)) As TResult
 
         Dim result As TResult
+        Dim failure As Exception = Nothing
         Dim finished As Boolean = False
 
         ' Only the thread with managed id 1 hands the work to the thread pool and pumps. Every
@@ -49,7 +49,8 @@ Public Class UIAwaiter
             ThreadPool.QueueUserWorkItem(Sub()
                                              Try
                                                  result = fnAsync()
-                                             Catch
+                                             Catch ex As Exception
+                                                 failure = ex
 
                                              Finally
 
@@ -67,6 +68,8 @@ Public Class UIAwaiter
                 DoEvents()
             Loop
 
+            If failure IsNot Nothing Then Throw failure
+
             Return result
 
         Else
@@ -83,6 +86,7 @@ Public Class UIAwaiter
     Public Function Await(Of TArgs, TResult)(ByVal fnAsync As Func(Of TArgs, TResult), ByVal args As TArgs) As TResult
 
         Dim result As TResult
+        Dim failure As Exception = Nothing
         Dim finished As Boolean = False
 
         If _doEventsSupported AndAlso Thread.CurrentThread.ManagedThreadId = 1 Then
@@ -91,7 +95,8 @@ Public Class UIAwaiter
             ThreadPool.QueueUserWorkItem(Sub()
                                              Try
                                                  result = fnAsync(args)
-                                             Catch
+                                             Catch ex As Exception
+                                                 failure = ex
 
                                              Finally
 
@@ -105,6 +110,8 @@ Public Class UIAwaiter
                 Thread.Sleep(1)
                 DoEvents()
             Loop
+
+            If failure IsNot Nothing Then Throw failure
 
             Return result
 
@@ -117,11 +124,12 @@ Public Class UIAwaiter
     End Function
 
     ''' <summary>
-    ''' Same pattern without a result. Exceptions are discarded only on the pumping path.
+    ''' Same pattern without a result. Exceptions propagate to the caller on both paths.
     ''' </summary>
     Public Sub Await(ByVal fnAsync As System.Action)
 
         Dim finished As Boolean = False
+        Dim failure As Exception = Nothing
 
         If _doEventsSupported AndAlso Thread.CurrentThread.ManagedThreadId = 1 Then
 
@@ -129,7 +137,8 @@ Public Class UIAwaiter
             ThreadPool.QueueUserWorkItem(Sub()
                                              Try
                                                  fnAsync()
-                                             Catch
+                                             Catch ex As Exception
+                                                 failure = ex
 
                                              Finally
 
@@ -143,6 +152,8 @@ Public Class UIAwaiter
                 Thread.Sleep(1)
                 DoEvents()
             Loop
+
+            If failure IsNot Nothing Then Throw failure
 
         Else
 
@@ -158,6 +169,7 @@ Public Class UIAwaiter
     Public Sub Await(Of TArgs)(ByVal fnAsync As System.Action(Of TArgs), ByVal args As TArgs)
 
         Dim finished As Boolean = False
+        Dim failure As Exception = Nothing
 
         If _doEventsSupported AndAlso Thread.CurrentThread.ManagedThreadId = 1 Then
 
@@ -165,7 +177,8 @@ Public Class UIAwaiter
             ThreadPool.QueueUserWorkItem(Sub()
                                              Try
                                                  fnAsync(args)
-                                             Catch
+                                             Catch ex As Exception
+                                                 failure = ex
 
                                              Finally
 
@@ -179,6 +192,8 @@ Public Class UIAwaiter
                 Thread.Sleep(1)
                 DoEvents()
             Loop
+
+            If failure IsNot Nothing Then Throw failure
 
         Else
 
