@@ -927,12 +927,12 @@ Public MustInherit Class DataFacade
   ''' <remarks>
   ''' </remarks>
   Public Shared Function ColValueForFilterExpression(r As DataRow, col As DataColumn) As String
-    ' Strings come back quoted with apostrophes doubled. DateTime values come from ToString
-    ' under the current culture, without delimiters. All other types give Nothing.
+    ' Strings come back quoted with apostrophes doubled. DateTime values come back between #
+    ' delimiters in an invariant format. All other types give Nothing.
     If col.DataType.Equals(GetType(String)) Then
       Return "'" & Replace(CStr(DataFacade.ColValue(r, col)), "'", "''") & "'"
     ElseIf col.DataType.Equals(GetType(DateTime)) Then
-      Return DataFacade.ColValue(r, col).ToString
+      Return "#" & CDate(DataFacade.ColValue(r, col)).ToString("yyyy-MM-ddTHH:mm:ss.fffffff", System.Globalization.CultureInfo.InvariantCulture) & "#"
     Else
       Return Nothing
     End If
