@@ -455,7 +455,7 @@ Public Class DataFacadeRequest
             If Current > -1 Then
                 Return Me.FieldInfoPkeyBezFilter(Current)
             Else
-                Return False
+                Return Nothing
             End If
         End Get
     End Property
