@@ -278,7 +278,7 @@ Public Class DataFacadeResponse
     Public ReadOnly Property Document(ByVal index As Integer, ByVal documentIndex As Integer) As DataSet
         Get
             SyncLock Me._targetViews
-                If Current > -1 Then
+                If index > -1 Then
                     Return Me.CopyItem(index, Me.DocumentSetMainTable(index), documentIndex)
                 End If
                 Return Me.CopyItem(index, Nothing, documentIndex)
