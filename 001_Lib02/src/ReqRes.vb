@@ -175,13 +175,13 @@ Public Class ReqRes
 
     Public ReadOnly Property GetListDirectly() As Boolean
         Get
-            Return Me._request.FieldInfoGetListDirectly
+            Return Me._request IsNot Nothing AndAlso Me._request.FieldInfoGetListDirectly
         End Get
     End Property
 
     Public ReadOnly Property PkeyBezFilter() As String
         Get
-            Return Me._request.FieldInfoPkeyBezFilter
+            Return If(Me._request Is Nothing, Nothing, Me._request.FieldInfoPkeyBezFilter)
         End Get
     End Property
 
