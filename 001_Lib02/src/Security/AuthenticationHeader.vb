@@ -46,11 +46,16 @@ Namespace Security
             Me.SignatureIdentifier = NVL(properties, "SignatureIdentifier", template.SignatureIdentifier)
             Me.User = NVL(properties, "User", template.User)
             Me.UserHostAddress = NVL(properties, "UserHostAddress", template.UserHostAddress)
+            Me.Usage = NVL(properties, "Usage", template.Usage)
+            Me.Unlimited = NVL(properties, "Unlimited", template.Unlimited)
+            Me._passwordHash = template._passwordHash
 
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
-            CryptoMode = 0
+            Dim cp0 As BaseCryptoProvider = Me._cp
+            Me._cp = Nothing
+            If cp0 IsNot Nothing Then cp0.Dispose()
         End Sub
 
         Private Shared Function NVL(Of T)(properties As Dictionary(Of String, Object), ByVal key As String, fallbackValue As T) As T
@@ -330,11 +335,16 @@ Namespace Security
 
                     cMemory.FlushFinalBlock()
                     streamOut.Write(ms1.ToArray, 0, ms1.Length)
-                    cMemory.Close()
                     InternalDecryptStream = True
                 Catch ex As Exception
                     _lastException = ex
                 Finally
+                    If cMemory IsNot Nothing Then
+                        Try
+                            cMemory.Close()
+                        Catch
+                        End Try
+                    End If
                     If cTransform IsNot Nothing Then cTransform.Dispose()
                 End Try
             End If
@@ -342,7 +352,7 @@ Namespace Security
 
         Protected Overrides Function InternalDecryptString(ByVal iStr As String) As System.IO.MemoryStream
             Dim cTransform As System.Security.Cryptography.ICryptoTransform = Nothing
-            Dim cMemory As System.Security.Cryptography.CryptoStream
+            Dim cMemory As System.Security.Cryptography.CryptoStream = Nothing
             Dim oMs As System.IO.MemoryStream = Nothing
             InternalDecryptString = Nothing
             Try
@@ -352,11 +362,16 @@ Namespace Security
                 cMemory = New System.Security.Cryptography.CryptoStream(ms1, cTransform, System.Security.Cryptography.CryptoStreamMode.Write)
                 cMemory.Write(value, 0, value.Length)
                 cMemory.FlushFinalBlock()
-                cMemory.Close()
                 oMs = ms1
             Catch ex As Exception
                 _lastException = ex
             Finally
+                If cMemory IsNot Nothing Then
+                    Try
+                        cMemory.Close()
+                    Catch
+                    End Try
+                End If
                 If Not cTransform Is Nothing Then cTransform.Dispose()
             End Try
             Return oMs
@@ -442,13 +457,16 @@ Namespace Security
                 xmlDoc.LoadXml(xmlString)
                 Dim node As Xml.XmlNode = xmlDoc.FirstChild.Item("Key")
 
-                Key = Convert.FromBase64String(node.InnerText)
+                Dim newKey As Byte() = Convert.FromBase64String(node.InnerText)
 
                 node = xmlDoc.FirstChild.Item("IV")
-                IV = Convert.FromBase64String(node.InnerText)
+                Dim newIV As Byte() = Convert.FromBase64String(node.InnerText)
+
+                Key = newKey
+                IV = newIV
 
             Catch ex As Exception
-
+                _lastException = ex
             End Try
         End Sub
     End Class
