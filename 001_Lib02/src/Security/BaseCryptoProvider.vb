@@ -226,6 +226,7 @@ Public Class AESCryptoProvider
 			node = xml.FirstChild("IV")
 			Me.IV = Convert.FromBase64String(node.InnerText)
 		Catch ex As Exception
+			_lastException = ex
 		End Try
 	End Sub
 End Class
@@ -335,7 +336,7 @@ Public Class BaseCryptoProvider
 						If Not Directory.Exists(DestPath) Then
 							Directory.CreateDirectory(DestPath)
 						End If
-						Dim fstream As FileStream = File.Create(DestFilename)
+						Using fstream As FileStream = File.Create(DestFilename)
 						Do
 							curRead = zis.Read(buffer, 0, _bufferLength)
 							If curRead > 0 Then
@@ -344,7 +345,7 @@ Public Class BaseCryptoProvider
 						Loop While curRead > 0
 
 						fstream.Flush()
-						fstream.Close()
+						End Using
 					End If
 				Loop While Not ze Is Nothing
 			Else
@@ -391,6 +392,7 @@ Public Class BaseCryptoProvider
 			Do While enumer.MoveNext()
 				inFile = enumer.Current
 				inStream = File.OpenRead(inFile)
+				Try
 				If inFile.StartsWith(basePath) Then
 					inFile = inFile.Substring(basePathLen)
 				End If
@@ -403,7 +405,9 @@ Public Class BaseCryptoProvider
 						zs.Write(buffer, 0, curRead)
 					End If
 				Loop While curRead > 0
-				inStream.Close()
+				Finally
+					inStream.Close()
+				End Try
 			Loop
 			zs.Finish()
 			within = New FileStream(inArchivfilename, FileMode.OpenOrCreate, FileAccess.Write)
