@@ -236,6 +236,7 @@ Public MustInherit Class BaseSecuritySetting
                         rsa.FromXmlString(sKey)
                         rsa.PersistKeyInCsp = True
                     Catch
+                        Throw
                     Finally
                         If rsa IsNot Nothing Then rsa.Clear()
                     End Try
@@ -346,7 +347,7 @@ Public MustInherit Class BaseSecuritySetting
     Public Function ImportSignatureKeyFromFile(ByVal path As String, ByVal password As String) As Boolean
         Dim signatureIdentifier As String = Nothing
         Dim bret As Boolean = ImportSignatureKeyFromFile(path, password, signatureIdentifier)
-        If Not (_signatureIdentifier = signatureIdentifier) Then
+        If bret AndAlso Not (_signatureIdentifier = signatureIdentifier) Then
             DeleteKeyContainerName(_signatureIdentifier)
             _signatureIdentifier = signatureIdentifier
         End If
@@ -357,12 +358,11 @@ Public MustInherit Class BaseSecuritySetting
     path = System.IO.Path.ChangeExtension(path, "skf")
     If path <> "" AndAlso File.Exists(path) AndAlso password <> "" Then
       Try
-        Dim sr As New StreamReader(path, Encoding.UTF8)
-        signatureIdentifier = CStr(IIf((signatureIdentifier = ""), sr.ReadLine, signatureIdentifier))
+        Using sr As New StreamReader(path, Encoding.UTF8)
+          signatureIdentifier = CStr(IIf((signatureIdentifier = ""), sr.ReadLine, signatureIdentifier))
 
-        SignatureKey(password, signatureIdentifier) = sr.ReadToEnd
-
-        sr.Close()
+          SignatureKey(password, signatureIdentifier) = sr.ReadToEnd
+        End Using
         Return True
       Catch
       End Try
@@ -378,11 +378,11 @@ Public MustInherit Class BaseSecuritySetting
       path = System.IO.Path.ChangeExtension(path, "skf")
       Try
         If signatureIdentifier <> "" Then
-            Dim sw As New StreamWriter(path, False, Encoding.UTF8)
-            sw.WriteLine(signatureIdentifier)
-            sw.Write(SignatureKey(password, signatureIdentifier))
-
-            sw.Close()
+            Dim sKey As String = SignatureKey(password, signatureIdentifier)
+            Using sw As New StreamWriter(path, False, Encoding.UTF8)
+                sw.WriteLine(signatureIdentifier)
+                sw.Write(sKey)
+            End Using
             Return True
         End If
       Catch
@@ -395,24 +395,24 @@ Public MustInherit Class BaseSecuritySetting
     If path <> "" AndAlso password <> "" AndAlso signatureIdentifier <> "" Then
       path = System.IO.Path.ChangeExtension(path, "skf")
       Try
-        Dim sw As New StreamWriter(path, False, Encoding.UTF8)
-        Dim aes As New AESCryptoProvider(password)
-        Dim rsa As New RSACryptoServiceProvider()
+        Using sw As New StreamWriter(path, False, Encoding.UTF8)
+          Dim aes As New AESCryptoProvider(password)
+          Dim rsa As New RSACryptoServiceProvider()
 
-        Dim _key As String = Nothing
-        Dim bret As Boolean
-        If aes.EncryptString(rsa.ToXmlString(True), _key) Then
-          sw.WriteLine(signatureIdentifier)
-          sw.Write(_key)
-          bret = True
-        Else
-          bret = False
-        End If
+          Dim _key As String = Nothing
+          Dim bret As Boolean
+          If aes.EncryptString(rsa.ToXmlString(True), _key) Then
+            sw.WriteLine(signatureIdentifier)
+            sw.Write(_key)
+            bret = True
+          Else
+            bret = False
+          End If
 
-        sw.Close()
-        rsa.Clear()
-        aes.Dispose()
-        Return bret
+          rsa.Clear()
+          aes.Dispose()
+          Return bret
+        End Using
       Catch
       End Try
     End If
