@@ -106,7 +106,7 @@ Partial Public Class DataProtector
             memStream.Position = 0
             Return memStream
         Catch ex As Exception
-            Return Nothing
+            Throw
         End Try
 
     End Function
@@ -339,6 +339,7 @@ Partial Public Class DataProtector
         If res IsNot Nothing AndAlso res.Success Then
             bBase64 = res.Index + 2 >= base64.Length AndAlso base64.Substring(res.Index).Trim("="c) = ""
         End If
+        If bBase64 Then bBase64 = System.Text.RegularExpressions.Regex.Replace(base64, "\s", "").Length Mod 4 = 0
         Return bBase64
     End Function
 
