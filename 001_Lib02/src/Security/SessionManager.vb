@@ -142,7 +142,9 @@ Public Class SessionManager
 
     Public Shared Function ContainsSessionSetting(sessionId As String) As Boolean
         RemoveExpiredSessions()
-        Return sessionId <> "" AndAlso _sessionSettings.ContainsKey(sessionId)
+        SyncLock _sessionSettings
+            Return sessionId <> "" AndAlso _sessionSettings.ContainsKey(sessionId)
+        End SyncLock
     End Function
 
 
@@ -224,7 +226,7 @@ Public Class SessionManager
     Public Shared ReadOnly Property Sessions As ReadOnlyCollection(Of String)
         Get
             SyncLock _sessionSettings
-                Return _keys.AsReadOnly()
+                Return New List(Of String)(_keys).AsReadOnly()
             End SyncLock
         End Get
     End Property
