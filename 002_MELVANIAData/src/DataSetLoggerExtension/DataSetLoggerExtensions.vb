@@ -95,10 +95,10 @@ Public Module DataSetLoggerExtensions
 		           <CallerMemberName> Optional ByVal callerMemberName As String = Nothing,
 		           <CallerFilePath> Optional ByVal callerFilePath As String = Nothing,
 		           <CallerLineNumber> Optional ByVal callerLineNumber As Integer = Nothing)
-		' This overload always writes without a schema, unlike the overloads that default to
-		' DefaultXmlWriteMode.
-		confirmedLogger.LogDataSet(message, dataSet, XmlWriteMode.IgnoreSchema, callerMemberName, callerFilePath,
-		                           callerLineNumber)
+		' This overload uses the module-wide DefaultXmlWriteMode, like the other overloads without
+		' an explicit mode.
+		confirmedLogger.LogDataSet(message, dataSet, DataSetExtensions.DefaultXmlWriteMode, callerMemberName,
+		                           callerFilePath, callerLineNumber)
 	End Sub
 
 	<Extension>
