@@ -123,6 +123,7 @@ Public Module DataSetMerger
         End Function
 
         Private Function Merge(item As Object, itemType As Type, processedItems As ICollection(Of Object)) As Boolean
+            If Not IsValueTypeOrString(itemType) AndAlso processedItems.Contains(item) Then Return True
             Dim merged = MergeTable(item, itemType, processedItems)
             For Each collectionProperty In GetCollectionPropertyInfos(item, itemType)
                 merged = merged Or Merge(TryCast(collectionProperty.GetValue(item), ICollection), processedItems)
@@ -293,9 +294,9 @@ Public Module DataSetMerger
         If items Is Nothing Then Throw New ArgumentNullException(NameOf(items))
         ' Only the collection object is checked here, not its elements.
         ValidateDataObject(items)
-        ' The table entries are built once from the collection's type and reused for every
+        ' The table entries are built once from the element type and reused for every
         ' element.
-        Dim tableMergeItems = GetTableMergeItems(target, items.GetType)
+        Dim tableMergeItems = GetTableMergeItems(target, GetType(T))
         For Each item In items
             MergeCore(target, item, tableMergeItems)
         Next
@@ -354,6 +355,7 @@ Public Module DataSetMerger
         Dim attrValue As String
         If IsAttributeDefined(Of System.Data.Linq.Mapping.TableAttribute)(itemType) Then
             attrValue = GetAttributeProperty(Of TableAttribute)(itemType, "Name")
+            If String.IsNullOrEmpty(attrValue) Then attrValue = itemType.Name
         ElseIf IsAttributeDefined(Of SubTableAttribute)(itemType) Then
             Dim attr = GetAttribute(Of SubTableAttribute)(itemType)
             ' For example, Name "Order" with Number 3 gives "OrderST03".
