@@ -58,7 +58,7 @@ Public Class NullableValue(Of T As {Structure, IComparable(Of T)})
         End Get
         Set(ByVal newValue As Nullable(Of T))
             ' HasValue is only recomputed when SetProperty reports that the value changed.
-            If SetProperty(_value, newValue, "value") Then
+            If SetProperty(_value, newValue, "Value") Then
                 SetHasValue(DetermineHasValue(newValue))
             End If
         End Set
@@ -105,12 +105,12 @@ Public Class NullableValue(Of T As {Structure, IComparable(Of T)})
 #Region " Implementation of IComparable(Of NullableValue(Of T)) "
 
     ''' <summary>
-    ''' Items with a value sort ahead of items without one. An empty other always gives -1, even
-    ''' when this one is empty too; a Nothing other throws.
+    ''' Items with a value sort ahead of items without one, and two empty items compare equal;
+    ''' a Nothing other throws.
     ''' </summary>
     Public Function CompareTo(other As NullableValue(Of T)) As Integer Implements IComparable(Of NullableValue(Of T)).CompareTo
         If Not other.HasValue Then
-            Return -1
+            Return If(Me.HasValue, -1, 0)
         ElseIf Not Me.HasValue Then
             Return 1
         Else
@@ -301,10 +301,10 @@ Public Class NullableSubValue(Of T As {Structure, IComparable(Of T)})
     ''' </returns>
     Public Overloads Function CompareTo(other As NullableSubValue(Of T)) As Integer _
         Implements IComparable(Of NullableSubValue(Of T)).CompareTo
-        ' Same ordering as the base comparison: valued items sort first, and an empty other
-        ' always gives -1.
+        ' Same ordering as the base comparison: valued items sort first, and two empty items
+        ' compare equal.
         If Not other.HasValue Then
-            Return -1
+            Return If(Me.HasValue, -1, 0)
         ElseIf Not Me.HasValue Then
             Return 1
         Else
