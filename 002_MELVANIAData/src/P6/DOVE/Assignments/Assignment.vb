@@ -180,6 +180,7 @@ Namespace P6.DOVE.Assignments
     Friend Sub New(assignment As Assignment)
       Me.New(New ExtendedAssignmentPropertyCollection(assignment.ExtendedProperties))
       If assignment Is Nothing Then Throw New ArgumentNullException("assignment")
+      Me._source = assignment.Source
       Me._context = assignment.Context
       Me._value = assignment.Id
       Me._description = assignment.Description
