@@ -11,7 +11,7 @@ Public Class AssignmentContextEqualityComparer
     End Function
 
     Public Overloads Function GetHashCode(obj As Assignment) As Integer Implements IEqualityComparer(Of Assignment).GetHashCode
-        Return obj.Context.GetHashCode()
+        Return If(obj?.Context Is Nothing, 0, StringComparer.OrdinalIgnoreCase.GetHashCode(obj.Context))
     End Function
 
 End Class
