@@ -42,9 +42,9 @@ Public Class ContextConverter
         If String.Equals(item.Context, "P6.ADRS", StringComparison.Ordinal) Then
             Dim person = TryCast(item, MiningPersonResult)
 
-            ' The record type is matched ignoring case. For example, "v" or "P" gives
+            ' The record type is matched ignoring case. For example, "v" gives
             ' PersonVariant, while any other record type or non-person result gives Person.
-            If person IsNot Nothing AndAlso {Contexts.Person, Contexts.PersonVariant}.Contains(person.RecordType, StringComparer.OrdinalIgnoreCase) Then
+            If person IsNot Nothing AndAlso {Contexts.PersonVariant}.Contains(person.RecordType, StringComparer.OrdinalIgnoreCase) Then
                 Return Contexts.PersonVariant
             Else
                 Return Contexts.Person
