@@ -89,6 +89,7 @@ Public Class Comment
         Set(value As RecipientValue)
             If Me.SetProperty(_Recipient, value) Then
                 SubItem.SetReferenceId(value, Me.Id)
+                Data.Index.SetIndex(value, Me.Index)
             End If
         End Set
     End Property
@@ -101,6 +102,7 @@ Public Class Comment
         Set(value As DueDateValue)
             If Me.SetProperty(_dueDate, value) Then
                 SubItem.SetReferenceId(value, Me.Id)
+                Data.Index.SetIndex(value, Me.Index)
             End If
         End Set
     End Property
@@ -113,6 +115,7 @@ Public Class Comment
         Set(value As Finisher)
             If Me.SetProperty(_finisher, value) Then
                 SubItem.SetReferenceId(value, Me.Id)
+                Data.Index.SetIndex(value, Me.Index)
             End If
         End Set
     End Property
@@ -125,6 +128,7 @@ Public Class Comment
         Set(value As CommentValue)
             If Me.SetProperty(_text, value) Then
                 SubItem.SetReferenceId(value, Me.Id)
+                Data.Index.SetIndex(value, Me.Index)
             End If
         End Set
     End Property

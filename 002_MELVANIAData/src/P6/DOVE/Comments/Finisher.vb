@@ -66,6 +66,7 @@ Public Class Finisher
             ' A replacement value takes the finisher's current ReferenceId.
             If Me.SetProperty(_finishedBy, value) Then
                 SubItem.SetReferenceId(value, Me.ReferenceId)
+                Data.Index.SetIndex(value, Me.Index)
             End If
         End Set
     End Property
@@ -78,6 +79,7 @@ Public Class Finisher
         Set(value As FinishedOnValue)
             If Me.SetProperty(_finishedOn, value) Then
                 SubItem.SetReferenceId(value, Me.ReferenceId)
+                Data.Index.SetIndex(value, Me.Index)
             End If
         End Set
     End Property
