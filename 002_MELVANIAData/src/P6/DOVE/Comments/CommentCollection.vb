@@ -26,20 +26,24 @@ Public Class CommentCollection
         ' Each inserted comment takes its position as Index and the collection's ReferenceId.
         Data.Index.SetIndex(item, index)
 
+        For i = index + 1 To Me.Count - 1
+            Data.Index.SetIndex(Me(i), i)
+        Next
+
         ' automatically update reference id
         SubItem.SetReferenceId(item, ReferenceId)
     End Sub
 
     Protected Overrides Sub MoveItem(oldIndex As Integer, newIndex As Integer)
-        ' BlockReentrancy makes CollectionChanged handlers that try to modify the collection
-        ' during the move throw.
-        Using BlockReentrancy()
-            MyBase.MoveItem(oldIndex, newIndex)
+        MyBase.MoveItem(oldIndex, newIndex)
 
+        ' BlockReentrancy makes CollectionChanged handlers that try to modify the collection
+        ' during the reindexing throw.
+        Using BlockReentrancy()
             Data.Index.SetIndex(Me(newIndex), newIndex)
 
-            ' Reindexes every item after the moved one, because their positions may have shifted.
-            For index = newIndex + 1 To Me.Count - 1
+            ' Reindexes every item from the lower of the two positions, because their positions may have shifted.
+            For index = System.Math.Min(oldIndex, newIndex) To Me.Count - 1
                 Data.Index.SetIndex(Me(index), index)
             Next
         End Using
