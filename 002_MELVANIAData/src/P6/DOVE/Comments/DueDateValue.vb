@@ -53,7 +53,7 @@ Public Class DueDateValue
     Public Function Copy() As DueDateValue Implements ICopyable(Of DueDateValue).Copy
         Dim result As DueDateValue
         If HasValue Then
-            result = New DueDateValue(Me.Id, Me.Value.Value)
+            result = New DueDateValue(Me.Value.Value) With {.Id = Me.Id}
         Else
             result = New DueDateValue With {.Id = Me.Id}
         End If
