@@ -105,22 +105,19 @@ Namespace P6.DOVE.IDocumentFactoryExtensions
     End Function
 
     <Extension> Public Async Function CreateAsync(documentFactory As IDocumentFactory, path As String, mimeType As String, cancellationToken As CancellationToken) As Task(Of IDocument)
-      ' The file is disposed only after the awaited creation has finished.
-      Using file As MELVANIA.IO.IFile = New MELVANIA.IO.File(path, mimeType)
-        Return Await CreateAsync(documentFactory, file, cancellationToken)
-      End Using
+      ' The file stays open and is handed over to the returned document.
+      Dim file As MELVANIA.IO.IFile = New MELVANIA.IO.File(path, mimeType)
+      Return Await CreateAsync(documentFactory, file, cancellationToken)
     End Function
 
     <Extension> Public Async Function CreateAsync(documentFactory As IDocumentFactory, stream As Stream, mimeType As String, cancellationToken As CancellationToken) As Task(Of IDocument)
-      Using file As MELVANIA.IO.IFile = New MELVANIA.IO.File(stream, mimeType)
-        Return Await CreateAsync(documentFactory, file, cancellationToken)
-      End Using
+      Dim file As MELVANIA.IO.IFile = New MELVANIA.IO.File(stream, mimeType)
+      Return Await CreateAsync(documentFactory, file, cancellationToken)
     End Function
 
     <Extension> Public Async Function CreateAsync(documentFactory As IDocumentFactory, stream As Stream, mimeType As String, path As String, cancellationToken As CancellationToken) As Task(Of IDocument)
-      Using file As MELVANIA.IO.IFile = New MELVANIA.IO.File(stream, mimeType, path)
-        Return Await CreateAsync(documentFactory, file, cancellationToken)
-      End Using
+      Dim file As MELVANIA.IO.IFile = New MELVANIA.IO.File(stream, mimeType, path)
+      Return Await CreateAsync(documentFactory, file, cancellationToken)
     End Function
 
     <Extension> Public Async Function CreateAsync(documentFactory As IDocumentFactory, file As MELVANIA.IO.IFile, cancellationToken As CancellationToken) As Task(Of IDocument)
@@ -132,9 +129,8 @@ Namespace P6.DOVE.IDocumentFactoryExtensions
     End Function
 
     <Extension> Public Async Function CreateAsync(documentFactory As IDocumentFactory, path As String, cancellationToken As CancellationToken) As Task(Of IDocument)
-      Using file As MELVANIA.IO.IFile = New MELVANIA.IO.File(path)
-        Return Await CreateAsync(documentFactory, file, cancellationToken)
-      End Using
+      Dim file As MELVANIA.IO.IFile = New MELVANIA.IO.File(path)
+      Return Await CreateAsync(documentFactory, file, cancellationToken)
     End Function
   End Module
 End Namespace
