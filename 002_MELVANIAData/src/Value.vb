@@ -44,7 +44,7 @@ Public Class Value(Of T As IComparable(Of T))
     End Get
     Set(ByVal value As T)
       ' HasValue is recomputed only when SetProperty reports a change.
-      If SetProperty(_value, value, NameOf(value)) Then
+      If SetProperty(_value, value, NameOf(Me.Value)) Then
         SetHasValue(DetermineHasValue(value))
       End If
     End Set
