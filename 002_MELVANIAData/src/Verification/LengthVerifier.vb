@@ -63,7 +63,7 @@ Namespace Verification
       Else
         Dim length = maxLengthAttribute.Length
 
-        If String.IsNullOrEmpty(value) OrElse value.Length <= length Then
+        If String.IsNullOrEmpty(value) OrElse length < 0 OrElse value.Length <= length Then
           Return False
         Else
           Dim videw = value.Substring(0, length)
