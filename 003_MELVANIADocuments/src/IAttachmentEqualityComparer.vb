@@ -9,7 +9,7 @@ Public Class IAttachmentEqualityComparer
   ''' case, count as equal.
   ''' </summary>
   Protected Overrides Function CompareEquality(x As IAttachment, y As IAttachment) As Boolean
-    Return x.Stream?.Length = y.Stream?.Length AndAlso
+    Return Nullable.Equals(x.Stream?.Length, y.Stream?.Length) AndAlso
            String.Equals(x.Name, y.Name, StringComparison.OrdinalIgnoreCase) AndAlso
            String.Equals(x.MimeType, y.MimeType, StringComparison.OrdinalIgnoreCase)
   End Function
