@@ -1,3 +1,4 @@
+Imports System.Runtime.CompilerServices
 Imports System.Threading
 Imports MELVANIA.IO
 
@@ -26,11 +27,13 @@ Namespace IFileFactoryExtensions
       End If
     End Function
 
+    <Extension()>
     Public Function Create(fileFactory As IFileFactory, attachment As IAttachment) As IFile
       ' The attachment's own stream is handed on, not a copy.
       Return fileFactory.Create(attachment.Stream, attachment.MimeType, GetFileName(attachment))
     End Function
 
+    <Extension()>
     Public Async Function CreateAsync(fileFactory As IFileFactory, attachment As IAttachment, cancellationToken As CancellationToken) As Task(Of IFile)
       Return Await fileFactory.CreateAsync(attachment.Stream, attachment.MimeType, GetFileName(attachment), cancellationToken)
     End Function
