@@ -32,7 +32,7 @@ Namespace Pdf.Annotations
 
         Public Overloads Function Equals(x As IAnnotation, y As IAnnotation) As Boolean Implements IEqualityComparer(Of IAnnotation).Equals
             ' Names are compared ignoring case. Two annotations with null names count as equal.
-            Return String.Equals(x.Name, y.Name, StringComparison.OrdinalIgnoreCase)
+            Return If(x Is Nothing OrElse y Is Nothing, x Is y, String.Equals(x.Name, y.Name, StringComparison.OrdinalIgnoreCase))
         End Function
 
         Public Overloads Function GetHashCode(obj As IAnnotation) As Integer Implements IEqualityComparer(Of IAnnotation).GetHashCode
