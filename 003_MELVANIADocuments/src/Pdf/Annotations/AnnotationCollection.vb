@@ -62,10 +62,10 @@ Namespace Pdf.Annotations
         End Property
 
         Public Sub Add(ByVal item As IAnnotation) Implements ICollection(Of IAnnotation).Add
+            ' AddItem needs item to be a TAnnotation. The cast runs before Items is updated.
+            Dim annotation = CType(item, TAnnotation)
             Items.Add(item)
-            ' AddItem needs item to be a TAnnotation. The cast runs after Items has already been
-            ' updated.
-            AddItem(CType(item, TAnnotation))
+            AddItem(annotation)
         End Sub
 
         Public Function Remove(ByVal item As IAnnotation) As Boolean Implements ICollection(Of IAnnotation).Remove
