@@ -30,6 +30,10 @@ Namespace Pdf.Annotations
         End Function
 
         Public Function ComparePages(ByVal x As IAnnotation, ByVal y As IAnnotation, ByRef compareToResult As Integer) As Boolean
+            ' A missing page sorts first; two missing pages leave the order to the next criterion.
+            If x.Page Is Nothing OrElse y.Page Is Nothing Then
+                Return x.Page IsNot y.Page AndAlso CompareInstances(x.Page, y.Page, compareToResult)
+            End If
             Return Compare(Of Integer)(AddressOf GetPageNumber, x, y, compareToResult)
         End Function
 
@@ -72,9 +76,11 @@ Namespace Pdf.Annotations
         End Function
 
         Private Function Compare(Of T As IComparable(Of T))(x As T, y As T, ByRef compareToResult As Integer) As Boolean
-            ' A null x leaves the order undecided, so the next criterion applies or the result
-            ' stays 0.
-            If x Is Nothing Then Return False
+            ' Two null values leave the order undecided, so the next criterion applies or the
+            ' result stays 0. A single null value sorts first.
+            If x Is Nothing AndAlso y Is Nothing Then Return False
+            If x Is Nothing Then Return Compare(-1, compareToResult)
+            If y Is Nothing Then Return Compare(1, compareToResult)
 
             Return Compare(x.CompareTo(y), compareToResult)
         End Function
