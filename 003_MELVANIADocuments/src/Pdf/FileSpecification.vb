@@ -167,13 +167,14 @@ Public Class FileSpecification
 
         Try
 
-            ' Any failure is logged. If the constructor throws, the previous FileParameters
-            ' remain.
+            ' Any failure is logged. If the recomputation throws, FileParameters is cleared.
             Me.UpdateFileParameters()
 
         Catch ex As Exception
 
             ex.Log()
+
+            Me.FileParameters = Nothing
 
         End Try
 
