@@ -65,10 +65,7 @@ Public Module IMetadataDictionaryExtensions
         If Not removeExistingEntries Then Return True
 
         'Remove entries
-        Dim startsWithComparer As New StartsWithEqualityComparer(StringComparison.OrdinalIgnoreCase)
-
-        'Remove entries
-        Dim keys = pdfMetadata.Values.Where(Function(x) startsWithComparer.Equals(x.Name, prefix)).Select(Function(x) x.Name).ToArray
+        Dim keys = pdfMetadata.Values.Where(Function(x) x.Name IsNot Nothing AndAlso x.Name.StartsWith(prefix & ":", StringComparison.Ordinal)).Select(Function(x) x.Name).ToArray
 
         ' Keys were copied with ToArray, so removing entries does not change the sequence being
         ' iterated.
