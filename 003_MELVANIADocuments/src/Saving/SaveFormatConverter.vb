@@ -14,9 +14,9 @@ Public NotInheritable Class SaveFormatConverter
         ElseIf compareMimeType.Equals("application/vnd.openxmlformats-officedocument.wordprocessingml.document") Then
             Return SaveFormat.Docx
         ElseIf compareMimeType.Equals("application/msword") Then
-            ' Both Word MIME types give Docx. ConvertToMimeType maps Doc to "application/msword",
-            ' so a round trip turns Doc into Docx.
-            Return SaveFormat.Docx
+            ' The legacy Word MIME type gives Doc. ConvertToMimeType maps Doc to "application/msword",
+            ' so a round trip keeps Doc.
+            Return SaveFormat.Doc
 
         ElseIf compareMimeType.Equals("text/html") Then
             Return SaveFormat.Html
