@@ -147,6 +147,10 @@ Public MustInherit Class StationeryLoaderBase(Of TStationerySource As Class, TSt
                                 ' exception from creating the extractor or extracting the page
                                 ' reaches the caller.
                                 ex.Log()
+                            Catch
+                                TryCast(stationery.First, IDisposable)?.Dispose()
+                                TryCast(stationery, IDisposable)?.Dispose()
+                                Throw
                             End Try
 
                         End If
