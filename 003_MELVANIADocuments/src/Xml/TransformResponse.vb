@@ -135,7 +135,7 @@ Namespace Xml
 
         Return False
       Else
-        Dim pattern As String = "{0}=(\""|\')(?<result>[^(\""|\')]+)"
+        Dim pattern As String = "{0}=(\""|\')(?<result>[^\""\']+)"
         Dim matchType As Match = Regex.Match(elem.Value, String.Format(pattern, "type"), RegexOptions.IgnoreCase Or RegexOptions.Multiline Or RegexOptions.ExplicitCapture)
         Dim matchHref As Match = Regex.Match(elem.Value, String.Format(pattern, "href"), RegexOptions.IgnoreCase Or RegexOptions.Multiline Or RegexOptions.ExplicitCapture)
 
