@@ -61,6 +61,14 @@ Namespace Collections.Generic
                 ''' </summary>
                 Private _wehps As New System.Collections.Generic.List(Of Common.Generic.WeakEventHandlerProxy(Of EventArgs))
                 Private _changedHandler As New EventHandler(Of EventArgs)(AddressOf ChangedHandler)
+                Private _detached As Boolean
+
+                ''' <summary>
+                ''' Stops this entry from re-filing itself once it has left the index.
+                ''' </summary>
+                Public Sub Detach()
+                    _detached = True
+                End Sub
 
                 Public ReadOnly Property Key As KeyReference
                     Get
@@ -84,6 +92,9 @@ Namespace Collections.Generic
                     ' Any event args other than PropertyChangedEventArgs always re-key.
                     ' PropertyChanged re-keys only when its PropertyName matches the indexed
                     ' property, ignoring case.
+                    If _detached Then
+                        Return
+                    End If
                     If TypeOf e IsNot System.ComponentModel.PropertyChangedEventArgs OrElse String.Compare(_owner._pd.Name, CType(e, System.ComponentModel.PropertyChangedEventArgs).PropertyName, True) = 0 Then
                         OnKeyChanged()
                     End If
@@ -164,6 +175,11 @@ Namespace Collections.Generic
             End Sub
 
             Public Sub Clear()
+                For Each valueList As System.Collections.Generic.List(Of ValueReference) In _values.Values
+                    For Each v As ValueReference In valueList
+                        v.Detach()
+                    Next
+                Next
                 _map.Clear()
                 _values.Clear()
                 _keys.Clear()
@@ -334,6 +350,7 @@ Namespace Collections.Generic
                     ' The earliest entry for the item is removed.
                     Dim value As ValueReference = valueList(0)
                     Dim key As KeyReference = value.Key
+                    value.Detach()
                     If valueList.Count = 1 Then
                         _values.Remove(item)
                     Else
@@ -569,7 +586,7 @@ Namespace Collections.Generic
                     _suppressListChanged = True
                 End If
 
-                MyBase.Item(index) = value
+                MyBase.Item(If(IsSorted, MyBase.IndexOf(previous), index)) = value
 
                 For Each ii As KeyValuePair(Of String, Index) In _indexes
                     ii.Value.Remove(previous)
@@ -594,7 +611,7 @@ Namespace Collections.Generic
                     _suppressListChanged = True
                 End If
 
-                MyBase.RemoveAtCore(index)
+                MyBase.RemoveAtCore(If(IsSorted, MyBase.IndexOf(existing), index))
 
                 For Each ii As Index In _indexes.Values
                     ii.Remove(existing)
