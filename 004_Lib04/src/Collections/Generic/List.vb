@@ -638,6 +638,14 @@ Partial Public Class List(Of T)
 
    Public Overrides Function Equals(ByVal obj As Object) As Boolean
 
+      Dim other As List(Of T) = TryCast(obj, List(Of T))
+
+      If other IsNot Nothing Then
+
+         Return _list.Equals(other._list)
+
+      End If
+
       Return _list.Equals(obj)
 
    End Function
@@ -1110,6 +1118,9 @@ Partial Public Class List(Of T)
    Public Overridable Sub Move(ByVal oldIndex As Integer, ByVal newIndex As Integer)
 
       ' The element is read before ListChanging so listeners know which item is about to move.
+      ' An old index at or beyond Count throws, as the standard list does; Me.Item keeps the
+      ' position a subclass reads (e.g. a sorted BindingList) in step with its RemoveAtCore.
+      If oldIndex >= Count Then Throw New ArgumentOutOfRangeException("oldIndex")
       Dim movedItem As T = Me.Item(oldIndex)
       ' Following System.ComponentModel.ListChangedEventArgs, the new index comes before the old
       ' index.
