@@ -42,7 +42,8 @@ Namespace Collections.Generic
             ' The key is read before the base removal, while the item is still at this index.
             Dim item As TValue = MyBase.Item(index)
             Dim k As TKey = GetKey(item)
-            If k IsNot Nothing Then
+            Dim mapped As TValue = Nothing
+            If k IsNot Nothing AndAlso _map.TryGetValue(k, mapped) AndAlso Object.Equals(mapped, item) Then
                 _map.Remove(k)
             End If
             MyBase.RemoveAtCore(index)
