@@ -265,11 +265,10 @@ Namespace Collections
         If value = _capacity Then Exit Property
         Dim newList As New List(Of ListEntry)(value + 1)
         Dim index As Integer = 0
-        ' Count, Increment and Decrement below already use the new size.
-        _capacity = value
-        ' When Count is at least value, this runs Count - value + 1 times, e.g. three times for 5
+        ' Count, Increment and Decrement below still use the old size, matching the old layout.
+        ' When Count is above value, this runs Count - value times, e.g. twice for 5
         ' entries and value 3; each call drops one entry.
-        For n As Integer = Me.Count To value Step -1
+        For n As Integer = Me.Count To value + 1 Step -1
           AcceptChanges(Common.Enums.Enums.enumAcceptChangesMode.oldestChange)
         Next
 
@@ -288,6 +287,10 @@ Namespace Collections
           End With
           _lowIndex = Increment(_lowIndex)
         End While
+        If _currentIndex = _highIndex Then
+          index = newList.Count
+        End If
+        _capacity = value
         _currentIndex = index
         _lowIndex = 0
         _highIndex = newList.Count()
