@@ -79,6 +79,7 @@ Namespace Common
                         Finally
                             _thread = Nothing
                             ThreadStart()
+                            If _actionIdentifiers.Count > 0 Then _ewh.Set()
                         End Try
                     End If
                 End If
