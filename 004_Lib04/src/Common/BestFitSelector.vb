@@ -37,9 +37,14 @@ Public MustInherit Class BestFitSelector
    Public Shared Function [Select](ByVal dt As DataTable, ParamArray criterias As CriteriaDescriptor()) As DataRow
       If criterias IsNot Nothing AndAlso criterias.Length > 0 Then
          Dim cs As BestFitSelector = CreateBestFitSelector()
+         Dim added As Boolean = False
          For Each criteria As CriteriaDescriptor In criterias
-            If criteria IsNot Nothing Then criteria.AppendTo(cs)
+            If criteria IsNot Nothing Then
+               criteria.AppendTo(cs)
+               added = True
+            End If
          Next
+         If Not added Then Return Nothing
          Return cs.Select(dt)
       Else
          Return Nothing
