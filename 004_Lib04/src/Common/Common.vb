@@ -270,9 +270,9 @@ Namespace Common
       End Sub
 
       Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
-        ' Only messages for this handle whose WParam equals the negated LParam are treated as
-        ' queued events. Everything still goes on to the base WndProc.
-        If m.HWnd = Me.Handle AndAlso m.WParam.ToInt64 = -m.LParam.ToInt64 Then
+        ' Only WM_USER messages for this handle whose WParam equals the negated LParam are treated
+        ' as queued events. Everything still goes on to the base WndProc.
+        If m.HWnd = Me.Handle AndAlso m.Msg = CInt(WinAPI.WinAPI.enumMsg.WM_USER) AndAlso m.WParam.ToInt64 = -m.LParam.ToInt64 Then
           If _map.ContainsKey(m.WParam.ToInt32) Then
             _map(m.WParam.ToInt32).RaiseEvent()
             _map.Remove(m.WParam.ToInt32)
@@ -310,7 +310,7 @@ Namespace Common
         ' The caught error is rewrapped with its message, inner exception and this method's
         ' location, then reported, not rethrown. Handlers after the failing one do not run in that
         ' pass.
-        Exception.DisposeException(Me, Exception.CreateException(ex.Message, ex.InnerException, Me.GetType.GetMethod("RaiseEvent", BindingFlags.IgnoreCase Or BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.InvokeMethod, Nothing, New Type() {GetType(OnRaiseMethod)}, Nothing)))
+        Exception.DisposeException(Me, Exception.CreateException(ex.Message, ex.InnerException, Me.GetType.GetMethod("RaiseEvent", BindingFlags.IgnoreCase Or BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.InvokeMethod, Nothing, New Type() {GetType(OnRaiseMethod())}, Nothing)))
       End Try
     End Sub
 
@@ -332,7 +332,7 @@ Namespace Common
           Next
         End If
       Catch ex As System.Exception
-        Exception.DisposeException(Me, Exception.CreateException(ex.Message, ex.InnerException, Me.GetType.GetMethod("RaiseEvent", BindingFlags.IgnoreCase Or BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.InvokeMethod, Nothing, New Type() {GetType(GenericEventHandler(Of IEventArgs)), GetType(Object)}, Nothing)))
+        Exception.DisposeException(Me, Exception.CreateException(ex.Message, ex.InnerException, Me.GetType.GetMethod("RaiseEvent", BindingFlags.IgnoreCase Or BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.InvokeMethod, Nothing, New Type() {GetType(Object), GetType(GenericEventHandler(Of IEventArgs)())}, Nothing)))
       End Try
     End Sub
 
