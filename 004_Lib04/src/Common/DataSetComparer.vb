@@ -19,7 +19,9 @@ Public Class DataSetComparer
             If Not String.IsNullOrEmpty(tbName) AndAlso tbName.IndexOfAny({"¤"c, "¶"c, "$"c}) <= -1 Then
                Dim tbB As DataTable = y.Tables(tbName)
                If tbB IsNot Nothing Then
-                  resDown += 1
+                  SyncLock _syncObj
+                     resDown += 1
+                  End SyncLock
                   ' Each table pair is compared on a pool thread; resDown counts those still
                   ' running.
                   Dim worker As New Global.System.Threading.ThreadStart(Sub()
