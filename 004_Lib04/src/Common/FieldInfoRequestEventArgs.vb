@@ -26,7 +26,7 @@ Public Class FieldInfoRequestEventArgs
                    ByVal columnName As String, ByVal objectIdentifier As String, ByVal fieldInfoType As PatConstants.enumFieldInfoType, _
                    ByVal tag As String, ByVal [readOnly] As Boolean)
         ' selectedPkeys defaults to Nothing.
-        Me.New(context, infoCondParam, multiSelect, pKey, qMode, rowIdentifier, columnName, objectIdentifier, fieldInfoType, tag, false, Nothing)
+        Me.New(context, infoCondParam, multiSelect, pKey, qMode, rowIdentifier, columnName, objectIdentifier, fieldInfoType, tag, [readOnly], Nothing)
     End Sub
 
     Public Sub New(ByVal context As String, ByVal infoCondParam As String, ByVal multiSelect As Boolean, _
@@ -34,7 +34,7 @@ Public Class FieldInfoRequestEventArgs
                    ByVal columnName As String, ByVal objectIdentifier As String, ByVal fieldInfoType As PatConstants.enumFieldInfoType, _
                    ByVal tag As String, ByVal [readOnly] As Boolean, ByVal selectedPkeys As String)
         ' unique defaults to True.
-        Me.New(context, infoCondParam, multiSelect, pKey, qMode, rowIdentifier, columnName, objectIdentifier, fieldInfoType, tag, false, selectedPkeys, True)
+        Me.New(context, infoCondParam, multiSelect, pKey, qMode, rowIdentifier, columnName, objectIdentifier, fieldInfoType, tag, [readOnly], selectedPkeys, True)
     End Sub
 
     Public Sub New(ByVal context As String, ByVal infoCondParam As String, ByVal multiSelect As Boolean, _
@@ -42,7 +42,7 @@ Public Class FieldInfoRequestEventArgs
                    ByVal columnName As String, ByVal objectIdentifier As String, ByVal fieldInfoType As PatConstants.enumFieldInfoType, _
                    ByVal tag As String, ByVal [readOnly] As Boolean, ByVal selectedPkeys As String, ByVal unique As Boolean)
         ' hidden defaults to False.
-        Me.New(context, infoCondParam, multiSelect, pKey, qMode, rowIdentifier, columnName, objectIdentifier, fieldInfoType, tag, false, selectedPkeys, unique, False)
+        Me.New(context, infoCondParam, multiSelect, pKey, qMode, rowIdentifier, columnName, objectIdentifier, fieldInfoType, tag, [readOnly], selectedPkeys, unique, False)
     End Sub
 
     Public Sub New(ByVal context As String, ByVal infoCondParam As String, ByVal multiSelect As Boolean, _
@@ -50,7 +50,7 @@ Public Class FieldInfoRequestEventArgs
                    ByVal columnName As String, ByVal objectIdentifier As String, ByVal fieldInfoType As PatConstants.enumFieldInfoType, _
                    ByVal tag As String, ByVal [readOnly] As Boolean, ByVal selectedPkeys As String, ByVal unique As Boolean, ByVal hidden As Boolean)
         ' getListDirectly defaults to False.
-        Me.New(context, infoCondParam, multiSelect, pKey, qMode, rowIdentifier, columnName, objectIdentifier, fieldInfoType, tag, false, selectedPkeys, unique, hidden, False)
+        Me.New(context, infoCondParam, multiSelect, pKey, qMode, rowIdentifier, columnName, objectIdentifier, fieldInfoType, tag, [readOnly], selectedPkeys, unique, hidden, False)
     End Sub
 
     Public Sub New(ByVal context As String, ByVal infoCondParam As String, ByVal multiSelect As Boolean, _
@@ -59,7 +59,7 @@ Public Class FieldInfoRequestEventArgs
                    ByVal tag As String, ByVal [readOnly] As Boolean, ByVal selectedPkeys As String, ByVal unique As Boolean, _
                    ByVal hidden As Boolean, ByVal getListDirectly As Boolean)
         ' pkeyBezFilter defaults to Nothing.
-        Me.New(context, infoCondParam, multiSelect, pKey, qMode, rowIdentifier, columnName, objectIdentifier, fieldInfoType, tag, false, selectedPkeys, unique, hidden, getListDirectly, Nothing)
+        Me.New(context, infoCondParam, multiSelect, pKey, qMode, rowIdentifier, columnName, objectIdentifier, fieldInfoType, tag, [readOnly], selectedPkeys, unique, hidden, getListDirectly, Nothing)
     End Sub
 
     Public Sub New(ByVal context As String, ByVal infoCondParam As String, ByVal multiSelect As Boolean, _
@@ -69,7 +69,7 @@ Public Class FieldInfoRequestEventArgs
                    ByVal hidden As Boolean, ByVal getListDirectly As Boolean, ByVal pkeyBezFilter As String)
         ' This is the only place a fresh empty Hashtable is supplied. Passing Nothing to the full
         ' overload leaves DocParams as Nothing.
-        Me.New(context, infoCondParam, multiSelect, pKey, qMode, rowIdentifier, columnName, objectIdentifier, fieldInfoType, tag, false, selectedPkeys, unique, hidden, getListDirectly, pkeyBezFilter, New Hashtable)
+        Me.New(context, infoCondParam, multiSelect, pKey, qMode, rowIdentifier, columnName, objectIdentifier, fieldInfoType, tag, [readOnly], selectedPkeys, unique, hidden, getListDirectly, pkeyBezFilter, New Hashtable)
     End Sub
 
     Public Sub New(ByVal context As String, ByVal infoCondParam As String, ByVal multiSelect As Boolean, _
