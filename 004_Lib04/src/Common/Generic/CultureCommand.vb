@@ -68,6 +68,10 @@ Namespace Common.Generic
                 If disposing Then
                     _stayAlive = False
                     _ewhRun.Set()
+                    ' No Join: a worker still in a timed-out ExecuteCore ends on the closed handles,
+                    ' and Run swallows that.
+                    _ewhRun.Close()
+                    _ewhExecute.Close()
                 End If
             End If
             Me.disposedValue = True
@@ -86,7 +90,7 @@ Namespace Common.Generic
 
         Public ReadOnly Property Busy() As Boolean
             Get
-                Return _busy AndAlso Not _stayAlive
+                Return _busy OrElse Not _stayAlive
             End Get
         End Property
 #End Region
@@ -109,6 +113,7 @@ Namespace Common.Generic
                 End If
                 _busy = True
                 _lastException = Nothing
+                _lastResult = Nothing
                 _parameter = parameter
                 ' Clears any completion signal left over, for example the worker's startup signal
                 ' or a late finish. This way the wait below belongs to this call.
