@@ -45,6 +45,7 @@ Namespace Common.Generic
         End Operator
 
         Public Shared Widening Operator CType(value As Reference(Of T)) As T
+            If value Is Nothing Then Return Nothing
             Return value.Target
         End Operator
 #End Region
