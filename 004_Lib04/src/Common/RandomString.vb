@@ -23,8 +23,8 @@ Public Class RandomString
       Dim builder As New Text.StringBuilder()
 
       While length > 0
-         ' NextDouble is below 1, so the rounded index stays between 0 and 61, inside the pool.
-         Dim strIdx As Integer = CInt(random.NextDouble() * (POOL.Length - 1))
+         ' Next returns a value below the pool length, so the index stays between 0 and 61, inside the pool.
+         Dim strIdx As Integer = random.Next(POOL.Length)
          builder.Append(POOL.Chars(strIdx))
          length -= 1
       End While
