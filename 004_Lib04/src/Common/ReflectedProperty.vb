@@ -309,7 +309,7 @@ Namespace Common
                 If Not _readOnly Then
                     _propertyValue = value
                 End If
-                If _propertyStatus = enumPropertyStatus.attached Then
+                If Not _readOnly AndAlso _propertyStatus = enumPropertyStatus.attached Then
                     Dim target As Object = _targetProvider.GetTarget()
                     ' The walk stops one level short because the last PropertyInfo is written, not
                     ' read. For "Parent.Items(2).Text" it reads Parent and Items(2), then sets
