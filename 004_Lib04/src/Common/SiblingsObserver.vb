@@ -143,12 +143,24 @@ Public Class SiblingsObserver
   End Sub
   Private Sub _dt_RowChanged(ByVal sender As Object, ByVal e As System.Data.DataRowChangeEventArgs) Handles _dt.RowChanged
     ' After a delete, refreshes stop until this row changes again, which then rebuilds all views.
-    If e.Row Is _row AndAlso _broken Then InitClass()
+    If e.Row Is _row AndAlso _row.RowState = DataRowState.Detached Then
+      Release()
+    ElseIf e.Row Is _row AndAlso _broken Then
+      InitClass()
+    End If
   End Sub
   Private Sub _dt_RowDeleted(ByVal sender As Object, ByVal e As System.Data.DataRowChangeEventArgs) Handles _dt.RowDeleted
     If e.Row Is _row Then
       _broken = True
+      If _row.RowState = DataRowState.Detached Then Release()
     End If
+  End Sub
+  Private Sub Release()
+    For Each helper As DVHelper In _dvHelpers.Values
+      If helper.DataView IsNot Nothing Then helper.DataView.Dispose()
+      helper.DataView = Nothing
+    Next
+    _dt = Nothing
   End Sub
 End Class
 End Namespace
