@@ -124,7 +124,7 @@ Public Class Project
     ''' </summary>
     Public Sub AddReferenceFile(fileName As String, content As IO.Stream)
         Try
-            If content.Position > 0 Then
+            If content.CanSeek AndAlso content.Position > 0 Then
                 content.Position = 0
             End If
             Using fs As New IO.FileStream(IO.Path.Combine(_referencePath, fileName), IO.FileMode.Create, IO.FileAccess.ReadWrite, IO.FileShare.None)
@@ -164,6 +164,7 @@ Public Class Project
             ' Rewound so the caller reads from the start.
             res.Position = 0
         End If
+        proj.ProjectCollection.UnloadProject(proj)
         log = logger.ToString
         Return res
     End Function
@@ -444,9 +445,8 @@ Public Class Project
                     With value.Target
                         ' The revision is masked to 0..32767, so 1.2.3.40000 becomes 1.2.3.7232. A
                         ' three-part Version has Revision -1 and gets 32767, since -1 And 32767 =
-                        ' 32767. A two-part one has Build -1, which the Version constructor
-                        ' rejects.
-                        _assemblyVersion = New Version(.Major, .Minor, .Build, .Revision And 32767)
+                        ' 32767. A two-part one has Build -1, which is stored as 0.
+                        _assemblyVersion = New Version(.Major, .Minor, Math.Max(.Build, 0), .Revision And 32767)
                     End With
                 Else
                     _assemblyVersion = value
@@ -486,7 +486,7 @@ Public Class Project
                             ' Basic, so it is rewritten with ".".
                             sb.Append(value.GetType.FullName.Replace("+", ".") & "." & value.ToString)
                         ElseIf value.GetType Is GetType(String) Then
-                            sb.Append("""" & CStr(value) & """")
+                            sb.Append("""" & CStr(value).Replace("""", """""") & """")
                         ElseIf GetType(Permission).IsAssignableFrom(value.GetType) Then
                             ' The permission object supplies the whole argument text itself.
                             sb.Append(DirectCast(value, Permission).GetConstructorParameters)
