@@ -64,7 +64,8 @@ Namespace ComponentModel.Design.ComponentManager
       Value = Nothing
       If Type Is Nothing = False Then
         Try
-          If Not component Is Nothing AndAlso Not component.Site Is Nothing Then
+          If Not component Is Nothing AndAlso Not component.Site Is Nothing AndAlso TypeOf component.Site.GetService( _
+            System.Type.GetType("System.ComponentModel.Design.IDesignerHost, System")) Is System.ComponentModel.Design.IDesignerHost Then
             Dim DesignerHost As System.ComponentModel.Design.IDesignerHost
             Dim DesignerTransaction As System.ComponentModel.Design.DesignerTransaction = Nothing
 
@@ -98,7 +99,7 @@ Namespace ComponentModel.Design.ComponentManager
 
         Catch ex As Exception
           Const BindingFlagsA As System.Reflection.BindingFlags = System.Reflection.BindingFlags.IgnoreCase Or _
-                                                                  System.Reflection.BindingFlags.Instance Or _
+                                                                  System.Reflection.BindingFlags.Static Or _
                                                                   System.Reflection.BindingFlags.Public Or _
                                                                   System.Reflection.BindingFlags.InvokeMethod
 
@@ -149,7 +150,7 @@ Namespace ComponentModel.Design.ComponentManager
         End If
       Catch ex As Exception
         Const BindingFlagsA As System.Reflection.BindingFlags = System.Reflection.BindingFlags.IgnoreCase Or _
-                                                                System.Reflection.BindingFlags.Instance Or _
+                                                                System.Reflection.BindingFlags.Static Or _
                                                                 System.Reflection.BindingFlags.Public Or _
                                                                 System.Reflection.BindingFlags.InvokeMethod
 
