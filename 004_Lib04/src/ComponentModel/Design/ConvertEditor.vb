@@ -44,6 +44,8 @@ Namespace ComponentModel.Design
           ' returns the value unchanged.
           AddHandler ListBox.Click, AddressOf ValueChanged
           _edSvc.DropDownControl(ListBox)
+          RemoveHandler ListBox.Click, AddressOf ValueChanged
+          ListBox.Dispose()
         End If
       End If
       Return _editValue
@@ -60,6 +62,7 @@ Namespace ComponentModel.Design
     Private Sub ValueChanged(sender As Object, e As EventArgs)
       If Not _edSvc Is Nothing Then
         Dim ListBox As System.Windows.Forms.ListBox = DirectCast(sender, System.Windows.Forms.ListBox)
+        If ListBox.SelectedIndex < 0 Then Return
         Dim Item As Object = ListBox.Items(ListBox.SelectedIndex)
 
         If TypeOf Item Is Lib04.Convert.ConvertClassAttribute Then
