@@ -17,6 +17,7 @@ Namespace ComponentModel.Design.Generic
 
       ' The WithEvents assignment subscribes the handler, and clearing the field unsubscribes it,
       ' so only changes raised during this edit are seen.
+      _componentChanged = False
       _componentChangeService = DirectCast(provider.GetService(GetType(System.ComponentModel.Design.IComponentChangeService)), System.ComponentModel.Design.IComponentChangeService)
       EditValue = MyBase.EditValue(context, provider, value)
       If _componentChanged Then
