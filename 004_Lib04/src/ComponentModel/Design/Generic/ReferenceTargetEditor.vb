@@ -14,6 +14,7 @@ Namespace ComponentModel.Design.Generic
 
     Public Overrides Function EditValue(context As System.ComponentModel.ITypeDescriptorContext, provider As System.IServiceProvider, value As Object) As Object
       ' Other instances get no list, and the value is returned after the cast.
+      _editValue = CType(value, T)
       If Not context Is Nothing AndAlso TypeOf context.Instance Is Lib04.Interfaces.IReferenceTargetProvider(Of T) AndAlso Not provider Is Nothing Then
         Dim ReferenceTargetProvider As Lib04.Interfaces.IReferenceTargetProvider(Of T) = DirectCast(context.Instance, Lib04.Interfaces.IReferenceTargetProvider(Of T))
 
@@ -57,7 +58,9 @@ Namespace ComponentModel.Design.Generic
 
         ' Only a click changes the value; closing the drop-down any other way keeps the value
         ' passed in.
-        _editValue = CType(ListBox.Items(ListBox.SelectedIndex), T)
+        If ListBox.SelectedIndex >= 0 Then
+          _editValue = CType(ListBox.Items(ListBox.SelectedIndex), T)
+        End If
         _edSvc.CloseDropDown()
       End If
     End Sub
