@@ -65,6 +65,8 @@ Namespace ComponentModel.Design
                     ' _editValue below already holds the pick. Closing without a click returns the
                     ' value passed in.
                     _edSvc.DropDownControl(box)
+                    RemoveHandler box.Click, AddressOf ValueChanged
+                    box.Dispose()
                 End If
             End If
             Return _editValue
@@ -81,7 +83,8 @@ Namespace ComponentModel.Design
         Private Sub ValueChanged(sender As System.Object, e As System.EventArgs)
             If Not _edSvc Is Nothing Then
                 Dim box As ListBox = CType(sender, ListBox)
-                Dim val As Object = box.Items(box.SelectedIndex)
+                ' A click with no item selected keeps the current value.
+                Dim val As Object = If(box.SelectedIndex >= 0, box.Items(box.SelectedIndex), _editValue)
                 ' The no-selection entry is a string, not a Type, so picking it clears the value.
                 If TypeOf val Is System.Type Then
                     _editValue = CType(val, System.Type)

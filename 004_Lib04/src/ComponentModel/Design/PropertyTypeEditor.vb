@@ -52,7 +52,9 @@ Namespace ComponentModel.Design
       If Not _edSvc Is Nothing Then
         Dim ListBox As System.Windows.Forms.ListBox = DirectCast(sender, System.Windows.Forms.ListBox)
 
-        _editValue = DirectCast(ListBox.Items(ListBox.SelectedIndex), System.Type)
+        If ListBox.SelectedIndex >= 0 Then
+          _editValue = DirectCast(ListBox.Items(ListBox.SelectedIndex), System.Type)
+        End If
         _edSvc.CloseDropDown()
       End If
     End Sub
