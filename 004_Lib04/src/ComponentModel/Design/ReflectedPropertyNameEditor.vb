@@ -63,6 +63,7 @@ Namespace ComponentModel.Design
       Static Level As Integer = 0
 
       Level = Level + 1
+      Try
       ' With maxLevel 2, nodes are made at depths 1 and 2. Enums, interfaces and value types are
       ' not expanded.
       If Level <= maxLevel AndAlso Not instance Is Nothing AndAlso IsTypeSupported(instance.GetType) Then
@@ -122,7 +123,9 @@ Namespace ComponentModel.Design
           End If
         Next
       End If
-      Level = Level - 1
+      Finally
+        Level = Level - 1
+      End Try
     End Sub
 
     ''' <summary>
