@@ -71,7 +71,7 @@ Namespace ComponentModel.Generic
 			For Each A As System.Attribute In GetType(T).GetCustomAttributes(True)
 				If TypeOf A Is TypeDescriptionProviderAttribute Then
 					Dim tProvider As Type = Type.GetType(DirectCast(A, TypeDescriptionProviderAttribute).TypeName)
-					Dim cProvider As ConstructorInfo = tProvider.GetConstructor(New Type() {})
+					Dim cProvider As ConstructorInfo = If(tProvider Is Nothing, Nothing, tProvider.GetConstructor(New Type() {}))
 					If cProvider IsNot Nothing Then
 						Dim Provider As TypeDescriptionProvider = DirectCast(cProvider.Invoke(New Object() {}), TypeDescriptionProvider)
 						_customTypeDescriptor = Provider.GetTypeDescriptor(GetType(T), instance)
@@ -160,7 +160,7 @@ Namespace ComponentModel.Generic
 				Dim curType As Type = GetType(T)
 				' Walks T and each base type up to, but not including, Object, because cached
 				' descriptors are stored per declaring type.
-				While Not curType Is GetType(Object)
+				While curType IsNot Nothing AndAlso Not curType Is GetType(Object)
 					Dim pds() As PropertyDescriptor = DirectCast(_htCache(curType), PropertyDescriptor())
 					If pds IsNot Nothing AndAlso pds.Length > 0 Then
 						For Each pd As PropertyDescriptor In pds
