@@ -19,6 +19,9 @@ Public Class PropertyDescriptorProxy : Inherits PropertyDescriptor
     ' without unwrapping.
     _instance.AddValueChanged(component, handler)
   End Sub
+  Public Overrides Sub RemoveValueChanged(ByVal component As Object, ByVal handler As System.EventHandler)
+    _instance.RemoveValueChanged(component, handler)
+  End Sub
   Protected Overrides Property AttributeArray() As System.Attribute()
     Get
       ' Protected members of PropertyDescriptor cannot be called on a different instance directly,
