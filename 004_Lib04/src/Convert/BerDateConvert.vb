@@ -16,12 +16,13 @@ Namespace Convert
     ' ########################################################################
     Private Const csFormat As String = "format"
     ''' <summary>
-    ''' Matches a "{0:" header followed by runs of Y, M or D letters, ignoring case. Each group's
+    ''' Matches a "{0:" header followed by runs of Y, M or D letters, with any other characters
+    ''' between them as separators, ignoring case. Each group's
     ''' index minus the header length is its offset in the value. For "{0:yyyyMMdd}" the header is 3
     ''' characters long, so year is at offset 0 with length 4, month at offset 4 with length 2, and
     ''' day at offset 6 with length 2.
     ''' </summary>
-    Private Shared _regEx As New Regex("(?<Header>\{0:)((?<Year>Y+)|(?<Month>M+)|(?<Day>D+))*\}",
+    Private Shared _regEx As New Regex("(?<Header>\{0:)((?<Year>Y+)|(?<Month>M+)|(?<Day>D+)|[^YMDymd}])*\}",
                                        RegexOptions.IgnoreCase Or RegexOptions.ExplicitCapture)
 
     ' ########################################################################
