@@ -16,9 +16,9 @@ Namespace Convert
     ' ########################################################################
     Private Const csFormat As String = "format"
     ''' <summary>
-    ''' Same pattern as in BerDateConvert; see there for the offset arithmetic.
+    ''' Like the pattern in BerDateConvert, but also allows separators between the date parts; see there for the offset arithmetic.
     ''' </summary>
-    Private Shared _regEx As New Regex("(?<Header>\{0:)((?<Year>Y+)|(?<Month>M+)|(?<Day>D+))*\}",
+    Private Shared _regEx As New Regex("(?<Header>\{0:)((?<Year>Y+)|(?<Month>M+)|(?<Day>D+)|[^YMD}])*\}",
                                        RegexOptions.IgnoreCase Or RegexOptions.ExplicitCapture)
 
     ' ########################################################################
