@@ -315,9 +315,8 @@ Public MustInherit Class MapConvertBase(Of fromClass, toClass, entryType As Inte
 	Protected MustOverride ReadOnly Property Entries() As Lib04.Collections.Generic.List(Of entryType)
 
 	Protected Overridable Sub _entries_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles _entries.ListChanged
-        ' The entries property value is refreshed only on ItemAdded; the maps are rebuilt on every
-        ' change type.
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then _dynamicProperties(csEntries).PropertyValue = _entries.ToArray
+        ' The entries property value is refreshed and the maps are rebuilt on every change type.
+        _dynamicProperties(csEntries).PropertyValue = _entries.ToArray
         ' wenn gelöscht oder verändert, muß die Map neu erstellt werden, da sonst unsynchrone Dinge passieren
         _map.Clear()
         _mapReverse.Clear()
