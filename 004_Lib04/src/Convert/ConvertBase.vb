@@ -138,10 +138,10 @@ Namespace Convert
       End If
 
       Try
-        ' On failure the current database value is returned, so the field keeps what it held.
+        ' On failure the exception is passed on to the caller, so the failed edit is reported.
         Return ConvertTo(value, currentValue)
       Catch ex As Exception
-        Return currentValue
+        Throw
       End Try
     End Function
 
