@@ -116,9 +116,10 @@ Namespace Convert
 
         Dim enumText As String = Nothing
         Try
-          ' GetName gives Nothing without throwing for a value with no defined member. Only an
-          ' exception falls back to the number as text.
+          ' GetName gives Nothing without throwing for a value with no defined member. Then, as
+          ' after an exception, the number is written as text.
           enumText = [Enum].GetName(typeOfEnum, value)
+          If enumText Is Nothing Then enumText = value.ToString
         Catch ex As Exception
           enumText = value.ToString
         End Try
