@@ -90,6 +90,8 @@ Namespace Convert
       End Get
       Set(value As Integer)
         _flag = value
+        ' More than one of bits 0 to 30 set, counted as in the constructor.
+        _combinedFlags = ((value And &H7FFFFFFF) And ((value And &H7FFFFFFF) - 1)) <> 0
         _dynamicProperties(csFlag).PropertyValue = value
       End Set
     End Property
