@@ -34,6 +34,7 @@ Namespace EventBus
         ''' filed under the wildcard.
         ''' </summary>
         Private Function AddListener(listener As WeakListener, listenOnFirm As String, listenOnContext As String, listenOnPKey As String, listenOnActions() As Enums.enumEventBusAction, listenOnNamedActions() As String) As Integer Implements IRegisterService.AddListener
+            SyncLock _syncObject
             Try
                 For Each actionCollection As ClassifiedByEventBusAction In _listeners.Add(listenOnPKey).Add(listenOnFirm).Add(listenOnContext).Add(listenOnNamedActions)
                     actionCollection.Add(listenOnActions, listener)
@@ -45,9 +46,11 @@ Namespace EventBus
             Finally
                 _listenersCounter += 1
             End Try
+            End SyncLock
         End Function
 
         Private Function AddListener(listener As WeakListener, listenOnFirm As String, listenOnContext As String, listenOnPKeys() As String, listenOnActions() As Enums.enumEventBusAction, listenOnNamedActions() As String) As Integer Implements IRegisterService.AddListener
+            SyncLock _syncObject
             Try
                 ' Duplicate pKeys resolve to the same firm collection. The listener still ends up
                 ' once per leaf, because ListenerStore.Add ignores a listener it already holds.
@@ -60,6 +63,7 @@ Namespace EventBus
             Finally
                 _listenersCounter += 1
             End Try
+            End SyncLock
         End Function
 
         Private Class ClassifiedByEventBusAction
@@ -326,10 +330,11 @@ Namespace EventBus
                                               ' here.
                                               Try
                                                   method(e, runAt)
+                                              Catch
+                                              Finally
                                                   SyncLock _syncObject
                                                       _threads.Remove(Thread.CurrentThread)
                                                   End SyncLock
-                                              Catch
                                               End Try
                                           End Sub)
             Dim workerThread As New Thread(worker)
@@ -576,16 +581,15 @@ Namespace EventBus
 
             ''' <summary>
             ''' Drops a listener that reports its removal. When the store becomes empty it raises
-            ''' Cleared outside the lock so the parent can prune it.
+            ''' Cleared while still holding the lock so the parent can prune it.
             ''' </summary>
             Private Sub ListenerRemoved(sender As Object, e As System.EventArgs)
                 SyncLock _syncObject
                     Dim listener As WeakListener = CType(sender, WeakListener)
                     RemoveHandler listener.ListenerRemoved, AddressOf ListenerRemoved
                     _listeners.Remove(listener)
-                    If _listeners.Count > 0 Then Return
+                    If _listeners.Count = 0 Then OnCleared()
                 End SyncLock
-                OnCleared()
             End Sub
         End Class
 
