@@ -120,7 +120,7 @@ Public Class WeakListener
       listenOnActions() As enumEventBusAction,
       listenOnNamedActions() As String
     )
-    _listener = CType(listener, Generic.WeakReference(Of Func(Of EventArgs, enumEventBusListenerResult)))
+    _listener = New Generic.WeakReference(Of Func(Of EventArgs, enumEventBusListenerResult))(listener)
     _listenOnContext = listenOnContext
     _listenOnPKeys = listenOnPKeys
     _listenOnActions = listenOnActions
@@ -159,13 +159,19 @@ Public Class WeakListener
     ' thread, and the caller waits until it has finished there. Without a helper, the callback
     ' runs on the calling thread.
     If _syncHelper Is Nothing OrElse Not _syncHelper.InvokeRequired Then
-      Dim o As Func(Of EventArgs, enumEventBusListenerResult) = CType(_listener, Func(Of EventArgs, enumEventBusListenerResult))
+      Dim o As Func(Of EventArgs, enumEventBusListenerResult) = GetListener()
       ' The registration ends when the callback is gone or returns removeListener.
       If o Is Nothing OrElse o(e) = enumEventBusListenerResult.removeListener Then RemoveListener()
     Else
-      _syncHelper.Invoke(New Action(Of EventArgs)(AddressOf Invoke), e)
+      _syncHelper.Invoke(New Action(Of EventArgs)(AddressOf MyClass.Invoke), e)
     End If
   End Sub
+
+  Private Function GetListener() As Func(Of EventArgs, enumEventBusListenerResult)
+    Dim o As Func(Of EventArgs, enumEventBusListenerResult) = Nothing
+    If _listener IsNot Nothing Then o = _listener.Target
+    Return o
+  End Function
 #End Region
 
 #Region "Debounce"
@@ -312,7 +318,7 @@ Public Class WeakListener
     ''' </summary>
     Public Overrides Sub Invoke(e As EventArgs)
 
-      If CType(_listener, Func(Of EventArgs, enumEventBusListenerResult)) Is Nothing Then
+      If GetListener() Is Nothing Then
         Me.RemoveListener()
         Exit Sub
       End If
@@ -507,7 +513,7 @@ Public Class WeakListener
     ''' </summary>
     Public Overrides Sub Invoke(e As EventArgs)
 
-      If CType(_listener, Func(Of EventArgs, enumEventBusListenerResult)) Is Nothing Then
+      If GetListener() Is Nothing Then
         Me.RemoveListener()
         Exit Sub
       End If
