@@ -40,7 +40,7 @@ Namespace EventLog
 
 				If sizeInKB = -1 Then
 					Try
-						_eventlog.WriteEntry("Größe des Eventlogs konnte nicht bestimmt werden")
+						WriteEntry("Größe des Eventlogs konnte nicht bestimmt werden")
 					Catch ex As Exception
 						WriteToFile(ex.Message, _defaultSource, EventLogEntryType.Error)
 					End Try
@@ -67,7 +67,7 @@ Namespace EventLog
 		Public Shared Function GetSizeOfEventlog(log As System.Diagnostics.EventLog) As Long
 			Dim _size As Long = -1
 
-			Dim _logKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("System\CurrentControlSet\Services\EventLog\" & log.Log)
+			Using _logKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("System\CurrentControlSet\Services\EventLog\" & log.Log)
 
 			If _logKey IsNot Nothing Then
 				Dim tmp = _logKey.GetValue("File")
@@ -86,6 +86,7 @@ Namespace EventLog
 
 				End If
 			End If
+			End Using
 
 			Return _size
 
