@@ -15,11 +15,12 @@ Public Class ImportExport
     Public Shared Function GetDocumentsFromFileStream(ByVal filename As String, ByVal stream As Stream, ByRef errors As Dictionary(Of String, String)) As KeyValuePair(Of String, DataRow)()
         Dim retValue As New List(Of KeyValuePair(Of String, DataRow))
         Dim allStreams As New Dictionary(Of String, Stream)
+        Dim tempFolder As String = Nothing
 
         If filename.ToLower().EndsWith(".zip") Then
             Try
                 ' save date to temp file
-                Dim tempFolder As String = GetTempFolder()
+                tempFolder = GetTempFolder()
                 Directory.CreateDirectory(tempFolder)
                 Dim zipName As String = Path.Combine(tempFolder, filename)
                 Using fileStream = File.Open(zipName, FileMode.Create)
@@ -62,6 +63,8 @@ Public Class ImportExport
                 errors.Add(p.Key, ex.Message)
             End Try
         Next
+
+        If tempFolder IsNot Nothing AndAlso Directory.Exists(tempFolder) Then Directory.Delete(tempFolder, True)
 
         ' return the retrieved items
         Return retValue.ToArray()
@@ -174,6 +177,7 @@ Public Class ImportExport
                 zipStream.CopyTo(stream)
             End Using
             stream.Position = 0
+            Directory.Delete(tempFolder, True)
 
             Return stream
         End If
