@@ -20,9 +20,8 @@ Namespace Globalization
       Private Shared _uiCulture As CultureInfo
 
       Shared Sub New()
-         ' Starts from the thread's formatting culture, not its UI culture; the setter later
-         ' changes only CurrentUICulture.
-         _uiCulture = Thread.CurrentThread.CurrentCulture
+         ' Starts from the thread's UI culture; the setter later changes only CurrentUICulture.
+         _uiCulture = Thread.CurrentThread.CurrentUICulture
 
          ' The library's own assembly is scanned when the type is first used, so its resource
          ' classes follow every later change.
@@ -34,9 +33,9 @@ Namespace Globalization
          Dim types As Type() = assembly.GetTypes
          For Each assemblyType As Type In types
             Dim cultureProperty As PropertyInfo = assemblyType.GetProperty("Culture", BindingFlags.IgnoreCase Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.GetProperty Or BindingFlags.SetProperty)
-            ' The full name must end in ".Resources" directly followed by the type's own name; a
-            ' type named Texts matches only if its full name ends in ".ResourcesTexts".
-            If cultureProperty IsNot Nothing AndAlso (assemblyType.FullName Like "*.Resources" & assemblyType.Name) Then
+            ' The full name must end in ".Resources." followed by the type's own name; a
+            ' type named Texts matches only if its full name ends in ".Resources.Texts".
+            If cultureProperty IsNot Nothing AndAlso (assemblyType.FullName Like "*.Resources." & assemblyType.Name) Then
                ' A newly found resource class gets the current culture at once; later changes
                ' reach it through the registered list.
                cultureProperty.SetValue(Nothing, _uiCulture, New Object() {})
