@@ -21,8 +21,8 @@ Public Class ProcessTimeCheck
         Get
             SyncLock SynlockObject
                 _callindex += 1
+                Return _callindex
             End SyncLock
-            Return _callindex
         End Get
     End Property
 
@@ -53,7 +53,7 @@ Public Class ProcessTimeCheck
 
     Public Shared Sub LogInfo(methodname As String, msg As String)
         ' The Id field is left empty so the fields line up with the start lines.
-        Debug.WriteLine("-*-;I;" & Thread.CurrentThread.Name & ";" & methodname & ";" & Now().Ticks & ";;" &
+        Debug.WriteLine("-*-;I;" & Thread.CurrentThread.Name & ";" & methodname & " " & msg & ";" & Now().Ticks & ";;" &
                         CallIndex)
     End Sub
 End Class
