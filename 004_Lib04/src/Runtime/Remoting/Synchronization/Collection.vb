@@ -96,7 +96,7 @@ Namespace Runtime.Remoting.Synchronization
         End Sub
         Default Public Overrides ReadOnly Property Relation(ByVal relationName As String) As Proxies.Relation
             Get
-                Return _dispatcher.Invoke(Function() _relationCollection(relationName).SynchronizedRelation)
+                Return _dispatcher.Invoke(Function() _relationCollection(relationName)?.SynchronizedRelation)
             End Get
         End Property
         Default Public Overrides ReadOnly Property Relation(ByVal index As Integer) As Proxies.Relation
@@ -144,7 +144,7 @@ Namespace Runtime.Remoting.Synchronization
             _dispatcher.Invoke(Sub() _columnCollection.Add(column))
         End Sub
         Public Overloads Overrides Function Add(ByVal columnName As String, ByVal dataType As System.Type) As Lib04.Runtime.Remoting.Proxies.Column
-            Return _dispatcher.Invoke(Function() _columnCollection.Add(columnName, dataType)).SynchronizedColumn
+            Return _dispatcher.Invoke(Function() _columnCollection.Add(columnName, dataType).SynchronizedColumn)
         End Function
         Public Overrides Sub Clear()
             _dispatcher.Invoke(Sub() _columnCollection.Clear())
@@ -203,7 +203,7 @@ Namespace Runtime.Remoting.Synchronization
             _dispatcher.Invoke(Sub() _tableCollection.Add(table))
         End Sub
         Public Overrides Function Add(ByVal tableName As String) As Lib04.Runtime.Remoting.Proxies.Table
-            Return _dispatcher.Invoke(Function() _tableCollection.Add(tableName)).SynchronizedTable
+            Return _dispatcher.Invoke(Function() _tableCollection.Add(tableName).SynchronizedTable)
         End Function
         Public Overrides Sub Clear()
             _dispatcher.Invoke(Sub() _tableCollection.Clear())
