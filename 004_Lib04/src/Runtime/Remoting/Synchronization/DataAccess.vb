@@ -68,7 +68,7 @@ Namespace Runtime.Remoting.Synchronization
         Public Overrides ReadOnly Property ExtendedProperties() As System.Collections.IDictionary
             Get
                 ' A new dictionary wrapper is created on every read.
-                Return New Lib04.Runtime.Remoting.Proxies.Dictionary(_table.ExtendedProperties)
+                Return New Lib04.Runtime.Remoting.Proxies.Dictionary(_dispatcher.Invoke(Function() _table.ExtendedProperties))
             End Get
         End Property
         Public Overrides Function GetChanges() As Lib04.Runtime.Remoting.Proxies.Table
@@ -240,7 +240,7 @@ Namespace Runtime.Remoting.Synchronization
         End Function
         Default Public Overrides ReadOnly Property Item(ByVal index As Integer) As Lib04.Runtime.Remoting.Proxies.RowView
             Get
-                Return _dispatcher.Invoke(Function() _view.Item(index))
+                Return _dispatcher.Invoke(Function() _view.Item(index).SynchronizedRowView)
             End Get
         End Property
         Public Overrides Property RowFilter() As String
@@ -306,7 +306,7 @@ Namespace Runtime.Remoting.Synchronization
 
         Public Overrides ReadOnly Property Row() As Proxies.Row
             Get
-                Return _dispatcher.Invoke(Function() _rowView.Row)
+                Return _dispatcher.Invoke(Function() _rowView.Row.SynchronizedRow)
             End Get
         End Property
     End Class
@@ -346,10 +346,10 @@ Namespace Runtime.Remoting.Synchronization
         End Function
         Public Overrides Function GetParentRow(ByVal relation As Lib04.Runtime.Remoting.Proxies.Relation) As Lib04.Runtime.Remoting.Proxies.Row
             ' The parent row is wrapped inside the delegate, so it binds to this row's dispatcher.
-            Return _dispatcher.Invoke(Function() _row.GetParentRow(relation).SynchronizedRow)
+            Return _dispatcher.Invoke(Function() _row.GetParentRow(relation)?.SynchronizedRow)
         End Function
         Public Overrides Function GetParentRow(ByVal relationName As String) As Lib04.Runtime.Remoting.Proxies.Row
-            Return _dispatcher.Invoke(Function() _row.GetParentRow(relationName).SynchronizedRow)
+            Return _dispatcher.Invoke(Function() _row.GetParentRow(relationName)?.SynchronizedRow)
         End Function
         Public Overrides Function IsNull(ByVal column As Lib04.Runtime.Remoting.Proxies.Column) As Boolean
             Return _dispatcher.Invoke(Function() _row.IsNull(column))
