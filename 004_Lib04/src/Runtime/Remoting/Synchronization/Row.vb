@@ -52,11 +52,11 @@ Public Class Row
 
    Public Overrides Function GetParentRow(relation As Proxies.Relation) As Proxies.Row
       ' The parent comes back as its synchronized wrapper, so edits through it stay marshalled.
-      Return _dispatcher.Invoke(Function() _row.GetParentRow(relation).SynchronizedRow)
+      Return _dispatcher.Invoke(Function() _row.GetParentRow(relation)?.SynchronizedRow)
    End Function
 
    Public Overrides Function GetParentRow(relationName As String) As Proxies.Row
-      Return _dispatcher.Invoke(Function() _row.GetParentRow(relationName).SynchronizedRow)
+      Return _dispatcher.Invoke(Function() _row.GetParentRow(relationName)?.SynchronizedRow)
    End Function
 
    Public Overrides Function IsNull(index As Integer) As Boolean
