@@ -43,15 +43,15 @@ Namespace Runtime.Remoting.Synchronization
             End Get
         End Property
 
-        Default Public Overrides ReadOnly Property ChildRelations(index As Integer) As Proxies.Relation
+        Public Overrides ReadOnly Property ChildRelations(index As Integer) As Proxies.Relation
             Get
                 Return _dispatcher.Invoke(Function() _table.ChildRelations(index).SynchronizedRelation)
             End Get
         End Property
 
-        Default Public Overrides ReadOnly Property ChildRelations(relationName As String) As Proxies.Relation
+        Public Overrides ReadOnly Property ChildRelations(relationName As String) As Proxies.Relation
             Get
-                Return _dispatcher.Invoke(Function() _table.ChildRelations(relationName).SynchronizedRelation)
+                Return _dispatcher.Invoke(Function() _table.ChildRelations(relationName)?.SynchronizedRelation)
             End Get
         End Property
 
@@ -118,7 +118,7 @@ Namespace Runtime.Remoting.Synchronization
 
         Public Overrides ReadOnly Property ParentRelations(relationName As String) As Proxies.Relation
             Get
-                Return _dispatcher.Invoke(Function() _table.ParentRelations(relationName).SynchronizedRelation)
+                Return _dispatcher.Invoke(Function() _table.ParentRelations(relationName)?.SynchronizedRelation)
             End Get
         End Property
 
