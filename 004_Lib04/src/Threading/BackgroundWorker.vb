@@ -191,11 +191,13 @@ Namespace Threading
                         Next
                         _ewhs.Clear()
                     End SyncLock
+                    If ewh IsNot Nothing Then ewh.Dispose()
                 End Try
             Catch ex As ThreadAbortException
                 ' Without ResetAbort, an abort from Cancel or Dispose would be raised again at the
                 ' end of this Catch.
                 Thread.ResetAbort()
+                e.Cancel = True
             End Try
         End Sub
 
