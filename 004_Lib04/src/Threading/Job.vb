@@ -47,7 +47,11 @@ Namespace Threading
           'do action
           If Not Cancel Then
             If _timerEnabled = False Then
-              DoAction()
+              Try
+                DoAction()
+              Catch
+                ' A failing action does not end the worker; later assignments still run.
+              End Try
             Else
               _timer.Start()
             End If
@@ -63,6 +67,14 @@ Namespace Threading
       _action?.Invoke()
     End Sub
 
+    Private Sub SignalWorker()
+      Try
+        _ewh.Set()
+      Catch ex As System.ObjectDisposedException
+        ' The worker has ended and closed the handle; there is nothing left to wake.
+      End Try
+    End Sub
+
     Public Property Action As System.Action
       Get
         Return _action
@@ -71,7 +83,7 @@ Namespace Threading
         _action = value
         ' Drops a pending delayed run. The worker starts the timer again when it wakes.
         _timer.Stop()
-        _ewh.Set()
+        SignalWorker()
       End Set
     End Property
 
@@ -82,7 +94,7 @@ Namespace Threading
       Set(value As Boolean)
         _cancel = value
         ' Wakes the worker so it sees the new value. True ends the loop for good.
-        _ewh.Set()
+        SignalWorker()
       End Set
     End Property
 
