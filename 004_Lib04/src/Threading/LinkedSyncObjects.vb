@@ -57,8 +57,10 @@ Namespace Threading
             _syncObjects = New Object() {syncObject}
           Else
             Dim _length_ As Integer = _syncObjects.Length
-            Array.Resize(_syncObjects, _length_ + 1)
-            _syncObjects(_length_) = syncObject
+            Dim _newSyncObjects_ As Object() = _syncObjects
+            Array.Resize(_newSyncObjects_, _length_ + 1)
+            _newSyncObjects_(_length_) = syncObject
+            _syncObjects = _newSyncObjects_
           End If
         End SyncLock
       End If
@@ -139,6 +141,7 @@ Namespace Threading
           ' Releases whatever was taken before the exception.
           [Exit](lockedSyncObjects)
         End Try
+        Throw
       End Try
     End Sub
 
