@@ -1,3 +1,4 @@
+Imports System.Runtime.ExceptionServices
 Imports System.Windows.Threading
 
 Namespace Threading
@@ -61,10 +62,13 @@ Namespace Threading
     End Sub
 
     Public Sub AsyncAwait(action As System.Action)
-      Dim _ewh_ As New System.Threading.EventWaitHandle(False, System.Threading.EventResetMode.ManualReset)
+      Using _ewh_ As New System.Threading.EventWaitHandle(False, System.Threading.EventResetMode.ManualReset)
+      Dim _error_ As ExceptionDispatchInfo = Nothing
       System.Threading.ThreadPool.QueueUserWorkItem(Sub()
                                                       Try
                                                         action()
+                                                      Catch ex As System.Exception
+                                                        _error_ = ExceptionDispatchInfo.Capture(ex)
                                                       Finally
                                                         ' Finally releases the waiting caller even if the
                                                         ' action throws.
@@ -72,20 +76,27 @@ Namespace Threading
                                                       End Try
                                                     End Sub)
       [Await](_ewh_)
+      If _error_ IsNot Nothing Then _error_.Throw()
+      End Using
     End Sub
 
     Public Function AsyncAwait(Of TResult)(fnInvoke As System.Func(Of TResult)) As TResult
       ' Written by the worker and read only after the event is set.
       Dim _result_ As TResult = Nothing
-      Dim _ewh_ As New System.Threading.EventWaitHandle(False, System.Threading.EventResetMode.ManualReset)
+      Using _ewh_ As New System.Threading.EventWaitHandle(False, System.Threading.EventResetMode.ManualReset)
+      Dim _error_ As ExceptionDispatchInfo = Nothing
       System.Threading.ThreadPool.QueueUserWorkItem(Sub()
                                                       Try
                                                         _result_ = fnInvoke()
+                                                      Catch ex As System.Exception
+                                                        _error_ = ExceptionDispatchInfo.Capture(ex)
                                                       Finally
                                                         _ewh_.Set()
                                                       End Try
                                                     End Sub)
       [Await](_ewh_)
+      If _error_ IsNot Nothing Then _error_.Throw()
+      End Using
       Return _result_
     End Function
 
