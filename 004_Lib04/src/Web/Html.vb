@@ -97,7 +97,7 @@ Public Module Html
 
                 Dim count As Integer = valueCollection.Count
                 For i As Integer = 1 To count
-                    dictObj.Add(i.ToString, valueCollection(i - 1).ToString)
+                    dictObj.Add(i.ToString, System.Convert.ToString(valueCollection(i - 1)))
                 Next
 
                 itemsList.Add(kvp.Key, dictObj)
@@ -217,7 +217,7 @@ Public Module Html
                         result &= String.Format(dataRow, item.Caption, item.Description, "<input type='text' name='" & item.Id & "' value='" & WebUtility.HtmlEncode(item.Value) & "'/>")
 
                     Case HtmlForm.ReadOnlyText
-                        result &= String.Format(dataRow, item.Caption, item.Description, "<input type='text' name='" & item.Id & "' value='" & WebUtility.HtmlEncode(item.Value) & "' />")
+                        result &= String.Format(dataRow, item.Caption, item.Description, "<input type='text' readonly='readonly' name='" & item.Id & "' value='" & WebUtility.HtmlEncode(item.Value) & "' />")
 
                     Case HtmlForm.Hidden
                         result &= "<input type='hidden' name='" & item.Id & "' value='" & WebUtility.HtmlEncode(item.Value) & "' />"
