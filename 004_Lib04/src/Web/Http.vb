@@ -17,9 +17,10 @@ Public Module Http
         Get
             ' Username und Passwort liegen in diesem Header im Format <Base64EncodedUsernameAndPassword>
             ' als Base64-Codierter String im Format "Basic <Base64>"
-            Dim authenticationHeader As String = WebOperationContext.Current.IncomingRequest.Headers("Authorization")?.Substring(6)
-            ' If the Authorization header is missing, the ?. yields Nothing and so does this
-            ' property. Substring(6) drops the "Basic " prefix.
+            Dim authorization As String = WebOperationContext.Current.IncomingRequest.Headers("Authorization")
+            Dim authenticationHeader As String = If(authorization IsNot Nothing AndAlso authorization.StartsWith("Basic ", StringComparison.OrdinalIgnoreCase), authorization.Substring(6), Nothing)
+            ' If the Authorization header is missing or uses another scheme, this yields Nothing
+            ' and so does this property. Substring(6) drops the "Basic " prefix.
             If String.IsNullOrWhiteSpace(authenticationHeader) Then
                 Return Nothing
             Else
@@ -89,14 +90,19 @@ Public Module Http
                         ' Wert is bereits gesetzt
                         Dim values() As Boolean
                         ' A flag repeated without a value becomes a Boolean array. "?a&a" gives
-                        ' {True, True}.
-                        If IsArray(d(part)) Then
-                            values = CType(d(part), Boolean())
+                        ' {True, True}. After a value it is added as "True" to the String values.
+                        If TypeOf d(part) Is String OrElse TypeOf d(part) Is String() Then
+                            Dim texts() As String = If(IsArray(d(part)), CType(d(part), String()), New String() {CStr(d(part))})
+                            d(part) = texts.Append(CStr(True)).ToArray
                         Else
-                            values = New Boolean() {CBool(d(part))}
+                            If IsArray(d(part)) Then
+                                values = CType(d(part), Boolean())
+                            Else
+                                values = New Boolean() {CBool(d(part))}
+                            End If
+                            values = values.Append(True).ToArray
+                            d(part) = values
                         End If
-                        values = values.Append(True).ToArray
-                        d(part) = values
                     Else
                         d.Add(part, True)
 
@@ -194,8 +200,10 @@ Public Module Http
                         ' as a PDF.
                         Dim match2 As Object = regexFilename.Match(test, test.IndexOf(part, StringComparison.Ordinal))
                         ' The content starts after the blank line that ends the part's headers.
-                        ' With vbNewLine = CRLF, this skips 4 characters past that blank line.
-                        Dim startFileIndex As Integer = test.IndexOf(vbNewLine & vbNewLine, match2.Index + match2.Length) + 2 * vbNewLine.Length
+                        ' Its byte position is found by searching the raw body for the boundary
+                        ' followed by the part's headers and that blank line.
+                        Dim headerBytes As Byte() = System.Text.Encoding.UTF8.GetBytes(boundary & vbNewLine & part.Substring(0, part.IndexOf(vbNewLine & vbNewLine, matchFilename.Index + matchFilename.Length) + 2 * vbNewLine.Length))
+                        Dim startFileIndex As Integer = IndexOf(bBody, headerBytes, 0) + headerBytes.Length
                         Dim endOfParam As Object = System.Text.Encoding.UTF8.GetBytes(vbNewLine & boundary)
                         Dim IndexEndFile As Integer = IndexOf(bBody, endOfParam, startFileIndex)
                         ' Den endOfParam nicht mitzählen
@@ -253,7 +261,7 @@ Public Module Http
                         Return startPos
                     End If
                 Else
-                    startPos = Array.IndexOf(searchWithin, serachFor(0), startPos + index)
+                    startPos = Array.IndexOf(searchWithin, serachFor(0), startPos + 1)
                     If startPos = -1 Then
                         Return -1
                     End If
