@@ -236,7 +236,7 @@ components:
             For Each item As KeyValuePair(Of String, Object) In values
                 If Not inputs.ContainsKey(item.Key) Then
                     inputs.Add(item.Key, item.Value)
-                ElseIf item.Value Is Nothing OrElse String.IsNullOrEmpty(item.Value.ToString) Then
+                ElseIf inputs(item.Key) Is Nothing OrElse String.IsNullOrEmpty(inputs(item.Key).ToString) Then
                     inputs(item.Key) = item.Value
                 End If
             Next
@@ -247,10 +247,10 @@ components:
 
             Dim ikey As String = GetCaseInsensitivKey(para.Key, inputs)
             ' Branch order matters. "Int" is tested with Contains, so any type name containing it,
-            ' such as Int64, goes to Integer.Parse and overflows beyond the Int32 range.
+            ' such as Int64, goes to the Int branch, where Int64 is parsed as Long.
             If para.Value.EndsWith("Date") OrElse para.Value.EndsWith("Time") Then
                 ' type DateTime
-                If ikey Is Nothing Then
+                If ikey Is Nothing OrElse String.IsNullOrEmpty(inputs(ikey).ToString) Then
                     parameter.Add(para.Key, Date.MinValue)
                 Else
                     parameter.Add(para.Key, Date.Parse(inputs(ikey).ToString))
@@ -267,9 +267,9 @@ components:
             ElseIf para.Value.Contains("Int") Then
                 ' type Integer
                 If ikey Is Nothing OrElse String.IsNullOrEmpty(inputs(ikey).ToString) Then
-                    parameter.Add(para.Key, 0)
+                    parameter.Add(para.Key, If(para.Value.Contains("Int64"), CObj(0L), CObj(0)))
                 Else
-                    parameter.Add(para.Key, Integer.Parse(inputs(ikey).ToString))
+                    parameter.Add(para.Key, If(para.Value.Contains("Int64"), CObj(Long.Parse(inputs(ikey).ToString)), CObj(Integer.Parse(inputs(ikey).ToString))))
                 End If
             ElseIf para.Value.EndsWith("Stream") Then
                 ' type stream
@@ -321,7 +321,7 @@ components:
                           Optional ByRef values As Dictionary(Of String, Object) = Nothing) As Dictionary(Of String, String)
         Dim paramInfo As New Dictionary(Of String, String)
         For Each row As Global.System.Data.DataRow In table.Rows
-            Dim paramName As String = row("PARAMNAME")
+            Dim paramName As String = row("PARAMNAME").ToString
             Dim type As String = row("PARAMTYPE").ToString
             If Not String.IsNullOrWhiteSpace(paramName) Then
                 Dim value As String = CommonFunctions.NVL(row, "VALUE", Nothing)
@@ -362,7 +362,7 @@ components:
                     info.AddRange(DictionaryToList(dict(key), includeKeys))
                 ElseIf TypeOf dict(key) Is IList Then
                     If includeKeys Then
-                        info.Add(key.ToString & ": " & String.Join(", ", dict(key).ToArray))
+                        info.Add(key.ToString & ": " & String.Join(", ", dict(key)))
                     Else
                         info.Add(String.Join(", ", dict(key)))
                     End If
@@ -454,7 +454,7 @@ components:
                 Dim outProps As Dictionary(Of String, String) = ReadOutputParameterFromActivity(activity)
                 Dim schemaProperties As New StringBuilder
                 For Each outProp In outProps
-                    schemaProperties.AppendFormat(SwaggerResponseSchemaPropertyTemplate, outProp.Key, outProp.Value)
+                    schemaProperties.AppendFormat(SwaggerResponseSchemaPropertyTemplate, outProp.Key, outProp.Value.Replace(vbLf & "  ", vbLf))
                 Next
                 schemas.AppendFormat(SwaggerResponseSchemaTemplate, pkey, schemaProperties.ToString)
             Next
