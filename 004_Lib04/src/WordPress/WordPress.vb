@@ -144,6 +144,7 @@ Public MustInherit Class WordPressEntities
             PostType = CType(info.GetInt32("PostType"), enumPostType)
             ExpirationDate = info.GetDateTime("ExpirationDate")
             KeyReferences = CType(info.GetValue("KeyReferences", GetType(Dictionary(Of String, String))), Dictionary(Of String, String))
+            DataReferences = CType(info.GetValue("DataReferences", GetType(Dictionary(Of String, List(Of DataSet)))), Dictionary(Of String, List(Of DataSet)))
         End Sub
         Public Sub New(ByVal postType As enumPostType, ByVal telteriaType As String, ByVal title As String, ByVal content As String, ByVal status As enumStatus, Optional ByVal expirationDate As Date = Nothing,
                        Optional ByVal keyReferences As Dictionary(Of String, String) = Nothing, Optional dataReferences As Dictionary(Of String, List(Of DataSet)) = Nothing)
@@ -271,7 +272,17 @@ Public MustInherit Class WordPressEntities
             MyBase.GetObjectData(info, context)
 
             info.AddValue("Caption", Caption)
-            info.AddValue("Content", Content, GetType(IO.Stream))
+            Dim storedContent As IO.Stream = Content
+            If Content IsNot Nothing AndAlso Not Content.GetType().IsSerializable Then
+                Dim buffer As New IO.MemoryStream
+                Dim position As Long = If(Content.CanSeek, Content.Position, 0)
+                If Content.CanSeek Then Content.Position = 0
+                Content.CopyTo(buffer)
+                If Content.CanSeek Then Content.Position = position
+                buffer.Position = 0
+                storedContent = buffer
+            End If
+            info.AddValue("Content", storedContent, GetType(IO.Stream))
             info.AddValue("Description", Description)
             info.AddValue("FileName", FileName)
             info.AddValue("MediaType", CInt(MediaType))
