@@ -121,7 +121,8 @@ Public Class ClientJobs
         For Each result In document.Validate()
             messages.Entries.Add(If(result.Column Is Nothing, "", result.Column.Name & ": ") & result.Message)
         Next
-        Return messages.Entries
+        ' The rules and the model's own checks may report the same fault: each message is given once.
+        Return messages.Entries.Distinct().ToList()
     End Function
 
     ''' <summary>Collects the messages the case rules add.</summary>

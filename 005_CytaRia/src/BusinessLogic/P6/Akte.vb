@@ -77,8 +77,8 @@ Namespace BusinessLogic.P6
       Dim c19 = New C19(Me)
       returnValue = returnValue Or c19.Validate(akte, feedBack)
 
-      Dim c19_A = New C19(Me)
-      returnValue = returnValue Or c19_A.Validate(akte, feedBack)
+      Dim c20 = New C20(Me)
+      returnValue = returnValue Or c20.Validate(akte, feedBack)
 
       Dim auswgr2 As String = akte.VGAR?("AUSWGR")
       Dim stw2 As String = akte.C01TexteEl("STW")
@@ -359,6 +359,7 @@ Namespace BusinessLogic.P6
                     Exit For
                   End If
                 Next
+                If Not String.IsNullOrEmpty(akte.MainRow.STATUSSACH) Then Exit For
 
               End If
             Else
@@ -376,6 +377,7 @@ Namespace BusinessLogic.P6
                     Exit For
                   End If
                 Next
+                If Not String.IsNullOrEmpty(akte.MainRow.STATUSSACH) Then Exit For
               End If
             End If
           End If
@@ -543,8 +545,8 @@ Namespace BusinessLogic.P6
           If benLndGroup.AbkommenExist Then
             Dim notAbkommenLandSet As HashSet(Of String) = benLndGroup.GetLandNotInAbkommen()
             If notAbkommenLandSet.Count > 0 Then
-              message = _gdp.GetTransMessage("~~~~~~~~MFNAKTE_011", {String.Join(" ", notAbkommenLandSet), notAbkommenLandSet.Count, index + 1, benLndGroup.Abkommen})
-              _blP6Akte.AddFeedback(feedBack, akte.MainRow.PKEY(), akte.MainRow.GetChildRows(akte.MainRow.Table.Relations("AKTE_BV_BENLNDBER"))(index), "BENLNDBER", message, enumMessageType.Warning)
+              message = _gdp.GetTransMessage("~~~~~~~~MFNAKTE_011", {String.Join(" ", notAbkommenLandSet), notAbkommenLandSet.Count, benLndGroup.RowNum + 1, benLndGroup.Abkommen})
+              _blP6Akte.AddFeedback(feedBack, akte.MainRow.PKEY(), akte.MainRow.GetChildRows(akte.MainRow.Table.Relations("AKTE_BV_BENLNDBER"))(benLndGroup.RowNum), "BENLNDBER", message, enumMessageType.Warning)
             End If
           End If
         Next
@@ -885,14 +887,14 @@ Namespace BusinessLogic.P6
             End If
 
             '1DEPAR ist Liste aus ST01
-            If verweiDb.Substring(0, 1) = "1" Then
+            If verweiDb.Substring(0, 1) = "1" OrElse String.Equals(verweiDb, "2DEPAR", StringComparison.OrdinalIgnoreCase) Then
               Dim count As Integer = akte.VerweiElAnz(akteST03) - 1
               For i As Integer = 0 To count
                 Dim verwei As ModelRow = akte.AKTEST03ST01Row(akteST03, i, False)
                 Dim verweiVal As String = verwei("VERWEI")?.trim
                 If String.IsNullOrEmpty(verweiVal) = False Then
                   If akte.AllowEditColumn("VALUEDB", verwei) Then
-                    If prueflgo = "01" Then
+                    If prueflgo = "01" AndAlso verweiDb.Substring(0, 1) = "1" Then
                       'Prüfen ob Wert mit einem gültigen Topographie-Kz im KY beginnt
                       Dim topte As String = Left(verweiVal, 5)
                       Dim result As Double
@@ -1581,7 +1583,7 @@ Namespace BusinessLogic.P6
             Dim land As String = ""
             Dim klasse As String = Nothing
             If Not String.IsNullOrEmpty(kmrVal) Then
-              land = kmrVal.ToString.Substring(0, 2).Trim
+              land = Left(kmrVal, 2).Trim
               If String.IsNullOrEmpty(land) Then land = ""
               If kmrVal.Length > 2 Then klasse = kmrVal.Substring(2)?.Trim
             End If
@@ -1635,6 +1637,7 @@ Namespace BusinessLogic.P6
         If Not String.IsNullOrEmpty(returnValue) Then
           Try
             Dim rgx As New Text.RegularExpressions.Regex("(\s*(?<von>\d+)(\s*)(bis|\-|to)(\s*)(?<bis>\d+)\s*)", Text.RegularExpressions.RegexOptions.IgnoreCase)
+            Dim shift As Integer = 0
             For Each m As Text.RegularExpressions.Match In rgx.Matches(returnValue)
               If m.Success Then
                 Dim newValue As String = ""
@@ -1652,9 +1655,11 @@ Namespace BusinessLogic.P6
                   newValue = String.Format(" {0:00} ", cod)
                 End If
 
-                ' String.Replace changes every occurrence of the matched text, not just this
-                ' match.
-                returnValue = returnValue.Replace(m.Value.Trim, newValue.Trim)
+                ' Only the text of this match is replaced. Its position is moved by the length
+                ' change of the earlier replacements.
+                Dim start As Integer = m.Index + shift + m.Value.Length - m.Value.TrimStart.Length
+                returnValue = returnValue.Remove(start, m.Value.Trim.Length).Insert(start, newValue.Trim)
+                shift += newValue.Trim.Length - m.Value.Trim.Length
               End If
             Next
           Catch
