@@ -1541,7 +1541,7 @@ Namespace BusinessLogic.P6.Entities
 
     Public Property SenioTeil(ByVal idx As Integer) As MELRIDOR20Lib_enumValue1
       Get
-        Dim val As String = GetTableValue("AKTE_BV_PRIOAZBER", _
+        Dim val As String = GetTableValue("AKTE_BV_SENIOAZBER", _
                                           idx, _
                                           "SENIOTEILBER")
 
@@ -1571,7 +1571,7 @@ Namespace BusinessLogic.P6.Entities
             newVal = "2"
         End Select
 
-        SetTableValue("AKTE_BV_PRIOAZBER", _
+        SetTableValue("AKTE_BV_SENIOAZBER", _
                       idx, _
                       "SENIOTEILBER", _
                       newVal)
@@ -1582,7 +1582,7 @@ Namespace BusinessLogic.P6.Entities
 
     Public Property SenioAusWO(ByVal idx As Integer) As MELRIDOR20Lib_enumValue1
       Get
-        Dim val As String = GetTableValue("AKTE_BV_PRIOAZBER", _
+        Dim val As String = GetTableValue("AKTE_BV_SENIOAZBER", _
                                           idx, _
                                           "SENIOAUSWOBER")
         If Not String.IsNullOrEmpty(val) Then
@@ -1610,7 +1610,7 @@ Namespace BusinessLogic.P6.Entities
             newVal = "2"
         End Select
 
-        SetTableValue("AKTE_BV_PRIOAZBER", _
+        SetTableValue("AKTE_BV_SENIOAZBER", _
                       idx, _
                       "SENIOAUSWOBER", _
                       newVal)
