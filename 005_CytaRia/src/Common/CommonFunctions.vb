@@ -47,7 +47,7 @@ Public MessagesResourceManager As Resources.ResourceManager
     ' An endIndex outside 1 to value.Length gives 0 instead of an exception.
     If endIndex <= value.Length AndAlso endIndex > 0 Then
       Dim zValue(endIndex - 1) As Char
-      Array.Copy(value.ToCharArray, 0, zValue, 0, endIndex - 1)
+      Array.Copy(value.ToCharArray, 0, zValue, 0, endIndex)
       Return CountCharacter(zValue, ch)
     End If
     Return 0
