@@ -22,8 +22,8 @@ Public Class GenericDelegateHelper
 
     ''' <summary>Casts a Func delegate with type parameter assignable from <c>TArg</c> to Func delegate with type parameter <c>TArg</c>.</summary>
     Public Shared Function [TryCast](Of TArg, TResult)(delegateType As Type, method As Func(Of TArg, TResult), ByRef result As Object) As Boolean
-        ' The helper is picked by the first generic argument of delegateType alone; the Func
-        ' stored in result keeps the TResult of method.
+        ' Returns False with result Nothing unless delegateType is Func(Of X, TResult) where X is
+        ' TArg or derives from it.
         Return GenericActionHelper(Of TArg).[TryCast](Of TResult)(delegateType, method, result)
     End Function
 
@@ -53,12 +53,14 @@ Public Class GenericDelegateHelper
             ' GetInstance gives Nothing for unsupported delegate types, so result becomes Nothing
             ' and the call returns False instead of throwing.
             result = GenericTypeHelper.GetInstance(delegateType)?.Cast(method)
+            If result IsNot Nothing AndAlso result.GetType() IsNot delegateType Then result = Nothing
             Return result IsNot Nothing
         End Function
 
         ''' <summary>Casts a Func delegate with type parameter assignable from <c>TArg</c> to Func delegate with type parameter <c>TArg</c>.</summary>
         Public Shared Function [TryCast](Of TResult)(delegateType As Type, method As Func(Of TArg, TResult), ByRef result As Object) As Boolean
             result = GenericTypeHelper.GetInstance(delegateType)?.Cast(method)
+            If result IsNot Nothing AndAlso result.GetType() IsNot delegateType Then result = Nothing
             Return result IsNot Nothing
         End Function
 
