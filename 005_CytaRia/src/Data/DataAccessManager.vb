@@ -896,7 +896,7 @@ Namespace Data
             If row.RowState = DataRowState.Detached Then tb.Rows.Add(row)
             idx += 1
           Next
-          For i As Integer = idx To tb.Rows.Count - 1
+          For i As Integer = tb.Rows.Count - 1 To idx Step -1
             tb.Rows(i).Delete()
           Next
         End If
