@@ -689,6 +689,7 @@ Namespace Data
             If tableName IsNot Nothing Then table = Me.Content.Tables(tableName)
             result = NewMetaDataRow()
             result.CurrentIndex = 0
+            result.TableName = If(tableName, "")
             If table IsNot Nothing Then
               result.TableName = tableName
               ' The unique TableName key would make a second add of the same name throw. The
