@@ -38,7 +38,8 @@ Public Class GlobalTranslation
     ''' </summary>
     Private Shared _messageIdParents As New Dictionary(Of String, RelationInfo)
     ''' <summary>
-    ''' German id to its children, one entry per language in coLangaugeChars.
+    ''' German id to its children, one entry per language in coLangaugeChars, plus the short ids
+    ''' where the long and short German ids are the same.
     ''' </summary>
     Private Shared _messageIdRelations As New Dictionary(Of String, RelationInfo())
 
@@ -73,15 +74,15 @@ Public Class GlobalTranslation
                      .TwoLetterISOLanguageName = de.Value
                  }).ToArray()
 
-            _messageIdRelations(
-                GetMonthMessageId(csMessageIdMonthShort, "D"c, lmi)) =
+            AddRelations(
+                GetMonthMessageId(csMessageIdMonthShort, "D"c, lmi),
                 (From de In coLangaugeChars
                  Select de, messageId = GetMonthMessageId(csMessageIdMonthShort, de.Key, lmi)
                  Select New RelationInfo() With {
                      .LanguageChar = de.Key,
                      .MessageId = messageId,
                      .TwoLetterISOLanguageName = de.Value
-                 }).ToArray()
+                 }).ToArray())
         Next
         ' The inversion must run after every relation is built, or parents of later months would
         ' be missing.
@@ -95,6 +96,15 @@ Public Class GlobalTranslation
                     }
             Next
         Next
+    End Sub
+
+    Private Shared Sub AddRelations(ByVal parent As String, ByVal children As RelationInfo())
+        Dim existing As RelationInfo() = Nothing
+        If _messageIdRelations.TryGetValue(parent, existing) Then
+            Dim known As RelationInfo() = existing
+            children = known.Concat(children.Where(Function(c) Not known.Any(Function(e) e.MessageId = c.MessageId))).ToArray()
+        End If
+        _messageIdRelations(parent) = children
     End Sub
 
 #End Region
