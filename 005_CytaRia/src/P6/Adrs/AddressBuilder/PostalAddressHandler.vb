@@ -44,6 +44,9 @@ Public Class PostalAddressHandler
         ' inside a code are skipped, so "8 000" yields "8000".
         For i = 0 To bufferLength - 1 - 1
             Do
+                If i + j >= bufferLength Then
+                    Return retVal
+                End If
                 currentChar = totalBuffer(i + j)
                 If Char.IsDigit(currentChar) Then
                     resultBuffer(j) = currentChar
@@ -68,6 +71,9 @@ Public Class PostalAddressHandler
                                               )).Trim()
                             Return retVal
                         End If
+                        resultBuffer(_postalAddress.PostalCodeLength - 1) = Nothing
+                        j = 0
+                        Exit Do
                     End If
                 Else
                     If allowedCharacterSeparateBetween.Contains(currentChar) Then
@@ -116,8 +122,12 @@ Public Class PostalAddressHandler
             j = j - 1
         End While
 
-        ' Reached when no line feed precedes the state separator. Index 0 is never examined.
-        Return Nothing
+        ' Reached when no line feed precedes the state separator; the city then starts at index 0.
+        ' Index 0 is never examined.
+        If result.State IsNot Nothing Then
+            Return New String(totalBuffer, 0, startIndex - stateLength)
+        End If
+        Return String.Empty
     End Function
 
     Private Function IsInvalid() As Boolean
