@@ -53,7 +53,7 @@ Public Class GroupSalutationBuilder
     End Function
 
     Public Sub Append(ByVal salutation As String)
-        If salutation Is Nothing Then
+        If String.IsNullOrEmpty(salutation) Then
             Return
         End If
         If _previousSalutation Is Nothing Then
