@@ -35,7 +35,7 @@ Namespace P6.CommonFunctions
                 Return "a"c
             End If
             ' A leading uppercase F is skipped, so "Fb" and "b" both give 'b'.
-            Dim result As Char = format(If(format.StartsWith("F"), 1, 0))
+            Dim result As Char = format(If(format.StartsWith("F") AndAlso format.Length > 1, 1, 0))
             ' Only lowercase a to z pass; uppercase letters and digits fall back to 'a', and
             ' nothing is lowercased.
             If result < "a"c OrElse result > "z"c Then
@@ -371,7 +371,7 @@ Namespace P6.DateFunctions
             End Function
             Private Function GetFormatK() As String
                 ' e.g. 9
-                Return If(SuppressZero, _value.ToString("d"), _value.ToString("dd"))
+                Return If(SuppressZero, _value.ToString("%d"), _value.ToString("dd"))
             End Function
             Private Function GetFormatM() As String
                 ' e.g. February
@@ -403,7 +403,7 @@ Namespace P6.DateFunctions
             End Function
             Private Function GetFormatX() As String
                 ' Standard date format e.g. 25.12.21
-                Return If(String.IsNullOrEmpty(_vbFormat), String.Format(_value, "ShortDate"), Format(_value, _vbFormat))
+                Return If(String.IsNullOrEmpty(_vbFormat), FormatDateTime(_value, DateFormat.ShortDate), Format(_value, _vbFormat))
             End Function
 
             Private ReadOnly Property SuppressZero As Boolean
@@ -539,7 +539,7 @@ Namespace P6.DateFunctions
                 If iObj.GetType Is GetType(String) Then
                     ' Parsed exactly in the current culture: "20210317" with "yyyyMMdd" gives
                     ' 17.03.2021.
-                    Date.TryParseExact(CStr(iObj), iFormat, Globalization.CultureInfo.CurrentCulture, Globalization.DateTimeStyles.None, result)
+                    If Not Date.TryParseExact(CStr(iObj), iFormat, Globalization.CultureInfo.CurrentCulture, Globalization.DateTimeStyles.None, result) Then result = iDefaultResult
                 ElseIf iObj.GetType Is GetType(Date) Then
                     result = CType(iObj, Date)
                 End If
