@@ -162,7 +162,10 @@ Namespace P6.DOCL
                 result.AccordResult.Score = _myModel.MCSVMachine.Score(docVector)
 
                 'BNr. in Resultklasse auffüllen
-                Dim classi As Integer = Lib04.Common.CommonFunctions.CommonFunctions.NVL(dtDOCL.Rows(0), "CNTXORFREE", 0)
+                Dim classi As Integer = 0
+                If Not dtDOCL Is Nothing AndAlso dtDOCL.Rows.Count > 0 Then
+                    classi = Lib04.Common.CommonFunctions.CommonFunctions.NVL(dtDOCL.Rows(0), "CNTXORFREE", 0)
+                End If
 
                 Dim NAME_DOCLCLASS As String = "REFID"
                 Dim bNrToUse As Boolean = False
@@ -188,6 +191,7 @@ Namespace P6.DOCL
                         refpkey = Lib04.Common.CommonFunctions.CommonFunctions.NVL(foundRs(0), "PKEY", String.Empty)
                         If bNrToUse Then
                             classValue = Lib04.Common.CommonFunctions.CommonFunctions.NVL(foundRs(0), "VALUE", String.Empty)
+                            result.AccordResult.ClassName = classValue
                         Else
 
                             Dim dtClassLU As DataTable = dsDocl.Tables(NAME_DOCLCLASS)
@@ -253,7 +257,7 @@ Namespace P6.DOCL
                 i += 1
             End While
 
-            For Each ngrams In result
+            For Each ngrams In If(result, Enumerable.Empty(Of String)())
                 documentNgrams.AddNGram(ngrams, -1)
             Next
 
@@ -323,6 +327,8 @@ Namespace P6.DOCL
                         Dim max As Integer
                         If pageRange.End = -1 OrElse pageRange.End = Integer.MaxValue OrElse pageRange.End > doc.Pages.Count Then
                             max = doc.Pages.Count
+                        Else
+                            max = pageRange.End
                         End If
 
                         For i = 1 To max
