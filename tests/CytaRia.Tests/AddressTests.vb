@@ -35,6 +35,14 @@ Public Class AddressTests
     End Sub
 
     <Fact>
+    Public Sub PostalAddressHandler_US_SingleLine()
+        Dim handler As New PostalAddressHandler(New PostalAddress() With {.AddressAlgorithm = "US", .PostalCodeLength = 5})
+        Dim result = handler.Handle("Springfield, IL 62704")
+        Assert.Equal("IL", result.State)
+        Assert.Equal("Springfield", result.Location)
+    End Sub
+
+    <Fact>
     Public Sub PostalAddressHandler_InvalidSettingsOrNoCode()
         Assert.True(New PostalAddressHandler(New PostalAddress() With {.AddressAlgorithm = "CH"}).Handle("8000 Zürich").IsInValid)
         Dim none = New PostalAddressHandler(New PostalAddress() With {.AddressAlgorithm = "CH", .PostalCodeLength = 4}).Handle("no code here")

@@ -96,4 +96,13 @@ Public Class DataTests
         Assert.Equal("FR1", groups(2)("REFPKEY"))
     End Sub
 
+    <Fact>
+    Public Sub SetSubTable_FewerValuesThanAddedRows_KeepsOnlyTheValues()
+        Dim ds = DueDateSet()
+        Dim dam = NewDataAccessManager(ds, "P6.FRST", "FRST", "FR1")
+        dam.SetSubTable(New List(Of KeyValuePair(Of String, IEnumerable)) From {New KeyValuePair(Of String, IEnumerable)("VALUEDB", {"G1", "G2", "G3", "G4"})}, "FEGRU")
+        dam.SetSubTable(New List(Of KeyValuePair(Of String, IEnumerable)) From {New KeyValuePair(Of String, IEnumerable)("VALUEDB", {"G1"})}, "FEGRU")
+        Assert.Equal({"G1"}, ds.Tables("FEGRU").Select("", "IDX").Select(Function(r) CStr(r("VALUEDB"))))
+    End Sub
+
 End Class

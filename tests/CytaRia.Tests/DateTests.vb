@@ -20,6 +20,11 @@ Public Class DateTests
         Assert.Equal(New Date(1899, 12, 30), CytaRia.P6.DateFunctions.DateFunctions.TranslateDate("F1", "¬", base))
     End Sub
 
+    <Fact>
+    Public Sub GetInsertDate_DayKeyGivesTheDayNumber()
+        Assert.Equal("9", CytaRia.P6.DateFunctions.DateFunctions.GetInsertDate(New Date(2021, 3, 9), "k", "D", False))
+    End Sub
+
     ''' <summary>A calendar of 2021 with 31 slots a month: weekends and the given days are marked.</summary>
     Private Shared Function Calendar2021(ParamArray holidays As Date()) As CalenderInfo
         Dim raw(12 * 31 - 1) As String

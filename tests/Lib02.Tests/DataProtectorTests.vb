@@ -63,6 +63,16 @@ Public Class DataProtectorTests
     End Sub
 
     <Fact>
+    Public Sub TruncatedPayloadIsRejectedCleanly()
+        Dim protocol = NewProtocol(enumCryptoMode.newCrypto, enumCompressionMode.gZip)
+        Dim text = DataProtector.Protect(protocol, Sample())
+
+        Dim truncated = text.Substring(0, (text.Length \ 4) * 4 - 1)
+
+        Assert.Null(DataProtector.Unprotect(protocol.Headers, truncated, GetType(DataSet)))
+    End Sub
+
+    <Fact>
     Public Sub DeflateAndInflateRoundTripSerializableGraphs()
         Dim graph As New Dictionary(Of String, Object) From {{"Context", "P6.AKTE"}, {"Count", 3}}
 

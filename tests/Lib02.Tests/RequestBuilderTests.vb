@@ -46,4 +46,16 @@ Public Class RequestBuilderTests
         Assert.Equal(-1, readOnlyRequest.Request.AddQuery("F1", "P6.AKTE", "PS.QERY", "T", Nothing))
     End Sub
 
+    <Fact>
+    Public Sub DateColumnValueFindsItsRowInAFilter()
+        Dim dt As New DataTable("AKTE")
+        dt.Columns.Add("DATUM", GetType(DateTime))
+        dt.Rows.Add(New DateTime(2020, 1, 2, 3, 4, 5))
+        Dim other = dt.Rows.Add(New DateTime(2021, 6, 7, 8, 9, 10))
+
+        Dim found = dt.Select("DATUM = " & DataFacade.ColValueForFilterExpression(other, dt.Columns("DATUM")))
+
+        Assert.Same(other, Assert.Single(found))
+    End Sub
+
 End Class

@@ -143,6 +143,14 @@ Public Class ResourceProviderTests
         Assert.NotNull(Provider(su, freshId, isNew:=False).GetContentStream().Failure)
     End Sub
 
+    <Fact>
+    Public Sub CmisSetContentStreamCreatesAMissingDocumentAsAWorkingCopyWithTheContent()
+        Dim su = Setup("cmis", New Uri(Path.Combine(NewRoot(), "repo")).AbsoluteUri, "repo", Nothing)
+        Dim rp = Provider(su, "c.txt")
+        ' The document does not exist yet: it is created checked out, so the content is written.
+        Assert.Null(Message(rp.SetContentStream(Content("c"))))
+    End Sub
+
     Private Shared Function ReadPost(provider As ResourceProvider) As String
         Dim cs = provider.GetContentStream()
         Assert.Null(cs.Failure)
@@ -206,6 +214,24 @@ Public Class ResourceProviderTests
         Assert.Equal(0L, rp.GetContentStream().StreamLength)
         ' Without a writer the content cannot be stored.
         Assert.False(Provider(Setup("dbObj", Nothing, Nothing, Nothing), "a.txt", Function() db).CanWrite())
+    End Sub
+
+    <Fact>
+    Public Sub DbObjStoresTheWholeContentOfAStreamLeftAtItsEnd()
+        Dim db As Byte() = Nothing
+        Dim rp = Provider(Setup("dbObj", Nothing, Nothing, Nothing), "a.txt", Function() db, Sub(b) db = b)
+        Dim written As New MemoryStream()
+        written.Write(Encoding.UTF8.GetBytes("third"), 0, 5)
+        Assert.Null(Message(rp.SetContentStream(written)))
+        Assert.Equal("third", Encoding.UTF8.GetString(db))
+    End Sub
+
+    <Fact>
+    Public Sub ASynopsisWithoutContextReadsAsAnXdocEntry()
+        Dim info As New ResourceInfo("F1", "{PKey: 42}{RESN: a.txt}")
+        Assert.Equal("PO.XDOC", info.Context)
+        Assert.Equal("42", info.PKey)
+        Assert.Equal("a.txt", info.ObjectId)
     End Sub
 
     <Fact>

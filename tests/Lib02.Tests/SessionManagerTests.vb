@@ -48,6 +48,20 @@ Public Class SessionManagerTests
     End Sub
 
     <Fact>
+    Public Sub CopyKeepsUsageAndUnlimited()
+        Dim session = SessionManager.CreateSession("F1", "user", "profile", "", enumCompressionMode.none, enumCryptoMode.none,
+                                                   enumDataRepresentationMode.Binary, Nothing, "", SessionManager.Unlimited_Maximum, Nothing,
+                                                   enumSessionSettingUsage.internal)
+
+        Dim copy = session.Copy(New Dictionary(Of String, Object) From {{"Profile", "other"}})
+
+        Assert.Equal(enumSessionSettingUsage.internal, copy.Usage)
+        Assert.True(copy.Unlimited)
+        Assert.Equal("other", copy.Profile)
+        SessionManager.RemoveSessionSetting(session.SessionId)
+    End Sub
+
+    <Fact>
     Public Sub LeaseTimeIsKeptWithinItsBounds()
         Dim original = SessionManager.LeaseTime
         Try

@@ -130,5 +130,20 @@ namespace Lib03.Tests
             provider.CreateResource("c", ref objectId, ref container, ref name, enumFileExistHandling.ErrorIfAlreadyExist, ref exc);
             Assert.Throws<Exception>(() => provider.CreateResource("c", ref objectId, ref container, ref name, enumFileExistHandling.ErrorIfAlreadyExist, ref exc));
         }
+
+        [Fact]
+        public void ErrorIfAlreadyExistStoresANewDocument()
+        {
+            var provider = ResProvFactory.ResourceProvider("cmisAtom");
+            provider.ResourceClient = new FolderRepositoryClient(_root);
+            string objectId = null, container = "A", name = "new.txt";
+            Exception exc = null;
+            provider.CreateResource("c", ref objectId, ref container, ref name, enumFileExistHandling.ErrorIfAlreadyExist, ref exc);
+            using (var content = new MemoryStream(Encoding.UTF8.GetBytes("new")))
+                provider.Store(0, content, name, "c", true, ref objectId, ref container, ref name, enumFileExistHandling.ErrorIfAlreadyExist, ref exc);
+            Assert.Null(exc);
+            using (var reader = new StreamReader(provider.GetFileAsStream("c", objectId, container, name)))
+                Assert.Equal("new", reader.ReadToEnd());
+        }
     }
 }

@@ -86,6 +86,18 @@ namespace Lib03.Tests
         }
 
         [Fact]
+        public void StreamStoreCreatesTheFolderAndReportsSuccess()
+        {
+            var provider = NewFileProvider();
+            string container = "new", name = "s.txt", objectId = null;
+            Exception exc = null;
+            using (var content = new MemoryStream(System.Text.Encoding.ASCII.GetBytes("data")))
+                Assert.True(provider.Store(0, content, "upload", null, true, ref objectId, ref container, ref name, enumFileExistHandling.OverwriteIfExists, ref exc));
+            Assert.Null(exc);
+            Assert.Equal("data", File.ReadAllText(Path.Combine(_root, "new", "s.txt")));
+        }
+
+        [Fact]
         public void UnknownProtocolGivesNoProvider()
         {
             Assert.Null(ResProvFactory.ResourceProvider("gopher"));

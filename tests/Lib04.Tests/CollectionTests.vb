@@ -46,6 +46,19 @@ Public Class CollectionTests
         Assert.Equal(-1, bl.Find(pdAge, 9))
     End Sub
 
+    <Fact>
+    Public Sub BindingList_RemoveAtWhileSortedRemovesTheSortedItem()
+        Dim list As New Lib04.Collections.Generic.BindingList(Of Person)(Function(l) New Person, True, True)
+        list.Add(New Person With {.Name = "b"})
+        list.Add(New Person With {.Name = "c"})
+        list.Add(New Person With {.Name = "a"})
+        Dim bl As IBindingList = list
+        bl.ApplySort(TypeDescriptor.GetProperties(GetType(Person))("Name"), ListSortDirection.Ascending)
+        list.RemoveAt(0)
+        bl.RemoveSort()
+        Assert.Equal({"b", "c"}, list.Select(Function(p) p.Name).ToArray())
+    End Sub
+
     Private Class UndoStep
         Implements IUndoProvider
         Private ReadOnly _log As List(Of String)
@@ -96,6 +109,20 @@ Public Class CollectionTests
         For Each name In {"1", "2", "3"}
             buffer.Add(New UndoStep(name, log))
         Next
+        While buffer.CanUndo
+            buffer.Undo()
+        End While
+        Assert.Equal({"undo 3", "undo 2"}, log)
+    End Sub
+
+    <Fact>
+    Public Sub UndoBuffer_LoweringCapacityKeepsTheNewestUndoable()
+        Dim log As New List(Of String)
+        Dim buffer As New UndoBuffer(5)
+        For Each name In {"1", "2", "3"}
+            buffer.Add(New UndoStep(name, log))
+        Next
+        buffer.Capacity = 2
         While buffer.CanUndo
             buffer.Undo()
         End While

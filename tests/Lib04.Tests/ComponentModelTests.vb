@@ -19,6 +19,27 @@ Public Class ComponentModelTests
     End Sub
 
     <Fact>
+    Public Sub BerDateConvert_ReadsBackADateWrittenWithSeparators()
+        Dim convert As New BerDateConvert(Date.MinValue, "{0:dd.MM.yyyy}")
+        Dim text As String = convert.ConvertTo(New Date(2021, 3, 14), Nothing)
+        Assert.Equal("14.03.2021", text)
+        Assert.Equal(New Date(2021, 3, 14), convert.ConvertFrom(text))
+    End Sub
+
+    <Flags>
+    Public Enum Rights
+        Read = 2
+        Write = 4
+    End Enum
+
+    <Fact>
+    Public Sub EnumNodeConvert_KeepsAFlagCombination()
+        Dim convert As New EnumNodeConvert(0, "Settings/Rights", GetType(Rights))
+        Dim xml As String = convert.ConvertTo(Rights.Read Or Rights.Write, Nothing)
+        Assert.Equal(6, convert.ConvertFrom(xml))
+    End Sub
+
+    <Fact>
     Public Sub ConvertClassAttribute_DiscoversTheConverters()
         Dim found = ConvertBase(Of String, Date).ConvertTypes
         Dim inverse = found.Single(Function(a) a.Name = "InversBoolean")

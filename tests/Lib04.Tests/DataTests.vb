@@ -46,6 +46,35 @@ Public Class DataTests
     End Sub
 
     <Fact>
+    Public Sub WordPressPost_SerializeRoundTripKeepsDataReferences()
+        Dim data As New DataSet("Refs")
+        data.Tables.Add("T").Columns.Add("C")
+        data.Tables(0).Rows.Add("v")
+        Dim post As New WordPressEntities.Post(WordPressEntities.enumPostType.Post, "Letter", "Title", "Content",
+                                              WordPressEntities.enumStatus.Draft, Nothing, Nothing,
+                                              New Dictionary(Of String, List(Of DataSet)) From {{"D", New List(Of DataSet) From {data}}})
+        Dim copy = CType(WordPressEntities.Deserialize(post.Serialize()), WordPressEntities.Post)
+        Assert.Equal("v", copy.DataReferences("D").Single().Tables("T").Rows(0)("C"))
+    End Sub
+
+    <Fact>
+    Public Sub WordPressMediaItem_SerializesAFileStream()
+        Dim path As String = IO.Path.GetTempFileName()
+        Try
+            IO.File.WriteAllBytes(path, New Byte() {1, 2, 3})
+            Using media As New WordPressEntities.MediaItem("Logo", "cap", "desc", "logo.png", WordPressEntities.enumMediaType.image, "image/png",
+                                                           IO.File.OpenRead(path))
+                Dim copy = CType(WordPressEntities.Deserialize(media.Serialize()), WordPressEntities.MediaItem)
+                Dim bytes As New IO.MemoryStream
+                copy.Content.CopyTo(bytes)
+                Assert.Equal(New Byte() {1, 2, 3}, bytes.ToArray())
+            End Using
+        Finally
+            IO.File.Delete(path)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub QueryDescriptor_CarriesTheFilterItems()
         Dim items = FilterItemDescriptor.CreateFilterItems({"NONE.PKEYEXACT", "DOC.DATE"}, Nothing, {"4711", "<FROM>1</FROM><TO>9</TO>"}, 0, 50)
         Dim qd As New QueryDescriptor("F1", "P6.AKTE", items, "A and B", True, "LIST1", "{T:P6.AKTE}", Nothing, Nothing, False)
@@ -83,6 +112,21 @@ Public Class DataTests
         Assert.Equal("4711", pkey)
         Assert.Equal("Patent file", row("BEZEICHNUNG"))
         Assert.Equal(DataRowState.Added, row.RowState)
+    End Sub
+
+    <Fact>
+    Public Sub Converter_RowWithoutChildRowsInASingleRowRelation()
+        Dim ds As New DataSet
+        Dim parent As DataTable = ds.Tables.Add("AKTE")
+        parent.Columns.Add("PKEY", GetType(String))
+        Dim child As DataTable = ds.Tables.Add("AKTE_DATA")
+        child.Columns.Add("REFPKEY", GetType(String))
+        child.ExtendedProperties("enumTableKind") = "fiNoBer"
+        ds.Relations.Add(parent.Columns("PKEY"), child.Columns("REFPKEY"))
+        parent.Rows.Add("A1")
+        Dim values = Evrenex.Data.Converter.RowToDictionary(parent.Rows(0), False)
+        Assert.Equal("A1", values("PKEY"))
+        Assert.Null(values("AKTE_DATA"))
     End Sub
 
     <Fact>

@@ -76,6 +76,20 @@ Public Class WebTests
     End Sub
 
     <Fact>
+    Public Sub ParseHtmlBody_FileAfterANonAsciiFieldKeepsItsBytes()
+        Dim boundary As String = "----------da3f41113ec9"
+        Dim body As String = "--" & boundary & vbCrLf &
+            "Content-Disposition: form-data; name=""Benutzer""" & vbCrLf & vbCrLf & "Müller" & vbCrLf &
+            "--" & boundary & vbCrLf &
+            "Content-Disposition: form-data; name=""upload""; filename=""muster.pdf""" & vbCrLf &
+            "Content-Type: application/pdf" & vbCrLf & vbCrLf & "%PDF-1.4 data" & vbCrLf &
+            "--" & boundary & "--" & vbCrLf
+        Dim result = Http.ParseHtmlBody(New IO.MemoryStream(Text.Encoding.UTF8.GetBytes(body)))
+        Assert.Equal("Müller", result("Benutzer"))
+        Assert.Equal("%PDF-1.4 data", Text.Encoding.UTF8.GetString(CType(result("upload"), IO.MemoryStream).ToArray()))
+    End Sub
+
+    <Fact>
     Public Sub ParseHtmlBody_WithoutMultipartNeedsAJsonSerializer()
         Dim body = New IO.MemoryStream(Text.Encoding.UTF8.GetBytes("{""a"":1}"))
         Assert.Throws(Of ArgumentNullException)(Function() Http.ParseHtmlBody(body))

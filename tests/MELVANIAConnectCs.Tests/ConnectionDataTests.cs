@@ -98,5 +98,13 @@ namespace MELVANIA.Connect.Tests
             Assert.False(new IConnectionDataEqualityComparer().Equals(a, c));
             Assert.True(new IConnectionDataEqualityComparer(ignorePassword: true).Equals(a, c));
         }
+
+        [Fact]
+        public void SettingsWithAPasswordCanCreateConnectionData()
+        {
+            IConnectionSettings settings = new ConnectionData("srv", 8085, new Identity("user", Secure("secret"), "FIRM")).ToConnectionSettings();
+
+            Assert.True(settings.CanCreateConnectionData());
+        }
     }
 }

@@ -42,6 +42,14 @@ Public Class DataSetMergerTests
     End Sub
 
     <Fact>
+    Public Sub AnArrayOfObjectsBecomesRows()
+        Dim ds As New DataSet
+        ds.Merge({New MergeItem With {.Id = "1", .Name = "first"}, New MergeItem With {.Id = "2", .Name = "second"}})
+
+        Assert.Equal({"first", "second"}, ds.Tables("ITEM").Rows.Cast(Of DataRow).Select(Function(r) r("NAME")))
+    End Sub
+
+    <Fact>
     Public Sub RowIsFilledFromTheMappedColumnsOnly()
         Dim table As New DataTable("ITEM")
         table.Columns.Add("NAME")

@@ -16,6 +16,11 @@ Public Class SavingTests
     End Sub
 
     <Fact>
+    Public Sub SaveFormat_LegacyWordMimeTypeGivesDoc()
+        Assert.Equal(SaveFormat.Doc, SaveFormatConverter.ConvertFromMimeType("application/msword"))
+    End Sub
+
+    <Fact>
     Public Sub PdfSaveOptions_TakeTheDefaultPdfAFormatAndCopyIt()
         Dim previous As PdfFormat = PdfSaveOptions.DefaultPdfFormat
         Try
