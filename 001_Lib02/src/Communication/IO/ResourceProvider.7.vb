@@ -860,39 +860,47 @@ Partial Public Class ResourceProvider
         End Sub
 
         ''' <summary>
-        ''' Managed thread id 1 is taken as the user interface thread. There the call runs on a
-        ''' thread-pool thread while this thread sleeps 1 ms and calls DoEvents until the result is
-        ''' in. Any events DoEvents dispatches run before this call returns, so their handlers can
-        ''' reenter this provider. On any other thread the call runs directly.
+        ''' Runs job on a thread-pool thread while this thread sleeps 1 ms and calls DoEvents until
+        ''' the job has returned or thrown; its exception is then rethrown on this thread. Any events
+        ''' DoEvents dispatches run before this call returns, so their handlers can reenter this
+        ''' provider.
+        ''' </summary>
+        Private Sub RunWhilePumping(job As Action)
+
+            Dim isCompleted As Boolean = False
+            Dim failure As Exception = Nothing
+            System.Threading.ThreadPool.QueueUserWorkItem(
+                Sub()
+                    Try
+                        job()
+                    Catch ex As Exception
+                        failure = ex
+                    Finally
+                        isCompleted = True
+                    End Try
+                End Sub)
+
+            ' The loop ends only when isCompleted is set, and the worker sets it after the job has
+            ' returned or thrown.
+            Do Until (isCompleted)
+                System.Threading.Thread.Sleep(1)
+                DoEvents()
+            Loop
+
+            If failure IsNot Nothing Then System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+
+        End Sub
+
+        ''' <summary>
+        ''' Managed thread id 1 is taken as the user interface thread. There the call runs through
+        ''' RunWhilePumping; on any other thread it runs directly.
         ''' </summary>
         Private Overloads Function Wait(Of TResult)(fnAsync As Func(Of ResourceProviderImpl, TResult)) As TResult
 
             If System.Threading.Thread.CurrentThread.ManagedThreadId = 1 Then
 
-                Dim isCompleted As Boolean = False
                 Dim result As TResult = Nothing
-
-                Dim failure As Exception = Nothing
-                Dim fn As System.Threading.WaitCallback =
-                        Sub()
-                            Try
-                                result = fnAsync(_innerResourceProvider)
-                            Catch ex As Exception
-                                failure = ex
-                            Finally
-                                isCompleted = True
-                            End Try
-                        End Sub
-                System.Threading.ThreadPool.QueueUserWorkItem(fn)
-
-                ' The loop ends only when isCompleted is set, and the worker sets it after the call
-                ' has returned or thrown.
-                Do Until (isCompleted)
-                    System.Threading.Thread.Sleep(1)
-                    DoEvents()
-                Loop
-
-                If failure IsNot Nothing Then System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+                RunWhilePumping(Sub() result = fnAsync(_innerResourceProvider))
 
                 Return result
 
@@ -909,28 +917,8 @@ Partial Public Class ResourceProvider
 
             If System.Threading.Thread.CurrentThread.ManagedThreadId = 1 Then
 
-                Dim isCompleted As Boolean = False
                 Dim result As TResult = Nothing
-
-                Dim failure As Exception = Nothing
-                Dim fn As System.Threading.WaitCallback =
-                        Sub()
-                            Try
-                                result = fnAsync(_innerResourceProvider, args)
-                            Catch ex As Exception
-                                failure = ex
-                            Finally
-                                isCompleted = True
-                            End Try
-                        End Sub
-                System.Threading.ThreadPool.QueueUserWorkItem(fn)
-
-                Do Until (isCompleted)
-                    System.Threading.Thread.Sleep(1)
-                    DoEvents()
-                Loop
-
-                If failure IsNot Nothing Then System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+                RunWhilePumping(Sub() result = fnAsync(_innerResourceProvider, args))
 
                 Return result
 
@@ -946,27 +934,7 @@ Partial Public Class ResourceProvider
 
             If System.Threading.Thread.CurrentThread.ManagedThreadId = 1 Then
 
-                Dim isCompleted As Boolean = False
-
-                Dim failure As Exception = Nothing
-                Dim fn As System.Threading.WaitCallback =
-                        Sub()
-                            Try
-                                fnAsync(_innerResourceProvider)
-                            Catch ex As Exception
-                                failure = ex
-                            Finally
-                                isCompleted = True
-                            End Try
-                        End Sub
-                System.Threading.ThreadPool.QueueUserWorkItem(fn)
-
-                Do Until (isCompleted)
-                    System.Threading.Thread.Sleep(1)
-                    DoEvents()
-                Loop
-
-                If failure IsNot Nothing Then System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+                RunWhilePumping(Sub() fnAsync(_innerResourceProvider))
 
             Else
 
@@ -981,27 +949,7 @@ Partial Public Class ResourceProvider
 
             If System.Threading.Thread.CurrentThread.ManagedThreadId = 1 Then
 
-                Dim isCompleted As Boolean = False
-
-                Dim failure As Exception = Nothing
-                Dim fn As System.Threading.WaitCallback =
-                        Sub()
-                            Try
-                                fnAsync(_innerResourceProvider, args)
-                            Catch ex As Exception
-                                failure = ex
-                            Finally
-                                isCompleted = True
-                            End Try
-                        End Sub
-                System.Threading.ThreadPool.QueueUserWorkItem(fn)
-
-                Do Until (isCompleted)
-                    System.Threading.Thread.Sleep(1)
-                    DoEvents()
-                Loop
-
-                If failure IsNot Nothing Then System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+                RunWhilePumping(Sub() fnAsync(_innerResourceProvider, args))
 
             Else
 
@@ -1068,28 +1016,8 @@ Partial Public Class ResourceProvider
 
             If System.Threading.Thread.CurrentThread.ManagedThreadId = 1 Then
 
-                Dim isCompleted As Boolean = False
                 Dim result As (detail As ResourceInfo, ex As Exception) = (detail, Nothing)
-
-                Dim failure As Exception = Nothing
-                Dim fn As System.Threading.WaitCallback =
-                        Sub()
-                            Try
-                                result.ex = _innerResourceProvider.DeleteDocument(result.detail)
-                            Catch ex As Exception
-                                failure = ex
-                            Finally
-                                isCompleted = True
-                            End Try
-                        End Sub
-                System.Threading.ThreadPool.QueueUserWorkItem(fn)
-
-                Do Until (isCompleted)
-                    System.Threading.Thread.Sleep(1)
-                    DoEvents()
-                Loop
-
-                If failure IsNot Nothing Then System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+                RunWhilePumping(Sub() result.ex = _innerResourceProvider.DeleteDocument(result.detail))
 
                 ' Copies any change the inner call made to detail back to the caller's variable.
                 detail = result.detail
@@ -1128,27 +1056,8 @@ Partial Public Class ResourceProvider
 
             If System.Threading.Thread.CurrentThread.ManagedThreadId = 1 Then
 
-                Dim isCompleted As Boolean = False
                 Dim result As ContentStream = Nothing
-                Dim failure As Exception = Nothing
-                Dim fn As System.Threading.WaitCallback =
-                        Sub()
-                            Try
-                                result = _innerResourceProvider.GetContentStream(Of TStream)(streamFactory)
-                            Catch ex As Exception
-                                failure = ex
-                            Finally
-                                isCompleted = True
-                            End Try
-                        End Sub
-                System.Threading.ThreadPool.QueueUserWorkItem(fn)
-
-                Do Until (isCompleted)
-                    System.Threading.Thread.Sleep(1)
-                    DoEvents()
-                Loop
-
-                If failure IsNot Nothing Then System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+                RunWhilePumping(Sub() result = _innerResourceProvider.GetContentStream(Of TStream)(streamFactory))
 
                 Return result
 

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Runtime.ExceptionServices
 
 Imports System.Threading
 Imports Lib02.Common.Generic
@@ -23,33 +22,7 @@ Partial Public Class ResourceProvider
             ' responsive. Any other thread calls the inner provider directly.
             If Threading.Thread.CurrentThread.ManagedThreadId = 1 Then
                 Dim result As ContentStream = Nothing
-                Dim workerBusy As Boolean = False
-                Dim workerError As Exception = Nothing
-                ' The worker's exception is kept and rethrown on this thread once the wait ends,
-                ' as it would be on any other thread.
-                Threading.ThreadPool.QueueUserWorkItem(
-                    Sub()
-                        Try
-                            result = _innerResourceProvider.GetRendition(streamId, streamFactory)
-                        Catch ex As Exception
-                            workerError = ex
-                        Finally
-                            ' Set in Finally, so the flag becomes True when the worker ends,
-                            ' whether it returned or threw. Without that the loop below would
-                            ' never exit.
-                            workerBusy = True
-                        End Try
-                    End Sub)
-                ' This polls about once per millisecond. Because DoEvents runs pending window
-                ' messages, other event handlers can run during the wait, including ones that call
-                ' this provider again.
-                While Not workerBusy
-                    Threading.Thread.Sleep(1)
-                    DoEvents()
-                End While
-                If workerError IsNot Nothing Then
-                    ExceptionDispatchInfo.Capture(workerError).Throw()
-                End If
+                RunWhilePumping(Sub() result = _innerResourceProvider.GetRendition(streamId, streamFactory))
                 Return result
             End If
             Return _innerResourceProvider.GetRendition(streamId, streamFactory)

@@ -33,13 +33,33 @@ Public Class UIAwaiter
     End Sub
 
     ''' <summary>
-    ''' Two paths exist. On both of them an exception from fnAsync propagates to the caller.
+    ''' Runs through the Action overload, so an exception from fnAsync propagates to the caller
+    ''' on both of its paths.
     ''' </summary>
     Public Function Await(Of TResult)(ByVal fnAsync As Func(Of TResult)) As TResult
 
         Dim result As TResult
-        Dim failure As Exception = Nothing
+        Me.Await(Sub() result = fnAsync())
+        Return result
+
+    End Function
+
+    ''' <summary>
+    ''' Same as the parameterless overload, with args passed through to fnAsync.
+    ''' </summary>
+    Public Function Await(Of TArgs, TResult)(ByVal fnAsync As Func(Of TArgs, TResult), ByVal args As TArgs) As TResult
+
+        Return Me.Await(Of TResult)(Function() fnAsync(args))
+
+    End Function
+
+    ''' <summary>
+    ''' Two paths exist. On both of them an exception from fnAsync propagates to the caller.
+    ''' </summary>
+    Public Sub Await(ByVal fnAsync As System.Action)
+
         Dim finished As Boolean = False
+        Dim failure As Exception = Nothing
 
         ' Only the thread with managed id 1 hands the work to the thread pool and pumps. Every
         ' other thread blocks on a direct call.
@@ -48,7 +68,7 @@ Public Class UIAwaiter
             ' start call
             ThreadPool.QueueUserWorkItem(Sub()
                                              Try
-                                                 result = fnAsync()
+                                                 fnAsync()
                                              Catch ex As Exception
                                                  failure = ex
 
@@ -70,91 +90,6 @@ Public Class UIAwaiter
 
             If failure IsNot Nothing Then Throw failure
 
-            Return result
-
-        Else
-
-            Return fnAsync()
-
-        End If
-
-    End Function
-
-    ''' <summary>
-    ''' Same pattern as the parameterless overload, with args passed through to fnAsync.
-    ''' </summary>
-    Public Function Await(Of TArgs, TResult)(ByVal fnAsync As Func(Of TArgs, TResult), ByVal args As TArgs) As TResult
-
-        Dim result As TResult
-        Dim failure As Exception = Nothing
-        Dim finished As Boolean = False
-
-        If _doEventsSupported AndAlso Thread.CurrentThread.ManagedThreadId = 1 Then
-
-            ' start call
-            ThreadPool.QueueUserWorkItem(Sub()
-                                             Try
-                                                 result = fnAsync(args)
-                                             Catch ex As Exception
-                                                 failure = ex
-
-                                             Finally
-
-                                                 finished = True
-
-                                             End Try
-                                         End Sub)
-
-            ' await answer
-            Do Until finished
-                Thread.Sleep(1)
-                DoEvents()
-            Loop
-
-            If failure IsNot Nothing Then Throw failure
-
-            Return result
-
-        Else
-
-            Return fnAsync(args)
-
-        End If
-
-    End Function
-
-    ''' <summary>
-    ''' Same pattern without a result. Exceptions propagate to the caller on both paths.
-    ''' </summary>
-    Public Sub Await(ByVal fnAsync As System.Action)
-
-        Dim finished As Boolean = False
-        Dim failure As Exception = Nothing
-
-        If _doEventsSupported AndAlso Thread.CurrentThread.ManagedThreadId = 1 Then
-
-            ' start call
-            ThreadPool.QueueUserWorkItem(Sub()
-                                             Try
-                                                 fnAsync()
-                                             Catch ex As Exception
-                                                 failure = ex
-
-                                             Finally
-
-                                                 finished = True
-
-                                             End Try
-                                         End Sub)
-
-            ' await answer
-            Do Until finished
-                Thread.Sleep(1)
-                DoEvents()
-            Loop
-
-            If failure IsNot Nothing Then Throw failure
-
         Else
 
             fnAsync()
@@ -168,38 +103,7 @@ Public Class UIAwaiter
     ''' </summary>
     Public Sub Await(Of TArgs)(ByVal fnAsync As System.Action(Of TArgs), ByVal args As TArgs)
 
-        Dim finished As Boolean = False
-        Dim failure As Exception = Nothing
-
-        If _doEventsSupported AndAlso Thread.CurrentThread.ManagedThreadId = 1 Then
-
-            ' start call
-            ThreadPool.QueueUserWorkItem(Sub()
-                                             Try
-                                                 fnAsync(args)
-                                             Catch ex As Exception
-                                                 failure = ex
-
-                                             Finally
-
-                                                 finished = True
-
-                                             End Try
-                                         End Sub)
-
-            ' await answer
-            Do Until finished
-                Thread.Sleep(1)
-                DoEvents()
-            Loop
-
-            If failure IsNot Nothing Then Throw failure
-
-        Else
-
-            fnAsync(args)
-
-        End If
+        Me.Await(Sub() fnAsync(args))
 
     End Sub
 
