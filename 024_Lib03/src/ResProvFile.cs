@@ -288,9 +288,6 @@ namespace Lib03
                         return exc == null;
 
                     case enumFileExistHandling.RenameIfExists:
-                        // *** Make sure the directory is available
-                        if (!AssertDirectoryExists(Path.GetDirectoryName(targetPath), ref exc))
-                            return false;
                         // The cast requires the stream to be a FileStream when RenameIfExists is
                         // used; any other stream type throws InvalidCastException here.
                         return SaveWithRename((FileStream)readFileStream, targetPath, ref resourceName, ref exc);
@@ -332,9 +329,6 @@ namespace Lib03
                         return exc == null;
 
                     case enumFileExistHandling.RenameIfExists:
-                        // *** Make sure the directory is available
-                        if (!AssertDirectoryExists(Path.GetDirectoryName(targetPath), ref exc))
-                            return false;
                         return SaveWithRename(readFileStream, targetPath, ref resourceName, ref exc);
 
                     case enumFileExistHandling.ErrorIfExists:

@@ -198,7 +198,6 @@ Public Module Http
                         ' The file bytes are copied from the raw body array rather than the
                         ' decoded string, because UTF-8 decoding would alter binary content such
                         ' as a PDF.
-                        Dim match2 As Object = regexFilename.Match(test, test.IndexOf(part, StringComparison.Ordinal))
                         ' The content starts after the blank line that ends the part's headers.
                         ' Its byte position is found by searching the raw body for the boundary
                         ' followed by the part's headers and that blank line.

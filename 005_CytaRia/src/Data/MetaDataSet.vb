@@ -691,7 +691,6 @@ Namespace Data
             result.CurrentIndex = 0
             result.TableName = If(tableName, "")
             If table IsNot Nothing Then
-              result.TableName = tableName
               ' The unique TableName key would make a second add of the same name throw. The
               ' FindByTableName call above keeps that from happening.
               Rows.Add(result)

@@ -101,8 +101,7 @@ Public Class GlobalTranslation
     Private Shared Sub AddRelations(ByVal parent As String, ByVal children As RelationInfo())
         Dim existing As RelationInfo() = Nothing
         If _messageIdRelations.TryGetValue(parent, existing) Then
-            Dim known As RelationInfo() = existing
-            children = known.Concat(children.Where(Function(c) Not known.Any(Function(e) e.MessageId = c.MessageId))).ToArray()
+            children = existing.Concat(children.Where(Function(c) Not existing.Any(Function(e) e.MessageId = c.MessageId))).ToArray()
         End If
         _messageIdRelations(parent) = children
     End Sub

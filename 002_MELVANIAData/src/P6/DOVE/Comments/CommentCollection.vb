@@ -40,8 +40,6 @@ Public Class CommentCollection
         ' BlockReentrancy makes CollectionChanged handlers that try to modify the collection
         ' during the reindexing throw.
         Using BlockReentrancy()
-            Data.Index.SetIndex(Me(newIndex), newIndex)
-
             ' Reindexes every item from the lower of the two positions, because their positions may have shifted.
             For index = System.Math.Min(oldIndex, newIndex) To Me.Count - 1
                 Data.Index.SetIndex(Me(index), index)

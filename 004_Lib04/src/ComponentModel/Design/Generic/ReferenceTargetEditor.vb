@@ -20,7 +20,6 @@ Namespace ComponentModel.Design.Generic
 
         _edSvc = DirectCast(provider.GetService(GetType(System.Windows.Forms.Design.IWindowsFormsEditorService)), System.Windows.Forms.Design.IWindowsFormsEditorService)
         _selSvc = DirectCast(provider.GetService(GetType(System.ComponentModel.Design.ISelectionService)), System.ComponentModel.Design.ISelectionService)
-        _editValue = CType(value, T)
         ' A primary selection is required; without one, no list is shown and the value comes back
         ' unchanged.
         If Not _edSvc Is Nothing AndAlso Not _selSvc Is Nothing AndAlso Not _selSvc.PrimarySelection Is Nothing Then
