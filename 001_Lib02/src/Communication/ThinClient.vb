@@ -146,14 +146,14 @@ Namespace Communication
       ' connection. It asks for default application type, so the client kind follows the running
       ' UI framework.
       Dim result As ThinClient = CreateInstance(If(serverConnection Is Nothing, Nothing, CType(New Uri(serverConnection.Url), ServiceUri)), _
-                                                If(serverConnection Is Nothing, Nothing, serverConnection.LoginIdentity), _
-                                                If(serverConnection Is Nothing, Nothing, serverConnection.CultureInfo), _
+                                                serverConnection?.LoginIdentity, _
+                                                serverConnection?.CultureInfo, _
                                                 enumExecutableType.default, _
-                                                If(serverConnection Is Nothing, Nothing, serverConnection.Version), _
+                                                serverConnection?.Version, _
                                                 workstation, _
                                                 lan, _
                                                 enableAutoReconnect:=(fnReconnect IsNot Nothing), _
-                                                clientTypeIdent:=If(serverConnection Is Nothing, Nothing, serverConnection.ClientTypeIdent), _
+                                                clientTypeIdent:=serverConnection?.ClientTypeIdent, _
                                                 pingInterval:=pingInterval)
       With result
         ' When no reconnect function is given, a function returning Nothing is stored, so the

@@ -37,7 +37,8 @@ Public Class Converter
         ' add related rows
         For Each relation As DataRelation In row.Table.ChildRelations
             Dim title As Object = relation.ChildTable.ExtendedProperties("Bezeichnung")
-            retValue.Add(If(title IsNot Nothing, title.ToString(), relation.ChildTable.TableName), If(Not "fiNoBer".Equals(relation.ChildTable.ExtendedProperties("enumTableKind")) AndAlso (Not ("ber".Equals(relation.ChildTable.ExtendedProperties("enumTableKind")) AndAlso relation.ParentTable.TableName.StartsWith("BV_"))), SubRowsToDictionaries(row.GetChildRows(relation)), If(row.GetChildRows(relation).Length > 0, RowToDictionary(row.GetChildRows(relation)(0), True), Nothing)))
+            Dim childRows As DataRow() = row.GetChildRows(relation)
+            retValue.Add(If(title IsNot Nothing, title.ToString(), relation.ChildTable.TableName), If(Not "fiNoBer".Equals(relation.ChildTable.ExtendedProperties("enumTableKind")) AndAlso (Not ("ber".Equals(relation.ChildTable.ExtendedProperties("enumTableKind")) AndAlso relation.ParentTable.TableName.StartsWith("BV_"))), SubRowsToDictionaries(childRows), If(childRows.Length > 0, RowToDictionary(childRows(0), True), Nothing)))
         Next
 
         Return retValue

@@ -57,10 +57,7 @@ Public Class RelationCollection
 
    Default Public Overrides ReadOnly Property Relation(relationName As String) As Proxies.Relation
       Get
-         Return _dispatcher.Invoke(Function()
-                                      Dim found As Proxies.Relation = _relationCollection.Relation(relationName)
-                                      Return If(found Is Nothing, Nothing, found.SynchronizedRelation)
-                                   End Function)
+         Return _dispatcher.Invoke(Function() _relationCollection.Relation(relationName)?.SynchronizedRelation)
       End Get
    End Property
 
