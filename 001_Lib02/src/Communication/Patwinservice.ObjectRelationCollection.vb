@@ -135,23 +135,23 @@ Namespace Communication
 
       Public Function TryGetValue(key As PatWinServiceWCFClient,
                                   ByRef value As Threading.Thread) As Boolean
-        SyncLock _connectionThreadCollection
-          Dim result As Stack(Of Threading.Thread) = Nothing
-          If key IsNot Nothing AndAlso _connectionThreadCollection.TryGetValue(key, result) Then
-            ' Peek gives the thread of the innermost call on the connection.
-            value = result.Peek
-            Return True
-          Else
-            Return False
-          End If
-        End SyncLock
+        Return TryPeek(_connectionThreadCollection, key, value)
       End Function
 
       Public Function TryGetValue(key As Threading.Thread,
                                   ByRef value As PatWinServiceWCFClient) As Boolean
+        Return TryPeek(_threadConnectionCollection, key, value)
+      End Function
+
+      ''' <summary>
+      ''' Gives the top of the key's stack, that is the entry of the innermost call (for a
+      ''' connection, the thread of its innermost call).
+      ''' </summary>
+      Private Function TryPeek(Of TKey, TValue)(collection As Dictionary(Of TKey, Stack(Of TValue)), key As TKey,
+                                                ByRef value As TValue) As Boolean
         SyncLock _connectionThreadCollection
-          Dim result As Stack(Of PatWinServiceWCFClient) = Nothing
-          If key IsNot Nothing AndAlso _threadConnectionCollection.TryGetValue(key, result) Then
+          Dim result As Stack(Of TValue) = Nothing
+          If key IsNot Nothing AndAlso collection.TryGetValue(key, result) Then
             value = result.Peek
             Return True
           Else

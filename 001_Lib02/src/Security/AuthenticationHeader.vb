@@ -339,12 +339,7 @@ Namespace Security
                 Catch ex As Exception
                     _lastException = ex
                 Finally
-                    If cMemory IsNot Nothing Then
-                        Try
-                            cMemory.Close()
-                        Catch
-                        End Try
-                    End If
+                    CloseIgnoringErrors(cMemory)
                     If cTransform IsNot Nothing Then cTransform.Dispose()
                 End Try
             End If
@@ -366,16 +361,23 @@ Namespace Security
             Catch ex As Exception
                 _lastException = ex
             Finally
-                If cMemory IsNot Nothing Then
-                    Try
-                        cMemory.Close()
-                    Catch
-                    End Try
-                End If
+                CloseIgnoringErrors(cMemory)
                 If Not cTransform Is Nothing Then cTransform.Dispose()
             End Try
             Return oMs
         End Function
+
+        ''' <summary>
+        ''' Closes a decrypting stream. After bad input its Close throws again while it flushes the
+        ''' final block; that failure is already in _lastException, so it is not raised twice.
+        ''' </summary>
+        Private Shared Sub CloseIgnoringErrors(stream As IO.Stream)
+            If stream Is Nothing Then Return
+            Try
+                stream.Close()
+            Catch
+            End Try
+        End Sub
 
         Protected Overrides Function InternalEncryptStream(ByVal streamIn As System.IO.Stream, ByRef streamOut As System.IO.Stream) As Boolean
             Dim cTransform As System.Security.Cryptography.ICryptoTransform = Nothing
