@@ -84,6 +84,30 @@ Public Class DocTypeList
         OnPropertyChanged(New PropertyChangedEventArgs("IsMarkedForTrainingCount"))
     End Sub
 
+    Protected Overrides Sub ClearItems()
+        Dim oldItems As New List(Of DocType)(Items)
+        MyBase.ClearItems()
+        For Each dt As DocType In oldItems
+            RemoveHandler dt.IsMarkedforTrainingChanged, AddressOf IsMarkedforTrainingChangedHandler
+        Next
+        _isMarkedForTrainingCount = 0
+        OnPropertyChanged(New PropertyChangedEventArgs("IsMarkedForTrainingCount"))
+    End Sub
+
+    Protected Overrides Sub SetItem(index As Integer, item As DocType)
+        Dim oldItem As DocType = Items(index)
+        MyBase.SetItem(index, item)
+        RemoveHandler oldItem.IsMarkedforTrainingChanged, AddressOf IsMarkedforTrainingChangedHandler
+        If oldItem.IsMarkedforTraining Then
+            _isMarkedForTrainingCount -= 1
+        End If
+        AddHandler item.IsMarkedforTrainingChanged, AddressOf IsMarkedforTrainingChangedHandler
+        If item.IsMarkedforTraining Then
+            _isMarkedForTrainingCount += 1
+        End If
+        OnPropertyChanged(New PropertyChangedEventArgs("IsMarkedForTrainingCount"))
+    End Sub
+
 
     Private Sub IsMarkedforTrainingChangedHandler(sender As DocType, e As EventArgs)
         If sender.IsMarkedforTraining Then
