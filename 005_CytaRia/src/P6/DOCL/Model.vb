@@ -50,7 +50,7 @@ Public Class Model
         End Get
         Set(ByVal value As String)
             Me._cla = value
-            Me.OnPropertyChanged("[Class]")
+            Me.OnPropertyChanged("Class")
         End Set
     End Property
     Private _docTypeList As New Data.DocTypeList
@@ -332,7 +332,7 @@ Public Class NGrams
         ' Iteration runs from the lowest to the highest frequency, and ctr counts positions in
         ' that order starting at 1.
         For Each kvp In From key In NGramsDic Order By key.Value
-            If ctr >= deleteCount Then toCut.Add(kvp)
+            If ctr <= deleteCount Then toCut.Add(kvp)
             ctr += 1
         Next
         For Each kvp In toCut
