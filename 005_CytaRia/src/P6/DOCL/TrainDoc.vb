@@ -10,9 +10,9 @@ Namespace P6.DOCL
         Public Property Path As String
         Public Sub New(path As String)
 
-            ' EndsWith here is case-sensitive, so "x.PDF" is rejected, and ".docx" fails too
+            ' EndsWith here ignores case, so "x.PDF" is accepted, but ".docx" fails
             ' because it does not end in ".doc".
-            If (path.EndsWith(".pdf") OrElse path.EndsWith(".txt") OrElse path.EndsWith(".doc")) = False Then
+            If (path.EndsWith(".pdf", StringComparison.OrdinalIgnoreCase) OrElse path.EndsWith(".txt", StringComparison.OrdinalIgnoreCase) OrElse path.EndsWith(".doc", StringComparison.OrdinalIgnoreCase)) = False Then
                 Throw New Exception("Dateiendung wird nicht unterstützt, Unterstützung: .txt, .pdf, doc")
             End If
 
