@@ -104,7 +104,7 @@ Namespace P6
             Dim persFktIdberString = fipaRow("PERSFKTIDBER")?.ToString
             ' Entries are separated by "¤". Each one is a two-character id followed by its value:
             ' "01X¤42YZ" maps "01" to "X" and "42" to "YZ".
-            Dim persFktEntries = persFktIdberString?.Split("¤")
+            Dim persFktEntries = If(persFktIdberString?.Split("¤"), New String() {})
             _DictPersFktIdber.Clear()
             For Each piFE In persFktEntries
                 ' Entries of two characters or fewer are skipped, so an id without a value is not
