@@ -57,7 +57,18 @@ Public Class FileCache
     Public Overloads Function GetOrAdd(key As String) As Global.System.IO.Stream
         ' The file is read only when the key is absent. Every caller then gets the one stream
         ' that was stored.
-        Return GetOrAdd(key, AddressOf AddFactory)
+        Dim existing As Global.System.IO.Stream = Nothing
+        If TryGetValue(key, existing) Then
+            Return existing
+        End If
+
+        Dim created As Global.System.IO.Stream = AddFactory(key)
+        Dim stored As Global.System.IO.Stream = GetOrAdd(key, created)
+        If stored IsNot created AndAlso created IsNot Nothing Then
+            created.Dispose()
+        End If
+
+        Return stored
     End Function
 
     ''' <inheritdoc />
