@@ -27,9 +27,9 @@ Public Module IFileSaveToExtensions
 
     ''' <summary> CanWrite() </summary>
     Private Function CanWrite(file As IFile) As Boolean
-        ' This returns False only when the stream is Nothing and the path is null, empty or
-        ' whitespace; either one alone gives True.
-        Return file.Stream IsNot Nothing OrElse Not String.IsNullOrWhiteSpace(file.Path)
+        ' This returns True only when the stream is not Nothing and the path is not null, empty
+        ' or whitespace; either one missing gives False.
+        Return file.Stream IsNot Nothing AndAlso Not String.IsNullOrWhiteSpace(file.Path)
     End Function
 #End Region
 
@@ -91,8 +91,8 @@ Public Module IFileSaveToExtensions
         ''If file is not saved to disk
         If IsSaveToDiskRequired(file) Then
 
-            ''If we have no way to save this file, exit the method
-            If Not CanWrite(file) Then Return False
+            ''If we have no way to save this file, exit the method (the factory needs no path)
+            If file.Stream Is Nothing Then Return False
 
             ''Save the stream to disk
             Dim savedfile = fileFactory.Create(file.Stream,
@@ -236,8 +236,8 @@ Public Module IFileSaveToExtensions
         If IsSaveToDiskRequired(file) Then
 
 
-            '' If we have no way to save this file, exit the method
-            If Not CanWrite(file) Then Return False
+            '' If we have no way to save this file, exit the method (the factory needs no path)
+            If file.Stream Is Nothing Then Return False
 
 
             ''Save the stream to disk
