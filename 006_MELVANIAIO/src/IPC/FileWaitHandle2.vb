@@ -80,18 +80,18 @@ Namespace IPC
 
         Protected IsOwnedSyncLock As Object = New Object()
         ''' <summary>
-        ''' ThreadStatic on a Shared field makes the flag per thread and common to all instances on
-        ''' that thread.
+        ''' The flag belongs to this instance and counts as owned only on the thread that acquired it.
         ''' </summary>
-        <ThreadStatic>
-        Private Shared _isOwned As Boolean
+        Private _isOwned As Boolean
+        Private _ownerThreadId As Integer
         Public ReadOnly Property IsOwned As Boolean
             Get
-                Return _isOwned
+                Return _isOwned AndAlso _ownerThreadId = System.Threading.Thread.CurrentThread.ManagedThreadId
             End Get
         End Property
         Protected Sub SetIsOwned(ByVal value As Boolean)
             SyncLock IsOwnedSyncLock
+                If value Then _ownerThreadId = System.Threading.Thread.CurrentThread.ManagedThreadId
                 _isOwned = value
             End SyncLock
         End Sub

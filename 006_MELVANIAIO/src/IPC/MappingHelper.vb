@@ -94,7 +94,7 @@ Namespace IPC
 			'validates the given parameters
 			If timeout < -1 Then Throw New ArgumentOutOfRangeException(NameOf(timeout), "timeout must be -1 for System.Threading.Timeout.Infinite or greater.")
 			Dim success As Boolean
-			If _isOwned Then 'we already own this instance, so there is no point to test that again...
+			If _isOwned AndAlso _ownerThreadId = System.Threading.Thread.CurrentThread.ManagedThreadId Then 'we already own this instance, so there is no point to test that again...
 				success = True
 			Else
 				' Tries to remove an existing lock file at this path before polling starts.
@@ -120,11 +120,10 @@ Namespace IPC
 		End Function
 
 		''' <summary>
-		''' ThreadStatic and Shared means one flag per thread for all instances, so another instance
-		''' on a thread that already owns a lock returns True from Wait without claiming its own
-		''' file.
+		''' The flag belongs to this instance and counts as owned only on the thread that acquired it.
 		''' </summary>
-		<ThreadStatic> Private Shared _isOwned As Boolean
+		Private _isOwned As Boolean
+		Private _ownerThreadId As Integer
 
 		Private _isOwnedByInstance As Boolean
 		Public ReadOnly Property IsOwnedByInstance As Boolean
@@ -185,6 +184,7 @@ Namespace IPC
 					Return False
 				Else
 					stream = New System.IO.FileStream(lockFileName, System.IO.FileMode.CreateNew, System.IO.FileAccess.ReadWrite)
+					_ownerThreadId = System.Threading.Thread.CurrentThread.ManagedThreadId
 					Return True
 				End If
 			Catch ex As Exception
