@@ -115,7 +115,7 @@ Namespace IPC
         End Function
 
         ''' <summary>
-        ''' The loop counts only slept time, not time spent in attempts. With interval 500 and
+        ''' The loop counts only slept time (the elapsed time when the interval is 0), not time spent in attempts. With interval 500 and
         ''' timeout 1200, attempts run at 0, 500 and 1000 ms. timeSpent then reaches 1500 and the
         ''' loop ends. A timeout of 0 gives exactly one attempt.
         ''' </summary>
@@ -127,6 +127,7 @@ Namespace IPC
             File.TryDelete(Path, False)
 
             Dim timeSpent As Integer = 0
+            Dim watch = System.Diagnostics.Stopwatch.StartNew()
             Dim acquireResult As LockResult = Nothing
             Dim lockAcquired As Boolean
             Do
@@ -136,6 +137,8 @@ Namespace IPC
                     LockSucceed(timeSpent, timeout)
                 Else
                     LockFailed(timeSpent, timeout, acquireResult)
+                    ' With an interval of 0 the sleeps add nothing, so the elapsed time counts instead.
+                    If WaitInterval = 0 Then timeSpent = CInt(System.Math.Min(watch.ElapsedMilliseconds, Integer.MaxValue))
                 End If
 
                 ' A Nothing result counts as not acquired, so the loop continues.

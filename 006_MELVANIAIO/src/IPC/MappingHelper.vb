@@ -100,6 +100,7 @@ Namespace IPC
 				' Tries to remove an existing lock file at this path before polling starts.
 				File.TryDelete(GetPath, True)
 				Dim waitTime As Integer = 0
+				Dim watch = System.Diagnostics.Stopwatch.StartNew()
 				'else loop until the lock was released from the holding owner or until the timeout expires
 				Do
 					' On success the new stream is stored in StreamHandler through ByRef, and the
@@ -110,9 +111,10 @@ Namespace IPC
 						_isOwnedByInstance = True
 					Else
 						System.Threading.Thread.Sleep(WaitIntervalTime)
-						' waitTime counts only the sleeps; for example, timeout 1200 with interval
-						' 500 gives three attempts and 1500 ms of sleeping.
+						' waitTime counts only the sleeps (or the elapsed time when the interval is 0); for
+						' example, timeout 1200 with interval 500 gives three attempts and 1500 ms of sleeping.
 						waitTime += WaitIntervalTime
+						If WaitIntervalTime = 0 Then waitTime = CInt(System.Math.Min(watch.ElapsedMilliseconds, Integer.MaxValue))
 					End If
 				Loop While Not success AndAlso (timeout = -1 OrElse waitTime < timeout)
 			End If
