@@ -25,7 +25,7 @@ Public Class MemoryFileStream
     ''' <param name="path"></param>
     ''' <remarks>The MimeType will be inferred from the <paramref name="path"/>'s extension</remarks>
     Public Sub New(buffer As Byte(), path As String)
-        Me.New(buffer, Documents.Mapping.FileTypes.Types.GetMimeTypeByFileName(path, False), path)
+        Me.New(buffer, path, Documents.Mapping.FileTypes.Types.GetMimeTypeByFileName(path, False))
     End Sub
     Public Sub New(buffer As Byte(), path As String, mimeType As String)
         ' The base order is buffer, MIME type, path.
