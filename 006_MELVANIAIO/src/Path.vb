@@ -208,7 +208,7 @@ Public Class Path
     ' GetExtension returns "" for a path without extension, which is treated like the empty-path
     ' case.
     If String.IsNullOrEmpty(filePath) Then
-      Return GetTempFilePath(context)
+      Return GetTempFilePath(String.Empty, context)
     Else
       Return GetTempFilePath(System.IO.Path.GetExtension(filePath), context)
     End If
