@@ -10,10 +10,21 @@ Namespace Pipes.Data
 			Dim len As Integer
 			' The length prefix is two bytes, high byte first; for example, bytes 1 and 44 give
 			' 300 bytes of UTF-16 text.
-			len = stream.ReadByte() * 256
-			len += stream.ReadByte()
+			Dim high As Integer = stream.ReadByte()
+			Dim low As Integer = stream.ReadByte()
+			If high = -1 OrElse low = -1 Then
+				Return Nothing
+			End If
+			len = high * 256 + low
 			Dim inBuffer(len - 1) As Byte
-			stream.Read(inBuffer, 0, len)
+			Dim offset As Integer = 0
+			While offset < len
+				Dim count As Integer = stream.Read(inBuffer, offset, len - offset)
+				If count <= 0 Then
+					Throw New System.IO.EndOfStreamException()
+				End If
+				offset += count
+			End While
 			Return encoding.GetString(inBuffer)
 		End Function
 		Public Function WriteString(ByVal outString As String) As Integer
@@ -27,7 +38,7 @@ Namespace Pipes.Data
 			stream.WriteByte(CByte(len And 255))
 			stream.Write(outBuffer, 0, len)
 			stream.Flush()
-			Return outBuffer.Length + 2
+			Return len + 2
 		End Function
 	End Class
 
