@@ -89,7 +89,7 @@ Namespace SettingsProvider
     ''' </summary>
     Protected Overridable Function CreateXmlAttributeOverrides() As XmlAttributeOverrides
       Dim xmlOverrides As New XmlAttributeOverrides
-      xmlOverrides.Add(GetType(FileSettingsProvide(Of TSettings)), "IsSaveWatcherEnabled", New XmlAttributes() With {.XmlIgnore = True})
+      xmlOverrides.Add(GetType(FileSettingsProvider(Of TSettings)), "IsSaveWatcherEnabled", New XmlAttributes() With {.XmlIgnore = True})
 
       Return xmlOverrides
     End Function
