@@ -179,6 +179,7 @@ Public Class Stream
         ' The length is read before CopyCore runs, so it covers the whole source regardless of its
         ' current position. A stream whose length cannot be found fails here, before anything is
         ' written.
+        If source Is Nothing Then Throw New ArgumentNullException(NameOf(source))
         Dim validator As New MemoryAllocationValidator(GetStreamLength(source))
         validator.Run(AddressOf CopyCore, source, destination, copyStreamOptions)
     End Sub
@@ -223,12 +224,18 @@ Public Class Stream
     ''' <param name="copyOptions">Options for copy operations.</param>
     ''' <returns>Copy of the source stream.</returns>
     Public Shared Function Copy(source As System.IO.Stream, copyOptions As ICopyStreamOptions) As System.IO.Stream
+        If source Is Nothing Then Throw New ArgumentNullException(NameOf(source))
         Dim copyFunc As Func(Of System.IO.Stream) =
             Function()
                 ' The destination is created inside the delegate, so it is allocated only when the
                 ' validator invokes it. The caller owns the returned stream.
                 Dim destination = CreateCopyStream(source)
-                CopyCore(source, destination, copyOptions)
+                Try
+                    CopyCore(source, destination, copyOptions)
+                Catch
+                    destination.Dispose()
+                    Throw
+                End Try
                 Return destination
             End Function
         Dim validator As New MemoryAllocationValidator(GetStreamLength(source))
@@ -255,7 +262,7 @@ Public Class Stream
         ' Anything larger spills to a temporary file whose length is reserved up front. Writing
         ' starts at position 0 inside the reserved space.
         Dim tempFileStream As New TemporaryFileStream
-        tempFileStream.SetLength(source.Length)
+        tempFileStream.SetLength(streamLength)
         Return tempFileStream
     End Function
 
@@ -543,7 +550,12 @@ Public Class Stream
                 ' As in the synchronous version, the destination is allocated only when the
                 ' validator invokes the delegate, and the caller owns the result.
                 Dim destination = CreateCopyStream(source)
-                Await CopyCoreAsync(source, destination, copyOptions, cancellationToken)
+                Try
+                    Await CopyCoreAsync(source, destination, copyOptions, cancellationToken)
+                Catch
+                    destination.Dispose()
+                    Throw
+                End Try
                 Return destination
             End Function
 
