@@ -71,9 +71,9 @@ Public Class ZipArchive
     ''' <param name="stringComparison">The comparison rule, e.g. for case sensitivity or culture-dependent string comparison.</param>
     ''' <returns>True if entry was found and returned, false otherwise.</returns>
     Public Function TryGetEntry(entryName As String, ByRef entry As ZipArchiveEntry, stringComparison As StringComparison) As Boolean
-        ' Matches by prefix of the full name, so "docs/a" also matches "docs/a.txt" and
+        ' Matches the whole full name, so "docs/a" does not match "docs/a.txt" or
         ' "docs/abc/x.xml". The first match in Entries order wins.
-        Return TryGetEntry(entry, Function(x As ZipArchiveEntry) x.FullName.StartsWith(entryName, stringComparison))
+        Return TryGetEntry(entry, Function(x As ZipArchiveEntry) String.Equals(x.FullName, entryName, stringComparison))
     End Function
 
     ''' <summary>
@@ -93,9 +93,9 @@ Public Class ZipArchive
     ''' <param name="entry">The returned entry as object of type <see cref="ZipArchiveEntry"/>.</param>
     ''' <returns>True if entry was found and returned, false otherwise.</returns>
     Public Function TryGetEntryByFileName(fileName As String, ByRef entry As ZipArchiveEntry, stringComparison As StringComparison) As Boolean
-        ' Matches by prefix of the name without its directory, so "a.xml" matches
-        ' "sub/a.xml.bak" as well. The first match in Entries order wins.
-        Return TryGetEntry(entry, Function(x As ZipArchiveEntry) x.Name.StartsWith(fileName, stringComparison))
+        ' Matches the whole name without its directory, so "a.xml" matches "sub/a.xml" but not
+        ' "sub/a.xml.bak". The first match in Entries order wins.
+        Return TryGetEntry(entry, Function(x As ZipArchiveEntry) String.Equals(x.Name, fileName, stringComparison))
     End Function
 
     ''' <summary>
@@ -133,9 +133,8 @@ Public Class ZipArchive
     ''' <param name="stringComparison">The comparison rule, e.g. for case sensitivity or culture-dependent string comparison.</param>
     ''' <returns>True if an entry exists with the given <paramref name="entryName"/>, false otherwise.</returns>
     Public Function Contains(entryName As String, stringComparison As StringComparison) As Boolean
-        ' Prefix match on the full name. An empty entryName matches any entry, so the result
-        ' is True for every non-empty archive.
-        Return Contains(Function(x As ZipArchiveEntry) x.FullName.StartsWith(entryName, stringComparison))
+        ' Match on the whole full name.
+        Return Contains(Function(x As ZipArchiveEntry) String.Equals(x.FullName, entryName, stringComparison))
     End Function
 
     ''' <summary>
@@ -154,9 +153,8 @@ Public Class ZipArchive
     ''' <param name="stringComparison">The comparison rule, e.g. for case sensitivity or culture-dependent string comparison.</param>
     ''' <returns>True if an entry exists with the given <paramref name="fileName"/>, false otherwise.</returns>
     Public Function ContainsFileName(fileName As String, stringComparison As StringComparison) As Boolean
-        ' Prefix match on the name without its directory, with the same rule for an empty
-        ' fileName.
-        Return Contains(Function(x As ZipArchiveEntry) x.Name.StartsWith(fileName, stringComparison))
+        ' Match on the whole name without its directory.
+        Return Contains(Function(x As ZipArchiveEntry) String.Equals(x.Name, fileName, stringComparison))
     End Function
 
     ''' <summary>
