@@ -17,7 +17,13 @@ Public NotInheritable Class ZipArchiveFactory
     Public Shared Function Read(path As String) As ZipArchive
         ' The archive is created without leaveOpen, so disposing it closes the file stream
         ' opened here.
-        Return Read(File.ReadFile(path, FileShare.ReadWrite))
+        Dim fileStream As System.IO.Stream = File.ReadFile(path, FileShare.ReadWrite)
+        Try
+            Return Read(fileStream)
+        Catch
+            fileStream.Dispose()
+            Throw
+        End Try
     End Function
 
     ''' <summary>
