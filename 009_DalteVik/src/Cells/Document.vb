@@ -444,7 +444,7 @@ Namespace Cells
 						' This overload changes the workbook in place: a path column is appended
 						' for each source column that has pictures, and it is reused for later
 						' pictures in that column.
-						Dim newColIndex As Integer = worksheet.Cells.Columns.Count
+						Dim newColIndex As Integer = System.Math.Max(worksheet.Cells.MaxDataColumn, If(columns.Count > 0, columns.Values.Max(), -1)) + 1
 						worksheet.Cells.InsertColumn(newColIndex)
 
 						If exportColumnName Then
@@ -787,9 +787,9 @@ Namespace Cells
 		''' <param name="fp"></param>
 		''' <returns></returns>
 		Private Shared Function SavePicture(bytes() As Byte, ByRef fp As String) As Boolean
-			Using ms As New System.IO.MemoryStream(bytes)
-				Using imgs = System.Drawing.Image.FromStream(ms)
-					Try
+			Try
+				Using ms As New System.IO.MemoryStream(bytes)
+					Using imgs = System.Drawing.Image.FromStream(ms)
 
 						' The extension comes from the decoded format, not a stored type. JPEG
 						' gives ".jpeg" here but ".jpg" in the ImageType overload.
@@ -797,11 +797,11 @@ Namespace Cells
 						System.IO.File.WriteAllBytes(fp, bytes)
 						Return True
 
-					Catch ex As Exception
-
-					End Try
+					End Using
 				End Using
-			End Using
+			Catch ex As Exception
+
+			End Try
 
 			Return False
 		End Function

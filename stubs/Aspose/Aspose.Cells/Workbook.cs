@@ -364,6 +364,8 @@ namespace Aspose.Cells
 
         internal int MaxColumn => All.Select(c => c.Column).DefaultIfEmpty(-1).Max();
 
+        public int MaxDataColumn => MaxColumn;
+
         public Cell this[int row, int column]
         {
             get
