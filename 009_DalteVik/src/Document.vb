@@ -74,7 +74,12 @@ Public Class Document
         Dim document As IDocument = DocumentMappings.CreateDocument([file])
         ' The loaded document goes back undisposed, and the caller owns it. An unsupported
         ' file type is handled by CreateDocument, not by a null check here.
-        document.Load([file])
+        Try
+            document.Load([file])
+        Catch
+            document.Dispose()
+            Throw
+        End Try
         Return document
     End Function
 
@@ -85,7 +90,14 @@ Public Class Document
         ' "Try" covers only the type lookup. A null file or an unmapped type gives Nothing,
         ' but exceptions from Load still propagate. A returned document is loaded and owned by
         ' the caller.
-        If DocumentMappings.TryCreateDocument([file], document) Then document.Load([file])
+        If DocumentMappings.TryCreateDocument([file], document) Then
+            Try
+                document.Load([file])
+            Catch
+                document.Dispose()
+                Throw
+            End Try
+        End If
 
         Return document
     End Function
@@ -96,7 +108,14 @@ Public Class Document
         Dim document As IDocument = Nothing
         ' The mapping is chosen from the attachment, but loading uses its Stream and MimeType,
         ' so both must describe the same content.
-        If DocumentMappings.TryCreateDocument(attachment, document) Then document.Load(attachment.Stream, attachment.MimeType)
+        If DocumentMappings.TryCreateDocument(attachment, document) Then
+            Try
+                document.Load(attachment.Stream, attachment.MimeType)
+            Catch
+                document.Dispose()
+                Throw
+            End Try
+        End If
 
         Return document
     End Function
@@ -197,7 +216,12 @@ Public Class Document
         Dim document As IDocument = DocumentMappings.CreateDocument([file])
         ' Like LoadDocument, this hands the caller an undisposed document. A cancelled load
         ' propagates out of the await.
-        Await document.LoadAsync([file], ct)
+        Try
+            Await document.LoadAsync([file], ct)
+        Catch
+            document.Dispose()
+            Throw
+        End Try
         Return document
     End Function
 
@@ -209,8 +233,14 @@ Public Class Document
         If [file] Is Nothing Then Return Nothing
         Dim document As IDocument = Nothing
         ' When the type is not mapped, the document stays Nothing and no load is attempted.
-        If DocumentMappings.TryCreateDocument([file], document) Then _
-            Await document.LoadAsync([file], ct)
+        If DocumentMappings.TryCreateDocument([file], document) Then
+            Try
+                Await document.LoadAsync([file], ct)
+            Catch
+                document.Dispose()
+                Throw
+            End Try
+        End If
         Return document
     End Function
 
@@ -222,7 +252,12 @@ Public Class Document
         If attachment Is Nothing Then Return Nothing
         Dim document As IDocument = Nothing
         If DocumentMappings.TryCreateDocument(attachment, document) Then
-            Await document?.LoadAsync(attachment.Stream, attachment.MimeType, ct)
+            Try
+                Await document?.LoadAsync(attachment.Stream, attachment.MimeType, ct)
+            Catch
+                document?.Dispose()
+                Throw
+            End Try
         End If
         Return document
     End Function
