@@ -105,10 +105,9 @@ Public Class DocumentProperties
     ''' <param name="value">Wert der Property</param>
     ''' <remarks></remarks>
     Friend Overloads Sub Add(dt As DocumentType, name As String, value As Object)
-        ' This writes straight into the inner list and skips InsertItem, so no
-        ' CollectionChanged event is raised and ItemPropertyChanged is not wired up for items
-        ' added here.
-        Me.Items.Add(New FormProperty(name, value, dt))
+        ' MyBase.Add goes through InsertItem, so CollectionChanged is raised and
+        ' ItemPropertyChanged is wired up for items added here.
+        MyBase.Add(New FormProperty(name, value, dt))
     End Sub
 
     ''' <summary>
@@ -127,10 +126,14 @@ Public Class DocumentProperties
         Set(value As DocumentProperty)
             Dim index = Me.IndexOf(name)
             If index <> -1 Then
-                ' This replaces the slot directly. No CollectionChanged event is raised, and
-                ' the new item gets no PropertyChanged handler. If the name is unknown,
+                ' This replaces the slot through the base indexer, which raises CollectionChanged.
+                ' The handler moves from the old item to the new one. If the name is unknown,
                 ' nothing happens.
-                Me.Items(index) = value
+                RemoveHandler Me.Items(index).PropertyChanged, AddressOf Me.OnItemPropertyChanged
+                MyBase.Item(index) = value
+                If value IsNot Nothing Then
+                    AddHandler value.PropertyChanged, AddressOf Me.OnItemPropertyChanged
+                End If
             End If
         End Set
     End Property
@@ -224,7 +227,7 @@ Public Class DocumentProperties
     Private Function GetPropertyValue(Of RT)(propertyName As String) As RT
         Dim dp = Me(propertyName)
         ' A missing property gives the default of RT. For Date that is Date.MinValue, not
-        ' Nothing, so the Date property still has a value when no "Date" entry exists.
+        ' Nothing, so the Date property checks for a "Date" entry first.
         If dp Is Nothing Then Return CType(Nothing, RT)
         ' This throws if the stored value cannot be converted to RT.
         Return CTypeDynamic(Of RT)(dp.Value)
@@ -306,6 +309,7 @@ Public Class DocumentProperties
     ''' <remarks></remarks>
     Public Property [Date]() As Date? Implements MELVANIA.Documents.IDocumentMetadata.Date
         Get
+            If Not Me.ContainsDate() Then Return Nothing
             Return GetPropertyValueDate("Date")
         End Get
         Set(value As Date?)
@@ -393,7 +397,10 @@ Namespace Words
                     ' Each group is a new collection holding the same DocumentProperty instances
                     ' as this one. Disposing a returned group disposes those shared items, because
                     ' Dispose calls Dispose on every item.
-                    Dim dc As New DocumentProperties((From dp As DocumentProperty In Me.Items Where dp.Name.StartsWith(Constants.CUSTOM_PROPERTY_PREFIX, StringComparison.OrdinalIgnoreCase) AndAlso dp.Name.EndsWith(Constants.CUSTOM_PROPERTY_FIELD_GROUP_SUFFIX, StringComparison.OrdinalIgnoreCase) AndAlso String.Compare(dp.Value.ToString(), r, StringComparison.OrdinalIgnoreCase) = 0))
+                    Dim dc As New DocumentProperties()
+                    For Each gp As DocumentProperty In (From dp As DocumentProperty In Me.Items Where dp.Name.StartsWith(Constants.CUSTOM_PROPERTY_PREFIX, StringComparison.OrdinalIgnoreCase) AndAlso dp.Name.EndsWith(Constants.CUSTOM_PROPERTY_FIELD_GROUP_SUFFIX, StringComparison.OrdinalIgnoreCase) AndAlso String.Compare(dp.Value.ToString(), r, StringComparison.OrdinalIgnoreCase) = 0)
+                        dc.Add(gp)
+                    Next
                     res.Add(dc)
                 Next
             End If
