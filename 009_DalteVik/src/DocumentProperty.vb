@@ -48,7 +48,7 @@ Public Class DocumentProperty
 	''' Returns a string that represents the current object.
 	''' </summary>
 	''' <returns>A string that represents the current object.</returns>
-	Public Overloads Function ToString() As String
+	Public Overrides Function ToString() As String
 		Return Me.Name & ": " & Convert.ToString(Me.Value)
 	End Function
 
