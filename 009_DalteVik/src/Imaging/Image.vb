@@ -28,7 +28,7 @@ Namespace Imaging
             ' Reuses the stream the image was loaded from when it still holds one, so nothing is
             ' re-encoded.
             If DirectCast(image, Aspose.Imaging.DataStreamSupporter).DataStreamContainer?.Stream IsNot Nothing Then
-                Return New MELVANIA.IO.File(CType(DirectCast(image, Aspose.Imaging.DataStreamSupporter).DataStreamContainer, System.IO.Stream), GetMimeType(image))
+                Return New MELVANIA.IO.File(DirectCast(image, Aspose.Imaging.DataStreamSupporter).DataStreamContainer.Stream, GetMimeType(image))
             Else
                 ' Without a source stream the image is written into memory, tagged with the mime
                 ' type derived from it.
