@@ -70,7 +70,7 @@ Namespace Cells.Saving
     <Obsolete("2022-04-12 jdo: Use Stationery As MELVANIA.Documents.IStationery instead!")>
     Public Property IsStationeryInBackground As Boolean
       Get
-        Return Me.Stationery?.IsBackground
+        Return If(Me.Stationery?.IsBackground, False)
       End Get
       Set
         Me.Stationery.IsBackground = Value

@@ -64,7 +64,7 @@ Namespace Imaging.Saving
         <System.Obsolete("2022-04-12 jdo: Use Stationery As BS.Documents.IStationery instead!")>
         Public Property IsStationeryInBackground As Boolean
             Get
-                Return Me.Stationery?.IsBackground
+                Return If(Me.Stationery?.IsBackground, False)
             End Get
             Set(ByVal value As Boolean)
                 Me.Stationery.IsBackground = value

@@ -63,9 +63,7 @@ Namespace Mails.Saving
         <Obsolete("2022-04-12 jdo: Use Stationery As BS.Documents.IStationery instead!")>
         Public Property IsStationeryInBackground As Boolean
             Get
-                ' Requires Stationery; without it, reading Value on the empty nullable throws
-                ' InvalidOperationException.
-                Return (Me.Stationery?.IsBackground).Value
+                Return If(Me.Stationery?.IsBackground, False)
             End Get
             Set
                 Me.Stationery.IsBackground = Value

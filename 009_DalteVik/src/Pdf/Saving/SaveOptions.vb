@@ -47,7 +47,7 @@ Namespace Pdf.Saving
     <Obsolete("2022-04-12 jdo: Use Stationery As BS.Documents.IStationery instead!")>
     Public Property IsStationeryInBackground As Boolean
       Get
-        Return Stationery?.IsBackground
+        Return If(Stationery?.IsBackground, False)
       End Get
       Set(ByVal value As Boolean)
         Stationery.IsBackground = value

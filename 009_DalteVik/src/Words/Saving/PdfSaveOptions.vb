@@ -45,9 +45,7 @@ Namespace Words.Saving
 		<Obsolete("2022-04-12 jdo: Use Stationery As BS.Documents.IStationery instead!")> _
 		Public Property IsStationeryInBackground As Boolean
 			Get
-				' Throws InvalidOperationException when Stationery is Nothing, because the empty
-				' nullable is read with Value.
-				Return (Stationery?.IsBackground).Value
+				Return If(Stationery?.IsBackground, False)
 			End Get
 			Set(value As Boolean)
 				Me.Stationery.IsBackground = value
