@@ -18,7 +18,7 @@ namespace Aspose.Imaging
         public void SetLicense(Stream stream) { }
     }
 
-    public enum FileFormat { Undefined, Bmp, Gif, Jpeg, Png, Tiff, Wmf, Emf, Psd, Odg, Cdr, Svg }
+    public enum FileFormat { Undefined, Bmp, Gif, Jpeg, Png, Tiff, Wmf, Emf, Psd, Odg, Cdr, Svg, Cmx }
 
     public struct Size
     {
@@ -89,6 +89,7 @@ namespace Aspose.Imaging
             if (Starts(0x01, 0x00, 0x00, 0x00) && d.Length > 44 && d[40] == 0x20 && d[41] == 0x45) return FileFormat.Emf;
             if (Starts(0x38, 0x42, 0x50, 0x53)) return FileFormat.Psd;
             if (Starts(0x52, 0x49, 0x46, 0x46) && d.Length > 12 && d[8] == (byte)'C' && d[9] == (byte)'D' && d[10] == (byte)'R') return FileFormat.Cdr;
+            if (Starts(0x52, 0x49, 0x46, 0x46) && d.Length > 12 && d[8] == (byte)'C' && d[9] == (byte)'M' && d[10] == (byte)'X') return FileFormat.Cmx;
             if (Starts(0x50, 0x4B) && System.Text.Encoding.ASCII.GetString(d, 0, Math.Min(d.Length, 200)).Contains("opendocument.graphics")) return FileFormat.Odg;
             string head = System.Text.Encoding.UTF8.GetString(d, 0, Math.Min(d.Length, 512));
             if (head.Contains("<svg")) return FileFormat.Svg;
@@ -139,6 +140,7 @@ namespace Aspose.Imaging
                 case FileFormat.Wmf: image = new FileFormats.Wmf.WmfImage(); break;
                 case FileFormat.Odg: image = new FileFormats.OpenDocument.OdgImage(); break;
                 case FileFormat.Cdr: image = new FileFormats.Cdr.CdrImage(); break;
+                case FileFormat.Cmx: image = new FileFormats.Cmx.CmxImage(); break;
                 case FileFormat.Undefined: throw new NotSupportedException("Cannot open an image. The image file format may be not supported at the moment.");
                 default: image = new VectorImage(); break;
             }
@@ -225,6 +227,7 @@ namespace Aspose.Imaging.FileFormats.Jpeg { public class JpegImage : Image { } }
 namespace Aspose.Imaging.FileFormats.Png { public class PngImage : Image { } }
 namespace Aspose.Imaging.FileFormats.Wmf { public class WmfImage : Image { } }
 namespace Aspose.Imaging.FileFormats.Cdr { public class CdrImage : Image { } }
+namespace Aspose.Imaging.FileFormats.Cmx { public class CmxImage : Image { } }
 namespace Aspose.Imaging.FileFormats.OpenDocument { public class OdgImage : Image { } }
 
 namespace Aspose.Imaging.FileFormats.Tiff

@@ -42,7 +42,7 @@ Namespace Imaging.Saving
         Friend Overloads Sub SetImageSize(ByVal image As Aspose.Imaging.Image, ByVal saveOptions As Aspose.Imaging.ImageOptionsBase)
             Dim rasterizationOptions As Aspose.Imaging.ImageOptions.VectorRasterizationOptions = Nothing
 
-            If TypeOf image Is Aspose.Imaging.FileFormats.Png.PngImage Then
+            If TypeOf image Is Aspose.Imaging.FileFormats.Cmx.CmxImage Then
                 rasterizationOptions = New Aspose.Imaging.ImageOptions.CmxRasterizationOptions()
             ElseIf TypeOf image Is Aspose.Imaging.FileFormats.Cdr.CdrImage Then
                 rasterizationOptions = New Aspose.Imaging.ImageOptions.CdrRasterizationOptions()
@@ -52,7 +52,7 @@ Namespace Imaging.Saving
                 rasterizationOptions = New Aspose.Imaging.ImageOptions.WmfRasterizationOptions()
             End If
 
-            ' Only PNG, CDR, ODG and WMF sources reach this point.
+            ' Only CMX, CDR, ODG and WMF sources reach this point.
             If rasterizationOptions IsNot Nothing Then SetImageSaveOptions(rasterizationOptions, saveOptions)
         End Sub
 
