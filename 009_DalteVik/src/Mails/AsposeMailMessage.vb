@@ -24,7 +24,9 @@ Namespace Mails
             Dim result As New Aspose.Email.MailMessage()
 
             result.Subject = mailItem.Subject
-            result.From = AsposeMailAddress.CreateFromNetMailMessage(mailItem.From)
+            If mailItem.From IsNot Nothing Then
+                result.From = AsposeMailAddress.CreateFromNetMailMessage(mailItem.From)
+            End If
             result.[To] = AsposeMailAddressCollection.CreateFromNetMailMessage(mailItem.[To])
             result.CC = AsposeMailAddressCollection.CreateFromNetMailMessage(mailItem.CC)
             result.Bcc = AsposeMailAddressCollection.CreateFromNetMailMessage(mailItem.Bcc)
