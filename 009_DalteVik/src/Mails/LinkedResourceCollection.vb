@@ -46,7 +46,7 @@ Namespace Mails
                 ' Only LinkedResource wrappers are mirrored, appended regardless of index. Other
                 ' ILinkedResource types live only in this list.
                 Dim attach As LinkedResource = TryCast(item, LinkedResource)
-                If attach IsNot Nothing Then
+                If attach IsNot Nothing AndAlso Me.LinkedResources IsNot Nothing Then
                     Me.LinkedResources.Add(attach.LinkedResourceObject)
                 End If
                 MyBase.InsertItem(index, item)
@@ -57,7 +57,7 @@ Namespace Mails
                 Dim item As MELVANIA.Documents.Mails.ILinkedResource = Me.Items(index)
                 If item IsNot Nothing Then
                     Dim attach As LinkedResource = TryCast(item, LinkedResource)
-                    If attach IsNot Nothing Then
+                    If attach IsNot Nothing AndAlso Me.LinkedResources IsNot Nothing Then
                         ' The counterpart is found by lookup rather than by index, and a missing
                         ' one (-1) is tolerated.
                         Dim buffer = Me.LinkedResources.IndexOf(attach.LinkedResourceObject)
@@ -74,7 +74,7 @@ Namespace Mails
                 Try
                     ' An already-disposed library collection is ignored, so the local list still
                     ' clears. The wrappers are not disposed.
-                    If Not Me.LinkedResources.Count = 0 Then Me.LinkedResources.Clear()
+                    If Me.LinkedResources IsNot Nothing AndAlso Not Me.LinkedResources.Count = 0 Then Me.LinkedResources.Clear()
                 Catch ex As ObjectDisposedException
                 End Try
                 MyBase.ClearItems()
