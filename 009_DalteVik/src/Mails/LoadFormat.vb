@@ -88,15 +88,15 @@ Namespace Mails
 		'   29  30  31  32!  33" 34# 35$ 36% 37& 38' 39( 40) 41* 42+ 43,
 
 
-		' Regex = R"  := ^FIELDNAME:\s*FIELDBODY
-		'        := ^FIELDNAME:\s*VALUE
-		'        := ^FIELDNAME:\s*(?<value>VALUE)
+		' Regex = R"  := ^FIELDNAME:(?:[ \t]|\r?\n[ \t])*FIELDBODY
+		'        := ^FIELDNAME:(?:[ \t]|\r?\n[ \t])*VALUE
+		'        := ^FIELDNAME:(?:[ \t]|\r?\n[ \t])*(?<value>VALUE)
 		' FIELDNAME := "subject"
 		' FIELDBODY := (?<value>BODY)
 		' BODY - single line := "Message Subject"
 		' BODY - multi  line := "Message Subject <P><A href="""">Message Subject"
-		' Regex := "^subject:\s*(?<value>Message Subject <P><A href="""">Message Subject)"
-		Private Shared ReadOnly HeaderPatternTemplate As String = "^{0}:\s*" & HeaderValuePattern
+		' Regex := "^subject:(?:[ \t]|\r?\n[ \t])*(?<value>Message Subject <P><A href="""">Message Subject)"
+		Private Shared ReadOnly HeaderPatternTemplate As String = "^{0}:(?:[ \t]|\r?\n[ \t])*" & HeaderValuePattern
 
 		' Pattern for the entire HeaderField
 		Public Shared ReadOnly HeaderPattern As String = String.Format(HeaderPatternTemplate, HeaderKeyPattern)
@@ -408,7 +408,7 @@ Namespace Mails
 				If (group.Success) Then
 
 					If Mails.Header.TryGetValue(match, value) Then
-						collection(group.Value) = value.Trim()
+						collection.Add(group.Value, value.Trim())
 					Else
 						Mails.Header.LogNameNotFoundOnParse(header, group.Value, Mails.Header.HeaderPattern, match)
 					End If
