@@ -133,6 +133,7 @@ Namespace Mails.Loading
 		Private Sub LoadMapiDocument(mailmessage As Aspose.Email.MailMessage, stream As System.IO.Stream, loadOptions As Aspose.Email.LoadOptions)
 			If IsMapiDocumentRequired(mailmessage, loadOptions) Then
 				Try
+					MELVANIA.IO.Stream.ResetPosition(stream)
 					_mailMessage.MapiDocument = MapiMessage.FromStream(stream)
 				Catch ex As Exception
 					ex.Log()
@@ -200,10 +201,11 @@ Namespace Mails.Loading
 		End Sub
 
 		''' <summary>
-		''' Unlike New(mimeType), this overload does not derive _LoadFormat from the MIME type.
+		''' Like New(mimeType), this overload derives _LoadFormat from the MIME type.
 		''' </summary>
 		Sub New(mimeType As String, password As Security.SecureString)
 			MyBase.New(mimeType, password)
+			_LoadFormat = LoadFormatConverter.ConvertFromMimeType(mimeType)
 		End Sub
 
 		Sub New(loadFormat As LoadFormat)
