@@ -10,8 +10,8 @@ Namespace Mails
         Implements IMailAddress
 
         ''' <summary>
-        ''' Blank input to the String constructor reuses this instance's Aspose address object
-        ''' instead of creating a new one, so those instances share it.
+        ''' Blank input to the String constructor creates a new Aspose address object with the same
+        ''' empty values as this instance, so those instances do not share it.
         ''' </summary>
         Public Shared ReadOnly Empty As MailAddress = New MailAddress()
 
@@ -20,9 +20,9 @@ Namespace Mails
         End Sub
 
         Public Sub New(address As String)
-            ' Null, empty or whitespace input takes the Aspose address object held by Empty rather
-            ' than a new one.
-            Me.New(If(String.IsNullOrWhiteSpace(address), Empty.AsposeMailAddress, New Aspose.Email.MailAddress(address, True)))
+            ' Null, empty or whitespace input takes a new Aspose address object with empty address
+            ' and name.
+            Me.New(If(String.IsNullOrWhiteSpace(address), New Aspose.Email.MailAddress(String.Empty, String.Empty, True), New Aspose.Email.MailAddress(address, True)))
         End Sub
 
         Public Sub New(address As String,
@@ -237,7 +237,7 @@ Namespace Mails
         ''' </summary>
         Protected Overrides Sub InsertItem(index As Integer, item As MailAddress)
             SyncLock CType(Me, ICollection).SyncRoot
-                AddressCollection.Add(item.AsposeMailAddress)
+                AddressCollection.Insert(index, item.AsposeMailAddress)
                 MyBase.InsertItem(index, item)
             End SyncLock
         End Sub
@@ -304,10 +304,11 @@ Namespace Mails
         End Sub
 
         ''' <summary>
-        ''' Replacing an item changes only this list, not AddressCollection.
+        ''' Replacing an item changes both this list and AddressCollection at the same index.
         ''' </summary>
         Protected Overrides Sub SetItem(index As Integer, item As MailAddress)
             SyncLock CType(Me, ICollection).SyncRoot
+                AddressCollection(index) = item.AsposeMailAddress
                 MyBase.SetItem(index, item)
             End SyncLock
         End Sub
@@ -342,9 +343,10 @@ Namespace Mails
 
         Private Sub IMailAddressCollection_CopyTo(array() As IMailAddress,
                                                   arrayIndex As Integer) Implements ICollection(Of IMailAddress).CopyTo
-            ' Succeeds only when the array's runtime type is MailAddress(). Otherwise
-            ' InvalidCastException is thrown.
-            MyBase.CopyTo(CType(array, MailAddress()), arrayIndex)
+            ' Copies each item into the array starting at arrayIndex.
+            For i As Integer = 0 To Count - 1
+                array(arrayIndex + i) = Me(i)
+            Next
         End Sub
 
         Private Function IMailAddressEnumerable_GetEnumerator() As IEnumerator(Of IMailAddress) Implements IEnumerable(Of IMailAddress).GetEnumerator
