@@ -24,6 +24,7 @@ Namespace Mails
                     ' Flush moves the buffered text into the memory stream before Aspose.Words
                     ' reads from it.
                     writer.Flush()
+                    stream.Position = 0
                     Dim doc As Aspose.Words.Document = New Aspose.Words.Document(stream)
                     ' Images are embedded as base64 data, so the HTML body refers to no external
                     ' image files.
