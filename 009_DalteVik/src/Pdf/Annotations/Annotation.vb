@@ -127,10 +127,10 @@ Namespace Pdf.Annotations
                 Return _modified
             End Get
             Set(ByVal value As DateTimeOffset?)
-                ' Only the date part is written. A value at 14:30 with any offset is stored as
-                ' midnight of that day, without the offset. Setting Nothing clears the cached
+                ' The value is written as the same instant in local time, since the PDF date
+                ' carries no separate offset here. Setting Nothing clears the cached
                 ' value but leaves the PDF date unchanged.
-                If SetProperty(_modified, value) AndAlso value IsNot Nothing Then Adapter.Modified = value.Value.Date
+                If SetProperty(_modified, value) AndAlso value IsNot Nothing Then Adapter.Modified = value.Value.LocalDateTime
             End Set
         End Property
 
