@@ -45,9 +45,9 @@ Namespace Pdf.Annotations
 				' The target is found by reference identity of its Adapter among wrappers already
 				' on the page. With no such wrapper, InReplyTo stays unset.
 				Dim replyAnnotation = result.Page.Annotations.OfType(Of Annotation).FirstOrDefault(Function(x) x.Adapter Is markupAnnotation.InReplyTo)
-				' The cast requires the wrapper to implement IMarkupAnnotation and throws
-				' otherwise.
-				If replyAnnotation IsNot Nothing Then DirectCast(result, IMarkupAnnotation).SetInReplyTo(replyAnnotation)
+				' A wrapper that does not implement IMarkupAnnotation keeps no reply link.
+				Dim markupResult = TryCast(result, IMarkupAnnotation)
+				If replyAnnotation IsNot Nothing AndAlso markupResult IsNot Nothing Then markupResult.SetInReplyTo(replyAnnotation)
 			End If
 		End Sub
 
