@@ -36,7 +36,7 @@ Namespace Pdf.Annotations
                                                                             ' Matched by name with ordinal comparison, not by
                                                                             ' reference as reply links are. If several
                                                                             ' annotations share the name, the first one wins.
-                                                                            If markupAnnotation IsNot Nothing Then Return String.Equals(markupAnnotation.Name, annotation.Parent.Name, StringComparison.Ordinal)
+                                                                            If markupAnnotation IsNot Nothing AndAlso annotation.Parent IsNot Nothing Then Return String.Equals(markupAnnotation.Name, annotation.Parent.Name, StringComparison.Ordinal)
                                                                             Return False
                                                                           End Function)
     End Function
