@@ -23,7 +23,7 @@ Namespace Pdf
     ''' <summary>
     ''' This key takes two placeholders: the field name first, then a second value.
     ''' </summary>
-    Public Shared ReadOnly CUSTOM_PROPERTY_FIELD_LIST_MAPPING As String = CUSTOM_PROPERTY_PREFIX_FORMAT & CUSTOM_PROPERTY_FIELD_REGPATTERN_SUFFIX & "{1}"
+    Public Shared ReadOnly CUSTOM_PROPERTY_FIELD_LIST_MAPPING As String = CUSTOM_PROPERTY_PREFIX_FORMAT & CUSTOM_PROPERTY_FIELD_LIST_MAPPING_SUFFIX & "{1}"
     ''' <summary>
     ''' Const values are copied into calling assemblies at compile time, so changing them means
     ''' rebuilding those callers.
@@ -31,7 +31,7 @@ Namespace Pdf
     Public Const CUSTOM_PROPERTY_FIELD_JAVASCRIPTACTION_SUFFIX As String = "JavaScriptAction"
     Public Shared ReadOnly CUSTOM_PROPERTY_FIELD_JAVASCRIPTACTION As String = CUSTOM_PROPERTY_PREFIX_FORMAT & CUSTOM_PROPERTY_FIELD_JAVASCRIPTACTION_SUFFIX
     Public Const CUSTOM_PROPERTY_FIELD_JAVASCRIPTACTIONTARGET_SUFFIX As String = "JavaScriptActionTarget"
-    Public Shared ReadOnly CUSTOM_PROPERTY_FIELD_JAVASCRIPTACTIONTARGET As String = CUSTOM_PROPERTY_PREFIX_FORMAT & CUSTOM_PROPERTY_FIELD_JAVASCRIPTACTION_SUFFIX
+    Public Shared ReadOnly CUSTOM_PROPERTY_FIELD_JAVASCRIPTACTIONTARGET As String = CUSTOM_PROPERTY_PREFIX_FORMAT & CUSTOM_PROPERTY_FIELD_JAVASCRIPTACTIONTARGET_SUFFIX
 
     ''' <summary>
     ''' The submit keys carry no placeholder and are used as they stand.
