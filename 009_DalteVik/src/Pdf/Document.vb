@@ -297,7 +297,7 @@ Namespace Pdf
 
             ' The loop returns at the first page with non-whitespace text, so a document made only
             ' of images is read to the end.
-            For i = 0 To doc.Pages.Count - 1
+            For i = 1 To doc.Pages.Count
                 extractor.StartPage = i
                 extractor.EndPage = i
                 ' First try to extract
@@ -604,9 +604,9 @@ Namespace Pdf
             ' The image is re-encoded into a bitmap and checked pixel by pixel, and any pixel with
             ' R, G or B below 255 makes it non-white. Alpha is ignored. The cost is width times
             ' height GetPixel calls: an A4 scan at 300 dpi, 2480 x 3508, needs about 8.7 million.
-            Dim ms = New System.IO.MemoryStream()
+            Using ms = New System.IO.MemoryStream()
             image.Save(ms)
-            Dim bmp = New System.Drawing.Bitmap(ms)
+            Using bmp = New System.Drawing.Bitmap(ms)
             For i As Integer = 0 To bmp.Height - 1
                 For j As Integer = 0 To bmp.Width - 1
                     Dim c = bmp.GetPixel(j, i)
@@ -616,6 +616,8 @@ Namespace Pdf
                     End If
                 Next j
             Next i
+            End Using
+            End Using
             Return True
         End Function
 
@@ -669,7 +671,7 @@ Namespace Pdf
         Public Sub ExtractPages(ByVal result As Global.System.IO.Stream, ByVal ParamArray pages As Integer())
             Invoker.Invoke(Sub()
                                Using newDoc = ExtractPagesCore(pages)
-                                   newDoc.Save(result)
+                                   If newDoc IsNot Nothing Then newDoc.Save(result)
                                End Using
                            End Sub)
         End Sub
@@ -849,6 +851,8 @@ Namespace Pdf
                     End If
                 Catch ex As Exception
                     If result IsNot Nothing Then result = Nothing
+                Finally
+                    If result Is Nothing AndAlso docp IsNot Nothing Then docp.Dispose()
                 End Try
             End If
             Return result
