@@ -77,7 +77,9 @@ Namespace Pdf
         ''' </summary>
         ''' <returns>A new Document.</returns>
         Public Shared Function CreateDocument() As Document
-            Return New Document(New Aspose.Pdf.Document())
+            Dim result As New Document(New Aspose.Pdf.Document())
+            result.IsInternalDocument = False
+            Return result
         End Function
 
         ''' <summary>
@@ -686,7 +688,9 @@ Namespace Pdf
             End If
 
             Return Invoker.Invoke(Function()
-                                      Return New Document(ExtractPagesCore(pages))
+                                      Dim result As New Document(ExtractPagesCore(pages))
+                                      result.IsInternalDocument = False
+                                      Return result
                                   End Function)
         End Function
 

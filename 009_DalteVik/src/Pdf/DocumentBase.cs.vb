@@ -64,7 +64,9 @@ Namespace Pdf
 #Region " Public Methods "
 
 		Public Shared Function CreateDocument() As DocumentBase
-			Return New DocumentBase(New Aspose.Pdf.Document())
+			Dim result As New DocumentBase(New Aspose.Pdf.Document())
+			result.IsInternalDocument = False
+			Return result
 		End Function
 
 #End Region

@@ -156,7 +156,9 @@ Namespace Pdf
             ' Create text paragraph
             pdfDocument.Pages.Add.Paragraphs.Add(textFragment)
 
-            Return New Document(pdfDocument)
+            Dim result As New Document(pdfDocument)
+            result.IsInternalDocument = False
+            Return result
         End Function
 
         Friend Shared Sub CreateTextDocumentCore(ByVal content As String, ByVal [out] As Stream)

@@ -48,7 +48,9 @@ Namespace Pdf.Forms
 #Region "functions"
 
         Public Shared Function CreateDocument() As Form
-            Return New Form(New Aspose.Pdf.Document)
+            Dim result As New Form(New Aspose.Pdf.Document)
+            result.IsInternalDocument = False
+            Return result
         End Function
 
         ''' <summary>

@@ -41,7 +41,9 @@ Namespace Pdf.Forms
         End Sub
 
         Public Shared Function CreateDocument() As InteractiveForm
-            Return New InteractiveForm(New Aspose.Pdf.Document())
+            Dim result As New InteractiveForm(New Aspose.Pdf.Document())
+            result.IsInternalDocument = False
+            Return result
         End Function
 
 #End Region
