@@ -31,6 +31,7 @@ Namespace Pdf
 		Protected Overrides Sub SetAttachments(ByVal attachments As ICollection(Of MELVANIA.Documents.IAttachment))
 			' CType throws InvalidCastException unless the collection is an AttachmentCollection,
 			' as SetDocument supplies.
+			If Not Object.ReferenceEquals(_Attachments, attachments) Then Disposable.DisposeAndReset(_Attachments)
 			_Attachments = CType(attachments, AttachmentCollection)
 			MyBase.SetAttachments(attachments)
 		End Sub
