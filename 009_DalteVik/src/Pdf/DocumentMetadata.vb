@@ -170,9 +170,9 @@ Namespace Pdf
 
         Private Sub TrySetValue(Of T)(key As String, value As T)
             ' A key missing from Info is added as text from ToString instead of through the typed
-            ' property. A DateTime is formatted with the current culture, and a Nothing value adds
+            ' property. A DateTime always goes through the typed property, and a Nothing value adds
             ' a Nothing string.
-            If Not Me.Document.Info.ContainsKey(key) Then
+            If Not Me.Document.Info.ContainsKey(key) AndAlso GetType(T) IsNot GetType(DateTime) Then
                 Me.Document.Info.Add(key, value?.ToString())
                 Return
             End If
