@@ -159,7 +159,7 @@ Namespace Pdf.Forms
                 Me.ClearListItems(choiceField)
                 For Each exportValue In existingItems
                     Dim displayValue = items.FirstOrDefault(Function(item) String.Compare(item.ExportValue,
-                                                                                          exportValue) = 0).ExportValue
+                                                                                          exportValue) = 0).DisplayValue
                     AddListItem(fieldName,
                                 exportValue,
                                 displayValue)
