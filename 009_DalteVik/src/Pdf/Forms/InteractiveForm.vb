@@ -289,7 +289,7 @@ Namespace Pdf.Forms
             ' Everything after the formatted prefix is the lookup, e.g. with a 20-character prefix
             ' a 23-character property name leaves a 3-character lookup. It is paired with the
             ' property value.
-            Dim mPropertyPrefixLength As Integer = String.Format(Constants.CUSTOM_PROPERTY_PREFIX_FORMAT + Constants.CUSTOM_PROPERTY_FIELD_LIST_MAPPING_SUFFIX, name).Length
+            Dim mPropertyPrefixLength As Integer = String.Format(Constants.CUSTOM_PROPERTY_PREFIX_FORMAT + Constants.CUSTOM_PROPERTY_FIELD_LIST_MAPPING_SUFFIX, name.Substring(name.LastIndexOf("."c) + 1)).Length
             For Each mProperty As IXmpValue In metadata
                 Dim mLookup As String = mProperty.Name.Substring(mPropertyPrefixLength)
                 mOptionCollection.Add(Convert.ToString(mProperty.Value), mLookup)
@@ -337,9 +337,9 @@ Namespace Pdf.Forms
                     ' width extends right from LowerLeftX, e.g. left 100 with a converted width of
                     ' 140 gives a right edge of 240.
                     Dim mTargetRect As MELVANIA.Documents.Pdf.IRectangle = New MELVANIA.Documents.Pdf.Rectangle(field.Rectangle.LowerLeftX,
-                                                                                              If(height = -1, field.Rectangle.LowerLeftY, field.Rectangle.UpperRightY),
+                                                                                              If(height = -1, field.Rectangle.LowerLeftY, field.Rectangle.UpperRightY - height),
                                                                                               If(width = -1, field.Rectangle.UpperRightX, field.Rectangle.LowerLeftX + width),
-                                                                                              If(height = -1, field.Rectangle.UpperRightY, field.Rectangle.UpperRightY - height))
+                                                                                              field.Rectangle.UpperRightY)
 
                     ' Only a dimension that was changed is clamped. A right edge beyond the page
                     ' width is pulled back to the crop box's right edge.
