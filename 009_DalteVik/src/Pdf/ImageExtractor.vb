@@ -71,6 +71,7 @@ Namespace Pdf
 
             ' convert a particular page and save the image to stream
             jpeg.Process(Me._document.Pages(pageIndex), ms)
+            ms.Position = 0
 
             Return ms
         End Function
