@@ -143,7 +143,7 @@ Namespace Pdf
             End Using
           End Using
         Catch ex As Exception
-          If Not MergeItemErrorHandler?.HandleError(item, ex) Then
+          If MergeItemErrorHandler Is Nothing OrElse Not MergeItemErrorHandler.HandleError(item, ex) Then
             _HasErrors = True
             Throw
           End If
@@ -261,17 +261,18 @@ Namespace Pdf
 #End Region
 
     Protected Overridable Function ConvertItem(item As MELVANIA.IO.IFile) As MELVANIA.IO.IFile
-      Dim doc = DalteVik.Document.TryLoadDocument(item)
+      Using doc = DalteVik.Document.TryLoadDocument(item)
 
-      If doc Is Nothing Then
-        Throw New FileLoadNotSupportedException(item)
-      End If
+        If doc Is Nothing Then
+          Throw New FileLoadNotSupportedException(item)
+        End If
 
-      ' The source length only sizes the new file. A missing item or stream gives 0.
-      Dim pdf = MELVANIA.IO.FileFactory.CreateByFileLength((item?.Stream?.Length).GetValueOrDefault, "application/pdf")
+        ' The source length only sizes the new file. A missing item or stream gives 0.
+        Dim pdf = MELVANIA.IO.FileFactory.CreateByFileLength((item?.Stream?.Length).GetValueOrDefault, "application/pdf")
 
-      DalteVik.Document.Save(doc, pdf, Me.SaveOptions)
-      Return pdf
+        DalteVik.Document.Save(doc, pdf, Me.SaveOptions)
+        Return pdf
+      End Using
     End Function
 
     Protected Overridable Sub ProcessItem(item As T, pdf As Document)
@@ -356,11 +357,11 @@ Namespace Pdf
       PreProcess()
 
       Dim files = GetProcessedItems()
-      Dim pdf = Merge(files)
-
-      If pdf IsNot Nothing Then
-        DocumentBase.Save(pdf.GetInternalAsposeDocument, [file])
-      End If
+      Using pdf = Merge(files)
+        If pdf IsNot Nothing Then
+          DocumentBase.Save(pdf.GetInternalAsposeDocument, [file])
+        End If
+      End Using
 
       ' This is True whenever an item was skipped: 5 items with 1 skipped gives 4 <> 5. The value
       ' is recomputed on every merge.
@@ -397,7 +398,9 @@ Namespace Pdf
     End Function
 
     Protected Overridable Function Merge(files As IEnumerable(Of MELVANIA.IO.IFile)) As Document
-      Return New Document(MergeCore(files))
+      Dim result As New Document(MergeCore(files))
+      result.IsInternalDocument = False
+      Return result
     End Function
 
     Private Function MergeCore(files As IEnumerable(Of MELVANIA.IO.IFile)) As Aspose.Pdf.Document
