@@ -113,8 +113,9 @@ Namespace Pdf
                 Return
             End If
 
-            ' An existing Page is added to the list only. No document page is created for it.
-            MyBase.Add(pdfPage)
+            ' An existing Page is likewise applied to a newly appended document page.
+            pdfPage = Add()
+            pdfPage.Override(item)
         End Sub
 
         Private Sub IPageCollection_Clear() Implements ICollection(Of IPage).Clear
@@ -122,8 +123,8 @@ Namespace Pdf
         End Sub
 
         Private Function IPageCollection_Contains(item As IPage) As Boolean Implements ICollection(Of IPage).Contains
-            ' DirectCast throws InvalidCastException for an IPage that is not a Page.
-            Return MyBase.Contains(DirectCast(item, Page))
+            ' An IPage that is not a Page is never contained.
+            Return (item Is Nothing OrElse TypeOf item Is Page) AndAlso MyBase.Contains(TryCast(item, Page))
         End Function
 
         Private Sub IPageCollection_CopyTo(array() As IPage, arrayIndex As Integer) Implements ICollection(Of IPage).CopyTo
@@ -131,7 +132,7 @@ Namespace Pdf
         End Sub
 
         Private Function IPageCollection_Remove(item As IPage) As Boolean Implements ICollection(Of IPage).Remove
-            Return MyBase.Remove(DirectCast(item, Page))
+            Return (item Is Nothing OrElse TypeOf item Is Page) AndAlso MyBase.Remove(TryCast(item, Page))
         End Function
 
         Private Function IPageCollection_GetEnumerator() As IEnumerator(Of IPage) Implements IEnumerable(Of IPage).GetEnumerator
