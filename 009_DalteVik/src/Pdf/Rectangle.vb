@@ -13,7 +13,7 @@ Namespace Pdf
         End Sub
 
         Public Sub New(ByVal width As Double, ByVal height As Double)
-            Me.New(width, height, 0, 0)
+            Me.New(0, 0, width, height)
         End Sub
 
         Public Sub New(ByVal llx As Double, ByVal lly As Double, ByVal urx As Double, ByVal ury As Double)
