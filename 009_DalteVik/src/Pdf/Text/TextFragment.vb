@@ -83,7 +83,7 @@ Namespace Pdf.Text
 
     Public ReadOnly Property PageNumber As Integer
       Get
-        Return NestedObject.Page?.Number
+        Return (NestedObject.Page?.Number).GetValueOrDefault()
       End Get
     End Property
 
