@@ -1,5 +1,6 @@
 Imports System.Collections.Specialized
 Imports System.ComponentModel
+Imports System.Runtime.CompilerServices
 Imports System.Xml
 Imports MELVANIA.Diagnostics.Logging
 Imports MELVANIA.Documents.Pdf.Xmp.PdfA
@@ -15,6 +16,11 @@ Namespace Pdf.Xmp.PdfA
     Public Class ExtensionSchema
         Inherits MELVANIA.Documents.Pdf.Xmp.PdfA.ExtensionSchema
         Friend AsposeExtensionSchema As AsposeSchema
+        ''' <summary>
+        ''' An add can run InsertItemCore twice (InsertItem and the Add notification), so an item can
+        ''' have more than one copy in the Aspose schema.
+        ''' </summary>
+        Private ReadOnly insertedObjects As New ConditionalWeakTable(Of MELVANIA.Documents.Pdf.Xmp.PdfA.IExtension, List(Of AsposeObject))()
 
         Public Sub New(prefix As String, [namespace] As String)
             Me.New(prefix, [namespace], String.Empty)
@@ -123,6 +129,7 @@ Namespace Pdf.Xmp.PdfA
                 Dim extensionProprety As MELVANIA.Documents.Pdf.Xmp.PdfA.IExtensionProperty = TryCast(item, MELVANIA.Documents.Pdf.Xmp.PdfA.IExtensionProperty)
                 If extensionProprety IsNot Nothing Then
                     Dim schemaDescription As New ExtensionProperty(extensionProprety)
+                    Me.TrackInserted(item, schemaDescription)
                     ' The argument is typed ExtensionProperty, so this call binds to the Extension
                     ' overload and does not recurse.
                     Me.InsertItemCore(schemaDescription)
@@ -130,6 +137,7 @@ Namespace Pdf.Xmp.PdfA
                     Dim fieldItem As MELVANIA.Documents.Pdf.Xmp.PdfA.IExtensionField = TryCast(item, MELVANIA.Documents.Pdf.Xmp.PdfA.IExtensionField)
                     If fieldItem IsNot Nothing Then
                         Dim schemaDescription As New ExtensionField(fieldItem)
+                        Me.TrackInserted(item, schemaDescription)
                         Me.InsertItemCore(schemaDescription)
                     Else
                         ' Unsupported item types are only logged at Notice level. Nothing is
@@ -144,6 +152,9 @@ Namespace Pdf.Xmp.PdfA
                 Me.AsposeExtensionSchema.Add(item.AsposeObject)
             End If
         End Sub
+        Private Sub TrackInserted(item As MELVANIA.Documents.Pdf.Xmp.PdfA.IExtension, copy As Extension)
+            Me.insertedObjects.GetOrCreateValue(item).Add(copy.AsposeObject)
+        End Sub
         Public Overrides Function Remove(item As MELVANIA.Documents.Pdf.Xmp.PdfA.IExtension) As Boolean
             ' RemoveCore always returns True, so the result depends only on the base removal. The
             ' Aspose side is removed first.
@@ -153,7 +164,15 @@ Namespace Pdf.Xmp.PdfA
         Private Function RemoveCore(item As MELVANIA.Documents.Pdf.Xmp.PdfA.IExtension) As Boolean
             ' Items that are not an Extension become Nothing here, and Nothing is passed on to the
             ' Aspose schema's Remove.
-            Invoker.Invoke(Of Extension)(AddressOf Me.Remove, TryCast(item, Extension))
+            Dim copies As List(Of AsposeObject) = Nothing
+            If item IsNot Nothing AndAlso Me.insertedObjects.TryGetValue(item, copies) Then
+                Me.insertedObjects.Remove(item)
+                For Each insertedObject In copies
+                    Invoker.Invoke(Of AsposeObject)(AddressOf Me.Remove, insertedObject)
+                Next
+            Else
+                Invoker.Invoke(Of Extension)(AddressOf Me.Remove, TryCast(item, Extension))
+            End If
             Return True
         End Function
         Friend Overloads Sub Remove(item As Extension)
