@@ -13,7 +13,7 @@ Namespace Pdf.Xmp.PdfA
     Protected Overridable Sub Dispose(disposing As Boolean)
       If Not Me.disposedValue Then
         If disposing Then
-          Me.Clear()
+          MyBase.Clear()
         End If
 
         Me.Document = Nothing
