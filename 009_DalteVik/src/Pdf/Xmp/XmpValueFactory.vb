@@ -38,10 +38,9 @@ Namespace Pdf.Xmp
             Return New XmpValue(key, value)
         End Function
         Private Shared Function TryGetXmpKey(xmpValuePairs As IEnumerable(Of KeyValuePair(Of String, Aspose.Pdf.XmpValue)), ByRef result As XmpKey) As Boolean
-            ' First throws InvalidOperationException when the set has no Name entry, so that case
-            ' is not reported through the False return.
+            ' A set with no Name entry is reported through the False return.
             Dim xmpKeyValuePair As KeyValuePair(Of String, Aspose.Pdf.XmpValue) = XmpValueFactory.GetXmpValuePairItem(xmpValuePairs, "Name")
-            If xmpKeyValuePair.Value.IsString Then
+            If xmpKeyValuePair.Value IsNot Nothing AndAlso xmpKeyValuePair.Value.IsString Then
                 result = New XmpKey(xmpKeyValuePair)
             Else
                 Logger.Log("Unable to extract xmp-Name.", MELVANIA.Diagnostics.Logging.LogLevel.Notice, NameOf(XmpValueFactory))
@@ -82,7 +81,7 @@ Namespace Pdf.Xmp
         End Function
         Private Shared Function GetXmpValuePairItem(xmpValues As IEnumerable(Of KeyValuePair(Of String, Aspose.Pdf.XmpValue)), name As String) As KeyValuePair(Of String, Aspose.Pdf.XmpValue)
             ' Matching ignores case, so "CustProps:name" also finds the Name entry.
-            Return xmpValues.First(Function(x) String.Equals(x.Key, $"custprops:{name}", StringComparison.OrdinalIgnoreCase))
+            Return xmpValues.FirstOrDefault(Function(x) String.Equals(x.Key, $"custprops:{name}", StringComparison.OrdinalIgnoreCase))
         End Function
         ''' <summary>
         ''' Converts back for writing. Only exact runtime types map, so a Long, Single or Nothing
