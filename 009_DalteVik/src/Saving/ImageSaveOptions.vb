@@ -161,7 +161,7 @@ Namespace Saving
 		<Obsolete("2022-04-12 jdo: Use Stationery As BS.Documents.IStationery instead!")>
 		Public Property IsStationeryInBackground As Boolean
 			Get
-				Return Me.Stationery?.IsBackground
+				Return If(Me.Stationery?.IsBackground, False)
 			End Get
 			Set(value As Boolean)
 				' Also requires Stationery to be assigned.
