@@ -74,7 +74,7 @@ Namespace Slides.Saving
 		<Obsolete("2022-04-12 jdo: Use Stationery As BS.Documents.IStationery instead!")>
 		Public Property IsStationeryInBackground As Boolean
 			Get
-				Return Me.Stationery?.IsBackground
+				Return If(Me.Stationery?.IsBackground, False)
 			End Get
 			Set(value As Boolean)
 				' Stationery must be assigned before this setter runs.
