@@ -98,6 +98,9 @@ Public Class AtlantaDocument
 
     Protected Overridable Sub Dispose(disposing As Boolean)
         If Not disposedValue Then
+            If disposing AndAlso _HtmlDocument IsNot Nothing Then
+                _HtmlDocument.Dispose()
+            End If
             disposedValue = True
         End If
     End Sub
