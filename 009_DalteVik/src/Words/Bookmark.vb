@@ -38,7 +38,7 @@ Namespace Words
         ''' <summary>
         ''' Returns the bookmark name, not its text; use the format overload to render the content.
         ''' </summary>
-        Public Overloads Function ToString() As String
+        Public Overrides Function ToString() As String
             Return Name
         End Function
 
@@ -196,8 +196,8 @@ Namespace Words
         ''' holding both markers is added only on the end-marker call.
         ''' </summary>
         Private Shared Sub ProcessMarker(cloneNode As CompositeNode, nodes As ArrayList, node As Node, isInclusive As Boolean, isStartMarker As Boolean, isEndMarker As Boolean)
-            If IsInline(node) = False Then
-                ' We are dealing with a block level node.
+            If IsInline(node) = False OrElse node.ParentNode.ParentNode.NodeType <> NodeType.Body Then
+                ' We are dealing with a block level node, or a marker nested below the body-level clone.
                 If Not (isStartMarker AndAlso isEndMarker) Then
                     ' Node is a block level node, simply add it to the list
                     If isInclusive Then nodes.Add(cloneNode)
