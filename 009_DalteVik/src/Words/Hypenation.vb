@@ -28,6 +28,7 @@ Namespace Words
 				.Add("en-US", "hyph_en_US")
 				.Add("en-GB", "hyph_en_GB")
 				.Add("en", "hyph_en_US")
+				.Add("fr-FR", "hyph_fr_FR")
 				.Add("fr", "hyph_fr_FR")
 			End With
 		End Sub
