@@ -85,9 +85,9 @@ Namespace Words
 			Dim mimeType = TryCast(value, String)
 			If mimeType IsNot Nothing Then
 				Dim url As Uri = Nothing
-				' A string that parses as a relative or absolute URI is handled as a path; only
-				' strings that fail to parse are treated as MIME types.
-				If Uri.TryCreate(mimeType, UriKind.RelativeOrAbsolute, url) Then
+				' A string that names an existing file or parses as an absolute URI is handled as a
+				' path; other strings are treated as MIME types.
+				If IO.File.Exists(mimeType) OrElse Uri.TryCreate(mimeType, UriKind.Absolute, url) Then
 					Return ConvertFromPath(mimeType)
 				Else
 					Return ConvertFromMimeType(mimeType)
