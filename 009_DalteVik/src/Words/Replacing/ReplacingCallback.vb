@@ -78,7 +78,9 @@ Namespace Words.Replacing
 											  Dim table = TryCast(bookmark.BookmarkStart.GetAncestor(NodeType.Table), Table)
 											  Dim row = TryCast(bookmark.BookmarkStart.GetAncestor(NodeType.Row), Row)
 
-											  SplitTable(table, table.Rows.IndexOf(row))
+											  If table IsNot Nothing Then
+												  SplitTable(table, table.Rows.IndexOf(row))
+											  End If
 											  processedBookmarks.Enqueue(bookmark.Name)
 										  Next
 
