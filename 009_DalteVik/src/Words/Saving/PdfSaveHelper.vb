@@ -149,7 +149,7 @@ Namespace Words.Saving
           finalizeButtonCaption = My.Resources.strPdfFormFinalizeDefaultCaption
         End If
 
-        For Each sh As Aspose.Words.Drawing.Shape In doc.GetChildNodes(Aspose.Words.NodeType.Shape, True)
+        For Each sh As Aspose.Words.Drawing.Shape In doc.GetChildNodes(Aspose.Words.NodeType.Shape, True).Cast(Of Aspose.Words.Drawing.Shape)().ToList()
           ' Matching ignores case, line breaks and surrounding spaces, so "bswsubmit" followed by
           ' a newline and a space still matches.
           If Not String.IsNullOrWhiteSpace(sh.AlternativeText) AndAlso
@@ -253,7 +253,7 @@ Namespace Words.Saving
       ' reloaded from memory for post-processing.
       Using preProcessingResult As PreProcessingResult = Me.PreSave(doc, saveOptions)
         Using mstr As New System.IO.MemoryStream
-          Me.SaveCore(doc, saveOptions, mstr)
+          Me.SaveCore(preProcessingResult.Document, saveOptions, mstr)
           Using pdf As New DalteVik.Pdf.Document(mstr)
             Dim clonedSaveOptions As Disposable(Of MELVANIA.Documents.Saving.IPdfSaveOptions) = Nothing
             Try
