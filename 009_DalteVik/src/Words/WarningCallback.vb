@@ -20,7 +20,8 @@ Namespace Words
 		End Property
 
 		Private Sub WarningCallBack_Warning(info As WarningInfo) Implements IWarningCallback.Warning
-			' Warnings are logged, not stored. Log runs only when Confirm returns a logger for the
+			Me._warnings.Add(info)
+			' Warnings are stored and logged. Log runs only when Confirm returns a logger for the
 			' Warning level.
 			Logger.GetOrCreateLogger().Confirm(LogLevel.Warning)?.Log("Aspose.Words warning:" & info.Description, GetExtendedMessage(info), "WarningCallback", "Warning", "C:\ProgramData\Jenkins\.jenkins\workspace\dev\_VS.Net\Shared\DocumentHelper\DalteVik\Words\WarningCallback.vb", 37)
 		End Sub
