@@ -30,7 +30,7 @@ Public Class StringHelper
         End If
         ' With distinct brackets, each opening bracket found inside the current pair widens the
         ' pair to the next closing bracket. For example, "(a(b)c)d" gives ioStart 0 and oEnd 7.
-        Dim lastStart As Integer = ioStart, lastEnd As Integer = ioStart
+        Dim lastStart As Integer = ioStart, lastEnd As Integer = ioStart + bracketStart.Length
         Do While lastStart >= 0 'Schleife beschreiten, bis innerste Klammer oder richtige Klammerpaarigkeit gefunden
             oEnd = iStr.IndexOf(bracketEnd, lastEnd)
             ' A missing closing bracket ends the search with False, so unbalanced input like
@@ -300,9 +300,10 @@ Public Class StringHelper
     Public Shared Function ConvertToDate(ByVal baseDate As DateTime, ByVal term As String, ByVal ci As CultureInfo, ByVal firstDayOfWeek As System.DayOfWeek, ByRef isFormulaFormat As Boolean, ByRef lastException As Exception) As DateTime
         Try
             ' At position 0 the alternatives are tried in order: d.M.yyyy, digits only, formula
-            ' start (+, -, D, W, M, Q, J, Y in any case), then any text. The last alternative
-            ' matches any non-empty text, so only an empty or Nothing term fails.
-            Dim formatReg As New Regex("((?<DEFormat>(?<Day>\d{1,2})\.(?<Month>\d{1,2})\.\d{4})|(?<UniversalFormat>\d+\z)|(?<FormulaFormat>[\+\-DWMQJY].*)|(?<LocalFormat>.+))", RegexOptions.IgnoreCase Or RegexOptions.ExplicitCapture Or RegexOptions.Singleline)
+            ' (a start with + or -, or a whole term starting with D, W, M, Q, J, Y in any case),
+            ' then any text. The last alternative matches any non-empty text, so only an empty
+            ' or Nothing term fails.
+            Dim formatReg As New Regex("((?<DEFormat>(?<Day>\d{1,2})\.(?<Month>\d{1,2})\.\d{4})|(?<UniversalFormat>\d+\z)|(?<FormulaFormat>(?=[\+\-]|" & csCalcDateTerm & "\z)[\+\-DWMQJY].*)|(?<LocalFormat>.+))", RegexOptions.IgnoreCase Or RegexOptions.ExplicitCapture Or RegexOptions.Singleline)
             Dim match As Match = formatReg.Match(If(term Is Nothing, "", term))
             Dim groupFormula As Group = If(match Is Nothing, Nothing, match.Groups("FormulaFormat"))
             ' Set before any parsing, so it is valid even when an exception is caught.
