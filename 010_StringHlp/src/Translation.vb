@@ -6,10 +6,10 @@ Imports System.Text.RegularExpressions
 ''' </summary>
 Public Class Translation
     ''' <summary>
-    ''' Only \ ( ) [ ] ^ | and . are escaped. Other characters such as * + ? $ { keep their pattern
-    ''' meaning in search text.
+    ''' The characters \ ( ) [ ] ^ | . * + ? $ { and } are escaped, so they match literally in
+    ''' search text.
     ''' </summary>
-    Private Shared _regExSpecialChars As Regex = New Regex("\\|\(|\)|\[|\]|\^|\||\.")
+    Private Shared _regExSpecialChars As Regex = New Regex("\\|\(|\)|\[|\]|\^|\||\.|\*|\+|\?|\$|\{|\}")
     Private Shared _evaluateSpecialChars As MatchEvaluator = AddressOf EvaluateSpecialChars
     Private Shared Function EvaluateSpecialChars(ByVal match As Match) As String
         Return "\" & match.Value
@@ -50,6 +50,8 @@ Public Class Translation
         ' Removes the trailing |.
         If searchReg.Length > 0 Then
             searchReg.Length -= 1
+        Else
+            searchReg.Append("(?!)")
         End If
         _regEx = New Regex(searchReg.ToString)
         _useGroups = False
@@ -103,6 +105,8 @@ Public Class Translation
         Next
         If searchReg.Length > 0 Then
             searchReg.Length -= 1
+        Else
+            searchReg.Append("(?!)")
         End If
         ' Without IgnoreCase, keys match only with exact case.
         _regEx = New Regex(searchReg.ToString)
@@ -126,6 +130,8 @@ Public Class Translation
         Next
         If searchReg.Length > 0 Then
             searchReg.Length -= 1
+        Else
+            searchReg.Append("(?!)")
         End If
         _regEx = New Regex(searchReg.ToString)
         _useGroups = True
