@@ -129,7 +129,7 @@ Partial Public Class Connector
    ''' </summary>
    Private Async Function ImportFileCancellationTokenHandlerAsync(doc As IDocument, ct As CancellationToken) As Task
       If ct.IsCancellationRequested AndAlso doc IsNot Nothing Then
-         Await DeleteDocumentAsync(doc.Context, doc.Id, ct)
+         Await DeleteDocumentAsync(doc.Context, doc.Id, CancellationToken.None)
       End If
       ct.ThrowIfCancellationRequested()
    End Function
@@ -161,7 +161,7 @@ Public NotInheritable Class ConnectorFactory
          Catch ex As Exception
             ' If Load throws, allSettings is still Nothing, so only the message and exception
             ' are logged.
-            LogError(DirectCast(allSettings, IConnectionSettings), ex)
+            LogError(TryCast(allSettings, IConnectionSettings), ex)
             ' Throw keeps the original stack trace; the factory logs failures but never
             ' swallows them.
             Throw
