@@ -97,7 +97,7 @@ Partial Public Class Connector
                 ' position, and that row and every later row move up by one. Example: IDX 0..3
                 ' with VALUEDB 01, 05, 07, 09 gives indexMin 2, the 07 and 09 rows move to 3 and
                 ' 4, and the new 06 row takes 2.
-                If row("VALUEDB") > 6 OrElse indexMin > 0 Then
+                If row("VALUEDB") > 6 OrElse indexMin >= 0 Then
                     If indexMin < 0 Then indexMin = CInt(row("IDX"))
                     row("IDX") = row("IDX") + 1
                 End If
@@ -250,7 +250,7 @@ Partial Public Class Connector
     Private Sub SetConnection(connection As Lib02.Communication.ThinClient, Optional addHandlers As Boolean = True)
         RemoveConnectionEventHandlers(_connection)
         _connection = connection
-        AddConnectionEventHandlers(connection)
+        If addHandlers Then AddConnectionEventHandlers(connection)
     End Sub
 
     Public ReadOnly Property Connection As Lib02.Communication.ThinClient
@@ -385,7 +385,7 @@ Partial Public Class Connector
 
         Try
             Dim openConnectionResult = OpenConnectionCore(connection)
-            If OpenConnectionResponseHandler(openConnectionResult) Then
+            If OpenConnectionResponseHandler(openConnectionResult, connection) Then
                 SetConnection(connection, False)
                 ' Must follow SetConnection, because GetDocument goes through the Connection
                 ' property, which throws while no connection is set.
@@ -402,6 +402,7 @@ Partial Public Class Connector
         Catch ex As Exception
             ' Any failure, including one from a nested retry, closes the client of this attempt,
             ' reports Faulted and rethrows.
+            If _connection Is connection Then SetConnection(Nothing)
             CloseConnectionCore(connection)
             InvokeConnectionStateChangedCallback(ConnectionState.Faulted)
             Throw
@@ -417,14 +418,14 @@ Partial Public Class Connector
         End Try
     End Function
 
-    Private Function OpenConnectionResponseHandler(connectResult As PatConstants.enumReturnCode) As Boolean
+    Private Function OpenConnectionResponseHandler(connectResult As PatConstants.enumReturnCode, connection As Lib02.Communication.ThinClient) As Boolean
         If connectResult = PatConstants.enumReturnCode.Normal Then Return True
 
         ' True from the error callback means retry, so return False without raising Faulted.
         If OpenConnectionErrorCallback?.Error(Me, connectResult) Then Return False
         InvokeConnectionStateChangedCallback(ConnectionState.Faulted)
 
-        Dim responseEx = New ResponseException(connectResult, _connection?.LastOpenConnectionException)
+        Dim responseEx = New ResponseException(connectResult, connection?.LastOpenConnectionException)
         responseEx.AddConnectionData(ConnectionData)
         Throw responseEx
     End Function

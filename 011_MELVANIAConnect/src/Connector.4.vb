@@ -236,7 +236,7 @@ Partial Public Class Connector
 
                 ' CBool on the string accepts only "True", "False" or a number. Any other text
                 ' throws InvalidCastException, which the catch below reports as Faulted.
-                If CBool(CStr(OpenConnectionResponseHandler(returnCode))) Then
+                If CBool(CStr(OpenConnectionResponseHandler(returnCode, connection))) Then
                     SetConnection(connection, False)
                     ' The connection is stored before the K000 document is loaded. A failed load
                     ' still ends in the catch below.
@@ -251,6 +251,7 @@ Partial Public Class Connector
             Catch ex As Exception
                 ' Any exception, including a cancellation exception from RunAsync or
                 ' GetDocumentAsync, closes the new connection, reports Faulted and is rethrown.
+                If _connection Is connection Then SetConnection(Nothing)
                 CloseConnectionCore(connection)
                 InvokeConnectionStateChangedCallback(ConnectionState.Faulted)
                 Throw
