@@ -231,6 +231,7 @@ Partial Public Class Connector
                 Dim returnCode = Await MELVANIA.Threading.Thread.RunAsync(Of ThinClient, PatConstants.enumReturnCode)(AddressOf OpenConnectionCore, connection, cancellationToken)
 
                 If cancellationToken.CheckCancellationRequest() Then
+                    CloseConnectionCore(connection)
                     Return
                 End If
 
