@@ -157,7 +157,7 @@ Partial Public Class Connector
         If dataTable?.Rows?.Count > 0 Then
             Dim mainRow = dataTable.Rows(0)
 
-            If mainRow.IsNull("VERBDATEI") Then
+            If mainRow.IsNull("VERBDATEI") OrElse String.IsNullOrEmpty(Global.System.Convert.ToString(mainRow("VERBDATEI"))) Then
                 mainRow("VERBDATEI") = System.IO.Path.GetFileName(path)
             Else
                 Dim fileName = Global.System.Convert.ToString(mainRow("VERBDATEI"))
