@@ -147,6 +147,11 @@ Partial Public Class Connector
 
     Await ImportFileCancellationTokenHandlerAsync(doc, ct)
 
+    If content.Detail Is Nothing Then
+      ' This check runs before the document is created, so throwing here creates no record.
+      Throw New ImportException("ContentStream.Detail is empty")
+    End If
+
     ' (Lib01 no longer, just MELVANIA.Connect)
     doc = CType(Await CreateDocumentAsync(doc, transactionId, ct), IDataDocument)
 
@@ -157,11 +162,6 @@ Partial Public Class Connector
     'The import pkey corresponds to the fkey in MELVANIA.ImportDocuments
     'This information is important to create the relations between the import container
     'and the imported file in relations (ElementRelation Table)
-    If content.Detail Is Nothing Then
-      ' This check runs only after the document is created, checked in and registered, so
-      ' throwing here leaves those records in place.
-      Throw New ImportException("ContentStream.Detail is empty")
-    End If
 
     ' The import key is set only after Detail is known to be present.
     importArgs.ImportPkey = doc.Id

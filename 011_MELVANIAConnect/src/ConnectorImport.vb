@@ -67,10 +67,9 @@ Partial Public Class Connector
 
             contentStream.SetFileInfosInData(dataDocument.Data, Connection.Identity.User)
 
-            dataDocument = CreateDocument(dataDocument, transactionId)
-
-
             If contentStream.Detail Is Nothing Then Throw New ImportException($"{NameOf(contentStream)}.{NameOf(contentStream.Detail)} is empty")
+
+            dataDocument = CreateDocument(dataDocument, transactionId)
 
 
             importArgs.ImportPkey = dataDocument.Id
