@@ -148,6 +148,7 @@ Namespace Contextual.P6.DOVE.Assignments
 
     Private Async Function UpdateCoreAsync(assignment As Assignment, columnName As String, ct As System.Threading.CancellationToken) As Task
       Dim result As DataTable = Await Me.GetRecordAsync(assignment, ct)
+      ct.ThrowIfCancellationRequested()
       Me.UpdateCore(assignment, result, result?.Columns(columnName))
     End Function
 
