@@ -168,9 +168,9 @@ Namespace Contextual.P6
 
         Private Function DoVeHashDataTableToObject(dtDOVEHASH As DataTable) As List(Of PO6DoVeHash.DoVeHash)
             Dim result As New List(Of PO6DoVeHash.DoVeHash)
-            ' Only rows with DBNull PARENTPKEY become roots, so rows whose parent is not in the
+            ' Only rows with DBNull or empty PARENTPKEY become roots, so rows whose parent is not in the
             ' table never appear in the tree.
-            For Each dr As DataRow In (From dr1 As DataRow In dtDOVEHASH Where dr1.IsNull("PARENTPKEY")).ToList()
+            For Each dr As DataRow In (From dr1 As DataRow In dtDOVEHASH Where dr1.IsNull("PARENTPKEY") OrElse CStr(dr1("PARENTPKEY")) = String.Empty).ToList()
                 Dim obj As PO6DoVeHash.DoVeHash = DoVeHashDataRowToObject(dr)
                 obj.Items = DoVeHashDataTableToObject(dtDOVEHASH, CStr(dr("ID")))
                 result.Add(obj)
@@ -239,7 +239,8 @@ Namespace Contextual.P6
             If item Is Nothing Then Throw New ArgumentNullException(NameOf(item))
             If String.IsNullOrWhiteSpace(item.DoVeId) Then Throw New InvalidOperationException("DoveId of parameter item may not be empty")
             ' Task.Run moves the blocking server call off the caller's thread.
-            Dim currentResponse As ServerResponse = Await Task.Run(Function() Connection.NewDocument("P6.DOVEHASH"))
+            ct.ThrowIfCancellationRequested()
+            Dim currentResponse As ServerResponse = Await Task.Run(Function() Connection.NewDocument("P6.DOVEHASH"), ct)
             If currentResponse.ServerErrorCode <> PatConstants.enumReturnCode.OK Then
                 Logger.Log("AddDoveHash: NewDocument failed " & currentResponse.GetErrorMessage())
                 Return False
@@ -247,7 +248,7 @@ Namespace Contextual.P6
             Dim dsDoveHash As DataSet = currentResponse.GetFirstDataOf("P6.DOVEHASH")
             AddDoveHashRow(dsDoveHash, item, parentPkey)
 
-            currentResponse = Await Task.Run(Function() Connection.CreateDocument("P6.DOVEHASH", dsDoveHash.Tables("DOVEHASH").Rows(0), transactionId, False))
+            currentResponse = Await Task.Run(Function() Connection.CreateDocument("P6.DOVEHASH", dsDoveHash.Tables("DOVEHASH").Rows(0), transactionId, False), ct)
             If currentResponse.ServerErrorCode <> PatConstants.enumReturnCode.OK Then
                 Logger.Log("AddDoveHash: CreateDocument failed " & currentResponse.GetErrorMessage())
                 Return False
