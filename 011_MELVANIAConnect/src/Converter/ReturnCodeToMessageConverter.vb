@@ -33,6 +33,9 @@ Namespace Converter
                 ' it.
                 Return Convert(CType(CType(value, Integer), enumReturnCode?))
             End If
+            If value Is Nothing Then
+                Return Convert(CType(Nothing, enumReturnCode?))
+            End If
             ' Any other type leaves the binding target unchanged.
             Return Binding.DoNothing
         End Function
