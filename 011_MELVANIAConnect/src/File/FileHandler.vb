@@ -92,7 +92,12 @@ Public Class FileHandler
             ' stream. The content stream is disposed on return, but the file stays open for the
             ' caller.
             Dim file = GetStreamFileFactory(cs)
-            GetContentStream(cs.Detail, file.Stream)
+            Try
+                GetContentStream(cs.Detail, file.Stream)
+            Catch
+                file.Dispose()
+                Throw
+            End Try
             Return file
         End Using
     End Function
@@ -243,7 +248,7 @@ Public Class FileHandler
     Private Shared Sub SetCmisVerbDateiAfterCheckIn(cs As ContentStream, ds As DataSet)
         If cs Is Nothing Then Return
         If IsCmisDocument(ds) Then
-            If ds?.Tables?.Cast(Of DataTable)()?.FirstOrDefault()?.Rows?.Count > 0 Then
+            If ds?.Tables?.Cast(Of DataTable)()?.FirstOrDefault()?.Columns?.Contains("VERBDATEI") = True Then
                 ds.Tables(0).Rows(0)("VERBDATEI") = cs.ExtendedProperty("cmis:versionseriesid")
             Else
                 Dim str As New StringBuilder()
@@ -306,8 +311,14 @@ Public Class FileHandler
     Public Async Function GetFileAsync(id As String, ct As CancellationToken) As Task(Of MELVANIA.IO.IFile)
         Dim file As MELVANIA.IO.IFile
         Using cs = Await GetDocumentAsync(ObjectTypeId.P6.DOVE, id, ct)
+            If cs Is Nothing Then Throw New OperationCanceledException(ct)
             file = GetStreamFileFactory(cs)
-            Await GetContentStreamAsync(cs.Detail, file.Stream, ct)
+            Try
+                Await GetContentStreamAsync(cs.Detail, file.Stream, ct)
+            Catch
+                file.Dispose()
+                Throw
+            End Try
             Return file
         End Using
     End Function
@@ -345,7 +356,10 @@ Public Class FileHandler
             contentStream = Await Threading.Thread.RunAsync(AddressOf Connector.Connection.File.GetObject, resInfo, rCancellationToken, cancellationToken)
             ' This check runs after the server call, so a cancelled request returns Nothing
             ' without its result being validated.
-            If CheckCancellationRequest(cancellationToken) Then Return Nothing
+            If CheckCancellationRequest(cancellationToken) Then
+                contentStream?.Dispose()
+                Return Nothing
+            End If
             Return ContentStreamValidation(contentStream)
         End Using
     End Function
