@@ -88,7 +88,7 @@ Namespace File
             Dim criteriaParam = New ServerParameterCollection.NewResourceDocumentParameterCollection.PatternSelectorCriteria(
                 fileNameExtension.ToUpper(),
                 originalFileName,
-                If(title, originalFileName),
+                If(String.IsNullOrEmpty(title), originalFileName, title),
                 True,
                 references)
 
