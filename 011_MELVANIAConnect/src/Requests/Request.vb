@@ -86,12 +86,13 @@ Namespace Requests
             For Each filterName In attributes.Select(Function(att) att.FilterName).Distinct.ToArray
                 Dim values As New Dictionary(Of String, String)
                 For i = 0 To attributes.Count - 1
-                    ' Dictionary.Add throws ArgumentException if two attributes share the same
-                    ' KeyName.
+                    If attributes(i).FilterName <> filterName Then Continue For
+                    ' Dictionary.Add throws ArgumentException if two attributes of one filter share
+                    ' the same KeyName.
                     values.Add(attributes(i).KeyName, CStr(Data.DataSetExtension.GetFormattedValue(Me, propertyInfo(i))))
                 Next
-                ' First throws InvalidOperationException when no attribute is marked as primary.
-                AddFilterInfo(request, values, attributes.First(Function(x) x.IsPrimary))
+                ' First throws InvalidOperationException when no attribute of the filter is marked as primary.
+                AddFilterInfo(request, values, attributes.First(Function(x) x.FilterName = filterName AndAlso x.IsPrimary))
             Next
 
         End Sub
