@@ -33,12 +33,11 @@ Namespace Requests
 
         Public Sub New(request As SearchRequest)
             MyBase.New(request)
-            Initialize()
         End Sub
 
         Private Sub Initialize()
-            ' Called last in every constructor, so each new SearchRequest starts with Limit 50,
-            ' even one built from another request.
+            ' Called last in every constructor but the copy constructor, so each new SearchRequest
+            ' starts with Limit 50, even one built from a plain Request.
             Limit = 50
         End Sub
 
@@ -83,8 +82,9 @@ Namespace Requests
 
         Public Shadows Function Copy() As SearchRequest
             ' MyBase.Copy carries the base properties. FilterText, SearchOptions and StartIndex
-            ' are set afterwards because that constructor does not copy them.
-            Return New SearchRequest(MyBase.Copy()) With {.FilterText = Me.FilterText, .SearchOptions = Me.SearchOptions, .StartIndex = Me.StartIndex}
+            ' are set afterwards because that constructor does not copy them, and Limit because
+            ' the constructor resets it to 50.
+            Return New SearchRequest(MyBase.Copy()) With {.FilterText = Me.FilterText, .SearchOptions = Me.SearchOptions, .StartIndex = Me.StartIndex, .Limit = Me.Limit}
         End Function
 
         Friend Function UseOracleText() As Boolean
