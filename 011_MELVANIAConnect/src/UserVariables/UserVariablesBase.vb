@@ -140,7 +140,7 @@ Namespace UserVariables
                     connector.EndTransaction(transactionId)
                 Catch ex As Exception
                     connector.RollbackTransaction(transactionId)
-                    Exit Sub
+                    Throw
                 End Try
             End Using
 
