@@ -28,8 +28,9 @@ Public Module CollectionExtensions
         ' The stored element is passed as x and item as y, which matters for asymmetric comparers
         ' such as StringStartsWithComparer. On a match the stored instance is returned, not the
         ' argument.
-        Dim _Item As T = items.FirstOrDefault(Function(x) comparer.Equals(x, item))
-        If _Item Is Nothing Then
+        Dim _Matches As List(Of T) = items.Where(Function(x) comparer.Equals(x, item)).Take(1).ToList()
+        Dim _Item As T = If(_Matches.Count = 0, Nothing, _Matches(0))
+        If _Matches.Count = 0 Then
             If items IsNot Nothing Then
                 items.Add(item)
             End If
