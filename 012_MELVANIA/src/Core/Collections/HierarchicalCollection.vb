@@ -110,7 +110,8 @@ Namespace Core.Collections
             ' the end, and the search stops at the first removal, so only one occurrence goes.
             If Not collection.Remove(item) Then
                 For i As Integer = collection.Count - 1 To 0 Step -1
-                    If Remove(childSelector(collection(i)), item, childSelector) Then
+                    Dim children = childSelector(collection(i))
+                    If children IsNot Nothing AndAlso Remove(children, item, childSelector) Then
                         Return True
                     End If
                 Next
