@@ -161,7 +161,13 @@ Namespace Core
             Me.DisposeItem = disposeItem
         End Sub
 
+        Private _Item As T
+
         Public ReadOnly Property Item As T
+            Get
+                Return _Item
+            End Get
+        End Property
 
         ''' <summary>
         ''' Can change until Dispose runs. Only the value at that moment counts.
