@@ -107,10 +107,10 @@ Public NotInheritable Class Range
    ''' <param name="y">The <see cref="Range"/> to compare to <paramref name="x"/>.</param>  
    ''' <returns><c>true</c> if the <see cref="Range"/> are equal; otherwise, <c>false</c>.</returns>  
    Public Shared Operator =(x As Range, y As Range) As Boolean
-      ' Only Start and End are compared, never Length, so FirstOnly equals New(0) although their
+      ' Start, End and Length are all compared, so FirstOnly differs from New(0) because their
       ' lengths are 1 and 0. Both operands must be non-Nothing, because their members are read
       ' directly.
-      Return x.Start.Equals(y.Start) AndAlso x.[End].Equals(y.[End])
+      Return x.Start.Equals(y.Start) AndAlso x.[End].Equals(y.[End]) AndAlso x.Length.Equals(y.Length)
    End Operator
 
    ''' <summary>  
