@@ -33,7 +33,7 @@ Public Class MemberInfo
       Catch ex As Exception
          Logger.Log(ex, LogLevel.Warning, Nothing)
       End Try
-      Return Nothing
+      Return defaultValue
    End Function
 
    Public Shared Function GetNonPublicStaticFieldValue(Of T, RT)(ByVal name As String, ByVal defaultValue As RT) As RT
@@ -58,7 +58,7 @@ Public Class MemberInfo
       Catch ex As Exception
          Logger.Log(ex, LogLevel.Warning, Nothing)
       End Try
-      Return Nothing
+      Return defaultValue
    End Function
 
    Public Shared Function GetNonPublicStaticPropertyValue(Of T, RT)(ByVal name As String, ByVal defaultValue As RT) As RT
