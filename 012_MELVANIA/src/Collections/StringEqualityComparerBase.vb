@@ -21,9 +21,7 @@ Public MustInherit Class StringEqualityComparerBase
     End Sub
 
     Public Overrides Overloads Function GetHashCode(obj As String) As Integer
-        If obj Is Nothing Then Return 0
-
-        Return obj.GetHashCode()
+        Return 0
     End Function
 End Class
 End Namespace

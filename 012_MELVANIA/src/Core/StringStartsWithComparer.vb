@@ -24,7 +24,7 @@ Public Class StringStartsWithComparer
     End Function
 
     Public Function GetHashCode(obj As String) As Integer Implements IEqualityComparer(Of String).GetHashCode
-        Return obj.GetHashCode
+        Return 0
     End Function
 
 
