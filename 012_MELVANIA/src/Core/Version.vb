@@ -216,14 +216,14 @@ Public Class Version
     End Function
 
     ''' <summary>
-    ''' Counts buildNumber days after the base date, then adds revisionNumber / 2 seconds. The / is
-    ''' floating division. Example: build 100 and revision 3601 give 100 days and 1800.5 seconds.
+    ''' Counts buildNumber days after the base date, then adds revisionNumber * 2 seconds.
+    ''' Example: build 100 and revision 3601 give 100 days and 7202 seconds.
     ''' </summary>
     Public Shared Function GetDateByBuildNumber(buildNumber As Integer, revisionNumber As Integer) As Date
 
         Dim result As New Date(2000, 1, 1, 0, 0, 0, DateTimeKind.Local)
         result = result.AddDays(buildNumber)
-        Return result.AddSeconds(revisionNumber / 2)
+        Return result.AddSeconds(revisionNumber * 2)
     End Function
 
 #End Region
