@@ -3,7 +3,7 @@ Imports System.Text
 
 Public Class CultureInfoConverter
   Public Function ConvertToDictionary(cultureInfo As CultureInfo) As IReadOnlyDictionary(Of String, String)
-    Return GetCultureInfoConvertItems(cultureInfo).ToDictionary(Function(x) x.Key, Function(x) x.Value)
+    Return GetCultureInfoConvertItems(cultureInfo).Where(Function(x) Not String.IsNullOrEmpty(x.Key)).ToDictionary(Function(x) x.Key, Function(x) x.Value)
   End Function
 
   ''' <summary>
