@@ -121,6 +121,7 @@ Public MustInherit Class Enumeration(Of TId As {IComparable(Of TId), IEquatable(
   End Function
 
   Public Function CompareTo(obj As Object) As Integer Implements IComparable.CompareTo
+    If obj Is Nothing Then Return 1
     Dim other = TryCast(obj, Enumeration(Of TId))
     If other Is Nothing Then Return 0
 
