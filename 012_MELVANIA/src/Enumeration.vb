@@ -46,7 +46,7 @@ Public MustInherit Class Enumeration
 
     Private Shared Function GetFirstOfDefault(type As Type, comparer As Func(Of IEnumeration, Boolean)) As Object
       ' Returns Nothing when no item matches.
-      Return GetAll(type).Cast(Of IEnumeration)().ToList().FirstOrDefault(Function(x) comparer(x))
+      Return GetAll(type).OfType(Of IEnumeration)().ToList().FirstOrDefault(Function(x) comparer(x))
     End Function
 
 #Region " GetByName[Of T As IEnumeration] "
@@ -106,12 +106,16 @@ Public MustInherit Class Enumeration
     ''' </summary>
     Public Shared Function GetDefault(type As Type) As Object
       Dim defaultItem As Object = Nothing
-      If _defaultValueCache.TryGetValue(type, defaultItem) Then Return defaultItem
+      SyncLock _defaultValueCache
+        If _defaultValueCache.TryGetValue(type, defaultItem) Then Return defaultItem
+      End SyncLock
 
       ' Throws NotSupportedException unless the type's Id property is Integer or Long.
       Dim comparer As Func(Of IEnumeration, Boolean) = CreateDefaultItemComparer(GetEnumerationIdType(type))
       defaultItem = GetFirstOfDefault(type, comparer)
-      _defaultValueCache.Item(type) = defaultItem
+      SyncLock _defaultValueCache
+        _defaultValueCache.Item(type) = defaultItem
+      End SyncLock
       Return defaultItem
     End Function
 
