@@ -18,6 +18,7 @@ Public MustInherit Class GenericSingleMethodHandlerBase(Of TBase, T As {Class, T
   Protected Sub Process(item As TBase)
     Dim itemOfT = TryCast(item, T)
     If itemOfT Is Nothing Then Logger.GetOrCreateLogger().Confirm(LogLevel.Warning)?.Log("Type of '" & NameOf(item) & "' did not match the generich type '" & GetType(T).FullName & "'", "Item Type: " & If(item IsNot Nothing, item.GetType().FullName, Nothing), Nothing)
+    If itemOfT IsNot Nothing Then Process(itemOfT)
   End Sub
 
 End Class
