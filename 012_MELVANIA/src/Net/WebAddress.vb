@@ -133,7 +133,7 @@ Namespace Net
 
       If Not String.IsNullOrEmpty(Me.Scheme) Then builder.Scheme = Me.Scheme
       builder.Host = Me.Host
-      builder.Port = If(Me.Port, 0)
+      builder.Port = If(Me.Port, -1)
 
       Return builder.Uri
     End Function
@@ -198,7 +198,7 @@ Namespace Net
       Shared Sub New()
         ' Matches 250-255, 200-249 or 0-199.
         Dim numberPattern As String = "(25[0-5]|2[0-4][0-9]|1?[0-9]{1,2})"
-        RegularExpressions.IpV4AddressPattern = String.Format("(?<{0}>{1}.{1}.{1}.{1})", RegularExpressions.Groups.IpAddress, numberPattern)
+        RegularExpressions.IpV4AddressPattern = String.Format("(?<{0}>{1}\.{1}\.{1}\.{1})", RegularExpressions.Groups.IpAddress, numberPattern)
 
         ' A host name is letters and digits only and stops at the first other character, such as a
         ' dot or hyphen.
