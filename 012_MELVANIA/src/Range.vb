@@ -11,7 +11,7 @@ Public NotInheritable Class Range
 		StartArgumentValidation(start)
 		LengthArgumentValidation(length)
 
-		Dim endAsCalculated = start + length
+		Dim endAsCalculated = start + length - 1
 
 		Return New Range(start, endAsCalculated, length)
 	End Function

@@ -421,7 +421,7 @@ Public Class SmallHelperTests
     Public Sub RangeEndIsInclusive()
         Dim range As New Range(2, 5)
         Assert.Equal(4, range.Length)
-        Assert.True(Range.CreateByLength(2, 3) = New Range(2, 5))
+        Assert.True(Range.CreateByLength(2, 3) = New Range(2, 4))
         Assert.ThrowsAny(Of ArgumentException)(Function() New Range(5, 2))
     End Sub
 
