@@ -25,6 +25,7 @@ Public Class Task
   Public Shared Sub RunSynchronously(ByVal action As Action)
     Dim mainTask As New System.Threading.Tasks.Task(action, System.Threading.Tasks.TaskCreationOptions.RunContinuationsAsynchronously)
     mainTask.RunSynchronously()
+    mainTask.GetAwaiter().GetResult()
   End Sub
 
   ''' <summary>
@@ -33,6 +34,7 @@ Public Class Task
   Public Shared Sub RunSynchronously(Of T)(ByVal action As Action(Of T), ByVal arg As T)
     Dim mainTask As New System.Threading.Tasks.Task(Sub() action(arg), System.Threading.Tasks.TaskCreationOptions.RunContinuationsAsynchronously)
     mainTask.RunSynchronously()
+    mainTask.GetAwaiter().GetResult()
   End Sub
 
 #End Region
