@@ -42,12 +42,15 @@ Public NotInheritable Class ThreadPool
    Public Shared Function AwaitQueueUserWorkItem(Of TResult)(ByVal func As Func(Of System.Threading.CancellationToken, Task(Of TResult)), ByVal cancellationToken As System.Threading.CancellationToken) As TResult
       Dim resetEvent As System.Threading.ManualResetEventSlim = New System.Threading.ManualResetEventSlim
       Dim result As TResult = Nothing
+      Dim failure As System.Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
       ' Pool threads have no synchronization context, so the Await continuation does not need the
       ' blocked calling thread.
       System.Threading.ThreadPool.QueueUserWorkItem(
          Async Sub()
             Try
                result = Await func.Invoke(cancellationToken)
+            Catch ex As Exception
+               failure = System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
             Finally
                resetEvent.Set()
             End Try
@@ -55,6 +58,7 @@ Public NotInheritable Class ThreadPool
       ' Blocks the caller until the result is set. Cancelling the token throws
       ' OperationCanceledException here while the work keeps running.
       resetEvent.Wait(cancellationToken)
+      If failure IsNot Nothing Then failure.Throw()
       ' Read only after the signal, which follows the assignment in the work item.
       Return result
    End Function
@@ -66,16 +70,20 @@ Public NotInheritable Class ThreadPool
    Public Shared Function AwaitQueueUserWorkItem(Of T, TResult)(ByVal func As Func(Of T, System.Threading.CancellationToken, Task(Of TResult)), ByVal arg As T, ByVal cancellationToken As System.Threading.CancellationToken) As TResult
       Dim resetEvent As System.Threading.ManualResetEventSlim = New System.Threading.ManualResetEventSlim
       Dim result As TResult = Nothing
+      Dim failure As System.Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
       System.Threading.ThreadPool.QueueUserWorkItem(
             Async Sub()
                Try
                   result = Await func.Invoke(arg, cancellationToken)
+               Catch ex As Exception
+                  failure = System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
                Finally
                   resetEvent.Set()
                End Try
             End Sub)
       ' Same blocking and cancellation rules as the single-token overload above.
       resetEvent.Wait(cancellationToken)
+      If failure IsNot Nothing Then failure.Throw()
       Return result
    End Function
 
@@ -86,15 +94,19 @@ Public NotInheritable Class ThreadPool
    Public Shared Function AwaitQueueUserWorkItem(Of TArg1, TArg2, TResult)(ByVal func As Func(Of TArg1, TArg2, System.Threading.CancellationToken, Task(Of TResult)), ByVal arg1 As TArg1, ByVal arg2 As TArg2, ByVal cancellationToken As System.Threading.CancellationToken) As TResult
       Dim resetEvent As System.Threading.ManualResetEventSlim = New System.Threading.ManualResetEventSlim
       Dim result As TResult = Nothing
+      Dim failure As System.Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
       System.Threading.ThreadPool.QueueUserWorkItem(
             Async Sub()
                Try
                   result = Await func.Invoke(arg1, arg2, cancellationToken)
+               Catch ex As Exception
+                  failure = System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
                Finally
                   resetEvent.Set()
                End Try
             End Sub)
       resetEvent.Wait(cancellationToken)
+      If failure IsNot Nothing Then failure.Throw()
       Return result
    End Function
 
