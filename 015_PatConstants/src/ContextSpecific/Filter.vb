@@ -99,9 +99,9 @@ Public Class Filter
         ''' </summary>
         Public Shared Function PKeysToXml(ByVal ParamArray pKeys() As String) As String
 
-            ' One XmlDocument is kept across all calls and serves only to create nodes. The PKeys
+            ' Each call creates its own XmlDocument, which serves only to create nodes. The PKeys
             ' element is never appended to it, so the document stays empty.
-            Static documentTemplate As New XmlDocument
+            Dim documentTemplate As New XmlDocument
             Dim pKeysNode As XmlNode = documentTemplate.CreateElement("PKeys")
 
             If Not pKeys Is Nothing AndAlso pKeys.Length > 0 Then
