@@ -76,7 +76,7 @@ Public Class DataContext
                 Return 4
             Case DataContext.PW.dcAkte, DataContext.PW.dcAktewide
                 Dim i As Integer = 2
-                If galbeto.Length > 4 Then
+                If galbeto.Length > DataContext.PW.dcAkte.Length Then
                     i = 3
                 End If
                 Return i
