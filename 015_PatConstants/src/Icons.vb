@@ -31,7 +31,18 @@ Public Class Icons
             ' A size of 16 selects the small list. Any other value, whether 0, 24 or 32,
             ' selects the standard list.
             il = PatConstants.Images.GetImageAsList(PatConstants.Images.enumImageLists.NamedIcons, If(size = 16, enumIconSize.small, enumIconSize.standard))
-            ico = Drawing.Icon.FromHandle(New Drawing.Bitmap(il.Images(CInt(idxIcon))).GetHicon)
+            Using src As Drawing.Image = il.Images(CInt(idxIcon))
+                Using bmp As New Drawing.Bitmap(src)
+                    Dim hIcon As IntPtr = bmp.GetHicon()
+                    Try
+                        Using tmp As Drawing.Icon = Drawing.Icon.FromHandle(hIcon)
+                            ico = CType(tmp.Clone(), Drawing.Icon)
+                        End Using
+                    Finally
+                        DestroyIcon(hIcon)
+                    End Try
+                End Using
+            End Using
         Catch
             ' Any failure, including an index past the end of the list, falls back to a file
             ' named like "icoX_16" in the working directory. If that file cannot be loaded
@@ -40,6 +51,8 @@ Public Class Icons
         End Try
         Return ico
     End Function
+
+    Private Declare Function DestroyIcon Lib "user32.dll" (ByVal hIcon As IntPtr) As Boolean
 
     <Obsolete("GetImageSource(...) verwenden")>
     Public Shared Function GetImageList(Optional ByVal size As Integer = 16) As System.Windows.Forms.ImageList
