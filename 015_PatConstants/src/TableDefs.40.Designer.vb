@@ -96,12 +96,31 @@ Partial Public Class TableDefs
                 Return Nothing
             End If
             Dim serializer As Global.System.Runtime.Serialization.Formatters.Binary.BinaryFormatter = New Global.System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
+            serializer.Binder = New DocumentContentBinder()
             Dim memoryStream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream(buffer)
             memoryStream.Position = 0
             Using (memoryStream)
                 Return CType(serializer.Deserialize(memoryStream),Global.System.Data.DataSet)
             End Using
         End Function
+        
+        Private NotInheritable Class DocumentContentBinder
+            Inherits Global.System.Runtime.Serialization.SerializationBinder
+            
+            ' The mscorlib types that a DataSet writes besides its own: the remoting version, and
+            ' in binary format its property bags, row-state bits, column types and column values.
+            Private Shared ReadOnly DataSetPartTypes() As Global.System.Type = {GetType(Global.System.Version), GetType(Global.System.Collections.ArrayList), GetType(Global.System.Collections.Hashtable), GetType(Global.System.Collections.BitArray), GetType(Global.System.Guid), GetType(Global.System.DateTimeOffset), Global.System.Type.GetType("System.UnitySerializationHolder")}
+            
+            Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Global.System.Type
+                Dim resolved As Global.System.Type = Global.System.Type.GetType(typeName & ", " & assemblyName, False)
+                If (Not (resolved) Is Nothing) AndAlso (GetType(Global.System.Data.DataSet).IsAssignableFrom(resolved) _
+                        OrElse (resolved.Assembly Is GetType(Global.System.Data.DataSet).Assembly) _
+                        OrElse (Global.System.Array.IndexOf(DataSetPartTypes, resolved) >= 0)) Then
+                    Return resolved
+                End If
+                Throw New Global.System.Runtime.Serialization.SerializationException("Unexpected type in document content: " & typeName)
+            End Function
+        End Class
         
         Public Shared Function DocumentContentToArray(ByVal documentContent As Global.System.Data.DataSet) As Byte()
             If (documentContent Is Nothing) Then
