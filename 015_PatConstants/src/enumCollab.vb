@@ -213,6 +213,7 @@ Public Class Images
             ' its top-left 32x32 at (0,0).
             g.DrawImage(overlay, New Rectangle(img.Width - Math.Min(img.Width, overlay.Width), 0, Math.Min(img.Width, overlay.Width), Math.Min(img.Height, overlay.Height)), 0, 0, Math.Min(img.Width, overlay.Width), Math.Min(img.Height, overlay.Height), GraphicsUnit.Pixel, ia)
         End Using
+        ia.Dispose()
         Return b
     End Function
 
@@ -225,9 +226,9 @@ Public Class Images
         ' Invalid data or a Nothing array is caught here, and the function returns Nothing
         ' instead of throwing.
         Try
-            Using ms As New IO.MemoryStream(b, 0, b.Length)
-                img = Image.FromStream(ms)
-            End Using
+            ' The stream stays open for the lifetime of the image, which reads from it later.
+            Dim ms As New IO.MemoryStream(b, 0, b.Length)
+            img = Image.FromStream(ms)
         Catch ex As Exception
 
         End Try
