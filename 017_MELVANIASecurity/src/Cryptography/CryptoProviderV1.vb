@@ -54,8 +54,10 @@ Namespace Cryptography
             End If
 
             Dim DataToEncrypt() As Byte = Encoding.Unicode.GetBytes(decryptedValue)
-            Dim derivedPasswordAndIV = New Rfc2898DeriveBytes(CNST_CRYPTER, Encoding.ASCII.GetBytes("SALT_PLACEHOLDER"))
-            Dim encryptedByteData() As Byte = EncryptCore(DataToEncrypt, derivedPasswordAndIV.GetBytes(32), derivedPasswordAndIV.GetBytes(16))
+            Dim encryptedByteData() As Byte
+            Using derivedPasswordAndIV = New Rfc2898DeriveBytes(CNST_CRYPTER, Encoding.ASCII.GetBytes("SALT_PLACEHOLDER"))
+                encryptedByteData = EncryptCore(DataToEncrypt, derivedPasswordAndIV.GetBytes(32), derivedPasswordAndIV.GetBytes(16))
+            End Using
 
             Return Convert.ToBase64String(encryptedByteData)
 
@@ -84,11 +86,12 @@ Namespace Cryptography
 
         Private Function EncryptCore(decryptedValue() As Byte, Key() As Byte, IV() As Byte) As Byte()
             Dim encryptedStream As New MemoryStream()
-            Dim aes As Rijndael = Rijndael.Create()
-
-            Dim cryptoStream As New CryptoStream(encryptedStream, aes.CreateEncryptor(Key, IV), CryptoStreamMode.Write)
-            cryptoStream.Write(decryptedValue, 0, decryptedValue.Length)
-            cryptoStream.Close()
+            Using aes As Rijndael = Rijndael.Create()
+                Using cryptoStream As New CryptoStream(encryptedStream, aes.CreateEncryptor(Key, IV), CryptoStreamMode.Write)
+                    cryptoStream.Write(decryptedValue, 0, decryptedValue.Length)
+                    cryptoStream.Close()
+                End Using
+            End Using
 
             Return encryptedStream.ToArray()
         End Function
