@@ -64,7 +64,7 @@ Namespace Cryptography
             If Not String.IsNullOrEmpty(value) Then
                 Dim pass As String = decryptionKey
                 CreateKey(pass)
-                Return ByteArrayToStr(Decrypt(Convert.FromBase64String(value)))
+                Return Utf8OrLegacyToStr(Decrypt(Convert.FromBase64String(value)))
             Else
                 Return String.Empty
             End If
@@ -77,7 +77,8 @@ Namespace Cryptography
         Public Function EnCryptString(iText As String, encryptionKey As String) As String
             Dim pass As String = encryptionKey
             CreateKey(pass)
-            Return Convert.ToBase64String(Encrypt(StrToByteArray(iText)))
+            ' Text that fits one byte per char keeps its stored form; only other text is UTF-8.
+            Return Convert.ToBase64String(Encrypt(If(iText.Any(Function(c) AscW(c) > 255), System.Text.Encoding.UTF8.GetBytes(iText), StrToByteArray(iText))))
         End Function
 
 #End Region
@@ -101,6 +102,15 @@ Namespace Cryptography
                 text = (text & Convert.ToChar(b))
             Next
             Return text
+        End Function
+
+        Private Function Utf8OrLegacyToStr(theBytes As Byte()) As String
+            Try
+                Dim text As String = New System.Text.UTF8Encoding(False, True).GetString(theBytes)
+                If text.Any(Function(c) AscW(c) > 255) Then Return text
+            Catch ex As ArgumentException
+            End Try
+            Return ByteArrayToStr(theBytes)
         End Function
 
         Private SymmetricKey As Byte() = New Byte(7) {}
