@@ -100,7 +100,7 @@ Public NotInheritable Class SecureStringEqualityComparer
         If (obj Is Nothing) Then
             Return 0
         End If
-        Return obj.GetHashCode()
+        Return obj.Length
     End Function
 
     Private Overloads Function IEqualityComparer_GetHashCode(obj As System.Security.SecureString) As Integer Implements IEqualityComparer(Of System.Security.SecureString).GetHashCode
