@@ -168,7 +168,7 @@ Public Class SerializableSecureStringEqualityComparer
         If (obj Is Nothing) Then
             Return 0
         End If
-        Return obj.GetHashCode()
+        Return DirectCast(SecureStringEqualityComparer, IEqualityComparer(Of System.Security.SecureString)).GetHashCode(obj.SecureString)
     End Function
 
     Private Overloads Function IEqualityComparer_GetHashCode(obj As SerializableSecureString) As Integer Implements IEqualityComparer(Of SerializableSecureString).GetHashCode
