@@ -417,6 +417,7 @@ Public Class GenericDocumentList(Of TGenericDoc As IDataDocument, TModelRowView 
 
     Public Function ToSingleDataset() As DataSet
         Dim ds As DataSet = Nothing
+        If _list Is Nothing Then Return ds
         For Each item As IDataDocument In _list
             ' The first document's DataSet becomes the base, and later ones are merged into it
             ' with DataSet.Merge. An empty list returns Nothing.
@@ -466,7 +467,7 @@ Public Class DocumentCollection
             Dim idx As Integer = List.IndexOf(doc)
             ' A document already present is not added again. Its existing index is returned.
             If idx < 0 Then
-                List.Add(doc)
+                Return List.Add(doc)
             Else
                 Return idx
             End If
