@@ -61,6 +61,7 @@ Public Class AlgCls
                         Exit Property
                     End If
                 Next
+                Exit Property
             End If
             ' An entry for the same firm is replaced in place, keeping the list order; otherwise
             ' the value is appended.
@@ -304,10 +305,12 @@ Public Class AlgCls
     Public Shared Sub DrawLine(ByRef g As Graphics, ByVal x1 As Integer, ByVal y1 As Integer, ByVal x2 As Integer, ByVal y2 As Integer, ByVal color1 As Color, ByVal color2 As Color)
         Dim p1 As New Pen(Color1, 1)
         g.DrawLine(p1, x1, y1, x2, y2)
+        p1.Dispose()
         ' The second line is drawn one pixel down and right; Color.Transparent skips it.
         If Not color2.Equals(Color.Transparent) Then
             Dim p2 As New Pen(Color2, 1)
             g.DrawLine(p2, x1 + 1, y1 + 1, x2 + 1, y2 + 1)
+            p2.Dispose()
         End If
     End Sub
 
@@ -474,10 +477,10 @@ Public Class AlgCls
 
         Try
             ' Create a file to write to.
-            Dim sw As System.IO.FileStream = System.IO.File.Create(fileName)
-            Dim info As Byte() = System.Text.Encoding.UTF8.GetBytes(Text)
-            sw.Write(info, 0, info.Length)
-            sw.Close()
+            Using sw As System.IO.FileStream = System.IO.File.Create(fileName)
+                Dim info As Byte() = System.Text.Encoding.UTF8.GetBytes(Text)
+                sw.Write(info, 0, info.Length)
+            End Using
             Return True
         Catch
 
