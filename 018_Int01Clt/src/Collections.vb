@@ -487,10 +487,12 @@ Public Class MethodList
             End Get
             Set(value As [Delegate])
                 _del = New Lib04.Common.Generic.WeakReference(Of [Delegate])(value)
+                _delHolder = value
             End Set
         End Property
 
         Private _del As Lib04.Common.Generic.WeakReference(Of [Delegate])
+        Private _delHolder As [Delegate]
         ''' <summary>
         ''' Gibt die Werte der Parameter in Form eines ObjectArray
         ''' zurück. Setzt vorhandene Werte zurück.
