@@ -273,6 +273,9 @@ Public Class ViewSetting
     Default Public Property ToolWindow(ByVal usage As String) As WindowItem
         Get
             ' Empty slots are skipped, and Nothing is returned when no entry has that usage.
+            If _toolWindows Is Nothing Then
+                Return Nothing
+            End If
             For i As Integer = 0 To _toolWindows.GetUpperBound(0)
                 If Not _toolWindows(i) Is Nothing AndAlso _toolWindows(i).Usage = usage Then
                     Return _toolWindows(i)
@@ -660,7 +663,11 @@ Public Class DocumentReference
         Return docRef
     End Function
     Public Overrides Function ToString() As String
-        Return referenceDoc().ToString()
+        Dim doc As CmdBase.Interfaces.IDocument = referenceDoc()
+        If doc Is Nothing Then
+            Return MyBase.ToString()
+        End If
+        Return doc.ToString()
     End Function
 End Class
 #End Region
