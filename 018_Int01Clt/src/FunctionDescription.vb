@@ -86,6 +86,8 @@ Public Class FunctionDescription
         newFNCO.IsContainer = Me.IsContainer
         newFNCO.IsMultiContainer = Me.IsMultiContainer
         newFNCO.OpenContainerFunction = Me.OpenContainerFunction
+        newFNCO.ButtonType = Me.ButtonType
+        newFNCO.SubItemsAsStaticChilds = Me.SubItemsAsStaticChilds
         newFNCO.Group = Me.Group
 
         Copy = newFNCO
