@@ -39,7 +39,7 @@ Public Class LayoutSettings
 
     Default Public ReadOnly Property ViewPanelLayout(ByVal usage As String) As ViewPanelLayout
         Get
-            For Each vp As ViewPanelLayout In AlgCls.LayoutSettings.ViewPanelLayouts
+            For Each vp As ViewPanelLayout In Me.ViewPanelLayouts
                 If vp.Usage = usage Then
                     Return vp
                 End If
@@ -110,6 +110,8 @@ Public Class LayoutSettings
                 Layoutloaded = False
             End If
         Catch exp As Exception
+            If ViewPanelLayouts Is Nothing Then ViewPanelLayouts = New ArrayList
+            Layoutloaded = False
         Finally
             If Not filestream Is Nothing Then filestream.Close()
         End Try
@@ -235,6 +237,8 @@ Public Class ContextSetting
         Get
             If String.IsNullOrEmpty(iGalbeto) Then
                 Return My.Resources.ContextSetting_.descUnknownDocument
+            ElseIf Not _contexts.Contains(iGalbeto) Then
+                Return iGalbeto
             Else
                 Return CType(_contexts(iGalbeto), contextDesc).DescriptionSingle
             End If
@@ -377,6 +381,7 @@ Public Class FirmsSetting
         Get
             Dim i As Integer
             Dim cntAr() As String = Me(firma)
+            If cntAr Is Nothing Then Return New ContextSetting.contextDesc() {}
             Dim galbetoDescAr(cntAr.GetLength(0) - 1) As ContextSetting.contextDesc
             For i = 0 To cntAr.GetLength(0) - 1
                 galbetoDescAr(i) = allSettings.ContextSettings(cntAr(i))
