@@ -488,7 +488,7 @@ Public Class PathSetting
             For Each itm In Paths
                 If itm.Key = id Then
                     _pathChanged = (itm.Path <> value)
-                    itm = New PathItem(id, value)
+                    itm.Path = value
                     Exit For
                 End If
             Next
@@ -720,9 +720,9 @@ Public Class PathSetting
             xmlConfigNode = xmlDoc.CreateElement("configuration")
 
             xmlNode = xmlDoc.CreateElement("WebServiceURL")
-            ' The URL is assigned as markup, so a value that is not well-formed XML fails here
-            ' and leads to the empty return.
-            xmlNode.InnerXml = URL
+            ' The URL is assigned as text, so characters such as "&" in it are escaped when
+            ' the file is saved.
+            xmlNode.InnerText = URL
             xmlConfigNode.AppendChild(xmlNode)
 
             xmlDoc.AppendChild(xmlConfigNode)
@@ -818,9 +818,9 @@ Public Class PathSetting
             ' An empty stored URL falls back to a file URL for WebServiceInfo.xml in
             ' startupPath.
             If CStr(MyBase.Item("WebServiceInfoURL")) = "" Then
-                Dim infoFile As String = "file://" & System.IO.Path.Combine(startupPath, "WebServiceInfo.xml")
+                Dim infoFile As String = System.IO.Path.Combine(startupPath, "WebServiceInfo.xml")
                 If IO.File.Exists(infoFile) Then
-                    Return infoFile
+                    Return "file://" & infoFile
                 Else
                     Return ""
                 End If
