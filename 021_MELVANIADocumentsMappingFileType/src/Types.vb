@@ -455,6 +455,7 @@ Public Class Types
             ' Create itself failed, and the handler allows for that.
             GetMimeTypeByWebAddressWebExceptionHandler(req, ex)
             Logger.Log(ex)
+            If ex.Response IsNot Nothing Then ex.Response.Close()
 
         Catch ex As Exception
             GetMimeTypeByWebAddressExceptionHandler(address, timeout, defaultMimeType, ex)
