@@ -309,6 +309,8 @@ Namespace All2Pdf
                 If CInt(Convert(convertSource.Item.Path, targetFile.Path, converter, saveOptions)) = 0 Then
                     Return targetFile
                 End If
+                ' The unused PDF temp file is released before the failure is reported.
+                targetFile.Dispose()
                 ' With a single source, the first item is the one just converted, so its message
                 ' describes the failure.
                 Throw New Exception(Documents.Items.First().Message)
