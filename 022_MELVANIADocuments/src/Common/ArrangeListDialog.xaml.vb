@@ -62,7 +62,7 @@ Namespace Common
         Private Sub ButtonClick_Down(sender As Object, e As RoutedEventArgs)
 
             ' The last item cannot move further down.
-            If (Me.SelectedIndex < Me.Items.Count - 1) Then
+            If (Me.SelectedIndex >= 0 AndAlso Me.SelectedIndex < Me.Items.Count - 1) Then
                 Me.Items.Move(Me.SelectedIndex, Me.SelectedIndex + 1)
             End If
 
