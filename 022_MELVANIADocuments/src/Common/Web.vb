@@ -22,7 +22,7 @@ Namespace Common
                 If node IsNot Nothing AndAlso Not String.IsNullOrWhiteSpace(node.Value) Then
                     ' Accepts both "text/html; charset=utf-8" and a bare "utf-8". Either way the
                     ' charset group holds "utf-8".
-                    Dim charsetRegex As New Regex("([A-Z0-9\/]+\;\s+|)(charset+\=|)(?<charset>[A-Z0-9\-]+)", RegexOptions.IgnoreCase)
+                    Dim charsetRegex As New Regex("([A-Z0-9\/]+\;\s*|)(charset+\=|)(?<charset>[A-Z0-9\-]+)", RegexOptions.IgnoreCase)
                     Dim match As Match = charsetRegex.Match(node.Value)
 
                     If match.Success AndAlso match.Groups("charset").Success Then
