@@ -7,13 +7,14 @@ Namespace Convert
 ''' </summary>
 Public Class Plain
     Public Function Convert(ByVal source As String, ByVal destination As String) As Boolean
-        Using destinationStream As System.IO.Stream = System.IO.File.OpenWrite(destination)
+        Using destinationStream As System.IO.Stream = System.IO.File.Create(destination)
             ' The output format comes from the destination extension. Types other than text, RTF
             ' or PDF get the default SaveFormat value.
             Using sourceStream As System.IO.Stream = Convert(source, SaveFormatConverter.ConvertFromPath(destination))
                 sourceStream.CopyTo(destinationStream)
             End Using
         End Using
+        Return True
     End Function
 
     Public Function Convert(ByVal stream As System.IO.Stream, ByVal saveFormat As SaveFormat) As System.IO.Stream
