@@ -7,12 +7,13 @@ Namespace Convert
 ''' </summary>
 Public Class RTF
     Public Function Convert(ByVal inPath As String, ByVal outPath As String) As Boolean
-        Using destinationStream As System.IO.Stream = System.IO.File.OpenWrite(outPath)
+        Using destinationStream As System.IO.Stream = System.IO.File.Create(outPath)
             ' The output format comes from the extension of outPath.
             Using source As System.IO.Stream = Convert(inPath, SaveFormatConverter.ConvertFromPath(outPath))
                 source.CopyTo(destinationStream)
             End Using
         End Using
+        Return True
     End Function
 
     Public Function Convert(ByVal stream As System.IO.Stream, ByVal saveFormat As SaveFormat) As System.IO.Stream
