@@ -104,7 +104,7 @@ Public Shared Function GetMD5DoVeHash(ByVal stream As System.IO.Stream, mimeType
       ret.FileNameExt = Mapping.FileTypes.Types.GetExtensionByMimeType(mimeType)
       ret.HashValue = MELVANIA.Security.Cryptography.MD5.ComputeHash(stream)
     Catch exx As Exception
-      Logger.Log(ex)
+      Logger.Log(exx)
     End Try
   End Try
   Return ret
@@ -149,7 +149,7 @@ Public Shared Function GetDoVeHash(item As IFile, doc As IDocument) As PO6DoVeHa
 
   GetDoVeHashMetadata(hash, item, doc)
 
-  If doc IsNot Nothing Then
+  If doc IsNot Nothing AndAlso hash.Items.Count = 0 Then
     AppendDoVeHash(hash, doc.Attachments)
   End If
 
@@ -217,7 +217,7 @@ Public Shared Async Function GetMD5DoVeHashAsync(
     Dim tp = Mapping.FileTypes.Types.GetGenericTypeByMimeType(mimeType)
     Select Case tp
       Case GenericType.document
-        Using doc As IDocument = New DalteVik.Pdf.Document
+        Using doc As IDocument = DalteVik.Document.CreateDocumentByMimeType(mimeType)
           Await doc.LoadAsync(stream, mimeType, ct)
 
           ret = New PO6DoVeHash.DoVeHash
@@ -247,7 +247,7 @@ Public Shared Async Function GetMD5DoVeHashAsync(
       ret.FileNameExt = Mapping.FileTypes.Types.GetExtensionByMimeType(mimeType)
       ret.HashValue = MELVANIA.Security.Cryptography.MD5.ComputeHash(stream)
     Catch exx As Exception
-      Logger.Log(ex)
+      Logger.Log(exx)
     End Try
   End Try
 
@@ -278,7 +278,7 @@ Public Shared Async Function GetDoVeHashAsync(item As MELVANIA.IO.IFile, doc As 
 
   GetDoVeHashMetadata(hash, item, doc)
 
-  If doc IsNot Nothing Then
+  If doc IsNot Nothing AndAlso hash.Items.Count = 0 Then
     Await AppendDoVeHashAsync(hash, doc.Attachments, ct)
   End If
 
