@@ -152,6 +152,7 @@ Namespace Legacy
         ''' </returns>
         Public Shared ReadOnly Property Status As Attribute
             Get
+                If _message Is Nothing Then Reset()
                 Return _status
             End Get
         End Property
@@ -164,6 +165,7 @@ Namespace Legacy
         ''' </returns>
         Public Shared ReadOnly Property Message As String
             Get
+                If _message Is Nothing Then Reset()
                 Return _message.ToString
             End Get
         End Property
