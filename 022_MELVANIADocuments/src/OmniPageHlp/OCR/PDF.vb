@@ -80,12 +80,12 @@ Partial Public Class PDF
                 ' skipped.
                 If item.FileStatus = Status.Attribute.None Then
                     item.Modify(Recognize(item, all))
-                    RaiseEvent ItemRecognitionCompleted(item)
                 End If
             Next
 
         Catch ex As Exception
-
+            Logger.Log(ex.ToString(), LogLevel.Error, Nothing)
+            Documents.Modify(Status.Attribute.Failed)
         Finally
             ' Fires once per call, even after an exception or early return.
             RaiseEvent RecognitionCompleted()
@@ -123,12 +123,12 @@ Partial Public Class PDF
                 If oDocument.Items.First.FileStatus.Equals(Status.Attribute.None) Then
                     Return Recognize(oDocument.Items.First, all)
                 Else
-                    Return RecognitionCompletedHandler(oDocument.Items.First)
+                    Return RecognitionCompletedHandler(oDocument.Items.First, oDocument.Items.First.FileStatus)
                 End If
             End If
 
         Catch ex As Exception
-            Documents.Modify(Status.Attribute.OmniPageInvalid)
+            oDocument.Modify(Status.Attribute.OmniPageInvalid)
             Return ReturnHandler(oDocument)
         Finally
             RaiseEvent RecognitionCompleted()
