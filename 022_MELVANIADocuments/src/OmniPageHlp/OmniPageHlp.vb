@@ -229,8 +229,9 @@ Namespace OmniPageHlp
             Dim state As Status.Attribute = Status.Attribute.None
 
             'have we valid engine and enabled omnipage!
-            If (Installed AndAlso OPCore.Application Is Nothing) OrElse
-               (Valid AndAlso OPCore.Process Is Nothing) Then Call Init()
+            If (Installed AndAlso OPCore Is Nothing) OrElse
+               (Installed AndAlso OPCore.Application Is Nothing) OrElse
+               (Installed AndAlso Valid AndAlso OPCore.Process Is Nothing) Then Call Init()
 
             'check if we found a valid omnipage installation!
             If Not Installed Then Return Status.Attribute.OmniPageNotInstalled
@@ -255,16 +256,18 @@ Namespace OmniPageHlp
                                                  As Boolean
 
             'define the settings file dialog
-            Dim ofd As New OmniPageSettingFileDialog
+            Using ofd As New OmniPageSettingFileDialog
 
-            'show the dialog
-            If ofd.ShowDialog() = DialogResult.OK Then
-                'set the sts-file
-                My.Settings.OmniPageSetting = ofd.txtPath.Text
-            End If
+                'show the dialog
+                If ofd.ShowDialog() = DialogResult.OK Then
+                    'set the sts-file
+                    My.Settings.OmniPageSetting = ofd.txtPath.Text
+                End If
 
-            'return the result
-            Return ofd.DialogResult = DialogResult.OK
+                'return the result
+                Return ofd.DialogResult = DialogResult.OK
+
+            End Using
 
         End Function
 
@@ -339,8 +342,8 @@ Namespace OmniPageHlp
 #Region "Private Methods"
 
         ''' <summary>
-        ''' Only the two failure paths return an explicit code; success and a caught exception both
-        ''' return the default Status.Attribute value. _syncLockInit belongs to this instance, so
+        ''' The two failure paths and a caught exception return an explicit code; success returns
+        ''' the default Status.Attribute value. _syncLockInit belongs to this instance, so
         ''' the lock serialises Init only within one instance, not across threads that hold their
         ''' own instances.
         ''' </summary>
@@ -357,9 +360,9 @@ Namespace OmniPageHlp
 
                     'clear the previeous if we have any!
                     If Not _opCore Is Nothing Then
-                        ' The old COM objects are released before a new engine is created. The old
-                        ' engine process is not killed here; killing it is left to Clear.
-                        Call _opCore.Dispose()
+                        ' The old COM objects are released and the old engine process is killed
+                        ' through Clear before a new engine is created.
+                        Call Clear()
                         _opCore = Nothing
                     End If
 
@@ -382,6 +385,8 @@ Namespace OmniPageHlp
                         Call _opCore.Dispose()
                         _opCore = Nothing
                     End If
+
+                    Return Status.Attribute.OmniPageNotInstalled
 
                 End Try
 
@@ -425,6 +430,7 @@ Namespace OmniPageHlp
                         ' _processId and _processObject keep their earlier values.
                         _processId = proc.Id
                         _processObject = proc
+                        _processObject.EnableRaisingEvents = True
                         'new process found!
                         Exit For
                     End If
