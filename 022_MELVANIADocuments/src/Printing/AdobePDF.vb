@@ -207,7 +207,7 @@ Public Class AdobePDF
                 Dim extension As String = Path.GetExtension(printerFile.WorkingSourcePath).ToLowerInvariant
                 Select Case True
                     Case Supported.Text.Contains(extension),
-                         {".XML"}.Contains(extension)
+                         {".xml"}.Contains(extension)
 
                         Try
                             If Not WordDocument.Open(printerFile.WorkingSourcePath) Then
@@ -260,7 +260,7 @@ Public Class AdobePDF
                             Throw New PrintingException(Status.Attribute.Failed)
                         End If
 
-                    Case {".EML"}.Contains(extension)
+                    Case {".eml"}.Contains(extension)
                         PrintMailFile(printerFile)
 
                     Case Supported.Imaging.Contains(extension)
@@ -270,7 +270,7 @@ Public Class AdobePDF
                             Throw New PrintingException(Status.Attribute.Failed)
                         End If
 
-                    Case {".TIF", ".TIFF"}.Contains(extension)
+                    Case {".tif", ".tiff"}.Contains(extension)
                         If printer.PrintOtherFile(printerFile.WorkingSourcePath, PRINTER_NAME) Then
                             Throw New PrintingException(If(ValidateConvert(printerFile), Status.Attribute.Ok, Status.Attribute.CoverTargetNotValid))
                         Else
@@ -296,7 +296,7 @@ Public Class AdobePDF
                     Case Else
                         If printer.PrintOtherFile(printerFile.WorkingSourcePath, Nothing) Then
                             Throw New PrintingException(If(ValidateConvert(printerFile), Status.Attribute.Ok, Status.Attribute.CoverTargetNotValid))
-                        ElseIf extension = ".MSG" Then
+                        ElseIf extension = ".msg" Then
                             PrintMailFile(printerFile)
                         Else
                             Throw New PrintingException(Status.Attribute.PrinterNoFileAssociation, printerFile.WorkingSourcePath, Environment.NewLine, extension)
@@ -444,7 +444,11 @@ Public Class AdobePDF
                 Else
                     Using distillerOutputKey As RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(distillerKey, True)
                         If distillerOutputKey IsNot Nothing Then
-                            distillerOutputKey.SetValue(String.Empty, _adobeOutputFolder.Item2, RegistryValueKind.DWord)
+                            If String.IsNullOrEmpty(_adobeOutputFolder.Item2) Then
+                                distillerOutputKey.DeleteValue(String.Empty, False)
+                            Else
+                                distillerOutputKey.SetValue(String.Empty, _adobeOutputFolder.Item2, RegistryValueKind.DWord)
+                            End If
                             If String.IsNullOrWhiteSpace(CStr(_adobeOutputFolder.Item1)) Then
                                 ' False keeps a missing value from raising an error.
                                 distillerOutputKey.DeleteValue("2", False)
@@ -488,8 +492,8 @@ Public Class AdobePDF
                             ' removed only when its data equals the path, ignoring case. A null
                             ' name list makes this condition False.
                             If actualPrinterJobValueNames?.Contains("-1") Then
-                                valueName = CStr(jobControlKey.GetValue("-1"))
-                                If StringComparer.OrdinalIgnoreCase.Equals(targetPath, valueName) Then
+                                Dim defaultValueData As String = CStr(jobControlKey.GetValue("-1"))
+                                If StringComparer.OrdinalIgnoreCase.Equals(targetPath, defaultValueData) Then
                                     jobControlKey.DeleteValue("-1")
                                 End If
                             End If
