@@ -70,7 +70,7 @@ Public MustInherit Class AdobePdfSettings
     Friend MustOverride ReadOnly Property ShowOverwriteFileDialogIndex As Integer
 
     Friend Function UpdateSettingsRequired() As Boolean
-        Return ShowFileOnCompletion OrElse ShowFileDialog OrElse (Not ShowOverwriteFileDialog)
+        Return ShowFileOnCompletion OrElse ShowFileDialog OrElse ShowOverwriteFileDialog
     End Function
 
     ''' <summary>
