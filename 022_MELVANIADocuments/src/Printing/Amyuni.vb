@@ -197,8 +197,10 @@ Namespace Printing
             If PrinterDriver IsNot Nothing Then
                 Try : Logger.Log("RestoreSettings started.", LogLevel.Debug, NameOf(Amyuni))
 
-                    PrinterDriver.DefaultFileName = _defaultFileName
-                    PrinterDriver.FileNameOptionsEx = _defaultFileNameOptionsEx
+                    If _settingsStored Then
+                        PrinterDriver.DefaultFileName = _defaultFileName
+                        PrinterDriver.FileNameOptionsEx = _defaultFileNameOptionsEx
+                    End If
 
                     Logger.Log("RestoreSettings succeeded.", LogLevel.Debug, NameOf(Amyuni))
 
@@ -359,26 +361,28 @@ Namespace Printing
                     Dim _printingStatus As ModiHlp.Status.Attribute
 
                     _printer = New DocumentImaging
-                    _printer.Documents.Append(printerFile.WorkingSourcePath)
-                    ' Single requires exactly one document in the collection and throws for any
-                    ' other count.
-                    _printingStatus = _printer.Documents.Items.Single.Print()
+                    Try
+                        _printer.Documents.Append(printerFile.WorkingSourcePath)
+                        ' Single requires exactly one document in the collection and throws for any
+                        ' other count.
+                        _printingStatus = _printer.Documents.Items.Single.Print()
 
-                    ' Any status other than these three is treated as success.
-                    Select Case _printingStatus
-                        Case ModiHlp.Status.Attribute.Failed
-                            Throw New PrintingException(Attribute.Failed)
+                        ' Any status other than these three is treated as success.
+                        Select Case _printingStatus
+                            Case ModiHlp.Status.Attribute.Failed
+                                Throw New PrintingException(Attribute.Failed)
 
-                        Case ModiHlp.Status.Attribute.Incomplete
-                            Throw New PrintingException(Attribute.Incomplete)
+                            Case ModiHlp.Status.Attribute.Incomplete
+                                Throw New PrintingException(Attribute.Incomplete)
 
-                        Case ModiHlp.Status.Attribute.ModiNotInstalled
-                            Throw New PrintingException(Attribute.ModiNotInstalled)
+                            Case ModiHlp.Status.Attribute.ModiNotInstalled
+                                Throw New PrintingException(Attribute.ModiNotInstalled)
 
-                    End Select
-
-                    ' Reached only when no exception was thrown above.
-                    _printer.Clear()
+                        End Select
+                    Finally
+                        ' Runs whether or not an exception was thrown above.
+                        _printer.Clear()
+                    End Try
 
                 Case Else
                     Dim pntr As New MELVANIA.Documents.Printing.Printer

@@ -363,29 +363,31 @@ Namespace Printing
 				Case Supported.Modi.Contains(extension)
 
 					Dim modiDocument As New ModiHlp.DocumentImaging
-					modiDocument.Documents.Append(printerFile.WorkingSourcePath)
+					Try
+						modiDocument.Documents.Append(printerFile.WorkingSourcePath)
 
-					' Single throws unless the document holds exactly one item, which is the file
-					' just appended.
-					Dim modiStatus = modiDocument.Documents.Items.Single.Print
+						' Single throws unless the document holds exactly one item, which is the file
+						' just appended.
+						Dim modiStatus = modiDocument.Documents.Items.Single.Print
 
-					Select Case modiStatus
-						Case ModiHlp.Status.Attribute.Failed
+						Select Case modiStatus
+							Case ModiHlp.Status.Attribute.Failed
 
-							Throw New PrintingException(Status.Attribute.Failed)
+								Throw New PrintingException(Status.Attribute.Failed)
 
-						Case ModiHlp.Status.Attribute.Incomplete
+							Case ModiHlp.Status.Attribute.Incomplete
 
-							Throw New PrintingException(Status.Attribute.Incomplete)
+								Throw New PrintingException(Status.Attribute.Incomplete)
 
-						Case ModiHlp.Status.Attribute.ModiNotInstalled
+							Case ModiHlp.Status.Attribute.ModiNotInstalled
 
-							Throw New PrintingException(Status.Attribute.ModiNotInstalled)
+								Throw New PrintingException(Status.Attribute.ModiNotInstalled)
 
-					End Select
-
-					' Reached only when the status is none of the three failure values.
-					modiDocument.Clear()
+						End Select
+					Finally
+						' Runs whether or not an exception was thrown above.
+						modiDocument.Clear()
+					End Try
 
 				Case Else
 
