@@ -60,7 +60,7 @@ Namespace Printing
     ''' <param name="saveOptions"> the saveoptions to store in the <see cref="FilePrinterDocument">FilePrinterDocument</see> </param>
     ''' <returns></returns>
     Public Shared Function CreateDocumentMapping(file As MELVANIA.IO.IFile, saveOptions As ISaveOptions) As IDocumentMapping
-      Return CreateDocumentMappingByMimeType(FileTypes.Types.GetMimeTypeByFileName(file.MimeType, False), saveOptions)
+      Return CreateDocumentMappingByMimeType(file.MimeType, saveOptions)
     End Function
 
 
@@ -95,7 +95,7 @@ Namespace Printing
     ''' <param name="converter"> the converter to use for conversion</param>
     ''' <returns></returns>
     Public Shared Function CreateDocumentMapping(file As MELVANIA.IO.IFile, converter As Converter) As IDocumentMapping
-      Return CreateDocumentMappingByMimeType(FileTypes.Types.GetMimeTypeByFileName(file.MimeType, False), converter)
+      Return CreateDocumentMappingByMimeType(file.MimeType, converter)
     End Function
 
 #End Region
@@ -118,7 +118,7 @@ Namespace Printing
     End Function
 
     Public Shared Function TryCreateDocumentMapping(file As MELVANIA.IO.IFile, saveOptions As ISaveOptions, ByRef documentMapping As IDocumentMapping) As Boolean
-      Return TryCreateDocumentMappingByMimeType(FileTypes.Types.GetMimeTypeByFileName(file.MimeType, False), saveOptions, documentMapping)
+      Return TryCreateDocumentMappingByMimeType(file.MimeType, saveOptions, documentMapping)
     End Function
 #End Region
 
@@ -138,7 +138,7 @@ Namespace Printing
     End Function
 
     Public Shared Function TryCreateDocumentMapping(file As MELVANIA.IO.IFile, converter As Converter, ByRef documentMapping As IDocumentMapping) As Boolean
-      Return TryCreateDocumentMappingByMimeType(FileTypes.Types.GetMimeTypeByFileName(file.MimeType, False), converter, documentMapping)
+      Return TryCreateDocumentMappingByMimeType(file.MimeType, converter, documentMapping)
     End Function
 #End Region
 
