@@ -91,8 +91,8 @@ Namespace Printing
             'check if printer is installed and online
             ValidatePrinter(converter, printerName)
 
-            ' Serializes use of the virtual printer per converter. If the wait fails, the method
-            ' returns without writing a PDF or raising an error.
+            ' Serializes use of the virtual printer per converter. If the wait fails, a
+            ' PrintingException is raised and no PDF is written.
             Using virtualPrinter = New VirtualPrinterQueue(converter)
                 If virtualPrinter.WaitOne() Then
 
@@ -117,6 +117,8 @@ Namespace Printing
                         End If
                     End Try
 
+                Else
+                    Throw New PrintingException(Convert.Status.Attribute.UnhandledException)
                 End If
             End Using
 
@@ -149,7 +151,7 @@ Namespace Printing
 
             'only pdf is supported
             If verifiedSaveOptions.SaveFormat <> Saving.SaveFormat.Pdf Then
-                Throw New MELVANIA.Documents.Saving.SaveFormatNotSupportedException("application/pdf", Saving.SaveFormat.Pdf)
+                Throw New MELVANIA.Documents.Saving.SaveFormatNotSupportedException(verifiedSaveOptions.SaveFormat, Saving.SaveFormat.Pdf)
             End If
 
             Return verifiedSaveOptions
