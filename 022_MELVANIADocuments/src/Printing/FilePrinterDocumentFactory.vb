@@ -40,7 +40,7 @@ Namespace Printing
         End Function
 
         Public Shared Function CreateDocument(ByVal file As MELVANIA.IO.IFile, ByVal saveOptions As ISaveOptions) As IDocument
-            Return FilePrinterDocumentFactory.CreateDocumentByMimeType(Types.GetMimeTypeByFileName(file.MimeType, False), saveOptions)
+            Return FilePrinterDocumentFactory.CreateDocumentByMimeType(file.MimeType, saveOptions)
         End Function
 
         ''' <summary>
@@ -61,7 +61,7 @@ Namespace Printing
         End Function
 
         Public Shared Function CreateDocument(ByVal file As MELVANIA.IO.IFile, ByVal converter As Converter) As IDocument
-            Return FilePrinterDocumentFactory.CreateDocumentByMimeType(Types.GetMimeTypeByFileName(file.MimeType, False), converter)
+            Return FilePrinterDocumentFactory.CreateDocumentByMimeType(file.MimeType, converter)
         End Function
 #End Region
 #Region "TryCreate"
@@ -70,7 +70,7 @@ Namespace Printing
         ''' Returns True only when CreateDocumentByMimeType produced a document, and False when it
         ''' returned Nothing.
         ''' </summary>
-        Public Shared Function TryCreateDocumentByMimeType(ByVal mimeType As String, ByVal saveOptions As ISaveOptions, ByVal document As IDocument) As Boolean
+        Public Shared Function TryCreateDocumentByMimeType(ByVal mimeType As String, ByVal saveOptions As ISaveOptions, ByRef document As IDocument) As Boolean
             Dim _document As IDocument = CreateDocumentByMimeType(mimeType, saveOptions)
             If _document IsNot Nothing Then
                 document = _document
@@ -84,19 +84,19 @@ Namespace Printing
         ''' Despite its name, this returns a success flag like TryCreateDocumentByMimeType rather
         ''' than a document.
         ''' </summary>
-        Public Shared Function CreateDocumentByPath(ByVal path As String, ByVal saveOptions As ISaveOptions, ByVal document As IDocument) As Boolean
+        Public Shared Function CreateDocumentByPath(ByVal path As String, ByVal saveOptions As ISaveOptions, ByRef document As IDocument) As Boolean
             Return FilePrinterDocumentFactory.TryCreateDocumentByMimeType(Types.GetMimeTypeByFileName(path, False), saveOptions, document)
         End Function
 
-        Public Shared Function CreateDocument(ByVal file As MELVANIA.IO.IFile, ByVal saveOptions As ISaveOptions, ByVal document As IDocument) As Boolean
-            Return FilePrinterDocumentFactory.TryCreateDocumentByMimeType(Types.GetMimeTypeByFileName(file.MimeType, False), saveOptions, document)
+        Public Shared Function CreateDocument(ByVal file As MELVANIA.IO.IFile, ByVal saveOptions As ISaveOptions, ByRef document As IDocument) As Boolean
+            Return FilePrinterDocumentFactory.TryCreateDocumentByMimeType(file.MimeType, saveOptions, document)
         End Function
 
         ''' <summary>
         ''' Converter-based counterpart of the save-options TryCreate overload, with the same True
         ''' and False rule.
         ''' </summary>
-        Public Shared Function TryCreateDocumentByMimeType(ByVal mimeType As String, ByVal converter As Converter, ByVal document As IDocument) As Boolean
+        Public Shared Function TryCreateDocumentByMimeType(ByVal mimeType As String, ByVal converter As Converter, ByRef document As IDocument) As Boolean
             Dim _document As IDocument = FilePrinterDocumentFactory.CreateDocumentByMimeType(mimeType, converter)
             If _document IsNot Nothing Then
                 document = _document
@@ -106,12 +106,12 @@ Namespace Printing
             End If
         End Function
 
-        Public Shared Function CreateDocumentByPath(ByVal path As String, ByVal converter As Converter, ByVal document As IDocument) As Boolean
+        Public Shared Function CreateDocumentByPath(ByVal path As String, ByVal converter As Converter, ByRef document As IDocument) As Boolean
             Return FilePrinterDocumentFactory.TryCreateDocumentByMimeType(Types.GetMimeTypeByFileName(path, False), converter, document)
         End Function
 
-        Public Shared Function CreateDocument(ByVal file As MELVANIA.IO.IFile, ByVal converter As Converter, ByVal document As IDocument) As Boolean
-            Return FilePrinterDocumentFactory.TryCreateDocumentByMimeType(Types.GetMimeTypeByFileName(file.MimeType, False), converter, document)
+        Public Shared Function CreateDocument(ByVal file As MELVANIA.IO.IFile, ByVal converter As Converter, ByRef document As IDocument) As Boolean
+            Return FilePrinterDocumentFactory.TryCreateDocumentByMimeType(file.MimeType, converter, document)
         End Function
 #End Region
 
