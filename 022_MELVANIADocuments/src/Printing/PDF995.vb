@@ -50,8 +50,10 @@ Namespace Printing
 
 		Public Sub New()
 			' The wait file and the backup sit in the same folder as the ini.
-			_IniWaitForPath = Path.Combine(Directory.GetParent(IniPath).FullName, "WAITFOR.TALDENO")
-			_IniBackupPath = Path.Combine(Directory.GetParent(IniPath).FullName, "pdf995.bak")
+			If Not String.IsNullOrEmpty(IniPath) Then
+				_IniWaitForPath = Path.Combine(Directory.GetParent(IniPath).FullName, "WAITFOR.TALDENO")
+				_IniBackupPath = Path.Combine(Directory.GetParent(IniPath).FullName, "pdf995.bak")
+			End If
 			_gswin32ProcessIds = New List(Of Integer)
 		End Sub
 
@@ -321,7 +323,7 @@ Namespace Printing
 					If Not printer.PrintWordFile(printerFile.WorkingSourcePath, PRINTER_NAME, True) Then _
 						Throw New PrintingException(Status.Attribute.Failed)
 
-				Case Not String.Equals(extension, ".xml", StringComparison.OrdinalIgnoreCase)
+				Case String.Equals(extension, ".xml", StringComparison.OrdinalIgnoreCase)
 
 					Dim printer = New Printer
 					If Not printer.PrintPlainFile(printerFile.WorkingSourcePath) Then _
