@@ -300,7 +300,7 @@ Namespace Printing
 				If PDF995OmniFormat.Installed Then
 					item.Modify(Status.Attribute.None)
 					PDF995OmniFormat.Run(item, saveOptions, False)
-				ElseIf PDF995OmniFormat.SupportedFiles.Contains(Path.GetExtension(item.Source)) Then
+				ElseIf PDF995OmniFormat.SupportedFiles.Contains(Path.GetExtension(item.Source).ToUpperInvariant) Then
 					item.Modify(Status.Attribute.PDF995GetOmni)
 				End If
 			End Using

@@ -19,7 +19,7 @@ Namespace Printing
         ''' Each thread builds and keeps its own extension list on first read.
         ''' </summary>
         <ThreadStatic> Private Shared _supportedFiles As List(Of String) = Nothing
-        <ThreadStatic> Private Shared _installed As Boolean = Not String.IsNullOrWhiteSpace(ExePath)
+        Private Shared _installed As Boolean = Not String.IsNullOrWhiteSpace(ExePath)
         <ThreadStatic> Private Shared _exe As String = String.Empty
 
 
@@ -34,9 +34,8 @@ Namespace Printing
                 ' clear it.
                 If _supportedFiles Is Nothing OrElse _supportedFiles.Count = 0 Then
                     _supportedFiles = New List(Of String)
-                    ' Entries are uppercase with a leading dot. The lookup in Run uses
-                    ' List.Contains, which compares ordinally, so the extension must match in
-                    ' case.
+                    ' Entries are uppercase with a leading dot. The lookup in Run compares the
+                    ' extension ordinally, ignoring case.
                     _supportedFiles.Add(".ANS")
                     _supportedFiles.Add(".ART")
                     _supportedFiles.Add(".ASC")
@@ -260,7 +259,7 @@ Namespace Printing
             ' A null document, or one that already has a status, is left untouched.
             If (documentItem Is Nothing OrElse (documentItem.Status <> Status.Attribute.None)) Then Return
             Try
-                If Not SupportedFiles.Contains(Path.GetExtension(documentItem.Source)) Then
+                If Not SupportedFiles.Exists(Function(e) String.Equals(e, Path.GetExtension(documentItem.Source), StringComparison.OrdinalIgnoreCase)) Then
                     documentItem.Modify(Status.Attribute.ErrorOmniPageFileNotSupported, documentItem.Source)
                 Else
                     If checkAccess AndAlso Not _pdf995.CheckAccess() Then
@@ -289,6 +288,7 @@ Namespace Printing
                                 documentItem.Modify(Status.Attribute.Failed)
                             End If
                         End If
+                        Invoker.TryInvoke(Sub() System.IO.File.Delete(sourceAtTemp), 5, TimeSpan.FromMilliseconds(500))
                     End If
                 End If
             Catch ex As Exception
@@ -323,7 +323,7 @@ Namespace Printing
             dict.Add("IT", "su")
             Dim sb As New System.Text.StringBuilder
             sb.AppendLine("[Parameters]")
-            sb.AppendLine("ProcessPDF=" + Path.Combine(PDF995OmniFormat.ExePath, " deleteflag"))
+            sb.AppendLine("ProcessPDF=" + PDF995OmniFormat.ExePath + " deleteflag")
             sb.AppendLine("Autolaunch = 0")
             sb.AppendLine("Email = 0")
             sb.AppendLine("Autostationery=" + isBackground)
