@@ -12,7 +12,7 @@ Namespace Printing
             ' make sure at least an empty files are present
             If stationeryMode >= Stationeries.StationeryMode.First Then
                 Me.Stationery.First = New IO.File(System.IO.Stream.Null, "application/pdf")
-                If stationeryMode >= Stationeries.StationeryMode.First Then
+                If stationeryMode > Stationeries.StationeryMode.First Then
                     Me.Stationery.Other = New IO.File(System.IO.Stream.Null, "application/pdf")
                 End If
             End If
