@@ -123,9 +123,9 @@ Namespace Printing
                 Throw New PrintingException(Convert.Status.Attribute.ModiNotInstalled)
               Case ModiHlp.Status.Attribute.Incomplete
                 Throw New PrintingException(Convert.Status.Attribute.Incomplete)
+              Case ModiHlp.Status.Attribute.Failed
+                Throw New PrintingException(Convert.Status.Attribute.Failed)
             End Select
-
-            Throw New PrintingException(Convert.Status.Attribute.Failed)
 
           Case {".ps", ".eps"}.Contains(extension) '.PS, .EPS
             If False = PrintPostScriptFile(sourcePath) Then
@@ -147,14 +147,14 @@ Namespace Printing
         removeChannel = True
         Throw New PrintingException(ex)
       Finally
-        ClearChannelService()
         If removeChannel Then
+          ClearChannelService()
           Dim universalPdfPrinterProcess As Process =
             Process.GetProcessesByName("Universal-PDF-Printer").FirstOrDefault()
 
           If universalPdfPrinterProcess IsNot Nothing AndAlso
             Not universalPdfPrinterProcess.HasExited Then
-            If universalPdfPrinterProcess.CloseMainWindow() Then
+            If Not universalPdfPrinterProcess.CloseMainWindow() Then
               universalPdfPrinterProcess.Kill()
               MELVANIA.Diagnostics.Logging.Logger.Log(
                 String.Format(
@@ -392,7 +392,6 @@ Namespace Printing
       Inherits MarshalByRefObject
       Implements IPCUniversalPDFPrinter.ICommunicationService
 
-      <ThreadStatic()>
       Public Shared Bridge As UniversalPdfPrinter
 
       Public Sub SendPrintJobReady(Printnumber As String, user As String, pdffile As String) Implements IPCUniversalPDFPrinter.ICommunicationService.SendPrintJobReady
