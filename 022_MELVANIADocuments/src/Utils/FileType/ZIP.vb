@@ -358,15 +358,23 @@ Namespace Utils.FileType
         Private _zipName As String = String.Empty
 
         Public Sub Load(fp As String)
+            Dim fs = MELVANIA.IO.File.ReadFile(fp)
+            ' Any archive or stream from an earlier load is released first.
+            Me.Close()
             ' The stream returned by ReadFile belongs to this object, and Close disposes it.
             Me._freeStreamOnClose = True
             Me._zipName = System.IO.Path.GetFileNameWithoutExtension(fp)
-            Me.Load(MELVANIA.IO.File.ReadFile(fp))
+            Me.LoadStream(fs)
         End Sub
 
         Public Sub Load(fs As System.IO.Stream)
             ' Any archive or stream from an earlier load is released first.
             Me.Close()
+            Me._freeStreamOnClose = False
+            Me.LoadStream(fs)
+        End Sub
+
+        Private Sub LoadStream(fs As System.IO.Stream)
             Me._zipStream = fs
 
             ' A null or zero-length stream leaves no archive open. GetMD5DoVeHash then returns an
