@@ -100,11 +100,12 @@ Partial Public Class File
                         MELVANIA.IO.File.TryDelete(tmpFilePath, True)
                     End If
                 Catch ex As Exception
-                    Logger.Log("Copying ""{0}"" to ""{1}"" failed.", ex, LogLevel.Error)
+                    Logger.Log(String.Format("Copying ""{0}"" to ""{1}"" failed.", source(i), destination(i)), ex, LogLevel.Error)
                     If success Then success = False
                     ' Exists guards the case where the move at the start failed and no backup was
                     ' made.
                     If Not String.IsNullOrEmpty(tmpFilePath) AndAlso System.IO.File.Exists(tmpFilePath) Then
+                        If System.IO.File.Exists(destination(i)) Then System.IO.File.Delete(destination(i))
                         System.IO.File.Move(tmpFilePath, destination(i))
                     End If
                 Finally
@@ -205,6 +206,7 @@ Partial Public Class File
                 Using fs = New FileStream(fp, FileMode.Create, FileAccess.Write)
                     s.CopyTo(fs)
                 End Using
+                Return True
             Catch ex As Exception
                 MELVANIA.Diagnostics.Logging.Logger.Log(ex)
             End Try
