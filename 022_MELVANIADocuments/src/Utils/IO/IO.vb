@@ -137,7 +137,7 @@ Public Class Dir
 
     ''' <summary>
     ''' With subDirsAndFilesOnly the folder itself is kept and only its contents are removed.
-    ''' success turns False only when an exception escapes.
+    ''' success turns False when an exception escapes or a folder cannot be deleted.
     ''' </summary>
     Public Shared Function Delete(ByVal dir As String, Optional ByVal subDirsAndFilesOnly As Boolean = False) As Boolean
         If String.IsNullOrWhiteSpace(dir) Then Return True
@@ -147,10 +147,10 @@ Public Class Dir
         If dirInfo.Exists Then
             Try
                 If subDirsAndFilesOnly Then
-                    Delete(dirInfo.GetDirectories.AsEnumerable)
+                    success = Delete(dirInfo.GetDirectories.AsEnumerable)
                     MELVANIA.IO.File.TryDelete(dirInfo.GetFiles().Select(Function(item) item.FullName), False)
                 Else
-                    Delete(dirInfo)
+                    success = Delete(dirInfo)
                 End If
             Catch ex As Exception
                 success = False
