@@ -167,6 +167,7 @@ Partial Public Class WebBroser
     Public Overloads Function Print(Optional documentDestination As String = Nothing, Optional verifyDestination As Boolean = True) As Boolean
         Dim success As Boolean = True
         Dim checkDestinationIsFolder As Boolean = False
+        Dim storeAttempted As Boolean = False
 
         Try
             If Not String.IsNullOrWhiteSpace(documentDestination) Then
@@ -179,6 +180,7 @@ Partial Public Class WebBroser
                 End If
             End If
             ' If storing fails, the Finally block still runs RestorePageSetup.
+            storeAttempted = True
             If Not StorePageSetup() Then
                 Return False
             End If
@@ -187,7 +189,7 @@ Partial Public Class WebBroser
                 ' When destination path is a folder path, we need to allow any file extension
                 ' (i.e. it could be pdf, doc, docx, rtf or whatever)
                 ' 
-                _fileWatcher = New System.IO.FileSystemWatcher(documentDestination, "*" + Mapping.FileTypes.Types.GetExtensionByFileType(Mapping.FileTypes.FileType.PDF))
+                _fileWatcher = New System.IO.FileSystemWatcher(documentDestination, "*.*")
             Else
                 ' In file mode the parent folder is watched with a filter on the exact file name.
                 _fileWatcher = New System.IO.FileSystemWatcher(System.IO.Directory.GetParent(documentDestination).FullName, System.IO.Path.GetFileName(documentDestination))
@@ -216,9 +218,9 @@ Partial Public Class WebBroser
         Catch
             success = False
         Finally
-            ' The page setup is always put back. A failed restore turns success into False but
-            ' never the reverse.
-            If Not RestorePageSetup() Then
+            ' The page setup is put back once storing has been attempted. A failed restore turns
+            ' success into False but never the reverse.
+            If storeAttempted AndAlso Not RestorePageSetup() Then
                 If success Then
                     success = False
                 End If
@@ -361,9 +363,11 @@ Partial Public Class WebBroser
             End If
 
             Dim userSubKyes As List(Of String) = key.GetSubKeyNames().ToList()
+            Dim parentKey As Microsoft.Win32.RegistryKey = key
             ' Names are compared case-insensitively, as registry names are.
             If Not userSubKyes.Exists(Function(val) val.ToLower() = CNST_REG_PAGESETUP.ToLower()) Then
-                key = key.CreateSubKey(CNST_REG_PAGESETUP)
+                key = parentKey.CreateSubKey(CNST_REG_PAGESETUP)
+                parentKey.Close()
                 If (key IsNot Nothing) Then
                     key.SetValue(CNST_REG_PAGESETUP_HEADER, CNST_HEADER)
                     key.SetValue(CNST_REG_PAGESETUP_FOOTER, CNST_FOOTER)
@@ -377,7 +381,8 @@ Partial Public Class WebBroser
                     Return Nothing
                 End If
             Else
-                key = key.OpenSubKey(CNST_REG_PAGESETUP, True)
+                key = parentKey.OpenSubKey(CNST_REG_PAGESETUP, True)
+                parentKey.Close()
                 If (key IsNot Nothing) Then
                     Dim settings As List(Of String) = key.GetValueNames().ToList()
                     If Not settings.Exists(Function(name) name.ToLower() = CNST_REG_PAGESETUP_HEADER.ToLower()) Then
@@ -467,9 +472,9 @@ Partial Public Class WebBroser
 
     Private Sub WebBroser_Navigating(sender As Object, e As WebBrowserNavigatingEventArgs) Handles Me.Navigating
 
-        ' Everything except about:blank and mailto is cancelled. about:blank must pass because
-        ' setting DocumentText navigates there first.
-        e.Cancel = e.Url Is Nothing OrElse (String.Compare(e.Url.ToString(), "about:blank", StringComparison.OrdinalIgnoreCase) <> 0 AndAlso e.Url.Scheme <> Uri.UriSchemeMailto)
+        ' Apart from a load started through Url, everything except about:blank and mailto is
+        ' cancelled. about:blank must pass because setting DocumentText navigates there first.
+        e.Cancel = Not Loading AndAlso (e.Url Is Nothing OrElse (String.Compare(e.Url.ToString(), "about:blank", StringComparison.OrdinalIgnoreCase) <> 0 AndAlso e.Url.Scheme <> Uri.UriSchemeMailto))
         If e.Cancel AndAlso e.Url IsNot Nothing AndAlso (e.Url.Scheme = Uri.UriSchemeHttp OrElse e.Url.Scheme = Uri.UriSchemeHttps) Then
             Try
                 ' http and https targets go to the system's default handler; if starting it fails,
