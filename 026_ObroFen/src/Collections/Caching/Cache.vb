@@ -886,6 +886,7 @@ Public Class Cache
 		Public Overrides Sub Clear()
 			Me.Count = 0
 			Me._entries = Nothing
+			Me._freeIndexes = Nothing
 		End Sub
 
 		Public Function GetBlock(index As Integer) As T()
@@ -1012,7 +1013,7 @@ Public Class Cache
 					maxValue = Me._freeIndexes(index) + 1
 				Next
 
-				Yield New Tuple(Of Integer, Integer)(maxValue, Me.Count)
+				Yield New Tuple(Of Integer, Integer)(maxValue, Me.Count + Me._freeIndexes.Count)
 
 			End If
 
