@@ -138,6 +138,7 @@ Public Class ConcurrentTrie(Of TKey, TValue)
                 End If
                 _count = 0
                 _nextEntryIndex = 0
+                _nextFreeEntryIndex = -1
                 _linkToCount = 0
                 _nextFreeEntryIndexes = Nothing
                 'reset root to default values
@@ -548,24 +549,32 @@ ByVal scope As Enums.enumTrieLinkedToScope) As Boolean
     End Property
 
     Public Shadows Function Remove(ByVal key As TKey) As Boolean
-        Dim pwc As New PrivateWorkingCopy(Of ConcurrentTrie(Of TKey, TValue))(Me)
-        ' The lookup runs on a snapshot without the lock, and RemoveAt then takes the lock.
-        Return [RemoveAt](pwc.GetEntryIndex(-1, key, GetHashCode(key, MyBase._comparer)))
+        ' The lookup and RemoveAt run under the same lock, which RemoveAt enters again.
+        SyncLock Me
+            Dim pwc As New PrivateWorkingCopy(Of ConcurrentTrie(Of TKey, TValue))(Me)
+            Return [RemoveAt](pwc.GetEntryIndex(-1, key, GetHashCode(key, MyBase._comparer)))
+        End SyncLock
     End Function
 
     Public Shadows Function Remove(ByVal parentTrieIndex As Integer, ByVal key As TKey) As Boolean
-        Dim pwc As New PrivateWorkingCopy(Of ConcurrentTrie(Of TKey, TValue))(Me)
-        Return [RemoveAt](pwc.GetEntryIndex(parentTrieIndex, key, GetHashCode(key, MyBase._comparer)))
+        SyncLock Me
+            Dim pwc As New PrivateWorkingCopy(Of ConcurrentTrie(Of TKey, TValue))(Me)
+            Return [RemoveAt](pwc.GetEntryIndex(parentTrieIndex, key, GetHashCode(key, MyBase._comparer)))
+        End SyncLock
     End Function
 
     Public Shadows Function Remove(ByVal ParamArray keys As TKey()) As Boolean
-        Dim pwc As New PrivateWorkingCopy(Of ConcurrentTrie(Of TKey, TValue))(Me)
-        Return [RemoveAt](pwc.TryIndexOf(-1, keys))
+        SyncLock Me
+            Dim pwc As New PrivateWorkingCopy(Of ConcurrentTrie(Of TKey, TValue))(Me)
+            Return [RemoveAt](pwc.TryIndexOf(-1, keys))
+        End SyncLock
     End Function
 
     Public Shadows Function Remove(ByVal parentTrieIndex As Integer, ByVal ParamArray keys As TKey()) As Boolean
-        Dim pwc As New PrivateWorkingCopy(Of ConcurrentTrie(Of TKey, TValue))(Me)
-        Return [RemoveAt](pwc.TryIndexOf(parentTrieIndex, keys))
+        SyncLock Me
+            Dim pwc As New PrivateWorkingCopy(Of ConcurrentTrie(Of TKey, TValue))(Me)
+            Return [RemoveAt](pwc.TryIndexOf(parentTrieIndex, keys))
+        End SyncLock
     End Function
 
     ''' <summary>
@@ -581,6 +590,7 @@ ByVal scope As Enums.enumTrieLinkedToScope) As Boolean
 
         Try
             Monitor.Enter(Me, lockTaken)
+            length = If(_entries Is Nothing, 0, _entries.Length)
             _version = _version Or ciIgnoreComparerFlag
             stack.Push(trieIndex)
             While stack.Count
@@ -725,10 +735,17 @@ ByVal scope As Enums.enumTrieLinkedToScope) As Boolean
             ' UpdateEntry skipped the removed slots. They are chained into the free list here,
             ' walking backwards so that the chain hands them out in the order they were recorded.
             If _nextFreeEntryIndexes.Count Then
+                _nextFreeEntryIndex = -1
+                Dim local_chained As New HashSet(Of Integer)
                 With _nextFreeEntryIndexes
                     For i As Integer = .Count - 1 To 0 Step -1
-                        _entries(.Items(i)) = New Trie(Of TKey, TValue).Entry(_nextFreeEntryIndex)
-                        _nextFreeEntryIndex = .Items(i)
+                        ' Slots handed out again since they were recorded are live and skipped,
+                        ' and a slot recorded more than once is chained only once.
+                        If _entries(.Items(i)).Register = ciInvalidEntry AndAlso local_chained.Add(.Items(i)) Then
+                            _entries(.Items(i)) = New Trie(Of TKey, TValue).Entry(_nextFreeEntryIndex)
+                            _entries(.Items(i)).Register = ciInvalidEntry
+                            _nextFreeEntryIndex = .Items(i)
+                        End If
                     Next i
                 End With
             End If
@@ -765,9 +782,9 @@ ByVal scope As Enums.enumTrieLinkedToScope) As Boolean
 
         Try
             Monitor.Enter(Me, lockTaken)
-            _version = _version Or ciIgnoreComparerFlag
             ' Created after the lock is taken, so its arrays are current.
             Dim pwc As New PrivateWorkingCopy(Of ConcurrentTrie(Of TKey, TValue))(Me)
+            _version = _version Or ciIgnoreComparerFlag
             Dim hashCode As Integer = GetHashCode(newKey, _comparer)
 
             If pwc.GetEntryIndex(-1, newKey, hashCode) = -1 Then
@@ -796,8 +813,8 @@ ByVal scope As Enums.enumTrieLinkedToScope) As Boolean
 
         Try
             Monitor.Enter(Me, lockTaken)
-            _version = _version Or ciIgnoreComparerFlag
             Dim pwc As New PrivateWorkingCopy(Of ConcurrentTrie(Of TKey, TValue))(Me)
+            _version = _version Or ciIgnoreComparerFlag
             Dim hashCode As Integer = GetHashCode(newKey, _comparer)
 
             If pwc.GetEntryIndex(parentTrieIndex, newKey, hashCode) = -1 Then
@@ -1636,12 +1653,30 @@ If(
             End If
         End Function
 
+        ''' <summary>
+        ''' The path that a walk from entryIndex starts with. A removed starting entry still sits under
+        ''' its parent, so the parent's path with an empty last key is used and its siblings still get
+        ''' their paths; Nothing where the parent has no path either.
+        ''' </summary>
+        Private Function GetStartPath(ByVal entryIndex As Integer) As TKey()
+            Dim startPath As TKey() = GetPath(entryIndex)
+            If startPath Is Nothing Then
+                Dim parentPath As TKey() = GetPath(_entries(entryIndex).ParentEntryIndex)
+                If parentPath Is Nothing Then Return Nothing
+                startPath = New TKey(parentPath.Length) {}
+                parentPath.CopyTo(startPath, 0)
+            End If
+            Return startPath
+        End Function
+
         Private Iterator Function GetItemsPostOrder(ByVal entryIndex As Integer) As IEnumerable(Of KeyValuePair(Of TKey(), TValue))
             Dim stack As New Stack(Of Integer)
             ' path holds the keys from the root down to the current entry and is reused
             ' throughout. pathIndex is the current depth and starts at the position of the
             ' starting entry's key.
-            Dim path As New List(Of TKey)(GetPath(entryIndex))
+            Dim startPath As TKey() = GetStartPath(entryIndex)
+            If startPath Is Nothing Then Exit Function
+            Dim path As New List(Of TKey)(startPath)
             Dim pathIndex As Integer = path.Count - 1
             Dim firstChildEntryIndex As Integer
             Dim descend As Boolean = True
@@ -1693,7 +1728,9 @@ If(
 
         Private Iterator Function GetItemsPreOrder(ByVal entryIndex As Integer) As IEnumerable(Of KeyValuePair(Of TKey(), TValue))
             Dim stack As New Stack(Of KeyValuePair(Of Integer, Integer))
-            Dim path As New List(Of TKey)(GetPath(entryIndex))
+            Dim startPath As TKey() = GetStartPath(entryIndex)
+            If startPath Is Nothing Then Exit Function
+            Dim path As New List(Of TKey)(startPath)
             Dim pathIndex As Integer
 
             stack.Push(New KeyValuePair(Of Integer, Integer)(entryIndex, path.Count - 1))
