@@ -208,7 +208,7 @@ Namespace Collections
 
         Public ReadOnly Property SyncRoot As Object Implements ICollection.SyncRoot
             Get
-                Return Nothing
+                Return Me
             End Get
         End Property
 
