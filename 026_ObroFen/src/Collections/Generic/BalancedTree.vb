@@ -170,6 +170,14 @@ Namespace Collections.Generic
                                     RotateRight(parent)
                                     sibling = parent.Left
                                 End If
+
+                                If sibling.Left Is Nothing Then
+                                    sibling.Left = nil_node_collection.CreateNILNode()
+                                End If
+
+                                If sibling.Right Is Nothing Then
+                                    sibling.Right = nil_node_collection.CreateNILNode()
+                                End If
                             End If
 
                             ' step 2
@@ -588,7 +596,7 @@ Namespace Collections.Generic
         End Sub
 
         ''' <summary>
-        ''' Holds the black nil nodes made during one delete, at most three.
+        ''' Holds the black nil nodes made during one delete, at most five.
         ''' </summary>
         Private Class NILNodeCollection
             Implements IDisposable
