@@ -580,7 +580,7 @@ Namespace Data.Collections
                                 End If
                                 trieIndex = _cache.IndexOfCore(_contextTrieIndex, e.NewPKey, False)
                                 If th.HasValue Then
-                                    _cache.CreateLifetimeInfo(trieIndex, th.Value)
+                                    _cache._entries(trieIndex).LTI = _cache.CreateLifetimeInfo(trieIndex, th.Value)
                                 End If
                             End If
                             _cache._entries(trieIndex).Value = Nothing

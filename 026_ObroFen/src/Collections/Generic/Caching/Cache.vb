@@ -424,15 +424,11 @@ Namespace Collections.Generic.Caching
                   Me._entries = disposedEntries
 
                   If Me._count <> 0 Then
-                     Dim indexCount As Integer = 0
-                     ' Relinks entries two at a time, with an odd last one after the loop. E.g.
-                     ' _count 5 relinks 0-1, then 2-3, then 4.
-                     Do While indexCount < Me._count - 1
-                        Me.UpdateEntry(indexCount, value)
-                        Me.UpdateEntry(indexCount + 1, value)
-                        indexCount += 2
-                     Loop
-                     If (Me._count And 1) = 1 Then Me.UpdateEntry(Me._count - 1, value)
+                     ' Relinks every live slot; with freed slots present, live entries can lie
+                     ' above _count - 1, and free slots stay out of the hash chains.
+                     For indexCount As Integer = 0 To value - 1
+                        If Me.CheckTrieIndex(indexCount) Then Me.UpdateEntry(indexCount, value)
+                     Next
                   End If
                End If
             End SyncLock
@@ -494,6 +490,8 @@ Namespace Collections.Generic.Caching
             Me._count = 0
             Me._maxEntryCount = 0
             Me._nextFreeEntryIndex = -1
+            Me._newestEntryIndex = -1
+            Me._oldestEntryIndex = -1
             Me._root = New Entry() With {
                .FirstChildEntryIndex = -1,
                .NextSiblingEntryIndex = -1,
@@ -509,7 +507,7 @@ Namespace Collections.Generic.Caching
                Me.Clear()
                Exit Sub
             End If
-            If Not Me.CheckParentTrieIndex(parentTrieIndex) Then Exit Sub
+            If Not Me.CheckTrieIndex(parentTrieIndex) Then Exit Sub
 
             ' Each RemoveAtCore unlinks the current first child with its subtree, so the parent's
             ' FirstChildEntryIndex moves on until it is -1.
@@ -610,15 +608,26 @@ Namespace Collections.Generic.Caching
                Else
                   DirectCast(Me._entries(Me._newestEntryIndex).LTI, Common.Generic.LifetimeInfo(Of Integer, ChainStruct)).Custom.PreviousSiblingIndex = entryIndex
                End If
+               Me._newestEntryIndex = entryIndex
                lti.Observe()
 
             Case Else
                Return Nothing
          End Select
-         ' Once the count has reached _maxEntries, the oldest observed entry is removed together
-         ' with its whole subtree, instead of the count being raised.
+         ' Once the count has reached _maxEntries, the oldest observed entry that is not an
+         ' ancestor of the new one is removed together with its whole subtree, instead of the
+         ' count being raised. If no such entry exists, the count is raised.
          If Me._maxEntries = Me._maxEntryCount Then
-            Me.RemoveAtCore(Me._oldestEntryIndex)
+            Me._entries(entryIndex).LTI = lti
+            Dim evictEntryIndex As Integer = Me._oldestEntryIndex
+            Do While evictEntryIndex <> -1 AndAlso evictEntryIndex <> entryIndex AndAlso Me.IsAncestor(evictEntryIndex, entryIndex)
+               evictEntryIndex = Me.GetNewerChainEntryIndex(evictEntryIndex)
+            Loop
+            If evictEntryIndex = -1 OrElse evictEntryIndex = entryIndex Then
+               Me._maxEntryCount += 1
+            Else
+               Me.RemoveAtCore(evictEntryIndex)
+            End If
          Else
             Me._maxEntryCount += 1
          End If
@@ -1793,6 +1802,15 @@ Namespace Collections.Generic.Caching
          Me._entries(entryIndex).NextEntryIndex = Me._buckets(bucketIndex)
          Me._buckets(bucketIndex) = entryIndex
       End Sub
+
+      ''' <summary>
+      ''' Returns the next newer entry in the age chain of modes 2 and 3, or -1.
+      ''' </summary>
+      Private Function GetNewerChainEntryIndex(entryIndex As Integer) As Integer
+         Dim lti As ObroFen.Common.LifetimeInfo = Me._entries(entryIndex).LTI
+         If Me._ltiType = 2 Then Return DirectCast(lti, Common.Generic.LifetimeInfo(Of Common.SystemHelper.Void, ChainStruct)).Custom.PreviousSiblingIndex
+         Return DirectCast(lti, Common.Generic.LifetimeInfo(Of Integer, ChainStruct)).Custom.PreviousSiblingIndex
+      End Function
    #End Region
 
 #Region "Public Properties"
