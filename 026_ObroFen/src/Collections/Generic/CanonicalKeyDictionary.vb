@@ -40,8 +40,8 @@ Public Class CanonicalKeyDictionary(Of TKey, TValue)
     End Property
 
     Public Overrides Function Remove(item As Global.System.Collections.Generic.KeyValuePair(Of TKey, TValue)) As Boolean
-        ' Only the key is matched here, and the value in item is not compared.
-        Return Remove(item.Key)
+        ' The entry is removed only when both the key and the value in item match.
+        Return MyBase.Remove(New Global.System.Collections.Generic.KeyValuePair(Of TKey, TValue)(_fnCanonicalKey(item.Key), item.Value))
     End Function
 
     Public Overrides Function Remove(key As TKey) As Boolean
