@@ -284,7 +284,7 @@ Namespace Collections.Generic
 			' Pending index updates are applied before the bucket's Index is read.
 			If Not _dirty Is Nothing Then UpdateIndices()
 			If Not _map.ContainsKey(item) Then Return -1
-			Return _map.FirstValue(item).Index
+			Return _map.Values(item).Min(Function(listItem) listItem.Index)
 		End Function
 
 		''' <summary>
@@ -382,8 +382,8 @@ Namespace Collections.Generic
 		''' <remarks></remarks>
 		Public Function Remove(item As TItem) As Boolean Implements ICollection(Of TItem).Remove
 			If _map.ContainsKey(item) Then
-				' Removes the bucket the map returns first for this value.
-				Remove(_map.FirstValue(item))
+				' Removes the first occurrence in list order.
+				Remove(_items(IndexOf(item)))
 				Return True
 			End If
 			Return False
@@ -410,7 +410,7 @@ Namespace Collections.Generic
 		''' </summary>
 		Public Sub RemoveAll(item As TItem)
 			If Not _map.ContainsKey(item) Then Return
-			For Each listItem As TLinkedListItem In _map.Values(item)
+			For Each listItem As TLinkedListItem In _map.Values(item).ToArray()
 				Remove(listItem)
 			Next
 		End Sub
