@@ -222,7 +222,8 @@ Namespace Collections.Generic
         Public Overridable ReadOnly Property Keys(item As TValue) As TKey()
             Get
                 SyncLock _syncObject
-                    Dim keySet = _valueToKeys(item)
+                    Dim keySet As HashSet(Of TKey) = Nothing
+                    If Not _valueToKeys.TryGetValue(item, keySet) Then Return New TKey() {}
 
                     Return (From key In keySet Select key).ToArray
                 End SyncLock
@@ -317,7 +318,8 @@ Namespace Collections.Generic
         Public ReadOnly Property Values(key As TKey) As TValue()
             Get
                 SyncLock _syncObject
-                    Dim valueSet = _keyToValues(key)
+                    Dim valueSet As HashSet(Of TValue) = Nothing
+                    If Not _keyToValues.TryGetValue(key, valueSet) Then Return New TValue() {}
 
                     Return (From value In valueSet Select value).ToArray
                 End SyncLock
