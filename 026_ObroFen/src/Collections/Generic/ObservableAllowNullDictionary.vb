@@ -371,9 +371,9 @@ Namespace Collections.Generic
                         ' The old value is read into the args before SetValueAt overwrites it.
                         ea = New DictionaryChangeEventArgs(Of TKey, TValue)(enumCollectionChangedAction.itemChange, key, value, GetValueAt(ei))
 
-                        SetValueAt(ei, value)
-
                         OnCollectionChanging(ea)
+
+                        SetValueAt(ei, value)
 
                     End If
 
