@@ -340,17 +340,22 @@ Partial Public MustInherit Class ObservableKeyedCollection(Of TKey, TValue)
     Protected Overrides Function TryInsertAt(index As Integer, key As TKey, value As TValue) As Boolean
         ' An index at or past Count becomes an append. The notification then reports the append
         ' position, not the requested index: inserting at 10 into 5 items reports Add at 5.
-        If (index >= Count) Then
-            Return TryAdd(key, value, GetKeyComparer(), GetValueComparer())
-        End If
-
         Dim changedItems As IList(Of TValue)
-        SyncLock SyncObject
-            changedItems =
-                    If(MyBase.TryInsertAt(index, key, value),
-                       ToList(value),
-                       Nothing)
-        End SyncLock
+        Do
+            If (index >= Count) Then
+                Return TryAdd(key, value, GetKeyComparer(), GetValueComparer())
+            End If
+
+            SyncLock SyncObject
+                If (index < Count) Then
+                    changedItems =
+                            If(MyBase.TryInsertAt(index, key, value),
+                               ToList(value),
+                               Nothing)
+                    Exit Do
+                End If
+            End SyncLock
+        Loop
 
         If (changedItems Is Nothing) Then
             Return False
@@ -367,10 +372,14 @@ Partial Public MustInherit Class ObservableKeyedCollection(Of TKey, TValue)
     Public Overrides Sub Move(oldIndex As Integer, newIndex As Integer)
         ' The item is read back at newIndex after the move, so the notification carries the moved
         ' item.
-        MyBase.Move(oldIndex, newIndex)
+        Dim item As TValue
+        SyncLock SyncObject
+            MyBase.Move(oldIndex, newIndex)
+            item = GetValueAt(newIndex)
+        End SyncLock
         OnCollectionChanged(
             NotifyCollectionChangedAction.Move,
-            ToList(GetValueAt(newIndex)),
+            ToList(item),
             newIndex,
             oldIndex:=oldIndex
         )
