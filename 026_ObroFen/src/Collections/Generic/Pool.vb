@@ -157,6 +157,8 @@ Namespace Collections.Generic
                         ElseIf CheckItem(myItem) Then
                             BeginShutdownItem(myItem, AsynchronousCloseItemTimeoutMilliseconds)
                         End If
+
+                        myItem = Nothing
                     End While
 
                     If item Is Nothing Then
