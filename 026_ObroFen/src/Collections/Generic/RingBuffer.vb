@@ -152,6 +152,12 @@ Namespace Collections.Generic
                             oldStartIndex = 0
                         End If
 
+                        If oldEndIndex >= _capacity Then
+                            ' Popped values that wrapped to slot 0 follow the run up to the array end.
+                            System.Array.Copy(_buffer, 0, newBuffer, nbDestinationStartIndex + _capacity - oldStartIndex, oldEndIndex - _capacity + 1)
+                            oldEndIndex = _capacity - 1
+                        End If
+
                         If oldEndIndex >= oldStartIndex Then
                             System.Array.Copy(_buffer, oldStartIndex, newBuffer, nbDestinationStartIndex, oldEndIndex - oldStartIndex + 1)
                         End If
@@ -287,6 +293,7 @@ Namespace Collections.Generic
 
                 _readPointer = If(currentSize = 1, -1, 0)
                 _writePointer = 0
+                _popCounter = 0
 
                 Dim nbCopied As Integer
 
@@ -308,6 +315,7 @@ Namespace Collections.Generic
         Public Overridable Function UnPop() As TItem
             If _popCounter > 0 Then
                 Dim v As TItem = _buffer(_writePointer)
+                If _readPointer = -1 Then _readPointer = _writePointer
                 _writePointer = Me.Increment(_writePointer)
                 Me._popCounter -= 1
                 Return v
