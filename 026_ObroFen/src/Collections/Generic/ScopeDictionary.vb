@@ -275,7 +275,9 @@ Namespace Collections.Generic
 		''' <returns>true if the key is found in the current scope; otherwise, false.</returns>
 		Public Function CurrentScopeContainsKey(key As TKey) As Boolean
 			' Looks only at the innermost layer and ignores outer ones.
-			Return _currentScope IsNot Nothing AndAlso _currentScope.ContainsKey(key)
+			SyncLock _scopes
+				Return _currentScope IsNot Nothing AndAlso _currentScope.ContainsKey(key)
+			End SyncLock
 		End Function
 
 		''' <summary>
@@ -315,7 +317,13 @@ Namespace Collections.Generic
 		''' <returns>An AllowNullDictionary containing the combined items from all scopes.</returns>
 		Public Function ToDictionary() As AllowNullDictionary(Of TKey, TValue)
 			SyncLock _scopes
-				Return ToDictionaryCore()
+				Dim result As New AllowNullDictionary(Of TKey, TValue)
+
+				For Each item As KeyValuePair(Of TKey, TValue) In ToDictionaryCore()
+					result.Add(item.Key, item.Value)
+				Next
+
+				Return result
 			End SyncLock
 		End Function
 
