@@ -253,8 +253,8 @@ Namespace Collections.Generic
 
                 Dim entries = trie._entries
                 Dim movedEntry = entries(entryIndex)
-                Dim firstChildIndex As Integer = If(parentEntryIndex = -1, trie._root.FirstChildEntryIndex, entries(parentEntryIndex).FirstChildEntryIndex)
-                Dim newNextSiblingEntryIndex As Integer = If(newPreviousSiblingEntryIndex = -1, firstChildIndex, entries(newPreviousSiblingEntryIndex).NextSiblingEntryIndex)
+                ' Placing the entry after itself keeps its current position.
+                If newPreviousSiblingEntryIndex = entryIndex Then newPreviousSiblingEntryIndex = movedEntry.PreviousSiblingEntryIndex
 
                 ' With the same parent, the bucket depends only on hash and parent, so the hash
                 ' chain is kept and only the sibling links change.
@@ -275,6 +275,10 @@ Namespace Collections.Generic
                     trie._buckets(bucketIndex) = entryIndex
 
                 End If
+
+                ' The new next sibling is read after the entry is unlinked.
+                Dim firstChildIndex As Integer = If(parentEntryIndex = -1, trie._root.FirstChildEntryIndex, entries(parentEntryIndex).FirstChildEntryIndex)
+                Dim newNextSiblingEntryIndex As Integer = If(newPreviousSiblingEntryIndex = -1, firstChildIndex, entries(newPreviousSiblingEntryIndex).NextSiblingEntryIndex)
 
                 movedEntry.PreviousSiblingEntryIndex = newPreviousSiblingEntryIndex
                 movedEntry.NextSiblingEntryIndex = newNextSiblingEntryIndex

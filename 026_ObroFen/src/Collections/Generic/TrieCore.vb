@@ -1551,7 +1551,7 @@ Namespace Collections.Generic
             End Sub
             ''' <summary>
             ''' Puts entryIndex right after newPreviousSiblingEntryIndex among the children of
-            ''' parentEntryIndex; -1 puts it first. The new next sibling is read before the entry is
+            ''' parentEntryIndex; -1 puts it first. The new next sibling is read after the entry is
             ''' unlinked. A new parent also means a new bucket, so the entry leaves the old parent's
             ''' chain and is pushed onto the new one. ParentEntryIndex is read-only, so a new Entry
             ''' is built.
@@ -1559,15 +1559,8 @@ Namespace Collections.Generic
             Public Shared Sub Move(ByVal trie As TrieCore(Of TKey, TValue), ByVal entryIndex As Integer, ByVal parentEntryIndex As Integer, ByVal newPreviousSiblingEntryIndex As Integer)
                 Dim entries() As Entry = trie._entries
                 Dim movedEntry As Entry = entries(entryIndex)
-                'get next sibling
-                Dim parentFirstChildEntryIndex As Integer = If(
-                parentEntryIndex = -1,
-                trie._root.FirstChildEntryIndex,
-                entries(parentEntryIndex).FirstChildEntryIndex)
-                Dim newNextSiblingEntryIndex As Integer = If(
-                newPreviousSiblingEntryIndex = -1,
-                parentFirstChildEntryIndex,
-                entries(newPreviousSiblingEntryIndex).NextSiblingEntryIndex)
+                ' Placing the entry after itself keeps its current position.
+                If newPreviousSiblingEntryIndex = entryIndex Then newPreviousSiblingEntryIndex = movedEntry.PreviousSiblingEntryIndex
                 If parentEntryIndex = movedEntry.ParentEntryIndex Then
                     trie.FreeRelationships(entryIndex)
                 Else
@@ -1579,6 +1572,15 @@ Namespace Collections.Generic
                     movedEntry = New Entry(movedEntry.HashCode, trie._buckets(bucketIndex), movedEntry.Key, movedEntry.Value, parentEntryIndex, movedEntry.FirstChildEntryIndex, movedEntry.Register)
                     trie._buckets(bucketIndex) = entryIndex
                 End If
+                'get next sibling
+                Dim parentFirstChildEntryIndex As Integer = If(
+                parentEntryIndex = -1,
+                trie._root.FirstChildEntryIndex,
+                entries(parentEntryIndex).FirstChildEntryIndex)
+                Dim newNextSiblingEntryIndex As Integer = If(
+                newPreviousSiblingEntryIndex = -1,
+                parentFirstChildEntryIndex,
+                entries(newPreviousSiblingEntryIndex).NextSiblingEntryIndex)
                 movedEntry.PreviousSiblingEntryIndex = newPreviousSiblingEntryIndex
                 movedEntry.NextSiblingEntryIndex = newNextSiblingEntryIndex
                 entries(entryIndex) = movedEntry

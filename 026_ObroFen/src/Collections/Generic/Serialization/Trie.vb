@@ -168,19 +168,11 @@ Namespace Collections.Generic.Serialization
 
 				Dim _source As Entry = _entries(entryIndex)
 
+				' Placing the entry after itself keeps its current position.
+				If newPreviousSiblingEntryIndex = entryIndex Then newPreviousSiblingEntryIndex = _source.PreviousSiblingEntryIndex
+
 				Dim oldNextSiblingEntryIndex As Integer
 				Dim newNextSiblingEntryIndex As Integer
-
-				If parentEntryIndex = -1 Then
-					oldNextSiblingEntryIndex = trie._root.FirstChildEntryIndex
-				Else
-					oldNextSiblingEntryIndex = _entries(parentEntryIndex).FirstChildEntryIndex
-				End If
-				If newPreviousSiblingEntryIndex = -1 Then
-					newNextSiblingEntryIndex = oldNextSiblingEntryIndex
-				Else
-					newNextSiblingEntryIndex = _entries(newPreviousSiblingEntryIndex).NextSiblingEntryIndex
-				End If
 
 				If parentEntryIndex = _source.ParentEntryIndex Then
 					trie.FreeRelationships(entryIndex)
@@ -195,6 +187,17 @@ Namespace Collections.Generic.Serialization
 					_source = New Entry(_source.HashCode, trie._buckets(bucketIndex), parentEntryIndex,
 						_source.FirstChildEntryIndex, _source.Register)
 					trie._buckets(bucketIndex) = entryIndex
+				End If
+
+				If parentEntryIndex = -1 Then
+					oldNextSiblingEntryIndex = trie._root.FirstChildEntryIndex
+				Else
+					oldNextSiblingEntryIndex = _entries(parentEntryIndex).FirstChildEntryIndex
+				End If
+				If newPreviousSiblingEntryIndex = -1 Then
+					newNextSiblingEntryIndex = oldNextSiblingEntryIndex
+				Else
+					newNextSiblingEntryIndex = _entries(newPreviousSiblingEntryIndex).NextSiblingEntryIndex
 				End If
 
 				_source.PreviousSiblingEntryIndex = newPreviousSiblingEntryIndex
@@ -892,8 +895,9 @@ Namespace Collections.Generic.Serialization
 			' is values buffer not empty?
 			If length <> 0 AndAlso arrayLength <> 0 Then
 
-				' write array counter
+				' write array counter and item count
 				WriteInteger(ms, arrayLength)
+				WriteInteger(ms, Math.Min(length, arrayLength))
 
 				' write array to the stream
 				ms.Write(graph, 0, Math.Min(length, arrayLength))
@@ -1082,7 +1086,7 @@ Namespace Collections.Generic.Serialization
 							enumContentType.is64BitProcess) <> Environment.Is64BitProcess OrElse
 							GetType(TKey) IsNot GetType(String) Then
 
-							For index As Integer = 0 To _count - 1
+							For index As Integer = 0 To entryLength - 1
 								' Only if key is not null
 								If _keys(index) IsNot Nothing Then _
 									_entries(index).HashCode = GetHashCode(_keys(index), _comparer)
@@ -1090,18 +1094,10 @@ Namespace Collections.Generic.Serialization
 						End If
 					End If
 
-					' Reserve the parent indexes
-					For index As Integer = 0 To _count - 2 Step 2
-
-						' load parent entry
-						UpdateEntry(index, _length)
-
-						' load entry itself entry
-						UpdateEntry(index + 1, _length)
+					' Reserve the parent indexes of the entries in use
+					For index As Integer = 0 To entryLength - 1
+						If CheckTrieIndex(index) Then UpdateEntry(index, _length)
 					Next
-
-					' Is index odd? (Apply rest)
-					If (_count And 1) = 1 Then UpdateEntry(_count - 1, _length)
 				End If
 			End If
 
@@ -1276,18 +1272,10 @@ Namespace Collections.Generic.Serialization
 
 					If Me._count <> 0 Then
 
-						' load parent entries
-						For i As Integer = 0 To Me._count - 2 Step 2
-
-							' load parent entry
-							UpdateEntry(i, value)
-
-							' load entry itself entry
-							UpdateEntry(i + 1, value)
+						' load the entries in use
+						For i As Integer = 0 To Me._count + Me._freeEntries - 1
+							If CheckTrieIndex(i) Then UpdateEntry(i, value)
 						Next
-
-						' Is index odd? (Apply rest)
-						If (Me._count And 1) = 1 Then UpdateEntry(Me._count - 1, value)
 
 					End If
 				End If
@@ -1687,6 +1675,8 @@ Namespace Collections.Generic.Serialization
 			trie._linkToCount = _linkToCount
 			trie._nextFreeEntryIndex = _nextFreeEntryIndex
 			trie._freeEntries = _freeEntries
+			trie._rootValue = _rootValue
+			trie._defaultValue = _defaultValue
 
 			' Initialize _root
 			trie._root = _root
@@ -3212,6 +3202,7 @@ Namespace Collections.Generic.Serialization
 					End If
 
 				ElseIf trieIndex = linkedToTrieIndex Then
+					firstChildTrieIndex = _entries(boundTrieIndex).FirstChildEntryIndex
 
 					' Has the trieIndex a relation and the trieIndex force the original parent proximity, shift the parents child status to ciScopeFlag.
 					If proximity <> 0 AndAlso
@@ -3693,6 +3684,9 @@ Namespace Collections.Generic.Serialization
 
 		Private Sub TranscodeCore(parentTrieIndex As Integer, newKey As TKey, entryIndex As Integer)
 
+			' Gets the parent of the entry itself
+			parentTrieIndex = _entries(entryIndex).ParentEntryIndex
+
 			' Gets the old hashcode and bucketindex
 			Dim hashCode As Integer = _entries(entryIndex).HashCode
 
@@ -3890,6 +3884,11 @@ Namespace Collections.Generic.Serialization
 		<MethodImpl(MethodImplOptions.AggressiveInlining)>
 		Protected Function TryIndexOfCore(parentTrieIndex As Integer, key As TKey) As Integer
 			If _entries Is Nothing Then Return -1
+
+			' Follow a linked parent entry
+			If _linkToCount <> 0 AndAlso parentTrieIndex >= 0 AndAlso parentTrieIndex < _entries.Length AndAlso
+				_entries(parentTrieIndex).FirstChildEntryIndex < -1 Then _
+					parentTrieIndex = GetLinkedToParentTrieIndex(parentTrieIndex)
 
 			' avoid repeated calculation.
 			Dim _length As Integer = _entries.Length
