@@ -1588,10 +1588,10 @@ Namespace Collections.Generic
                 If newNextSiblingEntryIndex > -1 Then entries(newNextSiblingEntryIndex).PreviousSiblingEntryIndex = entryIndex
                 If parentEntryIndex = -1 Then
                     If newPreviousSiblingEntryIndex = -1 Then trie._root.FirstChildEntryIndex = entryIndex
-                    If newNextSiblingEntryIndex = -1 Then trie._root.Register = (trie._root.Register And ciIgnoreComparerInheritanceMask) Or entryIndex
+                    If newNextSiblingEntryIndex = -1 Then trie._root.Register = (trie._root.Register And ciIgnoreComparerMask) Or entryIndex
                 Else
                     If newPreviousSiblingEntryIndex = -1 Then entries(parentEntryIndex).FirstChildEntryIndex = entryIndex
-                    If newNextSiblingEntryIndex = -1 Then entries(parentEntryIndex).Register = (entries(parentEntryIndex).Register And ciIgnoreComparerInheritanceMask) Or entryIndex
+                    If newNextSiblingEntryIndex = -1 Then entries(parentEntryIndex).Register = (entries(parentEntryIndex).Register And ciIgnoreComparerMask) Or entryIndex
                 End If
             End Sub
             Public Function ToKeyValuePair() As KeyValuePair(Of TKey, TValue)

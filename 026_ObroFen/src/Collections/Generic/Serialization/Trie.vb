@@ -214,12 +214,12 @@ Namespace Collections.Generic.Serialization
 				If parentEntryIndex = -1 Then
 					If newPreviousSiblingEntryIndex = -1 Then trie._root.FirstChildEntryIndex = entryIndex
 					If newNextSiblingEntryIndex = -1 Then _
-						trie._root.Register = (trie._root.Register And ciIgnoreComparerInheritanceMask) Or entryIndex
+						trie._root.Register = (trie._root.Register And ciIgnoreComparerMask) Or entryIndex
 				Else
 					If newPreviousSiblingEntryIndex = -1 Then _entries(parentEntryIndex).FirstChildEntryIndex = entryIndex
 					If newNextSiblingEntryIndex = -1 Then _
 						_entries(parentEntryIndex).Register =
-						(_entries(parentEntryIndex).Register And ciIgnoreComparerInheritanceMask) Or entryIndex
+						(_entries(parentEntryIndex).Register And ciIgnoreComparerMask) Or entryIndex
 				End If
 			End Sub
 
@@ -1074,6 +1074,7 @@ Namespace Collections.Generic.Serialization
 
 				' read _keys and apply the quorum to replenish the content
 				_keys = DeserializeArray(Of TKey)(ms)
+				If _keys Is Nothing AndAlso _length <> 0 Then _keys = New TKey(_length - 1) {}
 
 				_defaultValue = CType(Deserialize(ms), TValue)
 
@@ -1104,6 +1105,7 @@ Namespace Collections.Generic.Serialization
 			' read data
 			If (contentType And enumContentType.data) = enumContentType.data Then
 				_values = DeserializeArray(Of TValue)(ms)
+				If _values Is Nothing AndAlso _entries IsNot Nothing Then _values = New TValue(_entries.Length - 1) {}
 				_rootValue = CType(Deserialize(ms), TValue)
 			End If
 

@@ -160,18 +160,8 @@ Namespace Collections.Generic.Serialization
       ByVal newPreviousSiblingEntryIndex As Integer)
         Dim entries() As Entry = trie._entries
         Dim movedEntry As Entry = entries(entryIndex)
-        Dim firstSiblingEntryIndex As Integer
-        If parentEntryIndex = -1 Then
-          firstSiblingEntryIndex = trie._root.FirstChildEntryIndex
-        Else
-          firstSiblingEntryIndex = entries(parentEntryIndex).FirstChildEntryIndex
-        End If
-        Dim nextSiblingEntryIndex As Integer
-        If newPreviousSiblingEntryIndex = -1 Then
-          nextSiblingEntryIndex = firstSiblingEntryIndex
-        Else
-          nextSiblingEntryIndex = entries(newPreviousSiblingEntryIndex).NextSiblingEntryIndex
-        End If
+        ' Placing the entry after itself keeps its current position.
+        If newPreviousSiblingEntryIndex = entryIndex Then newPreviousSiblingEntryIndex = movedEntry.PreviousSiblingEntryIndex
         If parentEntryIndex = movedEntry.ParentEntryIndex Then
           trie.FreeRelationships(entryIndex)
         Else
@@ -190,6 +180,19 @@ Namespace Collections.Generic.Serialization
                                   movedEntry.Register)
           trie._buckets(bucketIndex) = entryIndex
         End If
+        ' The new neighbours are read after the entry is unlinked.
+        Dim firstSiblingEntryIndex As Integer
+        If parentEntryIndex = -1 Then
+          firstSiblingEntryIndex = trie._root.FirstChildEntryIndex
+        Else
+          firstSiblingEntryIndex = entries(parentEntryIndex).FirstChildEntryIndex
+        End If
+        Dim nextSiblingEntryIndex As Integer
+        If newPreviousSiblingEntryIndex = -1 Then
+          nextSiblingEntryIndex = firstSiblingEntryIndex
+        Else
+          nextSiblingEntryIndex = entries(newPreviousSiblingEntryIndex).NextSiblingEntryIndex
+        End If
         movedEntry.PreviousSiblingEntryIndex = newPreviousSiblingEntryIndex
         movedEntry.NextSiblingEntryIndex = nextSiblingEntryIndex
         entries(entryIndex) = movedEntry
@@ -204,14 +207,14 @@ Namespace Collections.Generic.Serialization
             trie._root.FirstChildEntryIndex = entryIndex
           End If
           If nextSiblingEntryIndex = -1 Then
-            trie._root.Register = trie._root.Register And ciIgnoreComparerInheritanceMask Or entryIndex
+            trie._root.Register = trie._root.Register And ciIgnoreComparerMask Or entryIndex
           End If
         Else
           If newPreviousSiblingEntryIndex = -1 Then
             entries(parentEntryIndex).FirstChildEntryIndex = entryIndex
           End If
           If nextSiblingEntryIndex = -1 Then
-            entries(parentEntryIndex).Register = entries(parentEntryIndex).Register And ciIgnoreComparerInheritanceMask Or entryIndex
+            entries(parentEntryIndex).Register = entries(parentEntryIndex).Register And ciIgnoreComparerMask Or entryIndex
           End If
         End If
       End Sub
@@ -359,13 +362,9 @@ Namespace Collections.Generic.Serialization
             _values = tempValues
 
             If _count Then
-              For index As Integer = 0 To _count - 2 Step 2
-                UpdateEntry(index, value)
-                UpdateEntry(index + 1, value)
+              For index As Integer = 0 To _count + _freeEntries - 1
+                If CheckTrieIndex(index) Then UpdateEntry(index, value)
               Next
-              If (_count And 1) = 1 Then
-                UpdateEntry(_count - 1, value)
-              End If
             End If
           End If
         End If
@@ -664,6 +663,7 @@ Namespace Collections.Generic.Serialization
       trie._nextFreeEntryIndex = _nextFreeEntryIndex
       trie._freeEntries = _freeEntries
       trie._root = _root
+      trie._rootValue = _rootValue
       Return trie
     End Function
 
@@ -2330,7 +2330,7 @@ Namespace Collections.Generic.Serialization
       Dim size As Integer = If(graph Is Nothing, 0, graph.Length)
 
       If length AndAlso size Then
-        WriteInteger(ms, size)
+        WriteInteger(ms, Math.Min(length, size))
         ms.Write(graph, 0, Math.Min(length, size))
         Return
       End If
@@ -2367,7 +2367,15 @@ Namespace Collections.Generic.Serialization
     End Sub
     Protected Shared Sub SerializeArrayBuffer(ByVal ms As System.IO.MemoryStream,
     ByVal buffer As ArrayBufferStruct(Of Byte))
-      SerializeArray(ms, buffer.Items, buffer.Count)
+      Dim size As Integer = If(buffer.Items Is Nothing, 0, buffer.Items.Length)
+
+      WriteInteger(ms, size)
+      If size Then
+        Dim count As Integer = Math.Min(buffer.Count, size)
+
+        WriteInteger(ms, count)
+        ms.Write(buffer.Items, 0, count)
+      End If
     End Sub
     Protected Shared Sub SerializeArrayBuffer(Of T)(ByVal ms As System.IO.MemoryStream,
     ByVal buffer As ArrayBufferStruct(Of T))
@@ -2524,6 +2532,7 @@ Namespace Collections.Generic.Serialization
         End If
 
         _keys = DeserializeArray(Of TKey)(ms)
+        If _keys Is Nothing AndAlso entriesLength <> 0 Then _keys = New TKey(entriesLength - 1) {}
         _defaultValue = CType(Deserialize(ms), TValue)
 
         ' update hashCodes
@@ -2531,27 +2540,22 @@ Namespace Collections.Generic.Serialization
           If Not GetType(TKey).IsPrimitive Then
             If (contentType And enumContentType.is64BitProcess) = enumContentType.is64BitProcess <> Environment.Is64BitProcess OrElse
                GetType(TKey) IsNot GetType(String) Then
-              For index As Integer = 0 To _count - 1
+              For index As Integer = 0 To entriesCount - 1
                 If _keys(index) IsNot Nothing Then
                   _entries(index).HashCode = GetHashCode(_keys(index), _comparer)
                 End If
               Next
             End If
           End If
-          For i As Integer = 0 To _count - 2 Step 2
-
-            UpdateEntry(i, entriesLength)
-            UpdateEntry(i + 1, entriesLength)
-
+          For i As Integer = 0 To entriesCount - 1
+            If CheckTrieIndex(i) Then UpdateEntry(i, entriesLength)
           Next
-          If (_count And 1) = 1 Then
-            UpdateEntry(_count - 1, entriesLength)
-          End If
         End If
       End If
 
       If (contentType And enumContentType.data) = enumContentType.data Then
         _values = DeserializeArray(Of TValue)(ms)
+        If _values Is Nothing AndAlso _entries IsNot Nothing Then _values = New TValue(_entries.Length - 1) {}
         _rootValue = CType(Deserialize(ms), TValue)
       End If
 
