@@ -46,7 +46,7 @@ Namespace Collections.Generic
                 Dim newKey As NullableKey
                 ' Only the first item of a key creates the group. Later items must carry that
                 ' group's inner list, which the owner's Add looks up.
-                If Not _map.ContainsKey(value.Key) Then
+                If Not _groups.ContainsKey(New NullableKey(value.Key)) Then
                     newKey = New NullableKey(value.Key)
                     _nullableKeys.Add(value.Key, newKey)
                     _groups.Add(newKey, value.InnerList)
@@ -69,7 +69,7 @@ Namespace Collections.Generic
             End Sub
 
             Public Function ContainsKey(key As TKey) As Boolean
-                Return _map.ContainsKey(key)
+                Return _groups.ContainsKey(New NullableKey(key))
             End Function
 
             Public ReadOnly Property Count As Integer
@@ -102,8 +102,9 @@ Namespace Collections.Generic
 
             Default Public ReadOnly Property Group(key As TKey) As TInnerList
                 Get
-                    If Not _nullableKeys.ContainsKey(key) Then Return Nothing
-                    Return _groups(_nullableKeys(key))
+                    Dim wrappedKey = New NullableKey(key)
+                    If Not _groups.ContainsKey(wrappedKey) Then Return Nothing
+                    Return _groups(wrappedKey)
                 End Get
             End Property
 
@@ -149,13 +150,18 @@ Namespace Collections.Generic
             Public Function Remove(item As ListItem) As Boolean
                 If item IsNot Nothing Then
                     _map.Remove(item.Key, item)
+                    ' The entry leaves _values before its inner list, because the comparer ranks
+                    ' items of one key by their index in that list.
+                    Dim res = _values.Remove(item)
+                    item.InnerList.Remove(item.Item)
                     ' The group and its key wrapper are dropped only when the last item with this
                     ' key is gone.
-                    If Not _map.ContainsKey(item.Key) Then
-                        _groups.Remove(_nullableKeys(item.Key))
-                        _nullableKeys.RemoveKey(item.Key)
+                    If item.InnerList.Count = 0 Then
+                        Dim groupIndex = _groups.IndexOfKey(New NullableKey(item.Key))
+                        _nullableKeys.RemoveKey(_groups.Keys(groupIndex).Key)
+                        _groups.RemoveAt(groupIndex)
                     End If
-                    Return _values.Remove(item)
+                    Return res
                 End If
                 Return False
             End Function
@@ -424,6 +430,8 @@ Namespace Collections.Generic
             If foundItem IsNot Nothing Then
                 ' Taken before removal so the Remove notification reports where the item was.
                 Dim currentIndex = _allowNullSortedList.IndexOf(foundItem)
+                ' An equal entry may be found at that index; that entry is the one removed from both maps.
+                foundItem = _allowNullSortedList.Item(currentIndex)
                 Dim res = _allowNullSortedList.Remove(foundItem)
                 ' The owner's _map entry is removed only after the inner Remove, because the
                 ' comparer reads the owner's _map to rank equal entries while the inner list
@@ -440,6 +448,9 @@ Namespace Collections.Generic
             ' An out-of-range index yields Nothing, so nothing is removed and no event is raised.
             Dim removedItem = _allowNullSortedList.Item(index)
             If removedItem IsNot Nothing Then
+                ' An equal entry may be found in its place; that entry is the one removed from both maps.
+                index = _allowNullSortedList.IndexOf(removedItem)
+                removedItem = _allowNullSortedList.Item(index)
                 _allowNullSortedList.Remove(removedItem)
                 _map.Remove(removedItem.Item, removedItem)
                 Me.OnCollectionChanged(New System.Collections.Specialized.NotifyCollectionChangedEventArgs(System.Collections.Specialized.NotifyCollectionChangedAction.Remove, removedItem.Item, index))
