@@ -103,6 +103,7 @@ Namespace Collections.Generic.Specialized
                         ' Sibling links i - 1 and i + 1 chain the slots in order; slot 0 gets -1
                         ' as previous, and the last slot's next is reset below.
                         _entries(i) = New Entry(i, defaultValue, -1, i - 1, i + 1, -1, -1, -1)
+                        UpdateEntry(i, _entries.Length)
                     Next
                     _entries(capacity - 1).NextSiblingEntryIndex = -1
                     _root.FirstChildEntryIndex = 0
@@ -137,13 +138,10 @@ Namespace Collections.Generic.Specialized
                         _entries = entries
 
                         If _count <> 0 Then
-                            ' Rehashes two entries per pass; an odd leftover is handled after the
-                            ' loop.
-                            For i As Integer = 0 To _count - 2 Step 2
-                                UpdateEntry(i, value)
-                                UpdateEntry(i + 1, value)
+                            ' Rehashes every live slot; freed slots keep their free-list links.
+                            For i As Integer = 0 To _entries.Length - 1
+                                If CheckTrieIndex(i) Then UpdateEntry(i, value)
                             Next
-                            If (_count And 1) = 1 Then UpdateEntry(_count - 1, value)
                         End If
                     End If
                 End If
@@ -480,7 +478,7 @@ Namespace Collections.Generic.Specialized
                         ' single hop.
                         If extraLookup Then
                             Dim flags As Integer = _entries(parentTrieIndex).FirstChildEntryIndex And ciScopeFlag
-                            _entries(parentTrieIndex).FirstChildEntryIndex = ((Not linkedToParentTrieIndex) - 1) Or flags
+                            _entries(parentTrieIndex).FirstChildEntryIndex = (((Not linkedToParentTrieIndex) - 1) And ciLinkedToMask) Or flags
                         End If
                         Return linkedToParentTrieIndex
                     End If
@@ -730,8 +728,8 @@ Namespace Collections.Generic.Specialized
                 If trieIndex = rootTrieIndex Then
                     If childEntryIndex <> -1 Then Return False
 
-                    ' Stored as -target - 2, plus the scope bit.
-                    _entries(trieIndex).FirstChildEntryIndex = ((Not linkedToTrieIndex) - 1) Or flagScope
+                    ' Stored as -target - 2 with bit 30 cleared, then the scope bit added.
+                    _entries(trieIndex).FirstChildEntryIndex = (((Not linkedToTrieIndex) - 1) And ciLinkedToMask) Or flagScope
                     If flagScope Then _entries(trieIndex).Value = Nothing
 
                     _linkToCount += 1
@@ -985,6 +983,7 @@ Namespace Collections.Generic.Specialized
 
         <MethodImpl(MethodImplOptions.AggressiveInlining)>
         Protected Function TryIndexOfCore(ByVal parentTrieIndex As Integer, ByVal key As Integer) As Integer
+            If _linkToCount <> 0 AndAlso _entries IsNot Nothing AndAlso parentTrieIndex >= 0 AndAlso parentTrieIndex < _entries.Length AndAlso _entries(parentTrieIndex).FirstChildEntryIndex < -1 Then parentTrieIndex = GetLinkedToParentTrieIndex(parentTrieIndex)
             If _entries IsNot Nothing Then
                 Dim length As Integer = _entries.Length
                 Dim bucketIndex As Integer = GetBucketIndex(key, parentTrieIndex, length)
@@ -1215,9 +1214,8 @@ Namespace Collections.Generic.Specialized
             Public Shared Sub Move(ByVal trie As Trie(Of TValue), ByVal entryIndex As Integer, ByVal parentEntryIndex As Integer, ByVal newPreviousSiblingEntryIndex As Integer)
                 Dim entries As Entry() = trie._entries
                 Dim entry As Entry = entries(entryIndex)
-                Dim previousFirstChildEntryIndex As Integer = If(parentEntryIndex = -1, trie._root.FirstChildEntryIndex, entries(parentEntryIndex).FirstChildEntryIndex)
-                ' Read before the entry is unlinked.
-                Dim newNextSiblingEntryIndex As Integer = If(newPreviousSiblingEntryIndex = -1, previousFirstChildEntryIndex, entries(newPreviousSiblingEntryIndex).NextSiblingEntryIndex)
+                ' Placing the entry after itself keeps its current position.
+                If newPreviousSiblingEntryIndex = entryIndex Then newPreviousSiblingEntryIndex = entry.PreviousSiblingEntryIndex
 
                 ' The hash bucket depends only on key and parent, so a same-parent move keeps it.
                 If parentEntryIndex = entry.ParentEntryIndex Then
@@ -1232,6 +1230,10 @@ Namespace Collections.Generic.Specialized
                     entry = New Entry(trie._buckets(bucketIndex), entry.Key, entry.Value, parentEntryIndex, entry.FirstChildEntryIndex, entry.LastChildEntryIndex)
                     trie._buckets(bucketIndex) = entryIndex
                 End If
+
+                Dim previousFirstChildEntryIndex As Integer = If(parentEntryIndex = -1, trie._root.FirstChildEntryIndex, entries(parentEntryIndex).FirstChildEntryIndex)
+                ' Read after the entry is unlinked.
+                Dim newNextSiblingEntryIndex As Integer = If(newPreviousSiblingEntryIndex = -1, previousFirstChildEntryIndex, entries(newPreviousSiblingEntryIndex).NextSiblingEntryIndex)
 
                 entry.PreviousSiblingEntryIndex = newPreviousSiblingEntryIndex
                 entry.NextSiblingEntryIndex = newNextSiblingEntryIndex
