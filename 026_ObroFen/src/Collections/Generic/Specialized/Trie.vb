@@ -705,7 +705,7 @@ Namespace Collections.Generic.Specialized
         Public ReadOnly Property LastChildTrieIndex(ByVal parentTrieIndex As Integer) As Integer
             Get
                 If parentTrieIndex = -1 Then
-                    Return _root.LastChildEntryIndex
+                    Return If(_root.FirstChildEntryIndex = -1, -1, _root.LastChildEntryIndex)
                 Else
                     Return If(CheckParentTrieIndex(parentTrieIndex), _entries(parentTrieIndex).LastChildEntryIndex, -1)
                 End If

@@ -70,7 +70,7 @@ Namespace Collections.Generic.Specialized
     ''' Sentinel above the root level. It is never stored in _entries, and its FirstChild and
     ''' LastChild bound the sibling list of the root nodes.
     ''' </summary>
-    Protected _root As Entry = New Entry With {.FirstChildEntryIndex = -1, .NextSiblingEntryIndex = -1, .PreviousSiblingEntryIndex = -1}
+    Protected _root As Entry = New Entry With {.FirstChildEntryIndex = -1, .LastChildEntryIndex = -1, .NextSiblingEntryIndex = -1, .PreviousSiblingEntryIndex = -1}
 
     ''' <summary>
     ''' Creates a new Trie object as instance of the derived class defined in the parameter.
@@ -128,6 +128,7 @@ Namespace Collections.Generic.Specialized
             ' Entry i gets key i and is linked as the i-th root child. The last one's next sibling
             ' is cut to -1 below.
             _entries(i) = New Entry(i, defaultValue, parentEntryIndex:=-1, previousSiblingEntryIndex:=i - 1, nextSiblingEntryIndex:=i + 1, firstChildEntryIndex:=-1, lastChildEntryIndex:=-1, nextEntryIndex:=-1)
+            UpdateEntry(i, _buckets.Length)
           Next
           _entries(capacity - 1).NextSiblingEntryIndex = -1
           _root.FirstChildEntryIndex = 0
@@ -157,6 +158,7 @@ Namespace Collections.Generic.Specialized
           CommonFunctions.MemSet(_buckets, 255)
           ReDim _entries(value)
         ElseIf _entries.Length < value Then
+          Dim oldLength As Int32 = _entries.Length
           value = CommonFunctions.NearestBucketSize(value)
           ReDim _buckets(value - 1)
           CommonFunctions.MemSet(_buckets, 255)
@@ -164,13 +166,13 @@ Namespace Collections.Generic.Specialized
           _entries.CopyTo(tmpEntries, 0)
           _entries = tmpEntries
           If _count Then
-            For i As Int32 = 0 To _count - 2 Step 2
-              UpdateEntry(i, value)
-              UpdateEntry(i + 1, value)
+            For i As Int32 = 0 To oldLength - 2 Step 2
+              If CheckTrieIndex(i) Then UpdateEntry(i, value)
+              If CheckTrieIndex(i + 1) Then UpdateEntry(i + 1, value)
             Next
-            ' An odd count leaves one entry that the paired loop did not rechain.
-            If _count And 1 Then
-              UpdateEntry(_count - 1, value)
+            ' An odd length leaves one slot that the paired loop did not rechain.
+            If oldLength And 1 Then
+              If CheckTrieIndex(oldLength - 1) Then UpdateEntry(oldLength - 1, value)
             End If
           End If
         End If
@@ -281,7 +283,7 @@ Namespace Collections.Generic.Specialized
       _linkToCount = 0
       _nextFreeEntryIndex = -1
       ' The root is rebuilt too, so its value and child bounds are reset.
-      _root = New Entry() With {.FirstChildEntryIndex = -1, .NextSiblingEntryIndex = -1, .PreviousSiblingEntryIndex = -1}
+      _root = New Entry() With {.FirstChildEntryIndex = -1, .LastChildEntryIndex = -1, .NextSiblingEntryIndex = -1, .PreviousSiblingEntryIndex = -1}
     End Sub
 
     ''' <summary>
@@ -1713,8 +1715,7 @@ Namespace Collections.Generic.Specialized
       Public Shared Sub Move(trie As TrieCore(Of TValue), entryIndex As Int32, parentEntryIndex As Int32, newPreviousSiblingEntryIndex As Int32)
         Dim entries As Entry() = trie._entries
         Dim curEntry As Entry = entries(entryIndex)
-        Dim firstChildEntryIndex As Int32 = If(parentEntryIndex = -1, trie._root.FirstChildEntryIndex, entries(parentEntryIndex).FirstChildEntryIndex)
-        Dim newNextSiblingEntryIndex As Int32 = If(newPreviousSiblingEntryIndex = -1, firstChildEntryIndex, entries(newPreviousSiblingEntryIndex).NextSiblingEntryIndex)
+        If newPreviousSiblingEntryIndex = entryIndex Then newPreviousSiblingEntryIndex = curEntry.PreviousSiblingEntryIndex
         ' With the parent unchanged the key and parent stay the same, so the bucket stays too and
         ' only the sibling list changes. Otherwise the entry is rebuilt, because ParentEntryIndex
         ' is ReadOnly, and rechained under the new parent's bucket. The new head is read after
@@ -1731,6 +1732,8 @@ Namespace Collections.Generic.Specialized
           '4) Update the NextIndex the index within the buckets.
           trie._buckets(newBucketIndex) = entryIndex
         End If
+        Dim firstChildEntryIndex As Int32 = If(parentEntryIndex = -1, trie._root.FirstChildEntryIndex, entries(parentEntryIndex).FirstChildEntryIndex)
+        Dim newNextSiblingEntryIndex As Int32 = If(newPreviousSiblingEntryIndex = -1, firstChildEntryIndex, entries(newPreviousSiblingEntryIndex).NextSiblingEntryIndex)
         curEntry.PreviousSiblingEntryIndex = newPreviousSiblingEntryIndex
         curEntry.NextSiblingEntryIndex = newNextSiblingEntryIndex
         ' Entry is a structure, so the changed copy has to be stored back into the array.
