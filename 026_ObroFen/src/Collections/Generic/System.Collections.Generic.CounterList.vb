@@ -33,6 +33,7 @@ Namespace Collections.Generic
 
         Public Property Count(item As TValue) As Integer
             Get
+                If Not _map.ContainsKey(item) Then Return 0
                 Return _map(item)
             End Get
             Set(value As Integer)
