@@ -56,7 +56,8 @@ Namespace Collections.Generic
                 destination._items = newItems
             End If
             ' Walks source chunks in order. Each slot uses up its full size from length even when
-            ' the source chunk is Nothing; in that case the destination chunk is left as it is.
+            ' the source chunk is Nothing; in that case an existing destination chunk is reset to
+            ' default values over that range.
             While length > 0 AndAlso srcChunkIndex < source._items.Length
                 Dim srcChunk() As T = source._items(srcChunkIndex)
                 Dim chunkSize As Integer = GetChunkSize(srcChunkIndex)
@@ -69,6 +70,8 @@ Namespace Collections.Generic
                     ' Only the last chunk is partial. With length 100, slot 0 copies 64 items,
                     ' then slot 1 copies Min(64, 36) = 36.
                     Array.Copy(srcChunk, dstChunk, Math.Min(chunkSize, length))
+                ElseIf destination._items(srcChunkIndex) IsNot Nothing Then
+                    Array.Clear(destination._items(srcChunkIndex), 0, Math.Min(chunkSize, length))
                 End If
                 length -= chunkSize
                 srcChunkIndex += 1
@@ -169,7 +172,7 @@ Namespace Collections.Generic
                     ' The chunk holding position length has its tail reset to default values,
                     ' copied in blocks of at most 512. With length 100, slot 0 passes whole and 36
                     ' remains, so slot 1 gets its last 28 items cleared from offset 36. Chunks 2
-                    ' to 6 are then released.
+                    ' and above are then released.
                     If chunk IsNot Nothing AndAlso chunk.Length > length Then
                         Dim maxLength As Integer = _nullValueArray.Length
                         chunkSize -= length
@@ -184,7 +187,7 @@ Namespace Collections.Generic
                     length -= chunkSize
                     chunkIndex += 1
                 End While
-                For chunkIndex = chunkIndex To highestChunkIndex
+                For chunkIndex = chunkIndex To _items.Length - 1
                     _items(chunkIndex) = Nothing
                 Next
             End If
