@@ -242,6 +242,9 @@ Public MustInherit Class Tree(Of TBranchKey, TLeafKey, TLeafValue, TDerived As [
                     Else
                         For Each key In keys
                             d = d._branches(key)
+                            If d Is Nothing Then
+                                Exit For
+                            End If
                         Next
                     End If
                 End If
@@ -267,6 +270,9 @@ Public MustInherit Class Tree(Of TBranchKey, TLeafKey, TLeafValue, TDerived As [
                     Else
                         For i As Integer = 0 To c - 2
                             d = d._branches(keys(i))
+                            If d Is Nothing Then
+                                Exit Property
+                            End If
                         Next
                     End If
                     ' Assigning Nothing removes the key rather than storing Nothing.
