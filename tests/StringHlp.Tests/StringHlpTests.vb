@@ -19,6 +19,12 @@ Public Class StringHlpTests
     End Sub
 
     <Fact>
+    Public Sub DivideParams_KeepsQuotedSeparators()
+        Dim s As String = "a,""b,c"",d"
+        Assert.Equal({"a", """b,c""", "d"}, StringHelper.DivideParams(s, ","c, {"""", """"}))
+    End Sub
+
+    <Fact>
     Public Sub VB6Formatter_FormatsDatesAndNumbers()
         Dim d As New DateTime(2024, 3, 5, 9, 7, 30)
         Assert.Equal("2024-03-05", VB6Formatter.Format(d, "yyyy-mm-dd"))
