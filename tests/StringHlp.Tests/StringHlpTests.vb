@@ -25,6 +25,16 @@ Public Class StringHlpTests
     End Sub
 
     <Fact>
+    Public Sub ConvertToDate_ParsesLocalDateStartingWithFormulaLetter()
+        Dim isFormula As Boolean
+        Dim ex As Exception = Nothing
+        Dim result = StringHelper.ConvertToDate(New DateTime(2024, 1, 1), "Dec 5, 2020", Globalization.CultureInfo.InvariantCulture, DayOfWeek.Monday, isFormula, ex)
+        Assert.Equal(New DateTime(2020, 12, 5), result)
+        Assert.False(isFormula)
+        Assert.Null(ex)
+    End Sub
+
+    <Fact>
     Public Sub VB6Formatter_FormatsDatesAndNumbers()
         Dim d As New DateTime(2024, 3, 5, 9, 7, 30)
         Assert.Equal("2024-03-05", VB6Formatter.Format(d, "yyyy-mm-dd"))
