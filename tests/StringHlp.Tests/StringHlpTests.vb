@@ -60,4 +60,9 @@ Public Class StringHlpTests
         Dim words As New Translation({"cat", "dog"}, {"dog", "cat"})
         Assert.Equal("dog chases cat", words.Replace("cat chases dog"))
     End Sub
+
+    <Fact>
+    Public Sub Translation_ReplacesPatternCharactersLiterally()
+        Assert.Equal("1 plus 1 = 2 USD", New Translation("+$", " plus ", " USD").Replace("1+1 = 2$"))
+    End Sub
 End Class
