@@ -26,6 +26,16 @@ Public Class ZipArchiveTests
     End Sub
 
     <Fact>
+    Public Sub EntryIsFoundByItsWholeName()
+        Using archive = ZipArchiveFactory.Read(CreateZip("docs/a.txt", "long", "docs/a", "short"))
+            Dim entry As ZipArchiveEntry = Nothing
+            Assert.True(archive.TryGetEntry("docs/a", entry))
+            Assert.Equal("docs/a", entry.FullName)
+            Assert.False(archive.Contains("docs/a.t"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PlainTextEntrySplitsAtTheFirstDelimiter()
         Using archive = ZipArchiveFactory.Read(CreateZip("info.txt", "a=b=c" & vbCrLf & "no delimiter" & vbCrLf & "k=v"))
             Dim values = archive.GetPlainTextEntryAsStringDictionary("info.txt", "=")
