@@ -156,6 +156,17 @@ Public Class MailDocumentTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub RepeatedAndEmptyHeaderFieldsAreParsed()
+        Dim headers = DalteVik.Mails.HeaderCollection.Parse(
+            "Received: from a" & vbCrLf &
+            "Received: from b" & vbCrLf &
+            "X-Empty:" & vbCrLf &
+            "Subject: Renewal due" & vbCrLf)
+        Assert.Equal(2, headers.GetValues("Received").Count())
+        Assert.Equal("Renewal due", headers("Subject"))
+    End Sub
+
 End Class
 
 Public Class TextDocumentTests
