@@ -167,6 +167,14 @@ Public Class MailDocumentTests
         Assert.Equal("Renewal due", headers("Subject"))
     End Sub
 
+    <Fact>
+    Public Sub RecipientsCopyToAnArrayOfIMailAddress()
+        Using mail = DalteVik.Mails.MailMessageFactory.Create("a@example.org", "b@example.org", "Recipients", "Body")
+            Dim recipients = DirectCast(mail.To, IEnumerable(Of MELVANIA.Documents.Mails.IMailAddress)).ToArray()
+            Assert.Equal("b@example.org", recipients.Single().Address)
+        End Using
+    End Sub
+
 End Class
 
 Public Class TextDocumentTests
