@@ -175,6 +175,14 @@ Public Class MailDocumentTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub RtfContentBecomesTheHtmlBody()
+        Using mail = DalteVik.Mails.MailMessageFactory.Create("a@example.org", "b@example.org", "Rtf", "Body")
+            DalteVik.Mails.MailMessageExtensions.SetHtmlBodyByRtfContent(mail, "{\rtf1\ansi The renewal fee is due.\par}")
+            Assert.Contains("renewal fee", mail.HtmlBody)
+        End Using
+    End Sub
+
 End Class
 
 Public Class TextDocumentTests
