@@ -129,4 +129,37 @@ Public Class FormTests
         End Using
     End Sub
 
+    ''' <summary>Mapped list items show their display texts and keep the field's items as their export values.</summary>
+    <Fact>
+    Public Sub ListItemsTakeTheirDisplayTexts()
+        Using doc As New PdfDocument()
+            doc.AddPage()
+            Dim field As New PdfDictionary(doc)
+            field.Elements.SetName("/FT", "/Ch")
+            field.Elements.SetInteger("/Ff", 1 << 17)
+            field.Elements.SetString("/T", "Country")
+            doc.Internals.AddObject(field)
+            Dim fields As New PdfArray(doc)
+            fields.Elements.Add(field.Reference)
+            Dim acroForm As New PdfDictionary(doc)
+            acroForm.Elements("/Fields") = fields
+            doc.Internals.AddObject(acroForm)
+            doc.Internals.Catalog.Elements("/AcroForm") = acroForm.Reference
+            Using pdf As New MemoryStream()
+                doc.Save(pdf, False)
+                pdf.Position = 0
+                Using form As New DalteVik.Pdf.Forms.Form(pdf)
+                    form.AddListItem("Country", "DE")
+                    form.AddListItem("Country", "AT")
+                    Dim items As New DalteVik.Pdf.Forms.OptionCollection()
+                    items.Add("Germany", "DE")
+                    items.Add("Austria", "AT")
+                    form.AddListItems("Country", items)
+                    form.SetFieldValue("Country", "Austria")
+                    Assert.Equal("AT", form.GetFieldValue("Country"))
+                End Using
+            End Using
+        End Using
+    End Sub
+
 End Class
