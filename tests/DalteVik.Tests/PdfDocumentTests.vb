@@ -163,4 +163,15 @@ Public Class PdfDocumentTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub APageImageIsReadFromItsStream()
+        Using pdf = BlankPdf(1), doc As New DalteVik.Pdf.Document(pdf), extractor As New DalteVik.Pdf.ImageExtractor(doc)
+            Using jpeg = extractor.ExtractImageFromPage(1, 72)
+                Dim head(1) As Byte
+                Assert.Equal(2, jpeg.Read(head, 0, 2))
+                Assert.Equal(New Byte() {&HFF, &HD8}, head)
+            End Using
+        End Using
+    End Sub
+
 End Class
