@@ -48,4 +48,12 @@ Public Class RequestTests
         Assert.Contains("A2", keys)
     End Sub
 
+    <Fact>
+    Public Sub ACopiedSearchKeepsItsLimit()
+        Dim request = New SearchRequest("P6.AKTE", "Mei") With {.Limit = 200}
+
+        Assert.Equal(200, request.Copy().Limit)
+        Assert.Equal(200, New SearchRequest(request).Limit)
+    End Sub
+
 End Class
