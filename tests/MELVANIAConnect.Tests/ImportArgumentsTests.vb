@@ -52,4 +52,15 @@ Public Class ImportArgumentsTests
         Assert.Contains("T9", CStr(invalid.Data("TemplateId")))
     End Sub
 
+    <Fact>
+    Public Async Function ADocumentWithoutTitleIsImportedUnderItsFileName() As Task
+        Dim doc = Await MELVANIA.Data.P6.DOVE.DocumentFactory.CreateAsync("letter.pdf", "application/pdf", New MemoryStream({1, 2, 3}), Global.System.Threading.CancellationToken.None)
+        doc.Description = String.Empty
+
+        Using args = ImportArgumentsFactory.Create(doc)
+            Dim criteria = Assert.IsType(Of Lib02.Communication.ServerParameterCollection.NewResourceDocumentParameterCollection.PatternSelectorCriteria)(args.ToServerParameterCollection())
+            Assert.Equal("letter.pdf", criteria.Description)
+        End Using
+    End Function
+
 End Class
