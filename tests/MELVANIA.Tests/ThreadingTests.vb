@@ -51,6 +51,15 @@ Public Class ThreadingTests
     End Sub
 
     <Fact>
+    Public Sub AwaitQueueUserWorkItemRethrowsTheWorkFailure()
+        Dim ex = Assert.Throws(Of InvalidOperationException)(Function() MELVANIA.Threading.ThreadPool.AwaitQueueUserWorkItem(Async Function(x As Integer) As Task(Of Integer)
+                                                                                                                                  Await Task.Delay(20)
+                                                                                                                                  Throw New InvalidOperationException("work")
+                                                                                                                              End Function, 41))
+        Assert.Equal("work", ex.Message)
+    End Sub
+
+    <Fact>
     Public Async Function SafeDelayAndSafeWaitStopOnTokenOrTask() As Task
         Assert.True(Await MELVANIA.Threading.Tasks.Task.SafeDelay(30, 10, CancellationToken.None))
         Using cts As New System.Threading.CancellationTokenSource()
