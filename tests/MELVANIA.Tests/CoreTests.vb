@@ -136,6 +136,13 @@ Public Class CollectionTests
         Assert.Same(first, dict.GetOrAdd("Token", Function() New Object()))
     End Sub
 
+    <Fact>
+    Public Sub AddAndReturnAddsAMissingValueTypeItem()
+        Dim items As New List(Of Integer) From {1, 2}
+        Assert.Equal(3, MELVANIA.Collections.ICollectionExtensions.CollectionExtensions.AddAndReturn(items, 3, EqualityComparer(Of Integer).Default))
+        Assert.Equal({1, 2, 3}, items)
+    End Sub
+
     Private Class Node
         Implements IHierarchicalItem(Of Node)
         Public Sub New(name As String)
