@@ -323,6 +323,12 @@ Public Class NetTests
     End Sub
 
     <Fact>
+    Public Sub WebAddressWithoutPortUsesTheSchemesDefaultPort()
+        Assert.Equal("http://proxy/", New WebAddress("proxy", Nothing).ToUri().ToString())
+        Assert.Equal(3128, New WebAddress("proxy", 3128).ToUri().Port)
+    End Sub
+
+    <Fact>
     Public Sub RejectsEmptyAndNothingAndLogsNothing()
         Dim result As WebProxyAddresses = Nothing
         Using log As New LogCollector()
