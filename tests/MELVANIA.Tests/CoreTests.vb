@@ -465,6 +465,14 @@ Public Class SmallHelperTests
         Assert.Contains("check the share", text)
         Assert.Equal(New Exception("x").GetMessages().Trim(), "x")
     End Sub
+
+    <Fact>
+    Public Sub CultureInfoConverterListsEntriesByKey()
+        Dim culture = Globalization.CultureInfo.InvariantCulture
+        Dim entries = New CultureInfoConverter().ConvertToDictionary(culture)
+        Assert.Equal(17, entries.Count)
+        Assert.Equal(culture.DateTimeFormat.ShortDatePattern, entries("DateTimeFormat.ShortDatePattern"))
+    End Sub
 End Class
 
 <Collection("Logger")>
