@@ -33,6 +33,15 @@ Public Class SecurityTests
     End Sub
 
     <Fact>
+    Public Sub SerializableSecureStringRoundTripsTextBeyondLatin1()
+        Dim password = "Gr" & ChrW(252) & "ne 5" & ChrW(&H20AC)
+        Dim writer As New StringWriter()
+        MELVANIA.Xml.Serialization.XmlSerializer.Serialize(writer, New Credentials With {.User = "u", .Password = New SerializableSecureString(password)})
+        Dim copy = MELVANIA.Xml.Serialization.XmlSerializer.Deserialize(Of Credentials)(New StringReader(writer.ToString()))
+        Assert.Equal(password, MELVANIA.Security.SecureString.ConvertToString(copy.Password.SecureString))
+    End Sub
+
+    <Fact>
     Public Sub VersionTwoFallsBackToVersionOneCipher()
         Dim v1Cipher = New CryptoProviderV1().Encrypt("legacy")
         Dim decrypted = CryptoProvider.GetDefaultSecureStringCryptoProvider().Decrypt(v1Cipher)
