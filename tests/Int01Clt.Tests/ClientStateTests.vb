@@ -31,6 +31,19 @@ Public Class AlgClsTests
         Assert.Equal("String 'noSuchKey' not found in Resourcefile 'Int01Clt.Int01_.resx'", AlgCls.locStr(Nothing, "noSuchKey"))
     End Sub
 
+
+    <Fact>
+    Public Sub Identity_NothingRemovesTheFirmAndAppendsNothing()
+        AlgCls.Identity("T38A") = New Lib02.Security.Identity("T38A", "anna", "pw")
+        AlgCls.Identity("T38B") = New Lib02.Security.Identity("T38B", "bert", "pw")
+        AlgCls.Identity("T38A") = Nothing
+        ' The firm is gone now: removing it again leaves the list as it is.
+        AlgCls.Identity("T38A") = Nothing
+        Assert.Null(AlgCls.Identity("T38A"))
+        Assert.Equal("bert", AlgCls.Identity("T38B").User)
+        AlgCls.Identity("T38B") = Nothing
+    End Sub
+
 End Class
 
 Public Class ViewSettingTests
