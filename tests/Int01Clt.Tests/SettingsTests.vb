@@ -43,6 +43,25 @@ Public Class ApplicationSettingsTests
         End Try
     End Sub
 
+
+    <Fact>
+    Public Sub Path_SetterChangesTheStoredItem()
+        Dim dir = Path.Combine(Path.GetTempPath(), Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(dir)
+        Dim file = Path.Combine(dir, "client.config")
+        IO.File.WriteAllText(file, "<?xml version=""1.0"" encoding=""utf-8""?><configuration></configuration>")
+        Try
+            Dim settings As New ApplicationSettings("Int01Clt.Tests", False)
+            AlgCls.allSettings = settings
+            settings.pathSettings.SetPaths(dir, dir, dir, dir, dir)
+            settings.LoadAppSettings(file)
+            settings.pathSettings.Path(PathSetting.enumPathID.TPL) = "/data/templates"
+            Assert.Equal("/data/templates", settings.pathSettings.Path(PathSetting.enumPathID.TPL))
+        Finally
+            Directory.Delete(dir, True)
+        End Try
+    End Sub
+
 End Class
 
 Public Class GeneralSettingsTests
