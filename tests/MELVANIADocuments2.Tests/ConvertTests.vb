@@ -69,4 +69,21 @@ Public Class ConvertTests
         Assert.Equal("Zweite Zeile für", File.ReadAllText(back).Trim())
     End Sub
 
+    <Fact>
+    Public Sub ConvertedFileReplacesALongerOldFile()
+        Dim source = Path.Combine(_folder, "kurz.txt")
+        File.WriteAllText(source, "Akte 4711")
+        Dim html = Path.Combine(_folder, "ziel.html")
+        File.WriteAllText(html, New String("x"c, 5000))
+        Assert.True(New Plain().Convert(source, html))
+        Assert.DoesNotContain("xxx", File.ReadAllText(html))
+        ' RTF to plain text over an older, longer text file.
+        Dim rtfFile = Path.Combine(_folder, "kurz.rtf")
+        File.WriteAllText(rtfFile, "{\rtf1\ansi Akte 4711}")
+        Dim text = Path.Combine(_folder, "ziel.txt")
+        File.WriteAllText(text, New String("x"c, 5000))
+        Assert.True(New RTF().Convert(rtfFile, text))
+        Assert.Equal("Akte 4711", File.ReadAllText(text).Trim())
+    End Sub
+
 End Class
