@@ -33,4 +33,9 @@ Public Class HtmlTests
         Assert.Null(MELVANIA.Documents.Common.Web.GetEncoding("<html><head></head></html>"))
     End Sub
 
+    <Fact>
+    Public Sub CharsetWithoutSpaceAfterTheMediaTypeIsRead()
+        Assert.Equal("utf-8", MELVANIA.Documents.Common.Web.GetEncoding("<html><head><meta http-equiv=""Content-Type"" content=""text/html;charset=utf-8""></head></html>").WebName)
+    End Sub
+
 End Class
