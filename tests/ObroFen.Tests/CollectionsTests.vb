@@ -53,4 +53,14 @@ Public Class CollectionsTests
         Assert.Equal(-1, cache.TryGetValue("k", value))
     End Sub
 
+    <Fact>
+    Public Sub BalancedTree_DeletesLeafBesideRedSibling()
+        Dim tree As New BalancedTree(Of Integer)()
+        For Each value In {1, 2, 3, 4, 5, 6}
+            tree.Insert(value)
+        Next
+        tree.Delete(1)
+        Assert.Equal({2, 3, 4, 5, 6}, tree.ToArray())
+    End Sub
+
 End Class
