@@ -63,4 +63,15 @@ Public Class CollectionsTests
         Assert.Equal({2, 3, 4, 5, 6}, tree.ToArray())
     End Sub
 
+    <Fact>
+    Public Sub Cache_WithEntryLimitEvictsTheOldestEntry()
+        Dim cache As New ObroFen.Collections.Generic.Caching.Cache(Of String, String)(TimeSpan.FromMinutes(5), 2)
+        cache.Value("a") = "1"
+        cache.Value("b") = "2"
+        cache.Value("c") = "3"
+        Assert.False(cache.ContainsKey("a"))
+        Assert.True(cache.ContainsKey("b"))
+        Assert.True(cache.ContainsKey("c"))
+    End Sub
+
 End Class
