@@ -74,4 +74,14 @@ Public Class CollectionsTests
         Assert.True(cache.ContainsKey("c"))
     End Sub
 
+    <Fact>
+    Public Sub RingBuffer_UnPopRestoresThePoppedItem()
+        Dim ring As New RingBuffer(Of Integer)(3)
+        ring.Append(7)
+        Assert.Equal(7, ring.Pop())
+        Assert.Equal(7, ring.UnPop())
+        Assert.Equal(1, ring.Count)
+        Assert.Equal({7}, ring.ToArray())
+    End Sub
+
 End Class
