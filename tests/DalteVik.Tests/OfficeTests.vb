@@ -156,6 +156,33 @@ Public Class MailDocumentTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub RepeatedAndEmptyHeaderFieldsAreParsed()
+        Dim headers = DalteVik.Mails.HeaderCollection.Parse(
+            "Received: from a" & vbCrLf &
+            "Received: from b" & vbCrLf &
+            "X-Empty:" & vbCrLf &
+            "Subject: Renewal due" & vbCrLf)
+        Assert.Equal(2, headers.GetValues("Received").Count())
+        Assert.Equal("Renewal due", headers("Subject"))
+    End Sub
+
+    <Fact>
+    Public Sub RecipientsCopyToAnArrayOfIMailAddress()
+        Using mail = DalteVik.Mails.MailMessageFactory.Create("a@example.org", "b@example.org", "Recipients", "Body")
+            Dim recipients = DirectCast(mail.To, IEnumerable(Of MELVANIA.Documents.Mails.IMailAddress)).ToArray()
+            Assert.Equal("b@example.org", recipients.Single().Address)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RtfContentBecomesTheHtmlBody()
+        Using mail = DalteVik.Mails.MailMessageFactory.Create("a@example.org", "b@example.org", "Rtf", "Body")
+            DalteVik.Mails.MailMessageExtensions.SetHtmlBodyByRtfContent(mail, "{\rtf1\ansi The renewal fee is due.\par}")
+            Assert.Contains("renewal fee", mail.HtmlBody)
+        End Using
+    End Sub
+
 End Class
 
 Public Class TextDocumentTests

@@ -136,6 +136,13 @@ Public Class CollectionTests
         Assert.Same(first, dict.GetOrAdd("Token", Function() New Object()))
     End Sub
 
+    <Fact>
+    Public Sub AddAndReturnAddsAMissingValueTypeItem()
+        Dim items As New List(Of Integer) From {1, 2}
+        Assert.Equal(3, MELVANIA.Collections.ICollectionExtensions.CollectionExtensions.AddAndReturn(items, 3, EqualityComparer(Of Integer).Default))
+        Assert.Equal({1, 2, 3}, items)
+    End Sub
+
     Private Class Node
         Implements IHierarchicalItem(Of Node)
         Public Sub New(name As String)
@@ -316,6 +323,12 @@ Public Class NetTests
     End Sub
 
     <Fact>
+    Public Sub WebAddressWithoutPortUsesTheSchemesDefaultPort()
+        Assert.Equal("http://proxy/", New WebAddress("proxy", Nothing).ToUri().ToString())
+        Assert.Equal(3128, New WebAddress("proxy", 3128).ToUri().Port)
+    End Sub
+
+    <Fact>
     Public Sub RejectsEmptyAndNothingAndLogsNothing()
         Dim result As WebProxyAddresses = Nothing
         Using log As New LogCollector()
@@ -421,7 +434,7 @@ Public Class SmallHelperTests
     Public Sub RangeEndIsInclusive()
         Dim range As New Range(2, 5)
         Assert.Equal(4, range.Length)
-        Assert.True(Range.CreateByLength(2, 3) = New Range(2, 5))
+        Assert.True(Range.CreateByLength(2, 3) = New Range(2, 4))
         Assert.ThrowsAny(Of ArgumentException)(Function() New Range(5, 2))
     End Sub
 
@@ -451,6 +464,14 @@ Public Class SmallHelperTests
         Assert.Contains("disk", text)
         Assert.Contains("check the share", text)
         Assert.Equal(New Exception("x").GetMessages().Trim(), "x")
+    End Sub
+
+    <Fact>
+    Public Sub CultureInfoConverterListsEntriesByKey()
+        Dim culture = Globalization.CultureInfo.InvariantCulture
+        Dim entries = New CultureInfoConverter().ConvertToDictionary(culture)
+        Assert.Equal(17, entries.Count)
+        Assert.Equal(culture.DateTimeFormat.ShortDatePattern, entries("DateTimeFormat.ShortDatePattern"))
     End Sub
 End Class
 

@@ -53,4 +53,35 @@ Public Class CollectionsTests
         Assert.Equal(-1, cache.TryGetValue("k", value))
     End Sub
 
+    <Fact>
+    Public Sub BalancedTree_DeletesLeafBesideRedSibling()
+        Dim tree As New BalancedTree(Of Integer)()
+        For Each value In {1, 2, 3, 4, 5, 6}
+            tree.Insert(value)
+        Next
+        tree.Delete(1)
+        Assert.Equal({2, 3, 4, 5, 6}, tree.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub Cache_WithEntryLimitEvictsTheOldestEntry()
+        Dim cache As New ObroFen.Collections.Generic.Caching.Cache(Of String, String)(TimeSpan.FromMinutes(5), 2)
+        cache.Value("a") = "1"
+        cache.Value("b") = "2"
+        cache.Value("c") = "3"
+        Assert.False(cache.ContainsKey("a"))
+        Assert.True(cache.ContainsKey("b"))
+        Assert.True(cache.ContainsKey("c"))
+    End Sub
+
+    <Fact>
+    Public Sub RingBuffer_UnPopRestoresThePoppedItem()
+        Dim ring As New RingBuffer(Of Integer)(3)
+        ring.Append(7)
+        Assert.Equal(7, ring.Pop())
+        Assert.Equal(7, ring.UnPop())
+        Assert.Equal(1, ring.Count)
+        Assert.Equal({7}, ring.ToArray())
+    End Sub
+
 End Class

@@ -19,6 +19,22 @@ Public Class StringHlpTests
     End Sub
 
     <Fact>
+    Public Sub DivideParams_KeepsQuotedSeparators()
+        Dim s As String = "a,""b,c"",d"
+        Assert.Equal({"a", """b,c""", "d"}, StringHelper.DivideParams(s, ","c, {"""", """"}))
+    End Sub
+
+    <Fact>
+    Public Sub ConvertToDate_ParsesLocalDateStartingWithFormulaLetter()
+        Dim isFormula As Boolean
+        Dim ex As Exception = Nothing
+        Dim result = StringHelper.ConvertToDate(New DateTime(2024, 1, 1), "Dec 5, 2020", Globalization.CultureInfo.InvariantCulture, DayOfWeek.Monday, isFormula, ex)
+        Assert.Equal(New DateTime(2020, 12, 5), result)
+        Assert.False(isFormula)
+        Assert.Null(ex)
+    End Sub
+
+    <Fact>
     Public Sub VB6Formatter_FormatsDatesAndNumbers()
         Dim d As New DateTime(2024, 3, 5, 9, 7, 30)
         Assert.Equal("2024-03-05", VB6Formatter.Format(d, "yyyy-mm-dd"))
@@ -43,5 +59,10 @@ Public Class StringHlpTests
         Assert.Equal("Strasse aeu", New Translation("ßäü", "ss", "ae", "u").Replace("Straße äü"))
         Dim words As New Translation({"cat", "dog"}, {"dog", "cat"})
         Assert.Equal("dog chases cat", words.Replace("cat chases dog"))
+    End Sub
+
+    <Fact>
+    Public Sub Translation_ReplacesPatternCharactersLiterally()
+        Assert.Equal("1 plus 1 = 2 USD", New Translation("+$", " plus ", " USD").Replace("1+1 = 2$"))
     End Sub
 End Class

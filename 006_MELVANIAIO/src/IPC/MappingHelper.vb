@@ -94,12 +94,13 @@ Namespace IPC
 			'validates the given parameters
 			If timeout < -1 Then Throw New ArgumentOutOfRangeException(NameOf(timeout), "timeout must be -1 for System.Threading.Timeout.Infinite or greater.")
 			Dim success As Boolean
-			If _isOwned Then 'we already own this instance, so there is no point to test that again...
+			If _isOwned AndAlso _ownerThreadId = System.Threading.Thread.CurrentThread.ManagedThreadId Then 'we already own this instance, so there is no point to test that again...
 				success = True
 			Else
 				' Tries to remove an existing lock file at this path before polling starts.
 				File.TryDelete(GetPath, True)
 				Dim waitTime As Integer = 0
+				Dim watch = System.Diagnostics.Stopwatch.StartNew()
 				'else loop until the lock was released from the holding owner or until the timeout expires
 				Do
 					' On success the new stream is stored in StreamHandler through ByRef, and the
@@ -110,9 +111,10 @@ Namespace IPC
 						_isOwnedByInstance = True
 					Else
 						System.Threading.Thread.Sleep(WaitIntervalTime)
-						' waitTime counts only the sleeps; for example, timeout 1200 with interval
-						' 500 gives three attempts and 1500 ms of sleeping.
+						' waitTime counts only the sleeps (or the elapsed time when the interval is 0); for
+						' example, timeout 1200 with interval 500 gives three attempts and 1500 ms of sleeping.
 						waitTime += WaitIntervalTime
+						If WaitIntervalTime = 0 Then waitTime = CInt(System.Math.Min(watch.ElapsedMilliseconds, Integer.MaxValue))
 					End If
 				Loop While Not success AndAlso (timeout = -1 OrElse waitTime < timeout)
 			End If
@@ -120,11 +122,10 @@ Namespace IPC
 		End Function
 
 		''' <summary>
-		''' ThreadStatic and Shared means one flag per thread for all instances, so another instance
-		''' on a thread that already owns a lock returns True from Wait without claiming its own
-		''' file.
+		''' The flag belongs to this instance and counts as owned only on the thread that acquired it.
 		''' </summary>
-		<ThreadStatic> Private Shared _isOwned As Boolean
+		Private _isOwned As Boolean
+		Private _ownerThreadId As Integer
 
 		Private _isOwnedByInstance As Boolean
 		Public ReadOnly Property IsOwnedByInstance As Boolean
@@ -185,6 +186,7 @@ Namespace IPC
 					Return False
 				Else
 					stream = New System.IO.FileStream(lockFileName, System.IO.FileMode.CreateNew, System.IO.FileAccess.ReadWrite)
+					_ownerThreadId = System.Threading.Thread.CurrentThread.ManagedThreadId
 					Return True
 				End If
 			Catch ex As Exception

@@ -50,8 +50,10 @@ Namespace Printing
 
 		Public Sub New()
 			' The wait file and the backup sit in the same folder as the ini.
-			_IniWaitForPath = Path.Combine(Directory.GetParent(IniPath).FullName, "WAITFOR.TALDENO")
-			_IniBackupPath = Path.Combine(Directory.GetParent(IniPath).FullName, "pdf995.bak")
+			If Not String.IsNullOrEmpty(IniPath) Then
+				_IniWaitForPath = Path.Combine(Directory.GetParent(IniPath).FullName, "WAITFOR.TALDENO")
+				_IniBackupPath = Path.Combine(Directory.GetParent(IniPath).FullName, "pdf995.bak")
+			End If
 			_gswin32ProcessIds = New List(Of Integer)
 		End Sub
 
@@ -298,7 +300,7 @@ Namespace Printing
 				If PDF995OmniFormat.Installed Then
 					item.Modify(Status.Attribute.None)
 					PDF995OmniFormat.Run(item, saveOptions, False)
-				ElseIf PDF995OmniFormat.SupportedFiles.Contains(Path.GetExtension(item.Source)) Then
+				ElseIf PDF995OmniFormat.SupportedFiles.Contains(Path.GetExtension(item.Source).ToUpperInvariant) Then
 					item.Modify(Status.Attribute.PDF995GetOmni)
 				End If
 			End Using
@@ -321,7 +323,7 @@ Namespace Printing
 					If Not printer.PrintWordFile(printerFile.WorkingSourcePath, PRINTER_NAME, True) Then _
 						Throw New PrintingException(Status.Attribute.Failed)
 
-				Case Not String.Equals(extension, ".xml", StringComparison.OrdinalIgnoreCase)
+				Case String.Equals(extension, ".xml", StringComparison.OrdinalIgnoreCase)
 
 					Dim printer = New Printer
 					If Not printer.PrintPlainFile(printerFile.WorkingSourcePath) Then _
@@ -363,29 +365,31 @@ Namespace Printing
 				Case Supported.Modi.Contains(extension)
 
 					Dim modiDocument As New ModiHlp.DocumentImaging
-					modiDocument.Documents.Append(printerFile.WorkingSourcePath)
+					Try
+						modiDocument.Documents.Append(printerFile.WorkingSourcePath)
 
-					' Single throws unless the document holds exactly one item, which is the file
-					' just appended.
-					Dim modiStatus = modiDocument.Documents.Items.Single.Print
+						' Single throws unless the document holds exactly one item, which is the file
+						' just appended.
+						Dim modiStatus = modiDocument.Documents.Items.Single.Print
 
-					Select Case modiStatus
-						Case ModiHlp.Status.Attribute.Failed
+						Select Case modiStatus
+							Case ModiHlp.Status.Attribute.Failed
 
-							Throw New PrintingException(Status.Attribute.Failed)
+								Throw New PrintingException(Status.Attribute.Failed)
 
-						Case ModiHlp.Status.Attribute.Incomplete
+							Case ModiHlp.Status.Attribute.Incomplete
 
-							Throw New PrintingException(Status.Attribute.Incomplete)
+								Throw New PrintingException(Status.Attribute.Incomplete)
 
-						Case ModiHlp.Status.Attribute.ModiNotInstalled
+							Case ModiHlp.Status.Attribute.ModiNotInstalled
 
-							Throw New PrintingException(Status.Attribute.ModiNotInstalled)
+								Throw New PrintingException(Status.Attribute.ModiNotInstalled)
 
-					End Select
-
-					' Reached only when the status is none of the three failure values.
-					modiDocument.Clear()
+						End Select
+					Finally
+						' Runs whether or not an exception was thrown above.
+						modiDocument.Clear()
+					End Try
 
 				Case Else
 

@@ -48,7 +48,9 @@ Namespace Pdf.Forms
 #Region "functions"
 
         Public Shared Function CreateDocument() As Form
-            Return New Form(New Aspose.Pdf.Document)
+            Dim result As New Form(New Aspose.Pdf.Document)
+            result.IsInternalDocument = False
+            Return result
         End Function
 
         ''' <summary>
@@ -157,7 +159,7 @@ Namespace Pdf.Forms
                 Me.ClearListItems(choiceField)
                 For Each exportValue In existingItems
                     Dim displayValue = items.FirstOrDefault(Function(item) String.Compare(item.ExportValue,
-                                                                                          exportValue) = 0).ExportValue
+                                                                                          exportValue) = 0).DisplayValue
                     AddListItem(fieldName,
                                 exportValue,
                                 displayValue)

@@ -253,8 +253,8 @@ Namespace Collections.Generic
 
                 Dim entries = trie._entries
                 Dim movedEntry = entries(entryIndex)
-                Dim firstChildIndex As Integer = If(parentEntryIndex = -1, trie._root.FirstChildEntryIndex, entries(parentEntryIndex).FirstChildEntryIndex)
-                Dim newNextSiblingEntryIndex As Integer = If(newPreviousSiblingEntryIndex = -1, firstChildIndex, entries(newPreviousSiblingEntryIndex).NextSiblingEntryIndex)
+                ' Placing the entry after itself keeps its current position.
+                If newPreviousSiblingEntryIndex = entryIndex Then newPreviousSiblingEntryIndex = movedEntry.PreviousSiblingEntryIndex
 
                 ' With the same parent, the bucket depends only on hash and parent, so the hash
                 ' chain is kept and only the sibling links change.
@@ -276,6 +276,10 @@ Namespace Collections.Generic
 
                 End If
 
+                ' The new next sibling is read after the entry is unlinked.
+                Dim firstChildIndex As Integer = If(parentEntryIndex = -1, trie._root.FirstChildEntryIndex, entries(parentEntryIndex).FirstChildEntryIndex)
+                Dim newNextSiblingEntryIndex As Integer = If(newPreviousSiblingEntryIndex = -1, firstChildIndex, entries(newPreviousSiblingEntryIndex).NextSiblingEntryIndex)
+
                 movedEntry.PreviousSiblingEntryIndex = newPreviousSiblingEntryIndex
                 movedEntry.NextSiblingEntryIndex = newNextSiblingEntryIndex
                 entries(entryIndex) = movedEntry
@@ -287,12 +291,12 @@ Namespace Collections.Generic
                 If parentEntryIndex = -1 Then
 
                     If newPreviousSiblingEntryIndex = -1 Then trie._root.FirstChildEntryIndex = entryIndex
-                    If newNextSiblingEntryIndex = -1 Then trie._root.Register = (trie._root.Register And ciIgnoreComparerInheritanceMask) Or entryIndex
+                    If newNextSiblingEntryIndex = -1 Then trie._root.Register = (trie._root.Register And ciIgnoreComparerMask) Or entryIndex
 
                 Else
 
                     If newPreviousSiblingEntryIndex = -1 Then entries(parentEntryIndex).FirstChildEntryIndex = entryIndex
-                    If newNextSiblingEntryIndex = -1 Then entries(parentEntryIndex).Register = (entries(parentEntryIndex).Register And ciIgnoreComparerInheritanceMask) Or entryIndex
+                    If newNextSiblingEntryIndex = -1 Then entries(parentEntryIndex).Register = (entries(parentEntryIndex).Register And ciIgnoreComparerMask) Or entryIndex
 
                 End If
 
