@@ -77,9 +77,7 @@ Namespace Pdf
         ''' </summary>
         ''' <returns>A new Document.</returns>
         Public Shared Function CreateDocument() As Document
-            Dim result As New Document(New Aspose.Pdf.Document())
-            result.IsInternalDocument = False
-            Return result
+            Return Owning(New Document(New Aspose.Pdf.Document()))
         End Function
 
         ''' <summary>
@@ -688,9 +686,7 @@ Namespace Pdf
             End If
 
             Return Invoker.Invoke(Function()
-                                      Dim result As New Document(ExtractPagesCore(pages))
-                                      result.IsInternalDocument = False
-                                      Return result
+                                      Return Owning(New Document(ExtractPagesCore(pages)))
                                   End Function)
         End Function
 

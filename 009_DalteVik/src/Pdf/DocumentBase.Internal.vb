@@ -7,6 +7,15 @@ Namespace Pdf
 		''' </summary>
 		Friend Property IsInternalDocument As Boolean
 
+		''' <summary>
+		''' Marks a wrapper whose toolkit document was made just for it, so that Close disposes that
+		''' document.
+		''' </summary>
+		Friend Shared Function Owning(Of TDocument As DocumentBase)(wrapper As TDocument) As TDocument
+			wrapper.IsInternalDocument = False
+			Return wrapper
+		End Function
+
 	End Class
 End Namespace
 

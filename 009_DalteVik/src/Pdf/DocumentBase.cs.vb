@@ -64,9 +64,7 @@ Namespace Pdf
 #Region " Public Methods "
 
 		Public Shared Function CreateDocument() As DocumentBase
-			Dim result As New DocumentBase(New Aspose.Pdf.Document())
-			result.IsInternalDocument = False
-			Return result
+			Return Owning(New DocumentBase(New Aspose.Pdf.Document()))
 		End Function
 
 #End Region

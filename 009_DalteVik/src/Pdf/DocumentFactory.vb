@@ -156,9 +156,7 @@ Namespace Pdf
             ' Create text paragraph
             pdfDocument.Pages.Add.Paragraphs.Add(textFragment)
 
-            Dim result As New Document(pdfDocument)
-            result.IsInternalDocument = False
-            Return result
+            Return DocumentBase.Owning(New Document(pdfDocument))
         End Function
 
         Friend Shared Sub CreateTextDocumentCore(ByVal content As String, ByVal [out] As Stream)

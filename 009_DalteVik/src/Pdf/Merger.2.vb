@@ -398,9 +398,7 @@ Namespace Pdf
     End Function
 
     Protected Overridable Function Merge(files As IEnumerable(Of MELVANIA.IO.IFile)) As Document
-      Dim result As New Document(MergeCore(files))
-      result.IsInternalDocument = False
-      Return result
+      Return DocumentBase.Owning(New Document(MergeCore(files)))
     End Function
 
     Private Function MergeCore(files As IEnumerable(Of MELVANIA.IO.IFile)) As Aspose.Pdf.Document

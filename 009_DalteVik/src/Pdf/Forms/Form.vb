@@ -48,9 +48,7 @@ Namespace Pdf.Forms
 #Region "functions"
 
         Public Shared Function CreateDocument() As Form
-            Dim result As New Form(New Aspose.Pdf.Document)
-            result.IsInternalDocument = False
-            Return result
+            Return Owning(New Form(New Aspose.Pdf.Document))
         End Function
 
         ''' <summary>

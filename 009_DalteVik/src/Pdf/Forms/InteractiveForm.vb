@@ -41,9 +41,7 @@ Namespace Pdf.Forms
         End Sub
 
         Public Shared Function CreateDocument() As InteractiveForm
-            Dim result As New InteractiveForm(New Aspose.Pdf.Document())
-            result.IsInternalDocument = False
-            Return result
+            Return Owning(New InteractiveForm(New Aspose.Pdf.Document()))
         End Function
 
 #End Region
