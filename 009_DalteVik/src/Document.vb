@@ -74,12 +74,7 @@ Public Class Document
         Dim document As IDocument = DocumentMappings.CreateDocument([file])
         ' The loaded document goes back undisposed, and the caller owns it. An unsupported
         ' file type is handled by CreateDocument, not by a null check here.
-        Try
-            document.Load([file])
-        Catch
-            document.Dispose()
-            Throw
-        End Try
+        LoadOrDispose(document, Sub() document.Load([file]))
         Return document
     End Function
 
@@ -91,12 +86,7 @@ Public Class Document
         ' but exceptions from Load still propagate. A returned document is loaded and owned by
         ' the caller.
         If DocumentMappings.TryCreateDocument([file], document) Then
-            Try
-                document.Load([file])
-            Catch
-                document.Dispose()
-                Throw
-            End Try
+            LoadOrDispose(document, Sub() document.Load([file]))
         End If
 
         Return document
@@ -109,16 +99,24 @@ Public Class Document
         ' The mapping is chosen from the attachment, but loading uses its Stream and MimeType,
         ' so both must describe the same content.
         If DocumentMappings.TryCreateDocument(attachment, document) Then
-            Try
-                document.Load(attachment.Stream, attachment.MimeType)
-            Catch
-                document.Dispose()
-                Throw
-            End Try
+            LoadOrDispose(document, Sub() document.Load(attachment.Stream, attachment.MimeType))
         End If
 
         Return document
     End Function
+
+    ''' <summary>
+    ''' Runs the load of a new document. A failed load disposes the document before the exception
+    ''' goes on to the caller.
+    ''' </summary>
+    Private Shared Sub LoadOrDispose(document As IDocument, load As Action)
+        Try
+            load()
+        Catch
+            document?.Dispose()
+            Throw
+        End Try
+    End Sub
 
     <Obsolete("28.01.2022 jdo: Use BS.Documents.DocumentMappingsExtensions instead!")>
     Public Shared Function IsSupported(mimeType As String) As Boolean
@@ -216,12 +214,7 @@ Public Class Document
         Dim document As IDocument = DocumentMappings.CreateDocument([file])
         ' Like LoadDocument, this hands the caller an undisposed document. A cancelled load
         ' propagates out of the await.
-        Try
-            Await document.LoadAsync([file], ct)
-        Catch
-            document.Dispose()
-            Throw
-        End Try
+        Await LoadOrDisposeAsync(document, Function() document.LoadAsync([file], ct))
         Return document
     End Function
 
@@ -234,12 +227,7 @@ Public Class Document
         Dim document As IDocument = Nothing
         ' When the type is not mapped, the document stays Nothing and no load is attempted.
         If DocumentMappings.TryCreateDocument([file], document) Then
-            Try
-                Await document.LoadAsync([file], ct)
-            Catch
-                document.Dispose()
-                Throw
-            End Try
+            Await LoadOrDisposeAsync(document, Function() document.LoadAsync([file], ct))
         End If
         Return document
     End Function
@@ -252,14 +240,21 @@ Public Class Document
         If attachment Is Nothing Then Return Nothing
         Dim document As IDocument = Nothing
         If DocumentMappings.TryCreateDocument(attachment, document) Then
-            Try
-                Await document?.LoadAsync(attachment.Stream, attachment.MimeType, ct)
-            Catch
-                document?.Dispose()
-                Throw
-            End Try
+            Await LoadOrDisposeAsync(document, Function() document?.LoadAsync(attachment.Stream, attachment.MimeType, ct))
         End If
         Return document
+    End Function
+
+    ''' <summary>
+    ''' The awaited form of LoadOrDispose.
+    ''' </summary>
+    Private Shared Async Function LoadOrDisposeAsync(document As IDocument, load As Func(Of Task)) As Task
+        Try
+            Await load()
+        Catch
+            document?.Dispose()
+            Throw
+        End Try
     End Function
 
     Public Shared Async Function GetTitleAsync(path As String, ct As CancellationToken) As Task(Of String)
