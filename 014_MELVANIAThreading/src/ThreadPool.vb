@@ -68,23 +68,8 @@ Public NotInheritable Class ThreadPool
    End Function
 
    Public Shared Function AwaitQueueUserWorkItem(Of T, TResult)(ByVal func As Func(Of T, System.Threading.CancellationToken, Task(Of TResult)), ByVal arg As T, ByVal cancellationToken As System.Threading.CancellationToken) As TResult
-      Dim resetEvent As System.Threading.ManualResetEventSlim = New System.Threading.ManualResetEventSlim
-      Dim result As TResult = Nothing
-      Dim failure As System.Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
-      System.Threading.ThreadPool.QueueUserWorkItem(
-            Async Sub()
-               Try
-                  result = Await func.Invoke(arg, cancellationToken)
-               Catch ex As Exception
-                  failure = System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
-               Finally
-                  resetEvent.Set()
-               End Try
-            End Sub)
-      ' Same blocking and cancellation rules as the single-token overload above.
-      resetEvent.Wait(cancellationToken)
-      If failure IsNot Nothing Then failure.Throw()
-      Return result
+      ' Same blocking, cancellation and failure rules as the single-token overload above.
+      Return AwaitQueueUserWorkItem(Function(ct As System.Threading.CancellationToken) func.Invoke(arg, ct), cancellationToken)
    End Function
 
    Public Shared Function AwaitQueueUserWorkItem(Of TArg1, TArg2, TResult)(ByVal func As Func(Of TArg1, TArg2, Task(Of TResult)), ByVal arg1 As TArg1, ByVal arg2 As TArg2) As TResult
@@ -92,22 +77,7 @@ Public NotInheritable Class ThreadPool
    End Function
 
    Public Shared Function AwaitQueueUserWorkItem(Of TArg1, TArg2, TResult)(ByVal func As Func(Of TArg1, TArg2, System.Threading.CancellationToken, Task(Of TResult)), ByVal arg1 As TArg1, ByVal arg2 As TArg2, ByVal cancellationToken As System.Threading.CancellationToken) As TResult
-      Dim resetEvent As System.Threading.ManualResetEventSlim = New System.Threading.ManualResetEventSlim
-      Dim result As TResult = Nothing
-      Dim failure As System.Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
-      System.Threading.ThreadPool.QueueUserWorkItem(
-            Async Sub()
-               Try
-                  result = Await func.Invoke(arg1, arg2, cancellationToken)
-               Catch ex As Exception
-                  failure = System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
-               Finally
-                  resetEvent.Set()
-               End Try
-            End Sub)
-      resetEvent.Wait(cancellationToken)
-      If failure IsNot Nothing Then failure.Throw()
-      Return result
+      Return AwaitQueueUserWorkItem(Function(ct As System.Threading.CancellationToken) func.Invoke(arg1, arg2, ct), cancellationToken)
    End Function
 
    Public Shared Sub QueueUserWorkItem(Of T1, T2)(ByVal func As Func(Of T1, T2, System.Threading.CancellationToken, Task), ByVal arg1 As T1, ByVal arg2 As T2, ByVal cancellationToken As System.Threading.CancellationToken)
