@@ -133,13 +133,7 @@ Namespace Collections.Generic
                                 Dim brother As Node = GetSibling(node)
 
                                 child = nil_node_collection.CreateNILNode()
-                                If brother.Left Is Nothing Then
-                                    brother.Left = nil_node_collection.CreateNILNode()
-                                End If
-
-                                If brother.Right Is Nothing Then
-                                    brother.Right = nil_node_collection.CreateNILNode()
-                                End If
+                                AddNilChildren(brother, nil_node_collection)
                             End If
 
                             If parent.Left Is node Then
@@ -171,13 +165,7 @@ Namespace Collections.Generic
                                     sibling = parent.Left
                                 End If
 
-                                If sibling.Left Is Nothing Then
-                                    sibling.Left = nil_node_collection.CreateNILNode()
-                                End If
-
-                                If sibling.Right Is Nothing Then
-                                    sibling.Right = nil_node_collection.CreateNILNode()
-                                End If
+                                AddNilChildren(sibling, nil_node_collection)
                             End If
 
                             ' step 2
@@ -314,6 +302,19 @@ Namespace Collections.Generic
                 End If
             Loop
         End Function
+
+        ''' <summary>
+        ''' Gives a node the temporary black nil children that the delete steps read, where it has none.
+        ''' </summary>
+        Private Shared Sub AddNilChildren(ByVal node As Node, ByVal nilNodes As NILNodeCollection)
+            If node.Left Is Nothing Then
+                node.Left = nilNodes.CreateNILNode()
+            End If
+
+            If node.Right Is Nothing Then
+                node.Right = nilNodes.CreateNILNode()
+            End If
+        End Sub
 
         Protected Shared Function GetSibling(ByVal node As Node) As Node
             Dim parent As Node = node.Parent

@@ -66,21 +66,15 @@ Public Class DocTypeList
     Protected Overrides Sub InsertItem(index As Integer, item As DocType)
         MyBase.InsertItem(index, item)
         ' Inserting one instance twice attaches two handlers, so each flip then counts twice.
-        AddHandler item.IsMarkedforTrainingChanged, AddressOf IsMarkedforTrainingChangedHandler
-        If item.IsMarkedforTraining Then
-            _isMarkedForTrainingCount += 1
-        End If
+        Attach(item)
         OnPropertyChanged(New PropertyChangedEventArgs("IsMarkedForTrainingCount"))
     End Sub
 
     Protected Overrides Sub RemoveItem(index As Integer)
         ' Read first, because after removal Items(index) holds a different item.
-        Dim wasMarked As Boolean = Items(index).IsMarkedforTraining
-        RemoveHandler Items(index).IsMarkedforTrainingChanged, AddressOf IsMarkedforTrainingChangedHandler
+        Dim oldItem As DocType = Items(index)
         MyBase.RemoveItem(index)
-        If wasMarked Then
-            _isMarkedForTrainingCount -= 1
-        End If
+        Detach(oldItem)
         OnPropertyChanged(New PropertyChangedEventArgs("IsMarkedForTrainingCount"))
     End Sub
 
@@ -97,15 +91,25 @@ Public Class DocTypeList
     Protected Overrides Sub SetItem(index As Integer, item As DocType)
         Dim oldItem As DocType = Items(index)
         MyBase.SetItem(index, item)
-        RemoveHandler oldItem.IsMarkedforTrainingChanged, AddressOf IsMarkedforTrainingChangedHandler
-        If oldItem.IsMarkedforTraining Then
-            _isMarkedForTrainingCount -= 1
-        End If
+        Detach(oldItem)
+        Attach(item)
+        OnPropertyChanged(New PropertyChangedEventArgs("IsMarkedForTrainingCount"))
+    End Sub
+
+    ''' <summary>Counts a new item and follows its mark.</summary>
+    Private Sub Attach(item As DocType)
         AddHandler item.IsMarkedforTrainingChanged, AddressOf IsMarkedforTrainingChangedHandler
         If item.IsMarkedforTraining Then
             _isMarkedForTrainingCount += 1
         End If
-        OnPropertyChanged(New PropertyChangedEventArgs("IsMarkedForTrainingCount"))
+    End Sub
+
+    ''' <summary>Stops counting an item that left the list.</summary>
+    Private Sub Detach(item As DocType)
+        RemoveHandler item.IsMarkedforTrainingChanged, AddressOf IsMarkedforTrainingChangedHandler
+        If item.IsMarkedforTraining Then
+            _isMarkedForTrainingCount -= 1
+        End If
     End Sub
 
 
