@@ -135,7 +135,7 @@ Namespace Collections.Generic
                             Dim key = keys(levels)
                             With node.Children
                                 If Not .TryGetValue(key, childNode) Then
-                                    childNode = New Tree(Of TKey, TValue)(_settings)
+                                    childNode = New Tree(Of TKey, TValue)(node._settings)
                                     .Item(key) = childNode
                                 End If
                             End With
@@ -169,7 +169,7 @@ Namespace Collections.Generic
                             Dim key = keys(levels)
                             With node.Children
                                 If Not .TryGetValue(key, childNode) Then
-                                    childNode = New Tree(Of TKey, TValue)(_settings)
+                                    childNode = New Tree(Of TKey, TValue)(node._settings)
                                     .Item(key) = childNode
                                 End If
                             End With
