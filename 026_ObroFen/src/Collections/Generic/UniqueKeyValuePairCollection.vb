@@ -52,6 +52,8 @@ Public MustInherit Class UniqueKeyValuePairCollection(Of TKey, TValue, TItem)
 	''' <summary>Clears the collection.</summary>
 	Public Overridable Sub Clear() Implements ICollection(Of TItem).Clear
 		' The arrays are dropped, not emptied, and the next add starts again at capacity 3.
+		If _isSealed Then Return	  ' DO NOTHING IF READONLY
+
 		SyncLock Me
 			_count = 0
 			_keyBuckets = Nothing
@@ -518,16 +520,25 @@ Public MustInherit Class UniqueKeyValuePairCollection(Of TKey, TValue, TItem)
 			Next
 
 			If (shiftStart And 1) = 1 Then UpdateEntry(shiftStart - 1, oldIndex, newIndex, shiftStart, shiftEnd, shiftOffset)
+			' A bucket head naming the moved entry is parked at -2 while the range is renumbered,
+			' then set to newIndex.
+			Dim movedKeyBucketIndex As Integer = (_entries(oldIndex).KeyHashCode And &H7FFFFFFF) Mod length
+			Dim movedValueBucketIndex As Integer = (_entries(oldIndex).ValueHashCode And &H7FFFFFFF) Mod length
+			If _keyBuckets(movedKeyBucketIndex) = oldIndex Then _keyBuckets(movedKeyBucketIndex) = -2
+			If _valueBuckets(movedValueBucketIndex) = oldIndex Then _valueBuckets(movedValueBucketIndex) = -2
 			' Entries from shiftStart to shiftEnd are the ones changing position, so a bucket head
-			' naming one of them must be renumbered too. The loop is unrolled by two.
+			' naming one of them must be renumbered too. The loop is unrolled by two, and runs
+			' downward when moving backward so a renumbered head always names a visited entry.
 			For index As Integer = shiftStart To shiftEnd - 1 Step 2
-				UpdateBucketAndEntry(index, length, oldIndex, newIndex, shiftStart, shiftEnd, shiftOffset)
-				UpdateBucketAndEntry(index + 1, length, oldIndex, newIndex, shiftStart, shiftEnd, shiftOffset)
+				UpdateBucketAndEntry(If(shiftOffset < 0, index, shiftStart + shiftEnd - index), length, oldIndex, newIndex, shiftStart, shiftEnd, shiftOffset)
+				UpdateBucketAndEntry(If(shiftOffset < 0, index + 1, shiftStart + shiftEnd - index - 1), length, oldIndex, newIndex, shiftStart, shiftEnd, shiftOffset)
 			Next
 
 			' The range holds shiftEnd - shiftStart + 1 entries. When that count is odd, for
 			' example 1 to 3, the pair loop stops before shiftEnd.
-			If ((shiftEnd - shiftStart) And 1) = 0 Then UpdateBucketAndEntry(shiftEnd, length, oldIndex, newIndex, shiftStart, shiftEnd, shiftOffset)
+			If ((shiftEnd - shiftStart) And 1) = 0 Then UpdateBucketAndEntry(If(shiftOffset < 0, shiftEnd, shiftStart), length, oldIndex, newIndex, shiftStart, shiftEnd, shiftOffset)
+			If _keyBuckets(movedKeyBucketIndex) = -2 Then _keyBuckets(movedKeyBucketIndex) = newIndex
+			If _valueBuckets(movedValueBucketIndex) = -2 Then _valueBuckets(movedValueBucketIndex) = newIndex
 			For index As Integer = shiftEnd + 1 To _count - 2 Step 2
 				UpdateEntry(index, oldIndex, newIndex, shiftStart, shiftEnd, shiftOffset)
 				UpdateEntry(index + 1, oldIndex, newIndex, shiftStart, shiftEnd, shiftOffset)
@@ -1150,14 +1161,14 @@ Public MustInherit Class UniqueKeyValuePairCollection(Of TKey, TValue, TItem)
 			Next
 
 			If (index And 1) = 1 Then UpdateEntry(index - 1, -2, -2, index, _count - 1, 1)
-			For entryIndex As Integer = index To _count - 2 Step 2
+			For entryIndex As Integer = _count - 1 To index + 1 Step -2
 				UpdateBucketAndEntry(entryIndex, length, -2, -2, index, _count - 1, 1)
-				UpdateBucketAndEntry(entryIndex + 1, length, -2, -2, index, _count - 1, 1)
+				UpdateBucketAndEntry(entryIndex - 1, length, -2, -2, index, _count - 1, 1)
 			Next
 
-			' _count - index entries are moving. When that count is odd, the pair loop leaves the
-			' last one.
-			If ((_count - index) And 1) = 1 Then UpdateBucketAndEntry(_count - 1, length, -2, -2, index, _count - 1, 1)
+			' _count - index entries are moving, visited from the top down. When that count is
+			' odd, the pair loop leaves the entry at index.
+			If ((_count - index) And 1) = 1 Then UpdateBucketAndEntry(index, length, -2, -2, index, _count - 1, 1)
 
 			Array.Copy(_entries, index, _entries, index + 1, _count - index)
 
