@@ -43,7 +43,7 @@ Public Class Instances
     Dim key As String = If([object] Is Nothing, Nothing, [object].ObjectIdentifier)
     ' An identifier that is already registered keeps its first object, and later objects with the
     ' same identifier are not stored.
-    If key = "" OrElse _instances.ContainsKey(key) Then
+    If key = "" Then
       Return
     End If
 
