@@ -33,8 +33,8 @@ Namespace Collections
             SyncLock Me._currentMULIds
 
                 If Me._newMULIds Is Nothing Then
-                    'no init in progress - we contain it when in current:
-                    Return Me._currentMULIds.Contains(item)
+                    'no init in progress - we contain it when in current, or when current is empty and it is the default:
+                    Return If(Me._currentMULIds.Count > 0, Me._currentMULIds.Contains(item), Not String.IsNullOrWhiteSpace(Me.DefaultMULId) AndAlso String.Equals(Me.DefaultMULId, item))
                 Else
                     Return Me._newMULIds.Contains(item)
                 End If
