@@ -13,8 +13,14 @@ Public Class RowIdentifierCollection
         dt.ExtendedProperties.Add(csPropertyIdentifier, Me)
     End Sub
 
+    ' Builds a collection bound to the table without storing it on the table.
+    Private Sub New(dt As DataTable, comparer As System.Collections.Generic.IEqualityComparer(Of Object))
+        MyBase.New(comparer)
+        _dt = dt
+    End Sub
+
     Protected Overrides Function CreateInstance(defaultValue As String, capacity? As Integer, comparer As System.Collections.Generic.IEqualityComparer(Of Object)) As TrieCore(Of Object, String)
-        Return New RowIdentifierCollection(_dt)
+        Return New RowIdentifierCollection(_dt, KeyComparer.Instance)
     End Function
 
     ''' <summary>
