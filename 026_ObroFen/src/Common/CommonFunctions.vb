@@ -936,7 +936,7 @@ Namespace Common
         Public Function MemConvert(Of TBlittable As Structure)(source As TBlittable()) As Byte()
             If source Is Nothing Then Return Nothing
 
-            Dim length As Integer = source.Length * Marshal.SizeOf(Of TBlittable)()
+            Dim length As Integer = source.Length * If(GetType(TBlittable) Is GetType(Char), 2, If(GetType(TBlittable) Is GetType(Boolean), 1, Marshal.SizeOf(Of TBlittable)()))
             Dim result(length - 1) As Byte
             If length <> 0 Then memcpy(Of Byte, TBlittable)(result, source, length)
             Return result
@@ -948,7 +948,7 @@ Namespace Common
                 Return
             End If
 
-            Dim size As Integer = Marshal.SizeOf(Of TBlittable)()
+            Dim size As Integer = If(GetType(TBlittable) Is GetType(Char), 2, If(GetType(TBlittable) Is GetType(Boolean), 1, Marshal.SizeOf(Of TBlittable)()))
             ' Trailing bytes that do not fill a whole element are dropped, so 10 bytes give two
             ' Integers.
             Dim count As Integer = source.Length \ size
@@ -966,6 +966,7 @@ Namespace Common
             ' Marshal.SizeOf reports 1 for Char, its marshalled size, while a managed Char takes 2
             ' bytes.
             If GetType(T) Is GetType(Char) Then size <<= 1
+            If GetType(T) Is GetType(Boolean) Then size = 1
             Try
                 handle = GCHandle.Alloc(array, GCHandleType.Pinned)
                 _memset(handle.AddrOfPinnedObject, value, array.Length * size)
@@ -1514,6 +1515,7 @@ Namespace Common
                 If columnsEndIndexUpperBound >= 0 Then
 
                     For Each row As DataRow In dt.Rows
+                        If row.RowState = DataRowState.Deleted Then Continue For
 
                         For i As Integer = 0 To columnsEndIndexUpperBound
                             Dim languageColumn = languageColumns(i)
