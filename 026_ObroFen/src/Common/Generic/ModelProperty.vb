@@ -143,9 +143,12 @@ Namespace Common.Generic
                 ' the converted value already equals _current (if the conversion round-trips), so
                 ' it is not set a second time. Suspending events hides the in-between state.
                 Me.SuspendEvents()
-                MyBase.Current = value
-                _innerProperty.Current = ConvertBack(value, _innerProperty.Current)
-                Me.ResumeEvents()
+                Try
+                    MyBase.Current = value
+                    _innerProperty.Current = ConvertBack(value, _innerProperty.Current)
+                Finally
+                    Me.ResumeEvents()
+                End Try
             End Set
         End Property
 
