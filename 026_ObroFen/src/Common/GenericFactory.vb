@@ -16,10 +16,10 @@ Namespace Common
                 Dim result As GenericFactory = Nothing
                 SyncLock _factories
                     If Not _factories.TryGetValue(dataType, result) Then
-                        ' A public parameterless constructor selects GenericFactoryAsNew, else the
+                        ' A value type or a public parameterless constructor selects GenericFactoryAsNew, else the
                         ' plain factory; either is closed over dataType through reflection and
                         ' stored, so later calls reuse it.
-                        result = CType(If(dataType.GetConstructor({}) Is Nothing, GetType(GenericFactory(Of Object)), GetType(GenericFactoryAsNew(Of Object))).GetGenericTypeDefinition.MakeGenericType({dataType}).GetConstructor({}).Invoke({}), GenericFactory)
+                        result = CType(If(dataType.GetConstructor({}) Is Nothing AndAlso Not dataType.IsValueType, GetType(GenericFactory(Of Object)), GetType(GenericFactoryAsNew(Of Object))).GetGenericTypeDefinition.MakeGenericType({dataType}).GetConstructor({}).Invoke({}), GenericFactory)
                         _factories(dataType) = result
                     End If
 
