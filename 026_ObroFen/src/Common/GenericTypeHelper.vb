@@ -143,7 +143,7 @@ Public MustInherit Class GenericTypeHelper
           Else
             Dim args As Type() = {GetType(T), GetType(T)}
             ' Fallback to op_Equality and op_LessThan, each taking two T parameters. If either is
-            ' missing, values are only tested for equality.
+            ' missing, unequal values are ordered by their hash codes.
             Dim eq As MethodInfo = GetType(T).GetMethod("op_Equality", args)
             Dim lt As MethodInfo = GetType(T).GetMethod("op_LessThan", args)
             If eq Is Nothing OrElse lt Is Nothing Then
@@ -156,8 +156,8 @@ Public MustInherit Class GenericTypeHelper
                 If y Is Nothing Then
                   Return 1
                 End If
-                ' Unequal non-null values have no order here, and x is reported as less.
-                Return Integer.MinValue
+                ' Unequal non-null values have no natural order here, so their hash codes decide.
+                Return x.GetHashCode().CompareTo(y.GetHashCode())
               ElseIf Not (y Is Nothing) Then
                 If y.Equals(x) Then
                   Return 0
