@@ -225,7 +225,7 @@ Namespace Common
               ' Wakes just after the next expiry, because the check above uses a strict "<".
               ' Example: an expiry 250.4 ms ahead gives 251.4, which CInt rounds to 251. The value
               ' is never less than 1 ms.
-              timeout = CInt(Math.Max(1, (minExpirationDate.Value - DateTime.UtcNow).TotalMilliseconds + 1))
+              timeout = CInt(Math.Min(Integer.MaxValue, Math.Max(1, (minExpirationDate.Value - DateTime.UtcNow).TotalMilliseconds + 1)))
             Else
               timeout = -1
             End If
