@@ -342,12 +342,14 @@ Namespace Common
     End Sub
 
     Public Sub ReleaseRef() Implements IUnknown.ReleaseRef
+      Dim released As Boolean
       SyncLock Me
         ' The count stops at zero. Any release that leaves it at zero disposes, including a
         ' release on a property that was never given AddRef.
         If ((_register And refCounterMask) <> 0) Then Me._register -= 1
+        released = ((_register And refCounterMask) = 0)
       End SyncLock
-      If ((_register And refCounterMask) = 0) Then
+      If (released) Then
         Me.Dispose()
       End If
     End Sub
