@@ -67,6 +67,7 @@ Namespace Common
           Collections.Instances.UnRegister(Me)
         End If
         _isDisposed = True
+        If _owner IsNot Nothing Then RemoveHandler _owner.Disposed, AddressOf _owner_Disposed
         RaiseEvent Disposed(Me, _disposedEventArgs)
       End If
     End Sub
