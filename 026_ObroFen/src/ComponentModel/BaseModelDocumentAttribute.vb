@@ -74,5 +74,14 @@ Namespace ComponentModel
             Return False
         End Function
 
+        Public Overrides Function GetHashCode() As Integer
+            ' Order-independent and case-insensitive, matching Equals.
+            Dim hash As Integer = Me.GetType.GetHashCode
+            For Each item As String In _contexts
+                If item IsNot Nothing Then hash = hash Xor System.StringComparer.OrdinalIgnoreCase.GetHashCode(item)
+            Next
+            Return hash
+        End Function
+
     End Class
 End Namespace
