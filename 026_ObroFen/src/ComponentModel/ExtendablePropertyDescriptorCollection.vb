@@ -34,17 +34,21 @@ Namespace ComponentModel
 
         Default Public Overrides ReadOnly Property Item(name As String) As PropertyDescriptor
             Get
-                If _properties.ContainsKey(name) Then
+                ' Searched directly, because the base Find caches hits and keeps returning removed
+                ' descriptors.
+                Dim existing As PropertyDescriptor = If(name IsNot Nothing, Me.Cast(Of PropertyDescriptor)().FirstOrDefault(Function(pd) pd.Name = name), Nothing)
+                If existing IsNot Nothing Then
+                    Return existing
+                ElseIf name Is Nothing AndAlso _properties.ContainsKey(name) Then
                     Return _properties(name)
                 ElseIf NewPropertyDescriptorSupported Then
                     Dim propertyDescriptor As PropertyDescriptor = NewPropertyDescriptor(name)
                     If propertyDescriptor IsNot Nothing Then
                         ' Created descriptors are cached, so the callback runs once per name. When
                         ' it returns Nothing, it runs again on the next lookup.
-                        _properties.Add(name, propertyDescriptor)
                         ' A descriptor for a Nothing name is cached but not added to the base
                         ' collection.
-                        If name IsNot Nothing Then Me.Add(propertyDescriptor)
+                        If name Is Nothing Then _properties.Add(name, propertyDescriptor) Else Me.Add(propertyDescriptor)
                     End If
                     Return propertyDescriptor
                 Else
