@@ -62,9 +62,11 @@ Partial Public NotInheritable Class ModelColumnCollection(Of TModelColumn As Mod
     ''' </summary>
     ''' <param name="column">New coulmn</param>
     Public Sub Add(ByVal column As TModelColumn) Implements ICollection(Of TModelColumn).Add
-        Dim args As NotifyCollectionChangedEventArgs
+        Dim args As NotifyCollectionChangedEventArgs = Nothing
         SyncLock Me
-            args = InsertCore(_register And CountFlags, column)
+            If (_register And IsSealedFlag) = 0 Then
+                args = InsertCore(_register And CountFlags, column)
+            End If
         End SyncLock
         ' Events are raised after the lock is released, so observers do not run while holding it.
         If (args IsNot Nothing) Then
@@ -105,6 +107,7 @@ Partial Public NotInheritable Class ModelColumnCollection(Of TModelColumn As Mod
     Public Sub CopyTo(ByVal array() As TModelColumn, ByVal arrayIndex As Int32) Implements ICollection(Of TModelColumn).CopyTo
         SyncLock Me
             Dim columnCount As Int32 = (_register And CountFlags)
+            If (columnCount = 0) Then Return
             ' The array needs room for Count columns from arrayIndex onward.
             If (arrayIndex = 0) Then
                 System.Array.Copy(ColumnBuffer, array, columnCount)
@@ -518,9 +521,10 @@ Partial Public NotInheritable Class ModelColumnCollection(Of TModelColumn As Mod
     Default Public ReadOnly Property Item(ByVal columnName As String) As TModelColumn
         Get
             ' Lookup uses two sets of chains over the same entries. The case-sensitive chains,
-            ' keyed by String.GetHashCode, are searched first without the lock. The
-            ' case-insensitive chains, keyed by PropertyNameEqualityComparer, are searched under
-            ' the lock. A null or empty name, or an empty collection, gives Nothing.
+            ' keyed by String.GetHashCode, are searched first. The case-insensitive chains, keyed
+            ' by PropertyNameEqualityComparer, are searched next. Both are searched under the
+            ' lock. A null or empty name, or an empty collection, gives Nothing.
+            SyncLock Me
             If ((_buckets Is Nothing) OrElse (String.IsNullOrEmpty(columnName))) Then Return Nothing
             Dim entries() As Entry = _entries
             'Check if column is mapped to BD
@@ -540,7 +544,6 @@ Partial Public NotInheritable Class ModelColumnCollection(Of TModelColumn As Mod
             End While
             ' This fallback compares with OrdinalIgnoreCase, so a name differing only in letter
             ' case still finds the column.
-            SyncLock Me
                 hash = PropertyNameEqualityComparer.GetHashCode(columnName)
                 bucket = ((hash And Int32.MaxValue) Mod _buckets.Length)
                 entryIndex = _buckets(bucket)
@@ -587,7 +590,8 @@ Partial Public NotInheritable Class ModelColumnCollection(Of TModelColumn As Mod
     ''' <returns>True if exist column name in col else false or unset column</returns>
     Public Function ContainsColumn(ByVal columnName As String) As Boolean
         ' Like the indexer, this tries an exact match and then a case-insensitive one, so True is
-        ' also returned for a name that differs only in case.
+        ' also returned for a name that differs only in case. Both chains are walked under the lock.
+        SyncLock Me
         If (String.IsNullOrEmpty(columnName)) OrElse (_buckets Is Nothing) Then
             Return False
         Else
@@ -602,7 +606,6 @@ Partial Public NotInheritable Class ModelColumnCollection(Of TModelColumn As Mod
                 entryIndex = _entries(entryIndex).NextEntryIndexCaseSensitive
             End While
             hash = PropertyNameEqualityComparer.GetHashCode(columnName)
-            SyncLock Me
                 bucket = ((hash And Int32.MaxValue) Mod (_buckets.Length))
                 entryIndex = _buckets(bucket)
                 While (entryIndex <> -1)
@@ -611,8 +614,8 @@ Partial Public NotInheritable Class ModelColumnCollection(Of TModelColumn As Mod
                     End If
                     entryIndex = _entries(entryIndex).NextEntryIndex
                 End While
-            End SyncLock
         End If
+        End SyncLock
         Return False
     End Function
     ''' <summary>
@@ -807,8 +810,8 @@ Partial Public NotInheritable Class ModelColumnCollection(Of TModelColumn As Mod
         SyncLock Me
             If (oldIndex < 0) OrElse (oldIndex >= (_register And CountFlags)) Then _
                 Throw New IndexOutOfRangeException()
-            ' Only oldIndex is validated. newIndex is clamped to 0..Count.
-            args = MoveCore(oldIndex, Math.Min(Math.Max(0, newIndex), _register And CountFlags))
+            ' Only oldIndex is validated. newIndex is clamped to 0..Count - 1.
+            args = MoveCore(oldIndex, Math.Min(Math.Max(0, newIndex), (_register And CountFlags) - 1))
         End SyncLock
         If (args IsNot Nothing) Then
             RaiseEvent CollectionChanged(Me, args)
