@@ -112,7 +112,7 @@ Namespace Data.Collections
         Public Shared ReadOnly Property [Default] As ModelDocumentCache
             Get
                 If _default Is Nothing Then
-                    _default = New ModelDocumentCache
+                    System.Threading.Interlocked.CompareExchange(_default, New ModelDocumentCache, Nothing)
                 End If
                 Return _default
             End Get
