@@ -905,16 +905,19 @@ Namespace Data.Collections
 
             ' Rows from the cursor on were not handed out by GetNextUnusedRow. They are removed
             ' together with their child rows and disposed.
+            SyncLock Me.WriteSyncObject
             SyncLock Me
                 Dim rowIndex As Int32 = _firstUnusedRowIndex
 
                 _firstUnusedRowIndex = -1
 
-                ' rowIndex stays fixed. Each removal shifts the next row into that position until
-                ' Count drops to rowIndex.
+                ' rowIndex stays fixed while removals succeed. Each removal shifts the next row into
+                ' that position until Count drops to rowIndex. A row that cannot be removed is skipped.
                 Do While (rowIndex >= 0)
                     If (rowIndex < Me.Count) Then
+                        Dim rowCount As Int32 = Me.Count
                         Me.RemoveAt(rowIndex)?.Dispose()
+                        If (Me.Count = rowCount) Then rowIndex += 1
                     Else
 
                         rowIndex = -1
@@ -922,6 +925,7 @@ Namespace Data.Collections
                     End If
                 Loop
 
+            End SyncLock
             End SyncLock
         End Sub
 
@@ -933,6 +937,7 @@ Namespace Data.Collections
         Public Overridable Function GetNextUnusedRow() As ModelRowBase
             Dim row As ModelRowBase
 
+            SyncLock Me.WriteSyncObject
             SyncLock Me
                 Do While (_firstUnusedRowIndex >= 0 AndAlso _firstUnusedRowIndex < Me.Count)
                     row = Me(_firstUnusedRowIndex)
@@ -941,12 +946,14 @@ Namespace Data.Collections
                             OrElse row.State = DataRowState.Deleted) Then
 
                         ' RemoveAt resets _firstUnusedRowIndex to -1, so the cursor is saved and
-                        ' restored. The next row has already shifted into the same position.
+                        ' restored. The next row has already shifted into the same position. A row
+                        ' that cannot be removed is passed over.
                         Dim firstUnusedRowIndex As Int32 = _firstUnusedRowIndex
+                        Dim rowCount As Int32 = Me.Count
 
                         Me.RemoveAt(_firstUnusedRowIndex)?.Dispose()
 
-                        _firstUnusedRowIndex = firstUnusedRowIndex
+                        _firstUnusedRowIndex = If(Me.Count = rowCount, firstUnusedRowIndex + 1, firstUnusedRowIndex)
 
                     Else
                         _firstUnusedRowIndex += 1
@@ -956,6 +963,7 @@ Namespace Data.Collections
                 Loop
 
                 _firstUnusedRowIndex = -1
+            End SyncLock
             End SyncLock
             Return Nothing
         End Function
@@ -1290,22 +1298,33 @@ Namespace Data.Collections
         ' Returns:
         '     it returns a reference to the row removed by this collection.
         Private Function RemoveAt(index As Int32, suppressRemoveChildRows As Boolean) As ModelRowBase
-            Dim row As ModelRowBase
+            Dim row As ModelRowBase = Nothing
 
-            Dim rowCount As Int32 = _register And CountFlags
+            Dim rowCount As Int32
+            Dim containerRowIndex As Int32 = -1
+
+            SyncLock Me
+                rowCount = _register And CountFlags
+                If (index >= 0 AndAlso index < rowCount) Then
+                    containerRowIndex = _entries(index).ContainerRowIndex
+                End If
+            End SyncLock
 
             ' Returns Nothing when index is out of range, when sealed, or when a child removal
             ' fails.
             If (index >= 0 _
                     AndAlso index < rowCount _
-                    AndAlso Me.AllowRemove(Me.Container.GetRow(_entries(index).ContainerRowIndex))) Then
+                    AndAlso Me.AllowRemove(Me.Container.GetRow(containerRowIndex))) Then
 
-                If (suppressRemoveChildRows OrElse Me.RemoveChildRows(index)) Then
+                If (suppressRemoveChildRows OrElse Me.RemoveChildRows(Me.Container.GetRow(containerRowIndex))) Then
 
                     SyncLock Me.WriteSyncObject
 
                         SyncLock Me
-                            row = Me.RemoveAtCore(index)
+                            If (index < (_register And CountFlags) _
+                                    AndAlso _entries(index).ContainerRowIndex = containerRowIndex) Then
+                                row = Me.RemoveAtCore(index)
+                            End If
                         End SyncLock
 
                         If (row IsNot Nothing) Then
