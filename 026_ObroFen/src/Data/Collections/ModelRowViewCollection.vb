@@ -67,9 +67,9 @@ Namespace Data.Collections
                     Dim parentRow = DirectCast(sender, ModelRowBase).ParentRow
                     Dim ix = _owner.IndexOf(parentRow)
                     If ix <> -1 Then
-                        Dim changedRow = _owner(ix)
-                        ' The sort value lives on a related row, so its view parent is re-sorted
-                        ' and moved instead.
+                        Dim changedRow = _owner(ix).BasedOn
+                        ' The sort value lives on a related row, so the base row behind its view
+                        ' parent is re-sorted and the view entry moved instead.
                         Me.Remove(changedRow)
                         Me.Add(changedRow)
                         _owner.MyBaseMove(ix, Me.IndexOf(changedRow))
