@@ -75,7 +75,7 @@ Namespace Data.ComponentModel
         End If
       End If
       If TypeOf x Is String Then
-        Return TypeOf x Is String AndAlso StringComparer.OrdinalIgnoreCase.Equals(CStr(x), CStr(y))
+        Return TypeOf y Is String AndAlso StringComparer.OrdinalIgnoreCase.Equals(CStr(x), CStr(y))
       End If
       Return x Is y
     End Function
