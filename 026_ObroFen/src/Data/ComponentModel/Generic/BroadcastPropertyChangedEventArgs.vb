@@ -58,7 +58,7 @@ Namespace Data.ComponentModel.Generic
         Protected Overrides ReadOnly Property OldValueCore As Object
             Get
 
-                If TypeOf Column Is ModelColumn(Of TProperty) Then
+                If TypeOf _tempColumn Is ModelColumn(Of TProperty) Then
 
                     Return Row.Get(Of TProperty)(DirectCast(_tempColumn, ModelColumn(Of TProperty)))
 
