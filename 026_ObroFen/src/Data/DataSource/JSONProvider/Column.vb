@@ -79,6 +79,7 @@ Namespace Data.DataSource.JSONProvider
     ''' </summary>
     Public Shared Function GetConverter(dataType As Type) As Func(Of String, Object)
       Dim converter As Func(Of String, Object) = Nothing
+      If dataType Is Nothing Then Return Nothing
       SyncLock _synObj
         If Not _knownConverters.TryGetValue(dataType, converter) Then
           ' Enum types report their underlying type code, so enum columns get the integer
