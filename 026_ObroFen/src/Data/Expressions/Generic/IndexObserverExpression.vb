@@ -293,6 +293,7 @@ Public MustInherit Class IndexObserverExpression(Of TResult)
           expression,
           GetAncestorIndexKey(expressionTable, relationPath.NextRelation)}
         fields.TableIndexKey = GetAncestorIndexKey(table, relationPath.PreviousRelation)
+        fields.RelationshipType = enumRelationshipType.descendant
       End If
     End If
     ' register observed index
