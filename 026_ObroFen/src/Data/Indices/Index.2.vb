@@ -263,6 +263,7 @@ Namespace Data.Indices
       Dim oldRowState = GetDataViewRowState(e.OldValue)
       Dim newRowState = GetDataViewRowState(e.NewValue)
       Dim unregistrationInfo As Object() = Nothing
+      Dim registrationInfo As Object() = Nothing
       Dim action As Nullable(Of ListChangedType)
       Dim lockTaken As Boolean = False
       Try
@@ -285,16 +286,16 @@ Namespace Data.Indices
 
             ElseIf KeysChanged(row) Then
               unregistrationInfo = Unregister(row)
-              Register(row)
+              registrationInfo = Register(row)
               action = Global.System.ComponentModel.ListChangedType.ItemChanged
             End If
           ElseIf (newRowState And _rowState) <> 0 Then
-            Register(row)
+            registrationInfo = Register(row)
             action = Global.System.ComponentModel.ListChangedType.ItemAdded
           End If
 
         ElseIf (newRowState And _rowState) <> 0 Then
-          Register(row)
+          registrationInfo = Register(row)
           action = Global.System.ComponentModel.ListChangedType.ItemAdded
         End If
       Finally
@@ -302,8 +303,8 @@ Namespace Data.Indices
       End Try
 
       If (_observers IsNot Nothing AndAlso action.HasValue) Then
-        ' This path always passes Nothing as the new keys, even for ItemChanged.
-        OnIndexUpdated(action.Value, Nothing, unregistrationInfo, row)
+        ' New keys are passed whenever the row was registered on this path.
+        OnIndexUpdated(action.Value, registrationInfo, unregistrationInfo, row)
       End If
     End Sub
 
