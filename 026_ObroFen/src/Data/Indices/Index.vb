@@ -237,8 +237,8 @@ Namespace Data.Indices
         ''' <summary>
         ''' Returns Nothing for rows outside the row-state filter. The collection is found under the
         ''' lock, but the row is inserted only after Monitor.Exit, so the collection's change
-        ''' handling never runs while the index lock is held. _lockRequired carries that decision
-        ''' out of the lock and is set back to True once used.
+        ''' handling never runs while the index lock is held. The local rows reference carries that
+        ''' decision out of the lock.
         ''' </summary>
         Protected Overrides Function Register(row As ModelRowBase) As Object()
             If (GetDataViewRowState(row.State) And _rowState) = 0 Then Return Nothing
@@ -256,14 +256,11 @@ Namespace Data.Indices
 
                 TrieIndex(row) = listIndex
 
-                _lockRequired = rows Is Nothing
-
             Finally
                 If lockTaken Then
                     Monitor.Exit(Me)
-                    If Not _lockRequired Then
+                    If rows IsNot Nothing Then
                         Collections.ModelRowCollection.ModelRowCollectionService.InsertRow(rows, row, PreferredIndex(rows, row))
-                        _lockRequired = True
                     End If
                 End If
             End Try
@@ -284,14 +281,11 @@ Namespace Data.Indices
             Try
                 Monitor.Enter(Me, lockTaken)
                 rows = _rows.Value(trieIndex)
-
-                _lockRequired = rows Is Nothing
             Finally
                 If lockTaken Then
                     Monitor.Exit(Me)
-                    If Not _lockRequired Then
+                    If rows IsNot Nothing Then
                         rows.Clear()
-                        _lockRequired = True
                     End If
                 End If
             End Try
@@ -319,15 +313,12 @@ Namespace Data.Indices
 
                     Me.TrieIndex(row) = -1
 
-                    _lockRequired = rows Is Nothing
-
                 End If
             Finally
                 If lockTaken Then
                     Monitor.Exit(Me)
-                    If Not _lockRequired Then
+                    If rows IsNot Nothing Then
                         rows.Remove(row)
-                        _lockRequired = True
                     End If
                 End If
             End Try
