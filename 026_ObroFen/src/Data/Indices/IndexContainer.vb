@@ -336,13 +336,17 @@ Partial Public Class IndexContainer
                     Do
                         Dim currentIndexTree As IndexTree(Of TIndex) = parentTreeNodes.Pop
                         Dim treeNodes As IEnumerable(Of IndexTree(Of TIndex)) = currentIndexTree.Children
-                        Dim index As Index(Of TTrieValue) = currentIndexTree.Index
+                        Dim syncObject As Object = currentIndexTree
 
-                        If index IsNot Nothing Then
-                            ' The level passed is that of the starting node from IndexTrees, not
-                            ' of currentIndexTree, so every descendant index gets the same level.
-                            index.Transcode(indexTree.Level, oldKey, newKey)
-                        End If
+                        SyncLock syncObject
+                            Dim index As Index(Of TTrieValue) = currentIndexTree.Index
+
+                            If index IsNot Nothing Then
+                                ' The level passed is that of the starting node from IndexTrees, not
+                                ' of currentIndexTree, so every descendant index gets the same level.
+                                index.Transcode(indexTree.Level, oldKey, newKey)
+                            End If
+                        End SyncLock
 
                         If treeNodes IsNot Nothing Then
                             For Each children As IndexTree(Of TIndex) In treeNodes
