@@ -541,13 +541,12 @@ Namespace Data.KNNN
 			End Function
 
 			''' <summary>
-			''' Returns the entry's value, i.e. the row position set by Write, not the trie index;
-			''' -1 when the key is absent.
+			''' Returns the request's trie index, as AddRequest does; -1 when the key is absent.
 			''' </summary>
 			Public Function GetRequestId(tableId As Int32, refId As String) As Int32 Implements IKNNNRequestCollector.GetRequestId
 				Dim index As Int32 = TryIndexOfCore(tableId, refId)
 
-				If index >= 0 Then Return _values(index)
+				If index >= 0 Then Return index
 				Return -1
 			End Function
 
