@@ -412,7 +412,7 @@ Namespace Data.KNNN
 
 					SerializeBlittable(ms, _columns)
 					SerializeArrayBuffer(ms, _columnStrings)
-					SerializeArray(ms, Encoding.UTF8.GetBytes(_firm))
+					SerializeArray(ms, If(_firm Is Nothing, Nothing, Encoding.UTF8.GetBytes(_firm)))
 					WriteInteger(ms, _register And &HFFFFFF)
 				End If
 

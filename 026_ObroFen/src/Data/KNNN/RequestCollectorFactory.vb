@@ -83,8 +83,8 @@ Namespace Data.KNNN
         MyBase.StreamOutCore(ms, contentType)
         If (contentType And enumContentType.metadata) = enumContentType.metadata Then
           With ms
-            Trie(Of String, ComparerFactory(Of String), Integer).SerializeArray(ms, System.Text.Encoding.UTF8.GetBytes(_firm))
-            Trie(Of String, ComparerFactory(Of String), Integer).SerializeArray(ms, System.Text.Encoding.UTF8.GetBytes(_context))
+            Trie(Of String, ComparerFactory(Of String), Integer).SerializeArray(ms, If(_firm Is Nothing, Nothing, System.Text.Encoding.UTF8.GetBytes(_firm)))
+            Trie(Of String, ComparerFactory(Of String), Integer).SerializeArray(ms, If(_context Is Nothing, Nothing, System.Text.Encoding.UTF8.GetBytes(_context)))
           End With
         End If
       End Sub
