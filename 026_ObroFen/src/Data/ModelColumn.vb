@@ -356,6 +356,11 @@ Namespace Data
 				ElseIf mc Is Me Then
 					If vc Is Nothing Then
 						vc = CreateMULColumn(value, mulId)
+					Else
+						If Not String.IsNullOrEmpty(vc._mulId) Then
+							_mulColumns.Remove(vc._mulId)
+						End If
+						vc._mulId = mulId
 					End If
 					_mulId = Nothing
 					_mulColumns(mulId) = vc
