@@ -189,6 +189,7 @@ Namespace Data
                                                  ' (m = c is matched and both are nothing elsewhere)
                                                  c._next = m._previous
                                                  m._previous._previous = c
+                                                 m._previous._previousRelation = c._nextRelation
 
                                              Else
                                                  _result = _empty
@@ -200,6 +201,11 @@ Namespace Data
                                      End Sub)
 
                 End With
+
+                SyncLock Me
+                    _ewh.Dispose()
+                    _ewh = Nothing
+                End SyncLock
 
             End Sub
 
@@ -275,7 +281,9 @@ Namespace Data
                             ' Only the start walk signals, also when it throws, so the wait in
                             ' Factory ends as soon as that walk does.
                             If ._ewhSet Then
-                                ._owner._ewh.Set()
+                                SyncLock ._owner
+                                    If ._owner._ewh IsNot Nothing Then ._owner._ewh.Set()
+                                End SyncLock
                             End If
                         End Try
 
