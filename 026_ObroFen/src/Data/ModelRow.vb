@@ -1858,7 +1858,7 @@ Namespace Data
             Get
                 If _messageIndex <> -1 Then
                     Dim messagesTrie = CType(_container, ModelTable).Messages, value As ModelTable.Message
-                    If messagesTrie.TryGetValue(columnName, value) <> -1 Then _
+                    If messagesTrie.TryGetValue(_messageIndex, columnName, value) <> -1 Then _
                         Return value.ErrorText
                 End If
                 Return Nothing
@@ -1969,7 +1969,7 @@ Namespace Data
             Get
                 If _messageIndex <> -1 Then
                     Dim messagesTrie = CType(_container, ModelTable).Messages, value As ModelTable.Message
-                    If messagesTrie.TryGetValue(columnName, value) <> -1 Then _
+                    If messagesTrie.TryGetValue(_messageIndex, columnName, value) <> -1 Then _
                         Return value.ValidationMessage
                 End If
                 Return Nothing
