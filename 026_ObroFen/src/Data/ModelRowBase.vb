@@ -174,7 +174,7 @@ Partial Public MustInherit Class ModelRowBase
             ' Data change args go to the column-aware overload so the parent-key handling runs;
             ' plain args go straight out.
             If TypeOf e Is ObroFen.Data.ComponentModel.PropertyChangedEventArgs Then
-                OnPropertyChanged(Me, DirectCast(e, ObroFen.Data.ComponentModel.PropertyChangedEventArgs))
+                OnPropertyChanged(DirectCast(e, ObroFen.Data.ComponentModel.PropertyChangedEventArgs))
             Else
                 OnPropertyChanged(Me, e)
             End If
@@ -1398,6 +1398,11 @@ Partial Public MustInherit Class ModelRowBase
             ' property.
             AddHandler owner._container._columns.CollectionChanged, AddressOf OnColumnsChanged
             owner._container.[AddHandler](New System.ComponentModel.PropertyChangedEventHandler(AddressOf OnPropertyChanged), owner, Nothing)
+        End Sub
+
+        Friend Sub Detach()
+            RemoveHandler Me._owner._container._columns.CollectionChanged, AddressOf OnColumnsChanged
+            Me._owner._container.[RemoveHandler](New System.ComponentModel.PropertyChangedEventHandler(AddressOf OnPropertyChanged), Me._owner, Nothing)
         End Sub
 
         Public Function GetEnumerator() As IEnumerator(Of UniversalDocumentProperty) Implements IEnumerable(Of UniversalDocumentProperty).GetEnumerator

@@ -995,6 +995,9 @@ Namespace Data
             If Not _rows.IsSealed AndAlso row.Container Is Me Then
                 Dim containerRowIndex As Integer
                 Dim detailViews As DetailViewTrie = _detailViews
+                ' The row's property collection is detached while its extended properties still exist.
+                Dim udp = CType(row.ExtendedProperties(ModelRowBase.UniversalDocumentPropertyCollection.ExtendedPropertiesIdentifier), ModelRowBase.UniversalDocumentPropertyCollection)
+                If udp IsNot Nothing Then udp.Detach()
 
                 _rows.Remove(row)
                 SyncLock _rows
