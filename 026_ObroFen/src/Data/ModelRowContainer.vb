@@ -1590,16 +1590,18 @@ Namespace Data
           End If
           Dim colIndexesLength As Integer = colIndexes.Length
           ' A VB array declared with upper bound n has n + 1 slots, and the extra slot holds
-          ' RowConstraints. For 3 columns and 2 child table names this gives 6 slots: 0 to 2 for
-          ' values, 3 for the row constraints, and 4 and 5 for the child constraints in ¶ column
-          ' order.
-          Dim tempResult(baseColumnsCount + colIndexesLength) As Object
+          ' RowConstraints. For 3 columns, one of them ¤RowIdentifier, and 2 child table names this
+          ' gives 6 slots: 0 to 2 for values, 3 for the row constraints, and 4 and 5 for the child
+          ' constraints in ¶ column order. An appended ¤RowIdentifier column takes one more slot
+          ' before the row constraints.
+          Dim rowIdentifierOffset As Integer = If(bt._columns("¤RowIdentifier") Is Nothing, 1, 0)
+          Dim tempResult(baseColumnsCount + rowIdentifierOffset + colIndexesLength) As Object
           If (baseColumnsCount <> 0) Then
             Array.Copy(MyBase.StreamOut(row), tempResult, baseColumnsCount)
           End If
-          tempResult(baseColumnsCount) = CInt(row.RowConstraints)
+          tempResult(baseColumnsCount + rowIdentifierOffset) = CInt(row.RowConstraints)
           For i As Integer = 1 To colIndexesLength
-            tempResult(baseColumnsCount + i) = CInt(row.ChildRowConstraints(colIndexes(i - 1)))
+            tempResult(baseColumnsCount + rowIdentifierOffset + i) = CInt(row.ChildRowConstraints(colIndexes(i - 1)))
           Next
           Return tempResult
         End Function
@@ -2025,6 +2027,7 @@ Namespace Data
                 ' after the column values and before any ¶ values, which matches the descriptor
                 ' order from CreateColumns.
                 temp.Insert(rowIdentifierIndex, row.ObjectIdentifier)
+                If (rowIdentifierIndex < container.Columns.Count) Then temp.RemoveAt(rowIdentifierIndex + 1)
                 values = temp.ToArray
               End If
 
@@ -2067,6 +2070,7 @@ Namespace Data
                 Dim temp As New List(Of Object)
                 temp.AddRange(values)
                 temp.Insert(rowIdentifierIndex, row.ObjectIdentifier)
+                If (rowIdentifierIndex < container.Columns.Count) Then temp.RemoveAt(rowIdentifierIndex + 1)
                 values = temp.ToArray
               End If
 
