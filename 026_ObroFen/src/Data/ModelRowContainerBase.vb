@@ -762,8 +762,9 @@ Namespace Data
                 ' Job 0 starts the other ranges and then handles its own. Every other job first
                 ' builds its own args from e, because Row is overwritten for each row visited.
                 job = Sub(currentParallel As ObroFen.Threading.Parallel, isMainThread As Boolean, rangeIndex As Integer)
+                          Dim args As BroadcastPropertyChangedEventArgs(Of TProperty) = e
                           If rangeIndex <> 0 Then
-                              e = New BroadcastPropertyChangedEventArgs(Of TProperty)(e)
+                              args = New BroadcastPropertyChangedEventArgs(Of TProperty)(e)
                           Else
                               For index As Integer = 1 To ranges.Count - 1
                                   currentParallel.ExecuteParallel(Of Integer)(job, index, False)
@@ -789,8 +790,8 @@ Namespace Data
                                       Continue For
                                   End If
 
-                                  e.Row = row
-                                  OnPropertyChanged(row, DirectCast(e, Data.ComponentModel.PropertyChangedEventArgs))
+                                  args.Row = row
+                                  OnPropertyChanged(row, DirectCast(args, Data.ComponentModel.PropertyChangedEventArgs))
                               Next
                           Catch
                           End Try
@@ -899,7 +900,8 @@ Namespace Data
 
         ''' <summary>
         ''' A given row or column must belong to this container. When the node found is the row node
-        ''' or the column node itself, the matching cache is reset to -1. A row-in-column node never
+        ''' or the column node itself and that node has been removed, the matching cache is reset to
+        ''' -1. A row-in-column node never
         ''' equals either cache, so both caches stay.
         ''' </summary>
         Public Sub [RemoveHandler](ByVal handler As System.ComponentModel.PropertyChangedEventHandler, _
@@ -920,10 +922,12 @@ Namespace Data
                     If TryGetPropertyChangedTrieIndex(row, column, trieIndex) Then
                         RemoveHandlerCore(handler, trieIndex)
 
-                        If row IsNot Nothing AndAlso row._containerPropertyChangedIndex = trieIndex Then
+                        If row IsNot Nothing AndAlso row._containerPropertyChangedIndex = trieIndex AndAlso _
+                            _propertyChangedManager.TryIndexOf(-1, GetType(Integer), row._containerRowIndex) = -1 Then
                             row._containerPropertyChangedIndex = -1
                         End If
-                        If column IsNot Nothing AndAlso column._containerPropertyChangedIndex = trieIndex Then
+                        If column IsNot Nothing AndAlso column._containerPropertyChangedIndex = trieIndex AndAlso _
+                            _propertyChangedManager.TryIndexOf(column) = -1 Then
                             column._containerPropertyChangedIndex = -1
                         End If
                     End If
