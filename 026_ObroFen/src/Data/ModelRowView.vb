@@ -412,7 +412,7 @@ Namespace Data
             ' The column storage holds values of the version this view's row-state filter shows.
             ' It is used when the requested version matches that filter (Original with original
             ' rows, or non-Original without). Otherwise the value is read through Item.
-            If (rowVersion = DataRowVersion.Original) = ((View.RowStateFilter And DataViewRowState.OriginalRows) <> 0) Then
+            If (rowVersion = DataRowVersion.Original) = ((View.RowStateFilter And DataViewRowState.CurrentRows) = 0) Then
                 Return DirectCast(column._columnStorage, Storage.StorageManager.ModelViewStorage(Of TProperty)).Get(Me)
             Else
                 Return CType(Item(column, rowVersion), TProperty)
@@ -426,7 +426,7 @@ Namespace Data
         Public Overrides Function [Get](Of TProperty)(column As Generic.ModelColumn(Of TProperty), mulId As String, rowVersion As DataRowVersion) As TProperty
             If column Is Nothing Then Throw New ArgumentNullException("column")
             ' Same version rule as the overload without mulId.
-            If (rowVersion = DataRowVersion.Original) = ((View.RowStateFilter And DataViewRowState.OriginalRows) <> 0) Then
+            If (rowVersion = DataRowVersion.Original) = ((View.RowStateFilter And DataViewRowState.CurrentRows) = 0) Then
                 Return DirectCast(column._columnStorage, Storage.StorageManager.ModelViewStorage(Of TProperty)).Get(Me, mulId)
             Else
                 Return CType(Item(column, mulId, rowVersion), TProperty)
