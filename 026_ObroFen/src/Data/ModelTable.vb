@@ -498,6 +498,7 @@ Partial Public Class ModelTable
                         Next
                     End If
                 Catch ex As Exception
+                    Throw
                 End Try
             End If
         Next
@@ -531,14 +532,14 @@ Partial Public Class ModelTable
                     row = CType(_rows(i), ModelRow)
                     For j = 0 To handlers.Length - 1
                         If Not handlers(j).HandleEvent(row, e) Then
-                            table.RemoveFamilyEventHandler(handlers(j), column)
+                            RemoveFamilyEventHandler(handlers(j), column)
                         End If
                     Next
                 Next
             ElseIf relationPath.NextRelation Is Nothing Then
                 For i = 0 To handlers.Length - 1
                     If Not handlers(i).HandleEvent(row, e) Then
-                        table.RemoveFamilyEventHandler(handlers(i), column)
+                        RemoveFamilyEventHandler(handlers(i), column)
                     End If
                 Next
             ElseIf relationPath.NextRelation.ParentTable Is Me Then
@@ -548,7 +549,7 @@ Partial Public Class ModelTable
                 If row IsNot Nothing Then
                     For i = 0 To handlers.Length - 1
                         If Not handlers(i).HandleEvent(row, e) Then
-                            table.RemoveFamilyEventHandler(handlers(i), column)
+                            RemoveFamilyEventHandler(handlers(i), column)
                         End If
                     Next
                 End If
@@ -566,7 +567,7 @@ Partial Public Class ModelTable
                 For Each childRow In GetChildRows(row, relationList.ToArray)
                     For j = 0 To handlers.Length - 1
                         If Not handlers(j).HandleEvent(childRow, e) Then
-                            table.RemoveFamilyEventHandler(handlers(j), column)
+                            RemoveFamilyEventHandler(handlers(j), column)
                         End If
                     Next
                 Next
