@@ -627,6 +627,7 @@ Namespace Data.Serialization
                 End If
 
                 If mt IsNot Nothing Then
+                    If tables Is Nothing Then tables = mt.Tables
                     If TypeOf mt.DataEnvironment Is Specialized.Interfaces.IDataEnvironment Then
                         document = DirectCast(mt.DataEnvironment, Specialized.Interfaces.IDataEnvironment).Document
                     End If
@@ -641,7 +642,7 @@ Namespace Data.Serialization
                 info.AddValue(csTables, _
                               tables.Values.Select(Function(mt) New With {Key .mt = mt, _
                                                                           Key .formatter = additional.GetFormatter(Of ModelTable)(mt, _
-                                                                                                                                  Function(table) New BinaryFormatter(table, document.MetadataTables.ContainsValue(table), False))}).Select(Function(a) a.formatter).ToArray)
+                                                                                                                                  Function(table) New BinaryFormatter(table, table.MetadataTables.ContainsValue(table), False))}).Select(Function(a) a.formatter).ToArray)
 
                 info.AddValue(csRelations, _
                               GetRelations(tables.Values).Select(Function(relation) New With {Key .relation = relation, _
@@ -817,6 +818,7 @@ Namespace Data.Serialization
             Dim mtParent As ModelTable = mt.ParentTable
 
             info.AddValue(csTableName, mt.Name)
+            info.AddValue(csIsMetadataTable, _isMetadataTable)
             If mtParent IsNot Nothing Then
                 info.AddValue(csParentTableName, mtParent.Name)
             End If
@@ -1176,7 +1178,7 @@ Namespace Data.Serialization
                         If doc IsNot Nothing Then
                             For Each metadatatable As System.Collections.Generic.KeyValuePair(Of String, ModelTable) In doc.MetadataTables
                                 rel = metadatatable.Value.Relations.Item(relationName)
-                                Exit For
+                                If rel IsNot Nothing Then Exit For
                             Next
                         End If
                     End If
