@@ -403,9 +403,9 @@ Namespace Data.Specialized.Server
         Columns.Add(Me.PKEYColumn)
         If isMainTable Then
           ' The USERDATZUIDBER and USERDATAENIDBER tables are created only when
-          ' IgnorePredefinedTables returns True. Each is linked from PKEY to its REFPKEY column by
+          ' IgnorePredefinedTables returns False. Each is linked from PKEY to its REFPKEY column by
           ' a nested relation.
-          If IgnorePredefinedTables Then
+          If Not IgnorePredefinedTables Then
             ' Create Admin and System Tables
             Dim userDATZUIDBER As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
             Dim userDATAENIDBER As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
