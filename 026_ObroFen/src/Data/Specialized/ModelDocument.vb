@@ -1539,7 +1539,7 @@ Namespace Data.Specialized
             Try
                 results = CreateValidationContext().ValidationResults
             Catch ex As Exception
-                Dim key = CStr(MainTable.Rows(0)(MainTable.GetKeyColumn()))
+                Dim key = If(MainTable.Rows.Count > 0, CStr(MainTable.Rows(0)(MainTable.GetKeyColumn())), Nothing)
                 results = New List(Of ValidationResultStruct) From {
                     New ValidationResultStruct(enumMessageType.Error, String.Format("Exception in validaton for {0} (Kontext={1}): {2}", key, Context, ex.ToString), Nothing, Nothing)}
             End Try
