@@ -52,6 +52,7 @@ Namespace Data.Specialized
         ''' <param name="name">Table name</param>
         Protected Sub New(ByVal name As String)
             MyBase.New(name, Nothing)
+            SetStatusView(Nothing)
         End Sub
 
         ''' <summary>
