@@ -8,8 +8,8 @@ Namespace Data.Storage
 
 		''' <summary>
 		''' Head of the free-slot list, -1 when the list is empty. A freed slot keeps the next link
-		''' in _rows in negated form: Not (x - 1) equals -x, so link 5 is stored as -5 and decoded
-		''' with the same expression.
+		''' in _rows in negative form: Not (x + 1) equals -x - 2, so link 5 is stored as -7, the end
+		''' of the list as -1, and (Not v) - 1 decodes it.
 		''' </summary>
 		Private _nextFreeStorageIndex As Integer = -1
 		''' <summary>
@@ -66,7 +66,7 @@ Namespace Data.Storage
 			' Freed slots are reused before the array grows.
 			If _nextFreeStorageIndex <> -1 Then
 				result = _nextFreeStorageIndex
-				_nextFreeStorageIndex = Not _rows(result) - 1
+				_nextFreeStorageIndex = (Not _rows(result)) - 1
 			Else
 				#If DEBUG Then
 					Contract.Assert(_validRows >= 0)
@@ -127,7 +127,7 @@ Namespace Data.Storage
 			Dim storageIndex = _nextFreeStorageIndex
 			While storageIndex <> -1
 				result += 1
-				storageIndex = Not _rows(storageIndex) - 1
+				storageIndex = (Not _rows(storageIndex)) - 1
 			End While
 			Return result
 		End Function
@@ -179,7 +179,7 @@ Namespace Data.Storage
 			If storageIndex < 0 Then storageIndex = (Not storageIndex) - 1
 			' The slot is linked into the free list and its column values are cleared; it then
 			' becomes the new head.
-			_rows(storageIndex) = Not _nextFreeStorageIndex - 1
+			_rows(storageIndex) = Not (_nextFreeStorageIndex + 1)
 			Dim columnsCount = _columns.Count
 			For i As Integer = 0 To columnsCount - 1
 				_columns.ColumnBuffer(i)._columnStorage.Reset(storageIndex)
@@ -210,7 +210,7 @@ Namespace Data.Storage
 						'переставляем первую пустую строку на место текущей, если текущая строка не пустая
 						Do
 							nextFreeStorageIndex = _nextFreeStorageIndex
-							_nextFreeStorageIndex = Not _rows(_nextFreeStorageIndex) - 1
+							_nextFreeStorageIndex = (Not _rows(_nextFreeStorageIndex)) - 1
 						Loop While nextFreeStorageIndex >= newLength 'Перемещаем только строки в пределах новой длины хранилища
 						'Перемещяем строку
 						_rows(nextFreeStorageIndex) = _rows(_validRows)
@@ -238,6 +238,7 @@ Namespace Data.Storage
 					' Every row was freed: start over with the minimum capacity and cleared
 					' buffers.
 					_validRows = 0
+					_nextFreeStorageIndex = -1
 					_rows = New Integer(NormalizeCapacity(0) - 1) {}
 					Dim columnsCount = _columns.Count
 					For i As Integer = 0 To columnsCount - 1
