@@ -113,8 +113,9 @@ Namespace Data.Storage
 				Public Sub New(foreignKeyColumn As ModelColumn(Of TProperty), source As Storage(Of TProperty), storageSize As Integer)
 					_foreignKeyColumn = foreignKeyColumn
 					_uniqueIndex = foreignKeyColumn.Container.IndexContainer.GetUniqueIndex(New ModelColumn() {foreignKeyColumn})
-					' Sized to the source's capacity, so storageSize must not exceed it.
-					ReDim _parentRows(source.Capacity - 1)
+					' Sized to at least the source's capacity; only slots the source holds are read.
+					ReDim _parentRows(Math.Max(source.Capacity, storageSize) - 1)
+					If storageSize > source.Capacity Then storageSize = source.Capacity
 					Dim item As TProperty
 					' The loop handles two slots per pass, and an odd last slot is handled after
 					' it.
@@ -692,7 +693,10 @@ Namespace Data.Storage
 							' Passing Nothing removes the language's storage. If that storage was
 							' the visible one, the main array is shown again.
 							If _mulStorages.TryRemove(mulId, oldStorage) <> Common.Enums.enumTryRemoveResult.removed Then Return False
-							If oldStorage Is _currentStorage Then SetStorage(_mainStorage)
+							If oldStorage Is _currentStorage Then
+								_currentStorage = _mainStorage
+								SetStorage(_mainStorage)
+							End If
 							Return True
 						End If
 						If TypeOf (storage) Is StorageImpl = False Then Return False
@@ -707,7 +711,10 @@ Namespace Data.Storage
 						_mulStorages(mulId) = newStorage
 						' Language ids compare case-insensitively. When mulId is the current
 						' language, the new array becomes visible.
-						If StringComparer.InvariantCultureIgnoreCase.Compare(_currentMULId, mulId) = 0 Then SetStorage(newStorage)
+						If StringComparer.InvariantCultureIgnoreCase.Compare(_currentMULId, mulId) = 0 Then
+							_currentStorage = newStorage
+							SetStorage(newStorage)
+						End If
 						Return True
 					End Function
 
@@ -730,6 +737,7 @@ Namespace Data.Storage
 
 					Protected Overrides Sub SetStorage(storage As TProperty(), storageSize As Integer)
 						_currentStorage.SetStorage(storage, storageSize)
+						SetStorage(_currentStorage)
 					End Sub
 
 					Public Overrides Sub SetValueAsObject(index As Integer, mulId As String, value As Object)
@@ -852,7 +860,11 @@ Namespace Data.Storage
 					If capacity <> length Then
 						Dim storage = If(capacity = 0, _emptyStorage, New TProperty(capacity - 1) {})
 						If capacity < length Then length = capacity
-						If preserveItems Then Array.Copy(_storage, storage, length)
+						If preserveItems Then
+							Array.Copy(_storage, storage, length)
+						Else
+							length = 0
+						End If
 						If length < capacity Then
 							For i As Integer = length To capacity - 2 Step 2
 								storage(i) = _customDefaultValue
