@@ -385,8 +385,8 @@ Namespace Data.Validation
                     nameLength -= 4
                     name = name.Substring(0, nameLength)
 
-                    ' IndexOfString adds the shortened name to the string table when it is new.
-                    tableTrieIndex = TryIndexOf(contextTrieIndex, IndexOfString(name))
+                    ' The shortened name is looked up without adding it to the string table.
+                    tableTrieIndex = TryIndexOf(contextTrieIndex, name)
 
                     If tableTrieIndex < 0 Then _
                         Exit Do
@@ -1041,7 +1041,7 @@ Namespace Data.Validation
                    _entries(_currentTrieIndex + ciBVIdCollectionTrieIndexOffset).Key <> -1 Then
                     ' The BV base is table + 2, so subtracting the offset gives the table; base 12
                     ' belongs to table 10.
-                    Return ColumnInfo.GetOrCreateInstance(_cis, _currentTrieIndex + ciBVIdCollectionTrieIndexOffset, _baseTrieIndex - ciBVsBaseTrieIndexOffset)
+                    Return _cis.GetColumnInfo(_baseTrieIndex - ciBVsBaseTrieIndexOffset, _entries(_currentTrieIndex + ciBVIdCollectionTrieIndexOffset).Key, False)
                 End If
 
                 Return Nothing
@@ -2687,24 +2687,24 @@ Namespace Data.Validation
                     _dynamicColumnInfos.IndexOfString(valueIndFIQModeColFunc), valueIndFIColumnFunctionsTrieIndex, valueLength
                     }
 
-                ' Find the last position holding a positive value.
+                ' Find the last position holding a value other than -1.
                 Dim level As Integer = 22
 
-                ' Trailing values of 0 or less are left out of the key. For example, a handler of
-                ' 3 and a valueFIC at string index 5, with everything else 0 or -1, stop at
-                ' position 1 and use the key {3, 5}. Definitions that differ only in such trailing
-                ' values share one node and one struct.
+                ' Trailing values of -1 are left out of the key. For example, a handler of
+                ' 3 and a valueFIC at string index 5, with everything else -1, stop at
+                ' position 1 and use the key {3, 5}. Since every key has 23 values, each
+                ' definition still gets its own node.
                 Do
-                    If strings(level) > 0 Then Exit Do
+                    If strings(level) <> -1 Then Exit Do
                     level -= 1
                 Loop While level >= 0
 
                 Dim stringTrieIndex As Integer
 
                 Select Case level
-                    ' With no positive value at all, node 4 itself carries the struct index.
+                    ' With every value -1, node 4 itself carries the struct index.
                     Case -1
-                        ' No positive values, use the parent trie index itself.
+                        ' All values -1, use the parent trie index itself.
                         stringTrieIndex = ciDynamicColumnInfoParentTrieIndex
 
                     Case 0
@@ -2715,7 +2715,7 @@ Namespace Data.Validation
                         stringTrieIndex = _dynamicColumnInfos.IndexOf(ciDynamicColumnInfoParentTrieIndex, strings)
 
                     Case Else
-                        ' Only the fields up to the last positive value are used as key.
+                        ' Only the fields up to the last value other than -1 are used as key.
                         Dim fields As Integer() = New Integer(level) {}
                         Array.Copy(strings, fields, level + 1)
 
@@ -3268,7 +3268,7 @@ Namespace Data.Validation
             ''' </summary>
             Public ReadOnly Property IsEmpty As Boolean
                 Get
-                    Return _currentTrieIndex <= _baseTrieIndex OrElse _entries(_currentTrieIndex).FirstChildEntryIndex < 0
+                    Return _currentTrieIndex <= _baseTrieIndex OrElse _entries(_currentTrieIndex + ciColumnInfosBaseTrieIndexOffset).FirstChildEntryIndex < 0
                 End Get
             End Property
 
