@@ -17,7 +17,9 @@ Namespace Diagnostics
 
         Public Shared ReadOnly Property ThreadBoundStopwatches As Stopwatch()
             Get
-                Return _threadBoundStopWatches.Values.ToArray
+                SyncLock _threadBoundStopWatches
+                    Return _threadBoundStopWatches.Values.ToArray
+                End SyncLock
             End Get
         End Property
 
@@ -25,6 +27,7 @@ Namespace Diagnostics
             Get
                 ' An instance is created on the first request from each thread. It is not running
                 ' until Start, Restart or AddMeasurePoint is called.
+                SyncLock _threadBoundStopWatches
                 If _threadBoundStopWatches.ContainsKey(System.Threading.Thread.CurrentThread) Then
                     Return _threadBoundStopWatches(System.Threading.Thread.CurrentThread)
                 Else
@@ -32,6 +35,7 @@ Namespace Diagnostics
                     _threadBoundStopWatches.Add(System.Threading.Thread.CurrentThread, sw)
                     Return sw
                 End If
+                End SyncLock
             End Get
         End Property
 
