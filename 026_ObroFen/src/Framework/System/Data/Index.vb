@@ -43,8 +43,9 @@ Public Class Index
 
         Protected Overrides Function GetKeys(ByVal row As DataRow) As Object()
             ' Deleted rows only have an Original version, and ADO.NET throws when Current is read
-            ' on them, so a deleted row's keys come from Original.
-            Return New Object() {row.Item(_column, If(row.RowState = DataRowState.Deleted, DataRowVersion.Original, DataRowVersion.Current))}
+            ' on them, so a deleted row's keys come from Original. An Original index always reads
+            ' Original.
+            Return New Object() {row.Item(_column, If(row.RowState = DataRowState.Deleted OrElse MyBase._rowVersion = DataRowVersion.Original, DataRowVersion.Original, DataRowVersion.Current))}
         End Function
 
 #End Region
@@ -75,7 +76,7 @@ Public Class Index
 #Region " Protected Methods "
 
         Protected Overrides Function GetKeys(ByVal row As DataRow) As Object()
-            Dim rowVersion As DataRowVersion = If(row.RowState = DataRowState.Deleted, DataRowVersion.Original, DataRowVersion.Current)
+            Dim rowVersion As DataRowVersion = If(row.RowState = DataRowState.Deleted OrElse MyBase._rowVersion = DataRowVersion.Original, DataRowVersion.Original, DataRowVersion.Current)
             Return New Object() {row.Item(_column0, rowVersion), row.Item(_column1, rowVersion)}
         End Function
 
@@ -170,7 +171,7 @@ Public Class Index
     End Function
 
     Protected Overridable Function GetKeys(ByVal row As DataRow) As Object()
-        Dim rowVersion As DataRowVersion = If(row.RowState = DataRowState.Deleted, DataRowVersion.Original, DataRowVersion.Current)
+        Dim rowVersion As DataRowVersion = If(row.RowState = DataRowState.Deleted OrElse _rowVersion = DataRowVersion.Original, DataRowVersion.Original, DataRowVersion.Current)
         Dim columnCount As Integer = _columns.Length
         Dim result(columnCount - 1) As Object
 
