@@ -82,6 +82,15 @@ Namespace Framework.System.Data
 
         Public SuppressRowIndexCheck As Boolean = False
 
+        Private Shared Function HasIndex(tr As Tree(Of DataColumn, DataRowVersion, Index)) As Boolean
+            If tr.Branches.Count > 0 OrElse tr.Leaf IsNot Nothing Then Return True
+            For Each v As DataRowVersion In {DataRowVersion.Original, DataRowVersion.Current,
+                                             DataRowVersion.Proposed, DataRowVersion.Default}
+                If tr.Leaf(v) IsNot Nothing Then Return True
+            Next
+            Return False
+        End Function
+
         Public Sub RemoveIndex(rowVersion As DataRowVersion, ParamArray columns() As DataColumn)
             SyncLock _rootIndex
                 If GetTable(columns) IsNot Nothing Then
@@ -101,21 +110,21 @@ Namespace Framework.System.Data
                         End If
                     Next
                     If S.Peek.Branches.TryGetValue(columns(n - 1), tr) Then
-                        Dim as0 As Index = tr.Leaf(0)
+                        Dim as0 As Index = tr.Leaf(rowVersion)
                         If as0 IsNot Nothing Then
                             ' Clears the cache entry before disposing, so the tree never hands out
                             ' the disposed index.
-                            tr.Leaf(0) = Nothing
+                            tr.Leaf(rowVersion) = Nothing
                             as0.Dispose()
+                            If HasIndex(tr) Then Exit Sub
                             ' Pops from the deepest node up to the root, removing the child key at
-                            ' each level. It stops at the first node that still has branches or a
-                            ' default leaf. With columns A, B, node A drops B first, and the root
+                            ' each level. It stops at the first node that still has branches or any
+                            ' leaf. With columns A, B, node A drops B first, and the root
                             ' drops A only if node A is then empty.
                             For i As Integer = n - 1 To 0 Step -1
                                 Dim tr0 As Tree(Of DataColumn, DataRowVersion, Index) = S.Pop
                                 tr0.Branches.Remove(columns(i))
-                                If tr0.Branches.Count > 0 OrElse
-                                   tr0.Leaf IsNot Nothing Then Exit Sub
+                                If HasIndex(tr0) Then Exit Sub
                                 tr0 = Nothing
                             Next
                         End If
