@@ -77,7 +77,7 @@ Namespace Operators.Logical
 		''' Direct is tried first so "[%]" is not split into three matches. For example, "a%b_[%]"
 		''' becomes "a*b?%".
 		''' </summary>
-		Private Shared ReadOnly _regEx As New Regex("((?<Direct>\[[\%_]\])|(?<Multi>\%)|(?<Single>_)|\[[\[\]]\]|(?<SquaredBracketRequired>[\[\]]))" _
+		Private Shared ReadOnly _regEx As New Regex("((?<Direct>\[[\%_]\])|(?<Multi>\%)|(?<Single>_)|\[[\[\]]\]|(?<SquaredBracketRequired>[\[\]\*\?#]))" _
 				 , RegexOptions.Singleline _
 				)
 
