@@ -4,6 +4,8 @@ Namespace Threading
 		Implements IDisposable
 
 		Protected _ewhJoin As System.Threading.EventWaitHandle
+		Private _ewhAbort As System.Threading.EventWaitHandle
+		Private _joinWaiters As Integer
 		Protected _isDisposed As Boolean = False
 		Protected _lastException As Exception
 		Protected _syncObject As New Object()
@@ -71,6 +73,11 @@ Namespace Threading
 							End If
 						End SyncLock
 					End Try
+
+					' A requested abort is awaited here so that it lands before this pool thread returns.
+					If _ewhAbort IsNot Nothing Then
+						_ewhAbort.WaitOne()
+					End If
 				End Sub
 			)
 		End Sub
@@ -88,9 +95,11 @@ Namespace Threading
 				If disposing Then
 					If _thread IsNot Nothing Then
 						Dim thread As System.Threading.Thread = _thread
+						Dim ewhAbort As New System.Threading.EventWaitHandle(False, System.Threading.EventResetMode.ManualReset)
 
 						_thread = Nothing
 						_threadState = System.Threading.ThreadState.AbortRequested
+						_ewhAbort = ewhAbort
 
 						' Abort runs on another pool thread so Dispose never waits on the worker
 						' while holding the lock. Failures of Abort are ignored.
@@ -99,9 +108,13 @@ Namespace Threading
 								Try
 									thread.Abort()
 								Catch
+								Finally
+									ewhAbort.Set()
 								End Try
 							End Sub
 						)
+					ElseIf _threadState = System.Threading.ThreadState.Unstarted Then
+						_threadState = System.Threading.ThreadState.AbortRequested
 					End If
 
 					If _ewhJoin IsNot Nothing Then
@@ -130,8 +143,12 @@ Namespace Threading
 
 			SyncLock _syncObject
 				If _threadState = System.Threading.ThreadState.Unstarted OrElse _threadState = System.Threading.ThreadState.Running Then
-					ewh = New System.Threading.EventWaitHandle(False, System.Threading.EventResetMode.ManualReset)
-					_ewhJoin = ewh
+					If _ewhJoin Is Nothing Then
+						_ewhJoin = New System.Threading.EventWaitHandle(False, System.Threading.EventResetMode.ManualReset)
+					End If
+
+					ewh = _ewhJoin
+					_joinWaiters += 1
 				Else
 					ewh = Nothing
 				End If
@@ -141,7 +158,13 @@ Namespace Threading
 				Try
 					ewh.WaitOne()
 				Finally
-					ewh.Dispose()
+					SyncLock _syncObject
+						_joinWaiters -= 1
+
+						If _joinWaiters = 0 Then
+							ewh.Dispose()
+						End If
+					End SyncLock
 				End Try
 			End If
 
