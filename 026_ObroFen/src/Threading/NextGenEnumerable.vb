@@ -28,8 +28,10 @@ Namespace Threading
 		Private Sub CreateNextGen()
 			' The enumerator is taken before the field is replaced, or the filled collection would
 			' be lost.
+			Dim nextGen As TNextGenCollection = _nextGenCollectionFactory()
+			_enumerator.Dispose()
 			_enumerator = _nextGenCollection.GetEnumerator()
-			_nextGenCollection = _nextGenCollectionFactory()
+			_nextGenCollection = nextGen
 		End Sub
 
 		''' <summary>
@@ -38,6 +40,9 @@ Namespace Threading
 		''' </summary>
 		Public Sub ForEach(ByVal method As Action(Of TItem), Optional ByVal threadCount As Integer = -1)
 			SyncLock Me
+				If _enumerator IsNot Nothing Then
+					_enumerator.Dispose()
+				End If
 				_enumerator = _items.GetEnumerator()
 				_method = method
 				_abort = False
@@ -100,6 +105,9 @@ Namespace Threading
 						Dim bWaitResult As Boolean = _ewh.WaitOne(_millisecondsTimeout)
 
 						SyncLock _syncObject
+							If Not bWaitResult Then
+								bWaitResult = _ewh.WaitOne(0)
+							End If
 							_pendingRequest = False
 
 							If bWaitResult = True AndAlso TryGetItem(item) Then
@@ -113,8 +121,15 @@ Namespace Threading
 ItemFound:
 					' The action runs outside both locks. Its exceptions are swallowed so one item
 					' does not stop the loop.
-					_method(item)
+					Try
+						_method(item)
+					Catch
+					End Try
 				Catch
+					SyncLock _syncObject
+						_abort = True
+					End SyncLock
+					Throw
 				Finally
 					SyncLock _syncObject
 						_concurrentCounter -= 1
