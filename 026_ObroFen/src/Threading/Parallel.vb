@@ -346,16 +346,29 @@ Namespace Threading
             End SyncLock
 
             If parallelInstance IsNot Nothing Then
+                Dim startOnMainThread As Boolean = False
+
                 SyncLock parallelInstance._syncObject
                     ' The state is checked and the job handed over under the instance lock, so
                     ' FetchNextJob cannot switch to StopRequested in between and make
                     ' ExecuteParallel throw. Unstarted is accepted because ExecuteParallel starts
-                    ' the instance.
-                    If parallelInstance._state = System.Threading.ThreadState.Unstarted OrElse parallelInstance._state = System.Threading.ThreadState.Running Then
+                    ' the instance. An unstarted instance with a main thread is started after the
+                    ' lock is released, because its first job runs the main loop on this thread.
+                    If parallelInstance._state = System.Threading.ThreadState.Unstarted AndAlso parallelInstance._useMainThread Then
+                        startOnMainThread = True
+                    ElseIf parallelInstance._state = System.Threading.ThreadState.Unstarted OrElse parallelInstance._state = System.Threading.ThreadState.Running Then
                         parallelInstance.ExecuteParallel(job, mainThreadRequired)
                         Return True
                     End If
                 End SyncLock
+
+                If startOnMainThread Then
+                    Try
+                        parallelInstance.ExecuteParallel(job, mainThreadRequired)
+                        Return True
+                    Catch ex As System.Threading.ThreadStateException
+                    End Try
+                End If
             End If
 
             Return False
@@ -1249,12 +1262,14 @@ Namespace Threading
         ''' <param name="abortThreadCallback">A callback that's called every time a thread is about to be aborted. Optional.</param>
         Public Shared Sub Abort(ByVal thread As System.Threading.Thread, ByVal abortThreadCallback As Action(Of System.Threading.Thread))
             Dim includedObjects As New HashSet(Of Object)
+            Dim threadIsRegistered As Boolean
 
             ' Collects under _currentParallels. Each thread's Parallels are asked to abort, and
             ' their threads are followed in turn. includedObjects stops the walk from visiting a
             ' thread or instance twice. Example: aborting a thread reaches a Parallel run there,
             ' its workers, and any Parallel whose loop one of those workers runs.
             SyncLock _currentParallels
+                threadIsRegistered = _currentParallels.ContainsKey(thread)
                 Abort(includedObjects, thread)
             End SyncLock
 
@@ -1268,6 +1283,8 @@ Namespace Threading
                                                                       For Each item As Object In includedObjects
                                                                           If TypeOf item Is Parallel Then
                                                                               DirectCast(item, Parallel).Abort(abortThreadCallback)
+                                                                          ElseIf abortThreadCallback IsNot Nothing AndAlso TypeOf item Is System.Threading.Thread AndAlso (item IsNot thread OrElse threadIsRegistered) Then
+                                                                              abortThreadCallback(DirectCast(item, System.Threading.Thread))
                                                                           End If
                                                                       Next
                                                                   Catch ex As Exception
@@ -1545,7 +1562,10 @@ Namespace Threading
                                                            End Try
                                                        End Sub, System.Action))
                 Else
-                    RaiseEvent Done(Me, Common.CommonFunctions.DefaultEventArgs)
+                    Try
+                        RaiseEvent Done(Me, Common.CommonFunctions.DefaultEventArgs)
+                    Catch ex As Exception
+                    End Try
                 End If
             Catch ex As Exception
                 Try
