@@ -181,7 +181,7 @@ Namespace Threading
           ' Setting the same value does nothing.
           If Not (value = ThreadPool._threadCount) Then
             ThreadPool._threadCount = value
-            While ((ThreadPool._threadCount > ThreadPool._threads.Count) AndAlso (ThreadPool._waitingThreads.Count > 0))
+            While ((ThreadPool._threads.Count > ThreadPool._threadCount) AndAlso (ThreadPool._waitingThreads.Count > 0))
               Dim index = ThreadPool._waitingThreads.Count - 1
               Dim worker = ThreadPool._waitingThreads(index)
               ThreadPool._waitingThreads.RemoveAt(index)
@@ -245,9 +245,9 @@ Namespace Threading
             ' example, 100 ms allows 50 polls, and the real wait can be longer.
             millisecondsTimeout -= 2
           End While
-          ' A timeout of 0, or a negative value other than -1, skips the loop and returns False
-          ' without checking the handle.
-          Return False
+          ' A timeout of 0, or a negative value other than -1, skips the loop; the handle is then
+          ' checked once without waiting.
+          Return ewh.WaitOne(0)
         End If
       Else
         '** Return immidiately if separate thread (e.g. is called in from Parallel task
