@@ -40,7 +40,7 @@ Namespace ValueConverter.Generic
       Try
         ' GetName returns Nothing for a value with no member name. The Catch handles a TEnum that
         ' is not an enum type.
-        Return [Enum].GetName(GetType(TEnum), value)
+        Return If([Enum].GetName(GetType(TEnum), value), value.ToString)
       Catch ex As Exception
         Return value.ToString
       End Try
