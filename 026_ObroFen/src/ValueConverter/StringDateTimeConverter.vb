@@ -25,8 +25,8 @@ Namespace ValueConverter
     ''' <returns>The modified result of the <paramref name="value">value</paramref> and <paramref name="currentValue">currentValue</paramref> converted back.</returns>
     Public Function ConvertBack(serviceProvider As System.IServiceProvider, value As Date, currentValue As String) As String Implements ObroFen.Interfaces.IValueConverter(Of String, Date).ConvertBack
       ' The default Date (DateTime.MinValue) becomes Nothing. Any other Date uses Visual Basic's
-      ' implicit Date-to-String conversion.
-      Return If(value.Equals(Nothing), Nothing, value)
+      ' Date-to-String conversion (CStr).
+      Return If(value.Equals(Nothing), Nothing, CStr(value))
     End Function
 
     ''' <summary>
