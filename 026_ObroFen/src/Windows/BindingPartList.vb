@@ -32,7 +32,7 @@ Namespace Windows
     Public Shared Function GetBindingParts(target As DependencyObject, dp As DependencyProperty, Optional level As Integer = 1) As BindingPartList
       Dim bindingExpression As System.Windows.Data.BindingExpression = System.Windows.Data.BindingOperations.GetBindingExpression(target, dp)
       If bindingExpression IsNot Nothing Then
-        Dim theName As String = bindingExpression.ParentBinding.Path.Path
+        Dim theName As String = If(bindingExpression.ParentBinding.Path Is Nothing, "", bindingExpression.ParentBinding.Path.Path)
         ' Splits the path into parts and gives each indexer its own part. Example: "Items[2].Name"
         ' gives {"Items", "[2]", "Name"}. The first character is copied as it is, so a path that
         ' starts with "[" does not begin with an empty part. "." or an empty path gives a single
@@ -77,7 +77,13 @@ Namespace Windows
               theParts(index) = New BindingPart(currentObject, parts(index), pis(0))
               ' The index text is converted to the chosen indexer's parameter type, so "2" becomes
               ' 2 for an Integer indexer.
-              currentObject = pis(0).GetValue(currentObject, {Convert.ChangeType(hackedIndexValue, pis(0).GetIndexParameters()(0).ParameterType)})
+              Dim indexArgument As Object = Nothing
+              Try
+                indexArgument = Convert.ChangeType(hackedIndexValue, pis(0).GetIndexParameters()(0).ParameterType)
+              Catch ex As Exception
+                ' The text cannot be converted to the indexer's type, so the walk ends here.
+              End Try
+              currentObject = If(indexArgument Is Nothing, Nothing, pis(0).GetValue(currentObject, {indexArgument}))
             Else
               ' No single-parameter indexer exists, so the path cannot be followed past this part.
               theParts(index) = New BindingPart(currentObject, parts(index), Nothing)
