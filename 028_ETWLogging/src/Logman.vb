@@ -49,7 +49,7 @@ Public Class Logman
             If SearchPhrase Then
                 If String.IsNullOrEmpty(msg) Then Exit For
                 Dim matches = PatternData.Match(msg)
-                If matches IsNot Nothing Then
+                If matches.Success Then
                     ret.Add(New StatusInfo With
                           {
                             .Name = matches.Groups("name").Value,
@@ -148,10 +148,12 @@ Public Class Logman
     End Function
 
     Public Function ToXML(etlFile As String) As Boolean
-        If Run(_csCmdTraceReport, etlFile, True) Then
-            Diagnostics.Process.Start(Dir())
+        Dim ok = Run(_csCmdTraceReport, etlFile, True)
+        If ok Then
+            ' Without -o, tracerpt writes its report to dumpfile.xml in the working directory.
+            Diagnostics.Process.Start("dumpfile.xml")
         End If
-        Return True
+        Return ok
     End Function
 
     ''' <summary>
@@ -233,9 +235,11 @@ Public Class Logman
 
 
                 p.BeginOutputReadLine()
+                Dim errText = p.StandardError.ReadToEnd()
                 ' WaitForExit without a timeout also waits until the asynchronous output has been
                 ' fully read, so all lines reach Log before Run returns.
                 p.WaitForExit()
+                If Not String.IsNullOrEmpty(errText) Then Log(errText.TrimEnd())
 
             End Using
 
