@@ -111,6 +111,7 @@ Public Class Client
     End Sub
 
     Public Function EndRPC(rpcRequest As IRPCRequest) As Object
+        DirectCast(rpcRequest, RPCRequest).AsyncWaitHandle(True).WaitOne()
         Dim result = DirectCast(rpcRequest, RPCRequest).Result
 
         Dim ex = TryCast(result, Exception)
@@ -465,12 +466,14 @@ Public Class Client
 
         Public ReadOnly Property AsyncWaitHandle(ensureHandle As Boolean) As EventWaitHandle
             Get
-                If _asyncWaitHandle Is Nothing Then
-                    If ensureHandle Then
-                        _asyncWaitHandle = New EventWaitHandle(_isCompleted, EventResetMode.ManualReset)
+                SyncLock _client._syncObject
+                    If _asyncWaitHandle Is Nothing Then
+                        If ensureHandle Then
+                            _asyncWaitHandle = New EventWaitHandle(_isCompleted, EventResetMode.ManualReset)
+                        End If
                     End If
-                End If
-                Return _asyncWaitHandle
+                    Return _asyncWaitHandle
+                End SyncLock
             End Get
         End Property
 
