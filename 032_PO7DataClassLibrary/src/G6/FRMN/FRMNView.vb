@@ -79,8 +79,8 @@ Namespace G6.FRMN
             ''' Each child table is constructed with this table as its parent.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim userDataEnTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim userDataZuTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim userDataEnTable As New FRMNView.USERDATAENIDBERTable(Me)
+                Dim userDataZuTable As New FRMNView.USERDATZUIDBERTable(Me)
             End Sub
 
             ''' <summary>

@@ -124,8 +124,8 @@ Namespace G6.WOST
             ''' Both user data child tables get this table as their parent.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim userDataEnTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim userDataZuTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim userDataEnTable As New WOSTView.USERDATAENIDBERTable(Me)
+                Dim userDataZuTable As New WOSTView.USERDATZUIDBERTable(Me)
             End Sub
 
             ''' <summary>

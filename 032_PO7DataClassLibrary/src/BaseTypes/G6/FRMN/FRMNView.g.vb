@@ -112,8 +112,8 @@ Partial Public Class FRMNView
         End Sub
 
         Protected Overridable Sub CreateChildTables()
-            Dim table_USERDATAENIDBER As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim table_USERDATZUIDBER As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim table_USERDATAENIDBER As New FRMNView.USERDATAENIDBERTable(Me)
+            Dim table_USERDATZUIDBER As New FRMNView.USERDATZUIDBERTable(Me)
         End Sub
 
         Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView

@@ -137,8 +137,8 @@ Partial Public Class WOSTView
 
         Protected Overridable Sub CreateChildTables()
 
-            Dim USERDATAENIDBER As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim USERDATZUIDBER As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim USERDATAENIDBER As New USERDATAENIDBERTable(Me)
+            Dim USERDATZUIDBER As New USERDATZUIDBERTable(Me)
 
         End Sub
 
