@@ -110,8 +110,8 @@ Namespace GS.CONF
             Protected Overrides Sub CreateChildTables()
                 ' Besides the two user data tables, configuration records get a CONFID child
                 ' table. All three are built with this table as parent.
-                Dim userDataEnTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim userDataZuTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim userDataEnTable As New CONFView.USERDATAENIDBERTable(Me)
+                Dim userDataZuTable As New CONFView.USERDATZUIDBERTable(Me)
                 Dim confIdTable As New CONFIDView.CONFIDTable(Me)
             End Sub
 

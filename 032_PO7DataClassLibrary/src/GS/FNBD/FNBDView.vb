@@ -76,9 +76,9 @@ Namespace GS.FNBD
             Protected Overrides Sub CreateChildTables()
                 Dim ct1 As New FNBDST01View.FNBDST01Table(Me)
 
-                Dim ct2 As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim ct2 As New FNBDView.USERDATZUIDBERTable(Me)
 
-                Dim ct3 As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim ct3 As New FNBDView.USERDATAENIDBERTable(Me)
 
             End Sub
 

@@ -105,8 +105,8 @@ Namespace GS.FNCO
 			''' </summary>
 			Protected Overrides Sub CreateChildTables()
 				Dim oSUBITEMSIDBER_Table As New SUBITEMSIDBERView.SUBITEMSIDBERTable(Me)
-				Dim oUSERDATAENIDBER_Table As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Dim oUSERDATZUIDBER_Table As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim oUSERDATAENIDBER_Table As New FNCOView.USERDATAENIDBERTable(Me)
+				Dim oUSERDATZUIDBER_Table As New FNCOView.USERDATZUIDBERTable(Me)
 				Dim ICONView As New PO7DataClassLibrary.BaseTypes.GS.FNCO.FNCOView.ICONTable(Me)
 				Dim RIBBONPARENTFUNCView As New PO7DataClassLibrary.BaseTypes.GS.FNCO.FNCOView.RIBBONPARENTFUNCTable(Me)
 			End Sub

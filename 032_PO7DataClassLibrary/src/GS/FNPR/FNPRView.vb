@@ -81,8 +81,8 @@ Public Class FNPRView
         Protected Overrides Sub CreateChildTables()
             ' The Child-Tables are created automaticly. It suffices to create them once.
             ' The new-operator may look unused but is not.
-            Dim selfTable As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim selfTable2 As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim selfTable As FNPRView.USERDATAENIDBERTable = New FNPRView.USERDATAENIDBERTable(Me)
+            Dim selfTable2 As FNPRView.USERDATZUIDBERTable = New FNPRView.USERDATZUIDBERTable(Me)
         End Sub
 
 		''' <summary>

@@ -113,8 +113,8 @@ Public Class FRMNView
             ' The Child-Tables are created automaticly. It suffices to create them once.
             ' The new-operator may look unused but is not.
             Dim selfTable4 As DOMAINSCHEMEBERView.DOMAINSCHEMEBERTable = New DOMAINSCHEMEBERView.DOMAINSCHEMEBERTable(Me)
-            Dim selfTable As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim selfTable2 As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim selfTable As FRMNView.USERDATAENIDBERTable = New FRMNView.USERDATAENIDBERTable(Me)
+            Dim selfTable2 As FRMNView.USERDATZUIDBERTable = New FRMNView.USERDATZUIDBERTable(Me)
         End Sub
 
 		''' <summary>

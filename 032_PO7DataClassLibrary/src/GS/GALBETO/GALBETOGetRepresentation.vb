@@ -115,8 +115,8 @@ Namespace GS.GALBETO
             Protected Overrides Sub CreateChildTables()
                 Dim galbetoSt01Table As New CNTXST01View.CNTXST01Table(Me)
                 Dim specClassIdBerTable As New SPECCLASSIDBERView.SPECCLASSIDBERTable(Me)
-                Dim userDataEnTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim userDataZuTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim userDataEnTable As New GALBETOView.USERDATAENIDBERTable(Me)
+                Dim userDataZuTable As New GALBETOView.USERDATZUIDBERTable(Me)
                 Dim neroWithTable As New PO7DataClassLibrary.BaseTypes.GS.GALBETO.GALBETOView.NEROWITHTable(Me)
             End Sub
 

@@ -279,8 +279,8 @@ Namespace BaseTypes.GS.CONF
       ''' still create all three tables under these names for those relations to resolve.
       ''' </summary>
       Protected Overridable Sub CreateChildTables()
-        Dim userDataEnTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Dim userDatZuTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim userDataEnTable As New USERDATAENIDBERTable(Me)
+        Dim userDatZuTable As New USERDATZUIDBERTable(Me)
         Dim confIdTable As New CONFIDView.CONFIDTable(Me)
       End Sub
 

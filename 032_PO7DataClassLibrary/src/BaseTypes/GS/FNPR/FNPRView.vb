@@ -167,8 +167,8 @@ Namespace BaseTypes.GS.FNPR
       Protected Overridable Sub CreateChildTables()
 				' Both tables receive Me as their parent. Afterwards they are reached by name,
 				' through Column and GetSafeChildTableProperties, not through these locals.
-				Dim enidberTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Dim zuidberTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim enidberTable As New FNPRView.USERDATAENIDBERTable(Me)
+				Dim zuidberTable As New FNPRView.USERDATZUIDBERTable(Me)
 			End Sub
 
 			Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView

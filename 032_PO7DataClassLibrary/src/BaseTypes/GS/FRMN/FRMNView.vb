@@ -193,8 +193,8 @@ Partial Public Class FRMNView
         ''' </summary>
         Protected Overridable Sub CreateChildTables()
             Dim domainSchemeTable As New DOMAINSCHEMEBERView.DOMAINSCHEMEBERTable(Me)
-            Dim modifiedByTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim authorTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim modifiedByTable As New FRMNView.USERDATAENIDBERTable(Me)
+            Dim authorTable As New FRMNView.USERDATZUIDBERTable(Me)
         End Sub
 
         Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView

@@ -153,8 +153,8 @@ Columns.Add(PKEYColumn)
 	Protected Overridable Sub CreateChildTables()
             ' The locals are not used afterwards; each child table receives this table as its
             ' parent through its constructor.
-            Dim t0 As USERDATAENIDBERView.USERDATAENIDBERTable = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-			Dim t1 As USERDATZUIDBERView.USERDATZUIDBERTable = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim t0 As PRTCView.USERDATAENIDBERTable = New PRTCView.USERDATAENIDBERTable(Me)
+			Dim t1 As PRTCView.USERDATZUIDBERTable = New PRTCView.USERDATZUIDBERTable(Me)
 	End Sub
 	''' <summary>
 	''' Both arguments are ignored; the returned view always covers this whole table.
