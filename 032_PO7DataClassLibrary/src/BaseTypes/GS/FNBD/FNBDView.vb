@@ -215,8 +215,8 @@ Namespace BaseTypes.GS.FNBD
         ' The locals are dropped at once. Later code reaches these tables by name, so constructing
         ' them with Me is what ties them to this table.
         Dim fnbdst01Table As New FNBDST01View.FNBDST01Table(Me)
-        Dim userDatZuidberTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        Dim userDatAenidberTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim userDatZuidberTable As New FNBDView.USERDATZUIDBERTable(Me)
+        Dim userDatAenidberTable As New FNBDView.USERDATAENIDBERTable(Me)
       End Sub
       ''' <summary>
       ''' The parent relation and parent row are ignored, so the result always spans the whole
