@@ -415,8 +415,8 @@ Namespace BaseTypes.GS.FNCO
             ''' </summary>
             Protected Overridable Sub CreateChildTables()
                 Dim inner00001 As New SUBITEMSIDBERView.SUBITEMSIDBERTable(Me)
-                Dim inner00002 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim inner00003 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim inner00002 As New USERDATAENIDBERTable(Me)
+                Dim inner00003 As New USERDATZUIDBERTable(Me)
                 Dim inner00004 As New ICONTable(Me)
                 Dim inner00005 As New RIBBONPARENTFUNCTable(Me)
             End Sub
