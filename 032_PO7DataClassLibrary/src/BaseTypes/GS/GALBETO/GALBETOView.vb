@@ -364,8 +364,8 @@ Namespace BaseTypes.GS.GALBETO
             Protected Overridable Sub CreateChildTables()
                 Dim CNTXST01Table As New CNTXST01View.CNTXST01Table(Me)
                 Dim SPECCLASSIDBERTable As New SPECCLASSIDBERView.SPECCLASSIDBERTable(Me)
-                Dim USERDATAENIDBERTable As New Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim USERDATZUIDBERTable As New Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim USERDATAENIDBERTable As New GALBETOView.USERDATAENIDBERTable(Me)
+                Dim USERDATZUIDBERTable As New GALBETOView.USERDATZUIDBERTable(Me)
                 Dim NEROWITHTable As New NEROWITHTable(Me)
             End Sub
 
