@@ -230,8 +230,8 @@ Namespace BaseTypes.GS.INFI
                 ' The instances are not stored here. The constructor later finds them by name
                 ' through Me(...), so an override must still create tables named "USERDATAENIDBER"
                 ' and "USERDATZUIDBER", or the relations cannot be built.
-                Dim _childTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim _childTable2 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim _childTable As New USERDATAENIDBERTable(Me)
+                Dim _childTable2 As New USERDATZUIDBERTable(Me)
             End Sub
 
 
