@@ -75,8 +75,8 @@ Namespace P6.ABFR
                 Dim c3 As New SORTBERView.SORTBERTable(Me)
                 Dim c4 As New SORTOPTBERView.SORTOPTBERTable(Me)
 
-                Dim c11 As New Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim c12 As New Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim c11 As New ABFRView.USERDATAENIDBERTable(Me)
+                Dim c12 As New ABFRView.USERDATZUIDBERTable(Me)
 
             End Sub
 

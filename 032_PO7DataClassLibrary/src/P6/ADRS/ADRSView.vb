@@ -155,8 +155,8 @@ Namespace P6.ADRS
                 Dim SATZTYP = New BaseTypes.P6.ADRS.ADRSView.SATZTYPTable(Me)
                 Dim SPRSL = New BaseTypes.P6.ADRS.ADRSView.SPRSLTable(Me)
                 Dim STATUS = New BaseTypes.P6.ADRS.ADRSView.STATUSTable(Me)
-                Dim USERDATAENIDBER = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim USERDATZUIDBER = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim USERDATAENIDBER = New BaseTypes.P6.ADRS.ADRSView.USERDATAENIDBERTable(Me)
+                Dim USERDATZUIDBER = New BaseTypes.P6.ADRS.ADRSView.USERDATZUIDBERTable(Me)
                 Dim VARIANTE = New BaseTypes.P6.ADRS.ADRSView.VARIANTETable(Me)
             End Sub
 

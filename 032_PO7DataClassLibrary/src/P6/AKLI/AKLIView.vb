@@ -91,8 +91,8 @@ Partial Public Class AKLIView
             lChildTabelle = New AKLIST05View.AKLIST05Table(Me)
             lChildTabelle = New BaseTypes.P6.AKLI.AKLIView.ANLASSTable(Me)
             lChildTabelle = New BaseTypes.P6.AKLI.AKLIView.STATUSTable(Me)
-            lChildTabelle = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            lChildTabelle = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            lChildTabelle = New BaseTypes.P6.AKLI.AKLIView.USERDATAENIDBERTable(Me)
+            lChildTabelle = New BaseTypes.P6.AKLI.AKLIView.USERDATZUIDBERTable(Me)
             lChildTabelle = New BaseTypes.P6.AKLI.AKLIView.VERSCHIEBBARKEITTable(Me)
             lChildTabelle = New BaseTypes.P6.AKLI.AKLIView.VERWARTTable(Me)
         End Sub

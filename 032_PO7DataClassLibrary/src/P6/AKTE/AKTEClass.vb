@@ -124,8 +124,8 @@ Inherits BaseTypes.P6.AKTE.AKTEView
             Dim vSTATUSSACH = New PO7DataClassLibrary.BaseTypes.P6.AKTE.AKTEView.STATUSSACHTable(Me)
             Dim vSTATUSTX = New PO7DataClassLibrary.BaseTypes.P6.AKTE.AKTEView.STATUSTXTable(Me)
             Dim vSTATUSTXID = New PO7DataClassLibrary.BaseTypes.P6.AKTE.AKTEView.STATUSTXIDTable(Me)
-            Dim vUSERDATAENIDBER = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim vUSERDATZUIDBER = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim vUSERDATAENIDBER = New PO7DataClassLibrary.BaseTypes.P6.AKTE.AKTEView.USERDATAENIDBERTable(Me)
+            Dim vUSERDATZUIDBER = New PO7DataClassLibrary.BaseTypes.P6.AKTE.AKTEView.USERDATZUIDBERTable(Me)
             Dim vVGART = New PO7DataClassLibrary.BaseTypes.P6.AKTE.AKTEView.VGARTTable(Me)
         End Sub
 

@@ -75,8 +75,8 @@ Namespace P6.B003
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
                 Dim dummy_VGARTBERView_VGARTBERTable As New VGARTBERView.VGARTBERTable(Me)
-                Dim dummy_USERDATAENIDBERView_USERDATAENIDBERTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim dummy_USERDATZUIDBERView_USERDATZUIDBERTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim dummy_USERDATAENIDBERView_USERDATAENIDBERTable As New B003View.USERDATAENIDBERTable(Me)
+                Dim dummy_USERDATZUIDBERView_USERDATZUIDBERTable As New B003View.USERDATZUIDBERTable(Me)
             End Sub
             ''' <summary>
             ''' Both arguments are ignored. The result is always a top-level view over this table,

@@ -158,8 +158,8 @@ Namespace P6.BAHW
         tbl = New BAHWST01View.BAHWST01Table(Me)
         tbl = New BTbahw.BAHWView.HWIDTable(Me)
 
-        tbl = New Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        tbl = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        tbl = New BTbahw.BAHWView.USERDATAENIDBERTable(Me)
+        tbl = New BTbahw.BAHWView.USERDATZUIDBERTable(Me)
 
       End Sub
 

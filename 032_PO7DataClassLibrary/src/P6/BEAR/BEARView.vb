@@ -67,8 +67,8 @@ Namespace P6.BEAR
             ''' does with Me as parent. Unlike B003, there is no VGARTBER table here.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim dummy_USERDATAENIDBERView_USERDATAENIDBERTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim dummy_USERDATZUIDBERView_USERDATZUIDBERTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim dummy_USERDATAENIDBERView_USERDATAENIDBERTable As New BEARView.USERDATAENIDBERTable(Me)
+                Dim dummy_USERDATZUIDBERView_USERDATZUIDBERTable As New BEARView.USERDATZUIDBERTable(Me)
             End Sub
             ''' <summary>
             ''' Both arguments are ignored. The result is always a top-level view over this table.

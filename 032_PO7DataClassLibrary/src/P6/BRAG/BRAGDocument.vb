@@ -153,8 +153,8 @@ Namespace P6.BRAG
         Dim tbl As ObroFen.Data.ModelTable
         tbl = New BRAGST01View.BRAGST01Table(Me)
 
-        tbl = New Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        tbl = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        tbl = New BTbrag.BRAGView.USERDATAENIDBERTable(Me)
+        tbl = New BTbrag.BRAGView.USERDATZUIDBERTable(Me)
 
         tbl = New BTbrag.BRAGView.WAESLTable(Me)
       End Sub

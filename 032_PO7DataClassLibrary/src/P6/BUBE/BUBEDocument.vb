@@ -163,11 +163,11 @@ Namespace P6.BUBE
         tbl3 = New BTbube.BUBEView.BUTYPTable(Me)
         tbl3 = New BTbube.BUBEView.FORDVERBKTOTable(Me)
 
-        Dim tbl4 As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable
-        tbl4 = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim tbl4 As BTbube.BUBEView.USERDATAENIDBERTable
+        tbl4 = New BTbube.BUBEView.USERDATAENIDBERTable(Me)
 
-        Dim tbl5 As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable
-        tbl5 = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim tbl5 As BTbube.BUBEView.USERDATZUIDBERTable
+        tbl5 = New BTbube.BUBEView.USERDATZUIDBERTable(Me)
 
         tbl3 = New BTbube.BUBEView.UZTable(Me)
       End Sub

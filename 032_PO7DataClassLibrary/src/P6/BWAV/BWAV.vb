@@ -108,11 +108,11 @@ Public Class BWAVView
             Dim T2 As FORMBRIEFTable
             T2 = New FORMBRIEFTable(Me)
 
-            Dim T3 As USERDATAENIDBERView.USERDATAENIDBERTable
-            T3 = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim T3 As BWAVView.USERDATAENIDBERTable
+            T3 = New BWAVView.USERDATAENIDBERTable(Me)
 
-            Dim T4 As USERDATZUIDBERView.USERDATZUIDBERTable
-            T4 = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim T4 As BWAVView.USERDATZUIDBERTable
+            T4 = New BWAVView.USERDATZUIDBERTable(Me)
         End Sub
 
         ''' <summary>

@@ -346,8 +346,8 @@ Public Class DOCLView
             Dim child346 As New PO7DataClassLibrary.BaseTypes.P6.DOCL.DOCLView.CASCPKEYTable(Me)
             Dim child347 As New PO7DataClassLibrary.BaseTypes.P6.DOCL.DOCLView.REFCONTEXTTable(Me)
             Dim child348 As New PO7DataClassLibrary.BaseTypes.P6.DOCL.DOCLView.REFTRAITTable(Me)
-            Dim child349 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim child350 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim child349 As New DOCLView.USERDATAENIDBERTable(Me)
+            Dim child350 As New DOCLView.USERDATZUIDBERTable(Me)
 
         End Sub
 

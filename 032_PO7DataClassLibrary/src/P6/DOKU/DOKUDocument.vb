@@ -130,8 +130,8 @@ Namespace P6.DOKU
         Dim child130 As New UIDERLIDBERView.UIDERLIDBERTable(Me)
         Dim child131 As New DOKUView.SACHGEBTable(Me)
         Dim child132 As New DOKUView.UIDBEATable(Me)
-        Dim child133 As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Dim child134 As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim child133 As New DOKUView.USERDATAENIDBERTable(Me)
+        Dim child134 As New DOKUView.USERDATZUIDBERTable(Me)
       End Sub
 
       ''' <summary>

@@ -138,9 +138,9 @@ Public Class EFABView
             ' these is declared in this file.
             Dim kostenstelleTable As New BaseTypes.P6.EFAB.EFABView.KOSTENSTELLETable(Me)
 
-            Dim userDatAenTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim userDatAenTable As New BaseTypes.P6.EFAB.EFABView.USERDATAENIDBERTable(Me)
 
-            Dim userDatZuTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim userDatZuTable As New BaseTypes.P6.EFAB.EFABView.USERDATZUIDBERTable(Me)
 
             Dim uzKomplexTable As New BaseTypes.P6.EFAB.EFABView.UZKOMPLEXTable(Me)
 

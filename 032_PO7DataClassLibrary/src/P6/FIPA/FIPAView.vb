@@ -69,8 +69,8 @@ Namespace P6.FIPA
             Protected Overrides Sub CreateChildTables()
                 Dim dummy_FIPAST02View_FIPAST02Table As New FIPAST02View.FIPAST02Table(Me)
                 Dim dummy_PERSFKTIDBERView_PERSFKTIDBERTable As New PERSFKTIDBERView.PERSFKTIDBERTable(Me)
-                Dim dummy_USERDATAENIDBERView_USERDATAENIDBERTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim dummy_USERDATZUIDBERView_USERDATZUIDBERTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim dummy_USERDATAENIDBERView_USERDATAENIDBERTable As New FIPAView.USERDATAENIDBERTable(Me)
+                Dim dummy_USERDATZUIDBERView_USERDATZUIDBERTable As New FIPAView.USERDATZUIDBERTable(Me)
             End Sub
             ''' <summary>
             ''' Both arguments are ignored. The result is always a top-level view over this table,

@@ -175,8 +175,8 @@ Namespace P6.FRST
             '... zusätzliche Tabellen, die keine direkte Entsprechung in P7 haben
             '... analog Document...
             '
-            Dim tUSERDATAENID As New Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim tUSERDATZUID As New Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim tUSERDATAENID As New BaseTypes.P6.FRST.FRSTView.USERDATAENIDBERTable(Me)
+            Dim tUSERDATZUID As New BaseTypes.P6.FRST.FRSTView.USERDATZUIDBERTable(Me)
 
             Dim tUZ As New BaseTypes.P6.FRST.FRSTView.UZTable(Me)
 

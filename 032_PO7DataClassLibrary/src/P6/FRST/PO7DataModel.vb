@@ -562,8 +562,8 @@ Namespace P6.GEBO
                 Dim tableTXTAUFBRGTable As BaseTypes.P6.GEBO.GEBOView.TXTAUFBRGTable = New BaseTypes.P6.GEBO.GEBOView.TXTAUFBRGTable(Me)
                 Dim tableÜBERWBEZAUFTable As BaseTypes.P6.GEBO.GEBOView.ÜBERWBEZAUFTable = New BaseTypes.P6.GEBO.GEBOView.ÜBERWBEZAUFTable(Me)
                 Dim tableUGRUTable As BaseTypes.P6.GEBO.GEBOView.UGRUTable = New BaseTypes.P6.GEBO.GEBOView.UGRUTable(Me)
-                Dim tableUSERDATAENIDBERTable As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim tableUSERDATZUIDBERTable As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim tableUSERDATAENIDBERTable As BaseTypes.P6.GEBO.GEBOView.USERDATAENIDBERTable = New BaseTypes.P6.GEBO.GEBOView.USERDATAENIDBERTable(Me)
+                Dim tableUSERDATZUIDBERTable As BaseTypes.P6.GEBO.GEBOView.USERDATZUIDBERTable = New BaseTypes.P6.GEBO.GEBOView.USERDATZUIDBERTable(Me)
                 Dim tableVERZIDTable As BaseTypes.P6.GEBO.GEBOView.VERZIDTable = New BaseTypes.P6.GEBO.GEBOView.VERZIDTable(Me)
                 Dim tableZTRGICDTable As BaseTypes.P6.GEBO.GEBOView.ZTRGICDTable = New BaseTypes.P6.GEBO.GEBOView.ZTRGICDTable(Me)
             End Sub

@@ -72,8 +72,8 @@ Public Class HOCDView
             childTable = New HOCDST01View.HOCDST01Table(Me)
             childTable = New BV_NRPREISBERView.BV_NRPREISBERTable(Me)
 
-            childTable = New Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            childTable = New Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            childTable = New HOCDView.USERDATAENIDBERTable(Me)
+            childTable = New HOCDView.USERDATZUIDBERTable(Me)
 
         End Sub
 

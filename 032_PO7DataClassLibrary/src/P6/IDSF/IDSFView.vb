@@ -81,8 +81,8 @@ Public Class IDSFView
 
             ' DOCTYPETable is taken directly from the base types.
             childTable = New BaseTypes.P6.IDSF.IDSFView.DOCTYPETable(Me)
-            childTable = New Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            childTable = New Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            childTable = New BaseTypes.P6.IDSF.IDSFView.USERDATAENIDBERTable(Me)
+            childTable = New BaseTypes.P6.IDSF.IDSFView.USERDATZUIDBERTable(Me)
 
         End Sub
 

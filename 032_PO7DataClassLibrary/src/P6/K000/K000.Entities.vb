@@ -97,8 +97,8 @@ Public Class K000View
             Dim child97 As New FEGRUView.FEGRUTable(Me)
             Dim child98 As New SEKTIONBERView.SEKTIONBERTable(Me)
             Dim child99 As New TAXSTANDORTBERView.TAXSTANDORTBERTable(Me)
-            Dim child100 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim child101 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim child100 As New K000View.USERDATAENIDBERTable(Me)
+            Dim child101 As New K000View.USERDATZUIDBERTable(Me)
         End Sub
 
         ''' <summary>

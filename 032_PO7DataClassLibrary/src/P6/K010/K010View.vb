@@ -138,8 +138,8 @@ Namespace P6.K010
                 ' uses the base-type table class directly, and the other two use the table classes
                 ' of their own views.
                 Dim DAT_I As New BaseTypes.P6.K010.K010View.SPRSLK009Table(Me)
-                Dim DAT_J As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim DAT_K As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim DAT_J As New BaseTypes.P6.K010.K010View.USERDATAENIDBERTable(Me)
+                Dim DAT_K As New BaseTypes.P6.K010.K010View.USERDATZUIDBERTable(Me)
 
 
             End Sub

@@ -84,8 +84,8 @@ Public Class K015View
       Dim tiffView As K015ST01View.K015ST01Table = New K015ST01View.K015ST01Table(Me)
       Dim adrsView As New PO7DataClassLibrary.BaseTypes.P6.K015.K015View.ADRSFKTTable(Me)
       Dim ereichView As New PO7DataClassLibrary.BaseTypes.P6.K015.K015View.BEREICHTable(Me)
-      Dim userView2 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-      Dim userView As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+      Dim userView2 As New PO7DataClassLibrary.BaseTypes.P6.K015.K015View.USERDATAENIDBERTable(Me)
+      Dim userView As New PO7DataClassLibrary.BaseTypes.P6.K015.K015View.USERDATZUIDBERTable(Me)
     End Sub
 
     ''' <summary>

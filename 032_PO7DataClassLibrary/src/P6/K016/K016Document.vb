@@ -121,8 +121,8 @@ Public Class K016View : Inherits PO7DataClassLibrary.BaseTypes.P6.K016.K016View
         ''' argument, so deleting a line removes that child table from K016.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim zuiTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-            Dim aenTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim zuiTable As New K016View.USERDATZUIDBERTable(Me)
+            Dim aenTable As New K016View.USERDATAENIDBERTable(Me)
         End Sub
 
 

@@ -121,8 +121,8 @@ Public Class K018View : Inherits PO7DataClassLibrary.BaseTypes.P6.K018.K018View
         ''' argument, so deleting a line removes that child table from K018.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim zuiTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-            Dim aenTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim zuiTable As New K018View.USERDATZUIDBERTable(Me)
+            Dim aenTable As New K018View.USERDATAENIDBERTable(Me)
         End Sub
 
 

@@ -117,8 +117,8 @@ Public Class K020ADRSView : Inherits PO7DataClassLibrary.BaseTypes.P6.K020ADRS.K
         ''' argument, so deleting a line removes that child table.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim aenTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim zuiTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim aenTable As New K020ADRSView.USERDATAENIDBERTable(Me)
+            Dim zuiTable As New K020ADRSView.USERDATZUIDBERTable(Me)
         End Sub
 
 

@@ -117,8 +117,8 @@ Public Class K020K067View : Inherits PO7DataClassLibrary.BaseTypes.P6.K020K067.K
         ''' argument, so deleting a line removes that child table.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim aenTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim zuiTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim aenTable As New K020K067View.USERDATAENIDBERTable(Me)
+            Dim zuiTable As New K020K067View.USERDATZUIDBERTable(Me)
         End Sub
 
 

@@ -134,8 +134,8 @@ Public Class K021View : Inherits PO7DataClassLibrary.BaseTypes.P6.K021.K021View
             Dim sings5Table As GRBEZSINGS5BERView.GRBEZSINGS5BERTable = New GRBEZSINGS5BERView.GRBEZSINGS5BERTable(Me)
 
             Dim idTable As IDBERView.IDBERTable = New IDBERView.IDBERTable(Me)
-            Dim aenTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim zuiTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim aenTable As New K021View.USERDATAENIDBERTable(Me)
+            Dim zuiTable As New K021View.USERDATZUIDBERTable(Me)
         End Sub
 
 

@@ -146,8 +146,8 @@ Public Class K024View
       Dim tiff5View As New BV_WOFLDEFBERView.BV_WOFLDEFBERTable(Me)
       Dim tiff7View As New REAKTBERView.REAKTBERTable(Me)
       Dim tiff6View As New PO7DataClassLibrary.BaseTypes.P6.K024.K024View.BSTEXTTable(Me)
-      Dim userView2 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-      Dim userView As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+      Dim userView2 As New PO7DataClassLibrary.BaseTypes.P6.K024.K024View.USERDATAENIDBERTable(Me)
+      Dim userView As New PO7DataClassLibrary.BaseTypes.P6.K024.K024View.USERDATZUIDBERTable(Me)
       Dim tiff3View As New PO7DataClassLibrary.BaseTypes.P6.K024.K024View.VIDTable(Me)
     End Sub
 

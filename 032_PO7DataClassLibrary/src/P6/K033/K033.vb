@@ -159,8 +159,8 @@ Namespace P6.K033
                 Dim t_KLASSE As New BaseTypes.P6.K033.K033View.KLASSETable(Me)
                 Dim t_KOSTAUSWERT As New BaseTypes.P6.K033.K033View.KOSTAUSWERTTable(Me)
                 Dim t_UMSATZ As New BaseTypes.P6.K033.K033View.UMSATZTable(Me)
-                Dim t_USERDATAENIDBER As New Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim t_USERDATZUIDBER As New Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim t_USERDATAENIDBER As New BaseTypes.P6.K033.K033View.USERDATAENIDBERTable(Me)
+                Dim t_USERDATZUIDBER As New BaseTypes.P6.K033.K033View.USERDATZUIDBERTable(Me)
             End Sub
 #End Region
 

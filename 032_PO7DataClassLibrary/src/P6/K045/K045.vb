@@ -170,8 +170,8 @@ Namespace P6.K045
 
 
                 Dim t_BERGRU As New BaseTypes.P6.K045.K045View.BERGRUTable(Me)
-                Dim t_USERDATAENIDBER As New Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim t_USERDATZUIDBER As New Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim t_USERDATAENIDBER As New BaseTypes.P6.K045.K045View.USERDATAENIDBERTable(Me)
+                Dim t_USERDATZUIDBER As New BaseTypes.P6.K045.K045View.USERDATZUIDBERTable(Me)
                 Dim t_VERLLND As New BaseTypes.P6.K045.K045View.VERLLNDTable(Me)
 
             End Sub

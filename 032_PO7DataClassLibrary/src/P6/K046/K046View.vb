@@ -116,8 +116,8 @@ Namespace P6.K046
         Dim childNamizid2 As New PO7DataClassLibrary.BaseTypes.P6.K046.K046View.NAMIZID2Table(Me)
         Dim childNamizid3 As New PO7DataClassLibrary.BaseTypes.P6.K046.K046View.NAMIZID3Table(Me)
         Dim childTxid As New PO7DataClassLibrary.BaseTypes.P6.K046.K046View.TXIDTable(Me)
-        Dim childUserdataenidber As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Dim childUserdatzuidber As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim childUserdataenidber As New PO7DataClassLibrary.BaseTypes.P6.K046.K046View.USERDATAENIDBERTable(Me)
+        Dim childUserdatzuidber As New PO7DataClassLibrary.BaseTypes.P6.K046.K046View.USERDATZUIDBERTable(Me)
         Dim childWoflid As New PO7DataClassLibrary.BaseTypes.P6.K046.K046View.WOFLIDTable(Me)
         Dim childZtdiffeinh As New PO7DataClassLibrary.BaseTypes.P6.K046.K046View.ZTDIFFEINHTable(Me)
 

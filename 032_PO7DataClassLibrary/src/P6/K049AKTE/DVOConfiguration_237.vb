@@ -110,8 +110,8 @@ Namespace P6.K049AKTE
             ''' Each user-data table receives this table as its parent in its constructor.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim userDataEnTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim userDataZuTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim userDataEnTable As New K049AKTEView.USERDATAENIDBERTable(Me)
+                Dim userDataZuTable As New K049AKTEView.USERDATZUIDBERTable(Me)
             End Sub
 
             ''' <summary>

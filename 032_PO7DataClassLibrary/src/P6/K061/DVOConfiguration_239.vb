@@ -109,8 +109,8 @@ Namespace P6.K061
             ''' Both user-data tables take this table as their parent when constructed.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim userDataEnTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim userDataZuTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim userDataEnTable As New K061View.USERDATAENIDBERTable(Me)
+                Dim userDataZuTable As New K061View.USERDATZUIDBERTable(Me)
             End Sub
 
             ''' <summary>

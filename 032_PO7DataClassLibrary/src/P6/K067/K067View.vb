@@ -110,8 +110,8 @@ Namespace P6.K067
         Dim childKstnr As New PO7DataClassLibrary.BaseTypes.P6.K067.K067View.KSTNRTable(Me)
         Dim childRangke As New PO7DataClassLibrary.BaseTypes.P6.K067.K067View.RANGKETable(Me)
         Dim childReinpkey As New PO7DataClassLibrary.BaseTypes.P6.K067.K067View.REINPKEYTable(Me)
-        Dim childUserdataenidber As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Dim childUserdatzuidber As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim childUserdataenidber As New PO7DataClassLibrary.BaseTypes.P6.K067.K067View.USERDATAENIDBERTable(Me)
+        Dim childUserdatzuidber As New PO7DataClassLibrary.BaseTypes.P6.K067.K067View.USERDATZUIDBERTable(Me)
 
       End Sub
 

@@ -72,9 +72,9 @@ Namespace P6.K070
 				' Hinzufügen der Untertabelle P2AZUOSLAND3 der P6 Tabelle 
 				Dim P2AZUOSLAND3Tab As BaseTypes.P6.K070.K070View.AZUOSLLAND3Table = New BaseTypes.P6.K070.K070View.AZUOSLLAND3Table(CType(Me, BaseTypes.P6.K070.K070View.K070Table))
 				' Hinzufügen der Untertabelle USERDATAENIDBER der P6 Tabelle 
-				Dim URDATENIDBERTab As Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = New Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+				Dim URDATENIDBERTab As BaseTypes.P6.K070.K070View.USERDATAENIDBERTable = New BaseTypes.P6.K070.K070View.USERDATAENIDBERTable(Me)
 				' Hinzufügen der Untertabelle USERDATZUIDBER der P6 Tabelle 
-				Dim URDATZUIDBERTab As Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = New Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim URDATZUIDBERTab As BaseTypes.P6.K070.K070View.USERDATZUIDBERTable = New BaseTypes.P6.K070.K070View.USERDATZUIDBERTable(Me)
 			End Sub
 			''' <summary>
 			''' Both parameters are ignored. K070 has no parent, so the view always covers the whole

@@ -109,8 +109,8 @@ Namespace P6.K075
             ''' Both user-data tables take this table as their parent when constructed.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim userDataEnTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim userDataZuTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim userDataEnTable As New K075View.USERDATAENIDBERTable(Me)
+                Dim userDataZuTable As New K075View.USERDATZUIDBERTable(Me)
             End Sub
 
             ''' <summary>

@@ -73,8 +73,8 @@ Namespace P6.K083
 			''' Builds the two standard child tables, passing this table to each constructor.
 			''' </summary>
 			Protected Overrides Sub CreateChildTables()
-				Dim reportTableUSERDATAENIDB As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Dim reportTableUSERDATZUIDB As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim reportTableUSERDATAENIDB As K083View.USERDATAENIDBERTable = New K083View.USERDATAENIDBERTable(Me)
+				Dim reportTableUSERDATZUIDB As K083View.USERDATZUIDBERTable = New K083View.USERDATZUIDBERTable(Me)
 
 			End Sub
 

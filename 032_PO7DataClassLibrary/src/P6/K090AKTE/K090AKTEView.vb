@@ -73,8 +73,8 @@ Namespace P6.K090AKTE
 			''' Builds the two standard child tables, passing this table to each constructor.
 			''' </summary>
 			Protected Overrides Sub CreateChildTables()
-				Dim reportTableUSERDATAENIDB As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Dim reportTableUSERDATZUIDB As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim reportTableUSERDATAENIDB As K090AKTEView.USERDATAENIDBERTable = New K090AKTEView.USERDATAENIDBERTable(Me)
+				Dim reportTableUSERDATZUIDB As K090AKTEView.USERDATZUIDBERTable = New K090AKTEView.USERDATZUIDBERTable(Me)
 
 			End Sub
 

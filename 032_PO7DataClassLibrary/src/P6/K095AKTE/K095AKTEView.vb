@@ -73,8 +73,8 @@ Namespace P6.K095AKTE
 			''' Builds the two standard child tables, passing this table to each constructor.
 			''' </summary>
 			Protected Overrides Sub CreateChildTables()
-				Dim reportTableUSERDATAENIDB As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Dim reportTableUSERDATZUIDB As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim reportTableUSERDATAENIDB As K095AKTEView.USERDATAENIDBERTable = New K095AKTEView.USERDATAENIDBERTable(Me)
+				Dim reportTableUSERDATZUIDB As K095AKTEView.USERDATZUIDBERTable = New K095AKTEView.USERDATZUIDBERTable(Me)
 
 			End Sub
 

@@ -119,8 +119,8 @@ Namespace P6.K097
       ''' Two user-data child tables, each built with this table as its parent.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Dim t025 = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Dim t026 = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim t025 = New K097View.USERDATAENIDBERTable(Me)
+        Dim t026 = New K097View.USERDATZUIDBERTable(Me)
       End Sub
 
       Public Overrides Function CreateView(ByVal parentRelation As ObroFen.Data.ModelRelation, ByVal parentRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelView

@@ -120,8 +120,8 @@ Namespace P6.K120
       ''' USERDATZUIDBER table is created before the USERDATAENIDBER table.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Dim t024 = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        Dim t027 = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim t024 = New K120View.USERDATZUIDBERTable(Me)
+        Dim t027 = New K120View.USERDATAENIDBERTable(Me)
       End Sub
 
       Public Overrides Function CreateView(ByVal parentRelation As ObroFen.Data.ModelRelation, ByVal parentRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelView

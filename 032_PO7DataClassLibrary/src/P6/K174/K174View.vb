@@ -64,10 +64,10 @@ Namespace P6.K174
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
                 Dim ts As EWSTAFFELTable = New EWSTAFFELTable(Me)
-                Dim tu As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable( _
+                Dim tu As K174View.USERDATZUIDBERTable = New K174View.USERDATZUIDBERTable( _
                     Me)
-                Dim tv As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = _
-                    New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim tv As K174View.USERDATAENIDBERTable = _
+                    New K174View.USERDATAENIDBERTable(Me)
             End Sub
             ''' <summary>
             ''' Both arguments are ignored. Every call returns a new unbound view over this table,

@@ -64,9 +64,9 @@ Namespace P6.K183
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
                 Dim ts As PARENTPKEYTable = New PARENTPKEYTable(Me)
-                Dim tu As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = _
-                    New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim tv As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable( _
+                Dim tu As K183View.USERDATAENIDBERTable = _
+                    New K183View.USERDATAENIDBERTable(Me)
+                Dim tv As K183View.USERDATZUIDBERTable = New K183View.USERDATZUIDBERTable( _
                     Me)
             End Sub
             ''' <summary>

@@ -57,9 +57,9 @@ Namespace P6.K185
                 Dim ts As K185ST01View.K185ST01Table = New K185ST01View.K185ST01Table(Me)
                 Dim tu As KOSTNRTable = New KOSTNRTable(Me)
                 Dim tv As LANDTable = New LANDTable(Me)
-                Dim tw As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = _
-                    New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim tx As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable( _
+                Dim tw As K185View.USERDATAENIDBERTable = _
+                    New K185View.USERDATAENIDBERTable(Me)
+                Dim tx As K185View.USERDATZUIDBERTable = New K185View.USERDATZUIDBERTable( _
                     Me)
             End Sub
             Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView

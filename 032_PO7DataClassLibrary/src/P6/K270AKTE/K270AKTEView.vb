@@ -93,8 +93,8 @@ Namespace P6.K270AKTE
                 ' Three child tables are attached: the BV_BEZFEGRUBER table first, then the two
                 ' user-data tables. Each takes Me as parent, and none is stored here.
                 Dim child95 As New BV_BEZFEGRUBERView.BV_BEZFEGRUBERTable(Me)
-                Dim child96 As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim child97 As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim child96 As New K270AKTEView.USERDATAENIDBERTable(Me)
+                Dim child97 As New K270AKTEView.USERDATZUIDBERTable(Me)
             End Sub
             Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' parentRelation and parentRow are not used, so the view is always top-level over

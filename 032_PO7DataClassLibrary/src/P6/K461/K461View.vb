@@ -125,8 +125,8 @@ Public Class K461View
 			' dropping a line removes that child table.
 			Dim persap As New PO7DataClassLibrary.BaseTypes.P6.K461.K461View.PERSAPTable(Me)
 			Dim persid As New PO7DataClassLibrary.BaseTypes.P6.K461.K461View.PERSIDTable(Me)
-			Dim userDataEnId As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-			Dim userDatZuId As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+			Dim userDataEnId As New PO7DataClassLibrary.BaseTypes.P6.K461.K461View.USERDATAENIDBERTable(Me)
+			Dim userDatZuId As New PO7DataClassLibrary.BaseTypes.P6.K461.K461View.USERDATZUIDBERTable(Me)
 
 		End Sub
 

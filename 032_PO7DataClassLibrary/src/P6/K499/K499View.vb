@@ -124,8 +124,8 @@ Public Class K499View
 			' specialized tables from this namespace.
 			Dim ldslber As New LDSLBERView.LDSLBERTable(Me)
 			Dim vg02ber As New VG02BERView.VG02BERTable(Me)
-			Dim userDataEnId As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-			Dim userDatZuId As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+			Dim userDataEnId As New K499View.USERDATAENIDBERTable(Me)
+			Dim userDatZuId As New K499View.USERDATZUIDBERTable(Me)
 
 		End Sub
 

@@ -104,8 +104,8 @@ Public Class K540View
         ''' parent table, so removing them as unused variables would also remove these calls.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim userDataEnTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim userDataZuTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim userDataEnTable As New K540View.USERDATAENIDBERTable(Me)
+            Dim userDataZuTable As New K540View.USERDATZUIDBERTable(Me)
         End Sub
         ''' <summary>
         ''' Both arguments are ignored, so the result is always a new view over the whole table and
@@ -257,8 +257,8 @@ Public Class K541View
         ''' Same two user-data tables, in the same order, as K540.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim userDataEnTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim userDataZuTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim userDataEnTable As New K541View.USERDATAENIDBERTable(Me)
+            Dim userDataZuTable As New K541View.USERDATZUIDBERTable(Me)
         End Sub
         ''' <summary>
         ''' Parent relation and parent row are ignored here too, and the view always covers the
@@ -396,8 +396,8 @@ Public Class K545View
         ''' Same two user-data tables, in the same order, as K540.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim userDataEnTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim userDataZuTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim userDataEnTable As New K545View.USERDATAENIDBERTable(Me)
+            Dim userDataZuTable As New K545View.USERDATZUIDBERTable(Me)
         End Sub
         ''' <summary>
         ''' Parent relation and parent row are ignored, as in the other record tables.
@@ -534,8 +534,8 @@ Public Class K560View
         ''' Same two user-data tables, in the same order, as K540.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim userDataEnTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim userDataZuTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim userDataEnTable As New K560View.USERDATAENIDBERTable(Me)
+            Dim userDataZuTable As New K560View.USERDATZUIDBERTable(Me)
         End Sub
         ''' <summary>
         ''' Parent relation and parent row are ignored, as in the other record tables.
@@ -674,8 +674,8 @@ Public Class K950View
         ''' changes behaviour.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim userDataZuTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-            Dim userDataEnTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim userDataZuTable As New K950View.USERDATZUIDBERTable(Me)
+            Dim userDataEnTable As New K950View.USERDATAENIDBERTable(Me)
         End Sub
         ''' <summary>
         ''' Parent relation and parent row are ignored, as in the other record tables.
@@ -816,8 +816,8 @@ Public Class KABSView
             ' The locals are never read. The calls stay for what each constructor does with Me as
             ' its parent table, so these lines cannot be dropped as unused variables.
             Dim varFieldTable As New VARFLDIDBERView.VARFLDIDBERTable(Me)
-            Dim userDataEnTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim userDataZuTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim userDataEnTable As New KABSView.USERDATAENIDBERTable(Me)
+            Dim userDataZuTable As New KABSView.USERDATZUIDBERTable(Me)
         End Sub
         ''' <summary>
         ''' Parent relation and parent row are ignored. Only the variable-field table looks at the

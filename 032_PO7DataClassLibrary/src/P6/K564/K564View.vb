@@ -125,8 +125,8 @@ Public Class K564View
 			Dim fsspezi As New PO7DataClassLibrary.BaseTypes.P6.K564.K564View.FSSPEZITable(Me)
 			Dim fsspeziQuery As New PO7DataClassLibrary.BaseTypes.P6.K564.K564View.FSSPEZIQERYTable(Me)
 			Dim maske As New PO7DataClassLibrary.BaseTypes.P6.K564.K564View.MASKETable(Me)
-			Dim userDataEnId As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-			Dim userDatZuId As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+			Dim userDataEnId As New PO7DataClassLibrary.BaseTypes.P6.K564.K564View.USERDATAENIDBERTable(Me)
+			Dim userDatZuId As New PO7DataClassLibrary.BaseTypes.P6.K564.K564View.USERDATZUIDBERTable(Me)
 
 		End Sub
 

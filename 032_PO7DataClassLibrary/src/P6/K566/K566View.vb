@@ -127,8 +127,8 @@ Public Class K566View
 			Dim category As New PO7DataClassLibrary.BaseTypes.P6.K566.K566View.CATEGORYTable(Me)
 			Dim doveMask As New PO7DataClassLibrary.BaseTypes.P6.K566.K566View.DOVEMASKTable(Me)
 			Dim statusTbl As New PO7DataClassLibrary.BaseTypes.P6.K566.K566View.STATUSTable(Me)
-			Dim userDataEnId As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-			Dim userDatZuId As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+			Dim userDataEnId As New PO7DataClassLibrary.BaseTypes.P6.K566.K566View.USERDATAENIDBERTable(Me)
+			Dim userDatZuId As New PO7DataClassLibrary.BaseTypes.P6.K566.K566View.USERDATZUIDBERTable(Me)
 			Dim woflid As New PO7DataClassLibrary.BaseTypes.P6.K566.K566View.WOFLIDTable(Me)
 
 		End Sub

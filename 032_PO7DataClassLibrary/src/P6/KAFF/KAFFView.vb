@@ -60,8 +60,8 @@ Namespace P6.KAFF
 
                 t = New PRGERLTable(Me)
                 t = New UIDERLTable(Me)
-                t = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                t = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                t = New KAFFView.USERDATAENIDBERTable(Me)
+                t = New KAFFView.USERDATZUIDBERTable(Me)
 
             End Sub
 

@@ -79,8 +79,8 @@ Namespace P6.KOMU
 				t = New SENDERTable(Me)
 
 				t = New STATUSTable(Me)
-				t = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				t = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				t = New KOMUView.USERDATAENIDBERTable(Me)
+				t = New KOMUView.USERDATZUIDBERTable(Me)
 
 			End Sub
 

@@ -556,8 +556,8 @@ Public Class KOVEView
         Protected Overrides Sub CreateChildTables()
             'Callback for base class implemention
             Dim anteilTable As New BV_BGANTEILBERView.BV_BGANTEILBERTable(Me)
-            Dim userDataEnTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim userDataZuTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim userDataEnTable As New KOVEView.USERDATAENIDBERTable(Me)
+            Dim userDataZuTable As New KOVEView.USERDATZUIDBERTable(Me)
 
         End Sub
 

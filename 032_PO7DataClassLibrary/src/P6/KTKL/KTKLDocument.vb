@@ -115,8 +115,8 @@ Public Class KTKLView
         ''' variables are not read afterwards.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim USERDATZUIDBER = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-            Dim USERDATAENIDBER = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim USERDATZUIDBER = New KTKLView.USERDATZUIDBERTable(Me)
+            Dim USERDATAENIDBER = New KTKLView.USERDATAENIDBERTable(Me)
 
         End Sub
 

@@ -82,11 +82,11 @@ Public Class LANDView
             ' Child PO7DataClassLibrary.BaseTypes.P6.LAND.LANDView.PORTOTable
             Dim t4 As PO7DataClassLibrary.BaseTypes.P6.LAND.LANDView.PORTOTable = New PO7DataClassLibrary.BaseTypes.P6.LAND.LANDView.PORTOTable(Me)
 
-            ' Child ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable
-            Dim t5 As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            ' Child PO7DataClassLibrary.BaseTypes.P6.LAND.LANDView.USERDATAENIDBERTable
+            Dim t5 As PO7DataClassLibrary.BaseTypes.P6.LAND.LANDView.USERDATAENIDBERTable = New PO7DataClassLibrary.BaseTypes.P6.LAND.LANDView.USERDATAENIDBERTable(Me)
 
-            ' Child ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable
-            Dim t6 As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            ' Child PO7DataClassLibrary.BaseTypes.P6.LAND.LANDView.USERDATZUIDBERTable
+            Dim t6 As PO7DataClassLibrary.BaseTypes.P6.LAND.LANDView.USERDATZUIDBERTable = New PO7DataClassLibrary.BaseTypes.P6.LAND.LANDView.USERDATZUIDBERTable(Me)
 
         End Sub
 

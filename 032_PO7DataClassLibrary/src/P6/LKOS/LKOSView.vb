@@ -156,10 +156,10 @@ Namespace P6.LKOS
                 _table = New BaseTypes.P6.LKOS.LKOSView.PROJECTTable(Me)
 
                 'Hilft die Datensegmente deinfieren
-                _table = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                _table = New BaseTypes.P6.LKOS.LKOSView.USERDATAENIDBERTable(Me)
 
                 'Hilft die zugehörige User ID zum Datensegment zuzuordnen
-                _table = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                _table = New BaseTypes.P6.LKOS.LKOSView.USERDATZUIDBERTable(Me)
 
                 'Liefert die Nutzungssätze passend zum User.
                 _table = New BaseTypes.P6.LKOS.LKOSView.UZTable(Me)

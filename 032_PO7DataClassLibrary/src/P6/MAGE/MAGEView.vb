@@ -118,8 +118,8 @@ Namespace P6.MAGE
                 Dim t7 As New BaseTypes.P6.MAGE.MAGEView.AMTZHLUIDTable(Me)
                 Dim t8 As New BaseTypes.P6.MAGE.MAGEView.GEPABRSTUFETable(Me)
                 Dim t9 As New BaseTypes.P6.MAGE.MAGEView.REGABRSTUFETable(Me)
-                Dim t10 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim t11 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim t10 As New BaseTypes.P6.MAGE.MAGEView.USERDATAENIDBERTable(Me)
+                Dim t11 As New BaseTypes.P6.MAGE.MAGEView.USERDATZUIDBERTable(Me)
 
             End Sub
 

@@ -96,9 +96,9 @@ Namespace P6.PAGE
                 ' Hint -  build child tables
                 Dim child97 As New BV_PREISBERView.BV_PREISBERTable(Me)
                 ' Hint -  build child tables
-                Dim child99 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim child99 As New PAGEView.USERDATAENIDBERTable(Me)
                 ' Hint -  build child tables
-                Dim child101 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim child101 As New PAGEView.USERDATZUIDBERTable(Me)
                 ' Hint -  build child tables
                 Dim child103 As New WSLView.WSLTable(Me)
             End Sub

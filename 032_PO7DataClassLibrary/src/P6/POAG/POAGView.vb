@@ -115,9 +115,9 @@ Namespace P6.POAG
                 ' Hint -  build child tables
                 Dim child116 As New FRSTTYPBERView.FRSTTYPBERTable(Me)
                 ' Hint -  build child tables
-                Dim child118 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim child118 As New POAGView.USERDATAENIDBERTable(Me)
                 ' Hint -  build child tables
-                Dim child120 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim child120 As New POAGView.USERDATZUIDBERTable(Me)
                 ' Hint -  build child tables
                 Dim child122 As New UZTable(Me)
             End Sub

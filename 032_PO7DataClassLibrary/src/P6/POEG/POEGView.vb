@@ -84,8 +84,8 @@ Namespace P6.POEG
             Protected Overrides Sub CreateChildTables()
                 Dim vERBDOKBERTable As New VERBDOKBERView.VERBDOKBERTable(Me)
                 Dim cONTEXTTable As New CONTEXTView.CONTEXTTable(Me)
-                Dim uSERDATAENIDBERTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim uSERDATZUIDBERTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim uSERDATAENIDBERTable As New POEGView.USERDATAENIDBERTable(Me)
+                Dim uSERDATZUIDBERTable As New POEGView.USERDATZUIDBERTable(Me)
 
                 Dim uZTable As New UZView.UZTable(Me)
             End Sub

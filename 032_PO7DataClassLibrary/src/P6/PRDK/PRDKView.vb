@@ -85,8 +85,8 @@ Namespace P6.PRDK
 				Dim obj1 As New PO7DataClassLibrary.P6.PRDK.BV_JAHRBERView.BV_JAHRBERTable(Me)
 				Dim obj2 As New PO7DataClassLibrary.P6.PRDK.BV_UZBERView.BV_UZBERTable(Me)
 				Dim obj3 As New PO7DataClassLibrary.P6.PRDK.VIELZWIDBERView.VIELZWIDBERTable(Me)
-				Dim obj4 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Dim obj5 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim obj4 As New PRDKView.USERDATAENIDBERTable(Me)
+				Dim obj5 As New PRDKView.USERDATZUIDBERTable(Me)
       End Sub
 
 

@@ -115,8 +115,8 @@ Public Class REINView
         ''' variables are not read afterwards.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim USERDATAENIDBER = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim USERDATZUIDBER = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim USERDATAENIDBER = New REINView.USERDATAENIDBERTable(Me)
+            Dim USERDATZUIDBER = New REINView.USERDATZUIDBERTable(Me)
 
         End Sub
 

@@ -158,10 +158,8 @@ Public Class RGKOView
             tbl = New PO7DataClassLibrary.BaseTypes.P6.RGKO.RGKOView.STANDORTTable(Me)
             tbl = New PO7DataClassLibrary.BaseTypes.P6.RGKO.RGKOView.STATUSTable(Me)
             tbl = New PO7DataClassLibrary.BaseTypes.P6.RGKO.RGKOView.TAXKYTable(Me)
-            ' These two user-data tables come from the shared specialized namespace, not from the
-            ' RGKO base types.
-            tbl = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            tbl = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            tbl = New PO7DataClassLibrary.BaseTypes.P6.RGKO.RGKOView.USERDATAENIDBERTable(Me)
+            tbl = New PO7DataClassLibrary.BaseTypes.P6.RGKO.RGKOView.USERDATZUIDBERTable(Me)
             tbl = New PO7DataClassLibrary.BaseTypes.P6.RGKO.RGKOView.UZTable(Me)
             tbl = New PO7DataClassLibrary.BaseTypes.P6.RGKO.RGKOView.VGARTTable(Me)
             tbl = New PO7DataClassLibrary.BaseTypes.P6.RGKO.RGKOView.VORAUSZHLMWSTSLTable(Me)

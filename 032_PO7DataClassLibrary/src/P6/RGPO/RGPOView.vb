@@ -115,8 +115,8 @@ Namespace P6.RGPO
                 Dim t3 As New BaseTypes.P6.RGPO.RGPOView.GEBONRTable(Me)
                 Dim t4 As New BaseTypes.P6.RGPO.RGPOView.GRUIDTable(Me)
                 Dim t5 As New BaseTypes.P6.RGPO.RGPOView.MAGEKYTable(Me)
-                Dim t6 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim t7 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim t6 As New BaseTypes.P6.RGPO.RGPOView.USERDATAENIDBERTable(Me)
+                Dim t7 As New BaseTypes.P6.RGPO.RGPOView.USERDATZUIDBERTable(Me)
                 Dim t8 As New BaseTypes.P6.RGPO.RGPOView.RGKO__RGKOTable(Me)
 
             End Sub

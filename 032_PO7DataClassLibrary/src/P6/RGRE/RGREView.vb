@@ -123,8 +123,8 @@ Namespace P6.RGRE
                 Dim l31 As New FORMBRIEFTable(Me)
                 Dim l4 As New RABTXBSTable(Me)
                 Dim l5 As New UEBERTRPARTable(Me)
-                Dim l6 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim l7 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim l6 As New RGREView.USERDATAENIDBERTable(Me)
+                Dim l7 As New RGREView.USERDATZUIDBERTable(Me)
             End Sub
 
             ''' <summary>

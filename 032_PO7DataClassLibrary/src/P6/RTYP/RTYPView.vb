@@ -82,9 +82,9 @@ Namespace P6.RTYP
 
                 Dim rGSTATUSTable As New PO7DataClassLibrary.BaseTypes.P6.RTYP.RTYPView.RGSTATUSTable(Me)
 
-                Dim uSERDATAENIDBERTable As New Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim uSERDATAENIDBERTable As New PO7DataClassLibrary.BaseTypes.P6.RTYP.RTYPView.USERDATAENIDBERTable(Me)
 
-                Dim uSERDATZUIDBERTable As New Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim uSERDATZUIDBERTable As New PO7DataClassLibrary.BaseTypes.P6.RTYP.RTYPView.USERDATZUIDBERTable(Me)
 
             End Sub
 

@@ -75,9 +75,9 @@ Namespace P6.SEND
 
                 Dim sTATUSTable As New PO7DataClassLibrary.BaseTypes.P6.SEND.SENDView.STATUSTable(Me)
 
-                Dim uSERDATAENIDBERTable As New Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim uSERDATAENIDBERTable As New PO7DataClassLibrary.BaseTypes.P6.SEND.SENDView.USERDATAENIDBERTable(Me)
 
-                Dim uSERDATZUIDBERTable As New Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim uSERDATZUIDBERTable As New PO7DataClassLibrary.BaseTypes.P6.SEND.SENDView.USERDATZUIDBERTable(Me)
 
                 Dim vIATable As New PO7DataClassLibrary.BaseTypes.P6.SEND.SENDView.VIATable(Me)
 

@@ -85,9 +85,9 @@ Namespace P6.SKTO
 
                 Dim sECZUOTable As New PO7DataClassLibrary.BaseTypes.P6.SKTO.SKTOView.SECZUOTable(Me)
 
-                Dim uSERDATAENIDBERTable As New Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim uSERDATAENIDBERTable As New PO7DataClassLibrary.BaseTypes.P6.SKTO.SKTOView.USERDATAENIDBERTable(Me)
 
-                Dim uSERDATZUIDBERTable As New Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim uSERDATZUIDBERTable As New PO7DataClassLibrary.BaseTypes.P6.SKTO.SKTOView.USERDATZUIDBERTable(Me)
 
                 Dim uSTTable As New PO7DataClassLibrary.BaseTypes.P6.SKTO.SKTOView.USTTable(Me)
 

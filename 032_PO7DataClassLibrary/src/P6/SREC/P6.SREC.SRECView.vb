@@ -73,8 +73,8 @@ Namespace P6.SREC
                 childTable = new PO7DataClassLibrary.BaseTypes.P6.SREC.SRECView.P14GRUIDTable(me)
                 childTable = new PO7DataClassLibrary.BaseTypes.P6.SREC.SRECView.STANDORTTable(me)
                 ' Same user-data pair that TALATable creates.
-                childTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(me)
-                childTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(me)
+                childTable = New SRECView.USERDATAENIDBERTable(me)
+                childTable = New SRECView.USERDATZUIDBERTable(me)
             End Sub
 
             Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView

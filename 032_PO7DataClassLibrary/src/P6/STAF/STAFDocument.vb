@@ -114,8 +114,8 @@ Public Class STAFView
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
             Dim STAFST01 = New STAFST01View.STAFST01Table(Me)
-            Dim USERDATAENIDBER = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim USERDATZUIDBER = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim USERDATAENIDBER = New STAFView.USERDATAENIDBERTable(Me)
+            Dim USERDATZUIDBER = New STAFView.USERDATZUIDBERTable(Me)
 
         End Sub
 

@@ -97,10 +97,8 @@ Namespace P6.TALA
                 childTable = new PO7DataClassLibrary.BaseTypes.P6.TALA.TALAView.STATUSAKTTable(me)
                 childTable = new PO7DataClassLibrary.BaseTypes.P6.TALA.TALAView.STATUSSACHTable(me)
                 childTable = new PO7DataClassLibrary.P6.TALA.TAXZHLÜBERView.TAXZHLÜBERTable(me)
-                ' The two user-data tables come from the shared model library. SRECTable creates
-                ' the same pair.
-                childTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(me)
-                childTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(me)
+                childTable = New TALAView.USERDATAENIDBERTable(me)
+                childTable = New TALAView.USERDATZUIDBERTable(me)
             End Sub
 
             Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView

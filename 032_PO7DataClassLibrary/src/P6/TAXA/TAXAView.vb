@@ -116,8 +116,8 @@ Public Class TAXAView
             childTable = New TAXANLASSView.TAXANLASSTable(Me)
             childTable = New PO7DataClassLibrary.BaseTypes.P6.TAXA.TAXAView.TAXLDSLTable(Me)
             childTable = New PO7DataClassLibrary.BaseTypes.P6.TAXA.TAXAView.TAXZHLÜBERPERSTable(Me)
-            childTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            childTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            childTable = New PO7DataClassLibrary.BaseTypes.P6.TAXA.TAXAView.USERDATAENIDBERTable(Me)
+            childTable = New PO7DataClassLibrary.BaseTypes.P6.TAXA.TAXAView.USERDATZUIDBERTable(Me)
             childTable = New PO7DataClassLibrary.BaseTypes.P6.TAXA.TAXAView.UZTable(Me)
         End Sub
 

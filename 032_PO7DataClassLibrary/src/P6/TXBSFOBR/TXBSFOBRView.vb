@@ -93,8 +93,8 @@ Namespace P6.TXBSFOBR
                 Dim grbsberTable As New BV_GRBSBERTable(Me)
 
                 ' Basistabellen für spezielle Eigenschaften erzeugen
-                Dim userDatAenIdBerTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim userDatZuIdBerTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim userDatAenIdBerTable As New TXBSFOBRView.USERDATAENIDBERTable(Me)
+                Dim userDatZuIdBerTable As New TXBSFOBRView.USERDATZUIDBERTable(Me)
             End Sub
 
 #End Region ' Create Child Tables

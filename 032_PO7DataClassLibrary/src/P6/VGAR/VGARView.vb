@@ -126,8 +126,8 @@ Namespace P6.VGAR
 
 
                 ' Basistabellen für spezielle Eigenschaften erzeugen
-                Dim userDatAenIdBerTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim userDatZuIdBerTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim userDatAenIdBerTable As New BaseTypes.P6.VGAR.VGARView.USERDATAENIDBERTable(Me)
+                Dim userDatZuIdBerTable As New BaseTypes.P6.VGAR.VGARView.USERDATZUIDBERTable(Me)
 
             End Sub
 

@@ -142,8 +142,8 @@ Namespace P6.VNRE
                 Dim amtazidTable = New AMTAZIDTable(Me)    ' Amtliche Datumsangaben
                 Dim siderstable = New SIDERSBEZIDTable(Me)
 
-                Dim usdataenidtable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim usdatazuidtable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim usdataenidtable = New VNREView.USERDATAENIDBERTable(Me)
+                Dim usdatazuidtable = New VNREView.USERDATZUIDBERTable(Me)
 
             End Sub
 

@@ -81,8 +81,8 @@ Namespace P6.VZDF
 			End Function
 			Protected Overrides Sub CreateChildTables()
 				Dim kennwortberTable As New KENNWORTBERView.KENNWORTBERTable(Me)
-				Dim userdatenIdTable As New Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Dim userdatZuIdTable As New Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim userdatenIdTable As New VZDFView.USERDATAENIDBERTable(Me)
+				Dim userdatZuIdTable As New VZDFView.USERDATZUIDBERTable(Me)
 			End Sub
 			''' <summary>
 			''' Both arguments are ignored. The result is always a view over the whole table, with
