@@ -623,8 +623,8 @@ Namespace BaseTypes.P6.AKLI
 				childTable = New AKLIST05View.AKLIST05Table(Me)
 				childTable = New ANLASSTable(Me)
 				childTable = New STATUSTable(Me)
-				childTable = New Global.ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				childTable = New Global.ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				childTable = New USERDATAENIDBERTable(Me)
+				childTable = New USERDATZUIDBERTable(Me)
 				childTable = New VERSCHIEBBARKEITTable(Me)
 				childTable = New VERWARTTable(Me)
 			End Sub
