@@ -1612,7 +1612,12 @@ Public Class AKTEDocument
       End If
       Dim classes As New ObroFen.Collections.Generic.ArrayBufferStruct(Of String)(rowsSt18St01.Count())
       For Each rSt18St01 As AKTEST18ST01View.AKTEST18ST01Table.AKTEST18ST01Row In rowsSt18St01
-        Dim classMatch As System.Text.RegularExpressions.Match = _replaceClassBerRegEx.Match(rSt18St01.KLASSMRID)
+        Dim classMatch As System.Text.RegularExpressions.Match = _replaceClassBerRegEx.Match(If(rSt18St01.KLASSMRID, String.Empty))
+        ' Text without any number is kept as entered.
+        If Not classMatch.Success Then
+          classes.Add(rSt18St01.KLASSMRID)
+          Continue For
+        End If
         Dim classGroup As System.Text.RegularExpressions.Group = classMatch.Groups("Class")
         If classGroup.Success Then
           ' Classes are two-digit: "7" becomes "07".
