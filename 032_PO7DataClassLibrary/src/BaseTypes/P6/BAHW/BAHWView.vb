@@ -394,8 +394,8 @@ Namespace BaseTypes.P6.BAHW
         ' table to this one.
         Dim childBAHWST01 As New BAHWST01View.BAHWST01Table(Me)
         Dim childHWID As New BAHWView.HWIDTable(Me)
-        Dim childUSERDATAENIDBER As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Dim childUSERDATZUIDBER As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim childUSERDATAENIDBER As New BAHWView.USERDATAENIDBERTable(Me)
+        Dim childUSERDATZUIDBER As New BAHWView.USERDATZUIDBERTable(Me)
       End Sub
 
       Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
