@@ -396,8 +396,8 @@ Namespace BaseTypes.P6.BRAG
 				' Each child table receives Me as its parent. The locals are not read again, and
 				' the tables are reached later by name.
 				Dim bragSt01Child As New BRAGST01View.BRAGST01Table(Me)
-				Dim aenidberChild As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Dim zuidberChild As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim aenidberChild As New BRAGView.USERDATAENIDBERTable(Me)
+				Dim zuidberChild As New BRAGView.USERDATZUIDBERTable(Me)
 				Dim waeslChild As New WAESLTable(Me)
 
 			End Sub
