@@ -49,7 +49,7 @@ Namespace BaseTypes.P6.BUBE
       ''' row accessors cast their container back to BUNETTOBERTable.
       ''' </summary>
       Public Overrides Function NewRow() As ObroFen.Data.ModelRowBase
-        Return MyBase.InitRow(New BUNETTOBERRow(Me))
+        Return InitRow(New BUNETTOBERRow(Me))
       End Function
 
       ''' <summary>
