@@ -741,8 +741,8 @@ Namespace BaseTypes.P6.EFAB
                 Dim fegruChild As New FEGRUView.FEGRUTable(Me)
                 Dim flatrateChild As New FLATRATEIDBERView.FLATRATEIDBERTable(Me)
                 Dim kostenstelleChild As New KOSTENSTELLETable(Me)
-                Dim changedByChild As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim createdByChild As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim changedByChild As New EFABView.USERDATAENIDBERTable(Me)
+                Dim createdByChild As New EFABView.USERDATZUIDBERTable(Me)
                 Dim uzkomplexChild As New EFABView.UZKOMPLEXTable(Me)
                 Dim uzsrposChild As New EFABView.UZSRPOSTable(Me)
             End Sub
