@@ -277,8 +277,8 @@ Namespace BaseTypes.P6.FIPA
           Dim childTable As Object
           childTable = New FIPAST02View.FIPAST02Table(Me)
           childTable = New PERSFKTIDBERView.PERSFKTIDBERTable(Me)
-          childTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-          childTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+          childTable = New USERDATAENIDBERTable(Me)
+          childTable = New USERDATZUIDBERTable(Me)
         End Sub ' CreateChildTables
 
 #End Region ' Child Tables Management
