@@ -419,8 +419,8 @@ Namespace BaseTypes.P6.HOCD
             Protected Overridable Sub CreateChildTables()
                 Dim __HOCDST01Table As New HOCDST01View.HOCDST01Table(Me)
                 Dim __BV_NRPREISBERTable As New BV_NRPREISBERView.BV_NRPREISBERTable(Me)
-                Dim __USERDATAENIDBERTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim __USERDATZUIDBERTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim __USERDATAENIDBERTable As New HOCDView.USERDATAENIDBERTable(Me)
+                Dim __USERDATZUIDBERTable As New HOCDView.USERDATZUIDBERTable(Me)
             End Sub
 
             'Creates a view based on this table.
