@@ -555,8 +555,8 @@ Partial Public Class IDSFView
             Dim dt_VUZTERBER As New VUZTERBERView.VUZTERBERTable(Me)  ' VUZTERBER
             Dim dt_VUZZUOBER As New VUZZUOBERView.VUZZUOBERTable(Me)  ' VUZZUOBER
             Dim dt_DOCTYPE As New IDSFView.DOCTYPETable(Me)  ' DOCTYPE
-            Dim dt_USERDATAENIDBER As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)  ' USERDATAENIDBER
-            Dim dt_USERDATZUIDBER As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)  ' USERDATZUIDBER
+            Dim dt_USERDATAENIDBER As New IDSFView.USERDATAENIDBERTable(Me)  ' USERDATAENIDBER
+            Dim dt_USERDATZUIDBER As New IDSFView.USERDATZUIDBERTable(Me)  ' USERDATZUIDBER
 
         End Sub
         ' create View
