@@ -223,11 +223,11 @@ Namespace BaseTypes.P6.K013
           ''' this table, and later code reaches them by name, not through these variables.
           ''' </summary>
           Protected Overridable Sub CreateChildTables()
-              Dim cmm0 As USERDATAENIDBERView.USERDATAENIDBERTable
-              Dim cmm1 As USERDATZUIDBERView.USERDATZUIDBERTable
+              Dim cmm0 As USERDATAENIDBERTable
+              Dim cmm1 As USERDATZUIDBERTable
 
-              cmm0 = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-              cmm1 = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+              cmm0 = New USERDATAENIDBERTable(Me)
+              cmm1 = New USERDATZUIDBERTable(Me)
           End Sub
 
 #End Region
