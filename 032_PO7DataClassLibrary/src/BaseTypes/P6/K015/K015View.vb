@@ -641,12 +641,11 @@ Public Class K015View
 
         Dim BEREICH As New BEREICHTable(Me)
 
-        ' The two user tables come from USERDATAENIDBERView and USERDATZUIDBERView in
-        ' ObroFen.Data.Specialized, not from the nested classes of the same name
+        ' The two user tables are the nested classes of the same name in K015View
         ' below.
-        Dim userdataenidber As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim userdataenidber As New K015View.USERDATAENIDBERTable(Me)
 
-        Dim userdatzuidber As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim userdatzuidber As New K015View.USERDATZUIDBERTable(Me)
 
     End Sub
     
