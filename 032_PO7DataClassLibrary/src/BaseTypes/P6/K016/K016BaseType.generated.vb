@@ -269,8 +269,8 @@ Namespace BaseTypes.P6.K016
             Protected Overridable Sub CreateChildTables()
                 ' The locals are not kept. Both tables are reached later only by name through this
                 ' table, via Me.Column and GetSafeChildTableProperties.
-                Dim zuidberTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                Dim aenidberTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim zuidberTable As New USERDATZUIDBERTable(Me)
+                Dim aenidberTable As New USERDATAENIDBERTable(Me)
             End Sub
 
             Public Overrides Function CreateView(
