@@ -192,13 +192,13 @@ Public Class K020ADRSView
         Public ReadOnly EXECCOMMANDColumn As New ModelColumn(Of String)("EXECCOMMAND")
 
         Protected Overridable Sub CreateChildTables()
-            Dim newTable As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable
-            Dim newZuidberTable As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable
+            Dim newTable As K020ADRSView.USERDATAENIDBERTable
+            Dim newZuidberTable As K020ADRSView.USERDATZUIDBERTable
 
             ' Each child table is built with this table as its parent table.
-            newTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            newTable = New K020ADRSView.USERDATAENIDBERTable(Me)
 
-            newZuidberTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            newZuidberTable = New K020ADRSView.USERDATZUIDBERTable(Me)
         End Sub
 
         Public Overrides Function CreateView(ByVal parentRelation As ModelRelation,
