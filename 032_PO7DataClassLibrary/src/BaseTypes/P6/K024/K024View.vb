@@ -160,8 +160,8 @@ Partial Public Class [K024View]
 			Dim wofldefberChild As New BV_WOFLDEFBERView.BV_WOFLDEFBERTable(Me)
 			Dim reaktberChild As New REAKTBERView.REAKTBERTable(Me)
 			Dim bstextChild As New K024View.BSTEXTTable(Me)
-			Dim userdataenidberChild As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-			Dim userdatzuidberChild As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+			Dim userdataenidberChild As New K024View.USERDATAENIDBERTable(Me)
+			Dim userdatzuidberChild As New K024View.USERDATZUIDBERTable(Me)
 			Dim vidChild As New K024View.VIDTable(Me)
 		End Sub
 
