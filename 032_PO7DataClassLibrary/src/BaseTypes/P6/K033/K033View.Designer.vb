@@ -470,8 +470,8 @@ Namespace BaseTypes.P6.K033
                 Dim newKLASSETable = New KLASSETable(Me)
                 Dim newKOSTAUSWERTTable = New KOSTAUSWERTTable(Me)
                 Dim newUMSATZTable = New UMSATZTable(Me)
-                Dim newUSERDATAENIDBERTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim newUSERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim newUSERDATAENIDBERTable = New USERDATAENIDBERTable(Me)
+                Dim newUSERDATZUIDBERTable = New USERDATZUIDBERTable(Me)
             End Sub
 
             ''' <inheritdoc/>
