@@ -266,8 +266,8 @@ Public Class K035View
     End Sub
 
     Protected Overridable Sub CreateChildTables()
-      Dim t As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me) 'create child table
-      Dim t1 As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me) 'create child table
+      Dim t As USERDATAENIDBERTable = New USERDATAENIDBERTable(Me) 'create child table
+      Dim t1 As USERDATZUIDBERTable = New USERDATZUIDBERTable(Me) 'create child table
     End Sub
 
     Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
