@@ -751,9 +751,9 @@ Public Class K045View
       
       Dim child0 As BERGRUTable = new BERGRUTable(Me)
       
-      Dim child1 As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = new ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+      Dim child1 As K045View.USERDATAENIDBERTable = new K045View.USERDATAENIDBERTable(Me)
       
-      Dim child2 As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = new ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+      Dim child2 As K045View.USERDATZUIDBERTable = new K045View.USERDATZUIDBERTable(Me)
       
       Dim child3 As VERLLNDTable = new VERLLNDTable(Me)
       
