@@ -304,8 +304,8 @@ Namespace BaseTypes.P6.K049AKTE
       ''' again.
       ''' </summary>
       Protected Overridable Sub CreateChildTables()
-        Dim childTable1 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Dim childTable2 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim childTable1 As New K049AKTEView.USERDATAENIDBERTable(Me)
+        Dim childTable2 As New K049AKTEView.USERDATZUIDBERTable(Me)
       End Sub
 
       ''' <summary>
