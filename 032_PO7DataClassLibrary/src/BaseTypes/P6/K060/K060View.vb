@@ -277,8 +277,8 @@ Partial Public Class K060View
         ''' </summary>
         Protected Overridable Sub CreateChildTables()
 
-            Dim userdataenidber_Table = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim userdatzuidber_Table = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim userdataenidber_Table = New USERDATAENIDBERTable(Me)
+            Dim userdatzuidber_Table = New USERDATZUIDBERTable(Me)
         End Sub
 
         Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
