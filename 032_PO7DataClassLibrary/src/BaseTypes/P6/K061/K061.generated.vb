@@ -294,8 +294,8 @@ Namespace BaseTypes.P6.K061
             ''' override must still create both tables under these names.
             ''' </summary>
             Protected Overridable Sub CreateChildTables()
-                Dim userdataenidber As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim userdatzuidber As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim userdataenidber As New USERDATAENIDBERTable(Me)
+                Dim userdatzuidber As New USERDATZUIDBERTable(Me)
             End Sub
 
             Public Overrides Function CreateView(ByVal parentRelation As ObroFen.Data.ModelRelation, ByVal parentRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelView
