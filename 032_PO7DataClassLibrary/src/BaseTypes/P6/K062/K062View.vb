@@ -299,8 +299,8 @@ Namespace BaseTypes.P6.K062
             Protected Overridable Sub CreateChildTables()
                 ' Each child table is built with Me as its parent. The local variables are not
                 ' kept, so later code reaches these tables only through this table, by name.
-                Dim userdataenidberTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim userdatzuidberTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim userdataenidberTable As New K062View.USERDATAENIDBERTable(Me)
+                Dim userdatzuidberTable As New K062View.USERDATZUIDBERTable(Me)
             End Sub
 
             '********************************************
