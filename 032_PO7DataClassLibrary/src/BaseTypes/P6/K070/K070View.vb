@@ -601,8 +601,8 @@ Public Class K070View
             Dim childAZUOSLLAND1 As New AZUOSLLAND1Table(Me)
             Dim childAZUOSLLAND2 As New AZUOSLLAND2Table(Me)
             Dim childAZUOSLLAND3 As New AZUOSLLAND3Table(Me)
-            Dim childUSERDATAENIDBER As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim childUSERDATZUIDBER As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim childUSERDATAENIDBER As New USERDATAENIDBERTable(Me)
+            Dim childUSERDATZUIDBER As New USERDATZUIDBERTable(Me)
         End Sub
 
         ''' <summary>
