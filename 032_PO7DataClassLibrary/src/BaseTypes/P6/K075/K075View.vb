@@ -228,8 +228,8 @@ Partial Public Class K075View
         ''' parent. CreateRelation and GetSafeChildTableProperties later reach them by name.
         ''' </summary>
         Protected Overridable Sub CreateChildTables()
-            Dim c As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim c2 As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim c As New USERDATAENIDBERTable(Me)
+            Dim c2 As New USERDATZUIDBERTable(Me)
         End Sub
 #End Region
 
