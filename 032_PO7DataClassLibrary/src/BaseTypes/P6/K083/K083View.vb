@@ -494,8 +494,8 @@ Namespace BaseTypes.P6.K083
       ''' </summary>
       Protected Overridable Sub CreateChildTables()
         ' Each child table is built with Me as its parent table.
-        Dim c_USERDATAENIDBER As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Dim c_USERDATZUIDBER As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim c_USERDATAENIDBER As New K083View.USERDATAENIDBERTable(Me)
+        Dim c_USERDATZUIDBER As New K083View.USERDATZUIDBERTable(Me)
       End Sub
 
       ''' <summary>
