@@ -353,10 +353,10 @@ Namespace BaseTypes.P6.K090AKTE
       ''' </summary>
       Protected Overridable Sub CreateChildTables()
         'defining child relations
-        Dim _S_USERDATAENIDBER = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim _S_USERDATAENIDBER = New USERDATAENIDBERTable(Me)
         ' The two local variables are not read afterwards. Only constructing each table with Me as
         ' its parent matters here.
-        Dim _S_USERDATZUIDBER = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim _S_USERDATZUIDBER = New USERDATZUIDBERTable(Me)
       End Sub
 
       ''' <summary>
