@@ -423,8 +423,8 @@ Namespace BaseTypes.P6.K095AKTE
 			''' afterwards the tables are reached only by name.
 			''' </summary>
 			Protected Overridable Sub CreateChildTables()
-				Dim enidberTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Dim zuidberTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim enidberTable As New USERDATAENIDBERTable(Me)
+				Dim zuidberTable As New USERDATZUIDBERTable(Me)
 			End Sub
 			
 			Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ModelView
