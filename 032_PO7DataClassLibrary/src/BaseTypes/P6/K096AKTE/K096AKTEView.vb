@@ -548,8 +548,8 @@ Namespace BaseTypes.P6.K096AKTE
 				' CreateRelation and every GetSafeChildTableProperties call together.
 				Dim BV_COMBOWERTBER As New BV_COMBOWERTBERView.BV_COMBOWERTBERTable(Me)
 				Dim BEZFELDAUSLBER As New BEZFELDAUSLBERView.BEZFELDAUSLBERTable(Me)
-				Dim USERDATAENIDBER As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Dim USERDATZUIDBER As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim USERDATAENIDBER As New USERDATAENIDBERTable(Me)
+				Dim USERDATZUIDBER As New USERDATZUIDBERTable(Me)
 
 			End Sub
 
