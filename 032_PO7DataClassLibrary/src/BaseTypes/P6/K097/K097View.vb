@@ -260,8 +260,8 @@ Namespace BaseTypes.P6.K097
             Protected Overridable Sub CreateChildTables()
                 ' Each child table gets this table as its parent. The relations in the document
                 ' constructor reach the child tables by name, not through these locals.
-                Dim c01 = New Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim c02 = New Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim c01 = New USERDATAENIDBERTable(Me)
+                Dim c02 = New USERDATZUIDBERTable(Me)
             End Sub
 
             ''' <summary>
