@@ -293,8 +293,8 @@ Namespace BaseTypes.P6.K099
 				' Each child table receives this table as its parent in its constructor. Later it
 				' is reached through the parent by name, as in GetSafeChildTableProperties, and
 				' not through these locals.
-				Dim t1 = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Dim t2 = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim t1 = New USERDATAENIDBERTable(Me)
+				Dim t2 = New USERDATZUIDBERTable(Me)
 			End Sub
 
 			Public Overrides Function CreateView(parentRelation As ObroFen.Data.ModelRelation, parentRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelView
