@@ -478,8 +478,8 @@ Namespace BaseTypes.P6.K115
         ' The detail tables are later reached only by the names they pass to their base
         ' constructors. Those names must stay in step with CreateRelation and with the row
         ' properties of K115Row.
-        Dim t1 = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        Dim t2 = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim t1 = New USERDATZUIDBERTable(Me)
+        Dim t2 = New USERDATAENIDBERTable(Me)
       End Sub
 
       ''' <summary>
