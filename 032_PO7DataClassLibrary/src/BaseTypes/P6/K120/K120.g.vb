@@ -327,8 +327,8 @@ Namespace BaseTypes.P6.K120
         End Sub
 
         Protected Overridable Sub CreateChildTables()
-            Dim aUSERDATZUIDBERTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-            Dim aUSERDATAENIDBERTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim aUSERDATZUIDBERTable As New K120View.USERDATZUIDBERTable(Me)
+            Dim aUSERDATAENIDBERTable As New K120View.USERDATAENIDBERTable(Me)
 
         End Sub
 
