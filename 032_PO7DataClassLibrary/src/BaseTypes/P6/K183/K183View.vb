@@ -355,9 +355,9 @@ Namespace BaseTypes.P6.K183
                 ' constructor then look it up by name.
                 Dim parentKeyChildTable As K183View.PARENTPKEYTable = New K183View.PARENTPKEYTable(Me)
                 
-                Dim modifiedByChildTable As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim modifiedByChildTable As K183View.USERDATAENIDBERTable = New K183View.USERDATAENIDBERTable(Me)
                 
-                Dim createdByChildTable As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim createdByChildTable As K183View.USERDATZUIDBERTable = New K183View.USERDATZUIDBERTable(Me)
                 
             End Sub
             
