@@ -453,9 +453,9 @@ Public Class K185Table
         Dim kostnr_Table = New KOSTNRTable(Me)
 
         Dim land_Table = New LANDTable(Me)
-        Dim USERDATAENIDBER_Table = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim USERDATAENIDBER_Table = New USERDATAENIDBERTable(Me)
 
-        Dim USERDATZUIDBER_Table = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim USERDATZUIDBER_Table = New USERDATZUIDBERTable(Me)
     End Sub
 
     ''' <summary>
