@@ -580,8 +580,8 @@ Namespace BaseTypes.P6.K260
       ''' </summary>
       Protected Overridable Sub CreateChildTables()
         'create inner tables...
-        Dim mt6 As New Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Dim mt7 As New Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim mt6 As New USERDATAENIDBERTable(Me)
+        Dim mt7 As New USERDATZUIDBERTable(Me)
 
       End Sub
 
