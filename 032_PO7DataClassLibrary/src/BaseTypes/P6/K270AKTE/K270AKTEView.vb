@@ -100,8 +100,8 @@ Namespace BaseTypes.P6.K270AKTE
                 ' the accessors later find the tables by name. Those names must therefore stay as
                 ' "BV_BEZFEGRUBER", "USERDATAENIDBER" and "USERDATZUIDBER".
                 Dim bv_bezfegruber As BV_BEZFEGRUBERView.BV_BEZFEGRUBERTable = New BV_BEZFEGRUBERView.BV_BEZFEGRUBERTable(Me)
-                Dim userdataenidber As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim userdatzuidber As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim userdataenidber As K270AKTEView.USERDATAENIDBERTable = New K270AKTEView.USERDATAENIDBERTable(Me)
+                Dim userdatzuidber As K270AKTEView.USERDATZUIDBERTable = New K270AKTEView.USERDATZUIDBERTable(Me)
             End Sub 'CreateChildTables
 
 
