@@ -385,9 +385,9 @@ Partial Public Class K421View
     ''' </summary>
     Protected Overridable Sub CreateChildTables()
       ' USERDATAENIDBER
-      Dim userdataenidberChild As New Global.ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+      Dim userdataenidberChild As New USERDATAENIDBERTable(Me)
       ' USERDATZUIDBER
-      Dim userdatzuidberChild As New Global.ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+      Dim userdatzuidberChild As New USERDATZUIDBERTable(Me)
     End Sub
 
     ''' <summary>
