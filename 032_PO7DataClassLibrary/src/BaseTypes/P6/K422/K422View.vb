@@ -271,8 +271,8 @@ Partial Public Class K422View
     Protected Overridable Sub CreateChildTables()
 
 #Region "Create ChildTables"
-      Dim userdatzuidberTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-      Dim userdataenidberTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+      Dim userdatzuidberTable As New USERDATZUIDBERTable(Me)
+      Dim userdataenidberTable As New USERDATAENIDBERTable(Me)
 #End Region
 
 		End Sub
