@@ -301,8 +301,8 @@ Public Partial Class K461View
 		Protected Overridable Sub CreateChildTables()
 			Dim persapChild As New PERSAPTable(Me)
 			Dim persidChild As New PERSIDTable(Me)
-			Dim lastModifiedByChild As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-			Dim authorChild As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+			Dim lastModifiedByChild As New USERDATAENIDBERTable(Me)
+			Dim authorChild As New USERDATZUIDBERTable(Me)
 		End Sub
 
 		Public Overrides Function CreateView(parentRelation As ObroFen.Data.ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
