@@ -402,8 +402,8 @@ Namespace BaseTypes.P6.K484
             ''' </summary>
             Protected Overridable Sub CreateChildTables()
 
-                Dim dataAenTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim dataZuTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim dataAenTable = New K484View.USERDATAENIDBERTable(Me)
+                Dim dataZuTable = New K484View.USERDATZUIDBERTable(Me)
 
             End Sub
 
