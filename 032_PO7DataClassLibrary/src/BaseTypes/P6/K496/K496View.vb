@@ -267,8 +267,8 @@ Namespace BaseTypes.P6.K496
             ''' </summary>
             Protected Overridable Sub CreateChildTables()
                 Dim childTable As ObroFen.Data.ModelTable
-                childTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                childTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                childTable = New USERDATZUIDBERTable(Me)
+                childTable = New USERDATAENIDBERTable(Me)
             End Sub
 
 #End Region 'Child Table "
