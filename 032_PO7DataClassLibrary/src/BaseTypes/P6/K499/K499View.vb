@@ -627,9 +627,9 @@ Namespace BaseTypes.P6.K499
 
                 ' The user-data tables are the nested K499View types, each built with this table
                 ' as parent.
-                Dim userDatAenIdTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim userDatAenIdTable As New K499View.USERDATAENIDBERTable(Me)
 
-                Dim userDatZuIdTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim userDatZuIdTable As New K499View.USERDATZUIDBERTable(Me)
 
             End Sub
 
