@@ -63,8 +63,8 @@ Partial Public Class K539View
             Protected Overridable Sub CreateChildTables()
                 ' The instances are not kept in fields. Later code reaches them only by name, and
                 ' each constructor receives this table as its parent.
-                Dim zuidberTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                Dim aenidberTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim zuidberTable As New USERDATZUIDBERTable(Me)
+                Dim aenidberTable As New USERDATAENIDBERTable(Me)
 
             End Sub
 
