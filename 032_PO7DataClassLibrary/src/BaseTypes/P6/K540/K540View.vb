@@ -177,8 +177,8 @@ Public Class K540View
     ''' used by CreateRelation and by the row properties.
     ''' </summary>
     Protected Overridable Sub CreateChildTables()
-      Dim enidberTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-      Dim zuidberTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+      Dim enidberTable As New USERDATAENIDBERTable(Me)
+      Dim zuidberTable As New USERDATZUIDBERTable(Me)
     End Sub
 
 #End Region
