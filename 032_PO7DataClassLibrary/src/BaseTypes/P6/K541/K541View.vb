@@ -293,11 +293,11 @@ Partial Public Class K541View : Inherits ObroFen.Data.Specialized.ModelView
         ''' both child tables before the constructor creates the relations.
         ''' </summary>
         Protected Overridable Sub CreateChildTables()
-            Dim lookupTable As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable
+            Dim lookupTable As USERDATAENIDBERTable
             ' Passing Me as the parent table ties the child table to this K541 table.
-            lookupTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim lookupTable2 As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable
-            lookupTable2 = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            lookupTable = New USERDATAENIDBERTable(Me)
+            Dim lookupTable2 As USERDATZUIDBERTable
+            lookupTable2 = New USERDATZUIDBERTable(Me)
         End Sub
 
 #End Region
