@@ -144,8 +144,8 @@ Namespace BaseTypes.P6.K545
             Protected Overridable Sub CreateChildTables()
                 ' Each child table is built with this table as its parent. The constructor's
                 ' relations reach these tables by name, not through these variables.
-                Dim t_USERDATAENIDBER As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim t_USERDATZUIDBER As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim t_USERDATAENIDBER As USERDATAENIDBERTable = New USERDATAENIDBERTable(Me)
+                Dim t_USERDATZUIDBER As USERDATZUIDBERTable = New USERDATZUIDBERTable(Me)
             End Sub
 
             Public Overrides Function CreateView(parentRelation As ObroFen.Data.ModelRelation, parentRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelView
