@@ -82,8 +82,8 @@ Namespace BaseTypes.P6.K560
     ''' fail.
     ''' </summary>
     Protected Overridable Sub CreateChildTables()
-      Dim aenIdBerTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-      Dim zuIdBerTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+      Dim aenIdBerTable As New K560View.USERDATAENIDBERTable(Me)
+      Dim zuIdBerTable As New K560View.USERDATZUIDBERTable(Me)
     End Sub
 
     ''' <summary>
