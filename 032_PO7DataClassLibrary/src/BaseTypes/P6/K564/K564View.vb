@@ -542,8 +542,8 @@ Namespace BaseTypes.P6.K564
                 child = New FSSPEZITable(Me)
                 child = New FSSPEZIQERYTable(Me)
                 child = New MASKETable(Me)
-                child = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                child = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                child = New USERDATAENIDBERTable(Me)
+                child = New USERDATZUIDBERTable(Me)
             End Sub
 #End Region
 
