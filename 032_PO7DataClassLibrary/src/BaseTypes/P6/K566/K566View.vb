@@ -732,8 +732,8 @@ Public Class K566View
             Dim newCategory As K566View.CATEGORYTable = New K566View.CATEGORYTable(Me)
             Dim newDoveMask As K566View.DOVEMASKTable = New K566View.DOVEMASKTable(Me)
             Dim newStatus As K566View.STATUSTable = New K566View.STATUSTable(Me)
-            Dim newUserDatAenIdBer As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim newUserDatZuIdBer As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim newUserDatAenIdBer As New K566View.USERDATAENIDBERTable(Me)
+            Dim newUserDatZuIdBer As New K566View.USERDATZUIDBERTable(Me)
             Dim newWoflId As K566View.WOFLIDTable = New K566View.WOFLIDTable(Me)
 
         End Sub
