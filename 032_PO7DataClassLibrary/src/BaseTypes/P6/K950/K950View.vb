@@ -216,8 +216,8 @@ Namespace BaseTypes.P6.K950
             ''' read again; the tables are later reached by name, as in GetSafeChildTableProperties.
             ''' </summary>
             Protected Overridable Sub CreateChildTables()
-                Dim userdatzuidberTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                Dim userdataenidberTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim userdatzuidberTable As New USERDATZUIDBERTable(Me)
+                Dim userdataenidberTable As New USERDATAENIDBERTable(Me)
             End Sub
 
             ''' <summary>
