@@ -286,8 +286,8 @@ Me.BSTEXTColumn = New ModelColumn(Of String)("BSTEXT", Nothing)
   ''' </summary>
   Protected Overridable Sub CreateChildTables()
   Dim VARFLDIDBER As VARFLDIDBERView.VARFLDIDBERTable = New VARFLDIDBERView.VARFLDIDBERTable(Me)
-  Dim USERDATAENIDBER As USERDATAENIDBERView.USERDATAENIDBERTable = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-  Dim USERDATZUIDBER As USERDATZUIDBERView.USERDATZUIDBERTable = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+  Dim USERDATAENIDBER As KABSView.USERDATAENIDBERTable = New KABSView.USERDATAENIDBERTable(Me)
+  Dim USERDATZUIDBER As KABSView.USERDATZUIDBERTable = New KABSView.USERDATZUIDBERTable(Me)
   End Sub
 
   Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
