@@ -492,8 +492,8 @@ Namespace BaseTypes.P6.KAFF
                 ' the view's _tables lookup.
                 Dim childTable1 As PRGERLTable = New PRGERLTable(Me)
                 Dim childTable2 As UIDERLTable = New UIDERLTable(Me)
-                Dim childTable3 As USERDATAENIDBERView.USERDATAENIDBERTable = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim childTable4 As USERDATZUIDBERView.USERDATZUIDBERTable = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim childTable3 As USERDATAENIDBERTable = New USERDATAENIDBERTable(Me)
+                Dim childTable4 As USERDATZUIDBERTable = New USERDATZUIDBERTable(Me)
 
             End Sub
 
