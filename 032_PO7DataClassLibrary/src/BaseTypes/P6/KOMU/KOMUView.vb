@@ -498,8 +498,8 @@ Namespace BaseTypes.P6.KOMU
                 Dim KIND As New KINDTable(Me)
                 Dim SENDER As New SENDERTable(Me)
                 Dim STATUS As New STATUSTable(Me)
-                Dim USERDATAENIDBER As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim USERDATZUIDBER As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim USERDATAENIDBER As New USERDATAENIDBERTable(Me)
+                Dim USERDATZUIDBER As New USERDATZUIDBERTable(Me)
             End Sub
 
             ''' <summary>
