@@ -344,8 +344,8 @@ Namespace BaseTypes.P6.KOVE
             Protected Overridable Sub CreateChildTables()
 
                 Dim BV_BGANTEILBERtbl = New BV_BGANTEILBERView.BV_BGANTEILBERTable(Me)
-                Dim USERDATAENIDBERtbl = New Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim USERDATZUIDBERtbl = New Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim USERDATAENIDBERtbl = New USERDATAENIDBERTable(Me)
+                Dim USERDATZUIDBERtbl = New USERDATZUIDBERTable(Me)
 
             End Sub
 
