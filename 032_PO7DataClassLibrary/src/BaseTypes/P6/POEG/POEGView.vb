@@ -455,8 +455,8 @@ Namespace BaseTypes.P6.POEG
       Protected Overridable Sub CreateChildTables()
         Dim VERBDOKBER As New VERBDOKBERView.VERBDOKBERTable(Me)
         Dim CONTEXT As New CONTEXTView.CONTEXTTable(Me)
-        Dim USERDATAENIDBER As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Dim USERDATZUIDBER As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim USERDATAENIDBER As New POEGView.USERDATAENIDBERTable(Me)
+        Dim USERDATZUIDBER As New POEGView.USERDATZUIDBERTable(Me)
         Dim UZ As New UZView.UZTable(Me)
 
       End Sub
