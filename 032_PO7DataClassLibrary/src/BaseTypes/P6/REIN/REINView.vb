@@ -257,8 +257,8 @@ Namespace BaseTypes.P6.REIN
       Protected Overridable Sub CreateChildTables()
         ' These locals are never read again. Later code reaches the child tables only through the
         ' names they are built with.
-        Dim enidberTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Dim zuidberTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim enidberTable As New USERDATAENIDBERTable(Me)
+        Dim zuidberTable As New USERDATZUIDBERTable(Me)
       End Sub
 
       ''' <summary>
