@@ -500,8 +500,8 @@ Namespace BaseTypes.P6.RGRE
         Dim CT4 As New RGREView.FORMBRIEFTable(Me)
         Dim CT5 As New RGREView.RABTXBSTable(Me)
         Dim CT6 As New RGREView.UEBERTRPARTable(Me)
-        Dim CT7 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Dim CT8 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim CT7 As New RGREView.USERDATAENIDBERTable(Me)
+        Dim CT8 As New RGREView.USERDATZUIDBERTable(Me)
       End Sub
 
 
