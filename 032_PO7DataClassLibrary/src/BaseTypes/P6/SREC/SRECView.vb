@@ -539,16 +539,16 @@ Namespace BaseTypes.P6.SREC
       ''' that.
       ''' </summary>
       Protected Overridable Sub CreateChildTables()
-        ' BUTYPBER and the two user tables are built from other classes. The remaining four are
-        ' the nested tables of this view.
+        ' BUTYPBER is built from another class. The remaining tables are the nested tables of this
+        ' view.
         Dim tmpBUTYPBERTable As BUTYPBERView.BUTYPBERTable = New BUTYPBERView.BUTYPBERTable(Me)
         Dim tmpADRSNRTable As ADRSNRTable = New ADRSNRTable(Me)
         Dim tmpAKFAMSLTable As AKFAMSLTable = New AKFAMSLTable(Me)
         Dim tmpFORMBRIEFTable As FORMBRIEFTable = New FORMBRIEFTable(Me)
         Dim tmpP14GRUIDTable As P14GRUIDTable = New P14GRUIDTable(Me)
         Dim tmpSTANDORTTable As STANDORTTable = New STANDORTTable(Me)
-        Dim tmpUSERDATAENIDBERTable As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Dim tmpUSERDATZUIDBERTable As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim tmpUSERDATAENIDBERTable As USERDATAENIDBERTable = New USERDATAENIDBERTable(Me)
+        Dim tmpUSERDATZUIDBERTable As USERDATZUIDBERTable = New USERDATZUIDBERTable(Me)
       End Sub
 
       ''' <summary>
