@@ -283,8 +283,8 @@ Namespace BaseTypes.P6.STAF
             ''' </summary>
             Protected Overridable Sub CreateChildTables()
                 Dim stafst01Table As New STAFST01View.STAFST01Table(Me)
-                Dim enidberTable As New Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim zuidberTable As New Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim enidberTable As New USERDATAENIDBERTable(Me)
+                Dim zuidberTable As New USERDATZUIDBERTable(Me)
             End Sub
 
             ''' <summary>
