@@ -123,8 +123,8 @@ Partial Public Class STAKView
       Dim filteridberTable = New FILTERIDBERView.FILTERIDBERTable(Me)
       Dim fixprog1berTable = New FIXPROG1BERView.FIXPROG1BERTable(Me)
       Dim fegruTable = New FEGRUView.FEGRUTable(Me)
-      Dim userdatzuidberTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-      Dim userdataenidberTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+      Dim userdatzuidberTable = New USERDATZUIDBERTable(Me)
+      Dim userdataenidberTable = New USERDATAENIDBERTable(Me)
 
     End Sub
 
