@@ -351,8 +351,8 @@ Namespace BaseTypes.P6.TXBSFOBR
             ''' </summary>
             Protected Overridable Sub CreateChildTables()
                 Dim _BV_GRBSBERTable As New BV_GRBSBERTable(Me)
-                Dim _USERDATAENIDBERTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim _USERDATZUIDBERTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim _USERDATAENIDBERTable As New USERDATAENIDBERTable(Me)
+                Dim _USERDATZUIDBERTable As New USERDATZUIDBERTable(Me)
             End Sub
 
             Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
