@@ -176,10 +176,8 @@ Partial Public Class ADRSView
       tTable = New PO7DataClassLibrary.BaseTypes.P6.ADRS.ADRSView.SATZTYPTable(Me)
       tTable = New PO7DataClassLibrary.BaseTypes.P6.ADRS.ADRSView.SPRSLTable(Me)
       tTable = New PO7DataClassLibrary.BaseTypes.P6.ADRS.ADRSView.STATUSTable(Me)
-      ' These two come from ObroFen.Data.Specialized and not from the ADRS namespace,
-      ' so changing them affects every table that builds them, not just this one.
-      tTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-      tTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+      tTable = New PO7DataClassLibrary.BaseTypes.P6.ADRS.ADRSView.USERDATAENIDBERTable(Me)
+      tTable = New PO7DataClassLibrary.BaseTypes.P6.ADRS.ADRSView.USERDATZUIDBERTable(Me)
       tTable = New PO7DataClassLibrary.BaseTypes.P6.ADRS.ADRSView.VARIANTETable(Me)
     End Sub
 

@@ -288,8 +288,8 @@ Inherits ObroFen.Data.Specialized.ModelView
             Dim org53 = New AKTEView.STATUSSACHTable(Me)
             Dim org54 = New AKTEView.STATUSTXTable(Me)
             Dim org55 = New AKTEView.STATUSTXIDTable(Me)
-            Dim org56 = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim org57 = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim org56 = New AKTEView.USERDATAENIDBERTable(Me)
+            Dim org57 = New AKTEView.USERDATZUIDBERTable(Me)
             Dim org58 = New AKTEView.VGARTTable(Me)
         End Sub
 

@@ -327,8 +327,8 @@ Public Class B003View
         ''' </summary>
         Protected Overridable Sub CreateChildTables()
             Dim TVGARTBER As New VGARTBERView.VGARTBERTable(Me)
-            Dim TUSERDATAENIDBER As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim TUSERDATZUIDBER As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim TUSERDATAENIDBER As New B003View.USERDATAENIDBERTable(Me)
+            Dim TUSERDATZUIDBER As New B003View.USERDATZUIDBERTable(Me)
         End Sub
         ''' <summary>
         ''' Create a view for the table.

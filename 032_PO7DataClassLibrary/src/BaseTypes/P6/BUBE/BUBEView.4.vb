@@ -62,8 +62,8 @@ Namespace BaseTypes.P6.BUBE
                 Dim butextChildTable As New BUTEXTTable(Me)
                 Dim butypChildTable As New BUTYPTable(Me)
                 Dim fordverbktoChildTable As New FORDVERBKTOTable(Me)
-                Dim userdataenidberTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim userdatzuidberTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim userdataenidberTable As New BUBEView.USERDATAENIDBERTable(Me)
+                Dim userdatzuidberTable As New BUBEView.USERDATZUIDBERTable(Me)
                 Dim uzChildTable As New UZTable(Me)
             End Sub
 

@@ -60,8 +60,8 @@ Partial Public Class DOCLView
             Dim x_CASCPKEY = New CASCPKEYTable(Me)
             Dim x_REFCONTEXT = New REFCONTEXTTable(Me)
             Dim x_REFTRAIT = New REFTRAITTable(Me)
-            Dim x_USERDATAENIDBER = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim x_USERDATZUIDBER = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim x_USERDATAENIDBER = New DOCLView.USERDATAENIDBERTable(Me)
+            Dim x_USERDATZUIDBER = New DOCLView.USERDATZUIDBERTable(Me)
 
         End Sub
 

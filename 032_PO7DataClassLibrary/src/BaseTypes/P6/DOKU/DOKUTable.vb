@@ -525,8 +525,8 @@ Namespace BaseTypes.P6.DOKU
             Dim child525 As New SACHGEBTable(Me)
             Dim child526 As New UIDBEATable(Me)
 
-            Dim child528 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim child529 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim child528 As New DOKUView.USERDATAENIDBERTable(Me)
+            Dim child529 As New DOKUView.USERDATZUIDBERTable(Me)
 
          End Sub
 

@@ -176,11 +176,8 @@ Namespace BaseTypes.P6.DOVE
                 aChildTable = New DOVEView.STATUSTable(Me)
                 aChildTable = New DOVEView.STORELOCTable(Me)
                 aChildTable = New DOVEView.TAXFSIDTable(Me)
-                ' These two are the only child tables named by their full path in
-                ' ObroFen.Data.Specialized rather than through this namespace or the
-                ' import.
-                aChildTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                aChildTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                aChildTable = New DOVEView.USERDATAENIDBERTable(Me)
+                aChildTable = New DOVEView.USERDATZUIDBERTable(Me)
                 aChildTable = New DOVEView.VERFSTANDTable(Me)
                 aChildTable = New DOVEView.VERZIDTable(Me)
                 aChildTable = New DOVEView.WOFLIDTable(Me)

@@ -124,10 +124,10 @@ Namespace BaseTypes.P6.FRST
                 table18 = New TERSTATable(Me)
                 Dim table19 As TERTYPTable
                 table19 = New TERTYPTable(Me)
-                Dim table21 As USERDATAENIDBERView.USERDATAENIDBERTable
-                table21 = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim table22 As USERDATZUIDBERView.USERDATZUIDBERTable
-                table22 = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim table21 As FRSTView.USERDATAENIDBERTable
+                table21 = New FRSTView.USERDATAENIDBERTable(Me)
+                Dim table22 As FRSTView.USERDATZUIDBERTable
+                table22 = New FRSTView.USERDATZUIDBERTable(Me)
                 Dim table23 As UZTable
                 table23 = New UZTable(Me)
             End Sub

@@ -187,8 +187,8 @@ Namespace BaseTypes.P6.GEBO
         Dim z14 = New TXTAUFBRGTable(Me)
         Dim z15 = New ÜBERWBEZAUFTable(Me)
         Dim z16 = New UGRUTable(Me)
-        Dim z17 = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Dim z18 = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim z17 = New GEBOView.USERDATAENIDBERTable(Me)
+        Dim z18 = New GEBOView.USERDATZUIDBERTable(Me)
         Dim z19 = New VERZIDTable(Me)
         Dim z20 = New ZTRGICDTable(Me)
       End Sub

@@ -299,8 +299,8 @@ Namespace BaseTypes.P6.K000
                 Dim fegruChild As New FEGRUView.FEGRUTable(Me)
                 Dim sektionberChild As New SEKTIONBERView.SEKTIONBERTable(Me)
                 Dim taxstandortberChild As New TAXSTANDORTBERView.TAXSTANDORTBERTable(Me)
-                Dim userdataenidberChild As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim userdatzuidberChild As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim userdataenidberChild As New K000View.USERDATAENIDBERTable(Me)
+                Dim userdatzuidberChild As New K000View.USERDATZUIDBERTable(Me)
 
             End Sub
 

@@ -158,13 +158,11 @@ Namespace BaseTypes.P6.K010
                 ' Each child table gets Me as its parent through its constructor. K010Table keeps
                 ' no field referring to the children.
                 Dim sprslk009Child As New SPRSLK009Table(Me)
-                ' The two user-reference children are built from the Specialized
-                ' USERDATAENIDBERView and USERDATZUIDBERView table types. The USERDATAENIDBERTable
-                ' and USERDATZUIDBERTable classes nested in K010View are not used for them, while
-                ' SPRSLK009 does use the nested SPRSLK009Table. Edits to those nested column lists
-                ' do not change the tables created here.
-                Dim userDatAenIdBerChild As New Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim userDatZuIdBerChild As New Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                ' The two user-reference children are the USERDATAENIDBERTable and
+                ' USERDATZUIDBERTable classes nested in K010View, as SPRSLK009 uses the nested
+                ' SPRSLK009Table.
+                Dim userDatAenIdBerChild As New K010View.USERDATAENIDBERTable(Me)
+                Dim userDatZuIdBerChild As New K010View.USERDATZUIDBERTable(Me)
             End Sub
 
             ''' <summary>

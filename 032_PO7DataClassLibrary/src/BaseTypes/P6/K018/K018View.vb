@@ -202,8 +202,8 @@ Namespace BaseTypes.P6.K018
             Protected Overridable Sub CreateChildTables()
                 ' Both child tables receive Me as parent table. The relations created in New look
                 ' them up by the names "USERDATZUIDBER" and "USERDATAENIDBER".
-                Dim authorTable = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)                 'Link with Autor table
-                Dim lastModifiedByTable = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)       'Link with lastmodifiedby table
+                Dim authorTable = New K018View.USERDATZUIDBERTable(Me)                 'Link with Autor table
+                Dim lastModifiedByTable = New K018View.USERDATAENIDBERTable(Me)       'Link with lastmodifiedby table
             End Sub 'CreateChildTables
 
 #End Region

@@ -194,8 +194,8 @@ Public Class K020K067View
         ''' row properties reach them afterwards by name through GetSafeChildTableProperties.
         ''' </summary>
         Protected Overridable Sub CreateChildTables()
-            Dim temp_USERDATAENIDBERtable = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim temp_USERDATZUIDBERtable = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim temp_USERDATAENIDBERtable = New K020K067View.USERDATAENIDBERTable(Me)
+            Dim temp_USERDATZUIDBERtable = New K020K067View.USERDATZUIDBERTable(Me)
         End Sub
 
         Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView

@@ -438,8 +438,8 @@ Namespace BaseTypes.P6.K021
 				Dim child438 As New GRBEZSINGS4BERView.GRBEZSINGS4BERTable(Me)
 				Dim child439 As New GRBEZSINGS5BERView.GRBEZSINGS5BERTable(Me)
 				Dim child440 As New IDBERView.IDBERTable(Me)
-				Dim child441 As New Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Dim child442 As New Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim child441 As New K021View.USERDATAENIDBERTable(Me)
+				Dim child442 As New K021View.USERDATZUIDBERTable(Me)
 
 			End Sub
 

@@ -130,8 +130,8 @@ Namespace BaseTypes.P6.K046
                 Dim temp_NAMIZID2 As K046View.NAMIZID2Table = New K046View.NAMIZID2Table(Me)
                 Dim temp_NAMIZID3 As K046View.NAMIZID3Table = New K046View.NAMIZID3Table(Me)
                 Dim temp_TXID As K046View.TXIDTable = New K046View.TXIDTable(Me)
-                Dim temp_USERDATAENIDBER As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim temp_USERDATZUIDBER As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim temp_USERDATAENIDBER As K046View.USERDATAENIDBERTable = New K046View.USERDATAENIDBERTable(Me)
+                Dim temp_USERDATZUIDBER As K046View.USERDATZUIDBERTable = New K046View.USERDATZUIDBERTable(Me)
                 Dim temp_WOFLID As K046View.WOFLIDTable = New K046View.WOFLIDTable(Me)
                 Dim temp_ZTDIFFEINH As K046View.ZTDIFFEINHTable = New K046View.ZTDIFFEINHTable(Me)
             End Sub

@@ -558,8 +558,8 @@ Namespace BaseTypes.P6.K067
 				Dim kstnrTable As New K067View.KSTNRTable(Me)
 				Dim rangkeTable As New K067View.RANGKETable(Me)
 				Dim reinpkeyTable As New K067View.REINPKEYTable(Me)
-				Dim userdataenidberTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Dim userdatzuidberTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim userdataenidberTable As New K067View.USERDATAENIDBERTable(Me)
+				Dim userdatzuidberTable As New K067View.USERDATZUIDBERTable(Me)
 			End Sub
 
 			''' <summary>

@@ -292,10 +292,10 @@ Partial Public Class K111View
         Protected Overridable Sub CreateChildTables()
 
             ' ModelColumnsCreateChildTables
-            Dim ChildTable_USERDATAENIDBER As New Global.ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim ChildTable_USERDATAENIDBER As New K111View.USERDATAENIDBERTable(Me)
             ' Each child table is built with this table as its parent. The relations in the
             ' constructor depend on that.
-            Dim ChildTable_USERDATZUIDBER As New Global.ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim ChildTable_USERDATZUIDBER As New K111View.USERDATZUIDBERTable(Me)
         End Sub
 
         ''' <summary>

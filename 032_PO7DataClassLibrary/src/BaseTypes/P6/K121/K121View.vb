@@ -333,8 +333,8 @@ Namespace BaseTypes.P6.K121
             ''' </summary>
             Protected Overridable Sub CreateChildTables()
 
-                Dim dynUSERDATAENIDBERTable = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim dynUSERDATZUIDBERTable = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim dynUSERDATAENIDBERTable = New K121View.USERDATAENIDBERTable(Me)
+                Dim dynUSERDATZUIDBERTable = New K121View.USERDATZUIDBERTable(Me)
             End Sub
 
             ''' <summary>

@@ -125,8 +125,8 @@ Namespace BaseTypes.P6.K174
 
                 Dim child126 As New EWSTAFFELTable(Me)
 
-                Dim child128 As New Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                Dim child129 As New Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim child128 As New K174View.USERDATZUIDBERTable(Me)
+                Dim child129 As New K174View.USERDATAENIDBERTable(Me)
 
             End Sub
 

@@ -217,8 +217,8 @@ Partial Public Class K493View
         Protected Overridable Sub CreateChildTables()
 
             Dim mt As Data.Specialized.ModelTable
-            mt = New Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            mt = New Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            mt = New K493View.USERDATAENIDBERTable(Me)
+            mt = New K493View.USERDATZUIDBERTable(Me)
 
         End Sub
 

@@ -271,10 +271,10 @@ Partial Public Class K507View
 		Protected Overridable Sub CreateChildTables()
 			' Some child relations
 
-			Dim tUSERDATZUIDBER = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+			Dim tUSERDATZUIDBER = New K507View.USERDATZUIDBERTable(Me)
 
 
-			Dim tUSERDATAENIDBER = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+			Dim tUSERDATAENIDBER = New K507View.USERDATAENIDBERTable(Me)
 
 
 		End Sub

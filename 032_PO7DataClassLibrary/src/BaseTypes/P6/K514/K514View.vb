@@ -196,10 +196,10 @@ Public Class K514View
 
 		Protected Overridable Sub CreateChildTables()
 			'Tabelle USERDATAENIDBER
-			Dim TempUSERDATAENIDBEREnTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+			Dim TempUSERDATAENIDBEREnTable = New K514View.USERDATAENIDBERTable(Me)
  
 			'Tabelle USERDATZUIDBER
-			Dim TempUSERDATZUIDBEREnTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+			Dim TempUSERDATZUIDBEREnTable = New K514View.USERDATZUIDBERTable(Me)
      
 		End Sub
 

@@ -307,10 +307,10 @@ Public Class KTKLView
         Protected Overridable Sub CreateChildTables()
 
             ' Create USERDATZUIDBER child table
-            Dim USERDATZUIDBERDummy As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim USERDATZUIDBERDummy As New KTKLView.USERDATZUIDBERTable(Me)
 
             ' Create USERDATAENIDBER child table
-            Dim USERDATAENIDBERDummy As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim USERDATAENIDBERDummy As New KTKLView.USERDATAENIDBERTable(Me)
 
         End Sub
 

@@ -153,8 +153,8 @@ Partial Public Class LANDView
             childTable = New PO7DataClassLibrary.BaseTypes.P6.LAND.LANDView.AUSLFAKTTable(Me)
             childTable = New PO7DataClassLibrary.BaseTypes.P6.LAND.LANDView.ERDTEILTable(Me)
             childTable = New PO7DataClassLibrary.BaseTypes.P6.LAND.LANDView.PORTOTable(Me)
-            childTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            childTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            childTable = New PO7DataClassLibrary.BaseTypes.P6.LAND.LANDView.USERDATAENIDBERTable(Me)
+            childTable = New PO7DataClassLibrary.BaseTypes.P6.LAND.LANDView.USERDATZUIDBERTable(Me)
         End Sub
 
 

@@ -170,8 +170,8 @@ Namespace BaseTypes.P6.MAGE
                 Dim amtZhlUidTable As New AMTZHLUIDTable(Me)
                 Dim gepAbrStufeTable As New GEPABRSTUFETable(Me)
                 Dim regAbrStufeTable As New REGABRSTUFETable(Me)
-                Dim userDatAenIdBerTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim userDatZuIdBerTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim userDatAenIdBerTable As New MAGEView.USERDATAENIDBERTable(Me)
+                Dim userDatZuIdBerTable As New MAGEView.USERDATZUIDBERTable(Me)
 
             End Sub
 

@@ -317,8 +317,8 @@ Namespace BaseTypes.P6.PAGE
 			''' </summary>
 			Protected Overridable Sub CreateChildTables()
 				Dim BV_PREISBER As New BV_PREISBERView.BV_PREISBERTable(Me)
-				Dim USERDATAENIDBER As New Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Dim USERDATZUIDBER As New Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim USERDATAENIDBER As New PAGEView.USERDATAENIDBERTable(Me)
+				Dim USERDATZUIDBER As New PAGEView.USERDATZUIDBERTable(Me)
 				Dim WSL As New WSLView.WSLTable(Me)
 			End Sub
 

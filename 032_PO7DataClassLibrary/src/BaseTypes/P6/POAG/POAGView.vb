@@ -507,8 +507,8 @@ Public Class POAGView
             Dim _PARENT_child1 As New BEZEICHNUNGBERView.BEZEICHNUNGBERTable(Me)
             Dim _PARENT_child2 As New FRSTANLBERView.FRSTANLBERTable(Me)
             Dim _PARENT_child3 As New FRSTTYPBERView.FRSTTYPBERTable(Me)
-            Dim _PARENT_child4 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim _PARENT_child5 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim _PARENT_child4 As New POAGView.USERDATAENIDBERTable(Me)
+            Dim _PARENT_child5 As New POAGView.USERDATZUIDBERTable(Me)
             Dim _PARENT_child6 As New UZTable(Me)
         End Sub
          

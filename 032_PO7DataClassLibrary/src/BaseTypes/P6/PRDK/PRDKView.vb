@@ -330,8 +330,8 @@ Namespace BaseTypes.P6.PRDK
         Dim child330 As New BV_JAHRBERView.BV_JAHRBERTable(Me)
         Dim child331 As New BV_UZBERView.BV_UZBERTable(Me)
         Dim child332 As New VIELZWIDBERView.VIELZWIDBERTable(Me)
-        Dim child333 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Dim child334 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim child333 As New PRDKView.USERDATAENIDBERTable(Me)
+        Dim child334 As New PRDKView.USERDATZUIDBERTable(Me)
       End Sub
 
       Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView

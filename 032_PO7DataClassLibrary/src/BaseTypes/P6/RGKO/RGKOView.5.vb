@@ -272,10 +272,10 @@ Partial Public Class RGKOView
             ModelTable_19 = New STATUSTable(Me)
             Dim ModelTable_20 As TAXKYTable
             ModelTable_20 = New TAXKYTable(Me)
-            Dim ModelTable_21 As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable
-            ModelTable_21 = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim ModelTable_22 As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable
-            ModelTable_22 = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim ModelTable_21 As RGKOView.USERDATAENIDBERTable
+            ModelTable_21 = New RGKOView.USERDATAENIDBERTable(Me)
+            Dim ModelTable_22 As RGKOView.USERDATZUIDBERTable
+            ModelTable_22 = New RGKOView.USERDATZUIDBERTable(Me)
             Dim ModelTable_23 As UZTable
             ModelTable_23 = New UZTable(Me)
             Dim ModelTable_24 As VGARTTable

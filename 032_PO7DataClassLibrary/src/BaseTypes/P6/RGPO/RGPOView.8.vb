@@ -147,8 +147,8 @@ Partial Public Class RGPOView
             tmp = New GEBONRTable(Me)
             tmp = New GRUIDTable(Me)
             tmp = New MAGEKYTable(Me)
-            tmp = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            tmp = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            tmp = New RGPOView.USERDATAENIDBERTable(Me)
+            tmp = New RGPOView.USERDATZUIDBERTable(Me)
             tmp = New RGKO__RGKOTable(Me)
         End Sub
 

@@ -533,8 +533,8 @@ Namespace BaseTypes.P6.RTYP
         Dim bSTEXTRGKOTable As New BSTEXTRGKOTable(Me)
         Dim fORMBRIEFTable As New FORMBRIEFTable(Me)
         Dim rGSTATUSTable As New RGSTATUSTable(Me)
-        Dim uSERDATAENIDBERTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Dim uSERDATZUIDBERTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim uSERDATAENIDBERTable As New RTYPView.USERDATAENIDBERTable(Me)
+        Dim uSERDATZUIDBERTable As New RTYPView.USERDATZUIDBERTable(Me)
       End Sub
 
       ''' <summary>

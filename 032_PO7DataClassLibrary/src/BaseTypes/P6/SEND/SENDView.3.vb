@@ -482,8 +482,8 @@ Namespace BaseTypes.P6.SEND
 				childTable = New SENDView.PARENTTable(Me)
 				childTable = New SENDView.RICHTUNGTable(Me)
 				childTable = New SENDView.STATUSTable(Me)
-				childTable = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				childTable = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				childTable = New SENDView.USERDATAENIDBERTable(Me)
+				childTable = New SENDView.USERDATZUIDBERTable(Me)
 				childTable = New SENDView.VIATable(Me)
 			End Sub
 

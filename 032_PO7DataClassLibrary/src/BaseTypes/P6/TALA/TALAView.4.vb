@@ -234,8 +234,8 @@ Namespace BaseTypes.P6.TALA
                 temp = New TALAView.STATUSAKTTable(Me)
                 temp = New TALAView.STATUSSACHTable(Me)
                 temp = New TAXZHLÜBERView.TAXZHLÜBERTable(Me)
-                temp = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                temp = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                temp = New TALAView.USERDATAENIDBERTable(Me)
+                temp = New TALAView.USERDATZUIDBERTable(Me)
             End Sub
 
             Public Overrides Function CreateView(parentRelation As ObroFen.Data.ModelRelation, parentRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelView

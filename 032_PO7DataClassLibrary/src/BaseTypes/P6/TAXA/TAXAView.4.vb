@@ -248,8 +248,8 @@ Partial Public Class TAXAView
       childTable = New TAXANLASSView.TAXANLASSTable(Me)
       childTable = New TAXAView.TAXLDSLTable(Me)
       childTable = New TAXAView.TAXZHLÜBERPERSTable(Me)
-      childTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-      childTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+      childTable = New TAXAView.USERDATAENIDBERTable(Me)
+      childTable = New TAXAView.USERDATZUIDBERTable(Me)
       childTable = New TAXAView.UZTable(Me)
     End Sub
 

@@ -237,8 +237,8 @@ Namespace BaseTypes.P6.VGAR
                 Dim dummy_TAXERM As New VGARView.TAXERMTable(Me)
                 Dim dummy_UAKTGRU As New VGARView.UAKTGRUTable(Me)
                 Dim dummy_ÜBERGKLA As New VGARView.ÜBERGKLATable(Me)
-                Dim dummy_USERDATAENIDBER As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim dummy_USERDATZUIDBER As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim dummy_USERDATAENIDBER As New VGARView.USERDATAENIDBERTable(Me)
+                Dim dummy_USERDATZUIDBER As New VGARView.USERDATZUIDBERTable(Me)
             End Sub
 
             Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView

@@ -545,8 +545,8 @@ Namespace BaseTypes.P6.VNRE
                 Dim wLBERTab As WLBERView.WLBERTable = New WLBERView.WLBERTable(Me)
                 Dim aMTAZIDTab As New AMTAZIDTable(Me)
                 Dim sIDERSBEZIDTab As New SIDERSBEZIDTable(Me)
-                Dim uSERDATAENIDBERTab As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim uSERDATZUIDBERTab As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim uSERDATAENIDBERTab As New VNREView.USERDATAENIDBERTable(Me)
+                Dim uSERDATZUIDBERTab As New VNREView.USERDATZUIDBERTable(Me)
 
             End Sub
 

@@ -679,9 +679,9 @@ Namespace BaseTypes.P6.VZDF
                 'Create child table KENNWORTBER with relation[VZDF_KENNWORTBER] 
                 Dim KENNWORTBERTable As New KENNWORTBERView.KENNWORTBERTable(Me)
                 'Create child table USERDATAENIDBER with relation[VZDF_USERDATAENIDBER] 
-                Dim USERDATAENIDBERTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim USERDATAENIDBERTable As New VZDFView.USERDATAENIDBERTable(Me)
                 'Create child table USERDATZUIDBER with relation[VZDF_USERDATZUIDBER] 
-                Dim USERDATZUIDBERTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim USERDATZUIDBERTable As New VZDFView.USERDATZUIDBERTable(Me)
             End Sub
 
             ''' <summary>
