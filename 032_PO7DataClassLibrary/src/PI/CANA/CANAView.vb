@@ -70,8 +70,8 @@ Namespace PI.CANA
                 childTable = New CANAST01View.CANAST01Table(Me)
                 childTable = New CANAST02View.CANAST02Table(Me)
                 childTable = New CANAST03View.CANAST03Table(Me)
-                childTable = New Global.ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                childTable = New Global.ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                childTable = New CANAView.USERDATZUIDBERTable(Me)
+                childTable = New CANAView.USERDATAENIDBERTable(Me)
                 childTable = New PO7DataClassLibrary.BaseTypes.PI.CANA.CANAView.STPJIDTable(Me)
                 childTable = New PO7DataClassLibrary.BaseTypes.PI.CANA.CANAView.EAMSIDTable(Me)
             End Sub

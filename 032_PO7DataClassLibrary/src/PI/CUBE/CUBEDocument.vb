@@ -127,8 +127,8 @@ Namespace PI.CUBE
         childTable = CType(New CUBEST01View.CUBEST01Table(Me), Data.Specialized.ModelTable)
         childTable = New CUBEST02View.CUBEST02Table(Me)
         childTable = New CUBEST03View.CUBEST03Table(Me)
-        childTable = New Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        childTable = New Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        childTable = New CUBEView.USERDATZUIDBERTable(Me)
+        childTable = New CUBEView.USERDATAENIDBERTable(Me)
 
       End Sub
 

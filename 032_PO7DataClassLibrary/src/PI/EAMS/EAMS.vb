@@ -107,8 +107,8 @@ Public Class EAMSView
             Dim eamsst01 As New EAMSST01View.EAMSST01Table(Me)
             Dim eamsst02 As New EAMSST02View.EAMSST02Table(Me)
 
-            Dim userDat_zui As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-            Dim userDat_eni As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim userDat_zui As New EAMSView.USERDATZUIDBERTable(Me)
+            Dim userDat_eni As New EAMSView.USERDATAENIDBERTable(Me)
         End Sub
 
         ''' <summary>

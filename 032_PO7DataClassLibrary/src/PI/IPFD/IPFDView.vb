@@ -98,8 +98,8 @@ Public Class IPFDView
             ' This is the root table, so we create all subsequent child tables
             Dim tmpchildtable As IPFDST01View.IPFDST01Table = New IPFDST01View.IPFDST01Table(Me)
             Dim tmpchildtable1 As IPFDST02View.IPFDST02Table = New IPFDST02View.IPFDST02Table(Me)
-            Dim tmpchildtable2 As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-            Dim tmpchildtable3 As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim tmpchildtable2 As IPFDView.USERDATZUIDBERTable = New IPFDView.USERDATZUIDBERTable(Me)
+            Dim tmpchildtable3 As IPFDView.USERDATAENIDBERTable = New IPFDView.USERDATAENIDBERTable(Me)
             Dim tmpchildtable4 As BaseTypes.PI.IPFD.IPFDView.CUBEIDTable = New BaseTypes.PI.IPFD.IPFDView.CUBEIDTable(Me)
             Dim tmpchildtable5 As BaseTypes.PI.IPFD.IPFDView.RECOIDTable = New BaseTypes.PI.IPFD.IPFDView.RECOIDTable(Me)
             Dim tmpchildtable6 As BaseTypes.PI.IPFD.IPFDView.CANATable = New BaseTypes.PI.IPFD.IPFDView.CANATable(Me)

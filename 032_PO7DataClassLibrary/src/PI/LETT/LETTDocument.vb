@@ -133,8 +133,8 @@ Namespace PI.LETT
 				Dim child133 As New LETTST04View.LETTST04Table(Me)
 				Dim child134 As New LETTST05View.LETTST05Table(Me)
 				Dim child135 As New LETTST01View.LETTST01Table(Me)
-				Dim child136 As New dms.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-				Dim child137 As New dms.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+				Dim child136 As New LETTView.USERDATZUIDBERTable(Me)
+				Dim child137 As New LETTView.USERDATAENIDBERTable(Me)
 				Dim child138 As New VB_PI_LETT.LETTView.FAMILYIDTable(Me)
 			End Sub
 

@@ -105,10 +105,10 @@ Public Class PFAMView
             Dim tb2 As New PFAMST01View.PFAMST01Table(Me)
 
             'USERDATZUIDBERTable
-            Dim tb0 As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim tb0 As New PFAMView.USERDATZUIDBERTable(Me)
 
             'USERDATAENIDBERTable
-            Dim tb1 As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim tb1 As New PFAMView.USERDATAENIDBERTable(Me)
 
             'REPRESENTATIVETable
             Dim tb5 As New BaseTypes.PI.PFAM.PFAMView.REPRESENTATIVETable(Me)

@@ -123,9 +123,9 @@ Public Class PJEVView
             '--- CHILD RELATION DEFINITION: Name= ST01 ParentTable= PJEV ChildTable= ST01 ParentPrimary= True ChildPrimary= False SupportsQuery= True
             Dim relST01 = New PJEVST01View.PJEVST01Table(Me)
             '--- CHILD RELATION DEFINITION: Name= USERDATZUIDBER ParentTable= PJEV ChildTable= USERDATZUIDBER ParentPrimary= False ChildPrimary= True SupportsQuery= False
-            Dim relUSERDATZUIDBER = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim relUSERDATZUIDBER = New PJEVView.USERDATZUIDBERTable(Me)
             '--- CHILD RELATION DEFINITION: Name= USERDATAENIDBER ParentTable= PJEV ChildTable= USERDATAENIDBER ParentPrimary= False ChildPrimary= True SupportsQuery= False
-            Dim relUSERDATAENIDBER = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim relUSERDATAENIDBER = New PJEVView.USERDATAENIDBERTable(Me)
             '--- CHILD RELATION DEFINITION: Name= PRJID ParentTable= PJEV ChildTable= PRJID ParentPrimary= False ChildPrimary= True SupportsQuery= True
             Dim relPRJID = New PJEVView.PRJIDTable(Me)
         End Sub

@@ -123,9 +123,9 @@ Public Class RECOView
             '--- CHILD RELATION DEFINITION: Name= ST01 ParentTable= RECO ChildTable= ST01 ParentPrimary= True ChildPrimary= False SupportsQuery= True
             Dim relST01 = New RECOST01View.RECOST01Table(Me)
             '--- CHILD RELATION DEFINITION: Name= USERDATZUIDBER ParentTable= RECO ChildTable= USERDATZUIDBER ParentPrimary= False ChildPrimary= True SupportsQuery= False
-            Dim relUSERDATZUIDBER = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim relUSERDATZUIDBER = New RECOView.USERDATZUIDBERTable(Me)
             '--- CHILD RELATION DEFINITION: Name= USERDATAENIDBER ParentTable= RECO ChildTable= USERDATAENIDBER ParentPrimary= False ChildPrimary= True SupportsQuery= False
-            Dim relUSERDATAENIDBER = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim relUSERDATAENIDBER = New RECOView.USERDATAENIDBERTable(Me)
             '--- CHILD RELATION DEFINITION: Name= BIBLIMPPKEY ParentTable= RECO ChildTable= BIBLIMPPKEY ParentPrimary= True ChildPrimary= False SupportsQuery= True
             Dim relBIBLIMPPKEY = New RECOView.BIBLIMPPKEYTable(Me)
         End Sub

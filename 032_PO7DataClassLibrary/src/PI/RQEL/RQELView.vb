@@ -63,8 +63,8 @@ Public Class RQELView
         Protected Overrides Sub CreateChildTables()
             ' Each child table is constructed with this table as its parent.
             Dim st01Children As New RQELST01View.RQELST01Table(Me)
-            Dim userDatZuIdBer As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-            Dim userDatAenIdBer As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim userDatZuIdBer As New RQELView.USERDATZUIDBERTable(Me)
+            Dim userDatAenIdBer As New RQELView.USERDATAENIDBERTable(Me)
             Dim stpjKeys As New BaseTypes.PI.RQEL.RQELView.STPJKEYTable(Me)
             Dim canaKeys As New BaseTypes.PI.RQEL.RQELView.CANAKEYTable(Me)
             Dim cubeKeys As New BaseTypes.PI.RQEL.RQELView.CUBEKEYTable(Me)

@@ -92,8 +92,8 @@ Namespace PI.STPJ
                 Dim tmpCHi1 As STPJST01View.STPJST01Table = New STPJST01View.STPJST01Table(Me)
                 Dim tmpCHi2 As STPJST02View.STPJST02Table = New STPJST02View.STPJST02Table(Me)
                 Dim tmpCHi3 As STPJST03View.STPJST03Table = New STPJST03View.STPJST03Table(Me)
-                Dim tmpCHi4 As Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = New Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                Dim tmpCHi5 As Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = New Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim tmpCHi4 As STPJView.USERDATZUIDBERTable = New STPJView.USERDATZUIDBERTable(Me)
+                Dim tmpCHi5 As STPJView.USERDATAENIDBERTable = New STPJView.USERDATAENIDBERTable(Me)
 
             End Sub
 

@@ -103,8 +103,8 @@ Namespace BaseTypes.PI.RQEL
                 ' parent and the locals are not read afterwards. The seven children match the
                 ' seven relations in the public constructor.
                 Dim tmp_RQELST01 = New RQELST01View.RQELST01Table(Me)      'Relation="RQEL_RQELST01(RQEL.PKEY=RQELST01.REFPKEY)"
-                Dim tmp_USERDATZUIDBER = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)  'Relation="RQEL_USERDATZUIDBER(RQEL.PKEY=USERDATZUIDBER.REFPKEY)"
-                Dim tmp_USERDATAENIDBER = New USERDATAENIDBERView.USERDATAENIDBERTable(Me) 'Relation="RQEL_USERDATAENIDBER(RQEL.PKEY=USERDATAENIDBER.REFPKEY)"
+                Dim tmp_USERDATZUIDBER = New RQELView.USERDATZUIDBERTable(Me)  'Relation="RQEL_USERDATZUIDBER(RQEL.PKEY=USERDATZUIDBER.REFPKEY)"
+                Dim tmp_USERDATAENIDBER = New RQELView.USERDATAENIDBERTable(Me) 'Relation="RQEL_USERDATAENIDBER(RQEL.PKEY=USERDATAENIDBER.REFPKEY)"
                 Dim tmp_STPJKEY = New STPJKEYTable(Me)      'Relation="RQEL_STPJKEY(RQEL.PKEY=STPJKEY.REFPKEY)"
                 Dim tmp_CANAKEY = New CANAKEYTable(Me)      'Relation="RQEL_CANAKEY(RQEL.PKEY=CANAKEY.REFPKEY)"
                 Dim tmp_CUBEKEY = New CUBEKEYTable(Me)      'Relation="RQEL_CUBEKEY(RQEL.PKEY=CUBEKEY.REFPKEY)"
