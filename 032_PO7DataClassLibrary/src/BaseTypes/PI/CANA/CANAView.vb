@@ -287,8 +287,8 @@ Namespace BaseTypes.PI.CANA
         Dim tCANAST01Table As New CANAST01View.CANAST01Table(Me)
         Dim tCANAST02Table As New CANAST02View.CANAST02Table(Me)
         Dim tCANAST03Table As New CANAST03View.CANAST03Table(Me)
-        Dim tUSERDATZUIDBERTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        Dim tUSERDATAENIDBERTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim tUSERDATZUIDBERTable As New USERDATZUIDBERTable(Me)
+        Dim tUSERDATAENIDBERTable As New USERDATAENIDBERTable(Me)
         Dim tSTPJIDTable As New STPJIDTable(Me)
         Dim tEAMSIDTable As New EAMSIDTable(Me)
       End Sub
