@@ -153,8 +153,8 @@ Namespace BaseTypes.PI.CUBE
                 Dim cubest01Table As New CUBEST01View.CUBEST01Table(Me)
                 Dim cubest02Table As New CUBEST02View.CUBEST02Table(Me)
                 Dim cubest03Table As New CUBEST03View.CUBEST03Table(Me)
-                Dim userdatzuidberTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                Dim userdataenidberTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim userdatzuidberTable As New CUBEView.USERDATZUIDBERTable(Me)
+                Dim userdataenidberTable As New CUBEView.USERDATAENIDBERTable(Me)
             End Sub
 
             ''' <summary>
