@@ -167,8 +167,8 @@ Partial Public Class EAMSView
 			' depends on their constructors attaching them to Me.
 			Dim EAMSST01 As New EAMSST01View.EAMSST01Table(Me) 'add child table
 			Dim EAMSST02 As New EAMSST02View.EAMSST02Table(Me) 'add child table
-			Dim USERDATZUIDBER As New Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me) 'add child table
-			Dim USERDATAENIDBER As New Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me) 'add child table
+			Dim USERDATZUIDBER As New EAMSView.USERDATZUIDBERTable(Me) 'add child table
+			Dim USERDATAENIDBER As New EAMSView.USERDATAENIDBERTable(Me) 'add child table
 		End Sub
 
 		''' <summary>
