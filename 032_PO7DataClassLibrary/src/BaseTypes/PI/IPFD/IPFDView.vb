@@ -332,8 +332,8 @@ Namespace BaseTypes.PI.IPFD
                 Dim childTable As ObroFen.Data.ModelTable
                 childTable = New IPFDST01View.IPFDST01Table(Me)
                 childTable = New IPFDST02View.IPFDST02Table(Me)
-                childTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                childTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                childTable = New USERDATZUIDBERTable(Me)
+                childTable = New USERDATAENIDBERTable(Me)
                 childTable = New CUBEIDTable(Me)
                 childTable = New RECOIDTable(Me)
                 childTable = New CANATable(Me)
