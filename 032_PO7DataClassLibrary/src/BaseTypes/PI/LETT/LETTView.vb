@@ -284,8 +284,8 @@ Partial Public Class LETTView
             childTable = New LETTST04View.LETTST04Table(Me)
             childTable = New LETTST05View.LETTST05Table(Me)
             childTable = New LETTST01View.LETTST01Table(Me)
-            childTable = New Global.ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-            childTable = New Global.ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            childTable = New USERDATZUIDBERTable(Me)
+            childTable = New USERDATAENIDBERTable(Me)
             childTable = New FAMILYIDTable(Me)
         End Sub
 
