@@ -265,8 +265,8 @@ Namespace BaseTypes.PI.PFAM
       Protected Overridable Sub CreateChildTables()
         Dim st02Child As New PFAMST02View.PFAMST02Table(Me)
         Dim st01Child As New PFAMST01View.PFAMST01Table(Me)
-        Dim zuidberChild As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        Dim aenidberChild As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim zuidberChild As New USERDATZUIDBERTable(Me)
+        Dim aenidberChild As New USERDATAENIDBERTable(Me)
         Dim representativeChild As New REPRESENTATIVETable(Me)
       End Sub
 
