@@ -341,8 +341,8 @@ Partial Public Class PJEVView
       Dim PJEVST02Table = New PJEVST02View.PJEVST02Table(Me)
       Dim PJEVST03Table = New PJEVST03View.PJEVST03Table(Me)
       Dim PJEVST01Table = New PJEVST01View.PJEVST01Table(Me)
-      Dim USERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-      Dim USERDATAENIDBERTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+      Dim USERDATZUIDBERTable = New PJEVView.USERDATZUIDBERTable(Me)
+      Dim USERDATAENIDBERTable = New PJEVView.USERDATAENIDBERTable(Me)
       Dim PRJIDTable = New PJEVView.PRJIDTable(Me)
     End Sub
 
