@@ -239,8 +239,8 @@ Namespace BaseTypes.PI.RECO
                 Dim tableRECOST03 As New RECOST03View.RECOST03Table(Me)
                 Dim tableRECOST02 As New RECOST02View.RECOST02Table(Me)
                 Dim tableRECOST01 As New RECOST01View.RECOST01Table(Me)
-                Dim tableUSERDATZUIDBER As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                Dim tableUSERDATAENIDBER As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim tableUSERDATZUIDBER As New USERDATZUIDBERTable(Me)
+                Dim tableUSERDATAENIDBER As New USERDATAENIDBERTable(Me)
                 Dim tableBIBLIMPPKEY As New BIBLIMPPKEYTable(Me)
 
             End Sub
