@@ -174,8 +174,8 @@ Partial Public Class STPJView
             Dim st01Table As New STPJST01View.STPJST01Table(Me)
             Dim st02Table As New STPJST02View.STPJST02Table(Me)
             Dim st03Table As New STPJST03View.STPJST03Table(Me)
-            Dim zuidberTable As New Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-            Dim aenidberTable As New Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim zuidberTable As New USERDATZUIDBERTable(Me)
+            Dim aenidberTable As New USERDATAENIDBERTable(Me)
         End Sub
 
         Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
