@@ -165,6 +165,8 @@ Namespace BaseTypes.PO.AKTE
                 '
                 result(Me.PrimaryKeyColumn) = result.RowIdentifier
                 '
+                result = MyBase.InitRow(result)
+                '
                 Return result
             End Function
 
