@@ -477,11 +477,11 @@ Namespace BaseTypes.PO.ASSE
             Dim childTable2 As New ASSEST01View.ASSEST01Table(Me)
             Dim childTable3 As New ASSEST03View.ASSEST03Table(Me)
             Dim childTable4 As New ASSEST02View.ASSEST02Table(Me)
-            ' The two user tables are built from the library's shared types here. ASSERow,
-            ' however, casts the tables it finds to the nested USERDATZUIDBERTable and
-            ' USERDATAENIDBERTable types of this view.
-            Dim childTable5 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-            Dim childTable6 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            ' The two user tables are built from the nested USERDATZUIDBERTable and
+            ' USERDATAENIDBERTable types of this view, the same types ASSERow casts the tables it
+            ' finds to.
+            Dim childTable5 As New USERDATZUIDBERTable(Me)
+            Dim childTable6 As New USERDATAENIDBERTable(Me)
             Dim childTable7 As New FEGRUBERTable(Me)
             Dim childTable8 As New CONTEXTTable(Me)
             Dim childTable9 As New FOREIGNPKEYTable(Me)
