@@ -134,8 +134,8 @@ Namespace BaseTypes.PO.CASC
         ' These locals are not read again. Each child table receives Me as its parent through its
         ' constructor.
         Dim dmyCASCST01Table = New CASCST01View.CASCST01Table(Me)
-        Dim dmyUSERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        Dim dmyUSERDATAENIDBERTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim dmyUSERDATZUIDBERTable = New CASCView.USERDATZUIDBERTable(Me)
+        Dim dmyUSERDATAENIDBERTable = New CASCView.USERDATAENIDBERTable(Me)
       End Sub
 
 
