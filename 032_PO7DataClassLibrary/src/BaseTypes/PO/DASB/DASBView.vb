@@ -245,8 +245,8 @@ Namespace BaseTypes.PO.DASB
             ''' </summary>
             Protected Overridable Sub CreateChildTables()
                 Dim DASBST01 = New DASBST01View.DASBST01Table(Me)
-                Dim USERDATAENIDBER = New Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim USERDATZUIDBER = New Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim USERDATAENIDBER = New USERDATAENIDBERTable(Me)
+                Dim USERDATZUIDBER = New USERDATZUIDBERTable(Me)
             End Sub
 
             ''' <summary>
