@@ -240,8 +240,8 @@ Namespace BaseTypes.PO.LAND
                 ' Each child table is built with Me as its parent. No variable in this method
                 ' keeps the instances beyond this point.
                 Dim newLANDST01 As New LANDST01View.LANDST01Table(Me)
-                Dim newUSERDATZUIDBER As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                Dim newUSERDATAENIDBER As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim newUSERDATZUIDBER As New USERDATZUIDBERTable(Me)
+                Dim newUSERDATAENIDBER As New USERDATAENIDBERTable(Me)
                 Dim newAFBR As New AFBRTable(Me)
             End Sub
 
