@@ -77,8 +77,8 @@ Namespace BaseTypes.PO.MCHO
 			Protected Overridable Sub CreateChildTables()
 				Dim childTableMCHOST01 As MCHOST01View.MCHOST01Table = New MCHOST01View.MCHOST01Table(Me)
 				Dim childTableCONTEXT As New CONTEXTTable(Me)
-				Dim childTableUSERDATZUIDBER As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-				Dim childTableUSERDATAENIDBER As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+				Dim childTableUSERDATZUIDBER As New USERDATZUIDBERTable(Me)
+				Dim childTableUSERDATAENIDBER As New USERDATAENIDBERTable(Me)
 			End Sub
 
 			''' <summary>
