@@ -272,8 +272,8 @@ Partial Public Class S004View
         ''' </summary>
         Protected Overridable Sub CreateChildTables()
             Dim childTableS004ST02 As New S004ST02View.S004ST02Table(Me)
-            Dim childTableEnteredBy As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim childTableAuthor As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim childTableEnteredBy As New USERDATAENIDBERTable(Me)
+            Dim childTableAuthor As New USERDATZUIDBERTable(Me)
         End Sub
 
         ''' <summary>
