@@ -89,8 +89,8 @@ Partial Public Class S014View
     ''' relations right after this call.
     ''' </summary>
     Protected Overridable Sub CreateChildTables()
-      Dim childTable As ObroFen.Data.ModelTable = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-      childTable = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+      Dim childTable As ObroFen.Data.ModelTable = New USERDATZUIDBERTable(Me)
+      childTable = New USERDATAENIDBERTable(Me)
     End Sub
 
     ''' <summary>
