@@ -360,8 +360,8 @@ Partial Public Class S015View
 
         Protected Overridable Sub CreateChildTables()
             Dim t_S015ST01 As New S015ST01View.S015ST01Table(Me)
-            Dim t_USERDATAENIDBER As New Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim t_USERDATZUIDBER As New Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim t_USERDATAENIDBER As New S015View.USERDATAENIDBERTable(Me)
+            Dim t_USERDATZUIDBER As New S015View.USERDATZUIDBERTable(Me)
             Dim t_ADRSMASK As New S015View.ADRSMASKTable(Me)
             Dim t_CAS02RELAPKEY As New S015View.CAS02RELAPKEYTable(Me)
             Dim t_NGENQMODE As New S015View.NGENQMODETable(Me)
