@@ -145,8 +145,8 @@ Namespace BaseTypes.PO.S019
 				' The child tables are constructed with this table as their parent. The locals are
 				' not read afterwards.
 				Dim s019St01Child As New S019ST01View.S019ST01Table(DirectCast(Me, S019Table))
-				Dim createdChild As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(CType(Me, ObroFen.Data.Specialized.ModelTable))
-				Dim modifiedChild As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(CType(Me, ObroFen.Data.Specialized.ModelTable))
+				Dim createdChild As New S019View.USERDATZUIDBERTable(DirectCast(Me, S019Table))
+				Dim modifiedChild As New S019View.USERDATAENIDBERTable(DirectCast(Me, S019Table))
 			End Sub
 #End Region
 
