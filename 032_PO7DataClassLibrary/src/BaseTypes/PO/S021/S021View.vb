@@ -232,8 +232,8 @@ Namespace BaseTypes.PO.S021
                 Dim s021ST05Tbl As New S021ST05View.S021ST05Table(Me)
                 Dim s021ST01Tbl As New S021ST01View.S021ST01Table(Me)
                 Dim s021ST02Tbl As New S021ST02View.S021ST02Table(Me)
-                Dim userDatZuIdBerTbl As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                Dim userDatAenIdBerTbl As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim userDatZuIdBerTbl As New S021View.USERDATZUIDBERTable(Me)
+                Dim userDatAenIdBerTbl As New S021View.USERDATAENIDBERTable(Me)
             End Sub
 
 #End Region
