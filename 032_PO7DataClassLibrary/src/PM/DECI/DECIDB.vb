@@ -108,8 +108,8 @@ Namespace PM.DECI
                 ' Every table below is created with Me as its parent table. The four DECIST tables
                 ' and the USERDATZUIDBER and USERDATAENIDBER tables are direct children, and the
                 ' last four are relation tables.
-                Dim childTable As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable
-                Dim childTable1 As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable
+                Dim childTable As DECIView.USERDATZUIDBERTable
+                Dim childTable1 As DECIView.USERDATAENIDBERTable
                 Dim childTable5 As PO7DataClassLibrary.BaseTypes.PM.DECI.DECIView.PTMGIDTable
                 Dim childTable6 As PO7DataClassLibrary.BaseTypes.PM.DECI.DECIView.PTVLIDTable
                 Dim childTable7 As PO7DataClassLibrary.BaseTypes.PM.DECI.DECIView.DECISIONTable
@@ -124,8 +124,8 @@ Namespace PM.DECI
                 DECIST01Table = New DECIST01View.DECIST01Table(Me)
                 DECIST03Table = New DECIST03View.DECIST03Table(Me)
                 DECIST02Table = New DECIST02View.DECIST02Table(Me)
-                childTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                childTable1 = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                childTable = New DECIView.USERDATZUIDBERTable(Me)
+                childTable1 = New DECIView.USERDATAENIDBERTable(Me)
 
                 ' Child view and copied relation views (not immediatly dbchildview)
                 childTable5 = New PO7DataClassLibrary.BaseTypes.PM.DECI.DECIView.PTMGIDTable(Me)

@@ -114,8 +114,8 @@ Namespace PO.CASC
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
         Dim child116 As New CASCST01View.CASCST01Table(Me)
-        Dim zuidberTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        Dim enidberTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim zuidberTable As New CASCView.USERDATZUIDBERTable(Me)
+        Dim enidberTable As New CASCView.USERDATAENIDBERTable(Me)
       End Sub
 
       ''' <summary>

@@ -111,8 +111,8 @@ Namespace PO.DASB
 			''' </summary>
 			Protected Overrides Sub CreateChildTables()
 				Dim dasbst01Table As New DASBST01View.DASBST01Table(Me)
-				Dim enidberTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Dim zuidberTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim enidberTable As New DASBView.USERDATAENIDBERTable(Me)
+				Dim zuidberTable As New DASBView.USERDATZUIDBERTable(Me)
 			End Sub
 
 			''' <summary>

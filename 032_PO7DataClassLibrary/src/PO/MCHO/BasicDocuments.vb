@@ -170,8 +170,8 @@ Namespace PO.MCHO
 
                 Dim relCONTEXT As New BaseTypes.PO.MCHO.MCHOView.CONTEXTTable(Me) 'Data table for subtable CONTEXT.
 
-                Dim rel01 As New USERDATZUIDBERView.USERDATZUIDBERTable(Me) 'Data table for subtable USERDATZUIDBER.
-                Dim rel02 As New USERDATAENIDBERView.USERDATAENIDBERTable(Me) 'Data table for subtable USERDATAENIDBER.
+                Dim rel01 As New MCHOView.USERDATZUIDBERTable(Me) 'Data table for subtable USERDATZUIDBER.
+                Dim rel02 As New MCHOView.USERDATAENIDBERTable(Me) 'Data table for subtable USERDATAENIDBER.
             End Sub
 
             Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
@@ -334,8 +334,8 @@ Namespace PO.LAND
             Protected Overrides Sub CreateChildTables()
                 Dim st01 As New LANDST01View.LANDST01Table(Me) 'Data table for subtable st01.
 
-                Dim rel01 As New USERDATZUIDBERView.USERDATZUIDBERTable(Me) 'Data table for subtable USERDATZUIDBER.
-                Dim rel02 As New USERDATAENIDBERView.USERDATAENIDBERTable(Me) 'Data table for subtable USERDATAENIDBER.
+                Dim rel01 As New LANDView.USERDATZUIDBERTable(Me) 'Data table for subtable USERDATZUIDBER.
+                Dim rel02 As New LANDView.USERDATAENIDBERTable(Me) 'Data table for subtable USERDATAENIDBER.
                 Dim relAFBR As New BaseTypes.PO.LAND.LANDView.AFBRTable(Me) 'Data table for subtable AFBR.
 
             End Sub

@@ -148,8 +148,8 @@ Namespace PO.ROOM
 
                 ' create new tables
                 Dim st01Table As New ROOMST01View.ROOMST01Table(Me)
-                Dim enidberTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim zuidberTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim enidberTable As New ROOMView.USERDATAENIDBERTable(Me)
+                Dim zuidberTable As New ROOMView.USERDATZUIDBERTable(Me)
                 Dim adrsTable As New BaseTypes.PO.ROOM.ROOMView.ADRSTable(Me)
 
             End Sub

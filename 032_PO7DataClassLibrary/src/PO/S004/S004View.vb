@@ -150,8 +150,8 @@ Namespace PO.S004
 
                 ' create new tables
                 Dim st02Table As New S004ST02View.S004ST02Table(Me)
-                Dim enidberTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim zuidberTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim enidberTable As New S004View.USERDATAENIDBERTable(Me)
+                Dim zuidberTable As New S004View.USERDATZUIDBERTable(Me)
 
             End Sub
 #End Region

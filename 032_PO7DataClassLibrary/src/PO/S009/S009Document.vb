@@ -109,8 +109,8 @@ Namespace PO.S009
       ''' dropped here.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Dim zuidberTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        Dim enidberTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim zuidberTable As New S009View.USERDATZUIDBERTable(Me)
+        Dim enidberTable As New S009View.USERDATAENIDBERTable(Me)
       End Sub
 
       ''' <summary>

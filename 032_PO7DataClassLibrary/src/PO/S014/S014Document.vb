@@ -112,8 +112,8 @@ Namespace PO.S014
       ''' dropped here.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Dim zuidberTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        Dim enidberTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim zuidberTable As New S014View.USERDATZUIDBERTable(Me)
+        Dim enidberTable As New S014View.USERDATAENIDBERTable(Me)
       End Sub
 
       ''' <summary>

@@ -136,8 +136,8 @@ Namespace PO.S015
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
                 Dim st01Child As New S015ST01View.S015ST01Table(Me)
-                Dim userDataEnIdBerChild As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim userDatZuIdBerChild As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim userDataEnIdBerChild As New S015View.USERDATAENIDBERTable(Me)
+                Dim userDatZuIdBerChild As New S015View.USERDATZUIDBERTable(Me)
                 Dim adrsMaskChild As New PO7DataClassLibrary.BaseTypes.PO.S015.S015View.ADRSMASKTable(Me)
                 Dim cas02RelapKeyChild As New PO7DataClassLibrary.BaseTypes.PO.S015.S015View.CAS02RELAPKEYTable(Me)
                 Dim ngenqModeChild As New PO7DataClassLibrary.BaseTypes.PO.S015.S015View.NGENQMODETable(Me)

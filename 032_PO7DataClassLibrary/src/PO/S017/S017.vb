@@ -130,8 +130,8 @@ Namespace PO.S017
             ''' Me as the parent.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim userDatZuIdBerChild As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                Dim userDataEnIdBerChild As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim userDatZuIdBerChild As New S017View.USERDATZUIDBERTable(Me)
+                Dim userDataEnIdBerChild As New S017View.USERDATAENIDBERTable(Me)
                 Dim aEquivalentToChild As New PO7DataClassLibrary.BaseTypes.PO.S017.S017View.AEQUIVALENTTOTable(Me)
             End Sub
 

@@ -149,8 +149,8 @@ Public Class S019View
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
             Dim st1 As New S019ST01View.S019ST01Table(Me)
-            Dim zu As New Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-            Dim t As New Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim zu As New S019View.USERDATZUIDBERTable(Me)
+            Dim t As New S019View.USERDATAENIDBERTable(Me)
         End Sub
 
         ''' <summary>

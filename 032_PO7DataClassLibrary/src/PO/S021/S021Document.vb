@@ -237,10 +237,10 @@ End Class 'S021Document
                 Dim child237 As New S021ST02View.S021ST02Table(Me)
 
                 ' USERDATZUIDBER - Pseudotable code related to S021View table
-                Dim child240 As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim child240 As New S021View.USERDATZUIDBERTable(Me)
 
                 ' USERDATAENIDBER - Pseudotable code related to S021View table
-                Dim child243 As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim child243 As New S021View.USERDATAENIDBERTable(Me)
 
             End Sub
 

@@ -144,8 +144,8 @@ Namespace PO.S026
       Protected Overrides Sub CreateChildTables()
         Dim st01Table As New BaseTypes.PO.S026.S026View.S026ST01Table(Me)
         Dim st02Table As New BaseTypes.PO.S026.S026View.S026ST02Table(Me)
-        Dim userDataEnIdTable As New Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Dim userDatZuIdTable As New Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim userDataEnIdTable As New S026View.USERDATAENIDBERTable(Me)
+        Dim userDatZuIdTable As New S026View.USERDATZUIDBERTable(Me)
       End Sub
 
       ''' <summary>
@@ -315,8 +315,8 @@ Namespace PO.S027
       ''' reference tables next to the user-data tables.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Dim userDataEnIdTable As New Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Dim userDatZuIdTable As New Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim userDataEnIdTable As New S027View.USERDATAENIDBERTable(Me)
+        Dim userDatZuIdTable As New S027View.USERDATZUIDBERTable(Me)
 
         Dim refContextTable As New BaseTypes.PO.S027.S027View.REFCONTEXTTable(Me)
         Dim referenceTable As New BaseTypes.PO.S027.S027View.REFERENCETable(Me)
@@ -481,8 +481,8 @@ Namespace PO.VZDF
         Dim st02Table As New VZDFST02View.VZDFST02Table(Me)
         Dim fegruberTable As New FEGRUBERView.FEGRUBERTable(Me)
         Dim groupBerTable As New GROUP_BERView.GROUP_BERTable(Me)
-        Dim userDataEnIdTable As New Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Dim userDatZuIdTable As New Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim userDataEnIdTable As New VZDFView.USERDATAENIDBERTable(Me)
+        Dim userDatZuIdTable As New VZDFView.USERDATZUIDBERTable(Me)
         Dim valueListContextTable As New BaseTypes.PO.VZDF.VZDFView.VALUELISTCONTEXTTable(Me)
 
       End Sub

@@ -108,8 +108,8 @@ Namespace PO.S039
             Protected Overrides Sub CreateChildTables()
                 Dim table As PO7DataClassLibrary.BaseTypes.PO.S039.S039ST01View.S039ST01Table
                 table = New S039ST01View.S039ST01Table(Me)
-                Dim table21 As USERDATAENIDBERView.USERDATAENIDBERTable = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim table22 As USERDATZUIDBERView.USERDATZUIDBERTable = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim table21 As S039View.USERDATAENIDBERTable = New S039View.USERDATAENIDBERTable(Me)
+                Dim table22 As S039View.USERDATZUIDBERTable = New S039View.USERDATZUIDBERTable(Me)
             End Sub
             ''' <summary>
             ''' Both arguments are ignored. Every request gets an unfiltered view over this whole

@@ -103,8 +103,8 @@ Namespace PO.TODO
                 table5 = New TODOST07View.TODOST07Table(Me)
                 Dim table6 As PO7DataClassLibrary.BaseTypes.PO.TODO.TODOST02View.TODOST02Table
                 table6 = New TODOST02View.TODOST02Table(Me)
-                Dim table13 As USERDATZUIDBERView.USERDATZUIDBERTable = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                Dim table14 As USERDATAENIDBERView.USERDATAENIDBERTable = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim table13 As TODOView.USERDATZUIDBERTable = New TODOView.USERDATZUIDBERTable(Me)
+                Dim table14 As TODOView.USERDATAENIDBERTable = New TODOView.USERDATAENIDBERTable(Me)
                 Dim table16 As PO7DataClassLibrary.BaseTypes.PO.TODO.TODOView.PRIORITAETTable = New PO7DataClassLibrary.BaseTypes.PO.TODO.TODOView.PRIORITAETTable(Me)
                 Dim table17 As PO7DataClassLibrary.BaseTypes.PO.TODO.TODOView.KATEGTable = New PO7DataClassLibrary.BaseTypes.PO.TODO.TODOView.KATEGTable(Me)
                 Dim table18 As PO7DataClassLibrary.BaseTypes.PO.TODO.TODOView.AKTSTATUSUSERTable = New PO7DataClassLibrary.BaseTypes.PO.TODO.TODOView.AKTSTATUSUSERTable(Me)

@@ -75,8 +75,8 @@ Namespace PO.WRAPWOFL
 			Protected Overrides Sub CreateChildTables()
 				Dim st01Table As New WRAPWOFLST01View.WRAPWOFLST01Table(Me)
 				Dim st02Table As New WRAPWOFLST02View.WRAPWOFLST02Table(Me)
-				Dim zuidberTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-				Dim aenidberTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+				Dim zuidberTable As New WRAPWOFLView.USERDATZUIDBERTable(Me)
+				Dim aenidberTable As New WRAPWOFLView.USERDATAENIDBERTable(Me)
 				Dim qualifiedNameTable As New ACTIVITYQUALIFIEDNAMETable(Me)
 			End Sub
 

@@ -152,8 +152,8 @@ Namespace PO.XDOC
                 Dim childTable_XDOCST04 As New XDOCST04View.XDOCST04Table(Me)
                 ' These two tables come from the model library's specialized namespace, not from
                 ' this document's namespace.
-                Dim childTable_USERDATZUIDBER As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                Dim childTable_USERDATAENIDBER As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim childTable_USERDATZUIDBER As New XDOCView.USERDATZUIDBERTable(Me)
+                Dim childTable_USERDATAENIDBER As New XDOCView.USERDATAENIDBERTable(Me)
                 Dim childTable_STATE As New XDOCView.STATETable(Me)
                 Dim childTable_CATEGORY As New XDOCView.CATEGORYTable(Me)
                 Dim childTable_SCOPE As New XDOCView.SCOPETable(Me)

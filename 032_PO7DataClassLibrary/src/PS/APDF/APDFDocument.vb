@@ -144,8 +144,8 @@ Public Class APDFView
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
             Dim st1 As New APDFST01View.APDFST01Table(Me)
-            Dim t As New Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim zu As New Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim t As New APDFView.USERDATAENIDBERTable(Me)
+            Dim zu As New APDFView.USERDATZUIDBERTable(Me)
 
             Dim APDF_APDX_CONTEXT As New PO7DataClassLibrary.BaseTypes.PS.APDF.APDFView.APDXCONTEXTTable(Me)
             Dim APDF_BASE_CONTEXT As New PO7DataClassLibrary.BaseTypes.PS.APDF.APDFView.BASECONTEXTTable(Me)

@@ -135,8 +135,8 @@ Public Class CMISView
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
             Dim st1 As New CMISST01View.CMISST01Table(Me)
-            Dim t As New Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim zu As New Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim t As New CMISView.USERDATAENIDBERTable(Me)
+            Dim zu As New CMISView.USERDATZUIDBERTable(Me)
             Dim cont As New PO7DataClassLibrary.BaseTypes.PS.CMIS.CMISView.CONTEXTTable(Me)
             Dim EXTERNALTYPEIDSELECTOR As New PO7DataClassLibrary.BaseTypes.PS.CMIS.CMISView.EXTERNALTYPEIDSELECTORTable(Me)
         End Sub

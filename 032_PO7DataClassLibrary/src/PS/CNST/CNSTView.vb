@@ -102,8 +102,8 @@ Namespace PS.CNST
                 ' The new tables are not stored. The two user data tables are the same types
                 ' WOFLTable creates, here created in the opposite order.
                 Dim child104 As New CNSTST01View.CNSTST01Table(Me)
-                Dim child105 As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                Dim child106 As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim child105 As New CNSTView.USERDATZUIDBERTable(Me)
+                Dim child106 As New CNSTView.USERDATAENIDBERTable(Me)
 				
             End Sub
 

@@ -117,10 +117,10 @@ Namespace PS.DIALOG
                 Dim DIALOGST01Table = New DIALOGST01View.DIALOGST01Table(Me)
                 'END Link to DIALOGST01
                 'BEGIN Outgoing Link to DIALOGRMF_UIDBER (UIDAsset)       
-                Dim USERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim USERDATZUIDBERTable = New DIALOGView.USERDATZUIDBERTable(Me)
                 'END Outgoing Link to DIALOGRMF_UIDBER
                 'BEGIN Outgoing Link to DIALOGRMF_UIDENT (UIDAsset)       
-                Dim USERDATAENIDBERTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim USERDATAENIDBERTable = New DIALOGView.USERDATAENIDBERTable(Me)
                 'END Outgoing Link to DIALOGRMF_UIDENT
             End Sub
 

@@ -135,8 +135,8 @@ Namespace PS.EXECWOFL
             ''' USERDATZUIDBER tables are built the same way under FILTTable.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim uSERDATAENIDBERTable = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim uSERDATZUIDBERTable = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim uSERDATAENIDBERTable = New EXECWOFLView.USERDATAENIDBERTable(Me)
+                Dim uSERDATZUIDBERTable = New EXECWOFLView.USERDATZUIDBERTable(Me)
                 Dim galbeToTable = New BaseTypes.PS.EXECWOFL.EXECWOFLView.GALBETOTable(Me)
                 Dim iCONTable = New BaseTypes.PS.EXECWOFL.EXECWOFLView.ICONTable(Me)
                 Dim kATEGORIETable = New BaseTypes.PS.EXECWOFL.EXECWOFLView.KATEGORIETable(Me)

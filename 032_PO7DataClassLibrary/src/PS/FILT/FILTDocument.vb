@@ -131,8 +131,8 @@ Namespace PS.FILT
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
                 Dim cAPTIONIDBERTable = New CAPTIONIDBERView.CAPTIONIDBERTable(Me)
-                Dim uSERDATAENIDBERTable = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim uSERDATZUIDBERTable = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim uSERDATAENIDBERTable = New FILTView.USERDATAENIDBERTable(Me)
+                Dim uSERDATZUIDBERTable = New FILTView.USERDATZUIDBERTable(Me)
                 Dim fILTCTRLTable = New FILTCTRLView.FILTCTRLTable(Me)
             End Sub
 

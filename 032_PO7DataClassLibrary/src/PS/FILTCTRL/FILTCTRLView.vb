@@ -113,9 +113,9 @@ Namespace PS.FILTCTRL
       Protected Overrides Sub CreateChildTables()
 
         ' Both user-data tables are created with this table as their parent.
-        Dim child As USERDATAENIDBERView.USERDATAENIDBERTable = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim child As FILTCTRLView.USERDATAENIDBERTable = New FILTCTRLView.USERDATAENIDBERTable(Me)
 
-        Dim child1 As USERDATZUIDBERView.USERDATZUIDBERTable = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim child1 As FILTCTRLView.USERDATZUIDBERTable = New FILTCTRLView.USERDATZUIDBERTable(Me)
 
       End Sub
 

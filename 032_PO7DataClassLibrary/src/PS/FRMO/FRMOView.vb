@@ -218,8 +218,8 @@ Public Class FRMOView
       Dim frmost02Table As New FRMOST02View.FRMOST02Table(Me)
       Dim frmost01Table As New FRMOST01View.FRMOST01Table(Me)
       ' These two child tables come from the data model library, not from this namespace.
-      Dim userdata_enidberTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-      Dim userdata_zuidberTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+      Dim userdata_enidberTable As New FRMOView.USERDATAENIDBERTable(Me)
+      Dim userdata_zuidberTable As New FRMOView.USERDATZUIDBERTable(Me)
       Dim pwrite As New BaseTypes.PS.FRMO.FRMOView.PWRITable(Me)
     End Sub
 

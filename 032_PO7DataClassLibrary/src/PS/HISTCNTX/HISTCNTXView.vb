@@ -69,9 +69,9 @@ Namespace PS.HISTCNTX
             Protected Overrides Sub CreateChildTables()
                 Dim t1 As New HISTCNTXST01View.HISTCNTXST01Table(Me)
                 Dim t2 As New HISTCNTXST02View.HISTCNTXST02Table(Me)
-                Dim t3 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim t3 As New HISTCNTXView.USERDATAENIDBERTable(Me)
                 Dim t4 As New PO7DataClassLibrary.BaseTypes.PS.HISTCNTX.HISTCNTXView.CONTEXTTable(Me)
-                Dim t5 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim t5 As New HISTCNTXView.USERDATZUIDBERTable(Me)
             End Sub
 
             ''' <summary>

@@ -102,8 +102,8 @@ Public Class LFLDView
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
             Dim LFLDST01Table As New PS.LFLD.LFLDST01View.LFLDST01Table(Me)
-            Dim USERDATZUIDBERTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-            Dim USERDATAENIDBERTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim USERDATZUIDBERTable As New LFLDView.USERDATZUIDBERTable(Me)
+            Dim USERDATAENIDBERTable As New LFLDView.USERDATAENIDBERTable(Me)
             Dim TABLESELECTORBERTable As New TABLESELECTORBERView.TABLESELECTORBERTable(Me)
             Dim DESCLFLDPKEYTable As New DESCLFLDPKEYView.DESCLFLDPKEYTable(Me)
             Dim FICONTEXTTable As New FICONTEXTView.FICONTEXTTable(Me)

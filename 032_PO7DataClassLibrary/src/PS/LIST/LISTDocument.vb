@@ -105,8 +105,8 @@ Public Class LISTView
             Dim d As New LISTST02View.LISTST02Table(Me)
             Dim d2 As New LISTST01View.LISTST01Table(Me)
 
-            Dim du As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-            Dim due As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim du As New LISTView.USERDATZUIDBERTable(Me)
+            Dim due As New LISTView.USERDATAENIDBERTable(Me)
 
             Dim dContext = New BaseTypes.PS.LIST.LISTView.CONTEXTTable(Me)
             Dim dQuickview = New BaseTypes.PS.LIST.LISTView.QUICKVIEWTable(Me)

@@ -69,8 +69,8 @@ Namespace PS.MBAR
                 ' and its effect is what counts.
                 Dim tST02 As New MBARST02View.MBARST02Table(Me)
                 Dim tST01 As New MBARST01View.MBARST01Table(Me)
-                Dim tEnID As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim tZuID As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim tEnID As New MBARView.USERDATAENIDBERTable(Me)
+                Dim tZuID As New MBARView.USERDATZUIDBERTable(Me)
                 Dim tContext As New BaseTypes.PS.MBAR.MBARView.CONTEXTTable(Me)
                 Dim tFuncCost As New BaseTypes.PS.MBAR.MBARView.FNCOSTable(Me)
                 Dim tTgtKey As New BaseTypes.PS.MBAR.MBARView.TARGETKEYTable(Me)

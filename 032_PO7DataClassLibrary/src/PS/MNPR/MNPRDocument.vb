@@ -169,8 +169,8 @@ Namespace PS.MNPR
         'MNPRST01
         Dim st01 As New MNPRST01View.MNPRST01Table(Me)
 
-        Dim ds As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        Dim ae As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim ds As New MNPRView.USERDATZUIDBERTable(Me)
+        Dim ae As New MNPRView.USERDATAENIDBERTable(Me)
       End Sub
 
       ''' <summary>

@@ -51,8 +51,8 @@ Namespace PS.NGEN
       ''' parent, and the locals are never read.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Dim DummyUser As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        Dim DummyUserEn As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim DummyUser As New NGENView.USERDATZUIDBERTable(Me)
+        Dim DummyUserEn As New NGENView.USERDATAENIDBERTable(Me)
         Dim DummyCorrectAlg As New BaseTypes.PS.NGEN.NGENView.CORRECTALGTable(Me)
       End Sub
       ''' <summary>

@@ -113,9 +113,9 @@ Namespace PS.PWRI
       Protected Overrides Sub CreateChildTables()
 
         ' Both user-data tables are created with this table as their parent.
-        Dim child As USERDATAENIDBERView.USERDATAENIDBERTable = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim child As PWRIView.USERDATAENIDBERTable = New PWRIView.USERDATAENIDBERTable(Me)
 
-        Dim child1 As USERDATZUIDBERView.USERDATZUIDBERTable = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim child1 As PWRIView.USERDATZUIDBERTable = New PWRIView.USERDATZUIDBERTable(Me)
 
       End Sub
 

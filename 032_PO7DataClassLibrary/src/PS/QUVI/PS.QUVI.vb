@@ -158,8 +158,8 @@ Namespace PS.QUVI
 
         t = New QUVIST01View.QUVIST01Table(Me)
         Dim st02Table As New QUVIST02View.QUVIST02Table(Me)
-        Dim ENIDBER As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Dim ZUIDBER As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim ENIDBER As New QUVIView.USERDATAENIDBERTable(Me)
+        Dim ZUIDBER As New QUVIView.USERDATZUIDBERTable(Me)
         Dim contextTable As New PO7BaseTypes.PS.QUVI.QUVIView.CONTEXTTable(Me)
         Dim endActivityTable As New ENDACTIVITYView.ENDACTIVITYTable(Me)
         Dim listIdTable As New PO7BaseTypes.PS.QUVI.QUVIView.LISTIDTable(Me)

@@ -113,9 +113,9 @@ Namespace PS.SCED
       Protected Overrides Sub CreateChildTables()
 
         ' Both user-data tables are created with this table as their parent.
-        Dim child As USERDATAENIDBERView.USERDATAENIDBERTable = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim child As SCEDView.USERDATAENIDBERTable = New SCEDView.USERDATAENIDBERTable(Me)
 
-        Dim child1 As USERDATZUIDBERView.USERDATZUIDBERTable = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim child1 As SCEDView.USERDATZUIDBERTable = New SCEDView.USERDATZUIDBERTable(Me)
 
       End Sub
 

@@ -115,8 +115,8 @@ End Class
             ' STORST01Table, the USERDATZUIDBER and USERDATAENIDBER tables from the model library,
             ' and LANDOCUMENTSTable.
             Dim ss01 = New STORST01View.STORST01Table(Me)
-            Dim zuid = new ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-            Dim enid = new ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)       
+            Dim zuid = new STORView.USERDATZUIDBERTable(Me)
+            Dim enid = new STORView.USERDATAENIDBERTable(Me)       
             Dim ld   = New BaseTypes.PS.STORAGE.STORView.LANDOCUMENTSTable(Me)
 
         End Sub

@@ -113,9 +113,9 @@ Namespace PS.TBRD
       Protected Overrides Sub CreateChildTables()
 
         ' Both user-data tables are created with this table as their parent.
-        Dim child As USERDATAENIDBERView.USERDATAENIDBERTable = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim child As TBRDView.USERDATAENIDBERTable = New TBRDView.USERDATAENIDBERTable(Me)
 
-        Dim child1 As USERDATZUIDBERView.USERDATZUIDBERTable = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim child1 As TBRDView.USERDATZUIDBERTable = New TBRDView.USERDATZUIDBERTable(Me)
 
       End Sub
 

@@ -111,8 +111,8 @@ End Class
 
             ' Builds the child tables, each with this table as its parent. APDFBERTable is created
             ' here, which is why its constructor takes a USERAPDXTable.
-            Dim zuid = new ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-            Dim enid = new ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim zuid = new USERAPDXView.USERDATZUIDBERTable(Me)
+            Dim enid = new USERAPDXView.USERDATAENIDBERTable(Me)
             Dim pdf = New APDFBERView.APDFBERTable(Me)
             Dim dasb = New BaseTypes.PS.USERAPDX.USERAPDXView.DASBTable(Me)
 

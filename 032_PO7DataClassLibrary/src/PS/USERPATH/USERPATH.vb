@@ -75,8 +75,8 @@ Namespace PS.USERPATH
          Protected Overrides Sub CreateChildTables()
 				Dim child76 As New PATHBERView.PATHBERTable(Me)
 
-				Dim child78 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Dim child79 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim child78 As New USERPATHView.USERDATAENIDBERTable(Me)
+				Dim child79 As New USERPATHView.USERDATZUIDBERTable(Me)
 
 				Dim child81 As New PO7DataClassLibrary.BaseTypes.PS.USERPATH.USERPATHView.LANCLIENTTable(Me)
 				Dim child82 As New PO7DataClassLibrary.BaseTypes.PS.USERPATH.USERPATHView.LANDOCUMENTTable(Me)

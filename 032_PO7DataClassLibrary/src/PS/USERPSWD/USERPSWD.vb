@@ -231,8 +231,8 @@ HasPasswords:
 				Dim child231 As New CNSTPROFILEBERView.CNSTPROFILEBERTable(Me)
 				Dim child232 As New EXCLCNSTPROFILEBERView.EXCLCNSTPROFILEBERTable(Me)
 				Dim child233 As New FNCTPROFILEIDBERView.FNCTPROFILEIDBERTable(Me)
-				Dim child234 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Dim child235 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim child234 As New USERPSWDView.USERDATAENIDBERTable(Me)
+				Dim child235 As New USERPSWDView.USERDATZUIDBERTable(Me)
 				Dim child236 As New RT_SEARCHABLEBERView.RT_SEARCHABLEBERTable(Me)
 
 				Dim child238 As New PO7DataClassLibrary.BaseTypes.PS.USERPSWD.USERPSWDView.ADRSIDTable(Me)

@@ -105,8 +105,8 @@ Namespace PS.WOFL
                 ' constructor does with the Me it receives.
                 Dim child106 As New WOFLST01View.WOFLST01Table(Me)
                 Dim child107 As New WOFLST02View.WOFLST02Table(Me)
-                Dim child108 As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim child109 As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim child108 As New WOFLView.USERDATAENIDBERTable(Me)
+                Dim child109 As New WOFLView.USERDATZUIDBERTable(Me)
 				
                 Dim child111 As New WOFLView.CONTEXTTable(Me)
             End Sub

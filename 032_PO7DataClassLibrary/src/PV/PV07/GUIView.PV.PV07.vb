@@ -100,8 +100,8 @@ Namespace PV.PV07
                 ' The variable is never read. Each child table is tied to this table through the
                 ' constructor argument.
                 childTable = New PV07ST01View.PV07ST01Table(Me)
-                childTable = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                childTable = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                childTable = New PV07View.USERDATZUIDBERTable(Me)
+                childTable = New PV07View.USERDATAENIDBERTable(Me)
                 childTable = New TEFITable(Me)
             End Sub
 

@@ -229,8 +229,8 @@ Namespace BaseTypes.PO.ADRS
                 table = New ADRSST01View.ADRSST01Table(Me)
                 table = New ADRSST05View.ADRSST05Table(Me)
                 table = New ADRSST02View.ADRSST02Table(Me)
-                table = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                table = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                table = New ADRSView.USERDATZUIDBERTable(Me)
+                table = New ADRSView.USERDATAENIDBERTable(Me)
                 table = New FEGRUBERView.FEGRUBERTable(Me)
                 table = New MUFUIDBERView.MUFUIDBERTable(Me)
                 ' The lookup tables from LANDSL through KREWAEHRSL are nested in ADRSView. The

@@ -112,8 +112,8 @@ Namespace BaseTypes.PO.COMU
         Dim child112 As New COMUST01View.COMUST01Table(Me)
         Dim child113 As New COMUST02View.COMUST02Table(Me)
 
-        Dim child115 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        Dim child116 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim child115 As New COMUView.USERDATZUIDBERTable(Me)
+        Dim child116 As New COMUView.USERDATAENIDBERTable(Me)
         Dim child117 As New STATUSTable(Me)
         Dim child118 As New SENDERTable(Me)
         Dim child119 As New BASEIDTable(Me)

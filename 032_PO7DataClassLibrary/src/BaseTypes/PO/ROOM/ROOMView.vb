@@ -247,9 +247,9 @@ Partial Public Class ROOMView
         Protected Overridable Sub CreateChildTables()
             Dim ROOMST01 As New ROOMST01View.ROOMST01Table(Me)
 
-            Dim USERDATAENIDBER As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim USERDATAENIDBER As New ROOMView.USERDATAENIDBERTable(Me)
 
-            Dim USERDATZUIDBER As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim USERDATZUIDBER As New ROOMView.USERDATZUIDBERTable(Me)
 
             Dim ADRS As New ADRSTable(Me)
 

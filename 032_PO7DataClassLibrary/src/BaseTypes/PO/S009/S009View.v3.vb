@@ -178,8 +178,8 @@ Namespace BaseTypes.PO.S009
 
         ' Each child table is built with Me as its parent table. The relations in New then find it
         ' under its TABLENAME.
-        table = New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        table = New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        table = New S009View.USERDATZUIDBERTable(Me)
+        table = New S009View.USERDATAENIDBERTable(Me)
       End Sub
 
       Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView

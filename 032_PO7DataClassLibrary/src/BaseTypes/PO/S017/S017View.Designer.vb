@@ -298,8 +298,8 @@ Namespace BaseTypes.PO.S017
       End Sub
 
       Protected Overridable Sub CreateChildTables()
-        Dim USERDATZUIDBERTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        Dim USERDATAENIDBERTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim USERDATZUIDBERTable As New S017View.USERDATZUIDBERTable(Me)
+        Dim USERDATAENIDBERTable As New S017View.USERDATAENIDBERTable(Me)
         Dim AEQUIVALENTTOTable As New S017View.AEQUIVALENTTOTable(Me)
       End Sub
 

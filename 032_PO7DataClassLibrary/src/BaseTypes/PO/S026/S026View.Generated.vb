@@ -319,8 +319,8 @@ Namespace BaseTypes.PO.S026
                 ' variables are not read again.
                 Dim S026ST01 As New S026ST01Table(Me)
                 Dim S026ST02 As New S026ST02Table(Me)
-                Dim USERDATAENIDBER As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim USERDATZUIDBER As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim USERDATAENIDBER As New S026View.USERDATAENIDBERTable(Me)
+                Dim USERDATZUIDBER As New S026View.USERDATZUIDBERTable(Me)
 
             End Sub
             Public Overrides Function CreateView(ByVal parentRelation As ObroFen.Data.ModelRelation, ByVal parentRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelView

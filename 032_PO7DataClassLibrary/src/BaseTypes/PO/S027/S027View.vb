@@ -294,8 +294,8 @@ Namespace BaseTypes.PO.S027
             ''' </summary>
             Protected Overridable Sub CreateChildTables()
 
-                Dim t3_USERDATAENIDBER As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim t3_USERDATZUIDBER As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim t3_USERDATAENIDBER As New S027View.USERDATAENIDBERTable(Me)
+                Dim t3_USERDATZUIDBER As New S027View.USERDATZUIDBERTable(Me)
                 Dim t4_REFCONTEXT As New REFCONTEXTTable(Me)
                 Dim t6_REFERENCE As New REFERENCETable(Me)
             End Sub

@@ -185,8 +185,8 @@ Namespace BaseTypes.PO.S039
       ''' </summary>
       Protected Overridable Sub CreateChildTables()
         Dim S039ST01 = new S039ST01View.S039ST01Table(me)
-        Dim USERDATAENIDBER = new ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(me)
-        Dim USERDATZUIDBER = new ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(me)
+        Dim USERDATAENIDBER = new S039View.USERDATAENIDBERTable(me)
+        Dim USERDATZUIDBER = new S039View.USERDATZUIDBERTable(me)
 
       End Sub
 

@@ -492,8 +492,8 @@ Namespace BaseTypes.PO.TODO
                 childTable0 = New TODOST03View.TODOST03Table(Me)
                 childTable0 = New TODOST07View.TODOST07Table(Me)
                 childTable0 = New TODOST02View.TODOST02Table(Me)
-                childTable0 = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                childTable0 = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                childTable0 = New TODOView.USERDATZUIDBERTable(Me)
+                childTable0 = New TODOView.USERDATAENIDBERTable(Me)
                 ' PRIORITAET, KATEG, AKTSTATUSUSER, AKTSTATUS and AUFWANDUSER are built without a
                 ' View qualifier. They resolve to table types visible from this namespace.
                 childTable0 = New PRIORITAETTable(Me)

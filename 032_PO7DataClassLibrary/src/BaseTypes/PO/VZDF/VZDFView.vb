@@ -108,8 +108,8 @@ Namespace BaseTypes.PO.VZDF
                 Dim x1 As VZDFST02View.VZDFST02Table = New VZDFST02View.VZDFST02Table(Me)
                 Dim x2 As FEGRUBERView.FEGRUBERTable = New FEGRUBERView.FEGRUBERTable(Me)
                 Dim x3 As GROUP_BERView.GROUP_BERTable = New GROUP_BERView.GROUP_BERTable(Me)
-                Dim x4 As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim x5 As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim x4 As VZDFView.USERDATAENIDBERTable = New VZDFView.USERDATAENIDBERTable(Me)
+                Dim x5 As VZDFView.USERDATZUIDBERTable = New VZDFView.USERDATZUIDBERTable(Me)
                 ' VALUELISTCONTEXTTable is declared at the VZDFView level, not nested inside a
                 ' view class like the other children.
                 Dim x6 As New VALUELISTCONTEXTTable(Me)

@@ -291,8 +291,8 @@ Public Class WIDGView
         Protected Overridable Sub CreateChildTables()
 
             Dim childWIDGST01 As New WIDGST01View.WIDGST01Table(Me)
-            Dim childUSERDATAENIDBER As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim childUSERDATZUIDBER As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim childUSERDATAENIDBER As New WIDGView.USERDATAENIDBERTable(Me)
+            Dim childUSERDATZUIDBER As New WIDGView.USERDATZUIDBERTable(Me)
             Dim childWIDGETDBQERYCNTX As New WIDGETDBQERYCNTXTable(Me)
         End Sub
 

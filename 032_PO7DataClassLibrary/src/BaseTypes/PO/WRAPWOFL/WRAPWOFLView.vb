@@ -68,8 +68,8 @@ Namespace BaseTypes.PO.WRAPWOFL
         ' through Me.Column and GetSafeChildTableProperties.
         Dim lcltobjWRAPWOFLST01 As New WRAPWOFLST01View.WRAPWOFLST01Table(Me)
         Dim lcltobjWRAPWOFLST02 As New WRAPWOFLST02View.WRAPWOFLST02Table(Me)
-        Dim lcltobjUSERDATZUIDBER As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        Dim lcltobjUSERDATAENIDBER As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim lcltobjUSERDATZUIDBER As New WRAPWOFLView.USERDATZUIDBERTable(Me)
+        Dim lcltobjUSERDATAENIDBER As New WRAPWOFLView.USERDATAENIDBERTable(Me)
         Dim lcltobjACTIVITYQUALIFIEDNAME As New WRAPWOFLView.ACTIVITYQUALIFIEDNAMETable(Me)
       End Sub
 

@@ -149,8 +149,8 @@ Partial Public Class APDFView
         Protected Overridable Sub CreateChildTables()
             '--- Child part ---
             Dim apdfst01Table As New APDFST01View.APDFST01Table(Me)
-            Dim userdataenidberTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-            Dim userdatzuidberTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+            Dim userdataenidberTable As New APDFView.USERDATAENIDBERTable(Me)
+            Dim userdatzuidberTable As New APDFView.USERDATZUIDBERTable(Me)
             Dim apdxcontextTable As New APDXCONTEXTTable(Me)
             Dim basecontextTable As New BASECONTEXTTable(Me)
             Dim corefunctionTable As New COREFUNCTIONTable(Me)

@@ -334,8 +334,8 @@ Namespace BaseTypes.PS.CMIS
                 ' child to this table, and the Me.Column lookups in the constructor rely on that
                 ' tie.
                 Dim cmisst01Child As New CMISST01View.CMISST01Table(Me)
-                Dim userdataenidberChild As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim userdatzuidberChild As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim userdataenidberChild As New CMISView.USERDATAENIDBERTable(Me)
+                Dim userdatzuidberChild As New CMISView.USERDATZUIDBERTable(Me)
                 Dim contextChild As New CMISView.CONTEXTTable(Me)
                 Dim externalTypeIdSelectorChild As New CMISView.EXTERNALTYPEIDSELECTORTable(Me)
             End Sub

@@ -200,8 +200,8 @@ Namespace BaseTypes.PS.CNST
                 ' Passing Me to each constructor is what links the child table to this table. The
                 ' locals are not read afterwards.
                 Dim ct_3 As New CNSTST01View.CNSTST01Table(Me)
-                Dim ct_4 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                Dim ct_5 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim ct_4 As New CNSTView.USERDATZUIDBERTable(Me)
+                Dim ct_5 As New CNSTView.USERDATAENIDBERTable(Me)
             End Sub
 
             Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView

@@ -236,8 +236,8 @@ Namespace BaseTypes.PS.DIALOG
 				' dropped. Their constructors must therefore be what makes them reachable by name
 				' for the relation calls.
 				Dim _uid As New DIALOGST01View.DIALOGST01Table(Me)
-				Dim _auid As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-				Dim _aaid As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+				Dim _auid As New DIALOGView.USERDATZUIDBERTable(Me)
+				Dim _aaid As New DIALOGView.USERDATAENIDBERTable(Me)
 			End Sub
 #End Region ' New Instance
 

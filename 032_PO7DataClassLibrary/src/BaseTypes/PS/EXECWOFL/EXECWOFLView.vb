@@ -450,8 +450,8 @@ Namespace BaseTypes.PS.EXECWOFL
 				' The two user tables are built from the library's USERDATAENIDBERView and
 				' USERDATZUIDBERView. They are not the classes of the same name that are nested in
 				' this view.
-				Dim table1 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Dim table2 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim table1 As New EXECWOFLView.USERDATAENIDBERTable(Me)
+				Dim table2 As New EXECWOFLView.USERDATZUIDBERTable(Me)
 				Dim table3 As New EXECWOFLView.GALBETOTable(Me)
 				Dim table4 As New EXECWOFLView.ICONTable(Me)
 				Dim table5 As New EXECWOFLView.KATEGORIETable(Me)

@@ -415,8 +415,8 @@ Namespace BaseTypes.PS.FILT
                 ' so building them is the whole effect, and it is what lets the relations find the
                 ' tables by name.
                 Dim c1 = New CAPTIONIDBERView.CAPTIONIDBERTable(Me)
-                Dim userDatEn = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim userDatDe = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim userDatEn = New FILTView.USERDATAENIDBERTable(Me)
+                Dim userDatDe = New FILTView.USERDATZUIDBERTable(Me)
                 Dim p = New FILTCTRLView.FILTCTRLTable(Me)
 
             End Sub

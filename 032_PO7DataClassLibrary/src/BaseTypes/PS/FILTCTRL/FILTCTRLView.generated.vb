@@ -99,8 +99,8 @@ Namespace BaseTypes.PS.FILTCTRL
             Protected Overridable Sub CreateChildTables()
                 ' Both child tables are constructed with this table as their parent. The locals
                 ' are not read again; the relations and row accessors reach the tables by name.
-                Dim USERDATAENIDBER As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim USERDATZUIDBER As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim USERDATAENIDBER As New FILTCTRLView.USERDATAENIDBERTable(Me)
+                Dim USERDATZUIDBER As New FILTCTRLView.USERDATZUIDBERTable(Me)
             End Sub
             #End Region
 

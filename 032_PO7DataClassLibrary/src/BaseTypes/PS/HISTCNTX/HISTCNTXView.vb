@@ -226,10 +226,10 @@ Namespace BaseTypes.PS.HISTCNTX
             Protected Overridable Sub CreateChildTables()
                 Dim UtilUserDataTypeSTRUKTUR01 As New HISTCNTXST01View.HISTCNTXST01Table(Me)
                 Dim UtilUserDataTypeSTRUKTUR02 As New HISTCNTXST02View.HISTCNTXST02Table(Me)
-                Dim UserDataTypeENIDBER As New Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim UserDataTypeENIDBER As New HISTCNTXView.USERDATAENIDBERTable(Me)
                 Dim PRPMessung1 As New CONTEXTTable(Me)
 
-                Dim UserDataTypeZUIDBER As New Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim UserDataTypeZUIDBER As New HISTCNTXView.USERDATZUIDBERTable(Me)
             End Sub
 
             Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView

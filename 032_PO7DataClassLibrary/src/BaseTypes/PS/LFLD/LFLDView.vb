@@ -845,9 +845,9 @@ Namespace BaseTypes.PS.LFLD
 
                 Dim LFLDST01_Table As New LFLDST01View.LFLDST01Table(Me)
 
-                Dim USERDATZUIDBER_Table As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim USERDATZUIDBER_Table As New LFLDView.USERDATZUIDBERTable(Me)
 
-                Dim USERDATAENIDBER_Table As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim USERDATAENIDBER_Table As New LFLDView.USERDATAENIDBERTable(Me)
 
                 Dim TABLESELECTORBER_Table As New TABLESELECTORBERView.TABLESELECTORBERTable(Me)
 

@@ -325,8 +325,8 @@ Namespace BaseTypes.PS.LIST
                 ' GetSafeChildTableProperties in LISTRow.
                 Dim childLISTST02 As New LISTST02View.LISTST02Table(Me)
                 Dim childLISTST01 As New LISTST01View.LISTST01Table(Me)
-                Dim childUSERDATZUIDBER As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                Dim childUSERDATAENIDBER As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim childUSERDATZUIDBER As New LISTView.USERDATZUIDBERTable(Me)
+                Dim childUSERDATAENIDBER As New LISTView.USERDATAENIDBERTable(Me)
                 Dim childCONTEXT As New CONTEXTTable(Me)
                 Dim childQUICKVIEW As New QUICKVIEWTable(Me)
 

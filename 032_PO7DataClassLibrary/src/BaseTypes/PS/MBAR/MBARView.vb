@@ -708,8 +708,8 @@ Namespace BaseTypes.PS.MBAR
 
         Dim mbar_mbarst02v As New MBARST02View.MBARST02Table(Me)
         Dim mbar_mbarst01v As New MBARST01View.MBARST01Table(Me)
-        Dim mbar_userdataenidberv As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Dim mbar_userdatzuidberv As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim mbar_userdataenidberv As New MBARView.USERDATAENIDBERTable(Me)
+        Dim mbar_userdatzuidberv As New MBARView.USERDATZUIDBERTable(Me)
         Dim mbar_mbar_contextv As New CONTEXTTable(Me)
         Dim mbar_mbar_fncosv As New FNCOSTable(Me)
         Dim mbar_mbar_targetkeyv As New TARGETKEYTable(Me)

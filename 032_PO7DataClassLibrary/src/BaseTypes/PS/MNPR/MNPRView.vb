@@ -212,8 +212,8 @@ Namespace BaseTypes.PS.MNPR
             ''' </summary>
             Protected Overridable Sub CreateChildTables()
                 Dim mnprst01Table As New MNPRST01View.MNPRST01Table(Me)
-                Dim userDatZuidberTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                Dim userDatAenidberTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim userDatZuidberTable As New MNPRView.USERDATZUIDBERTable(Me)
+                Dim userDatAenidberTable As New MNPRView.USERDATAENIDBERTable(Me)
             End Sub
 
             Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView

@@ -330,8 +330,8 @@ Partial Public Class NGENView
       ' stay reachable through this table, which is how the relations in the constructor and
       ' GetSafeChildTableProperties find them by name. All three must exist before any
       ' CreateRelation call.
-      Dim child As ObroFen.Data.Specialized.ModelTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-      child = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+      Dim child As ObroFen.Data.Specialized.ModelTable = New NGENView.USERDATZUIDBERTable(Me)
+      child = New NGENView.USERDATAENIDBERTable(Me)
       child = New CORRECTALGTable(Me)
     End Sub
 

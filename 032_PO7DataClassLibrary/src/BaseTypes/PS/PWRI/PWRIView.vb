@@ -220,8 +220,8 @@ Namespace BaseTypes.PS.PWRI
 			Protected Overridable Sub CreateChildTables()
 				' Each child table is constructed with this table as its parent. The locals
 				' themselves are not kept beyond this method.
-				Dim tUSERDATAENIDBER As New Engine.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Dim tUSERDATZUIDBER As New Engine.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim tUSERDATAENIDBER As New PWRIView.USERDATAENIDBERTable(Me)
+				Dim tUSERDATZUIDBER As New PWRIView.USERDATZUIDBERTable(Me)
 
 			End Sub
 

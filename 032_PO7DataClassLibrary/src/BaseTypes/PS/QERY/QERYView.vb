@@ -116,8 +116,8 @@ Namespace BaseTypes.PS.QERY
 			Protected Overridable Sub CreateChildTables()
 				Dim ST01 As QERYST01View.QERYST01Table = New QERYST01View.QERYST01Table(Me)
 				Dim ST02 As QERYST02View.QERYST02Table = New QERYST02View.QERYST02Table(Me)
-				Dim UDEID As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Dim UDZID As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim UDEID As QERYView.USERDATAENIDBERTable = New QERYView.USERDATAENIDBERTable(Me)
+				Dim UDZID As QERYView.USERDATZUIDBERTable = New QERYView.USERDATZUIDBERTable(Me)
 
 				Dim CNTXT As CONTEXTTable = New CONTEXTTable(Me)
 				Dim LSTBLD As LISTBILDTable = New LISTBILDTable(Me)

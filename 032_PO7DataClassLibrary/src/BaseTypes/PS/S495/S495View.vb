@@ -147,11 +147,11 @@ Namespace BaseTypes.PS.S495
 			''' override must still create child tables under the names used in CreateRelation.
 			''' </summary>
 			Protected Overridable Sub CreateChildTables()
-				Dim childTable As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable
-				childTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+				Dim childTable As S495View.USERDATAENIDBERTable
+				childTable = New S495View.USERDATAENIDBERTable(Me)
 
-				Dim childTable2 As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable
-				childTable2 = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim childTable2 As S495View.USERDATZUIDBERTable
+				childTable2 = New S495View.USERDATZUIDBERTable(Me)
 
 			End Sub
 			''' <summary>

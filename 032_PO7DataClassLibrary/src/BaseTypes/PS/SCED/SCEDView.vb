@@ -276,8 +276,8 @@ Namespace BaseTypes.PS.SCED
             ''' document constructor still look for tables named USERDATAENIDBER and USERDATZUIDBER.
             ''' </summary>
             Protected Overridable Sub CreateChildTables()
-                Dim sCED_USERDATAENIDBERTable As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim sCED_USERDATZUIDBERTable As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim sCED_USERDATAENIDBERTable As SCEDView.USERDATAENIDBERTable = New SCEDView.USERDATAENIDBERTable(Me)
+                Dim sCED_USERDATZUIDBERTable As SCEDView.USERDATZUIDBERTable = New SCEDView.USERDATZUIDBERTable(Me)
             End Sub
 
             ''' <summary>

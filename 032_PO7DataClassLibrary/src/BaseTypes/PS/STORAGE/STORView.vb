@@ -206,8 +206,8 @@ Namespace BaseTypes.PS.STORAGE
       ''' </summary>
       Protected Overridable Sub CreateChildTables()
         Dim storst01Child As New STORST01View.STORST01Table(Me)
-        Dim authorChild As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        Dim lastModifiedByChild As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim authorChild As New STORView.USERDATZUIDBERTable(Me)
+        Dim lastModifiedByChild As New STORView.USERDATAENIDBERTable(Me)
         Dim documentsChild As New LANDOCUMENTSTable(Me)
       End Sub
 

@@ -210,8 +210,8 @@ Namespace BaseTypes.PS.TBRD
       ''' tables named USERDATAENIDBER and USERDATZUIDBER, each with a REFPKEY column.
       ''' </summary>
       Protected Overridable Sub CreateChildTables()
-        Dim USERDATAENIDBERTableChild As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-        Dim USERDATZUIDBERTableChild As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+        Dim USERDATAENIDBERTableChild As New TBRDView.USERDATAENIDBERTable(Me)
+        Dim USERDATZUIDBERTableChild As New TBRDView.USERDATZUIDBERTable(Me)
       End Sub
 #End Region
 

@@ -94,8 +94,8 @@ Partial Public Class USERAPDXView
         ''' makes the matching CreateRelation call fail to find its child column.
         ''' </summary>
         Protected Overridable Sub CreateChildTables()
-            Dim fDummyUSERDATZUIDBERTable As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-            Dim fDummyUSERDATAENIDBERTable As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim fDummyUSERDATZUIDBERTable As New USERAPDXView.USERDATZUIDBERTable(Me)
+            Dim fDummyUSERDATAENIDBERTable As New USERAPDXView.USERDATAENIDBERTable(Me)
             Dim fDummyAPDFBERTable As New APDFBERView.APDFBERTable(Me)
             Dim fDummyDASBTable As New DASBTable(Me)
         End Sub

@@ -316,8 +316,8 @@ Partial Class USERCONTROLView
         ''' </summary>
         Protected Overridable Sub CreateChildTables()
             Dim USERCONTROLST01 As New USERCONTROLST01View.USERCONTROLST01Table(Me)
-            Dim USERDATZUIDBER As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-            Dim USERDATAENIDBER As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim USERDATZUIDBER As New USERCONTROLView.USERDATZUIDBERTable(Me)
+            Dim USERDATAENIDBER As New USERCONTROLView.USERDATAENIDBERTable(Me)
             Dim CONTEXT As New USERCONTROLView.CONTEXTTable(Me)
         End Sub
 #End Region

@@ -346,8 +346,8 @@ Namespace BaseTypes.PS.USERFILT
       ''' relations to them right after this call.
       ''' </summary>
       Protected Overridable Sub CreateChildTables()
-        Dim authorChild As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        Dim modifierChild As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim authorChild As New USERFILTView.USERDATZUIDBERTable(Me)
+        Dim modifierChild As New USERFILTView.USERDATAENIDBERTable(Me)
         Dim userIdChild As New USERFILTView.USERIDTable(Me)
         Dim contextChild As New USERFILTView.CONTEXTTable(Me)
         Dim queryKeyChild As New USERFILTView.QERYPKEYTable(Me)

@@ -301,8 +301,8 @@ Namespace BaseTypes.PS.USERLIST
       ''' this call, so an override still has to create every one of them.
       ''' </summary>
       Protected Overridable Sub CreateChildTables()
-        Dim _userDATZUIDBER As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        Dim _userDATAENIDBER As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim _userDATZUIDBER As New USERLISTView.USERDATZUIDBERTable(Me)
+        Dim _userDATAENIDBER As New USERLISTView.USERDATAENIDBERTable(Me)
         Dim _lISTPKEY As New LISTPKEYTable(Me)
       End Sub
 #End Region

@@ -257,8 +257,8 @@ Namespace BaseTypes.PS.USERMENU
             ''' </summary>
             Protected Overridable Sub CreateChildTables()
                 Dim table_MENU As New MENUTable(Me)
-                Dim table_USERDATZUIDBER As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                Dim table_USERDATAENIDBER As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim table_USERDATZUIDBER As New USERMENUView.USERDATZUIDBERTable(Me)
+                Dim table_USERDATAENIDBER As New USERMENUView.USERDATAENIDBERTable(Me)
 
                 Dim table_USERID As New USERIDTable(Me)
             End Sub

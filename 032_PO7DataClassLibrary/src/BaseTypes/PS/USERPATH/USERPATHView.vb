@@ -426,8 +426,8 @@ Namespace BaseTypes.PS.USERPATH
             ''' </summary>
             Protected Overridable Sub CreateChildTables()
                 Dim it As New PATHBERView.PATHBERTable(Me)
-                Dim it1 As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-                Dim it2 As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+                Dim it1 As New USERPATHView.USERDATAENIDBERTable(Me)
+                Dim it2 As New USERPATHView.USERDATZUIDBERTable(Me)
                 Dim it3 As New LANCLIENTTable(Me)
                 Dim it4 As New LANDOCUMENTTable(Me)
                 Dim it5 As New STORAGEIDTable(Me)

@@ -497,8 +497,8 @@ Namespace BaseTypes.PS.WOFL
 
 				Dim resultT01 As New WOFLST01View.WOFLST01Table(Me)
 				Dim resultT02 As New WOFLST02View.WOFLST02Table(Me)
-				Dim resultENIDBER As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-				Dim resultZUIDBER As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+				Dim resultENIDBER As New WOFLView.USERDATAENIDBERTable(Me)
+				Dim resultZUIDBER As New WOFLView.USERDATZUIDBERTable(Me)
 				Dim resultT03 As New CONTEXTTable(Me)
 
 			End Sub

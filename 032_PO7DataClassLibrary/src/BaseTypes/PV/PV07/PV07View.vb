@@ -212,8 +212,8 @@ Namespace BaseTypes.PV.PV07
       ''' </summary>
       Protected Overridable Sub CreateChildTables()
         Dim pv07St01 As New PV07ST01Table(Me)
-        Dim userDatZuIDber As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-        Dim userDatAEnIDber As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+        Dim userDatZuIDber As New PV07View.USERDATZUIDBERTable(Me)
+        Dim userDatAEnIDber As New PV07View.USERDATAENIDBERTable(Me)
         Dim tefi As New TEFITable(Me)
       End Sub
 

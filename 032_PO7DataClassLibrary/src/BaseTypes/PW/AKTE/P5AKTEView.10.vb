@@ -81,8 +81,8 @@ Partial Public Class P5AKTEView
             ' These locals are never read again. The tables are constructed only for what their
             ' constructors do with Me as parent.
             Dim dummyAKTEEX01ST01Table As New AKTEEX01ST01Table(Me)
-            Dim dummyUSERDATZUIDBERTable As New USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-            Dim dummyUSERDATAENIDBERTable As New USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim dummyUSERDATZUIDBERTable As New P5AKTEView.USERDATZUIDBERTable(Me)
+            Dim dummyUSERDATAENIDBERTable As New P5AKTEView.USERDATAENIDBERTable(Me)
             Dim dummyFEGRUCAPTIONIDBERTable As New FEGRUCAPTIONIDBERTable(Me)
         End Sub
 #End Region

@@ -87,8 +87,8 @@ Partial Public Class P5AKTEView
         Protected Overridable Sub CreateChildTables()
             ' MUST BE CREATED BECAUSE OF GENERATED RELATIONS
             Dim subTable As P5AKTEView.AKTEEX01ST01Table = New P5AKTEView.AKTEEX01ST01Table(Me)
-            Dim subTable0 As ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable = New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-            Dim subTable1 As ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable = New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+            Dim subTable0 As P5AKTEView.USERDATZUIDBERTable = New P5AKTEView.USERDATZUIDBERTable(Me)
+            Dim subTable1 As P5AKTEView.USERDATAENIDBERTable = New P5AKTEView.USERDATAENIDBERTable(Me)
             Dim subTable2 As P5AKTEView.FEGRUCAPTIONIDBERTable = New P5AKTEView.FEGRUCAPTIONIDBERTable(Me)
         End Sub
 

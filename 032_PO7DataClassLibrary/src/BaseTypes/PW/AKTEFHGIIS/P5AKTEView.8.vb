@@ -146,8 +146,8 @@ Namespace BaseTypes.PW.AKTEFHGIIS
                 ' None of these variables is read again. Each table is constructed with Me as its
                 ' parent, and New looks these children up by name right after this call returns.
                 Dim akteEx01St01 As New P5AKTEView.AKTEEX01ST01Table(Me)
-                Dim userDatZu As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
-                Dim userDatAen As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
+                Dim userDatZu As New P5AKTEView.USERDATZUIDBERTable(Me)
+                Dim userDatAen As New P5AKTEView.USERDATAENIDBERTable(Me)
                 Dim fegruCaption As New P5AKTEView.FEGRUCAPTIONIDBERTable(Me)
             End Sub 'CreateChildTables
 

@@ -276,8 +276,8 @@ Public Class FRMOTable
     Dim FRMOST03_table As New FRMOST03View.FRMOST03Table(Me)
     Dim FRMOST02_table As New FRMOST02View.FRMOST02Table(Me)
     Dim FRMOST01_table As New FRMOST01View.FRMOST01Table(Me)
-    Dim USERDATAENIDBER_table As New ObroFen.Data.Specialized.USERDATAENIDBERView.USERDATAENIDBERTable(Me)
-    Dim USERDATZUIDBER_table As New ObroFen.Data.Specialized.USERDATZUIDBERView.USERDATZUIDBERTable(Me)
+    Dim USERDATAENIDBER_table As New FRMOView.USERDATAENIDBERTable(Me)
+    Dim USERDATZUIDBER_table As New FRMOView.USERDATZUIDBERTable(Me)
     Dim PWRI_table As New PWRITable(Me)
     End Sub
 
