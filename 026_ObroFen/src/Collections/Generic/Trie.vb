@@ -492,16 +492,18 @@ Namespace Collections.Generic
 
                     If _count <> 0 Then
 
-                        For i = 0 To _count - 2 Step 2
+                        ' Removed slots can sit below _count and live entries above it, so
+                        ' every slot is tested and free slots keep their free-list link.
+                        For i = 0 To value - 2 Step 2
 
-                            UpdateEntry(i, value)
-                            UpdateEntry(i + 1, value)
+                            If CheckTrieIndex(i) Then UpdateEntry(i, value)
+                            If CheckTrieIndex(i + 1) Then UpdateEntry(i + 1, value)
 
                         Next
 
-                        ' Covers the last entry when _count is odd, because the loop handles
+                        ' Covers the last slot when value is odd, because the loop handles
                         ' pairs.
-                        If (_count And 1) = 1 Then UpdateEntry(_count - 1, value)
+                        If (value And 1) = 1 AndAlso CheckTrieIndex(value - 1) Then UpdateEntry(value - 1, value)
 
                     End If
 
@@ -972,9 +974,9 @@ Namespace Collections.Generic
 
                     ' Here trieIndex was already a link resolving to the requested target. The
                     ' only change allowed is widening it to full scope.
-                    If flag AndAlso (firstChildEntryIndex And ciScopeFlag) = 0 Then
+                    If flag AndAlso (_entries(entryIndex).FirstChildEntryIndex And ciScopeFlag) = 0 Then
 
-                        _entries(entryIndex).FirstChildEntryIndex = firstChildEntryIndex Or ciScopeFlag
+                        _entries(entryIndex).FirstChildEntryIndex = _entries(entryIndex).FirstChildEntryIndex Or ciScopeFlag
                         _entries(entryIndex).Value = Nothing
 
                     End If
@@ -2802,13 +2804,15 @@ Traverse:
 
             Dim entries = trie._entries
 
-            ' The root value is mapped too, then every descendant in pre-order. A Nothing
-            ' fnCopyValue leaves the trie unchanged.
+            ' The root value is mapped too, then every descendant in pre-order, once each: the
+            ' walk enters link targets, so it can reach an entry twice. A Nothing fnCopyValue
+            ' leaves the trie unchanged.
             trie._root.Value = fnCopyValue(trie._root.Value)
+            Dim visited As New HashSet(Of Integer)
 
             For Each trieIndex In trie.GetDescendants(-1, enumOrderMode.preOrder)
 
-                entries(trieIndex).Value = fnCopyValue(entries(trieIndex).Value)
+                If visited.Add(trieIndex) Then entries(trieIndex).Value = fnCopyValue(entries(trieIndex).Value)
 
             Next
 
@@ -2824,10 +2828,11 @@ Traverse:
 
             ' The root is passed as index -1.
             trie._root.Value = fnCopyValue(-1, trie._root.Value)
+            Dim visited As New HashSet(Of Integer)
 
             For Each trieIndex In trie.GetDescendants(-1, enumOrderMode.preOrder)
 
-                entries(trieIndex).Value = fnCopyValue(trieIndex, entries(trieIndex).Value)
+                If visited.Add(trieIndex) Then entries(trieIndex).Value = fnCopyValue(trieIndex, entries(trieIndex).Value)
 
             Next
 
