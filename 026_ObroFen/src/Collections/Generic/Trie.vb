@@ -536,6 +536,8 @@ Namespace Collections.Generic
         Public Property Value(parentTrieIndex As Integer, key As TKey) As TValue
             Get
 
+                ' A linked parent is replaced by its target, as in the setter.
+                CheckParentTrieIndex(parentTrieIndex)
                 Dim index = TryIndexOfCore(parentTrieIndex, key)
                 Return If(index = -1, Nothing, _entries(GetTrieIndexFullScope(index)).Value)
 
@@ -945,7 +947,7 @@ Namespace Collections.Generic
                 ' no children and no link can become a link; otherwise the function returns False.
                 If trieIndex = entryIndex Then
 
-                    If firstChildEntryIndex <> -1 Then Exit Function
+                    If firstChildEntryIndex <> -1 OrElse IsAncestor(linkedToTrieIndex, trieIndex) Then Exit Function
 
                     If flag Then
 
@@ -1105,6 +1107,7 @@ Namespace Collections.Generic
                     _entries(trieIndex) = New Entry(_nextFreeEntryIndex)
                     _nextFreeEntryIndex = trieIndex
                     _count -= 1
+                    If _linkToCount Then UnlinkLinksTo(trieIndex)
 
                     ' The first entry's next sibling is never pushed, so its siblings stay. For
                     ' descendants the next sibling is pushed, so every child is visited.
@@ -1229,6 +1232,7 @@ Namespace Collections.Generic
 
         Public Function TryGetValue(parentTrieIndex As Integer, key As TKey, ByRef value As TValue) As Integer
 
+            CheckParentTrieIndex(parentTrieIndex)
             Dim result = TryIndexOfCore(parentTrieIndex, key)
             If result <> -1 Then value = _entries(GetTrieIndexFullScope(result)).Value
             Return result
@@ -2745,6 +2749,25 @@ Traverse:
 
         End Function
 
+
+        ''' <summary>
+        ''' Clears every link whose stored target is linkedToTrieIndex.
+        ''' </summary>
+        Private Sub UnlinkLinksTo(linkedToTrieIndex As Integer)
+
+            For i = 0 To _entries.Length - 1
+
+                Dim firstChildEntryIndex = _entries(i).FirstChildEntryIndex
+                If firstChildEntryIndex < -1 AndAlso (((Not firstChildEntryIndex) - 1) And ciLinkedToMask) = linkedToTrieIndex Then
+
+                    _entries(i).FirstChildEntryIndex = -1
+                    _linkToCount -= 1
+
+                End If
+
+            Next
+
+        End Sub
 
         <MethodImpl(MethodImplOptions.AggressiveInlining)>
         Private Function IsAncestor(ancestorTrieIndex As Integer, trieIndex As Integer) As Boolean

@@ -170,15 +170,12 @@ Namespace Collections.Generic
                     Dim n As Entry() = New Entry(value - 1) {}
                     Array.Copy(_entries, n, _entries.Length)
                     _entries = n
-                    ' Relinks entries 0 to _count - 1 two at a time, and an odd count leaves the
-                    ' last one for the next line. Example: _count = 5 relinks 0 and 1, 2 and 3,
-                    ' then 4.
+                    ' Relinks every live entry. Removed slots can sit below _count and live entries
+                    ' above it, so each slot is tested, and free slots keep their free-list link.
                     If _count <> 0 Then
-                        For j As Int32 = 0 To _count - 2 Step 2
-                            UpdateEntry(j, value)
-                            UpdateEntry(j + 1, value)
+                        For j As Int32 = 0 To value - 1
+                            If CheckTrieIndex(j) Then UpdateEntry(j, value)
                         Next j
-                        If (_count And 1) = 1 Then UpdateEntry(_count - 1, value)
                     End If
                 End If
             End Set
@@ -857,10 +854,10 @@ Namespace Collections.Generic
             Dim oldTrieIndex As Integer = trieIndex
             Dim fullScope As Integer = (CInt(scope) And ciScopeFlag)
             If CheckParentTrieIndex(trieIndex) AndAlso CheckParentTrieIndex(linkedToTrieIndex) Then
-                Dim firstChildEntryIndex As Integer = _entries(trieIndex).FirstChildEntryIndex
+                Dim firstChildEntryIndex As Integer = _entries(oldTrieIndex).FirstChildEntryIndex
                 ' trieIndex unchanged means the node held no link before.
                 If trieIndex = oldTrieIndex Then
-                    If firstChildEntryIndex = -1 Then
+                    If firstChildEntryIndex = -1 AndAlso Not IsAncestor(linkedToTrieIndex, trieIndex) Then
                         If fullScope <> 0 Then
                             ' Full scope clears the node's own value, since reads now go to the
                             ' target. Unlink does not bring it back.
@@ -999,6 +996,7 @@ Namespace Collections.Generic
                     _entries(trieIndex) = New Entry(_nextFreeEntryIndex)
                     _nextFreeEntryIndex = trieIndex
                     _count -= 1
+                    If _linkToCount <> 0 Then UnlinkLinksTo(trieIndex)
                     If includeRelationships Then
                         includeRelationships = False
                     ElseIf currentEntry.NextSiblingEntryIndex <> -1 Then
@@ -1168,6 +1166,7 @@ Namespace Collections.Generic
             Return entryIndex
         End Function
         Protected Function TryGetValue(ByVal parentTrieIndex As Integer, ByVal key As TKey, ByRef value As TValue) As Integer
+            CheckParentTrieIndex(parentTrieIndex)
             Dim entryIndex As Integer = TryIndexOfCore(parentTrieIndex, key)
             If entryIndex <> -1 Then
                 value = _entries(GetTrieIndexFullScope(entryIndex)).Value
@@ -1304,6 +1303,18 @@ Namespace Collections.Generic
             End If
         End Sub
         ''' <summary>
+        ''' Clears every link whose stored target is linkedToTrieIndex.
+        ''' </summary>
+        Private Sub UnlinkLinksTo(ByVal linkedToTrieIndex As Integer)
+            For i As Integer = 0 To _entries.Length - 1
+                Dim firstChildEntryIndex As Integer = _entries(i).FirstChildEntryIndex
+                If firstChildEntryIndex < -1 AndAlso (((Not firstChildEntryIndex) - 1) And ciLinkedToMask) = linkedToTrieIndex Then
+                    _entries(i).FirstChildEntryIndex = -1
+                    _linkToCount -= 1
+                End If
+            Next i
+        End Sub
+        ''' <summary>
         ''' No checks: a non-negative index must be a live entry. Links of either scope are
         ''' followed.
         ''' </summary>
@@ -1348,15 +1359,17 @@ Namespace Collections.Generic
             _buckets(bucketIndex) = entryIndex
         End Sub
         ''' <summary>
-        ''' Applies fnCopyValue to the root value, then to each index of the pre-order walk, which
-        ''' follows links into their targets. A Nothing function changes nothing.
+        ''' Applies fnCopyValue to the root value, then once to each index of the pre-order walk,
+        ''' which follows links into their targets and can reach an index more than once. A
+        ''' Nothing function changes nothing.
         ''' </summary>
         Protected Shared Function UpdateValues(Of TTrie As TrieCore(Of TKey, TValue))(ByVal trie As TTrie, ByVal fnCopyValue As Func(Of TValue, TValue)) As TTrie
             If fnCopyValue IsNot Nothing Then
                 Dim entries As Entry() = trie._entries
                 trie._root.Value = fnCopyValue(trie._root.Value)
+                Dim visited As New HashSet(Of Integer)
                 For Each entryIndex As Integer In trie.GetDescendants(-1, Common.Enums.enumOrderMode.preOrder)
-                    entries(entryIndex).Value = fnCopyValue(entries(entryIndex).Value)
+                    If visited.Add(entryIndex) Then entries(entryIndex).Value = fnCopyValue(entries(entryIndex).Value)
                 Next entryIndex
             End If
             Return trie
@@ -1368,8 +1381,9 @@ Namespace Collections.Generic
             If fnCopyValue IsNot Nothing Then
                 Dim entries As Entry() = trie._entries
                 trie._root.Value = fnCopyValue(-1, trie._root.Value)
+                Dim visited As New HashSet(Of Integer)
                 For Each entryIndex As Integer In trie.GetDescendants(-1, Common.Enums.enumOrderMode.preOrder)
-                    entries(entryIndex).Value = fnCopyValue(entryIndex, entries(entryIndex).Value)
+                    If visited.Add(entryIndex) Then entries(entryIndex).Value = fnCopyValue(entryIndex, entries(entryIndex).Value)
                 Next entryIndex
             End If
             Return trie
@@ -1401,6 +1415,8 @@ Namespace Collections.Generic
         ''' <returns>Value of the specified key of the specified node.</returns>
         Protected Property Value(ByVal parentTrieIndex As Integer, ByVal key As TKey) As TValue
             Get
+                ' A linked parent is replaced by its target, as in the setter.
+                CheckParentTrieIndex(parentTrieIndex)
                 Dim entryIndex As Integer = TryIndexOfCore(parentTrieIndex, key)
                 Return If(entryIndex <> -1, _entries(GetTrieIndexFullScope(entryIndex)).Value, Nothing)
             End Get
