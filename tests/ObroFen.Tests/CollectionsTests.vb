@@ -84,4 +84,54 @@ Public Class CollectionsTests
         Assert.Equal({7}, ring.ToArray())
     End Sub
 
+    <Fact>
+    Public Sub Trie_GrowingAfterRemovalKeepsLiveEntries()
+        Dim trie As New Trie(Of String, Integer)()
+        Dim a = trie.IndexOf(-1, "a")
+        trie.IndexOf(-1, "b")
+        trie.IndexOf(-1, "c")
+        Assert.True(trie.RemoveAt(a))
+        trie.Capacity = 100
+        Assert.NotEqual(-1, trie.TryIndexOf(-1, "b"))
+        Assert.NotEqual(-1, trie.TryIndexOf(-1, "c"))
+        Assert.NotEqual(-1, trie.IndexOf(-1, "d"))
+        Assert.NotEqual(-1, trie.TryIndexOf(-1, "c"))
+    End Sub
+
+    <Fact>
+    Public Sub Trie_LinksKeepTheirTargetAndValues()
+        Dim trie As New Trie(Of String, Integer)()
+        Dim a = trie.IndexOf(-1, "a")
+        trie.Value(trie.IndexOf(a, "x")) = 1
+        Dim b = trie.IndexOf(-1, "b")
+        Assert.True(trie.LinkTo(b, a, ObroFen.Common.Enums.enumTrieLinkedToScope.childrenOnly))
+        Assert.True(trie.LinkTo(b, a, ObroFen.Common.Enums.enumTrieLinkedToScope.full))
+        Assert.Equal(a, trie.GetLinkedToTrieIndex(b, ObroFen.Common.Enums.enumTrieLinkedToScope.full))
+        trie.Value(b, "y") = 5
+        Assert.Equal(5, trie.Value(b, "y"))
+        Assert.Equal(2, trie.Copy(Function(v) v + 1).Value({"a", "x"}))
+        Assert.False(trie.LinkTo(trie.IndexOf(trie.TryIndexOf(-1, "a"), "z"), a, ObroFen.Common.Enums.enumTrieLinkedToScope.full))
+        Assert.True(trie.RemoveAt(a))
+        For Each key In {"n1", "n2", "n3", "n4"}
+            trie.IndexOf(-1, key)
+        Next
+        Assert.Equal(b, trie.GetLinkedToTrieIndex(b, ObroFen.Common.Enums.enumTrieLinkedToScope.full))
+    End Sub
+
+    <Fact>
+    Public Sub KeyedCollection_InsertAndMoveKeepLookups()
+        Dim inserted = KeyedCollection(Of String, Integer).CreateInstance(Function(i) "k" & i)
+        inserted.Add(0)
+        inserted.Insert(0, 3)
+        inserted.Insert(0, 1)
+        Assert.Equal(1, inserted.IndexOf(3))
+        Assert.Equal(2, inserted.IndexOf(0))
+        Dim moved = KeyedCollection(Of String, Integer).CreateInstance(Function(i) "k" & i)
+        moved.Add(0)
+        moved.Insert(0, 3)
+        moved.Move(0, 1)
+        Assert.Equal(1, moved.IndexOf(3))
+        Assert.Equal(0, moved.IndexOf(0))
+    End Sub
+
 End Class

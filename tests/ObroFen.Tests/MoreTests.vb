@@ -69,4 +69,13 @@ Public Class MoreTests
         Return New WeakReference(l)
     End Function
 
+    <Fact>
+    Public Sub MemConvert_UsesManagedSizeOfCharAndBoolean()
+        Assert.Equal(New Byte() {97, 0, 98, 0}, CommonFunctions.MemConvert({"a"c, "b"c}))
+        Assert.Equal(New Byte() {1, 0}, CommonFunctions.MemConvert({True, False}))
+        Dim chars As Char() = Nothing
+        CommonFunctions.MemConvert(chars, New Byte() {97, 0, 98, 0})
+        Assert.Equal({"a"c, "b"c}, chars)
+    End Sub
+
 End Class
