@@ -134,4 +134,14 @@ Public Class CollectionsTests
         Assert.Equal(0, moved.IndexOf(0))
     End Sub
 
+    <Fact>
+    Public Sub ExtendablePropertyDescriptorCollection_FollowsAddAndRemove()
+        Dim pdc As New ObroFen.ComponentModel.ExtendablePropertyDescriptorCollection(Function(name) Nothing)
+        Dim pd = System.ComponentModel.TypeDescriptor.GetProperties(GetType(String))("Length")
+        pdc.Add(pd)
+        Assert.Same(pd, pdc("Length"))
+        pdc.Remove(pd)
+        Assert.Null(pdc("Length"))
+    End Sub
+
 End Class

@@ -85,4 +85,12 @@ Public Class DocumentTests
         Assert.Equal(3, items.Rows.Count)
     End Sub
 
+    <Fact>
+    Public Sub Columns_MoveToTheEndKeepsEveryColumn()
+        Dim table = DirectCast(LoadedDocument().MainTable, OrderTable)
+        table.Columns.Move(0, table.Columns.Count)
+        Assert.Same(table.NAMEColumn, table.Columns(0))
+        Assert.Same(table.PKEYColumn, table.Columns(table.Columns.Count - 1))
+    End Sub
+
 End Class

@@ -31,4 +31,18 @@ Public Class FilterTests
         Assert.Equal("First", DirectCast(view.Rows(0), ModelRowBase)("NAME"))
     End Sub
 
+    ' A deleted child row that is restored counts for its order again.
+    <Fact>
+    Public Sub RowFilter_ExistsCountsARestoredChildRowAgain()
+        Dim doc = TwoOrders()
+        Dim table = DirectCast(doc.MainTable, OrderTable)
+        Dim view As New ModelView("ORDERS", table)
+        view.RowFilter = "Exists[ITEM](TEXT = 'bolt')"
+        Dim bolt = table.Items.Rows.Cast(Of ModelRow)().Single(Function(r) CStr(r(table.Items.TEXTColumn)) = "bolt")
+        bolt.Delete()
+        Assert.Equal(0, view.Rows.Count)
+        bolt.RejectChanges()
+        Assert.Equal(1, view.Rows.Count)
+    End Sub
+
 End Class
