@@ -93,4 +93,39 @@ Public Class DocumentTests
         Assert.Same(table.PKEYColumn, table.Columns(table.Columns.Count - 1))
     End Sub
 
+    <Fact>
+    Public Sub RowView_GetsOriginalValueOfChangedRow()
+        Dim doc = LoadedDocument()
+        Dim table = DirectCast(doc.MainTable, OrderTable)
+        DirectCast(table.Rows(0), ModelRow)(table.NAMEColumn) = "Changed"
+        For Each rowStates In {DataViewRowState.CurrentRows, DataViewRowState.OriginalRows}
+            Dim view As New ModelView("ORDERS", table, True, rowStates)
+            Dim name = DirectCast(view.Columns("NAME"), Generic.ModelColumn(Of String))
+            Assert.Equal("First", DirectCast(view.Rows(0), ModelRowView).Get(name, DataRowVersion.Original))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub RowHandlers_StayRaisedWhenAnotherIsRemoved()
+        Dim doc = LoadedDocument()
+        Dim table = DirectCast(doc.MainTable, OrderTable)
+        Dim row = DirectCast(table.Rows(0), ModelRow)
+        Dim raised = 0
+        Dim first As System.ComponentModel.PropertyChangedEventHandler = Sub(s, e) Return
+        AddHandler row.PropertyChanged, first
+        AddHandler row.PropertyChanged, Sub(s, e) raised += 1
+        RemoveHandler row.PropertyChanged, first
+        row(table.NAMEColumn) = "Changed"
+        Assert.NotEqual(0, raised)
+    End Sub
+
+    <Fact>
+    Public Sub ToDataTable_WithConstraints_PutsRowConstraintsUnderTheirColumn()
+        Dim table = DirectCast(LoadedDocument().MainTable, OrderTable)
+        Dim dt = ModelRowContainer.ToDataTableConverter.IncludeConstraints.ToDataTable(table)
+        Dim row = DirectCast(table.Rows(0), ModelRow)
+        Assert.Equal(CInt(row.RowConstraints), dt.Rows(0)("¶"))
+        Assert.Equal(row.ObjectIdentifier, dt.Rows(0)("¤RowIdentifier"))
+    End Sub
+
 End Class

@@ -34,4 +34,26 @@ Public Class KnnnTests
         Assert.Contains("Alice", found.Select(Function(v) CStr(If(v, "").ToString())))
     End Sub
 
+    <Fact>
+    Public Sub Collectors_WithoutFirm_StreamOut()
+        Dim all = ObroFen.Common.Enums.enumContentType.data Or ObroFen.Common.Enums.enumContentType.metadata
+        Dim rc = RequestCollectorFactory.CreateRequestCollector(Nothing, Nothing)
+        Dim id = rc.AddRequest("CUSTOMER", "K1")
+        Dim copy = RequestCollectorFactory.CreateRequestCollector(Nothing, Nothing)
+        copy.StreamIn(rc.StreamOut(all))
+        Assert.Equal("K1", copy.GetRefId(id))
+
+        Dim knnn = KNNNRequestCollectorFactory.CreateRequestCollector(Nothing, 7)
+        Dim knnnCopy = KNNNRequestCollectorFactory.CreateRequestCollector(Nothing, 7)
+        knnnCopy.StreamIn(knnn.StreamOut(all))
+        Assert.NotEmpty(knnnCopy.StreamOut(all))
+    End Sub
+
+    <Fact>
+    Public Sub GetRequestId_GivesTheIdOfAddRequest()
+        Dim rc = KNNNRequestCollectorFactory.CreateRequestCollector("F1", 7)
+        Dim tableId = rc.AddTable("CUSTOMER", Nothing, Nothing, False, New FieldDefinition("ID"))
+        Assert.Equal(rc.AddRequest(tableId, "K1"), rc.GetRequestId(tableId, "K1"))
+    End Sub
+
 End Class

@@ -78,4 +78,10 @@ Public Class MoreTests
         Assert.Equal({"a"c, "b"c}, chars)
     End Sub
 
+    <Fact>
+    Public Sub BinaryFormatter_RoundTripsTableWithoutDocument()
+        Dim bytes = ObroFen.Data.Serialization.BinaryFormatter.ToArray(New OrderTable(Nothing))
+        Assert.IsType(Of OrderTable)(ObroFen.Data.Serialization.BinaryFormatter.Deserialize(bytes))
+    End Sub
+
 End Class

@@ -22,4 +22,16 @@ Public Class ValidationTests
         Assert.Contains("space", result.Message)
     End Sub
 
+    <Fact>
+    Public Sub ColumnMessages_ReadBackFromTheRow()
+        Dim doc As New OrderDocument()
+        doc.Load(LoadTests.OrderDataSet())
+        doc.WaitUntilLoaded()
+        Dim row = DirectCast(doc.MainTable.Rows(0), ModelRow)
+        row.ColumnError("NAME") = "wrong"
+        row.ValidationMessage("NAME") = "check"
+        Assert.Equal("wrong", row.ColumnError("NAME"))
+        Assert.Equal("check", row.ValidationMessage("NAME"))
+    End Sub
+
 End Class
