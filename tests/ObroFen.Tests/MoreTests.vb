@@ -84,4 +84,23 @@ Public Class MoreTests
         Assert.IsType(Of OrderTable)(ObroFen.Data.Serialization.BinaryFormatter.Deserialize(bytes))
     End Sub
 
+    <Fact>
+    Public Sub StringDateTimeConverter_DefaultDateConvertsBackToNothing()
+        Assert.Null(New ObroFen.ValueConverter.StringDateTimeConverter().ConvertBack(Nothing, Nothing, "01.01.2020"))
+    End Sub
+
+    <Fact>
+    Public Sub XmlNodeEnumConverter_KeepsValueWithoutName()
+        Dim converter As New ObroFen.ValueConverter.Generic.XmlNodeEnumConverter(Of DayOfWeek)("DAY")
+        Assert.Equal("<DAY>9</DAY>", converter.ConvertBack(Nothing, 9, Nothing))
+    End Sub
+
+    <Fact>
+    Public Sub LikeOperator_TakesVbWildcardsLiterally()
+        Assert.False(New ObroFen.Operators.Logical.LikeOperator("abc", "a*c").Evaluate(Nothing))
+        Assert.False(New ObroFen.Operators.Logical.LikeOperator("abc", "a?c").Evaluate(Nothing))
+        Assert.False(New ObroFen.Operators.Logical.LikeOperator("a1c", "a#c").Evaluate(Nothing))
+        Assert.True(New ObroFen.Operators.Logical.LikeOperator("a*c", "a*c").Evaluate(Nothing))
+    End Sub
+
 End Class

@@ -43,6 +43,18 @@ Public Class ClientTests
     End Sub
 
     <Fact>
+    Public Sub EndRpcWaitsForTheResult()
+        Dim serviceName = UniqueName("late")
+        Using server = NewClient(), caller = NewClient()
+            server.AddRPCService(Of String, String)(serviceName, Function(name, arg)
+                                                                     Thread.Sleep(500)
+                                                                     Return arg & "!"
+                                                                 End Function)
+            Assert.Equal("x!", caller.EndRPC(caller.BeginRPC(serviceName, "x")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ServiceFailureComesBackAsRPCRequestException()
         Dim serviceName = UniqueName("failing")
         Using server = NewClient(), caller = NewClient()
