@@ -62,4 +62,37 @@ Public Class AkteTests
         End Using
     End Sub
 
+    ' C19: the class entries of a trademark are written out one class per row, two-digit; text without a number stays.
+    <Fact>
+    Public Sub Validate_C19_KeepsEntriesWithoutNumberAndExpandsRanges()
+        Dim pkey As String = "AB".PadRight(20) & "0001"
+        Dim ds As New DataSet("P6.AKTE")
+        ds.Tables.Add("AKTE").Columns.Add("PKEY", GetType(String))
+        ds.Tables("AKTE").Rows.Add(pkey)
+        For Each t In {"AKTEST18", "AKTEST18ST01", "KLASSMRID"}
+            ds.Tables.Add(t).Columns.Add("PKEY", GetType(String))
+            ds.Tables(t).Columns.Add("REFPKEY", GetType(String))
+        Next
+        ds.Tables("KLASSMRID").Columns.Add("VALUEDB", GetType(String))
+        ds.Relations.Add("AKTE_AKTEST18", ds.Tables("AKTE").Columns("PKEY"), ds.Tables("AKTEST18").Columns("REFPKEY")).Nested = True
+        ds.Relations.Add("AKTEST18_AKTEST18ST01", ds.Tables("AKTEST18").Columns("PKEY"), ds.Tables("AKTEST18ST01").Columns("REFPKEY")).Nested = True
+        ds.Relations.Add("AKTEST18ST01_KLASSMRID", ds.Tables("AKTEST18ST01").Columns("PKEY"), ds.Tables("KLASSMRID").Columns("REFPKEY")).Nested = True
+        ds.Tables("AKTEST18").Rows.Add("M0", pkey)
+        ' The last entry is a class row left empty.
+        Dim entries As String() = {"7", "abc", "1-3", Nothing}
+        For i As Integer = 0 To entries.Length - 1
+            ds.Tables("AKTEST18ST01").Rows.Add("K" & i, "M0")
+            If entries(i) IsNot Nothing Then ds.Tables("KLASSMRID").Rows.Add("L" & i, "K" & i, entries(i))
+        Next
+        ds.AcceptChanges()
+        Using connector = _server.Login()
+            Dim host As New Global.FormsClient.ClientHost(connector)
+            host.Register()
+            Dim doc = Load(ds)
+            doc.Validate()
+            Dim rSt18 = DirectCast(doc.MainTable.Rows(0), PO7DataClassLibrary.BaseTypes.P6.AKTE.AKTEView.AKTETable.AKTERow).AKTEST18_Rows.Single()
+            Assert.Equal({"07", "abc", "01", "02", "03", Nothing}, rSt18.AKTEST18ST01_Rows.Select(Function(r) r.KLASSMRID).ToArray())
+        End Using
+    End Sub
+
 End Class
