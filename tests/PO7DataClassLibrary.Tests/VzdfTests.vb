@@ -33,4 +33,27 @@ Public Class VzdfTests
         Assert.Empty(Validate("A", "B", "a"))
     End Sub
 
+    ' The user who last changed a P6.VZDF entry is read from its USERDATAENIDBER child row, in the server and the client document.
+    <Fact>
+    Public Sub P6Vzdf_LastModifiedByReadsTheLoadedUserRow()
+        Dim ds As New DataSet("P6.VZDF")
+        Dim vzdf = ds.Tables.Add("VZDF")
+        vzdf.Columns.Add("PKEY", GetType(String))
+        Dim user = ds.Tables.Add("USERDATAENIDBER")
+        user.Columns.Add("PKEY", GetType(String))
+        user.Columns.Add("REFPKEY", GetType(String))
+        user.Columns.Add("IDX", GetType(Integer))
+        user.Columns.Add("VALUEDB", GetType(String))
+        ds.Relations.Add("VZDF_USERDATAENIDBER", vzdf.Columns("PKEY"), user.Columns("REFPKEY")).Nested = True
+        vzdf.Rows.Add("V1")
+        user.Rows.Add("U1", "V1", 0, "MEIER")
+        ds.AcceptChanges()
+        For Each doc As ObroFen.Data.Specialized.ModelDocument In {New PO7DataClassLibrary.BaseTypes.P6.VZDF.VZDFDocument(), New PO7DataClassLibrary.P6.VZDF.VZDFDocument()}
+            doc.Load(ds)
+            doc.WaitUntilLoaded()
+            Dim row = DirectCast(doc.MainTable.Rows(0), PO7DataClassLibrary.BaseTypes.P6.VZDF.VZDFView.VZDFTable.VZDFRow)
+            Assert.Equal("MEIER", row.LastModifiedBy)
+        Next
+    End Sub
+
 End Class
