@@ -69,4 +69,38 @@ Public Class MoreTests
         Return New WeakReference(l)
     End Function
 
+    <Fact>
+    Public Sub MemConvert_UsesManagedSizeOfCharAndBoolean()
+        Assert.Equal(New Byte() {97, 0, 98, 0}, CommonFunctions.MemConvert({"a"c, "b"c}))
+        Assert.Equal(New Byte() {1, 0}, CommonFunctions.MemConvert({True, False}))
+        Dim chars As Char() = Nothing
+        CommonFunctions.MemConvert(chars, New Byte() {97, 0, 98, 0})
+        Assert.Equal({"a"c, "b"c}, chars)
+    End Sub
+
+    <Fact>
+    Public Sub BinaryFormatter_RoundTripsTableWithoutDocument()
+        Dim bytes = ObroFen.Data.Serialization.BinaryFormatter.ToArray(New OrderTable(Nothing))
+        Assert.IsType(Of OrderTable)(ObroFen.Data.Serialization.BinaryFormatter.Deserialize(bytes))
+    End Sub
+
+    <Fact>
+    Public Sub StringDateTimeConverter_DefaultDateConvertsBackToNothing()
+        Assert.Null(New ObroFen.ValueConverter.StringDateTimeConverter().ConvertBack(Nothing, Nothing, "01.01.2020"))
+    End Sub
+
+    <Fact>
+    Public Sub XmlNodeEnumConverter_KeepsValueWithoutName()
+        Dim converter As New ObroFen.ValueConverter.Generic.XmlNodeEnumConverter(Of DayOfWeek)("DAY")
+        Assert.Equal("<DAY>9</DAY>", converter.ConvertBack(Nothing, 9, Nothing))
+    End Sub
+
+    <Fact>
+    Public Sub LikeOperator_TakesVbWildcardsLiterally()
+        Assert.False(New ObroFen.Operators.Logical.LikeOperator("abc", "a*c").Evaluate(Nothing))
+        Assert.False(New ObroFen.Operators.Logical.LikeOperator("abc", "a?c").Evaluate(Nothing))
+        Assert.False(New ObroFen.Operators.Logical.LikeOperator("a1c", "a#c").Evaluate(Nothing))
+        Assert.True(New ObroFen.Operators.Logical.LikeOperator("a*c", "a*c").Evaluate(Nothing))
+    End Sub
+
 End Class

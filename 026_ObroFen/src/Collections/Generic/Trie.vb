@@ -492,16 +492,18 @@ Namespace Collections.Generic
 
                     If _count <> 0 Then
 
-                        For i = 0 To _count - 2 Step 2
+                        ' Removed slots can sit below _count and live entries above it, so
+                        ' every slot is tested and free slots keep their free-list link.
+                        For i = 0 To value - 2 Step 2
 
-                            UpdateEntry(i, value)
-                            UpdateEntry(i + 1, value)
+                            If CheckTrieIndex(i) Then UpdateEntry(i, value)
+                            If CheckTrieIndex(i + 1) Then UpdateEntry(i + 1, value)
 
                         Next
 
-                        ' Covers the last entry when _count is odd, because the loop handles
+                        ' Covers the last slot when value is odd, because the loop handles
                         ' pairs.
-                        If (_count And 1) = 1 Then UpdateEntry(_count - 1, value)
+                        If (value And 1) = 1 AndAlso CheckTrieIndex(value - 1) Then UpdateEntry(value - 1, value)
 
                     End If
 
@@ -534,6 +536,8 @@ Namespace Collections.Generic
         Public Property Value(parentTrieIndex As Integer, key As TKey) As TValue
             Get
 
+                ' A linked parent is replaced by its target, as in the setter.
+                CheckParentTrieIndex(parentTrieIndex)
                 Dim index = TryIndexOfCore(parentTrieIndex, key)
                 Return If(index = -1, Nothing, _entries(GetTrieIndexFullScope(index)).Value)
 
@@ -943,7 +947,7 @@ Namespace Collections.Generic
                 ' no children and no link can become a link; otherwise the function returns False.
                 If trieIndex = entryIndex Then
 
-                    If firstChildEntryIndex <> -1 Then Exit Function
+                    If firstChildEntryIndex <> -1 OrElse IsAncestor(linkedToTrieIndex, trieIndex) Then Exit Function
 
                     If flag Then
 
@@ -972,9 +976,9 @@ Namespace Collections.Generic
 
                     ' Here trieIndex was already a link resolving to the requested target. The
                     ' only change allowed is widening it to full scope.
-                    If flag AndAlso (firstChildEntryIndex And ciScopeFlag) = 0 Then
+                    If flag AndAlso (_entries(entryIndex).FirstChildEntryIndex And ciScopeFlag) = 0 Then
 
-                        _entries(entryIndex).FirstChildEntryIndex = firstChildEntryIndex Or ciScopeFlag
+                        _entries(entryIndex).FirstChildEntryIndex = _entries(entryIndex).FirstChildEntryIndex Or ciScopeFlag
                         _entries(entryIndex).Value = Nothing
 
                     End If
@@ -1103,6 +1107,7 @@ Namespace Collections.Generic
                     _entries(trieIndex) = New Entry(_nextFreeEntryIndex)
                     _nextFreeEntryIndex = trieIndex
                     _count -= 1
+                    If _linkToCount Then UnlinkLinksTo(trieIndex)
 
                     ' The first entry's next sibling is never pushed, so its siblings stay. For
                     ' descendants the next sibling is pushed, so every child is visited.
@@ -1227,6 +1232,7 @@ Namespace Collections.Generic
 
         Public Function TryGetValue(parentTrieIndex As Integer, key As TKey, ByRef value As TValue) As Integer
 
+            CheckParentTrieIndex(parentTrieIndex)
             Dim result = TryIndexOfCore(parentTrieIndex, key)
             If result <> -1 Then value = _entries(GetTrieIndexFullScope(result)).Value
             Return result
@@ -2744,6 +2750,25 @@ Traverse:
         End Function
 
 
+        ''' <summary>
+        ''' Clears every link whose stored target is linkedToTrieIndex.
+        ''' </summary>
+        Private Sub UnlinkLinksTo(linkedToTrieIndex As Integer)
+
+            For i = 0 To _entries.Length - 1
+
+                Dim firstChildEntryIndex = _entries(i).FirstChildEntryIndex
+                If firstChildEntryIndex < -1 AndAlso (((Not firstChildEntryIndex) - 1) And ciLinkedToMask) = linkedToTrieIndex Then
+
+                    _entries(i).FirstChildEntryIndex = -1
+                    _linkToCount -= 1
+
+                End If
+
+            Next
+
+        End Sub
+
         <MethodImpl(MethodImplOptions.AggressiveInlining)>
         Private Function IsAncestor(ancestorTrieIndex As Integer, trieIndex As Integer) As Boolean
 
@@ -2802,13 +2827,15 @@ Traverse:
 
             Dim entries = trie._entries
 
-            ' The root value is mapped too, then every descendant in pre-order. A Nothing
-            ' fnCopyValue leaves the trie unchanged.
+            ' The root value is mapped too, then every descendant in pre-order, once each: the
+            ' walk enters link targets, so it can reach an entry twice. A Nothing fnCopyValue
+            ' leaves the trie unchanged.
             trie._root.Value = fnCopyValue(trie._root.Value)
+            Dim visited As New HashSet(Of Integer)
 
             For Each trieIndex In trie.GetDescendants(-1, enumOrderMode.preOrder)
 
-                entries(trieIndex).Value = fnCopyValue(entries(trieIndex).Value)
+                If visited.Add(trieIndex) Then entries(trieIndex).Value = fnCopyValue(entries(trieIndex).Value)
 
             Next
 
@@ -2824,10 +2851,11 @@ Traverse:
 
             ' The root is passed as index -1.
             trie._root.Value = fnCopyValue(-1, trie._root.Value)
+            Dim visited As New HashSet(Of Integer)
 
             For Each trieIndex In trie.GetDescendants(-1, enumOrderMode.preOrder)
 
-                entries(trieIndex).Value = fnCopyValue(trieIndex, entries(trieIndex).Value)
+                If visited.Add(trieIndex) Then entries(trieIndex).Value = fnCopyValue(trieIndex, entries(trieIndex).Value)
 
             Next
 

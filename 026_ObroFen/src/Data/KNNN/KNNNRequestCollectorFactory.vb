@@ -412,7 +412,7 @@ Namespace Data.KNNN
 
 					SerializeBlittable(ms, _columns)
 					SerializeArrayBuffer(ms, _columnStrings)
-					SerializeArray(ms, Encoding.UTF8.GetBytes(_firm))
+					SerializeArray(ms, If(_firm Is Nothing, Nothing, Encoding.UTF8.GetBytes(_firm)))
 					WriteInteger(ms, _register And &HFFFFFF)
 				End If
 
@@ -541,13 +541,12 @@ Namespace Data.KNNN
 			End Function
 
 			''' <summary>
-			''' Returns the entry's value, i.e. the row position set by Write, not the trie index;
-			''' -1 when the key is absent.
+			''' Returns the request's trie index, as AddRequest does; -1 when the key is absent.
 			''' </summary>
 			Public Function GetRequestId(tableId As Int32, refId As String) As Int32 Implements IKNNNRequestCollector.GetRequestId
 				Dim index As Int32 = TryIndexOfCore(tableId, refId)
 
-				If index >= 0 Then Return _values(index)
+				If index >= 0 Then Return index
 				Return -1
 			End Function
 
