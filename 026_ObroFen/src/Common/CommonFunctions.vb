@@ -930,13 +930,23 @@ Namespace Common
         End Sub
 
         ''' <summary>
+        ''' Bytes one element takes in a managed array. Marshal.SizeOf reports the marshalled size,
+        ''' which is 1 for Char (managed: 2) and 4 for Boolean (managed: 1).
+        ''' </summary>
+        Private Function ManagedSizeOf(Of T As Structure)() As Integer
+            If GetType(T) Is GetType(Char) Then Return 2
+            If GetType(T) Is GetType(Boolean) Then Return 1
+            Return Marshal.SizeOf(Of T)()
+        End Function
+
+        ''' <summary>
         ''' Example: three Integers give 12 bytes. Nothing gives Nothing, and an empty array gives
         ''' an empty byte array.
         ''' </summary>
         Public Function MemConvert(Of TBlittable As Structure)(source As TBlittable()) As Byte()
             If source Is Nothing Then Return Nothing
 
-            Dim length As Integer = source.Length * If(GetType(TBlittable) Is GetType(Char), 2, If(GetType(TBlittable) Is GetType(Boolean), 1, Marshal.SizeOf(Of TBlittable)()))
+            Dim length As Integer = source.Length * ManagedSizeOf(Of TBlittable)()
             Dim result(length - 1) As Byte
             If length <> 0 Then memcpy(Of Byte, TBlittable)(result, source, length)
             Return result
@@ -948,7 +958,7 @@ Namespace Common
                 Return
             End If
 
-            Dim size As Integer = If(GetType(TBlittable) Is GetType(Char), 2, If(GetType(TBlittable) Is GetType(Boolean), 1, Marshal.SizeOf(Of TBlittable)()))
+            Dim size As Integer = ManagedSizeOf(Of TBlittable)()
             ' Trailing bytes that do not fill a whole element are dropped, so 10 bytes give two
             ' Integers.
             Dim count As Integer = source.Length \ size
@@ -962,11 +972,7 @@ Namespace Common
         ''' </summary>
         Public Sub MemSet(Of T As Structure)(array As T(), value As Byte)
             Dim handle As GCHandle = Nothing
-            Dim size As Integer = Marshal.SizeOf(Of T)()
-            ' Marshal.SizeOf reports 1 for Char, its marshalled size, while a managed Char takes 2
-            ' bytes.
-            If GetType(T) Is GetType(Char) Then size <<= 1
-            If GetType(T) Is GetType(Boolean) Then size = 1
+            Dim size As Integer = ManagedSizeOf(Of T)()
             Try
                 handle = GCHandle.Alloc(array, GCHandleType.Pinned)
                 _memset(handle.AddrOfPinnedObject, value, array.Length * size)

@@ -494,16 +494,11 @@ Namespace Collections.Generic
 
                         ' Removed slots can sit below _count and live entries above it, so
                         ' every slot is tested and free slots keep their free-list link.
-                        For i = 0 To value - 2 Step 2
+                        For i = 0 To value - 1
 
                             If CheckTrieIndex(i) Then UpdateEntry(i, value)
-                            If CheckTrieIndex(i + 1) Then UpdateEntry(i + 1, value)
 
                         Next
-
-                        ' Covers the last slot when value is odd, because the loop handles
-                        ' pairs.
-                        If (value And 1) = 1 AndAlso CheckTrieIndex(value - 1) Then UpdateEntry(value - 1, value)
 
                     End If
 
