@@ -204,8 +204,8 @@ Public Class DIALOGST01ST01View
 
         Public Overrides ReadOnly Property TableKind() As PatConstants.enumTableKind
             Get
-                ' Reported as a virtual table kind.
-                Return enumTableKind.Virtual
+                ' Reported as a subtable table kind.
+                Return enumTableKind.SubTable
             End Get
         End Property
 
