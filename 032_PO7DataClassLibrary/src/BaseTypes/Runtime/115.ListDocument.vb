@@ -194,7 +194,7 @@ Namespace BaseTypes.Runtime
 
                             Dim m As ModelDocument = needDocArgs.Result
                             If m Is Nothing Then
-                                Dim ds As DataSet = DirectCast(row(dt.Columns("LISTDEF")), DataSet)
+                                Dim ds As DataSet = TryCast(row(dt.Columns("LISTDEF")), DataSet)
                                 If ds IsNot Nothing Then
                                     m = New PO7DataClassLibrary.PS.LIST.LISTDocument
                                     m.Load(ds)
@@ -257,7 +257,7 @@ Namespace BaseTypes.Runtime
                 If _fncoTable Is Nothing Then Return Nothing
 
                 ' Blocks the calling thread until the background fill ends.
-                Do While _fncoTable.IsLoading : Loop
+                Do While _fncoTable.IsLoaded <> ObroFen.Common.Enums.enumTriState.True : Loop
 
                 Return _fncoTable.DefaultView
             End Get
@@ -306,7 +306,7 @@ Namespace BaseTypes.Runtime
             Get
                 If _fieldInfoRequestTable Is Nothing Then Return Nothing
 
-                Wait.ShortTime(Function() _fieldInfoRequestTable.IsLoaded)
+                Wait.ShortTime(Function() _fieldInfoRequestTable.IsLoaded = ObroFen.Common.Enums.enumTriState.True)
 
                 ' A new view is built on every read, unlike the cached ListInfo view.
                 Return New GenQueryDocument.FieldInfoRequestView(_fieldInfoRequestTable).Rows.FirstOrDefault()
