@@ -1540,8 +1540,6 @@ Namespace BaseTypes.Runtime
                 Me.Columns.Add(_FieldInfoRequest_BASEFIRMColumn)
                 _FieldInfoRequest_BASEPKEYColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("FieldInfoRequest_BASEPKEY", tt.BASEPKEYColumn, Nothing, Nothing)
                 Me.Columns.Add(_FieldInfoRequest_BASEPKEYColumn)
-                _FieldInfoRequest_BASEPKEYColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("FieldInfoRequest_BASEPKEY", tt.BASEPKEYColumn, Nothing, Nothing)
-                Me.Columns.Add(_FieldInfoRequest_BASEPKEYColumn)
                 _FieldInfoRequest_READONLYColumn = New ObroFen.Data.Generic.ModelColumn(Of Boolean, Boolean)("FieldInfoRequest_READONLY", tt.READONLYColumn, Nothing, False)
                 Me.Columns.Add(_FieldInfoRequest_READONLYColumn)
                 _FieldInfoRequest_OBJECTIDENTIFIERColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("FieldInfoRequest_OBJECTIDENTIFIER", tt.OBJECTIDENTIFIERColumn, Nothing, Nothing)
