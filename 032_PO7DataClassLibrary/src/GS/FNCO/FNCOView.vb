@@ -286,7 +286,7 @@ Namespace GS.FNCO
                 End Get
                 Set(ByVal value As Boolean)
                     If value <> _eAModesEnabled_All Then
-                        Dim Old As Boolean = value
+                        Dim Old As Boolean = _eAModesEnabled_All
                         _eAModesEnabled_All = value
                         MyBase.OnPropertyChanged(Of Boolean)("EAModesEnabled_All", Old, _eAModesEnabled_All)
                         ' The flag is stored before Edit, Show and New are set. Their
@@ -312,7 +312,7 @@ Namespace GS.FNCO
                 End Get
                 Set(ByVal value As Boolean)
                     If value <> _eAModesEnabled_Show Then
-                        Dim Old As Boolean = value
+                        Dim Old As Boolean = _eAModesEnabled_Show
                         _eAModesEnabled_Show = value
                         MyBase.OnPropertyChanged(Of Boolean)("EAModesEnabled_Show", Old, _eAModesEnabled_Show)
                         If (value = True) AndAlso (Not EAModesEnabled_List.Contains(PatConstants.enumEAMode.Show)) Then
@@ -332,7 +332,7 @@ Namespace GS.FNCO
                 End Get
                 Set(ByVal value As Boolean)
                     If value <> _eAModesEnabled_New Then
-                        Dim Old As Boolean = value
+                        Dim Old As Boolean = _eAModesEnabled_New
                         _eAModesEnabled_New = value
                         MyBase.OnPropertyChanged(Of Boolean)("EAModesEnabled_New", Old, _eAModesEnabled_New)
                         If (value = True) AndAlso (Not EAModesEnabled_List.Contains(PatConstants.enumEAMode.[New])) Then
@@ -352,7 +352,7 @@ Namespace GS.FNCO
                 End Get
                 Set(ByVal value As Boolean)
                     If value <> _eAModesEnabled_Edit Then
-                        Dim Old As Boolean = value
+                        Dim Old As Boolean = _eAModesEnabled_Edit
                         _eAModesEnabled_Edit = value
                         MyBase.OnPropertyChanged(Of Boolean)("EAModesEnabled_Edit", Old, _eAModesEnabled_Edit)
                         If (value = True) AndAlso (Not EAModesEnabled_List.Contains(PatConstants.enumEAMode.Edit)) Then
@@ -372,7 +372,7 @@ Namespace GS.FNCO
                 End Get
                 Set(ByVal value As Boolean)
                     If value <> _eAModesEnabled_None Then
-                        Dim Old As Boolean = value
+                        Dim Old As Boolean = _eAModesEnabled_None
                         _eAModesEnabled_None = value
                         MyBase.OnPropertyChanged(Of Boolean)("EAModesEnabled_None", Old, _eAModesEnabled_None)
                         ' None is added first, then Edit, Show and New are cleared. Each of those
@@ -486,7 +486,7 @@ Namespace GS.FNCO
                 End Get
                 Set(ByVal value As Boolean)
                     If value <> _eAModesVisible_All Then
-                        Dim Old As Boolean = value
+                        Dim Old As Boolean = _eAModesVisible_All
                         _eAModesVisible_All = value
                         MyBase.OnPropertyChanged(Of Boolean)("EAModesVisible_All", Old, _eAModesVisible_All)
                         ' As with Enabled, All is stored before the three sub-flags are set, so
@@ -511,7 +511,7 @@ Namespace GS.FNCO
                 End Get
                 Set(ByVal value As Boolean)
                     If value <> _eAModesVisible_Show Then
-                        Dim Old As Boolean = value
+                        Dim Old As Boolean = _eAModesVisible_Show
                         _eAModesVisible_Show = value
                         MyBase.OnPropertyChanged(Of Boolean)("EAModesVisible_Show", Old, _eAModesVisible_Show)
                         If (value = True) AndAlso Not (EAModesVisible_List.Contains(PatConstants.enumEAMode.Show)) Then
@@ -531,7 +531,7 @@ Namespace GS.FNCO
                 End Get
                 Set(ByVal value As Boolean)
                     If value <> _eAModesVisible_New Then
-                        Dim Old As Boolean = value
+                        Dim Old As Boolean = _eAModesVisible_New
                         _eAModesVisible_New = value
                         MyBase.OnPropertyChanged(Of Boolean)("EAModesVisible_New", Old, _eAModesVisible_New)
                         If (value = True) AndAlso (Not EAModesVisible_List.Contains(PatConstants.enumEAMode.[New])) Then
@@ -551,7 +551,7 @@ Namespace GS.FNCO
                 End Get
                 Set(ByVal value As Boolean)
                     If value <> _eAModesVisible_Edit Then
-                        Dim Old As Boolean = value
+                        Dim Old As Boolean = _eAModesVisible_Edit
                         _eAModesVisible_Edit = value
                         MyBase.OnPropertyChanged(Of Boolean)("EAModesVisible_Edit", Old, _eAModesVisible_Edit)
                         If (value = True) AndAlso (Not EAModesVisible_List.Contains(PatConstants.enumEAMode.Edit)) Then
@@ -571,7 +571,7 @@ Namespace GS.FNCO
                 End Get
                 Set(ByVal value As Boolean)
                     If value <> _eAModesVisible_None Then
-                        Dim Old As Boolean = value
+                        Dim Old As Boolean = _eAModesVisible_None
                         _eAModesVisible_None = value
                         MyBase.OnPropertyChanged(Of Boolean)("EAModesVisible_None", Old, _eAModesVisible_None)
                         ' None is added first, then Show, New and Edit are cleared. Each of those
