@@ -288,7 +288,7 @@ Namespace P6.ADRS
                     ' does not. The country value must also convert to an integer above 0. The
                     ' flag is recomputed only when the country changes, not when the record type
                     ' changes.
-                    _IsBuLandVisible = "HV".Contains(SATZTYP_VALUEDB) AndAlso CInt(LANDSL_VALUE2) > 0
+                    _IsBuLandVisible = Not String.IsNullOrEmpty(SATZTYP_VALUEDB) AndAlso "HV".Contains(SATZTYP_VALUEDB) AndAlso CInt(LANDSL_VALUE2) > 0
                     ' Raised on every country change, even when the value stays the same.
                     OnPropertyChanged("IsBuLandVisible", old, _IsBuLandVisible)
                 End If
