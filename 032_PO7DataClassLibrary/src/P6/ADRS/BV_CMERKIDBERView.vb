@@ -179,9 +179,9 @@ Namespace P6.ADRS
                   idfeld = tableK096Fremd.Columns(0).Name
                 End If
                 Dim colDis As ObroFen.Data.ModelColumn = tableK096Fremd.Columns.FirstOrDefault(Function(col) col.Name.Equals(bezfeld, StringComparison.InvariantCultureIgnoreCase))
-                ' With no match, the last column's DisplayName is used as the text field.
+                ' With no match, the last column's Name is used as the text field.
                 If colDis Is Nothing Then
-                  bezfeld = tableK096Fremd.Columns(tableK096Fremd.Columns.Count - 1).DisplayName
+                  bezfeld = tableK096Fremd.Columns(tableK096Fremd.Columns.Count - 1).Name
                 End If
                 For Each rowFremd As ObroFen.Data.ModelRow In tableK096Fremd.Rows
                   ' In VB, comparing a string to Nothing is also true for "", so an empty text
@@ -211,13 +211,13 @@ Namespace P6.ADRS
                 ' The four language slots are checked in order and the first match wins. Slot 1
                 ' reads translation relation 01, slot 2 reads 02, and so on.
                 If lang = rowK096("RT_FIPASPRID1") Then
-                  tKomboWert = CStr(vKomboWert.GetChildRows(vKomboWert.Table.Relations("BV_COMBOWERTBER_COMBOWERTAUSL01BER")).FirstOrDefault()("VALUEDB"))
+                  tKomboWert = CStr(vKomboWert.GetChildRows(vKomboWert.Table.Relations("BV_COMBOWERTBER_COMBOWERTAUSL01BER")).FirstOrDefault()?("VALUEDB"))
                 ElseIf lang = rowK096("RT_FIPASPRID2") Then
-                  tKomboWert = CStr(vKomboWert.GetChildRows(vKomboWert.Table.Relations("BV_COMBOWERTBER_COMBOWERTAUSL02BER")).FirstOrDefault()("VALUEDB"))
+                  tKomboWert = CStr(vKomboWert.GetChildRows(vKomboWert.Table.Relations("BV_COMBOWERTBER_COMBOWERTAUSL02BER")).FirstOrDefault()?("VALUEDB"))
                 ElseIf lang = rowK096("RT_FIPASPRID3") Then
-                  tKomboWert = CStr(vKomboWert.GetChildRows(vKomboWert.Table.Relations("BV_COMBOWERTBER_COMBOWERTAUSL03BER")).FirstOrDefault()("VALUEDB"))
+                  tKomboWert = CStr(vKomboWert.GetChildRows(vKomboWert.Table.Relations("BV_COMBOWERTBER_COMBOWERTAUSL03BER")).FirstOrDefault()?("VALUEDB"))
                 ElseIf lang = rowK096("RT_FIPASPRID4") Then
-                  tKomboWert = CStr(vKomboWert.GetChildRows(vKomboWert.Table.Relations("BV_COMBOWERTBER_COMBOWERTAUSL04BER")).FirstOrDefault()("VALUEDB"))
+                  tKomboWert = CStr(vKomboWert.GetChildRows(vKomboWert.Table.Relations("BV_COMBOWERTBER_COMBOWERTAUSL04BER")).FirstOrDefault()?("VALUEDB"))
                 End If
                 ' With no matching slot or an empty translation, the base value from
                 ' BV_COMBOWERTBER is used.
@@ -229,9 +229,8 @@ Namespace P6.ADRS
             End If
           End If
         End If
-        ' The saved value is written back only when the column still holds a value after the
-        ' rebuild.
-        If CMERKIDBER_VALUEDB IsNot Nothing Then CMERKIDBER_VALUEDB = currentValue
+        ' The saved value is written back only when a value was saved before the rebuild.
+        If currentValue IsNot Nothing Then CMERKIDBER_VALUEDB = currentValue
       End Sub
 #End Region
     End Class 'BV_CMERKIDBERRowView
