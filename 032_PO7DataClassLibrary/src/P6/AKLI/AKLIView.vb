@@ -216,7 +216,7 @@ Partial Public Class AKLIST01View
                     ' OnPropertyChanged, it is cut to six characters there.
                     lRowView.AKLIST01_VALUEHLP1 = lVALUE
                 End If
-                ' HLP2 is set after HLP1 because a change of HLP1 clears HLP2 in
+                ' HLP2 is set after HLP1 because a change of HLP1 sets HLP2 anew in
                 ' OnPropertyChanged.
                 If lVALUE.Length > 6 Then
                     lRowView.AKLIST01_VALUEHLP2 = lVALUE.Substring(6)
@@ -344,9 +344,12 @@ Partial Public Class AKLIST01View
                     VALUE_VALUEDB = AKLIST01_VALUEHLP1
                 End If
 
-                ' Whenever this change reaches the HLP2 branch below, it cuts VALUE_VALUEDB back
-                ' to its first six characters and drops the tail kept above.
-                AKLIST01_VALUEHLP2 = String.Empty
+                ' HLP2 takes the tail kept above, so the HLP2 branch below rebuilds the same value.
+                If VALUE_VALUEDB.Length > 6 Then
+                    AKLIST01_VALUEHLP2 = VALUE_VALUEDB.Substring(6)
+                Else
+                    AKLIST01_VALUEHLP2 = String.Empty
+                End If
             ElseIf e.Column Is lView._AKLIST01_VALUEHLP2Column Then
                 ' With a stored value shorter than six characters, or none, a change of HLP2 does
                 ' not touch VALUE_VALUEDB. Example: "AB    xyz" with HLP2 "q" gives "AB    q".
