@@ -476,12 +476,13 @@ Inherits BaseTypes.P6.AKTE.AKTEView
                             ' VALUEDB is read as an OLE colour value and converted to a
                             ' System.Drawing colour.
                             Dim Col As System.Drawing.Color = ColorTranslator.FromOle(DirectCast(FeGru.GetChildRows(FeGru.Table.Relations("BV_BEZFEGRUBER_FARBEBER")).FirstOrDefault(), PO7DataClassLibrary.BaseTypes.P6.K270AKTE.BV_BEZFEGRUBERView.FARBEBERTable.FARBEBERRow).VALUEDB)
-                            ' A header whose colour equals SystemColors.Control gets no brush
-                            ' here. The brush list can therefore be shorter than the text list;
-                            ' the loop below fills its end with the default brush.
+                            ' A header whose colour equals SystemColors.Control gets the default
+                            ' brush, so each brush stays at the same index as its caption.
                             If Col <> SystemColors.Control Then
                                 ' Converts the colour to a WPF brush, keeping its alpha channel.
                                 FeGruHeaderBrush.Add(New SolidColorBrush(System.Windows.Media.Color.FromArgb(Col.A, Col.R, Col.G, Col.B)))
+                            Else
+                                FeGruHeaderBrush.Add(DirectCast(Me.View.Document, AKTEDocument).DefaultHeaderBrush)
                             End If
                         Next
                     End If
