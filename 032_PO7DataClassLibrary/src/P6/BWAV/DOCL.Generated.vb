@@ -505,7 +505,7 @@ Public Class DOCLST01View
                 Dim otherRow As DOCLST01RowView = CType(If(e.NewItems IsNot Nothing AndAlso e.NewItems.Count <> 0, e.NewItems(0), Nothing), DOCLST01RowView)
                 Dim row As DOCLST01RowView = CType(If(e.OldItems IsNot Nothing AndAlso e.OldItems.Count <> 0, e.OldItems(0), Nothing), DOCLST01RowView)
 
-                If otherRow IsNot Nothing Then
+                If otherRow IsNot Nothing OrElse row IsNot Nothing Then
                     Dim effectedRow As DOCLST01RowView = If(otherRow, row)
                     If effectedRow IsNot Nothing Then
                         ' The entry's parent row view must be a DOCLView.DOCLRowView; any other
