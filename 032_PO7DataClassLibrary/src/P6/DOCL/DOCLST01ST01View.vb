@@ -53,6 +53,17 @@ Namespace P6.DOCL
 
     Public Overrides Function AddRow(row As ModelRowBase) As Integer
       Dim r As Integer = MyBase.AddRow(row)
+      MarkForTraining(row)
+      Return r
+    End Function
+
+    Public Overrides Sub InsertRow(row As ModelRowBase, insertAt As Integer)
+      MyBase.InsertRow(row, insertAt)
+      ' Inserted rows get the same flags as appended ones.
+      MarkForTraining(row)
+    End Sub
+
+    Private Sub MarkForTraining(row As ModelRowBase)
       ' Only rows in Added state clear DOCL_ISTRAINED and get DOCLST01ST01_USE4TRAIN = 1. Rows
       ' attached in any other state leave both values as they are.
       If row.RowState = DataRowState.Added Then
@@ -60,14 +71,6 @@ Namespace P6.DOCL
         CType(CType(v.ParentRowView, DOCLST01View.DOCLST01RowView).ParentRowView, DOCLView.DOCLRowView).DOCL_ISTRAINED = 0
         v.DOCLST01ST01_USE4TRAIN = 1
       End If
-      Return r
-    End Function
-
-    Public Overrides Sub InsertRow(row As ModelRowBase, insertAt As Integer)
-      MyBase.InsertRow(row, insertAt)
-      ' This runs the AddRow handling after the base insert, so inserted rows get the same flags
-      ' as appended ones.
-      AddRow(row)
     End Sub
 
     Public Class DOCLST01ST01Table
