@@ -365,13 +365,11 @@ Namespace P6.K070
 						_ExitDate = value
 						' ExitDate is announced before its text fields are written.
 						OnPropertyChanged(Of DateTime)("ExitDate", Nothing, _ExitDate)
-						Me.LANDSLDTAUSBER_VALUE = value.ToString()
-						' In a custom format string, "/" stands for the current culture's date
-						' separator. Where that separator is ".", 31 Dec 2024 formats as
-						' "31.12.2024", splits into three parts and is rebuilt as "20241231". With
-						' any other separator the split yields one part and the block below is
-						' skipped.
-						Dim DatPartsT As String() = CStr(value.Date.ToString("dd/MM/yyyy")).Split("."c)
+						Me.LANDSLDTAUSBER_VALUE = value.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture)
+						' The dots are literal and the culture is invariant, so 31 Dec 2024 always
+						' formats as "31.12.2024", splits into three parts and is rebuilt as
+						' "20241231".
+						Dim DatPartsT As String() = CStr(value.Date.ToString("dd'.'MM'.'yyyy", System.Globalization.CultureInfo.InvariantCulture)).Split("."c)
 						If DatPartsT.Length >= 3 Then
 							Me.LANDSLDTAUSBER_VALUE = DatPartsT(2) & DatPartsT(1) & DatPartsT(0)
 							' The display field and the DB field receive the same yyyyMMdd text,
@@ -395,13 +393,13 @@ Namespace P6.K070
 					Return _Accession
 				End Get
 				Set(ByVal value As DateTime)
-					' Uses the same day-only comparison and culture-dependent split as ExitDate;
+					' Uses the same day-only comparison and invariant split as ExitDate;
 					' the results go to the LANDSLDTBER fields.
 					If _Accession.Date.ToString("dd/MM/yyyy") <> value.Date.ToString("dd/MM/yyyy") Then
 						_Accession = value
 						' Accession is announced before its text fields are written.
 						OnPropertyChanged(Of DateTime)("Accession", Nothing, _Accession)
-						Dim DatPartsT As String() = CStr(value.Date.ToString("dd/MM/yyyy")).Split("."c)
+						Dim DatPartsT As String() = CStr(value.Date.ToString("dd'.'MM'.'yyyy", System.Globalization.CultureInfo.InvariantCulture)).Split("."c)
 						If DatPartsT.Length >= 3 Then
 							Me.LANDSLDTBER_VALUE = DatPartsT(2) & DatPartsT(1) & DatPartsT(0)
 							Me.LANDSLDTBER_VALUEDB = DatPartsT(2) & DatPartsT(1) & DatPartsT(0)
