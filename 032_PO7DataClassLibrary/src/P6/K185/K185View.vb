@@ -206,9 +206,18 @@ Namespace P6.K185
             ' Expects the parent row to be a K185RowView. CType throws InvalidCastException for
             ' any other non-null parent type.
             Dim pr As K185View.K185RowView = CType(Me.ParentRow, K185View.K185RowView)
+            If pr Is Nothing Then
+                Return
+            End If
             ' For a removal the affected row is in OldItems, otherwise in NewItems. Only the first
-            ' item of the change is inspected.
-            Dim st01Row As K185ST01RowView = DirectCast(If(e.Action = System.Collections.Specialized.NotifyCollectionChangedAction.Remove, e.OldItems(0), e.NewItems(0)), K185ST01RowView)
+            ' item of the change is inspected. A change without items, such as a reset, always
+            ' rebuilds the list.
+            Dim items As System.Collections.IList = If(e.Action = System.Collections.Specialized.NotifyCollectionChangedAction.Remove, e.OldItems, e.NewItems)
+            If items Is Nothing OrElse items.Count = 0 Then
+                pr.UpdateFilterList()
+                Return
+            End If
+            Dim st01Row As K185ST01RowView = DirectCast(items(0), K185ST01RowView)
             ' Rebuilds only when the changed holiday lies in the year on display. With
             ' SelectedYear 2024, for example, adding a 2025 holiday triggers no refresh.
             If pr.SelectedYear = st01Row.K185ST01_HOLIDAY.Year Then
