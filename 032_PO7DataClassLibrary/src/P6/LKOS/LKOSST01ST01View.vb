@@ -207,11 +207,12 @@ Public Class LKOSST01ST01View
                 ' Nothing on a Date is Date.MinValue. An unset start or end, equal times, or an
                 ' end before the start therefore all yield 0.
                 If MyBase.LKOSST01ST01_START_ZEIT <> Nothing AndAlso MyBase.LKOSST01ST01_END_ZEIT <> Nothing AndAlso MyBase.LKOSST01ST01_START_ZEIT < MyBase.LKOSST01ST01_END_ZEIT Then
-                    Return CDec((MyBase.LKOSST01ST01_END_ZEIT - MyBase.LKOSST01ST01_START_ZEIT).TotalHours)
+                    _dauer = CDec((MyBase.LKOSST01ST01_END_ZEIT - MyBase.LKOSST01ST01_START_ZEIT).TotalHours)
                 Else
-                    Return Nothing
+                    _dauer = Nothing
 
                 End If
+                Return _dauer
             End Get
 
         End Property
