@@ -54,17 +54,18 @@ Namespace P6.POEG
 
         ''' <summary>
         ''' The base AddRow runs first, and then the stored value is split into two display fields.
-        ''' The value must hold at least three characters, or Substring throws
-        ''' ArgumentOutOfRangeException. A value of Nothing throws NullReferenceException.
+        ''' A value shorter than three characters fills Verzeichnis only, and a value of Nothing
+        ''' gives two empty fields.
         ''' </summary>
         Public Overrides Function AddRow(ByVal row As ModelRowBase) As Integer
             Dim iRet = MyBase.AddRow(row)
             Dim vRow = DirectCast(row, VERBDOKBERView.VERBDOKBERRowView)
             ' The first three characters are a fixed-width prefix, and Trim drops its padding. For
             ' example, "X1 archiv\akten" gives Verzeichnis "X1" and Path "archiv\akten".
-            vRow.Verzeichnis = vRow.VERBDOKBER_VALUEDB.Substring(0, 3).Trim
+            Dim sValue As String = If(vRow.VERBDOKBER_VALUEDB, String.Empty)
+            vRow.Verzeichnis = If(sValue.Length >= 3, sValue.Substring(0, 3), sValue).Trim
             ' Everything from the fourth character on, trimmed at both ends.
-            vRow.Path = vRow.VERBDOKBER_VALUEDB.Substring(3).Trim
+            vRow.Path = If(sValue.Length > 3, sValue.Substring(3), String.Empty).Trim
             Return iRet
         End Function
 
