@@ -135,19 +135,20 @@ Namespace PI.BIBLIMP
     Private Sub FillI565DS(ByVal dt As DataTable)
         ' Copy takes schema and rows and leaves the copy outside any DataSet, so it can be added
         ' here. A table without a DataSet has no child relations, so then only that table is
-        ' copied.
+        ' copied. A table that is already in the data set is not copied again.
+        If Me._I565DS.Tables.Contains(dt.TableName) Then Return
         Me._I565DS.Tables.Add(dt.Copy)
         For Each rel As DataRelation In dt.ChildRelations
             Dim tab As DataTable = rel.ChildTable
             ' The child is copied first so that both tables exist in _I565DS by name before the
             ' relation is added.
             FillI565DS(tab)
-            ' Only the first key column of each side is linked. With createConstraints True,
+            ' All key columns of each side are linked. With createConstraints True,
             ' existing rows must satisfy the new unique and foreign key constraints or Add throws.
-            ' A child table reached by two relations is added twice, and the second Tables.Add
-            ' throws on the duplicate name. Example: BIBLDATEN with a relation to BiblValues
+            ' A child table reached by two relations is copied once and gets both relations.
+            ' Example: BIBLDATEN with a relation to BiblValues
             ' copies BIBLDATEN, then BiblValues, then links BIBLDATEN.PKEY to BiblValues.REFPKEY.
-            _I565DS.Relations.Add(rel.RelationName, _I565DS.Tables(rel.ParentTable.TableName).Columns(rel.ParentColumns(0).ColumnName), _I565DS.Tables(rel.ChildTable.TableName).Columns(rel.ChildColumns(0).ColumnName), True)
+            _I565DS.Relations.Add(rel.RelationName, Array.ConvertAll(Of System.Data.DataColumn, System.Data.DataColumn)(rel.ParentColumns, Function(c) _I565DS.Tables(rel.ParentTable.TableName).Columns(c.ColumnName)), Array.ConvertAll(Of System.Data.DataColumn, System.Data.DataColumn)(rel.ChildColumns, Function(c) _I565DS.Tables(rel.ChildTable.TableName).Columns(c.ColumnName)), True)
 
         Next
     End Sub
