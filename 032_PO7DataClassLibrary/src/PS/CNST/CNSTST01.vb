@@ -156,9 +156,8 @@ Namespace PS.CNST
             ''' </summary>
             Private _setDetailView As CNSTST01ST01View = Nothing
             ''' <summary>
-            ''' Keeps every item whose object does not start with LFLD:, FILT: or FNCO:. EXEC: is
-            ''' not in the exclusion list, so an item such as 'EXEC:RUN' appears both here and in
-            ''' ActionsDetailView. To keep a new prefix out of this view, add it to this list.
+            ''' Keeps every item whose object does not start with LFLD:, FILT:, FNCO: or EXEC:.
+            ''' To keep a new prefix out of this view, add it to this list.
             ''' </summary>
             Public ReadOnly Property SetDetailView As CNSTST01ST01View
                 Get
@@ -166,7 +165,7 @@ Namespace PS.CNST
                     ' is tried again on the next read. The same holds for the other four
                     ' properties.
                     If _setDetailView Is Nothing Then
-                        _setDetailView = Me.CreateDetailView("NOT (CNSTST01ST01_CNSTOBJECT LIKE 'LFLD:%') AND NOT (CNSTST01ST01_CNSTOBJECT LIKE 'FILT:%') AND NOT (CNSTST01ST01_CNSTOBJECT LIKE 'FNCO:%')")
+                        _setDetailView = Me.CreateDetailView("NOT (CNSTST01ST01_CNSTOBJECT LIKE 'LFLD:%') AND NOT (CNSTST01ST01_CNSTOBJECT LIKE 'FILT:%') AND NOT (CNSTST01ST01_CNSTOBJECT LIKE 'FNCO:%') AND NOT (CNSTST01ST01_CNSTOBJECT LIKE 'EXEC:%')")
                     End If
                     Return _setDetailView
                 End Get
