@@ -146,6 +146,7 @@ Public Class LFLDView
         Inherits BaseTypes.PS.LFLD.LFLDView.LFLDRowView
 
         Private _lfldParameter As ObroFen.Data.Runtime.ModelView
+        Private _lfldParametersUnreadable As Boolean
 
 
 #Region "product library calls"
@@ -228,6 +229,7 @@ Public Class LFLDView
             If Me.LFLDParameter IsNot Nothing Then
                 ' Clearing first keeps repeated loads from duplicating rows.
                 Me.LFLDParameter.ClearRows()
+                _lfldParametersUnreadable = False
 
                 ' An empty parameter string leaves the list empty.
                 If Me.LFLD_PARAMETERS <> "" Then
@@ -235,9 +237,11 @@ Public Class LFLDView
                     Dim configDoc As New XmlDocument
                     Try
                         ' Malformed XML falls back to an empty root, so the list ends up empty
-                        ' without an error.
+                        ' without an error; the stored text is then kept on write while the list
+                        ' stays empty.
                         configDoc.LoadXml(Me.LFLD_PARAMETERS)
                     Catch xEx As Exception
+                        _lfldParametersUnreadable = True
                         configDoc.LoadXml("<main/>")
                     End Try
 
@@ -284,7 +288,7 @@ Public Class LFLDView
         <System.Diagnostics.CodeAnalysis.SuppressMessage("Microsoft.Performance", "CA1307")> _
         <System.Diagnostics.CodeAnalysis.SuppressMessage("Microsoft.Performance", "CA1305")> _
         Friend Sub WriteLFLDParameters()
-            If Me.LFLDParameter IsNot Nothing Then
+            If Me.LFLDParameter IsNot Nothing AndAlso Not (_lfldParametersUnreadable AndAlso Me.LFLDParameter.Rows.Count = 0) Then
 
                 ' Static means one document is shared by every call on every row view. LoadXml
                 ' replaces its content each time, so no items carry over from another row.
