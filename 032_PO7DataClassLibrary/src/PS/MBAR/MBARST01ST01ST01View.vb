@@ -308,8 +308,8 @@ Namespace PS.MBAR
                   If Not String.IsNullOrEmpty(FUNCTIONCAPTION) Then
                      Return FUNCTIONCAPTION
                   Else
-                     ' First() throws when the FUNCTION detail view has no rows. A row with an
-                     ' empty FUNCTIONCAPTION therefore needs at least one detail row.
+                     ' When the FUNCTION detail view has no rows, an empty caption is returned.
+                     If Not DetailView("MBARST01ST01ST01_FUNCTION").Rows.Any() Then Return String.Empty
                      Return DirectCast((DetailView("MBARST01ST01ST01_FUNCTION").Rows.First()).InnerRow, FUNCTIONView.FUNCTIONTable.FUNCTIONRow).VALUE
                   End If
                End Get
