@@ -146,7 +146,7 @@ Public Class USERPSWDST10View : Inherits BaseTypes.PS.USERPSWD.USERPSWDST10View
                 Return _foregroundColor
             End Get
             Set(value As Integer)
-                Dim oldValue = _foregroundColor
+                Dim oldValue = USERPSWDST10_VARVALUE
                 _foregroundColor = value
 
                 ' The background part is kept only when the text contains ", ", otherwise it
@@ -157,7 +157,7 @@ Public Class USERPSWDST10View : Inherits BaseTypes.PS.USERPSWD.USERPSWDST10View
                     USERPSWDST10_VARVALUE = value.ToString & ", " & -1
                 End If
 
-                OnPropertyChanged("USERPSWDST10_VARVALUE", oldValue, _parameter)
+                OnPropertyChanged("USERPSWDST10_VARVALUE", oldValue, USERPSWDST10_VARVALUE)
             End Set
         End Property
 
@@ -179,7 +179,7 @@ Public Class USERPSWDST10View : Inherits BaseTypes.PS.USERPSWD.USERPSWDST10View
                 Return _backgroundColor
             End Get
             Set(value As Integer)
-                Dim oldValue = _backgroundColor
+                Dim oldValue = USERPSWDST10_VARVALUE
                 _backgroundColor = value
 
                 ' Mirror of the foreground setter: setting 0 on "255, 16777215" gives "255, 0"; on
@@ -190,7 +190,7 @@ Public Class USERPSWDST10View : Inherits BaseTypes.PS.USERPSWD.USERPSWDST10View
                     USERPSWDST10_VARVALUE = -1 & ", " & value.ToString
                 End If
 
-                OnPropertyChanged("USERPSWDST10_VARVALUE", oldValue, _parameter)
+                OnPropertyChanged("USERPSWDST10_VARVALUE", oldValue, USERPSWDST10_VARVALUE)
             End Set
         End Property
 
