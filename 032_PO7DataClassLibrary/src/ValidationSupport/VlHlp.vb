@@ -462,7 +462,7 @@ Namespace ValidationSupport
                     Case 2
                         EvaluateMatch()
                     Case 3
-                        _argIndex += AscW(_buffer(_currentCharIndex)) - _ascW0
+                        _argIndex = _argIndex * 10 + AscW(_buffer(_currentCharIndex)) - _ascW0
                     Case 4
                         TryEvaluateMatch()
                     Case 5
@@ -596,6 +596,7 @@ Namespace ValidationSupport
                         Case "}"c
                             'Continue below
                         Case Else
+                            matchExpected = False
                             Continue For
                     End Select
                     If matchExpected Then
