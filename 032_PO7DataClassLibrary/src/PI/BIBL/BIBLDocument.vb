@@ -74,17 +74,17 @@ Namespace PI.BIBL
     End Sub
     Private Sub FillI565DS(ByVal dt As System.Data.DataTable)
       ' Copy takes schema and data, so later edits to the source tables do not reach I565DS.
-      ' Tables are added by name, so a table reached twice through relations makes Add throw
-      ' DuplicateNameException.
+      ' A table that is already in the data set is not copied again.
+      If _I565DS.Tables.Contains(dt.TableName) Then Return
       _I565DS.Tables.Add(dt.Copy())
       For Each cr As DataRelation In dt.ChildRelations
         Dim ct As DataTable = cr.ChildTable
         ' Recursion must come before Relations.Add, because the relation looks up the child's copy
         ' by name in I565DS.Tables.
         FillI565DS(ct)
-        ' Only the first parent/child column pair is rebuilt. Passing True creates the
+        ' All parent/child column pairs are rebuilt. Passing True creates the
         ' constraints, so every child value must have a matching parent value or Add throws.
-        _I565DS.Relations.Add(cr.RelationName, _I565DS.Tables(cr.ParentTable.TableName).Columns(cr.ParentColumns(0).ColumnName), _I565DS.Tables(cr.ChildTable.TableName).Columns(cr.ChildColumns(0).ColumnName), True)
+        _I565DS.Relations.Add(cr.RelationName, Array.ConvertAll(Of System.Data.DataColumn, System.Data.DataColumn)(cr.ParentColumns, Function(c) _I565DS.Tables(cr.ParentTable.TableName).Columns(c.ColumnName)), Array.ConvertAll(Of System.Data.DataColumn, System.Data.DataColumn)(cr.ChildColumns, Function(c) _I565DS.Tables(cr.ChildTable.TableName).Columns(c.ColumnName)), True)
       Next
     End Sub
 
