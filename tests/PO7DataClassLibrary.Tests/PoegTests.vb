@@ -1,0 +1,27 @@
+Imports System.Data
+Imports Xunit
+
+Public Class PoegTests
+
+    ' A new document link (no stored value yet) gets an empty directory and path.
+    <Fact>
+    Public Sub NewDocumentLink_GetsEmptyDirectoryAndPath()
+        Dim ds As New DataSet("P6.POEG")
+        ds.Tables.Add("POEG").Columns.Add("PKEY", GetType(String))
+        Dim link = ds.Tables.Add("VERBDOKBER")
+        For Each c In {"PKEY", "REFPKEY", "VALUEDB"}
+            link.Columns.Add(c, GetType(String))
+        Next
+        ds.Relations.Add("POEG_VERBDOKBER", ds.Tables("POEG").Columns("PKEY"), link.Columns("REFPKEY")).Nested = True
+        ds.Tables("POEG").Rows.Add("P1")
+        ds.AcceptChanges()
+
+        Dim doc As New PO7DataClassLibrary.P6.POEG.POEGDocument()
+        doc.Load(ds)
+        doc.WaitUntilLoaded()
+        Dim row = DirectCast(doc.MainView.MainRow.DetailView("POEG_VERBDOKBER").AddNew(), PO7DataClassLibrary.P6.POEG.VERBDOKBERView.VERBDOKBERRowView)
+        Assert.Equal("", row.Verzeichnis)
+        Assert.Equal("", row.Path)
+    End Sub
+
+End Class
