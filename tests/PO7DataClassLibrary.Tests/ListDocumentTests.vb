@@ -20,4 +20,23 @@ Public Class ListDocumentTests
         Assert.Equal({"list pt", "list tm", "list gm"}, doc.MainTable.Rows.Cast(Of ObroFen.Data.ModelRowBase).Select(Function(r) CStr(r.Item("BEZ"))))
     End Sub
 
+    ' A list info row without a stored list definition adds no definition, and the list still loads.
+    <Fact>
+    Public Sub AListInfoWithoutDefinitionIsSkipped()
+        Dim ds As New DataSet()
+        Dim listing = ds.Tables.Add("LISTING")
+        listing.Columns.Add("PKEY", GetType(String))
+        listing.Rows.Add("pt")
+        Dim listInfo = ds.Tables.Add("LISTINFO")
+        listInfo.Columns.Add("LISTPKEY", GetType(String))
+        listInfo.Columns.Add("LISTDEF", GetType(Object))
+        listInfo.Rows.Add("L1", DBNull.Value)
+        ds.AcceptChanges()
+        Dim doc = DirectCast(Activator.CreateInstance(PO7DataClassLibrary.Runtime.ModelDocumentTypeProvider.GetType("PS.LIST")), PO7DataClassLibrary.Runtime.ListDocument)
+        doc.Load(listing)
+        doc.WaitUntilLoaded()
+        Assert.Null(doc.ListDefinitions("L1"))
+        Assert.Equal(1, doc.MainTable.Rows.Count)
+    End Sub
+
 End Class
