@@ -365,20 +365,15 @@ Namespace P6.K070
 						_ExitDate = value
 						' ExitDate is announced before its text fields are written.
 						OnPropertyChanged(Of DateTime)("ExitDate", Nothing, _ExitDate)
-						Me.LANDSLDTAUSBER_VALUE = value.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture)
-						' The dots are literal and the culture is invariant, so 31 Dec 2024 always
-						' formats as "31.12.2024", splits into three parts and is rebuilt as
-						' "20241231".
-						Dim DatPartsT As String() = CStr(value.Date.ToString("dd'.'MM'.'yyyy", System.Globalization.CultureInfo.InvariantCulture)).Split("."c)
-						If DatPartsT.Length >= 3 Then
-							Me.LANDSLDTAUSBER_VALUE = DatPartsT(2) & DatPartsT(1) & DatPartsT(0)
-							' The display field and the DB field receive the same yyyyMMdd text,
-							' which is the form AddRow parses back.
-							Me.LANDSLDTAUSBER_VALUEDB = DatPartsT(2) & DatPartsT(1) & DatPartsT(0)
-							' Only LANDSLDTAUSBER_VALUE is announced; no notification is raised
-							' here for the DB field.
-							OnPropertyChanged(Of String)("LANDSLDTAUSBER_VALUE", Nothing, Me.LANDSLDTAUSBER_VALUE)
-						End If
+						' The culture is invariant, so 31 Dec 2024 always gives "20241231". The
+						' display field and the DB field receive the same yyyyMMdd text, which is
+						' the form AddRow parses back.
+						Dim DatText As String = value.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture)
+						Me.LANDSLDTAUSBER_VALUE = DatText
+						Me.LANDSLDTAUSBER_VALUEDB = DatText
+						' Only LANDSLDTAUSBER_VALUE is announced; no notification is raised
+						' here for the DB field.
+						OnPropertyChanged(Of String)("LANDSLDTAUSBER_VALUE", Nothing, Me.LANDSLDTAUSBER_VALUE)
 					End If
 				End Set
 			End Property
@@ -393,19 +388,17 @@ Namespace P6.K070
 					Return _Accession
 				End Get
 				Set(ByVal value As DateTime)
-					' Uses the same day-only comparison and invariant split as ExitDate;
+					' Uses the same day-only comparison and yyyyMMdd text as ExitDate;
 					' the results go to the LANDSLDTBER fields.
 					If _Accession.Date.ToString("dd/MM/yyyy") <> value.Date.ToString("dd/MM/yyyy") Then
 						_Accession = value
 						' Accession is announced before its text fields are written.
 						OnPropertyChanged(Of DateTime)("Accession", Nothing, _Accession)
-						Dim DatPartsT As String() = CStr(value.Date.ToString("dd'.'MM'.'yyyy", System.Globalization.CultureInfo.InvariantCulture)).Split("."c)
-						If DatPartsT.Length >= 3 Then
-							Me.LANDSLDTBER_VALUE = DatPartsT(2) & DatPartsT(1) & DatPartsT(0)
-							Me.LANDSLDTBER_VALUEDB = DatPartsT(2) & DatPartsT(1) & DatPartsT(0)
-							' As with ExitDate, the DB field gets no notification of its own.
-							OnPropertyChanged(Of String)("LANDSLDTBER_VALUE", Nothing, Me.LANDSLDTBER_VALUE)
-						End If
+						Dim DatText As String = value.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture)
+						Me.LANDSLDTBER_VALUE = DatText
+						Me.LANDSLDTBER_VALUEDB = DatText
+						' As with ExitDate, the DB field gets no notification of its own.
+						OnPropertyChanged(Of String)("LANDSLDTBER_VALUE", Nothing, Me.LANDSLDTBER_VALUE)
 					End If
 				End Set
 			End Property
