@@ -505,25 +505,23 @@ Public Class DOCLST01View
                 Dim otherRow As DOCLST01RowView = CType(If(e.NewItems IsNot Nothing AndAlso e.NewItems.Count <> 0, e.NewItems(0), Nothing), DOCLST01RowView)
                 Dim row As DOCLST01RowView = CType(If(e.OldItems IsNot Nothing AndAlso e.OldItems.Count <> 0, e.OldItems(0), Nothing), DOCLST01RowView)
 
-                If otherRow IsNot Nothing OrElse row IsNot Nothing Then
-                    Dim effectedRow As DOCLST01RowView = If(otherRow, row)
-                    If effectedRow IsNot Nothing Then
-                        ' The entry's parent row view must be a DOCLView.DOCLRowView; any other
-                        ' type makes this cast throw.
-                        Dim parent As DOCLView.DOCLRowView = CType(effectedRow.ParentRowView, DOCLView.DOCLRowView)
-                        ' The trained flag is only touched while the parent document is in edit
-                        ' mode and currently has DOCL_ISTRAINED = 1. Outside edit mode, adding or
-                        ' removing entries leaves the flag as it is.
-                        If parent.InEditMode AndAlso parent.DOCL_ISTRAINED = 1 Then
-                            ' A newly added or detached entry always clears the trained flag.
-                            If effectedRow.RowState = Global.System.Data.DataRowState.Added Then
+                Dim effectedRow As DOCLST01RowView = If(otherRow, row)
+                If effectedRow IsNot Nothing Then
+                    ' The entry's parent row view must be a DOCLView.DOCLRowView; any other
+                    ' type makes this cast throw.
+                    Dim parent As DOCLView.DOCLRowView = CType(effectedRow.ParentRowView, DOCLView.DOCLRowView)
+                    ' The trained flag is only touched while the parent document is in edit
+                    ' mode and currently has DOCL_ISTRAINED = 1. Outside edit mode, adding or
+                    ' removing entries leaves the flag as it is.
+                    If parent.InEditMode AndAlso parent.DOCL_ISTRAINED = 1 Then
+                        ' A newly added or detached entry always clears the trained flag.
+                        If effectedRow.RowState = Global.System.Data.DataRowState.Added Then
+                            parent.DOCL_ISTRAINED = 0
+                        ElseIf effectedRow.RowState = Global.System.Data.DataRowState.Detached Then
+                            parent.DOCL_ISTRAINED = 0
+                        ElseIf effectedRow.RowState = Global.System.Data.DataRowState.Deleted Then
+                            If effectedRow.DOCLST01_ISMARKEDFORTRAINING <> 0 Then
                                 parent.DOCL_ISTRAINED = 0
-                            ElseIf effectedRow.RowState = Global.System.Data.DataRowState.Detached Then
-                                parent.DOCL_ISTRAINED = 0
-                            ElseIf effectedRow.RowState = Global.System.Data.DataRowState.Deleted Then
-                                If effectedRow.DOCLST01_ISMARKEDFORTRAINING <> 0 Then
-                                    parent.DOCL_ISTRAINED = 0
-                                End If
                             End If
                         End If
                     End If
