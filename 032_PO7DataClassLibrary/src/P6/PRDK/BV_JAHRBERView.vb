@@ -88,9 +88,9 @@ Namespace P6.PRDK
       ''' Creates the JAHRBER, WÄHSLBER and BETRAGBER child tables, each with this table as parent.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-				Dim obj1 As New PO7DataClassLibrary.BaseTypes.P6.PRDK.BV_JAHRBERView.JAHRBERTable(Me)
-				Dim obj2 As New PO7DataClassLibrary.BaseTypes.P6.PRDK.BV_JAHRBERView.WÄHSLBERTable(Me)
-				Dim obj3 As New PO7DataClassLibrary.BaseTypes.P6.PRDK.BV_JAHRBERView.BETRAGBERTable(Me)
+				Dim jahrberTable As New PO7DataClassLibrary.BaseTypes.P6.PRDK.BV_JAHRBERView.JAHRBERTable(Me)
+				Dim waehslberTable As New PO7DataClassLibrary.BaseTypes.P6.PRDK.BV_JAHRBERView.WÄHSLBERTable(Me)
+				Dim betragberTable As New PO7DataClassLibrary.BaseTypes.P6.PRDK.BV_JAHRBERView.BETRAGBERTable(Me)
       End Sub
 
 

@@ -89,10 +89,10 @@ Namespace P6.PRDK
       ''' table as parent.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-				Dim obj1 As New PO7DataClassLibrary.BaseTypes.P6.PRDK.BV_UZBERView.UZBERTable(Me)
-				Dim obj2 As New PO7DataClassLibrary.BaseTypes.P6.PRDK.BV_UZBERView.PROZBERTable(Me)
-				Dim obj3 As New PO7DataClassLibrary.BaseTypes.P6.PRDK.BV_UZBERView.UZBENBEGINNBERTable(Me)
-				Dim obj4 As New PO7DataClassLibrary.BaseTypes.P6.PRDK.BV_UZBERView.UZBENENDEBERTable(Me)
+				Dim uzberTable As New PO7DataClassLibrary.BaseTypes.P6.PRDK.BV_UZBERView.UZBERTable(Me)
+				Dim prozberTable As New PO7DataClassLibrary.BaseTypes.P6.PRDK.BV_UZBERView.PROZBERTable(Me)
+				Dim uzbenbeginnberTable As New PO7DataClassLibrary.BaseTypes.P6.PRDK.BV_UZBERView.UZBENBEGINNBERTable(Me)
+				Dim uzbenendeberTable As New PO7DataClassLibrary.BaseTypes.P6.PRDK.BV_UZBERView.UZBENENDEBERTable(Me)
       End Sub
 
 

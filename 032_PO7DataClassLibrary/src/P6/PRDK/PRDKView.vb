@@ -82,11 +82,11 @@ Namespace P6.PRDK
       ''' tables. Each one gets this table as its parent.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-				Dim obj1 As New PO7DataClassLibrary.P6.PRDK.BV_JAHRBERView.BV_JAHRBERTable(Me)
-				Dim obj2 As New PO7DataClassLibrary.P6.PRDK.BV_UZBERView.BV_UZBERTable(Me)
-				Dim obj3 As New PO7DataClassLibrary.P6.PRDK.VIELZWIDBERView.VIELZWIDBERTable(Me)
-				Dim obj4 As New PRDKView.USERDATAENIDBERTable(Me)
-				Dim obj5 As New PRDKView.USERDATZUIDBERTable(Me)
+				Dim bvJahrberTable As New PO7DataClassLibrary.P6.PRDK.BV_JAHRBERView.BV_JAHRBERTable(Me)
+				Dim bvUzberTable As New PO7DataClassLibrary.P6.PRDK.BV_UZBERView.BV_UZBERTable(Me)
+				Dim vielzwidberTable As New PO7DataClassLibrary.P6.PRDK.VIELZWIDBERView.VIELZWIDBERTable(Me)
+				Dim userdataenidberTable As New PRDKView.USERDATAENIDBERTable(Me)
+				Dim userdatzuidberTable As New PRDKView.USERDATZUIDBERTable(Me)
       End Sub
 
 
