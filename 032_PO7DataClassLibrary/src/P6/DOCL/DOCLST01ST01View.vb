@@ -92,7 +92,7 @@ Namespace P6.DOCL
       ''' The path subtable receives Me as its parent table; the instance is not kept here.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Dim child92 As New DOCLST01ST01View.PATHTable(Me)
+        Dim pathTable As New DOCLST01ST01View.PATHTable(Me)
       End Sub
 
       Public Overrides Function CreateView(ByVal parentRelation As ModelRelation,
