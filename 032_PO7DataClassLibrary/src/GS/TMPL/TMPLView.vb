@@ -102,7 +102,7 @@ Namespace GS.TMPL
       ''' Both arguments are ignored. The result is always a view over this whole table.
       ''' </summary>
       Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
-        Return New TMPLView(DirectCast(Me, TMPLTable))
+        Return New TMPLView(Me)
       End Function
 
       Public Overrides Function NewRow() As ModelRowBase

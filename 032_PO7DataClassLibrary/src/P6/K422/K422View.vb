@@ -101,7 +101,7 @@ Namespace P6.K422
             ''' table.
             ''' </summary>
             Public Overrides Function CreateView(parentRelation As ObroFen.Data.ModelRelation, parentRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelView
-                Return New K422View(CType(Me, K422View.K422Table))
+                Return New K422View(Me)
             End Function
 
             Public Overrides Function NewRow() As ObroFen.Data.ModelRowBase

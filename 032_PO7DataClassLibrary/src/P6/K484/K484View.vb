@@ -101,7 +101,7 @@ Namespace P6.K484
             ''' table.
             ''' </summary>
             Public Overrides Function CreateView(parentRelation As ObroFen.Data.ModelRelation, parentRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelView
-                Return New K484View(CType(Me, K484View.K484Table))
+                Return New K484View(Me)
             End Function
 
             Public Overrides Function NewRow() As ObroFen.Data.ModelRowBase

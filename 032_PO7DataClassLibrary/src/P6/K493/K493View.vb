@@ -101,7 +101,7 @@ Namespace P6.K493
             ''' table.
             ''' </summary>
             Public Overrides Function CreateView(parentRelation As ObroFen.Data.ModelRelation, parentRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelView
-                Return New K493View(CType(Me, K493View.K493Table))
+                Return New K493View(Me)
             End Function
 
             Public Overrides Function NewRow() As ObroFen.Data.ModelRowBase

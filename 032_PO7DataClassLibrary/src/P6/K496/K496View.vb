@@ -101,7 +101,7 @@ Namespace P6.K496
             ''' table.
             ''' </summary>
             Public Overrides Function CreateView(parentRelation As ObroFen.Data.ModelRelation, parentRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelView
-                Return New K496View(CType(Me, K496View.K496Table))
+                Return New K496View(Me)
             End Function
 
             Public Overrides Function NewRow() As ObroFen.Data.ModelRowBase

@@ -101,7 +101,7 @@ Namespace P6.K507
             ''' table.
             ''' </summary>
             Public Overrides Function CreateView(parentRelation As ObroFen.Data.ModelRelation, parentRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelView
-                Return New K507View(CType(Me, K507View.K507Table))
+                Return New K507View(Me)
             End Function
 
             Public Overrides Function NewRow() As ObroFen.Data.ModelRowBase

@@ -194,7 +194,7 @@ Namespace PI.BIBL
       ''' Both arguments are ignored. The result is always a view over this whole table.
       ''' </summary>
       Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
-        Return New BIBLView(DirectCast(Me, BIBLTable))
+        Return New BIBLView(Me)
       End Function
 
       Public Overrides Function NewRow() As ModelRowBase

@@ -112,7 +112,7 @@ Public Class AKTEST23View
 
   Protected Overrides Function NewRow(ByVal innerRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelRowBase
     ' innerRow must be an AKTEST23Row; any other row type makes DirectCast throw.
-    Return New AKTEST23RowView(DirectCast(Me, AKTEST23View), DirectCast(innerRow, AKTEST23View.AKTEST23Table.AKTEST23Row))
+    Return New AKTEST23RowView(Me, DirectCast(innerRow, AKTEST23View.AKTEST23Table.AKTEST23Row))
   End Function
 
   Public Overrides ReadOnly Property RowType() As System.Type

@@ -104,7 +104,7 @@ Partial Public Class BIBLIMPOST06View
     ''' The inner row must be a BIBLIMPOST06Row, otherwise DirectCast throws InvalidCastException.
     ''' </summary>
     Protected Overrides Function NewRow(ByVal innerRow As ModelRowBase) As ObroFen.Data.ModelRowBase
-        Return New BIBLIMPOST06RowView(DirectCast(Me, BIBLIMPOST06View), DirectCast(DirectCast(innerRow, ModelRowBase), BIBLIMPOST06Table.BIBLIMPOST06Row))
+        Return New BIBLIMPOST06RowView(Me, DirectCast(innerRow, BIBLIMPOST06Table.BIBLIMPOST06Row))
     End Function
 
     Public Overrides ReadOnly Property RowType As Type
@@ -172,9 +172,9 @@ Partial Public Class BIBLIMPOST06View
 #Region "Child Tables"
         Protected Overridable Sub CreateChildTables()
             Dim ct As BIBLIMPOST06ST01View.BIBLIMPOST06ST01Table
-            ct = New BIBLIMPOST06ST01View.BIBLIMPOST06ST01Table(DirectCast(Me, BIBLIMPOST06Table))
+            ct = New BIBLIMPOST06ST01View.BIBLIMPOST06ST01Table(Me)
             Dim ctWRAPWOFLID As WRAPWOFLIDTable
-            ctWRAPWOFLID = New WRAPWOFLIDTable(DirectCast(Me, BIBLIMPOST06Table))
+            ctWRAPWOFLID = New WRAPWOFLIDTable(Me)
         End Sub
 #End Region
 
@@ -185,7 +185,7 @@ Partial Public Class BIBLIMPOST06View
         ''' </summary>
         Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
             If parentRow Is Nothing Then
-                Return New BIBLIMPOST06View(DirectCast(Me, BIBLIMPOST06Table))
+                Return New BIBLIMPOST06View(Me)
             ElseIf TypeOf parentRow Is BIBLIMPOView.BIBLIMPORowView Then
                 Return New BIBLIMPOST06View(DirectCast(parentRow, BIBLIMPOView.BIBLIMPORowView), parentRelation)
             ElseIf TypeOf parentRow Is BIBLIMPOView.BIBLIMPOTable.BIBLIMPORow Then

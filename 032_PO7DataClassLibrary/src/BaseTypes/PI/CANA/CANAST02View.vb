@@ -183,7 +183,7 @@ Partial Public Class CANAST02View
         ''' </summary>
         Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
             If parentRow Is Nothing Then
-                Return New CANAST02View(CType(Me, CANAST02View.CANAST02Table))
+                Return New CANAST02View(Me)
             ElseIf TypeOf parentRow Is CANAView.CANARowView Then
                 Return New CANAST02View(CType(parentRow, CANAView.CANARowView), parentRelation)
             ElseIf TypeOf parentRow Is CANAView.CANATable.CANARow Then

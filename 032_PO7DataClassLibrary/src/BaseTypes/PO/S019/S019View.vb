@@ -144,9 +144,9 @@ Namespace BaseTypes.PO.S019
 			Protected Overridable Sub CreateChildTables()
 				' The child tables are constructed with this table as their parent. The locals are
 				' not read afterwards.
-				Dim s019St01Child As New S019ST01View.S019ST01Table(DirectCast(Me, S019Table))
-				Dim createdChild As New S019View.USERDATZUIDBERTable(DirectCast(Me, S019Table))
-				Dim modifiedChild As New S019View.USERDATAENIDBERTable(DirectCast(Me, S019Table))
+				Dim s019St01Child As New S019ST01View.S019ST01Table(Me)
+				Dim createdChild As New S019View.USERDATZUIDBERTable(Me)
+				Dim modifiedChild As New S019View.USERDATAENIDBERTable(Me)
 			End Sub
 #End Region
 

@@ -306,7 +306,7 @@ Namespace BaseTypes.PO.S027
             ''' this whole table.
             ''' </summary>
             Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
-                Return New S027View(CType(Me, S027Table))
+                Return New S027View(Me)
             End Function
 
             Protected Overrides Function InitRow(ByVal result As ObroFen.Data.ModelRow) As ObroFen.Data.ModelRow

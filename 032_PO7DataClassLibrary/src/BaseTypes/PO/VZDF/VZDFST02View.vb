@@ -111,7 +111,7 @@ Partial Public Class VZDFST02View
 
     Protected Overrides Function NewRow(innerRow As ModelRowBase) As ModelRowBase
         ' The inner row must be a VZDFST02Row, otherwise the cast throws.
-        Return New VZDFST02RowView(DirectCast(Me, VZDFST02View), DirectCast(innerRow, VZDFST02Table.VZDFST02Row))
+        Return New VZDFST02RowView(Me, DirectCast(innerRow, VZDFST02Table.VZDFST02Row))
     End Function
 
     Public Overrides ReadOnly Property RowType() As Type

@@ -358,7 +358,7 @@ Public Class BV_KALANDBERView
         End Function
 
         Public Overrides Function NewRow() As ModelRowBase
-            Return InitRow(New BV_KALANDBERView.BV_KALANDBERTable.BV_KALANDBERRow(CType(Me, BV_KALANDBERView.BV_KALANDBERTable)))
+            Return InitRow(New BV_KALANDBERView.BV_KALANDBERTable.BV_KALANDBERRow(Me))
         End Function   
         ''' <summary>
         ''' The type of row stored in this table
@@ -670,7 +670,7 @@ Public Class BV_KALANDBERView
         End Function
 
         Public Overrides Function NewRow() As ModelRowBase
-            Return InitRow(New BV_KALANDBERView.KALANDBERTable.KALANDBERRow(CType(Me, BV_KALANDBERView.KALANDBERTable)))
+            Return InitRow(New BV_KALANDBERView.KALANDBERTable.KALANDBERRow(Me))
         End Function   
         ''' <summary>
         ''' The type of row stored in this table
@@ -896,7 +896,7 @@ Public Class BV_KALANDBERView
         End Function
 
         Public Overrides Function NewRow() As ModelRowBase
-            Return InitRow(New BV_KALANDBERView.KAADRSBERTable.KAADRSBERRow(CType(Me, BV_KALANDBERView.KAADRSBERTable)))
+            Return InitRow(New BV_KALANDBERView.KAADRSBERTable.KAADRSBERRow(Me))
         End Function   
         ''' <summary>
         ''' The type of row stored in this table
