@@ -570,7 +570,7 @@ Namespace BaseTypes.PW.AKTE
                             ' The "N" format gives 32 hex digits with no hyphens or braces. Child
                             ' keys are made here and do not come from the child table's own
                             ' InitRow.
-                            temp2.PKEY = CStr(System.Guid.NewGuid().ToString("N"))
+                            temp2.PKEY = System.Guid.NewGuid().ToString("N")
                             ' This links the child to this row under the BV_ADRSBER_ADRSBER
                             ' relation built in the table constructor. If PKEY is still Nothing,
                             ' the child is linked to Nothing.
@@ -634,7 +634,7 @@ Namespace BaseTypes.PW.AKTE
                         Else
                             Dim temp2 As ADRSFKTBERTable.ADRSFKTBERRow = CType(DirectCast(temp0, ObroFen.Data.ModelTable).NewRow(), ADRSFKTBERTable.ADRSFKTBERRow)
 
-                            temp2.PKEY = CStr(System.Guid.NewGuid().ToString("N"))
+                            temp2.PKEY = System.Guid.NewGuid().ToString("N")
                             temp2.REFPKEY = PKEY
 
                             DirectCast(temp0, ObroFen.Data.ModelTable).AddRow(temp2)
@@ -682,7 +682,7 @@ Namespace BaseTypes.PW.AKTE
                         Else
                             Dim temp2 As ADRSSZBERTable.ADRSSZBERRow = CType(DirectCast(temp0, ObroFen.Data.ModelTable).NewRow(), ADRSSZBERTable.ADRSSZBERRow)
 
-                            temp2.PKEY = CStr(System.Guid.NewGuid().ToString("N"))
+                            temp2.PKEY = System.Guid.NewGuid().ToString("N")
                             temp2.REFPKEY = PKEY
 
                             DirectCast(temp0, ObroFen.Data.ModelTable).AddRow(temp2)
@@ -729,7 +729,7 @@ Namespace BaseTypes.PW.AKTE
                         Else
                             Dim temp2 As ADRSRABERTable.ADRSRABERRow = CType(DirectCast(temp0, ObroFen.Data.ModelTable).NewRow(), ADRSRABERTable.ADRSRABERRow)
 
-                            temp2.PKEY = CStr(System.Guid.NewGuid().ToString("N"))
+                            temp2.PKEY = System.Guid.NewGuid().ToString("N")
                             temp2.REFPKEY = PKEY
 
                             DirectCast(temp0, ObroFen.Data.ModelTable).AddRow(temp2)
@@ -776,7 +776,7 @@ Namespace BaseTypes.PW.AKTE
                         Else
                             Dim temp2 As ADRSANGBERTable.ADRSANGBERRow = CType(DirectCast(temp0, ObroFen.Data.ModelTable).NewRow(), ADRSANGBERTable.ADRSANGBERRow)
 
-                            temp2.PKEY = CStr(System.Guid.NewGuid().ToString("N"))
+                            temp2.PKEY = System.Guid.NewGuid().ToString("N")
                             temp2.REFPKEY = PKEY
 
                             DirectCast(temp0, ObroFen.Data.ModelTable).AddRow(temp2)
@@ -823,7 +823,7 @@ Namespace BaseTypes.PW.AKTE
                         Else
                             Dim temp2 As ADRSAPBERTable.ADRSAPBERRow = CType(DirectCast(temp0, ObroFen.Data.ModelTable).NewRow(), ADRSAPBERTable.ADRSAPBERRow)
 
-                            temp2.PKEY = CStr(System.Guid.NewGuid().ToString("N"))
+                            temp2.PKEY = System.Guid.NewGuid().ToString("N")
                             temp2.REFPKEY = PKEY
 
                             DirectCast(temp0, ObroFen.Data.ModelTable).AddRow(temp2)
