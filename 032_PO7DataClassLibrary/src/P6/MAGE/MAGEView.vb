@@ -21,9 +21,7 @@ Namespace P6.MAGE
         Public Overrides Function CreateMetadataEnvironment() As ObroFen.Data.Specialized.Interfaces.IDataEnvironment
             ' Every call builds a new environment bound to this document; nothing is cached
             ' between calls.
-            Dim ClonedEnvironment As New ObroFen.Data.Specialized.ModelDocument.GUIMetadataEnvironment(Me)
-
-            Return ClonedEnvironment
+            Return New ObroFen.Data.Specialized.ModelDocument.GUIMetadataEnvironment(Me)
         End Function
 
         Protected Overrides Function CreateMainRowContainer() As ObroFen.Data.ModelRowContainer

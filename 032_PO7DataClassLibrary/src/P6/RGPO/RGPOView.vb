@@ -20,9 +20,7 @@ Namespace P6.RGPO
         Dim _Dispatcher As System.Windows.Threading.Dispatcher = ObroFen.Data.Specialized.ModelDocument.GetDispatcher()
         Public Overrides Function CreateMetadataEnvironment() As ObroFen.Data.Specialized.Interfaces.IDataEnvironment
             ' Each call returns a new environment bound to this document.
-            Dim ClonedEnvironment As New ObroFen.Data.Specialized.ModelDocument.GUIMetadataEnvironment(Me)
-
-            Return ClonedEnvironment
+            Return New ObroFen.Data.Specialized.ModelDocument.GUIMetadataEnvironment(Me)
         End Function
 
         Protected Overrides Function CreateMainRowContainer() As ObroFen.Data.ModelRowContainer

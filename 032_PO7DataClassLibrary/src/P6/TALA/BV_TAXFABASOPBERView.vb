@@ -95,8 +95,7 @@ Public Class BV_TAXFABASOPBERView
             ElseIf TypeOf parentRow Is BV_TAXFABASOPBERView.BV_TAXFABASOPBERTable.BV_TAXFABASOPBERRow Then
                 Return New BV_TAXFABASOPBERView(CType(parentRow, BV_TAXFABASOPBERView.BV_TAXFABASOPBERTable.BV_TAXFABASOPBERRow), parentRelation)
             Else
-                Dim baseView As Data.ModelView = MyBase.CreateView(parentRelation, parentRow)
-                Return baseView
+                Return MyBase.CreateView(parentRelation, parentRow)
             End If
         End Function
 

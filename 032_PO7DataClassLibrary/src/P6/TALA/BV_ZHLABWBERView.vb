@@ -97,8 +97,7 @@ Public Class BV_ZHLABWBERView
             ElseIf TypeOf parentRow Is BV_ZHLABWBERView.BV_ZHLABWBERTable.BV_ZHLABWBERRow Then
                 Return New BV_ZHLABWBERView(CType(parentRow, BV_ZHLABWBERView.BV_ZHLABWBERTable.BV_ZHLABWBERRow), parentRelation)
             Else
-                Dim baseView As Data.ModelView = MyBase.CreateView(parentRelation, parentRow)
-                Return baseView
+                Return MyBase.CreateView(parentRelation, parentRow)
             End If
         End Function
 

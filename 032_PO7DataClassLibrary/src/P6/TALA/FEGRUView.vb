@@ -85,8 +85,7 @@ Public Class FEGRUView
             ElseIf TypeOf parentRow Is FEGRUView.FEGRUTable.FEGRURow Then
                 Return New FEGRUView(CType(parentRow, FEGRUView.FEGRUTable.FEGRURow), parentRelation)
             Else
-                Dim baseView As Data.ModelView = MyBase.CreateView(parentRelation, parentRow)
-                Return baseView
+                Return MyBase.CreateView(parentRelation, parentRow)
             End If
         End Function
 

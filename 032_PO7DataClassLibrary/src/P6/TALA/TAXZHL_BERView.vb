@@ -87,8 +87,7 @@ Public Class TAXZHLÜBERView
             ElseIf TypeOf parentRow Is TAXZHLÜBERView.TAXZHLÜBERTable.TAXZHLÜBERRow Then
                 Return New TAXZHLÜBERView(CType(parentRow, TAXZHLÜBERView.TAXZHLÜBERTable.TAXZHLÜBERRow), parentRelation)
             Else
-                Dim baseView As Data.ModelView = MyBase.CreateView(parentRelation, parentRow)
-                Return baseView
+                Return MyBase.CreateView(parentRelation, parentRow)
             End If
         End Function
 

@@ -87,8 +87,7 @@ Public Class VARFLDIDBERView
             ElseIf TypeOf parentRow Is VARFLDIDBERView.VARFLDIDBERTable.VARFLDIDBERRow Then
                 Return New VARFLDIDBERView(CType(parentRow, VARFLDIDBERView.VARFLDIDBERTable.VARFLDIDBERRow), parentRelation)
             Else
-                Dim baseView As Data.ModelView = MyBase.CreateView(parentRelation, parentRow)
-                Return baseView
+                Return MyBase.CreateView(parentRelation, parentRow)
             End If
         End Function
 

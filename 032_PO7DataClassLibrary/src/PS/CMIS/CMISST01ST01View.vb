@@ -87,8 +87,7 @@ Namespace PS.CMIS
 #End Region
 
             Public Overrides Function Clone() As ObroFen.Data.ModelTable
-                Dim newClone = InitClone(New CMISST01ST01Table())
-                Return newClone
+                Return InitClone(New CMISST01ST01Table())
             End Function
 
 

@@ -124,8 +124,7 @@ Namespace PS.EXECWOFL
 #End Region
 
             Public Overrides Function Clone() As ObroFen.Data.ModelTable
-                Dim newClone = InitClone(New EXECWOFLTable())
-                Return newClone
+                Return InitClone(New EXECWOFLTable())
             End Function
 
 

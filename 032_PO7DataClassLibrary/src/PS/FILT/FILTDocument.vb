@@ -118,8 +118,7 @@ Namespace PS.FILT
 #End Region
 
             Public Overrides Function Clone() As ObroFen.Data.ModelTable
-                Dim newClone = InitClone(New FILTTable())
-                Return newClone
+                Return InitClone(New FILTTable())
             End Function
 
 
@@ -251,8 +250,7 @@ Namespace PS.FILT
 #End Region
 
             Public Overrides Function Clone() As ObroFen.Data.ModelTable
-                Dim newClone = InitClone(New CAPTIONIDBERTable())
-                Return newClone
+                Return InitClone(New CAPTIONIDBERTable())
             End Function
 
 
@@ -380,8 +378,7 @@ Namespace PS.FILT
 #End Region
 
             Public Overrides Function Clone() As ObroFen.Data.ModelTable
-                Dim newClone = InitClone(New FILTCTRLTable())
-                Return newClone
+                Return InitClone(New FILTCTRLTable())
             End Function
 
 

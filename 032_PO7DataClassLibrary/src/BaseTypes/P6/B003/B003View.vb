@@ -294,8 +294,7 @@ Public Class B003View
         Public Overrides Function Clone() As ObroFen.Data.ModelTable
             ' The new table comes from the parameterless constructor, so it starts without child
             ' tables or relations; anything further is left to InitClone.
-            Dim t = InitClone(New B003Table())
-            Return t
+            Return InitClone(New B003Table())
         End Function
 
         ''' <summary>
@@ -756,8 +755,7 @@ Public Class B003View
         End Sub
 
         Public Overrides Function Clone() As ObroFen.Data.ModelTable
-            Dim t = InitClone(New USERDATAENIDBERTable())
-            Return t
+            Return InitClone(New USERDATAENIDBERTable())
         End Function
 
         ''' <summary>
@@ -986,8 +984,7 @@ Public Class B003View
         End Sub
 
         Public Overrides Function Clone() As ObroFen.Data.ModelTable
-            Dim t = InitClone(New USERDATZUIDBERTable())
-            Return t
+            Return InitClone(New USERDATZUIDBERTable())
         End Function
 
         ''' <summary>

@@ -131,8 +131,7 @@ Namespace BaseTypes.P6.DOCL
       Public Overrides Function Clone() As ObroFen.Data.ModelTable
         ' The clone is built with the protected parameterless constructor, so it has its columns
         ' and InitClass applied but no parent table before InitClone receives it.
-        Dim tableClone As ObroFen.Data.ModelTable = InitClone(New REFCONTEXTTable())
-        Return tableClone
+        Return InitClone(New REFCONTEXTTable())
       End Function
 
       ''' <summary>
@@ -354,8 +353,7 @@ Namespace BaseTypes.P6.DOCL
       Public Overrides Function Clone() As ObroFen.Data.ModelTable
         ' As with REFCONTEXT, the clone comes from the protected parameterless constructor and so
         ' has no parent table.
-        Dim tableClone As ObroFen.Data.ModelTable = InitClone(New REFTRAITTable())
-        Return tableClone
+        Return InitClone(New REFTRAITTable())
       End Function
 
       '--- make new row

@@ -169,8 +169,7 @@ Namespace BaseTypes.P6.DOVE
         ''' Must create the same type that RowType reports.
         ''' </summary>
         Protected Overrides Function NewRow(ByVal innerRow As ModelRowBase) As ModelRowBase
-            Dim result = New DOVEST01RowView(Me, innerRow)
-            Return result
+            Return New DOVEST01RowView(Me, innerRow)
         End Function
 
         ''' <summary>

@@ -68,8 +68,7 @@ Namespace BaseTypes.P6.FRST
                     Get
                         ' The value comes from VALUEDB, not VALUE. This read creates the child row
                         ' if it is missing.
-                        Dim result = Me.USERDATZUIDBER_Row.VALUEDB
-                        Return result
+                        Return Me.USERDATZUIDBER_Row.VALUEDB
                     End Get
                     Set(ByVal value As String)
                         With Me.USERDATZUIDBER_Row
@@ -93,8 +92,7 @@ Namespace BaseTypes.P6.FRST
                     Get
                         ' This returns VALUE. The Author setter fills it with the same text it
                         ' stores in VALUEDB.
-                        Dim result = Me.USERDATZUIDBER_Row.VALUE
-                        Return result
+                        Return Me.USERDATZUIDBER_Row.VALUE
                     End Get
                 End Property
 #End Region
@@ -132,8 +130,7 @@ Namespace BaseTypes.P6.FRST
                     Get
                         ' This reads VALUEDB of the UZ child row and creates that row first if
                         ' none is linked.
-                        Dim result = Me.UZ_Row.VALUEDB
-                        Return result
+                        Return Me.UZ_Row.VALUEDB
                     End Get
                     Set(ByVal value As String)
                         With Me.UZ_Row
@@ -159,8 +156,7 @@ Namespace BaseTypes.P6.FRST
                     Get
                         ' This returns VALUE, which the UZ setter fills with the raw value and
                         ' which can differ only if it is set elsewhere.
-                        Dim result = Me.UZ_Row.VALUE
-                        Return result
+                        Return Me.UZ_Row.VALUE
                     End Get
                 End Property
 #End Region

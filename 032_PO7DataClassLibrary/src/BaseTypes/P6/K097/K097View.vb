@@ -270,8 +270,7 @@ Namespace BaseTypes.P6.K097
             ''' </summary>
             Public Overrides Function CreateView(ByVal parentRelation As Data.ModelRelation,
                                                  ByVal parentRow As Data.ModelRowBase) As Data.ModelView
-                Dim vw = New K097View(Me)
-                Return vw
+                Return New K097View(Me)
             End Function
 
             Protected Overrides Function InitRow(ByVal result As Data.ModelRow) As Data.ModelRow

@@ -181,8 +181,7 @@ Public Class KTKLView
     ''' DirectCast throws InvalidCastException if the inner row is not a KTKLRow.
     ''' </summary>
     Protected Overrides Function NewRow(ByVal innerRow As ModelRowBase) As ModelRowBase
-        Dim _row As New KTKLRowView(Me, DirectCast(innerRow, KTKLTable.KTKLRow))
-        Return _row
+        Return New KTKLRowView(Me, DirectCast(innerRow, KTKLTable.KTKLRow))
     End Function
     ''' <summary>
     ''' Must name the class NewRow creates.

@@ -157,9 +157,7 @@ Partial Public Class RGPOView
         ''' used.
         ''' </summary>
         Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
-            Dim tmp As New RGPOView(Me)
-
-            Return tmp
+            Return New RGPOView(Me)
         End Function
 
         ''' <summary>

@@ -616,9 +616,7 @@ Namespace BaseTypes.PM.DECI
         Public ReadOnly Property DECIST04_Rows As IEnumerable(Of DECIST04View.DECIST04Table.DECIST04Row)
           Get
             Dim childTable As DECIST04View.DECIST04Table = DirectCast(Me.GetSafeChildTableProperties("DECIST04"), DECIST04View.DECIST04Table)
-            Dim rslt As IEnumerable(Of DECIST04View.DECIST04Table.DECIST04Row) = childTable.IndexContainer.GetIndex(childTable.REFPKEYColumn).Rows(Me.PKEY).AsEnumerable(Of DECIST04View.DECIST04Table.DECIST04Row)()
-
-            Return rslt
+            Return childTable.IndexContainer.GetIndex(childTable.REFPKEYColumn).Rows(Me.PKEY).AsEnumerable(Of DECIST04View.DECIST04Table.DECIST04Row)()
           End Get
         End Property
 
@@ -664,9 +662,7 @@ Namespace BaseTypes.PM.DECI
         Public ReadOnly Property DECIST01_Rows As IEnumerable(Of DECIST01View.DECIST01Table.DECIST01Row)
           Get
             Dim childTable As DECIST01View.DECIST01Table = DirectCast(Me.GetSafeChildTableProperties("DECIST01"), DECIST01View.DECIST01Table)
-            Dim rslt As IEnumerable(Of DECIST01View.DECIST01Table.DECIST01Row) = childTable.IndexContainer.GetIndex(childTable.REFPKEYColumn).Rows(Me.PKEY).AsEnumerable(Of DECIST01View.DECIST01Table.DECIST01Row)()
-
-            Return rslt
+            Return childTable.IndexContainer.GetIndex(childTable.REFPKEYColumn).Rows(Me.PKEY).AsEnumerable(Of DECIST01View.DECIST01Table.DECIST01Row)()
           End Get
         End Property
 
@@ -710,9 +706,7 @@ Namespace BaseTypes.PM.DECI
         Public ReadOnly Property DECIST03_Rows As IEnumerable(Of DECIST03View.DECIST03Table.DECIST03Row)
           Get
             Dim childTable As DECIST03View.DECIST03Table = DirectCast(Me.GetSafeChildTableProperties("DECIST03"), DECIST03View.DECIST03Table)
-            Dim rslt As IEnumerable(Of DECIST03View.DECIST03Table.DECIST03Row) = childTable.IndexContainer.GetIndex(childTable.REFPKEYColumn).Rows(Me.PKEY).AsEnumerable(Of DECIST03View.DECIST03Table.DECIST03Row)()
-
-            Return rslt
+            Return childTable.IndexContainer.GetIndex(childTable.REFPKEYColumn).Rows(Me.PKEY).AsEnumerable(Of DECIST03View.DECIST03Table.DECIST03Row)()
           End Get
         End Property
 
@@ -756,9 +750,7 @@ Namespace BaseTypes.PM.DECI
         Public ReadOnly Property DECIST02_Rows As IEnumerable(Of DECIST02View.DECIST02Table.DECIST02Row)
           Get
             Dim childTable As DECIST02View.DECIST02Table = DirectCast(Me.GetSafeChildTableProperties("DECIST02"), DECIST02View.DECIST02Table)
-            Dim rslt As IEnumerable(Of DECIST02View.DECIST02Table.DECIST02Row) = childTable.IndexContainer.GetIndex(childTable.REFPKEYColumn).Rows(Me.PKEY).AsEnumerable(Of DECIST02View.DECIST02Table.DECIST02Row)()
-
-            Return rslt
+            Return childTable.IndexContainer.GetIndex(childTable.REFPKEYColumn).Rows(Me.PKEY).AsEnumerable(Of DECIST02View.DECIST02Table.DECIST02Row)()
           End Get
         End Property
 

@@ -154,8 +154,7 @@ Namespace BaseTypes.PO.ADRS
                 ' A new row's primary key is seeded from its own RowIdentifier, so every row
                 ' created through NewRow has a key before any value is set.
                 result.Item(Me.PrimaryKeyColumn) = result.RowIdentifier
-                Dim returnValue As ObroFen.Data.ModelRow = result
-                Return returnValue
+                Return result
             End Function
 
             Public Overrides Function NewRow() As ModelRowBase

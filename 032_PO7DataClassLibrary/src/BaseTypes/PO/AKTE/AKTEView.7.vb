@@ -89,8 +89,7 @@ Partial Public Class AKTEView
             ''' </summary>
             Public ReadOnly Property [ERFVIELZW5HEAD_DESC] As String
                 Get
-                    Dim value As String = ERFVIELZW5HEAD_Row.VALUE
-                    Return value
+                    Return ERFVIELZW5HEAD_Row.VALUE
                 End Get
 
             End Property

@@ -436,8 +436,7 @@ Namespace BaseTypes.PO.ASSE
             Overrides Public Function Clone() As ObroFen.Data.ModelTable
                 ' Clone goes through the protected constructor, so the clone starts without a
                 ' parent table.
-                Dim result As ObroFen.Data.ModelTable = InitClone(New ASSEST01Table)
-                Return result
+                Return InitClone(New ASSEST01Table)
             End Function
 
             ' Adds all columns to the main object
@@ -925,8 +924,7 @@ Namespace BaseTypes.PO.ASSE
             ' Returns an exact copy of the class
             Overrides Public Function Clone() As ObroFen.Data.ModelTable
                 ' The clone comes from the protected constructor, so it has no parent table.
-                Dim result As ObroFen.Data.ModelTable = InitClone(New ADRSFUNCTIONTable)
-                Return result
+                Return InitClone(New ADRSFUNCTIONTable)
             End Function
 
             ' Adds all columns to the main object
@@ -1236,8 +1234,7 @@ Namespace BaseTypes.PO.ASSE
             ' Returns an exact copy of the class
             Overrides Public Function Clone() As ObroFen.Data.ModelTable
                 ' The clone is built without a parent table, through the protected constructor.
-                Dim result As ObroFen.Data.ModelTable = InitClone(New ADRSIDTable)
-                Return result
+                Return InitClone(New ADRSIDTable)
             End Function
 
             ' Adds all columns to the main object

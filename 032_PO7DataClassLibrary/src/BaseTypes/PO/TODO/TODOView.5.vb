@@ -175,8 +175,7 @@ Partial Public Class TODOView
         ''' The row is typed as AKTSTATUSRow so the typed properties below can cast its table.
         ''' </summary>
         Public Overrides Function NewRow() As ModelRowBase
-            Dim newRowObj As ModelRowBase = InitRow(New AKTSTATUSRow(Me))
-            Return newRowObj
+            Return InitRow(New AKTSTATUSRow(Me))
         End Function
 
         Public Overrides ReadOnly Property RowType As System.Type
@@ -375,8 +374,7 @@ Partial Public Class TODOView
         End Function
 
         Public Overrides Function NewRow() As ModelRowBase
-            Dim newRowObj As ModelRowBase = InitRow(New AKTSTATUSUSERRow(Me))
-            Return newRowObj
+            Return InitRow(New AKTSTATUSUSERRow(Me))
         End Function
 
         Public Overrides ReadOnly Property RowType As System.Type

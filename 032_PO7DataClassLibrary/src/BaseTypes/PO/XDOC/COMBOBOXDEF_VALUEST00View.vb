@@ -73,8 +73,7 @@ Namespace BaseTypes.PO.XDOC
         Protected Overrides Function NewRow(innerRow As ModelRowBase) As ModelRowBase
             ' Only rows of COMBOBOXDEF_VALUEST00Table are accepted here. Any other inner row makes
             ' DirectCast throw InvalidCastException.
-            Dim result = New COMBOBOXDEF_VALUEST00RowView(Me, DirectCast(innerRow, COMBOBOXDEF_VALUEST00Table.COMBOBOXDEF_VALUEST00Row))
-            Return result
+            Return New COMBOBOXDEF_VALUEST00RowView(Me, DirectCast(innerRow, COMBOBOXDEF_VALUEST00Table.COMBOBOXDEF_VALUEST00Row))
         End Function
 
         Public Overrides ReadOnly Property RowType As Type

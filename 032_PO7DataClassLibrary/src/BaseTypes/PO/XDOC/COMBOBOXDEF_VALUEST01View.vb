@@ -73,8 +73,7 @@ Namespace BaseTypes.PO.XDOC
         Protected Overrides Function NewRow(innerRow As ModelRowBase) As ModelRowBase
             ' Only rows of COMBOBOXDEF_VALUEST01Table fit here. Other inner rows make DirectCast
             ' throw InvalidCastException.
-            Dim result = New COMBOBOXDEF_VALUEST01RowView(Me, DirectCast(innerRow, COMBOBOXDEF_VALUEST01Table.COMBOBOXDEF_VALUEST01Row))
-            Return result
+            Return New COMBOBOXDEF_VALUEST01RowView(Me, DirectCast(innerRow, COMBOBOXDEF_VALUEST01Table.COMBOBOXDEF_VALUEST01Row))
         End Function
 
         Public Overrides ReadOnly Property RowType As Type

@@ -495,8 +495,7 @@ Namespace BaseTypes.PS.CMIS
                 Public ReadOnly Property CMISST01_Rows As IEnumerable(Of CMISST01View.CMISST01Table.CMISST01Row)
                     Get
                         Dim resultTable = DirectCast(MyBase.GetSafeChildTableProperties("CMISST01"), CMISST01View.CMISST01Table)
-                        Dim result = resultTable.IndexContainer.GetIndex(resultTable.REFPKEYColumn).Rows(Me.PKEY).AsEnumerable(Of CMISST01View.CMISST01Table.CMISST01Row)()
-                        Return result
+                        Return resultTable.IndexContainer.GetIndex(resultTable.REFPKEYColumn).Rows(Me.PKEY).AsEnumerable(Of CMISST01View.CMISST01Table.CMISST01Row)()
                     End Get
                 End Property
 

@@ -101,20 +101,15 @@ Namespace BaseTypes.PW.AKTEFHGIIS
 				' of the parent row picks the view constructor, and both row views and raw rows
 				' are accepted, for P5AKTE and for this table itself.
 				If parentRow Is Nothing Then
-					Dim res As BV_ADRSBERView = New BV_ADRSBERView(Me)
-					Return res
+					Return New BV_ADRSBERView(Me)
 				ElseIf TypeOf parentRow Is P5AKTEView.P5AKTERowView Then
-					Dim res As BV_ADRSBERView = New BV_ADRSBERView(CType(parentRow, P5AKTEView.P5AKTERowView), parentRelation)
-					Return res
+					Return New BV_ADRSBERView(CType(parentRow, P5AKTEView.P5AKTERowView), parentRelation)
 				ElseIf TypeOf parentRow Is P5AKTEView.P5AKTETable.P5AKTERow Then
-					Dim res As BV_ADRSBERView = New BV_ADRSBERView(CType(parentRow, P5AKTEView.P5AKTETable.P5AKTERow), parentRelation)
-					Return res
+					Return New BV_ADRSBERView(CType(parentRow, P5AKTEView.P5AKTETable.P5AKTERow), parentRelation)
 				ElseIf TypeOf parentRow Is BV_ADRSBERView.BV_ADRSBERRowView Then
-					Dim res As BV_ADRSBERView = New BV_ADRSBERView(CType(parentRow, BV_ADRSBERView.BV_ADRSBERRowView), parentRelation)
-					Return res
+					Return New BV_ADRSBERView(CType(parentRow, BV_ADRSBERView.BV_ADRSBERRowView), parentRelation)
 				ElseIf TypeOf parentRow Is BV_ADRSBERView.BV_ADRSBERTable.BV_ADRSBERRow Then
-					Dim res As BV_ADRSBERView = New BV_ADRSBERView(CType(parentRow, BV_ADRSBERView.BV_ADRSBERTable.BV_ADRSBERRow), parentRelation)
-					Return res
+					Return New BV_ADRSBERView(CType(parentRow, BV_ADRSBERView.BV_ADRSBERTable.BV_ADRSBERRow), parentRelation)
 				End If
 				' Parent rows of any other type fall through to the base implementation.
 				Return MyBase.CreateView(parentRelation, parentRow)

@@ -323,8 +323,7 @@ Namespace BaseTypes.PW.AKTEFHGIIS
 			End Function
 
 			Public Overrides Function NewRow() As ModelRowBase
-				Dim r = InitRow(New BV_PRIOAZBERRow(Me))
-				Return r
+				Return InitRow(New BV_PRIOAZBERRow(Me))
 			End Function
 
 			Public Overrides ReadOnly Property RowType() As Type
@@ -424,9 +423,7 @@ Namespace BaseTypes.PW.AKTEFHGIIS
 				Public Property PRIOAZ As String
 					Get
 
-						Dim rt = PRIOAZBER_Row.VALUEDB
-
-						Return rt
+						Return PRIOAZBER_Row.VALUEDB
 					End Get
 					Set(value As String)
 						With PRIOAZBER_Row
@@ -485,9 +482,7 @@ Namespace BaseTypes.PW.AKTEFHGIIS
 				Public Property PRIODT As String
 					Get
 
-						Dim rt = PRIODTBER_Row.VALUEDB
-
-						Return rt
+						Return PRIODTBER_Row.VALUEDB
 					End Get
 					Set(value As String)
 						With PRIODTBER_Row
@@ -534,9 +529,7 @@ Namespace BaseTypes.PW.AKTEFHGIIS
 				Public Property PRIOLD As String
 					Get
 
-						Dim rt = PRIOLDBER_Row.VALUEDB
-
-						Return rt
+						Return PRIOLDBER_Row.VALUEDB
 					End Get
 					Set(value As String)
 						With PRIOLDBER_Row
@@ -617,8 +610,7 @@ Namespace BaseTypes.PW.AKTEFHGIIS
 			End Function
 
 			Public Overrides Function NewRow() As ModelRowBase
-				Dim r = InitRow(New PRIOAZBERRow(Me))
-				Return r
+				Return InitRow(New PRIOAZBERRow(Me))
 			End Function
 
 			Public Overrides ReadOnly Property RowType() As Type
@@ -779,8 +771,7 @@ Namespace BaseTypes.PW.AKTEFHGIIS
 			End Function
 
 			Public Overrides Function NewRow() As ModelRowBase
-				Dim r = InitRow(New PRIODTBERRow(Me))
-				Return r
+				Return InitRow(New PRIODTBERRow(Me))
 			End Function
 
 			Public Overrides ReadOnly Property RowType() As Type
@@ -938,8 +929,7 @@ Namespace BaseTypes.PW.AKTEFHGIIS
 			End Function
 
 			Public Overrides Function NewRow() As ModelRowBase
-				Dim r = InitRow(New PRIOLDBERRow(Me))
-				Return r
+				Return InitRow(New PRIOLDBERRow(Me))
 			End Function
 
 			Public Overrides ReadOnly Property RowType() As Type
