@@ -122,7 +122,7 @@ Public Class BooleanNodeConvert
 			' The path is split on \ or /, so "Options/Visible" walks Main > Options > Visible.
 			' Split is evaluated once before the loop, so reusing nodeName as the loop variable
 			' does not change the path.
-			For Each nodeName In CType(nodeName, String).Split(New Char() {"\"c, "/"c})
+			For Each nodeName In nodeName.Split(New Char() {"\"c, "/"c})
 				If asNode Is Nothing Then
 					Exit For
 				Else
@@ -153,7 +153,7 @@ Public Class BooleanNodeConvert
 
 		topNode.InnerXml = IIf(currentValue Is Nothing, "", currentValue)
 		If nodeName <> "" Then
-			For Each nodeName In CType(nodeName, String).Split(New Char() {"\"c, "/"c})
+			For Each nodeName In nodeName.Split(New Char() {"\"c, "/"c})
 				findNode = asNode(nodeName)
 				If findNode Is Nothing Then
 					' Each path segment must be a valid XML name or CreateElement throws.

@@ -527,7 +527,7 @@ Partial Public Class ResourceProvider
       Dim collection As New Dictionary(Of String, Object) From {{"isVersionSeriesId", False}}
       ' Die nicht ausgecheckten Versionen (LatestVersion) besorgen
       Dim stack As New Stack(Of ResourceInfo)()
-      Dim getVersion = Function(r As ResourceInfo) GetObject(CType(r, ResourceInfo))
+      Dim getVersion = Function(r As ResourceInfo) GetObject(r)
       ' Pushed first and popped last, so when the document is checked out AllVersions(0) is the
       ' PWC entry and AllVersions(1) is the latest version.
       stack.Push(_detail.Copy(collection))

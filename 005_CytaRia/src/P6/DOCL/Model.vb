@@ -118,9 +118,9 @@ Public Class Model
         Dim tmp As String = "R"
 
         If IsGlatt(number) Then
-            Return CType(number, Double).ToString(tmp, System.Globalization.CultureInfo.InvariantCulture) & ".0"
+            Return number.ToString(tmp, System.Globalization.CultureInfo.InvariantCulture) & ".0"
         Else
-            Return CType(number, Double).ToString(tmp, System.Globalization.CultureInfo.InvariantCulture)
+            Return number.ToString(tmp, System.Globalization.CultureInfo.InvariantCulture)
         End If
     End Function
 

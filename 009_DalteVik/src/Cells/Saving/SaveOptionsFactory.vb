@@ -6,7 +6,7 @@ Namespace Cells.Saving
     ''' SaveFormatNotSupportedException with the supported list.
     ''' </summary>
     Public Overloads Shared Function Create(saveFormat As SaveFormat) As MELVANIA.Documents.Saving.ISaveOptions
-      Select Case CType(saveFormat, MELVANIA.Documents.Saving.SaveFormat)
+      Select Case saveFormat
         Case MELVANIA.Documents.Saving.SaveFormat.Pdf : Return New PdfSaveOptions()
         Case MELVANIA.Documents.Saving.SaveFormat.Html, MELVANIA.Documents.Saving.SaveFormat.MHtml : Return New HtmlSaveOptions(saveFormat)
         Case MELVANIA.Documents.Saving.SaveFormat.Text : Return New TextSaveOptions
