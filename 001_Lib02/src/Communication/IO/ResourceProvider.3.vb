@@ -124,9 +124,8 @@ Namespace Communication.IO
               result.StreamLength = streamLength
               ' Every successful write gets a new ticket.
               result.TransferTicket = Guid.NewGuid().ToString("N")
-              Dim contentStream1 As ContentStream = result
-              Me.CopyProperties(contentStream1, document)
-              Return contentStream1
+              Me.CopyProperties(result, document)
+              Return result
             End If
             Return failure
           End If
@@ -549,18 +548,18 @@ Namespace Communication.IO
 
         Private Function AppendContentStream() As Exception
           Dim memoryStream As System.IO.MemoryStream = Me.CreateNextChunk()
-          Dim memoryStream1 As System.IO.MemoryStream = Nothing
+          Dim nextChunk As System.IO.MemoryStream = Nothing
           Try
             ' The first chunk replaces any existing content (overwrite True) and every later chunk
             ' is appended. The append whose read leaves no remaining bytes is flagged as the last
             ' one.
             If Me._document.SetContentStream(Me.CreateContentStream(memoryStream), True) Then
-              memoryStream1 = Me.CreateNextChunk()
-              If Me._document.AppendContentStream(Me.CreateContentStream(memoryStream1), Me._remainingBytes = 0) Then
+              nextChunk = Me.CreateNextChunk()
+              If Me._document.AppendContentStream(Me.CreateContentStream(nextChunk), Me._remainingBytes = 0) Then
                 Do While Me._remainingBytes > 0
-                  Me.Release(memoryStream1)
-                  memoryStream1 = Me.CreateNextChunk()
-                  If Not Me._document.AppendContentStream(Me.CreateContentStream(memoryStream1), Me._remainingBytes = 0) Then
+                  Me.Release(nextChunk)
+                  nextChunk = Me.CreateNextChunk()
+                  If Not Me._document.AppendContentStream(Me.CreateContentStream(nextChunk), Me._remainingBytes = 0) Then
                     Return If(DirectCast(Me._document, CmisObjectModel.Client.CmisDataModelObject).LastException, New Exception("Unknown error in CmisDocument.AppendContentStream()."))
                   End If
                 Loop
@@ -577,16 +576,16 @@ Namespace Communication.IO
                 ' content for the single upload.
                 If Not Me._content.CanSeek Then
                   memoryStream.Position = memoryStream.Length
-                  memoryStream1.Position = 0
-                  memoryStream1.CopyTo(memoryStream)
-                  Me.Release(memoryStream1)
+                  nextChunk.Position = 0
+                  nextChunk.CopyTo(memoryStream)
+                  Me.Release(nextChunk)
                   Me._content.CopyTo(memoryStream)
                   memoryStream.Position = 0
                   Me._content = memoryStream
                   Return Me.SetContentStream()
                 Else
                   Me.Release(memoryStream)
-                  Me.Release(memoryStream1)
+                  Me.Release(nextChunk)
                   Me._content.Position = 0
                   Return Me.SetContentStream()
                 End If
@@ -598,8 +597,8 @@ Namespace Communication.IO
             If memoryStream IsNot Nothing Then
               Me.Release(memoryStream)
             End If
-            If memoryStream1 IsNot Nothing Then
-              Me.Release(memoryStream1)
+            If nextChunk IsNot Nothing Then
+              Me.Release(nextChunk)
             End If
           End Try
         End Function

@@ -48,8 +48,7 @@ Namespace P6.DOCL
                     initproperties.Add("DovePKeyToClassify", dovePKeyToClassify)
                     initproperties.Add("Sender", System.Environment.MachineName)
 
-                    Dim requestproperties = DirectCast(initproperties, RabbitMQClient.PropertyBag)
-                    Dim replyproperties = CType(rabbitClient.RPC("DoClassify", requestproperties, -1), RabbitMQClient.PropertyBag)
+                    Dim replyproperties = CType(rabbitClient.RPC("DoClassify", initproperties, -1), RabbitMQClient.PropertyBag)
 
                     result = New ClassifyResult
                     ' A reply without an "Error" entry counts as success.
