@@ -294,7 +294,7 @@ Namespace Communication
 
                 ' A non-zero state with no exception still leaves the server's login message in
                 ' LastOpenConnectionException. Callers can then show why the login was rejected.
-                If _connectionState <> 0 AndAlso scn IsNot Nothing AndAlso
+                If _connectionState <> enumReturnCode.OK AndAlso scn IsNot Nothing AndAlso
                     scn.LoginIdentity IsNot Nothing AndAlso Not String.IsNullOrEmpty(scn.LoginIdentity.LastServerErrorMsg) Then
                     _lastOpenConnectionException = New Exception(scn.LoginIdentity.LastServerErrorMsg)
                 End If
@@ -429,7 +429,7 @@ Namespace Communication
                 ' Cached firms, contexts and menu are reloaded only when the replacement yields a
                 ' new session id; a resumed session keeps them. Load errors are ignored and True
                 ' is still returned, so True means the replacement ran, not that the state is ok.
-                If _connectionState = 0 AndAlso sessionId <> scn1.Session.SessionId Then
+                If _connectionState = enumReturnCode.OK AndAlso sessionId <> scn1.Session.SessionId Then
                     Try
                         ReadConnectionInfo()
                     Catch

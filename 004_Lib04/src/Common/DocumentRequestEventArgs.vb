@@ -56,7 +56,7 @@ Public Class DocumentRequestEventArgs
         End Get
     End Property
 
-    Private _addCurrentDocWithInfoType As PatConstants.enumDocInfoType = 0
+    Private _addCurrentDocWithInfoType As PatConstants.enumDocInfoType = PatConstants.enumDocInfoType.NotSet
     Private _filterValue As String
     Private _filter As String
 End Class

@@ -39,7 +39,7 @@ Public Class FileHandler
         ' so calls can be chained.
         If contentStream?.Failure IsNot Nothing Then
             Throw New FileException(contentStream)
-        ElseIf contentStream.ErrorCode <> 0 Then
+        ElseIf contentStream.ErrorCode <> PatConstants.enumReturnCode.OK Then
             Dim exception As New ResponseException(contentStream.ErrorCode)
             exception.AddOrUpdateData("ErrorText", contentStream.ErrorText)
             Throw exception
