@@ -66,13 +66,13 @@ Namespace Verification
         If String.IsNullOrEmpty(value) OrElse length < 0 OrElse value.Length <= length Then
           Return False
         Else
-          Dim videw = value.Substring(0, length)
-          Dim messageWW = maxLengthAttribute.FormatErrorMessage(propertyName)
+          Dim shortenedValue = value.Substring(0, length)
+          Dim message = maxLengthAttribute.FormatErrorMessage(propertyName)
           ' The log message carries the full original value, so entries can be much longer than
           ' the limit.
-          Dim messageWWW = $"The {propertyName} is shortened to '{videw}'{Environment.NewLine}The original {propertyName} value: '{value}'{Environment.NewLine}The original {propertyName} value length: {value.Length}"
-          Logger.GetOrCreateLogger.Confirm(LogLevel.Info)?.Log(messageWW, messageWWW)
-          verifiedValue = videw
+          Dim extendedMessage = $"The {propertyName} is shortened to '{shortenedValue}'{Environment.NewLine}The original {propertyName} value: '{value}'{Environment.NewLine}The original {propertyName} value length: {value.Length}"
+          Logger.GetOrCreateLogger.Confirm(LogLevel.Info)?.Log(message, extendedMessage)
+          verifiedValue = shortenedValue
           Return True
         End If
       End If
