@@ -145,13 +145,13 @@ Namespace BusinessLogic.P6
         For i As Integer = 1 To akte.C01TexteEff
           If (akte.MainRow.GetChildRows(akte.MainRow.Table.Relations("AKTE_C01TEXTEIDBER"))(i).ColumnConstraints("VALUEDB") And enumColumnConstraints.AllowEdit) = enumColumnConstraints.None Then
             Dim idber As String = akte.MainRow.GetChildRows(akte.MainRow.Table.Relations("AKTE_C01TEXTEIDBER"))(i)("ID1")
-            Dim nurx As Boolean = akte.MainRow.GetChildRows(akte.MainRow.Table.Relations("AKTE_C01TEXTEIDBER"))(i)("ID2")
+            Dim wholeTextIsOneValue As Boolean = akte.MainRow.GetChildRows(akte.MainRow.Table.Relations("AKTE_C01TEXTEIDBER"))(i)("ID2")
             ' Ranges named "KYR" and empty texts are not checked.
             If Not String.IsNullOrEmpty(akte.C01TexteEl(i)) AndAlso Not String.IsNullOrEmpty(idber) AndAlso idber.Length > 0 AndAlso Not idber = "KYR" Then
               Dim list As New List(Of String)
               ' With ID2 set, the whole text is one value. Otherwise it is split on single spaces,
               ' and the empty pieces from repeated spaces are skipped below.
-              If nurx Then
+              If wholeTextIsOneValue Then
                 list.Add(akte.C01TexteEl(i))
               Else
                 list = akte.C01TexteEl(i).Split(" ").ToList
@@ -774,9 +774,9 @@ Namespace BusinessLogic.P6
               Dim landSlDtBerFrom As New Bereich(2)
               landSlDtBerFrom.BerString(Nothing) = _row("LANDSLDTAUSBER")
 
-              Dim ldstb As New Lib04.Convert.BerDateConvert
-              Dim dateTo As Date = ldstb.ConvertFrom(landSlDtBerTo.Item(land, 0))
-              Dim dateFrom As Date = ldstb.ConvertFrom(landSlDtBerFrom.Item(land, 0))
+              Dim dateConverter As New Lib04.Convert.BerDateConvert
+              Dim dateTo As Date = dateConverter.ConvertFrom(landSlDtBerTo.Item(land, 0))
+              Dim dateFrom As Date = dateConverter.ConvertFrom(landSlDtBerFrom.Item(land, 0))
 
               ' With ANMDATVRHENTF set, the reference date is always today, and a land without a
               ' LANDSLDTBER date passes whatever its LANDSLDTAUSBER date is.
@@ -896,12 +896,12 @@ Namespace BusinessLogic.P6
                   If akte.AllowEditColumn("VALUEDB", verwei) Then
                     If prueflgo = "01" AndAlso verweiDb.Substring(0, 1) = "1" Then
                       'Prüfen ob Wert mit einem gültigen Topographie-Kz im KY beginnt
-                      Dim topte As String = Left(verweiVal, 5)
+                      Dim topographyPrefix As String = Left(verweiVal, 5)
                       Dim result As Double
                       ' The first five characters must parse as a number in the current culture
                       ' and occur somewhere in KyHaupt. For "12345-A", "12345" must appear in
                       ' KyHaupt.
-                      If Not Double.TryParse(topte, Globalization.NumberStyles.Number, Globalization.CultureInfo.CurrentCulture.NumberFormat, result) OrElse InStr(akte.KyHaupt, topte) = 0 Then
+                      If Not Double.TryParse(topographyPrefix, Globalization.NumberStyles.Number, Globalization.CultureInfo.CurrentCulture.NumberFormat, result) OrElse InStr(akte.KyHaupt, topographyPrefix) = 0 Then
                         message = _gdp.GetTransMessage("AKTEP00 MEAVERWEISEL_002", verweiVal)
                         _blP6Akte.AddFeedback(feedBack, akte.MainRow.PKEY(), verwei, "VALUEDB", message, enumMessageType.Fehler)
                         returnValue = enumReturnCode.DatenFehler
@@ -1376,16 +1376,16 @@ Namespace BusinessLogic.P6
               For i As Integer = 0 To amtAzBerId.Count - 1
                 If Not String.IsNullOrEmpty(amtAzBerId.Item(i)) Then
 
-                  Dim lamx As New LandAmtAzMaskInfo(pruefAlgoBer.Item(i),
+                  Dim maskInfo As New LandAmtAzMaskInfo(pruefAlgoBer.Item(i),
                                                     startTimeBer.Item(i),
                                                    endTimeBer.Item(i),
                                                    maskeBer.Item(i),
                                                    fnMaskeBer.Item(i))
 
                   If _landAmtAzMasks.ContainsKey(amtAzBerId.Item(i)) Then
-                    _landAmtAzMasks(amtAzBerId.Item(i)).Add(lamx)
+                    _landAmtAzMasks(amtAzBerId.Item(i)).Add(maskInfo)
                   Else
-                    _landAmtAzMasks.Add(amtAzBerId.Item(i), New List(Of LandAmtAzMaskInfo)({lamx}))
+                    _landAmtAzMasks.Add(amtAzBerId.Item(i), New List(Of LandAmtAzMaskInfo)({maskInfo}))
                   End If
                 End If
               Next
@@ -1641,18 +1641,18 @@ Namespace BusinessLogic.P6
             For Each m As Text.RegularExpressions.Match In rgx.Matches(returnValue)
               If m.Success Then
                 Dim newValue As String = ""
-                Dim cod As Integer = CInt(m.Groups("von").Value)
-                Dim coi As Integer = CInt(m.Groups("bis").Value)
-                If cod > coi Then
-                  cod = CInt(m.Groups("bis").Value)
-                  coi = CInt(m.Groups("von").Value)
+                Dim firstClass As Integer = CInt(m.Groups("von").Value)
+                Dim lastClass As Integer = CInt(m.Groups("bis").Value)
+                If firstClass > lastClass Then
+                  firstClass = CInt(m.Groups("bis").Value)
+                  lastClass = CInt(m.Groups("von").Value)
                 End If
-                If Not cod = coi Then
-                  For i As Integer = cod To coi
+                If Not firstClass = lastClass Then
+                  For i As Integer = firstClass To lastClass
                     newValue &= String.Format(" {0:00}", i)
                   Next
                 Else
-                  newValue = String.Format(" {0:00} ", cod)
+                  newValue = String.Format(" {0:00} ", firstClass)
                 End If
 
                 ' Only the text of this match is replaced. Its position is moved by the length
