@@ -195,11 +195,11 @@ Partial Public Class ResourceProvider
 
           ' The session id is fetched before credentials are looked up. Its failure is returned
           ' unchanged and no login is attempted.
-          Dim scrmRes As Response(Of String) = fnGetSessionId.Invoke()
+          Dim sessionIdResponse As Response(Of String) = fnGetSessionId.Invoke()
 
-          Dim scrmEx As Exception = Nothing
+          Dim lastConnectError As Exception = Nothing
 
-          If scrmRes.Failure Is Nothing Then
+          If sessionIdResponse.Failure Is Nothing Then
 
             For index As Integer = 0 To userCredentialsList.Length - 1
 
@@ -215,16 +215,16 @@ Partial Public Class ResourceProvider
                   ' provider. Every other executable type gets it unwrapped.
                   Select Case ExecutableType
                     Case ThinClient.enumExecutableType.winFormsApplication
-                      Return (New ResourceProvider(New WinFormsResourceProvider(info, storageItem, userId, New AWSResourceProvider(info, storageItem, userId, bucketName, loginCredentials, scrmRes.Success))))
+                      Return (New ResourceProvider(New WinFormsResourceProvider(info, storageItem, userId, New AWSResourceProvider(info, storageItem, userId, bucketName, loginCredentials, sessionIdResponse.Success))))
                     Case ThinClient.enumExecutableType.wpfApplication
-                      Return (New ResourceProvider(New WpfResourceProvider(info, storageItem, userId, New AWSResourceProvider(info, storageItem, userId, bucketName, loginCredentials, scrmRes.Success))))
+                      Return (New ResourceProvider(New WpfResourceProvider(info, storageItem, userId, New AWSResourceProvider(info, storageItem, userId, bucketName, loginCredentials, sessionIdResponse.Success))))
                     Case Else
-                      Return (New ResourceProvider(New AWSResourceProvider(info, storageItem, userId, bucketName, loginCredentials, scrmRes.Success)))
+                      Return (New ResourceProvider(New AWSResourceProvider(info, storageItem, userId, bucketName, loginCredentials, sessionIdResponse.Success)))
                   End Select
                 Catch ex As Exception
                   ' Only the last construction error is kept. The loop then moves on to the next
                   ' candidate.
-                  scrmEx = ex
+                  lastConnectError = ex
                 End Try
 
               End If
@@ -233,14 +233,14 @@ Partial Public Class ResourceProvider
             ' A null error means no candidate had credentials at all. Otherwise credentials
             ' existed but every connection attempt failed, and the last error becomes the inner
             ' exception.
-            If scrmEx Is Nothing Then
+            If lastConnectError Is Nothing Then
               Return (New ArgumentException($"Unable to find credentials for user: '{userId}' (server: '{serverName}', bucket: '{bucketName}')", "userId"))
             Else
-              Return (New ArgumentException($"Unable to connect to server: '{serverName}', bucket: '{bucketName}', userId: '{userId}'", "storageItem", scrmEx))
+              Return (New ArgumentException($"Unable to connect to server: '{serverName}', bucket: '{bucketName}', userId: '{userId}'", "storageItem", lastConnectError))
             End If
 
           Else
-            Return (scrmRes.Failure)
+            Return (sessionIdResponse.Failure)
           End If
 
         Case "dbObj"
@@ -293,21 +293,21 @@ Partial Public Class ResourceProvider
           Dim userCredentials As UserPasswordInfo = UserPasswordInfo.Service.Singleton.UserPasswordInfo(storageItem.Firm, If(userId, String.Empty))
           Dim loginCredentials As UserPasswordInfo.LoginCredentials = userCredentials(serverName, "wordPress", String.Empty, "*")
 
-          Dim scrmRes As Response(Of String) = fnGetSessionId.Invoke()
+          Dim sessionIdResponse As Response(Of String) = fnGetSessionId.Invoke()
 
-          If scrmRes.Failure Is Nothing Then
+          If sessionIdResponse.Failure Is Nothing Then
 
             If loginCredentials Is Nothing Then
               Return (New ArgumentException($"Unable to find credentials for user: '{userId}' (server: '{serverName}')", "userId"))
             Else
               Try
-                Return (New ResourceProvider(New WordPressResourceProvider(info, storageItem, WordPressClient.GetInstance(serverName, storageItem.Path, loginCredentials, scrmRes.Success))))
+                Return (New ResourceProvider(New WordPressResourceProvider(info, storageItem, WordPressClient.GetInstance(serverName, storageItem.Path, loginCredentials, sessionIdResponse.Success))))
               Catch ex As Exception
                 Return (New ArgumentException($"Unable to connect to server: '{serverName}', userId: '{userId}'", "storageItem", ex))
               End Try
             End If
           Else
-            Return (scrmRes.Failure)
+            Return (sessionIdResponse.Failure)
           End If
 
 
@@ -351,11 +351,11 @@ Partial Public Class ResourceProvider
             Dim serverName As String = storageItem.ServerName
             Dim repositoryId As String = storageItem.DriveOrRepositoryId
 
-            Dim scrmRes As Response(Of String) = fnGetSessionId.Invoke()
+            Dim sessionIdResponse As Response(Of String) = fnGetSessionId.Invoke()
 
-            Dim scrmEx As Exception = Nothing
+            Dim lastConnectError As Exception = Nothing
 
-            If scrmRes.Failure Is Nothing Then
+            If sessionIdResponse.Failure Is Nothing Then
 
               For index As Integer = 0 To userCredentialsList.Length - 1
 
@@ -376,25 +376,25 @@ Partial Public Class ResourceProvider
                         ' New Uri throws when the server name is not an absolute URI. The catch
                         ' below records that error like any connection failure, and the loop tries
                         ' the next credentials.
-                        Return (New ResourceProvider(New JoinedCmisResourceProvider(info, storageItem, userId, CmisRepository.GetInstance(New Uri(serverName), CType(storageItem.VendorType, enumVendor), repositoryId, CmisRepository.CreateAuthentication(loginCredentials), scrmRes.Success, cmisClientType.Value, Nothing, Nothing, True))))
+                        Return (New ResourceProvider(New JoinedCmisResourceProvider(info, storageItem, userId, CmisRepository.GetInstance(New Uri(serverName), CType(storageItem.VendorType, enumVendor), repositoryId, CmisRepository.CreateAuthentication(loginCredentials), sessionIdResponse.Success, cmisClientType.Value, Nothing, Nothing, True))))
                       Else
-                        Return (New ResourceProvider(New CmisResourceProvider(info, storageItem, userId, CmisRepository.GetInstance(New Uri(serverName), CType(storageItem.VendorType, enumVendor), repositoryId, CmisRepository.CreateAuthentication(loginCredentials), scrmRes.Success, cmisClientType.Value, Nothing, Nothing, True))))
+                        Return (New ResourceProvider(New CmisResourceProvider(info, storageItem, userId, CmisRepository.GetInstance(New Uri(serverName), CType(storageItem.VendorType, enumVendor), repositoryId, CmisRepository.CreateAuthentication(loginCredentials), sessionIdResponse.Success, cmisClientType.Value, Nothing, Nothing, True))))
                       End If
                     Catch ex As Exception
-                      scrmEx = ex
+                      lastConnectError = ex
                     End Try
                   End If
                 Next
               Next
 
-              If scrmEx Is Nothing Then
+              If lastConnectError Is Nothing Then
                 Return (New ArgumentException($"Unable to find credentials for user: '{userId}' (server: '{serverName}', repositoryId: '{repositoryId}')", "userId"))
               Else
-                Return (New ArgumentException($"Unable to connect to server: '{serverName}', repositoryId: '{repositoryId}', userId: '{userId}'", "storageItem", scrmEx))
+                Return (New ArgumentException($"Unable to connect to server: '{serverName}', repositoryId: '{repositoryId}', userId: '{userId}'", "storageItem", lastConnectError))
               End If
 
             Else
-              Return (scrmRes.Failure)
+              Return (sessionIdResponse.Failure)
             End If
           End If
 

@@ -134,23 +134,23 @@ Namespace Communication.IO
 
     Public Function GetStorageItemsDOVE() As Dictionary(Of String, StorageInfo.StorageItem)
       Dim result As New Dictionary(Of String, StorageInfo.StorageItem)
-      Dim sixDocumentDove = Me.StorageXDOC
+      Dim xdocStorage = Me.StorageXDOC
       For Each key In _storageDOVE.Keys(True)
         result.Add(key, _storageDOVE.Item(key))
       Next
-      If sixDocumentDove IsNot Nothing Then
-        For Each key In sixDocumentDove.Keys(True)
-          If key.Contains("@") AndAlso Not result.ContainsKey(key) Then result.Add(key, sixDocumentDove.Item(key))
+      If xdocStorage IsNot Nothing Then
+        For Each key In xdocStorage.Keys(True)
+          If key.Contains("@") AndAlso Not result.ContainsKey(key) Then result.Add(key, xdocStorage.Item(key))
         Next
       End If
       Return result
     End Function
     Public Function GetStorageItemsXDOC() As Dictionary(Of String, StorageInfo.StorageItem)
       Dim result As New Dictionary(Of String, StorageInfo.StorageItem)
-      Dim sixDocumentDove = Me.StorageXDOC
-      If sixDocumentDove IsNot Nothing Then
-        For Each key In sixDocumentDove.Keys(True)
-          If Not key.Contains("@") Then result.Add(key, sixDocumentDove.Item(key))
+      Dim xdocStorage = Me.StorageXDOC
+      If xdocStorage IsNot Nothing Then
+        For Each key In xdocStorage.Keys(True)
+          If Not key.Contains("@") Then result.Add(key, xdocStorage.Item(key))
         Next
       End If
       Return result
@@ -189,23 +189,23 @@ Namespace Communication.IO
     Public Function SplitPath(serverName As String, driveOrRepositoryId As String, path As String,
                               Optional context As String = Nothing,
                               Optional fnGetRank As Func(Of StorageInfo.StorageItem, Integer) = Nothing) As Tuple(Of StorageInfo.StorageItem, String)
-      Dim sixDocumentDove = Me.StorageXDOC
+      Dim xdocStorage = Me.StorageXDOC
       Select Case context
         Case "P6.DOVE", "P6.DOVEMASK", "PW.DOVE"
           Return If(_storageDOVE.SplitPath(serverName, driveOrRepositoryId, path, fnGetRank),
-                    If(sixDocumentDove Is Nothing, Nothing, sixDocumentDove.SplitPath(serverName, driveOrRepositoryId, path, fnGetRank)))
+                    If(xdocStorage Is Nothing, Nothing, xdocStorage.SplitPath(serverName, driveOrRepositoryId, path, fnGetRank)))
         Case "PO.XDOC"
-          Return If(sixDocumentDove Is Nothing, Nothing, sixDocumentDove.SplitPath(serverName, driveOrRepositoryId, path, fnGetRank))
+          Return If(xdocStorage Is Nothing, Nothing, xdocStorage.SplitPath(serverName, driveOrRepositoryId, path, fnGetRank))
         Case Else
-          Return If(If(sixDocumentDove Is Nothing, Nothing, sixDocumentDove.SplitPath(serverName, driveOrRepositoryId, path, fnGetRank)),
+          Return If(If(xdocStorage Is Nothing, Nothing, xdocStorage.SplitPath(serverName, driveOrRepositoryId, path, fnGetRank)),
                     _storageDOVE.SplitPath(serverName, driveOrRepositoryId, path, fnGetRank))
       End Select
     End Function
 
     Default Public ReadOnly Property StorageItem(s495PKey As String) As StorageInfo.StorageItem
       Get
-        Dim sixDocumentDove = Me.StorageXDOC
-        Return If(sixDocumentDove Is Nothing, Nothing, sixDocumentDove.Item(s495PKey))
+        Dim xdocStorage = Me.StorageXDOC
+        Return If(xdocStorage Is Nothing, Nothing, xdocStorage.Item(s495PKey))
       End Get
     End Property
     Default Public ReadOnly Property StorageItem(k495PKey As String, reinPKey As String) As StorageInfo.StorageItem
@@ -213,8 +213,8 @@ Namespace Communication.IO
         If String.IsNullOrEmpty(reinPKey) Then
           Return _storageDOVE.Item(k495PKey)
         Else
-          Dim sixDocumentDove = Me.StorageXDOC
-          Return If(sixDocumentDove Is Nothing, Nothing, sixDocumentDove.Item(k495PKey & "@" & reinPKey))
+          Dim xdocStorage = Me.StorageXDOC
+          Return If(xdocStorage Is Nothing, Nothing, xdocStorage.Item(k495PKey & "@" & reinPKey))
         End If
       End Get
     End Property
