@@ -78,17 +78,17 @@ Public Class StringHelper
         Dim i As Integer
         'Klammern anonymisieren
         If bracketpairs IsNot Nothing Then
-            Dim ib As Integer, end1 As Integer
+            Dim bracketIndex As Integer, pairEnd As Integer
             ' bracketpairs holds opening and closing brackets alternately. With an odd count the
             ' last entry is ignored.
-            Do While ib < UBound(bracketpairs)
+            Do While bracketIndex < UBound(bracketpairs)
                 ' The search restarts at 0 after each masking. Masked brackets are spaces now, so
                 ' the next call finds the next pair.
                 i = 0
-                Do While FindBracketLevel(maskedStr, bracketpairs(ib), bracketpairs(ib + 1), i, end1)
-                    maskedStr = maskedStr.Substring(0, i) & Space(end1 - i) & maskedStr.Substring(end1)
+                Do While FindBracketLevel(maskedStr, bracketpairs(bracketIndex), bracketpairs(bracketIndex + 1), i, pairEnd)
+                    maskedStr = maskedStr.Substring(0, i) & Space(pairEnd - i) & maskedStr.Substring(pairEnd)
                 Loop
-                ib += 2
+                bracketIndex += 2
             Loop
         End If
         Dim params As String() = maskedStr.Split(trennZeichen)

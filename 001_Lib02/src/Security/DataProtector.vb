@@ -240,14 +240,14 @@ Partial Public Class DataProtector
             outputStream.SetLevel(9) ' 0-9, 9 being the highest level of compression
 
             Dim buf As Byte() = Array.CreateInstance(GetType(Byte), _bufferLength)
-            Dim rl As Integer = _bufferLength
+            Dim bytesRead As Integer = _bufferLength
             Dim entry = New SharpZipLib.Zip.ZipEntry("data")
             entry.DateTime = DateTime.Now
             outputStream.PutNextEntry(entry)
             ' create the zipped data package to be tranmitted in the user thread ...
-            While (rl = _bufferLength)
-                rl = stream.Read(buf, 0, _bufferLength)
-                If rl > 0 Then outputStream.Write(buf, 0, rl)
+            While (bytesRead = _bufferLength)
+                bytesRead = stream.Read(buf, 0, _bufferLength)
+                If bytesRead > 0 Then outputStream.Write(buf, 0, bytesRead)
             End While
             outputStream.Finish()
             outputStream.Close()
@@ -292,11 +292,11 @@ Partial Public Class DataProtector
         Dim bf As New MemoryStream
         Using inStream As New SharpZipLib.Zip.ZipInputStream(stream)
             Dim buf As Byte() = Array.CreateInstance(GetType(Byte), _bufferLength)
-            Dim tlIn As Integer = _bufferLength
+            Dim bytesRead As Integer = _bufferLength
             Dim entry = inStream.GetNextEntry
-            While tlIn > 0
-                tlIn = inStream.Read(buf, 0, _bufferLength)
-                If tlIn > 0 Then bf.Write(buf, 0, tlIn)
+            While bytesRead > 0
+                bytesRead = inStream.Read(buf, 0, _bufferLength)
+                If bytesRead > 0 Then bf.Write(buf, 0, bytesRead)
             End While
             inStream.Close()
         End Using
