@@ -75,15 +75,15 @@ Public Class ExtendedPropertyConverter
         Dim tbl As Collection(Of Tuple(Of PropertyInfo, DataColumn)) = New Collection(Of Tuple(Of PropertyInfo, DataColumn))()
         Dim pi As System.Reflection.PropertyInfo() = GetType(ItemType).GetProperties()
 
-        For Each property1 As PropertyInfo In pi
-            Dim lds As ExtendedPropertyAttribute() = MELVANIA.Core.Attribute.GetAttributes(Of ExtendedPropertyAttribute)(property1)
+        For Each propertyInfo As PropertyInfo In pi
+            Dim propertyAttributes As ExtendedPropertyAttribute() = MELVANIA.Core.Attribute.GetAttributes(Of ExtendedPropertyAttribute)(propertyInfo)
 
-            For Each ld As ExtendedPropertyAttribute In lds
+            For Each propertyAttribute As ExtendedPropertyAttribute In propertyAttributes
                 ' An empty key throws ArgumentNullException.
-                Dim col As DataColumn = DataTableExtensions.GetColumnByColumnFunction(dataTable, ld.Key)
+                Dim col As DataColumn = DataTableExtensions.GetColumnByColumnFunction(dataTable, propertyAttribute.Key)
 
                 If col IsNot Nothing Then
-                    tbl.Add(New Tuple(Of PropertyInfo, DataColumn)(property1, col))
+                    tbl.Add(New Tuple(Of PropertyInfo, DataColumn)(propertyInfo, col))
                     Exit For
                 End If
             Next
