@@ -657,16 +657,16 @@ Public Class ApplicationSettings
             ' Base64 of the XML, read back with the system ANSI code page. A string that decodes
             ' to empty leaves it without tables, so it is decoded again on the next read.
             If _contextSpecific.Tables.Count = 0 Then
-                Dim ss As String = ""
-                ss = System.Text.Encoding.Default.GetString(System.Convert.FromBase64String(startSettings.ContextSpecific))
+                Dim xmlText As String = ""
+                xmlText = System.Text.Encoding.Default.GetString(System.Convert.FromBase64String(startSettings.ContextSpecific))
 
-                If ss <> "" Then
-                    Dim zs As New System.Xml.XmlDocument()
+                If xmlText <> "" Then
+                    Dim parsedXml As New System.Xml.XmlDocument()
                     ' Loading into an XmlDocument first makes malformed XML throw before ReadXml
                     ' runs.
-                    zs.LoadXml(ss)
+                    parsedXml.LoadXml(xmlText)
 
-                    _contextSpecific.ReadXml(New System.IO.StringReader(zs.OuterXml))
+                    _contextSpecific.ReadXml(New System.IO.StringReader(parsedXml.OuterXml))
                 End If
             End If
             Return _contextSpecific
@@ -764,11 +764,11 @@ Public Class ApplicationSettings
                 End If
             End If
 
-            Dim sotr As String() = allSettings.firmsSettings.Contexts(Firm)
-            If Not sotr Is Nothing AndAlso sotr.Length > 0 Then
-                For Each scx As String In sotr
-                    If Not allSettings.ContextSettings.context(scx) Is Nothing AndAlso allSettings.ContextSettings.context(scx).ContextType = enumContextType.ROOT Then
-                        Return scx
+            Dim firmContexts As String() = allSettings.firmsSettings.Contexts(Firm)
+            If Not firmContexts Is Nothing AndAlso firmContexts.Length > 0 Then
+                For Each contextName As String In firmContexts
+                    If Not allSettings.ContextSettings.context(contextName) Is Nothing AndAlso allSettings.ContextSettings.context(contextName).ContextType = enumContextType.ROOT Then
+                        Return contextName
                     End If
                 Next
                 Return Nothing
@@ -907,7 +907,7 @@ Public Class ApplicationSettings
         Me.ConfigKeyExists(group, strKey)
         Dim xmlNode As XmlNode = xmlDoc.SelectSingleNode("configuration/" & group)
 
-        Dim zs As Type = newValue.GetType()
+        Dim valueType As Type = newValue.GetType()
 
 
         If TypeOf newValue Is Windows.Point Then
@@ -978,9 +978,9 @@ Public Class ApplicationSettings
 
         'Previous version folder
         curVer = New Version(curVerFolder)
-        Dim di2 As New IO.DirectoryInfo(IO.Path.Combine(curVerPath, ".."))
-        If di2.Exists Then
-            dis = di2.GetDirectories()
+        Dim parentDir As New IO.DirectoryInfo(IO.Path.Combine(curVerPath, ".."))
+        If parentDir.Exists Then
+            dis = parentDir.GetDirectories()
         End If
 
         prevVerFolder = ""
@@ -997,7 +997,7 @@ Public Class ApplicationSettings
         End If
 
         If prevVerFolder <> "" Then
-            Return IO.Path.Combine(di2.FullName, prevVerFolder)
+            Return IO.Path.Combine(parentDir.FullName, prevVerFolder)
         Else
             Return ""
         End If
