@@ -461,13 +461,13 @@ Public Class AlgCls
 
     End Class
     Public Shared Function GetErrMsgByEx(ByVal ex As Exception) As String
-        Dim sNow As String = ex.Message
+        Dim message As String = ex.Message
         ' Messages run outermost first, joined by CRLF; ex must not be Nothing.
         While ex.InnerException IsNot Nothing
             ex = ex.InnerException
-            sNow &= vbCr & vbLf & ex.Message
+            message &= vbCr & vbLf & ex.Message
         End While
-        Return sNow
+        Return message
     End Function
     ''' <summary>
     ''' Overwrites any existing file with UTF-8 bytes without a byte order mark; any failure,

@@ -70,19 +70,19 @@ Public Class FunctionGroup
     ''' lists with the original. A style changed on one shows on the other.
     ''' </summary>
     Public Function Copy() As FunctionGroup
-        Dim fnbd As New FunctionGroup
-        fnbd.Name = Me.Name
-        fnbd.Active = Me.Active
-        fnbd.BarDockStyle = Me.BarDockStyle
-        fnbd.BarMoveable = Me.BarMoveable
-        fnbd.BarUsesWholeRow = Me.BarUsesWholeRow
-        fnbd.Functions = Me.Functions
-        fnbd.BarItemPaintStyles = Me.BarItemPaintStyles
-        fnbd.Icon = Me.Icon
-        fnbd.RibbonDisplayText = Me.RibbonDisplayText
-        fnbd.SortIndex = Me.SortIndex
-        fnbd.RibbonPageCaption = Me.RibbonPageCaption
-        Copy = fnbd
+        Dim newGroup As New FunctionGroup
+        newGroup.Name = Me.Name
+        newGroup.Active = Me.Active
+        newGroup.BarDockStyle = Me.BarDockStyle
+        newGroup.BarMoveable = Me.BarMoveable
+        newGroup.BarUsesWholeRow = Me.BarUsesWholeRow
+        newGroup.Functions = Me.Functions
+        newGroup.BarItemPaintStyles = Me.BarItemPaintStyles
+        newGroup.Icon = Me.Icon
+        newGroup.RibbonDisplayText = Me.RibbonDisplayText
+        newGroup.SortIndex = Me.SortIndex
+        newGroup.RibbonPageCaption = Me.RibbonPageCaption
+        Copy = newGroup
     End Function
 
     Public Property Functions() As System.Collections.Specialized.StringCollection
