@@ -92,7 +92,7 @@ Public Class DocumentList
         ' roles are left alone.
         If docType = PatConstants.enumDocInfoType.MainDoc Then
             ' in diesem Fall wurde ein Hauptdokument entfernt - aus dem Elternteil die Referenz löschen
-            TryCast(doc, IDocument)?.RemoveChildDoc(_container)
+            doc?.RemoveChildDoc(_container)
         End If
         If docType = PatConstants.enumDocInfoType.DetailDoc Then
             ' in diesem Fall wurde ein Detaildokument entfernt - aus dem Elternteil die Referenz des Hauptdokuments (Master) löschen
@@ -529,8 +529,7 @@ Public Class MethodList
                 End If
 
                 For Each param As Object In value
-                    Dim paramObj As Object = param
-                    _params.Add(New WeakReference(paramObj))
+                    _params.Add(New WeakReference(param))
                 Next param
             End Set
         End Property
