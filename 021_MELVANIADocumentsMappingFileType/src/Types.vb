@@ -30,34 +30,34 @@ Public Class Types
 
         ' load all nodes as GenericTypeItem
 
-        Dim _types = GetDeclaredMembers(Of FileType)()
+        Dim fileTypeMembers = GetDeclaredMembers(Of FileType)()
 
-        For Each _gtm In GetDeclaredMembers(Of GenericType)()
+        For Each genericTypeMember In GetDeclaredMembers(Of GenericType)()
 
-            Dim _gt = _gtm.Value
-            Dim gt As New GenericTypeItem(_gt)
+            Dim genericTypeValue = genericTypeMember.Value
+            Dim groupItem As New GenericTypeItem(genericTypeValue)
 
 
             ' Matching is by name prefix, ignoring case. A FileType whose name starts with two
             ' GenericType names is added to both groups, and one that starts with none is in
             ' no group. GetFileTypeItem and everything built on it need each FileType in
             ' exactly one group.
-            For Each _ftm In _types.Where(Function(item) _
-                                         item.Key.StartsWith(_gtm.Key, StringComparison.OrdinalIgnoreCase))
+            For Each fileTypeMember In fileTypeMembers.Where(Function(item) _
+                                         item.Key.StartsWith(genericTypeMember.Key, StringComparison.OrdinalIgnoreCase))
 
                 ' The extension is the FileType name minus its GenericType prefix,
                 ' lower-cased. A FileType named WordDocx under GenericType.Word would get
                 ' ".docx". A FileType named exactly like its GenericType gets no extension and
                 ' the single MIME type String.Empty.
-                Dim ext = _ftm.Key.Substring(_gtm.Key.Length).ToLowerInvariant
+                Dim ext = fileTypeMember.Key.Substring(genericTypeMember.Key.Length).ToLowerInvariant
                 ' The MIME type a FileType declares (FileTypeInfo) is the name the callers use: it goes first.
-                Dim declared = If(String.IsNullOrEmpty(ext), Nothing, GetEnumValueAttributes(Of FileType, FileTypeInfoAttribute)(_ftm.Value).FirstOrDefault?.MimeType)
+                Dim declared = If(String.IsNullOrEmpty(ext), Nothing, GetEnumValueAttributes(Of FileType, FileTypeInfoAttribute)(fileTypeMember.Value).FirstOrDefault?.MimeType)
                 Dim mimeTypes = GetMimeTypesByExtensionForInitialization(ext)
                 If Not String.IsNullOrEmpty(declared) Then mimeTypes = {declared}.Concat(If(mimeTypes, {})).Distinct(StringComparer.OrdinalIgnoreCase).ToList
-                gt.AddSubType(_ftm.Value, If(Not String.IsNullOrWhiteSpace(ext), "." + ext, Nothing), mimeTypes)
+                groupItem.AddSubType(fileTypeMember.Value, If(Not String.IsNullOrWhiteSpace(ext), "." + ext, Nothing), mimeTypes)
             Next
 
-            _library.Add(gt)
+            _library.Add(groupItem)
         Next
 
     End Sub
@@ -169,14 +169,14 @@ Public Class Types
     ''' <returns>GenericType.</returns>
     Public Shared Function GetGenericType(ByVal ft As FileType) As GenericType
 
-        Dim _result = _library.FirstOrDefault(Function(item)
+        Dim groupItem = _library.FirstOrDefault(Function(item)
                                                   ' If ft sits in more than one group, the first in
                                                   ' GenericType enum order wins.
-                                                  Return item.FileItems.ToList.Exists(Function(_item) _item.FileType = ft)
+                                                  Return item.FileItems.ToList.Exists(Function(fileItem) fileItem.FileType = ft)
                                               End Function)
 
-        If _result IsNot Nothing Then
-            Return _result.GenericType
+        If groupItem IsNot Nothing Then
+            Return groupItem.GenericType
         Else
             Return GenericType.None
         End If
