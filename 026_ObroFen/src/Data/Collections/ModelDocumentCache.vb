@@ -214,7 +214,7 @@ Namespace Data.Collections
         ''' with the sign bit and starts its listener.
         ''' </summary>
         Public Shadows Sub MakeSustainable(ByVal contextTrieIndex As Integer, ByVal pKeys As IEnumerable(Of String))
-            Dim trieIndex1 As Integer
+            Dim childTrieIndex As Integer
             SyncLock Me
                 If AssertLevel(contextTrieIndex, 1) Then
                     If _entries(contextTrieIndex).Register >= 0 Then
@@ -231,17 +231,17 @@ Namespace Data.Collections
                             ' Bit 30 is a temporary keep mark. A duplicate key only sets it again.
                             _entries(docTrieIndex).Register = _entries(docTrieIndex).Register Or 1 << 30
                         Next pKey
-                        trieIndex1 = _entries(contextTrieIndex).FirstChildEntryIndex
-                        Do While trieIndex1 > -1
+                        childTrieIndex = _entries(contextTrieIndex).FirstChildEntryIndex
+                        Do While childTrieIndex > -1
                             ' Marked children are kept and unmarked, so bit 30 never outlasts the
                             ' call. Unmarked children are removed.
-                            If (_entries(trieIndex1).Register And (1 << 30)) = 1 << 30 Then
-                                _entries(trieIndex1).Register = _entries(trieIndex1).Register Xor 1 << 30
-                                trieIndex1 = _entries(trieIndex1).NextSiblingEntryIndex
+                            If (_entries(childTrieIndex).Register And (1 << 30)) = 1 << 30 Then
+                                _entries(childTrieIndex).Register = _entries(childTrieIndex).Register Xor 1 << 30
+                                childTrieIndex = _entries(childTrieIndex).NextSiblingEntryIndex
                             Else
-                                Dim nextTrieIndex As Integer = _entries(trieIndex1).NextSiblingEntryIndex
-                                RemoveAtCore(trieIndex1)
-                                trieIndex1 = nextTrieIndex
+                                Dim nextTrieIndex As Integer = _entries(childTrieIndex).NextSiblingEntryIndex
+                                RemoveAtCore(childTrieIndex)
+                                childTrieIndex = nextTrieIndex
                             End If
                         Loop
                     End If

@@ -1008,11 +1008,11 @@ Namespace Data.Specialized
                     SyncLock _loadedSyncObject
                         _loadedHandler = CType([Delegate].Remove(_loadedHandler, value), EventHandler(Of LoadEventArgs(Of ModelDocument)))
                         If _loadedHandler IsNot Nothing Then
-                            Dim _ih = _loadedHandler.GetInvocationList
+                            Dim invocationList = _loadedHandler.GetInvocationList
 
                             ' An empty invocation list is stored as Nothing, so OnLoaded treats it
                             ' as no subscribers.
-                            If _ih Is Nothing OrElse _ih.Length = 0 Then
+                            If invocationList Is Nothing OrElse invocationList.Length = 0 Then
                                 _loadedHandler = Nothing
                             End If
                         End If

@@ -67,14 +67,14 @@ Namespace Framework.System.Data
                     ' Columns that don't share one table fall through and return Nothing.
                     If dt IsNot Nothing Then
                         Dim tr As Tree(Of DataColumn, DataRowVersion, Index) = _rootIndex(columns)
-                        Dim as0 As Index = tr.Leaf(rowVersion)
+                        Dim cachedIndex As Index = tr.Leaf(rowVersion)
                         ' Created on first request and cached, so later requests with the same
                         ' columns and row version get the same instance.
-                        If as0 Is Nothing Then
-                            as0 = Index.CreateInstance(Me, dt, rowVersion, columns)
-                            tr.Leaf(rowVersion) = as0
+                        If cachedIndex Is Nothing Then
+                            cachedIndex = Index.CreateInstance(Me, dt, rowVersion, columns)
+                            tr.Leaf(rowVersion) = cachedIndex
                         End If
-                        Return as0
+                        Return cachedIndex
                     End If
                 End SyncLock
             End Get
@@ -110,22 +110,22 @@ Namespace Framework.System.Data
                         End If
                     Next
                     If S.Peek.Branches.TryGetValue(columns(n - 1), tr) Then
-                        Dim as0 As Index = tr.Leaf(rowVersion)
-                        If as0 IsNot Nothing Then
+                        Dim cachedIndex As Index = tr.Leaf(rowVersion)
+                        If cachedIndex IsNot Nothing Then
                             ' Clears the cache entry before disposing, so the tree never hands out
                             ' the disposed index.
                             tr.Leaf(rowVersion) = Nothing
-                            as0.Dispose()
+                            cachedIndex.Dispose()
                             If HasIndex(tr) Then Exit Sub
                             ' Pops from the deepest node up to the root, removing the child key at
                             ' each level. It stops at the first node that still has branches or any
                             ' leaf. With columns A, B, node A drops B first, and the root
                             ' drops A only if node A is then empty.
                             For i As Integer = n - 1 To 0 Step -1
-                                Dim tr0 As Tree(Of DataColumn, DataRowVersion, Index) = S.Pop
-                                tr0.Branches.Remove(columns(i))
-                                If HasIndex(tr0) Then Exit Sub
-                                tr0 = Nothing
+                                Dim node As Tree(Of DataColumn, DataRowVersion, Index) = S.Pop
+                                node.Branches.Remove(columns(i))
+                                If HasIndex(node) Then Exit Sub
+                                node = Nothing
                             Next
                         End If
                     End If
