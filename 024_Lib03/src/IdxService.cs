@@ -83,7 +83,6 @@ namespace Lib03 {
             }
             catch (System.Exception ex) {
                 Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
-                System.Exception ex1 = ex;
                 Microsoft.VisualBasic.CompilerServices.ProjectData.ClearProjectError();
             }
             if (((dataSet != null) 

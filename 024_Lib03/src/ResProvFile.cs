@@ -193,8 +193,7 @@ namespace Lib03
                 }
                 catch (Exception e)
                 {
-                    Exception ex = e;
-                    exc = ex;
+                    exc = e;
                     Success = false;
                 }
             }
@@ -232,8 +231,7 @@ namespace Lib03
                         }
                         catch (Exception e)
                         {
-                            Exception ex = e;
-                            exc = ex;
+                            exc = e;
                             return false;
                         }
                         break;
@@ -249,8 +247,7 @@ namespace Lib03
                         }
                         catch(Exception e)
                         {
-                            Exception ex = e;
-                            exc = ex;
+                            exc = e;
                             return false;
                         }
                         break;
@@ -374,8 +371,7 @@ namespace Lib03
             }
             catch (Exception e)
             {
-                Exception ex = e;
-                exc = ex;
+                exc = e;
             }
         }
 
@@ -392,8 +388,7 @@ namespace Lib03
             }
             catch (Exception e)
             {
-                Exception ex = e;
-                exc = ex;
+                exc = e;
             }
 
         }
@@ -431,8 +426,7 @@ namespace Lib03
             }
             catch (Exception e)
             {
-                Exception ex = e;
-                exc = ex;
+                exc = e;
             }
 
         }
@@ -474,8 +468,7 @@ namespace Lib03
             }
             catch (Exception e)
             {
-                Exception ex = e;
-                exc = ex;
+                exc = e;
 
             }
 
@@ -493,8 +486,7 @@ namespace Lib03
                     }
                     catch(Exception e)
                     {
-                        Exception ex = e;
-                        exc = ex;
+                        exc = e;
                     }
                 }
                 while (exc != null && exc is System.IO.IOException && ExceptionHResult(exc) == hResFileExists);
@@ -526,8 +518,7 @@ namespace Lib03
             }
             catch (Exception e)
             {
-                Exception ex = e;
-                exc = ex;
+                exc = e;
             }
 
             if (exc != null && exc is System.IO.IOException && ExceptionHResult(exc) == hResFileExists)
@@ -543,8 +534,7 @@ namespace Lib03
                     }
                     catch (Exception e)
                     {
-                        Exception ex = e;
-                        exc = ex;
+                        exc = e;
                     }
                 }
                 while (exc != null && exc is System.IO.IOException && ExceptionHResult(exc) == hResFileExists);
@@ -607,8 +597,7 @@ namespace Lib03
                     }
                     catch (Exception e)
                     {
-                        Exception ex = e;
-                        exc = ex;
+                        exc = e;
                         return false;
                     }
             }
@@ -640,8 +629,7 @@ namespace Lib03
             }
             catch(Exception e)
             {
-                Exception ex = e;
-                exc = ex;
+                exc = e;
 
             }
             if (exc != null && exc is System.IO.IOException && ExceptionHResult(exc) == hResFileExists)
@@ -657,8 +645,7 @@ namespace Lib03
                     }
                     catch (Exception e)
                     {
-                        Exception ex = e;
-                        exc = ex;
+                        exc = e;
                     }
                 }
                 while (exc != null && exc is System.IO.IOException && ExceptionHResult(exc) == hResFileExists);

@@ -307,8 +307,7 @@ namespace Lib03.List
 			}
 			public override bool ShouldSerializeValue(object component)
 			{
-				bool ret = default;
-				return ret;
+				return false;
 			}
 
 			private ListDefinition.LFLDRow _lfldRow;
