@@ -63,17 +63,16 @@ namespace MELVANIA.Connect.Settings
         {
             foreach (var cred in credentialSettingsItems)
             {
-                ICredentialSettings items;
+                ICredentialSettings item;
                 if (cred is not null)
                 {
-                    ICredentialSettings item = cred;
-                    items = item;
+                    item = cred;
                 }
                 else
                 {
-                    items = converter(cred);
+                    item = converter(cred);
                 }
-                Add(items);
+                Add(item);
             }
         }
         #endregion
