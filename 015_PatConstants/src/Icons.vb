@@ -35,8 +35,8 @@ Public Class Icons
                 Using bmp As New Drawing.Bitmap(src)
                     Dim hIcon As IntPtr = bmp.GetHicon()
                     Try
-                        Using tmp As Drawing.Icon = Drawing.Icon.FromHandle(hIcon)
-                            ico = CType(tmp.Clone(), Drawing.Icon)
+                        Using handleIcon As Drawing.Icon = Drawing.Icon.FromHandle(hIcon)
+                            ico = CType(handleIcon.Clone(), Drawing.Icon)
                         End Using
                     Finally
                         DestroyIcon(hIcon)

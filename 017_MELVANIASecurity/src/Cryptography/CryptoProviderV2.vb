@@ -62,8 +62,7 @@ Namespace Cryptography
 
         Private Function DeCryptStringCore(value As String, decryptionKey As String) As String
             If Not String.IsNullOrEmpty(value) Then
-                Dim pass As String = decryptionKey
-                CreateKey(pass)
+                CreateKey(decryptionKey)
                 Return Utf8OrLegacyToStr(Decrypt(Convert.FromBase64String(value)))
             Else
                 Return String.Empty
@@ -75,8 +74,7 @@ Namespace Cryptography
 #Region " Encrypt "
 
         Public Function EnCryptString(iText As String, encryptionKey As String) As String
-            Dim pass As String = encryptionKey
-            CreateKey(pass)
+            CreateKey(encryptionKey)
             ' Text that fits one byte per char keeps its stored form; only other text is UTF-8.
             Return Convert.ToBase64String(Encrypt(If(iText.Any(Function(c) AscW(c) > 255), System.Text.Encoding.UTF8.GetBytes(iText), StrToByteArray(iText))))
         End Function

@@ -142,8 +142,7 @@ Public Class AdobePDF
     ''' </summary>
     Private Function GetWorkingDirectoryPdfFiles(printerFile As IPrinterFile) As IEnumerable(Of String)
         Dim info As DirectoryInfo = Directory.GetParent(printerFile.WorkingTargetPath)
-        Dim files As IEnumerable(Of String) = Directory.GetFiles(info.FullName, "*.pdf").ToArray()
-        Return files
+        Return Directory.GetFiles(info.FullName, "*.pdf").ToArray()
     End Function
 
     Private Sub PrintMailFile(printerFile As IPrinterFile)

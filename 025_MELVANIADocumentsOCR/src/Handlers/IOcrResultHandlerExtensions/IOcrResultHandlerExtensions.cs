@@ -49,9 +49,9 @@ namespace MELVANIA.Documents.OCR.Handlers.IOcrResultHandlerExtensions
 		{
 			// As in Apply, the single result becomes a one-item read-only list before the
 			// handler's list-based ApplyAsync is awaited.
-			var orcResults = new List<IOcrResult>() { orcResult };
+			var ocrResults = new List<IOcrResult>() { orcResult };
 
-			return await ocrResultHandler.ApplyAsync(orcResults.AsReadOnly(), progress, cancellationToken);
+			return await ocrResultHandler.ApplyAsync(ocrResults.AsReadOnly(), progress, cancellationToken);
 		}
 
 		#endregion
