@@ -99,7 +99,7 @@ Namespace P6.ADRS
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
 
-                Dim child102 As New PO7DataClassLibrary.BaseTypes.P6.ADRS.ADRSST04View.MUFUIDTable(Me)
+                Dim mufuidTable As New PO7DataClassLibrary.BaseTypes.P6.ADRS.ADRSST04View.MUFUIDTable(Me)
 
             End Sub
 

@@ -74,7 +74,7 @@ End Property
 
             ' The new table is not stored here; it is kept only through whatever its constructor
             ' does with Me.
-            Dim child77 As New IDTable(Me)
+            Dim idTable As New IDTable(Me)
 
         End Sub
     ''' <summary>

@@ -74,8 +74,8 @@ End Property
 
             ' Neither child table is stored here; each is kept only through whatever its
             ' constructor does with Me.
-            Dim child77 As New PRIOLDTable(Me)
-            Dim child78 As New PRIOUZTable(Me)
+            Dim prioldTable As New PRIOLDTable(Me)
+            Dim priouzTable As New PRIOUZTable(Me)
 
         End Sub
     ''' <summary>

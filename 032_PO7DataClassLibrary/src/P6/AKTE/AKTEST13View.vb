@@ -74,8 +74,8 @@ End Property
 
             ' Neither child table is stored here; each is kept only through whatever its
             ' constructor does with Me.
-            Dim child77 As New BTRIDTable(Me)
-            Dim child78 As New BTRWSLTable(Me)
+            Dim btridTable As New BTRIDTable(Me)
+            Dim btrwslTable As New BTRWSLTable(Me)
 
         End Sub
     ''' <summary>

@@ -74,10 +74,10 @@ End Property
 
             ' None of the four child tables is stored here; each is kept only through whatever its
             ' constructor does with Me.
-            Dim child77 As New ERFIDTable(Me)
-            Dim child78 As New ERFVIELZW1Table(Me)
-            Dim child79 As New ERFVIELZW2Table(Me)
-            Dim child80 As New ERFVIELZW3Table(Me)
+            Dim erfidTable As New ERFIDTable(Me)
+            Dim erfvielzw1Table As New ERFVIELZW1Table(Me)
+            Dim erfvielzw2Table As New ERFVIELZW2Table(Me)
+            Dim erfvielzw3Table As New ERFVIELZW3Table(Me)
 
         End Sub
     ''' <summary>

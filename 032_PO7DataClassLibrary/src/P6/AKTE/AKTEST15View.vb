@@ -74,9 +74,9 @@ End Property
 
             ' None of the three child tables is stored here; each is kept only through whatever
             ' its constructor does with Me.
-            Dim child77 As New SENIOANMAZTable(Me)
-            Dim child78 As New SENIOAZTable(Me)
-            Dim child79 As New SENIOLDTable(Me)
+            Dim senioanmazTable As New SENIOANMAZTable(Me)
+            Dim senioazTable As New SENIOAZTable(Me)
+            Dim senioldTable As New SENIOLDTable(Me)
 
         End Sub
     ''' <summary>

@@ -342,12 +342,12 @@ Public Class DOCLView
         Protected Overrides Sub CreateChildTables()
             ' The instances are not kept. Each child table is created only for the effect of its
             ' constructor, which receives this table as parent.
-            Dim child345 As New DOCLST01View.DOCLST01Table(Me)
-            Dim child346 As New PO7DataClassLibrary.BaseTypes.P6.DOCL.DOCLView.CASCPKEYTable(Me)
-            Dim child347 As New PO7DataClassLibrary.BaseTypes.P6.DOCL.DOCLView.REFCONTEXTTable(Me)
-            Dim child348 As New PO7DataClassLibrary.BaseTypes.P6.DOCL.DOCLView.REFTRAITTable(Me)
-            Dim child349 As New DOCLView.USERDATAENIDBERTable(Me)
-            Dim child350 As New DOCLView.USERDATZUIDBERTable(Me)
+            Dim doclst01Table As New DOCLST01View.DOCLST01Table(Me)
+            Dim cascpkeyTable As New PO7DataClassLibrary.BaseTypes.P6.DOCL.DOCLView.CASCPKEYTable(Me)
+            Dim refcontextTable As New PO7DataClassLibrary.BaseTypes.P6.DOCL.DOCLView.REFCONTEXTTable(Me)
+            Dim reftraitTable As New PO7DataClassLibrary.BaseTypes.P6.DOCL.DOCLView.REFTRAITTable(Me)
+            Dim userdataenidberTable As New DOCLView.USERDATAENIDBERTable(Me)
+            Dim userdatzuidberTable As New DOCLView.USERDATZUIDBERTable(Me)
 
         End Sub
 
@@ -567,10 +567,10 @@ Public Class DOCLST01View
         Protected Overrides Sub CreateChildTables()
             ' As in DOCLTable, child tables are created only for the effect of their constructors,
             ' with this table as parent.
-            Dim child572 As New DOCLST01ST01View.DOCLST01ST01Table(Me)
-            Dim child573 As New PO7DataClassLibrary.BaseTypes.P6.DOCL.DOCLST01View.CASCIDTable(Me)
-            Dim child574 As New PO7DataClassLibrary.BaseTypes.P6.DOCL.DOCLST01View.REFIDTable(Me)
-            Dim child575 As New PO7DataClassLibrary.BaseTypes.P6.DOCL.DOCLST01View.REFVZELIDTable(Me)
+            Dim doclst01st01Table As New DOCLST01ST01View.DOCLST01ST01Table(Me)
+            Dim cascidTable As New PO7DataClassLibrary.BaseTypes.P6.DOCL.DOCLST01View.CASCIDTable(Me)
+            Dim refidTable As New PO7DataClassLibrary.BaseTypes.P6.DOCL.DOCLST01View.REFIDTable(Me)
+            Dim refvzelidTable As New PO7DataClassLibrary.BaseTypes.P6.DOCL.DOCLST01View.REFVZELIDTable(Me)
 
         End Sub
 

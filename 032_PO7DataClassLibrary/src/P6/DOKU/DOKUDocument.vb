@@ -124,14 +124,14 @@ Namespace P6.DOKU
       ''' or removing a line here changes which subtables exist under a document row.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Dim child127 As New BEMERLIDBERView.BEMERLIDBERTable(Me)
-        Dim child128 As New DATUMERLIDBERView.DATUMERLIDBERTable(Me)
-        Dim child129 As New DOKERLIDBERView.DOKERLIDBERTable(Me)
-        Dim child130 As New UIDERLIDBERView.UIDERLIDBERTable(Me)
-        Dim child131 As New DOKUView.SACHGEBTable(Me)
-        Dim child132 As New DOKUView.UIDBEATable(Me)
-        Dim child133 As New DOKUView.USERDATAENIDBERTable(Me)
-        Dim child134 As New DOKUView.USERDATZUIDBERTable(Me)
+        Dim bemerlidberTable As New BEMERLIDBERView.BEMERLIDBERTable(Me)
+        Dim datumerlidberTable As New DATUMERLIDBERView.DATUMERLIDBERTable(Me)
+        Dim dokerlidberTable As New DOKERLIDBERView.DOKERLIDBERTable(Me)
+        Dim uiderlidberTable As New UIDERLIDBERView.UIDERLIDBERTable(Me)
+        Dim sachgebTable As New DOKUView.SACHGEBTable(Me)
+        Dim uidbeaTable As New DOKUView.UIDBEATable(Me)
+        Dim userdataenidberTable As New DOKUView.USERDATAENIDBERTable(Me)
+        Dim userdatzuidberTable As New DOKUView.USERDATZUIDBERTable(Me)
       End Sub
 
       ''' <summary>

@@ -97,10 +97,10 @@ Namespace P6.IDSF
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
         Dim child0 As New BaseTypes.P6.IDSF.BV_UZBERView.UZBERTable(Me)
-        Dim child1 As New BaseTypes.P6.IDSF.BV_UZBERView.UZLDBERTable(Me)
-        Dim child2 As New BaseTypes.P6.IDSF.BV_UZBERView.UZPKUBERTable(Me)
-        Dim child3 As New BaseTypes.P6.IDSF.BV_UZBERView.UZARTBERTable(Me)
-        Dim child4 As New BaseTypes.P6.IDSF.BV_UZBERView.UZDATVOMBERTable(Me)
+        Dim uzldberTable As New BaseTypes.P6.IDSF.BV_UZBERView.UZLDBERTable(Me)
+        Dim uzpkuberTable As New BaseTypes.P6.IDSF.BV_UZBERView.UZPKUBERTable(Me)
+        Dim uzartberTable As New BaseTypes.P6.IDSF.BV_UZBERView.UZARTBERTable(Me)
+        Dim uzdatvomberTable As New BaseTypes.P6.IDSF.BV_UZBERView.UZDATVOMBERTable(Me)
         Dim child5 As New BaseTypes.P6.IDSF.BV_UZBERView.UZBEMERKBERTable(Me)
       End Sub
 

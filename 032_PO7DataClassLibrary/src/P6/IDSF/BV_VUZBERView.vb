@@ -100,11 +100,11 @@ Namespace P6.IDSF
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
         Dim child0 As New BaseTypes.P6.IDSF.BV_VUZBERView.VUZBERTable(Me)
-        Dim child1 As New BaseTypes.P6.IDSF.BV_VUZBERView.VUZLDBERTable(Me)
-        Dim child2 As New BaseTypes.P6.IDSF.BV_VUZBERView.VUZFIDBERTable(Me)
-        Dim child3 As New BaseTypes.P6.IDSF.BV_VUZBERView.VUZUEBBERTable(Me)
-        Dim child4 As New BaseTypes.P6.IDSF.BV_VUZBERView.VUZUIDBERTable(Me)
-        Dim child5 As New BaseTypes.P6.IDSF.BV_VUZBERView.VUZSUBBERTable(Me)
+        Dim vuzldberTable As New BaseTypes.P6.IDSF.BV_VUZBERView.VUZLDBERTable(Me)
+        Dim vuzfidberTable As New BaseTypes.P6.IDSF.BV_VUZBERView.VUZFIDBERTable(Me)
+        Dim vuzuebberTable As New BaseTypes.P6.IDSF.BV_VUZBERView.VUZUEBBERTable(Me)
+        Dim vuzuidberTable As New BaseTypes.P6.IDSF.BV_VUZBERView.VUZUIDBERTable(Me)
+        Dim vuzsubberTable As New BaseTypes.P6.IDSF.BV_VUZBERView.VUZSUBBERTable(Me)
         Dim child6 As New BaseTypes.P6.IDSF.BV_VUZBERView.VUZSUBMUIDBERTable(Me)
       End Sub
 

@@ -93,12 +93,12 @@ Public Class K000View
         Protected Overrides Sub CreateChildTables()
             ' No reference to these instances is kept here. Each child table only gets this table
             ' through its constructor. Removing a line leaves that child table uncreated.
-            Dim child96 As New ADRSFKTBERView.ADRSFKTBERTable(Me)
-            Dim child97 As New FEGRUView.FEGRUTable(Me)
-            Dim child98 As New SEKTIONBERView.SEKTIONBERTable(Me)
-            Dim child99 As New TAXSTANDORTBERView.TAXSTANDORTBERTable(Me)
-            Dim child100 As New K000View.USERDATAENIDBERTable(Me)
-            Dim child101 As New K000View.USERDATZUIDBERTable(Me)
+            Dim adrsfktberTable As New ADRSFKTBERView.ADRSFKTBERTable(Me)
+            Dim fegruTable As New FEGRUView.FEGRUTable(Me)
+            Dim sektionberTable As New SEKTIONBERView.SEKTIONBERTable(Me)
+            Dim taxstandortberTable As New TAXSTANDORTBERView.TAXSTANDORTBERTable(Me)
+            Dim userdataenidberTable As New K000View.USERDATAENIDBERTable(Me)
+            Dim userdatzuidberTable As New K000View.USERDATZUIDBERTable(Me)
         End Sub
 
         ''' <summary>

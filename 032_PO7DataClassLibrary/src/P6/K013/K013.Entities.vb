@@ -138,8 +138,8 @@ Public Class K013View
         Protected Overrides Sub CreateChildTables()
             ' Only the two user-data tables are children of K013. No references to them are kept
             ' here, and each gets this table through its constructor.
-            Dim child141 As New K013View.USERDATAENIDBERTable(Me)
-            Dim child142 As New K013View.USERDATZUIDBERTable(Me)
+            Dim userdataenidberTable As New K013View.USERDATAENIDBERTable(Me)
+            Dim userdatzuidberTable As New K013View.USERDATZUIDBERTable(Me)
         End Sub
 
         ''' <summary>

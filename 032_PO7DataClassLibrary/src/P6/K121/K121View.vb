@@ -63,8 +63,8 @@ Namespace P6.K121
             Protected Overrides Sub CreateChildTables()
                 ' The new child tables are not kept here. Only their constructors receiving Me as
                 ' the parent table is relied on.
-                Dim child66 As New K121View.USERDATAENIDBERTable(Me)
-                Dim child67 As New K121View.USERDATZUIDBERTable(Me)
+                Dim userdataenidberTable As New K121View.USERDATAENIDBERTable(Me)
+                Dim userdatzuidberTable As New K121View.USERDATZUIDBERTable(Me)
             End Sub
             Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' parentRelation and parentRow are ignored. The result is always a top-level view

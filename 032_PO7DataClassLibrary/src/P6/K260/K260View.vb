@@ -93,8 +93,8 @@ Namespace P6.K260
             Protected Overrides Sub CreateChildTables()
                 ' The references are dropped at once. Only the effect of constructing each child
                 ' table with Me as its parent is used.
-                Dim child96 As New K260View.USERDATAENIDBERTable(Me)
-                Dim child97 As New K260View.USERDATZUIDBERTable(Me)
+                Dim userdataenidberTable As New K260View.USERDATAENIDBERTable(Me)
+                Dim userdatzuidberTable As New K260View.USERDATZUIDBERTable(Me)
             End Sub
             Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' Both arguments are ignored, so this always gives a top-level K260View over this

@@ -92,9 +92,9 @@ Namespace P6.K270AKTE
             Protected Overrides Sub CreateChildTables()
                 ' Three child tables are attached: the BV_BEZFEGRUBER table first, then the two
                 ' user-data tables. Each takes Me as parent, and none is stored here.
-                Dim child95 As New BV_BEZFEGRUBERView.BV_BEZFEGRUBERTable(Me)
-                Dim child96 As New K270AKTEView.USERDATAENIDBERTable(Me)
-                Dim child97 As New K270AKTEView.USERDATZUIDBERTable(Me)
+                Dim bv_bezfegruberTable As New BV_BEZFEGRUBERView.BV_BEZFEGRUBERTable(Me)
+                Dim userdataenidberTable As New K270AKTEView.USERDATAENIDBERTable(Me)
+                Dim userdatzuidberTable As New K270AKTEView.USERDATZUIDBERTable(Me)
             End Sub
             Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' parentRelation and parentRow are not used, so the view is always top-level over
@@ -204,8 +204,8 @@ Namespace P6.K270AKTE
             Protected Overrides Sub CreateChildTables()
                 ' Both children are built straight from the BaseTypes classes, each with Me as
                 ' parent. The references are discarded.
-                Dim child207 As New BaseTypes.P6.K270AKTE.BV_BEZFEGRUBERView.BEZFEGRUBERTable(Me)
-                Dim child208 As New BaseTypes.P6.K270AKTE.BV_BEZFEGRUBERView.FARBEBERTable(Me)
+                Dim bezfegruberTable As New BaseTypes.P6.K270AKTE.BV_BEZFEGRUBERView.BEZFEGRUBERTable(Me)
+                Dim farbeberTable As New BaseTypes.P6.K270AKTE.BV_BEZFEGRUBERView.FARBEBERTable(Me)
             End Sub
 
             Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView

@@ -93,8 +93,8 @@ Namespace P6.K300
             Protected Overrides Sub CreateChildTables()
                 ' The user-data tables are created in the reverse order of the other record types.
                 ' Each is built with Me as parent and not stored.
-                Dim child96 As New K300View.USERDATZUIDBERTable(Me)
-                Dim child97 As New K300View.USERDATAENIDBERTable(Me)
+                Dim userdatzuidberTable As New K300View.USERDATZUIDBERTable(Me)
+                Dim userdataenidberTable As New K300View.USERDATAENIDBERTable(Me)
             End Sub
             Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' The arguments are ignored, so the result is always a top-level K300View over

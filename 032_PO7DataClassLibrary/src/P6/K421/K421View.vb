@@ -93,8 +93,8 @@ Namespace P6.K421
             Protected Overrides Sub CreateChildTables()
                 ' The child tables are constructed with Me as parent and immediately discarded.
                 ' Only their construction matters here.
-                Dim child96 As New K421View.USERDATAENIDBERTable(Me)
-                Dim child97 As New K421View.USERDATZUIDBERTable(Me)
+                Dim userdataenidberTable As New K421View.USERDATAENIDBERTable(Me)
+                Dim userdatzuidberTable As New K421View.USERDATZUIDBERTable(Me)
             End Sub
             Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
                 ' parentRelation and parentRow are ignored, and a top-level view over this table

@@ -92,8 +92,8 @@ Namespace P6.K539
             ''' what their constructors do with this parent table.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim child95 As New PO7DataClassLibrary.P6.K539.K539View.USERDATZUIDBERTable(Me)
-                Dim child96 As New PO7DataClassLibrary.P6.K539.K539View.USERDATAENIDBERTable(Me)
+                Dim userdatzuidberTable As New PO7DataClassLibrary.P6.K539.K539View.USERDATZUIDBERTable(Me)
+                Dim userdataenidberTable As New PO7DataClassLibrary.P6.K539.K539View.USERDATAENIDBERTable(Me)
             End Sub
 
             ''' <summary>

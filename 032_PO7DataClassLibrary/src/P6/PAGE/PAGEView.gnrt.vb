@@ -94,9 +94,9 @@ Namespace P6.PAGE
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
                 ' Hint -  build child tables
-                Dim child97 As New BaseTypes.P6.PAGE.BV_PREISBERView.PREISBERTable(Me)
+                Dim preisberTable As New BaseTypes.P6.PAGE.BV_PREISBERView.PREISBERTable(Me)
                 ' Hint -  build child tables
-                Dim child99 As New BaseTypes.P6.PAGE.BV_PREISBERView.TAXANLASSBERTable(Me)
+                Dim taxanlassberTable As New BaseTypes.P6.PAGE.BV_PREISBERView.TAXANLASSBERTable(Me)
             End Sub
 
 #End Region

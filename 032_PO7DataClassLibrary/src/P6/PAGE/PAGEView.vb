@@ -94,13 +94,13 @@ Namespace P6.PAGE
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
                 ' Hint -  build child tables
-                Dim child97 As New BV_PREISBERView.BV_PREISBERTable(Me)
+                Dim bv_preisberTable As New BV_PREISBERView.BV_PREISBERTable(Me)
                 ' Hint -  build child tables
-                Dim child99 As New PAGEView.USERDATAENIDBERTable(Me)
+                Dim userdataenidberTable As New PAGEView.USERDATAENIDBERTable(Me)
                 ' Hint -  build child tables
-                Dim child101 As New PAGEView.USERDATZUIDBERTable(Me)
+                Dim userdatzuidberTable As New PAGEView.USERDATZUIDBERTable(Me)
                 ' Hint -  build child tables
-                Dim child103 As New WSLView.WSLTable(Me)
+                Dim wslTable As New WSLView.WSLTable(Me)
             End Sub
 
 #End Region

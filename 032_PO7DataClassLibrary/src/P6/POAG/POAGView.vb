@@ -107,19 +107,19 @@ Namespace P6.POAG
 
             Protected Overrides Sub CreateChildTables()
                 ' Hint -  build child tables
-                Dim child110 As New BV_DATNAMBERView.BV_DATNAMBERTable(Me)
+                Dim bv_datnamberTable As New BV_DATNAMBERView.BV_DATNAMBERTable(Me)
                 ' Hint -  build child tables
-                Dim child112 As New BEZEICHNUNGBERView.BEZEICHNUNGBERTable(Me)
+                Dim bezeichnungberTable As New BEZEICHNUNGBERView.BEZEICHNUNGBERTable(Me)
                 ' Hint -  build child tables
-                Dim child114 As New FRSTANLBERView.FRSTANLBERTable(Me)
+                Dim frstanlberTable As New FRSTANLBERView.FRSTANLBERTable(Me)
                 ' Hint -  build child tables
-                Dim child116 As New FRSTTYPBERView.FRSTTYPBERTable(Me)
+                Dim frsttypberTable As New FRSTTYPBERView.FRSTTYPBERTable(Me)
                 ' Hint -  build child tables
-                Dim child118 As New POAGView.USERDATAENIDBERTable(Me)
+                Dim userdataenidberTable As New POAGView.USERDATAENIDBERTable(Me)
                 ' Hint -  build child tables
-                Dim child120 As New POAGView.USERDATZUIDBERTable(Me)
+                Dim userdatzuidberTable As New POAGView.USERDATZUIDBERTable(Me)
                 ' Hint -  build child tables
-                Dim child122 As New UZTable(Me)
+                Dim uzTable As New UZTable(Me)
             End Sub
 
 #End Region

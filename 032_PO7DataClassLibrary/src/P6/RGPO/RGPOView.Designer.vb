@@ -123,7 +123,7 @@ Public Class RGPOST01View
             Return Me.InitClone(New RGPOST01Table())
         End Function
         Protected Overrides Sub CreateChildTables()
-            Dim child126 As New IDTable(Me)
+            Dim idTable As New IDTable(Me)
         End Sub
         Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As Global.ObroFen.Data.ModelView
             If (parentRow Is Nothing) Then
@@ -204,15 +204,15 @@ Public Class RGPOST02View
             Return Me.InitClone(New RGPOST02Table())
         End Function
         Protected Overrides Sub CreateChildTables()
-            Dim child207 As New ABRCODETable(Me)
-            Dim child208 As New BEAGRUTable(Me)
-            Dim child209 As New BTRCODETable(Me)
-            Dim child210 As New FREMDWSLTable(Me)
-            Dim child211 As New IDCODETable(Me)
-            Dim child212 As New KNDAKTIVCDTable(Me)
-            Dim child213 As New KNDCODETable(Me)
-            Dim child214 As New SECIDTable(Me)
-            Dim child215 As New UIDBEATable(Me)
+            Dim abrcodeTable As New ABRCODETable(Me)
+            Dim beagruTable As New BEAGRUTable(Me)
+            Dim btrcodeTable As New BTRCODETable(Me)
+            Dim fremdwslTable As New FREMDWSLTable(Me)
+            Dim idcodeTable As New IDCODETable(Me)
+            Dim kndaktivcdTable As New KNDAKTIVCDTable(Me)
+            Dim kndcodeTable As New KNDCODETable(Me)
+            Dim secidTable As New SECIDTable(Me)
+            Dim uidbeaTable As New UIDBEATable(Me)
         End Sub
         Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As Global.ObroFen.Data.ModelView
             If (parentRow Is Nothing) Then

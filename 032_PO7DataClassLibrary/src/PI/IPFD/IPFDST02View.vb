@@ -69,7 +69,7 @@ Namespace PI.IPFD
 			''' matters only for what its constructor does with that parent.
 			''' </summary>
 			Protected Overrides Sub CreateChildTables()
-				Dim child72 As New VB_PI_IPFD.IPFDST02View.TXTIDTable(Me)
+				Dim txtidTable As New VB_PI_IPFD.IPFDST02View.TXTIDTable(Me)
 			End Sub
 
 			''' <summary>

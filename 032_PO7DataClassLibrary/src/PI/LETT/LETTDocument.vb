@@ -128,14 +128,14 @@ Namespace PI.LETT
 			''' is kept, so each call matters only for what its constructor does with Me.
 			''' </summary>
 			Protected Overrides Sub CreateChildTables()
-				Dim child131 As New LETTST02View.LETTST02Table(Me)
-				Dim child132 As New LETTST03View.LETTST03Table(Me)
-				Dim child133 As New LETTST04View.LETTST04Table(Me)
-				Dim child134 As New LETTST05View.LETTST05Table(Me)
-				Dim child135 As New LETTST01View.LETTST01Table(Me)
-				Dim child136 As New LETTView.USERDATZUIDBERTable(Me)
-				Dim child137 As New LETTView.USERDATAENIDBERTable(Me)
-				Dim child138 As New VB_PI_LETT.LETTView.FAMILYIDTable(Me)
+				Dim lettst02Table As New LETTST02View.LETTST02Table(Me)
+				Dim lettst03Table As New LETTST03View.LETTST03Table(Me)
+				Dim lettst04Table As New LETTST04View.LETTST04Table(Me)
+				Dim lettst05Table As New LETTST05View.LETTST05Table(Me)
+				Dim lettst01Table As New LETTST01View.LETTST01Table(Me)
+				Dim userdatzuidberTable As New LETTView.USERDATZUIDBERTable(Me)
+				Dim userdataenidberTable As New LETTView.USERDATAENIDBERTable(Me)
+				Dim familyidTable As New VB_PI_LETT.LETTView.FAMILYIDTable(Me)
 			End Sub
 
 			''' <summary>
@@ -242,7 +242,7 @@ Namespace PI.LETT
 			''' constructor's use of Me counts.
 			''' </summary>
 			Protected Overrides Sub CreateChildTables()
-				Dim child245 As New VB_PI_LETT.LETTST01View.TITIDTable(Me)
+				Dim titidTable As New VB_PI_LETT.LETTST01View.TITIDTable(Me)
 			End Sub
 
 			''' <summary>

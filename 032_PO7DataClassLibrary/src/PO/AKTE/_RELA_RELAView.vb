@@ -73,13 +73,13 @@ Namespace PO.AKTE
       ''' added to the model needs a line here.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Dim child76 As New _RELA_USERDATZUIDBERTable(Me)
-        Dim child77 As New _RELA_USERDATAENIDBERTable(Me)
-        Dim child78 As New _RELA_LEFTCONTEXTTable(Me)
-        Dim child79 As New _RELA_LEFTPKEYTable(Me)
-        Dim child80 As New _RELA_RIGHTCONTEXTTable(Me)
-        Dim child81 As New _RELA_RIGHTPKEYTable(Me)
-        Dim child82 As New _RELA_RELATIONTable(Me)
+        Dim _rela_userdatzuidberTable As New _RELA_USERDATZUIDBERTable(Me)
+        Dim _rela_userdataenidberTable As New _RELA_USERDATAENIDBERTable(Me)
+        Dim _rela_leftcontextTable As New _RELA_LEFTCONTEXTTable(Me)
+        Dim _rela_leftpkeyTable As New _RELA_LEFTPKEYTable(Me)
+        Dim _rela_rightcontextTable As New _RELA_RIGHTCONTEXTTable(Me)
+        Dim _rela_rightpkeyTable As New _RELA_RIGHTPKEYTable(Me)
+        Dim _rela_relationTable As New _RELA_RELATIONTable(Me)
       End Sub
 
       ''' <summary>

@@ -113,7 +113,7 @@ Namespace PO.CASC
       ''' dropped here.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Dim child116 As New CASCST01View.CASCST01Table(Me)
+        Dim cascst01Table As New CASCST01View.CASCST01Table(Me)
         Dim zuidberTable As New CASCView.USERDATZUIDBERTable(Me)
         Dim enidberTable As New CASCView.USERDATAENIDBERTable(Me)
       End Sub

@@ -222,25 +222,25 @@ End Class 'S021Document
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
                 ' ST03
-                Dim child225 As New S021ST03View.S021ST03Table(Me)
+                Dim s021st03Table As New S021ST03View.S021ST03Table(Me)
 
                 ' ST04
-                Dim child228 As New S021ST04View.S021ST04Table(Me)
+                Dim s021st04Table As New S021ST04View.S021ST04Table(Me)
 
                 ' ST05
-                Dim child231 As New S021ST05View.S021ST05Table(Me)
+                Dim s021st05Table As New S021ST05View.S021ST05Table(Me)
 
                 ' ST01
-                Dim child234 As New S021ST01View.S021ST01Table(Me)
+                Dim s021st01Table As New S021ST01View.S021ST01Table(Me)
 
                 ' ST02
-                Dim child237 As New S021ST02View.S021ST02Table(Me)
+                Dim s021st02Table As New S021ST02View.S021ST02Table(Me)
 
                 ' USERDATZUIDBER - Pseudotable code related to S021View table
-                Dim child240 As New S021View.USERDATZUIDBERTable(Me)
+                Dim userdatzuidberTable As New S021View.USERDATZUIDBERTable(Me)
 
                 ' USERDATAENIDBER - Pseudotable code related to S021View table
-                Dim child243 As New S021View.USERDATAENIDBERTable(Me)
+                Dim userdataenidberTable As New S021View.USERDATAENIDBERTable(Me)
 
             End Sub
 

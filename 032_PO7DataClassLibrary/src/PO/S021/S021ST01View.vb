@@ -178,7 +178,7 @@ Public Class S021ST01View : Inherits BaseTypes.PO.S021.S021ST01View
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
             ' LNDCODE Embedded Table
-            Dim child181 As New BaseTypes.PO.S021.S021ST01View.LNDCODETable(Me)
+            Dim lndcodeTable As New BaseTypes.PO.S021.S021ST01View.LNDCODETable(Me)
 
         End Sub
 

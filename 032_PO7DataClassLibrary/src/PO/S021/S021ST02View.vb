@@ -179,7 +179,7 @@ Public Class S021ST02View : Inherits BaseTypes.PO.S021.S021ST02View
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
             ' VGARTEN Embedded Table
-            Dim child182 As New BaseTypes.PO.S021.S021ST02View.VGARTENTable(Me)
+            Dim vgartenTable As New BaseTypes.PO.S021.S021ST02View.VGARTENTable(Me)
 
         End Sub
 

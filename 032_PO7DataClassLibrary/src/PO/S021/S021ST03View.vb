@@ -179,7 +179,7 @@ Public Class S021ST03View : Inherits BaseTypes.PO.S021.S021ST03View
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
             ' LNDCODE1 Embedded Table
-            Dim child182 As New BaseTypes.PO.S021.S021ST03View.LNDCODE1Table(Me)
+            Dim lndcode1Table As New BaseTypes.PO.S021.S021ST03View.LNDCODE1Table(Me)
 
         End Sub
 

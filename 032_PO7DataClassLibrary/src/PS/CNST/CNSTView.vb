@@ -101,9 +101,9 @@ Namespace PS.CNST
             Protected Overrides Sub CreateChildTables()
                 ' The new tables are not stored. The two user data tables are the same types
                 ' WOFLTable creates, here created in the opposite order.
-                Dim child104 As New CNSTST01View.CNSTST01Table(Me)
-                Dim child105 As New CNSTView.USERDATZUIDBERTable(Me)
-                Dim child106 As New CNSTView.USERDATAENIDBERTable(Me)
+                Dim cnstst01Table As New CNSTST01View.CNSTST01Table(Me)
+                Dim userdatzuidberTable As New CNSTView.USERDATZUIDBERTable(Me)
+                Dim userdataenidberTable As New CNSTView.USERDATAENIDBERTable(Me)
 				
             End Sub
 

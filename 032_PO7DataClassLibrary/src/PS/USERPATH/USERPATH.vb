@@ -73,14 +73,14 @@ Namespace PS.USERPATH
          ''' here. Each one receives this table as its parent.
          ''' </summary>
          Protected Overrides Sub CreateChildTables()
-				Dim child76 As New PATHBERView.PATHBERTable(Me)
+				Dim pathberTable As New PATHBERView.PATHBERTable(Me)
 
-				Dim child78 As New USERPATHView.USERDATAENIDBERTable(Me)
-				Dim child79 As New USERPATHView.USERDATZUIDBERTable(Me)
+				Dim userdataenidberTable As New USERPATHView.USERDATAENIDBERTable(Me)
+				Dim userdatzuidberTable As New USERPATHView.USERDATZUIDBERTable(Me)
 
-				Dim child81 As New PO7DataClassLibrary.BaseTypes.PS.USERPATH.USERPATHView.LANCLIENTTable(Me)
-				Dim child82 As New PO7DataClassLibrary.BaseTypes.PS.USERPATH.USERPATHView.LANDOCUMENTTable(Me)
-				Dim child83 As New PO7DataClassLibrary.BaseTypes.PS.USERPATH.USERPATHView.STORAGEIDTable(Me)
+				Dim lanclientTable As New PO7DataClassLibrary.BaseTypes.PS.USERPATH.USERPATHView.LANCLIENTTable(Me)
+				Dim landocumentTable As New PO7DataClassLibrary.BaseTypes.PS.USERPATH.USERPATHView.LANDOCUMENTTable(Me)
+				Dim storageidTable As New PO7DataClassLibrary.BaseTypes.PS.USERPATH.USERPATHView.STORAGEIDTable(Me)
 
 			End Sub
 

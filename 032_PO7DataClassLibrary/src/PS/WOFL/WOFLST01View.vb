@@ -114,8 +114,8 @@ Namespace PS.WOFL
             Protected Overrides Sub CreateChildTables()
                 ' Both child tables receive Me as their parent, and the results are discarded as
                 ' in WOFLTable.
-                Dim child117 As New GACTIVITYCONTEXTTable(Me)
-                Dim child118 As New GACTIVITYLISTTable(Me)
+                Dim gactivitycontextTable As New GACTIVITYCONTEXTTable(Me)
+                Dim gactivitylistTable As New GACTIVITYLISTTable(Me)
 				
             End Sub
 

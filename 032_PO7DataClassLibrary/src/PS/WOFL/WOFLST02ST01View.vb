@@ -112,8 +112,8 @@ Namespace PS.WOFL
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
                 ' Both child tables receive Me as their parent, and the results are discarded.
-                Dim child115 As New LACTIVITYCONTEXTTable(Me)
-                Dim child116 As New LACTIVITYLISTTable(Me)
+                Dim lactivitycontextTable As New LACTIVITYCONTEXTTable(Me)
+                Dim lactivitylistTable As New LACTIVITYLISTTable(Me)
 				
             End Sub
 

@@ -106,8 +106,8 @@ Namespace PS.WOFL
             Protected Overrides Sub CreateChildTables()
                 ' WOFLST02ST01Table is created under this table, so it sits two levels below
                 ' WOFLTable.
-                Dim child109 As New WOFLST02ST01View.WOFLST02ST01Table(Me)
-                Dim child110 As New TOOLBOXICONTable(Me)
+                Dim woflst02st01Table As New WOFLST02ST01View.WOFLST02ST01Table(Me)
+                Dim toolboxiconTable As New TOOLBOXICONTable(Me)
 				
             End Sub
 

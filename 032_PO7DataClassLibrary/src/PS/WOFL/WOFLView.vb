@@ -103,12 +103,12 @@ Namespace PS.WOFL
             Protected Overrides Sub CreateChildTables()
                 ' The new tables are not stored. Each child stays reachable only through what its
                 ' constructor does with the Me it receives.
-                Dim child106 As New WOFLST01View.WOFLST01Table(Me)
-                Dim child107 As New WOFLST02View.WOFLST02Table(Me)
-                Dim child108 As New WOFLView.USERDATAENIDBERTable(Me)
-                Dim child109 As New WOFLView.USERDATZUIDBERTable(Me)
+                Dim woflst01Table As New WOFLST01View.WOFLST01Table(Me)
+                Dim woflst02Table As New WOFLST02View.WOFLST02Table(Me)
+                Dim userdataenidberTable As New WOFLView.USERDATAENIDBERTable(Me)
+                Dim userdatzuidberTable As New WOFLView.USERDATZUIDBERTable(Me)
 				
-                Dim child111 As New WOFLView.CONTEXTTable(Me)
+                Dim contextTable As New WOFLView.CONTEXTTable(Me)
             End Sub
 
             ''' <summary>

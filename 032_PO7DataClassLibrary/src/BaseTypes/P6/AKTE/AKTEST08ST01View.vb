@@ -178,7 +178,7 @@ Partial Public Class AKTEST08ST01View
         End Sub
 
         Protected Overridable Sub CreateChildTables()
-            Dim child181 As New BENLANDSLTable(Me)
+            Dim benlandslTable As New BENLANDSLTable(Me)
         End Sub
 
         ''' <summary>

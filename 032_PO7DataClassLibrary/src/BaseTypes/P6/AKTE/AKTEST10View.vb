@@ -319,7 +319,7 @@ Protected _ID_VALUEDBColumn As ModelColumn(Of String, String)
         Protected Overridable Sub CreateChildTables()
             ' The new table is not stored in a variable. Later code reaches it through the parent
             ' under the name "ID".
-            Dim child322 As New IDTable(Me)
+            Dim idTable As New IDTable(Me)
         End Sub
 #End Region
 

@@ -286,8 +286,8 @@ Namespace BaseTypes.P6.BEAR
                 ' The new instance is not stored here. The child constructor receives Me as
                 ' parent, and later lookups by the names USERDATAENIDBER and USERDATZUIDBER depend
                 ' on that.
-                Dim child289 As New BEARView.USERDATAENIDBERTable(Me)
-                Dim child290 As New BEARView.USERDATZUIDBERTable(Me)
+                Dim userdataenidberTable As New BEARView.USERDATAENIDBERTable(Me)
+                Dim userdatzuidberTable As New BEARView.USERDATZUIDBERTable(Me)
             End Sub
 
             Public Overrides Function CreateView(ByVal parentRelation As Data.ModelRelation, ByVal parentRow As Data.ModelRowBase) As Data.ModelView

@@ -417,16 +417,16 @@ Partial Public Class BV_PAKSTBERView
       ' Each result is discarded here, so every child table has to register itself with the parent
       ' passed as Me. The relations in the constructor find them by name only through that
       ' registration.
-      Dim child420 As New PAKTOSOLLBERTable(Me)
-      Dim child421 As New PAKTOHABENBERTable(Me)
-      Dim child422 As New PABUBRUTTOBERTable(Me)
-      Dim child423 As New PAUSTSLBERTable(Me)
-      Dim child424 As New PAUSTBETRAGBERTable(Me)
-      Dim child425 As New PAUSTKENSHBERTable(Me)
-      Dim child426 As New PAUSTKTONRBERTable(Me)
-      Dim child427 As New PAKSTSOLLBERTable(Me)
-      Dim child428 As New PAKSTHABENBERTable(Me)
-      Dim child429 As New PABUNETTOBERTable(Me)
+      Dim paktosollberTable As New PAKTOSOLLBERTable(Me)
+      Dim paktohabenberTable As New PAKTOHABENBERTable(Me)
+      Dim pabubruttoberTable As New PABUBRUTTOBERTable(Me)
+      Dim paustslberTable As New PAUSTSLBERTable(Me)
+      Dim paustbetragberTable As New PAUSTBETRAGBERTable(Me)
+      Dim paustkenshberTable As New PAUSTKENSHBERTable(Me)
+      Dim paustktonrberTable As New PAUSTKTONRBERTable(Me)
+      Dim pakstsollberTable As New PAKSTSOLLBERTable(Me)
+      Dim paksthabenberTable As New PAKSTHABENBERTable(Me)
+      Dim pabunettoberTable As New PABUNETTOBERTable(Me)
 
     End Sub
 

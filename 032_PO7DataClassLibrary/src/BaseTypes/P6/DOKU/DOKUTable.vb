@@ -518,15 +518,15 @@ Namespace BaseTypes.P6.DOKU
          ''' </summary>
          Protected Overridable Sub CreateChildTables()
 
-            Dim child521 As New BEMERLIDBERView.BEMERLIDBERTable(Me)
-            Dim child522 As New DATUMERLIDBERView.DATUMERLIDBERTable(Me)
-            Dim child523 As New DOKERLIDBERView.DOKERLIDBERTable(Me)
-            Dim child524 As New UIDERLIDBERView.UIDERLIDBERTable(Me)
-            Dim child525 As New SACHGEBTable(Me)
-            Dim child526 As New UIDBEATable(Me)
+            Dim bemerlidberTable As New BEMERLIDBERView.BEMERLIDBERTable(Me)
+            Dim datumerlidberTable As New DATUMERLIDBERView.DATUMERLIDBERTable(Me)
+            Dim dokerlidberTable As New DOKERLIDBERView.DOKERLIDBERTable(Me)
+            Dim uiderlidberTable As New UIDERLIDBERView.UIDERLIDBERTable(Me)
+            Dim sachgebTable As New SACHGEBTable(Me)
+            Dim uidbeaTable As New UIDBEATable(Me)
 
-            Dim child528 As New DOKUView.USERDATAENIDBERTable(Me)
-            Dim child529 As New DOKUView.USERDATZUIDBERTable(Me)
+            Dim userdataenidberTable As New DOKUView.USERDATAENIDBERTable(Me)
+            Dim userdatzuidberTable As New DOKUView.USERDATZUIDBERTable(Me)
 
          End Sub
 

@@ -427,19 +427,19 @@ Namespace BaseTypes.P6.K021
 			''' CreateRelation calls, because those run immediately after this method.
 			''' </summary>
 			Protected Overridable Sub CreateChildTables()
-				Dim child430 As New GRBEZPLURS1BERView.GRBEZPLURS1BERTable(Me)
-				Dim child431 As New GRBEZPLURS2BERView.GRBEZPLURS2BERTable(Me)
-				Dim child432 As New GRBEZPLURS3BERView.GRBEZPLURS3BERTable(Me)
-				Dim child433 As New GRBEZPLURS4BERView.GRBEZPLURS4BERTable(Me)
-				Dim child434 As New GRBEZPLURS5BERView.GRBEZPLURS5BERTable(Me)
-				Dim child435 As New GRBEZSINGS1BERView.GRBEZSINGS1BERTable(Me)
-				Dim child436 As New GRBEZSINGS2BERView.GRBEZSINGS2BERTable(Me)
-				Dim child437 As New GRBEZSINGS3BERView.GRBEZSINGS3BERTable(Me)
-				Dim child438 As New GRBEZSINGS4BERView.GRBEZSINGS4BERTable(Me)
-				Dim child439 As New GRBEZSINGS5BERView.GRBEZSINGS5BERTable(Me)
-				Dim child440 As New IDBERView.IDBERTable(Me)
-				Dim child441 As New K021View.USERDATAENIDBERTable(Me)
-				Dim child442 As New K021View.USERDATZUIDBERTable(Me)
+				Dim grbezplurs1berTable As New GRBEZPLURS1BERView.GRBEZPLURS1BERTable(Me)
+				Dim grbezplurs2berTable As New GRBEZPLURS2BERView.GRBEZPLURS2BERTable(Me)
+				Dim grbezplurs3berTable As New GRBEZPLURS3BERView.GRBEZPLURS3BERTable(Me)
+				Dim grbezplurs4berTable As New GRBEZPLURS4BERView.GRBEZPLURS4BERTable(Me)
+				Dim grbezplurs5berTable As New GRBEZPLURS5BERView.GRBEZPLURS5BERTable(Me)
+				Dim grbezsings1berTable As New GRBEZSINGS1BERView.GRBEZSINGS1BERTable(Me)
+				Dim grbezsings2berTable As New GRBEZSINGS2BERView.GRBEZSINGS2BERTable(Me)
+				Dim grbezsings3berTable As New GRBEZSINGS3BERView.GRBEZSINGS3BERTable(Me)
+				Dim grbezsings4berTable As New GRBEZSINGS4BERView.GRBEZSINGS4BERTable(Me)
+				Dim grbezsings5berTable As New GRBEZSINGS5BERView.GRBEZSINGS5BERTable(Me)
+				Dim idberTable As New IDBERView.IDBERTable(Me)
+				Dim userdataenidberTable As New K021View.USERDATAENIDBERTable(Me)
+				Dim userdatzuidberTable As New K021View.USERDATZUIDBERTable(Me)
 
 			End Sub
 

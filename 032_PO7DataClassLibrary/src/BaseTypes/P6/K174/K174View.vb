@@ -123,10 +123,10 @@ Namespace BaseTypes.P6.K174
             ''' </summary>
             Protected Overridable Sub CreateChildTables()
 
-                Dim child126 As New EWSTAFFELTable(Me)
+                Dim ewstaffelTable As New EWSTAFFELTable(Me)
 
-                Dim child128 As New K174View.USERDATZUIDBERTable(Me)
-                Dim child129 As New K174View.USERDATAENIDBERTable(Me)
+                Dim userdatzuidberTable As New K174View.USERDATZUIDBERTable(Me)
+                Dim userdataenidberTable As New K174View.USERDATAENIDBERTable(Me)
 
             End Sub
 

@@ -193,8 +193,8 @@ Namespace BaseTypes.P6.K300
       ''' constructor still expect both names to exist.
       ''' </summary>
       Protected Overridable Sub CreateChildTables()
-        Dim child196 As New K300View.USERDATZUIDBERTable(Me)
-        Dim child197 As New K300View.USERDATAENIDBERTable(Me)
+        Dim userdatzuidberTable As New K300View.USERDATZUIDBERTable(Me)
+        Dim userdataenidberTable As New K300View.USERDATAENIDBERTable(Me)
 
       End Sub
 

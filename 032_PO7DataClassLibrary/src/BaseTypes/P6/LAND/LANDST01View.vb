@@ -99,11 +99,11 @@ Namespace BaseTypes.P6.LAND
                 '
                 'ADRSTable
                 '
-                Dim child102 As New ADRSTable(Me)
+                Dim adrsTable As New ADRSTable(Me)
                 '
                 'VGARTTable
                 '
-                Dim child106 As New VGARTTable(Me)
+                Dim vgartTable As New VGARTTable(Me)
                 '
             End Sub
 

@@ -130,19 +130,19 @@ Namespace BaseTypes.P6.LKOS
       ''' constructor still look up every table named there by name.
       ''' </summary>
       Protected Overridable Sub CreateChildTables()
-        Dim child133 As New LKOSST01View.LKOSST01Table(Me)
-        Dim child134 As New LKOSST02View.LKOSST02Table(Me)
-        Dim child135 As New LKOSST03View.LKOSST03Table(Me)
-        Dim child136 As New MNGIDBERView.MNGIDBERTable(Me)
-        Dim child137 As New ADRSNRTable(Me)
-        Dim child138 As New GEBONRTable(Me)
-        Dim child139 As New GRUIDTable(Me)
-        Dim child140 As New PROJECTTable(Me)
-        Dim child141 As New LKOSView.USERDATAENIDBERTable(Me)
-        Dim child142 As New LKOSView.USERDATZUIDBERTable(Me)
-        Dim child143 As New UZTable(Me)
-        Dim child144 As New ZTRGICDTable(Me)
-        Dim child145 As New _RELA_RELAView._RELA_RELATable(Me)
+        Dim lkosst01Table As New LKOSST01View.LKOSST01Table(Me)
+        Dim lkosst02Table As New LKOSST02View.LKOSST02Table(Me)
+        Dim lkosst03Table As New LKOSST03View.LKOSST03Table(Me)
+        Dim mngidberTable As New MNGIDBERView.MNGIDBERTable(Me)
+        Dim adrsnrTable As New ADRSNRTable(Me)
+        Dim gebonrTable As New GEBONRTable(Me)
+        Dim gruidTable As New GRUIDTable(Me)
+        Dim projectTable As New PROJECTTable(Me)
+        Dim userdataenidberTable As New LKOSView.USERDATAENIDBERTable(Me)
+        Dim userdatzuidberTable As New LKOSView.USERDATZUIDBERTable(Me)
+        Dim uzTable As New UZTable(Me)
+        Dim ztrgicdTable As New ZTRGICDTable(Me)
+        Dim _rela_relaTable As New _RELA_RELAView._RELA_RELATable(Me)
       End Sub
       Public Overloads Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
         ' The view is always built on this table; parentRelation and parentRow are not used here.

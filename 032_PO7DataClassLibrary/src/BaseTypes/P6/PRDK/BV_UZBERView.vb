@@ -341,10 +341,10 @@ Namespace BaseTypes.P6.PRDK
                 ' found later only by its name: "UZBER", "PROZBER", "UZBENBEGINNBER" or
                 ' "UZBENENDEBER". CreateColumns, the relations and the *_Row properties all use
                 ' these names.
-                Dim child344 As New UZBERTable(Me)
-                Dim child345 As New PROZBERTable(Me)
-                Dim child346 As New UZBENBEGINNBERTable(Me)
-                Dim child347 As New UZBENENDEBERTable(Me)
+                Dim uzberTable As New UZBERTable(Me)
+                Dim prozberTable As New PROZBERTable(Me)
+                Dim uzbenbeginnberTable As New UZBENBEGINNBERTable(Me)
+                Dim uzbenendeberTable As New UZBENENDEBERTable(Me)
             End Sub
 
 

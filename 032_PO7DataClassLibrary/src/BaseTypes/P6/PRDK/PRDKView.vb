@@ -327,11 +327,11 @@ Namespace BaseTypes.P6.PRDK
         ' The new instances are not kept here. The relations in the constructor and
         ' GetSafeChildTableProperties find them by name, so each child constructor has to attach
         ' its table to this parent.
-        Dim child330 As New BV_JAHRBERView.BV_JAHRBERTable(Me)
-        Dim child331 As New BV_UZBERView.BV_UZBERTable(Me)
-        Dim child332 As New VIELZWIDBERView.VIELZWIDBERTable(Me)
-        Dim child333 As New PRDKView.USERDATAENIDBERTable(Me)
-        Dim child334 As New PRDKView.USERDATZUIDBERTable(Me)
+        Dim bv_jahrberTable As New BV_JAHRBERView.BV_JAHRBERTable(Me)
+        Dim bv_uzberTable As New BV_UZBERView.BV_UZBERTable(Me)
+        Dim vielzwidberTable As New VIELZWIDBERView.VIELZWIDBERTable(Me)
+        Dim userdataenidberTable As New PRDKView.USERDATAENIDBERTable(Me)
+        Dim userdatzuidberTable As New PRDKView.USERDATZUIDBERTable(Me)
       End Sub
 
       Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView

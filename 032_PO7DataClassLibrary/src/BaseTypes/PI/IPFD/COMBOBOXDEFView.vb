@@ -670,11 +670,11 @@ Namespace BaseTypes.PI.IPFD
 
         ' The new table is not stored here. Its constructor receives Me, and that is the only way
         ' this table gets hold of it.
-        Dim child673 As New COMBOBOXDEF_VALUEST00View.COMBOBOXDEF_VALUEST00Table(Me)
+        Dim comboboxdef_valuest00Table As New COMBOBOXDEF_VALUEST00View.COMBOBOXDEF_VALUEST00Table(Me)
 
-        Dim child675 As New COMBOBOXDEF_VALUEST01View.COMBOBOXDEF_VALUEST01Table(Me)
+        Dim comboboxdef_valuest01Table As New COMBOBOXDEF_VALUEST01View.COMBOBOXDEF_VALUEST01Table(Me)
 
-        Dim child677 As New COMBOBOXDEF_VALUEST02View.COMBOBOXDEF_VALUEST02Table(Me)
+        Dim comboboxdef_valuest02Table As New COMBOBOXDEF_VALUEST02View.COMBOBOXDEF_VALUEST02Table(Me)
 
       End Sub
 

@@ -108,11 +108,11 @@ Partial Public Class LETTST02View
             '
             'Create table "LETTST02ST01"
             '
-            Dim child111 As New LETTST02ST01View.LETTST02ST01Table(Me)
+            Dim lettst02st01Table As New LETTST02ST01View.LETTST02ST01Table(Me)
             '
             'Create table "CLASSID"
             '
-            Dim child115 As New LETTST02View.CLASSIDTable(Me)
+            Dim classidTable As New LETTST02View.CLASSIDTable(Me)
         End Sub
 
         '

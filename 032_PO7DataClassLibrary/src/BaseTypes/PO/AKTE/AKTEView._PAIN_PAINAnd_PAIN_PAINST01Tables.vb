@@ -122,9 +122,9 @@ Partial Public Class AKTEView
         Protected Overridable Sub CreateChildTables()
             ' The new tables are not stored here. Each one is given this table as its parent, and
             ' the relations created in the constructor look them up by name.
-            Dim child125 As New _PAIN_PAINST01Table(Me)
-            Dim child126 As New _PAIN_USERDATAENIDBERTable(Me)
-            Dim child127 As New _PAIN_USERDATZUIDBERTable(Me)
+            Dim _pain_painst01Table As New _PAIN_PAINST01Table(Me)
+            Dim _pain_userdataenidberTable As New _PAIN_USERDATAENIDBERTable(Me)
+            Dim _pain_userdatzuidberTable As New _PAIN_USERDATZUIDBERTable(Me)
         End Sub
 
         Protected Overrides Function InitRow(ByVal result As ObroFen.Data.ModelRow) As ObroFen.Data.ModelRow
@@ -389,7 +389,7 @@ Partial Public Class AKTEView
         End Sub
 
         Protected Overridable Sub CreateChildTables()
-            Dim child392 As New _PAIN_LINEFEEDTable(Me)
+            Dim _pain_linefeedTable As New _PAIN_LINEFEEDTable(Me)
         End Sub
 
         Protected Overrides Function InitRow(ByVal result As ObroFen.Data.ModelRow) As ObroFen.Data.ModelRow

@@ -108,15 +108,15 @@ Namespace BaseTypes.PO.COMU
         ' The tables are reached later only by name, through GetSafeChildTableProperties and
         ' MyBase.Column. The names the child tables register under must therefore match those used
         ' in CreateRelation and in the COMURow accessors.
-        Dim child111 As New COMUST04View.COMUST04Table(Me)
-        Dim child112 As New COMUST01View.COMUST01Table(Me)
-        Dim child113 As New COMUST02View.COMUST02Table(Me)
+        Dim comust04Table As New COMUST04View.COMUST04Table(Me)
+        Dim comust01Table As New COMUST01View.COMUST01Table(Me)
+        Dim comust02Table As New COMUST02View.COMUST02Table(Me)
 
-        Dim child115 As New COMUView.USERDATZUIDBERTable(Me)
-        Dim child116 As New COMUView.USERDATAENIDBERTable(Me)
-        Dim child117 As New STATUSTable(Me)
-        Dim child118 As New SENDERTable(Me)
-        Dim child119 As New BASEIDTable(Me)
+        Dim userdatzuidberTable As New COMUView.USERDATZUIDBERTable(Me)
+        Dim userdataenidberTable As New COMUView.USERDATAENIDBERTable(Me)
+        Dim statusTable As New STATUSTable(Me)
+        Dim senderTable As New SENDERTable(Me)
+        Dim baseidTable As New BASEIDTable(Me)
       End Sub
 
       Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView

@@ -254,7 +254,7 @@ Namespace BaseTypes.PS.FRMO
          ''' name must match.
          ''' </summary>
          Protected Overridable Sub CreateChildTables()
-            Dim child257 As New RELATIONSIDTable(Me)
+            Dim relationsidTable As New RELATIONSIDTable(Me)
          End Sub
 
 
