@@ -128,9 +128,7 @@ Partial Public Class Connector
 
     Dim response As ServerResponse = Await Me.NewDocumentCoreAsync(context, ct)
 
-    Dim document As IDataDocument = Me.NewDocumentPostProcessing(response)
-
-    Return document
+    Return Me.NewDocumentPostProcessing(response)
 
   End Function
 

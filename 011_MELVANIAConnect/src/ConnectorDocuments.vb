@@ -62,9 +62,7 @@ Partial Public Class Connector
 
         End If
 
-        Dim dataDocument As New Data.DataDocument(doc.Context, id, docDataSet)
-
-        Return dataDocument
+        Return New Data.DataDocument(doc.Context, id, docDataSet)
 
     End Function
 

@@ -147,8 +147,7 @@ Namespace Common
             ' the cached value and ReadOnly are not, and the status is recomputed by the
             ' constructor. The path text may already be the normalized form written back by
             ' RefreshReflectionPath.
-            Dim rp As New ReflectedProperty(_propertyName, _reflectedPropertyName, _correspondenceLanguageIndex)
-            Return rp
+            Return New ReflectedProperty(_propertyName, _reflectedPropertyName, _correspondenceLanguageIndex)
         End Function
 
 
