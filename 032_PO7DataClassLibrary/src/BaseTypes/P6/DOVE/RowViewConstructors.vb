@@ -131,7 +131,7 @@ Namespace BaseTypes.P6.DOVE
     End Class
     Partial Class DOVEView
         Partial Class DOVERowView
-            ' The row's container as the DOVEView it is: DOVEView.24.vb reads the view's columns
+            ' The row's container as the DOVEView it is: DOVEView.DOVERowView.TAXFSIDToWOFLIDValues.vb reads the view's columns
             ' through _container.
             Private Shadows ReadOnly Property _container As DOVEView
                 Get

@@ -5,7 +5,7 @@ Imports ObroFen.Data
 
 Namespace BaseTypes.PO.XDOC
 
-    ' The child lookups XDOCView.4.vb calls on its child tables, typed to each table's row: the
+    ' The child lookups XDOCView.XDOCRow.ColumnProperties.vb calls on its child tables, typed to each table's row: the
     ' rows whose REFPKEY is the parent's key, as ObroFen's ModelTable.I_REFPKEY finds and adds them.
     Partial Public Class XDOCST01View
         Partial Public Class XDOCST01Table

@@ -5,7 +5,7 @@ Namespace BaseTypes.PO.XDOC
 	Partial Public Class XDOCView
 		Inherits ObroFen.Data.Specialized.ModelView
 
-		' The constructors and Clone of USERDATZUIDBERTable (XDOCView.6.vb holds its columns, rows
+		' The constructors and Clone of USERDATZUIDBERTable (XDOCView.USERDATZUIDBERToSTATETables.vb holds its columns, rows
 		' and accessors), made as those of USERDATAENIDBERTable beside it.
 		Partial Public Class USERDATZUIDBERTable
 			Inherits ObroFen.Data.Specialized.ModelTable

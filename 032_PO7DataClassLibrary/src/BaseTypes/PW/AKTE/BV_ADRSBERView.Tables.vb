@@ -6,7 +6,7 @@ Namespace BaseTypes.PW.AKTE
 
 ' The parts of the BV_ADRSBER child tables that its view, table and rows name and the pieces leave
 ' out, made as ADRSPOSTARTBERTable beside them: ADRSFKTBERTable whole, the columns, constructors
-' and rows of ADRSIDPABERTable (BV_ADRSBERView.4.vb holds its VALUEDB accessor) and the rows of
+' and rows of ADRSIDPABERTable (BV_ADRSBERView.ADRSPOSTARTBERToADRSSZBERTables.vb holds its VALUEDB accessor) and the rows of
 ' ADRSBERTable (BV_AKTBER.vb holds its columns and constructors).
 Partial Public Class BV_ADRSBERView
     Inherits Specialized.ModelView
