@@ -7,56 +7,56 @@ Public Class Zip
 
   Public Shared Function Compress(ByVal str As String) As String
 
-    Dim r As String = ""
+    Dim result As String = ""
 
     Try
       If Not String.IsNullOrEmpty(str) Then
-        Dim b() As Byte
-        b = System.Text.Encoding.UTF8.GetBytes(str)
+        Dim bytes() As Byte
+        bytes = System.Text.Encoding.UTF8.GetBytes(str)
         Dim ms As New MemoryStream
-        Dim zs As New GZipStream(ms, CompressionMode.Compress)
-        zs.Write(b, 0, b.Length)
-        zs.Close()
+        Dim compressionStream As New GZipStream(ms, CompressionMode.Compress)
+        compressionStream.Write(bytes, 0, bytes.Length)
+        compressionStream.Close()
 
-        r = Global.System.Convert.ToBase64String(ms.GetBuffer)
+        result = Global.System.Convert.ToBase64String(ms.GetBuffer)
       End If
     Catch e As Exception
     End Try
 
-    Return r
+    Return result
   End Function
   Public Shared Function Decompress(ByVal str As String) As String
 
-    Dim r As String = ""
+    Dim result As String = ""
 
     Try
-      Dim b() As Byte
-      b = Global.System.Convert.FromBase64String(str)
-      Dim ms As New MemoryStream(b)
-      Dim zs As New GZipStream(ms, CompressionMode.Decompress)
+      Dim bytes() As Byte
+      bytes = Global.System.Convert.FromBase64String(str)
+      Dim ms As New MemoryStream(bytes)
+      Dim compressionStream As New GZipStream(ms, CompressionMode.Decompress)
 
-      Using sr As New StreamReader(zs)
-        r = sr.ReadToEnd
+      Using sr As New StreamReader(compressionStream)
+        result = sr.ReadToEnd
       End Using
 
-      zs.Close()
+      compressionStream.Close()
     Catch e As Exception
     End Try
 
-    Return r
+    Return result
   End Function
   Public Shared Function ZipStream(ByVal stream As MemoryStream) As MemoryStream
     Using ms As New MemoryStream()
-      Using garbMs As New GZipStream(ms, CompressionMode.Compress)
-        Dim length As Integer = CInt(Math.Min(4096L, stream.Length))
+      Using compressionStream As New GZipStream(ms, CompressionMode.Compress)
+        Dim length As Integer = CInt(Math.Min(_bufferLength, stream.Length))
         Dim buffer(0 To length - 1) As Byte
         Dim bytes As Integer = length
         While bytes > 0 AndAlso bytes = length
           bytes = stream.Read(buffer, 0, length)
-          If bytes > 0 Then garbMs.Write(buffer, 0, bytes)
+          If bytes > 0 Then compressionStream.Write(buffer, 0, bytes)
         End While
 
-        garbMs.Close()
+        compressionStream.Close()
 
         Dim retStream As New MemoryStream(ms.ToArray())
         retStream.Position = 0
