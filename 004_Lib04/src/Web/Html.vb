@@ -209,7 +209,7 @@ Public Module Html
             result += "<table>"
 
             Dim dataRow As String = "<tr><td>{0} &nbsp;</td><td>{2}</td><td>&nbsp;<small>&nbsp;{1}</small></td></tr>"
-            Dim dataRow2 As String = "<tr><td>{0} &nbsp;</td><td align='right'>{2}</td><td>&nbsp;<small>&nbsp;{1}</small></td></tr>" ' right aligned buttons
+            Dim rightAlignedDataRow As String = "<tr><td>{0} &nbsp;</td><td align='right'>{2}</td><td>&nbsp;<small>&nbsp;{1}</small></td></tr>" ' right aligned buttons
             For Each item In forms
                 If Not item.Type = HtmlForm.BeginGroupItem AndAlso Not item.Type = HtmlForm.EndGroup Then result &= "<tr><td colspan=100%><small>" & If(item.NoLine, String.Empty, "<hr/>") & "</small></td></tr>"
                 Select Case item.Type
@@ -229,16 +229,16 @@ Public Module Html
                         result &= String.Format(dataRow, item.Caption, item.Description, "<textarea type='text' name='" & item.Id & "' rows=12 cols=74>" & WebUtility.HtmlEncode(item.Value) & "</textarea>")
 
                     Case HtmlForm.RadioButton
-                        Dim x As String = If(item.Checked, "checked='checked' ", String.Empty)
-                        result &= String.Format(dataRow, item.Caption, item.Description, "<input type=radio name='" & item.Id & "' " & x & "value='" & item.Action & "'/>&nbsp;&nbsp;" & item.Value)
+                        Dim checkedAttribute As String = If(item.Checked, "checked='checked' ", String.Empty)
+                        result &= String.Format(dataRow, item.Caption, item.Description, "<input type=radio name='" & item.Id & "' " & checkedAttribute & "value='" & item.Action & "'/>&nbsp;&nbsp;" & item.Value)
 
                     Case HtmlForm.ComboBox
-                        Dim x As String = String.Empty
+                        Dim options As String = String.Empty
                         For Each kvp In item.Items
                             Dim selected = If(kvp.Key.Equals(item.Value), "selected ", String.Empty)
-                            x &= "<option " & selected & "value=""" & WebUtility.HtmlEncode(kvp.Key) & """>" & kvp.Key & " - " & kvp.Value & "</option>"
+                            options &= "<option " & selected & "value=""" & WebUtility.HtmlEncode(kvp.Key) & """>" & kvp.Key & " - " & kvp.Value & "</option>"
                         Next
-                        result &= String.Format(dataRow, item.Caption, item.Description, "<select name='" & item.Id & "'> " & x & "</select>")
+                        result &= String.Format(dataRow, item.Caption, item.Description, "<select name='" & item.Id & "'> " & options & "</select>")
 
                     Case HtmlForm.Button, HtmlForm.Get
                         result &= String.Format(dataRow, item.Caption, item.Description, "<input type='submit' formmethod='get' name='" & item.Id & "' formaction='" & item.Action & "' value='" & WebUtility.HtmlEncode(item.Value) & "'/>")
@@ -250,10 +250,10 @@ Public Module Html
                         result &= String.Format(dataRow, item.Caption, item.Description, "<input type='submit' formmethod='delete' name='" & item.Id & "' formaction='" & item.Action & "' value='" & WebUtility.HtmlEncode(item.Value) & "'/>")
 
                     Case HtmlForm.ButtonRight
-                        result &= String.Format(dataRow2, item.Caption, item.Description, "<input type='submit' formmethod='get' name='" & item.Id & "' formaction='" & item.Action & "' value='" & WebUtility.HtmlEncode(item.Value) & "'/>")
+                        result &= String.Format(rightAlignedDataRow, item.Caption, item.Description, "<input type='submit' formmethod='get' name='" & item.Id & "' formaction='" & item.Action & "' value='" & WebUtility.HtmlEncode(item.Value) & "'/>")
 
                     Case HtmlForm.PostRight
-                        result &= String.Format(dataRow2, item.Caption, item.Description, "<input type='submit' formmethod='post' name='" & item.Id & "' formaction='" & item.Action & "' value='" & WebUtility.HtmlEncode(item.Value) & "'/>")
+                        result &= String.Format(rightAlignedDataRow, item.Caption, item.Description, "<input type='submit' formmethod='post' name='" & item.Id & "' formaction='" & item.Action & "' value='" & WebUtility.HtmlEncode(item.Value) & "'/>")
 
                     Case HtmlForm.File
                         result &= String.Format(dataRow, item.Caption, item.Description, "<input type='file' name='" & item.Id & "' value='" & WebUtility.HtmlEncode(item.Value) & "'/>")
@@ -262,8 +262,8 @@ Public Module Html
                         result &= String.Format(dataRow, If(String.IsNullOrWhiteSpace(item.Caption), Nothing, item.Caption & ":"), item.Description, If(String.IsNullOrWhiteSpace(item.Value), "<i>- keine Angabe -</i>", "<b>" & item.Value & "</b>"))
 
                     Case HtmlForm.CheckBox
-                        Dim x As String = If(item.Checked, "checked='checked' ", String.Empty)
-                        result &= String.Format(dataRow, item.Caption, item.Description, "<input type=checkbox name='" & item.Id & "' " & x & "value='True'/>&nbsp;&nbsp;" & item.Value)
+                        Dim checkedAttribute As String = If(item.Checked, "checked='checked' ", String.Empty)
+                        result &= String.Format(dataRow, item.Caption, item.Description, "<input type=checkbox name='" & item.Id & "' " & checkedAttribute & "value='True'/>&nbsp;&nbsp;" & item.Value)
 
                     Case HtmlForm.Image
                         Throw New NotImplementedException("HtmlFormElement=" & item.Type.ToString)
@@ -313,26 +313,26 @@ Public Module Html
             WebOperationContext.Current.OutgoingResponse.StatusCode = HttpStatusCode.InternalServerError
         End If
 
-        Dim ex2 As Exception = ex
+        Dim currentException As Exception = ex
         Dim itemsList As New Dictionary(Of String, List(Of String))
         Dim i As String = 1
         Do
             itemsList.Add("Fehler " & i, New List(Of String))
-            itemsList("Fehler " & i).Add("Typ: " & WebUtility.HtmlEncode(ex2.GetType.ToString))
-            itemsList("Fehler " & i).Add("HResult: " & ex2.HResult)
-            If Not String.IsNullOrWhiteSpace(ex2.Source) Then
-                itemsList("Fehler " & i).Add("Source: " & WebUtility.HtmlEncode(ex2.Source))
+            itemsList("Fehler " & i).Add("Typ: " & WebUtility.HtmlEncode(currentException.GetType.ToString))
+            itemsList("Fehler " & i).Add("HResult: " & currentException.HResult)
+            If Not String.IsNullOrWhiteSpace(currentException.Source) Then
+                itemsList("Fehler " & i).Add("Source: " & WebUtility.HtmlEncode(currentException.Source))
             End If
-            itemsList("Fehler " & i).Add("Message: <b>" & WebUtility.HtmlEncode(ex2.Message).Replace(vbCrLf, "<br/>" & vbCrLf) & "</b>")
+            itemsList("Fehler " & i).Add("Message: <b>" & WebUtility.HtmlEncode(currentException.Message).Replace(vbCrLf, "<br/>" & vbCrLf) & "</b>")
 
-            If Not String.IsNullOrWhiteSpace(ex2.Source) Then
-                itemsList("Fehler " & i).Add(("StackTrace:" & vbCrLf & WebUtility.HtmlEncode(ex2.StackTrace)).Replace(vbCrLf, "<br> &nbsp; &nbsp; &nbsp; "))
+            If Not String.IsNullOrWhiteSpace(currentException.Source) Then
+                itemsList("Fehler " & i).Add(("StackTrace:" & vbCrLf & WebUtility.HtmlEncode(currentException.StackTrace)).Replace(vbCrLf, "<br> &nbsp; &nbsp; &nbsp; "))
             End If
-            itemsList("Fehler " & i).Add("HasInnerException: " & (ex2.InnerException IsNot Nothing))
+            itemsList("Fehler " & i).Add("HasInnerException: " & (currentException.InnerException IsNot Nothing))
 
             i += 1
-            ex2 = ex2.InnerException
-        Loop Until ex2 Is Nothing
+            currentException = currentException.InnerException
+        Loop Until currentException Is Nothing
 
         Return GetHtml(itemsList, "Es ist ein Fehler aufgetreten :(", Nothing, "red", navigation, serviceName)
 

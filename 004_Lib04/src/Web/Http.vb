@@ -28,8 +28,7 @@ Public Module Http
                 Dim usernameAndPasswordText As String = System.Text.Encoding.UTF8.GetString(bytes)
                 ' The limit of 2 keeps colons inside the password. "user:pa:ss" gives {"user",
                 ' "pa:ss"}. Text without a colon gives a one-element array.
-                Dim result() As String = usernameAndPasswordText.Split(New Char() {":"c}, 2)
-                Return result
+                Return usernameAndPasswordText.Split(New Char() {":"c}, 2)
             End If
         End Get
     End Property
@@ -60,10 +59,8 @@ Public Module Http
                 ' also be built outside a request.
                 WebOperationContext.Current.OutgoingResponse.StatusCode = HttpStatusCode.Forbidden
             End If
-            Dim result As String
             ' The text is split at "|" into two entries. The second names this machine.
-            result = Html.GetHtml(("Fehlercode 403 - Forbidden|<b>Die Nutzung dieses Service ist nur vom Rechner " & Environment.MachineName & " aus erlaubt!</b>").Split("|"c), header, Nothing, "red", Nothing, serviceName)
-            Return result
+            Return Html.GetHtml(("Fehlercode 403 - Forbidden|<b>Die Nutzung dieses Service ist nur vom Rechner " & Environment.MachineName & " aus erlaubt!</b>").Split("|"c), header, Nothing, "red", Nothing, serviceName)
         End Get
     End Property
 
@@ -72,12 +69,12 @@ Public Module Http
     ''' </summary>
     ''' <returns></returns>
     Public Function ReadGetParamsFromMessageHeader() As Dictionary(Of String, Object)
-        Dim d As New System.Collections.Generic.Dictionary(Of String, Object)
+        Dim parameters As New System.Collections.Generic.Dictionary(Of String, Object)
         Dim qs As String = OperationContext.Current.IncomingMessageHeaders.To.Query
 
         ' With no query string, Query is empty and an empty dictionary is returned.
         If Not qs.StartsWith("?") Then
-            Return d
+            Return parameters
         Else
             qs = qs.Substring(1)
 
@@ -86,25 +83,25 @@ Public Module Http
                 Dim index As Integer = part.IndexOf("=")
                 If index < 0 Then
                     ' Keine Wertzuweisung
-                    If d.ContainsKey(part) Then
+                    If parameters.ContainsKey(part) Then
                         ' Wert is bereits gesetzt
                         Dim values() As Boolean
                         ' A flag repeated without a value becomes a Boolean array. "?a&a" gives
                         ' {True, True}. After a value it is added as "True" to the String values.
-                        If TypeOf d(part) Is String OrElse TypeOf d(part) Is String() Then
-                            Dim texts() As String = If(IsArray(d(part)), CType(d(part), String()), New String() {CStr(d(part))})
-                            d(part) = texts.Append(CStr(True)).ToArray
+                        If TypeOf parameters(part) Is String OrElse TypeOf parameters(part) Is String() Then
+                            Dim texts() As String = If(IsArray(parameters(part)), CType(parameters(part), String()), New String() {CStr(parameters(part))})
+                            parameters(part) = texts.Append(CStr(True)).ToArray
                         Else
-                            If IsArray(d(part)) Then
-                                values = CType(d(part), Boolean())
+                            If IsArray(parameters(part)) Then
+                                values = CType(parameters(part), Boolean())
                             Else
-                                values = New Boolean() {CBool(d(part))}
+                                values = New Boolean() {CBool(parameters(part))}
                             End If
                             values = values.Append(True).ToArray
-                            d(part) = values
+                            parameters(part) = values
                         End If
                     Else
-                        d.Add(part, True)
+                        parameters.Add(part, True)
 
                     End If
                 Else
@@ -112,25 +109,25 @@ Public Module Http
                     ' Only the first "=" separates name and value. "a=b=c" gives name "a" and
                     ' value "b=c". Only the value is URL-decoded.
                     Dim value As String = HttpUtility.UrlDecode(part.Substring(index + 1))
-                    If d.ContainsKey(name) Then
+                    If parameters.ContainsKey(name) Then
                         ' Wert is bereits gesetzt, evtl Array verwenden
                         Dim values() As String
                         ' A repeated name becomes a String array in order of appearance.
                         ' "?x=1&x=2" gives {"1", "2"}.
-                        If IsArray(d(name)) Then
-                            values = CType(d(name), String())
+                        If IsArray(parameters(name)) Then
+                            values = CType(parameters(name), String())
                         Else
-                            values = New String() {CStr(d(name))}
+                            values = New String() {CStr(parameters(name))}
                         End If
                         values = values.Append(value).ToArray
-                        d(name) = values
+                        parameters(name) = values
                     Else
                         ' Wert neu anlegen
-                        d.Add(name, value)
+                        parameters.Add(name, value)
                     End If
                 End If
             Next
-            Return d
+            Return parameters
         End If
     End Function
 
@@ -148,16 +145,16 @@ Public Module Http
         Dim properties As New Dictionary(Of String, Object)
         Dim contentType As String = WebOperationContext.Current?.IncomingRequest?.Headers("Content-Type")
         Dim bBody As Byte() = ToByteArray(body)
-        Dim test As String = System.Text.Encoding.UTF8.GetString(bBody)
-        Dim indexStartMail As Integer = test.IndexOf(vbNewLine)
+        Dim bodyText As String = System.Text.Encoding.UTF8.GetString(bBody)
+        Dim firstLineEnd As Integer = bodyText.IndexOf(vbNewLine)
         ' Multipart is assumed when the Content-Type is missing or says multipart and the body
         ' starts with "--". The boundary is the whole first line, including its leading "--".
-        If (String.IsNullOrWhiteSpace(contentType) OrElse contentType.ToLower.Contains("multipart/form-data")) AndAlso indexStartMail > -1 AndAlso test.StartsWith("--") Then
+        If (String.IsNullOrWhiteSpace(contentType) OrElse contentType.ToLower.Contains("multipart/form-data")) AndAlso firstLineEnd > -1 AndAlso bodyText.StartsWith("--") Then
             ' Content-Type: multipart/form-data; boundary=----------------------------da3f41113ec9
-            Dim boundary As String = test.Substring(0, indexStartMail)
+            Dim boundary As String = bodyText.Substring(0, firstLineEnd)
             ' Richtige Aufteilung: Die erste Zeile ist der String mit neuen Zeilen bis zum ersten boundary-String, der zweite Teil endet direkt auf dem boundary - damit ist der Boundary-String am Ende 
             Dim parts() As String =
-                test.Substring(indexStartMail + vbNewLine.Length).Split(New String() {vbNewLine & boundary & vbNewLine, vbNewLine & boundary & "--"}, StringSplitOptions.RemoveEmptyEntries)
+                bodyText.Substring(firstLineEnd + vbNewLine.Length).Split(New String() {vbNewLine & boundary & vbNewLine, vbNewLine & boundary & "--"}, StringSplitOptions.RemoveEmptyEntries)
             ' Den ersten Teil (vor der ersten boundary) einfach verwerfen
             For Each part As String In parts
 
@@ -185,15 +182,15 @@ Public Module Http
                 ' Parts without a name are skipped. An example is the line break left after the
                 ' closing boundary.
                 If MatchName.Success Then
-                    Dim matchEinzelMail As Match = New Regex("(?<=Content\-Type:)(.*?)(?=" & vbNewLine & ")").Match(part)
+                    Dim matchContentType As Match = New Regex("(?<=Content\-Type:)(.*?)(?=" & vbNewLine & ")").Match(part)
                     Dim regexFilename As New Regex("(?<=filename\=\"")(.*?)(?=\"")")
                     Dim matchFilename As Match = regexFilename.Match(part)
                     ' A part counts as a file only if it has both a Content-Type and a filename.
                     ' Its data is stored under three keys. For name "upload" these are
                     ' "upload_contentType", "upload_filename" and "upload", which holds a
                     ' MemoryStream.
-                    If matchEinzelMail.Success AndAlso matchFilename.Success Then
-                        properties.Add(MatchName.Value & "_contentType", matchEinzelMail.Value.Trim)   ' December 2018: Die trim-Funktion hier eingefügt, weil das für einzelne Dateien notwendig war
+                    If matchContentType.Success AndAlso matchFilename.Success Then
+                        properties.Add(MatchName.Value & "_contentType", matchContentType.Value.Trim)   ' December 2018: Die trim-Funktion hier eingefügt, weil das für einzelne Dateien notwendig war
                         properties.Add(MatchName.Value & "_filename", matchFilename.Value.Trim)
                         ' The file bytes are copied from the raw body array rather than the
                         ' decoded string, because UTF-8 decoding would alter binary content such
@@ -235,7 +232,7 @@ Public Module Http
                 End If
             Next
         ElseIf jsonSerializer IsNot Nothing Then
-            properties = jsonSerializer(test)
+            properties = jsonSerializer(bodyText)
         Else
             ' A body that is not multipart can only be parsed with a JSON serializer, so its
             ' absence is reported here.
