@@ -422,20 +422,20 @@ components:
                 ' The literal qualified name is matched against a pattern built from each row, so
                 ' a row matches when "prgid.activityid," occurs in it. For example, prgid W1 and
                 ' activityid A7 give the pattern "%W1.A7,%". The trailing comma is required.
-                Dim workflowRow As Global.System.Data.DataRow() = wofl.Tables("WOFLST02").Select(String.Format("'{0}' like '%{1}.' + activityid + ',%'", qname, prgid))
+                Dim workflowRows As Global.System.Data.DataRow() = wofl.Tables("WOFLST02").Select(String.Format("'{0}' like '%{1}.' + activityid + ',%'", qname, prgid))
                 ' only add to yaml if linked with a workflow
-                If workflowRow Is Nothing OrElse workflowRow.Count() = 0 Then
+                If workflowRows Is Nothing OrElse workflowRows.Count() = 0 Then
                     Continue For ' skip wrapwofl that are not linked in woflst02 (workflow)
                 End If
                 ' Single throws if more than one WOFLST02 row matches.
-                Dim activityRow As Global.System.Data.DataRow = workflowRow.Single()
+                Dim activityRow As Global.System.Data.DataRow = workflowRows.Single()
 
                 Dim summary As String = activityRow("activitydesc")
 
                 Dim parameters As New StringBuilder
                 ' Only parameters without a preset value become query parameters, in idx order.
-                Dim fictxtRows As Global.System.Data.DataRow() = wrapwofl.Tables("WRAPWOFLST01").Select("value is null", "idx")
-                For Each wrapwoflst01 As Global.System.Data.DataRow In fictxtRows
+                Dim wrapwoflst01Rows As Global.System.Data.DataRow() = wrapwofl.Tables("WRAPWOFLST01").Select("value is null", "idx")
+                For Each wrapwoflst01 As Global.System.Data.DataRow In wrapwoflst01Rows
                     Dim type As String = ToSwaggerType(wrapwoflst01("paramtype"))
                     ' Each such parameter needs exactly one FICONTEXT row, otherwise Single
                     ' throws.
