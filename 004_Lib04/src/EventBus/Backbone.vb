@@ -265,7 +265,7 @@ Namespace EventBus
         ''' <summary>
         ''' Until it is set, the application type is the enum member with value 0.
         ''' </summary>
-        Public Shared _ApplicationType As enumApplicationType = CType(0, enumApplicationType)
+        Public Shared _ApplicationType As enumApplicationType = enumApplicationType.undefined
 
         Public Shared Property ApplicationType() As enumApplicationType
             Get
@@ -400,11 +400,11 @@ Namespace EventBus
         Private Sub New()
             'This coding is based on that we are not allowed to generate any instance of Backbone
             'without firing shared constructor as this contains necessary initialization
-            Dim doNotForget As New StackTrace
+            Dim callStack As New StackTrace
             ' Only the shared constructor may create the instance. Any other caller, reflection
             ' included, gets an exception, so Singleton stays the only usable instance.
             Dim sharedConstructor As ConstructorInfo = Me.GetType.GetConstructor(BindingFlags.Static Or BindingFlags.NonPublic, Nothing, New Type() {}, Nothing)
-            For Each frame As StackFrame In doNotForget.GetFrames
+            For Each frame As StackFrame In callStack.GetFrames
                 If frame.GetMethod.MethodHandle = sharedConstructor.MethodHandle Then
                     _syncObject = New Object
                     _listeners = New ClassifiedByPKey(_syncObject)
@@ -559,8 +559,8 @@ Namespace EventBus
 
             Public Sub CopyListenersTo(listeners As HashSet(Of WeakListener))
                 SyncLock _syncObject
-                    For Each _listener In _listeners
-                        listeners.Add(_listener)
+                    For Each listener In _listeners
+                        listeners.Add(listener)
                     Next
                 End SyncLock
             End Sub

@@ -272,19 +272,19 @@ Namespace EventBus
 		End Sub
 
 		Protected Sub New(info As SerializationInfo, context As StreamingContext)
-			Dim h = New SerializationInfoHelper(info)
-			Me._Action = CType(h.GetInt32("_action"), enumEventBusAction)
-			Me._ApplicationType = CType(h.GetInt32("_applicationType"), enumApplicationType)
-			Me._Context = h.GetString("_context")
-			Me._firm = h.GetString("_firm")
-			Me._Handled = h.GetBoolean("_handled")
-			Me._Identifier = h.GetString("_identifier")
-			Me._NamedAction = h.GetString("_namedAction")
-			Me._newPKey = h.GetString("_newPKey")
-			Me._PKey = h.GetString("_pKey")
-			Me._Request = DirectCast(h.GetValue("_request", GetType(DataSet)), DataSet)
-			Me._Response = DirectCast(h.GetValue("_response", GetType(Dictionary(Of String, Object))), Dictionary(Of String, Object))
-			h = Nothing
+			Dim infoHelper = New SerializationInfoHelper(info)
+			Me._Action = CType(infoHelper.GetInt32("_action"), enumEventBusAction)
+			Me._ApplicationType = CType(infoHelper.GetInt32("_applicationType"), enumApplicationType)
+			Me._Context = infoHelper.GetString("_context")
+			Me._firm = infoHelper.GetString("_firm")
+			Me._Handled = infoHelper.GetBoolean("_handled")
+			Me._Identifier = infoHelper.GetString("_identifier")
+			Me._NamedAction = infoHelper.GetString("_namedAction")
+			Me._newPKey = infoHelper.GetString("_newPKey")
+			Me._PKey = infoHelper.GetString("_pKey")
+			Me._Request = DirectCast(infoHelper.GetValue("_request", GetType(DataSet)), DataSet)
+			Me._Response = DirectCast(infoHelper.GetValue("_response", GetType(Dictionary(Of String, Object))), Dictionary(Of String, Object))
+			infoHelper = Nothing
 		End Sub
 
 		Protected Overridable Sub GetObjectData(info As SerializationInfo, context As StreamingContext)
@@ -335,19 +335,19 @@ Namespace EventBus
 
 		Public Shared Widening Operator CType(value As EventArgs) As String
 			If value Is Nothing Then Return Nothing
-			Dim s = New BinaryFormatter()
-			Dim m = New MemoryStream()
-			s.Serialize(m, value)
-			m.Position = 0
-			Return Global.System.Convert.ToBase64String(m.ToArray())
+			Dim binaryFormatter = New BinaryFormatter()
+			Dim memoryStream = New MemoryStream()
+			binaryFormatter.Serialize(memoryStream, value)
+			memoryStream.Position = 0
+			Return Global.System.Convert.ToBase64String(memoryStream.ToArray())
 		End Operator
 
 		Public Shared Widening Operator CType(value As String) As EventArgs
 			If value = "" Then Return Nothing
 			Try
-				Dim s = New BinaryFormatter()
-				Dim m = New MemoryStream(Global.System.Convert.FromBase64String(value))
-				Return DirectCast(s.Deserialize(m), EventArgs)
+				Dim binaryFormatter = New BinaryFormatter()
+				Dim memoryStream = New MemoryStream(Global.System.Convert.FromBase64String(value))
+				Return DirectCast(binaryFormatter.Deserialize(memoryStream), EventArgs)
 			Catch
 				Return Nothing
 			End Try

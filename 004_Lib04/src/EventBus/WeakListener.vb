@@ -23,9 +23,9 @@ Public Class WeakListener
     ) As WeakListener
     ' The single key is wrapped, so ListenOnPKeys becomes a one-element array, while the register
     ' service receives the plain string.
-    Dim l As New WeakListener(listener, listenOnContext, ToArray(listenOnPKey), listenOnActions, listenOnNamedActions)
-    l._orderIndex = Backbone.Singleton.GetService(Of Backbone.IRegisterService).AddListener(l, listenOnFirm, listenOnContext, listenOnPKey, listenOnActions, listenOnNamedActions)
-    Return l
+    Dim newListener As New WeakListener(listener, listenOnContext, ToArray(listenOnPKey), listenOnActions, listenOnNamedActions)
+    newListener._orderIndex = Backbone.Singleton.GetService(Of Backbone.IRegisterService).AddListener(newListener, listenOnFirm, listenOnContext, listenOnPKey, listenOnActions, listenOnNamedActions)
+    Return newListener
   End Function
 
   Public Shared Function CreateInstance(
@@ -36,9 +36,9 @@ Public Class WeakListener
       listenOnActions() As enumEventBusAction,
       ByVal ParamArray listenOnNamedActions() As String
     ) As WeakListener
-    Dim l As New WeakListener(listener, listenOnContext, listenOnPKeys, listenOnActions, listenOnNamedActions)
-    l._orderIndex = Backbone.Singleton.GetService(Of Backbone.IRegisterService).AddListener(l, listenOnFirm, listenOnContext, listenOnPKeys, listenOnActions, listenOnNamedActions)
-    Return l
+    Dim newListener As New WeakListener(listener, listenOnContext, listenOnPKeys, listenOnActions, listenOnNamedActions)
+    newListener._orderIndex = Backbone.Singleton.GetService(Of Backbone.IRegisterService).AddListener(newListener, listenOnFirm, listenOnContext, listenOnPKeys, listenOnActions, listenOnNamedActions)
+    Return newListener
   End Function
 
   Public Shared Function CreateInstance(
@@ -159,18 +159,18 @@ Public Class WeakListener
     ' thread, and the caller waits until it has finished there. Without a helper, the callback
     ' runs on the calling thread.
     If _syncHelper Is Nothing OrElse Not _syncHelper.InvokeRequired Then
-      Dim o As Func(Of EventArgs, enumEventBusListenerResult) = GetListener()
+      Dim callback As Func(Of EventArgs, enumEventBusListenerResult) = GetListener()
       ' The registration ends when the callback is gone or returns removeListener.
-      If o Is Nothing OrElse o(e) = enumEventBusListenerResult.removeListener Then RemoveListener()
+      If callback Is Nothing OrElse callback(e) = enumEventBusListenerResult.removeListener Then RemoveListener()
     Else
       _syncHelper.Invoke(New Action(Of EventArgs)(AddressOf MyClass.Invoke), e)
     End If
   End Sub
 
   Private Function GetListener() As Func(Of EventArgs, enumEventBusListenerResult)
-    Dim o As Func(Of EventArgs, enumEventBusListenerResult) = Nothing
-    If _listener IsNot Nothing Then o = _listener.Target
-    Return o
+    Dim callback As Func(Of EventArgs, enumEventBusListenerResult) = Nothing
+    If _listener IsNot Nothing Then callback = _listener.Target
+    Return callback
   End Function
 #End Region
 
@@ -215,11 +215,11 @@ Public Class WeakListener
         listenOnActions() As enumEventBusAction,
         ByVal ParamArray listenOnNamedActions() As String
       ) As Debounce
-      Dim l As New Debounce(delayMilliseconds, eventMode, listener, listenOnContext, ToArray(listenOnPKey), listenOnActions, listenOnNamedActions)
-      l._orderIndex = Backbone.Singleton.GetService(Of Backbone.IRegisterService).AddListener(l, listenOnFirm, listenOnContext, listenOnPKey, listenOnActions, listenOnNamedActions)
+      Dim newListener As New Debounce(delayMilliseconds, eventMode, listener, listenOnContext, ToArray(listenOnPKey), listenOnActions, listenOnNamedActions)
+      newListener._orderIndex = Backbone.Singleton.GetService(Of Backbone.IRegisterService).AddListener(newListener, listenOnFirm, listenOnContext, listenOnPKey, listenOnActions, listenOnNamedActions)
       ' Same order as the base factory, construct and then register, so that OrderIndex is set on
       ' the returned object.
-      Return l
+      Return newListener
     End Function
 
     Public Shadows Shared Function CreateInstance(
@@ -232,9 +232,9 @@ Public Class WeakListener
         listenOnActions() As enumEventBusAction,
         ByVal ParamArray listenOnNamedActions() As String
       ) As Debounce
-      Dim l As New Debounce(delayMilliseconds, eventMode, listener, listenOnContext, listenOnPKeys, listenOnActions, listenOnNamedActions)
-      l._orderIndex = Backbone.Singleton.GetService(Of Backbone.IRegisterService).AddListener(l, listenOnFirm, listenOnContext, listenOnPKeys, listenOnActions, listenOnNamedActions)
-      Return l
+      Dim newListener As New Debounce(delayMilliseconds, eventMode, listener, listenOnContext, listenOnPKeys, listenOnActions, listenOnNamedActions)
+      newListener._orderIndex = Backbone.Singleton.GetService(Of Backbone.IRegisterService).AddListener(newListener, listenOnFirm, listenOnContext, listenOnPKeys, listenOnActions, listenOnNamedActions)
+      Return newListener
     End Function
 
     Public Shadows Shared Function CreateInstance(
@@ -332,19 +332,19 @@ Public Class WeakListener
           Global.System.Threading.ThreadPool.QueueUserWorkItem(
           Sub()
             ' Im Thread-Pool warten bis die Event-Infos mit Prozess-Daten ergänzt wurden!
-            Dim t As ThrottleEventArgs = _te
+            Dim bundle As ThrottleEventArgs = _te
             ' This lock lets only one worker per listener run at a time. A worker for the next
             ' burst waits here until the previous callback has returned, so the callbacks of one
             ' listener never overlap.
             SyncLock _threadSyncObject
-              Dim i As Integer
+              Dim remainingMilliseconds As Integer
               Do
                 SyncLock Me
                   ' The deadline is read again under the lock on every pass because Invoke may
                   ' have moved it during the sleep, so the worker sleeps only for the time still
                   ' left.
-                  i = CInt(_utcPausedUntil.Subtract(DateTimeOffset.UtcNow).TotalMilliseconds)
-                  If i <= 0 Then
+                  remainingMilliseconds = CInt(_utcPausedUntil.Subtract(DateTimeOffset.UtcNow).TotalMilliseconds)
+                  If remainingMilliseconds <= 0 Then
                     ' _te is cleared under the same lock as the deadline check. An event that
                     ' arrives after this point starts a new bundle and a new worker instead of
                     ' joining arguments that were already handed on.
@@ -352,13 +352,13 @@ Public Class WeakListener
                     Exit Do
                   End If
                 End SyncLock
-                Global.System.Threading.Thread.Sleep(i)
+                Global.System.Threading.Thread.Sleep(remainingMilliseconds)
               Loop
               ' Exceptions from the callback are swallowed here. An unhandled exception on a
               ' thread-pool thread would end the process, and leaving this block also releases
               ' _threadSyncObject for the next worker.
               Try
-                MyBase.Invoke(t)
+                MyBase.Invoke(bundle)
               Catch
               End Try
             End SyncLock
@@ -412,9 +412,9 @@ Public Class WeakListener
         listenOnActions() As enumEventBusAction,
         ByVal ParamArray listenOnNamedActions() As String
       ) As Throttle
-      Dim l As New Throttle(delayMilliseconds, eventMode, listener, listenOnContext, ToArray(listenOnPKey), listenOnActions, listenOnNamedActions)
-      l._orderIndex = Backbone.Singleton.GetService(Of Backbone.IRegisterService).AddListener(l, listenOnFirm, listenOnContext, listenOnPKey, listenOnActions, listenOnNamedActions)
-      Return l
+      Dim newListener As New Throttle(delayMilliseconds, eventMode, listener, listenOnContext, ToArray(listenOnPKey), listenOnActions, listenOnNamedActions)
+      newListener._orderIndex = Backbone.Singleton.GetService(Of Backbone.IRegisterService).AddListener(newListener, listenOnFirm, listenOnContext, listenOnPKey, listenOnActions, listenOnNamedActions)
+      Return newListener
     End Function
 
     Public Shadows Shared Function CreateInstance(
@@ -427,9 +427,9 @@ Public Class WeakListener
         listenOnActions() As enumEventBusAction,
         ByVal ParamArray listenOnNamedActions() As String
       ) As Throttle
-      Dim l As New Throttle(delayMilliseconds, eventMode, listener, listenOnContext, listenOnPKeys, listenOnActions, listenOnNamedActions)
-      l._orderIndex = Backbone.Singleton.GetService(Of Backbone.IRegisterService).AddListener(l, listenOnFirm, listenOnContext, listenOnPKeys, listenOnActions, listenOnNamedActions)
-      Return l
+      Dim newListener As New Throttle(delayMilliseconds, eventMode, listener, listenOnContext, listenOnPKeys, listenOnActions, listenOnNamedActions)
+      newListener._orderIndex = Backbone.Singleton.GetService(Of Backbone.IRegisterService).AddListener(newListener, listenOnFirm, listenOnContext, listenOnPKeys, listenOnActions, listenOnNamedActions)
+      Return newListener
     End Function
 
     Public Shadows Shared Function CreateInstance(
@@ -524,7 +524,7 @@ Public Class WeakListener
           Global.System.Threading.ThreadPool.QueueUserWorkItem(
           Sub()
             ' Im Thread-Pool warten bis die Event-Infos mit Prozess-Daten ergänzt wurden!
-            Dim t As ThrottleEventArgs = _te
+            Dim bundle As ThrottleEventArgs = _te
             SyncLock _threadSyncObject
               ' Only the rest of the pause left over from the previous call is waited for. If that
               ' pause has already run out, the call is made without sleeping.
@@ -537,7 +537,7 @@ Public Class WeakListener
               End SyncLock
 
               Try
-                MyBase.Invoke(t)
+                MyBase.Invoke(bundle)
               Catch
               Finally
                 ' The pause is measured from the end of the call. It sits in Finally so that a
