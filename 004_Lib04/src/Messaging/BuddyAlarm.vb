@@ -27,9 +27,7 @@ Namespace Messaging
 			Dim ds = New DataSet()
 			ds.Tables.Add(allUsersTable)
 			ds.Tables.Add(currentUsersOnline)
-			Dim e = New EventArgs(enumEventBusAction.currentUsers, Nothing, Nothing, "", "", ds)
-
-			Backbone.Singleton.DispatchEvent(e, enumEventBusRunAt.intern)
+			Backbone.Singleton.DispatchEvent(New EventArgs(enumEventBusAction.currentUsers, Nothing, Nothing, "", "", ds), enumEventBusRunAt.intern)
 		End Sub
 
 #End Region
@@ -50,18 +48,17 @@ Namespace Messaging
 
 #Region "Do Event"
 
-		Private Shared Function CreateUserAction(pkey As String, action As buddyAction) As DataSet
+		Private Shared Function CreateUserAction(user As String, action As buddyAction) As DataSet
 			Dim ds As DataSet = New DataSet
 			ds.Tables.Add(New DataTable("BUDDYACTION"))
 			ds.Tables("BUDDYACTION").Columns.Add("ACTION")
 			ds.Tables("BUDDYACTION").Columns.Add("USER")
-			ds.Tables("BUDDYACTION").Rows.Add(action, pkey)
+			ds.Tables("BUDDYACTION").Rows.Add(action, user)
 			Return ds
 		End Function
 
 		Private Shared Sub DoEvent(buddyDs As DataSet, firm As String)
-			Dim e As EventArgs = New EventArgs(enumEventBusAction.buddyAlarm, Nothing, firm, "", "", buddyDs)
-			Backbone.Singleton.DispatchEvent(e, enumEventBusRunAt.extern)
+			Backbone.Singleton.DispatchEvent(New EventArgs(enumEventBusAction.buddyAlarm, Nothing, firm, "", "", buddyDs), enumEventBusRunAt.extern)
 		End Sub
 
 #End Region
