@@ -240,27 +240,27 @@ Namespace Collections
         ' Builds one schema-only table per list key, whatever identifiers point to it.
         For Each map As KeyValuePair(Of String, Dictionary(Of Integer, ColumnDescriptor)) In _columnDescriptorMap
           'Copy the composite table
-          Dim t As DataTable = compositeTable.Clone()
-          t.PrimaryKey = Nothing
+          Dim table As DataTable = compositeTable.Clone()
+          table.PrimaryKey = Nothing
           'Delete the column id/groups
           Dim index As Integer
           ' Marker-prefixed columns are dropped first, so descriptor indices count only the
           ' remaining columns.
-          For index = t.Columns.Count - 1 To 0 Step -1
-            If t.Columns(index).ColumnName.StartsWith("¤") OrElse _
-               t.Columns(index).ColumnName.StartsWith("¶") Then
-              t.Columns.RemoveAt(index)
+          For index = table.Columns.Count - 1 To 0 Step -1
+            If table.Columns(index).ColumnName.StartsWith("¤") OrElse _
+               table.Columns(index).ColumnName.StartsWith("¶") Then
+              table.Columns.RemoveAt(index)
             End If
           Next
           'Delete the selected columns
-          For index = t.Columns.Count - 1 To map.Value.Count Step -1
-            t.Columns.RemoveAt(index)
+          For index = table.Columns.Count - 1 To map.Value.Count Step -1
+            table.Columns.RemoveAt(index)
           Next
           'Add column descriptors
-          For index = 0 To t.Columns.Count - 1
+          For index = 0 To table.Columns.Count - 1
             If map.Value.ContainsKey(index) Then
               Dim columnDescriptor As ColumnDescriptor = map.Value(index)
-              Dim column As DataColumn = t.Columns(index)
+              Dim column As DataColumn = table.Columns(index)
               'Check if already exists the column descriptor data
               If column.ExtendedProperties.ContainsKey("Caption") Then column.ExtendedProperties.Remove("Caption")
               If column.ExtendedProperties.ContainsKey("ColWidth") Then column.ExtendedProperties.Remove("ColWidth")
@@ -298,7 +298,7 @@ Namespace Collections
             End If
           Next
           'Append to the list
-          tableMap.Add(map.Key, t)
+          tableMap.Add(map.Key, table)
         Next
         Return tableMap
       End Get
@@ -317,14 +317,14 @@ Namespace Collections
         For Each map As KeyValuePair(Of String, Dictionary(Of Integer, ColumnDescriptor)) In source._columnDescriptorMap
           ' The whole descriptor set for a list key is replaced, not merged. The descriptor
           ' objects are shared with the source, not copied.
-          Dim t As New Dictionary(Of Integer, ColumnDescriptor)
+          Dim descriptors As New Dictionary(Of Integer, ColumnDescriptor)
           If _columnDescriptorMap.ContainsKey(map.Key) Then
-            _columnDescriptorMap(map.Key) = t
+            _columnDescriptorMap(map.Key) = descriptors
           Else
-            _columnDescriptorMap.Add(map.Key, t)
+            _columnDescriptorMap.Add(map.Key, descriptors)
           End If
           For Each kv As KeyValuePair(Of Integer, ColumnDescriptor) In map.Value
-            t.Add(kv.Key, kv.Value)
+            descriptors.Add(kv.Key, kv.Value)
           Next
         Next
       End If

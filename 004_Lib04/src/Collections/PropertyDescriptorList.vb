@@ -27,13 +27,13 @@ Namespace Collections
         ''' </returns>
         Protected Overrides Function GetKey(ByVal value As PropertyDescriptor) As String
             ' A null descriptor maps to a null key instead of throwing.
-            Dim r As String = Nothing
+            Dim key As String = Nothing
 
             If value IsNot Nothing Then
-                r = value.Name
+                key = value.Name
             End If
 
-            Return r
+            Return key
         End Function
     End Class
 End Namespace

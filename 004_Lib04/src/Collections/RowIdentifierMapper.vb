@@ -64,14 +64,14 @@ Namespace Collections
     ''' identifier is returned if available.</remarks>
     Default Public Property Item(row As System.Data.DataRow, columnName As String) As String
       Get
-        Dim d As Dictionary(Of String, String) = Nothing
-        If row IsNot Nothing AndAlso _map.TryGetValue(row, d) Then
+        Dim columnIdentifiers As Dictionary(Of String, String) = Nothing
+        If row IsNot Nothing AndAlso _map.TryGetValue(row, columnIdentifiers) Then
           Dim result As String = Nothing
           ' A column-specific identifier wins; otherwise the row default, stored under the empty
           ' string, is returned. A column set to Nothing still counts as present, so there is no
           ' fallback to the default.
-          If d.TryGetValue(If(columnName, String.Empty), result) OrElse
-            d.TryGetValue(String.Empty, result) Then
+          If columnIdentifiers.TryGetValue(If(columnName, String.Empty), result) OrElse
+            columnIdentifiers.TryGetValue(String.Empty, result) Then
             Return result
           End If
         End If
@@ -79,14 +79,14 @@ Namespace Collections
       End Get
       Set(value As String)
         If row Is Nothing Then Exit Property
-        Dim d As Dictionary(Of String, String) = Nothing
-        If Not _map.TryGetValue(row, d) Then
+        Dim columnIdentifiers As Dictionary(Of String, String) = Nothing
+        If Not _map.TryGetValue(row, columnIdentifiers) Then
           ' Column names are compared ignoring case, so "Name" and "NAME" share one identifier.
-          d = New Dictionary(Of String, String)(StringComparer.InvariantCultureIgnoreCase)
-          _map.Add(row, d)
+          columnIdentifiers = New Dictionary(Of String, String)(StringComparer.InvariantCultureIgnoreCase)
+          _map.Add(row, columnIdentifiers)
         End If
         ' A Nothing column name sets the row default.
-        d(If(columnName, String.Empty)) = value
+        columnIdentifiers(If(columnName, String.Empty)) = value
       End Set
     End Property
 

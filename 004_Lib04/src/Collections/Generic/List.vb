@@ -904,7 +904,7 @@ Partial Public Class List(Of T)
 
       ' The upper bound is clamped to the last element. For example, Count 5, index 3 and count 10
       ' copy indices 3 and 4. The result is a shallow copy with no listeners.
-      For idx As Integer = index To CType(Math.Min(index + count - 1, _list.Count - 1), Integer)
+      For idx As Integer = index To Math.Min(index + count - 1, _list.Count - 1)
 
          result.Add(_list(idx))
 
@@ -1281,7 +1281,7 @@ Partial Public Class List(Of T)
       ' The upper bound is clamped to the last element, and removal walks backward so lower
       ' indices stay valid. For example, index 2 with count 5 on 4 items removes index 3 and then
       ' index 2. Each removal raises its own event pair.
-      For idx As Integer = CType(Math.Min(index + count - 1, _list.Count - 1), Integer) To index Step -1
+      For idx As Integer = Math.Min(index + count - 1, _list.Count - 1) To index Step -1
 
          RemoveAt(idx)
 
@@ -1645,9 +1645,9 @@ Partial Public Class List(Of T)
 
             ' A Static local in an instance member is kept per proxy instance. The type test runs
             ' on the first read only and is not repeated if _listInstance is later replaced.
-            Static _list As Boolean = (TypeOf _listInstance Is TListInstance)
+            Static isListInstance As Boolean = (TypeOf _listInstance Is TListInstance)
 
-            If _list Then
+            If isListInstance Then
 
                ' The value goes through Object because there is no compile-time conversion from
                ' List(Of T) to the open type TListInstance.

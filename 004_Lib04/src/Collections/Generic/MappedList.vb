@@ -22,29 +22,29 @@ Namespace Collections.Generic
 
         Protected Overrides Sub AddCore(item As TValue)
             MyBase.AddCore(item)
-            Dim k As TKey = GetKey(item)
+            Dim key As TKey = GetKey(item)
             ' Only the first item seen for a key is mapped, so lookups keep returning it. Items
             ' whose key is Nothing are listed but never mapped.
-            If k IsNot Nothing AndAlso Not _map.ContainsKey(k) Then
-                _map.Add(k, item)
+            If key IsNot Nothing AndAlso Not _map.ContainsKey(key) Then
+                _map.Add(key, item)
             End If
         End Sub
 
         Protected Overrides Sub InsertCore(index As Integer, item As TValue)
             MyBase.InsertCore(index, item)
-            Dim k As TKey = GetKey(item)
-            If k IsNot Nothing AndAlso Not _map.ContainsKey(k) Then
-                _map.Add(k, item)
+            Dim key As TKey = GetKey(item)
+            If key IsNot Nothing AndAlso Not _map.ContainsKey(key) Then
+                _map.Add(key, item)
             End If
         End Sub
 
         Protected Overrides Sub RemoveAtCore(index As Integer)
             ' The key is read before the base removal, while the item is still at this index.
             Dim item As TValue = MyBase.Item(index)
-            Dim k As TKey = GetKey(item)
+            Dim key As TKey = GetKey(item)
             Dim mapped As TValue = Nothing
-            If k IsNot Nothing AndAlso _map.TryGetValue(k, mapped) AndAlso Object.Equals(mapped, item) Then
-                _map.Remove(k)
+            If key IsNot Nothing AndAlso _map.TryGetValue(key, mapped) AndAlso Object.Equals(mapped, item) Then
+                _map.Remove(key)
             End If
             MyBase.RemoveAtCore(index)
         End Sub
