@@ -30,16 +30,16 @@ Public Class ProcessTimeCheck
     ''' Debug.WriteLine output exists only in builds where DEBUG is defined.
     ''' </summary>
     Public Shared Function LogStart(methodname As String, msg As String) As FunctionCallInfo
-        Dim fciTemp As New FunctionCallInfo
-        fciTemp.Id = Guid.NewGuid().ToString("N")
-        fciTemp.MethodName = methodname
-        fciTemp.StartTime = Now()
-        fciTemp.ThreadName = Thread.CurrentThread.Name
+        Dim callInfo As New FunctionCallInfo
+        callInfo.Id = Guid.NewGuid().ToString("N")
+        callInfo.MethodName = methodname
+        callInfo.StartTime = Now()
+        callInfo.ThreadName = Thread.CurrentThread.Name
         ' The fields are separated by semicolons: marker, S, thread, method and message, ticks,
         ' Id, index. The Id links this line to its end line.
         Debug.WriteLine("-*-;S;" & System.Threading.Thread.CurrentThread.Name & ";" & methodname & " " & msg & ";" &
-                        fciTemp.StartTime.Ticks & ";" & fciTemp.Id & ";" & CallIndex)
-        Return fciTemp
+                        callInfo.StartTime.Ticks & ";" & callInfo.Id & ";" & CallIndex)
+        Return callInfo
     End Function
 
 

@@ -53,10 +53,10 @@ Public Class UniversalEventSink
             ei = _target.GetType().GetEvent(_targetEventName)
             If ei IsNot Nothing Then
                 ' Passt unser TargetEventHandler zur Signatur dieses Events?
-                Dim mi1 As System.Reflection.MethodInfo = ei.EventHandlerType.GetMethod("Invoke")
+                Dim invokeMethod As System.Reflection.MethodInfo = ei.EventHandlerType.GetMethod("Invoke")
                 Dim pi As System.Reflection.ParameterInfo() = Nothing
-                If mi1 IsNot Nothing Then
-                    pi = mi1.GetParameters()
+                If invokeMethod IsNot Nothing Then
+                    pi = invokeMethod.GetParameters()
                 End If
                 ' Only handler types with two parameters, the second accepting EventArgs, are
                 ' bound; others count as not found.

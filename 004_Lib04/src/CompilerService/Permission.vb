@@ -21,25 +21,25 @@ Namespace CompilerService
                                Order By If(propertyMap.ContainsKey(pi.Name), propertyMap(pi.Name), propertyMap.Count)).ToArray
                 Dim value = CType(prop.GetValue(Me, {}), Nullable)
                 If Not value.IsNull Then
-                    Dim obj = value.GetTarget
+                    Dim target = value.GetTarget
                     For Each attrib In prop.GetCustomAttributes(True)
                         If TypeOf attrib Is Attributes.NamedParameterAttribute Then
                             result.Append(prop.Name & ":=")
                             Exit For
                         End If
                     Next
-                    If obj Is Nothing Then
+                    If target Is Nothing Then
                         result.Append("Nothing")
-                    ElseIf obj.GetType.IsEnum Then
+                    ElseIf target.GetType.IsEnum Then
                         ' A nested enum type has "+" in its FullName. Replacing it gives Visual
                         ' Basic dotted syntax, so Outer+Kind with value Read becomes
                         ' Outer.Kind.Read.
-                        result.Append(obj.GetType.FullName.Replace("+", ".") &
-                                    "." & obj.ToString)
-                    ElseIf obj.GetType Is GetType(String) Then
-                        result.Append("""" & CStr(obj) & """")
+                        result.Append(target.GetType.FullName.Replace("+", ".") &
+                                    "." & target.ToString)
+                    ElseIf target.GetType Is GetType(String) Then
+                        result.Append("""" & CStr(target) & """")
                     Else
-                        result.Append(obj.ToString)
+                        result.Append(target.ToString)
                     End If
                     result.Append(", ")
                 End If

@@ -17,15 +17,15 @@ Namespace Convert
     End Sub
 
     Public Overrides Function ConvertFrom(value As Byte()) As String
-      Dim _s As String = Nothing
+      Dim result As String = Nothing
       ' Nothing and an empty array both read as Nothing, so empty and NULL fields cannot be told
       ' apart.
       If value IsNot Nothing AndAlso value.Length > 0 Then
         ' UTF-8 is used in both directions. Invalid byte sequences decode to replacement
         ' characters.
-        _s = Encoding.UTF8.GetString(value)
+        result = Encoding.UTF8.GetString(value)
       End If
-      Return _s
+      Return result
     End Function
 
     Public Overrides Function ConvertTo(value As String,

@@ -157,7 +157,7 @@ Public Class BooleanNodeConvert
 				findNode = asNode(nodeName)
 				If findNode Is Nothing Then
 					' Each path segment must be a valid XML name or CreateElement throws.
-					findNode = CType(asNode.AppendChild(_xmlDoc.CreateElement(nodeName)), XmlNode)
+					findNode = asNode.AppendChild(_xmlDoc.CreateElement(nodeName))
 					asNode = findNode
 				Else
 					asNode = findNode

@@ -101,14 +101,14 @@ Namespace Drawing
         Shared Function LightenDarkenColor(color As String, amt As Int32) As String
             ' Channels are shifted by amt and clamped to 0..255. For example, #FE2712 with +30
             ' gives (255, 69, 48) = #FF4530.
-            Dim collor_value As Int32 = Int32.Parse(color.TrimStart({"#"c}), NumberStyles.HexNumber)
-            Dim r As Int32 = Math.Max(0, Math.Min(255, (collor_value >> 16) + amt))
-            Dim b As Int32 = Math.Max(0, Math.Min(255, (collor_value And &HFF) + amt))
-            Dim g As Int32 = Math.Max(0, Math.Min(255, (collor_value >> 8 And &HFF) + amt))
+            Dim colorValue As Int32 = Int32.Parse(color.TrimStart({"#"c}), NumberStyles.HexNumber)
+            Dim r As Int32 = Math.Max(0, Math.Min(255, (colorValue >> 16) + amt))
+            Dim b As Int32 = Math.Max(0, Math.Min(255, (colorValue And &HFF) + amt))
+            Dim g As Int32 = Math.Max(0, Math.Min(255, (colorValue >> 8 And &HFF) + amt))
 
-            collor_value = (b Or (g << 8) Or (r << 16))
+            colorValue = (b Or (g << 8) Or (r << 16))
             ' The top byte is zero, but ToHtml writes only the red, green and blue bytes.
-            Return System.Drawing.ColorTranslator.ToHtml(System.Drawing.Color.FromArgb(collor_value))
+            Return System.Drawing.ColorTranslator.ToHtml(System.Drawing.Color.FromArgb(colorValue))
         End Function
     End Class
 

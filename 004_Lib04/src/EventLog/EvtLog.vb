@@ -65,21 +65,21 @@ Namespace EventLog
 		End Sub
 
 		Public Shared Function GetSizeOfEventlog(log As System.Diagnostics.EventLog) As Long
-			Dim _size As Long = -1
+			Dim sizeInKB As Long = -1
 
 			Using _logKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("System\CurrentControlSet\Services\EventLog\" & log.Log)
 
 			If _logKey IsNot Nothing Then
-				Dim tmp = _logKey.GetValue("File")
+				Dim logFile = _logKey.GetValue("File")
 
-				If tmp IsNot Nothing Then
-					Dim fi As FileInfo = New FileInfo(tmp.ToString())
+				If logFile IsNot Nothing Then
+					Dim fi As FileInfo = New FileInfo(logFile.ToString())
 
 					If fi.Exists Then
-						_size = fi.Length \ 1024
+						sizeInKB = fi.Length \ 1024
 
 						If fi.Length Mod 1024 <> 0 Then
-							_size += 1
+							sizeInKB += 1
 						End If
 
 					End If
@@ -88,7 +88,7 @@ Namespace EventLog
 			End If
 			End Using
 
-			Return _size
+			Return sizeInKB
 
 		End Function
 

@@ -128,10 +128,10 @@ Namespace Common.Generic
                     _ewhExecute.WaitOne()
                 End If
                 Dim result As TResult = _lastResult
-                Dim ex1 As Exception = _lastException
+                Dim lastException As Exception = _lastException
                 _busy = False
-                If ex1 IsNot Nothing AndAlso _throwException Then
-                    Throw ex1
+                If lastException IsNot Nothing AndAlso _throwException Then
+                    Throw lastException
                 End If
                 Return result
             End SyncLock

@@ -152,12 +152,12 @@ Namespace ComponentModel.Generic
 
                 For Each attr As Attribute In filter
                     If dict.ContainsKey(attr.GetType) Then
-                        Dim temp As Boolean = False
+                        Dim matched As Boolean = False
                         For Each attr2 As Attribute In dict(attr.GetType)
-                            temp = temp Or attr2.Match(attr)
-                            If temp Then Exit For
+                            matched = matched Or attr2.Match(attr)
+                            If matched Then Exit For
                         Next
-                        If Not temp Then Return False
+                        If Not matched Then Return False
                     Else
                         If Not attr.IsDefaultAttribute() Then Return False
                     End If
