@@ -19,7 +19,7 @@ Namespace Mails
             ' A null message is ignored and no error is raised.
             If mailMessage Is Nothing Then Exit Sub
             Using stream As MemoryStream = New MemoryStream()
-                Using writer As StreamWriter = New StreamWriter(CType(stream, Stream))
+                Using writer As StreamWriter = New StreamWriter(stream)
                     writer.Write(rtfContent)
                     ' Flush moves the buffered text into the memory stream before Aspose.Words
                     ' reads from it.

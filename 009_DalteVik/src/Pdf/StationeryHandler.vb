@@ -86,7 +86,7 @@ Namespace Pdf
           ' Indices outside 1..Pages.Count are skipped, because the loop end can pass the last
           ' page.
           If i > 0 AndAlso i <= _document.Pages.Count Then
-            _document.Pages(i)?.AddStamp(CType(stamp, Aspose.Pdf.Stamp))
+            _document.Pages(i)?.AddStamp(stamp)
           End If
         Next
 
