@@ -23,8 +23,7 @@ Friend Class PathOutputStorage
     Public Function CreateStream(context As OutputStreamContext) As OutputStream Implements IOutputStorage.CreateStream
         ' File.Create overwrites an existing file, so a second stream request replaces the
         ' earlier output.
-        Dim str As Stream = File.Create(Me.Path)
-        Return New OutputStream(str, context.Uri)
+        Return New OutputStream(File.Create(Me.Path), context.Uri)
     End Function
 
     Public Sub ReleaseStream(stream As OutputStream) Implements IOutputStorage.ReleaseStream

@@ -139,7 +139,6 @@ Namespace Xml
         Dim matchType As Match = Regex.Match(elem.Value, String.Format(pattern, "type"), RegexOptions.IgnoreCase Or RegexOptions.Multiline Or RegexOptions.ExplicitCapture)
         Dim matchHref As Match = Regex.Match(elem.Value, String.Format(pattern, "href"), RegexOptions.IgnoreCase Or RegexOptions.Multiline Or RegexOptions.ExplicitCapture)
 
-        Dim href As String = matchHref.Groups("result").Value
         Me._XmlStylesheet = New XmlStylesheet(matchType.Groups("result").Value, matchHref.Groups("result").Value)
         Me._HasStylesheet = matchHref.Groups("result").Success
         If Not Me._HasStylesheet Then

@@ -913,15 +913,11 @@ Namespace Web
         End Function
 
         Private Function CreateBRElement(htmlDocument As Html.HTMLDocument) As Html.HTMLBRElement
-            Dim retVal As Html.HTMLBRElement
-            retVal = htmlDocument.CreateElement("br")
-            Return retVal
+            Return htmlDocument.CreateElement("br")
         End Function
 
         Private Function CreateHRElement(htmlDocument As Html.HTMLDocument) As Html.HTMLElement
-            Dim retVal As Html.HTMLElement
-            retVal = htmlDocument.CreateElement("hr")
-            Return retVal
+            Return htmlDocument.CreateElement("hr")
         End Function
 
         Private Function CreateSpanElement(htmlDocument As Html.HTMLDocument, content As String, includeSmallElement As Boolean) As Html.HTMLElement

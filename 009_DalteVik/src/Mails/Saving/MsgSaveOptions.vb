@@ -24,8 +24,7 @@ Namespace Mails.Saving
         Public Property PreserveOriginalDates As Boolean
 
         Protected Overrides Function ConvertSaveOptions() As Object
-            Dim saveOptions As New Aspose.Email.MsgSaveOptions(Me.MailMessageSaveType) With {.PreserveOriginalDates = Me.PreserveOriginalDates}
-            Return saveOptions
+            Return New Aspose.Email.MsgSaveOptions(Me.MailMessageSaveType) With {.PreserveOriginalDates = Me.PreserveOriginalDates}
         End Function
 
     End Class
