@@ -191,9 +191,7 @@ Namespace Pdf
           files.Add(ConvertItem(tmp))
         End Using
       Else
-        Dim tmp = New MELVANIA.IO.FileFactory().Create(attachment)
-
-        files.Add(tmp)
+        files.Add(New MELVANIA.IO.FileFactory().Create(attachment))
       End If
 
       If files IsNot Nothing Then
@@ -386,11 +384,11 @@ Namespace Pdf
 
     Private Function MergeFiles(files As IEnumerable(Of MELVANIA.IO.IFile)) As MELVANIA.IO.IFile
       Dim mdf = MELVANIA.IO.FileFactory.CreateByFileLength(MELVANIA.IO.File.GetFileSize(files), "application/pdf")
-      Dim e = CreatePdfFileEditor()
+      Dim editor = CreatePdfFileEditor()
 
-      If e.Concatenate(files.Select(Function(x) MELVANIA.IO.File.GetStream(x)).ToArray, mdf.Stream) = False Then
-        If e.LastException IsNot Nothing Then
-          Throw e.LastException
+      If editor.Concatenate(files.Select(Function(x) MELVANIA.IO.File.GetStream(x)).ToArray, mdf.Stream) = False Then
+        If editor.LastException IsNot Nothing Then
+          Throw editor.LastException
         End If
       End If
 
@@ -419,14 +417,14 @@ Namespace Pdf
 
     Private Function MergeCore(documents As IEnumerable(Of Aspose.Pdf.Document)) As Aspose.Pdf.Document
       Dim pdf As New Aspose.Pdf.Document()
-      Dim e = CreatePdfFileEditor()
+      Dim editor = CreatePdfFileEditor()
 
       ' When Concatenate fails without a LastException, the unfilled document is still returned.
-      If e.Concatenate(documents.ToArray, pdf) Then
+      If editor.Concatenate(documents.ToArray, pdf) Then
         Return pdf
       Else
-        If e.LastException IsNot Nothing Then
-          Throw e.LastException
+        If editor.LastException IsNot Nothing Then
+          Throw editor.LastException
         End If
       End If
 
