@@ -44,20 +44,20 @@ Namespace Words
 
         Public Overloads Function ToString(format As MELVANIA.Documents.Saving.SaveFormat) As String
             ' Inclusive extraction, so the clones keep the bookmark's own start and end markers.
-            Dim _list As ArrayList = ExtractContent(AsposeBookmark.BookmarkStart, AsposeBookmark.BookmarkEnd, True)
-            Dim _document As New Aspose.Words.Document
+            Dim extractedNodes As ArrayList = ExtractContent(AsposeBookmark.BookmarkStart, AsposeBookmark.BookmarkEnd, True)
+            Dim bookmarkDocument As New Aspose.Words.Document
             ' A new Document starts with an empty paragraph; clearing the body leaves only the
             ' extracted nodes in the output.
-            _document.FirstSection.Body.RemoveAllChildren()
-            Dim importer As New NodeImporter(AsposeDocument, _document, ImportFormatMode.KeepSourceFormatting)
+            bookmarkDocument.FirstSection.Body.RemoveAllChildren()
+            Dim importer As New NodeImporter(AsposeDocument, bookmarkDocument, ImportFormatMode.KeepSourceFormatting)
 
             ' Loop through the cloned nodes and import them into DestDoc from SourceDoc.
-            For Each node As Node In _list
+            For Each node As Node In extractedNodes
                 Dim importedNode As Node = importer.ImportNode(node, True)
-                _document.FirstSection.Body.AppendChild(importedNode)
+                bookmarkDocument.FirstSection.Body.AppendChild(importedNode)
             Next
-            Dim s As String = _document.ToString(SaveFormatConverter.ConvertToWords(format))
-            _document = Nothing
+            Dim s As String = bookmarkDocument.ToString(SaveFormatConverter.ConvertToWords(format))
+            bookmarkDocument = Nothing
             Return s
         End Function
 
@@ -70,7 +70,7 @@ Namespace Words
             VerifyParameterNodes(startNode, endNode)
 
             ' Create a list in which to store the extracted nodes.
-            Dim _list As New ArrayList
+            Dim extractedNodes As New ArrayList
 
             ' Keep a record of the original nodes passed to this method to split marker nodes if needed.
             Dim originalStartNode As Node = startNode
@@ -112,30 +112,30 @@ Namespace Words
                         ' of a run of text, the part of the text in the beginning of the run gets included
                         ' and we need this partial content to appear in its appropriate place) provided we are doing an inclusive import.
                         ' We don't specify the start and end is inclusive of, so appropriate checks are required.
-                        ProcessMarker(cloneNode, _list, originalStartNode, isInclusive, isStartNode, isEndSibling)
+                        ProcessMarker(cloneNode, extractedNodes, originalStartNode, isInclusive, isStartNode, isEndSibling)
                         isStartNode = False
                     End If
 
                     If isEndSibling Then
                         ' The last extracted node can also be a copy of the end node
                         ' (e.g. we am in the middle of a run, and the rest of the run after the end node has to be included as well).
-                        ProcessMarker(cloneNode, _list, originalEndNode, isInclusive, isStartNode, isEndSibling)
+                        ProcessMarker(cloneNode, extractedNodes, originalEndNode, isInclusive, isStartNode, isEndSibling)
                         isInsideNodes = False
                     End If
                 Else
-                    _list.Add(cloneNode)
+                    extractedNodes.Add(cloneNode)
                 End If
 
                 ' At the end of a section, continue in the next one.
                 If currentNode.NextSibling Is Nothing AndAlso isInsideNodes Then
                     'Move to the next section
-                    currentNode = CType(CType(currentNode.GetAncestor(NodeType.Section).NextSibling, Section).Body, CompositeNode).FirstChild
+                    currentNode = CType(currentNode.GetAncestor(NodeType.Section).NextSibling, Section).Body.FirstChild
                 Else
                     ' Keep moving to the next sibling in the node collection until we find the end node.
                     currentNode = currentNode.NextSibling
                 End If
             End While ' end While
-            Return _list
+            Return extractedNodes
         End Function
 
         ''' <summary>
