@@ -389,19 +389,19 @@ Namespace Words
             ' This yields one name per group, ignoring case, taken from the first property seen.
             ' For example, group values "A", "a", "B" give "A" and "B". Every group property needs
             ' a value, since ToString is called on it.
-            Dim d = (From dp As DocumentProperty In Me.Items Where dp.Name.StartsWith(Constants.CUSTOM_PROPERTY_PREFIX, StringComparison.OrdinalIgnoreCase) AndAlso dp.Name.EndsWith(Constants.CUSTOM_PROPERTY_FIELD_GROUP_SUFFIX, StringComparison.OrdinalIgnoreCase)).Distinct(New RadioGroudNameComparer()).Select(Function(dp) dp.Value.ToString()).ToList()
+            Dim groupNames = (From dp As DocumentProperty In Me.Items Where dp.Name.StartsWith(Constants.CUSTOM_PROPERTY_PREFIX, StringComparison.OrdinalIgnoreCase) AndAlso dp.Name.EndsWith(Constants.CUSTOM_PROPERTY_FIELD_GROUP_SUFFIX, StringComparison.OrdinalIgnoreCase)).Distinct(New RadioGroudNameComparer()).Select(Function(dp) dp.Value.ToString()).ToList()
             Dim res As New List(Of DocumentProperties)
 
-            If d IsNot Nothing Then
-                For Each r As String In d
+            If groupNames IsNot Nothing Then
+                For Each groupName As String In groupNames
                     ' Each group is a new collection holding the same DocumentProperty instances
                     ' as this one. Disposing a returned group disposes those shared items, because
                     ' Dispose calls Dispose on every item.
-                    Dim dc As New DocumentProperties()
-                    For Each gp As DocumentProperty In (From dp As DocumentProperty In Me.Items Where dp.Name.StartsWith(Constants.CUSTOM_PROPERTY_PREFIX, StringComparison.OrdinalIgnoreCase) AndAlso dp.Name.EndsWith(Constants.CUSTOM_PROPERTY_FIELD_GROUP_SUFFIX, StringComparison.OrdinalIgnoreCase) AndAlso String.Compare(dp.Value.ToString(), r, StringComparison.OrdinalIgnoreCase) = 0)
-                        dc.Add(gp)
+                    Dim groupProperties As New DocumentProperties()
+                    For Each gp As DocumentProperty In (From dp As DocumentProperty In Me.Items Where dp.Name.StartsWith(Constants.CUSTOM_PROPERTY_PREFIX, StringComparison.OrdinalIgnoreCase) AndAlso dp.Name.EndsWith(Constants.CUSTOM_PROPERTY_FIELD_GROUP_SUFFIX, StringComparison.OrdinalIgnoreCase) AndAlso String.Compare(dp.Value.ToString(), groupName, StringComparison.OrdinalIgnoreCase) = 0)
+                        groupProperties.Add(gp)
                     Next
-                    res.Add(dc)
+                    res.Add(groupProperties)
                 Next
             End If
 

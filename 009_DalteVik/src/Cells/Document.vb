@@ -317,10 +317,10 @@ Namespace Cells
 															  worksheet.Cells.MaxDisplayRange.ColumnCount, options)
 
 				resultTable.TableName = worksheet.Name
-			Catch exception1 As SystemException
+			Catch systemException As SystemException
 				Throw
 
-			Catch exception2 As ApplicationException
+			Catch applicationException As ApplicationException
 				Throw
 
 			Catch ex As Exception
@@ -612,31 +612,31 @@ Namespace Cells
 			' loop would change the collection being enumerated.
 			Dim sheetsForRemove As New Collection(Of DataTable)()
 			For Each dt As DataTable In GetOriginalDataTables(ds)
-				Dim dta As DataTable = GetPictureDataTable(ds, dt)
+				Dim pictureTable As DataTable = GetPictureDataTable(ds, dt)
 
-				If dta IsNot Nothing Then
-					sheetsForRemove.Add(dta)
+				If pictureTable IsNot Nothing Then
+					sheetsForRemove.Add(pictureTable)
 
 					' находим колонки, в которых есть ссылки на картинки
 					Dim columns As New Collection(Of Tuple(Of Integer, Integer))() 'item1 - PictureColumn, item2 - PictureColumnDestination
 
-					For i = 0 To dta.Columns.Count - 1
+					For i = 0 To pictureTable.Columns.Count - 1
 						' A destination column is added only for picture-table columns that hold
 						' at least one value.
-						If dta.AsEnumerable().FirstOrDefault(Function(r) r(i) IsNot DBNull.Value) IsNot Nothing Then
+						If pictureTable.AsEnumerable().FirstOrDefault(Function(r) r(i) IsNot DBNull.Value) IsNot Nothing Then
 							' The destination column keeps the picture column's type. That is a
 							' byte array after Export and a string after ExportPictures(ds).
-							dt.Columns.Add($"{dt.Columns(i).ColumnName}{columnPictureSuffix}", dta.Columns(i).DataType)
+							dt.Columns.Add($"{dt.Columns(i).ColumnName}{columnPictureSuffix}", pictureTable.Columns(i).DataType)
 							columns.Add(New Tuple(Of Integer, Integer)(i, dt.Columns.Count - 1))
 						End If
 					Next
 
 					' Rows are matched by index, so the original table needs at least as many rows
 					' as its picture table.
-					For i = 0 To dta.Rows.Count - 1
+					For i = 0 To pictureTable.Rows.Count - 1
 						For Each t In columns
-							If dta.AsEnumerable().ElementAtOrDefault(i)(t.Item1) IsNot DBNull.Value Then
-								dt.Rows(i)(t.Item2) = dta.AsEnumerable().ElementAtOrDefault(i)(t.Item1)
+							If pictureTable.AsEnumerable().ElementAtOrDefault(i)(t.Item1) IsNot DBNull.Value Then
+								dt.Rows(i)(t.Item2) = pictureTable.AsEnumerable().ElementAtOrDefault(i)(t.Item1)
 							End If
 						Next
 
@@ -679,12 +679,12 @@ Namespace Cells
 			' ds. Only the copy's table names are used, and the picture table is still looked up
 			' in the live ds.
 			For Each dt As DataTable In GetOriginalDataTables(ds.Copy())
-				Dim dta As DataTable = GetPictureDataTable(ds, dt)
+				Dim pictureTable As DataTable = GetPictureDataTable(ds, dt)
 
-				If dta IsNot Nothing Then
+				If pictureTable IsNot Nothing Then
 					' Numbering continues across tables and advances only by files actually
 					' written.
-					no += ExportPicturesDataSet(ds, dta, folderPath, fileNamePrefix, no, picturesNeededNumerationSpace)
+					no += ExportPicturesDataSet(ds, pictureTable, folderPath, fileNamePrefix, no, picturesNeededNumerationSpace)
 				End If
 			Next
 

@@ -537,9 +537,9 @@ Namespace Pdf
             If Pages.Count = 0 Then Pages.Add()
             ' The PDF-specific steps run only for PDF save options, and other options pass through
             ' unchanged.
-            Dim pdfsava = TryCast([opt], IPdfSaveOptions)
-            If pdfsava IsNot Nothing Then
-                PreSavePdfSaveOptions(pdfsava)
+            Dim pdfOptions = TryCast([opt], IPdfSaveOptions)
+            If pdfOptions IsNot Nothing Then
+                PreSavePdfSaveOptions(pdfOptions)
             End If
 
             Return [opt]

@@ -52,7 +52,7 @@ Namespace Pdf.Forms
         ''' and it returns True. Field sizes and lists are applied before the submit scripts.
         ''' </summary>
         Public Function AcceptExtendedProperties() As Boolean
-            Dim r As Boolean = True
+            Dim result As Boolean = True
 
             Try
                 'Setting submit buttons on click
@@ -62,11 +62,11 @@ Namespace Pdf.Forms
                     AcceptFormButtonsToSubmitButtons(mRelevantMetaData)
                 End If
             Catch ex As System.Exception
-                r = False
+                result = False
                 Logger.Log(ex)
             End Try
 
-            Return r
+            Return result
         End Function
 
         Private Function GetExtendedPropertyValue(ByVal metadata As IEnumerable(Of IXmpValue), ByVal key As String) As Object
