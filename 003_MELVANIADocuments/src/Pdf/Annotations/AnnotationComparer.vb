@@ -69,10 +69,10 @@ Namespace Pdf.Annotations
         ''' Reads the same key from both annotations, then compares the two values.
         ''' </summary>
         Private Function Compare(Of T As IComparable(Of T))(ByVal func As Func(Of IAnnotation, T), ByVal x As IAnnotation, ByVal y As IAnnotation, ByRef compareToResult As Integer) As Boolean
-            Dim x_Value = func.Invoke(x)
-            Dim y_Value = func.Invoke(y)
+            Dim xValue = func.Invoke(x)
+            Dim yValue = func.Invoke(y)
 
-            Return Compare(Of T)(x_Value, y_Value, compareToResult)
+            Return Compare(Of T)(xValue, yValue, compareToResult)
         End Function
 
         Private Function Compare(Of T As IComparable(Of T))(x As T, y As T, ByRef compareToResult As Integer) As Boolean

@@ -12,10 +12,10 @@ Namespace Pdf.IDocumentMetadataExtensions
         Public Sub Add(pdfDocumentMetadata As IDocumentMetadata, ByVal prefix As String, ByVal name As String, ByVal value As Object)
             ' Unlike the overload that takes a namespace, this one looks the namespace up from the
             ' prefix in the registered schemas.
-            Dim x As IXmpValue = New XmpValue(prefix, name, value)
+            Dim newValue As IXmpValue = New XmpValue(prefix, name, value)
             Dim [namespace] = pdfDocumentMetadata.ExtensionSchemas.GetNamespace(prefix)
 
-            pdfDocumentMetadata.Add(prefix, x, [namespace])
+            pdfDocumentMetadata.Add(prefix, newValue, [namespace])
         End Sub
 
         <Extension>
@@ -56,13 +56,13 @@ Namespace Pdf.IDocumentMetadataExtensions
             If String.IsNullOrEmpty([namespace]) Then Return Nothing
 
             For Each x In pdfDocumentMetadata.ExtensionSchemas
-                Dim d = x.Value?.Description
-                Dim schemaNamespace = d?.Namespace
+                Dim schemaDescription = x.Value?.Description
+                Dim schemaNamespace = schemaDescription?.Namespace
 
                 ' The namespace match ignores case and the first matching schema wins. A schema
                 ' with no prefix returns String.Empty, so a match is never Nothing.
                 If Not String.IsNullOrEmpty(schemaNamespace) AndAlso String.Equals(schemaNamespace, [namespace], StringComparison.OrdinalIgnoreCase) Then
-                    Return If(d.Prefix, String.Empty)
+                    Return If(schemaDescription.Prefix, String.Empty)
                 End If
             Next
 
@@ -71,12 +71,12 @@ Namespace Pdf.IDocumentMetadataExtensions
 
         <Extension>
         Public Function TryGetPrefix(pdfDocumentMetadata As IDocumentMetadata, ByVal [namespace] As String, ByRef result As String) As Boolean
-            Dim x = pdfDocumentMetadata.GetPrefix([namespace])
+            Dim foundPrefix = pdfDocumentMetadata.GetPrefix([namespace])
 
             ' A match with an empty prefix still counts as success. On failure result is left
             ' unchanged.
-            If x IsNot Nothing Then
-                result = x
+            If foundPrefix IsNot Nothing Then
+                result = foundPrefix
                 Return True
             End If
 
@@ -88,13 +88,13 @@ Namespace Pdf.IDocumentMetadataExtensions
             If String.IsNullOrEmpty(prefix) Then Return Nothing
 
             For Each x In pdfDocumentMetadata.ExtensionSchemas
-                Dim d = x.Value?.Description
-                Dim schemaPrefix = d?.Prefix
+                Dim schemaDescription = x.Value?.Description
+                Dim schemaPrefix = schemaDescription?.Prefix
 
                 ' The prefix match ignores case and the first matching schema wins. A schema with
                 ' no namespace returns String.Empty.
                 If Not String.IsNullOrEmpty(schemaPrefix) AndAlso String.Equals(schemaPrefix, prefix, StringComparison.OrdinalIgnoreCase) Then
-                    Return If(d.Namespace, String.Empty)
+                    Return If(schemaDescription.Namespace, String.Empty)
                 End If
             Next
 
@@ -103,12 +103,12 @@ Namespace Pdf.IDocumentMetadataExtensions
 
         <Extension>
         Public Function TryGetNamespace(pdfDocumentMetadata As IDocumentMetadata, ByVal prefix As String, ByRef result As String) As Boolean
-            Dim x = pdfDocumentMetadata.GetNamespace(prefix)
+            Dim foundNamespace = pdfDocumentMetadata.GetNamespace(prefix)
 
             ' A match with an empty namespace still counts as success. On failure result is left
             ' unchanged.
-            If x IsNot Nothing Then
-                result = x
+            If foundNamespace IsNot Nothing Then
+                result = foundNamespace
                 Return True
             End If
 
