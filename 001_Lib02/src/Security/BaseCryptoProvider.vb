@@ -372,7 +372,7 @@ Public Class BaseCryptoProvider
 
 		Dim zs As ZipOutputStream = Nothing
 		Dim ze As ZipEntry = Nothing
-		Dim within As FileStream = Nothing
+		Dim archiveStream As FileStream = Nothing
 		Dim mStream As MemoryStream = Nothing
 
 		Try
@@ -410,11 +410,11 @@ Public Class BaseCryptoProvider
 				End Try
 			Loop
 			zs.Finish()
-			within = New FileStream(inArchivfilename, FileMode.OpenOrCreate, FileAccess.Write)
-			within.SetLength(0)
+			archiveStream = New FileStream(inArchivfilename, FileMode.OpenOrCreate, FileAccess.Write)
+			archiveStream.SetLength(0)
 			mStream.Position = 0
-			rv = InternalEncryptStream(mStream, within)
-			within.Flush()
+			rv = InternalEncryptStream(mStream, archiveStream)
+			archiveStream.Flush()
 		Catch ex As Exception
 			_lastException = ex
 			rv = False
@@ -425,8 +425,8 @@ Public Class BaseCryptoProvider
 			If Not mStream Is Nothing Then
 				mStream.Close()
 			End If
-			If Not within Is Nothing Then
-				within.Close()
+			If Not archiveStream Is Nothing Then
+				archiveStream.Close()
 			End If
 		End Try
 		Return rv

@@ -234,7 +234,7 @@ Partial Public Class DataProtector
 
     Public Shared Function Zip(stream As MemoryStream) As MemoryStream
 
-        Using mySelf As New MemoryStream, outputStream As New SharpZipLib.Zip.ZipOutputStream(mySelf)
+        Using zippedData As New MemoryStream, outputStream As New SharpZipLib.Zip.ZipOutputStream(zippedData)
 
 
             outputStream.SetLevel(9) ' 0-9, 9 being the highest level of compression
@@ -251,7 +251,7 @@ Partial Public Class DataProtector
             End While
             outputStream.Finish()
             outputStream.Close()
-            Dim bf As New MemoryStream(mySelf.ToArray()) : bf.Position = 0
+            Dim bf As New MemoryStream(zippedData.ToArray()) : bf.Position = 0
             Return bf
         End Using
 
