@@ -331,11 +331,11 @@ Partial Public Class ThinClient : Implements IDisposable
 		Dim cData As DataSet
 		Dim localPingTimer As PingTimer
 
-		Dim x As Integer
-		' x counts the attempts left: 2 when auto-reconnect is enabled, otherwise 1. Each pass
+		Dim attemptsLeft As Integer
+		' The attempts left: 2 when auto-reconnect is enabled, otherwise 1. Each pass
 		' through the loop takes one, whether it ended in a server response or in an exception
 		' that is not a timeout or an abort.
-		x = If(_enableAutoReconnect, 1, 0) + 1
+		attemptsLeft = If(_enableAutoReconnect, 1, 0) + 1
 
 		sr = Nothing
 		localPingTimer = _pingTimer
@@ -380,9 +380,9 @@ Partial Public Class ThinClient : Implements IDisposable
 						clientProtocol.Parameters("Request") = DataProtector.Protect(clientProtocol, serRequest)
 
 						Using serviceProtocol As Protocol = _serverConnection.GenQuery(clientProtocol)
-							sr = New ServerResponse(clientProtocol, serRequest, serviceProtocol, mainRowCardinality) With {.Reconnected = _enableAutoReconnect AndAlso x < 2}
+							sr = New ServerResponse(clientProtocol, serRequest, serviceProtocol, mainRowCardinality) With {.Reconnected = _enableAutoReconnect AndAlso attemptsLeft < 2}
 
-							x -= 1
+							attemptsLeft -= 1
 
 							Select Case sr.ServerErrorCode
 								Case enumReturnCode.CommFailed
@@ -393,11 +393,11 @@ Partial Public Class ThinClient : Implements IDisposable
 									' and the request token, if one is used, has not been aborted.
 									' Continue Do still runs the Finally block, so EndRequest is
 									' called once for every attempt, not once per call.
-									If x > 0 AndAlso (Not useRequestToken OrElse Not requestToken.Aborted) Then Continue Do
+									If attemptsLeft > 0 AndAlso (Not useRequestToken OrElse Not requestToken.Aborted) Then Continue Do
 
 								Case enumReturnCode.NoConnection
 
-									If x > 0 AndAlso (Not useRequestToken OrElse Not requestToken.Aborted) Then Continue Do
+									If attemptsLeft > 0 AndAlso (Not useRequestToken OrElse Not requestToken.Aborted) Then Continue Do
 							End Select
 
 							' Every other error code, NoError included, goes back unchanged. Only
@@ -432,7 +432,7 @@ Partial Public Class ThinClient : Implements IDisposable
 							' failure result is returned.
 							sr = Nothing
 
-							x -= 1
+							attemptsLeft -= 1
 						End If
 
 					Finally
@@ -440,12 +440,12 @@ Partial Public Class ThinClient : Implements IDisposable
 						' exception. It gets the response, or the shared failure result when there
 						' is none, plus the attempts left. That is why sr is set to the timeout or
 						' abort result before those are returned.
-						If useRequestToken Then requestToken.EndRequest(If(sr, _genQueryCoreFailureResult), x)
+						If useRequestToken Then requestToken.EndRequest(If(sr, _genQueryCoreFailureResult), attemptsLeft)
 					End Try
 				End Using
 			End With
 
-        Loop While x > 0
+        Loop While attemptsLeft > 0
 
         ' Reached only when every attempt ended in a retryable exception.
         Return _genQueryCoreFailureResult
@@ -968,7 +968,7 @@ Partial Public Class ThinClient : Implements IDisposable
 	Public Function GetResourceProvider(storageItem As IO.StorageInfo.StorageItem, info As ResourceInfo,
 	 Optional ByVal dbObjectReader As Func(Of Byte()) = Nothing, Optional ByVal dbObjectWriter As Action(Of Byte()) = Nothing) As Response(Of ResourceProvider)
 
-		Dim pr As ServerConnection = Nothing
+		Dim connection As ServerConnection = Nothing
 		Dim args As KeyValuePair(Of String, Object)() = {
 			New KeyValuePair(Of String, Object)(
 			"storageItem", storageItem),
@@ -988,12 +988,12 @@ Partial Public Class ThinClient : Implements IDisposable
 
 		' The connection is fixed here. The provider's factory always returns this instance, which
 		' may be Nothing, and never a later reconnected one.
-		pr = If(_serverConnection,
+		connection = If(_serverConnection,
 													   OpenConnectionCore())
 
-		Return ResourceProvider.CreateResourceProvider(If(pr Is Nothing, Nothing, pr.Session.SessionId),
+		Return ResourceProvider.CreateResourceProvider(If(connection Is Nothing, Nothing, connection.Session.SessionId),
 														_identity.User, storageItem, info,
-														Function() pr,
+														Function() connection,
 														dbObjectReader, dbObjectWriter)
 	End Function
 

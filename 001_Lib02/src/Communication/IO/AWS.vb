@@ -97,7 +97,7 @@ Namespace Communication.IO
 				' This runs at most two passes of check-then-create. A failed create on the first
 				' pass is retried once after checking again; a second failure either throws or
 				' leaves the instance unregistered.
-				For loopy = 0 To 1
+				For attempt = 0 To 1
 					Dim exists = Me.Wait(Client.BucketExistsAsync(New BucketExistsArgs().WithBucket(bucketId), ct), cts, 5000)
 					If exists.Success Then Exit For
 					Try
@@ -106,7 +106,7 @@ Namespace Communication.IO
 						Dim makeError = Me.Wait(Client.MakeBucketAsync(New MakeBucketArgs().WithBucket(bucketId).WithObjectLock(), ct), cts, 5000)
 						If makeError IsNot Nothing Then Throw makeError
 					Catch ex As Exception
-						If loopy <> 0 Then
+						If attempt <> 0 Then
 							If throwException Then Throw
 							doContinue = True
 							Exit For
@@ -126,14 +126,14 @@ Namespace Communication.IO
 				' names must be lowercase.
 				Me.PWCBucketId = Lib04.Common.CommonFunctions.CommonFunctions.GenerateHash32Id(bucketId).ToLowerInvariant()
 
-				For loopy = 0 To 1
+				For attempt = 0 To 1
 					Dim exists = Me.Wait(Client.BucketExistsAsync(New BucketExistsArgs().WithBucket(Me.PWCBucketId), ct), cts, 5000)
 					If exists.Success Then Exit For
 					Try
 						Dim makePwcError = Me.Wait(Client.MakeBucketAsync(New MakeBucketArgs().WithBucket(Me.PWCBucketId), ct), cts, 5000)
 						If makePwcError IsNot Nothing Then Throw makePwcError
 					Catch ex As Exception
-						If loopy <> 0 Then
+						If attempt <> 0 Then
 							If throwException Then Throw New Exception("Unable to create pwc-bucket.", ex)
 							doContinue = True
 							Exit For

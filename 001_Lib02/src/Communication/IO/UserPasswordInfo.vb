@@ -1266,7 +1266,7 @@ Public Class UserPasswordInfo
                       Select upi.Value
             End If
 
-            Dim adminCredentialLists As IEnumerable(Of List(Of LoginCredentials)) = From us In adminUsers Select us._credentials.GetLoginCredentials
+            Dim adminCredentialLists As IEnumerable(Of List(Of LoginCredentials)) = From adminUser In adminUsers Select adminUser._credentials.GetLoginCredentials
             Dim adminCredentials As New HashSet(Of LoginCredentials)
             For Each l In adminCredentialLists
               adminCredentials.UnionWith(l)
@@ -1282,8 +1282,8 @@ Public Class UserPasswordInfo
             Next upi
 
             Dim adminVariables As New HashSet(Of UserVariable)
-            For Each us In adminUsers
-              adminVariables.UnionWith(us._variables.ToList)
+            For Each adminUser In adminUsers
+              adminVariables.UnionWith(adminUser._variables.ToList)
             Next
             For Each upi As UserPasswordInfo In targetUsers
               For Each var As UserVariable In adminVariables
