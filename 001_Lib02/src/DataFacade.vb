@@ -148,7 +148,7 @@ Public MustInherit Class DataFacade
     _sdc = New DataFacade.SeparatedDataCollection(_ds)
     ' readOnly gives in, which blocks AddDocInfo, AddTargetInfo and AddClientParam by index.
     ' Otherwise inout.
-    _direction = CType(If([readOnly], enumDirection.[in], enumDirection.inout), enumDirection)
+    _direction = If([readOnly], enumDirection.[in], enumDirection.inout)
     InitClass()
     ' ArrayList vorbelegen
     For k As Integer = 0 To Count - 1
@@ -733,7 +733,7 @@ Public MustInherit Class DataFacade
   ''' <remarks></remarks>
   Public Overloads Shared Function NVL(dbValue As Object, Optional insteadOfDBNull As Object = Nothing) As Object
     ' Only DBNull.Value is replaced. Nothing passes through unchanged.
-    If DirectCast(dbValue Is DBNull.Value, Boolean) Then
+    If dbValue Is DBNull.Value Then
       Return insteadOfDBNull
     Else
       Return dbValue

@@ -72,7 +72,7 @@ Namespace Communication
     Public Function GetInfo(docInfoType As PatConstants.enumDocInfoType) As DocInfo
       ' HashSet order is not defined, so with several infos of one type it is not fixed which one
       ' is returned.
-      Return CType(If(Me.DocInfos(docInfoType), New HashSet(Of DocInfo)), IEnumerable(Of DocInfo)).FirstOrDefault()
+      Return If(Me.DocInfos(docInfoType), New HashSet(Of DocInfo)).FirstOrDefault()
     End Function
 
     Protected Overrides Sub InsertItem(index As Integer, item As DocInfo)

@@ -550,7 +550,7 @@ Namespace Communication
                         ' identity and the session all match and that session still answers a
                         ' ping.
                         If newServerConnection.LoginIdentity.Equals(ioCurrentServerConnection.LoginIdentity) AndAlso newServerConnection.Session.Equals(ioCurrentServerConnection.Session) _
-                            AndAlso newServerConnection.Ping(CType(ioCurrentServerConnection.Session, SessionSetting)) Then
+                            AndAlso newServerConnection.Ping(ioCurrentServerConnection.Session) Then
                             ' After the swap, the new instance holds the old, still-open session,
                             ' and the session just created by InitService moves to the old
                             ' instance, which then closes it.

@@ -96,10 +96,10 @@ Namespace Communication
                 ep = New Protocol(_serverConnection.Session.SessionId, _serverConnection.CultureInfo)
                 If request IsNot Nothing Then
                   Backbone.Singleton.DispatchServiceRequest(request, enumEventBusRunAt.CurrentThread)
-                  If CType(request.Response, Dictionary(Of String, Object)) Is Nothing Then
+                  If request.Response Is Nothing Then
                     ep(0, Nothing) = Nothing
                   Else
-                    ep(0, Nothing) = DataProtector.Protect(ep, DataProtector.SerializeBinary(CType(request.Response, Dictionary(Of String, Object))))
+                    ep(0, Nothing) = DataProtector.Protect(ep, DataProtector.SerializeBinary(request.Response))
                   End If
                 Else
                   ep(0, Nothing) = Nothing

@@ -1031,8 +1031,7 @@ Partial Public Class ThinClient : Implements IDisposable
 			If re.Failure Is Nothing Then
 				Dim rp As Response(Of ResourceProvider)
 
-				rp = CType(GetResourceProvider(re.Success, dbObjectReader, dbObjectWriter
-														), Response(Of ResourceProvider))
+				rp = GetResourceProvider(re.Success, dbObjectReader, dbObjectWriter)
 				' A provider obtained by type and id is reset to not being a private working copy.
 				If rp.Success IsNot Nothing Then rp.Success.ResetIsPrivateWorkingCopy()
 

@@ -779,7 +779,7 @@ Namespace Communication.IO
             Dim cols As PatConstants.TableDefs.CONTENTSTREAMINFORow = tmpTable.AddCONTENTSTREAMINFORow(0, 0, False, Nothing, Nothing, True, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, 0, Guid.NewGuid.ToString("N"))
             cols.AcceptChanges()
             ' Little performance improvement to avoid data types marshalling
-            Me._contentStreamInfoTable = CType(tmpTable, DataTable).Copy()
+            Me._contentStreamInfoTable = tmpTable.Copy()
             Me._contentStreamInfo = Me._contentStreamInfoTable.Rows(0)
             tmpTable = Nothing
             Me._processedContentStreamInfo = Nothing

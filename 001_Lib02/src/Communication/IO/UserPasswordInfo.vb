@@ -1249,7 +1249,7 @@ Public Class UserPasswordInfo
 
             ' Settings of the administration users (names starting with "~") are passed on to the other users
             Dim adminUsers As IEnumerable(Of UserPasswordInfo) = From upi As KeyValuePair(Of String, UserPasswordInfo) In userPasswordInfos
-                                                          Where CBool(upi.Value.UserName.StartsWith("~"))
+                                                          Where upi.Value.UserName.StartsWith("~")
                                                           Select upi.Value
 
             Dim targetUsers As IEnumerable(Of UserPasswordInfo) = Nothing
@@ -1262,7 +1262,7 @@ Public Class UserPasswordInfo
                       Select upi.Value
             Else
               targetUsers = From upi As KeyValuePair(Of String, UserPasswordInfo) In userPasswordInfos
-                      Where CBool(Not upi.Value.UserName.StartsWith("~"))
+                      Where Not upi.Value.UserName.StartsWith("~")
                       Select upi.Value
             End If
 
@@ -1351,7 +1351,7 @@ Public Class UserPasswordInfo
       Else
         Dim pwdArray As List(Of Char) = loginCredentials.ConvertPasswordToCharList
         pwdArray.Add(ChrW(0))
-        Return WNetAddConnection2(New NETRESOURCE(uncMatch.Groups("RemoteName").Value), pwdArray.ToArray, CStr(loginCredentials.UserName & (Chr(0))), CONNECT_UPDATE_PROFILE)
+        Return WNetAddConnection2(New NETRESOURCE(uncMatch.Groups("RemoteName").Value), pwdArray.ToArray, loginCredentials.UserName & (Chr(0)), CONNECT_UPDATE_PROFILE)
       End If
     End Function
 
