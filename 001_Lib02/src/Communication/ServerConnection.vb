@@ -332,8 +332,7 @@ Namespace Communication
         Private Function GetStackTrace() As String
             ' Skipping one frame leaves this helper out of the trace. File and line details appear
             ' only where symbols are available.
-            Dim st = New StackTrace(1, True)
-            Return st.ToString()
+            Return New StackTrace(1, True).ToString()
         End Function
 
         Private Function CreateSession(ByVal response As Protocol, ByVal rsa As RSACryptoServiceProvider, ByVal serializedTimeZoneInfo As String) As enumReturnCode

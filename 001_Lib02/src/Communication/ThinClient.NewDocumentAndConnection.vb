@@ -30,8 +30,7 @@ Namespace Communication
             Dim resource As String = $"{product.ToString}{VersionPostfix}.{GetSetupFileExtension(product)}"
 
             Dim resInfo As New ResourceInfo(Identity.Firm, "PO.XDOC", Nothing, filename, filename, False, resource, Nothing, "SETUP", Nothing, "application/octet-stream")
-            Dim fo = GetResourceProvider(resInfo, Nothing, Nothing)
-            Return fo.Success.GetContentStream
+            Return GetResourceProvider(resInfo, Nothing, Nothing).Success.GetContentStream
         End Function
         Private Function GetSetupFileExtension(product As enumTelteriaClientProgram) As String
             Return "msi"

@@ -40,8 +40,7 @@ Namespace Communication.IO
         If innerExceptions Is Nothing OrElse innerExceptions.Count = 0 Then
           Return Nothing
         Else
-          Dim nl As String = vbCrLf
-          Return String.Join(nl, From innerException As Exception In innerExceptions
+          Return String.Join(vbCrLf, From innerException As Exception In innerExceptions
                                  Let message As String = If(innerException Is Nothing, Nothing, innerException.Message)
                                  Where Not String.IsNullOrEmpty(message)
                                  Select message)

@@ -56,8 +56,7 @@ Namespace Communication.IO
         ElseIf DirectCast(Me._cmisRepository, CmisObjectModel.Client.CmisDataModelObject).LastException IsNot Nothing Then
           Return DirectCast(Me._cmisRepository, CmisObjectModel.Client.CmisDataModelObject).LastException
         Else
-          Dim iOException As New System.IO.FileNotFoundException(String.Concat("Object not found: ", MyBase._detail.ObjectId), MyBase._detail.ObjectId)
-          Return iOException
+          Return New System.IO.FileNotFoundException(String.Concat("Object not found: ", MyBase._detail.ObjectId), MyBase._detail.ObjectId)
         End If
       End Function
 
@@ -134,8 +133,7 @@ Namespace Communication.IO
         ElseIf DirectCast(Me._cmisRepository, CmisObjectModel.Client.CmisDataModelObject).LastException IsNot Nothing Then
           Return DirectCast(Me._cmisRepository, CmisObjectModel.Client.CmisDataModelObject).LastException
         Else
-          Dim notFound As New System.IO.FileNotFoundException(String.Concat("Object not found: ", MyBase._detail.ObjectId), MyBase._detail.ObjectId)
-          Return notFound
+          Return New System.IO.FileNotFoundException(String.Concat("Object not found: ", MyBase._detail.ObjectId), MyBase._detail.ObjectId)
         End If
       End Function
 
