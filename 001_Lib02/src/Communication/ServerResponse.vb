@@ -34,7 +34,7 @@ Namespace Communication
     ' Constructor für eine negative Server-Antwort
     Public Sub New(errorText As String)
       ' Passes -255 as the error code when the caller has none.
-      Me.New(errorText, CType(-255, PatConstants.enumReturnCode))
+      Me.New(errorText, PatConstants.enumReturnCode.ERRORCODE_UNSPECIFIED)
     End Sub
 
     ' Constructor für eine negative Server-Antwort
@@ -59,9 +59,9 @@ Namespace Communication
 
       ' A missing response, or a response header code of -102, is reported as not connected. The
       ' stored code then becomes -10055 instead of the header's code.
-      If response Is Nothing OrElse response.Headers.ErrorCode = CType(-102, PatConstants.enumReturnCode) Then
+      If response Is Nothing OrElse response.Headers.ErrorCode = PatConstants.enumReturnCode.NoConnection Then
         Me._serverMessages.Add(My.Resources.errNotConnected)
-        Me._serverErrorCode = CType(-10055, PatConstants.enumReturnCode)
+        Me._serverErrorCode = PatConstants.enumReturnCode.NotConnected
       Else
         ' Action is read only from the first QUERY row of an error-free response. Otherwise it
         ' stays Nothing.

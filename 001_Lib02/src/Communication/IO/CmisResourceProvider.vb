@@ -115,7 +115,7 @@ Namespace Communication.IO
 					'' Prevent deletion of this resource when checking in.
 					Me._onPWCRemovedPaused = True
 
-					If Me.IsPrivateWorkingCopy <> 0 Then
+					If Me.IsPrivateWorkingCopy <> enumPrivateWorkingCopy.notCheckedOut Then
 						Dim success As Boolean
 						Dim cmisDocument As CmisObjectModel.Client.CmisDocument = Me.GetDocument()
 

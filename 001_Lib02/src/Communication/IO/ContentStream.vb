@@ -397,7 +397,7 @@ Namespace Communication.IO
         Public ReadOnly Property ErrorCode As PatConstants.enumReturnCode
             Get
                 Return If(Me.Failure Is Nothing, Nothing,
-                          If(TypeOf Me.Failure Is ContentStreamException, DirectCast(Me.Failure, ContentStreamException).ErrorCode, CType(-255, PatConstants.enumReturnCode)))
+                          If(TypeOf Me.Failure Is ContentStreamException, DirectCast(Me.Failure, ContentStreamException).ErrorCode, PatConstants.enumReturnCode.ERRORCODE_UNSPECIFIED))
             End Get
         End Property
 
@@ -449,7 +449,7 @@ Namespace Communication.IO
                 info.AddValue("ErrorCode", CInt(Me.ErrorCode))
             End Sub
 
-            Public ReadOnly ErrorCode As PatConstants.enumReturnCode = CInt(-255)
+            Public ReadOnly ErrorCode As PatConstants.enumReturnCode = PatConstants.enumReturnCode.ERRORCODE_UNSPECIFIED
 
         End Class
 

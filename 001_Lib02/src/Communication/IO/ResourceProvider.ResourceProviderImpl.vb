@@ -237,7 +237,7 @@ Partial Public Class ResourceProvider
                 ' the "N" format.
                 Return New ContentStream() With {
                     .ChunkOffset = 0,
-                    .ChunkPosition = 0,
+                    .ChunkPosition = PatConstants.enumChunkPosition.none,
                     .Detail = _detail,
                     .StreamLength = GetContentStreamLength(),
                     .TransferTicket = Guid.NewGuid().ToString("N")
@@ -384,7 +384,7 @@ Partial Public Class ResourceProvider
 
             Dim result As New ContentStream() With {
                 .ChunkOffset = 0,
-                .ChunkPosition = 0,
+                .ChunkPosition = PatConstants.enumChunkPosition.none,
                 .Detail = _detail.Copy(Nothing),
                 .StreamLength = GetContentStreamLength(),
                 .TransferTicket = Guid.NewGuid().ToString("N")
