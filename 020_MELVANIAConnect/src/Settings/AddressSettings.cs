@@ -46,7 +46,7 @@ namespace MELVANIA.Connect.Settings
                 if (Uri is null)
                 {
                     // With no Uri yet, the host is combined with port 8085.
-                    SetUri( CreateUri( value, 8085 ) );
+                    SetUri( CreateUri( value, ConnectionData.DefaultServicePort ) );
                     RaisePropertiesChanged( nameof( Host ) );
                     return;
                 }
@@ -59,7 +59,7 @@ namespace MELVANIA.Connect.Settings
                     }
                     catch (InvalidOperationException)
                     {
-                        SetUri( CreateUri( value, 8085 ) );
+                        SetUri( CreateUri( value, ConnectionData.DefaultServicePort ) );
                         RaisePropertiesChanged( nameof( Host ) );
                     }
                 }
@@ -70,7 +70,7 @@ namespace MELVANIA.Connect.Settings
         public int Port
         {
             // Reports 8085 while no Uri is set.
-            get => Uri?.Port ?? 8085;
+            get => Uri?.Port ?? ConnectionData.DefaultServicePort;
             set {
                 if (Uri is null)
                 {

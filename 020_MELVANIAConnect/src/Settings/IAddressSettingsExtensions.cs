@@ -49,7 +49,7 @@ namespace MELVANIA.Connect.Settings
         /// </summary>
         public static int GetPort(this IAddressSettings addressSettings)
         {
-            return CreateUri(addressSettings)?.Port ?? 8085;
+            return CreateUri(addressSettings)?.Port ?? ConnectionData.DefaultServicePort;
         }
 
         /// <summary>
