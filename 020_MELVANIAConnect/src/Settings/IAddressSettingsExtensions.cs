@@ -10,14 +10,13 @@ namespace MELVANIA.Connect.Settings
     {
         public static IAddressSettings Copy(this IAddressSettings addressSettings)
         {
-            var result =
+            return
                 new AddressSettings(addressSettings.Address)
                 {
                     Description = addressSettings.Description,
                     Id = addressSettings.Id,
                     References = addressSettings.References
                 };
-            return result;
         }
 
         /// <summary>

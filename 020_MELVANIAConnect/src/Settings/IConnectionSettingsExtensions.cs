@@ -13,13 +13,12 @@ namespace MELVANIA.Connect.Settings
         /// </summary>
         public static IConnectionSettings Copy(this IConnectionSettings connectionSettings)
         {
-            var result =
+            return
                 new ConnectionSettings
                     (
                     connectionSettings.AddressSettings?.Copy(),
                     connectionSettings.CredentialSettings?.Copy()
                     );
-            return result;
         }
 
         /// <summary>
@@ -30,7 +29,7 @@ namespace MELVANIA.Connect.Settings
         {
             var addressSettings = connectionSettings.AddressSettings;
 
-            var result =
+            return
                 new ConnectionData
                     (
                         addressSettings.CreateUri(),
@@ -40,7 +39,6 @@ namespace MELVANIA.Connect.Settings
                     Descriptions = new ConnectionDataDescriptions(connectionSettings),
                     ConnectionSettingsRelation = connectionSettings.ToConnectionSettingsRelation()
                 };
-            return result;
         }
 
         public static IIdentity ToIdentity(this IConnectionSettings connectionSettings)

@@ -14,7 +14,7 @@ namespace MELVANIA.Connect.Settings
         /// </summary>
         public static ICredentialSettings Copy(this ICredentialSettings credentialSettings)
         {
-            var result = new CredentialSettings
+            return new CredentialSettings
             {
                 Description = credentialSettings.Description,
                 Id = credentialSettings.Id,
@@ -27,7 +27,6 @@ namespace MELVANIA.Connect.Settings
                 AutomaticConnect = credentialSettings.AutomaticConnect,
                 WcfDBConnect = credentialSettings.UseVpn
             };
-            return result;
         }
 
         /// <summary>
