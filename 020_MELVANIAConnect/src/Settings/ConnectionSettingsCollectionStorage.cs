@@ -39,7 +39,7 @@ namespace MELVANIA.Connect.Settings
                 {
                     _addressSettingsCollectionStorage?.Dispose();
                     _credentialSettingsCollectionStorage?.Dispose();
-                    ((IDisposable)((IConnectionSettingsCollectionProvider)this).ConnectionSettingsItems)?.Dispose();
+                    ((IConnectionSettingsCollectionProvider)this).ConnectionSettingsItems?.Dispose();
                 }
                 _addressSettingsCollectionStorage = null;
                 _credentialSettingsCollectionStorage = null;
@@ -66,7 +66,7 @@ namespace MELVANIA.Connect.Settings
         private void SetConnectionSettingsItems(IConnectionSettingsCollection connectionSettingsItems)
         {
             IConnectionSettingsCollectionProvider provider = this;
-            ((IDisposable)provider.ConnectionSettingsItems)?.Dispose();
+            provider.ConnectionSettingsItems?.Dispose();
             provider.ConnectionSettingsItems = connectionSettingsItems;
         }
 
@@ -166,7 +166,7 @@ namespace MELVANIA.Connect.Settings
         /// </summary>
         protected internal bool CombineSettings(IConnectionSettingsCollection connectionSettingsItems, IAddressSettingsCollection addressSettingsItems, ICredentialSettingsCollection credentialSettingsItems)
         {
-            bool refs = false;
+            bool credentialsCreated = false;
             string defaultCredentialSettingsId = credentialSettingsItems.DefaultId;
             foreach (IAddressSettings addressSettings in addressSettingsItems)
             {
@@ -180,12 +180,12 @@ namespace MELVANIA.Connect.Settings
                         if (credentialSettingsItems.IsNullOrEmpty())
                         {
                             AddDefaultCredentialSettings(connectionSettingsItems, addressSettingsItems, credentialSettingsItems, addressSettings);
-                            refs = true;
+                            credentialsCreated = true;
                             continue;
                         }
 
                         // The default id points nowhere, so the address is paired with every
-                        // credential. Nothing is created, so refs stays false.
+                        // credential. Nothing is created, so credentialsCreated stays false.
                         foreach (ICredentialSettings credSettings in credentialSettingsItems)
                             connectionSettingsItems.AddIfValid(addressSettings, credSettings);
 
@@ -196,10 +196,10 @@ namespace MELVANIA.Connect.Settings
                     continue;
                 }
 
-                IList<ICredentialSettings> credentialSettings2 = credentialSettingsItems.Where(x => addressSettings.References.Contains(x.Id)).ToList();
-                if (credentialSettings2.Count != 0)
+                IList<ICredentialSettings> referencedCredentialSettings = credentialSettingsItems.Where(x => addressSettings.References.Contains(x.Id)).ToList();
+                if (referencedCredentialSettings.Count != 0)
                 {
-                    foreach (ICredentialSettings cred in credentialSettings2)
+                    foreach (ICredentialSettings cred in referencedCredentialSettings)
                         connectionSettingsItems.AddIfValid(addressSettings, cred);
 
                     continue;
@@ -209,10 +209,10 @@ namespace MELVANIA.Connect.Settings
                 // id. The remaining dangling ids are kept as they are.
                 string addressSettingsReferenceId = addressSettings.References.First();
                 AddDefaultCredentialSettings(connectionSettingsItems, addressSettingsItems, credentialSettingsItems, addressSettings, addressSettingsReferenceId);
-                refs = true;
+                credentialsCreated = true;
             }
 
-            return refs;
+            return credentialsCreated;
         }
 
         /// <summary>
@@ -270,7 +270,7 @@ namespace MELVANIA.Connect.Settings
         /// </summary>
         private bool VerifySettings(IConnectionSettingsCollection connectionSettingsItems, IAddressSettingsCollection addressSettingsItems, ICredentialSettingsCollection credentialSettingsItems)
         {
-            bool refs = false;
+            bool settingsUpdated = false;
             if (connectionSettingsItems.Count == 1)
             {
                 IAddressSettings addressSettings = addressSettingsItems.GetDefaultAddressSettings();
@@ -316,16 +316,16 @@ namespace MELVANIA.Connect.Settings
                         credentialSettings.UpdateReferences(addressSettings, true);
                 }
 
-                refs = defaultRelationUpdated | defaultIdsUpdated | referencesUpdated;
-                if (refs)
+                settingsUpdated = defaultRelationUpdated | defaultIdsUpdated | referencesUpdated;
+                if (settingsUpdated)
                     Logger.GetOrCreateLogger().Confirm(LogLevel.Information)?.Log($"Settings updated due issues.", $"defaultRelationUpdated: {Convert.ToString(defaultRelationUpdated)}defaultIdsUpdated: {Convert.ToString(defaultIdsUpdated)}referencesUpdated: {Convert.ToString(referencesUpdated)}");
 
                 // The outer branch requires Count == 1, so this condition is never true here.
-                if (connectionSettingsItems.Count == 0 & refs)
+                if (connectionSettingsItems.Count == 0 & settingsUpdated)
                     connectionSettingsItems.AddIfValid(addressSettings, credentialSettings);
             }
 
-            return refs;
+            return settingsUpdated;
         }
 
         
@@ -379,18 +379,18 @@ namespace MELVANIA.Connect.Settings
             where TSettings : ISettingsId, ISettingsReferences, ISettingsDescription
             where TSettingsReferences : ISettingsReferences
         {
-            bool refs;
+            bool idInUse;
             TSettings existingSettings = settingsItems.FirstOrDefault(settingsItem, comparer);
             if (existingSettings is null)
             {
                 // Contains is checked before Add, because after adding, the item would always
                 // match itself.
-                refs = settingsItems.Contains(settingsItem, settingsIdComparer);
+                idInUse = settingsItems.Contains(settingsItem, settingsIdComparer);
                 settingsItems.Add(settingsItem);
             }
             else
             {
-                refs = false;
+                idInUse = false;
                 if (!StringComparer.Ordinal.Equals(settingsItem.Id, existingSettings.Id))
                 {
                     UpdateSettingsIds(settingsReferencesItems, settingsItem.Id, existingSettings.Id);
@@ -402,7 +402,7 @@ namespace MELVANIA.Connect.Settings
                 UpdateDescription(existingSettings, settingsItem);
             }
 
-            return refs;
+            return idInUse;
         }
 
         private void UpdateSettingsIds<TSettingsReferences>(IEnumerable<TSettingsReferences> settingsReferencesItems, string currentId, string newId) where TSettingsReferences : ISettingsReferences
