@@ -162,9 +162,9 @@ namespace MELVANIA.Connect
         {
             // Data that is itself the relation is returned directly; otherwise a provider's
             // relation is used, else null.
-            if (connectionData is IConnectionSettingsRelation connectionSettingsRelationProvider)
+            if (connectionData is IConnectionSettingsRelation connectionSettingsRelation)
             {
-                return connectionSettingsRelationProvider;
+                return connectionSettingsRelation;
             }
 
             return (connectionData as IConnectionSettingsRelationProvider)?.ConnectionSettingsRelation;

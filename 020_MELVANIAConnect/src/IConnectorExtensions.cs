@@ -56,7 +56,7 @@ namespace MELVANIA.Connect
         {
             // Returns false when nothing changed, true when the connector was disconnected and
             // given the new data.
-            if (connector.SetConnectionDataCore(connectionData))
+            if (connector.HasEqualConnectionData(connectionData))
             {
                 // If the connectionData is equal, there's nothing more to do and we return early.
                 return false;
@@ -72,7 +72,7 @@ namespace MELVANIA.Connect
 
         public static async Task<bool> SetConnectionDataAsync(this IConnector connector, IConnectionData connectionData, CancellationToken cancellationToken)
         {
-            if (connector.SetConnectionDataCore(connectionData))
+            if (connector.HasEqualConnectionData(connectionData))
             {
                 // If the current client and the given description are equal, there's nothing more to do and we return early.
                 return false;
@@ -84,7 +84,7 @@ namespace MELVANIA.Connect
             return true;
         }
 
-        private static bool SetConnectionDataCore(this IConnector connector, IConnectionData connectionData)
+        private static bool HasEqualConnectionData(this IConnector connector, IConnectionData connectionData)
         {
             // Full comparison including password, so a password change alone forces a disconnect.
             IConnectionDataEqualityComparer connectionDataComparer = new IConnectionDataEqualityComparer();

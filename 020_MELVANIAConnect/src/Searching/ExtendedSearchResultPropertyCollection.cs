@@ -53,13 +53,13 @@ namespace MELVANIA.Connect.Searching
         /// </summary>
         public bool TryGetExtensionField( string key, ref ExtendedSearchResultProperty result, bool checkValueIsNullOrEmpty = false )
         {
-            var temp = this[ key ];
-            if( temp is null )
+            var property = this[ key ];
+            if( property is null )
                 return false;
 
-            var succeeded = !checkValueIsNullOrEmpty || !IsExtensionFieldNullOrEmpty( temp );
+            var succeeded = !checkValueIsNullOrEmpty || !IsExtensionFieldNullOrEmpty( property );
             if( succeeded )
-                result = temp;
+                result = property;
             return succeeded;
         }
 

@@ -63,9 +63,9 @@ namespace MELVANIA.Connect.Searching
         /// <summary>
         /// Sorting gives a new collection; the original order is kept.
         /// </summary>
-        private SearchResultCollection<TSearchResult> OrderBy( Func<TSearchResult, string> func )
+        private SearchResultCollection<TSearchResult> OrderBy( Func<TSearchResult, string> keySelector )
         {
-            return new SearchResultCollection<TSearchResult>( Items.OrderBy( func ).ToList() );
+            return new SearchResultCollection<TSearchResult>( Items.OrderBy( keySelector ).ToList() );
         }
 
         public IEnumerable<ExtendedSearchResultProperty> GetExtendedPropertiesByKey( string key )

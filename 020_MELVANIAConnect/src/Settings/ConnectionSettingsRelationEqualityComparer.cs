@@ -70,15 +70,15 @@ namespace MELVANIA.Connect.Settings
         {
             // Skips the same parts as Equals, so equal links get equal hashes. Changing a flag
             // while links sit in a set breaks lookups. obj must not be null.
-            int s = 0;
+            int hashCode = 0;
 
             if (!IgnoreAddressSettings)
-                s ^= obj.AddressSettingsId?.GetHashCode() ?? 0;
+                hashCode ^= obj.AddressSettingsId?.GetHashCode() ?? 0;
 
             if (!IgnoreCredentialSettings)
-                s ^= obj.CredentialSettingsId?.GetHashCode() ?? 0;
+                hashCode ^= obj.CredentialSettingsId?.GetHashCode() ?? 0;
 
-            return s;
+            return hashCode;
         }
     }
 }
