@@ -91,8 +91,7 @@ namespace Lib03
             }
             // Normalizes "." and ".." segments of the configured path so that callers can compare
             // this result directly with GetFullPath of a source path.
-            FullPath = System.IO.Path.GetFullPath(FullPath);
-            return FullPath;
+            return System.IO.Path.GetFullPath(FullPath);
         }
 
         /// <summary>

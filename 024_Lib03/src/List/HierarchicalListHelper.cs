@@ -35,20 +35,20 @@ namespace Lib03.List
 			{
 				// Handlers are created fresh each time, but removal still works because delegates
 				// built from the same instance method compare equal.
-				System.Data.DataRowChangeEventHandler EventDelegate = new System.Data.DataRowChangeEventHandler(_dtListST03_RowDeleted);
-				System.Data.DataRowChangeEventHandler EventDelegate2 = new System.Data.DataRowChangeEventHandler(_dtListST03_RowDeleting);
-				var tempLISTST03DataTable = __dtListST03;
-				if (tempLISTST03DataTable != null)
+				System.Data.DataRowChangeEventHandler rowDeletedHandler = new System.Data.DataRowChangeEventHandler(_dtListST03_RowDeleted);
+				System.Data.DataRowChangeEventHandler rowDeletingHandler = new System.Data.DataRowChangeEventHandler(_dtListST03_RowDeleting);
+				var listST03Table = __dtListST03;
+				if (listST03Table != null)
 				{
-					tempLISTST03DataTable.RowDeleted -= EventDelegate;
-					tempLISTST03DataTable.RowDeleting -= EventDelegate2;
+					listST03Table.RowDeleted -= rowDeletedHandler;
+					listST03Table.RowDeleting -= rowDeletingHandler;
 				}
 				__dtListST03 = value;
-				tempLISTST03DataTable = __dtListST03;
-				if (tempLISTST03DataTable != null)
+				listST03Table = __dtListST03;
+				if (listST03Table != null)
 				{
-					tempLISTST03DataTable.RowDeleted += EventDelegate;
-					tempLISTST03DataTable.RowDeleting += EventDelegate2;
+					listST03Table.RowDeleted += rowDeletedHandler;
+					listST03Table.RowDeleting += rowDeletingHandler;
 				}
 			}
 		}

@@ -321,7 +321,7 @@ namespace Lib03.Query
         {
             if (queryDescriptor is string)
                 return Convert(Conversions.ToString(queryDescriptor));
-            return queryDescriptor is QueryDescriptor queryDescriptor1 ? queryDescriptor1 : null;
+            return queryDescriptor is QueryDescriptor descriptor ? descriptor : null;
         }
 
         public static implicit operator string(QueryHelper value) =>
