@@ -36,9 +36,9 @@ namespace SelriRa
 
 					if (ds.Tables.Contains("DOCUMENTCONTENTS"))
 					{
-						var documentsDataRow = ds.Tables["DOCUMENTCONTENTS"].Select($"colDocIdx={document["colDocIdx"]}")?.FirstOrDefault();
-						if (documentsDataRow != null)
-							documentDataSet = (DataSet)documentsDataRow["colDocContent"];
+						var documentContentRow = ds.Tables["DOCUMENTCONTENTS"].Select($"colDocIdx={document["colDocIdx"]}")?.FirstOrDefault();
+						if (documentContentRow != null)
+							documentDataSet = (DataSet)documentContentRow["colDocContent"];
 					}
 
 					string targetUsage = null;
@@ -49,14 +49,14 @@ namespace SelriRa
 
 					if (ds.Tables.Contains("TARGETS"))
 					{
-						var documentsDataRow = ds.Tables["TARGETS"].Select($"colDocIdx={document["colDocIdx"]}")?.FirstOrDefault();
-						if (documentsDataRow != null)
+						var targetRow = ds.Tables["TARGETS"].Select($"colDocIdx={document["colDocIdx"]}")?.FirstOrDefault();
+						if (targetRow != null)
 						{
-							targetUsage = ((documentsDataRow["colTargetUsage"] is DBNull) ? null : documentsDataRow["colTargetUsage"]?.ToString());
-							targetName = ((documentsDataRow["colName"] is DBNull) ? null : documentsDataRow["colName"]?.ToString());
-							targetVersion = ((documentsDataRow["colVersion"] is DBNull) ? null : documentsDataRow["colVersion"]?.ToString());
-							targetOptional = !(documentsDataRow["colOptional"] is DBNull) && ((bool)documentsDataRow["colOptional"]);
-							targetTableNames = ((documentsDataRow["colTableNames"] is DBNull) ? null : documentsDataRow["colTableNames"]?.ToString());
+							targetUsage = ((targetRow["colTargetUsage"] is DBNull) ? null : targetRow["colTargetUsage"]?.ToString());
+							targetName = ((targetRow["colName"] is DBNull) ? null : targetRow["colName"]?.ToString());
+							targetVersion = ((targetRow["colVersion"] is DBNull) ? null : targetRow["colVersion"]?.ToString());
+							targetOptional = !(targetRow["colOptional"] is DBNull) && ((bool)targetRow["colOptional"]);
+							targetTableNames = ((targetRow["colTableNames"] is DBNull) ? null : targetRow["colTableNames"]?.ToString());
 						}
 					}
 
@@ -496,7 +496,7 @@ namespace SelriRa
 				if (IsBase64String(item.ToString()))
 					return Convert.FromBase64String(item.ToString());
 
-				return ((object[])item).Cast<object>().Select(objectItem => new { objectItem, byteItem = Convert.ToByte(int.Parse(objectItem.ToString())) }).Select(r => r.byteItem).ToArray();
+				return ((object[])item).Select(objectItem => new { objectItem, byteItem = Convert.ToByte(int.Parse(objectItem.ToString())) }).Select(r => r.byteItem).ToArray();
 			}
 			else if (type == typeof(char[]))
 			{

@@ -238,7 +238,7 @@ namespace SelriRa
                                 {
                                     Id = r[2].ToString(),
                                     Value = r.ItemArray.Skip(3)
-                                        .Cast<object>().Select(item => new XValue
+                                        .Select(item => new XValue
                                         {
                                             Value = item.ToString()
                                         }).ToArray()
@@ -337,13 +337,13 @@ namespace SelriRa
                         // FEGRU child rows appear only in the "full" format.
                         if (!sysTabs.Contains(child.Table.TableName) && ("full".Equals(format) || !"FEGRU".Equals(child.Table.TableName)))
                         {
-                            var childextab = FromRow(child, format);
+                            var childField = FromRow(child, format);
                             // A child with an empty ValueDB is still kept as long as it has
                             // children of its own. Children is never null here, because every
                             // FromRow call sets it before returning.
-                            if (("full".Equals(format) || !string.IsNullOrEmpty(childextab.ValueDB)) || childextab.Children.Length > 0)
+                            if (("full".Equals(format) || !string.IsNullOrEmpty(childField.ValueDB)) || childField.Children.Length > 0)
                             {
-                                fields.Add(childextab);
+                                fields.Add(childField);
                             }
                         }
                     }
