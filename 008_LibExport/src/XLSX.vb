@@ -36,7 +36,7 @@ Public Class XLSX
         Return False
     End Function
 
-    Private Shared Sub SetCellStyle(ByRef cell As IXLCell, x As Integer, y As Integer, colorDef As ListColorDef, listing As DataTable, listST01 As DataTable)
+    Private Shared Sub SetCellStyle(ByRef cell As IXLCell, column As Integer, listingRow As Integer, colorDef As ListColorDef, listing As DataTable, listST01 As DataTable)
         If colorDef.Source Is Nothing Then Exit Sub
         ' A source such as "{3}" is replaced by the CAPTION of LISTST01 row 3, falling back to
         ' "3". The definition is overwritten, so later cells use the caption directly.
@@ -47,9 +47,9 @@ Public Class XLSX
             colorDef.Source = GetCellValue(Of String)(listST01(i), "CAPTION", s)
         End If
         Dim sourceValue As String
-        sourceValue = GetCellValue(Of String)(listing.Rows(y), colorDef.Source, "")
+        sourceValue = GetCellValue(Of String)(listing.Rows(listingRow), colorDef.Source, "")
 
-        If Not Evaluate(y, colorDef.Op, sourceValue, colorDef.Value1, colorDef.Value2) Then Exit Sub
+        If Not Evaluate(listingRow, colorDef.Op, sourceValue, colorDef.Value1, colorDef.Value2) Then Exit Sub
         If colorDef.BackColor IsNot Nothing Then cell.Style.Fill.BackgroundColor = XLColor.FromHtml(colorDef.BackColor)
         If colorDef.ForeColor IsNot Nothing Then cell.Style.Font.FontColor = XLColor.FromHtml(colorDef.ForeColor)
         If colorDef.Bold Then cell.Style.Font.SetBold()
