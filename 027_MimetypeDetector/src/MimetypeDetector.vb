@@ -34,8 +34,8 @@ Public Class MimetypeDetector
     Public Function DetectMimeTypes(ByVal path As String, ByVal checkContent As Boolean) As List(Of MimeType)
         Dim result As New List(Of MimeType)
         If checkContent Then
-            Dim ft = Global.MimeDetective.FileInfoExtensions.GetFileType(New FileInfo(path))
-            If ft IsNot Nothing AndAlso Not String.IsNullOrEmpty(ft.Mime) Then result.Add(New MimeType(ft.Mime))
+            Dim fileType = Global.MimeDetective.FileInfoExtensions.GetFileType(New FileInfo(path))
+            If fileType IsNot Nothing AndAlso Not String.IsNullOrEmpty(fileType.Mime) Then result.Add(New MimeType(fileType.Mime))
         End If
         Dim byExtension = GetMimeTypesByExtension(System.IO.Path.GetExtension(path))
         If byExtension IsNot Nothing Then

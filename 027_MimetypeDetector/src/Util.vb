@@ -8,12 +8,12 @@ Public Class Util
         Dim result(inp.Count - 1) As SByte
 
         For i As Integer = 0 To inp.Count - 1
-            Dim k As Integer = inp(i)
+            Dim value As Integer = inp(i)
             ' Bytes above 127 wrap to negative values with the same bits, so 200 becomes -56.
-            If k > 127 Then
-                k = k - 256
+            If value > 127 Then
+                value = value - 256
             End If
-            result(i) = Convert.ToSByte(k)
+            result(i) = Convert.ToSByte(value)
         Next
 
         Return result
