@@ -135,33 +135,33 @@ Partial Public Class Connector
     ''' value from GetSource.
     ''' </summary>
     Private Shared Function CreateMiningResultItem(miningResultGenerator As Mining.MiningResultGenerator, context As String, result As DataRow, extendedResult As DataTable, miningText As String) As Data.Mining.IMiningResult
-        Dim key = miningResultGenerator.GetSource(result)
-        Dim source = miningResultGenerator.GetKey(result)
-        Dim Position = GetMiningPositions(extendedResult, source)
+        Dim source = miningResultGenerator.GetSource(result)
+        Dim key = miningResultGenerator.GetKey(result)
+        Dim positions = GetMiningPositions(extendedResult, key)
 
         If String.Equals(context, "P6.AKTE", StringComparison.Ordinal) Then
 
             Dim caseDescription = miningResultGenerator.GetCaseDescription(result)
-            Dim caseItem = New Data.Mining.MiningCaseResult(source, caseDescription, miningText, Position)
+            Dim caseItem = New Data.Mining.MiningCaseResult(key, caseDescription, miningText, positions)
 
-            caseItem.Source = key
+            caseItem.Source = source
             Return caseItem
 
         ElseIf String.Equals(context, "P6.ADRS", StringComparison.Ordinal) Then
 
             Dim description = miningResultGenerator.GetDescription(result)
-            Dim RecordType = miningResultGenerator.GetPersonRecordType(result)
-            Dim personItem = New Data.Mining.MiningPersonResult(source, description, RecordType, miningText, Position)
+            Dim recordType = miningResultGenerator.GetPersonRecordType(result)
+            Dim personItem = New Data.Mining.MiningPersonResult(key, description, recordType, miningText, positions)
 
-            personItem.Source = key
+            personItem.Source = source
             Return personItem
 
         Else
 
             Dim description = miningResultGenerator.GetDescription(result)
-            Dim resultItem = New Data.Mining.MiningResult(context, source, description, miningText, Position)
+            Dim resultItem = New Data.Mining.MiningResult(context, key, description, miningText, positions)
 
-            resultItem.Source = key
+            resultItem.Source = source
             Return resultItem
 
         End If
