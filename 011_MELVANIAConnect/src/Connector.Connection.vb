@@ -483,9 +483,9 @@ Partial Public Class Connector
 
     Public Function BeginTransaction() As String
         ' The new GUID is the transaction id that EndTransaction or RollbackTransaction needs.
-        Dim tid As String = Guid.NewGuid.ToString
-        Me.Connection.BeginTransaction(tid)
-        Return tid
+        Dim transactionId As String = Guid.NewGuid.ToString
+        Me.Connection.BeginTransaction(transactionId)
+        Return transactionId
     End Function
 
     Public Function EndTransaction(transactionId As String) As Boolean

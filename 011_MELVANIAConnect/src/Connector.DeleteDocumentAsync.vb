@@ -69,8 +69,8 @@ Partial Public Class Connector
     ' An invalid request yields an empty result without querying the server.
     If Not CheckMiningRequest(request) Then Return MELVANIA.Data.Mining.MiningResultCollection.Empty
 
-    Dim resp = Await DoQueryAsync(request, ct)
-    Return GetTextMiningResults(request, resp, Nothing, ct)
+    Dim response = Await DoQueryAsync(request, ct)
+    Return GetTextMiningResults(request, response, Nothing, ct)
 
   End Function
 

@@ -28,15 +28,15 @@ Partial Public Class Connector
 		Try
 			ArgumentValidation.ThrowIfNullOrEmpty(pkey, "pkey")
 
-			Dim p6docReply = Await Me.GetDocumentCoreAsync(context, pkey, transactionId, ct)
-			Return Connector.GetDataSet(p6docReply, context)
+			Dim response = Await Me.GetDocumentCoreAsync(context, pkey, transactionId, ct)
+			Return Connector.GetDataSet(response, context)
 
-		Catch x As ArgumentException
+		Catch ex As ArgumentException
 			' Only ArgumentException, including the pkey check, gets context and transactionId
 			' attached; Throw rethrows it with its stack trace, and other exceptions pass
 			' unchanged.
-			x.AddOrUpdateData("context", context)
-			x.AddOrUpdateData("transactionId", transactionId)
+			ex.AddOrUpdateData("context", context)
+			ex.AddOrUpdateData("transactionId", transactionId)
 			Throw
 		End Try
 

@@ -143,8 +143,8 @@ Partial Public Class Connector
     ' The request token lives only for this call and is disposed once the response is validated or
     ' the call throws.
     Using requestToken As New RequestCancellationToken(Me.Connection, ct)
-      Dim retVal As ServerResponse = Await Task.Factory.FromAsync(Of String, String, RequestToken, ServerResponse)(AddressOf Me.Connection.BeginNewDocument, AddressOf Me.Connection.EndNewDocument, context, String.Empty, requestToken, Nothing)
-      Return Me.ServerResponseValidation(retVal, ct)
+      Dim response As ServerResponse = Await Task.Factory.FromAsync(Of String, String, RequestToken, ServerResponse)(AddressOf Me.Connection.BeginNewDocument, AddressOf Me.Connection.EndNewDocument, context, String.Empty, requestToken, Nothing)
+      Return Me.ServerResponseValidation(response, ct)
     End Using
 
   End Function

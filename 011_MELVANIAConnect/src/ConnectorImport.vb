@@ -16,22 +16,22 @@ Partial Public Class Connector
     ''' </summary>
     Public Function ImportFile(ByVal doc As P6.DOVE.IDocument, ByVal transactionId As String) As Boolean
         If doc Is Nothing Then Throw New ArgumentNullException(NameOf(doc))
-        Dim response As Boolean
+        Dim result As Boolean
 
         If doc.Children?.Count > 0 Then
             For Each containedDoc As P6.DOVE.IDocument In doc.Children
-                response = response And ImportFile(containedDoc, transactionId)
+                result = result And ImportFile(containedDoc, transactionId)
             Next
         End If
 
         Using importArgs = MELVANIA.Connect.File.ImportArgumentsFactory.Create(doc)
-            response = ImportFile(importArgs, transactionId)
+            result = ImportFile(importArgs, transactionId)
 
             doc.Id = importArgs.ImportPkey
 
         End Using
 
-        Return response
+        Return result
     End Function
 
     Public Function ImportFile(importArgs As MELVANIA.Connect.File.ImportArguments) As Boolean
