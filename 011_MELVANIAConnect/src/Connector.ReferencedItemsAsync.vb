@@ -27,8 +27,8 @@ Partial Public Class Connector
     ' Each id gets its own awaited request, so requests run one after another and all rows are
     ' merged into a single DataSet. An empty ids array returns an empty DataSet without
     ' contacting the server.
-    For Each idx In ids
-      Dim ds As DataSet = Await GetDoveItemAsync(idx, transactionId, ct)
+    For Each id In ids
+      Dim ds As DataSet = Await GetDoveItemAsync(id, transactionId, ct)
       dovesDs.Merge(ds)
       ' Cancellation is checked only after a request has been merged. A cancel throws here and
       ' discards everything merged so far, including a request that has just completed.
@@ -41,9 +41,9 @@ Partial Public Class Connector
   Private Async Function NewDocumentTemplateValidationAsync(response As ServerResponse, serverParameterCollection As Lib02.Communication.ServerParameterCollection, importArguments As ImportArguments, cancellationToken As CancellationToken) As Task(Of Lib02.Communication.ServerResponse)
     ' A Nothing result means the template needs no further step, so the server response is
     ' passed back unchanged. Otherwise the document is created from the new response.
-    Dim newResponse = NewDocumentTemplateValidationCore(response, serverParameterCollection, importArguments)
-    If newResponse IsNot Nothing Then
-      Return Await NewDocumentCoreAsync(importArguments.Context, newResponse, cancellationToken)
+    Dim modifiedServerParameterCollection = NewDocumentTemplateValidationCore(response, serverParameterCollection, importArguments)
+    If modifiedServerParameterCollection IsNot Nothing Then
+      Return Await NewDocumentCoreAsync(importArguments.Context, modifiedServerParameterCollection, cancellationToken)
     Else
       Return response
     End If

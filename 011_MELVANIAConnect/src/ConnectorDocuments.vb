@@ -256,13 +256,13 @@ Partial Public Class Connector
                 cmisData.Rows(0).Item("VERBDATEI") = fileName
 
             Else
-                Dim innerException As New System.Text.StringBuilder
+                Dim details As New System.Text.StringBuilder
 
-                innerException.AppendLine($"DataSet valid: {(dataDocument IsNot Nothing).ToString}")
-                innerException.AppendLine($"DataTable valid: {(cmisData IsNot Nothing).ToString}")
-                innerException.AppendLine($"DataRow valid: {(cmisData?.Rows?.Count > 0).ToString}")
-                innerException.AppendLine($"Contains {NameOf(Data.DocumentViewTable.VERBDATEI)}: {(cmisData?.Columns?.Contains(NameOf(Data.DocumentViewTable.VERBDATEI))).ToString}")
-                Throw New ImportException(innerException.ToString)
+                details.AppendLine($"DataSet valid: {(dataDocument IsNot Nothing).ToString}")
+                details.AppendLine($"DataTable valid: {(cmisData IsNot Nothing).ToString}")
+                details.AppendLine($"DataRow valid: {(cmisData?.Rows?.Count > 0).ToString}")
+                details.AppendLine($"Contains {NameOf(Data.DocumentViewTable.VERBDATEI)}: {(cmisData?.Columns?.Contains(NameOf(Data.DocumentViewTable.VERBDATEI))).ToString}")
+                Throw New ImportException(details.ToString)
 
             End If
         End If

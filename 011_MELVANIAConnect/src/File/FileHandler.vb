@@ -79,8 +79,8 @@ Public Class FileHandler
     Public Function GetContentStream(resourceInfo As ResourceInfo, result As Stream) As String
         ' The factory always hands back the caller's stream, so the content is written there. The
         ' caller keeps ownership of that stream.
-        Dim ct = Connector.Connection.File.GetContentStream(resourceInfo, Function() result)
-        Return GetContentStream(ct)
+        Dim contentStream = Connector.Connection.File.GetContentStream(resourceInfo, Function() result)
+        Return GetContentStream(contentStream)
     End Function
     Public Function GetContentStream(id As String, result As Stream) As String
         Return GetContentStream(ObjectTypeId.P6.DOVE, id, result)
@@ -232,12 +232,12 @@ Public Class FileHandler
             If row?.Table?.Columns?.Contains("VERBDATEI") = True Then
                 row("VERBDATEI") = cs.ExtendedProperty("cmis:ObjectId")
             Else
-                Dim str As New StringBuilder()
-                str.AppendLine($"DataSet valid:{vbTab}{vbTab}{ds IsNot Nothing}")
-                str.AppendLine($"DataTable valid:{vbTab}{vbTab}{ds?.Tables?.Count > 0}")
-                str.AppendLine($"DataRow valid:{vbTab}{vbTab}{ds?.Tables?.Cast(Of DataTable)()?.FirstOrDefault()?.Rows?.Count > 0}")
-                str.AppendLine($"Contains VERBDATEI:{vbTab}{ds?.Tables?.Cast(Of DataTable)()?.FirstOrDefault()?.Columns?.Contains("VERBDATEI")}")
-                Throw New ImportException(str.ToString)
+                Dim details As New StringBuilder()
+                details.AppendLine($"DataSet valid:{vbTab}{vbTab}{ds IsNot Nothing}")
+                details.AppendLine($"DataTable valid:{vbTab}{vbTab}{ds?.Tables?.Count > 0}")
+                details.AppendLine($"DataRow valid:{vbTab}{vbTab}{ds?.Tables?.Cast(Of DataTable)()?.FirstOrDefault()?.Rows?.Count > 0}")
+                details.AppendLine($"Contains VERBDATEI:{vbTab}{ds?.Tables?.Cast(Of DataTable)()?.FirstOrDefault()?.Columns?.Contains("VERBDATEI")}")
+                Throw New ImportException(details.ToString)
             End If
         End If
     End Sub
@@ -251,12 +251,12 @@ Public Class FileHandler
             If ds?.Tables?.Cast(Of DataTable)()?.FirstOrDefault()?.Columns?.Contains("VERBDATEI") = True Then
                 ds.Tables(0).Rows(0)("VERBDATEI") = cs.ExtendedProperty("cmis:versionseriesid")
             Else
-                Dim str As New StringBuilder()
-                str.AppendLine($"DataSet valid:{vbTab}{vbTab}{ds IsNot Nothing}")
-                str.AppendLine($"DataTable valid:{vbTab}{vbTab}{ds?.Tables?.Count > 0}")
-                str.AppendLine($"DataRow valid:{vbTab}{vbTab}{ds?.Tables?.Cast(Of DataTable)()?.FirstOrDefault()?.Rows?.Count > 0}")
-                str.AppendLine($"Contains VERBDATEI:{vbTab}{ds?.Tables?.Cast(Of DataTable)()?.FirstOrDefault()?.Columns?.Contains("VERBDATEI").ToString}")
-                Throw New ImportException(str.ToString)
+                Dim details As New StringBuilder()
+                details.AppendLine($"DataSet valid:{vbTab}{vbTab}{ds IsNot Nothing}")
+                details.AppendLine($"DataTable valid:{vbTab}{vbTab}{ds?.Tables?.Count > 0}")
+                details.AppendLine($"DataRow valid:{vbTab}{vbTab}{ds?.Tables?.Cast(Of DataTable)()?.FirstOrDefault()?.Rows?.Count > 0}")
+                details.AppendLine($"Contains VERBDATEI:{vbTab}{ds?.Tables?.Cast(Of DataTable)()?.FirstOrDefault()?.Columns?.Contains("VERBDATEI").ToString}")
+                Throw New ImportException(details.ToString)
             End If
         End If
     End Sub
@@ -288,17 +288,17 @@ Public Class FileHandler
     End Function
 
     Private Async Function GetContentStreamAsync(resourceInfo As ResourceInfo, result As Stream, cancellationToken As CancellationToken) As Task(Of String)
-        Dim ct As ContentStream
+        Dim contentStream As ContentStream
         Dim connection = Connector?.Connection
         Using rCancellationToken As New Connector.RequestCancellationToken(connection, cancellationToken)
             ' If the token is already cancelled, Task.Run never starts the transfer and the await
             ' throws TaskCanceledException.
-            ct = Await Task.Run(Function() connection.File.GetContentStream(resourceInfo, Function() result, Nothing, Nothing, rCancellationToken), cancellationToken)
+            contentStream = Await Task.Run(Function() connection.File.GetContentStream(resourceInfo, Function() result, Nothing, Nothing, rCancellationToken), cancellationToken)
         End Using
         ' If cancellation is seen after the transfer, an empty string is returned, even though
         ' content may already be in the stream.
         If CheckCancellationRequest(cancellationToken) Then Return String.Empty
-        Return GetContentStream(ct)
+        Return GetContentStream(contentStream)
     End Function
     Public Async Function GetContentStreamAsync(id As String, result As Stream) As Task(Of String)
         Return Await GetContentStreamAsync(id, result, CancellationToken.None)
