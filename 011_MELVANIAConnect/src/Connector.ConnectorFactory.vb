@@ -51,7 +51,6 @@ Partial Public Class Connector
             ByVal document As IDataDocument, ByVal transactionId As String, ByVal cancellationToken As CancellationToken) _
             As Task(Of IDocument)
 
-      Dim doc As IDocument
       Dim response As ServerResponse
 
       ' The linked request token lets the caller's token cancel the server call. It is disposed
@@ -68,9 +67,7 @@ Partial Public Class Connector
 
       End Using
 
-      doc = CreateDocumentPostProcessing(response)
-
-      Return doc
+      Return CreateDocumentPostProcessing(response)
    End Function
 
 #End Region
@@ -91,8 +88,6 @@ Partial Public Class Connector
       Dim searchedConcepts As DataTable = Nothing
       Dim nestedServerResponse As ServerResponse
 
-      Dim miningResults As MiningResultCollection
-
       Using New RequestCancellationToken(CType(Connection, ThinClient.RequestToken), ct)
 
          ' Step 1: find matching concepts
@@ -112,9 +107,7 @@ Partial Public Class Connector
          ' Step 2: get contexts
          nestedServerResponse = Await DoQueryAsync(GetExtendedTextMiningContextResultRequest(request, searchedConcepts), ct)
 
-         miningResults = GetTextMiningResults(request, nestedServerResponse, searchedConcepts, ct)
-
-         Return miningResults
+         Return GetTextMiningResults(request, nestedServerResponse, searchedConcepts, ct)
 
       End Using
 

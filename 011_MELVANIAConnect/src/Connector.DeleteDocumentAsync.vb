@@ -39,13 +39,11 @@ Partial Public Class Connector
   Protected Async Function NewDocumentCoreAsync(context As String, serverParams As ServerParameterCollection,
                                                 ByVal ct As CancellationToken) As Task(Of ServerResponse)
     Using reqToken = New RequestCancellationToken(Me.Connection, ct)
-      Dim result = ServerResponseValidation(Await Task.Factory.FromAsync(Of String, ServerParameterCollection, RequestToken, ServerResponse)( _
+      Return ServerResponseValidation(Await Task.Factory.FromAsync(Of String, ServerParameterCollection, RequestToken, ServerResponse)( _
                                               AddressOf Me.Connection.BeginNewDocument,
                                               AddressOf Me.Connection.EndNewDocument,
                                               context, serverParams,
                                               reqToken, Nothing), ct)
-
-      Return result
     End Using
   End Function
 

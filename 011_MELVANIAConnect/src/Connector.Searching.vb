@@ -92,8 +92,7 @@ Partial Public Class Connector
     ' The full-text fallback runs only when the first answer fails validation and the request opts
     ' in. Its response then replaces the first one without being checked again.
     If Not Me.IsSearchResponseValid(response) AndAlso searchRequest.UseOracleText Then
-      Dim oraResponse As ServerResponse = Await Me.DoQueryAsync(New OracleTextSearchRequest(searchRequest), ct)
-      response = oraResponse
+      response = Await Me.DoQueryAsync(New OracleTextSearchRequest(searchRequest), ct)
       ct.ThrowIfCancellationRequested()
     End If
 

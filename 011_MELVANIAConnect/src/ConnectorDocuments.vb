@@ -279,8 +279,7 @@ Partial Public Class Connector
     Private Function NewDocumentCore(ByVal context As String) As Lib02.Communication.ServerResponse
         ' DirectCast picks the overload taking a string, because a bare Nothing argument would
         ' make the call ambiguous.
-        Dim currentResponse = Me.Connection.NewDocument(context, DirectCast(Nothing, String), Nothing)
-        Return ServerResponseValidation(currentResponse)
+        Return ServerResponseValidation(Me.Connection.NewDocument(context, DirectCast(Nothing, String), Nothing))
     End Function
 
     Protected Function NewDocumentCore(ByVal context As String, ByVal serverParams As Lib02.Communication.ServerParameterCollection) As Lib02.Communication.ServerResponse
