@@ -135,7 +135,7 @@ Partial Public Class Connector
     Await ImportFileCancellationTokenHandlerAsync(doc, ct)
 
     'BSTEST-107 [BSSTD-290] - Added permission Check
-    content = Await File.CheckInAsync(importArgs.Context, CType(doc.Data, DataSet), ct)
+    content = Await File.CheckInAsync(importArgs.Context, doc.Data, ct)
 
     Await ImportFileCancellationTokenHandlerAsync(doc, ct)
 
