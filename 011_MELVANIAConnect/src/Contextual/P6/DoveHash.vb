@@ -67,11 +67,11 @@ Namespace Contextual.P6
                 Logger.Log("AddDoveHash: CreateDocument failed " & currentResponse.GetErrorMessage())
                 Return False
             End If
-            For Each i As PO6DoVeHash.DoVeHash In item.Items
+            For Each child As PO6DoVeHash.DoVeHash In item.Items
                 ' Children are added only after the parent's CreateDocument succeeded. Each
                 ' child's PARENTPKEY is the PKEY generated for this item in AddDoveHashRow, and
                 ' the first failure stops the walk and returns False.
-                If Not AddCore(i, CType(dsDoveHash.Tables("DOVEHASH").Rows(0).Item("PKEY"), String)) Then
+                If Not AddCore(child, CType(dsDoveHash.Tables("DOVEHASH").Rows(0).Item("PKEY"), String)) Then
                     Return False
                 End If
             Next
@@ -96,8 +96,8 @@ Namespace Contextual.P6
                 Logger.Log("AddDoveHash: CreateDocument failed " & currentResponse.GetErrorMessage())
                 Return False
             End If
-            For Each i As PO6DoVeHash.DoVeHash In item.Items
-                If Not AddCore(i,
+            For Each child As PO6DoVeHash.DoVeHash In item.Items
+                If Not AddCore(child,
                                CType(dsDoveHash.Tables("DOVEHASH").Rows(0).Item("PKEY"), String),
                                transactionId) Then
                     Return False
@@ -171,9 +171,9 @@ Namespace Contextual.P6
             ' Only rows with DBNull or empty PARENTPKEY become roots, so rows whose parent is not in the
             ' table never appear in the tree.
             For Each dr As DataRow In (From dr1 As DataRow In dtDOVEHASH Where dr1.IsNull("PARENTPKEY") OrElse CStr(dr1("PARENTPKEY")) = String.Empty).ToList()
-                Dim obj As PO6DoVeHash.DoVeHash = DoVeHashDataRowToObject(dr)
-                obj.Items = DoVeHashDataTableToObject(dtDOVEHASH, CStr(dr("ID")))
-                result.Add(obj)
+                Dim item As PO6DoVeHash.DoVeHash = DoVeHashDataRowToObject(dr)
+                item.Items = DoVeHashDataTableToObject(dtDOVEHASH, CStr(dr("ID")))
+                result.Add(item)
             Next
             Return result
         End Function
@@ -182,9 +182,9 @@ Namespace Contextual.P6
             Dim result As New List(Of PO6DoVeHash.DoVeHash)
             ' Children are matched by comparing PARENTPKEY with the ID of the parent row.
             For Each dr As DataRow In (From dr1 As DataRow In dtDOVEHASH Where Not dr1.IsNull("PARENTPKEY") AndAlso dr1("PARENTPKEY") = parentPkey).ToList()
-                Dim obj As PO6DoVeHash.DoVeHash = DoVeHashDataRowToObject(dr)
-                obj.Items = DoVeHashDataTableToObject(dtDOVEHASH, CStr(dr("ID")))
-                result.Add(obj)
+                Dim item As PO6DoVeHash.DoVeHash = DoVeHashDataRowToObject(dr)
+                item.Items = DoVeHashDataTableToObject(dtDOVEHASH, CStr(dr("ID")))
+                result.Add(item)
             Next
             Return result
         End Function
@@ -209,10 +209,10 @@ Namespace Contextual.P6
                 ' Doubling single quotes keeps the value inside the SQL string literal, so ab'c is
                 ' sent as HASHVALUE = 'ab''c'. A Nothing hash becomes an empty string and matches
                 ' HASHVALUE = ''.
-                Dim hv As String = If(hashValues(i), String.Empty).Replace("'", "''")
+                Dim hashValue As String = If(hashValues(i), String.Empty).Replace("'", "''")
                 ' The doubled braces in the interpolated string emit the literal text
                 ' {A:P6.DOVEHASH}.
-                DataFacadeRequest.AddFilterInfo(dsRequest, "NONE.SQL", idx, $"{{A:P6.DOVEHASH}}.HASHVALUE = '{hv}'")
+                DataFacadeRequest.AddFilterInfo(dsRequest, "NONE.SQL", idx, $"{{A:P6.DOVEHASH}}.HASHVALUE = '{hashValue}'")
             Next
             Return dsRequest
         End Function
@@ -253,9 +253,9 @@ Namespace Contextual.P6
                 Logger.Log("AddDoveHash: CreateDocument failed " & currentResponse.GetErrorMessage())
                 Return False
             End If
-            For Each i As PO6DoVeHash.DoVeHash In item.Items
+            For Each child As PO6DoVeHash.DoVeHash In item.Items
                 ' Children are added one after another, since each needs the parent's PKEY.
-                If Not Await AddCoreAsync(i,
+                If Not Await AddCoreAsync(child,
                                           CType(dsDoveHash.Tables("DOVEHASH").Rows(0).Item("PKEY"), String),
                                           transactionId,
                                           ct) Then
