@@ -97,9 +97,9 @@ Public Module DataSetExtension
     ) As Object
         ' Nothing from the prevalidation means the table or column could not be resolved; the
         ' cell read itself is delegated to the table.
-        Dim RV As Tuple(Of DataTable, DataColumn) = TryGetValuePreValidation(dataSet, tableName, columnName)
-        If RV IsNot Nothing Then
-            Return RV.Item1.TryGetValueCore(rowIndex, RV.Item2)
+        Dim tableAndColumn As Tuple(Of DataTable, DataColumn) = TryGetValuePreValidation(dataSet, tableName, columnName)
+        If tableAndColumn IsNot Nothing Then
+            Return tableAndColumn.Item1.TryGetValueCore(rowIndex, tableAndColumn.Item2)
         End If
         Return Nothing
     End Function
@@ -140,9 +140,9 @@ Public Module DataSetExtension
         ByVal rowIndex As Integer,
         ByVal column As DataColumn
     ) As Object
-        Dim RV As Tuple(Of DataTable, DataColumn) = TryGetValuePreValidation(dataSet, tableName, column)
-        If RV IsNot Nothing Then
-            Return RV.Item1.TryGetValueCore(rowIndex, RV.Item2)
+        Dim tableAndColumn As Tuple(Of DataTable, DataColumn) = TryGetValuePreValidation(dataSet, tableName, column)
+        If tableAndColumn IsNot Nothing Then
+            Return tableAndColumn.Item1.TryGetValueCore(rowIndex, tableAndColumn.Item2)
         End If
         Return Nothing
     End Function
@@ -185,9 +185,9 @@ Public Module DataSetExtension
     ) As ObjectModel.ReadOnlyCollection(Of String)
         ' Returns Nothing, not an empty collection, when the table or column cannot be
         ' resolved.
-        Dim RV As Tuple(Of DataTable, DataColumn) = TryGetValuePreValidation(dataSet, tableName, columnName)
-        If RV IsNot Nothing Then
-            Return RV.Item1.TryGetStringValuesCore(RV.Item2, ignoreNullOrEmpty)
+        Dim tableAndColumn As Tuple(Of DataTable, DataColumn) = TryGetValuePreValidation(dataSet, tableName, columnName)
+        If tableAndColumn IsNot Nothing Then
+            Return tableAndColumn.Item1.TryGetStringValuesCore(tableAndColumn.Item2, ignoreNullOrEmpty)
         End If
         Return Nothing
     End Function
@@ -206,9 +206,9 @@ Public Module DataSetExtension
         ByVal column As DataColumn,
         ByVal ignoreNullOrEmpty As Boolean
     ) As ObjectModel.ReadOnlyCollection(Of String)
-        Dim RV As Tuple(Of DataTable, DataColumn) = TryGetValuePreValidation(dataSet, tableName, column)
-        If RV IsNot Nothing Then
-            Return RV.Item1.TryGetStringValues(RV.Item2, ignoreNullOrEmpty)
+        Dim tableAndColumn As Tuple(Of DataTable, DataColumn) = TryGetValuePreValidation(dataSet, tableName, column)
+        If tableAndColumn IsNot Nothing Then
+            Return tableAndColumn.Item1.TryGetStringValues(tableAndColumn.Item2, ignoreNullOrEmpty)
         End If
         Return Nothing
     End Function
@@ -286,16 +286,16 @@ Public Module DataSetExtension
     ''' attribute, the result of the TableAttribute lookup is returned.
     ''' </summary>
     Public Function GetTableNameFromAttribute(ByVal obj As Object) As String
-        Dim RV As String = Attribute.GetAttributeProperty(Of TableAttribute)(obj, "Name")
-        If String.IsNullOrEmpty(RV) Then
+        Dim tableName As String = Attribute.GetAttributeProperty(Of TableAttribute)(obj, "Name")
+        If String.IsNullOrEmpty(tableName) Then
             If Attribute.IsAttributeDefined(Of SubTableAttribute)(obj) Then
                 Dim tableAttribute As SubTableAttribute = Attribute.GetAttribute(Of SubTableAttribute)(obj)
                 ' D2 pads to at least two digits, so 7 gives "ST07" and 123 gives "ST123";
                 ' this must stay in step with the naming in InsertSubTabeRow.
-                RV = String.Format("{0}ST{1:D2}", tableAttribute.Name, tableAttribute.Number)
+                tableName = String.Format("{0}ST{1:D2}", tableAttribute.Name, tableAttribute.Number)
             End If
         End If
-        Return RV
+        Return tableName
     End Function
 
     Public Function GetColumnNameFromAttribute(ByVal obj As Object) As String
@@ -308,16 +308,16 @@ Public Module DataSetExtension
     ''' "00042".
     ''' </summary>
     Public Function GetFormattedValue(ByVal obj As Object, ByVal propertyInfo As PropertyInfo) As Object
-        Dim RV As Object = propertyInfo.GetValue(obj)
+        Dim value As Object = propertyInfo.GetValue(obj)
         '
         If Attribute.IsAttributeDefined(Of DataFormatAttribute)(propertyInfo) Then
             Dim dataFormatAttribute As DataFormatAttribute = Attribute.GetAttribute(Of DataFormatAttribute)(propertyInfo)
             If Not String.IsNullOrWhiteSpace(dataFormatAttribute.FormatString) Then
-                RV = String.Format(dataFormatAttribute.FormatString, RV)
+                value = String.Format(dataFormatAttribute.FormatString, value)
             End If
         End If
         '
-        Return RV
+        Return value
     End Function
 
     <Extension> Public Sub InsertAssignment(ByVal ds As DataSet, ByVal id As String, ByVal value As String)
