@@ -134,9 +134,9 @@ Public Module DataSetMerger
         Private Function Merge(items As ICollection, processedItems As ICollection(Of Object)) As Boolean
             If items.IsNullOrEmpty Then Return False
             Dim merged As Boolean
-            For Each _item In items
-                If _item Is Nothing Then Continue For
-                If Merge(_item, _item.GetType, processedItems) Then
+            For Each item In items
+                If item Is Nothing Then Continue For
+                If Merge(item, item.GetType, processedItems) Then
                     merged = True
                 End If
             Next
@@ -158,7 +158,7 @@ Public Module DataSetMerger
             ' properties.
             If nonColProperties.Count = 0 Then Return False
             Dim mergedRow As Boolean
-            Dim _row As DataRow = Nothing
+            Dim row As DataRow = Nothing
             For Each nonCollectionProperty In nonColProperties
                 ' Indexed properties are not read for nested merges because GetValue without
                 ' index arguments would throw.
@@ -170,15 +170,15 @@ Public Module DataSetMerger
                     ' At most one row per object. The row is created only when the first
                     ' column property is met and is added once after the loop, so objects
                     ' without column values add no empty row.
-                    _row = If(_row, Table.NewRow)
-                    MergeRow(_row, item, nonCollectionProperty)
+                    row = If(row, Table.NewRow)
+                    MergeRow(row, item, nonCollectionProperty)
                     mergedRow = True
                 ElseIf Not IsValueTypeOrString(nonCollectionProperty.PropertyType) AndAlso Not isIndexedProperty Then
                     Merge(nonCollectionProperty.GetValue(item), processedItems)
                 End If
             Next
             If mergedRow Then
-                Table.Rows.Add(_row)
+                Table.Rows.Add(row)
             End If
             Return mergedRow
         End Function
@@ -311,8 +311,8 @@ Public Module DataSetMerger
     Private Function MergeCore(destination As DataSet, item As Object, tableMergeItems As IEnumerable(Of TableMergeItem)) As Boolean
         If item Is Nothing OrElse tableMergeItems Is Nothing Then Return Nothing
         Dim merged As Boolean
-        For Each _tableMergeItem In tableMergeItems
-            merged = merged Or _tableMergeItem.Merge(item)
+        For Each mergeItem In tableMergeItems
+            merged = merged Or mergeItem.Merge(item)
         Next
         Return merged
     End Function

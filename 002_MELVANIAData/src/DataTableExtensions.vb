@@ -125,8 +125,8 @@ Public Module DataTableExtensions
     <Extension> Friend Function TryGetStringValuesCore(ByVal table As DataTable, ByVal column As DataColumn, ByVal ignoreNullOrEmpty As Boolean) As ReadOnlyCollection(Of String)
         Dim values As List(Of String) = New List(Of String)()
 
-        For Each emrDataRow As DataRow In table.Rows
-            Dim value As String = DataRowExtensions.GetStringValue(emrDataRow, column)
+        For Each row As DataRow In table.Rows
+            Dim value As String = DataRowExtensions.GetStringValue(row, column)
 
             ' When ignoreNullOrEmpty is False there is one entry per row, in row order. When it is
             ' True, Nothing and "" are dropped, but whitespace-only strings are kept.
@@ -166,12 +166,12 @@ Public Module DataTableExtensions
             Throw New ArgumentNullException(NameOf(columnFunction))
         End If
 
-        For Each c As DataColumn In table.Columns
+        For Each column As DataColumn In table.Columns
             ' A tag that is not a String is treated as absent.
-            Dim ce As String = TryCast(c.ExtendedProperties("ColFunction"), String)
+            Dim tag As String = TryCast(column.ExtendedProperties("ColFunction"), String)
 
-            If String.Equals(ce, columnFunction, StringComparison.OrdinalIgnoreCase) Then
-                Return c
+            If String.Equals(tag, columnFunction, StringComparison.OrdinalIgnoreCase) Then
+                Return column
             End If
         Next
 
@@ -228,33 +228,33 @@ Public Module DataTableExtensions
     ''' no rows.
     ''' </summary>
     <Extension> Public Sub MergeFirstRow(ByVal source As DataSet, ByVal target As DataSet, ByVal tableName As String)
-        Dim emrSourceTable As DataTable = source.Tables(tableName)
+        Dim sourceTable As DataTable = source.Tables(tableName)
 
-        If emrSourceTable Is Nothing OrElse emrSourceTable.Rows.Count = 0 Then
+        If sourceTable Is Nothing OrElse sourceTable.Rows.Count = 0 Then
             Return
         End If
 
-        Dim emrTargetTable As DataTable = target.Tables(tableName)
+        Dim targetTable As DataTable = target.Tables(tableName)
 
-        If emrTargetTable Is Nothing OrElse emrTargetTable.Rows.Count = 0 Then
+        If targetTable Is Nothing OrElse targetTable.Rows.Count = 0 Then
             Return
         End If
 
         Try
-            DataRowExtensions.MergeRow(emrSourceTable.Rows(0), emrTargetTable.Rows(0))
-        Catch x As Exception
+            DataRowExtensions.MergeRow(sourceTable.Rows(0), targetTable.Rows(0))
+        Catch ex As Exception
             ' Table context is attached to the exception's Data before rethrowing, so logs show
             ' which table failed.
-            x.AddOrUpdateData("TableName", tableName)
+            ex.AddOrUpdateData("TableName", tableName)
 
-            If emrSourceTable IsNot Nothing Then
-                x.AddOrUpdateData("SourceTable:Exists", Convert.ToString(emrSourceTable IsNot Nothing))
-                x.AddOrUpdateData("SourceTable:Rows.Count", Convert.ToString(emrSourceTable.Rows.Count))
+            If sourceTable IsNot Nothing Then
+                ex.AddOrUpdateData("SourceTable:Exists", Convert.ToString(sourceTable IsNot Nothing))
+                ex.AddOrUpdateData("SourceTable:Rows.Count", Convert.ToString(sourceTable.Rows.Count))
             End If
 
-            If emrTargetTable IsNot Nothing Then
-                x.AddOrUpdateData("TargetTable:Exists", Convert.ToString(emrTargetTable IsNot Nothing))
-                x.AddOrUpdateData("TargetTable:Rows.Count", Convert.ToString(emrTargetTable.Rows.Count))
+            If targetTable IsNot Nothing Then
+                ex.AddOrUpdateData("TargetTable:Exists", Convert.ToString(targetTable IsNot Nothing))
+                ex.AddOrUpdateData("TargetTable:Rows.Count", Convert.ToString(targetTable.Rows.Count))
             End If
 
             ' A bare Throw keeps the original stack trace.
@@ -270,17 +270,17 @@ Public Module DataTableExtensions
     <Extension> Public Sub MergeFirstRow(ByVal sourceTable As DataTable, ByVal targetTable As DataTable, ByVal excludedColumnNames As IEnumerable(Of String))
         Try
             DataRowExtensions.MergeRow(sourceTable.Rows(0), targetTable.Rows(0), excludedColumnNames)
-        Catch x As Exception
-            x.AddOrUpdateData("TableName", targetTable.TableName)
+        Catch ex As Exception
+            ex.AddOrUpdateData("TableName", targetTable.TableName)
 
             If sourceTable IsNot Nothing Then
-                x.AddOrUpdateData("SourceTable:Exists", Convert.ToString(sourceTable IsNot Nothing))
-                x.AddOrUpdateData("SourceTable:Rows.Count", Convert.ToString(sourceTable.Rows.Count))
+                ex.AddOrUpdateData("SourceTable:Exists", Convert.ToString(sourceTable IsNot Nothing))
+                ex.AddOrUpdateData("SourceTable:Rows.Count", Convert.ToString(sourceTable.Rows.Count))
             End If
 
             If targetTable IsNot Nothing Then
-                x.AddOrUpdateData("TargetTable:Exists", Convert.ToString(targetTable IsNot Nothing))
-                x.AddOrUpdateData("TargetTable:Rows.Count", Convert.ToString(targetTable.Rows.Count))
+                ex.AddOrUpdateData("TargetTable:Exists", Convert.ToString(targetTable IsNot Nothing))
+                ex.AddOrUpdateData("TargetTable:Rows.Count", Convert.ToString(targetTable.Rows.Count))
             End If
 
             Throw

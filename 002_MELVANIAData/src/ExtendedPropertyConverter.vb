@@ -43,13 +43,13 @@ Public Class ExtendedPropertyConverter
     ''' </summary>
     Public Shared Function Convert(Of ItemType)(ByVal source As DataTable, ByVal instanceFactory As Func(Of ItemType)) As IEnumerable(Of ItemType)
         ' The column map is built once per table and reused for every row.
-        Dim tbl As IEnumerable(Of Tuple(Of PropertyInfo, DataColumn)) = ExtendedPropertyConverter.GetColumnFunctions(Of ItemType)(source)
+        Dim columnFunctions As IEnumerable(Of Tuple(Of PropertyInfo, DataColumn)) = ExtendedPropertyConverter.GetColumnFunctions(Of ItemType)(source)
         Dim items As Collection(Of ItemType) = New Collection(Of ItemType)()
 
         ' Yields one item per row, in row order.
         For Each dr As DataRow In source.Rows
             Dim item As ItemType = instanceFactory.Invoke()
-            ExtendedPropertyConverter.Convert(Of ItemType)(dr, item, tbl)
+            ExtendedPropertyConverter.Convert(Of ItemType)(dr, item, columnFunctions)
             items.Add(item)
         Next
 
@@ -58,11 +58,11 @@ Public Class ExtendedPropertyConverter
 
 
     Private Shared Sub Convert(Of ItemType)(ByVal source As DataRow, ByVal item As ItemType, ByVal extendedProperties As IEnumerable(Of Tuple(Of PropertyInfo, DataColumn)))
-        For Each t As Tuple(Of PropertyInfo, DataColumn) In extendedProperties
+        For Each propertyColumn As Tuple(Of PropertyInfo, DataColumn) In extendedProperties
             ' DBNull cells are skipped, so the property keeps the value the factory gave it.
             ' Values are assigned without conversion, so the column type must fit the property.
-            If t.Item2 IsNot Nothing AndAlso source.IsNull(t.Item2) = False Then
-                t.Item1.SetValue(item, source(t.Item2))
+            If propertyColumn.Item2 IsNot Nothing AndAlso source.IsNull(propertyColumn.Item2) = False Then
+                propertyColumn.Item1.SetValue(item, source(propertyColumn.Item2))
             End If
         Next
     End Sub
@@ -72,23 +72,23 @@ Public Class ExtendedPropertyConverter
     ''' Properties without a match are left out.
     ''' </summary>
     Private Shared Function GetColumnFunctions(Of ItemType)(ByVal dataTable As DataTable) As IEnumerable(Of Tuple(Of PropertyInfo, DataColumn))
-        Dim tbl As Collection(Of Tuple(Of PropertyInfo, DataColumn)) = New Collection(Of Tuple(Of PropertyInfo, DataColumn))()
-        Dim pi As System.Reflection.PropertyInfo() = GetType(ItemType).GetProperties()
+        Dim columnFunctions As Collection(Of Tuple(Of PropertyInfo, DataColumn)) = New Collection(Of Tuple(Of PropertyInfo, DataColumn))()
+        Dim propertyInfos As System.Reflection.PropertyInfo() = GetType(ItemType).GetProperties()
 
-        For Each propertyInfo As PropertyInfo In pi
+        For Each propertyInfo As PropertyInfo In propertyInfos
             Dim propertyAttributes As ExtendedPropertyAttribute() = MELVANIA.Core.Attribute.GetAttributes(Of ExtendedPropertyAttribute)(propertyInfo)
 
             For Each propertyAttribute As ExtendedPropertyAttribute In propertyAttributes
                 ' An empty key throws ArgumentNullException.
-                Dim col As DataColumn = DataTableExtensions.GetColumnByColumnFunction(dataTable, propertyAttribute.Key)
+                Dim column As DataColumn = DataTableExtensions.GetColumnByColumnFunction(dataTable, propertyAttribute.Key)
 
-                If col IsNot Nothing Then
-                    tbl.Add(New Tuple(Of PropertyInfo, DataColumn)(propertyInfo, col))
+                If column IsNot Nothing Then
+                    columnFunctions.Add(New Tuple(Of PropertyInfo, DataColumn)(propertyInfo, column))
                     Exit For
                 End If
             Next
         Next
 
-        Return tbl
+        Return columnFunctions
     End Function
 End Class
