@@ -28,10 +28,10 @@ Public Class Directory
     End Sub
 
     Public Shared Sub Copy(source As String, target As String, overwrite As Boolean)
-        Dim objSource As New DirectoryInfo(source)
-        Dim objTarget As New DirectoryInfo(target)
+        Dim sourceDirectory As New DirectoryInfo(source)
+        Dim targetDirectory As New DirectoryInfo(target)
 
-        Copy(objSource, objTarget, overwrite)
+        Copy(sourceDirectory, targetDirectory, overwrite)
     End Sub
 
     Public Shared Sub Copy(source As DirectoryInfo, target As DirectoryInfo)

@@ -141,23 +141,23 @@ Public Class Path
   ''' <returns>The file path with <see cref="System.IO.Path.GetRandomFileName"/> as filename.</returns>
   Public Shared Function GetTempFilePath(ext As String, context As String) As String
     ' Creates the context folder but never the file itself.
-    Dim tmCtx As String = GetTempPath(context)
-    Dim tmFilePath As String
+    Dim tempDirectory As String = GetTempPath(context)
+    Dim tempFilePath As String
 
     ' Draws random names until no file exists at the final name. Only files are checked, not
     ' folders of the same name.
     Do
-      tmFilePath = System.IO.Path.Combine(tmCtx, System.IO.Path.GetRandomFileName())
+      tempFilePath = System.IO.Path.Combine(tempDirectory, System.IO.Path.GetRandomFileName())
 
       ' ChangeExtension takes the extension with or without a dot and replaces the random one,
       ' so "ab12cd34.ef5" with "pdf" or ".pdf" gives "ab12cd34.pdf". The existence test runs
       ' after this, so it checks the final name.
       If Not String.IsNullOrWhiteSpace(ext) Then
-        tmFilePath = System.IO.Path.ChangeExtension(tmFilePath, ext)
+        tempFilePath = System.IO.Path.ChangeExtension(tempFilePath, ext)
       End If
-    Loop While System.IO.File.Exists(tmFilePath)
+    Loop While System.IO.File.Exists(tempFilePath)
 
-    Return tmFilePath
+    Return tempFilePath
   End Function
 
   ''' <summary>
@@ -337,7 +337,7 @@ Public Class Path
   ''' </summary>
   ''' <param name="path">The original path.</param>
   Public Shared Function IsRelative(path As String) As Boolean
-    Dim res As Boolean = False
+    Dim result As Boolean = False
 
     Try
       Dim parsedUri As Uri = Nothing
@@ -345,14 +345,14 @@ Public Class Path
       ' Unparseable or Nothing input makes TryCreate fail, and the result is then False. So
       ' False does not mean absolute. "C:\x" is absolute, "a\b.txt" is relative.
       If Uri.TryCreate(path, UriKind.RelativeOrAbsolute, parsedUri) Then
-        res = Not parsedUri.IsAbsoluteUri
+        result = Not parsedUri.IsAbsoluteUri
       End If
     Catch ex As Exception
       ' Only logged; the method still returns False.
       Logger.Log(ex)
     End Try
 
-    Return res
+    Return result
   End Function
 
   ''' <summary>
