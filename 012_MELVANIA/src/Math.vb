@@ -10,11 +10,11 @@ Public Class Math
     If count = 0 Then Return dividend
     If count < 0 Then Throw New ArgumentOutOfRangeException(NameOf(count), "Argument count has to be greater than 0")
 
-    Dim retValue = dividend
+    Dim quotient = dividend
     For i As Integer = 1 To count
-      retValue = System.Math.DivRem(retValue, divisor, rest)
+      quotient = System.Math.DivRem(quotient, divisor, rest)
     Next i
 
-    Return retValue
+    Return quotient
   End Function
 End Class

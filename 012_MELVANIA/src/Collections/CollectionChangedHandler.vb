@@ -10,11 +10,11 @@ Public NotInheritable Class CollectionChangedHandler
 
         If item Is Nothing Then Return False
 
-        Dim _Item As INotifyCollectionChanged = TryCast(item, INotifyCollectionChanged)
-        If _Item IsNot Nothing Then
-            ' _Item is typed, so this call binds to the INotifyCollectionChanged overload rather
+        Dim notifyingItem As INotifyCollectionChanged = TryCast(item, INotifyCollectionChanged)
+        If notifyingItem IsNot Nothing Then
+            ' notifyingItem is typed, so this call binds to the INotifyCollectionChanged overload rather
             ' than recursing.
-            Return TryAddHandler(_Item, handler)
+            Return TryAddHandler(notifyingItem, handler)
         End If
 
         Return False

@@ -35,12 +35,12 @@ Public MustInherit Class CollectionImplementationHandlerBase(Of TList As ICollec
 
         ' An item that already is a TListItem is stored as is. Anything else, including Nothing,
         ' goes to CreateItemCallback.
-        Dim _Item As TListItem = TryCast(item, TListItem)
-        If _Item Is Nothing Then
-            _Item = CreateItemCallback(item)
+        Dim listItem As TListItem = TryCast(item, TListItem)
+        If listItem Is Nothing Then
+            listItem = CreateItemCallback(item)
         End If
 
-        Return _Item
+        Return listItem
     End Function
 
     ''' <summary>
@@ -48,9 +48,9 @@ Public MustInherit Class CollectionImplementationHandlerBase(Of TList As ICollec
     ''' </summary>
     Public Function Add(item As TImplementation) As TListItem
 
-        Dim _Item As TListItem = Me.GetOrCreateItem(item)
-        Me.Add(_Item)
-        Return _Item
+        Dim listItem As TListItem = Me.GetOrCreateItem(item)
+        Me.Add(listItem)
+        Return listItem
     End Function
 
 End Class

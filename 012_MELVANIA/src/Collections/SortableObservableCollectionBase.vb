@@ -108,13 +108,13 @@ Public MustInherit Class SortableObservableCollectionBase(Of T)
         ' the item is not found, BinarySearch returns the bitwise complement of the next larger
         ' element's index. For example, -3 gives insert index 2. When the item is found at 4, it
         ' is inserted after the equal element, at 5.
-        Dim Index = BinarySearch(item)
+        Dim searchIndex = BinarySearch(item)
         Dim insertIndex As Integer = 0
 
-        If Index < 0 Then
-          insertIndex = Global.System.Math.Abs(Index) - 1
+        If searchIndex < 0 Then
+          insertIndex = Global.System.Math.Abs(searchIndex) - 1
         Else
-          insertIndex = Index + 1
+          insertIndex = searchIndex + 1
         End If
 
         Insert(insertIndex, item)

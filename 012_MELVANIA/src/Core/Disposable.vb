@@ -87,9 +87,9 @@ Namespace Core
         ''' does not implement IDisposable.
         ''' </summary>
         Public Shared Function TryDispose(ByVal disposable As Object, throwException As Boolean) As Boolean
-            Dim x = TryCast(disposable, IDisposable)
-            If x IsNot Nothing Then
-                Return TryDispose(x, throwException)
+            Dim disposableItem = TryCast(disposable, IDisposable)
+            If disposableItem IsNot Nothing Then
+                Return TryDispose(disposableItem, throwException)
             End If
             Return False
         End Function

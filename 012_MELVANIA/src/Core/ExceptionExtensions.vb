@@ -165,15 +165,15 @@ Namespace Core
                 Return
             End If
 
-            Dim x = If(setValueInQuotes, $"'{value}'", value)
+            Dim dataValue = If(setValueInQuotes, $"'{value}'", value)
 
             SyncLock ex.Data.SyncRoot
                 If ex.Data.Contains(key) Then
-                    ex.Data.Item(key) = x
+                    ex.Data.Item(key) = dataValue
                     Return
                 End If
 
-                ex.Data.Add(key, x)
+                ex.Data.Add(key, dataValue)
             End SyncLock
         End Sub
 

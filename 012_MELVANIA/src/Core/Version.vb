@@ -67,13 +67,13 @@ Public Class Version
     End Function
 
     Private Shared Function GetInformationalVersionByAttribute(assembly As Assembly) As String
-        Dim _Info As AssemblyInformationalVersionAttribute = Attribute.GetAttribute(Of AssemblyInformationalVersionAttribute)(assembly)
-        Dim _ProductVersion As String = _Info?.InformationalVersion
-        If String.IsNullOrEmpty(_ProductVersion) Then
+        Dim versionAttribute As AssemblyInformationalVersionAttribute = Attribute.GetAttribute(Of AssemblyInformationalVersionAttribute)(assembly)
+        Dim productVersion As String = versionAttribute?.InformationalVersion
+        If String.IsNullOrEmpty(productVersion) Then
             Return Nothing
         End If
 
-        Return _ProductVersion
+        Return productVersion
     End Function
 
     Private Shared Function GetInformationalVersionByFileVersionInfo(assembly As Assembly) As String
@@ -104,8 +104,8 @@ Public Class Version
         Try
             ' Any exception, including one from a Nothing assembly, is logged and the result stays
             ' Nothing.
-            Dim _AssemblyName As AssemblyName = New AssemblyName(assembly.FullName)
-            result = _AssemblyName?.Version
+            Dim name As AssemblyName = New AssemblyName(assembly.FullName)
+            result = name?.Version
         Catch ex As Exception
             Logging.Logger.Log(ex, NameOf(Version))
         End Try
@@ -121,27 +121,27 @@ Public Class Version
     End Function
 
     Private Shared Function GetFileVersionInfo(assembly As Assembly) As FileVersionInfo
-        Dim _Location As String = assembly.Location
+        Dim location As String = assembly.Location
 
         'Wenn wir irgendjemaden anderen Assembly Informationen abrufen möchten, dann wird :-( entry assembly genommen
         'und nicht die eigentlich spezifizierte
-        If Not Global.System.IO.File.Exists(_Location) Then
+        If Not Global.System.IO.File.Exists(location) Then
             Logging.Logger.Log(Logging.LogEntryFactory.Create("Unable to find main Assembly.", String.Format("Assembly: {0}{1}Location: {2}{3}",
                                                                                                               assembly.FullName, Environment.NewLine,
-                                                                                                              _Location, Environment.NewLine), Logging.LogLevel.Error, NameOf(Version)))
+                                                                                                              location, Environment.NewLine), Logging.LogLevel.Error, NameOf(Version)))
             Return Nothing
         End If
 
-        Dim _FileVersionInfo As FileVersionInfo = Nothing
+        Dim versionInfo As FileVersionInfo = Nothing
 
         Try
             'Hinweis: Wenn Datei nicht gefunden werden kann, dann wird eine Exceptions geworfen und FileVersion ist leer
-            _FileVersionInfo = FileVersionInfo.GetVersionInfo(_Location)
+            versionInfo = FileVersionInfo.GetVersionInfo(location)
         Catch ex As Exception
             Logging.Logger.Log(ex, NameOf(Version))
         End Try
 
-        Return _FileVersionInfo
+        Return versionInfo
     End Function
 
     <Obsolete("2022-11-10 xyz: Use GetVersionInfo(VersionInfo.Info.ReleaseDate) instead!")> _

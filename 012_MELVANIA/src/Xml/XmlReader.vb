@@ -9,14 +9,14 @@ Namespace Xml
             Dim value As T = Nothing
             ' Only a missing attribute yields nullValue; an empty one still goes through
             ' conversion, which can throw.
-            Dim s As String = reader.GetAttribute(name)
-            If s Is Nothing Then
+            Dim attributeValue As String = reader.GetAttribute(name)
+            If attributeValue Is Nothing Then
                 value = nullValue
             Else
                 If convertFunc IsNot Nothing Then
-                    value = convertFunc(s)
+                    value = convertFunc(attributeValue)
                 Else
-                    value = CTypeDynamic(Of T)(s)
+                    value = CTypeDynamic(Of T)(attributeValue)
                 End If
             End If
             Return value

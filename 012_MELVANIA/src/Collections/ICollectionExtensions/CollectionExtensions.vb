@@ -28,17 +28,17 @@ Public Module CollectionExtensions
         ' The stored element is passed as x and item as y, which matters for asymmetric comparers
         ' such as StringStartsWithComparer. On a match the stored instance is returned, not the
         ' argument.
-        Dim _Matches As List(Of T) = items.Where(Function(x) comparer.Equals(x, item)).Take(1).ToList()
-        Dim _Item As T = If(_Matches.Count = 0, Nothing, _Matches(0))
-        If _Matches.Count = 0 Then
+        Dim matches As List(Of T) = items.Where(Function(x) comparer.Equals(x, item)).Take(1).ToList()
+        Dim result As T = If(matches.Count = 0, Nothing, matches(0))
+        If matches.Count = 0 Then
             If items IsNot Nothing Then
                 items.Add(item)
             End If
 
-            _Item = item
+            result = item
         End If
 
-        Return _Item
+        Return result
     End Function
 
     ''' <summary>
@@ -135,10 +135,10 @@ Public Module CollectionExtensions
         Dim stack As New Stack(Of T)(removableItems)
 
         Do
-            Dim _Removable As T = stack.Pop
-            Dim _Removed As Boolean = collection.Remove(_Removable)
-            If _Removed Then
-                If itemRemovedCallback IsNot Nothing Then itemRemovedCallback(_Removable)
+            Dim removable As T = stack.Pop
+            Dim removed As Boolean = collection.Remove(removable)
+            If removed Then
+                If itemRemovedCallback IsNot Nothing Then itemRemovedCallback(removable)
                 count += 1
             End If
 

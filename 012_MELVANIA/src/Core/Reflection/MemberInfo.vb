@@ -22,13 +22,13 @@ Public Class MemberInfo
 
          ' The Nothing target means only a static field yields a value. A missing field or a
          ' Nothing value returns defaultValue.
-         Dim o As Object = fi.GetValue(Nothing)
-         If o Is Nothing Then
+         Dim fieldValue As Object = fi.GetValue(Nothing)
+         If fieldValue Is Nothing Then
             Return defaultValue
          Else
             ' CTypeDynamic converts at run time by Visual Basic rules, so an Int32 field can be
             ' read as Int64. A failed conversion throws and is logged.
-            Return CTypeDynamic(Of RT)(o)
+            Return CTypeDynamic(Of RT)(fieldValue)
          End If
       Catch ex As Exception
          Logger.Log(ex, LogLevel.Warning, Nothing)
@@ -49,11 +49,11 @@ Public Class MemberInfo
 
          ' Same rules as the field read: only static properties are read, and a missing property
          ' or a Nothing value returns defaultValue.
-         Dim o As Object = pi.GetValue(Nothing)
-         If o Is Nothing Then
+         Dim propertyValue As Object = pi.GetValue(Nothing)
+         If propertyValue Is Nothing Then
             Return defaultValue
          Else
-            Return CTypeDynamic(Of RT)(o)
+            Return CTypeDynamic(Of RT)(propertyValue)
          End If
       Catch ex As Exception
          Logger.Log(ex, LogLevel.Warning, Nothing)
