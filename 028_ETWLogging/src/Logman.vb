@@ -31,29 +31,29 @@ Public Class Logman
     ''' </summary>
     Public Shared Function GetStatus() As List(Of StatusInfo)
 
-        Dim msgcache As New List(Of String)
+        Dim messages As New List(Of String)
 
-        Dim Logger As New Logman With
+        Dim logmanRunner As New Logman With
             {
-                .Log = Sub(x) msgcache.Add(x)
+                .Log = Sub(x) messages.Add(x)
             }
-        Logger.Status()
+        logmanRunner.Status()
 
-        Dim SearchPhrase As Boolean = False
-        Dim ret = New List(Of StatusInfo)
+        Dim separatorFound As Boolean = False
+        Dim statusInfos = New List(Of StatusInfo)
 
-        Dim PatternData As New System.Text.RegularExpressions.Regex("(?<name>[^\s]+)\s+\w+\s+(?<status>.+)")
+        Dim rowPattern As New System.Text.RegularExpressions.Regex("(?<name>[^\s]+)\s+\w+\s+(?<status>.+)")
 
-        For Each msg As String In msgcache
+        For Each msg As String In messages
 
-            If SearchPhrase Then
+            If separatorFound Then
                 If String.IsNullOrEmpty(msg) Then Exit For
-                Dim matches = PatternData.Match(msg)
-                If matches.Success Then
-                    ret.Add(New StatusInfo With
+                Dim match = rowPattern.Match(msg)
+                If match.Success Then
+                    statusInfos.Add(New StatusInfo With
                           {
-                            .Name = matches.Groups("name").Value,
-                            .Status = matches.Groups("status").Value.Trim
+                            .Name = match.Groups("name").Value,
+                            .Status = match.Groups("status").Value.Trim
                           })
                 End If
 
@@ -61,12 +61,12 @@ Public Class Logman
 
             ' Checked after parsing so the separator itself is never treated as a row; msg is
             ' Nothing for the end-of-stream callback.
-            If msg IsNot Nothing AndAlso msg.StartsWith("-----") Then SearchPhrase = True
+            If msg IsNot Nothing AndAlso msg.StartsWith("-----") Then separatorFound = True
 
 
         Next
 
-        Return ret
+        Return statusInfos
 
     End Function
 
@@ -90,22 +90,22 @@ Public Class Logman
     Public Shared Function Run(name, method) As String
 
 
-        Dim _msgcache As New List(Of String)
-        Dim M As New Logman With
+        Dim messages As New List(Of String)
+        Dim logmanRunner As New Logman With
             {
               .Log = Sub(x As String)
-                         _msgcache.Add(x)
+                         messages.Add(x)
                      End Sub
             }
         Select Case method
             Case "Start"
-                M.Start(name)
+                logmanRunner.Start(name)
             Case "Stop"
-                M.Stop(name)
+                logmanRunner.Stop(name)
             Case "Query"
-                M.Query(name)
+                logmanRunner.Query(name)
             Case "Delete"
-                M.Delete(name)
+                logmanRunner.Delete(name)
 
             Case Else
                 Throw New Exception("Unkown Method")
@@ -114,9 +114,9 @@ Public Class Logman
 
         Dim sb As New Text.StringBuilder
 
-        For i = 0 To _msgcache.Count - 1
-            If Not String.IsNullOrEmpty(_msgcache.Item(i)) Then
-                sb.AppendLine(_msgcache.Item(i))
+        For i = 0 To messages.Count - 1
+            If Not String.IsNullOrEmpty(messages.Item(i)) Then
+                sb.AppendLine(messages.Item(i))
             End If
         Next
 
@@ -126,20 +126,20 @@ Public Class Logman
 
     Public Shared Function CreateCollecion(cmd As String, args As String) As String
 
-        Dim _msgcache As New List(Of String)
-        Dim m As New Logman With
+        Dim messages As New List(Of String)
+        Dim logmanRunner As New Logman With
             {
               .Log = Sub(x As String)
-                         _msgcache.Add(x)
+                         messages.Add(x)
                      End Sub
             }
-        m.Run(cmd, args, True)
+        logmanRunner.Run(cmd, args, True)
 
         Dim sb As New Text.StringBuilder
 
-        For i = 0 To _msgcache.Count - 1
-            If Not String.IsNullOrEmpty(_msgcache.Item(i)) Then
-                sb.AppendLine(_msgcache.Item(i))
+        For i = 0 To messages.Count - 1
+            If Not String.IsNullOrEmpty(messages.Item(i)) Then
+                sb.AppendLine(messages.Item(i))
             End If
         Next
 
