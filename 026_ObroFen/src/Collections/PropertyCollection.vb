@@ -156,7 +156,7 @@ Namespace Collections
           ' Each observer gets its own Try, so an exception in one does not skip the rest of the
           ' array.
           Try
-            invokeMethod(arrObservers(l), Me, column, CType(e, ComponentModel.PropertyChangedEventArgs))
+            invokeMethod(arrObservers(l), Me, column, e)
           Catch
           End Try
         Next

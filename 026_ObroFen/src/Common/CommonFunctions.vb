@@ -265,7 +265,7 @@ Namespace Common
                 If position = keysLength Then
                     ' ToArray copies the shared buffer, so yielded arrays stay unchanged while
                     ' iteration goes on.
-                    Yield CType(keyCollection.ToArray, Object())
+                    Yield keyCollection.ToArray
                 Else
                     enumeratorStack.Push(current.Value.GetEnumerator)
                 End If
@@ -301,7 +301,7 @@ Namespace Common
                 ' all upper levels of the stack will have been collected already
                 ' when the current level has gained an entry
                 If position = keysLength Then
-                    Yield CType(keyCollection.ToArray, Object())
+                    Yield keyCollection.ToArray
                 Else
                     enumeratorStack.Push(root.GetChildren(current).GetEnumerator)
                 End If
@@ -338,7 +338,7 @@ Namespace Common
                 ' all upper levels of the stack will have been collected already
                 ' when the current level has gained an entry
                 If position = keysLength Then
-                    Yield CType(keyCollection.ToArray, Object())
+                    Yield keyCollection.ToArray
                 Else
                     enumeratorStack.Push(current.Value.GetEnumerator)
                 End If
@@ -1126,7 +1126,7 @@ Namespace Common
         Public Function ConvertToInteger(value As String) As Integer
             Dim result As Integer
             ' Text that is invalid or out of range gives 0.
-            Return CInt(If(Integer.TryParse(value, result), result, 0))
+            Return If(Integer.TryParse(value, result), result, 0)
         End Function
 
         Public Function ConvertToSingle(value As String) As Single

@@ -22,12 +22,12 @@ Public MustInherit Class GenericTypeHelper
       {GetType(Char()), New Comparison(Of Char())(
           Function(x, y) If(x Is Nothing, If(y Is Nothing, 0, -1), If(y Is Nothing, 1, StringComparer.CurrentCulture.Compare(New String(x), New String(y)))))},
       {GetType(Integer), New Comparison(Of Integer)(Function(x, y) x.CompareTo(y))},
-      {GetType(IntPtr), New Comparison(Of IntPtr)(Function(x, y) CType(x, IntPtr).ToInt64().CompareTo(CType(y, IntPtr).ToInt64()))},
+      {GetType(IntPtr), New Comparison(Of IntPtr)(Function(x, y) x.ToInt64().CompareTo(y.ToInt64()))},
       {GetType(Long), New Comparison(Of Long)(Function(x, y) x.CompareTo(y))},
       {GetType(Short), New Comparison(Of Short)(Function(x, y) x.CompareTo(y))},
       {GetType(String), New Comparison(Of String)(AddressOf StringComparer.CurrentCulture.Compare)},
       {GetType(UInteger), New Comparison(Of UInteger)(Function(x, y) x.CompareTo(y))},
-      {GetType(UIntPtr), New Comparison(Of UIntPtr)(Function(x, y) CType(x, UIntPtr).ToUInt64().CompareTo(CType(y, UIntPtr).ToUInt64()))},
+      {GetType(UIntPtr), New Comparison(Of UIntPtr)(Function(x, y) x.ToUInt64().CompareTo(y.ToUInt64()))},
       {GetType(ULong), New Comparison(Of ULong)(Function(x, y) x.CompareTo(y))},
       {GetType(UShort), New Comparison(Of UShort)(Function(x, y) x.CompareTo(y))}}
 

@@ -100,7 +100,7 @@ Namespace Data
         Dim current = GetCurrentRow(manager)
         Dim index = If(current Is Nothing, -1, rows.IndexOf(current))
         If index + 1 >= rows.Count Then Return False
-        SetCurrentRow(manager, DirectCast(rows(index + 1), ModelRowBase))
+        SetCurrentRow(manager, rows(index + 1))
         Return True
       End Function
 

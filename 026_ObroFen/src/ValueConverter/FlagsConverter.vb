@@ -15,7 +15,7 @@ Namespace ValueConverter
     Public Sub New(ByVal flag As System.Int32)
       Me._flag = flag
       ' Counts the set bits of the flag to decide whether it combines several flags.
-      Dim _bit = CInt(1)
+      Dim _bit = 1
       Dim _count = 0
       Do
         If (Me._flag And _bit) <> 0 Then

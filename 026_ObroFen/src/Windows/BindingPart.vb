@@ -30,7 +30,7 @@ Namespace Windows
       If TypeOf [property] Is PropertyDescriptor Then
         Me.PropertyDescriptor = CType([property], PropertyDescriptor)
         If TypeOf [property] Is DependencyPropertyDescriptor Then
-          Me.DependencyProperty = CType(CType([property], DependencyPropertyDescriptor).DependencyProperty, DependencyProperty)
+          Me.DependencyProperty = CType([property], DependencyPropertyDescriptor).DependencyProperty
         End If
       ElseIf TypeOf [property] Is PropertyInfo Then
         Me.PropertyInfo = CType([property], PropertyInfo)
@@ -69,7 +69,7 @@ Namespace Windows
         ' A Nothing or empty array adds nothing.
         If parts IsNot Nothing AndAlso parts.Length > 0 Then
           '** Setting SourceType of first part
-          parts(0)._sourceType = CType(If(Me.Count = 0, Enums.enumBindingPartSourceType.data, Enums.enumBindingPartSourceType.pathWalk), Enums.enumBindingPartSourceType)
+          parts(0)._sourceType = If(Me.Count = 0, Enums.enumBindingPartSourceType.data, Enums.enumBindingPartSourceType.pathWalk)
           For index = 1 To parts.Length - 1
             '** Setting SourceType of following parts
             parts(index)._sourceType = Enums.enumBindingPartSourceType.pathWalk

@@ -16,7 +16,7 @@ Public Class ConcurrentTrie(Of TKey, TValue)
     ''' <summary>
     ''' Register value that marks a removed slot. As a mask it keeps the low 29 bits of Register.
     ''' </summary>
-    Protected Const ciInvalidEntry As Integer = CInt(&H1FFFFFFF)
+    Protected Const ciInvalidEntry As Integer = &H1FFFFFFF
 
     ''' <summary>
     ''' Index of the first slot never handed out; slots below it are live or removed.
@@ -98,7 +98,7 @@ Public Class ConcurrentTrie(Of TKey, TValue)
                                 UpdateEntry(idx, value)
                                 UpdateEntry(idx + 1, value)
                             Next idx
-                            If _nextEntryIndex And CInt(&H1) Then
+                            If _nextEntryIndex And &H1 Then
                                 UpdateEntry(_nextEntryIndex - 1, value)
                             End If
                         End If

@@ -561,7 +561,7 @@ Namespace Collections.Generic
 
                 ' With no keys the result is -1, nothing is set, and the root value stays
                 ' unchanged. Otherwise every missing segment is created.
-                Dim index = IndexOf(CInt(-1), keys)
+                Dim index = IndexOf(-1, keys)
                 If index <> -1 Then _entries(GetTrieIndexFullScope(index)).Value = value
 
             End Set

@@ -97,7 +97,7 @@ Namespace Data.ComponentModel
       Return New ObroFen.ComponentModel.Generic.PropertyDescriptor(Of Data.Collections.ColumnConstraintsCollection, PatConstants.enumConstraints)(
                   name,
                   Function(columnConstraintsCollection) columnConstraintsCollection.GetValue(name),
-                  Sub(columnConstraintsCollection, value) columnConstraintsCollection.SetValue(name, DirectCast(value, PatConstants.enumConstraints)),
+                  Sub(columnConstraintsCollection, value) columnConstraintsCollection.SetValue(name, value),
                   Sub(columnConstraintsCollection) columnConstraintsCollection.ResetValue(name))
     End Function
 

@@ -662,7 +662,7 @@ Namespace Data.Expressions
 					_container.Push(container)
 					' Only a ModelView carries a row-state filter. Every other container filters
 					' on CurrentRows.
-					_rowStateFilter = CType(If(TypeOf container Is ModelView, DirectCast(container, ModelView).RowStateFilter, DataViewRowState.CurrentRows), DataViewRowState)
+					_rowStateFilter = If(TypeOf container Is ModelView, DirectCast(container, ModelView).RowStateFilter, DataViewRowState.CurrentRows)
 					_operations.Push(New Operation(Me))
 					For Each match As Match In _regEx.Matches(rowFilterText)
 						Dim group As Group = match.Groups("Space")

@@ -559,7 +559,7 @@ Namespace Data.KNNN
 				' An empty list gives "1 = 0" so the statement stays valid and returns no rows.
 				If refIds Is Nothing OrElse refIds.Length = 0 Then Return "1 = 0"
 				' Quotes are doubled; Nothing becomes an empty key.
-				If refIds.Length = 1 Then Return primaryKey & " = '" & CStr(If(refIds(0), String.Empty)).Replace("'", "''") & "'"
+				If refIds.Length = 1 Then Return primaryKey & " = '" & If(refIds(0), String.Empty).Replace("'", "''") & "'"
 
 				' Empty ids are dropped from the In list.
 				Return primaryKey & " In ('" & String.Join("', '", From refId In refIds Where Not String.IsNullOrEmpty(refId) Select refId.Replace("'", "''")) & "')"

@@ -95,7 +95,7 @@ Partial Public Class TableBuilder
 				If relation.Nested Then
 					' An existing child model table with the relation's name is reused. Passing it
 					' to the builder keeps the constructor from calling the factory again.
-					Dim childTable As Data.ModelTable = CType(If(mt.Relations.ChildTable(relation.RelationName), _tableFactory(relation.ChildTable, mt)), Data.ModelTable)
+					Dim childTable As Data.ModelTable = If(mt.Relations.ChildTable(relation.RelationName), _tableFactory(relation.ChildTable, mt))
 
 					Dim builder As New TableBuilder(relation.ChildTable, Me, childTable, _tableFactory, _columnFactory)
 					BuildTableScheme(relation.ChildTable, childTable, builderList.Node(builder))

@@ -469,7 +469,7 @@ Namespace Data.Specialized
                             AddRow(result)
                         End Try
                     End If
-                    Return CType(result, StatusRowView)
+                    Return result
                 End SyncLock
             End Get
         End Property

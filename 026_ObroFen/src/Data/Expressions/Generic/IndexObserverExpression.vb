@@ -369,7 +369,7 @@ Public MustInherit Class IndexObserverExpression(Of TResult)
       Dim tableRow As ModelRow = TryCast(Me._fields.Table.IndexContainer.GetUniqueIndex(New ModelColumn() {Me._fields.TableIndexKey})({key}), ModelRow) ' if exists
       If tableRow IsNot Nothing Then Me.Evaluate(tableRow, True)
     Else
-      Dim rows As ModelRowCollection = CType(Me._fields.TableIndex({key}), ModelRowCollection)
+      Dim rows As ModelRowCollection = Me._fields.TableIndex({key})
       ' Only groups held by a table are re-evaluated; collections of any other container are
       ' skipped.
       If TypeOf rows.Container Is ModelTable Then
