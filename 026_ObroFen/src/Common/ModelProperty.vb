@@ -104,7 +104,7 @@ Namespace Common
       Dim observer As Object = Nothing
       Dim observers As Object() = Nothing
       Dim containers As New Queue(Of IObserverContainerImpl)()
-      containers.Enqueue(CType(Me, IObserverContainerImpl))
+      containers.Enqueue(Me)
       While (containers.Count <> 0)
         ' GetObservers sets observer when it returns 1 and observers when it returns more. The
         ' other ByRef variable keeps its earlier value, so only the one matching the count may be
@@ -128,7 +128,7 @@ Namespace Common
       Dim observer As Object = Nothing
       Dim observers As Object() = Nothing
       Dim containers As New Queue(Of IObserverContainerImpl)()
-      containers.Enqueue(CType(Me, IObserverContainerImpl))
+      containers.Enqueue(Me)
       While (containers.Count <> 0)
         Dim count As Integer = containers.Dequeue().GetObservers(observer, observers)
         If (count = 1) Then
@@ -256,7 +256,7 @@ Namespace Common
         Next
       ElseIf (TypeOf (observers) Is TObserver) Then
         Try
-          callback.Invoke(CType(CObj(observers), TObserver), mp, arg)
+          callback.Invoke(CType(observers, TObserver), mp, arg)
         Catch
         End Try
       End If
@@ -519,7 +519,7 @@ Namespace Common
 
     Public ReadOnly Property RefCounter As Integer
       Get
-        Return CInt(_register And refCounterMask)
+        Return _register And refCounterMask
       End Get
     End Property
 

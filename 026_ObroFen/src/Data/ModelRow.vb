@@ -2028,7 +2028,7 @@ Namespace Data
         ''' </summary>
         Protected Friend Overridable Function CreateSelfRelationView(selfRelation As ModelRelation) As ModelView
             Return New ModelView(selfRelation.ChildTable.Name & "_" & selfRelation.ChildTable.Name,
-                                 CType(Me, ModelRowBase), selfRelation, True, DataViewRowState.CurrentRows)
+                                 Me, selfRelation, True, DataViewRowState.CurrentRows)
         End Function
 
         ''' <summary>
@@ -2356,7 +2356,7 @@ Namespace Data
             End Select
 
             LoadDataRow(source, keyColumnName)
-            If State = DataRowState.Detached Then Table.AddRow(CType(Me, ModelRowBase))
+            If State = DataRowState.Detached Then Table.AddRow(Me)
             ' The reloaded row is accepted; the source's own state is applied at the end, after
             ' the children.
             AcceptChanges()
@@ -2466,7 +2466,7 @@ Namespace Data
                 Catch
                 End Try
 
-                Me.ChildTable.AddRow(CType(row, ModelRowBase))
+                Me.ChildTable.AddRow(row)
                 Return row
             End Function
 
@@ -2583,7 +2583,7 @@ Namespace Data
                                     Dim cachedRow = _rowMapping.Items(newRowIndex)
                                     _rowMapping.Items(newRowIndex) = Nothing
                                     cachedRow(_childColumnName) = parentKey
-                                    _key.AddRow(CType(cachedRow, ModelRowBase))
+                                    _key.AddRow(cachedRow)
                                 Else
                                     _key.ImportRow(newRow.ItemArray)
                                 End If

@@ -1577,7 +1577,7 @@ Namespace Data.Collections
 
             SyncLock Me
 
-                index = Me.IndexOf(DirectCast(row, ModelRowBase))
+                index = Me.IndexOf(row)
 
                 If (index <> -1) Then
                     Return (TryCast(Me.Container.GetRow(_entries(index).ContainerRowIndex), TModelRowBase))

@@ -1828,10 +1828,10 @@ Namespace Data.Specialized
                 If row Is Nothing Then
                     level = selectors.Count - 1
                     mt = selectors.Items(level).Item1
-                    row = CType(CType(mt, Data.ModelTable).NewRow(), ModelRow)
+                    row = CType(mt.NewRow(), ModelRow)
                     row("PKEY") = ""
                     selectors.Items(level).Item2?.InitRow(row)
-                    CType(mt, Data.ModelTable).AddRow(row)
+                    mt.AddRow(row)
                     parentMatch = AddMatch(matches, row)
                 End If
                 ' Every table on the path from level-1 down to 0 must have PKEY, REFPKEY and IDX
@@ -1845,12 +1845,12 @@ Namespace Data.Specialized
                     ' children adds three rows and returns the third.
                     Do
                         mt = selectors.Items(k).Item1
-                        row = CType(CType(mt, Data.ModelTable).NewRow(), ModelRow)
+                        row = CType(mt.NewRow(), ModelRow)
                         row("PKEY") = Guid.NewGuid.ToString("N")
                         row("REFPKEY") = refPKey
                         row("IDX") = mt.Rows.Count
                         selectors.Items(k).Item2?.InitRow(row)
-                        CType(mt, Data.ModelTable).AddRow(row)
+                        mt.AddRow(row)
                         matchIndex = AddMatch(matches, row)
                     Loop While rowIndex >= 0 AndAlso matches.Count(parentMatch) <= rowIndex
                     parentMatch = matchIndex

@@ -329,7 +329,7 @@ Partial Public NotInheritable Class ModelColumnCollection(Of TModelColumn As Mod
         Dim observer As Object = Nothing
         Dim observers As Object() = Nothing
         Dim containers As New Queue(Of Interfaces.IObserverContainerImpl)
-        containers.Enqueue(DirectCast(Me, Interfaces.IObserverContainerImpl))
+        containers.Enqueue(Me)
         While (containers.Count <> 0)
             Dim observerCount As Int32 = containers.Dequeue().GetObservers(observer, observers)
             If (observerCount = 1) Then
@@ -357,7 +357,7 @@ Partial Public NotInheritable Class ModelColumnCollection(Of TModelColumn As Mod
         Dim observer As Object = Nothing
         Dim observers As Object() = Nothing
         Dim containers As New Queue(Of Interfaces.IObserverContainerImpl)
-        containers.Enqueue(DirectCast(Me, Interfaces.IObserverContainerImpl))
+        containers.Enqueue(Me)
         While (containers.Count <> 0)
             Dim observerCount As Int32 = containers.Dequeue().GetObservers(observer, observers)
             If (observerCount = 1) Then
