@@ -498,9 +498,7 @@ Namespace Collections.Generic
 
                 Return result
             Catch e As Exception
-                Dim result As Exception = e
-
-                Return result
+                Return e
             Finally
                 If item IsNot Nothing Then
                     If doAbort Then
@@ -592,7 +590,7 @@ Namespace Collections.Generic
                 ' wakes only one waiter each time.
                 While _strobe IsNot Nothing AndAlso _waitCounter > 0
                     SyncLock Me
-                        DirectCast(_strobe, EventWaitHandle)?.Set()
+                        _strobe?.Set()
                     End SyncLock
 
                     Global.System.Threading.Thread.Sleep(1)
@@ -691,7 +689,7 @@ Namespace Collections.Generic
                             _pulseResult = True
 
                             SyncLock Me
-                                DirectCast(_ack, EventWaitHandle)?.Set()
+                                _ack?.Set()
                             End SyncLock
                         End Try
                     End If
