@@ -538,9 +538,9 @@ Public Class Cache
 			' bucketsLength - 1 are relinked: whole 4096-slot blocks first, then the partial last
 			' block. Example: 5471 entries give one full block (0 to 4095) and a last block up to
 			' slot 1374 (index 5470).
-			For i As Integer = 0 To (bucketsLength >> 12) - 1
-				UpdateEntries(_entries.GetBlock(entryIndex), entryIndex, 4095, length)
-				entryIndex += 4096
+			For i As Integer = 0 To (bucketsLength >> LargeBuffer.BufferExp) - 1
+				UpdateEntries(_entries.GetBlock(entryIndex), entryIndex, LargeBuffer.BufferMask, length)
+				entryIndex += LargeBuffer.BufferSize
 			Next
 
 			UpdateEntries(_entries.GetBlock(bucketsLength - 1, blockIndex), entryIndex, blockIndex, length)

@@ -22,7 +22,7 @@ Namespace Collections.Generic
 
 #Region "Public Constructors"
         Public Sub New()
-            Me.New(4, 64)
+            Me.New(DefaultInitialCapacity, DefaultMaxIncrease)
         End Sub
 
         Public Sub New(initialCapacity As Integer, maxIncrease As Integer)
