@@ -130,13 +130,13 @@ Namespace Data.Runtime
 
                     ' A child table that the model already holds under this relation name is
                     ' reused; otherwise the factory creates one with this table as its parent.
-                    Dim ChileTable As Data.ModelTable = CType(If(mt.Relations.ChildTable(dr.RelationName), _tableFactory(dr.ChildTable, mt)), Data.ModelTable)
+                    Dim childTable As Data.ModelTable = If(mt.Relations.ChildTable(dr.RelationName), _tableFactory(dr.ChildTable, mt))
 
-                    Dim builder As New JsonTableBuilder(dr.ChildTable, Me, ChileTable, _tableFactory, _columnFactory)
+                    Dim builder As New JsonTableBuilder(dr.ChildTable, Me, childTable, _tableFactory, _columnFactory)
 
                     ' Child schemas are built before this table's own columns, and each child
                     ' builder becomes a branch of the tree so it is filled after its parent.
-                    BuildTableScheme(dr.ChildTable, ChileTable, builderList(builder))
+                    BuildTableScheme(dr.ChildTable, childTable, builderList(builder))
 
                 End If
 

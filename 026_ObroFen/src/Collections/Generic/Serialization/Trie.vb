@@ -52,7 +52,7 @@ Namespace Collections.Generic.Serialization
 			ciIgnoreComparerInheritanceChildrenOnly Or ciIgnoreComparerInheritanceDescendants
 		Protected Const ciIgnoreComparerMask As Integer =
 			ciIgnoreComparerFlag Or ciIgnoreComparerInheritanceMask
-		Protected Const ciLastChildEntryIndexMask As Integer = Not CInt(ciIgnoreComparerMask)
+		Protected Const ciLastChildEntryIndexMask As Integer = Not ciIgnoreComparerMask
 
 #End Region
 
@@ -3587,9 +3587,9 @@ Namespace Collections.Generic.Serialization
 
 		Protected Shared Sub Swap(Of T)(ByRef x As T, ByRef y As T)
 
-			Dim _obj As T = x
+			Dim temp As T = x
 			x = y
-			y = _obj
+			y = temp
 
 		End Sub
 
