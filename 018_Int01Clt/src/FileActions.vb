@@ -672,7 +672,7 @@ Public Class FileActions
       Dim result As Response(Of Boolean) = provider.Success.QualifiedCheckOut
 
       If (result Is Nothing) Then
-        Return New Lib02.Communication.IO.ContentStream.ContentStreamException("Unable to check out for unknown reason.", CType(-255, PatConstants.enumReturnCode))
+        Return New Lib02.Communication.IO.ContentStream.ContentStreamException("Unable to check out for unknown reason.", PatConstants.enumReturnCode.ERRORCODE_UNSPECIFIED)
       ElseIf result.Failure IsNot Nothing Then
         ' The provider's own failure is passed on unchanged, keeping its reason.
         Return result.Failure
@@ -680,7 +680,7 @@ Public Class FileActions
       Then
         Return True
       Else
-        Return New Lib02.Communication.IO.ContentStream.ContentStreamException("Unable to check out for unknown reason.", CType(-255, PatConstants.enumReturnCode))
+        Return New Lib02.Communication.IO.ContentStream.ContentStreamException("Unable to check out for unknown reason.", PatConstants.enumReturnCode.ERRORCODE_UNSPECIFIED)
       End If
 
     Else
@@ -865,7 +865,7 @@ Public Class FileActions
     ' Builds a new ResourceInfo for the firm in the current settings and for the type's string
     ' form. Name, LAN, storage, container and MIME type come from the caller; the remaining fields
     ' are Nothing or False.
-    Return CreateCore(New Lib02.Communication.IO.ResourceInfo(AlgCls.allSettings.Firm, CType(objectTypeId, Lib02.Communication.ObjectTypeId).ToString, Nothing, Nothing, Nothing, False, name, lan, storage, container, mimeType, CType(Nothing, Byte())), content, dbObjectReader, dbObjectWriter)
+    Return CreateCore(New Lib02.Communication.IO.ResourceInfo(AlgCls.allSettings.Firm, objectTypeId.ToString, Nothing, Nothing, Nothing, False, name, lan, storage, container, mimeType, CType(Nothing, Byte())), content, dbObjectReader, dbObjectWriter)
 
   End Function
 
@@ -2583,7 +2583,7 @@ Public Class FileActions
 
         Using respProt As Communication.Protocol = scn.GenQuery(prt)
 
-          Dim reqResult As New Communication.ServerResponse(prt, ds, respProt, CType(0, Communication.ServerResponse.enumCardinality))
+          Dim reqResult As New Communication.ServerResponse(prt, ds, respProt, Communication.ServerResponse.enumCardinality.single)
           ' The record is read from the response under the same type string pCet that named the
           ' target; an answer without it (the record is not there) is the failure.
           Dim data = reqResult.GetFirstDataOf(pCet)
