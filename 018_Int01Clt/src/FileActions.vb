@@ -2456,9 +2456,9 @@ Public Class FileActions
 
     ' Dates and name are read before Dispose, because the file at targetFileName is touched only
     ' after cs has been disposed.
-    Dim cd As Date = cs.CreationDate
-    Dim lm As Date = cs.LastModificationDate
-    Dim nm As String = cs.Name
+    Dim creationDate As Date = cs.CreationDate
+    Dim lastModificationDate As Date = cs.LastModificationDate
+    Dim serverName As String = cs.Name
 
     ' cs was built around the FileStream opened on targetFileName. It is disposed before the
     ' file's times are set and before the file is moved.
@@ -2469,13 +2469,13 @@ Public Class FileActions
 
       ' The server's creation and modification dates are applied, so the local file carries the
       ' same times as the stored object.
-      fiDll.CreationTimeUtc = cd
-      fiDll.LastWriteTimeUtc = lm
+      fiDll.CreationTimeUtc = creationDate
+      fiDll.LastWriteTimeUtc = lastModificationDate
 
       ' Renamed only when the server name differs from fileName and the new path stays inside
       ' targetDirectoryName; otherwise the file keeps fileName. MoveTo throws if a file with the
       ' new name already exists.
-      If Not fileName = nm AndAlso IsInDirectory(targetDirectoryName, IO.Path.Combine(targetDirectoryName, nm)) Then fiDll.MoveTo(IO.Path.Combine(targetDirectoryName, nm))
+      If Not fileName = serverName AndAlso IsInDirectory(targetDirectoryName, IO.Path.Combine(targetDirectoryName, serverName)) Then fiDll.MoveTo(IO.Path.Combine(targetDirectoryName, serverName))
 
       fiDll = Nothing
 
@@ -2505,8 +2505,8 @@ Public Class FileActions
           fiRendition = New IO.FileInfo(targetFileName)
           ' Renditions get the library's dates, not dates of their own.
           If (fiRendition.Exists) Then
-            fiRendition.CreationTimeUtc = cd
-            fiRendition.LastWriteTimeUtc = lm
+            fiRendition.CreationTimeUtc = creationDate
+            fiRendition.LastWriteTimeUtc = lastModificationDate
           End If
           fiRendition = Nothing
         Next
