@@ -55,8 +55,8 @@ Public Class AlgCls
             ' Nothing removes the entry for this firm.
             If Value Is Nothing Then
                 For i = 0 To _identities.Count - 1
-                    Dim x As Identity = _identities(i)
-                    If x.Firm = firm Then
+                    Dim storedIdentity As Identity = _identities(i)
+                    If storedIdentity.Firm = firm Then
                         _identities.RemoveAt(i)
                         Exit Property
                     End If
@@ -66,8 +66,8 @@ Public Class AlgCls
             ' An entry for the same firm is replaced in place, keeping the list order; otherwise
             ' the value is appended.
             For i = 0 To _identities.Count - 1
-                Dim x As Identity = _identities(i)
-                If x.Firm = firm Then
+                Dim storedIdentity As Identity = _identities(i)
+                If storedIdentity.Firm = firm Then
                     _identities(i) = Value
                     Exit Property
                 End If

@@ -302,10 +302,10 @@ Public Class ApplicationSettings
                 If (Not String.IsNullOrEmpty(Username)) AndAlso (Not String.IsNullOrEmpty(CStr(Me("Password")))) Then
                     Dim sSigKey As String = BaseSecuritySetting.SignatureKey(Username, "Password", System.Security.Cryptography.CspProviderFlags.UseDefaultKeyContainer)
                     Dim Provider As BaseCryptoProvider
-                    Dim _secret As String = ""
+                    Dim decrypted As String = ""
                     Provider = BaseCryptoProvider.CryptoProviderFactory(enumCryptoMode.AES, sSigKey)
-                    Provider.DecryptString(CStr(Me("Password")), _secret)
-                    Return _secret
+                    Provider.DecryptString(CStr(Me("Password")), decrypted)
+                    Return decrypted
                 Else
                     Return ""
                 End If
@@ -315,10 +315,10 @@ Public Class ApplicationSettings
                 If (Not String.IsNullOrEmpty(Username)) AndAlso (Not String.IsNullOrEmpty(value)) Then
                     Dim sSigKey As String = BaseSecuritySetting.SignatureKey(Username, "Password", System.Security.Cryptography.CspProviderFlags.UseDefaultKeyContainer)
                     Dim Provider As BaseCryptoProvider
-                    Dim _crypted As String = ""
+                    Dim encrypted As String = ""
                     Provider = BaseCryptoProvider.CryptoProviderFactory(enumCryptoMode.AES, sSigKey)
-                    Provider.EncryptString(value, _crypted)
-                    Me("Password") = _crypted
+                    Provider.EncryptString(value, encrypted)
+                    Me("Password") = encrypted
                 Else
                     Me("Password") = ""
                 End If

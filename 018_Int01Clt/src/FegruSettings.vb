@@ -534,10 +534,10 @@ Public Class ViewSetting
             _settingTable.Rows.Add(row)
             Dim tblChild As DataTable = _settingTable.ChildRelations(_settingTable.TableName & "_VIEWCONTEXT").ChildTable
             If Not tblChild Is Nothing Then
-                Dim nrow As DataRow = tblChild.NewRow()
-                nrow.SetParentRow(row)
-                tblChild.Rows.Add(nrow)
-                nrow("VALUEDB") = key
+                Dim contextRow As DataRow = tblChild.NewRow()
+                contextRow.SetParentRow(row)
+                tblChild.Rows.Add(contextRow)
+                contextRow("VALUEDB") = key
             End If
         End Sub
 
@@ -560,10 +560,10 @@ Public Class ViewSetting
         ''' </summary>
         Public Function PreloadNum(ByVal context As String) As Integer
             If contains(context) Then
-                Dim ccolrows As DataRow() = _settingTable.ChildRelations(_settingTable.TableName & "_VIEWCONTEXT").ChildTable.Select("VALUEDB='" & Replace(context, "'", "''") & "'")
+                Dim contextRows As DataRow() = _settingTable.ChildRelations(_settingTable.TableName & "_VIEWCONTEXT").ChildTable.Select("VALUEDB='" & Replace(context, "'", "''") & "'")
                 ' If several child rows carry the same context, the parent of the first match
                 ' supplies PRELOADNUM.
-                Return ccolrows(0).GetParentRow(_settingTable.TableName & "_VIEWCONTEXT")("PRELOADNUM")
+                Return contextRows(0).GetParentRow(_settingTable.TableName & "_VIEWCONTEXT")("PRELOADNUM")
             Else
                 Return 0
             End If

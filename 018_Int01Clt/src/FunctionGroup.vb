@@ -34,11 +34,11 @@ Public Class FunctionGroup
 
     Public Sub New(ByVal rowFNBD As DataRow)
         Me.New()
-        Dim row As DataRow()
+        Dim childRows As DataRow()
         ' Each child row adds to both lists in the same step, which keeps them aligned. A row
         ' without children leaves the group with no functions.
-        row = rowFNBD.GetChildRows("FNBD_FNBDST01")
-        For Each r As DataRow In row
+        childRows = rowFNBD.GetChildRows("FNBD_FNBDST01")
+        For Each r As DataRow In childRows
             _functions.Add(CStr(DataFacade.ColValue(r, "COREFUNC", Nothing, DataRowVersion.Current)))
             _barItemPaintStyles.Add(CType(DataFacade.ColValue(r, "BARITEMPAINTSTYLE", Nothing, DataRowVersion.Current), BarItemPaintStyle))
         Next

@@ -204,55 +204,55 @@ Public Class PathSetting
         Public MonitorSearchPath As Boolean = False
 
         Public Function CreateDefaultPathItem(ByVal pi As enumPathID) As PathItem
-            Dim _pathitem As PathItem = Nothing
+            Dim item As PathItem = Nothing
 
             ' Items are keyed by the enum name, for example "TPL", so the lookup finds an item
             ' loaded from the configuration file.
-            _pathitem = Me([Enum].GetName(pi.GetType(), pi))
+            item = Me([Enum].GetName(pi.GetType(), pi))
 
             Select Case pi
 
                 Case enumPathID.TPL
-                    If _pathitem Is Nothing Then
-                        _pathitem = DirectCast(CreateNewElement([Enum].GetName(pi.GetType(), pi), ".\Templates"), PathItem)
-                        Me.Add(_pathitem)
+                    If item Is Nothing Then
+                        item = DirectCast(CreateNewElement([Enum].GetName(pi.GetType(), pi), ".\Templates"), PathItem)
+                        Me.Add(item)
                     Else
                         ' An existing item is reset to the default, so InitSettings overwrites
                         ' every configured path.
-                        _pathitem.Path = ".\Templates"
+                        item.Path = ".\Templates"
                     End If
                 Case enumPathID.TMP
-                    If _pathitem Is Nothing Then
-                        _pathitem = DirectCast(CreateNewElement([Enum].GetName(pi.GetType(), pi), ".\Temp"), PathItem)
-                        Me.Add(_pathitem)
+                    If item Is Nothing Then
+                        item = DirectCast(CreateNewElement([Enum].GetName(pi.GetType(), pi), ".\Temp"), PathItem)
+                        Me.Add(item)
                     Else
-                        _pathitem.Path = ".\Temp"
+                        item.Path = ".\Temp"
                     End If
                 Case enumPathID.LAY
-                    If _pathitem Is Nothing Then
-                        _pathitem = DirectCast(CreateNewElement([Enum].GetName(pi.GetType(), pi), ".\Layout"), PathItem)
-                        Me.Add(_pathitem)
+                    If item Is Nothing Then
+                        item = DirectCast(CreateNewElement([Enum].GetName(pi.GetType(), pi), ".\Layout"), PathItem)
+                        Me.Add(item)
                     Else
-                        _pathitem.Path = ".\Layout"
+                        item.Path = ".\Layout"
                     End If
                 Case enumPathID.XSL
-                    If _pathitem Is Nothing Then
-                        _pathitem = DirectCast(CreateNewElement([Enum].GetName(pi.GetType(), pi), ".\XSL"), PathItem)
-                        Me.Add(_pathitem)
+                    If item Is Nothing Then
+                        item = DirectCast(CreateNewElement([Enum].GetName(pi.GetType(), pi), ".\XSL"), PathItem)
+                        Me.Add(item)
                     Else
-                        _pathitem.Path = ".\XSL"
+                        item.Path = ".\XSL"
                     End If
                 Case enumPathID.DOC
-                    If _pathitem Is Nothing Then
-                        _pathitem = DirectCast(CreateNewElement([Enum].GetName(pi.GetType(), pi), ".\DOC"), PathItem)
-                        Me.Add(_pathitem)
+                    If item Is Nothing Then
+                        item = DirectCast(CreateNewElement([Enum].GetName(pi.GetType(), pi), ".\DOC"), PathItem)
+                        Me.Add(item)
                     Else
-                        _pathitem.Path = ".\DOC"
+                        item.Path = ".\DOC"
                     End If
 
             End Select
 
-            Return _pathitem
+            Return item
         End Function
 
         Public Sub SetSearchPaths()
@@ -266,10 +266,10 @@ Public Class PathSetting
             For Each fi In fis
                 ' Enum fields without a SearchPath attribute, or marked SearchPath(False),
                 ' contribute nothing, and bIsChanged stays False for them.
-                Dim saas() As SearchPathAttribute = CType(fi.GetCustomAttributes(GetType(SearchPathAttribute), False), SearchPathAttribute())
-                Dim saa As SearchPathAttribute
-                For Each saa In saas
-                    If saa.IsSearchPath Then
+                Dim attributes() As SearchPathAttribute = CType(fi.GetCustomAttributes(GetType(SearchPathAttribute), False), SearchPathAttribute())
+                Dim attribute As SearchPathAttribute
+                For Each attribute In attributes
+                    If attribute.IsSearchPath Then
                         ' Grows the array by one and appends the configured path after the
                         ' entries from RelativeSearchPath. For example, "bin;lib" gives two
                         ' entries, and each enum field marked SearchPath(True) adds a third,
@@ -478,21 +478,21 @@ Public Class PathSetting
     Default Public Overloads Property Path(ByVal id As String) As String
         Get
             ' An empty id or unknown key returns Nothing instead of throwing.
-            Dim _PathItem As PathItem = If(String.IsNullOrEmpty(id), Nothing, Paths(id))
-            Return If(_PathItem Is Nothing, Nothing, _PathItem.Path)
+            Dim item As PathItem = If(String.IsNullOrEmpty(id), Nothing, Paths(id))
+            Return If(item Is Nothing, Nothing, item.Path)
         End Get
         Set(ByVal value As String)
-            Dim _pathChanged As Boolean = True
+            Dim pathChanged As Boolean = True
 
             Dim itm As PathItem = Nothing
             For Each itm In Paths
                 If itm.Key = id Then
-                    _pathChanged = (itm.Path <> value)
+                    pathChanged = (itm.Path <> value)
                     itm.Path = value
                     Exit For
                 End If
             Next
-            If _pathChanged Then
+            If pathChanged Then
             End If
 
         End Set
@@ -796,13 +796,13 @@ Public Class PathSetting
         tx.WriteElementString("WebServiceProxy", AlgCls.allSettings.pathSettings.WebServiceProxyURL)
         tx.WriteStartElement("Credentials")
         tx.WriteElementString("User", AlgCls.allSettings.pathSettings.WebServiceProxyUser)
-        Dim ds As String = ""
+        Dim encryptedPassword As String = ""
         ' An empty password is written as an empty element, which WebServiceProxy reads back
         ' as an empty password without decrypting.
         If AlgCls.allSettings.pathSettings.WebServiceProxyPassword <> "" Then
-            ds = encrypt(AlgCls.allSettings.pathSettings.WebServiceProxyPassword, AlgCls.allSettings.pathSettings.WebServiceProxyUser)
+            encryptedPassword = encrypt(AlgCls.allSettings.pathSettings.WebServiceProxyPassword, AlgCls.allSettings.pathSettings.WebServiceProxyUser)
         End If
-        tx.WriteElementString("Password", ds)
+        tx.WriteElementString("Password", encryptedPassword)
         tx.WriteEndElement()
         tx.WriteEndElement()
         tx.WriteEndDocument()
