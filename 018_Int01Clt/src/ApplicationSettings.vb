@@ -1008,8 +1008,6 @@ Public Class ApplicationSettings
     ''' File.Copy with overwrite False throws if curpath already exists.
     ''' </summary>
     Private Function getPrevConfigVersion(ByVal curpath As String) As System.Configuration.Configuration
-        Dim config As System.Configuration.Configuration = Nothing
-
         Dim prevVerPath = Me.PrevVerPath(IO.Path.GetDirectoryName(curpath))
         Dim fi As IO.FileInfo
         'Previous version folder
@@ -1026,8 +1024,7 @@ Public Class ApplicationSettings
                 End If
             End If
         End If
-        config = ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.PerUserRoamingAndLocal)
-        Return config
+        Return ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.PerUserRoamingAndLocal)
     End Function
 #End Region
 
@@ -1383,7 +1380,6 @@ Public Class ApplicationSettings
     ''' none.
     ''' </summary>
     Public Sub deleteOldUserConfig()
-        Dim kz As Boolean = False
         Dim path As String = ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.PerUserRoamingAndLocal).FilePath
         Dim prePath As String = PrevVerPath(IO.Path.GetDirectoryName(path))
 

@@ -518,14 +518,12 @@ Public Class PathSetting
             End If
             If sPath.StartsWith(".\") Then
                 Dim enumId As enumPathID
-                Dim tId As String
 
                 ' Wenn es ein relativer Pfad ist: Base Path davorhängen
-                tId = id
                 ' Only relative paths reach this parse, so an id that is not an enumPathID
                 ' name throws here only when its stored path starts with ".\"; absolute paths
                 ' are returned as they are for any key.
-                enumId = DirectCast([Enum].Parse(GetType(enumPathID), tId), enumPathID)
+                enumId = DirectCast([Enum].Parse(GetType(enumPathID), id), enumPathID)
                 If enumId = enumPathID.TPL Then
                     ' Templates resolve against startupPath and every other relative path
                     ' against BasePath. For example, startupPath "C:\App" and ".\Temp" combine

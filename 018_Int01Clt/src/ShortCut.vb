@@ -13,7 +13,6 @@ Public Class ShortCut
    Public FocusedCtrl As Control
 
    Public Sub New(ByVal keys As String)
-      Dim KeyCombo As String
       Dim StrModifier As String
 
       ' Modifier names are the parts ending in "+" or "-". The rest is the key, or two keys
