@@ -138,7 +138,7 @@ Public Class Images
     Public Function GetImageSource(ByVal pkey As String, ByVal largeIcon As Boolean) As Windows.Media.Imaging.BitmapImage
         Dim args As New NeedIconEventArgs With {.PKey = pkey}
         ' True maps to enumIconSize value 1 and false to 0.
-        args.Size = CType(If(largeIcon, 1, 0), enumIconSize)
+        args.Size = If(largeIcon, enumIconSize.standard, enumIconSize.small)
         ' If no handler sets Icon, this returns Nothing.
         RaiseEvent NeedIcon(Nothing, args)
         Return args.Icon
@@ -147,7 +147,7 @@ Public Class Images
     Private Function PrepareNeedIconEventArgs(ByVal iconpkey As String, largeIcon As Boolean) As NeedIconEventArgs
         Dim Args As New NeedIconEventArgs
         Args.PKey = iconpkey
-        Args.Size = CType(If(largeIcon, 1, 0), enumIconSize)
+        Args.Size = If(largeIcon, enumIconSize.standard, enumIconSize.small)
         Return Args
     End Function
 
