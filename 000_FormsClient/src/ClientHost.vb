@@ -73,7 +73,7 @@ Public Class ClientHost
     End Function
 
     Public Function ReadRecord(context As String, pKey As String, ByRef messages As List(Of Lib04.Interfaces.IMessage), Optional asRawData As Boolean = False) As ModelRow Implements CytaRia.Contracts.IGeneralDataProvider.ReadRecord
-        Return DirectCast(ReadDocument(context, pKey, asRawData)?.MainTable.GetRow(0), ModelRow)
+        Return ReadDocument(context, pKey, asRawData)?.MainTable.GetRow(0)
     End Function
 
     ''' <summary>This host keeps no cache: the record is read from the server.</summary>
