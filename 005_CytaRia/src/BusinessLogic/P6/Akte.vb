@@ -513,16 +513,16 @@ Namespace BusinessLogic.P6
         Next
 
         'Test ob Bezugsart <> Wohnsitz bzw. Markenkurs -------------------
-        Dim aktRow As ModelRow = _gdp.ReadRecord("P6.VGAR", akte.MainRow.VGART)
+        Dim vgarRow As ModelRow = _gdp.ReadRecord("P6.VGAR", akte.MainRow.VGART)
         ' The cross-row duplicate check is skipped for LANDSL "WO" and for AUSWGR "MK".
-        If (akte.MainRow.LANDSL <> "WO") AndAlso (aktRow?("AUSWGR") <> "MK") Then
+        If (akte.MainRow.LANDSL <> "WO") AndAlso (vgarRow?("AUSWGR") <> "MK") Then
           'Cross check check benötigt Daten aus 2 Status
           If benLndGroupList.Count > 0 Then
 
             Dim benLandList As New List(Of BenLand)
 
-            For Each b As BenLndGroup In benLndGroupList
-              benLandList.AddRange(BenLand.CreateInstanceList(b))
+            For Each benLndGroup As BenLndGroup In benLndGroupList
+              benLandList.AddRange(BenLand.CreateInstanceList(benLndGroup))
             Next
 
             ' The key is land plus status. Rows with an empty status are never compared. Each
@@ -864,10 +864,10 @@ Namespace BusinessLogic.P6
         Dim returnValue As enumReturnCode = enumReturnCode.OK
         Dim message As String = Nothing
         Dim vgartRow As ModelRow = _gdp.ReadRecord("P6.VGAR", akte.MainRow.VGART)
-        Dim prueflgo As String = Nothing
+        Dim grafikPrAlgo As String = Nothing
 
         If vgartRow IsNot Nothing Then
-          prueflgo = vgartRow("GrafikPrAlgo")?.trim
+          grafikPrAlgo = vgartRow("GrafikPrAlgo")?.trim
         End If
 
         Dim akteVerwei As New Dictionary(Of String, Object)
@@ -894,7 +894,7 @@ Namespace BusinessLogic.P6
                 Dim verweiVal As String = verwei("VERWEI")?.trim
                 If String.IsNullOrEmpty(verweiVal) = False Then
                   If akte.AllowEditColumn("VALUEDB", verwei) Then
-                    If prueflgo = "01" AndAlso verweiDb.Substring(0, 1) = "1" Then
+                    If grafikPrAlgo = "01" AndAlso verweiDb.Substring(0, 1) = "1" Then
                       'Prüfen ob Wert mit einem gültigen Topographie-Kz im KY beginnt
                       Dim topographyPrefix As String = Left(verweiVal, 5)
                       Dim result As Double
@@ -1137,7 +1137,7 @@ Namespace BusinessLogic.P6
                 If Not reWriteAmtAz Then
                   If akte.AllowEditColumn("VALUEDB", amtArtDtRow) Then
                     If azDt > CDate(Nothing) Then
-                      If CDate(azDt) <> CDate(amtAZDate) Then
+                      If azDt <> amtAZDate Then
                         reWriteAmtAz = True
                       End If
                     End If
@@ -1169,7 +1169,7 @@ Namespace BusinessLogic.P6
                   ' The ANM date is written in the Ber date format, or Nothing when the follow-up
                   ' file has no ANM date. IIf evaluates both branches, so ConvertTo runs even for
                   ' an empty date.
-                  amtArtDtRow("VALUEDB") = IIf(CDate(amtAZDate) = Nothing, Nothing, dtBer.ConvertTo(amtAZDate, Nothing))
+                  amtArtDtRow("VALUEDB") = IIf(amtAZDate = Nothing, Nothing, dtBer.ConvertTo(amtAZDate, Nothing))
                 End If
 
               End If
@@ -1229,10 +1229,10 @@ Namespace BusinessLogic.P6
         ' 1st run: generate dictionary with <ModelRow, Date> pairs, abort if dates are not in order
         For pindex As Integer = 0 To akte.PrioAnz - 1
           Dim prio As ModelRow = akte(New KeyValuePair(Of String, Integer)("AKTE_BV_PRIOAZBER", pindex))
-          Dim uifolgeRow As ModelRow = akte(prio, New KeyValuePair(Of String, Integer)("BV_PRIOAZBER_PRIODTBER", 0))
+          Dim prioDateRow As ModelRow = akte(prio, New KeyValuePair(Of String, Integer)("BV_PRIOAZBER_PRIODTBER", 0))
           Dim priodate As Date = Date.MaxValue
-          If Not String.IsNullOrEmpty(uifolgeRow("VALUEDB")) Then
-            priodate = dtBer.ConvertFrom(uifolgeRow("VALUEDB"))
+          If Not String.IsNullOrEmpty(prioDateRow("VALUEDB")) Then
+            priodate = dtBer.ConvertFrom(prioDateRow("VALUEDB"))
           End If
           rowDatePairs.Add(prio, priodate)
           If Not isChronologischesDatum AndAlso priodate < previousPrioDate Then
@@ -1250,8 +1250,8 @@ Namespace BusinessLogic.P6
           ' OrderBy is a stable sort, so rows with equal dates keep their relative order. RowIndex
           ' is rewritten as 0, 1, 2, … in date order, and that new position is the only change
           ' made here.
-          For Each prezs As KeyValuePair(Of ModelRow, Date) In rowDatePairs.OrderBy(Function(row) row.Value)
-            prezs.Key.RowIndex = i
+          For Each rowDatePair As KeyValuePair(Of ModelRow, Date) In rowDatePairs.OrderBy(Function(row) row.Value)
+            rowDatePair.Key.RowIndex = i
             i += 1
           Next
         End If
@@ -1279,7 +1279,7 @@ Namespace BusinessLogic.P6
         Dim message As String
 
         Dim vgartRow As ModelRow = _gdp.ReadRecord("P6.VGAR", akte.MainRow.VGART)
-        Dim prueflgo As String = vgartRow?("PRÜFALGO")
+        Dim pruefAlgo As String = vgartRow?("PRÜFALGO")
 
         For i As Integer = 0 To akte.AmtAZAnz - 1
           Dim sysid As String = akte.AmtAZId(i)?.Trim
@@ -1303,19 +1303,19 @@ Namespace BusinessLogic.P6
           If akte.AllowEditColumn("VALUEDB", amtAzEl) Then
             If Not String.IsNullOrEmpty(akte.AmtAZEl(i)) Then
               If Not String.IsNullOrEmpty(akte.MainRow.LANDSL) Then
-                For Each max As LandAmtAzMaskInfo In LandAmtAzMask(akte.MainRow.LANDSL, sysid)
-                  If max.IsValid Then
-                    If prueflgo = max.PruefAlgo AndAlso Not max.Mask Is Nothing Then
+                For Each maskInfo As LandAmtAzMaskInfo In LandAmtAzMask(akte.MainRow.LANDSL, sysid)
+                  If maskInfo.IsValid Then
+                    If pruefAlgo = maskInfo.PruefAlgo AndAlso Not maskInfo.Mask Is Nothing Then
                       ' An office number without a date is checked against every mask of the
                       ' matching algorithm. A dated one is checked only against masks whose window
                       ' holds the date, StartTime ≤ date ≤ EndTime. Each failing mask adds its own
                       ' error.
-                      If akte.AmtAZDt(i) = Date.MinValue OrElse (akte.AmtAZDt(i) >= max.StartTime AndAlso Not akte.AmtAZDt(i) > max.EndTime) Then
+                      If akte.AmtAZDt(i) = Date.MinValue OrElse (akte.AmtAZDt(i) >= maskInfo.StartTime AndAlso Not akte.AmtAZDt(i) > maskInfo.EndTime) Then
                         ' Regex.IsMatch succeeds on a match anywhere in the text, so a mask must
                         ' carry its own ^ and $ anchors to check the whole number.
-                        If Not max.Mask.IsMatch(akte.AmtAZEl(i)) Then
+                        If Not maskInfo.Mask.IsMatch(akte.AmtAZEl(i)) Then
                           'AKTEP00 MEAAMTZEI_01,~~~~~~~~A03553,~~~~~~~~A00072,"Maskenprüfung fehlgeschlagen für AmtAzNr.  für Kopf-Staatengruppenkz. |M=~~~LAND| |V=| und Maske |V=|"
-                          message = _gdp.GetTransMessage("AKTEP00 MEAAMTZEI_01", {akte.AmtAZEl(i), _gdp.GetTransMessage("~~~~~~~~M~~~LAND"), akte.MainRow.LANDSL, max.FNMask})
+                          message = _gdp.GetTransMessage("AKTEP00 MEAAMTZEI_01", {akte.AmtAZEl(i), _gdp.GetTransMessage("~~~~~~~~M~~~LAND"), akte.MainRow.LANDSL, maskInfo.FNMask})
                           _blP6Akte.AddFeedback(feedBack, akte.MainRow.PKEY(), amtAzEl, "VALUEDB", message, enumMessageType.Fehler)
                           returnValue = enumReturnCode.DatenFehler
                         End If
