@@ -28,9 +28,9 @@ Namespace BusinessLogic.Base
     Protected Function GetChildRow(relationName As String, idx As Integer) As ObroFen.Data.ModelRow
       Dim re As ObroFen.Data.ModelRelation = _mr.Table.ChildRelations.FirstOrDefault(Function(r) r.Name = relationName)
       If re Is Nothing Then Return Nothing
-      Dim x As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
-      If x Is Nothing Then Return Nothing
-      Dim rc As ObroFen.Data.Collections.ModelRowCollection = x.Rows(_mr.Item(re.ParentColumn))
+      Dim index As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
+      If index Is Nothing Then Return Nothing
+      Dim rc As ObroFen.Data.Collections.ModelRowCollection = index.Rows(_mr.Item(re.ParentColumn))
       If rc Is Nothing OrElse idx < 0 OrElse idx >= rc.Count Then Return Nothing
       Return rc(idx)
     End Function

@@ -234,9 +234,9 @@ Namespace BusinessLogic.P6.Entities
       Get
         Dim result As Integer = -1
         Dim re As ObroFen.Data.ModelRelation = _mr.Table.Relations("AKTE_C01TEXTEIDBER")
-        Dim x As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
-        If (x IsNot Nothing) Then
-          Dim rc As ObroFen.Data.Collections.ModelRowCollection = x.Rows(_mr(re.ParentColumn))
+        Dim index As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
+        If (index IsNot Nothing) Then
+          Dim rc As ObroFen.Data.Collections.ModelRowCollection = index.Rows(_mr(re.ParentColumn))
           If (rc IsNot Nothing) Then
             result = rc.Count - 1
             ' Rows are walked backwards so that the highest filled position is found first and the
@@ -323,9 +323,9 @@ Namespace BusinessLogic.P6.Entities
       Get
         ' Returns -1 when the index is missing, otherwise the child row count of this record.
         Dim re As ObroFen.Data.ModelRelation = _mr.Table.Relations("AKTE_UIDBEABER")
-        Dim x As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
-        If (x IsNot Nothing) Then
-          Return x.Rows(_mr(re.ParentColumn)).Count
+        Dim index As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
+        If (index IsNot Nothing) Then
+          Return index.Rows(_mr(re.ParentColumn)).Count
         End If
         Return -1
       End Get
@@ -483,14 +483,14 @@ Namespace BusinessLogic.P6.Entities
       ' Baue einen Hash aller gültigen Elemente auf
       Dim idHash As New Hashtable
       Dim re As ObroFen.Data.ModelRelation = _mr.Table.Relations("AKTE_BMERKIDBER")
-      Dim x As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
-      If (x IsNot Nothing) Then
-        For Each r As ObroFen.Data.ModelRow In x.Rows(_mr(re.ParentColumn))
-          Dim o As String = r("IDDB")
-          If (Not String.IsNullOrEmpty(o)) Then
+      Dim index As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
+      If (index IsNot Nothing) Then
+        For Each r As ObroFen.Data.ModelRow In index.Rows(_mr(re.ParentColumn))
+          Dim id As String = r("IDDB")
+          If (Not String.IsNullOrEmpty(id)) Then
             ' Only the key set matters, so Nothing is stored as the value.
-            If Not idHash.ContainsKey(o) Then
-              idHash.Add(o, Nothing)
+            If Not idHash.ContainsKey(id) Then
+              idHash.Add(id, Nothing)
             Else
               Return True
             End If
@@ -595,11 +595,11 @@ Namespace BusinessLogic.P6.Entities
         Dim result As Integer = 0
 
         Dim re As ObroFen.Data.ModelRelation = _mr.Table.Relations("AKTE_BMERKIDBER")
-        Dim x As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
+        Dim index As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
 
         Dim j As Integer
-        If (x IsNot Nothing) Then
-          Dim rc As ObroFen.Data.Collections.ModelRowCollection = x.Rows(_mr(re.ParentColumn))
+        If (index IsNot Nothing) Then
+          Dim rc As ObroFen.Data.Collections.ModelRowCollection = index.Rows(_mr(re.ParentColumn))
           ' Position is counted over all rows, but only matching rows advance the occurrence
           ' counter j.
           For idx As Integer = 0 To rc.Count - 1
@@ -725,10 +725,10 @@ Namespace BusinessLogic.P6.Entities
       Get
         Dim result As Integer = 0
         Dim re As ObroFen.Data.ModelRelation = _mr.Table.Relations("AKTE_BV_BDMERKIDBER")
-        Dim x As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
+        Dim index As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
         Dim j As Integer
-        If (x IsNot Nothing) Then
-          Dim rc As ObroFen.Data.Collections.ModelRowCollection = x.Rows(_mr(re.ParentColumn))
+        If (index IsNot Nothing) Then
+          Dim rc As ObroFen.Data.Collections.ModelRowCollection = index.Rows(_mr(re.ParentColumn))
 
           For idx As Integer = 0 To rc.Count - 1
             Dim r As ObroFen.Data.ModelRow = rc(idx)
@@ -818,13 +818,13 @@ Namespace BusinessLogic.P6.Entities
       ' Baue einen Hash aller gültigen Elemente auf
       Dim idHash As New Hashtable
       Dim re As ObroFen.Data.ModelRelation = _mr.Table.Relations("AKTE_BV_BDMERKIDBER")
-      Dim x As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
-      If (x IsNot Nothing) Then
-        For Each r As ObroFen.Data.ModelRow In x.Rows(_mr(re.ParentColumn))
-          Dim o As String = r("IDDB")
-          If (Not String.IsNullOrEmpty(o)) Then
-            If Not idHash.ContainsKey(o) Then
-              idHash.Add(o, Nothing)
+      Dim index As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
+      If (index IsNot Nothing) Then
+        For Each r As ObroFen.Data.ModelRow In index.Rows(_mr(re.ParentColumn))
+          Dim id As String = r("IDDB")
+          If (Not String.IsNullOrEmpty(id)) Then
+            If Not idHash.ContainsKey(id) Then
+              idHash.Add(id, Nothing)
             Else
               Return True
             End If
@@ -926,10 +926,10 @@ Namespace BusinessLogic.P6.Entities
       Get
         Dim result As Integer = 0
         Dim re As ObroFen.Data.ModelRelation = _mr.Table.Relations("AKTE_BV_CMERKIDBER")
-        Dim x As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
+        Dim index As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
 
-        If (x IsNot Nothing) Then
-          Dim rc As ObroFen.Data.Collections.ModelRowCollection = x.Rows(_mr(re.ParentColumn))
+        If (index IsNot Nothing) Then
+          Dim rc As ObroFen.Data.Collections.ModelRowCollection = index.Rows(_mr(re.ParentColumn))
           For idx As Integer = 0 To rc.Count - 1
             Dim r As ObroFen.Data.ModelRow = rc(idx)
             If (String.Equals(r("IDDB"), inpCMerkId, StringComparison.OrdinalIgnoreCase)) Then
@@ -1000,10 +1000,10 @@ Namespace BusinessLogic.P6.Entities
     Public Function IdxVarFldId(ByVal inpVarFldId As String, Optional ByVal inpLNr As Integer = 1, Optional ByRef outVork As Integer = 0) As Integer
       Dim result As Integer = 0
       Dim re As ObroFen.Data.ModelRelation = _mr.Table.Relations("AKTE_VARFLDIDBER")
-      Dim x As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
+      Dim index As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
       Dim j As Integer
-      If (x IsNot Nothing) Then
-        Dim rc As ObroFen.Data.Collections.ModelRowCollection = x.Rows(_mr(re.ParentColumn))
+      If (index IsNot Nothing) Then
+        Dim rc As ObroFen.Data.Collections.ModelRowCollection = index.Rows(_mr(re.ParentColumn))
         For idx As Integer = 0 To rc.Count - 1
           Dim r As ObroFen.Data.ModelRow = rc(idx)
           If (String.Equals(r("IDDB"), inpVarFldId, StringComparison.OrdinalIgnoreCase)) Then
@@ -1076,9 +1076,9 @@ Namespace BusinessLogic.P6.Entities
       Get
         Dim result As Integer = 0
         Dim re As ObroFen.Data.ModelRelation = _mr.Table.Relations("AKTE_MENGEIDBER")
-        Dim x As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
-        If (x IsNot Nothing) Then
-          Dim rc As ObroFen.Data.Collections.ModelRowCollection = x.Rows(_mr(re.ParentColumn))
+        Dim index As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
+        If (index IsNot Nothing) Then
+          Dim rc As ObroFen.Data.Collections.ModelRowCollection = index.Rows(_mr(re.ParentColumn))
           For idx As Integer = 0 To rc.Count - 1
             Dim r As ObroFen.Data.ModelRow = rc(idx)
             If (String.Equals(r("IDDB"), inpMengeId, StringComparison.OrdinalIgnoreCase)) Then
@@ -1122,10 +1122,10 @@ Namespace BusinessLogic.P6.Entities
       Get
         Dim result As Integer = 0
         Dim re As ObroFen.Data.ModelRelation = _mr.Table.Relations("AKTE_BV_BETRAGIDBER")
-        Dim x As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
+        Dim index As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
         Dim j As Integer
-        If (x IsNot Nothing) Then
-          Dim rc As ObroFen.Data.Collections.ModelRowCollection = x.Rows(_mr(re.ParentColumn))
+        If (index IsNot Nothing) Then
+          Dim rc As ObroFen.Data.Collections.ModelRowCollection = index.Rows(_mr(re.ParentColumn))
           For idx As Integer = 0 To rc.Count - 1
             Dim r As ObroFen.Data.ModelRow = rc(idx)
             If (String.Equals(r("IDDB"), inpBetragId, StringComparison.OrdinalIgnoreCase)) Then
@@ -1641,14 +1641,14 @@ Namespace BusinessLogic.P6.Entities
       ' Baue einen Hash aller gültigen Elemente auf
       Dim idHash As New Hashtable
       Dim re As ObroFen.Data.ModelRelation = _mr.Table.Relations("AKTE_BV_AMTAZIDBER")
-      Dim x As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
+      Dim index As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
 
-      If (x IsNot Nothing) Then
-        For Each r As ObroFen.Data.ModelRow In x.Rows(_mr(re.ParentColumn))
-          Dim o As String = r("IDDB")
-          If (Not String.IsNullOrEmpty(o)) Then
-            If Not idHash.ContainsKey(o) Then
-              idHash.Add(o, Nothing)
+      If (index IsNot Nothing) Then
+        For Each r As ObroFen.Data.ModelRow In index.Rows(_mr(re.ParentColumn))
+          Dim id As String = r("IDDB")
+          If (Not String.IsNullOrEmpty(id)) Then
+            If Not idHash.ContainsKey(id) Then
+              idHash.Add(id, Nothing)
             Else
               Return True
             End If
@@ -1830,12 +1830,12 @@ Namespace BusinessLogic.P6.Entities
       Get
 
         Dim re As ObroFen.Data.ModelRelation = _mr.Table.Relations("AKTE_AKTEST03")
-        Dim x As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
+        Dim index As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
 
         Dim retRow As ObroFen.Data.ModelRow = Nothing
 
-        If (x IsNot Nothing) Then
-          Dim rc As ObroFen.Data.Collections.ModelRowCollection = x.Rows(_mr(re.ParentColumn))
+        If (index IsNot Nothing) Then
+          Dim rc As ObroFen.Data.Collections.ModelRowCollection = index.Rows(_mr(re.ParentColumn))
           If rc.Count <= idx Then
             If (fillMissingRows) Then
               ' Each appended row gets its IDX from the row collection's count at the moment it is
@@ -1872,10 +1872,10 @@ Namespace BusinessLogic.P6.Entities
         If (st03Row IsNot Nothing) Then
 
           Dim re As ObroFen.Data.ModelRelation = st03Row.Table.Relations("AKTEST03_AKTEST03ST01")
-          Dim x As ObroFen.Data.Indices.Index = st03Row.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
+          Dim index As ObroFen.Data.Indices.Index = st03Row.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
           Dim retRow As ObroFen.Data.ModelRow = Nothing
-          If (x IsNot Nothing) Then
-            Dim rc As ObroFen.Data.Collections.ModelRowCollection = x.Rows(st03Row(re.ParentColumn))
+          If (index IsNot Nothing) Then
+            Dim rc As ObroFen.Data.Collections.ModelRowCollection = index.Rows(st03Row(re.ParentColumn))
             ' After rows are filled in, retRow is the last row appended, which sits at idxST03ST01
             ' when the collection was contiguous.
             If rc.Count <= idxST03ST01 Then
@@ -1910,10 +1910,10 @@ Namespace BusinessLogic.P6.Entities
       Get
         Dim result As Integer = 0
         Dim re As ObroFen.Data.ModelRelation = _mr.Table.Relations("AKTE_AKTEST03")
-        Dim x As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
+        Dim index As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
         Dim retRow As ObroFen.Data.ModelRow = Nothing
-        If (x IsNot Nothing) Then
-          Dim rc As ObroFen.Data.Collections.ModelRowCollection = x.Rows(_mr(re.ParentColumn))
+        If (index IsNot Nothing) Then
+          Dim rc As ObroFen.Data.Collections.ModelRowCollection = index.Rows(_mr(re.ParentColumn))
           For idx As Integer = 0 To rc.Count - 1
             If String.Equals(rc(idx).Item("VERWEIID"), id, StringComparison.OrdinalIgnoreCase) Then
               result = idx
@@ -1945,10 +1945,10 @@ Namespace BusinessLogic.P6.Entities
         If (st03Row IsNot Nothing) Then
 
           Dim re As ObroFen.Data.ModelRelation = st03Row.Table.Relations("AKTEST03_AKTEST03ST01")
-          Dim x As ObroFen.Data.Indices.Index = st03Row.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
+          Dim index As ObroFen.Data.Indices.Index = st03Row.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
 
-          If (x IsNot Nothing) Then
-            Return x.Rows(st03Row(re.ParentColumn)).Count
+          If (index IsNot Nothing) Then
+            Return index.Rows(st03Row(re.ParentColumn)).Count
           End If
 
         End If
@@ -1970,11 +1970,11 @@ Namespace BusinessLogic.P6.Entities
         Dim subIdx As Integer = idx \ 5
 
         Dim re As ObroFen.Data.ModelRelation = _mr.Table.Relations("AKTE_KLASSPATENTBER")
-        Dim x As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
+        Dim index As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
         Dim retRow As ObroFen.Data.ModelRow = Nothing
 
-        If (x IsNot Nothing) Then
-          Dim rc As ObroFen.Data.Collections.ModelRowCollection = x.Rows(_mr(re.ParentColumn))
+        If (index IsNot Nothing) Then
+          Dim rc As ObroFen.Data.Collections.ModelRowCollection = index.Rows(_mr(re.ParentColumn))
           If rc.Count > subIdx Then
             retRow = rc(subIdx)
           End If
@@ -1997,11 +1997,11 @@ Namespace BusinessLogic.P6.Entities
         Dim subIdx As Integer = idx \ 5
 
         Dim re As ObroFen.Data.ModelRelation = _mr.Table.Relations("AKTE_KLASSPATENTBER")
-        Dim x As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
+        Dim index As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
         Dim retRow As ObroFen.Data.ModelRow = Nothing
 
-        If (x IsNot Nothing) Then
-          Dim rc As ObroFen.Data.Collections.ModelRowCollection = x.Rows(_mr(re.ParentColumn))
+        If (index IsNot Nothing) Then
+          Dim rc As ObroFen.Data.Collections.ModelRowCollection = index.Rows(_mr(re.ParentColumn))
           If rc.Count <= subIdx Then
             retRow = re.ChildTable.NewRow()
             retRow.SetParentRow(_mr)
@@ -2218,10 +2218,10 @@ Namespace BusinessLogic.P6.Entities
       Dim result As Boolean = False
 
       Dim re As ObroFen.Data.ModelRelation = _mr.Table.Relations("AKTE_BV_ERFBER")
-      Dim x As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
+      Dim index As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
 
-      If (x IsNot Nothing) Then
-        Dim rc As ObroFen.Data.Collections.ModelRowCollection = x.Rows(_mr(re.ParentColumn))
+      If (index IsNot Nothing) Then
+        Dim rc As ObroFen.Data.Collections.ModelRowCollection = index.Rows(_mr(re.ParentColumn))
 
       End If
 
@@ -2237,10 +2237,10 @@ Namespace BusinessLogic.P6.Entities
     Public Function IdxUZ(ByVal uz As String) As Integer
 
       Dim re As ObroFen.Data.ModelRelation = _mr.Table.Relations("AKTE_UZBER")
-      Dim x As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
+      Dim index As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
 
-      If (x IsNot Nothing) Then
-        Dim rc As ObroFen.Data.Collections.ModelRowCollection = x.Rows(_mr(re.ParentColumn))
+      If (index IsNot Nothing) Then
+        Dim rc As ObroFen.Data.Collections.ModelRowCollection = index.Rows(_mr(re.ParentColumn))
 
         For idx As Integer = 0 To rc.Count - 1
           If rc(idx).Item("VALUEDB") = uz Then
@@ -2272,10 +2272,10 @@ Namespace BusinessLogic.P6.Entities
 
       ' Alle Datenwerte der Tabelle AKTE_GJBER durchgehen
       Dim re As ObroFen.Data.ModelRelation = _mr.Table.Relations("AKTE_GJBER")
-      Dim x As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
+      Dim index As ObroFen.Data.Indices.Index = _mr.Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
 
-      If (x IsNot Nothing) Then
-        Dim rc As ObroFen.Data.Collections.ModelRowCollection = x.Rows(_mr(re.ParentColumn))
+      If (index IsNot Nothing) Then
+        Dim rc As ObroFen.Data.Collections.ModelRowCollection = index.Rows(_mr(re.ParentColumn))
 
         For idx As Integer = 0 To rc.Count - 1
           ' Non-numeric values are skipped. Each hit raises the lower bound, so a later, smaller
@@ -2329,10 +2329,10 @@ Namespace BusinessLogic.P6.Entities
       With row
 
         Dim re As ObroFen.Data.ModelRelation = .Table.Relations(relationName)
-        Dim x As ObroFen.Data.Indices.Index = .Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
+        Dim index As ObroFen.Data.Indices.Index = .Container.IndexContainer.GetIndex(New ObroFen.Data.ModelColumn() {re.ChildColumn})
 
-        If (x IsNot Nothing) Then
-          Dim rc As ObroFen.Data.Collections.ModelRowCollection = x.Rows(.Item(re.ParentColumn))
+        If (index IsNot Nothing) Then
+          Dim rc As ObroFen.Data.Collections.ModelRowCollection = index.Rows(.Item(re.ParentColumn))
           Return rc.Count
         End If
 
@@ -2370,14 +2370,12 @@ Namespace BusinessLogic.P6.Entities
     Private Function AdrsPKey(ByVal kyHaupt As String, ByVal kySub As String) As String
 
       Dim pkey As String = kyHaupt
-      ' The length test uses csAdrLngMax, but the cut and the padding use the literal 6, so all
-      ' three must change together.
       If (Not String.IsNullOrEmpty(pkey)) AndAlso (pkey.Length > csAdrLngMax) Then
-        pkey = pkey.Substring(0, 6)
+        pkey = pkey.Substring(0, csAdrLngMax)
       End If
 
       If (Not String.IsNullOrEmpty(kySub)) Then
-        pkey = pkey & Space(6 - pkey.Length) & kySub
+        pkey = pkey & Space(csAdrLngMax - pkey.Length) & kySub
       End If
 
       Return pkey
