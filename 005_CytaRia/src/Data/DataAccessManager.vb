@@ -253,21 +253,21 @@ Namespace Data
 
     Private Function CreateFINoBerChildRows(parentRow As DataRow) As Dictionary(Of String, DataRow)
       Dim res As New Dictionary(Of String, DataRow)(StringComparer.InvariantCultureIgnoreCase)
-      For Each dr As DataRelation In parentRow.Table.ChildRelations
+      For Each relation As DataRelation In parentRow.Table.ChildRelations
         ' Each nested FINoBer child table keeps exactly one row, which is created here if missing.
         ' The row can be looked up by table name or by table name plus ".valuedb", ignoring case.
-        If dr.Nested AndAlso TableKind(dr.ChildTable) = enumTableKind.FINoBerTable Then
-          Dim drarr As DataRow() = parentRow.GetChildRows(dr)
-          If drarr Is Nothing OrElse drarr.Length = 0 Then
-            Dim r = dr.ChildTable.NewRow()
+        If relation.Nested AndAlso TableKind(relation.ChildTable) = enumTableKind.FINoBerTable Then
+          Dim childRows As DataRow() = parentRow.GetChildRows(relation)
+          If childRows Is Nothing OrElse childRows.Length = 0 Then
+            Dim r = relation.ChildTable.NewRow()
             r("PKey") = Guid.NewGuid().ToString("N")
             r.SetParentRow(parentRow)
-            dr.ChildTable.Rows.Add(r)
-            res.Add(dr.ChildTable.TableName, r)
-            res.Add(dr.ChildTable.TableName & ".valuedb", r)
+            relation.ChildTable.Rows.Add(r)
+            res.Add(relation.ChildTable.TableName, r)
+            res.Add(relation.ChildTable.TableName & ".valuedb", r)
           Else
-            res.Add(dr.ChildTable.TableName, drarr(0))
-            res.Add(dr.ChildTable.TableName & ".valuedb", drarr(0))
+            res.Add(relation.ChildTable.TableName, childRows(0))
+            res.Add(relation.ChildTable.TableName & ".valuedb", childRows(0))
           End If
         End If
       Next
@@ -325,17 +325,17 @@ Namespace Data
                   Function(item As KeyValuePair(Of String, Object)) If(item.Key.StartsWith("Parent.", StringComparison.InvariantCultureIgnoreCase), enumSplitMode.Parent, enumSplitMode.None), _
                   Function(key As String) key.Substring("Parent.".Length), _
                   Nothing), Nothing)
-      For Each dr1 As DataRelation In dv.Table.ParentRelations
-        If dr1.Nested Then
-          Dim vv = _metadata.MetaData.Row(dr1.ParentTable.TableName)
+      For Each parentRelation As DataRelation In dv.Table.ParentRelations
+        If parentRelation.Nested Then
+          Dim parentMetaDataRow = _metadata.MetaData.Row(parentRelation.ParentTable.TableName)
 
-          Dim dv1 As DataView = vv.DataView
-          Dim absoluteRowIndex As Integer = vv.CurrentIndex
+          Dim parentView As DataView = parentMetaDataRow.DataView
+          Dim absoluteRowIndex As Integer = parentMetaDataRow.CurrentIndex
           ' If the parent table has no current row, a parent record is created first. That
           ' recursive call moves the parent's current index to the new row, which is why
           ' CurrentIndex is read again below instead of absoluteRowIndex.
-          If absoluteRowIndex < 0 OrElse absoluteRowIndex >= dv1.Count Then NewRecord(dv1, params)
-          dr.SetParentRow(dv1(vv.CurrentIndex).Row, dr1)
+          If absoluteRowIndex < 0 OrElse absoluteRowIndex >= parentView.Count Then NewRecord(parentView, params)
+          dr.SetParentRow(parentView(parentMetaDataRow.CurrentIndex).Row, parentRelation)
           ' Only the first nested parent relation is linked.
           Exit For
         End If
@@ -534,9 +534,7 @@ Namespace Data
     Default Public Property TryValue(tableName As String, columnName As String, Optional insteadOfDbNull As Object = Nothing, Optional format As String = Nothing, Optional rowFilters As Dictionary(Of String, String) = Nothing, Optional parentRowIndexes As Dictionary(Of String, Integer) = Nothing) As Object
       Get
         Try
-          Dim res As Object
-          res = Me.Value(tableName, columnName, insteadOfDbNull, format, rowFilters, parentRowIndexes)
-          Return res
+          Return Me.Value(tableName, columnName, insteadOfDbNull, format, rowFilters, parentRowIndexes)
         Catch ex As Exception
           Return ex
         End Try
@@ -552,9 +550,7 @@ Namespace Data
     Default Public Property TryValue(tableName As String, rowIndex As Integer, columnName As String, Optional insteadOfDbNull As Object = Nothing, Optional format As String = Nothing, Optional rowFilters As Dictionary(Of String, String) = Nothing, Optional parentRowIndexes As Dictionary(Of String, Integer) = Nothing) As Object
       Get
         Try
-          Dim res As Object
-          res = Me.Value(tableName, rowIndex, columnName, insteadOfDbNull, format, rowFilters, parentRowIndexes)
-          Return res
+          Return Me.Value(tableName, rowIndex, columnName, insteadOfDbNull, format, rowFilters, parentRowIndexes)
         Catch ex As Exception
           Return ex
         End Try
@@ -570,9 +566,7 @@ Namespace Data
     Default Public Property TryValue(tableName As String, rowIndex As Integer, columnName As String, culture As String, Optional insteadOfDbNull As Object = Nothing, Optional format As String = Nothing, Optional rowFilters As Dictionary(Of String, String) = Nothing, Optional parentRowIndexes As Dictionary(Of String, Integer) = Nothing) As Object
       Get
         Try
-          Dim res As Object
-          res = Me.Value(tableName, rowIndex, columnName, culture, insteadOfDbNull, format, rowFilters, parentRowIndexes)
-          Return res
+          Return Me.Value(tableName, rowIndex, columnName, culture, insteadOfDbNull, format, rowFilters, parentRowIndexes)
         Catch ex As Exception
           Return ex
         End Try
@@ -812,14 +806,13 @@ Namespace Data
     ''' False gives ijUnChecked and true gives ijChecked.
     ''' </summary>
     Private Function ConvertToThreeStateEnum(iValue As Object) As MELRIDOR20Lib_enumValue1
-      Dim flag As Boolean = True
       If iValue Is Nothing Then Return MELRIDOR20Lib_enumValue1.ijUndefined
 
       Try
         Dim b As Boolean = Convert.ToBoolean(iValue)
         If b = False Then
           Return MELRIDOR20Lib_enumValue1.ijUnChecked
-        ElseIf b = flag Then
+        ElseIf b = True Then
           Return MELRIDOR20Lib_enumValue1.ijChecked
         End If
       Catch ex As Exception

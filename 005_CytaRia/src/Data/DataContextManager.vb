@@ -32,21 +32,21 @@ Public Class DataContextManager
         ' GetObjectData writes the stack bottom-first, so pushing in index order rebuilds the same
         ' top. For example, a stack of C on B on A is saved as A, B, C and pushed back as A, B, C,
         ' leaving C on top.
-        Dim c As Integer = info.GetInt32("ValidUidsCount")
-        For i As Integer = 0 To c - 1
+        Dim validUidsCount As Integer = info.GetInt32("ValidUidsCount")
+        For i As Integer = 0 To validUidsCount - 1
             _currentUIds.Push(info.GetString("ValidUid" & i))
         Next
-        Dim n As Integer = CInt(info.GetUInt32("Count"))
-        For i As Integer = 0 To n - 1
+        Dim count As Integer = CInt(info.GetUInt32("Count"))
+        For i As Integer = 0 To count - 1
             ' Any item that fails to read, is stored as Nothing, or repeats an already added PKey
             ' is skipped silently, so the restored dictionary may hold fewer entries than Count.
             Try 'To avoid exception when new added members are not present in old versions
-                Dim oInfo = info.GetValue("Item" & i, GetType(DataAccessManager))
-                If oInfo IsNot Nothing Then
+                Dim item = info.GetValue("Item" & i, GetType(DataAccessManager))
+                If item IsNot Nothing Then
                     ' Each restored manager is handed this context before it is registered.
                     ' _collection is not serialized and stays Nothing until it is assigned again.
-                    DirectCast(oInfo, DataAccessManager).GetService(Of Action(Of DataContextManager))().Invoke(Me)
-                    _dataAccessManangers.Add(DirectCast(oInfo, DataAccessManager).PKey, CType(oInfo, DataAccessManager))
+                    DirectCast(item, DataAccessManager).GetService(Of Action(Of DataContextManager))().Invoke(Me)
+                    _dataAccessManangers.Add(DirectCast(item, DataAccessManager).PKey, CType(item, DataAccessManager))
                 End If
 
             Catch
@@ -59,12 +59,12 @@ Public Class DataContextManager
         info.AddValue("MainTableName", _mainTableName)
         ' Only uids that still resolve through the event bus are saved, so each stacked uid costs
         ' one bus request here.
-        Dim n = (From c In (From uid In _currentUIds.ToArray Select New With {.uid = uid, .dam = FromUId(uid)}) Where c.dam IsNot Nothing Select c.uid).ToArray
-        Dim count = n.Length
+        Dim validUids = (From c In (From uid In _currentUIds.ToArray Select New With {.uid = uid, .dam = FromUId(uid)}) Where c.dam IsNot Nothing Select c.uid).ToArray
+        Dim count = validUids.Length
         info.AddValue("ValidUidsCount", count)
-        Array.Reverse(n)
+        Array.Reverse(validUids)
         For i As Integer = 0 To count - 1
-            info.AddValue("ValidUid" & i, n(i))
+            info.AddValue("ValidUid" & i, validUids(i))
         Next
         Dim idx = 0
         ' Count is the full dictionary size, and a failed item is written as Nothing, so indices
@@ -246,9 +246,9 @@ Public Class DataContextManager
             Dim dam = _dataAccessManangers(pKey)
             Dim stk As New Stack(Of String)
             Do While _currentUIds.Count > 0
-                Dim p = _currentUIds.Pop()
-                If p <> dam.UId Then
-                    stk.Push(p)
+                Dim uid = _currentUIds.Pop()
+                If uid <> dam.UId Then
+                    stk.Push(uid)
                 ElseIf newUId IsNot Nothing Then
                     stk.Push(newUId)
                 End If
