@@ -106,26 +106,26 @@ Namespace P6
             ' "01X¤42YZ" maps "01" to "X" and "42" to "YZ".
             Dim persFktEntries = If(persFktIdberString?.Split("¤"), New String() {})
             _DictPersFktIdber.Clear()
-            For Each piFE In persFktEntries
+            For Each persFktEntry In persFktEntries
                 ' Entries of two characters or fewer are skipped, so an id without a value is not
                 ' stored. A repeated id throws from Dictionary.Add.
-                If (piFE?.Length > 2) Then
-                    _DictPersFktIdber.Add(piFE.Substring(0, 2), piFE.Substring(2))
+                If (persFktEntry?.Length > 2) Then
+                    _DictPersFktIdber.Add(persFktEntry.Substring(0, 2), persFktEntry.Substring(2))
                 End If
             Next
             ' Takes the first three runs of digits from krelimitber, in order: "100/20/5" gives
             ' 100, 20 and 5. With fewer matches the remaining fields stay 0, and further matches
             ' are ignored.
             Dim re As New RegularExpressions.Regex("\d+")
-            Dim c = re.Matches(fibuRow!krelimitber)
-            If (c.Count > 0) Then
-                KreLimitEl01 = Common.CommonFunctions.ToInteger(c(0).Value)
+            Dim matches = re.Matches(fibuRow!krelimitber)
+            If (matches.Count > 0) Then
+                KreLimitEl01 = Common.CommonFunctions.ToInteger(matches(0).Value)
             End If
-            If (c.Count > 1) Then
-                KreLimitEl02 = Common.CommonFunctions.ToInteger(c(1).Value)
+            If (matches.Count > 1) Then
+                KreLimitEl02 = Common.CommonFunctions.ToInteger(matches(1).Value)
             End If
-            If (c.Count > 2) Then
-                KreLimitEl03 = Common.CommonFunctions.ToInteger(c(2).Value)
+            If (matches.Count > 2) Then
+                KreLimitEl03 = Common.CommonFunctions.ToInteger(matches(2).Value)
             End If
             EZBRefKurs = fibuRow!EZBRefKurs
             EZBArchiv = fibuRow!EZBArchiv
@@ -148,12 +148,10 @@ Namespace P6
         End Property
 
         Private Function Serialize() As String
-            Dim result As String = Nothing
-            Dim s = New System.Xml.Serialization.XmlSerializer(GetType(P6Environment))
+            Dim serializer = New System.Xml.Serialization.XmlSerializer(GetType(P6Environment))
             Dim writer = New StringWriter()
-            s.Serialize(writer, Me)
-            result = writer.ToString
-            Return result
+            serializer.Serialize(writer, Me)
+            Return writer.ToString
         End Function
 
         ''' <summary>
@@ -161,10 +159,8 @@ Namespace P6
         ''' makes StringReader throw.
         ''' </summary>
         Public Shared Function DeSerialize(serializedXMLString As String) As P6Environment
-            Dim result As P6Environment = Nothing
-            Dim s = New System.Xml.Serialization.XmlSerializer(GetType(P6Environment))
-            result = s.Deserialize(New StringReader(serializedXMLString))
-            Return result
+            Dim serializer = New System.Xml.Serialization.XmlSerializer(GetType(P6Environment))
+            Return serializer.Deserialize(New StringReader(serializedXMLString))
         End Function
 
         Private _DictPersFktIdber As New Dictionary(Of String, String)
