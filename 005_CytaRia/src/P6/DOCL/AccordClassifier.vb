@@ -121,7 +121,7 @@ Public Class AccordClassifier
             Throw New Exception("Zuwenig Klassen definiert. (Klassenanzahl < 2.)  ")
         End If
 
-        Dim x As Integer = 0
+        Dim docIndex As Integer = 0
 
         Dim inputs(0 To Me.DocumentsNgrams.Count - 1)() As Double
 
@@ -131,13 +131,11 @@ Public Class AccordClassifier
 
             ' Every vector has one entry per fragment in GlobalNgrams, so CutGlobalTop must run
             ' before training to narrow the features.
-            Dim doc_fm_pair As Double() = document.GenerateFeatureVector(Me.GlobalNgrams)
+            inputs(docIndex) = document.GenerateFeatureVector(Me.GlobalNgrams)
 
-            inputs(x) = doc_fm_pair
+            outputs(docIndex) = CInt(document.GetClassId())
 
-            outputs(x) = CInt(document.GetClassId())
-
-            x = x + 1
+            docIndex = docIndex + 1
         Next
 
         Debug.WriteLine("Matrix Count: " & inputs.Count)
@@ -155,28 +153,28 @@ Public Class AccordClassifier
         Dim loss As Double = New ZeroOneLoss(outputs.ToArray()).Loss(_machine.Decide(inputs))
 
         _trainResults = New List(Of AccordResult)
-        Dim ar As AccordResult
+        Dim trainResult As AccordResult
 
         For i As Integer = 0 To inputs.Count - 1
-            ar = New AccordResult
-            ar.InpVectorNo = i
-            Dim iv As Double() = inputs(i)
-            ar.InputVector = iv
-            ar.Decision = _machine.Decide(iv)
+            trainResult = New AccordResult
+            trainResult.InpVectorNo = i
+            Dim inputVector As Double() = inputs(i)
+            trainResult.InputVector = inputVector
+            trainResult.Decision = _machine.Decide(inputVector)
             ' The decision is used as a position in doctypeList, so the list order must match the
             ' class ids from GetClassId.
-            ar.ClassIndex = doctypeList.Item(ar.Decision).ClassIndex
-            ar.ClassName = doctypeList.Item(ar.Decision).ValueID
-            ar.Score = _machine.Score(iv)
-            ar.Scores = _machine.Scores(iv)
-            ar.Probabilities = _machine.Probabilities(iv)
-            ar.Probability = ar.Probabilities(ar.ClassIndex)
-            ar.LogLikelihood = _machine.LogLikelihood(iv)
+            trainResult.ClassIndex = doctypeList.Item(trainResult.Decision).ClassIndex
+            trainResult.ClassName = doctypeList.Item(trainResult.Decision).ValueID
+            trainResult.Score = _machine.Score(inputVector)
+            trainResult.Scores = _machine.Scores(inputVector)
+            trainResult.Probabilities = _machine.Probabilities(inputVector)
+            trainResult.Probability = trainResult.Probabilities(trainResult.ClassIndex)
+            trainResult.LogLikelihood = _machine.LogLikelihood(inputVector)
             ' Every result carries the same loss over the whole training set, not a per-document
             ' value.
-            ar.Loss = loss
+            trainResult.Loss = loss
 
-            Me.TrainResults.Add(ar)
+            Me.TrainResults.Add(trainResult)
         Next
         _trainResults = TrainResults
 

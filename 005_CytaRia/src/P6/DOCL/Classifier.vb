@@ -28,11 +28,11 @@ Namespace P6.DOCL
                 Dim server As String = String.Empty
                 Dim port As String = String.Empty
 
-                Dim sa = rabbitServer.Split(":"c)
-                If Not sa Is Nothing Then
-                    If sa.Length() = 2 Then
-                        server = sa(0)
-                        port = sa(1)
+                Dim serverParts = rabbitServer.Split(":"c)
+                If Not serverParts Is Nothing Then
+                    If serverParts.Length() = 2 Then
+                        server = serverParts(0)
+                        port = serverParts(1)
                     End If
                 End If
 
@@ -238,20 +238,20 @@ Namespace P6.DOCL
         Private Function SplitToNGrams(documentNgrams As NGrams, text As String) As NGrams
 
             'Aufsplitten in NGrams
-            Dim sHlp = New StringSplitter(1000)
-            Dim max = sHlp.SafeSplit(text, " "c)
+            Dim splitter = New StringSplitter(1000)
+            Dim partCount = splitter.SafeSplit(text, " "c)
 
             Dim result As IEnumerable(Of String) = Nothing
 
             Dim i As Integer = 0
-            ' Stops at the first empty slot, even before max.
-            While i < max AndAlso sHlp.Results(i) IsNot Nothing
-                If sHlp.Results(i).Length > 1 AndAlso result Is Nothing Then
+            ' Stops at the first empty slot, even before partCount.
+            While i < partCount AndAlso splitter.Results(i) IsNot Nothing
+                If splitter.Results(i).Length > 1 AndAlso result Is Nothing Then
                     ' The first word starts the sequence; later words are concatenated lazily and
                     ' only run when enumerated below.
-                    result = MakeNGrams(sHlp.Results(i), 3)
-                ElseIf result IsNot Nothing AndAlso sHlp.Results(i).Length > 1 Then
-                    result = result.Concat(MakeNGrams(sHlp.Results(i), 3))
+                    result = MakeNGrams(splitter.Results(i), 3)
+                ElseIf result IsNot Nothing AndAlso splitter.Results(i).Length > 1 Then
+                    result = result.Concat(MakeNGrams(splitter.Results(i), 3))
                 End If
                 i += 1
             End While
@@ -320,19 +320,19 @@ Namespace P6.DOCL
 
             ' Without extracted text, pages are rendered as images for text recognition.
             If clearText Is Nothing OrElse clearText.Replace(vbLf, "").Replace(vbCr, "").Trim() = "" Then
-                Dim li As New List(Of Stream)
+                Dim pageImageStreams As New List(Of Stream)
                 Using doc = New DalteVik.Pdf.Document(filename)
                     Using extractor = New DalteVik.Pdf.ImageExtractor(doc)
-                        Dim max As Integer
+                        Dim lastPage As Integer
                         If pageRange.End = -1 OrElse pageRange.End = Integer.MaxValue OrElse pageRange.End > doc.Pages.Count Then
-                            max = doc.Pages.Count
+                            lastPage = doc.Pages.Count
                         Else
-                            max = pageRange.End
+                            lastPage = pageRange.End
                         End If
 
-                        For i = 1 To max
+                        For i = 1 To lastPage
                             Using strm As MemoryStream = CType(extractor.ExtractImageFromPage(i, 300), MemoryStream)
-                                li.Add(strm)
+                                pageImageStreams.Add(strm)
                                 Using activImage = Image.FromStream(strm)
                                     docCaller = New Document(activImage)
                                     docCaller.Filename = filename

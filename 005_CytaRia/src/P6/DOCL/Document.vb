@@ -20,24 +20,24 @@ Public Class Document
     ''' after Date.Now.
     ''' </summary>
     Public Function GetMaxDate(Optional allowFuture As Boolean = True) As Date
-        Dim mdate As Date = Nothing
-        mdate = New DateTime(1, 1, 1)
+        Dim maxDate As Date = Nothing
+        maxDate = New DateTime(1, 1, 1)
 
         For Each d As Data.DocDate In DocDates
-            Dim _d As Date = CType(d.FoundDateTime, Date)
-            If mdate.CompareTo(_d) < 0 Then
+            Dim foundDate As Date = CType(d.FoundDateTime, Date)
+            If maxDate.CompareTo(foundDate) < 0 Then
                 If allowFuture Then
-                    mdate = CType(d.FoundDateTime, Date)
+                    maxDate = CType(d.FoundDateTime, Date)
                 Else
                     ' Skipped future dates do not stop the scan, so earlier past dates can still
                     ' win.
-                    If _d.CompareTo(Date.Now) <= 0 Then
-                        mdate = CType(d.FoundDateTime, Date)
+                    If foundDate.CompareTo(Date.Now) <= 0 Then
+                        maxDate = CType(d.FoundDateTime, Date)
                     End If
                 End If
             End If
         Next
-        Return mdate
+        Return maxDate
     End Function
 
     ''' <summary>
@@ -46,16 +46,16 @@ Public Class Document
     ''' </summary>
     Public Function GetLowestYDocDate() As Data.DocDate
         Dim minYPos As Integer = Integer.MaxValue
-        Dim docDatw_minY As Data.DocDate = Nothing
+        Dim lowestDocDate As Data.DocDate = Nothing
         For Each d As Data.DocDate In DocDates
             For Each pos As Data.Position In d.Positions
                 If pos.y0 < minYPos Then
-                    docDatw_minY = d
+                    lowestDocDate = d
                     minYPos = pos.y0
                 End If
             Next
         Next
-        Return docDatw_minY
+        Return lowestDocDate
     End Function
 
     ''' <summary>
@@ -63,22 +63,22 @@ Public Class Document
     ''' </summary>
     Public Function GetHighestYDocDate() As Data.DocDate
         Dim maxYPos As Integer = Integer.MinValue
-        Dim docDatw_maxY As Data.DocDate = Nothing
+        Dim highestDocDate As Data.DocDate = Nothing
         For Each d As Data.DocDate In DocDates
             For Each pos As Data.Position In d.Positions
                 If pos.y0 > maxYPos Then
-                    docDatw_maxY = d
+                    highestDocDate = d
                     maxYPos = pos.y0
                 End If
             Next
         Next
-        Return docDatw_maxY
+        Return highestDocDate
     End Function
 
     Public Sub AddDocDate(orgDateStr As String, dt As Date, index As Integer, dlength As Integer)
-        Dim _docDate As Data.DocDate = New Data.DocDate(orgDateStr, dt, index, dlength)
-        _docDate.FoundDateTime = dt
-        DocDates.Add(_docDate)
+        Dim docDate As Data.DocDate = New Data.DocDate(orgDateStr, dt, index, dlength)
+        docDate.FoundDateTime = dt
+        DocDates.Add(docDate)
     End Sub
 
 

@@ -115,12 +115,12 @@ Public Class Model
     ''' get ".0" appended, so 3 becomes "3.0" while 2.5 stays "2.5".
     ''' </summary>
     Private Function DoubleToString(number As Double) As String
-        Dim tmp As String = "R"
+        Dim roundTripFormat As String = "R"
 
         If IsGlatt(number) Then
-            Return number.ToString(tmp, System.Globalization.CultureInfo.InvariantCulture) & ".0"
+            Return number.ToString(roundTripFormat, System.Globalization.CultureInfo.InvariantCulture) & ".0"
         Else
-            Return number.ToString(tmp, System.Globalization.CultureInfo.InvariantCulture)
+            Return number.ToString(roundTripFormat, System.Globalization.CultureInfo.InvariantCulture)
         End If
     End Function
 
@@ -172,9 +172,9 @@ Public Class Model
         Dim bytes As Byte()
         Using stream = New IO.MemoryStream()
 
-            Using writer = New IO.StreamReader(stream)
+            Using reader = New IO.StreamReader(stream)
                 Accord.IO.Serializer.Save(Of MulticlassSupportVectorMachine(Of Linear))(MCSVMachine, stream)
-                bytes = CType(stream, IO.MemoryStream).ToArray
+                bytes = stream.ToArray
             End Using
         End Using
         Return bytes
@@ -229,9 +229,7 @@ Public Class Model
     ''' </summary>
     Public Function Copy() As Model
 
-        Dim dtl As New Data.DocTypeList
-        dtl = DocTypeList
-        Return New Model(ID, Name, Description, [Class], dtl)
+        Return New Model(ID, Name, Description, [Class], DocTypeList)
 
     End Function
     Public Sub New()
@@ -261,10 +259,10 @@ Public Class Model
         ' Sorting by key gives the same order GenerateFeatureVector uses for vector positions, one
         ' n-gram per line.
         Dim orddic = From key In SVM_Schema_GlobalNGrams.NGramsDic Order By key.Key Select key
-        Dim x As List(Of KeyValuePair(Of String, Integer)) = orddic.ToList
+        Dim sortedNGrams As List(Of KeyValuePair(Of String, Integer)) = orddic.ToList
         Dim res As New Text.StringBuilder
 
-        For Each kvp As KeyValuePair(Of String, Integer) In x
+        For Each kvp As KeyValuePair(Of String, Integer) In sortedNGrams
             res.AppendLine(kvp.Key.ToString)
         Next
         Return res.ToString

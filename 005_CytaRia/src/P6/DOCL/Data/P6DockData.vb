@@ -132,11 +132,11 @@ Public Class DocTypeList
     ''' Starts from 0, so an empty list or only negative indexes return 0.
     ''' </summary>
     Public Function GetMaxClassIndex() As Double
-        Dim _maxClassIndex As Double = 0.0
+        Dim maxClassIndex As Double = 0.0
         For Each dt As DocType In Me
-            _maxClassIndex = Math.Max(_maxClassIndex, dt.ClassIndex)
+            maxClassIndex = Math.Max(maxClassIndex, dt.ClassIndex)
         Next
-        Return _maxClassIndex
+        Return maxClassIndex
     End Function
 
 
