@@ -104,7 +104,7 @@ Public Class CaseDataProvider
 
     Private Sub LoadGroupings()
         Dim groupingsIds As List(Of String) = DAM.GetListFromSubTable(Of String)("VIELZWID", "VALUEDB")
-        Dim basicTextValues As List(Of String) = DAM.GetListFromSubTable(Of String)("AKTEST26", "VIELZWVALUE")
+        Dim groupingValues As List(Of String) = DAM.GetListFromSubTable(Of String)("AKTEST26", "VIELZWVALUE")
 
         Groupings.Clear()
         Dim i As Integer = 0
@@ -116,7 +116,7 @@ Public Class CaseDataProvider
             Dim groupingValue As New IdAndValue
             If Not String.IsNullOrEmpty(id) Then
                 groupingValue.Id = id
-                If Not basicTextValues.Count < i Then groupingValue.Value = basicTextValues(i - 1)
+                If Not groupingValues.Count < i Then groupingValue.Value = groupingValues(i - 1)
             End If
             Groupings.Add(groupingValue)
         Next
@@ -234,21 +234,21 @@ Public Class CaseDataProvider
 
         ' This is one empty PKEY per person. The parent rows are written first so that SetSubTable
         ' returns their keys.
-        Dim iList As List(Of String) = (From e In PersonsInCharge Select String.Empty).ToList()
-        Dim g As List(Of String) = DAM.SetSubTable(New List(Of KeyValuePair(Of String, IEnumerable)) From {
-                                                               New KeyValuePair(Of String, IEnumerable)("PKEY", iList)},
+        Dim emptyPKeys As List(Of String) = (From e In PersonsInCharge Select String.Empty).ToList()
+        Dim aktest04Keys As List(Of String) = DAM.SetSubTable(New List(Of KeyValuePair(Of String, IEnumerable)) From {
+                                                               New KeyValuePair(Of String, IEnumerable)("PKEY", emptyPKeys)},
                                                    "AKTEST04")
-        ' Both child tables are written with the keys g returned for AKTEST04, which links each
+        ' Both child tables are written with the AKTEST04 keys in aktest04Keys, which links each
         ' person and role to its parent row. Their order must match PersonsInCharge.
         DAM.SetSubTable(New List(Of KeyValuePair(Of String, IEnumerable)) From {
                                                                New KeyValuePair(Of String, IEnumerable)(
                                                                    "VALUEDB", (From e In PersonsInCharge Select e.K067ID))},
-                                                    "K067ID", g)
+                                                    "K067ID", aktest04Keys)
 
         DAM.SetSubTable(New List(Of KeyValuePair(Of String, IEnumerable)) From {
                                                                New KeyValuePair(Of String, IEnumerable)(
                                                                     "VALUEDB", (From e In PersonsInCharge Select e.BEAROLLENID))},
-                                                    "BEAROLLENID", g)
+                                                    "BEAROLLENID", aktest04Keys)
         UpdateCheckBoxesWithDate()
         UpdateBasicTexts()
         UpdateGroupings()

@@ -165,7 +165,7 @@ Namespace P6.DateFunctions
             Dim wMonat As Integer
 
             ' An unset date (Nothing) comes back as Nothing.
-            If CDate(inpAusgDat) = Nothing Then Return Nothing
+            If inpAusgDat = Nothing Then Return Nothing
 
             Select Case inpInterval
                 Case "D"

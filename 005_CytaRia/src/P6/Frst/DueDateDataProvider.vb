@@ -82,12 +82,12 @@ Namespace P6.Frst
             Me.EndDate = DAM.Value("FRST", "TERBIS")
             Me.C01Field = DAM.Value("C01FELD")
 
-            Dim l As List(Of String) = DAM.GetListFromSubTable(Of String)("FEGRU", "VALUEDB")
+            Dim fieldGroups As List(Of String) = DAM.GetListFromSubTable(Of String)("FEGRU", "VALUEDB")
             ' The existing list is refilled rather than replaced, so references already handed out
             ' see the new values, and clearing keeps repeated loads from duplicating.
             Me.FieldGroup.Clear()
-            For Each s As String In l
-                Me.FieldGroup.Add(s)
+            For Each fieldGroup As String In fieldGroups
+                Me.FieldGroup.Add(fieldGroup)
             Next
 
 

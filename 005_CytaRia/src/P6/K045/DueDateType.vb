@@ -48,8 +48,8 @@ Namespace P6.K045
                 Dim verlLnd As String = mr("VerlLnd")
                 If Not String.IsNullOrWhiteSpace(verlLnd) Then
                     _validLandPKeys = New Generic.HashSet(Of String)
-                    For Each s As String In verlLnd.Trim.Split(New Char() {" "c})
-                        If Not String.IsNullOrEmpty(s) Then _validLandPKeys.Add(s)
+                    For Each landPKey As String In verlLnd.Trim.Split(New Char() {" "c})
+                        If Not String.IsNullOrEmpty(landPKey) Then _validLandPKeys.Add(landPKey)
                     Next
                 End If
             End If
@@ -85,14 +85,14 @@ Namespace P6.K045
             Dim backward, forward As Boolean
             direction = String.Empty
             Do
-                Dim y As String = baseDate.Year
+                Dim yearText As String = baseDate.Year
                 ' The calendar is reloaded only when stepping crosses a year boundary, e.g. from 1
                 ' January back to 31 December.
-                If holidayRepo Is Nothing OrElse Not String.Equals(y, holidayRepo.Year) Then
-                    holidayRepo = dataProvider.GetCalendarInfo(_firm, y)
+                If holidayRepo Is Nothing OrElse Not String.Equals(yearText, holidayRepo.Year) Then
+                    holidayRepo = dataProvider.GetCalendarInfo(_firm, yearText)
                 End If
                 If holidayRepo Is Nothing OrElse holidayRepo.Length = 0 Then
-                    If onMissingHolidays IsNot Nothing Then onMissingHolidays(y)
+                    If onMissingHolidays IsNot Nothing Then onMissingHolidays(yearText)
                     ' Returns the date reached so far, which may already be shifted.
                     Return baseDate
                 Else
