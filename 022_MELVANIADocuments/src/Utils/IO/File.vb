@@ -83,10 +83,9 @@ Partial Public Class File
             Dim tmpFilePath As String = String.Empty
             For i = 0 To source.Count - 1
                 Try
-                    ' Holds whether the destination already exists, despite its name.
-                    Dim sourceFileExists As Boolean = System.IO.File.Exists(destination(i))
+                    Dim destinationFileExists As Boolean = System.IO.File.Exists(destination(i))
 
-                    If sourceFileExists Then
+                    If destinationFileExists Then
                         If overwriteFiles = True Then
                             tmpFilePath = MELVANIA.IO.Path.GetTempFilePath()
                             System.IO.File.Move(destination(i), tmpFilePath)
@@ -95,7 +94,7 @@ Partial Public Class File
 
                     ' With overwriteFiles False an existing destination is skipped and still
                     ' counts as success.
-                    If sourceFileExists = False OrElse overwriteFiles = True Then
+                    If destinationFileExists = False OrElse overwriteFiles = True Then
                         System.IO.File.Copy(source(i), destination(i), overwriteFiles)
                         MELVANIA.IO.File.TryDelete(tmpFilePath, True)
                     End If
