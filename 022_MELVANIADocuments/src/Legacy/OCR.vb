@@ -337,11 +337,11 @@ Namespace Legacy
 
             result = omr.Recognize(False)
 
-            For Each i As OmniPageHlp.Collection.DocumentItem In omr.Documents.Items
+            For Each item As OmniPageHlp.Collection.DocumentItem In omr.Documents.Items
 
-                MessageAppend(i.Message)
+                MessageAppend(item.Message)
 
-            Next i
+            Next item
 
             Return result
 
@@ -364,11 +364,11 @@ Namespace Legacy
             ' numbers; for example FailedOpenFile 32 arrives as FailedLoadFile.
             result = modid.Recognize()
 
-            For Each i As ModiHlp.Collection.DocumentItem In modid.Documents.Items
+            For Each item As ModiHlp.Collection.DocumentItem In modid.Documents.Items
 
-                MessageAppend(i.Message)
+                MessageAppend(item.Message)
 
-            Next i
+            Next item
 
             Return result
 

@@ -82,11 +82,11 @@ Public Class Web
                              elementName As String,
                              attributeNames As IEnumerable(Of String)) As String
 
-        Dim hd As New HtmlAgilityPack.HtmlDocument()
-        hd.LoadHtml(htmlContent)
-        Dim root As HtmlNode = hd.DocumentNode
+        Dim htmlDocument As New HtmlAgilityPack.HtmlDocument()
+        htmlDocument.LoadHtml(htmlContent)
+        Dim root As HtmlNode = htmlDocument.DocumentNode
         RemoveAttributesFromElement(root, elementName, attributeNames)
-        Return hd.DocumentNode.OuterHtml
+        Return htmlDocument.DocumentNode.OuterHtml
     End Function
 
     Public Shared Function ApplyLinkedResources(htmlContent As String, linkedResources As IEnumerable(Of DalteVik.Mails.LinkedResource)) As String

@@ -20,18 +20,18 @@ Public Class Web
     ''' after the existing body, and False places it before.
     ''' </summary>
     Public Function Merge(htmlContent As String, Optional append As Boolean = True) As String
-        Dim hd As New HtmlAgilityPack.HtmlDocument()
-        hd.LoadHtml(htmlContent)
+        Dim incomingDocument As New HtmlAgilityPack.HtmlDocument()
+        incomingDocument.LoadHtml(htmlContent)
 
-        Dim body As String = hd.DocumentNode.DescendantsAndSelf.Where(Function(d) String.Compare(d.Name, "body", StringComparison.OrdinalIgnoreCase) = 0).Select(Function(d) d.InnerHtml).FirstOrDefault
+        Dim body As String = incomingDocument.DocumentNode.DescendantsAndSelf.Where(Function(d) String.Compare(d.Name, "body", StringComparison.OrdinalIgnoreCase) = 0).Select(Function(d) d.InnerHtml).FirstOrDefault
 
-        Dim hdn As HtmlAgilityPack.HtmlNode = Me._document.DocumentNode.DescendantsAndSelf.Where(Function(d) String.Compare(d.Name, "body", StringComparison.OrdinalIgnoreCase) = 0).FirstOrDefault
+        Dim bodyNode As HtmlAgilityPack.HtmlNode = Me._document.DocumentNode.DescendantsAndSelf.Where(Function(d) String.Compare(d.Name, "body", StringComparison.OrdinalIgnoreCase) = 0).FirstOrDefault
 
-        If hdn IsNot Nothing AndAlso Not String.IsNullOrEmpty(body) Then
+        If bodyNode IsNot Nothing AndAlso Not String.IsNullOrEmpty(body) Then
             If (append) Then
-                hdn.InnerHtml = hdn.InnerHtml & body
+                bodyNode.InnerHtml = bodyNode.InnerHtml & body
             Else
-                hdn.InnerHtml = body & hdn.InnerHtml
+                bodyNode.InnerHtml = body & bodyNode.InnerHtml
             End If
         End If
 

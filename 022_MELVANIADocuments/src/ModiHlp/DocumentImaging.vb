@@ -179,16 +179,16 @@ Namespace ModiHlp
 
           ' Only items still at None are recognised. Items marked at Append, or marked
           ' ModiNotInstalled just above, keep their status.
-          For Each i As Collection.DocumentItem In Documents.Items
+          For Each item As Collection.DocumentItem In Documents.Items
 
-              If i.FileStatus.Equals(Attribute.None) Then
+              If item.FileStatus.Equals(Attribute.None) Then
 
                   ' Modify stores the result and also rebuilds the item's message text.
-                  i.Modify(Recognize(i))
+                  item.Modify(Recognize(item))
 
               End If
 
-          Next i
+          Next item
 
           ' Raised even when no item was recognised.
           RaiseEvent RecognitionCompleted()

@@ -356,18 +356,18 @@ Namespace Printing
 
             ' the Size object used to resize the image
             Dim desiredSize As New Size(SheetSize, SizePageHeight)
-            Dim h As Single 'multiplier for new height
+            Dim heightRatio As Single 'multiplier for new height
 
             ' Calculate the image to new size
-            h = CSng(img.Height / img.Width)
-            ' A 1000 x 2000 image has h = 2.0 and becomes 425 x 850. A 2000 x 1500 image has h =
-            ' 0.75 and becomes 805 x 604. If h equals the limit exactly, the size stays 805 x 850.
-            If h > fFaktorViwerHeight Then
+            heightRatio = CSng(img.Height / img.Width)
+            ' A 1000 x 2000 image has heightRatio = 2.0 and becomes 425 x 850. A 2000 x 1500 image has heightRatio =
+            ' 0.75 and becomes 805 x 604. If heightRatio equals the limit exactly, the size stays 805 x 850.
+            If heightRatio > fFaktorViwerHeight Then
                 desiredSize.Height = SizePageHeight
-                desiredSize.Width = CInt(SizePageHeight / h)
+                desiredSize.Width = CInt(SizePageHeight / heightRatio)
             Else
-                If h < fFaktorViwerHeight Then
-                    desiredSize.Height = CInt(SheetSize * h)
+                If heightRatio < fFaktorViwerHeight Then
+                    desiredSize.Height = CInt(SheetSize * heightRatio)
                     desiredSize.Width = SheetSize
                 End If
             End If

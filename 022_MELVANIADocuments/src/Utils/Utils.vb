@@ -94,11 +94,11 @@ Namespace Utils
             ' Expects an even byte count, as ToByteArray produces. With 5 bytes the char array
             ' holds 2 chars (4 bytes), and copying 5 bytes into it throws ArgumentException. Null
             ' input throws before that.
-            Dim c((bytes.Length \ 2) - 1) As Char
+            Dim chars((bytes.Length \ 2) - 1) As Char
 
-            Buffer.BlockCopy(bytes, 0, c, 0, bytes.Length)
+            Buffer.BlockCopy(bytes, 0, chars, 0, bytes.Length)
 
-            Return New String(c)
+            Return New String(chars)
 
         End Function
 

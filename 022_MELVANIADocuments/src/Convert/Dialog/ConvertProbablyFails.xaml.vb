@@ -31,7 +31,7 @@ Partial Public Class ConvertProbablyFails
         DependencyProperty.Register("UsePrintDriver", _
         GetType(Boolean), _
         GetType(ConvertProbablyFails), _
-        New PropertyMetadata(CType(False, Boolean)))
+        New PropertyMetadata(False))
 
     Public Property UsePrintDriver() As Boolean
         Get
@@ -101,7 +101,7 @@ Partial Public Class ConvertProbablyFails
         DependencyProperty.Register("PrintSectionVisible", _
         GetType(Boolean), _
         GetType(ConvertProbablyFails), _
-        New PropertyMetadata(CType(True, Boolean)))
+        New PropertyMetadata(True))
 
     Public Property PrintSectionVisible() As Boolean
         Get
@@ -120,7 +120,7 @@ Partial Public Class ConvertProbablyFails
         DependencyProperty.Register("DoNotShowAgain", _
         GetType(Boolean), _
         GetType(ConvertProbablyFails), _
-        New PropertyMetadata(CType(False, Boolean)))
+        New PropertyMetadata(False))
 
     Public Property DoNotShowAgain() As Boolean
         Get

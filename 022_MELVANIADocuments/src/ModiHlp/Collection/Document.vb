@@ -175,11 +175,11 @@ Namespace ModiHlp.Collection
         ''' </summary>
         Friend Sub Modify(ByVal fs As Attribute)
 
-            For Each i As DocumentItem In Items
+            For Each item As DocumentItem In Items
 
-                i.Modify(fs)
+                item.Modify(fs)
 
-            Next i
+            Next item
 
         End Sub
 

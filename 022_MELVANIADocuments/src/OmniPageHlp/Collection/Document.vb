@@ -24,7 +24,7 @@ Public Class Document
             Return _supportedFileTypes
         End Get
         Set(value As List(Of String))
-            _supportedFileTypes = CType(value, List(Of String))
+            _supportedFileTypes = value
         End Set
     End Property
 
@@ -120,8 +120,8 @@ Public Class Document
                 .Where(Function(di)
                            Return di.FileStatus = Attribute.None
                        End Function).ToList
-        For Each d As DocumentItem In pending
-            d.Modify(fs)
+        For Each item As DocumentItem In pending
+            item.Modify(fs)
         Next
     End Sub
 End Class

@@ -44,10 +44,9 @@ Namespace Utils.FileType
                 ' This overload takes four arguments (stream, mode, access, streaming) and has no
                 ' share argument.
                 Dim zipArchiveMethod = If(GetType(Package).Assembly.GetType("MS.Internal.IO.Zip.ZipArchive"), GetType(ZipArchiveReader)).GetMethod("OpenOnStream", BindingFlags.[Static] Or BindingFlags.[Public] Or BindingFlags.NonPublic)
-                Dim tmp As MELVANIA.Documents.Utils.FileType.ZIP.ZipFile = New MELVANIA.Documents.Utils.FileType.ZIP.ZipFile() With {
+                Return New MELVANIA.Documents.Utils.FileType.ZIP.ZipFile() With {
                     .external = zipArchiveMethod.Invoke(Nothing, {stream, mode, access, streaming})
                 }
-                Return tmp
             End Function
 
             Public Sub Dispose() Implements IDisposable.Dispose
@@ -75,9 +74,9 @@ Namespace Utils.FileType
                         Dim lst = TryCast(external.[GetType]().GetMethod("GetFiles", BindingFlags.Instance Or BindingFlags.[Public] Or BindingFlags.NonPublic).Invoke(external, Nothing), IEnumerable)
                         _items = New List(Of MELVANIA.Documents.Utils.FileType.ZIP.ZipFile.ZipItem)()
 
-                        For Each x In lst
+                        For Each entry In lst
                             _items.Add(New MELVANIA.Documents.Utils.FileType.ZIP.ZipFile.ZipItem() With {
-                                .zipObject = x
+                                .zipObject = entry
                             })
                         Next
 
@@ -152,8 +151,8 @@ Namespace Utils.FileType
                 If items IsNot Nothing AndAlso items.Count > 0 Then
                     For Each item In items.Where(Function(itm) itm.Rank = rank).ToList()
                         Dim compareString As String = item.Name
-                        Dim l As Integer = compareString.Length
-                        item.Folder = SortFolder(items.Where(Function(itm) itm.Name.Length > l AndAlso itm.Name.StartsWith(compareString) AndAlso itm.Rank > rank).ToList(), rank + 1)
+                        Dim nameLength As Integer = compareString.Length
+                        item.Folder = SortFolder(items.Where(Function(itm) itm.Name.Length > nameLength AndAlso itm.Name.StartsWith(compareString) AndAlso itm.Rank > rank).ToList(), rank + 1)
                         result.Add(item)
                     Next
                 End If
@@ -444,21 +443,21 @@ Namespace Utils.FileType
 
                 ' Subfolders are added before files. This order, together with the name order of
                 ' the files, fixes the layout of Items.
-                For Each f In zipFolder.Folder
-                    dvHash.Items.Add(GetMD5DoVeHash(f))
+                For Each subFolder In zipFolder.Folder
+                    dvHash.Items.Add(GetMD5DoVeHash(subFolder))
                 Next
 
-                For Each f In zipFolder.Files
-                    Dim mimetype = MELVANIA.Documents.Mapping.FileTypes.Types.GetMimeTypeByExtension(f.Extension)
+                For Each fileItem In zipFolder.Files
+                    Dim mimetype = MELVANIA.Documents.Mapping.FileTypes.Types.GetMimeTypeByExtension(fileItem.Extension)
 
                     ' Each entry stream is disposed after hashing, so only one entry is open at a
                     ' time.
-                    Using fs = f.GetStream()
+                    Using fs = fileItem.GetStream()
                         Dim itmHash = Cryptography.GetMD5DoVeHash(fs, mimetype)
                         ' Only the last path part is kept: "a/b/c.txt" gives "c" and ".txt". The
                         ' folder path comes from the parent record.
-                        itmHash.FileNameBase = System.IO.Path.GetFileNameWithoutExtension(f.Name)
-                        itmHash.FileNameExt = System.IO.Path.GetExtension(f.Name)
+                        itmHash.FileNameBase = System.IO.Path.GetFileNameWithoutExtension(fileItem.Name)
+                        itmHash.FileNameExt = System.IO.Path.GetExtension(fileItem.Name)
                         dvHash.Items.Add(itmHash)
                     End Using
                 Next
