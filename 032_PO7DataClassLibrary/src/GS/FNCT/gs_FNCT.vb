@@ -134,9 +134,9 @@ Namespace GS.FNCT
             ''' here keeps the instances. Adding a child type means adding a line here.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim t As New FNBDBERView.FNBDBERTable(Me)
-                Dim t1 As New FNCOBERView.FNCOBERTable(Me)
-                Dim t2 As New FUNCPROFILETable(Me)
+                Dim fnbdberTable As New FNBDBERView.FNBDBERTable(Me)
+                Dim fncoberTable As New FNCOBERView.FNCOBERTable(Me)
+                Dim funcprofileTable As New FUNCPROFILETable(Me)
             End Sub
 
             ''' <summary>

@@ -126,9 +126,9 @@ Namespace GS.NERO
             ''' NEROST01Table adds two more levels in its own CreateChildTables.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim t As New NEROST01View.NEROST01Table(Me)
-                Dim t1 As New NEROST02View.NEROST02Table(Me)
-                Dim t2 As New CONTEXTTable(Me)
+                Dim nerost01Table As New NEROST01View.NEROST01Table(Me)
+                Dim nerost02Table As New NEROST02View.NEROST02Table(Me)
+                Dim contextTable As New CONTEXTTable(Me)
             End Sub
 
             ''' <summary>
@@ -245,8 +245,8 @@ Namespace GS.NERO
             ''' NERO.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim t As New NEROST01ST01View.NEROST01ST01Table(Me)
-                Dim t1 As New NEROST01ST02View.NEROST01ST02Table(Me)
+                Dim nerost01st01Table As New NEROST01ST01View.NEROST01ST01Table(Me)
+                Dim nerost01st02Table As New NEROST01ST02View.NEROST01ST02Table(Me)
             End Sub
 
             ''' <summary>

@@ -141,35 +141,35 @@ Namespace P6.BUBE
       End Function
 
       ''' <summary>
-      ''' All the locals are write-only, and tbl3 is overwritten several times. Each child table
+      ''' All the locals are write-only, and table is overwritten several times. Each child table
       ''' counts only through what its constructor does with Me as parent. UZ is created last, after
       ''' the user-data tables.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Dim tbl As BV_KTOBERView.BV_KTOBERTable
-        tbl = New BV_KTOBERView.BV_KTOBERTable(Me)
+        Dim bvKtoberTable As BV_KTOBERView.BV_KTOBERTable
+        bvKtoberTable = New BV_KTOBERView.BV_KTOBERTable(Me)
 
-        Dim tbl1 As BV_PAKSTBERView.BV_PAKSTBERTable
-        tbl1 = New BV_PAKSTBERView.BV_PAKSTBERTable(Me)
+        Dim bvPakstberTable As BV_PAKSTBERView.BV_PAKSTBERTable
+        bvPakstberTable = New BV_PAKSTBERView.BV_PAKSTBERTable(Me)
 
-        Dim tbl2 As FEGRUView.FEGRUTable
-        tbl2 = New FEGRUView.FEGRUTable(Me)
+        Dim fegruTable As FEGRUView.FEGRUTable
+        fegruTable = New FEGRUView.FEGRUTable(Me)
 
-        Dim tbl3 As ObroFen.Data.ModelTable
-        tbl3 = New BTbube.BUBEView.ADRSNRTable(Me)
+        Dim table As ObroFen.Data.ModelTable
+        table = New BTbube.BUBEView.ADRSNRTable(Me)
 
-        tbl3 = New BTbube.BUBEView.BEZDATSEGTable(Me)
-        tbl3 = New BTbube.BUBEView.BUTEXTTable(Me)
-        tbl3 = New BTbube.BUBEView.BUTYPTable(Me)
-        tbl3 = New BTbube.BUBEView.FORDVERBKTOTable(Me)
+        table = New BTbube.BUBEView.BEZDATSEGTable(Me)
+        table = New BTbube.BUBEView.BUTEXTTable(Me)
+        table = New BTbube.BUBEView.BUTYPTable(Me)
+        table = New BTbube.BUBEView.FORDVERBKTOTable(Me)
 
-        Dim tbl4 As BTbube.BUBEView.USERDATAENIDBERTable
-        tbl4 = New BTbube.BUBEView.USERDATAENIDBERTable(Me)
+        Dim userdataenidberTable As BTbube.BUBEView.USERDATAENIDBERTable
+        userdataenidberTable = New BTbube.BUBEView.USERDATAENIDBERTable(Me)
 
-        Dim tbl5 As BTbube.BUBEView.USERDATZUIDBERTable
-        tbl5 = New BTbube.BUBEView.USERDATZUIDBERTable(Me)
+        Dim userdatzuidberTable As BTbube.BUBEView.USERDATZUIDBERTable
+        userdatzuidberTable = New BTbube.BUBEView.USERDATZUIDBERTable(Me)
 
-        tbl3 = New BTbube.BUBEView.UZTable(Me)
+        table = New BTbube.BUBEView.UZTable(Me)
       End Sub
 
       ''' <summary>

@@ -99,20 +99,20 @@ Public Class BWAVView
         ''' Each constructor receives Me. The locals are not read afterwards.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim T As RT_SKTLIMITZUOKTONRBERView.RT_SKTLIMITZUOKTONRBERTable
-            T = New RT_SKTLIMITZUOKTONRBERView.RT_SKTLIMITZUOKTONRBERTable(Me)
+            Dim rtSktlimitzuoktonrberTable As RT_SKTLIMITZUOKTONRBERView.RT_SKTLIMITZUOKTONRBERTable
+            rtSktlimitzuoktonrberTable = New RT_SKTLIMITZUOKTONRBERView.RT_SKTLIMITZUOKTONRBERTable(Me)
 
-            Dim T1 As RT_SKTLIOHNEZUOKTONRBERView.RT_SKTLIOHNEZUOKTONRBERTable
-            T1 = New RT_SKTLIOHNEZUOKTONRBERView.RT_SKTLIOHNEZUOKTONRBERTable(Me)
+            Dim rtSktliohnezuoktonrberTable As RT_SKTLIOHNEZUOKTONRBERView.RT_SKTLIOHNEZUOKTONRBERTable
+            rtSktliohnezuoktonrberTable = New RT_SKTLIOHNEZUOKTONRBERView.RT_SKTLIOHNEZUOKTONRBERTable(Me)
 
-            Dim T2 As FORMBRIEFTable
-            T2 = New FORMBRIEFTable(Me)
+            Dim formbriefTable As FORMBRIEFTable
+            formbriefTable = New FORMBRIEFTable(Me)
 
-            Dim T3 As BWAVView.USERDATAENIDBERTable
-            T3 = New BWAVView.USERDATAENIDBERTable(Me)
+            Dim userdataenidberTable As BWAVView.USERDATAENIDBERTable
+            userdataenidberTable = New BWAVView.USERDATAENIDBERTable(Me)
 
-            Dim T4 As BWAVView.USERDATZUIDBERTable
-            T4 = New BWAVView.USERDATZUIDBERTable(Me)
+            Dim userdatzuidberTable As BWAVView.USERDATZUIDBERTable
+            userdatzuidberTable = New BWAVView.USERDATZUIDBERTable(Me)
         End Sub
 
         ''' <summary>

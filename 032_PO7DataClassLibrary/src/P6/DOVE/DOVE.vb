@@ -115,7 +115,7 @@ Public Class DOVEST03View
         Protected Overrides Sub CreateChildTables()
             ' The variable is never read. The constructor call, which is given this table, is the
             ' point of the line, so it must stay even though it looks unused.
-            Dim _tmpT As BESCHRIDTable = New BESCHRIDTable(Me)
+            Dim beschridTable As BESCHRIDTable = New BESCHRIDTable(Me)
 
         End Sub
 		
@@ -294,7 +294,7 @@ Public Class DOVEST04View
         Protected Overrides Sub CreateChildTables()
             ' The variable is never read. The constructor call, which is given this table, is the
             ' point of the line.
-            Dim _tmpT As VIELZWIDTable = New VIELZWIDTable(Me)
+            Dim vielzwidTable As VIELZWIDTable = New VIELZWIDTable(Me)
 
         End Sub
 		
@@ -452,13 +452,12 @@ Public Class DOVEST05View
         ''' point of the method.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim _tmpT As KOMMBEAERLTable = New KOMMBEAERLTable(Me)
+            Dim kommbeaerlTable As KOMMBEAERLTable = New KOMMBEAERLTable(Me)
 
-            ' The second and third child tables are built the same way. The separate names are
-            ' needed only because the locals share one scope.
-            Dim _tmpT2 As KOMMBEAFUETable = New KOMMBEAFUETable(Me)
+            ' The second and third child tables are built the same way.
+            Dim kommbeafueTable As KOMMBEAFUETable = New KOMMBEAFUETable(Me)
 
-            Dim _tmpT3 As KOMMBEAVONTable = New KOMMBEAVONTable(Me)
+            Dim kommbeavonTable As KOMMBEAVONTable = New KOMMBEAVONTable(Me)
 
         End Sub
 		
@@ -613,7 +612,7 @@ Public Class DOVEST06View
         Protected Overrides Sub CreateChildTables()
             ' The variable is never read. The constructor call, which is given this table, is the
             ' point of the line.
-            Dim _tmpT As BDMERKIDTable = New BDMERKIDTable(Me)
+            Dim bdmerkidTable As BDMERKIDTable = New BDMERKIDTable(Me)
 
         End Sub
 		
@@ -768,7 +767,7 @@ Public Class DOVEST07View
         Protected Overrides Sub CreateChildTables()
             ' The variable is never read. The constructor call, which is given this table, is the
             ' point of the line.
-            Dim _tmpT As EMADESCRIPTIVEFILENAMEIDTable = New EMADESCRIPTIVEFILENAMEIDTable(Me)
+            Dim emadescriptivefilenameidTable As EMADESCRIPTIVEFILENAMEIDTable = New EMADESCRIPTIVEFILENAMEIDTable(Me)
 
         End Sub
 		

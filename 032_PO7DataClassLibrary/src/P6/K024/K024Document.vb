@@ -142,13 +142,13 @@ Public Class K024View
     ''' </summary>
     Protected Overrides Sub CreateChildTables()
       'If children tables are queried in deriving types, they must implement them themselves.
-      Dim tiffView As New BV_AKTIONBERView.BV_AKTIONBERTable(Me)
-      Dim tiff5View As New BV_WOFLDEFBERView.BV_WOFLDEFBERTable(Me)
-      Dim tiff7View As New REAKTBERView.REAKTBERTable(Me)
-      Dim tiff6View As New PO7DataClassLibrary.BaseTypes.P6.K024.K024View.BSTEXTTable(Me)
-      Dim userView2 As New PO7DataClassLibrary.BaseTypes.P6.K024.K024View.USERDATAENIDBERTable(Me)
-      Dim userView As New PO7DataClassLibrary.BaseTypes.P6.K024.K024View.USERDATZUIDBERTable(Me)
-      Dim tiff3View As New PO7DataClassLibrary.BaseTypes.P6.K024.K024View.VIDTable(Me)
+      Dim bvAktionberTable As New BV_AKTIONBERView.BV_AKTIONBERTable(Me)
+      Dim bvWofldefberTable As New BV_WOFLDEFBERView.BV_WOFLDEFBERTable(Me)
+      Dim reaktberTable As New REAKTBERView.REAKTBERTable(Me)
+      Dim bstextTable As New PO7DataClassLibrary.BaseTypes.P6.K024.K024View.BSTEXTTable(Me)
+      Dim userdataenidberTable As New PO7DataClassLibrary.BaseTypes.P6.K024.K024View.USERDATAENIDBERTable(Me)
+      Dim userdatzuidberTable As New PO7DataClassLibrary.BaseTypes.P6.K024.K024View.USERDATZUIDBERTable(Me)
+      Dim vidTable As New PO7DataClassLibrary.BaseTypes.P6.K024.K024View.VIDTable(Me)
     End Sub
 
     Public Overrides Function CreateView(ByVal parentRelation As ObroFen.Data.ModelRelation, ByVal parentRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelView

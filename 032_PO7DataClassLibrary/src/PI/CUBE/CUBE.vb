@@ -88,8 +88,8 @@ Public Class CUBEST03View
         ''' a CLASSIFICATION_ID table from the base types.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim cst01 As New CUBEST03ST01View.CUBEST03ST01Table(Me)
-            Dim clid As New BaseTypes.PI.CUBE.CUBEST03View.CLASSIFICATION_IDTable(Me)
+            Dim cubest03st01Table As New CUBEST03ST01View.CUBEST03ST01Table(Me)
+            Dim classificationIdTable As New BaseTypes.PI.CUBE.CUBEST03View.CLASSIFICATION_IDTable(Me)
         End Sub
 
         ''' <summary>
@@ -233,7 +233,7 @@ Public Class CUBEST03ST01View
         ''' parent.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim classif As New BaseTypes.PI.CUBE.CUBEST03ST01View.CLASS_BERTable(Me)
+            Dim classBerTable As New BaseTypes.PI.CUBE.CUBEST03ST01View.CLASS_BERTable(Me)
         End Sub
 
         Public Overrides Function CreateView(parentRelation As ObroFen.Data.ModelRelation, parentRow As Global.ObroFen.Data.ModelRowBase) As Global.ObroFen.Data.ModelView

@@ -108,12 +108,12 @@ Namespace PM.DECI
                 ' Every table below is created with Me as its parent table. The four DECIST tables
                 ' and the USERDATZUIDBER and USERDATAENIDBER tables are direct children, and the
                 ' last four are relation tables.
-                Dim childTable As DECIView.USERDATZUIDBERTable
-                Dim childTable1 As DECIView.USERDATAENIDBERTable
-                Dim childTable5 As PO7DataClassLibrary.BaseTypes.PM.DECI.DECIView.PTMGIDTable
-                Dim childTable6 As PO7DataClassLibrary.BaseTypes.PM.DECI.DECIView.PTVLIDTable
-                Dim childTable7 As PO7DataClassLibrary.BaseTypes.PM.DECI.DECIView.DECISIONTable
-                Dim childTable8 As PO7DataClassLibrary.BaseTypes.PM.DECI.DECIView.CASEREFTable
+                Dim userdatzuidberTable As DECIView.USERDATZUIDBERTable
+                Dim userdataenidberTable As DECIView.USERDATAENIDBERTable
+                Dim ptmgidTable As PO7DataClassLibrary.BaseTypes.PM.DECI.DECIView.PTMGIDTable
+                Dim ptvlidTable As PO7DataClassLibrary.BaseTypes.PM.DECI.DECIView.PTVLIDTable
+                Dim decisionTable As PO7DataClassLibrary.BaseTypes.PM.DECI.DECIView.DECISIONTable
+                Dim caserefTable As PO7DataClassLibrary.BaseTypes.PM.DECI.DECIView.CASEREFTable
                 Dim DECIST01Table As DECIST01View.DECIST01Table
                 Dim DECIST02Table As DECIST02View.DECIST02Table
                 Dim DECIST03Table As DECIST03View.DECIST03Table
@@ -124,14 +124,14 @@ Namespace PM.DECI
                 DECIST01Table = New DECIST01View.DECIST01Table(Me)
                 DECIST03Table = New DECIST03View.DECIST03Table(Me)
                 DECIST02Table = New DECIST02View.DECIST02Table(Me)
-                childTable = New DECIView.USERDATZUIDBERTable(Me)
-                childTable1 = New DECIView.USERDATAENIDBERTable(Me)
+                userdatzuidberTable = New DECIView.USERDATZUIDBERTable(Me)
+                userdataenidberTable = New DECIView.USERDATAENIDBERTable(Me)
 
                 ' Child view and copied relation views (not immediatly dbchildview)
-                childTable5 = New PO7DataClassLibrary.BaseTypes.PM.DECI.DECIView.PTMGIDTable(Me)
-                childTable6 = New PO7DataClassLibrary.BaseTypes.PM.DECI.DECIView.PTVLIDTable(Me)
-                childTable7 = New PO7DataClassLibrary.BaseTypes.PM.DECI.DECIView.DECISIONTable(Me)
-                childTable8 = New PO7DataClassLibrary.BaseTypes.PM.DECI.DECIView.CASEREFTable(Me)
+                ptmgidTable = New PO7DataClassLibrary.BaseTypes.PM.DECI.DECIView.PTMGIDTable(Me)
+                ptvlidTable = New PO7DataClassLibrary.BaseTypes.PM.DECI.DECIView.PTVLIDTable(Me)
+                decisionTable = New PO7DataClassLibrary.BaseTypes.PM.DECI.DECIView.DECISIONTable(Me)
+                caserefTable = New PO7DataClassLibrary.BaseTypes.PM.DECI.DECIView.CASEREFTable(Me)
             End Sub
 
             '''<summary>

@@ -168,10 +168,10 @@ Namespace PO.MCHO
             Protected Overrides Sub CreateChildTables()
                 Dim st01 As New MCHOST01View.MCHOST01Table(Me) 'Data table for subtable st01.
 
-                Dim relCONTEXT As New BaseTypes.PO.MCHO.MCHOView.CONTEXTTable(Me) 'Data table for subtable CONTEXT.
+                Dim contextTable As New BaseTypes.PO.MCHO.MCHOView.CONTEXTTable(Me) 'Data table for subtable CONTEXT.
 
-                Dim rel01 As New MCHOView.USERDATZUIDBERTable(Me) 'Data table for subtable USERDATZUIDBER.
-                Dim rel02 As New MCHOView.USERDATAENIDBERTable(Me) 'Data table for subtable USERDATAENIDBER.
+                Dim userdatzuidberTable As New MCHOView.USERDATZUIDBERTable(Me) 'Data table for subtable USERDATZUIDBER.
+                Dim userdataenidberTable As New MCHOView.USERDATAENIDBERTable(Me) 'Data table for subtable USERDATAENIDBER.
             End Sub
 
             Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
@@ -334,9 +334,9 @@ Namespace PO.LAND
             Protected Overrides Sub CreateChildTables()
                 Dim st01 As New LANDST01View.LANDST01Table(Me) 'Data table for subtable st01.
 
-                Dim rel01 As New LANDView.USERDATZUIDBERTable(Me) 'Data table for subtable USERDATZUIDBER.
-                Dim rel02 As New LANDView.USERDATAENIDBERTable(Me) 'Data table for subtable USERDATAENIDBER.
-                Dim relAFBR As New BaseTypes.PO.LAND.LANDView.AFBRTable(Me) 'Data table for subtable AFBR.
+                Dim userdatzuidberTable As New LANDView.USERDATZUIDBERTable(Me) 'Data table for subtable USERDATZUIDBER.
+                Dim userdataenidberTable As New LANDView.USERDATAENIDBERTable(Me) 'Data table for subtable USERDATAENIDBER.
+                Dim afbrTable As New BaseTypes.PO.LAND.LANDView.AFBRTable(Me) 'Data table for subtable AFBR.
 
             End Sub
 
@@ -886,7 +886,7 @@ Namespace PO.HIST
             ''' its parent. The local is not read again.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim relLFLDPKey As New BaseTypes.PO.HIST.HISTST01ST01View.LFLDPKEYTable(Me) 'Data table for subtable LFLDPKEY.
+                Dim lfldpkeyTable As New BaseTypes.PO.HIST.HISTST01ST01View.LFLDPKEYTable(Me) 'Data table for subtable LFLDPKEY.
 
             End Sub
 

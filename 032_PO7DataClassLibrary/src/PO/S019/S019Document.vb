@@ -148,9 +148,9 @@ Public Class S019View
         ''' Builds the detail table and both user-data tables, each given this table as its parent.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim st1 As New S019ST01View.S019ST01Table(Me)
-            Dim zu As New S019View.USERDATZUIDBERTable(Me)
-            Dim t As New S019View.USERDATAENIDBERTable(Me)
+            Dim s019st01Table As New S019ST01View.S019ST01Table(Me)
+            Dim userdatzuidberTable As New S019View.USERDATZUIDBERTable(Me)
+            Dim userdataenidberTable As New S019View.USERDATAENIDBERTable(Me)
         End Sub
 
         ''' <summary>

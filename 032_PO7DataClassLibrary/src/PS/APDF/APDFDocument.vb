@@ -143,9 +143,9 @@ Public Class APDFView
         ''' base types; all take this table as parent.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim st1 As New APDFST01View.APDFST01Table(Me)
-            Dim t As New APDFView.USERDATAENIDBERTable(Me)
-            Dim zu As New APDFView.USERDATZUIDBERTable(Me)
+            Dim apdfst01Table As New APDFST01View.APDFST01Table(Me)
+            Dim userdataenidberTable As New APDFView.USERDATAENIDBERTable(Me)
+            Dim userdatzuidberTable As New APDFView.USERDATZUIDBERTable(Me)
 
             Dim APDF_APDX_CONTEXT As New PO7DataClassLibrary.BaseTypes.PS.APDF.APDFView.APDXCONTEXTTable(Me)
             Dim APDF_BASE_CONTEXT As New PO7DataClassLibrary.BaseTypes.PS.APDF.APDFView.BASECONTEXTTable(Me)

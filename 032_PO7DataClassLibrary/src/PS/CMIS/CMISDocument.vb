@@ -134,10 +134,10 @@ Public Class CMISView
         ''' each with this table as parent.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim st1 As New CMISST01View.CMISST01Table(Me)
-            Dim t As New CMISView.USERDATAENIDBERTable(Me)
-            Dim zu As New CMISView.USERDATZUIDBERTable(Me)
-            Dim cont As New PO7DataClassLibrary.BaseTypes.PS.CMIS.CMISView.CONTEXTTable(Me)
+            Dim cmisst01Table As New CMISST01View.CMISST01Table(Me)
+            Dim userdataenidberTable As New CMISView.USERDATAENIDBERTable(Me)
+            Dim userdatzuidberTable As New CMISView.USERDATZUIDBERTable(Me)
+            Dim contextTable As New PO7DataClassLibrary.BaseTypes.PS.CMIS.CMISView.CONTEXTTable(Me)
             Dim EXTERNALTYPEIDSELECTOR As New PO7DataClassLibrary.BaseTypes.PS.CMIS.CMISView.EXTERNALTYPEIDSELECTORTable(Me)
         End Sub
 

@@ -102,11 +102,11 @@ Public Class LISTView
         ''' constructor calls are the whole step.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim d As New LISTST02View.LISTST02Table(Me)
-            Dim d2 As New LISTST01View.LISTST01Table(Me)
+            Dim listst02Table As New LISTST02View.LISTST02Table(Me)
+            Dim listst01Table As New LISTST01View.LISTST01Table(Me)
 
-            Dim du As New LISTView.USERDATZUIDBERTable(Me)
-            Dim due As New LISTView.USERDATAENIDBERTable(Me)
+            Dim userdatzuidberTable As New LISTView.USERDATZUIDBERTable(Me)
+            Dim userdataenidberTable As New LISTView.USERDATAENIDBERTable(Me)
 
             Dim dContext = New BaseTypes.PS.LIST.LISTView.CONTEXTTable(Me)
             Dim dQuickview = New BaseTypes.PS.LIST.LISTView.QUICKVIEWTable(Me)

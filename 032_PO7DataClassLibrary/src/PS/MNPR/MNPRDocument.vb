@@ -169,8 +169,8 @@ Namespace PS.MNPR
         'MNPRST01
         Dim st01 As New MNPRST01View.MNPRST01Table(Me)
 
-        Dim ds As New MNPRView.USERDATZUIDBERTable(Me)
-        Dim ae As New MNPRView.USERDATAENIDBERTable(Me)
+        Dim userdatzuidberTable As New MNPRView.USERDATZUIDBERTable(Me)
+        Dim userdataenidberTable As New MNPRView.USERDATAENIDBERTable(Me)
       End Sub
 
       ''' <summary>

@@ -154,9 +154,9 @@ Namespace PS.QUVI
       ''' They are built in the order of these calls.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Dim t As QUVIST01View.QUVIST01Table
+        Dim quvist01Table As QUVIST01View.QUVIST01Table
 
-        t = New QUVIST01View.QUVIST01Table(Me)
+        quvist01Table = New QUVIST01View.QUVIST01Table(Me)
         Dim st02Table As New QUVIST02View.QUVIST02Table(Me)
         Dim ENIDBER As New QUVIView.USERDATAENIDBERTable(Me)
         Dim ZUIDBER As New QUVIView.USERDATZUIDBERTable(Me)
@@ -305,8 +305,8 @@ Namespace PS.QUVI
       ''' QUVIST01ST01 table.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Dim t As PO7BaseTypes.PS.QUVI.QUVIST01View.USERCTRLTable
-        t = New PO7BaseTypes.PS.QUVI.QUVIST01View.USERCTRLTable(Me)
+        Dim userctrlTable As PO7BaseTypes.PS.QUVI.QUVIST01View.USERCTRLTable
+        userctrlTable = New PO7BaseTypes.PS.QUVI.QUVIST01View.USERCTRLTable(Me)
         Dim st01Table As New QUVIST01ST01View.QUVIST01ST01Table(Me)
       End Sub
 

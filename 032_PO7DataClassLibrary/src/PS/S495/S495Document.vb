@@ -135,8 +135,8 @@ Public Class S495View
         ''' as parent.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim t As New S495View.USERDATAENIDBERTable(Me)
-            Dim zu As New S495View.USERDATZUIDBERTable(Me)
+            Dim userdataenidberTable As New S495View.USERDATAENIDBERTable(Me)
+            Dim userdatzuidberTable As New S495View.USERDATZUIDBERTable(Me)
         End Sub
 
         Public Overrides Function CreateView(ByVal parentRelation As ObroFen.Data.ModelRelation, ByVal parentRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelView

@@ -121,8 +121,8 @@ Namespace PS.USERCONTROL
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
                 Dim st01 As BaseTypes.PS.USERCONTROL.USERCONTROLST01View.USERCONTROLST01Table = New USERCONTROLST01View.USERCONTROLST01Table(Me)
-                Dim durz As USERCONTROLView.USERDATZUIDBERTable = New USERCONTROLView.USERDATZUIDBERTable(Me)
-                Dim dena As USERCONTROLView.USERDATAENIDBERTable = New USERCONTROLView.USERDATAENIDBERTable(Me)
+                Dim userdatzuidberTable As USERCONTROLView.USERDATZUIDBERTable = New USERCONTROLView.USERDATZUIDBERTable(Me)
+                Dim userdataenidberTable As USERCONTROLView.USERDATAENIDBERTable = New USERCONTROLView.USERDATAENIDBERTable(Me)
                 Dim contextTable As BaseTypes.PS.USERCONTROL.USERCONTROLView.CONTEXTTable = New BaseTypes.PS.USERCONTROL.USERCONTROLView.CONTEXTTable(Me)
             End Sub
 
@@ -374,8 +374,8 @@ Namespace PS.USERFILT
             ''' QERYPKEY child tables, each parented to this table.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim durz As USERFILTView.USERDATZUIDBERTable = New USERFILTView.USERDATZUIDBERTable(Me)
-                Dim dena As USERFILTView.USERDATAENIDBERTable = New USERFILTView.USERDATAENIDBERTable(Me)
+                Dim userdatzuidberTable As USERFILTView.USERDATZUIDBERTable = New USERFILTView.USERDATZUIDBERTable(Me)
+                Dim userdataenidberTable As USERFILTView.USERDATAENIDBERTable = New USERFILTView.USERDATAENIDBERTable(Me)
                 Dim userIdTable As BaseTypes.PS.USERFILT.USERFILTView.USERIDTable = New BaseTypes.PS.USERFILT.USERFILTView.USERIDTable(Me)
                 Dim contextTable As BaseTypes.PS.USERFILT.USERFILTView.CONTEXTTable = New BaseTypes.PS.USERFILT.USERFILTView.CONTEXTTable(Me)
                 Dim foreignKeys As BaseTypes.PS.USERFILT.USERFILTView.QERYPKEYTable = New BaseTypes.PS.USERFILT.USERFILTView.QERYPKEYTable(Me)
@@ -502,8 +502,8 @@ Namespace PS.USERLIST
             ''' Lists need the two user-data tables plus LISTPKEY, each parented to this table.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim durz As USERLISTView.USERDATZUIDBERTable = New USERLISTView.USERDATZUIDBERTable(Me)
-                Dim dena As USERLISTView.USERDATAENIDBERTable = New USERLISTView.USERDATAENIDBERTable(Me)
+                Dim userdatzuidberTable As USERLISTView.USERDATZUIDBERTable = New USERLISTView.USERDATZUIDBERTable(Me)
+                Dim userdataenidberTable As USERLISTView.USERDATAENIDBERTable = New USERLISTView.USERDATAENIDBERTable(Me)
                 Dim listPKeyTable As BaseTypes.PS.USERLIST.USERLISTView.LISTPKEYTable = New BaseTypes.PS.USERLIST.USERLISTView.LISTPKEYTable(Me)
             End Sub
 
@@ -628,8 +628,8 @@ Namespace PS.USERMENU
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
                 Dim menuTable As BaseTypes.PS.USERMENU.USERMENUView.MENUTable = New BaseTypes.PS.USERMENU.USERMENUView.MENUTable(Me)
-                Dim durz As USERMENUView.USERDATZUIDBERTable = New USERMENUView.USERDATZUIDBERTable(Me)
-                Dim dena As USERMENUView.USERDATAENIDBERTable = New USERMENUView.USERDATAENIDBERTable(Me)
+                Dim userdatzuidberTable As USERMENUView.USERDATZUIDBERTable = New USERMENUView.USERDATZUIDBERTable(Me)
+                Dim userdataenidberTable As USERMENUView.USERDATAENIDBERTable = New USERMENUView.USERDATAENIDBERTable(Me)
                 Dim userIdTable As BaseTypes.PS.USERMENU.USERMENUView.USERIDTable = New BaseTypes.PS.USERMENU.USERMENUView.USERIDTable(Me)
             End Sub
 

@@ -123,17 +123,17 @@ Public Class BV_BENLNDBERView
     ''' <summary/>
     Protected Overrides Sub CreateChildTables()
       ' Ensure that child tables are there
-      Dim t As BaseTypes.PW.AKTEFHG.BV_BENLNDBERView.BENLNDBERTable                 ' -=1=-
-      ' The variables t to t4 are never read. What counts is that each child table constructor
+      Dim benlndberTable As BaseTypes.PW.AKTEFHG.BV_BENLNDBERView.BENLNDBERTable                 ' -=1=-
+      ' The variables are never read. What counts is that each child table constructor
       ' runs with Me as its parent. Dropping a line because its variable looks unused also drops
       ' the construction of that child table, so this kind would have three instead of four.
-      t = New BaseTypes.PW.AKTEFHG.BV_BENLNDBERView.BENLNDBERTable(Me)         ' -=1=-
-      Dim t2 As BaseTypes.PW.AKTEFHG.BV_BENLNDBERView.BENABKOMMBERTable         ' -=2=-
-      t2 = New BaseTypes.PW.AKTEFHG.BV_BENLNDBERView.BENABKOMMBERTable(Me)        ' -=2=-
-      Dim t3 As BaseTypes.PW.AKTEFHG.BV_BENLNDBERView.BENSTATBERTable         ' -=3=-
-      t3 = New BaseTypes.PW.AKTEFHG.BV_BENLNDBERView.BENSTATBERTable(Me)        ' -=3=-
-      Dim t4 As BaseTypes.PW.AKTEFHG.BV_BENLNDBERView.BEMBERTable         ' -=4=-
-      t4 = New BaseTypes.PW.AKTEFHG.BV_BENLNDBERView.BEMBERTable(Me)        ' -=4=-
+      benlndberTable = New BaseTypes.PW.AKTEFHG.BV_BENLNDBERView.BENLNDBERTable(Me)         ' -=1=-
+      Dim benabkommberTable As BaseTypes.PW.AKTEFHG.BV_BENLNDBERView.BENABKOMMBERTable         ' -=2=-
+      benabkommberTable = New BaseTypes.PW.AKTEFHG.BV_BENLNDBERView.BENABKOMMBERTable(Me)        ' -=2=-
+      Dim benstatberTable As BaseTypes.PW.AKTEFHG.BV_BENLNDBERView.BENSTATBERTable         ' -=3=-
+      benstatberTable = New BaseTypes.PW.AKTEFHG.BV_BENLNDBERView.BENSTATBERTable(Me)        ' -=3=-
+      Dim bemberTable As BaseTypes.PW.AKTEFHG.BV_BENLNDBERView.BEMBERTable         ' -=4=-
+      bemberTable = New BaseTypes.PW.AKTEFHG.BV_BENLNDBERView.BEMBERTable(Me)        ' -=4=-
 
     End Sub
 
@@ -336,14 +336,14 @@ Public Class BV_BETRAGIDBERView
     ''' <summary/>
     Protected Overrides Sub CreateChildTables()
       ' Ensure that child tables are there
-      Dim t As BaseTypes.PW.AKTEFHG.BV_BETRAGIDBERView.BETRAGIDBERTable                 ' -=1=-
+      Dim betragidberTable As BaseTypes.PW.AKTEFHG.BV_BETRAGIDBERView.BETRAGIDBERTable                 ' -=1=-
       ' Same pattern with three child tables. The locals are never read; only the constructor
       ' calls with Me matter.
-      t = New BaseTypes.PW.AKTEFHG.BV_BETRAGIDBERView.BETRAGIDBERTable(Me)         ' -=1=-
-      Dim t2 As BaseTypes.PW.AKTEFHG.BV_BETRAGIDBERView.BETRAGWSLIDBERTable         ' -=2=-
-      t2 = New BaseTypes.PW.AKTEFHG.BV_BETRAGIDBERView.BETRAGWSLIDBERTable(Me)        ' -=2=-
-      Dim t3 As BaseTypes.PW.AKTEFHG.BV_BETRAGIDBERView.BETRAGDATIDBERTable         ' -=3=-
-      t3 = New BaseTypes.PW.AKTEFHG.BV_BETRAGIDBERView.BETRAGDATIDBERTable(Me)        ' -=3=-
+      betragidberTable = New BaseTypes.PW.AKTEFHG.BV_BETRAGIDBERView.BETRAGIDBERTable(Me)         ' -=1=-
+      Dim betragwslidberTable As BaseTypes.PW.AKTEFHG.BV_BETRAGIDBERView.BETRAGWSLIDBERTable         ' -=2=-
+      betragwslidberTable = New BaseTypes.PW.AKTEFHG.BV_BETRAGIDBERView.BETRAGWSLIDBERTable(Me)        ' -=2=-
+      Dim betragdatidberTable As BaseTypes.PW.AKTEFHG.BV_BETRAGIDBERView.BETRAGDATIDBERTable         ' -=3=-
+      betragdatidberTable = New BaseTypes.PW.AKTEFHG.BV_BETRAGIDBERView.BETRAGDATIDBERTable(Me)        ' -=3=-
 
     End Sub
 
@@ -539,12 +539,12 @@ Public Class BV_CMERKIDBERView
     ''' <summary/>
     Protected Overrides Sub CreateChildTables()
       ' Ensure that child tables are there
-      Dim t As BaseTypes.PW.AKTEFHG.BV_CMERKIDBERView.CMERKIDBERTable                 ' -=1=-
+      Dim cmerkidberTable As BaseTypes.PW.AKTEFHG.BV_CMERKIDBERView.CMERKIDBERTable                 ' -=1=-
       ' Same pattern with two child tables. The locals are never read; only the constructor calls
       ' with Me matter.
-      t = New BaseTypes.PW.AKTEFHG.BV_CMERKIDBERView.CMERKIDBERTable(Me)         ' -=1=-
-      Dim t2 As BaseTypes.PW.AKTEFHG.BV_CMERKIDBERView.CMERKDTIDBERTable         ' -=2=-
-      t2 = New BaseTypes.PW.AKTEFHG.BV_CMERKIDBERView.CMERKDTIDBERTable(Me)        ' -=2=-
+      cmerkidberTable = New BaseTypes.PW.AKTEFHG.BV_CMERKIDBERView.CMERKIDBERTable(Me)         ' -=1=-
+      Dim cmerkdtidberTable As BaseTypes.PW.AKTEFHG.BV_CMERKIDBERView.CMERKDTIDBERTable         ' -=2=-
+      cmerkdtidberTable = New BaseTypes.PW.AKTEFHG.BV_CMERKIDBERView.CMERKDTIDBERTable(Me)        ' -=2=-
 
     End Sub
 
@@ -740,22 +740,22 @@ Public Class BV_ERFBERView
     ''' <summary/>
     Protected Overrides Sub CreateChildTables()
       ' Ensure that child tables are there
-      Dim t As BaseTypes.PW.AKTEFHG.BV_ERFBERView.ERFBERTable                 ' -=1=-
-      ' Same pattern with seven child tables, t to t7. The locals are never read; only the
+      Dim erfberTable As BaseTypes.PW.AKTEFHG.BV_ERFBERView.ERFBERTable                 ' -=1=-
+      ' Same pattern with seven child tables. The locals are never read; only the
       ' constructor calls with Me matter.
-      t = New BaseTypes.PW.AKTEFHG.BV_ERFBERView.ERFBERTable(Me)         ' -=1=-
-      Dim t2 As BaseTypes.PW.AKTEFHG.BV_ERFBERView.ERFVIELZW1BERTable         ' -=2=-
-      t2 = New BaseTypes.PW.AKTEFHG.BV_ERFBERView.ERFVIELZW1BERTable(Me)        ' -=2=-
-      Dim t3 As BaseTypes.PW.AKTEFHG.BV_ERFBERView.ERFVIELZW2BERTable         ' -=3=-
-      t3 = New BaseTypes.PW.AKTEFHG.BV_ERFBERView.ERFVIELZW2BERTable(Me)        ' -=3=-
-      Dim t4 As BaseTypes.PW.AKTEFHG.BV_ERFBERView.ANTFAK1BERTable         ' -=4=-
-      t4 = New BaseTypes.PW.AKTEFHG.BV_ERFBERView.ANTFAK1BERTable(Me)        ' -=4=-
-      Dim t5 As BaseTypes.PW.AKTEFHG.BV_ERFBERView.ANTFAK2BERTable         ' -=5=-
-      t5 = New BaseTypes.PW.AKTEFHG.BV_ERFBERView.ANTFAK2BERTable(Me)        ' -=5=-
-      Dim t6 As BaseTypes.PW.AKTEFHG.BV_ERFBERView.ANTFAK3BERTable         ' -=6=-
-      t6 = New BaseTypes.PW.AKTEFHG.BV_ERFBERView.ANTFAK3BERTable(Me)        ' -=6=-
-      Dim t7 As BaseTypes.PW.AKTEFHG.BV_ERFBERView.ERFBETEILBERTable         ' -=7=-
-      t7 = New BaseTypes.PW.AKTEFHG.BV_ERFBERView.ERFBETEILBERTable(Me)        ' -=7=-
+      erfberTable = New BaseTypes.PW.AKTEFHG.BV_ERFBERView.ERFBERTable(Me)         ' -=1=-
+      Dim erfvielzw1berTable As BaseTypes.PW.AKTEFHG.BV_ERFBERView.ERFVIELZW1BERTable         ' -=2=-
+      erfvielzw1berTable = New BaseTypes.PW.AKTEFHG.BV_ERFBERView.ERFVIELZW1BERTable(Me)        ' -=2=-
+      Dim erfvielzw2berTable As BaseTypes.PW.AKTEFHG.BV_ERFBERView.ERFVIELZW2BERTable         ' -=3=-
+      erfvielzw2berTable = New BaseTypes.PW.AKTEFHG.BV_ERFBERView.ERFVIELZW2BERTable(Me)        ' -=3=-
+      Dim antfak1berTable As BaseTypes.PW.AKTEFHG.BV_ERFBERView.ANTFAK1BERTable         ' -=4=-
+      antfak1berTable = New BaseTypes.PW.AKTEFHG.BV_ERFBERView.ANTFAK1BERTable(Me)        ' -=4=-
+      Dim antfak2berTable As BaseTypes.PW.AKTEFHG.BV_ERFBERView.ANTFAK2BERTable         ' -=5=-
+      antfak2berTable = New BaseTypes.PW.AKTEFHG.BV_ERFBERView.ANTFAK2BERTable(Me)        ' -=5=-
+      Dim antfak3berTable As BaseTypes.PW.AKTEFHG.BV_ERFBERView.ANTFAK3BERTable         ' -=6=-
+      antfak3berTable = New BaseTypes.PW.AKTEFHG.BV_ERFBERView.ANTFAK3BERTable(Me)        ' -=6=-
+      Dim erfbeteilberTable As BaseTypes.PW.AKTEFHG.BV_ERFBERView.ERFBETEILBERTable         ' -=7=-
+      erfbeteilberTable = New BaseTypes.PW.AKTEFHG.BV_ERFBERView.ERFBETEILBERTable(Me)        ' -=7=-
 
     End Sub
 

@@ -135,14 +135,14 @@ Namespace PW.AKTEFHG
                 ' None of these locals is ever read. Each line exists only for what the child
                 ' table constructor does with Me. All eight are base-type classes, not typed
                 ' subclasses from this file.
-                Dim tm As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_ERGGERICHTBERView.ERGGERICHTBERTable(Me)
-                Dim tv As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_ERGGERICHTBERView.ERGVERFARTBERTable(Me)
-                Dim td As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_ERGGERICHTBERView.ERGDATEINRBERTable(Me)
-                Dim tt As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_ERGGERICHTBERView.ERGTXTBERTable(Me)
-                Dim tz As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_ERGGERICHTBERView.ERGZNRBERTable(Me)
-                Dim ta As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_ERGGERICHTBERView.ERGAKTZEIBERTable(Me)
-                Dim tv2 As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_ERGGERICHTBERView.ERGDATVERKBERTable(Me)
-                Dim tz2 As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_ERGGERICHTBERView.ERGDATZUGBERTable(Me)
+                Dim erggerichtberTable As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_ERGGERICHTBERView.ERGGERICHTBERTable(Me)
+                Dim ergverfartberTable As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_ERGGERICHTBERView.ERGVERFARTBERTable(Me)
+                Dim ergdateinrberTable As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_ERGGERICHTBERView.ERGDATEINRBERTable(Me)
+                Dim ergtxtberTable As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_ERGGERICHTBERView.ERGTXTBERTable(Me)
+                Dim ergznrberTable As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_ERGGERICHTBERView.ERGZNRBERTable(Me)
+                Dim ergaktzeiberTable As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_ERGGERICHTBERView.ERGAKTZEIBERTable(Me)
+                Dim ergdatverkberTable As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_ERGGERICHTBERView.ERGDATVERKBERTable(Me)
+                Dim ergdatzugberTable As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_ERGGERICHTBERView.ERGDATZUGBERTable(Me)
 
             End Sub
 
@@ -357,10 +357,10 @@ Namespace PW.AKTEFHG
 
                 ' The four locals are never read. The tables are created only for what their
                 ' constructors do with Me.
-                Dim tm As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_HISTIDBERView.HISTIDBERTable(Me)
-                Dim tk As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_HISTIDBERView.HISTDTBERTable(Me)
-                Dim tu As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_HISTIDBERView.HISTUSIDBERTable(Me)
-                Dim ti As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_HISTIDBERView.HISTINFOBERTable(Me)
+                Dim histidberTable As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_HISTIDBERView.HISTIDBERTable(Me)
+                Dim histdtberTable As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_HISTIDBERView.HISTDTBERTable(Me)
+                Dim histusidberTable As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_HISTIDBERView.HISTUSIDBERTable(Me)
+                Dim histinfoberTable As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_HISTIDBERView.HISTINFOBERTable(Me)
 
             End Sub
 
@@ -560,10 +560,10 @@ Namespace PW.AKTEFHG
             Protected Overrides Sub CreateChildTables()
 
                 ' Four base-type child tables. The locals are never used after construction.
-                Dim ts As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_KLASSMRBERView.KLASSMRANZBERTable(Me)
-                Dim tm As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_KLASSMRBERView.KLASSMRBERTable(Me)
-                Dim tx As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_KLASSMRBERView.KLASSMRANZMANBERTable(Me)
-                Dim tc As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_KLASSMRBERView.KLASSMRNATBERTable(Me)
+                Dim klassmranzberTable As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_KLASSMRBERView.KLASSMRANZBERTable(Me)
+                Dim klassmrberTable As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_KLASSMRBERView.KLASSMRBERTable(Me)
+                Dim klassmranzmanberTable As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_KLASSMRBERView.KLASSMRANZMANBERTable(Me)
+                Dim klassmrnatberTable As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_KLASSMRBERView.KLASSMRNATBERTable(Me)
 
             End Sub
 
@@ -764,9 +764,9 @@ Namespace PW.AKTEFHG
             Protected Overrides Sub CreateChildTables()
 
                 ' Three base-type child tables. The locals are never read again.
-                Dim tp As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_PRIOAZBERView.PRIOAZBERTable(Me)
-                Dim tk As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_PRIOAZBERView.PRIODTBERTable(Me)
-                Dim tg As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_PRIOAZBERView.PRIOLDBERTable(Me)
+                Dim prioazberTable As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_PRIOAZBERView.PRIOAZBERTable(Me)
+                Dim priodtberTable As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_PRIOAZBERView.PRIODTBERTable(Me)
+                Dim prioldberTable As New PO7DataClassLibrary.BaseTypes.PW.AKTEFHG.BV_PRIOAZBERView.PRIOLDBERTable(Me)
 
             End Sub
 
