@@ -75,15 +75,15 @@ Namespace P6.K033
         End Sub
 
         Public Sub New(ByVal mt As K033Table)
-            MyBase.New(CType(mt, BaseTypes.P6.K033.K033View.K033Table))
+            MyBase.New(mt)
         End Sub
 
         Public Sub New(ByVal parentRow As K033RowView, ByVal relation As Data.ModelRelation)
-            MyBase.New(CType(parentRow, BaseTypes.P6.K033.K033View.K033RowView), relation)
+            MyBase.New(parentRow, relation)
         End Sub
 
         Public Sub New(ByVal parentRow As K033Table.K033Row, ByVal relation As Data.ModelRelation)
-            MyBase.New(CType(parentRow, BaseTypes.P6.K033.K033View.K033Table.K033Row), relation)
+            MyBase.New(parentRow, relation)
         End Sub
 
 #End Region
@@ -233,18 +233,18 @@ Namespace P6.K033
         ''' <param name="mt">Master table.</param>
         ''' <remarks></remarks>
         Public Sub New(ByVal mt As BV_STORTRGAUSBERTable)
-            MyBase.New(CType(mt, BaseTypes.P6.K033.BV_STORTRGAUSBERView.BV_STORTRGAUSBERTable))
+            MyBase.New(mt)
         End Sub
 
         ''' <summary>
         ''' Builds the view as the child of a K033 row view through the given relation.
         ''' </summary>
         Public Sub New(ByVal parentRow As K033View.K033RowView, ByVal relation As Data.ModelRelation)
-            MyBase.New(CType(parentRow, BaseTypes.P6.K033.K033View.K033RowView), relation)
+            MyBase.New(parentRow, relation)
         End Sub
 
         Public Sub New(ByVal parentRow As K033View.K033Table.K033Row, ByVal relation As Data.ModelRelation)
-            MyBase.New(CType(parentRow, BaseTypes.P6.K033.K033View.K033Table.K033Row), relation)
+            MyBase.New(parentRow, relation)
         End Sub
 
         ''' <summary>
@@ -252,11 +252,11 @@ Namespace P6.K033
         ''' relation.
         ''' </summary>
         Public Sub New(ByVal parentRow As BV_STORTRGAUSBERRowView, ByVal relation As Data.ModelRelation)
-            MyBase.New(CType(parentRow, BaseTypes.P6.K033.BV_STORTRGAUSBERView.BV_STORTRGAUSBERRowView), relation)
+            MyBase.New(parentRow, relation)
         End Sub
 
         Public Sub New(ByVal parentRow As BV_STORTRGAUSBERTable.BV_STORTRGAUSBERRow, ByVal relation As Data.ModelRelation)
-            MyBase.New(CType(parentRow, BaseTypes.P6.K033.BV_STORTRGAUSBERView.BV_STORTRGAUSBERTable.BV_STORTRGAUSBERRow), relation)
+            MyBase.New(parentRow, relation)
         End Sub
 
 #End Region
@@ -429,23 +429,23 @@ Namespace P6.K033
         ''' <param name="mt">Master table.</param>
         ''' <remarks></remarks>
         Public Sub New(ByVal mt As BV_STORTRGEINBERTable)
-            MyBase.New(CType(mt, BaseTypes.P6.K033.BV_STORTRGEINBERView.BV_STORTRGEINBERTable))
+            MyBase.New(mt)
         End Sub
 
         Public Sub New(ByVal parentRow As K033View.K033RowView, ByVal relation As Data.ModelRelation)
-            MyBase.New(CType(parentRow, BaseTypes.P6.K033.K033View.K033RowView), relation)
+            MyBase.New(parentRow, relation)
         End Sub
 
         Public Sub New(ByVal parentRow As K033View.K033Table.K033Row, ByVal relation As Data.ModelRelation)
-            MyBase.New(CType(parentRow, BaseTypes.P6.K033.K033View.K033Table.K033Row), relation)
+            MyBase.New(parentRow, relation)
         End Sub
 
         Public Sub New(ByVal parentRow As BV_STORTRGEINBERRowView, ByVal relation As Data.ModelRelation)
-            MyBase.New(CType(parentRow, BaseTypes.P6.K033.BV_STORTRGEINBERView.BV_STORTRGEINBERRowView), relation)
+            MyBase.New(parentRow, relation)
         End Sub
 
         Public Sub New(ByVal parentRow As BV_STORTRGEINBERTable.BV_STORTRGEINBERRow, ByVal relation As Data.ModelRelation)
-            MyBase.New(CType(parentRow, BaseTypes.P6.K033.BV_STORTRGEINBERView.BV_STORTRGEINBERTable.BV_STORTRGEINBERRow), relation)
+            MyBase.New(parentRow, relation)
         End Sub
 
 #End Region

@@ -78,15 +78,15 @@ Namespace P6.K045
         End Sub
 
         Public Sub New(ByVal mt As K045Table)
-            MyBase.New(CType(mt, BaseTypes.P6.K045.K045View.K045Table))
+            MyBase.New(mt)
         End Sub
 
         Public Sub New(ByVal parentRow As K045RowView, ByVal relation As Data.ModelRelation)
-            MyBase.New(CType(parentRow, BaseTypes.P6.K045.K045View.K045RowView), relation)
+            MyBase.New(parentRow, relation)
         End Sub
 
         Public Sub New(ByVal parentRow As K045Table.K045Row, ByVal relation As Data.ModelRelation)
-            MyBase.New(CType(parentRow, BaseTypes.P6.K045.K045View.K045Table.K045Row), relation)
+            MyBase.New(parentRow, relation)
         End Sub
 
 #End Region

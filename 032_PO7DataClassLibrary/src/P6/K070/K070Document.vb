@@ -14,7 +14,7 @@ Namespace P6.K070
 #Region "IDataEnvironment Implementation"
 
 		Public Overrides Function CreateMetadataEnvironment() As IDataEnvironment
-			Return New GUIMetadataEnvironment(CType(Me, ModelDocument))
+			Return New GUIMetadataEnvironment(Me)
 		End Function
 
 		''' <summary>

@@ -99,7 +99,7 @@ Public Class KTKLView
         End Sub
 
         Public Sub New(document As KTKLDocument)
-            MyBase.New(CType(document, BaseTypes.P6.KTKL.KTKLDocument))
+            MyBase.New(document)
         End Sub
 
         ''' <summary>

@@ -99,7 +99,7 @@ Public Class REINView
         End Sub
 
         Public Sub New(document As REINDocument)
-            MyBase.New(CType(document, BaseTypes.P6.REIN.REINDocument))
+            MyBase.New(document)
         End Sub
 
         ''' <summary>

@@ -97,7 +97,7 @@ Public Class STAFView
         End Sub
 
         Public Sub New(document As STAFDocument)
-            MyBase.New(CType(document, BaseTypes.P6.STAF.STAFDocument))
+            MyBase.New(document)
         End Sub
 
         ''' <summary>

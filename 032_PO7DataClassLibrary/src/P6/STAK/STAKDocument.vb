@@ -99,7 +99,7 @@ Public Class STAKView
         End Sub
 
         Public Sub New(document As STAKDocument)
-            MyBase.New(CType(document, BaseTypes.P6.STAK.STAKDocument))
+            MyBase.New(document)
         End Sub
 
         ''' <summary>
