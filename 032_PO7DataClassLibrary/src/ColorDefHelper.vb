@@ -31,20 +31,20 @@ Public Class ColorDefHelper
     Public Function GetTable() As ObroFen.Data.ModelTable
 
         If _colorTable Is Nothing Then
-            Dim fcd As String = CStr(_listRow(_colName))
-            If Not String.IsNullOrEmpty(fcd) Then
+            Dim colorDefXml As String = CStr(_listRow(_colName))
+            If Not String.IsNullOrEmpty(colorDefXml) Then
                 'Create DataSet
-                Dim t As New DataSet
-                t.Tables.Add(New PatConstants.TableDefs.LISTCOLORDEFDataTable)
+                Dim colorDefDataSet As New DataSet
+                colorDefDataSet.Tables.Add(New PatConstants.TableDefs.LISTCOLORDEFDataTable)
 
                 ' Every rule needs a PKEY column so it can be keyed, even when the typed
                 ' schema does not define one.
-                If Not t.Tables(csListColorDef).Columns.Contains("PKEY") Then
-                    t.Tables(csListColorDef).Columns.Add("PKEY")
+                If Not colorDefDataSet.Tables(csListColorDef).Columns.Contains("PKEY") Then
+                    colorDefDataSet.Tables(csListColorDef).Columns.Add("PKEY")
                 End If
 
-                Dim b() As Byte = Encoding.UTF8.GetBytes(fcd.ToCharArray)
-                Dim stream As New MemoryStream(b)
+                Dim xmlBytes() As Byte = Encoding.UTF8.GetBytes(colorDefXml.ToCharArray)
+                Dim stream As New MemoryStream(xmlBytes)
 
                 Dim ds = New DataSet
                 ' ReadXml infers its schema from the XML, so the column set depends on the
@@ -54,16 +54,16 @@ Public Class ColorDefHelper
                 Dim dtCol As DataTable = ds.Tables(csListColorDef)
                 ' Columns that are not in the typed schema are dropped. If the XML has no
                 ' LISTCOLORDEF table, nothing is merged.
-                If dtCol IsNot Nothing Then t.Tables(csListColorDef).Merge(dtCol, False, MissingSchemaAction.Ignore)
+                If dtCol IsNot Nothing Then colorDefDataSet.Tables(csListColorDef).Merge(dtCol, False, MissingSchemaAction.Ignore)
 
                 'Add empty row
-                If t.Tables(csListColorDef).Rows.Count = 0 Then
+                If colorDefDataSet.Tables(csListColorDef).Rows.Count = 0 Then
                     ' When there are no rules, one blank row is added so there is always
                     ' something to edit.
-                    t.Tables(csListColorDef).Rows.Add(t.Tables(csListColorDef).NewRow)
+                    colorDefDataSet.Tables(csListColorDef).Rows.Add(colorDefDataSet.Tables(csListColorDef).NewRow)
                 End If
 
-                _colorTable = TableBuilder.Convert(t.Tables(csListColorDef), True)
+                _colorTable = TableBuilder.Convert(colorDefDataSet.Tables(csListColorDef), True)
                 _colNames = _colorTable.Columns.Select(Function(mc) mc.Name).ToList
                 ' Only changes to known column names trigger a write back.
                 _colorTable.AddHandler(AddressOf FieldColorDefPropertyChangedHandler)
@@ -92,9 +92,9 @@ Public Class ColorDefHelper
             If String.IsNullOrEmpty(CStr(mr.Item("PKEY"))) Then mr.Item("PKEY") = Guid.NewGuid.ToString("N")
         Next
 
-        Dim t = _colorTable.ToDataSet
+        Dim colorDefDataSet = _colorTable.ToDataSet
         Dim stream As New MemoryStream
-        t.WriteXml(stream)
+        colorDefDataSet.WriteXml(stream)
         stream.Flush()
         ' The whole column value is replaced with the serialised table. Earlier content is not
         ' kept.

@@ -48,8 +48,8 @@ Public Class ADRSDocument
         Dim bvCMerkIDBERRow As ADRSView.ADRSRowView = CType(Me.MainView.MainRow, ADRSView.ADRSRowView)
         ' If there is no main row, only the handler removal runs.
         If Not bvCMerkIDBERRow Is Nothing Then
-            Dim dt As String = "ADRS_BV_CMERKIDBER"
-            For Each bvCMerkIDBER As BV_CMERKIDBERView.BV_CMERKIDBERRowView In bvCMerkIDBERRow.DetailView(dt).Rows
+            Dim detailName As String = "ADRS_BV_CMERKIDBER"
+            For Each bvCMerkIDBER As BV_CMERKIDBERView.BV_CMERKIDBERRowView In bvCMerkIDBERRow.DetailView(detailName).Rows
                 bvCMerkIDBER.UpdateComboValues()
             Next
         End If
@@ -58,60 +58,60 @@ Public Class ADRSDocument
     End Sub
     Protected Overrides Sub OnLoaded(sender As Object, e As ModelDocument.LoadEventArgs(Of ModelDocument))
         If Not MainView.MainRow Is Nothing Then
-            Dim dt As String
-            dt = "ADRS_FEGRU"
-            Dim fegru As FEGRUView.FEGRURowView = CType(MainView.MainRow.DetailView(dt).Rows.FirstOrDefault(Function(r As FEGRUView.FEGRURowView) r.FEGRU_VALUEDB.Equals("00")), FEGRUView.FEGRURowView)
+            Dim detailName As String
+            detailName = "ADRS_FEGRU"
+            Dim fegru As FEGRUView.FEGRURowView = CType(MainView.MainRow.DetailView(detailName).Rows.FirstOrDefault(Function(r As FEGRUView.FEGRURowView) r.FEGRU_VALUEDB.Equals("00")), FEGRUView.FEGRURowView)
             ' Only P6.PSTY adds the missing "00" group, always as the first row. Only P6.ADRS
             ' removes an existing one. Any other context leaves the list as it is.
             If fegru Is Nothing AndAlso Context = "P6.PSTY" Then
-                fegru = CType(MainView.MainRow.DetailView(dt).NewRow, FEGRUView.FEGRURowView)
+                fegru = CType(MainView.MainRow.DetailView(detailName).NewRow, FEGRUView.FEGRURowView)
                 fegru.FEGRU_VALUEDB = "00"
-                MainView.MainRow.DetailView(dt).InsertRow(fegru, 0)
+                MainView.MainRow.DetailView(detailName).InsertRow(fegru, 0)
             ElseIf Not fegru Is Nothing AndAlso Context = "P6.ADRS" Then
-                MainView.MainRow.DetailView(dt).RemoveRow(fegru)
+                MainView.MainRow.DetailView(detailName).RemoveRow(fegru)
             End If
 
-            dt = "ADRS_SEKTIONBER"
+            detailName = "ADRS_SEKTIONBER"
             ' These loops only add rows up to the minimum and never trim rows above it.
-            Do While MainView.MainRow.DetailView(dt).Rows.Count < 2
-                MainView.MainRow.DetailView(dt).AddNew()
+            Do While MainView.MainRow.DetailView(detailName).Rows.Count < 2
+                MainView.MainRow.DetailView(detailName).AddNew()
             Loop
-            dt = "ADRS_KRESEKTIONBER"
-            Do While MainView.MainRow.DetailView(dt).Rows.Count < 2
-                MainView.MainRow.DetailView(dt).AddNew()
+            detailName = "ADRS_KRESEKTIONBER"
+            Do While MainView.MainRow.DetailView(detailName).Rows.Count < 2
+                MainView.MainRow.DetailView(detailName).AddNew()
             Loop
             ' Pass 1 uses ADRS_HOCDGRBER (empty suffix), passes 2–5 use ADRS_HOCDGR2BER to
             ' ADRS_HOCDGR5BER, each topped up to 3 rows. ADRS_HOCDBEZVGRBER gains at most one row
             ' per pass, so starting from 0 rows it ends with 5.
             For idx As Integer = 1 To 5
-                dt = String.Format("ADRS_HOCDGR{0}BER", If(idx > 1, idx.ToString, String.Empty))
-                Do While MainView.MainRow.DetailView(dt).Rows.Count < 3
-                    MainView.MainRow.DetailView(dt).AddNew()
+                detailName = String.Format("ADRS_HOCDGR{0}BER", If(idx > 1, idx.ToString, String.Empty))
+                Do While MainView.MainRow.DetailView(detailName).Rows.Count < 3
+                    MainView.MainRow.DetailView(detailName).AddNew()
                 Loop
-                dt = "ADRS_HOCDBEZVGRBER"
-                If MainView.MainRow.DetailView(dt).Rows.Count < idx Then
-                    MainView.MainRow.DetailView(dt).AddNew()
+                detailName = "ADRS_HOCDBEZVGRBER"
+                If MainView.MainRow.DetailView(detailName).Rows.Count < idx Then
+                    MainView.MainRow.DetailView(detailName).AddNew()
                 End If
             Next
-            dt = "ADRS_BETRGRBER"
-            Do While MainView.MainRow.DetailView(dt).Rows.Count < 5
-                MainView.MainRow.DetailView(dt).AddNew()
+            detailName = "ADRS_BETRGRBER"
+            Do While MainView.MainRow.DetailView(detailName).Rows.Count < 5
+                MainView.MainRow.DetailView(detailName).AddNew()
             Loop
-            dt = "ADRS_ANZGRBER"
-            Do While MainView.MainRow.DetailView(dt).Rows.Count < 5
-                MainView.MainRow.DetailView(dt).AddNew()
+            detailName = "ADRS_ANZGRBER"
+            Do While MainView.MainRow.DetailView(detailName).Rows.Count < 5
+                MainView.MainRow.DetailView(detailName).AddNew()
             Loop
-            dt = "ADRS_MANSTBER"
-            Do While MainView.MainRow.DetailView(dt).Rows.Count < 5
-                MainView.MainRow.DetailView(dt).AddNew()
+            detailName = "ADRS_MANSTBER"
+            Do While MainView.MainRow.DetailView(detailName).Rows.Count < 5
+                MainView.MainRow.DetailView(detailName).AddNew()
             Loop
-            dt = "ADRS_MANDATBER"
-            Do While MainView.MainRow.DetailView(dt).Rows.Count < 5
-                MainView.MainRow.DetailView(dt).AddNew()
+            detailName = "ADRS_MANDATBER"
+            Do While MainView.MainRow.DetailView(detailName).Rows.Count < 5
+                MainView.MainRow.DetailView(detailName).AddNew()
             Loop
-            dt = "ADRS_VIELZWMULTIIDBER"
-            Do While MainView.MainRow.DetailView(dt).Rows.Count < 5
-                MainView.MainRow.DetailView(dt).AddNew()
+            detailName = "ADRS_VIELZWMULTIIDBER"
+            Do While MainView.MainRow.DetailView(detailName).Rows.Count < 5
+                MainView.MainRow.DetailView(detailName).AddNew()
             Loop
         End If
         ' The base handler runs after the lists are topped up, so it sees the padded rows.

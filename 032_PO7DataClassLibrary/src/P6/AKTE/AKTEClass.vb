@@ -206,15 +206,15 @@ Inherits BaseTypes.P6.AKTE.AKTEView
 		''' </summary>
 		Public ReadOnly Property AKTE_SCHLAGTHESAURUS() As String
 			Get
-				Dim S As String = ""
+				Dim keywords As String = ""
 				' Each keyword row contributes its K183ID_VALUE3 followed by CRLF. With no rows
 				' the result is an empty string.
 				For Each aktest02Row As AKTEST02View.AKTEST02RowView In Me.DetailViews("AKTE_AKTEST02").Rows
-					S &= aktest02Row.K183ID_VALUE3 & vbCrLf
+					keywords &= aktest02Row.K183ID_VALUE3 & vbCrLf
 				Next
                 ' This strips every CR and LF at both ends, so the final separator disappears,
                 ' along with any line breaks at the start or end of the first or last entry.
-                Return S.Trim(vbCrLf.ToCharArray)
+                Return keywords.Trim(vbCrLf.ToCharArray)
             End Get
 		End Property
 
@@ -271,16 +271,16 @@ Inherits BaseTypes.P6.AKTE.AKTEView
 		''' Der Pkey, aus dem des Hauptkey herraus sortiert wird
 		''' </param>
 		Private Function GetMainKey(ByVal PKey As String) As String
-			Dim S As String = String.Empty
+			Dim mainKey As String = String.Empty
             ' In P6.AKTEAKTY the key is built from the AKTY parts, so there is no main key and the
             ' result is always empty. Otherwise the first 20 characters (or fewer, if the key is
             ' shorter) are returned with their padding trimmed.
             If Me.View.Document.Context <> "P6.AKTEAKTY" Then
                 If Not String.IsNullOrEmpty(PKey) Then
-                    S = PKey.Substring(0, Math.Min(20, PKey.Length)).Trim()
+                    mainKey = PKey.Substring(0, Math.Min(20, PKey.Length)).Trim()
                 End If
             End If
-            Return S
+            Return mainKey
         End Function
 
 		''' <summary>
@@ -290,17 +290,17 @@ Inherits BaseTypes.P6.AKTE.AKTEView
 		''' Der Pkey, aus dem der Subkey herraus sortiert wird 
 		''' </param>
 		Private Function GetSubKey(ByVal PKey As String) As String
-			Dim S As String = String.Empty
+			Dim subKey As String = String.Empty
             ' Returns everything after position 20, untrimmed, and only in P6.AKTEWIDE. A key of
             ' 20 characters or fewer gives an empty sub key.
             If Me.View.Document.Context = "P6.AKTEWIDE" Then
                 If Not String.IsNullOrEmpty(PKey) Then
                     If PKey.Length > 20 Then
-                        S = PKey.Substring(20)
+                        subKey = PKey.Substring(20)
                     End If
                 End If
             End If
-            Return S
+            Return subKey
         End Function
 
 		''' <summary>
@@ -363,14 +363,14 @@ Inherits BaseTypes.P6.AKTE.AKTEView
 		''' Die Quelle für den Datenwert
 		''' </param>
 		Private Function GetKyVG11(ByVal PKey As String) As String
-			Dim S As String = String.Empty
+			Dim kyVG11 As String = String.Empty
             If Me.View.Document.Context = "P6.AKTEAKTY" Then
                 If Not String.IsNullOrEmpty(PKey) Then
                     ' Takes up to the first 2 characters, trimmed; "A DE01" gives "A".
-                    S = PKey.Substring(0, Math.Min(2, PKey.Length)).Trim()
+                    kyVG11 = PKey.Substring(0, Math.Min(2, PKey.Length)).Trim()
                 End If
             End If
-            Return S
+            Return kyVG11
         End Function
 
 		''' <summary>
@@ -380,17 +380,17 @@ Inherits BaseTypes.P6.AKTE.AKTEView
 		''' Die Quelle für den Datenwert
 		''' </param>
 		Private Function GetKyLand(ByVal PKey As String) As String
-			Dim S As String = String.Empty
+			Dim kyLand As String = String.Empty
             If Me.View.Document.Context = "P6.AKTEAKTY" Then
                 If Not String.IsNullOrEmpty(PKey) Then
                     If PKey.Length > 2 Then
                         ' A key of 3 characters yields only one LAND character; "A DE01" gives
                         ' "DE".
-                        S = PKey.Substring(2, Math.Min(2, PKey.Length - 2)).Trim()
+                        kyLand = PKey.Substring(2, Math.Min(2, PKey.Length - 2)).Trim()
                     End If
                 End If
             End If
-            Return S
+            Return kyLand
         End Function
 
 		''' <summary>
@@ -400,17 +400,17 @@ Inherits BaseTypes.P6.AKTE.AKTEView
 		''' Die Quelle für den Datenwert
 		''' </param>
 		Private Function GetKyVari(ByVal PKey As String) As String
-			Dim S As String = String.Empty
+			Dim kyVari As String = String.Empty
             If Me.View.Document.Context = "P6.AKTEAKTY" Then
                 If Not String.IsNullOrEmpty(PKey) Then
                     If PKey.Length > 4 Then
                         ' Everything from position 4 on, trimmed; "A DE01" gives "01". A key of 4
                         ' or fewer characters gives an empty string.
-                        S = PKey.Substring(4).Trim()
+                        kyVari = PKey.Substring(4).Trim()
                     End If
                 End If
             End If
-            Return S
+            Return kyVari
         End Function
 
 #End Region
@@ -475,12 +475,12 @@ Inherits BaseTypes.P6.AKTE.AKTEView
                             FeGruHeaderText.Add(DirectCast(FeGru.GetChildRows(FeGru.Table.Relations("BV_BEZFEGRUBER_BEZFEGRUBER")).FirstOrDefault(), PO7DataClassLibrary.BaseTypes.P6.K270AKTE.BV_BEZFEGRUBERView.BEZFEGRUBERTable.BEZFEGRUBERRow).VALUEDB)
                             ' VALUEDB is read as an OLE colour value and converted to a
                             ' System.Drawing colour.
-                            Dim Col As System.Drawing.Color = ColorTranslator.FromOle(DirectCast(FeGru.GetChildRows(FeGru.Table.Relations("BV_BEZFEGRUBER_FARBEBER")).FirstOrDefault(), PO7DataClassLibrary.BaseTypes.P6.K270AKTE.BV_BEZFEGRUBERView.FARBEBERTable.FARBEBERRow).VALUEDB)
+                            Dim headerColor As System.Drawing.Color = ColorTranslator.FromOle(DirectCast(FeGru.GetChildRows(FeGru.Table.Relations("BV_BEZFEGRUBER_FARBEBER")).FirstOrDefault(), PO7DataClassLibrary.BaseTypes.P6.K270AKTE.BV_BEZFEGRUBERView.FARBEBERTable.FARBEBERRow).VALUEDB)
                             ' A header whose colour equals SystemColors.Control gets the default
                             ' brush, so each brush stays at the same index as its caption.
-                            If Col <> SystemColors.Control Then
+                            If headerColor <> SystemColors.Control Then
                                 ' Converts the colour to a WPF brush, keeping its alpha channel.
-                                FeGruHeaderBrush.Add(New SolidColorBrush(System.Windows.Media.Color.FromArgb(Col.A, Col.R, Col.G, Col.B)))
+                                FeGruHeaderBrush.Add(New SolidColorBrush(System.Windows.Media.Color.FromArgb(headerColor.A, headerColor.R, headerColor.G, headerColor.B)))
                             Else
                                 FeGruHeaderBrush.Add(DirectCast(Me.View.Document, AKTEDocument).DefaultHeaderBrush)
                             End If

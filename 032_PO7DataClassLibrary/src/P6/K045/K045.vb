@@ -123,14 +123,14 @@ Namespace P6.K045
         ''' and a flag already set is never cleared here.
         ''' </summary>
         Public Overrides Function AddRow(row As Data.ModelRowBase) As Integer
-            Dim r As Integer
-            r = MyBase.AddRow(row)
+            Dim index As Integer
+            index = MyBase.AddRow(row)
             ' CType throws InvalidCastException if the row is not a K045RowView. Through the
             ' setter, each flag writes the value it was derived from back into K045_KLASSF, so the
             ' field keeps its value.
             If CType(row, K045RowView).K045_KLASSF = -1 Then CType(row, K045RowView).VorKlass = True
             If CType(row, K045RowView).K045_KLASSF = 0 Then CType(row, K045RowView).EndKlass = True
-            Return r
+            Return index
         End Function
 #End Region
 
