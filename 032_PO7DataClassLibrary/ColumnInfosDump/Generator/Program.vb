@@ -29,15 +29,15 @@ Module Program
         Dim known As New HashSet(Of String)(strings, StringComparer.OrdinalIgnoreCase)
 
         ' The collection whose string table is LoadDefinitions' table, string for string.
-        Dim cis As ColumnInfoCollection = CType(Activator.CreateInstance(GetType(ColumnInfoCollection), True), ColumnInfoCollection)
+        Dim columnInfos As ColumnInfoCollection = CType(Activator.CreateInstance(GetType(ColumnInfoCollection), True), ColumnInfoCollection)
         Dim indexOfString As MethodInfo = GetType(ColumnInfoCollection).GetMethod("IndexOfString", NonPublic)
         For i As Integer = 0 To strings.Length - 1
-            If CInt(indexOfString.Invoke(cis, {strings(i)})) <> i Then Throw New InvalidDataException($"string {i} '{strings(i)}' is not unique")
+            If CInt(indexOfString.Invoke(columnInfos, {strings(i)})) <> i Then Throw New InvalidDataException($"string {i} '{strings(i)}' is not unique")
         Next
 
         ' A transaction that writes straight into that collection.
-        Dim tx As ColumnInfoCollection.Transaction = ColumnInfoCollection.BeginTransaction(True)
-        GetType(ColumnInfoCollection.Transaction).GetField("_template", NonPublic).SetValue(tx, cis)
+        Dim transaction As ColumnInfoCollection.Transaction = ColumnInfoCollection.BeginTransaction(True)
+        GetType(ColumnInfoCollection.Transaction).GetField("_template", NonPublic).SetValue(transaction, columnInfos)
 
         Dim baseTypes As String = Path.Combine(srcDir, "BaseTypes")
         Dim contexts As Integer = 0, tables As Integer = 0, columns As Integer = 0
@@ -50,15 +50,15 @@ Module Program
             Dim tableColumns As Dictionary(Of String, Dictionary(Of String, String)) = ReadTableColumns(files, mainTable)
             If tableColumns.Count = 0 Then Continue For
 
-            Dim contextTrieIndex As Integer = tx.AddContext(context)
+            Dim contextTrieIndex As Integer = transaction.AddContext(context)
             contexts += 1
             For Each table In tableColumns
                 If Not known.Contains(table.Key) Then Continue For
-                Dim tableTrieIndex As Integer = tx.AddTable(contextTrieIndex, table.Key)
+                Dim tableTrieIndex As Integer = transaction.AddTable(contextTrieIndex, table.Key)
                 tables += 1
                 For Each column In table.Value
                     If Not known.Contains(column.Key) Then Continue For
-                    tx.AddColumnInfo(tableTrieIndex, -1, column.Key, Nothing, enumContentRestrictions.None, 0, DataType(column.Value), enumErrorMode.load, enumErrorMode.load,
+                    transaction.AddColumnInfo(tableTrieIndex, -1, column.Key, Nothing, enumContentRestrictions.None, 0, DataType(column.Value), enumErrorMode.load, enumErrorMode.load,
                                      False, False, False, Nothing, Nothing, 0, Nothing, 0, False, False, column.Value = "Date" OrElse column.Value = "DateTime", False, False, False,
                                      Nothing, Nothing, False, False, Nothing, Nothing, Nothing, Nothing, Nothing, -1, Nothing, 0, Nothing, -1)
                     columns += 1
@@ -67,7 +67,7 @@ Module Program
         Next
 
         Dim streamArgs As Object() = {Nothing, Nothing}
-        GetType(ColumnInfoCollection).GetMethod("StreamOutCore", NonPublic).Invoke(cis, streamArgs)
+        GetType(ColumnInfoCollection).GetMethod("StreamOutCore", NonPublic).Invoke(columnInfos, streamArgs)
         Dim outStrings As String() = CType(streamArgs(0), String())
         Dim data As Long() = CType(streamArgs(1), Long())
         If outStrings.Length <> strings.Length Then Throw New InvalidDataException($"the dump names {outStrings.Length - strings.Length} strings beyond LoadDefinitions' table")

@@ -24,27 +24,27 @@ Public Class ModelDocumentTypeProvider
 #Region " static "
   Public Shared Function [GetType](ByVal context As String, Optional ByVal forServer As Boolean = False) As Type
 
-    Dim coll = If(forServer, _modelDocumentTypesServer, _modelDocumentTypes)
-    Dim res As Type = Nothing
+    Dim documentTypes = If(forServer, _modelDocumentTypesServer, _modelDocumentTypes)
+    Dim documentType As Type = Nothing
 
     ' One lock covers both the lookup and the reflection scan. Dictionary is not safe for a write
     ' during other reads, and two callers racing on a new code would both call Add and the second
     ' would throw.
     SyncLock _syncObject
       ' context must not be Nothing, because TryGetValue throws on a null key.
-      If Not coll.TryGetValue(context, res) Then
-        res = FindType(context, forServer)
+      If Not documentTypes.TryGetValue(context, documentType) Then
+        documentType = FindType(context, forServer)
         ' polymorph types
-        If res Is Nothing Then
-          res = If(forServer, GetType(ObroFen.Data.Specialized.Server.UniversalDocument), GetType(ObroFen.Data.Specialized.UniversalDocument))
+        If documentType Is Nothing Then
+          documentType = If(forServer, GetType(ObroFen.Data.Specialized.Server.UniversalDocument), GetType(ObroFen.Data.Specialized.UniversalDocument))
         End If
-        If Not res Is Nothing Then
-          coll.Add(context, res)
+        If Not documentType Is Nothing Then
+          documentTypes.Add(context, documentType)
         End If
       End If
     End SyncLock
 
-    Return res
+    Return documentType
   End Function
 #End Region
 

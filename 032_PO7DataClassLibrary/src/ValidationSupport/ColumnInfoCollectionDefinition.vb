@@ -334,18 +334,18 @@ Public Class ColumnInfoCollectionDefinition
             ' This type is used both to locate the assembly file to load and to name the type to
             ' create. That way the object created in the new domain is exactly this class from
             ' this same file.
-            Dim t = GetType(ColumnInfoCollectionDefinition)
+            Dim definitionType = GetType(ColumnInfoCollectionDefinition)
             ' This loads this same assembly by file path into the new domain and creates an
             ' instance there. Because the class inherits MarshalByRefObject, Unwrap returns a
             ' proxy rather than a copy, and the CType cast succeeds on that proxy. If the base
             ' class were removed, Unwrap would try to serialize the instance, and this class is
             ' not marked serializable.
-            Dim c = CType(Activator.CreateInstanceFrom(tempDomain, t.Assembly.ManifestModule.FullyQualifiedName, t.FullName).Unwrap, ColumnInfoCollectionDefinition)
+            Dim definition = CType(Activator.CreateInstanceFrom(tempDomain, definitionType.Assembly.ManifestModule.FullyQualifiedName, definitionType.FullName).Unwrap, ColumnInfoCollectionDefinition)
             ' GetDumpCore runs in the temporary domain. Its Byte array crosses the domain boundary
             ' by value, so this domain holds its own array, and that array stays valid after the
             ' domain is unloaded. MemConvert receives the return variable of this function
             ' together with those bytes, and its result is what this function returns.
-            MemConvert(GetDump, c.GetDumpCore)
+            MemConvert(GetDump, definition.GetDumpCore)
         Finally
             ' Unloading the domain also releases the companion assembly and the copy of this
             ' assembly loaded there, so neither stays in memory after the dump has been read. This

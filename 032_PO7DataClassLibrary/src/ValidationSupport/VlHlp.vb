@@ -199,13 +199,13 @@ Namespace ValidationSupport
 
 
         Public Overloads Shared Function GetList(ByVal sessionId As String, ByVal firm As String, ByVal context As String, ByVal fieldNames As String(), ByVal preCondition As String) As DataTable
-            Dim r As DataTable = Nothing
+            Dim result As DataTable = Nothing
             ' Without a firm or a precondition no query runs and Nothing is returned.
             If Not String.IsNullOrEmpty(firm) AndAlso Not String.IsNullOrEmpty(preCondition) Then
-                r = GetList(sessionId, VlHlp.CreateQueryDescriptor(firm, context, preCondition, fieldNames))
+                result = GetList(sessionId, VlHlp.CreateQueryDescriptor(firm, context, preCondition, fieldNames))
             End If
 
-            Return r
+            Return result
         End Function
 
         ' ======================================================================================================================================================
@@ -263,18 +263,18 @@ Namespace ValidationSupport
 
             Public Shared Function K000(ByVal firm As String) As K000View.K000Table.K000Row
                 Dim getEtwLogMethodInfo = RalsaliaEventSource.Instance.ValidGetDocumentRow("P6.K000", "pt")
-                Dim r As K000View.K000Table.K000Row = Nothing
+                Dim row As K000View.K000Table.K000Row = Nothing
                 Try
                     SyncLock _k000Collection
                         ' The host call runs inside the lock, so first requests for different
                         ' firms wait for each other. A Nothing row is cached too and not fetched
                         ' again. firm must not be Nothing, being a Dictionary key.
-                        If Not _k000Collection.TryGetValue(firm, r) Then
+                        If Not _k000Collection.TryGetValue(firm, row) Then
                             InitFields()
-                            r = _host.GetK000(firm)
-                            _k000Collection(firm) = r
+                            row = _host.GetK000(firm)
+                            _k000Collection(firm) = row
                         End If
-                        Return r
+                        Return row
                     End SyncLock
                 Finally
                     If getEtwLogMethodInfo IsNot Nothing Then
@@ -341,16 +341,16 @@ Namespace ValidationSupport
             End Sub
 
             Public Shared Function Format(ByVal input As String, ByVal ParamArray args As Object()) As String
-                Dim res As String
+                Dim result As String
                 ' Text without '{' is returned as is, including Nothing and empty, so doubled
                 ' closing braces in it stay doubled.
                 Dim indexOfOpenBrace = If(String.IsNullOrEmpty(input), -1, input.IndexOf("{"c))
                 If indexOfOpenBrace >= 0 Then
-                    res = (New FormatIIFProcessor(input, indexOfOpenBrace, args)).Format()
+                    result = (New FormatIIFProcessor(input, indexOfOpenBrace, args)).Format()
                 Else
-                    res = input
+                    result = input
                 End If
-                Return res
+                Return result
             End Function
 
             ''' <summary>

@@ -77,14 +77,14 @@ Namespace PI.BIBL
       ' A table that is already in the data set is not copied again.
       If _I565DS.Tables.Contains(dt.TableName) Then Return
       _I565DS.Tables.Add(dt.Copy())
-      For Each cr As DataRelation In dt.ChildRelations
-        Dim ct As DataTable = cr.ChildTable
+      For Each childRelation As DataRelation In dt.ChildRelations
+        Dim childTable As DataTable = childRelation.ChildTable
         ' Recursion must come before Relations.Add, because the relation looks up the child's copy
         ' by name in I565DS.Tables.
-        FillI565DS(ct)
+        FillI565DS(childTable)
         ' All parent/child column pairs are rebuilt. Passing True creates the
         ' constraints, so every child value must have a matching parent value or Add throws.
-        _I565DS.Relations.Add(cr.RelationName, Array.ConvertAll(Of System.Data.DataColumn, System.Data.DataColumn)(cr.ParentColumns, Function(c) _I565DS.Tables(cr.ParentTable.TableName).Columns(c.ColumnName)), Array.ConvertAll(Of System.Data.DataColumn, System.Data.DataColumn)(cr.ChildColumns, Function(c) _I565DS.Tables(cr.ChildTable.TableName).Columns(c.ColumnName)), True)
+        _I565DS.Relations.Add(childRelation.RelationName, Array.ConvertAll(Of System.Data.DataColumn, System.Data.DataColumn)(childRelation.ParentColumns, Function(c) _I565DS.Tables(childRelation.ParentTable.TableName).Columns(c.ColumnName)), Array.ConvertAll(Of System.Data.DataColumn, System.Data.DataColumn)(childRelation.ChildColumns, Function(c) _I565DS.Tables(childRelation.ChildTable.TableName).Columns(c.ColumnName)), True)
       Next
     End Sub
 
