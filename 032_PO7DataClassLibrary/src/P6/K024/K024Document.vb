@@ -61,9 +61,7 @@ Public Class K024Document
   ''' </summary>
   Public Overrides ReadOnly Property IsGUICompatible As Boolean
     Get
-      Dim rc As Boolean
-      rc = True
-      Return rc
+      Return True
     End Get
   End Property
 
@@ -98,9 +96,7 @@ Public Class K024View
   ''' </summary>
   Public Overrides ReadOnly Property IsGUICompatible As Boolean
     Get
-      Dim rc As Boolean
-      rc = True
-      Return rc
+      Return True
     End Get
   End Property
 

@@ -221,9 +221,7 @@ Public Class BIBLIMPOView
 
 #Region "Methods"
         Public Overrides Function Clone() As ObroFen.Data.ModelTable
-            Dim tab As BIBLIMPOTable = New BIBLIMPOTable()
-
-            Return MyBase.InitClone(tab)
+            Return MyBase.InitClone(New BIBLIMPOTable())
         End Function
 
 #End Region 'Methods
