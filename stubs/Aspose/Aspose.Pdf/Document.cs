@@ -18,7 +18,7 @@ namespace Aspose.Pdf
     public class Document : IDisposable
     {
         internal PdfSharp.Pdf.PdfDocument Pdf;
-        private byte[] _text;
+        private byte[] _bytes;
 
         static Document()
         {
@@ -66,7 +66,7 @@ namespace Aspose.Pdf
             {
                 throw new PdfException("Cannot open the PDF: " + ex.Message, ex);
             }
-            _text = data;
+            _bytes = data;
             Init();
             ReadEmbeddedFiles(data);
         }
@@ -137,19 +137,19 @@ namespace Aspose.Pdf
 
         public bool IsPdfaCompliant => PdfFormat <= PdfFormat.PDF_A_3U;
 
-        /// <summary>The text of the document as last saved or loaded, for PdfPig.</summary>
+        /// <summary>The bytes of the document as last saved or loaded, for PdfPig.</summary>
         internal byte[] CurrentBytes()
         {
-            if (_text == null || Pages.Dirty)
+            if (_bytes == null || Pages.Dirty)
             {
                 using (MemoryStream memory = new MemoryStream())
                 {
                     WritePdf(memory);
-                    _text = memory.ToArray();
+                    _bytes = memory.ToArray();
                 }
                 Pages.Dirty = false;
             }
-            return _text;
+            return _bytes;
         }
 
         public bool Convert(PdfFormatConversionOptions options)
@@ -292,11 +292,10 @@ namespace Aspose.Pdf
 
         private void Reopen(byte[] data)
         {
-            PdfSharp.Pdf.PdfDocument reopened = PdfReader.Open(new MemoryStream(data), PdfDocumentOpenMode.Modify);
-            Pdf = reopened;
+            Pdf = PdfReader.Open(new MemoryStream(data), PdfDocumentOpenMode.Modify);
             Pages.Rebind();
             Form.Rebind();
-            _text = data;
+            _bytes = data;
         }
 
         internal static byte[] Import(PdfSharp.Pdf.PdfDocument target, Document source, IEnumerable<int> pageNumbers)
