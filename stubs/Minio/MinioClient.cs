@@ -67,15 +67,15 @@ namespace Minio
             if (!Directory.Exists(folder)) return Enumerable.Empty<Version>();
             return Directory.GetFiles(folder, "*.xml").Select(f =>
             {
-                var x = XElement.Load(f);
+                var element = XElement.Load(f);
                 return new Version
                 {
                     Id = Path.GetFileNameWithoutExtension(f), Folder = folder, Key = obj,
-                    Sequence = (long)x.Attribute("seq"),
-                    LastModified = DateTime.Parse((string)x.Attribute("modified"), CultureInfo.InvariantCulture, DateTimeStyles.RoundtripKind),
-                    DeleteMarker = (bool)x.Attribute("deleteMarker"),
-                    ContentType = (string)x.Attribute("contentType"),
-                    Tags = x.Elements("tag").ToDictionary(t => (string)t.Attribute("key"), t => t.Value)
+                    Sequence = (long)element.Attribute("seq"),
+                    LastModified = DateTime.Parse((string)element.Attribute("modified"), CultureInfo.InvariantCulture, DateTimeStyles.RoundtripKind),
+                    DeleteMarker = (bool)element.Attribute("deleteMarker"),
+                    ContentType = (string)element.Attribute("contentType"),
+                    Tags = element.Elements("tag").ToDictionary(t => (string)t.Attribute("key"), t => t.Value)
                 };
             }).OrderByDescending(v => v.Sequence);
         }
@@ -88,15 +88,15 @@ namespace Minio
             return version;
         }
 
-        private void Save(Version v)
+        private void Save(Version version)
         {
             new XElement("version",
-                new XAttribute("seq", v.Sequence),
-                new XAttribute("modified", v.LastModified.ToString("o", CultureInfo.InvariantCulture)),
-                new XAttribute("deleteMarker", v.DeleteMarker),
-                new XAttribute("contentType", v.ContentType ?? "application/octet-stream"),
-                v.Tags.Select(kv => new XElement("tag", new XAttribute("key", kv.Key), kv.Value)))
-                .Save(Path.Combine(v.Folder, v.Id + ".xml"));
+                new XAttribute("seq", version.Sequence),
+                new XAttribute("modified", version.LastModified.ToString("o", CultureInfo.InvariantCulture)),
+                new XAttribute("deleteMarker", version.DeleteMarker),
+                new XAttribute("contentType", version.ContentType ?? "application/octet-stream"),
+                version.Tags.Select(kv => new XElement("tag", new XAttribute("key", kv.Key), kv.Value)))
+                .Save(Path.Combine(version.Folder, version.Id + ".xml"));
         }
 
         private Version NewVersion(string bucket, string obj)
@@ -111,11 +111,11 @@ namespace Minio
             return new Version { Id = id, Folder = folder, Key = obj, Sequence = seq, LastModified = DateTime.UtcNow };
         }
 
-        private static ObjectStat ToStat(Version v) => new ObjectStat
+        private static ObjectStat ToStat(Version version) => new ObjectStat
         {
-            ObjectName = v.Key, VersionId = v.Id, DeleteMarker = v.DeleteMarker, LastModified = v.LastModified,
-            ContentType = v.ContentType, Size = v.DeleteMarker || !File.Exists(v.DataFile) ? 0 : new FileInfo(v.DataFile).Length,
-            ETag = v.Sequence.ToString("x", CultureInfo.InvariantCulture)
+            ObjectName = version.Key, VersionId = version.Id, DeleteMarker = version.DeleteMarker, LastModified = version.LastModified,
+            ContentType = version.ContentType, Size = version.DeleteMarker || !File.Exists(version.DataFile) ? 0 : new FileInfo(version.DataFile).Length,
+            ETag = version.Sequence.ToString("x", CultureInfo.InvariantCulture)
         };
 
         private static Task Run(Action action, CancellationToken ct) => Task.Run(() => { lock (_sync) action(); }, ct);
@@ -149,10 +149,10 @@ namespace Minio
         public Task PutObjectAsync(PutObjectArgs args, CancellationToken cancellationToken = default(CancellationToken)) =>
             Run(() =>
             {
-                var v = NewVersion(args.BucketName, args.ObjectName);
-                v.ContentType = args.ContentType;
-                v.Tags = args.Tagging?.GetTags() ?? new Dictionary<string, string>();
-                using (var target = File.Create(v.DataFile))
+                var version = NewVersion(args.BucketName, args.ObjectName);
+                version.ContentType = args.ContentType;
+                version.Tags = args.Tagging?.GetTags() ?? new Dictionary<string, string>();
+                using (var target = File.Create(version.DataFile))
                 {
                     if (args.Size >= 0)
                     {
@@ -163,7 +163,7 @@ namespace Minio
                     }
                     else args.Data?.CopyTo(target);
                 }
-                Save(v);
+                Save(version);
             }, cancellationToken);
 
         public Task<ObjectStat> StatObjectAsync(StatObjectArgs args, CancellationToken cancellationToken = default(CancellationToken)) =>
@@ -172,10 +172,10 @@ namespace Minio
         public Task<ObjectStat> GetObjectAsync(GetObjectArgs args, CancellationToken cancellationToken = default(CancellationToken)) =>
             Run(() =>
             {
-                var v = Find(args.BucketName, args.ObjectName, args.VersionId);
-                if (v.DeleteMarker) throw new ObjectNotFoundException(args.ObjectName);
-                using (var data = File.OpenRead(v.DataFile)) args.Callback?.Invoke(data);
-                return ToStat(v);
+                var version = Find(args.BucketName, args.ObjectName, args.VersionId);
+                if (version.DeleteMarker) throw new ObjectNotFoundException(args.ObjectName);
+                using (var data = File.OpenRead(version.DataFile)) args.Callback?.Invoke(data);
+                return ToStat(version);
             }, cancellationToken);
 
         public Task RemoveObjectAsync(RemoveObjectArgs args, CancellationToken cancellationToken = default(CancellationToken)) =>
@@ -183,10 +183,10 @@ namespace Minio
             {
                 if (!string.IsNullOrEmpty(args.VersionId))
                 {
-                    var v = Versions(args.BucketName, args.ObjectName).FirstOrDefault(x => x.Id == args.VersionId);
-                    if (v == null) return;
-                    File.Delete(v.DataFile);
-                    File.Delete(Path.Combine(v.Folder, v.Id + ".xml"));
+                    var version = Versions(args.BucketName, args.ObjectName).FirstOrDefault(x => x.Id == args.VersionId);
+                    if (version == null) return;
+                    File.Delete(version.DataFile);
+                    File.Delete(Path.Combine(version.Folder, version.Id + ".xml"));
                 }
                 else if (VersioningEnabled(args.BucketName))
                 {
@@ -205,19 +205,19 @@ namespace Minio
             Run(() =>
             {
                 var source = Find(args.Source.BucketName, args.Source.ObjectName, args.Source.VersionId);
-                var v = NewVersion(args.BucketName, args.ObjectName ?? args.Source.ObjectName);
-                v.ContentType = source.ContentType;
-                v.Tags = args.ReplaceTags || args.Tagging != null ? (args.Tagging?.GetTags() ?? new Dictionary<string, string>()) : new Dictionary<string, string>(source.Tags);
-                File.Copy(source.DataFile, v.DataFile, true);
-                Save(v);
+                var version = NewVersion(args.BucketName, args.ObjectName ?? args.Source.ObjectName);
+                version.ContentType = source.ContentType;
+                version.Tags = args.ReplaceTags || args.Tagging != null ? (args.Tagging?.GetTags() ?? new Dictionary<string, string>()) : new Dictionary<string, string>(source.Tags);
+                File.Copy(source.DataFile, version.DataFile, true);
+                Save(version);
             }, cancellationToken);
 
         public Task SetObjectTagsAsync(SetObjectTagsArgs args, CancellationToken cancellationToken = default(CancellationToken)) =>
             Run(() =>
             {
-                var v = Find(args.BucketName, args.ObjectName, args.VersionId);
-                v.Tags = args.Tagging?.GetTags() ?? new Dictionary<string, string>();
-                Save(v);
+                var version = Find(args.BucketName, args.ObjectName, args.VersionId);
+                version.Tags = args.Tagging?.GetTags() ?? new Dictionary<string, string>();
+                Save(version);
             }, cancellationToken);
 
         public Task<Tagging> GetObjectTagsAsync(GetObjectTagsArgs args, CancellationToken cancellationToken = default(CancellationToken)) =>
