@@ -515,9 +515,9 @@ Public Class PatWinServiceWCF
         Case "SQL"
           If String.IsNullOrWhiteSpace(value) Then Continue For
           For Each condition In Text.RegularExpressions.Regex.Split(value.Trim(), "\s+AND\s+", Text.RegularExpressions.RegexOptions.IgnoreCase)
-            Dim m = Text.RegularExpressions.Regex.Match(condition, "^\{A:[^}]+\}\.(\w+)\s*=\s*'((?:[^']|'')*)'$")
-            If Not m.Success Then Throw New NotSupportedException("SQL filter not served: " & value)
-            result.Add(New KeyValuePair(Of String, String())(m.Groups(1).Value, {m.Groups(2).Value.Replace("''", "'")}))
+            Dim match = Text.RegularExpressions.Regex.Match(condition, "^\{A:[^}]+\}\.(\w+)\s*=\s*'((?:[^']|'')*)'$")
+            If Not match.Success Then Throw New NotSupportedException("SQL filter not served: " & value)
+            result.Add(New KeyValuePair(Of String, String())(match.Groups(1).Value, {match.Groups(2).Value.Replace("''", "'")}))
           Next
         Case Else
           If name.StartsWith("PKEY", StringComparison.OrdinalIgnoreCase) Then name = "PKEY"
@@ -549,9 +549,9 @@ Public Class PatWinServiceWCF
       Dim session = SessionManager.SessionSetting(target.Key)
       If session Is Nothing Then Continue For
       Try
-        Dim p As New Protocol(session.SessionId, "de-DE")
-        p.Parameters("e") = Lib02.Security.DataProtector.Protect(p, Lib02.Security.DataProtector.SerializeBinary(e))
-        target.Value.DispatchEvent(p)
+        Dim notification As New Protocol(session.SessionId, "de-DE")
+        notification.Parameters("e") = Lib02.Security.DataProtector.Protect(notification, Lib02.Security.DataProtector.SerializeBinary(e))
+        target.Value.DispatchEvent(notification)
       Catch ex As Exception
         SyncLock _callbacks
           _callbacks.Remove(target.Key)

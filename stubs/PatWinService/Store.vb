@@ -114,9 +114,9 @@ Partial Public Class Store
     Dim ds = EmptyRecord(firm, "P6.K505")
     Dim row = ds.Tables("K505").Rows.Add(CStr(year), "Kalender " & year)
     For i = 0 To If(Date.IsLeapYear(year), 365, 364)
-      Dim d = New Date(year, 1, 1).AddDays(i)
-      Dim type = If(holidays.Contains(d), "FE", If(d.DayOfWeek = DayOfWeek.Saturday, "SA", If(d.DayOfWeek = DayOfWeek.Sunday, "SO", Nothing)))
-      If type IsNot Nothing Then ds.Tables("K505ST01").Rows.Add(d.ToString("yyyyMMdd"), CStr(year), d, type)
+      Dim day = New Date(year, 1, 1).AddDays(i)
+      Dim type = If(holidays.Contains(day), "FE", If(day.DayOfWeek = DayOfWeek.Saturday, "SA", If(day.DayOfWeek = DayOfWeek.Sunday, "SO", Nothing)))
+      If type IsNot Nothing Then ds.Tables("K505ST01").Rows.Add(day.ToString("yyyyMMdd"), CStr(year), day, type)
     Next
     Insert(Nothing, firm, "P6.K505", row)
   End Sub
@@ -394,8 +394,7 @@ Partial Public Class Store
   Public Function BeginTransaction(transactionId As String) As Boolean
     SyncLock _sync
       If _transactions.ContainsKey(transactionId) Then Return False
-      Dim cn = Open()
-      _transactions.Add(transactionId, cn.BeginTransaction())
+      _transactions.Add(transactionId, Open().BeginTransaction())
       Return True
     End SyncLock
   End Function
