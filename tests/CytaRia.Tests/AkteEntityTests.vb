@@ -4,15 +4,15 @@ Imports Xunit
 Public Class AkteEntityTests
 
     Private Shared Function AddChild(ds As DataSet, name As String, ParamArray valueColumns As String()) As DataTable
-        Dim t = ds.Tables.Add(name)
-        t.Columns.Add("PKEY", GetType(String))
-        t.Columns.Add("REFPKEY", GetType(String))
-        t.Columns.Add("IDX", GetType(Integer))
+        Dim table = ds.Tables.Add(name)
+        table.Columns.Add("PKEY", GetType(String))
+        table.Columns.Add("REFPKEY", GetType(String))
+        table.Columns.Add("IDX", GetType(Integer))
         For Each c In valueColumns
-            t.Columns.Add(c, GetType(String))
+            table.Columns.Add(c, GetType(String))
         Next
-        ds.Relations.Add("AKTE_" & name, ds.Tables("AKTE").Columns("PKEY"), t.Columns("REFPKEY")).Nested = True
-        Return t
+        ds.Relations.Add("AKTE_" & name, ds.Tables("AKTE").Columns("PKEY"), table.Columns("REFPKEY")).Nested = True
+        Return table
     End Function
 
     <Fact>

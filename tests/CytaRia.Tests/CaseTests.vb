@@ -5,14 +5,14 @@ Imports Xunit
 Public Class CaseTests
 
     Private Shared Function AddSubTable(ds As DataSet, name As String, ParamArray valueColumns As String()) As DataTable
-        Dim t = ds.Tables.Add(name)
-        t.Columns.Add("PKEY", GetType(String))
-        t.Columns.Add("REFPKEY", GetType(String))
-        t.Columns.Add("IDX", GetType(Integer))
+        Dim table = ds.Tables.Add(name)
+        table.Columns.Add("PKEY", GetType(String))
+        table.Columns.Add("REFPKEY", GetType(String))
+        table.Columns.Add("IDX", GetType(Integer))
         For Each c In valueColumns
-            t.Columns.Add(c, GetType(String))
+            table.Columns.Add(c, GetType(String))
         Next
-        Return t
+        Return table
     End Function
 
     Private Shared Function CaseSet() As DataSet

@@ -76,11 +76,11 @@ Public Class DataProviderTests
         Next
         akte.Rows.Add("P-25".PadRight(20) & "01", Date.MinValue, Date.MinValue)
         For Each name In {"AKTEST04", "K067ID", "BEAROLLENID", "BENLNDBER", "STATUSAKT", "STATUSSACH", "ERFVIELZW1ID", "ERFVIELZW2ID", "ERFVIELZW3ID"}
-            Dim t = ds.Tables.Add(name)
+            Dim table = ds.Tables.Add(name)
             For Each c In {"PKEY", "REFPKEY", "VALUEDB"}
-                t.Columns.Add(c, GetType(String))
+                table.Columns.Add(c, GetType(String))
             Next
-            t.Columns.Add("IDX", GetType(Integer))
+            table.Columns.Add("IDX", GetType(Integer))
         Next
         For i = 0 To persons.Length - 1
             ds.Tables("AKTEST04").Rows.Add("B" & i, "P-25", Nothing, i)

@@ -102,12 +102,12 @@ Public Class JobTests
         akte.Rows.Add("AB".PadRight(20) & "0001")
         ' The country and the persons in charge are child tables of the case, each value in VALUEDB.
         For Each child In {({"LANDSL", landSl}), ({"UIDBEABER", personInCharge})}
-            Dim t = ds.Tables.Add(child(0))
+            Dim childTable = ds.Tables.Add(child(0))
             For Each c In {"PKEY", "REFPKEY", "VALUEDB"}
-                t.Columns.Add(c, GetType(String))
+                childTable.Columns.Add(c, GetType(String))
             Next
-            t.Rows.Add(child(0), akte.Rows(0)("PKEY"), child(1))
-            ds.Relations.Add("AKTE_" & child(0), akte.Columns("PKEY"), t.Columns("REFPKEY")).Nested = True
+            childTable.Rows.Add(child(0), akte.Rows(0)("PKEY"), child(1))
+            ds.Relations.Add("AKTE_" & child(0), akte.Columns("PKEY"), childTable.Columns("REFPKEY")).Nested = True
         Next
         ' The case's model names the person in charge in K067ID below a row of AKTEST04.
         Dim st04 = ValidationRequestTests.Child(ds, akte, "AKTEST04")

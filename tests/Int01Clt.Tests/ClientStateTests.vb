@@ -52,21 +52,21 @@ Public Class ViewSettingTests
     Public Sub Settings_RoundTripThroughTheUserTable()
         AlgCls.allSettings = New ApplicationSettings("Int01Clt.Tests", False)
         Dim ds As New DataSet
-        Dim t = ds.Tables.Add("USERPSWDST04")
-        t.Columns.Add("PKEY", GetType(String))
-        t.Columns.Add("TabMode", GetType(Integer))
-        t.Columns.Add("SeqMode", GetType(Integer))
-        t.Columns.Add("ViewStyle", GetType(Integer))
+        Dim userTable = ds.Tables.Add("USERPSWDST04")
+        userTable.Columns.Add("PKEY", GetType(String))
+        userTable.Columns.Add("TabMode", GetType(Integer))
+        userTable.Columns.Add("SeqMode", GetType(Integer))
+        userTable.Columns.Add("ViewStyle", GetType(Integer))
         Dim skin = ds.Tables.Add("Skin")
         skin.Columns.Add("PKEY", GetType(String))
         skin.Columns.Add("REFPKEY", GetType(String))
         skin.Columns.Add("VALUEDB", GetType(String))
-        ds.Relations.Add("USERPSWDST04_Skin", t.Columns("PKEY"), skin.Columns("REFPKEY"))
+        ds.Relations.Add("USERPSWDST04_Skin", userTable.Columns("PKEY"), skin.Columns("REFPKEY"))
 
         ' The constructor writes the defaults into a new row of the table.
-        Dim vs As New ViewSetting(t)
-        Assert.Equal(1, t.Rows.Count)
-        Assert.Equal(32, CStr(t.Rows(0)("PKEY")).Length)
+        Dim vs As New ViewSetting(userTable)
+        Assert.Equal(1, userTable.Rows.Count)
+        Assert.Equal(32, CStr(userTable.Rows(0)("PKEY")).Length)
         Assert.Equal(ViewSetting.enumSeqMode.GroupedByType, vs.SeqMode)
         Assert.Equal(Crownwood.DotNetMagic.Controls.DisplayTabModes.ShowAll, vs.TabMode)
 
@@ -77,7 +77,7 @@ Public Class ViewSettingTests
         vs.SeqMode = ViewSetting.enumSeqMode.NewLeaf
         Assert.Equal(1, skin.Rows.Count)
 
-        Dim again As New ViewSetting(t)
+        Dim again As New ViewSetting(userTable)
         Assert.Equal("Black", again.SkinName)
         Assert.Equal(PaintStyle.WindowsXP, again.ViewStyle)
         ' Building a view setting over the table resets SeqMode to its default.

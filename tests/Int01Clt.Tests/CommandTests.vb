@@ -35,14 +35,14 @@ Public Class FunctionDescriptionTests
 
     <Fact>
     Public Sub FromRow_EnabledAndVisiblePerEditMode()
-        Dim t As New DataTable("FNCO")
+        Dim table As New DataTable("FNCO")
         For Each c In {"PKEY", "BEZEICHNUNG", "SHORTCUT"}
-            t.Columns.Add(c, GetType(String))
+            table.Columns.Add(c, GetType(String))
         Next
-        t.Columns.Add("EAMODESENABLED", GetType(Integer))
-        t.Columns.Add("EAMODESVISIBLE", GetType(Integer))
-        t.Columns.Add("SMALLICON", GetType(Boolean))
-        Dim row = t.Rows.Add("cmdSave", "Speichern", "Ctrl+S", enumEAMode.Insert Or enumEAMode.Change, DBNull.Value, True)
+        table.Columns.Add("EAMODESENABLED", GetType(Integer))
+        table.Columns.Add("EAMODESVISIBLE", GetType(Integer))
+        table.Columns.Add("SMALLICON", GetType(Boolean))
+        Dim row = table.Rows.Add("cmdSave", "Speichern", "Ctrl+S", enumEAMode.Insert Or enumEAMode.Change, DBNull.Value, True)
 
         Dim fd As New FunctionDescription(row)
         Assert.True(fd.IsCoreFunction)

@@ -7,18 +7,18 @@ Imports Xunit
 Public Class XLSXTests
 
     Private Shared Function ColorDefXml(ParamArray rules As Object()()) As String
-        Dim t As New PatConstants.TableDefs.LISTCOLORDEFDataTable
-        For Each r In rules
-            Dim row = t.NewLISTCOLORDEFRow
-            row.SOURCE = CStr(r(0))
-            row.OPERAND = CInt(r(1))
-            If r(2) IsNot Nothing Then row.VALUE1 = CStr(r(2))
-            If r(3) IsNot Nothing Then row.BACKCOLOR = CStr(r(3))
-            row.BOLD = CBool(r(4))
-            t.Rows.Add(row)
+        Dim table As New PatConstants.TableDefs.LISTCOLORDEFDataTable
+        For Each rule In rules
+            Dim row = table.NewLISTCOLORDEFRow
+            row.SOURCE = CStr(rule(0))
+            row.OPERAND = CInt(rule(1))
+            If rule(2) IsNot Nothing Then row.VALUE1 = CStr(rule(2))
+            If rule(3) IsNot Nothing Then row.BACKCOLOR = CStr(rule(3))
+            row.BOLD = CBool(rule(4))
+            table.Rows.Add(row)
         Next
         Using sw As New StringWriter
-            t.WriteXml(sw)
+            table.WriteXml(sw)
             Return sw.ToString
         End Using
     End Function

@@ -13,12 +13,12 @@ Public Class S004Tests
             s004.Columns.Add("PKEY", GetType(String))
             s004.Rows.Add("E1")
             For Each user In {({"USERDATZUIDBER", "SCHULZ"}), ({"USERDATAENIDBER", "MEIER"})}
-                Dim t = ds.Tables.Add(user(0))
-                t.Columns.Add("PKEY", GetType(String))
-                t.Columns.Add("REFPKEY", GetType(String))
-                t.Columns.Add("VALUEDB", GetType(String))
-                ds.Relations.Add("S004_" & user(0), s004.Columns("PKEY"), t.Columns("REFPKEY")).Nested = True
-                t.Rows.Add("U" & user(0), "E1", user(1))
+                Dim userTable = ds.Tables.Add(user(0))
+                userTable.Columns.Add("PKEY", GetType(String))
+                userTable.Columns.Add("REFPKEY", GetType(String))
+                userTable.Columns.Add("VALUEDB", GetType(String))
+                ds.Relations.Add("S004_" & user(0), s004.Columns("PKEY"), userTable.Columns("REFPKEY")).Nested = True
+                userTable.Rows.Add("U" & user(0), "E1", user(1))
             Next
             ds.AcceptChanges()
             doc.Load(ds)

@@ -51,9 +51,9 @@ Public Class TableFactoryTests
 
     <Fact>
     Public Sub CreateTable_ByName()
-        Dim t = TableFactory.CreateTable(CN_FILTER)
-        Assert.IsType(Of TableDefs.FILTERDataTable)(t)
-        Assert.True(t.Columns.Contains(CN_SYMBOLNAME))
+        Dim table = TableFactory.CreateTable(CN_FILTER)
+        Assert.IsType(Of TableDefs.FILTERDataTable)(table)
+        Assert.True(table.Columns.Contains(CN_SYMBOLNAME))
         Assert.Null(TableFactory.CreateTable("NOSUCHTABLE"))
     End Sub
 
@@ -108,11 +108,11 @@ Public Class XmlParameterTests
 
     <Fact>
     Public Sub LfldParameters_ToDictionaryReadsWhatToStringWrites()
-        Dim d = LFLD.Parameters.ToDictionary(LFLD.Parameters.ToString("X", "1", defaultValue:="0"))
-        Assert.Equal("X", d("identifier"))
-        Assert.Equal("1", d(LFLD.Parameters.csValue))
-        Assert.Equal("0", d(LFLD.Parameters.csDefaultValue))
-        Assert.False(d.ContainsKey(LFLD.Parameters.csHelpText))
+        Dim values = LFLD.Parameters.ToDictionary(LFLD.Parameters.ToString("X", "1", defaultValue:="0"))
+        Assert.Equal("X", values("identifier"))
+        Assert.Equal("1", values(LFLD.Parameters.csValue))
+        Assert.Equal("0", values(LFLD.Parameters.csDefaultValue))
+        Assert.False(values.ContainsKey(LFLD.Parameters.csHelpText))
         Assert.Equal(0, LFLD.Parameters.ToDictionary("<broken").Count)
     End Sub
 
