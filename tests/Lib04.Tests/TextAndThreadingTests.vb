@@ -11,20 +11,20 @@ Public Class TextAndThreadingTests
         Dim oldText As String = "alpha" & vbCrLf & "beta" & vbCrLf & "gamma" & vbCrLf
         Dim newText As String = "alpha" & vbCrLf & "delta" & vbCrLf & "gamma" & vbCrLf
         Dim diffs = Diff.DiffText(oldText, newText, False, False, False, enumDiffUnit.line)
-        Dim d = Assert.Single(diffs)
-        Assert.Equal(1, d.DeletedUnits)
-        Assert.Equal(1, d.InsertedUnits)
-        Assert.Equal("beta", oldText.Substring(d.FirstIndex, d.DeletedChars).Trim())
-        Assert.Equal("delta", newText.Substring(d.SecondIndex, d.InsertedChars).Trim())
+        Dim difference = Assert.Single(diffs)
+        Assert.Equal(1, difference.DeletedUnits)
+        Assert.Equal(1, difference.InsertedUnits)
+        Assert.Equal("beta", oldText.Substring(difference.FirstIndex, difference.DeletedChars).Trim())
+        Assert.Equal("delta", newText.Substring(difference.SecondIndex, difference.InsertedChars).Trim())
     End Sub
 
     <Fact>
     Public Sub DiffText_ByWord_IgnoringCase()
         Dim oldText As String = "The quick brown fox"
         Dim newText As String = "the slow brown fox"
-        Dim d = Assert.Single(Diff.DiffText(oldText, newText, False, False, True, enumDiffUnit.word))
-        Assert.Equal("quick", oldText.Substring(d.FirstIndex, d.DeletedChars).Trim())
-        Assert.Equal("slow", newText.Substring(d.SecondIndex, d.InsertedChars).Trim())
+        Dim difference = Assert.Single(Diff.DiffText(oldText, newText, False, False, True, enumDiffUnit.word))
+        Assert.Equal("quick", oldText.Substring(difference.FirstIndex, difference.DeletedChars).Trim())
+        Assert.Equal("slow", newText.Substring(difference.SecondIndex, difference.InsertedChars).Trim())
         Assert.Empty(Diff.DiffText("same text", "same text"))
     End Sub
 
@@ -93,9 +93,9 @@ Public Class TextAndThreadingTests
             ' Another thread cannot take a linked object while the lock is held.
             Dim otherGotIt As Boolean = True
             Lib04.Threading.LinkedSyncObjects.SyncLock(Sub()
-                                                           Dim t As New System.Threading.Thread(Sub() otherGotIt = System.Threading.Monitor.TryEnter(second, 50))
-                                                           t.Start()
-                                                           t.Join()
+                                                           Dim otherThread As New System.Threading.Thread(Sub() otherGotIt = System.Threading.Monitor.TryEnter(second, 50))
+                                                           otherThread.Start()
+                                                           otherThread.Join()
                                                        End Sub, enumLinkedSyncObjects.SessionsList)
             Assert.False(otherGotIt)
         Finally

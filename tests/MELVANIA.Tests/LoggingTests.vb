@@ -116,8 +116,8 @@ Public Class LoggingTests
     <Runtime.CompilerServices.MethodImpl(Runtime.CompilerServices.MethodImplOptions.NoInlining)>
     Private Shared Sub StartFaultedTask()
         ' Runs inline on the starter thread, which then ends, so nothing keeps the task alive.
-        Dim t As New Task(Sub() Throw New InvalidOperationException("unobserved boom"))
-        t.RunSynchronously()
+        Dim faultedTask As New Task(Sub() Throw New InvalidOperationException("unobserved boom"))
+        faultedTask.RunSynchronously()
     End Sub
 
     Private Class StringTraceListener

@@ -101,23 +101,23 @@ Public Class ThreadingTests
             Assert.True(first.WaitOne())
             Assert.True(first.WaitOne(0, False))
             Dim other As Boolean = True
-            Dim t As New System.Threading.Thread(Sub()
-                                                     Using second As New MELVANIA.Threading.Mutex(name)
-                                                         other = second.WaitOne(50, False)
-                                                     End Using
-                                                 End Sub)
-            t.Start()
-            t.Join()
+            Dim otherThread As New System.Threading.Thread(Sub()
+                                                               Using second As New MELVANIA.Threading.Mutex(name)
+                                                                   other = second.WaitOne(50, False)
+                                                               End Using
+                                                           End Sub)
+            otherThread.Start()
+            otherThread.Join()
             Assert.False(other)
         End Using
         Dim afterwards As Boolean = False
-        Dim t2 As New System.Threading.Thread(Sub()
-                                                  Using second As New MELVANIA.Threading.Mutex(name)
-                                                      afterwards = second.WaitOne(1000, False)
-                                                  End Using
-                                              End Sub)
-        t2.Start()
-        t2.Join()
+        Dim laterThread As New System.Threading.Thread(Sub()
+                                                           Using second As New MELVANIA.Threading.Mutex(name)
+                                                               afterwards = second.WaitOne(1000, False)
+                                                           End Using
+                                                       End Sub)
+        laterThread.Start()
+        laterThread.Join()
         Assert.True(afterwards)
     End Sub
 

@@ -5,13 +5,13 @@ Public Class FileWaitHandleTests
 
     Private Shared Function WaitOnOtherThread(name As String, timeout As Integer) As Boolean
         Dim result As Boolean
-        Dim t As New Threading.Thread(Sub()
-                                          Using handle As New FileWaitHandle2(name, 10)
-                                              result = handle.Wait(timeout)
-                                          End Using
-                                      End Sub)
-        t.Start()
-        t.Join()
+        Dim otherThread As New Threading.Thread(Sub()
+                                                    Using handle As New FileWaitHandle2(name, 10)
+                                                        result = handle.Wait(timeout)
+                                                    End Using
+                                                End Sub)
+        otherThread.Start()
+        otherThread.Join()
         Return result
     End Function
 

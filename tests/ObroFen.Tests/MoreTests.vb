@@ -61,12 +61,12 @@ Public Class MoreTests
 
     <Global.System.Runtime.CompilerServices.MethodImpl(Global.System.Runtime.CompilerServices.MethodImplOptions.NoInlining)>
     Private Function Subscribe() As WeakReference
-        Dim l As New Listener()
+        Dim listener As New Listener()
         Dim manager As New WeakEventManager()
-        Assert.True(manager.AddHandler(Me, "Something", New EventHandler(AddressOf l.OnEvent)))
+        Assert.True(manager.AddHandler(Me, "Something", New EventHandler(AddressOf listener.OnEvent)))
         RaiseEvent Something(Me, EventArgs.Empty)
-        Assert.Equal(1, l.Calls)
-        Return New WeakReference(l)
+        Assert.Equal(1, listener.Calls)
+        Return New WeakReference(listener)
     End Function
 
     <Fact>

@@ -24,10 +24,10 @@ public class ServerFixture : IDisposable
     {
         // Two listeners held at once give two distinct free ports.
         var listeners = new[] { new TcpListener(IPAddress.Loopback, 0), new TcpListener(IPAddress.Loopback, 0) };
-        foreach (var l in listeners) l.Start();
+        foreach (var listener in listeners) listener.Start();
         var port = ((IPEndPoint)listeners[0].LocalEndpoint).Port;
         var webPort = ((IPEndPoint)listeners[1].LocalEndpoint).Port;
-        foreach (var l in listeners) l.Stop();
+        foreach (var listener in listeners) listener.Stop();
         dataFolder = Path.Combine(Path.GetTempPath(), "SelriRaClientTests_" + Guid.NewGuid().ToString("N"));
         var exe = new Uri(typeof(PatWinService.PatWinServiceHost).Assembly.CodeBase).LocalPath;
         process = Process.Start(new ProcessStartInfo("mono", string.Format("\"{0}\" --port {1} --webport {2} --data \"{3}\"", exe, port, webPort, dataFolder))
