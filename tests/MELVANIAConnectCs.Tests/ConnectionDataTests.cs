@@ -10,9 +10,9 @@ namespace MELVANIA.Connect.Tests
     {
         internal static SecureString Secure(string text)
         {
-            var s = new SecureString();
-            foreach (char c in text) s.AppendChar(c);
-            return s;
+            var secureString = new SecureString();
+            foreach (char c in text) secureString.AppendChar(c);
+            return secureString;
         }
 
         [Fact]

@@ -46,10 +46,10 @@ public class ConverterTests
     [Fact]
     public void XDocument_TakesFirstRowAsFieldTree()
     {
-        var x = XConverter.ToXDocument(MakeCase(), "F1", "P6.AKTE", "full");
-        Assert.Equal("A1", x.Id);
-        Assert.Equal("AKTE", x.Data.Id);
-        Assert.Equal("DESC", x.Data["TITLE"].ColFunction);
-        Assert.Equal("second", x.Data.Children.Last(c => c.Id == "AKTEST01")["NOTE"].ValueDB);
+        var document = XConverter.ToXDocument(MakeCase(), "F1", "P6.AKTE", "full");
+        Assert.Equal("A1", document.Id);
+        Assert.Equal("AKTE", document.Data.Id);
+        Assert.Equal("DESC", document.Data["TITLE"].ColFunction);
+        Assert.Equal("second", document.Data.Children.Last(c => c.Id == "AKTEST01")["NOTE"].ValueDB);
     }
 }
