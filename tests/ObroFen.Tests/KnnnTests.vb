@@ -31,7 +31,7 @@ Public Class KnnnTests
 
         Dim found = rc.ItemArray(tableId, "K1")
         Assert.NotNull(found)
-        Assert.Contains("Alice", found.Select(Function(v) CStr(If(v, "").ToString())))
+        Assert.Contains("Alice", found.Select(Function(v) If(v, "").ToString()))
     End Sub
 
     <Fact>
