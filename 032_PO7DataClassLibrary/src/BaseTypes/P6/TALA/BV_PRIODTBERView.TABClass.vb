@@ -64,9 +64,9 @@ Namespace BaseTypes.P6.TALA
 
          'Create child tables here
 
-         Dim Ptotbo As New BV_PRIODTBERView.PRIOOPBERTable(Me)
+         Dim prioOpTable As New BV_PRIODTBERView.PRIOOPBERTable(Me)
 
-         Dim Pdtbo As New BV_PRIODTBERView.PRIODTBERTable(Me)
+         Dim prioDtTable As New BV_PRIODTBERView.PRIODTBERTable(Me)
 
 
       End Sub
@@ -169,21 +169,21 @@ Namespace BaseTypes.P6.TALA
                ' REFPKEY, one is created and added, so even the PRIOOP and PRIOOP_DESC getters add
                ' a PRIOOPBER row on first access. When several child rows match, only the first
                ' one the index returns is used and the rest are ignored.
-               Dim Ptotbo As PRIOOPBERTable = DirectCast(GetSafeChildTableProperties("PRIOOPBER"), PRIOOPBERTable)
-               With Ptotbo.IndexContainer.GetIndex(Ptotbo.REFPKEYColumn).Rows({PKEY})
+               Dim prioOpTable As PRIOOPBERTable = DirectCast(GetSafeChildTableProperties("PRIOOPBER"), PRIOOPBERTable)
+               With prioOpTable.IndexContainer.GetIndex(prioOpTable.REFPKEYColumn).Rows({PKEY})
                   If .Count <> 0 Then
                      Return (DirectCast(.Item(0), PRIOOPBERTable.PRIOOPBERRow))
                   Else
                      'Add one
                      Dim newRow As PRIOOPBERTable.PRIOOPBERRow
-                     newRow = DirectCast(Ptotbo.NewRow, PRIOOPBERTable.PRIOOPBERRow)
+                     newRow = DirectCast(prioOpTable.NewRow, PRIOOPBERTable.PRIOOPBERRow)
                      ' Replaces the RowIdentifier key that InitRow gave the new row with a fresh
                      ' GUID in "N" format, 32 hex digits without hyphens.
                      newRow.PKEY = System.Guid.NewGuid.ToString("N")
                      ' REFPKEY must equal this row's PKEY, the key the lookup above searches for,
                      ' or every read would add yet another child row.
                      newRow.REFPKEY = Me.PKEY
-                     Ptotbo.AddRow(newRow)
+                     prioOpTable.AddRow(newRow)
                      Return (newRow)
                   End If
                End With
@@ -225,17 +225,17 @@ Namespace BaseTypes.P6.TALA
 
                ' Same lookup-or-create rule as PRIOOPBER_Row, against the PRIODTBER table: reading
                ' may add a row, and only the first match is used.
-               Dim Pdtbo As PRIODTBERTable = DirectCast(GetSafeChildTableProperties("PRIODTBER"), PRIODTBERTable)
-               With Pdtbo.IndexContainer.GetIndex(Pdtbo.REFPKEYColumn).Rows({PKEY})
+               Dim prioDtTable As PRIODTBERTable = DirectCast(GetSafeChildTableProperties("PRIODTBER"), PRIODTBERTable)
+               With prioDtTable.IndexContainer.GetIndex(prioDtTable.REFPKEYColumn).Rows({PKEY})
                   If .Count <> 0 Then
                      Return (DirectCast(.Item(0), PRIODTBERTable.PRIODTBERRow))
                   Else
                      'Add one
                      Dim newRow As PRIODTBERTable.PRIODTBERRow
-                     newRow = DirectCast(Pdtbo.NewRow, PRIODTBERTable.PRIODTBERRow)
+                     newRow = DirectCast(prioDtTable.NewRow, PRIODTBERTable.PRIODTBERRow)
                      newRow.PKEY = System.Guid.NewGuid.ToString("N")
                      newRow.REFPKEY = Me.PKEY
-                     Pdtbo.AddRow(newRow)
+                     prioDtTable.AddRow(newRow)
                      Return (newRow)
                   End If
                End With

@@ -127,34 +127,34 @@ Namespace BaseTypes.P6.TALA
       ' Child tables are found under the names their constructors pass to the base class,
       ' "PRIOOPBER" and "PRIODTBER". Renaming either there breaks this lookup. DirectCast throws
       ' InvalidCastException if the entry under the name is another table type.
-      Dim Ptotbo As BV_PRIODTBERView.PRIOOPBERTable = DirectCast(_tables.Value("PRIOOPBER"), BV_PRIODTBERView.PRIOOPBERTable)
-      Dim Pdtbo As BV_PRIODTBERView.PRIODTBERTable = DirectCast(_tables.Value("PRIODTBER"), BV_PRIODTBERView.PRIODTBERTable)
+      Dim prioOpTable As BV_PRIODTBERView.PRIOOPBERTable = DirectCast(_tables.Value("PRIOOPBER"), BV_PRIODTBERView.PRIOOPBERTable)
+      Dim prioDtTable As BV_PRIODTBERView.PRIODTBERTable = DirectCast(_tables.Value("PRIODTBER"), BV_PRIODTBERView.PRIODTBERTable)
 
       ' Each view column wraps the matching child column and prefixes its name with the child
       ' table name. This keeps the identically named columns of the two child tables distinct in
       ' the view: VALUE becomes PRIOOPBER_VALUE here and PRIODTBER_VALUE below.
-      _PRIOOPBER_VALUEColumn = New Generic.ModelColumn(Of String, String)("PRIOOPBER_VALUE", Ptotbo.VALUEColumn)
+      _PRIOOPBER_VALUEColumn = New Generic.ModelColumn(Of String, String)("PRIOOPBER_VALUE", prioOpTable.VALUEColumn)
       Me.Columns.Add(_PRIOOPBER_VALUEColumn)
-      _PRIOOPBER_VALUEFICColumn = New Generic.ModelColumn(Of String, String)("PRIOOPBER_VALUEFIC", Ptotbo.VALUEFICColumn)
+      _PRIOOPBER_VALUEFICColumn = New Generic.ModelColumn(Of String, String)("PRIOOPBER_VALUEFIC", prioOpTable.VALUEFICColumn)
       Me.Columns.Add(_PRIOOPBER_VALUEFICColumn)
-      _PRIOOPBER_VALUEQMODEColumn = New Generic.ModelColumn(Of String, String)("PRIOOPBER_VALUEQMODE", Ptotbo.VALUEQMODEColumn)
+      _PRIOOPBER_VALUEQMODEColumn = New Generic.ModelColumn(Of String, String)("PRIOOPBER_VALUEQMODE", prioOpTable.VALUEQMODEColumn)
       Me.Columns.Add(_PRIOOPBER_VALUEQMODEColumn)
-      _PRIOOPBER_VALUEINFOCONDPARAMColumn = New Generic.ModelColumn(Of String, String)("PRIOOPBER_VALUEINFOCONDPARAM", Ptotbo.VALUEINFOCONDPARAMColumn)
+      _PRIOOPBER_VALUEINFOCONDPARAMColumn = New Generic.ModelColumn(Of String, String)("PRIOOPBER_VALUEINFOCONDPARAM", prioOpTable.VALUEINFOCONDPARAMColumn)
       Me.Columns.Add(_PRIOOPBER_VALUEINFOCONDPARAMColumn)
-      _PRIOOPBER_VALUEDBColumn = New Generic.ModelColumn(Of String, String)("PRIOOPBER_VALUEDB", Ptotbo.VALUEDBColumn)
+      _PRIOOPBER_VALUEDBColumn = New Generic.ModelColumn(Of String, String)("PRIOOPBER_VALUEDB", prioOpTable.VALUEDBColumn)
       Me.Columns.Add(_PRIOOPBER_VALUEDBColumn)
 
       '#####################################################################################################
 
-      _PRIODTBER_VALUEColumn = New Generic.ModelColumn(Of String, String)("PRIODTBER_VALUE", Pdtbo.VALUEColumn)
+      _PRIODTBER_VALUEColumn = New Generic.ModelColumn(Of String, String)("PRIODTBER_VALUE", prioDtTable.VALUEColumn)
       Me.Columns.Add(_PRIODTBER_VALUEColumn)
-      _PRIODTBER_VALUEFICColumn = New Generic.ModelColumn(Of String, String)("PRIODTBER_VALUEFIC", Pdtbo.VALUEFICColumn)
+      _PRIODTBER_VALUEFICColumn = New Generic.ModelColumn(Of String, String)("PRIODTBER_VALUEFIC", prioDtTable.VALUEFICColumn)
       Me.Columns.Add(_PRIODTBER_VALUEFICColumn)
-      _PRIODTBER_VALUEQMODEColumn = New Generic.ModelColumn(Of String, String)("PRIODTBER_VALUEQMODE", Pdtbo.VALUEQMODEColumn)
+      _PRIODTBER_VALUEQMODEColumn = New Generic.ModelColumn(Of String, String)("PRIODTBER_VALUEQMODE", prioDtTable.VALUEQMODEColumn)
       Me.Columns.Add(_PRIODTBER_VALUEQMODEColumn)
-      _PRIODTBER_VALUEINFOCONDPARAMColumn = New Generic.ModelColumn(Of String, String)("PRIODTBER_VALUEINFOCONDPARAM", Pdtbo.VALUEINFOCONDPARAMColumn)
+      _PRIODTBER_VALUEINFOCONDPARAMColumn = New Generic.ModelColumn(Of String, String)("PRIODTBER_VALUEINFOCONDPARAM", prioDtTable.VALUEINFOCONDPARAMColumn)
       Me.Columns.Add(_PRIODTBER_VALUEINFOCONDPARAMColumn)
-      _PRIODTBER_VALUEDBColumn = New Generic.ModelColumn(Of String, String)("PRIODTBER_VALUEDB", Pdtbo.VALUEDBColumn)
+      _PRIODTBER_VALUEDBColumn = New Generic.ModelColumn(Of String, String)("PRIODTBER_VALUEDB", prioDtTable.VALUEDBColumn)
       Me.Columns.Add(_PRIODTBER_VALUEDBColumn)
 
    End Sub
