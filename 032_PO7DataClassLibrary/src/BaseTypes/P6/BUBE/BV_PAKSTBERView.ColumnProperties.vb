@@ -573,16 +573,16 @@ Partial Public Class BV_PAKSTBERView
         End Get
 
         Set(value As String)
-          Dim blk As PAKTOSOLLBERTable.PAKTOSOLLBERRow = PAKTOSOLLBER_Row
+          Dim childRow As PAKTOSOLLBERTable.PAKTOSOLLBERRow = PAKTOSOLLBER_Row
 
           ' The columns are written only when the comparison reports a difference. An equal value
           ' leaves both columns untouched, but the getter above has already run, so even an
           ' unchanged assignment can create the child row.
-          If Not ObroFen.Common.CommonFunctions.Compare.String.Invoke(blk.VALUEDB, value) Then
-            blk.VALUEDB = value
+          If Not ObroFen.Common.CommonFunctions.Compare.String.Invoke(childRow.VALUEDB, value) Then
+            childRow.VALUEDB = value
             ' VALUE is overwritten with the raw value as well. After this setter, PAKTOSOLL_DESC
             ' returns the same text as PAKTOSOLL until something else writes VALUE.
-            blk.VALUE = value
+            childRow.VALUE = value
           End If
         End Set
       End Property
@@ -627,13 +627,13 @@ Partial Public Class BV_PAKSTBERView
         End Get
 
         Set(value As String)
-          Dim blk As PAKTOHABENBERTable.PAKTOHABENBERRow = PAKTOHABENBER_Row
+          Dim childRow As PAKTOHABENBERTable.PAKTOHABENBERRow = PAKTOHABENBER_Row
 
           ' The columns are written only on a reported difference. VALUE is overwritten too, so
           ' PAKTOHABEN_DESC then mirrors the raw value.
-          If Not ObroFen.Common.CommonFunctions.Compare.String.Invoke(blk.VALUEDB, value) Then
-            blk.VALUEDB = value
-            blk.VALUE = value
+          If Not ObroFen.Common.CommonFunctions.Compare.String.Invoke(childRow.VALUEDB, value) Then
+            childRow.VALUEDB = value
+            childRow.VALUE = value
           End If
         End Set
       End Property
@@ -673,13 +673,13 @@ Partial Public Class BV_PAKSTBERView
         End Get
 
         Set(value As String)
-          Dim blk As PABUBRUTTOBERTable.PABUBRUTTOBERRow = PABUBRUTTOBER_Row
+          Dim childRow As PABUBRUTTOBERTable.PABUBRUTTOBERRow = PABUBRUTTOBER_Row
 
           ' The columns are written only on a reported difference. VALUE is overwritten too, so
           ' PABUBRUTTO_DESC then mirrors the raw value.
-          If Not ObroFen.Common.CommonFunctions.Compare.String.Invoke(blk.VALUEDB, value) Then
-            blk.VALUEDB = value
-            blk.VALUE = value
+          If Not ObroFen.Common.CommonFunctions.Compare.String.Invoke(childRow.VALUEDB, value) Then
+            childRow.VALUEDB = value
+            childRow.VALUE = value
           End If
         End Set
       End Property
@@ -719,13 +719,13 @@ Partial Public Class BV_PAKSTBERView
         End Get
 
         Set(value As String)
-          Dim blk As PAUSTSLBERTable.PAUSTSLBERRow = PAUSTSLBER_Row
+          Dim childRow As PAUSTSLBERTable.PAUSTSLBERRow = PAUSTSLBER_Row
 
           ' The columns are written only on a reported difference. VALUE is overwritten too, so
           ' PAUSTSL_DESC then mirrors the raw value.
-          If Not ObroFen.Common.CommonFunctions.Compare.String.Invoke(blk.VALUEDB, value) Then
-            blk.VALUEDB = value
-            blk.VALUE = value
+          If Not ObroFen.Common.CommonFunctions.Compare.String.Invoke(childRow.VALUEDB, value) Then
+            childRow.VALUEDB = value
+            childRow.VALUE = value
           End If
         End Set
       End Property
@@ -765,13 +765,13 @@ Partial Public Class BV_PAKSTBERView
         End Get
 
         Set(value As String)
-          Dim blk As PAUSTBETRAGBERTable.PAUSTBETRAGBERRow = PAUSTBETRAGBER_Row
+          Dim childRow As PAUSTBETRAGBERTable.PAUSTBETRAGBERRow = PAUSTBETRAGBER_Row
 
           ' The columns are written only on a reported difference. VALUE is overwritten too, so
           ' PAUSTBETRAG_DESC then mirrors the raw value.
-          If Not ObroFen.Common.CommonFunctions.Compare.String.Invoke(blk.VALUEDB, value) Then
-            blk.VALUEDB = value
-            blk.VALUE = value
+          If Not ObroFen.Common.CommonFunctions.Compare.String.Invoke(childRow.VALUEDB, value) Then
+            childRow.VALUEDB = value
+            childRow.VALUE = value
           End If
         End Set
       End Property

@@ -345,10 +345,10 @@ Namespace BaseTypes.P6.KOMU
                         Dim ct As ADRSSEEBERTable = DirectCast(Me.GetSafeChildTableProperties("ADRSSEEBER"), ADRSSEEBERTable)
                         ' This collects every child row whose REFPKEY equals this row's PKEY. The
                         ' relation built in the table constructor links the same two columns.
-                        Dim loR As ObroFen.Data.Collections.ModelRowCollection = ct.IndexContainer.GetIndex(ct.REFPKEYColumn).Rows(PKEY)
+                        Dim childRows As ObroFen.Data.Collections.ModelRowCollection = ct.IndexContainer.GetIndex(ct.REFPKEYColumn).Rows(PKEY)
                         ' Only the first match is used. Any further rows with the same REFPKEY are
                         ' never read or written through these properties.
-                        If loR.Count <> 0 Then Return DirectCast(loR(0), ADRSSEEBERTable.ADRSSEEBERRow)
+                        If childRows.Count <> 0 Then Return DirectCast(childRows(0), ADRSSEEBERTable.ADRSSEEBERRow)
                         ' No match was found, so a new child is built. InitRow has already given
                         ' it a key from RowIdentifier, and the next line replaces that key.
                         Dim NewRow As ADRSSEEBERTable.ADRSSEEBERRow = DirectCast(ct.NewRow, ADRSSEEBERTable.ADRSSEEBERRow)
@@ -415,8 +415,8 @@ Namespace BaseTypes.P6.KOMU
                 Public ReadOnly Property ADRSDATBER_Row As ADRSDATBERTable.ADRSDATBERRow
                     Get
                         Dim ct As ADRSDATBERTable = DirectCast(Me.GetSafeChildTableProperties("ADRSDATBER"), ADRSDATBERTable)
-                        Dim loR As ObroFen.Data.Collections.ModelRowCollection = ct.IndexContainer.GetIndex(ct.REFPKEYColumn).Rows(PKEY)
-                        If loR.Count <> 0 Then Return DirectCast(loR(0), ADRSDATBERTable.ADRSDATBERRow)
+                        Dim childRows As ObroFen.Data.Collections.ModelRowCollection = ct.IndexContainer.GetIndex(ct.REFPKEYColumn).Rows(PKEY)
+                        If childRows.Count <> 0 Then Return DirectCast(childRows(0), ADRSDATBERTable.ADRSDATBERRow)
                         Dim NewRow As ADRSDATBERTable.ADRSDATBERRow = DirectCast(ct.NewRow, ADRSDATBERTable.ADRSDATBERRow)
                         NewRow.PKEY = System.Guid.NewGuid.ToString("N")
                         NewRow.REFPKEY = Me.PKEY
@@ -459,8 +459,8 @@ Namespace BaseTypes.P6.KOMU
                 Public ReadOnly Property ADRSUIDBER_Row As ADRSUIDBERTable.ADRSUIDBERRow
                     Get
                         Dim ct As ADRSUIDBERTable = DirectCast(Me.GetSafeChildTableProperties("ADRSUIDBER"), ADRSUIDBERTable)
-                        Dim loR As ObroFen.Data.Collections.ModelRowCollection = ct.IndexContainer.GetIndex(ct.REFPKEYColumn).Rows(PKEY)
-                        If loR.Count <> 0 Then Return DirectCast(loR(0), ADRSUIDBERTable.ADRSUIDBERRow)
+                        Dim childRows As ObroFen.Data.Collections.ModelRowCollection = ct.IndexContainer.GetIndex(ct.REFPKEYColumn).Rows(PKEY)
+                        If childRows.Count <> 0 Then Return DirectCast(childRows(0), ADRSUIDBERTable.ADRSUIDBERRow)
                         Dim NewRow As ADRSUIDBERTable.ADRSUIDBERRow = DirectCast(ct.NewRow, ADRSUIDBERTable.ADRSUIDBERRow)
                         NewRow.PKEY = System.Guid.NewGuid.ToString("N")
                         NewRow.REFPKEY = Me.PKEY

@@ -309,16 +309,16 @@ Namespace BaseTypes.P6.VNRE
                             ' read here.
                             Return CType(ret(0), TTYPELTable.TTYPELRow)
                         Else
-                            Dim _rret As TTYPELTable.TTYPELRow = CType(t1.NewRow(), TTYPELTable.TTYPELRow)
+                            Dim childRow As TTYPELTable.TTYPELRow = CType(t1.NewRow(), TTYPELTable.TTYPELRow)
                             ' A new child row gets a fresh GUID as PKEY, replacing the
                             ' RowIdentifier that InitRow set. Format "N" gives 32 hex digits
                             ' without hyphens.
-                            _rret.PKEY = System.Guid.NewGuid.ToString("N")
+                            childRow.PKEY = System.Guid.NewGuid.ToString("N")
                             ' REFPKEY ties the new row to this parent, so the next read finds it
                             ' instead of creating another.
-                            _rret.REFPKEY = PKEY
-                            t1.AddRow(_rret)
-                            Return _rret
+                            childRow.REFPKEY = PKEY
+                            t1.AddRow(childRow)
+                            Return childRow
                         End If
                     End Get
                 End Property
@@ -362,11 +362,11 @@ Namespace BaseTypes.P6.VNRE
                         If ret.Count <> 0 Then
                             Return CType(ret(0), ANLAKTELTable.ANLAKTELRow)
                         Else
-                            Dim _rret As ANLAKTELTable.ANLAKTELRow = CType(t1.NewRow(), ANLAKTELTable.ANLAKTELRow)
-                            _rret.PKEY = System.Guid.NewGuid.ToString("N")
-                            _rret.REFPKEY = PKEY
-                            t1.AddRow(_rret)
-                            Return _rret
+                            Dim childRow As ANLAKTELTable.ANLAKTELRow = CType(t1.NewRow(), ANLAKTELTable.ANLAKTELRow)
+                            childRow.PKEY = System.Guid.NewGuid.ToString("N")
+                            childRow.REFPKEY = PKEY
+                            t1.AddRow(childRow)
+                            Return childRow
                         End If
                     End Get
                 End Property
@@ -405,11 +405,11 @@ Namespace BaseTypes.P6.VNRE
                         If ret.Count <> 0 Then
                             Return CType(ret(0), TIDELTable.TIDELRow)
                         Else
-                            Dim _rret As TIDELTable.TIDELRow = CType(t1.NewRow(), TIDELTable.TIDELRow)
-                            _rret.PKEY = System.Guid.NewGuid.ToString("N")
-                            _rret.REFPKEY = PKEY
-                            t1.AddRow(_rret)
-                            Return _rret
+                            Dim childRow As TIDELTable.TIDELRow = CType(t1.NewRow(), TIDELTable.TIDELRow)
+                            childRow.PKEY = System.Guid.NewGuid.ToString("N")
+                            childRow.REFPKEY = PKEY
+                            t1.AddRow(childRow)
+                            Return childRow
                         End If
                     End Get
                 End Property
@@ -444,11 +444,11 @@ Namespace BaseTypes.P6.VNRE
                         If ret.Count <> 0 Then
                             Return CType(ret(0), SIDELTable.SIDELRow)
                         Else
-                            Dim _rret As SIDELTable.SIDELRow = CType(t1.NewRow(), SIDELTable.SIDELRow)
-                            _rret.PKEY = System.Guid.NewGuid.ToString("N")
-                            _rret.REFPKEY = PKEY
-                            t1.AddRow(_rret)
-                            Return _rret
+                            Dim childRow As SIDELTable.SIDELRow = CType(t1.NewRow(), SIDELTable.SIDELRow)
+                            childRow.PKEY = System.Guid.NewGuid.ToString("N")
+                            childRow.REFPKEY = PKEY
+                            t1.AddRow(childRow)
+                            Return childRow
                         End If
                     End Get
                 End Property
@@ -483,11 +483,11 @@ Namespace BaseTypes.P6.VNRE
                         If ret.Count <> 0 Then
                             Return CType(ret(0), ETIDELTable.ETIDELRow)
                         Else
-                            Dim _rret As ETIDELTable.ETIDELRow = CType(t1.NewRow(), ETIDELTable.ETIDELRow)
-                            _rret.PKEY = System.Guid.NewGuid.ToString("N")
-                            _rret.REFPKEY = PKEY
-                            t1.AddRow(_rret)
-                            Return _rret
+                            Dim childRow As ETIDELTable.ETIDELRow = CType(t1.NewRow(), ETIDELTable.ETIDELRow)
+                            childRow.PKEY = System.Guid.NewGuid.ToString("N")
+                            childRow.REFPKEY = PKEY
+                            t1.AddRow(childRow)
+                            Return childRow
                         End If
                     End Get
                 End Property
@@ -522,11 +522,11 @@ Namespace BaseTypes.P6.VNRE
                         If ret.Count <> 0 Then
                             Return CType(ret(0), DIDELTable.DIDELRow)
                         Else
-                            Dim _rret As DIDELTable.DIDELRow = CType(t1.NewRow(), DIDELTable.DIDELRow)
-                            _rret.PKEY = System.Guid.NewGuid.ToString("N")
-                            _rret.REFPKEY = PKEY
-                            t1.AddRow(_rret)
-                            Return _rret
+                            Dim childRow As DIDELTable.DIDELRow = CType(t1.NewRow(), DIDELTable.DIDELRow)
+                            childRow.PKEY = System.Guid.NewGuid.ToString("N")
+                            childRow.REFPKEY = PKEY
+                            t1.AddRow(childRow)
+                            Return childRow
                         End If
                     End Get
                 End Property
@@ -561,11 +561,11 @@ Namespace BaseTypes.P6.VNRE
                         If ret.Count <> 0 Then
                             Return CType(ret(0), IIDELTable.IIDELRow)
                         Else
-                            Dim _rret As IIDELTable.IIDELRow = CType(t1.NewRow(), IIDELTable.IIDELRow)
-                            _rret.PKEY = System.Guid.NewGuid.ToString("N")
-                            _rret.REFPKEY = PKEY
-                            t1.AddRow(_rret)
-                            Return _rret
+                            Dim childRow As IIDELTable.IIDELRow = CType(t1.NewRow(), IIDELTable.IIDELRow)
+                            childRow.PKEY = System.Guid.NewGuid.ToString("N")
+                            childRow.REFPKEY = PKEY
+                            t1.AddRow(childRow)
+                            Return childRow
                         End If
                     End Get
                 End Property
@@ -600,11 +600,11 @@ Namespace BaseTypes.P6.VNRE
                         If ret.Count <> 0 Then
                             Return CType(ret(0), RNDELTable.RNDELRow)
                         Else
-                            Dim _rret As RNDELTable.RNDELRow = CType(t1.NewRow(), RNDELTable.RNDELRow)
-                            _rret.PKEY = System.Guid.NewGuid.ToString("N")
-                            _rret.REFPKEY = PKEY
-                            t1.AddRow(_rret)
-                            Return _rret
+                            Dim childRow As RNDELTable.RNDELRow = CType(t1.NewRow(), RNDELTable.RNDELRow)
+                            childRow.PKEY = System.Guid.NewGuid.ToString("N")
+                            childRow.REFPKEY = PKEY
+                            t1.AddRow(childRow)
+                            Return childRow
                         End If
                     End Get
                 End Property
@@ -639,11 +639,11 @@ Namespace BaseTypes.P6.VNRE
                         If ret.Count <> 0 Then
                             Return CType(ret(0), ZDIFFELTable.ZDIFFELRow)
                         Else
-                            Dim _rret As ZDIFFELTable.ZDIFFELRow = CType(t1.NewRow(), ZDIFFELTable.ZDIFFELRow)
-                            _rret.PKEY = System.Guid.NewGuid.ToString("N")
-                            _rret.REFPKEY = PKEY
-                            t1.AddRow(_rret)
-                            Return _rret
+                            Dim childRow As ZDIFFELTable.ZDIFFELRow = CType(t1.NewRow(), ZDIFFELTable.ZDIFFELRow)
+                            childRow.PKEY = System.Guid.NewGuid.ToString("N")
+                            childRow.REFPKEY = PKEY
+                            t1.AddRow(childRow)
+                            Return childRow
                         End If
                     End Get
                 End Property

@@ -429,8 +429,8 @@ Namespace BaseTypes.PS.HISTCNTX
 
                         ' This index is keyed on REFPKEY alone, so Rows(PKEY) returns every child
                         ' of this row.
-                        Dim mcf As ModelColumn() = {CT.REFPKEYColumn}
-                        Dim Rows As ModelRowCollection = CT.IndexContainer.GetIndex(mcf).Rows(PKEY)
+                        Dim keyColumns As ModelColumn() = {CT.REFPKEYColumn}
+                        Dim Rows As ModelRowCollection = CT.IndexContainer.GetIndex(keyColumns).Rows(PKEY)
 
                         If Rows.Count > rowIndex Then
                             Return CType(Rows(rowIndex), HISTCNTXST01ST01View.HISTCNTXST01ST01Table.HISTCNTXST01ST01Row)
@@ -468,8 +468,8 @@ Namespace BaseTypes.PS.HISTCNTX
                          "HISTCNTXST01ST01"
                         ), HISTCNTXST01ST01View.HISTCNTXST01ST01Table)
 
-                        Dim mcf As ModelColumn() = {CT.REFPKEYColumn}
-                        Dim Rows As ModelRowCollection = CT.IndexContainer.GetIndex(mcf).Rows(PKEY)
+                        Dim keyColumns As ModelColumn() = {CT.REFPKEYColumn}
+                        Dim Rows As ModelRowCollection = CT.IndexContainer.GetIndex(keyColumns).Rows(PKEY)
                         Return Rows.AsEnumerable(Of HISTCNTXST01ST01View.HISTCNTXST01ST01Table.HISTCNTXST01ST01Row)
                     End Get
                 End Property
@@ -483,8 +483,8 @@ Namespace BaseTypes.PS.HISTCNTX
                     Get
                         Dim CT As LFLDTable = CType(GetSafeChildTableProperties("LFLD"), LFLDTable)
 
-                        Dim mcf As ModelColumn() = {CT.REFPKEYColumn}
-                        Dim Rows As ModelRowCollection = CT.IndexContainer.GetIndex(mcf).Rows(PKEY)
+                        Dim keyColumns As ModelColumn() = {CT.REFPKEYColumn}
+                        Dim Rows As ModelRowCollection = CT.IndexContainer.GetIndex(keyColumns).Rows(PKEY)
 
                         If Rows.Count > 0 Then Return CType(Rows(0), LFLDTable.LFLDRow)
 
