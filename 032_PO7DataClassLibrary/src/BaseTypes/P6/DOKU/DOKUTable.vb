@@ -102,82 +102,82 @@ Namespace BaseTypes.P6.DOKU
          ' Tables are fetched by name. The keys must equal the names the table constructors pass
          ' to their base ("DOKU", "SACHGEB", "UIDBEA"). CType throws InvalidCastException if an
          ' entry has a different type.
-         Dim table1 As DOKUTable = CType(_tables.Value("DOKU"), DOKUTable)
-         Dim table2 As SACHGEBTable = CType(_tables.Value("SACHGEB"), SACHGEBTable)
-         Dim table3 As UIDBEATable = CType(_tables.Value("UIDBEA"), UIDBEATable)
+         Dim dokuTable As DOKUTable = CType(_tables.Value("DOKU"), DOKUTable)
+         Dim sachgebTable As SACHGEBTable = CType(_tables.Value("SACHGEB"), SACHGEBTable)
+         Dim uidbeaTable As UIDBEATable = CType(_tables.Value("UIDBEA"), UIDBEATable)
 
          ' Each view column wraps the matching source column, with Nothing for the two remaining
          ' arguments. The add order below is the column order binding sees, sorted alphabetically
          ' by prefixed name.
-         _DOKU_ABSKENNColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("DOKU_ABSKENN", table1.ABSKENNColumn, Nothing, Nothing)
+         _DOKU_ABSKENNColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("DOKU_ABSKENN", dokuTable.ABSKENNColumn, Nothing, Nothing)
          Columns.Add(_DOKU_ABSKENNColumn)
 
-         _DOKU_BEZEICHNUNGColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("DOKU_BEZEICHNUNG", table1.BEZEICHNUNGColumn, Nothing, Nothing)
+         _DOKU_BEZEICHNUNGColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("DOKU_BEZEICHNUNG", dokuTable.BEZEICHNUNGColumn, Nothing, Nothing)
          Columns.Add(_DOKU_BEZEICHNUNGColumn)
 
-         _DOKU_DATUMÄN1Column = New ObroFen.Data.Generic.ModelColumn(Of DateTime, DateTime)("DOKU_DATUMÄN1", table1.DATUMÄN1Column, Nothing, Nothing)
+         _DOKU_DATUMÄN1Column = New ObroFen.Data.Generic.ModelColumn(Of DateTime, DateTime)("DOKU_DATUMÄN1", dokuTable.DATUMÄN1Column, Nothing, Nothing)
          Columns.Add(_DOKU_DATUMÄN1Column)
 
-         _DOKU_DATUMÄN2Column = New ObroFen.Data.Generic.ModelColumn(Of DateTime, DateTime)("DOKU_DATUMÄN2", table1.DATUMÄN2Column, Nothing, Nothing)
+         _DOKU_DATUMÄN2Column = New ObroFen.Data.Generic.ModelColumn(Of DateTime, DateTime)("DOKU_DATUMÄN2", dokuTable.DATUMÄN2Column, Nothing, Nothing)
          Columns.Add(_DOKU_DATUMÄN2Column)
 
-         _DOKU_DATUMÄN3Column = New ObroFen.Data.Generic.ModelColumn(Of DateTime, DateTime)("DOKU_DATUMÄN3", table1.DATUMÄN3Column, Nothing, Nothing)
+         _DOKU_DATUMÄN3Column = New ObroFen.Data.Generic.ModelColumn(Of DateTime, DateTime)("DOKU_DATUMÄN3", dokuTable.DATUMÄN3Column, Nothing, Nothing)
          Columns.Add(_DOKU_DATUMÄN3Column)
 
-         _DOKU_DATUMZUColumn = New ObroFen.Data.Generic.ModelColumn(Of DateTime, DateTime)("DOKU_DATUMZU", table1.DATUMZUColumn, Nothing, Nothing)
+         _DOKU_DATUMZUColumn = New ObroFen.Data.Generic.ModelColumn(Of DateTime, DateTime)("DOKU_DATUMZU", dokuTable.DATUMZUColumn, Nothing, Nothing)
          Columns.Add(_DOKU_DATUMZUColumn)
 
-         _DOKU_PKEYColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("DOKU_PKEY", table1.PKEYColumn, Nothing, Nothing)
+         _DOKU_PKEYColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("DOKU_PKEY", dokuTable.PKEYColumn, Nothing, Nothing)
          Columns.Add(_DOKU_PKEYColumn)
 
-         _DOKU_STIWOColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("DOKU_STIWO", table1.STIWOColumn, Nothing, Nothing)
+         _DOKU_STIWOColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("DOKU_STIWO", dokuTable.STIWOColumn, Nothing, Nothing)
          Columns.Add(_DOKU_STIWOColumn)
 
-         _DOKU_USERÄN1Column = New ObroFen.Data.Generic.ModelColumn(Of String, String)("DOKU_USERÄN1", table1.USERÄN1Column, Nothing, Nothing)
+         _DOKU_USERÄN1Column = New ObroFen.Data.Generic.ModelColumn(Of String, String)("DOKU_USERÄN1", dokuTable.USERÄN1Column, Nothing, Nothing)
          Columns.Add(_DOKU_USERÄN1Column)
 
-         _DOKU_USERÄN2Column = New ObroFen.Data.Generic.ModelColumn(Of String, String)("DOKU_USERÄN2", table1.USERÄN2Column, Nothing, Nothing)
+         _DOKU_USERÄN2Column = New ObroFen.Data.Generic.ModelColumn(Of String, String)("DOKU_USERÄN2", dokuTable.USERÄN2Column, Nothing, Nothing)
          Columns.Add(_DOKU_USERÄN2Column)
 
-         _DOKU_USERÄN3Column = New ObroFen.Data.Generic.ModelColumn(Of String, String)("DOKU_USERÄN3", table1.USERÄN3Column, Nothing, Nothing)
+         _DOKU_USERÄN3Column = New ObroFen.Data.Generic.ModelColumn(Of String, String)("DOKU_USERÄN3", dokuTable.USERÄN3Column, Nothing, Nothing)
          Columns.Add(_DOKU_USERÄN3Column)
 
-         _DOKU_USERZUColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("DOKU_USERZU", table1.USERZUColumn, Nothing, Nothing)
+         _DOKU_USERZUColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("DOKU_USERZU", dokuTable.USERZUColumn, Nothing, Nothing)
          Columns.Add(_DOKU_USERZUColumn)
 
          ' From here on the columns come from the SACHGEB and UIDBEA child tables rather than from
          ' DOKU itself.
-         _SACHGEB_VALUEColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("SACHGEB_VALUE", table2.VALUEColumn, Nothing, Nothing)
+         _SACHGEB_VALUEColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("SACHGEB_VALUE", sachgebTable.VALUEColumn, Nothing, Nothing)
          Columns.Add(_SACHGEB_VALUEColumn)
 
-         _SACHGEB_VALUEDBColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("SACHGEB_VALUEDB", table2.VALUEDBColumn, Nothing, Nothing)
+         _SACHGEB_VALUEDBColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("SACHGEB_VALUEDB", sachgebTable.VALUEDBColumn, Nothing, Nothing)
          Columns.Add(_SACHGEB_VALUEDBColumn)
 
-         _SACHGEB_VALUEFICColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("SACHGEB_VALUEFIC", table2.VALUEFICColumn, Nothing, Nothing)
+         _SACHGEB_VALUEFICColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("SACHGEB_VALUEFIC", sachgebTable.VALUEFICColumn, Nothing, Nothing)
          Columns.Add(_SACHGEB_VALUEFICColumn)
 
-         _SACHGEB_VALUEINFOCONDPARAMColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("SACHGEB_VALUEINFOCONDPARAM", table2.VALUEINFOCONDPARAMColumn, Nothing, Nothing)
+         _SACHGEB_VALUEINFOCONDPARAMColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("SACHGEB_VALUEINFOCONDPARAM", sachgebTable.VALUEINFOCONDPARAMColumn, Nothing, Nothing)
          Columns.Add(_SACHGEB_VALUEINFOCONDPARAMColumn)
 
-         _SACHGEB_VALUEQMODEColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("SACHGEB_VALUEQMODE", table2.VALUEQMODEColumn, Nothing, Nothing)
+         _SACHGEB_VALUEQMODEColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("SACHGEB_VALUEQMODE", sachgebTable.VALUEQMODEColumn, Nothing, Nothing)
          Columns.Add(_SACHGEB_VALUEQMODEColumn)
 
-         _UIDBEA_VALUEColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("UIDBEA_VALUE", table3.VALUEColumn, Nothing, Nothing)
+         _UIDBEA_VALUEColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("UIDBEA_VALUE", uidbeaTable.VALUEColumn, Nothing, Nothing)
          Columns.Add(_UIDBEA_VALUEColumn)
 
-         _UIDBEA_VALUE1Column = New ObroFen.Data.Generic.ModelColumn(Of String, String)("UIDBEA_VALUE1", table3.VALUE1Column, Nothing, Nothing)
+         _UIDBEA_VALUE1Column = New ObroFen.Data.Generic.ModelColumn(Of String, String)("UIDBEA_VALUE1", uidbeaTable.VALUE1Column, Nothing, Nothing)
          Columns.Add(_UIDBEA_VALUE1Column)
 
-         _UIDBEA_VALUEDBColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("UIDBEA_VALUEDB", table3.VALUEDBColumn, Nothing, Nothing)
+         _UIDBEA_VALUEDBColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("UIDBEA_VALUEDB", uidbeaTable.VALUEDBColumn, Nothing, Nothing)
          Columns.Add(_UIDBEA_VALUEDBColumn)
 
-         _UIDBEA_VALUEFICColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("UIDBEA_VALUEFIC", table3.VALUEFICColumn, Nothing, Nothing)
+         _UIDBEA_VALUEFICColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("UIDBEA_VALUEFIC", uidbeaTable.VALUEFICColumn, Nothing, Nothing)
          Columns.Add(_UIDBEA_VALUEFICColumn)
 
-         _UIDBEA_VALUEINFOCONDPARAMColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("UIDBEA_VALUEINFOCONDPARAM", table3.VALUEINFOCONDPARAMColumn, Nothing, Nothing)
+         _UIDBEA_VALUEINFOCONDPARAMColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("UIDBEA_VALUEINFOCONDPARAM", uidbeaTable.VALUEINFOCONDPARAMColumn, Nothing, Nothing)
          Columns.Add(_UIDBEA_VALUEINFOCONDPARAMColumn)
 
-         _UIDBEA_VALUEQMODEColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("UIDBEA_VALUEQMODE", table3.VALUEQMODEColumn, Nothing, Nothing)
+         _UIDBEA_VALUEQMODEColumn = New ObroFen.Data.Generic.ModelColumn(Of String, String)("UIDBEA_VALUEQMODE", uidbeaTable.VALUEQMODEColumn, Nothing, Nothing)
          Columns.Add(_UIDBEA_VALUEQMODEColumn)
 
       End Sub
@@ -1066,19 +1066,19 @@ Namespace BaseTypes.P6.DOKU
                Get
                   ' Goes through SACHGEB_Row, so a missing child row is created before it is read.
                   ' A freshly created row's VALUEDB starts at the column default Nothing.
-                  Return CType(SACHGEB_Row, SACHGEBTable.SACHGEBRow).VALUEDB
+                  Return SACHGEB_Row.VALUEDB
                End Get
                Set(ByVal value As String)
                   ' Writes happen only when Compare.String reports a difference, so assigning an
                   ' unchanged value leaves the row untouched. VALUEDB and VALUE are always set
                   ' together to the same value.
-                  Dim ert As SACHGEBTable.SACHGEBRow = SACHGEB_Row
+                  Dim childRow As SACHGEBTable.SACHGEBRow = SACHGEB_Row
 
-                  If Not Compare.String(ert.VALUEDB, value) Then
-                     ert.VALUEDB = value
-                     ert.VALUE = value ' value
+                  If Not Compare.String(childRow.VALUEDB, value) Then
+                     childRow.VALUEDB = value
+                     childRow.VALUE = value ' value
                   End If
-                  ert = Nothing
+                  childRow = Nothing
                End Set
             End Property
             ''' <summary>Get or set the distinct formatted value (VALUE) of the default Sub-Table-Value (VALUE)
@@ -1091,7 +1091,7 @@ Namespace BaseTypes.P6.DOKU
                Get
                   ' Also goes through SACHGEB_Row, so reading the description can create the child
                   ' row too.
-                  Return CType(SACHGEB_Row, SACHGEBTable.SACHGEBRow).VALUE
+                  Return SACHGEB_Row.VALUE
                End Get
 
             End Property
@@ -1137,18 +1137,18 @@ Namespace BaseTypes.P6.DOKU
             Public Property UIDBEA() As String
                Get
                   ' Reading can create the UIDBEA row. A new row's VALUEDB starts as Nothing.
-                  Return CType(UIDBEA_Row, UIDBEATable.UIDBEARow).VALUEDB
+                  Return UIDBEA_Row.VALUEDB
                End Get
                Set(ByVal value As String)
-                  Dim ert As UIDBEATable.UIDBEARow = UIDBEA_Row
+                  Dim childRow As UIDBEATable.UIDBEARow = UIDBEA_Row
 
                   ' Same rule as SACHGEB, but every change also resets VALUE1.
-                  If Not Compare.String(ert.VALUEDB, value) Then
-                     ert.VALUEDB = value
-                     ert.VALUE = value ' value
-                     ert.VALUE1 = Nothing ' no value
+                  If Not Compare.String(childRow.VALUEDB, value) Then
+                     childRow.VALUEDB = value
+                     childRow.VALUE = value ' value
+                     childRow.VALUE1 = Nothing ' no value
                   End If
-                  ert = Nothing
+                  childRow = Nothing
                End Set
             End Property
             ''' <summary>Get or set the distinct formatted value (VALUE) of the default Sub-Table-Value (VALUE)
@@ -1160,7 +1160,7 @@ Namespace BaseTypes.P6.DOKU
             Public ReadOnly Property UIDBEA_DESC() As String
                Get
                   ' Reading the description can create the UIDBEA row as well.
-                  Return CType(UIDBEA_Row, UIDBEATable.UIDBEARow).VALUE
+                  Return UIDBEA_Row.VALUE
                End Get
 
             End Property
@@ -1207,18 +1207,18 @@ Namespace BaseTypes.P6.DOKU
                Get
                   ' Reading can create the USERDATAENIDBER row. A new row's VALUEDB starts as
                   ' Nothing.
-                  Return CType(USERDATAENIDBER_Row, USERDATAENIDBERTable.USERDATAENIDBERRow).VALUEDB
+                  Return USERDATAENIDBER_Row.VALUEDB
                End Get
                Set(ByVal value As String)
                   ' Writes only when Compare.String reports a difference. VALUEDB and VALUE are
                   ' set together; the ID columns are never touched here.
-                  Dim ert As USERDATAENIDBERTable.USERDATAENIDBERRow = USERDATAENIDBER_Row
+                  Dim childRow As USERDATAENIDBERTable.USERDATAENIDBERRow = USERDATAENIDBER_Row
 
-                  If Not Compare.String(ert.VALUEDB, value) Then
-                     ert.VALUEDB = value
-                     ert.VALUE = value ' value
+                  If Not Compare.String(childRow.VALUEDB, value) Then
+                     childRow.VALUEDB = value
+                     childRow.VALUE = value ' value
                   End If
-                  ert = Nothing
+                  childRow = Nothing
                End Set
             End Property
             ''' <summary>Get or set the distinct formatted value (VALUE) of the default Sub-Table-Value (VALUE)
@@ -1230,7 +1230,7 @@ Namespace BaseTypes.P6.DOKU
             Public ReadOnly Property LastModifiedBy_DESC() As String
                Get
                   ' Reading the description can create the USERDATAENIDBER row.
-                  Return CType(USERDATAENIDBER_Row, USERDATAENIDBERTable.USERDATAENIDBERRow).VALUE
+                  Return USERDATAENIDBER_Row.VALUE
                End Get
 
             End Property
@@ -1277,18 +1277,18 @@ Namespace BaseTypes.P6.DOKU
                Get
                   ' Reading can create the USERDATZUIDBER row. A new row's VALUEDB starts as
                   ' Nothing.
-                  Return CType(USERDATZUIDBER_Row, USERDATZUIDBERTable.USERDATZUIDBERRow).VALUEDB
+                  Return USERDATZUIDBER_Row.VALUEDB
                End Get
                Set(ByVal value As String)
                   ' Writes only when Compare.String reports a difference. VALUEDB and VALUE are
                   ' set together; the ID columns are never touched here.
-                  Dim ert As USERDATZUIDBERTable.USERDATZUIDBERRow = USERDATZUIDBER_Row
+                  Dim childRow As USERDATZUIDBERTable.USERDATZUIDBERRow = USERDATZUIDBER_Row
 
-                  If Not Compare.String(ert.VALUEDB, value) Then
-                     ert.VALUEDB = value
-                     ert.VALUE = value ' value
+                  If Not Compare.String(childRow.VALUEDB, value) Then
+                     childRow.VALUEDB = value
+                     childRow.VALUE = value ' value
                   End If
-                  ert = Nothing
+                  childRow = Nothing
                End Set
             End Property
             ''' <summary>Get or set the distinct formatted value (VALUE) of the default Sub-Table-Value (VALUE)
@@ -1300,7 +1300,7 @@ Namespace BaseTypes.P6.DOKU
             Public ReadOnly Property Author_DESC() As String
                Get
                   ' Reading the description can create the USERDATZUIDBER row.
-                  Return CType(USERDATZUIDBER_Row, USERDATZUIDBERTable.USERDATZUIDBERRow).VALUE
+                  Return USERDATZUIDBER_Row.VALUE
                End Get
 
             End Property
