@@ -198,26 +198,26 @@ Partial Public Class ADRSST08View
             Public ReadOnly Property INTBEAABANRED_Row As INTBEAABANREDTable.INTBEAABANREDRow
                 Get
                     'Verweis auf Lookup-Tabelle besorgen lassen
-                    Dim lut As INTBEAABANREDTable = GetSafeChildTableProperties("INTBEAABANRED")
+                    Dim lookupTable As INTBEAABANREDTable = GetSafeChildTableProperties("INTBEAABANRED")
 
                     ' All lookup rows whose REFPKEY equals this row's PKEY, taken from the REFPKEY
                     ' index instead of a scan of the table.
-                    Dim lur As ObroFen.Data.Collections.ModelRowCollection = lut.IndexContainer.GetIndex(lut.REFPKEYColumn).Rows(PKEY)
+                    Dim lookupRows As ObroFen.Data.Collections.ModelRowCollection = lookupTable.IndexContainer.GetIndex(lookupTable.REFPKEYColumn).Rows(PKEY)
                     ' Count is used as a Boolean, so any nonzero count means found. With several
                     ' matching rows, only the first is used and the others are ignored.
-                    If lur.Count Then
-                        Return lur(0)
+                    If lookupRows.Count Then
+                        Return lookupRows(0)
                     Else
-                        Dim x As INTBEAABANREDTable.INTBEAABANREDRow = lut.NewRow
+                        Dim lookupRow As INTBEAABANREDTable.INTBEAABANREDRow = lookupTable.NewRow
                         ' Format "N" gives 32 hex digits with no hyphens. This replaces the key
                         ' that InitRow set from RowIdentifier.
-                        x.PKEY = System.Guid.NewGuid.ToString("N") 'Neue PKEY-Value generieren lassen
+                        lookupRow.PKEY = System.Guid.NewGuid.ToString("N") 'Neue PKEY-Value generieren lassen
                         ' REFPKEY is set before AddRow so the row enters the table already linked.
                         ' The next read then finds it through the index instead of creating
                         ' another row.
-                        x.REFPKEY = PKEY
-                        lut.AddRow(x)
-                        Return x
+                        lookupRow.REFPKEY = PKEY
+                        lookupTable.AddRow(lookupRow)
+                        Return lookupRow
                     End If
 
                 End Get
@@ -231,14 +231,14 @@ Partial Public Class ADRSST08View
                     Return INTBEAABANRED_Row.VALUEDB
                 End Get
                 Set(Value As String)
-                    Dim x As INTBEAABANREDTable.INTBEAABANREDRow = INTBEAABANRED_Row
+                    Dim lookupRow As INTBEAABANREDTable.INTBEAABANREDRow = INTBEAABANRED_Row
                     ' Writes only when Compare.String reports a difference. Assigning the current
                     ' code leaves the lookup row untouched.
-                    If Not ObroFen.Common.CommonFunctions.Compare.String(x.VALUEDB, Value) Then
-                        x.VALUEDB = Value
+                    If Not ObroFen.Common.CommonFunctions.Compare.String(lookupRow.VALUEDB, Value) Then
+                        lookupRow.VALUEDB = Value
                         ' The description is overwritten with the raw code. After a change,
                         ' INTBEAABANRED_DESC returns the code until VALUE is filled in again.
-                        x.VALUE = Value
+                        lookupRow.VALUE = Value
                     End If
                 End Set
             End Property
@@ -258,17 +258,17 @@ Partial Public Class ADRSST08View
             Public ReadOnly Property ANSPFREMD_Row As ANSPFREMDTable.ANSPFREMDRow
                 Get
                     'Verweis auf Lookup-Tabelle besorgen lassen
-                    Dim lut As ANSPFREMDTable = GetSafeChildTableProperties("ANSPFREMD")
+                    Dim lookupTable As ANSPFREMDTable = GetSafeChildTableProperties("ANSPFREMD")
 
-                    Dim lur As ObroFen.Data.Collections.ModelRowCollection = lut.IndexContainer.GetIndex(lut.REFPKEYColumn).Rows(PKEY)
-                    If lur.Count Then
-                        Return lur(0)
+                    Dim lookupRows As ObroFen.Data.Collections.ModelRowCollection = lookupTable.IndexContainer.GetIndex(lookupTable.REFPKEYColumn).Rows(PKEY)
+                    If lookupRows.Count Then
+                        Return lookupRows(0)
                     Else
-                        Dim x As ANSPFREMDTable.ANSPFREMDRow = lut.NewRow
-                        x.PKEY = System.Guid.NewGuid.ToString("N") 'Neue PKEY-Value generieren lassen
-                        x.REFPKEY = PKEY
-                        lut.AddRow(x)
-                        Return x
+                        Dim lookupRow As ANSPFREMDTable.ANSPFREMDRow = lookupTable.NewRow
+                        lookupRow.PKEY = System.Guid.NewGuid.ToString("N") 'Neue PKEY-Value generieren lassen
+                        lookupRow.REFPKEY = PKEY
+                        lookupTable.AddRow(lookupRow)
+                        Return lookupRow
                     End If
 
                 End Get
@@ -278,12 +278,12 @@ Partial Public Class ADRSST08View
                     Return ANSPFREMD_Row.VALUEDB
                 End Get
                 Set(Value As String)
-                    Dim x As ANSPFREMDTable.ANSPFREMDRow = ANSPFREMD_Row
+                    Dim lookupRow As ANSPFREMDTable.ANSPFREMDRow = ANSPFREMD_Row
                     ' Changes only on a difference, and the description is replaced by the code,
                     ' as for INTBEAABANRED.
-                    If Not ObroFen.Common.CommonFunctions.Compare.String(x.VALUEDB, Value) Then
-                        x.VALUEDB = Value
-                        x.VALUE = Value
+                    If Not ObroFen.Common.CommonFunctions.Compare.String(lookupRow.VALUEDB, Value) Then
+                        lookupRow.VALUEDB = Value
+                        lookupRow.VALUE = Value
                     End If
                 End Set
             End Property
@@ -299,17 +299,17 @@ Partial Public Class ADRSST08View
             Public ReadOnly Property BEABANRED_Row As BEABANREDTable.BEABANREDRow
                 Get
                     'Verweis auf Lookup-Tabelle besorgen lassen
-                    Dim lut As BEABANREDTable = GetSafeChildTableProperties("BEABANRED")
+                    Dim lookupTable As BEABANREDTable = GetSafeChildTableProperties("BEABANRED")
 
-                    Dim lur As ObroFen.Data.Collections.ModelRowCollection = lut.IndexContainer.GetIndex(lut.REFPKEYColumn).Rows(PKEY)
-                    If lur.Count Then
-                        Return lur(0)
+                    Dim lookupRows As ObroFen.Data.Collections.ModelRowCollection = lookupTable.IndexContainer.GetIndex(lookupTable.REFPKEYColumn).Rows(PKEY)
+                    If lookupRows.Count Then
+                        Return lookupRows(0)
                     Else
-                        Dim x As BEABANREDTable.BEABANREDRow = lut.NewRow
-                        x.PKEY = System.Guid.NewGuid.ToString("N") 'Neue PKEY-Value generieren lassen
-                        x.REFPKEY = PKEY
-                        lut.AddRow(x)
-                        Return x
+                        Dim lookupRow As BEABANREDTable.BEABANREDRow = lookupTable.NewRow
+                        lookupRow.PKEY = System.Guid.NewGuid.ToString("N") 'Neue PKEY-Value generieren lassen
+                        lookupRow.REFPKEY = PKEY
+                        lookupTable.AddRow(lookupRow)
+                        Return lookupRow
                     End If
 
                 End Get
@@ -319,17 +319,17 @@ Partial Public Class ADRSST08View
                     Return BEABANRED_Row.VALUEDB
                 End Get
                 Set(Value As String)
-                    Dim x As BEABANREDTable.BEABANREDRow = BEABANRED_Row
-                    If Not ObroFen.Common.CommonFunctions.Compare.String(x.VALUEDB, Value) Then
-                        x.VALUEDB = Value
-                        x.VALUE = Value
+                    Dim lookupRow As BEABANREDTable.BEABANREDRow = BEABANRED_Row
+                    If Not ObroFen.Common.CommonFunctions.Compare.String(lookupRow.VALUEDB, Value) Then
+                        lookupRow.VALUEDB = Value
+                        lookupRow.VALUE = Value
                         ' VALUE1 to VALUE5 describe the previous code, so they are cleared
                         ' together with it. INTBEAABANRED and ANSPFREMD have no such columns.
-                        x.VALUE1 = Nothing
-                        x.VALUE2 = Nothing
-                        x.VALUE3 = Nothing
-                        x.VALUE4 = Nothing
-                        x.VALUE5 = Nothing
+                        lookupRow.VALUE1 = Nothing
+                        lookupRow.VALUE2 = Nothing
+                        lookupRow.VALUE3 = Nothing
+                        lookupRow.VALUE4 = Nothing
+                        lookupRow.VALUE5 = Nothing
                     End If
                 End Set
             End Property
@@ -344,17 +344,17 @@ Partial Public Class ADRSST08View
             Public ReadOnly Property BEABABRED_Row As BEABABREDTable.BEABABREDRow
                 Get
                     'Verweis auf Lookup-Tabelle besorgen lassen
-                    Dim lut As BEABABREDTable = GetSafeChildTableProperties("BEABABRED")
+                    Dim lookupTable As BEABABREDTable = GetSafeChildTableProperties("BEABABRED")
 
-                    Dim lur As ObroFen.Data.Collections.ModelRowCollection = lut.IndexContainer.GetIndex(lut.REFPKEYColumn).Rows(PKEY)
-                    If lur.Count Then
-                        Return lur(0)
+                    Dim lookupRows As ObroFen.Data.Collections.ModelRowCollection = lookupTable.IndexContainer.GetIndex(lookupTable.REFPKEYColumn).Rows(PKEY)
+                    If lookupRows.Count Then
+                        Return lookupRows(0)
                     Else
-                        Dim x As BEABABREDTable.BEABABREDRow = lut.NewRow
-                        x.PKEY = System.Guid.NewGuid.ToString("N") 'Neue PKEY-Value generieren lassen
-                        x.REFPKEY = PKEY
-                        lut.AddRow(x)
-                        Return x
+                        Dim lookupRow As BEABABREDTable.BEABABREDRow = lookupTable.NewRow
+                        lookupRow.PKEY = System.Guid.NewGuid.ToString("N") 'Neue PKEY-Value generieren lassen
+                        lookupRow.REFPKEY = PKEY
+                        lookupTable.AddRow(lookupRow)
+                        Return lookupRow
                     End If
 
                 End Get
@@ -364,17 +364,17 @@ Partial Public Class ADRSST08View
                     Return BEABABRED_Row.VALUEDB
                 End Get
                 Set(Value As String)
-                    Dim x As BEABABREDTable.BEABABREDRow = BEABABRED_Row
-                    If Not ObroFen.Common.CommonFunctions.Compare.String(x.VALUEDB, Value) Then
-                        x.VALUEDB = Value
-                        x.VALUE = Value
+                    Dim lookupRow As BEABABREDTable.BEABABREDRow = BEABABRED_Row
+                    If Not ObroFen.Common.CommonFunctions.Compare.String(lookupRow.VALUEDB, Value) Then
+                        lookupRow.VALUEDB = Value
+                        lookupRow.VALUE = Value
                         ' As for BEABANRED, the extra attributes of the old code are cleared when
                         ' the code changes.
-                        x.VALUE1 = Nothing
-                        x.VALUE2 = Nothing
-                        x.VALUE3 = Nothing
-                        x.VALUE4 = Nothing
-                        x.VALUE5 = Nothing
+                        lookupRow.VALUE1 = Nothing
+                        lookupRow.VALUE2 = Nothing
+                        lookupRow.VALUE3 = Nothing
+                        lookupRow.VALUE4 = Nothing
+                        lookupRow.VALUE5 = Nothing
                     End If
                 End Set
             End Property
