@@ -132,35 +132,35 @@ Namespace BaseTypes.GS.TMPL
         Protected Overrides Sub CreateColumns()
             ' "TMPL" must match the name the table was given in its constructor, or this lookup
             ' does not find the table.
-            Dim st As TMPLTable = Tables("TMPL")
+            Dim tmplTable As TMPLTable = Tables("TMPL")
 
             '** create base columns **
-            _TMPL_CONTEXTColumn = New ModelColumn(Of String, String)("TMPL_CONTEXT", st.CONTEXTColumn, Nothing, Nothing)
+            _TMPL_CONTEXTColumn = New ModelColumn(Of String, String)("TMPL_CONTEXT", tmplTable.CONTEXTColumn, Nothing, Nothing)
 
             Columns.Add(_TMPL_CONTEXTColumn)
 
 
-            _TMPL_PKEYColumn = New ModelColumn(Of String, String)("TMPL_PKEY", st.PKEYColumn, Nothing, Nothing)
+            _TMPL_PKEYColumn = New ModelColumn(Of String, String)("TMPL_PKEY", tmplTable.PKEYColumn, Nothing, Nothing)
 
             Columns.Add(_TMPL_PKEYColumn)
 
 
-            _TMPL_RELPATHColumn = New ModelColumn(Of String, String)("TMPL_RELPATH", st.RELPATHColumn, Nothing, Nothing)
+            _TMPL_RELPATHColumn = New ModelColumn(Of String, String)("TMPL_RELPATH", tmplTable.RELPATHColumn, Nothing, Nothing)
 
             Columns.Add(_TMPL_RELPATHColumn)
 
 
-            _TMPL_SYMBOLNAMEColumn = New ModelColumn(Of String, String)("TMPL_SYMBOLNAME", st.SYMBOLNAMEColumn, Nothing, Nothing)
+            _TMPL_SYMBOLNAMEColumn = New ModelColumn(Of String, String)("TMPL_SYMBOLNAME", tmplTable.SYMBOLNAMEColumn, Nothing, Nothing)
 
             Columns.Add(_TMPL_SYMBOLNAMEColumn)
 
 
-            _TMPL_TEMPLATEFILENAMEColumn = New ModelColumn(Of String, String)("TMPL_TEMPLATEFILENAME", st.TEMPLATEFILENAMEColumn, Nothing, Nothing)
+            _TMPL_TEMPLATEFILENAMEColumn = New ModelColumn(Of String, String)("TMPL_TEMPLATEFILENAME", tmplTable.TEMPLATEFILENAMEColumn, Nothing, Nothing)
 
             Columns.Add(_TMPL_TEMPLATEFILENAMEColumn)
 
 
-            _TMPL_VERSIONColumn = New ModelColumn(Of String, String)("TMPL_VERSION", st.VERSIONColumn, Nothing, Nothing)
+            _TMPL_VERSIONColumn = New ModelColumn(Of String, String)("TMPL_VERSION", tmplTable.VERSIONColumn, Nothing, Nothing)
 
             Columns.Add(_TMPL_VERSIONColumn)
 
@@ -488,12 +488,12 @@ Namespace BaseTypes.GS.TMPL
                 Public Default ReadOnly Property TMPLST01_Row(rowIndex As Integer, Optional ensureRow As Boolean = False) As TMPLST01View.TMPLST01Table.TMPLST01Row
                     Get
 
-                        Dim t = CType(GetSafeChildTableProperties("TMPLST01"), TMPLST01View.TMPLST01Table)
+                        Dim childTable = CType(GetSafeChildTableProperties("TMPLST01"), TMPLST01View.TMPLST01Table)
 
                         ' The lookup keys on this row's PKEY, so it finds only children whose
                         ' REFPKEY matches. Changing PKEY afterwards points this accessor at a
                         ' different set of children.
-                        Dim rows = t.IndexContainer.GetIndex(t.REFPKEYColumn).Rows(PKEY)
+                        Dim rows = childTable.IndexContainer.GetIndex(childTable.REFPKEYColumn).Rows(PKEY)
 
                         Dim result As TMPLST01View.TMPLST01Table.TMPLST01Row
 
@@ -506,7 +506,7 @@ Namespace BaseTypes.GS.TMPL
                             ' makes the new row show up in rows, which the REFPKEY index lookup
                             ' above provides.
                             Do
-                                result = CType(t.NewRow(), TMPLST01View.TMPLST01Table.TMPLST01Row)
+                                result = CType(childTable.NewRow(), TMPLST01View.TMPLST01Table.TMPLST01Row)
 
                                 ' Format "N" gives 32 hex digits without hyphens, so every added
                                 ' child gets a fresh key instead of the table's initial primary
@@ -523,7 +523,7 @@ Namespace BaseTypes.GS.TMPL
                                 ' zero-based position among this parent's children.
                                 result.IDX = rows.Count
 
-                                t.AddRow(result)
+                                childTable.AddRow(result)
 
                             Loop While rows.Count <= rowIndex
                         Else
@@ -536,9 +536,9 @@ Namespace BaseTypes.GS.TMPL
 
                 Public ReadOnly Property TMPLST01_Rows As IEnumerable(Of TMPLST01View.TMPLST01Table.TMPLST01Row)
                     Get
-                        Dim t = CType(GetSafeChildTableProperties("TMPLST01"), TMPLST01View.TMPLST01Table)
+                        Dim childTable = CType(GetSafeChildTableProperties("TMPLST01"), TMPLST01View.TMPLST01Table)
 
-                        Dim rows = t.IndexContainer.GetIndex(t.REFPKEYColumn).Rows(PKEY)
+                        Dim rows = childTable.IndexContainer.GetIndex(childTable.REFPKEYColumn).Rows(PKEY)
                         ' Yields only this parent's TMPLST01 children. Unlike TMPLST01_Row, it
                         ' never adds rows.
                         Return rows.AsEnumerable(Of TMPLST01View.TMPLST01Table.TMPLST01Row)()
@@ -552,9 +552,9 @@ Namespace BaseTypes.GS.TMPL
                 Public ReadOnly Property TMPLST02_Row(rowIndex As Integer, Optional ensureRow As Boolean = False) As TMPLST02View.TMPLST02Table.TMPLST02Row
                     Get
 
-                        Dim t = CType(GetSafeChildTableProperties("TMPLST02"), TMPLST02View.TMPLST02Table)
+                        Dim childTable = CType(GetSafeChildTableProperties("TMPLST02"), TMPLST02View.TMPLST02Table)
 
-                        Dim rows = t.IndexContainer.GetIndex(t.REFPKEYColumn).Rows(PKEY)
+                        Dim rows = childTable.IndexContainer.GetIndex(childTable.REFPKEYColumn).Rows(PKEY)
 
                         Dim result As TMPLST02View.TMPLST02Table.TMPLST02Row
 
@@ -562,7 +562,7 @@ Namespace BaseTypes.GS.TMPL
                             result = CType(rows(rowIndex), TMPLST02View.TMPLST02Table.TMPLST02Row)
                         ElseIf ensureRow Then
                             Do
-                                result = CType(t.NewRow(), TMPLST02View.TMPLST02Table.TMPLST02Row)
+                                result = CType(childTable.NewRow(), TMPLST02View.TMPLST02Table.TMPLST02Row)
 
                                 result.PKEY = Guid.NewGuid().ToString("N")
 
@@ -570,7 +570,7 @@ Namespace BaseTypes.GS.TMPL
 
                                 result.IDX = rows.Count
 
-                                t.AddRow(result)
+                                childTable.AddRow(result)
 
                             Loop While rows.Count <= rowIndex
                         Else
@@ -583,9 +583,9 @@ Namespace BaseTypes.GS.TMPL
 
                 Public ReadOnly Property TMPLST02_Rows As IEnumerable(Of TMPLST02View.TMPLST02Table.TMPLST02Row)
                     Get
-                        Dim t = CType(GetSafeChildTableProperties("TMPLST02"), TMPLST02View.TMPLST02Table)
+                        Dim childTable = CType(GetSafeChildTableProperties("TMPLST02"), TMPLST02View.TMPLST02Table)
 
-                        Dim rows = t.IndexContainer.GetIndex(t.REFPKEYColumn).Rows(PKEY)
+                        Dim rows = childTable.IndexContainer.GetIndex(childTable.REFPKEYColumn).Rows(PKEY)
                         Return rows.AsEnumerable(Of TMPLST02View.TMPLST02Table.TMPLST02Row)()
                     End Get
                 End Property

@@ -471,17 +471,17 @@ Public Class BV_ANSPGRLFDNRBERView
                     ' row.
                     Dim result As ModelRowCollection = childT.IndexContainer.GetIndex({childT.REFPKEYColumn}).Rows(PKEY)
                     If result.Count = 0 Then
-                        Dim res As ANSPGRLFDNRBERTable.ANSPGRLFDNRBERRow = DirectCast(childT.NewRow(), ANSPGRLFDNRBERTable.ANSPGRLFDNRBERRow)
+                        Dim childRow As ANSPGRLFDNRBERTable.ANSPGRLFDNRBERRow = DirectCast(childT.NewRow(), ANSPGRLFDNRBERTable.ANSPGRLFDNRBERRow)
                         ' The "N" format writes the GUID as 32 hexadecimal digits with no hyphens.
                         ' The usual 8-4-4-4-12 grouping becomes one 32-character string.
-                        res.PKEY = System.Guid.NewGuid.ToString("N")
+                        childRow.PKEY = System.Guid.NewGuid.ToString("N")
                         ' Must equal this row's PKEY. Without it, the next lookup through the
                         ' REFPKEY index would miss this row and create yet another one.
-                        res.REFPKEY = PKEY
+                        childRow.REFPKEY = PKEY
                         ' IDX and the value columns keep what NewRow gave them. The row only
                         ' becomes visible to later lookups once it has been added here.
-                        childT.AddRow(res)
-                        Return res
+                        childT.AddRow(childRow)
+                        Return childRow
                     End If
                     ' When several child rows share this REFPKEY, only the first one in the
                     ' collection is used. The others are neither read nor written by the members
@@ -531,11 +531,11 @@ Public Class BV_ANSPGRLFDNRBERView
                     Dim childT As ANSPGRMITGLBERTable = DirectCast(GetSafeChildTableProperties("ANSPGRMITGLBER"), ANSPGRMITGLBERTable)
                     Dim result As ModelRowCollection = childT.IndexContainer.GetIndex({childT.REFPKEYColumn}).Rows(PKEY)
                     If result.Count = 0 Then
-                        Dim res As ANSPGRMITGLBERTable.ANSPGRMITGLBERRow = DirectCast(childT.NewRow(), ANSPGRMITGLBERTable.ANSPGRMITGLBERRow)
-                        res.PKEY = System.Guid.NewGuid.ToString("N")
-                        res.REFPKEY = PKEY
-                        childT.AddRow(res)
-                        Return res
+                        Dim childRow As ANSPGRMITGLBERTable.ANSPGRMITGLBERRow = DirectCast(childT.NewRow(), ANSPGRMITGLBERTable.ANSPGRMITGLBERRow)
+                        childRow.PKEY = System.Guid.NewGuid.ToString("N")
+                        childRow.REFPKEY = PKEY
+                        childT.AddRow(childRow)
+                        Return childRow
                     End If
                     Return DirectCast(result(0), ANSPGRMITGLBERTable.ANSPGRMITGLBERRow)
                 End Get
@@ -577,11 +577,11 @@ Public Class BV_ANSPGRLFDNRBERView
                     Dim childT As ANSPGRKRZNAMEBERTable = DirectCast(GetSafeChildTableProperties("ANSPGRKRZNAMEBER"), ANSPGRKRZNAMEBERTable)
                     Dim result As ModelRowCollection = childT.IndexContainer.GetIndex({childT.REFPKEYColumn}).Rows(PKEY)
                     If result.Count = 0 Then
-                        Dim res As ANSPGRKRZNAMEBERTable.ANSPGRKRZNAMEBERRow = DirectCast(childT.NewRow(), ANSPGRKRZNAMEBERTable.ANSPGRKRZNAMEBERRow)
-                        res.PKEY = System.Guid.NewGuid.ToString("N")
-                        res.REFPKEY = PKEY
-                        childT.AddRow(res)
-                        Return res
+                        Dim childRow As ANSPGRKRZNAMEBERTable.ANSPGRKRZNAMEBERRow = DirectCast(childT.NewRow(), ANSPGRKRZNAMEBERTable.ANSPGRKRZNAMEBERRow)
+                        childRow.PKEY = System.Guid.NewGuid.ToString("N")
+                        childRow.REFPKEY = PKEY
+                        childT.AddRow(childRow)
+                        Return childRow
                     End If
                     Return DirectCast(result(0), ANSPGRKRZNAMEBERTable.ANSPGRKRZNAMEBERRow)
                 End Get
@@ -623,11 +623,11 @@ Public Class BV_ANSPGRLFDNRBERView
                     Dim childT As ANSPGRANSAUFBBERTable = DirectCast(GetSafeChildTableProperties("ANSPGRANSAUFBBER"), ANSPGRANSAUFBBERTable)
                     Dim result As ModelRowCollection = childT.IndexContainer.GetIndex({childT.REFPKEYColumn}).Rows(PKEY)
                     If result.Count = 0 Then
-                        Dim res As ANSPGRANSAUFBBERTable.ANSPGRANSAUFBBERRow = DirectCast(childT.NewRow(), ANSPGRANSAUFBBERTable.ANSPGRANSAUFBBERRow)
-                        res.PKEY = System.Guid.NewGuid.ToString("N")
-                        res.REFPKEY = PKEY
-                        childT.AddRow(res)
-                        Return res
+                        Dim childRow As ANSPGRANSAUFBBERTable.ANSPGRANSAUFBBERRow = DirectCast(childT.NewRow(), ANSPGRANSAUFBBERTable.ANSPGRANSAUFBBERRow)
+                        childRow.PKEY = System.Guid.NewGuid.ToString("N")
+                        childRow.REFPKEY = PKEY
+                        childT.AddRow(childRow)
+                        Return childRow
                     End If
                     Return DirectCast(result(0), ANSPGRANSAUFBBERTable.ANSPGRANSAUFBBERRow)
                 End Get

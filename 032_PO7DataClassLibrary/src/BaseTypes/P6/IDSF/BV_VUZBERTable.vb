@@ -72,13 +72,13 @@ Namespace BaseTypes.P6.IDSF
       ''' CreateRelation calls and the _Row properties.
       ''' </summary>
       Protected Overridable Sub CreateChildTables()
-        Dim c0 As New VUZBERTable(Me)
-        Dim c1 As New VUZLDBERTable(Me)
-        Dim c2 As New VUZFIDBERTable(Me)
-        Dim c3 As New VUZUEBBERTable(Me)
-        Dim c4 As New VUZUIDBERTable(Me)
-        Dim c5 As New VUZSUBBERTable(Me)
-        Dim c6 As New VUZSUBMUIDBERTable(Me)
+        Dim vuzberTable As New VUZBERTable(Me)
+        Dim vuzldberTable As New VUZLDBERTable(Me)
+        Dim vuzfidberTable As New VUZFIDBERTable(Me)
+        Dim vuzuebberTable As New VUZUEBBERTable(Me)
+        Dim vuzuidberTable As New VUZUIDBERTable(Me)
+        Dim vuzsubberTable As New VUZSUBBERTable(Me)
+        Dim vuzsubmuidberTable As New VUZSUBMUIDBERTable(Me)
       End Sub
 
       Public Overrides Function [CreateView](ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ObroFen.Data.ModelView
@@ -181,9 +181,9 @@ Namespace BaseTypes.P6.IDSF
             Dim result As VUZBERTable.VUZBERRow
             ' Child rows are found through an index on REFPKEY, keyed by this row's PKEY. If
             ' several rows match, only the first is used and the rest are ignored.
-            Dim c As ModelRowCollection = tbl.IndexContainer.GetIndex(New ModelColumn() {tbl.REFPKEYColumn})(PKEY)
-            If c.Count <> 0 Then
-              result = CType(c(0), VUZBERTable.VUZBERRow)
+            Dim childRows As ModelRowCollection = tbl.IndexContainer.GetIndex(New ModelColumn() {tbl.REFPKEYColumn})(PKEY)
+            If childRows.Count <> 0 Then
+              result = CType(childRows(0), VUZBERTable.VUZBERRow)
             Else
               result = CType(tbl.NewRow, VUZBERTable.VUZBERRow)
               ' Replaces the key that InitRow wrote with a new GUID in "N" format: 32 hex digits
@@ -228,9 +228,9 @@ Namespace BaseTypes.P6.IDSF
           Get
             Dim tbl As VUZLDBERTable = GetSafeChildTableProperties("VUZLDBER")
             Dim result As VUZLDBERTable.VUZLDBERRow
-            Dim c As ModelRowCollection = tbl.IndexContainer.GetIndex(New ModelColumn() {tbl.REFPKEYColumn})(PKEY)
-            If c.Count <> 0 Then
-              result = CType(c(0), VUZLDBERTable.VUZLDBERRow)
+            Dim childRows As ModelRowCollection = tbl.IndexContainer.GetIndex(New ModelColumn() {tbl.REFPKEYColumn})(PKEY)
+            If childRows.Count <> 0 Then
+              result = CType(childRows(0), VUZLDBERTable.VUZLDBERRow)
             Else
               result = CType(tbl.NewRow, VUZLDBERTable.VUZLDBERRow)
               result.PKEY = System.Guid.NewGuid.ToString("N")
@@ -269,9 +269,9 @@ Namespace BaseTypes.P6.IDSF
           Get
             Dim tbl As VUZFIDBERTable = GetSafeChildTableProperties("VUZFIDBER")
             Dim result As VUZFIDBERTable.VUZFIDBERRow
-            Dim c As ModelRowCollection = tbl.IndexContainer.GetIndex(New ModelColumn() {tbl.REFPKEYColumn})(PKEY)
-            If c.Count <> 0 Then
-              result = CType(c(0), VUZFIDBERTable.VUZFIDBERRow)
+            Dim childRows As ModelRowCollection = tbl.IndexContainer.GetIndex(New ModelColumn() {tbl.REFPKEYColumn})(PKEY)
+            If childRows.Count <> 0 Then
+              result = CType(childRows(0), VUZFIDBERTable.VUZFIDBERRow)
             Else
               result = CType(tbl.NewRow, VUZFIDBERTable.VUZFIDBERRow)
               result.PKEY = System.Guid.NewGuid.ToString("N")
@@ -321,9 +321,9 @@ Namespace BaseTypes.P6.IDSF
           Get
             Dim tbl As VUZUEBBERTable = GetSafeChildTableProperties("VUZUEBBER")
             Dim result As VUZUEBBERTable.VUZUEBBERRow
-            Dim c As ModelRowCollection = tbl.IndexContainer.GetIndex(New ModelColumn() {tbl.REFPKEYColumn})(PKEY)
-            If c.Count <> 0 Then
-              result = CType(c(0), VUZUEBBERTable.VUZUEBBERRow)
+            Dim childRows As ModelRowCollection = tbl.IndexContainer.GetIndex(New ModelColumn() {tbl.REFPKEYColumn})(PKEY)
+            If childRows.Count <> 0 Then
+              result = CType(childRows(0), VUZUEBBERTable.VUZUEBBERRow)
             Else
               result = CType(tbl.NewRow, VUZUEBBERTable.VUZUEBBERRow)
               result.PKEY = System.Guid.NewGuid.ToString("N")
@@ -359,9 +359,9 @@ Namespace BaseTypes.P6.IDSF
           Get
             Dim tbl As VUZUIDBERTable = GetSafeChildTableProperties("VUZUIDBER")
             Dim result As VUZUIDBERTable.VUZUIDBERRow
-            Dim c As ModelRowCollection = tbl.IndexContainer.GetIndex(New ModelColumn() {tbl.REFPKEYColumn})(PKEY)
-            If c.Count <> 0 Then
-              result = CType(c(0), VUZUIDBERTable.VUZUIDBERRow)
+            Dim childRows As ModelRowCollection = tbl.IndexContainer.GetIndex(New ModelColumn() {tbl.REFPKEYColumn})(PKEY)
+            If childRows.Count <> 0 Then
+              result = CType(childRows(0), VUZUIDBERTable.VUZUIDBERRow)
             Else
               result = CType(tbl.NewRow, VUZUIDBERTable.VUZUIDBERRow)
               result.PKEY = System.Guid.NewGuid.ToString("N")
@@ -398,9 +398,9 @@ Namespace BaseTypes.P6.IDSF
           Get
             Dim tbl As VUZSUBBERTable = GetSafeChildTableProperties("VUZSUBBER")
             Dim result As VUZSUBBERTable.VUZSUBBERRow
-            Dim c As ModelRowCollection = tbl.IndexContainer.GetIndex(New ModelColumn() {tbl.REFPKEYColumn})(PKEY)
-            If c.Count <> 0 Then
-              result = CType(c(0), VUZSUBBERTable.VUZSUBBERRow)
+            Dim childRows As ModelRowCollection = tbl.IndexContainer.GetIndex(New ModelColumn() {tbl.REFPKEYColumn})(PKEY)
+            If childRows.Count <> 0 Then
+              result = CType(childRows(0), VUZSUBBERTable.VUZSUBBERRow)
             Else
               result = CType(tbl.NewRow, VUZSUBBERTable.VUZSUBBERRow)
               result.PKEY = System.Guid.NewGuid.ToString("N")
@@ -436,9 +436,9 @@ Namespace BaseTypes.P6.IDSF
           Get
             Dim tbl As VUZSUBMUIDBERTable = GetSafeChildTableProperties("VUZSUBMUIDBER")
             Dim result As VUZSUBMUIDBERTable.VUZSUBMUIDBERRow
-            Dim c As ModelRowCollection = tbl.IndexContainer.GetIndex(New ModelColumn() {tbl.REFPKEYColumn})(PKEY)
-            If c.Count <> 0 Then
-              result = CType(c(0), VUZSUBMUIDBERTable.VUZSUBMUIDBERRow)
+            Dim childRows As ModelRowCollection = tbl.IndexContainer.GetIndex(New ModelColumn() {tbl.REFPKEYColumn})(PKEY)
+            If childRows.Count <> 0 Then
+              result = CType(childRows(0), VUZSUBMUIDBERTable.VUZSUBMUIDBERRow)
             Else
               result = CType(tbl.NewRow, VUZSUBMUIDBERTable.VUZSUBMUIDBERRow)
               result.PKEY = System.Guid.NewGuid.ToString("N")

@@ -150,17 +150,17 @@ Partial Public Class BV_BEZFEGRUBERView
             ''' </summary>
             Public ReadOnly Property BEZFEGRUBER_Row As PO7DataClassLibrary.BaseTypes.P6.K270AKTE.BV_BEZFEGRUBERView.BEZFEGRUBERTable.BEZFEGRUBERRow
                 Get
-                    Dim vt_Ref As PO7DataClassLibrary.BaseTypes.P6.K270AKTE.BV_BEZFEGRUBERView.BEZFEGRUBERTable = CType(GetSafeChildTableProperties("BEZFEGRUBER"), PO7DataClassLibrary.BaseTypes.P6.K270AKTE.BV_BEZFEGRUBERView.BEZFEGRUBERTable)
-                    Dim vr_Rows As ObroFen.Data.Collections.ModelRowCollection = vt_Ref.IndexContainer.GetIndex(vt_Ref.REFPKEYColumn).Rows(PKEY)
-                    If vr_Rows.Count <> 0 Then
-                        Return CType(vr_Rows(0), BV_BEZFEGRUBERView.BEZFEGRUBERTable.BEZFEGRUBERRow)
+                    Dim childTable As PO7DataClassLibrary.BaseTypes.P6.K270AKTE.BV_BEZFEGRUBERView.BEZFEGRUBERTable = CType(GetSafeChildTableProperties("BEZFEGRUBER"), PO7DataClassLibrary.BaseTypes.P6.K270AKTE.BV_BEZFEGRUBERView.BEZFEGRUBERTable)
+                    Dim childRows As ObroFen.Data.Collections.ModelRowCollection = childTable.IndexContainer.GetIndex(childTable.REFPKEYColumn).Rows(PKEY)
+                    If childRows.Count <> 0 Then
+                        Return CType(childRows(0), BV_BEZFEGRUBERView.BEZFEGRUBERTable.BEZFEGRUBERRow)
                     Else
-                        Dim NewChildRow As BV_BEZFEGRUBERView.BEZFEGRUBERTable.BEZFEGRUBERRow = CType(vt_Ref.NewRow, BV_BEZFEGRUBERView.BEZFEGRUBERTable.BEZFEGRUBERRow)
+                        Dim NewChildRow As BV_BEZFEGRUBERView.BEZFEGRUBERTable.BEZFEGRUBERRow = CType(childTable.NewRow, BV_BEZFEGRUBERView.BEZFEGRUBERTable.BEZFEGRUBERRow)
                         ' The child gets a fresh GUID as key, 32 hex digits with no hyphens, which
                         ' replaces the row identifier set by its InitRow.
                         NewChildRow.PKEY = System.Guid.NewGuid.ToString("N")
                         NewChildRow.REFPKEY = PKEY
-                        vt_Ref.AddRow(NewChildRow)
+                        childTable.AddRow(NewChildRow)
                         Return NewChildRow
                     End If
                 End Get
@@ -204,15 +204,15 @@ Partial Public Class BV_BEZFEGRUBERView
             ''' </summary>
             Public ReadOnly Property FARBEBER_Row As PO7DataClassLibrary.BaseTypes.P6.K270AKTE.BV_BEZFEGRUBERView.FARBEBERTable.FARBEBERRow
                 Get
-                    Dim vt_Ref As PO7DataClassLibrary.BaseTypes.P6.K270AKTE.BV_BEZFEGRUBERView.FARBEBERTable = CType(GetSafeChildTableProperties("FARBEBER"), PO7DataClassLibrary.BaseTypes.P6.K270AKTE.BV_BEZFEGRUBERView.FARBEBERTable)
-                    Dim vr_Rows As ObroFen.Data.Collections.ModelRowCollection = vt_Ref.IndexContainer.GetIndex(vt_Ref.REFPKEYColumn).Rows(PKEY)
-                    If vr_Rows.Count <> 0 Then
-                        Return CType(vr_Rows(0), BV_BEZFEGRUBERView.FARBEBERTable.FARBEBERRow)
+                    Dim childTable As PO7DataClassLibrary.BaseTypes.P6.K270AKTE.BV_BEZFEGRUBERView.FARBEBERTable = CType(GetSafeChildTableProperties("FARBEBER"), PO7DataClassLibrary.BaseTypes.P6.K270AKTE.BV_BEZFEGRUBERView.FARBEBERTable)
+                    Dim childRows As ObroFen.Data.Collections.ModelRowCollection = childTable.IndexContainer.GetIndex(childTable.REFPKEYColumn).Rows(PKEY)
+                    If childRows.Count <> 0 Then
+                        Return CType(childRows(0), BV_BEZFEGRUBERView.FARBEBERTable.FARBEBERRow)
                     Else
-                        Dim NewChildRow As BV_BEZFEGRUBERView.FARBEBERTable.FARBEBERRow = CType(vt_Ref.NewRow, BV_BEZFEGRUBERView.FARBEBERTable.FARBEBERRow)
+                        Dim NewChildRow As BV_BEZFEGRUBERView.FARBEBERTable.FARBEBERRow = CType(childTable.NewRow, BV_BEZFEGRUBERView.FARBEBERTable.FARBEBERRow)
                         NewChildRow.PKEY = System.Guid.NewGuid.ToString("N")
                         NewChildRow.REFPKEY = PKEY
-                        vt_Ref.AddRow(NewChildRow)
+                        childTable.AddRow(NewChildRow)
                         Return NewChildRow
                     End If
                 End Get

@@ -122,7 +122,7 @@ Namespace BaseTypes.PO.ADRS
             Protected Overridable Sub CreateChildTables()
                 ' The new table is not kept in this variable. It receives Me as its parent table,
                 ' and later code reaches it only by the name "_PAIN_LINEFEED".
-                Dim _PAIN_LINEFEed As _PAIN_LINEFEEDTable = New _PAIN_LINEFEEDTable(Me)
+                Dim linefeedTable As _PAIN_LINEFEEDTable = New _PAIN_LINEFEEDTable(Me)
 
             End Sub
 
@@ -345,14 +345,14 @@ Namespace BaseTypes.PO.ADRS
                 Public ReadOnly Property _PAIN_LINEFEED_Row() As _PAIN_LINEFEEDTable._PAIN_LINEFEEDRow
                     Get
                         ' Define a local child-table variable and call GetSafeChildTableProperties to return child-table. This is needed for safety for shared rows/tables.
-                        Dim _PAIN_LINEFenced As _PAIN_LINEFEEDTable = DirectCast(GetSafeChildTableProperties("_PAIN_LINEFEED"), _PAIN_LINEFEEDTable)
+                        Dim childTable As _PAIN_LINEFEEDTable = DirectCast(GetSafeChildTableProperties("_PAIN_LINEFEED"), _PAIN_LINEFEEDTable)
 
                         ' Use the "Index" to get a specific index of a child row as related to this table's PK.
-                        Dim selectRows As ModelRowCollection = _PAIN_LINEFenced.IndexContainer.GetIndex(_PAIN_LINEFenced.REFPKEYColumn).Rows(PKEY)
+                        Dim selectRows As ModelRowCollection = childTable.IndexContainer.GetIndex(childTable.REFPKEYColumn).Rows(PKEY)
 
                         If selectRows.Count = 0 Then
                             ' An instance of the child row table does not exist so create a new row instance and initialize it based on this row instance
-                            Dim newRow As _PAIN_LINEFEEDTable._PAIN_LINEFEEDRow = CType(_PAIN_LINEFenced.NewRow, _PAIN_LINEFEEDTable._PAIN_LINEFEEDRow)
+                            Dim newRow As _PAIN_LINEFEEDTable._PAIN_LINEFEEDRow = CType(childTable.NewRow, _PAIN_LINEFEEDTable._PAIN_LINEFEEDRow)
                             ' The "N" format gives 32 hex digits with no hyphens, for example
                             ' "3f2504e04f8911d39a0c0305e82c3301". It replaces the RowIdentifier
                             ' key that InitRow assigned.
@@ -360,7 +360,7 @@ Namespace BaseTypes.PO.ADRS
                             ' REFPKEY is set before AddRow, so the row is added already carrying
                             ' the key that the next lookup searches for.
                             newRow.REFPKEY = Me.PKEY
-                            _PAIN_LINEFenced.AddRow(newRow)
+                            childTable.AddRow(newRow)
                             Return newRow
                         End If
 
@@ -375,16 +375,15 @@ Namespace BaseTypes.PO.ADRS
                 ''' </summary>
                 Public Property _PAIN_LINEFEED() As String
                     Get
-                        Dim _PAIN_LINEFEedRow As _PAIN_LINEFEEDTable._PAIN_LINEFEEDRow = _PAIN_LINEFEED_Row
-                        Return _PAIN_LINEFEedRow.VALUEDB
+                        Return _PAIN_LINEFEED_Row.VALUEDB
                     End Get
                     Set(ByVal value As String)
-                        Dim _PAIN_LINEFEedRow As _PAIN_LINEFEEDTable._PAIN_LINEFEEDRow = _PAIN_LINEFEED_Row
+                        Dim childRow As _PAIN_LINEFEEDTable._PAIN_LINEFEEDRow = _PAIN_LINEFEED_Row
                         ' Equal text leaves both columns untouched, so a display value set on its
                         ' own is kept until a different stored value arrives.
-                        If Compare.String(_PAIN_LINEFEedRow.VALUEDB, value) = False Then
-                            _PAIN_LINEFEedRow.VALUEDB = value
-                            _PAIN_LINEFEedRow.VALUE = value
+                        If Compare.String(childRow.VALUEDB, value) = False Then
+                            childRow.VALUEDB = value
+                            childRow.VALUE = value
                         End If
                     End Set
                 End Property
@@ -394,8 +393,7 @@ Namespace BaseTypes.PO.ADRS
                 ''' </summary>
                 Public ReadOnly Property _PAIN_LINEFEED_DESC() As String
                     Get
-                        Dim _PAIN_LINEFEedRow As _PAIN_LINEFEEDTable._PAIN_LINEFEEDRow = _PAIN_LINEFEED_Row
-                        Return _PAIN_LINEFEedRow.VALUE
+                        Return _PAIN_LINEFEED_Row.VALUE
                     End Get
                 End Property
 

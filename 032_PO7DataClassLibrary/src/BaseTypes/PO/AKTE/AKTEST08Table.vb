@@ -321,13 +321,13 @@ Namespace BaseTypes.PO.AKTE
           Get
             Dim result As LANDSLTable.LANDSLRow
 
-            Dim mt As LANDSLTable = CType(GetSafeChildTableProperties("LANDSL"), LANDSLTable)
+            Dim childTable As LANDSLTable = CType(GetSafeChildTableProperties("LANDSL"), LANDSLTable)
             ' Lookup through the REFPKEY index of the LANDSL table, keyed by this row's PKEY.
-            Dim mrc As ModelRowCollection = mt.IndexContainer.GetIndex(mt.REFPKEYColumn).Rows(PKEY)
-            If (mrc.Count <> 0) Then
-              result = CType(mrc.Item(0), LANDSLTable.LANDSLRow)
+            Dim childRows As ModelRowCollection = childTable.IndexContainer.GetIndex(childTable.REFPKEYColumn).Rows(PKEY)
+            If (childRows.Count <> 0) Then
+              result = CType(childRows.Item(0), LANDSLTable.LANDSLRow)
             Else
-              result = CType(mt.NewRow(), LANDSLTable.LANDSLRow)
+              result = CType(childTable.NewRow(), LANDSLTable.LANDSLRow)
               ' The "N" format gives 32 hex digits without hyphens. It overwrites the key InitRow
               ' gave the new row.
               result.PKEY = System.Guid.NewGuid.ToString("N")
@@ -335,7 +335,7 @@ Namespace BaseTypes.PO.AKTE
               ' changes later.
               result.REFPKEY = PKEY
 
-              mt.AddRow(result)
+              childTable.AddRow(result)
             End If
 
             Return result

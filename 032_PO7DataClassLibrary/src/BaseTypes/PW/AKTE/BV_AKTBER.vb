@@ -44,17 +44,17 @@ Namespace BaseTypes.PW.AKTE
           ' new row is created and added to the child table, so even reading ADRSPOSTART or
           ' ADRSPOSTART_DESC can add a row.
           Dim row As ADRSPOSTARTBERTable.ADRSPOSTARTBERRow
-          Dim t As ADRSPOSTARTBERTable = DirectCast(Me.GetSafeChildTableProperties("ADRSPOSTARTBER"), ADRSPOSTARTBERTable)
+          Dim childTable As ADRSPOSTARTBERTable = DirectCast(Me.GetSafeChildTableProperties("ADRSPOSTARTBER"), ADRSPOSTARTBERTable)
 
           Dim rows As ModelRowCollection
-          rows = t.IndexContainer.GetIndex(t.REFPKEYColumn).Rows(Me.PKEY)
+          rows = childTable.IndexContainer.GetIndex(childTable.REFPKEYColumn).Rows(Me.PKEY)
 
           ' If several child rows carry the same REFPKEY, only the first one from the index is
           ' used. The others are never read or written here.
           If rows.Count <> 0 Then
             row = DirectCast(rows(0), ADRSPOSTARTBERTable.ADRSPOSTARTBERRow)
           Else
-            row = DirectCast(t.NewRow, ADRSPOSTARTBERTable.ADRSPOSTARTBERRow)
+            row = DirectCast(childTable.NewRow, ADRSPOSTARTBERTable.ADRSPOSTARTBERRow)
             ' The new key is a fresh GUID in "N" format: 32 hex digits with no hyphens, for
             ' example 3f2504e04f8911d39a0c0305e82c3301.
             row.PKEY = System.Guid.NewGuid.ToString("N")
@@ -62,7 +62,7 @@ Namespace BaseTypes.PW.AKTE
             ' to this row. Without REFPKEY the lookup above would never match it, and every read
             ' would add another row.
             row.REFPKEY = Me.PKEY
-            t.AddRow(row)
+            childTable.AddRow(row)
           End If
 
           Return row
@@ -116,18 +116,18 @@ Namespace BaseTypes.PW.AKTE
           ' ADRSIDPA_DESC adds a child row when none references this PKEY, and only the first
           ' match is used.
           Dim row As ADRSIDPABERTable.ADRSIDPABERRow
-          Dim t As ADRSIDPABERTable = DirectCast(Me.GetSafeChildTableProperties("ADRSIDPABER"), ADRSIDPABERTable)
+          Dim childTable As ADRSIDPABERTable = DirectCast(Me.GetSafeChildTableProperties("ADRSIDPABER"), ADRSIDPABERTable)
 
           Dim rows As ModelRowCollection
-          rows = t.IndexContainer.GetIndex(t.REFPKEYColumn).Rows(Me.PKEY)
+          rows = childTable.IndexContainer.GetIndex(childTable.REFPKEYColumn).Rows(Me.PKEY)
 
           If rows.Count <> 0 Then
             row = DirectCast(rows(0), ADRSIDPABERTable.ADRSIDPABERRow)
           Else
-            row = DirectCast(t.NewRow, ADRSIDPABERTable.ADRSIDPABERRow)
+            row = DirectCast(childTable.NewRow, ADRSIDPABERTable.ADRSIDPABERRow)
             row.PKEY = System.Guid.NewGuid.ToString("N")
             row.REFPKEY = Me.PKEY
-            t.AddRow(row)
+            childTable.AddRow(row)
           End If
 
           Return row
@@ -175,18 +175,18 @@ Namespace BaseTypes.PW.AKTE
           ' Follows the same lookup-or-create rule as ADRSPOSTARTBER_Row. Any read of
           ' RT_ADRSKRZNAMEIDS or its _DESC can add a child row.
           Dim row As RT_ADRSKRZNAMEIDSBERTable.RT_ADRSKRZNAMEIDSBERRow
-          Dim t As RT_ADRSKRZNAMEIDSBERTable = DirectCast(Me.GetSafeChildTableProperties("RT_ADRSKRZNAMEIDSBER"), RT_ADRSKRZNAMEIDSBERTable)
+          Dim childTable As RT_ADRSKRZNAMEIDSBERTable = DirectCast(Me.GetSafeChildTableProperties("RT_ADRSKRZNAMEIDSBER"), RT_ADRSKRZNAMEIDSBERTable)
 
           Dim rows As ModelRowCollection
-          rows = t.IndexContainer.GetIndex(t.REFPKEYColumn).Rows(Me.PKEY)
+          rows = childTable.IndexContainer.GetIndex(childTable.REFPKEYColumn).Rows(Me.PKEY)
 
           If rows.Count <> 0 Then
             row = DirectCast(rows(0), RT_ADRSKRZNAMEIDSBERTable.RT_ADRSKRZNAMEIDSBERRow)
           Else
-            row = DirectCast(t.NewRow, RT_ADRSKRZNAMEIDSBERTable.RT_ADRSKRZNAMEIDSBERRow)
+            row = DirectCast(childTable.NewRow, RT_ADRSKRZNAMEIDSBERTable.RT_ADRSKRZNAMEIDSBERRow)
             row.PKEY = System.Guid.NewGuid.ToString("N")
             row.REFPKEY = Me.PKEY
-            t.AddRow(row)
+            childTable.AddRow(row)
           End If
 
           Return row

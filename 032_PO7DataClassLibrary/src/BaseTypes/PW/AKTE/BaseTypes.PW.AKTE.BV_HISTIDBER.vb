@@ -480,13 +480,13 @@ Namespace BaseTypes.PW.AKTE
                         ' PKEY. This is the same pair of columns that the BV_HISTIDBER_HISTIDBER
                         ' relation joins, so a child only counts as belonging here when its
                         ' REFPKEY equals this PKEY exactly.
-                        Dim v = HISTIDBERTable_.IndexContainer.GetIndex(HISTIDBERTable_.REFPKEYColumn).Rows(PKEY)
+                        Dim childRows = HISTIDBERTable_.IndexContainer.GetIndex(HISTIDBERTable_.REFPKEYColumn).Rows(PKEY)
                         Dim HISTIDBERRow_ As HISTIDBERTable.HISTIDBERRow
                         ' If several child rows carry the same REFPKEY, only the first one the
                         ' index returns is used. The others are never read or written through this
                         ' row.
-                        If (v.Count <> 0) Then
-                            HISTIDBERRow_ = v(0)
+                        If (childRows.Count <> 0) Then
+                            HISTIDBERRow_ = childRows(0)
                         Else
                             ' NewRow runs InitRow, which first sets the key to the row's
                             ' RowIdentifier. The next line then replaces that key.
@@ -551,10 +551,10 @@ Namespace BaseTypes.PW.AKTE
                 Public ReadOnly Property HISTDTBER_Row As HISTDTBERTable.HISTDTBERRow
                     Get
                         Dim HISTDTBERTable_ As HISTDTBERTable = GetSafeChildTableProperties("HISTDTBER")
-                        Dim v = HISTDTBERTable_.IndexContainer.GetIndex(HISTDTBERTable_.REFPKEYColumn).Rows(PKEY)
+                        Dim childRows = HISTDTBERTable_.IndexContainer.GetIndex(HISTDTBERTable_.REFPKEYColumn).Rows(PKEY)
                         Dim HISTDTBERRow_ As HISTDTBERTable.HISTDTBERRow
-                        If (v.Count <> 0) Then
-                            HISTDTBERRow_ = v(0)
+                        If (childRows.Count <> 0) Then
+                            HISTDTBERRow_ = childRows(0)
                         Else
                             HISTDTBERRow_ = CType(HISTDTBERTable_.NewRow, HISTDTBERTable.HISTDTBERRow)
                             ' Fresh 32-digit key in "N" format, independent of RowIdentifier.
@@ -602,10 +602,10 @@ Namespace BaseTypes.PW.AKTE
                 Public ReadOnly Property HISTUSIDBER_Row As HISTUSIDBERTable.HISTUSIDBERRow
                     Get
                         Dim HISTUSIDBERTable_ As HISTUSIDBERTable = GetSafeChildTableProperties("HISTUSIDBER")
-                        Dim v = HISTUSIDBERTable_.IndexContainer.GetIndex(HISTUSIDBERTable_.REFPKEYColumn).Rows(PKEY)
+                        Dim childRows = HISTUSIDBERTable_.IndexContainer.GetIndex(HISTUSIDBERTable_.REFPKEYColumn).Rows(PKEY)
                         Dim HISTUSIDBERRow_ As HISTUSIDBERTable.HISTUSIDBERRow
-                        If (v.Count <> 0) Then
-                            HISTUSIDBERRow_ = v(0)
+                        If (childRows.Count <> 0) Then
+                            HISTUSIDBERRow_ = childRows(0)
                         Else
                             HISTUSIDBERRow_ = CType(HISTUSIDBERTable_.NewRow, HISTUSIDBERTable.HISTUSIDBERRow)
                             ' Fresh 32-digit key in "N" format, independent of RowIdentifier.
@@ -649,10 +649,10 @@ Namespace BaseTypes.PW.AKTE
                 Public ReadOnly Property HISTINFOBER_Row As HISTINFOBERTable.HISTINFOBERRow
                     Get
                         Dim HISTINFOBERTable_ As HISTINFOBERTable = GetSafeChildTableProperties("HISTINFOBER")
-                        Dim v = HISTINFOBERTable_.IndexContainer.GetIndex(HISTINFOBERTable_.REFPKEYColumn).Rows(PKEY)
+                        Dim childRows = HISTINFOBERTable_.IndexContainer.GetIndex(HISTINFOBERTable_.REFPKEYColumn).Rows(PKEY)
                         Dim HISTINFOBERRow_ As HISTINFOBERTable.HISTINFOBERRow
-                        If (v.Count <> 0) Then
-                            HISTINFOBERRow_ = v(0)
+                        If (childRows.Count <> 0) Then
+                            HISTINFOBERRow_ = childRows(0)
                         Else
                             HISTINFOBERRow_ = CType(HISTINFOBERTable_.NewRow, HISTINFOBERTable.HISTINFOBERRow)
                             ' Fresh 32-digit key in "N" format, independent of RowIdentifier.
