@@ -84,10 +84,10 @@ Public Class CMERKIDBERTable
 	''' the copied Expressions and ExtendedProperties, but no parent table and no rows.
 	''' </summary>
 	Public Overrides Function Clone() As ObroFen.Data.ModelTable
-		Dim cln As ObroFen.Data.ModelTable = New CMERKIDBERTable()
-		Me.Expressions.CopyTo(cln.Expressions)
-		Me.ExtendedProperties.CopyTo(cln.ExtendedProperties)
-		Return cln
+		Dim result As ObroFen.Data.ModelTable = New CMERKIDBERTable()
+		Me.Expressions.CopyTo(result.Expressions)
+		Me.ExtendedProperties.CopyTo(result.ExtendedProperties)
+		Return result
 	End Function
 
 	''' <summary>
@@ -329,10 +329,10 @@ Public Class CMERKDTIDBERTable
 	''' Same copy rule as CMERKIDBERTable.Clone: columns, Expressions and ExtendedProperties only.
 	''' </summary>
 	Public Overrides Function Clone() As ObroFen.Data.ModelTable
-		Dim cln As ObroFen.Data.ModelTable = New CMERKDTIDBERTable()
-		Me.Expressions.CopyTo(cln.Expressions)
-		Me.ExtendedProperties.CopyTo(cln.ExtendedProperties)
-		Return cln
+		Dim result As ObroFen.Data.ModelTable = New CMERKDTIDBERTable()
+		Me.Expressions.CopyTo(result.Expressions)
+		Me.ExtendedProperties.CopyTo(result.ExtendedProperties)
+		Return result
 	End Function
 
 	Protected Sub AddColumns
@@ -808,10 +808,10 @@ Public Class BV_CMERKIDBERTable
 	''' ExtendedProperties. Rows, parent table, child tables and relations are not carried over.
 	''' </summary>
 	Public Overrides Function Clone() As ObroFen.Data.ModelTable
-		Dim cln As ObroFen.Data.ModelTable = New BV_CMERKIDBERTable()
-		Me.Expressions.CopyTo(cln.Expressions)
-		Me.ExtendedProperties.CopyTo(cln.ExtendedProperties)
-		Return cln
+		Dim result As ObroFen.Data.ModelTable = New BV_CMERKIDBERTable()
+		Me.Expressions.CopyTo(result.Expressions)
+		Me.ExtendedProperties.CopyTo(result.ExtendedProperties)
+		Return result
 	End Function
 
 	''' <summary>

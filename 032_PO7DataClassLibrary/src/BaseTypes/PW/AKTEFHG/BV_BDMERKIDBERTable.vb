@@ -84,10 +84,10 @@ Namespace BaseTypes.PW.AKTEFHG
       ''' constructor. Rows, child tables and relations are not carried over by this method.
       ''' </summary>
       Public Overrides Function Clone() As ObroFen.Data.ModelTable
-        Dim t As ObroFen.Data.ModelTable = New BV_BDMERKIDBERTable()
-        Me.Expressions.CopyTo(t.Expressions)
-        Me.ExtendedProperties.CopyTo(t.ExtendedProperties)
-        Return t
+        Dim result As ObroFen.Data.ModelTable = New BV_BDMERKIDBERTable()
+        Me.Expressions.CopyTo(result.Expressions)
+        Me.ExtendedProperties.CopyTo(result.ExtendedProperties)
+        Return result
       End Function
 
       Protected Sub AddColumns()
@@ -103,9 +103,9 @@ Namespace BaseTypes.PW.AKTEFHG
       ''' by name.
       ''' </summary>
       Protected Overridable Sub CreateChildTables()
-        Dim BDMERKIDBERTableTable = New BDMERKIDBERTable(Me)
-        Dim BDMERKDTIDBERTableTable = New BDMERKDTIDBERTable(Me)
-        Dim BDMERKPERSIDBERTableTable = New BDMERKPERSIDBERTable(Me)
+        Dim bdmerkidberTable = New BDMERKIDBERTable(Me)
+        Dim bdmerkdtidberTable = New BDMERKDTIDBERTable(Me)
+        Dim bdmerkpersidberTable = New BDMERKPERSIDBERTable(Me)
       End Sub
 
       ''' <summary>
@@ -216,17 +216,17 @@ Namespace BaseTypes.PW.AKTEFHG
         Public ReadOnly Property BDMERKIDBER_Row As BDMERKIDBERTable.BDMERKIDBERRow
           Get
             Dim childRow As BDMERKIDBERTable.BDMERKIDBERRow
-            Dim t As BDMERKIDBERTable = DirectCast(GetSafeChildTableProperties("BDMERKIDBER"), BDMERKIDBERTable)
+            Dim childTable As BDMERKIDBERTable = DirectCast(GetSafeChildTableProperties("BDMERKIDBER"), BDMERKIDBERTable)
             ' The match goes through the REFPKEY index with this row's PKEY, not through the
             ' relation object, so it depends only on the two key values.
-            Dim rows As ModelRowCollection = t.IndexContainer.GetIndex(t.REFPKEYColumn).Rows(PKEY)
+            Dim rows As ModelRowCollection = childTable.IndexContainer.GetIndex(childTable.REFPKEYColumn).Rows(PKEY)
 
             If rows.Count <> 0 Then
               childRow = DirectCast(rows(0), BDMERKIDBERTable.BDMERKIDBERRow)
             Else
               'ROW nicht vorhanden also neu anlgen:
 
-              childRow = DirectCast(t.NewRow(), BDMERKIDBERTable.BDMERKIDBERRow)
+              childRow = DirectCast(childTable.NewRow(), BDMERKIDBERTable.BDMERKIDBERRow)
               ' This replaces the RowIdentifier key that InitRow gave the new row. Format "N"
               ' yields 32 hexadecimal digits with no hyphens, against 36 characters in the default
               ' "D" format.
@@ -236,9 +236,7 @@ Namespace BaseTypes.PW.AKTEFHG
               ' second one.
               childRow.REFPKEY = Me.PKEY
 
-              Dim t1 As ObroFen.Data.ModelTable = t
-
-              t1.AddRow(childRow)
+              childTable.AddRow(childRow)
             End If
 
             Return childRow
@@ -286,23 +284,21 @@ Namespace BaseTypes.PW.AKTEFHG
         Public ReadOnly Property BDMERKDTIDBER_Row As BDMERKDTIDBERTable.BDMERKDTIDBERRow
           Get
             Dim childRow As BDMERKDTIDBERTable.BDMERKDTIDBERRow
-            Dim t As BDMERKDTIDBERTable = DirectCast(GetSafeChildTableProperties("BDMERKDTIDBER"), BDMERKDTIDBERTable)
-            Dim rows As ModelRowCollection = t.IndexContainer.GetIndex(t.REFPKEYColumn).Rows(PKEY)
+            Dim childTable As BDMERKDTIDBERTable = DirectCast(GetSafeChildTableProperties("BDMERKDTIDBER"), BDMERKDTIDBERTable)
+            Dim rows As ModelRowCollection = childTable.IndexContainer.GetIndex(childTable.REFPKEYColumn).Rows(PKEY)
 
             If rows.Count <> 0 Then
               childRow = DirectCast(rows(0), BDMERKDTIDBERTable.BDMERKDTIDBERRow)
             Else
               'ROW nicht vorhanden also neu anlgen:
 
-              childRow = DirectCast(t.NewRow(), BDMERKDTIDBERTable.BDMERKDTIDBERRow)
+              childRow = DirectCast(childTable.NewRow(), BDMERKDTIDBERTable.BDMERKDTIDBERRow)
               ' A GUID in "N" format, 32 hex digits, replaces the RowIdentifier key that InitRow
               ' set.
               childRow.PKEY = System.Guid.NewGuid.ToString("N")
               childRow.REFPKEY = Me.PKEY
 
-              Dim t1 As ObroFen.Data.ModelTable = t
-
-              t1.AddRow(childRow)
+              childTable.AddRow(childRow)
             End If
 
             Return childRow
@@ -344,23 +340,21 @@ Namespace BaseTypes.PW.AKTEFHG
         Public ReadOnly Property BDMERKPERSIDBER_Row As BDMERKPERSIDBERTable.BDMERKPERSIDBERRow
           Get
             Dim childRow As BDMERKPERSIDBERTable.BDMERKPERSIDBERRow
-            Dim t As BDMERKPERSIDBERTable = DirectCast(GetSafeChildTableProperties("BDMERKPERSIDBER"), BDMERKPERSIDBERTable)
-            Dim rows As ModelRowCollection = t.IndexContainer.GetIndex(t.REFPKEYColumn).Rows(PKEY)
+            Dim childTable As BDMERKPERSIDBERTable = DirectCast(GetSafeChildTableProperties("BDMERKPERSIDBER"), BDMERKPERSIDBERTable)
+            Dim rows As ModelRowCollection = childTable.IndexContainer.GetIndex(childTable.REFPKEYColumn).Rows(PKEY)
 
             If rows.Count <> 0 Then
               childRow = DirectCast(rows(0), BDMERKPERSIDBERTable.BDMERKPERSIDBERRow)
             Else
               'ROW nicht vorhanden also neu anlgen:
 
-              childRow = DirectCast(t.NewRow(), BDMERKPERSIDBERTable.BDMERKPERSIDBERRow)
+              childRow = DirectCast(childTable.NewRow(), BDMERKPERSIDBERTable.BDMERKPERSIDBERRow)
               ' A GUID in "N" format, 32 hex digits, replaces the RowIdentifier key that InitRow
               ' set.
               childRow.PKEY = System.Guid.NewGuid.ToString("N")
               childRow.REFPKEY = Me.PKEY
 
-              Dim t1 As ObroFen.Data.ModelTable = t
-
-              t1.AddRow(childRow)
+              childTable.AddRow(childRow)
             End If
 
             Return childRow
@@ -485,10 +479,10 @@ Namespace BaseTypes.PW.AKTEFHG
       ''' Like the parent's Clone, this copies Expressions and ExtendedProperties only.
       ''' </summary>
       Public Overrides Function Clone() As ObroFen.Data.ModelTable
-        Dim t As ObroFen.Data.ModelTable = New BDMERKIDBERTable()
-        Me.Expressions.CopyTo(t.Expressions)
-        Me.ExtendedProperties.CopyTo(t.ExtendedProperties)
-        Return t
+        Dim result As ObroFen.Data.ModelTable = New BDMERKIDBERTable()
+        Me.Expressions.CopyTo(result.Expressions)
+        Me.ExtendedProperties.CopyTo(result.ExtendedProperties)
+        Return result
       End Function
 
       Protected Sub AddColumns()
@@ -746,10 +740,10 @@ Namespace BaseTypes.PW.AKTEFHG
       End Sub
 
       Public Overrides Function Clone() As ObroFen.Data.ModelTable
-        Dim t As ObroFen.Data.ModelTable = New BDMERKDTIDBERTable()
-        Me.Expressions.CopyTo(t.Expressions)
-        Me.ExtendedProperties.CopyTo(t.ExtendedProperties)
-        Return t
+        Dim result As ObroFen.Data.ModelTable = New BDMERKDTIDBERTable()
+        Me.Expressions.CopyTo(result.Expressions)
+        Me.ExtendedProperties.CopyTo(result.ExtendedProperties)
+        Return result
       End Function
 
       Protected Sub AddColumns()
@@ -1003,10 +997,10 @@ Namespace BaseTypes.PW.AKTEFHG
       End Sub
 
       Public Overrides Function Clone() As ObroFen.Data.ModelTable
-        Dim t As ObroFen.Data.ModelTable = New BDMERKPERSIDBERTable()
-        Me.Expressions.CopyTo(t.Expressions)
-        Me.ExtendedProperties.CopyTo(t.ExtendedProperties)
-        Return t
+        Dim result As ObroFen.Data.ModelTable = New BDMERKPERSIDBERTable()
+        Me.Expressions.CopyTo(result.Expressions)
+        Me.ExtendedProperties.CopyTo(result.ExtendedProperties)
+        Return result
       End Function
 
       Protected Sub AddColumns()

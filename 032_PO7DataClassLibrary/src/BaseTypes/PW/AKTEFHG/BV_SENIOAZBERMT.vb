@@ -65,10 +65,10 @@ End Sub
 ''' copied here.
 ''' </summary>
 Public Overrides Function Clone() As ObroFen.Data.ModelTable
-		Dim _Clone as ObroFen.Data.ModelTable = New BV_SENIOAZBERTable
-		Me.Expressions.CopyTo(_Clone.Expressions)
-		Me.ExtendedProperties.CopyTo(_Clone.ExtendedProperties)
-		return _Clone
+		Dim result as ObroFen.Data.ModelTable = New BV_SENIOAZBERTable
+		Me.Expressions.CopyTo(result.Expressions)
+		Me.ExtendedProperties.CopyTo(result.ExtendedProperties)
+		return result
 End Function
 
 #End Region
@@ -661,10 +661,10 @@ End Sub
 ''' rows are copied here.
 ''' </summary>
 Public Overrides Function Clone() As ObroFen.Data.ModelTable
-		Dim _Clone as ObroFen.Data.ModelTable = New SENIOAZBERTable
-		Me.Expressions.CopyTo(_Clone.Expressions)
-		Me.ExtendedProperties.CopyTo(_Clone.ExtendedProperties)
-		return _Clone
+		Dim result as ObroFen.Data.ModelTable = New SENIOAZBERTable
+		Me.Expressions.CopyTo(result.Expressions)
+		Me.ExtendedProperties.CopyTo(result.ExtendedProperties)
+		return result
 End Function
 
 #End Region
@@ -855,10 +855,10 @@ End Sub
 ''' The clone is parentless, with no rows copied here.
 ''' </summary>
 Public Overrides Function Clone() As ObroFen.Data.ModelTable
-		Dim _Clone as ObroFen.Data.ModelTable = New SENIODTBERTable
-		Me.Expressions.CopyTo(_Clone.Expressions)
-		Me.ExtendedProperties.CopyTo(_Clone.ExtendedProperties)
-		return _Clone
+		Dim result as ObroFen.Data.ModelTable = New SENIODTBERTable
+		Me.Expressions.CopyTo(result.Expressions)
+		Me.ExtendedProperties.CopyTo(result.ExtendedProperties)
+		return result
 End Function
 
 #End Region
@@ -1030,10 +1030,10 @@ Public Sub New(parentTable as BV_SENIOAZBERView.BV_SENIOAZBERTable)
 End Sub
 
 Public Overrides Function Clone() As ObroFen.Data.ModelTable
-		Dim _Clone as ObroFen.Data.ModelTable = New SENIOLDBERTable
-		Me.Expressions.CopyTo(_Clone.Expressions)
-		Me.ExtendedProperties.CopyTo(_Clone.ExtendedProperties)
-		return _Clone
+		Dim result as ObroFen.Data.ModelTable = New SENIOLDBERTable
+		Me.Expressions.CopyTo(result.Expressions)
+		Me.ExtendedProperties.CopyTo(result.ExtendedProperties)
+		return result
 End Function
 
 #End Region
@@ -1205,10 +1205,10 @@ Public Sub New(parentTable as BV_SENIOAZBERView.BV_SENIOAZBERTable)
 End Sub
 
 Public Overrides Function Clone() As ObroFen.Data.ModelTable
-		Dim _Clone as ObroFen.Data.ModelTable = New SENIOTEILBERTable
-		Me.Expressions.CopyTo(_Clone.Expressions)
-		Me.ExtendedProperties.CopyTo(_Clone.ExtendedProperties)
-		return _Clone
+		Dim result as ObroFen.Data.ModelTable = New SENIOTEILBERTable
+		Me.Expressions.CopyTo(result.Expressions)
+		Me.ExtendedProperties.CopyTo(result.ExtendedProperties)
+		return result
 End Function
 
 #End Region
@@ -1380,10 +1380,10 @@ Public Sub New(parentTable as BV_SENIOAZBERView.BV_SENIOAZBERTable)
 End Sub
 
 Public Overrides Function Clone() As ObroFen.Data.ModelTable
-		Dim _Clone as ObroFen.Data.ModelTable = New SENIOAUSWOBERTable
-		Me.Expressions.CopyTo(_Clone.Expressions)
-		Me.ExtendedProperties.CopyTo(_Clone.ExtendedProperties)
-		return _Clone
+		Dim result as ObroFen.Data.ModelTable = New SENIOAUSWOBERTable
+		Me.Expressions.CopyTo(result.Expressions)
+		Me.ExtendedProperties.CopyTo(result.ExtendedProperties)
+		return result
 End Function
 
 #End Region
@@ -1555,10 +1555,10 @@ Public Sub New(parentTable as BV_SENIOAZBERView.BV_SENIOAZBERTable)
 End Sub
 
 Public Overrides Function Clone() As ObroFen.Data.ModelTable
-		Dim _Clone as ObroFen.Data.ModelTable = New SENIOANMDTBERTable
-		Me.Expressions.CopyTo(_Clone.Expressions)
-		Me.ExtendedProperties.CopyTo(_Clone.ExtendedProperties)
-		return _Clone
+		Dim result as ObroFen.Data.ModelTable = New SENIOANMDTBERTable
+		Me.Expressions.CopyTo(result.Expressions)
+		Me.ExtendedProperties.CopyTo(result.ExtendedProperties)
+		return result
 End Function
 
 #End Region
@@ -1730,10 +1730,10 @@ Public Sub New(parentTable as BV_SENIOAZBERView.BV_SENIOAZBERTable)
 End Sub
 
 Public Overrides Function Clone() As ObroFen.Data.ModelTable
-		Dim _Clone as ObroFen.Data.ModelTable = New SENIOANMAZBERTable
-		Me.Expressions.CopyTo(_Clone.Expressions)
-		Me.ExtendedProperties.CopyTo(_Clone.ExtendedProperties)
-		return _Clone
+		Dim result as ObroFen.Data.ModelTable = New SENIOANMAZBERTable
+		Me.Expressions.CopyTo(result.Expressions)
+		Me.ExtendedProperties.CopyTo(result.ExtendedProperties)
+		return result
 End Function
 
 #End Region
@@ -1905,10 +1905,10 @@ Public Sub New(parentTable as BV_SENIOAZBERView.BV_SENIOAZBERTable)
 End Sub
 
 Public Overrides Function Clone() As ObroFen.Data.ModelTable
-		Dim _Clone as ObroFen.Data.ModelTable = New SENIOPRIDTBERTable
-		Me.Expressions.CopyTo(_Clone.Expressions)
-		Me.ExtendedProperties.CopyTo(_Clone.ExtendedProperties)
-		return _Clone
+		Dim result as ObroFen.Data.ModelTable = New SENIOPRIDTBERTable
+		Me.Expressions.CopyTo(result.Expressions)
+		Me.ExtendedProperties.CopyTo(result.ExtendedProperties)
+		return result
 End Function
 
 #End Region

@@ -66,13 +66,13 @@ Namespace BaseTypes.PW.AKTEFHGIIS
 			''' </summary>
 			Public Overrides Function Clone() As ObroFen.Data.ModelTable
 
-				Dim cln As ObroFen.Data.ModelTable = New BV_ADRSBERTable()
+				Dim result As ObroFen.Data.ModelTable = New BV_ADRSBERTable()
 
-				MyBase.Expressions.CopyTo(cln.Expressions)
+				MyBase.Expressions.CopyTo(result.Expressions)
 
-				MyBase.ExtendedProperties.CopyTo(cln.ExtendedProperties)
+				MyBase.ExtendedProperties.CopyTo(result.ExtendedProperties)
 
-				Return cln
+				Return result
 			End Function
 
 			Protected Sub AddColumns()

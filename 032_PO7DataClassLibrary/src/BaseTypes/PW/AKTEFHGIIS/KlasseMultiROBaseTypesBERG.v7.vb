@@ -360,11 +360,11 @@ Namespace BaseTypes.PW.AKTEFHGIIS
 			''' the clone has no child tables or relations.
 			''' </summary>
 			Public Overrides Function Clone() As ObroFen.Data.ModelTable
-				Dim c As ObroFen.Data.ModelTable = New BV_KLASSMRBERView.BV_KLASSMRBERTable()
+				Dim result As ObroFen.Data.ModelTable = New BV_KLASSMRBERView.BV_KLASSMRBERTable()
 
-				Me.Expressions.CopyTo(c.Expressions)
-				Me.ExtendedProperties.CopyTo(c.ExtendedProperties)
-				Return c
+				Me.Expressions.CopyTo(result.Expressions)
+				Me.ExtendedProperties.CopyTo(result.ExtendedProperties)
+				Return result
 			End Function
 
 			Protected Sub AddColumns()
@@ -500,13 +500,13 @@ Namespace BaseTypes.PW.AKTEFHGIIS
 						' The lookup goes through the index on REFPKEY, keyed by this row's PKEY.
 						' It only finds children already linked by that key. A child whose REFPKEY
 						' was never set is not found, and a second child is created next to it.
-						Dim rl As ObroFen.Data.Collections.ModelRowCollection = ct.IndexContainer.GetIndex(ct.REFPKEYColumn).Rows(PKEY)
+						Dim childRows As ObroFen.Data.Collections.ModelRowCollection = ct.IndexContainer.GetIndex(ct.REFPKEYColumn).Rows(PKEY)
 						' Count is an Integer used as a condition: any nonzero count is True and
 						' zero is False. With duplicates the first entry wins and the rest stay
 						' untouched. Two children with the same REFPKEY cause no error, but only
 						' one of them is ever reached through these properties.
-						If rl.Count Then
-							Return CType(rl.Item(0), KLASSMRANZBERTable.KLASSMRANZBERRow)
+						If childRows.Count Then
+							Return CType(childRows.Item(0), KLASSMRANZBERTable.KLASSMRANZBERRow)
 						End If
 						Dim newRow As KLASSMRANZBERTable.KLASSMRANZBERRow = CType(ct.NewRow(), KLASSMRANZBERTable.KLASSMRANZBERRow)
 						' NewRow has already put the row identifier into the primary key through
@@ -572,9 +572,9 @@ Namespace BaseTypes.PW.AKTEFHGIIS
 					Get
 						Dim ct As KLASSMRBERTable = CType(GetSafeChildTableProperties("KLASSMRBER"), KLASSMRBERTable)
 
-						Dim rl As ObroFen.Data.Collections.ModelRowCollection = ct.IndexContainer.GetIndex(ct.REFPKEYColumn).Rows(PKEY)
-						If rl.Count Then
-							Return CType(rl.Item(0), KLASSMRBERTable.KLASSMRBERRow)
+						Dim childRows As ObroFen.Data.Collections.ModelRowCollection = ct.IndexContainer.GetIndex(ct.REFPKEYColumn).Rows(PKEY)
+						If childRows.Count Then
+							Return CType(childRows.Item(0), KLASSMRBERTable.KLASSMRBERRow)
 						End If
 						Dim newRow As KLASSMRBERTable.KLASSMRBERRow = CType(ct.NewRow(), KLASSMRBERTable.KLASSMRBERRow)
 						' As in KLASSMRANZBER_Row, the key set by InitRow is replaced by a new
@@ -621,9 +621,9 @@ Namespace BaseTypes.PW.AKTEFHGIIS
 					Get
 						Dim ct As KLASSMRANZMANBERTable = CType(GetSafeChildTableProperties("KLASSMRANZMANBER"), KLASSMRANZMANBERTable)
 
-						Dim rl As ObroFen.Data.Collections.ModelRowCollection = ct.IndexContainer.GetIndex(ct.REFPKEYColumn).Rows(PKEY)
-						If rl.Count Then
-							Return CType(rl.Item(0), KLASSMRANZMANBERTable.KLASSMRANZMANBERRow)
+						Dim childRows As ObroFen.Data.Collections.ModelRowCollection = ct.IndexContainer.GetIndex(ct.REFPKEYColumn).Rows(PKEY)
+						If childRows.Count Then
+							Return CType(childRows.Item(0), KLASSMRANZMANBERTable.KLASSMRANZMANBERRow)
 						End If
 						Dim newRow As KLASSMRANZMANBERTable.KLASSMRANZMANBERRow = CType(ct.NewRow(), KLASSMRANZMANBERTable.KLASSMRANZMANBERRow)
 						newRow.PKEY = Guid.NewGuid.ToString("N")
@@ -667,9 +667,9 @@ Namespace BaseTypes.PW.AKTEFHGIIS
 					Get
 						Dim ct As KLASSMRNATBERTable = CType(GetSafeChildTableProperties("KLASSMRNATBER"), KLASSMRNATBERTable)
 
-						Dim rl As ObroFen.Data.Collections.ModelRowCollection = ct.IndexContainer.GetIndex(ct.REFPKEYColumn).Rows(PKEY)
-						If rl.Count Then
-							Return CType(rl.Item(0), KLASSMRNATBERTable.KLASSMRNATBERRow)
+						Dim childRows As ObroFen.Data.Collections.ModelRowCollection = ct.IndexContainer.GetIndex(ct.REFPKEYColumn).Rows(PKEY)
+						If childRows.Count Then
+							Return CType(childRows.Item(0), KLASSMRNATBERTable.KLASSMRNATBERRow)
 						End If
 						Dim newRow As KLASSMRNATBERTable.KLASSMRNATBERRow = CType(ct.NewRow(), KLASSMRNATBERTable.KLASSMRNATBERRow)
 						newRow.PKEY = Guid.NewGuid.ToString("N")
@@ -770,11 +770,11 @@ Namespace BaseTypes.PW.AKTEFHGIIS
 			''' ExtendedProperties; rows are not copied.
 			''' </summary>
 			Public Overrides Function Clone() As ObroFen.Data.ModelTable
-				Dim c As ObroFen.Data.ModelTable = New BV_KLASSMRBERView.KLASSMRANZBERTable()
+				Dim result As ObroFen.Data.ModelTable = New BV_KLASSMRBERView.KLASSMRANZBERTable()
 
-				Me.Expressions.CopyTo(c.Expressions)
-				Me.ExtendedProperties.CopyTo(c.ExtendedProperties)
-				Return c
+				Me.Expressions.CopyTo(result.Expressions)
+				Me.ExtendedProperties.CopyTo(result.ExtendedProperties)
+				Return result
 			End Function
 
 			Protected Sub AddColumns()
@@ -966,11 +966,11 @@ Namespace BaseTypes.PW.AKTEFHGIIS
 #End Region
 
 			Public Overrides Function Clone() As ObroFen.Data.ModelTable
-				Dim c As ObroFen.Data.ModelTable = New BV_KLASSMRBERView.KLASSMRBERTable()
+				Dim result As ObroFen.Data.ModelTable = New BV_KLASSMRBERView.KLASSMRBERTable()
 
-				Me.Expressions.CopyTo(c.Expressions)
-				Me.ExtendedProperties.CopyTo(c.ExtendedProperties)
-				Return c
+				Me.Expressions.CopyTo(result.Expressions)
+				Me.ExtendedProperties.CopyTo(result.ExtendedProperties)
+				Return result
 			End Function
 
 			Protected Sub AddColumns()
@@ -1196,11 +1196,11 @@ Namespace BaseTypes.PW.AKTEFHGIIS
 #End Region
 
 			Public Overrides Function Clone() As ObroFen.Data.ModelTable
-				Dim c As ObroFen.Data.ModelTable = New BV_KLASSMRBERView.KLASSMRANZMANBERTable()
+				Dim result As ObroFen.Data.ModelTable = New BV_KLASSMRBERView.KLASSMRANZMANBERTable()
 
-				Me.Expressions.CopyTo(c.Expressions)
-				Me.ExtendedProperties.CopyTo(c.ExtendedProperties)
-				Return c
+				Me.Expressions.CopyTo(result.Expressions)
+				Me.ExtendedProperties.CopyTo(result.ExtendedProperties)
+				Return result
 			End Function
 
 			Protected Sub AddColumns()
@@ -1372,11 +1372,11 @@ Namespace BaseTypes.PW.AKTEFHGIIS
 #End Region
 
 			Public Overrides Function Clone() As ObroFen.Data.ModelTable
-				Dim c As ObroFen.Data.ModelTable = New BV_KLASSMRBERView.KLASSMRNATBERTable()
+				Dim result As ObroFen.Data.ModelTable = New BV_KLASSMRBERView.KLASSMRNATBERTable()
 
-				Me.Expressions.CopyTo(c.Expressions)
-				Me.ExtendedProperties.CopyTo(c.ExtendedProperties)
-				Return c
+				Me.Expressions.CopyTo(result.Expressions)
+				Me.ExtendedProperties.CopyTo(result.ExtendedProperties)
+				Return result
 			End Function
 
 			Protected Sub AddColumns()
