@@ -50,16 +50,16 @@ Namespace BaseTypes.P6.MAGE
             ' The lookup key "AMTCODEBER" must match the name the table passes to its base
             ' constructor. DirectCast throws InvalidCastException if that entry holds some other
             ' table type.
-            Dim d As AMTCODEBERTable = DirectCast(_tables.Value("AMTCODEBER"), AMTCODEBERTable)
-            _AMTCODEBER_VALUEColumn = New ModelColumn(Of String, String)("AMTCODEBER_VALUE", d.VALUEColumn, Nothing, Nothing)
+            Dim amtcodeberTable As AMTCODEBERTable = DirectCast(_tables.Value("AMTCODEBER"), AMTCODEBERTable)
+            _AMTCODEBER_VALUEColumn = New ModelColumn(Of String, String)("AMTCODEBER_VALUE", amtcodeberTable.VALUEColumn, Nothing, Nothing)
             MyBase.Columns.Add(_AMTCODEBER_VALUEColumn)
-            _AMTCODEBER_VALUEFICColumn = New ModelColumn(Of String, String)("AMTCODEBER_VALUEFIC", d.VALUEFICColumn, Nothing, Nothing)
+            _AMTCODEBER_VALUEFICColumn = New ModelColumn(Of String, String)("AMTCODEBER_VALUEFIC", amtcodeberTable.VALUEFICColumn, Nothing, Nothing)
             MyBase.Columns.Add(_AMTCODEBER_VALUEFICColumn)
-            _AMTCODEBER_VALUEQMODEColumn = New ModelColumn(Of String, String)("AMTCODEBER_VALUEQMODE", d.VALUEQMODEColumn, Nothing, Nothing)
+            _AMTCODEBER_VALUEQMODEColumn = New ModelColumn(Of String, String)("AMTCODEBER_VALUEQMODE", amtcodeberTable.VALUEQMODEColumn, Nothing, Nothing)
             MyBase.Columns.Add(_AMTCODEBER_VALUEQMODEColumn)
-            _AMTCODEBER_VALUEINFOCONDPARAMColumn = New ModelColumn(Of String, String)("AMTCODEBER_VALUEINFOCONDPARAM", d.VALUEINFOCONDPARAMColumn, Nothing, Nothing)
+            _AMTCODEBER_VALUEINFOCONDPARAMColumn = New ModelColumn(Of String, String)("AMTCODEBER_VALUEINFOCONDPARAM", amtcodeberTable.VALUEINFOCONDPARAMColumn, Nothing, Nothing)
             MyBase.Columns.Add(_AMTCODEBER_VALUEINFOCONDPARAMColumn)
-            _AMTCODEBER_VALUEDBColumn = New ModelColumn(Of String, String)("AMTCODEBER_VALUEDB", d.VALUEDBColumn, Nothing, Nothing)
+            _AMTCODEBER_VALUEDBColumn = New ModelColumn(Of String, String)("AMTCODEBER_VALUEDB", amtcodeberTable.VALUEDBColumn, Nothing, Nothing)
             MyBase.Columns.Add(_AMTCODEBER_VALUEDBColumn)
         End Sub
 
@@ -174,21 +174,21 @@ Namespace BaseTypes.P6.MAGE
             ''' base implementation rather than failing.
             ''' </summary>
             Public Overrides Function CreateView(parentRelation As ModelRelation, parentRow As ModelRowBase) As ObroFen.Data.ModelView
-                Dim d As ObroFen.Data.ModelView
+                Dim result As ObroFen.Data.ModelView
                 If parentRow Is Nothing Then
-                    d = New AMTCODEBERView(Me)
+                    result = New AMTCODEBERView(Me)
                 ElseIf TypeOf parentRow Is MAGEView.MAGERowView Then
-                    d = New AMTCODEBERView(DirectCast(parentRow, MAGEView.MAGERowView), parentRelation)
+                    result = New AMTCODEBERView(DirectCast(parentRow, MAGEView.MAGERowView), parentRelation)
                 ElseIf TypeOf parentRow Is MAGEView.MAGETable.MAGERow Then
-                    d = New AMTCODEBERView(DirectCast(parentRow, MAGEView.MAGETable.MAGERow), parentRelation)
+                    result = New AMTCODEBERView(DirectCast(parentRow, MAGEView.MAGETable.MAGERow), parentRelation)
                 ElseIf TypeOf parentRow Is AMTCODEBERRowView Then
-                    d = New AMTCODEBERView(DirectCast(parentRow, AMTCODEBERRowView), parentRelation)
+                    result = New AMTCODEBERView(DirectCast(parentRow, AMTCODEBERRowView), parentRelation)
                 ElseIf TypeOf parentRow Is AMTCODEBERRow Then
-                    d = New AMTCODEBERView(DirectCast(parentRow, AMTCODEBERRow), parentRelation)
+                    result = New AMTCODEBERView(DirectCast(parentRow, AMTCODEBERRow), parentRelation)
                 Else
-                    d = MyBase.CreateView(parentRelation, parentRow)
+                    result = MyBase.CreateView(parentRelation, parentRow)
                 End If
-                Return d
+                Return result
             End Function
 
             ''' <summary>

@@ -37,16 +37,16 @@ Partial Public Class FILTCTRLView
     End Sub
 
     Protected Overrides Sub CreateColumns()
-        Dim ti As FILTCTRLView.FILTCTRLTable = CType(_tables.Value("FILTCTRL"), FILTCTRLView.FILTCTRLTable)
-        _FILTCTRL_VALUEColumn = New ModelColumn(Of String, String)("FILTCTRL_VALUE", ti.VALUEColumn, Nothing, Nothing)
+        Dim filtctrlTable As FILTCTRLView.FILTCTRLTable = CType(_tables.Value("FILTCTRL"), FILTCTRLView.FILTCTRLTable)
+        _FILTCTRL_VALUEColumn = New ModelColumn(Of String, String)("FILTCTRL_VALUE", filtctrlTable.VALUEColumn, Nothing, Nothing)
         Me.Columns.Add(_FILTCTRL_VALUEColumn)
-        _FILTCTRL_VALUEFICColumn = New ModelColumn(Of String, String)("FILTCTRL_VALUEFIC", ti.VALUEFICColumn, Nothing, Nothing)
+        _FILTCTRL_VALUEFICColumn = New ModelColumn(Of String, String)("FILTCTRL_VALUEFIC", filtctrlTable.VALUEFICColumn, Nothing, Nothing)
         Me.Columns.Add(_FILTCTRL_VALUEFICColumn)
-        _FILTCTRL_VALUEQMODEColumn = New ModelColumn(Of String, String)("FILTCTRL_VALUEQMODE", ti.VALUEQMODEColumn, Nothing, Nothing)
+        _FILTCTRL_VALUEQMODEColumn = New ModelColumn(Of String, String)("FILTCTRL_VALUEQMODE", filtctrlTable.VALUEQMODEColumn, Nothing, Nothing)
         Me.Columns.Add(_FILTCTRL_VALUEQMODEColumn)
-        _FILTCTRL_VALUEINFOCONDPARAMColumn = New ModelColumn(Of String, String)("FILTCTRL_VALUEINFOCONDPARAM", ti.VALUEINFOCONDPARAMColumn, Nothing, Nothing)
+        _FILTCTRL_VALUEINFOCONDPARAMColumn = New ModelColumn(Of String, String)("FILTCTRL_VALUEINFOCONDPARAM", filtctrlTable.VALUEINFOCONDPARAMColumn, Nothing, Nothing)
         Me.Columns.Add(_FILTCTRL_VALUEINFOCONDPARAMColumn)
-        _FILTCTRL_VALUEDBColumn = New ModelColumn(Of String, String)("FILTCTRL_VALUEDB", ti.VALUEDBColumn, Nothing, Nothing)
+        _FILTCTRL_VALUEDBColumn = New ModelColumn(Of String, String)("FILTCTRL_VALUEDB", filtctrlTable.VALUEDBColumn, Nothing, Nothing)
         Me.Columns.Add(_FILTCTRL_VALUEDBColumn)
     End Sub
 
