@@ -9,7 +9,7 @@ Public Class AKTEDocument
   Inherits ObroFen.Data.Specialized.ModelDocument
 
 
-  Private Shared ReadOnly _ciAdrsPostArtBer As ObroFen.Data.Validation.ColumnInfoCollection.ColumnInfo = ObroFen.Data.Validation.ColumnInfoCollection.ColumnInfo.GetOrCreateDynamicInstance("P6.AKTE", "AKTE", "ADRSPOSTARTBER", 10003, "P6.K484")
+  Private Shared ReadOnly _ciAdrsPostArtBer As ObroFen.Data.Validation.ColumnInfoCollection.ColumnInfo = ObroFen.Data.Validation.ColumnInfoCollection.ColumnInfo.GetOrCreateDynamicInstance("P6.AKTE", "AKTE", "ADRSPOSTARTBER", MissingRefIDHandler.ciAdrsPostArtBer, "P6.K484")
 
 
   ''' <summary>
@@ -23,11 +23,11 @@ Public Class AKTEDocument
   Private Const ciIsClosedStateIndex As Integer = 1
   Private Const ciAdditionIntegerValuesMaxIndex As Integer = 1
 
-  Private Shared ReadOnly _ciBenLndBer As ObroFen.Data.Validation.ColumnInfoCollection.ColumnInfo = ObroFen.Data.Validation.ColumnInfoCollection.ColumnInfo.GetOrCreateDynamicInstance("P6.AKTE", "AKTE", "BENLNDBER", 10000, "P6.LAND")
+  Private Shared ReadOnly _ciBenLndBer As ObroFen.Data.Validation.ColumnInfoCollection.ColumnInfo = ObroFen.Data.Validation.ColumnInfoCollection.ColumnInfo.GetOrCreateDynamicInstance("P6.AKTE", "AKTE", "BENLNDBER", MissingRefIDHandler.ciBenLndBer, "P6.LAND")
 
-  Private Shared ReadOnly _ciBetragWSlIdBer As ObroFen.Data.Validation.ColumnInfoCollection.ColumnInfo = ObroFen.Data.Validation.ColumnInfoCollection.ColumnInfo.GetOrCreateDynamicInstance("P6.AKTE", "AKTE", "BETRAGWSLIDBER", 10004, "P6.K016")
+  Private Shared ReadOnly _ciBetragWSlIdBer As ObroFen.Data.Validation.ColumnInfoCollection.ColumnInfo = ObroFen.Data.Validation.ColumnInfoCollection.ColumnInfo.GetOrCreateDynamicInstance("P6.AKTE", "AKTE", "BETRAGWSLIDBER", MissingRefIDHandler.ciBetragWSlIdBer, "P6.K016")
 
-  Private Shared ReadOnly _ciHerkunft As ObroFen.Data.Validation.ColumnInfoCollection.ColumnInfo = ObroFen.Data.Validation.ColumnInfoCollection.ColumnInfo.GetOrCreateDynamicInstance("P6.AKTE", "AKTE", "HERKUNFT", 10001, "P6.LAND")
+  Private Shared ReadOnly _ciHerkunft As ObroFen.Data.Validation.ColumnInfoCollection.ColumnInfo = ObroFen.Data.Validation.ColumnInfoCollection.ColumnInfo.GetOrCreateDynamicInstance("P6.AKTE", "AKTE", "HERKUNFT", MissingRefIDHandler.ciHerkunft, "P6.LAND")
 
   ''' <summary>
   ''' C11 and C16 store their request lists under the same _tiK095AKTE slot, and these usage indexes
@@ -366,7 +366,7 @@ Public Class AKTEDocument
       Dim info As ObroFen.Data.Validation.ColumnInfoCollection.ColumnInfo = Nothing
       SyncLock _dynamicColumnInfos
         If Not _dynamicColumnInfos.TryGetValue(context, info) Then
-          info = ObroFen.Data.Validation.ColumnInfoCollection.ColumnInfo.GetOrCreateDynamicInstance("P6.AKTE", "C01TEXTEIDBER", "VALUEDB", 10002, context)
+          info = ObroFen.Data.Validation.ColumnInfoCollection.ColumnInfo.GetOrCreateDynamicInstance("P6.AKTE", "C01TEXTEIDBER", "VALUEDB", MissingRefIDHandler.isC01TexteIdBer, context)
           _dynamicColumnInfos(context) = info
         End If
       End SyncLock
