@@ -114,10 +114,10 @@ Namespace BaseTypes.Runtime
         ''' <param name="qeryDoc"></param>
         Private Sub ImportFromQeryDocument(ByVal qeryDoc As BaseTypes.PS.QERY.QERYDocument)
             If qeryDoc Is Nothing Then Exit Sub
-            Dim qr As BaseTypes.PS.QERY.QERYView.QERYRowView = CType(qeryDoc.MainView.MainRow, BaseTypes.PS.QERY.QERYView.QERYRowView)
+            Dim queryRow As BaseTypes.PS.QERY.QERYView.QERYRowView = CType(qeryDoc.MainView.MainRow, BaseTypes.PS.QERY.QERYView.QERYRowView)
 
             'Context
-            AddTargetInfo(qeryDoc.Firm, qr.CONTEXT_VALUEDB)
+            AddTargetInfo(qeryDoc.Firm, queryRow.CONTEXT_VALUEDB)
 
             'Filterinformationen aus QERYST01 übertragen
             TransferFilterData(qeryDoc, True)
@@ -133,30 +133,30 @@ Namespace BaseTypes.Runtime
         Private Sub AddLinkage(ByVal qeryDoc As BaseTypes.PS.QERY.QERYDocument)
             If qeryDoc.MainView.MainRow Is Nothing Then Exit Sub
 
-            Dim qr1 As BaseTypes.PS.QERY.QERYView.QERYTable.QERYRow = CType(CType(qeryDoc.MainView.MainRow, BaseTypes.PS.QERY.QERYView.QERYRowView).Row, BaseTypes.PS.QERY.QERYView.QERYTable.QERYRow)
-            Dim vfsn As New StringNode(qr1.PREDEFINEDVALUES)
+            Dim queryRow As BaseTypes.PS.QERY.QERYView.QERYTable.QERYRow = CType(CType(qeryDoc.MainView.MainRow, BaseTypes.PS.QERY.QERYView.QERYRowView).Row, BaseTypes.PS.QERY.QERYView.QERYTable.QERYRow)
+            Dim predefinedValues As New StringNode(queryRow.PREDEFINEDVALUES)
 
-            If vfsn.InnerValueCount("FixBoolOp") > 0 Then
+            If predefinedValues.InnerValueCount("FixBoolOp") > 0 Then
                 If MainTable.ExtendedProperties.ContainsKey("FixBoolOp") Then
-                    MainTable.ExtendedProperties("FixBoolOp") = vfsn.InnerValue("FixBoolOp")
+                    MainTable.ExtendedProperties("FixBoolOp") = predefinedValues.InnerValue("FixBoolOp")
                 Else
-                    MainTable.ExtendedProperties.Add("FixBoolOp", vfsn.InnerValue("FixBoolOp"))
+                    MainTable.ExtendedProperties.Add("FixBoolOp", predefinedValues.InnerValue("FixBoolOp"))
                 End If
             End If
 
-            If vfsn.InnerValueCount("BoolOp") > 0 Then
+            If predefinedValues.InnerValueCount("BoolOp") > 0 Then
                 If MainTable.ExtendedProperties.ContainsKey("BoolOp") Then
-                    MainTable.ExtendedProperties("BoolOp") = vfsn.InnerValue("BoolOp")
+                    MainTable.ExtendedProperties("BoolOp") = predefinedValues.InnerValue("BoolOp")
                 Else
-                    MainTable.ExtendedProperties.Add("BoolOp", vfsn.InnerValue("BoolOp"))
+                    MainTable.ExtendedProperties.Add("BoolOp", predefinedValues.InnerValue("BoolOp"))
                 End If
             End If
 
         End Sub
 
         Private Sub AddListInfo(ByVal qeryDoc As BaseTypes.PS.QERY.QERYDocument)
-            Dim qr As BaseTypes.PS.QERY.QERYView.QERYRowView = CType(qeryDoc.MainView.MainRow, BaseTypes.PS.QERY.QERYView.QERYRowView)
-            Dim listKey As String = qr.LISTBILD_VALUEDB
+            Dim queryRow As BaseTypes.PS.QERY.QERYView.QERYRowView = CType(qeryDoc.MainView.MainRow, BaseTypes.PS.QERY.QERYView.QERYRowView)
+            Dim listKey As String = queryRow.LISTBILD_VALUEDB
 
             If qeryDoc.Tables.ContainsKey("LISTBILD") Then
                 If qeryDoc.Tables.Value("LISTBILD").Rows.Count > 0 Then
@@ -188,18 +188,18 @@ Namespace BaseTypes.Runtime
         Private Sub TransferFilterData(ByVal qeryDoc As BaseTypes.PS.QERY.QERYDocument,
                                        ByVal includeEmptyFilters As Boolean)
 
-            Dim qr As BaseTypes.PS.QERY.QERYView.QERYRowView = CType(qeryDoc.MainView.MainRow, BaseTypes.PS.QERY.QERYView.QERYRowView)
-            Dim qs02V As BaseTypes.PS.QERY.QERYST02View = CType(qr.DetailViews("QERY_QERYST02"), BaseTypes.PS.QERY.QERYST02View)
+            Dim queryRow As BaseTypes.PS.QERY.QERYView.QERYRowView = CType(qeryDoc.MainView.MainRow, BaseTypes.PS.QERY.QERYView.QERYRowView)
+            Dim qs02V As BaseTypes.PS.QERY.QERYST02View = CType(queryRow.DetailViews("QERY_QERYST02"), BaseTypes.PS.QERY.QERYST02View)
             Dim qs02QryREL As ModelRelation = qeryDoc.Relations("QERYST02_LFLDPKEY")
 
             'Aufbauen des FILTER-Baumes
-            AddFilterRows("", CType(qr.DetailViews("QERY_QERYST01"), BaseTypes.PS.QERY.QERYST01View), includeEmptyFilters)
+            AddFilterRows("", CType(queryRow.DetailViews("QERY_QERYST01"), BaseTypes.PS.QERY.QERYST01View), includeEmptyFilters)
 
-            Dim dt As ObroFen.Data.ModelTable = MainTable
-            Dim di2 As ObroFen.Data.Indices.Index = dt.IndexContainer.GetIndex({dt.Columns.Column("Filter")})
+            Dim filterTable As ObroFen.Data.ModelTable = MainTable
+            Dim filterIndex As ObroFen.Data.Indices.Index = filterTable.IndexContainer.GetIndex({filterTable.Columns.Column("Filter")})
 
             ' "NONE.MAXROWCOUNT" transfer
-            If qr.QERY_GETALLPOSSROWS <> 0 AndAlso di2.Rows("NONE.MAXROWCOUNT").Count = 0 Then
+            If queryRow.QERY_GETALLPOSSROWS <> 0 AndAlso filterIndex.Rows("NONE.MAXROWCOUNT").Count = 0 Then
                 Dim snMaxRowCount As New StringNode("VALUE", 0)
                 AddFilterInfo("NONE.MAXROWCOUNT", "ZZZ", snMaxRowCount.NodeInnerXML, True)
             End If
@@ -209,11 +209,11 @@ Namespace BaseTypes.Runtime
                 If qs02V.Rows.Count > 0 Then
                     If Not qs02QryREL Is Nothing Then
                         Dim lfld As New List(Of ListItemDescriptor)
-                        Dim queryDesc As New QueryDescriptor(qeryDoc.Firm, qr.CONTEXT_VALUEDB, Nothing, Nothing, True, lfld, Nothing, qr.QERY_PRECONDITION, Nothing, False)
+                        Dim queryDesc As New QueryDescriptor(qeryDoc.Firm, queryRow.CONTEXT_VALUEDB, Nothing, Nothing, True, lfld, Nothing, queryRow.QERY_PRECONDITION, Nothing, False)
 
-                        For Each dr1 As BaseTypes.PS.QERY.QERYST02View.QERYST02RowView In qs02V.Rows
-                            If Not String.IsNullOrEmpty(dr1.LFLDPKEY_VALUEDB) Then
-                                lfld.Add(New ListItemDescriptor(dr1.LFLDPKEY_VALUEDB, dr1.QERYST02_LFLDPARAMS, dr1.QERYST02_CAPTION, dr1.QERYST02_HIDDEN <> 0, dr1.QERYST02_FUNCTION, dr1.QERYST02_ORDERIDX, dr1.QERYST02_ORDERDIRECTION))
+                        For Each listFieldRow As BaseTypes.PS.QERY.QERYST02View.QERYST02RowView In qs02V.Rows
+                            If Not String.IsNullOrEmpty(listFieldRow.LFLDPKEY_VALUEDB) Then
+                                lfld.Add(New ListItemDescriptor(listFieldRow.LFLDPKEY_VALUEDB, listFieldRow.QERYST02_LFLDPARAMS, listFieldRow.QERYST02_CAPTION, listFieldRow.QERYST02_HIDDEN <> 0, listFieldRow.QERYST02_FUNCTION, listFieldRow.QERYST02_ORDERIDX, listFieldRow.QERYST02_ORDERDIRECTION))
                             End If
                         Next
 
@@ -231,19 +231,19 @@ Namespace BaseTypes.Runtime
             Dim symbolName As String = Nothing
             If Not view Is Nothing Then
                 For i As Integer = 0 To view.Rows.Count - 1
-                    Dim st1 As BaseTypes.PS.QERY.QERYST01View.QERYST01RowView = CType(view.Rows(i), BaseTypes.PS.QERY.QERYST01View.QERYST01RowView)
-                    Dim sr As ModelRowBase = st1.DetailViews("QERYST01_FILT").MainRow
+                    Dim st01Row As BaseTypes.PS.QERY.QERYST01View.QERYST01RowView = CType(view.Rows(i), BaseTypes.PS.QERY.QERYST01View.QERYST01RowView)
+                    Dim filtRow As ModelRowBase = st01Row.DetailViews("QERYST01_FILT").MainRow
                     Dim predefinedDoc As New XmlDocument
-                    predefinedDoc.LoadXml("<predefined>" & st1.BasedOn().Item("ST01PREDEFINEDVALUES") & "</predefined>")
+                    predefinedDoc.LoadXml("<predefined>" & st01Row.BasedOn().Item("ST01PREDEFINEDVALUES") & "</predefined>")
                     ' symbolnames can always exists when they are predefined or when thy have values
 
                     Dim predefinedNodes As String() = predefinedDoc.SelectNodes("/predefined//*").Cast(Of System.Xml.XmlNode).Where(Function(n) Not String.IsNullOrEmpty(n.InnerText)).Select(Function(n) n.InnerText).ToArray
                     symbolName = prefix & SymbolNameForIndex(i)
-                    If st1.FILTCTRLID = "PREDEFINED" OrElse predefinedNodes.Length > 0 OrElse includeEmptyFilter OrElse String.IsNullOrEmpty(CStr(st1.Item("SubQueryContext"))) = False AndAlso st1.SelfRelationView.Rows.Count > 0 Then
-                        AddFilterInfo(CStr(sr.BasedOn().Item("VALUEDB")), symbolName, CStr(st1.BasedOn().Item("ST01PREDEFINEDVALUES")), False)
+                    If st01Row.FILTCTRLID = "PREDEFINED" OrElse predefinedNodes.Length > 0 OrElse includeEmptyFilter OrElse String.IsNullOrEmpty(CStr(st01Row.Item("SubQueryContext"))) = False AndAlso st01Row.SelfRelationView.Rows.Count > 0 Then
+                        AddFilterInfo(CStr(filtRow.BasedOn().Item("VALUEDB")), symbolName, CStr(st01Row.BasedOn().Item("ST01PREDEFINEDVALUES")), False)
                     End If
 
-                    AddFilterRows(symbolName & ".", CType(st1.SelfRelationView, BaseTypes.PS.QERY.QERYST01View), includeEmptyFilter)
+                    AddFilterRows(symbolName & ".", CType(st01Row.SelfRelationView, BaseTypes.PS.QERY.QERYST01View), includeEmptyFilter)
                 Next
             End If
         End Sub
@@ -335,9 +335,9 @@ Namespace BaseTypes.Runtime
         End Function
 
         Public Sub AddTargetInfo(ByVal firm As String, ByVal context As String)
-            Dim t As TargetInfoView.TargetInfoTable.TargetInfoRow = New TargetInfoView.TargetInfoTable.TargetInfoRow(TargetInfoTable)
-            t.ItemArray = New Object() {firm, context}
-            TargetInfoTable.AddRow(t)
+            Dim row As TargetInfoView.TargetInfoTable.TargetInfoRow = New TargetInfoView.TargetInfoTable.TargetInfoRow(TargetInfoTable)
+            row.ItemArray = New Object() {firm, context}
+            TargetInfoTable.AddRow(row)
         End Sub
 
         ''' <summary>
@@ -353,9 +353,9 @@ Namespace BaseTypes.Runtime
         End Sub
 
         Public Sub AddDocInfo(ByVal docInfoType As enumDocInfoType, ByVal transID As String, ByVal firm As String, ByVal context As String, ByVal refPKey As String, Optional ByVal viewGrpIdx As Integer = 0)
-            Dim t As DocInfoView.DocInfoTable.DocInfoRow = New DocInfoView.DocInfoTable.DocInfoRow(DocInfoTable)
-            t.ItemArray = New Object() {firm, context, refPKey, viewGrpIdx, transID, docInfoType}
-            DocInfoTable.AddRow(t)
+            Dim row As DocInfoView.DocInfoTable.DocInfoRow = New DocInfoView.DocInfoTable.DocInfoRow(DocInfoTable)
+            row.ItemArray = New Object() {firm, context, refPKey, viewGrpIdx, transID, docInfoType}
+            DocInfoTable.AddRow(row)
         End Sub
 
         Public Shared Function GetDocParam(ByVal md As ObroFen.Data.Specialized.ModelDocument, ByVal paramName As String) As Object
@@ -480,10 +480,10 @@ Namespace BaseTypes.Runtime
 
             Dim requestTable As FieldInfoRequestView.FieldInfoRequestTable = FieldInfoRequestTable
 
-            Dim t As FieldInfoRequestView.FieldInfoRequestTable.FieldInfoRequestRow = New FieldInfoRequestView.FieldInfoRequestTable.FieldInfoRequestRow(requestTable)
-            t.ItemArray = New Object() {value, viewHandle.ToInt64, qMode, infoCondParam, rowIdentifier, columnName, infoContext, baseContext, baseFirm, basePKey, _
+            Dim row As FieldInfoRequestView.FieldInfoRequestTable.FieldInfoRequestRow = New FieldInfoRequestView.FieldInfoRequestTable.FieldInfoRequestRow(requestTable)
+            row.ItemArray = New Object() {value, viewHandle.ToInt64, qMode, infoCondParam, rowIdentifier, columnName, infoContext, baseContext, baseFirm, basePKey, _
                                             [readOnly], objectIdentifier, fieldInfoType, tag}
-            requestTable.AddRow(t)
+            requestTable.AddRow(row)
 
             Return requestTable
         End Function
@@ -493,31 +493,31 @@ Namespace BaseTypes.Runtime
                                        ByVal tgtUserPassword As String,
                                        ByVal overwrite As Boolean)
 
-            Dim cifTable As CopyIntoFirmView.CopyIntoFirmTable.CopyIntoFirmRow = New CopyIntoFirmView.CopyIntoFirmTable.CopyIntoFirmRow(CopyIntoFirmTable)
+            Dim row As CopyIntoFirmView.CopyIntoFirmTable.CopyIntoFirmRow = New CopyIntoFirmView.CopyIntoFirmTable.CopyIntoFirmRow(CopyIntoFirmTable)
 
             ' calculate password hash
             Dim bpw As Byte() = Encoding.UTF8.GetBytes(tgtUserPassword)
-            Dim halg As New SHA1CryptoServiceProvider
-            bpw = halg.ComputeHash(bpw)
-            bpw = RedimHash(halg, bpw, 32)
-            halg.Clear()
-            halg.Dispose()
+            Dim hashAlgorithm As New SHA1CryptoServiceProvider
+            bpw = hashAlgorithm.ComputeHash(bpw)
+            bpw = RedimHash(hashAlgorithm, bpw, 32)
+            hashAlgorithm.Clear()
+            hashAlgorithm.Dispose()
 
-            cifTable.ItemArray = New Object() {tgtFirm, tgtUser, bpw, overwrite}
-            CopyIntoFirmTable.AddRow(cifTable)
+            row.ItemArray = New Object() {tgtFirm, tgtUser, bpw, overwrite}
+            CopyIntoFirmTable.AddRow(row)
         End Sub
 
 
-        Private Shared Function RedimHash(ByVal halg As SHA1CryptoServiceProvider, ByVal hash As Byte(), ByVal hashLength As Int32) As Byte()
-            Dim bal As New ArrayList(hash)
-            While bal.Count < hashLength
-                hash = halg.ComputeHash(hash)
-                bal.AddRange(hash)
+        Private Shared Function RedimHash(ByVal hashAlgorithm As SHA1CryptoServiceProvider, ByVal hash As Byte(), ByVal hashLength As Int32) As Byte()
+            Dim hashBytes As New ArrayList(hash)
+            While hashBytes.Count < hashLength
+                hash = hashAlgorithm.ComputeHash(hash)
+                hashBytes.AddRange(hash)
             End While
-            If bal.Count > hashLength Then
-                bal.RemoveRange(hashLength, bal.Count - hashLength)
+            If hashBytes.Count > hashLength Then
+                hashBytes.RemoveRange(hashLength, hashBytes.Count - hashLength)
             End If
-            Return CType(bal.ToArray(GetType(Byte)), Byte())
+            Return CType(hashBytes.ToArray(GetType(Byte)), Byte())
         End Function
 
         Public Shared Sub AddClientInfo(ByVal md As ObroFen.Data.Specialized.ModelDocument, ByVal key As String, ByVal value As String)
