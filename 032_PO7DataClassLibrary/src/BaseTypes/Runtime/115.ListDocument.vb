@@ -192,17 +192,17 @@ Namespace BaseTypes.Runtime
 
                             RaiseEvent NeedModelDocument(Me, needDocArgs)
 
-                            Dim m As ModelDocument = needDocArgs.Result
-                            If m Is Nothing Then
+                            Dim listDef As ModelDocument = needDocArgs.Result
+                            If listDef Is Nothing Then
                                 Dim ds As DataSet = TryCast(row(dt.Columns("LISTDEF")), DataSet)
                                 If ds IsNot Nothing Then
-                                    m = New PO7DataClassLibrary.PS.LIST.LISTDocument
-                                    m.Load(ds)
+                                    listDef = New PO7DataClassLibrary.PS.LIST.LISTDocument
+                                    listDef.Load(ds)
                                 End If
                             End If
                             ' The dictionary holds LISTDocument, so a handler's Result must be
                             ' one.
-                            If m IsNot Nothing Then _listDefs(pkey) = m
+                            If listDef IsNot Nothing Then _listDefs(pkey) = listDef
                         Next
                     End If
                 Case "FIELDINFOREQUEST"
@@ -231,17 +231,17 @@ Namespace BaseTypes.Runtime
 
                             RaiseEvent NeedModelDocument(Me, needDocArgs)
 
-                            Dim m As ModelDocument = needDocArgs.Result
-                            If m Is Nothing Then
+                            Dim listDef As ModelDocument = needDocArgs.Result
+                            If listDef Is Nothing Then
                                 ' In JSON data the LISTDEF cell holds the definition as a string.
                                 ' An empty string skips the row.
                                 Dim json As String = CStr(jsonRow(tab.Columns("LISTDEF")))
                                 If Not String.IsNullOrEmpty(json) Then
-                                    m = New PO7DataClassLibrary.PS.LIST.LISTDocument
-                                    m.Load(json)
+                                    listDef = New PO7DataClassLibrary.PS.LIST.LISTDocument
+                                    listDef.Load(json)
                                 End If
                             End If
-                            If m IsNot Nothing Then _listDefs(pkey) = m
+                            If listDef IsNot Nothing Then _listDefs(pkey) = listDef
                         Next
                     End If
                 Case "FIELDINFOREQUEST"
@@ -268,19 +268,19 @@ Namespace BaseTypes.Runtime
         ''' </summary>
         Protected WithEvents _listInfoTable As LISTINFOView.LISTINFOTable
 
-        Private _liv As LISTINFOView
+        Private _listInfoView As LISTINFOView
         Public ReadOnly Property ListInfo As LISTINFOView.LISTINFORowView
             Get
                 ' The view is built and cached on the first read. Later reads reuse it without
                 ' waiting.
-                If _liv Is Nothing Then
+                If _listInfoView Is Nothing Then
                     If _listInfoTable Is Nothing Then Return Nothing
-                    _liv = New LISTINFOView(_listInfoTable)
+                    _listInfoView = New LISTINFOView(_listInfoTable)
 
-                    Wait.ShortTime(Function() _liv.IsLoaded)
+                    Wait.ShortTime(Function() _listInfoView.IsLoaded)
                 End If
 
-                Return _liv.Rows.FirstOrDefault()
+                Return _listInfoView.Rows.FirstOrDefault()
             End Get
         End Property
 
@@ -289,8 +289,8 @@ Namespace BaseTypes.Runtime
             ' repeated ListPKey makes Dictionary.Add throw.
             If _listInfos.Count > 0 Then Return
 
-            For Each m As LISTINFOView.LISTINFORowView In New LISTINFOView(_listInfoTable).Rows
-                _listInfos.Add(m.LISTINFO_ListPKey, m)
+            For Each listInfoRow As LISTINFOView.LISTINFORowView In New LISTINFOView(_listInfoTable).Rows
+                _listInfos.Add(listInfoRow.LISTINFO_ListPKey, listInfoRow)
             Next
         End Sub
 
@@ -331,13 +331,13 @@ Namespace BaseTypes.Runtime
                 ' enumeration order.
                 If _listDefs.Count = 0 Then Return Nothing
 
-                Dim ld As PO7DataClassLibrary.PS.LIST.LISTDocument = _listDefs.First.Value
-                If ld Is Nothing Then Return Nothing
+                Dim listDef As PO7DataClassLibrary.PS.LIST.LISTDocument = _listDefs.First.Value
+                If listDef Is Nothing Then Return Nothing
                 ' Blocks until that document reports loaded, with no time limit.
-                Do While Not ld.IsLoaded : Loop
+                Do While Not listDef.IsLoaded : Loop
 
-                If ld.MainView IsNot Nothing Then
-                    Return ld.MainView.MainRow
+                If listDef.MainView IsNot Nothing Then
+                    Return listDef.MainView.MainRow
                 Else
                     Return Nothing
                 End If
