@@ -49,17 +49,17 @@ Public Class VZDFDocument
 
 
   Private Sub CheckIdKeyEindeutigkeit(ByVal vc As ValidationContext, ByVal rVZDF As VZDFView.VZDFTable.VZDFRow)
-    Dim l As New List(Of String)
+    Dim seenKeys As New List(Of String)
 
     For Each r As VZDFST01View.VZDFST01Table.VZDFST01Row In rVZDF.VZDFST01_Rows
       ' KEY-Felder sind immer editierbar
       If VlHlp.EditAllowed(r, r.Table.Columns.Column("IDKEY")) Then
         ' Only later rows repeating an already seen key are flagged, not the first. The comparison
         ' is case-sensitive, so "A" and "a" count as distinct.
-        If l.Contains(r.IDKEY) Then
+        If seenKeys.Contains(r.IDKEY) Then
           VlHlp.AddError(vc.ValidationResults, My.Resources.P7VZDF.errVZDFST01PrimaryKey, r.RowIdentifier, r.Table.Columns.Column("IDKEY"))
         End If
-        l.Add(r.IDKEY)
+        seenKeys.Add(r.IDKEY)
       End If
     Next
   End Sub

@@ -65,9 +65,9 @@ Public Class LISTDocument
         If Not view Is Nothing Then
             ' A row whose FUNCTION is "KEY" wins over every caption-based guess below. Only the
             ' first matching row counts.
-            Dim vals As Index = view.IndexContainer.GetIndex(view.LISTST01_FUNCTIONColumn)
+            Dim columnIndex As Index = view.IndexContainer.GetIndex(view.LISTST01_FUNCTIONColumn)
 
-            Dim row As LISTST01View.LISTST01RowView = DirectCast(vals.Rows("KEY").FirstOrDefault(), LISTST01View.LISTST01RowView)
+            Dim row As LISTST01View.LISTST01RowView = DirectCast(columnIndex.Rows("KEY").FirstOrDefault(), LISTST01View.LISTST01RowView)
 
             If Not row Is Nothing Then
                 Return row.LISTST01_CAPTION
@@ -77,30 +77,30 @@ Public Class LISTDocument
             ' Fallback by caption, tried in a fixed order: PKEY, PKey, Pkey, pkey, then ID, Id,
             ' id. The first hit wins, so a "PKEY" caption beats an "ID" caption. Other spellings,
             ' such as "pKey", are never tried.
-            vals = view.IndexContainer.GetIndex(view.LISTST01_CAPTIONColumn)
+            columnIndex = view.IndexContainer.GetIndex(view.LISTST01_CAPTIONColumn)
 
-            row = DirectCast(vals.Rows("PKEY").FirstOrDefault(), LISTST01View.LISTST01RowView)
-
-            If Not row Is Nothing Then
-                Return row.LISTST01_CAPTION
-            End If
-
-
-            row = DirectCast(vals.Rows("PKey").FirstOrDefault(), LISTST01View.LISTST01RowView)
+            row = DirectCast(columnIndex.Rows("PKEY").FirstOrDefault(), LISTST01View.LISTST01RowView)
 
             If Not row Is Nothing Then
                 Return row.LISTST01_CAPTION
             End If
 
 
-            row = DirectCast(vals.Rows("Pkey").FirstOrDefault(), LISTST01View.LISTST01RowView)
+            row = DirectCast(columnIndex.Rows("PKey").FirstOrDefault(), LISTST01View.LISTST01RowView)
 
             If Not row Is Nothing Then
                 Return row.LISTST01_CAPTION
             End If
 
 
-            row = DirectCast(vals.Rows("pkey").FirstOrDefault(), LISTST01View.LISTST01RowView)
+            row = DirectCast(columnIndex.Rows("Pkey").FirstOrDefault(), LISTST01View.LISTST01RowView)
+
+            If Not row Is Nothing Then
+                Return row.LISTST01_CAPTION
+            End If
+
+
+            row = DirectCast(columnIndex.Rows("pkey").FirstOrDefault(), LISTST01View.LISTST01RowView)
 
             If Not row Is Nothing Then
                 Return row.LISTST01_CAPTION
@@ -108,19 +108,19 @@ Public Class LISTDocument
 
 
 
-            row = DirectCast(vals.Rows("ID").FirstOrDefault(), LISTST01View.LISTST01RowView)
+            row = DirectCast(columnIndex.Rows("ID").FirstOrDefault(), LISTST01View.LISTST01RowView)
 
             If Not row Is Nothing Then
                 Return row.LISTST01_CAPTION
             End If
 
-            row = DirectCast(vals.Rows("Id").FirstOrDefault(), LISTST01View.LISTST01RowView)
+            row = DirectCast(columnIndex.Rows("Id").FirstOrDefault(), LISTST01View.LISTST01RowView)
 
             If Not row Is Nothing Then
                 Return row.LISTST01_CAPTION
             End If
 
-            row = DirectCast(vals.Rows("id").FirstOrDefault(), LISTST01View.LISTST01RowView)
+            row = DirectCast(columnIndex.Rows("id").FirstOrDefault(), LISTST01View.LISTST01RowView)
 
             If Not row Is Nothing Then
                 Return row.LISTST01_CAPTION
@@ -159,8 +159,8 @@ Public Class LISTDocument
         If Not view Is Nothing Then
             ' A row whose FUNCTION is "DESC" wins over every caption-based guess below. Only the
             ' first matching row counts.
-            Dim vals As Index = view.IndexContainer.GetIndex(view.LISTST01_FUNCTIONColumn)
-            Dim row As LISTST01View.LISTST01RowView = DirectCast(vals.Rows("DESC").FirstOrDefault(), LISTST01View.LISTST01RowView)
+            Dim columnIndex As Index = view.IndexContainer.GetIndex(view.LISTST01_FUNCTIONColumn)
+            Dim row As LISTST01View.LISTST01RowView = DirectCast(columnIndex.Rows("DESC").FirstOrDefault(), LISTST01View.LISTST01RowView)
 
             If Not row Is Nothing Then
                 Return row.LISTST01_CAPTION
@@ -169,38 +169,38 @@ Public Class LISTDocument
 
             ' Fallback by caption, tried in order: BEZEICHNUNG, Bezeichnung, bezeichnung,
             ' DESCRIPTION, Description, description. Any German spelling beats any English one.
-            vals = view.IndexContainer.GetIndex(view.LISTST01_CAPTIONColumn)
-            row = DirectCast(vals.Rows("BEZEICHNUNG").FirstOrDefault(), LISTST01View.LISTST01RowView)
+            columnIndex = view.IndexContainer.GetIndex(view.LISTST01_CAPTIONColumn)
+            row = DirectCast(columnIndex.Rows("BEZEICHNUNG").FirstOrDefault(), LISTST01View.LISTST01RowView)
 
             If Not row Is Nothing Then
                 Return row.LISTST01_CAPTION
             End If
 
-            row = DirectCast(vals.Rows("Bezeichnung").FirstOrDefault(), LISTST01View.LISTST01RowView)
+            row = DirectCast(columnIndex.Rows("Bezeichnung").FirstOrDefault(), LISTST01View.LISTST01RowView)
 
             If Not row Is Nothing Then
                 Return row.LISTST01_CAPTION
             End If
 
-            row = DirectCast(vals.Rows("bezeichnung").FirstOrDefault(), LISTST01View.LISTST01RowView)
+            row = DirectCast(columnIndex.Rows("bezeichnung").FirstOrDefault(), LISTST01View.LISTST01RowView)
 
             If Not row Is Nothing Then
                 Return row.LISTST01_CAPTION
             End If
 
-            row = DirectCast(vals.Rows("DESCRIPTION").FirstOrDefault(), LISTST01View.LISTST01RowView)
+            row = DirectCast(columnIndex.Rows("DESCRIPTION").FirstOrDefault(), LISTST01View.LISTST01RowView)
 
             If Not row Is Nothing Then
                 Return row.LISTST01_CAPTION
             End If
 
-            row = DirectCast(vals.Rows("Description").FirstOrDefault(), LISTST01View.LISTST01RowView)
+            row = DirectCast(columnIndex.Rows("Description").FirstOrDefault(), LISTST01View.LISTST01RowView)
 
             If Not row Is Nothing Then
                 Return row.LISTST01_CAPTION
             End If
 
-            row = DirectCast(vals.Rows("description").FirstOrDefault(), LISTST01View.LISTST01RowView)
+            row = DirectCast(columnIndex.Rows("description").FirstOrDefault(), LISTST01View.LISTST01RowView)
 
             If Not row Is Nothing Then
                 Return row.LISTST01_CAPTION

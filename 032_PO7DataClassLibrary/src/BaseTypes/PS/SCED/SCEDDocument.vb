@@ -26,19 +26,19 @@ Namespace BaseTypes.PS.SCED
         Public Sub CreateJobs(ByVal dt As DataTable)
 
             Dim jobs As New DataSet
-            Dim dtj As DataTable
+            Dim st01Table As DataTable
 
             ' Nothing when dt has no DataSet or no JOBSST01 table.
-            dtj = dt.DataSet?.Tables("JOBSST01")?.Copy()
+            st01Table = dt.DataSet?.Tables("JOBSST01")?.Copy()
 
             ' Copied because a table that already belongs to a DataSet cannot be added to another.
             jobs.Tables.Add(dt.Copy())
 
-            If dtj IsNot Nothing Then
-                jobs.Tables.Add(dtj)
+            If st01Table IsNot Nothing Then
+                jobs.Tables.Add(st01Table)
                 ' Adds a unique constraint on PKEY and a foreign key on REFPKEY, so duplicate job
                 ' keys or orphan sub-records throw here. The passed table must be named JOBS.
-                jobs.Relations.Add("JOBS_JOBSST01", jobs.Tables("JOBS").Columns("PKEY"), dtj.Columns("REFPKEY"), True).Nested = True
+                jobs.Relations.Add("JOBS_JOBSST01", jobs.Tables("JOBS").Columns("PKEY"), st01Table.Columns("REFPKEY"), True).Nested = True
             End If
 
             _jobs = CreateJobsCore(jobs)
