@@ -98,9 +98,9 @@ Public Class StringHelper
         ' separator. For example, "a,(b,c),d" with ( and ) masks to "a,     ,d" and yields "a",
         ' "(b,c)" and "d". An empty paramStr gives one empty part.
         For i = 0 To params.GetUpperBound(0)
-            Dim l As Integer = params(i).Length
-            params(i) = paramStr.Substring(pPos, l)
-            pPos += l + 1
+            Dim partLength As Integer = params(i).Length
+            params(i) = paramStr.Substring(pPos, partLength)
+            pPos += partLength + 1
         Next
         Return params
     End Function
@@ -142,7 +142,7 @@ Public Class StringHelper
     ''' <returns>Anzahl des Vorkommens</returns>
     Public Shared Function CountStr(ByVal source As String, ByVal find As String) As Integer
         If String.IsNullOrEmpty(find) Then Return 0
-        Dim l As Integer = find.Length
+        Dim findLength As Integer = find.Length
         Dim pos As Integer
         Dim cnt As Integer
         ' The search resumes after each match, so overlaps are not counted: "aa" occurs twice in
@@ -150,7 +150,7 @@ Public Class StringHelper
         pos = source.IndexOf(find)
         Do While pos >= 0
             cnt += 1
-            pos = source.IndexOf(find, pos + l)
+            pos = source.IndexOf(find, pos + findLength)
         Loop
         Return cnt
     End Function

@@ -97,9 +97,9 @@ Public Class Translation
         ' but the pattern keeps the keys present now.
         _table = translationTable
 
-        For Each s As String In translationTable.Keys
+        For Each searchString As String In translationTable.Keys
             Try
-                addSearchExpression(searchReg, prefix, s, postfix)
+                addSearchExpression(searchReg, prefix, searchString, postfix)
             Catch ex As Exception
             End Try
         Next

@@ -50,8 +50,7 @@ Public Class VB6Formatter
                                                         If TypeOf inner Is DateTime Then
                                                             dt = CDate(inner)
                                                         ElseIf TypeOf inner Is DateTimeOffset Then
-                                                            Dim ofs As DateTimeOffset = CType(inner, DateTimeOffset)
-                                                            dt = ofs.Date
+                                                            dt = CType(inner, DateTimeOffset).Date
                                                         Else
                                                             dt = CDate(inner)
                                                         End If
@@ -64,8 +63,8 @@ Public Class VB6Formatter
                                                     If group IsNot Nothing AndAlso group.Success Then
                                                         Return "d"
                                                     End If
-                                                    For Each s As String In {"Day", "Year", "Second", "Hour"}
-                                                        group = match.Groups(s)
+                                                    For Each groupName As String In {"Day", "Year", "Second", "Hour"}
+                                                        group = match.Groups(groupName)
                                                         If group IsNot Nothing AndAlso group.Success Then
                                                             ' Single-letter custom specifiers need a "%" prefix,
                                                             ' or .NET reads "d", "s" or "h" alone as a standard
