@@ -109,11 +109,11 @@ Public NotInheritable Class SyncLockChecker
         Dim attr = GetType(IgnoreSyncLockCheckerAttribute)
         If mb.IsDefined(attr, True) Then Return True
         If Not mb.IsSpecialName OrElse mb.DeclaringType Is Nothing Then Return False
-        Dim i = mb.Name.IndexOf("_"c)
-        If i < 0 Then Return False
-        Dim memberName = mb.Name.Substring(i + 1)
+        Dim underscoreIndex = mb.Name.IndexOf("_"c)
+        If underscoreIndex < 0 Then Return False
+        Dim memberName = mb.Name.Substring(underscoreIndex + 1)
         Const flags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Static
-        Select Case mb.Name.Substring(0, i)
+        Select Case mb.Name.Substring(0, underscoreIndex)
             Case "get", "set"
                 Return mb.DeclaringType.GetProperties(flags).Any(Function(p) p.Name = memberName AndAlso p.IsDefined(attr, True))
             Case "add", "remove", "raise"

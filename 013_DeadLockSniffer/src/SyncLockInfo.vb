@@ -78,11 +78,11 @@ Public Class SyncLockInfo
                     Dim sli = SyncLockChecker.SyncLockInfo(kvp.Key)
                     If sli IsNot Nothing Then
                         Dim exitingCallStackList As New List(Of MethodBase())
-                        For Each kvp_1 In kvp.Value
-                            For Each kvp_2 In kvp_1.Value
+                        For Each firstMethodEntry In kvp.Value
+                            For Each lastMethodEntry In firstMethodEntry.Value
                                 ' ToArray hands out copies, so a later replacement of a shorter
                                 ' stack does not change arrays already returned.
-                                exitingCallStackList.Add(kvp_2.Value.ToArray)
+                                exitingCallStackList.Add(lastMethodEntry.Value.ToArray)
                             Next
                         Next
                         result.Add(New KeyValuePair(Of SyncLockInfo, List(Of MethodBase()))(sli, exitingCallStackList))
@@ -101,9 +101,9 @@ Public Class SyncLockInfo
                 ' An unknown lock gives an empty list, not Nothing.
                 If _connectedWith.ContainsKey(key) Then
                     Dim firstCollection = _connectedWith(key)
-                    For Each kvp_1 In firstCollection
-                        For Each kvp_2 In kvp_1.Value
-                            result.Add(kvp_2.Value.ToArray)
+                    For Each firstMethodEntry In firstCollection
+                        For Each lastMethodEntry In firstMethodEntry.Value
+                            result.Add(lastMethodEntry.Value.ToArray)
                         Next
                     Next
                 End If
