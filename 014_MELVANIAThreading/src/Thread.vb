@@ -33,21 +33,21 @@ Public Class Thread
 
 
 #Region "(TASK) Methods"
-    Private Shared Sub RunTaskThread(ByVal obj As Object)
+    Private Shared Sub RunTaskThread(ByVal state As Object)
 
         ' The only value ever passed here is the ThreadArguments given to worker.Start in
         ' RunAsyncCore.
-        Dim data As ThreadArguments = DirectCast(obj, ThreadArguments)
+        Dim args As ThreadArguments = DirectCast(state, ThreadArguments)
 
         Try
             ' Result must be stored before the task is completed. The awaiting side reads
             ' args.Result straight after the await, so reversing these two lines could hand
             ' back a stale Nothing. Routines from Action delegates leave Result as Nothing.
-            data.Result = data.Action.DynamicInvoke(data.Arguments)
-            data.CompletionSource.TrySetResult(True)
+            args.Result = args.Action.DynamicInvoke(args.Arguments)
+            args.CompletionSource.TrySetResult(True)
 
         Catch ex As System.Reflection.TargetInvocationException
-            data.CompletionSource.TrySetException(If(ex.InnerException, ex))
+            args.CompletionSource.TrySetException(If(ex.InnerException, ex))
 
 
         Catch ex As ThreadAbortException
@@ -55,13 +55,13 @@ Public Class Thread
             ' normally and Result stays Nothing.
             If CancellationTokenExtensions.ThrowIfCancellationRequested Then
 
-                data.CompletionSource.TrySetCanceled()
+                args.CompletionSource.TrySetCanceled()
             Else
-                data.CompletionSource.TrySetResult(False)
+                args.CompletionSource.TrySetResult(False)
             End If
 
         Catch ex As Exception
-            data.CompletionSource.TrySetException(ex)
+            args.CompletionSource.TrySetException(ex)
         End Try
     End Sub
 

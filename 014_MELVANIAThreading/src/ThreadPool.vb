@@ -36,7 +36,7 @@ Public NotInheritable Class ThreadPool
    Public Shared Function AwaitQueueUserWorkItem(Of TResult)(ByVal func As Func(Of Task(Of TResult))) As TResult
       ' The token passed is None, so the wait cannot be cancelled and func receives an uncancelled
       ' token.
-      Return AwaitQueueUserWorkItem(Function(x As System.Threading.CancellationToken) func.Invoke, System.Threading.CancellationToken.None)
+      Return AwaitQueueUserWorkItem(Function(cancellationToken As System.Threading.CancellationToken) func.Invoke, System.Threading.CancellationToken.None)
    End Function
 
    Public Shared Function AwaitQueueUserWorkItem(Of TResult)(ByVal func As Func(Of System.Threading.CancellationToken, Task(Of TResult)), ByVal cancellationToken As System.Threading.CancellationToken) As TResult
@@ -73,7 +73,7 @@ Public NotInheritable Class ThreadPool
    End Function
 
    Public Shared Function AwaitQueueUserWorkItem(Of TArg1, TArg2, TResult)(ByVal func As Func(Of TArg1, TArg2, Task(Of TResult)), ByVal arg1 As TArg1, ByVal arg2 As TArg2) As TResult
-      Return AwaitQueueUserWorkItem(Function(arg1_1 As TArg1, arg2_1 As TArg2, cancellationToken As System.Threading.CancellationToken) func.Invoke(arg1_1, arg2_1), arg1, arg2, System.Threading.CancellationToken.None)
+      Return AwaitQueueUserWorkItem(Function(first As TArg1, second As TArg2, cancellationToken As System.Threading.CancellationToken) func.Invoke(first, second), arg1, arg2, System.Threading.CancellationToken.None)
    End Function
 
    Public Shared Function AwaitQueueUserWorkItem(Of TArg1, TArg2, TResult)(ByVal func As Func(Of TArg1, TArg2, System.Threading.CancellationToken, Task(Of TResult)), ByVal arg1 As TArg1, ByVal arg2 As TArg2, ByVal cancellationToken As System.Threading.CancellationToken) As TResult
