@@ -6,9 +6,10 @@ Public Module DispatcherExtension
 
    <Obsolete("2022-02-18 jdo: Use IsCurrentThread (Imports MELVANIA.Threading.DispatcherExtensions) instead!")>
    <Runtime.CompilerServices.Extension>
-   Public Function IsCurrentThread(ByVal d As Windows.Threading.Dispatcher) As Boolean
-      ' Same reference comparison as DispatcherExtensions.IsCurrentThread; d must not be Nothing.
-      Return d.Thread Is System.Threading.Thread.CurrentThread
+   Public Function IsCurrentThread(ByVal dispatcher As Windows.Threading.Dispatcher) As Boolean
+      ' Same reference comparison as DispatcherExtensions.IsCurrentThread; dispatcher must not be
+      ' Nothing.
+      Return dispatcher.Thread Is System.Threading.Thread.CurrentThread
    End Function
 
    <Obsolete("2022-02-18 jdo: Use InvokeIfRequired (Imports MELVANIA.Threading.DispatcherExtensions) instead!")>

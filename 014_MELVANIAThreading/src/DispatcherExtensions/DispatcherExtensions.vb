@@ -5,12 +5,12 @@ Namespace DispatcherExtensions
 Public Module DispatcherExtensions
  
    ''' <summary>
-   ''' Reference comparison of the dispatcher's thread with the calling thread; d must not be
-   ''' Nothing.
+   ''' Reference comparison of the dispatcher's thread with the calling thread; dispatcher must not
+   ''' be Nothing.
    ''' </summary>
    <Runtime.CompilerServices.Extension>
-   Public Function IsCurrentThread(ByVal d As Windows.Threading.Dispatcher) As Boolean
-      Return d.Thread Is System.Threading.Thread.CurrentThread
+   Public Function IsCurrentThread(ByVal dispatcher As Windows.Threading.Dispatcher) As Boolean
+      Return dispatcher.Thread Is System.Threading.Thread.CurrentThread
    End Function
 
    <Runtime.CompilerServices.Extension>
