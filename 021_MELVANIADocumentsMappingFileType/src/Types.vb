@@ -120,11 +120,11 @@ Public Class Types
         ' if there's more than one mimetype for given extension first filter out the 'default' one.
         For Each item In matches
             Try
-                Dim key_ft = item?.FileType
+                Dim itemFileType = item?.FileType
 
                 ' An attribute lookup error is logged and that candidate is skipped, rather
                 ' than failing the whole lookup.
-                Dim atts = GetEnumValueAttributes(Of FileType, FileTypeInfoAttribute)(key_ft)
+                Dim atts = GetEnumValueAttributes(Of FileType, FileTypeInfoAttribute)(itemFileType)
                 If atts.Where(Function(attr) attr.IsDefault).Count <> 0 Then
                     Return item
                 End If
@@ -311,9 +311,9 @@ Public Class Types
 
     Public Shared Function GetFileTypeItemByFilePath(ByVal path As String) As FileTypeItem
 
-        Dim ut = GetUriType(path)
+        Dim uriType = GetUriType(path)
 
-        Select Case ut
+        Select Case uriType
             Case FileType.UriHttp
                 ' A failed or timed-out request returns "text/html" rather than an empty
                 ' string, so the lookup continues with that type. This call blocks for up to
@@ -326,11 +326,11 @@ Public Class Types
                 Else
                     ' GetFileTypeItem needs this FileType to sit in exactly one group,
                     ' otherwise Single throws.
-                    Return GetFileTypeItem(ut)
+                    Return GetFileTypeItem(uriType)
                 End If
 
             Case FileType.UriFtp
-                Return GetFileTypeItem(ut)
+                Return GetFileTypeItem(uriType)
 
             Case Else
                 ' Local paths, file and chrome URIs and non-URIs all resolve by extension.
@@ -443,8 +443,8 @@ Public Class Types
                 ' ContentType rejects an empty or malformed header, which lands in the general
                 ' Catch. MediaType drops parameters, so "text/html; charset=utf-8" gives
                 ' "text/html".
-                Dim ct = New System.Net.Mime.ContentType(resp.ContentType)
-                mimeType = ct.MediaType
+                Dim contentType = New System.Net.Mime.ContentType(resp.ContentType)
+                mimeType = contentType.MediaType
             End Using
 
         Catch ex As WebException
@@ -610,9 +610,9 @@ Public Class Types
     Public Shared Function GetMimeTypes(ByVal genericType As GenericType) As IEnumerable(Of String)
 
         Dim result As List(Of String) = New List(Of String)
-        For Each itemST As FileTypeItem In GetFileTypeItems(genericType)
-            If itemST.MimeTypes IsNot Nothing Then
-                result.AddRange(itemST.MimeTypes)
+        For Each fileItem As FileTypeItem In GetFileTypeItems(genericType)
+            If fileItem.MimeTypes IsNot Nothing Then
+                result.AddRange(fileItem.MimeTypes)
             End If
         Next
 
