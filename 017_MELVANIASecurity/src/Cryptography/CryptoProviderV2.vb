@@ -82,15 +82,15 @@ Namespace Cryptography
 #End Region
 
         Private Function StrToByteArray(aText As String) As Byte()
-            Dim b As Char() = aText.ToCharArray()
-            Dim length As Integer = b.Length
-            Dim j As Byte() = New Byte(length - 1) {}
+            Dim chars As Char() = aText.ToCharArray()
+            Dim length As Integer = chars.Length
+            Dim bytes As Byte() = New Byte(length - 1) {}
             Dim i As Integer = 0
             While (i <= length - 1)
-                j(i) = Convert.ToByte(b(i))
+                bytes(i) = Convert.ToByte(chars(i))
                 i += 1
             End While
-            Return j
+            Return bytes
         End Function
 
         Private Function ByteArrayToStr(theBytes As Byte()) As String
