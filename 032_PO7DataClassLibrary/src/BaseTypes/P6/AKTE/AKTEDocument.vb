@@ -1546,7 +1546,7 @@ Public Class AKTEDocument
         If k095Row IsNot Nothing Then
           Dim flags As KNNNRequestAttribute.P6AKTEInitializer.K095AKTEFlags = CType(k095Row(1), KNNNRequestAttribute.P6AKTEInitializer.K095AKTEFlags)
           ' Error when value 16 is clear in the flags of column 1 and the id is editable.
-          If requests(index).State AndAlso (CInt(k095Row(1)) And KNNNRequestAttribute.P6AKTEInitializer.K095AKTEFlags.mitDatum) = 0 Then
+          If requests(index).State AndAlso (flags And KNNNRequestAttribute.P6AKTEInitializer.K095AKTEFlags.mitDatum) = 0 Then
             AddError(vc.ValidationResults, GetMsg("~~~~~~~~MFNAKTE_017", CStr(k095Row(0))), rSt16.RowIdentifier, bdMerkIdColumn)
           End If
           If EditAllowed(rSt16, bdMerkValueColumn) AndAlso (flags And KNNNRequestAttribute.P6AKTEInitializer.K095AKTEFlags.autoChecked) = KNNNRequestAttribute.P6AKTEInitializer.K095AKTEFlags.autoChecked Then
