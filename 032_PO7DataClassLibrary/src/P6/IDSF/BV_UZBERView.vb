@@ -92,16 +92,16 @@ Namespace P6.IDSF
       End Function
 
       ''' <summary>
-      ''' Builds six child tables in order from child0 to child5, each with this table as its
+      ''' Builds six child tables in order from UZBER to UZBEMERKBER, each with this table as its
       ''' parent.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Dim child0 As New BaseTypes.P6.IDSF.BV_UZBERView.UZBERTable(Me)
+        Dim uzberTable As New BaseTypes.P6.IDSF.BV_UZBERView.UZBERTable(Me)
         Dim uzldberTable As New BaseTypes.P6.IDSF.BV_UZBERView.UZLDBERTable(Me)
         Dim uzpkuberTable As New BaseTypes.P6.IDSF.BV_UZBERView.UZPKUBERTable(Me)
         Dim uzartberTable As New BaseTypes.P6.IDSF.BV_UZBERView.UZARTBERTable(Me)
         Dim uzdatvomberTable As New BaseTypes.P6.IDSF.BV_UZBERView.UZDATVOMBERTable(Me)
-        Dim child5 As New BaseTypes.P6.IDSF.BV_UZBERView.UZBEMERKBERTable(Me)
+        Dim uzbemerkberTable As New BaseTypes.P6.IDSF.BV_UZBERView.UZBEMERKBERTable(Me)
       End Sub
 
       Public Overrides Function CreateView(ByVal parentRelation As ObroFen.Data.ModelRelation, ByVal parentRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelView

@@ -95,17 +95,17 @@ Namespace P6.IDSF
       End Function
 
       ''' <summary>
-      ''' Builds seven child tables in order from child0 to child6, each with this table as its
+      ''' Builds seven child tables in order from VUZBER to VUZSUBMUIDBER, each with this table as its
       ''' parent.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Dim child0 As New BaseTypes.P6.IDSF.BV_VUZBERView.VUZBERTable(Me)
+        Dim vuzberTable As New BaseTypes.P6.IDSF.BV_VUZBERView.VUZBERTable(Me)
         Dim vuzldberTable As New BaseTypes.P6.IDSF.BV_VUZBERView.VUZLDBERTable(Me)
         Dim vuzfidberTable As New BaseTypes.P6.IDSF.BV_VUZBERView.VUZFIDBERTable(Me)
         Dim vuzuebberTable As New BaseTypes.P6.IDSF.BV_VUZBERView.VUZUEBBERTable(Me)
         Dim vuzuidberTable As New BaseTypes.P6.IDSF.BV_VUZBERView.VUZUIDBERTable(Me)
         Dim vuzsubberTable As New BaseTypes.P6.IDSF.BV_VUZBERView.VUZSUBBERTable(Me)
-        Dim child6 As New BaseTypes.P6.IDSF.BV_VUZBERView.VUZSUBMUIDBERTable(Me)
+        Dim vuzsubmuidberTable As New BaseTypes.P6.IDSF.BV_VUZBERView.VUZSUBMUIDBERTable(Me)
       End Sub
 
       Public Overrides Function CreateView(ByVal parentRelation As ObroFen.Data.ModelRelation, ByVal parentRow As ObroFen.Data.ModelRowBase) As ObroFen.Data.ModelView

@@ -450,13 +450,13 @@ Namespace BaseTypes.P6.AKTE
             ''' body and cannot rely on its fields.
             ''' </summary>
             Protected overridable Sub CreateChildTables()
-                Dim child453 As New ERFIDTable(ME)
+                Dim erfidTable As New ERFIDTable(ME)
 
-                Dim child455 As New ERFVIELZW1Table(ME)
+                Dim erfvielzw1Table As New ERFVIELZW1Table(ME)
 
-                Dim child457 As New ERFVIELZW2Table(ME)
+                Dim erfvielzw2Table As New ERFVIELZW2Table(ME)
 
-                Dim child459 As New ERFVIELZW3Table(ME)
+                Dim erfvielzw3Table As New ERFVIELZW3Table(ME)
             End Sub
 
             ''' <summary>

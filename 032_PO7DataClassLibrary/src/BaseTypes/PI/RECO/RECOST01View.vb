@@ -177,9 +177,9 @@ Partial Public Class RECOST01View : Inherits ObroFen.Data.Specialized.ModelView
     '--------------------------------------------------------------
     Protected Overridable Sub CreateChildTables()
       ' Get RECOST01ST01
-      Dim child180 As New RECOST01ST01View.RECOST01ST01Table(Me) ' relation PKEY->REFPKEY
+      Dim recost01st01Table As New RECOST01ST01View.RECOST01ST01Table(Me) ' relation PKEY->REFPKEY
       ' Get CLASSIFICATION_ID
-      Dim child182 As New CLASSIFICATION_IDTable(Me) ' relation PKEY->REFPKEY
+      Dim classification_idTable As New CLASSIFICATION_IDTable(Me) ' relation PKEY->REFPKEY
     End Sub
 
 
