@@ -166,8 +166,8 @@ Partial Public Class Connector
     End Sub
 
     Public Sub New(host As String, identity As Identity)
-        ' Without a port, the connection uses 8085.
-        Me.ConnectionData = New ConnectionData(host, 8085, identity)
+        ' Without a port, the connection uses the default service port.
+        Me.ConnectionData = New ConnectionData(host, Global.MELVANIA.Connect.ConnectionData.DefaultServicePort, identity)
     End Sub
 
     Public Sub New(host As String, port As Integer, identity As Identity)
