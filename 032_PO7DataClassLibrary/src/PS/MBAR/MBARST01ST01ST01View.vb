@@ -309,8 +309,9 @@ Namespace PS.MBAR
                      Return FUNCTIONCAPTION
                   Else
                      ' When the FUNCTION detail view has no rows, an empty caption is returned.
-                     If Not DetailView("MBARST01ST01ST01_FUNCTION").Rows.Any() Then Return String.Empty
-                     Return DirectCast((DetailView("MBARST01ST01ST01_FUNCTION").Rows.First()).InnerRow, FUNCTIONView.FUNCTIONTable.FUNCTIONRow).VALUE
+                     Dim fnc = DetailView("MBARST01ST01ST01_FUNCTION").Rows.FirstOrDefault()
+                     If fnc Is Nothing Then Return String.Empty
+                     Return DirectCast(fnc.InnerRow, FUNCTIONView.FUNCTIONTable.FUNCTIONRow).VALUE
                   End If
                End Get
             End Property
