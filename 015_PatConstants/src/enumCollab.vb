@@ -136,9 +136,7 @@ Public Class Images
     Public Event NeedIcon(sender As Object, e As NeedIconEventArgs)
 
     Public Function GetImageSource(ByVal pkey As String, ByVal largeIcon As Boolean) As Windows.Media.Imaging.BitmapImage
-        Dim args As New NeedIconEventArgs With {.PKey = pkey}
-        ' True maps to enumIconSize value 1 and false to 0.
-        args.Size = If(largeIcon, enumIconSize.standard, enumIconSize.small)
+        Dim args As NeedIconEventArgs = PrepareNeedIconEventArgs(pkey, largeIcon)
         ' If no handler sets Icon, this returns Nothing.
         RaiseEvent NeedIcon(Nothing, args)
         Return args.Icon
