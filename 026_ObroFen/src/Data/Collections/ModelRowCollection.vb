@@ -1403,20 +1403,6 @@ Namespace Data.Collections
         End Function
 
         ''' <summary>
-        ''' An out-of-range index has no children to remove, so it reports success.
-        ''' </summary>
-        Private Function RemoveChildRows(rowIndex As Int32) As Boolean
-            Dim row As ModelRowBase
-
-            If (rowIndex >= 0 AndAlso rowIndex < (_register And CountFlags)) Then
-                row = (Me.Container.GetRow(_entries(rowIndex).ContainerRowIndex))
-                Return (Me.RemoveChildRows(row))
-            End If
-
-            Return True
-        End Function
-
-        ''' <summary>
         ''' Cascades only from the main collection of a table, depth first on a stack. A popped
         ''' collection pushes each of its rows, then pushes that row's nested child collections on
         ''' top, so descendants are removed before their parent. The first level follows every child
