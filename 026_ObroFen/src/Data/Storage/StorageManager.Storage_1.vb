@@ -694,7 +694,6 @@ Namespace Data.Storage
 							' the visible one, the main array is shown again.
 							If _mulStorages.TryRemove(mulId, oldStorage) <> Common.Enums.enumTryRemoveResult.removed Then Return False
 							If oldStorage Is _currentStorage Then
-								_currentStorage = _mainStorage
 								SetStorage(_mainStorage)
 							End If
 							Return True
@@ -704,7 +703,6 @@ Namespace Data.Storage
 						Dim newStorage As StorageImpl = CType(If(storage Is Me, _mainStorage, storage), StorageImpl)
 						If _mulStorages.TryRemove(mulId, oldStorage) Then
 							If oldStorage Is _currentStorage Then
-								_currentStorage = newStorage
 								SetStorage(newStorage)
 							End If
 						End If
@@ -712,7 +710,6 @@ Namespace Data.Storage
 						' Language ids compare case-insensitively. When mulId is the current
 						' language, the new array becomes visible.
 						If StringComparer.InvariantCultureIgnoreCase.Compare(_currentMULId, mulId) = 0 Then
-							_currentStorage = newStorage
 							SetStorage(newStorage)
 						End If
 						Return True
@@ -720,6 +717,8 @@ Namespace Data.Storage
 
 					<MethodImpl(MethodImplOptions.AggressiveInlining)>
 					Private Overloads Sub SetStorage(storage As StorageImpl)
+						' The current storage and the visible array always change together.
+						_currentStorage = storage
 						SetStorage(storage._storage)
 					End Sub
 
@@ -748,8 +747,7 @@ Namespace Data.Storage
 						_currentMULId = CType(sender, ModelRow).Get(_currentMULIdColumn)
 						' When the language changes in the status row, the current storage and the
 						' visible array switch together.
-						_currentStorage = GetStorage(_currentMULId)
-						SetStorage(_currentStorage)
+						SetStorage(GetStorage(_currentMULId))
 					End Sub
 
 					Public Overrides Sub StreamIn(index As Integer, value As Object)
