@@ -60,9 +60,6 @@ Namespace Data.Collections
       ' initialization
       Dim trieIndex As Integer = _entries.IndexOf(mainTable)
       Dim processingQueue As Queue(Of (Data As Object, ParentTrieIndex As Integer)) = New Queue(Of (Object, Integer))()
-      ' Parent trie position of each created entry, used to find the tables already on a path.
-      Dim parentTrieIndices As Dictionary(Of Integer, Integer) = New Dictionary(Of Integer, Integer)()
-      parentTrieIndices(trieIndex) = -1
       _mainTable = mainTable
       ' The root entry holds every row of the main table and has no parent relation.
       _entries.Value(trieIndex) = New Entry(mainTable, mainTable._rows, Nothing)
@@ -97,7 +94,7 @@ Namespace Data.Collections
               onPath = True
               Exit Do
             End If
-            ancestorTrieIndex = parentTrieIndices(ancestorTrieIndex)
+            ancestorTrieIndex = _entries.ParentTrieIndex(ancestorTrieIndex)
           Loop
           If onPath Then Continue For
           Dim tableHashCode As Integer = table.GetHashCode()
@@ -105,7 +102,6 @@ Namespace Data.Collections
           ' row's parent column; without a parent row there are none.
           Dim rows As ModelRowCollection = If(parentRow Is Nothing, Nothing, indexContainer.GetIndex(relation.ChildColumn)(parentRow.Item(relation.ParentColumn)))
           trieIndex = _entries.IndexOf(parentTrieIndex, table, tableHashCode)
-          parentTrieIndices(trieIndex) = parentTrieIndex
           ' Also registers the table at top level as a link whose CurrentIndex holds this trie
           ' position; if a table is reached by several paths, the last one overwrites the link.
           _entries.Value(_entries.IndexOf(-1, table, tableHashCode)) = New Entry(trieIndex)
