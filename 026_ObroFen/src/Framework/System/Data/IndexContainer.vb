@@ -83,12 +83,8 @@ Namespace Framework.System.Data
         Public SuppressRowIndexCheck As Boolean = False
 
         Private Shared Function HasIndex(tr As Tree(Of DataColumn, DataRowVersion, Index)) As Boolean
-            If tr.Branches.Count > 0 OrElse tr.Leaf IsNot Nothing Then Return True
-            For Each v As DataRowVersion In {DataRowVersion.Original, DataRowVersion.Current,
-                                             DataRowVersion.Proposed, DataRowVersion.Default}
-                If tr.Leaf(v) IsNot Nothing Then Return True
-            Next
-            Return False
+            ' Setting a leaf to Nothing removes it, so any stored leaf is an index.
+            Return tr.Branches.Count > 0 OrElse tr.Leaves.Count > 0
         End Function
 
         Public Sub RemoveIndex(rowVersion As DataRowVersion, ParamArray columns() As DataColumn)
