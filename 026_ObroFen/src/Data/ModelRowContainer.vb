@@ -2022,12 +2022,15 @@ Namespace Data
               If (rowIdentifierIndex >= 0) Then
                 Dim temp As New List(Of Object)
                 temp.AddRange(values)
-                ' Insert shifts the following values right, so {a, b, c} with index 1 becomes {a,
-                ' id, b, c}. When the identifier descriptor was appended, the identifier lands
-                ' after the column values and before any ¶ values, which matches the descriptor
-                ' order from CreateColumns.
-                temp.Insert(rowIdentifierIndex, row.ObjectIdentifier)
-                If (rowIdentifierIndex < container.Columns.Count) Then temp.RemoveAt(rowIdentifierIndex + 1)
+                ' When ¤RowIdentifier is a column of the container, the identifier takes that
+                ' column's place. When the identifier descriptor was appended, Insert shifts the
+                ' following values right, so the identifier lands after the column values and
+                ' before any ¶ values, which matches the descriptor order from CreateColumns.
+                If (rowIdentifierIndex < container.Columns.Count) Then
+                  temp(rowIdentifierIndex) = row.ObjectIdentifier
+                Else
+                  temp.Insert(rowIdentifierIndex, row.ObjectIdentifier)
+                End If
                 values = temp.ToArray
               End If
 
@@ -2069,8 +2072,11 @@ Namespace Data
               If (rowIdentifierIndex >= 0) Then
                 Dim temp As New List(Of Object)
                 temp.AddRange(values)
-                temp.Insert(rowIdentifierIndex, row.ObjectIdentifier)
-                If (rowIdentifierIndex < container.Columns.Count) Then temp.RemoveAt(rowIdentifierIndex + 1)
+                If (rowIdentifierIndex < container.Columns.Count) Then
+                  temp(rowIdentifierIndex) = row.ObjectIdentifier
+                Else
+                  temp.Insert(rowIdentifierIndex, row.ObjectIdentifier)
+                End If
                 values = temp.ToArray
               End If
 
