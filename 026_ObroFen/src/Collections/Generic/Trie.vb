@@ -2755,8 +2755,7 @@ Traverse:
                 Dim firstChildEntryIndex = _entries(i).FirstChildEntryIndex
                 If firstChildEntryIndex < -1 AndAlso (((Not firstChildEntryIndex) - 1) And ciLinkedToMask) = linkedToTrieIndex Then
 
-                    _entries(i).FirstChildEntryIndex = -1
-                    _linkToCount -= 1
+                    Unlink(i)
 
                 End If
 

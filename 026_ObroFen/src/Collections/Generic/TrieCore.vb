@@ -1309,8 +1309,7 @@ Namespace Collections.Generic
             For i As Integer = 0 To _entries.Length - 1
                 Dim firstChildEntryIndex As Integer = _entries(i).FirstChildEntryIndex
                 If firstChildEntryIndex < -1 AndAlso (((Not firstChildEntryIndex) - 1) And ciLinkedToMask) = linkedToTrieIndex Then
-                    _entries(i).FirstChildEntryIndex = -1
-                    _linkToCount -= 1
+                    Unlink(i)
                 End If
             Next i
         End Sub
