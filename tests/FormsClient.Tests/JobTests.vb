@@ -101,18 +101,13 @@ Public Class JobTests
         akte.Columns.Add("PKEY", GetType(String))
         akte.Rows.Add("AB".PadRight(20) & "0001")
         ' The country and the persons in charge are child tables of the case, each value in VALUEDB.
-        For Each child In {({"LANDSL", landSl}), ({"UIDBEABER", personInCharge})}
-            Dim childTable = ds.Tables.Add(child(0))
-            For Each c In {"PKEY", "REFPKEY", "VALUEDB"}
-                childTable.Columns.Add(c, GetType(String))
-            Next
-            childTable.Rows.Add(child(0), akte.Rows(0)("PKEY"), child(1))
-            ds.Relations.Add("AKTE_" & child(0), akte.Columns("PKEY"), childTable.Columns("REFPKEY")).Nested = True
+        For Each entry In {({"LANDSL", landSl}), ({"UIDBEABER", personInCharge})}
+            Child(ds, akte, entry(0), "VALUEDB").Rows.Add(entry(0), akte.Rows(0)("PKEY"), entry(1))
         Next
         ' The case's model names the person in charge in K067ID below a row of AKTEST04.
-        Dim st04 = ValidationRequestTests.Child(ds, akte, "AKTEST04")
+        Dim st04 = Child(ds, akte, "AKTEST04")
         st04.Rows.Add("B", akte.Rows(0)("PKEY"))
-        ValidationRequestTests.Child(ds, st04, "K067ID", "VALUEDB").Rows.Add("K", "B", personInCharge)
+        Child(ds, st04, "K067ID", "VALUEDB").Rows.Add("K", "B", personInCharge)
         ds.AcceptChanges()
         Dim doc As New PO7DataClassLibrary.P6.AKTE.AKTEDocument()
         doc.Load(ds)

@@ -13,16 +13,6 @@ Public Class ValidationRequestTests
         _server = server
     End Sub
 
-    ''' <summary>A table of the case's data set below parent (by REFPKEY), with the columns PKEY, REFPKEY and the given ones.</summary>
-    Friend Shared Function Child(ds As DataSet, parent As DataTable, name As String, ParamArray columns As String()) As DataTable
-        Dim table = ds.Tables.Add(name)
-        For Each c In {"PKEY", "REFPKEY"}.Concat(columns)
-            table.Columns.Add(c, GetType(String))
-        Next
-        ds.Relations.Add(parent.TableName & "_" & name, parent.Columns("PKEY"), table.Columns("REFPKEY")).Nested = True
-        Return table
-    End Function
-
     ''' <summary>A case of the procedure kind vgart and family key, with the person in charge ADM and amounts in the currencies.</summary>
     Private Shared Function CaseRow(vgart As String, familyKey As String, ParamArray currencies As String()) As PO7DataClassLibrary.P6.AKTE.AKTEView.AKTETable.AKTERow
         Return CaseRow(CaseSet(vgart, familyKey, currencies))

@@ -69,14 +69,8 @@ Public Class AkteTests
         Dim ds As New DataSet("P6.AKTE")
         ds.Tables.Add("AKTE").Columns.Add("PKEY", GetType(String))
         ds.Tables("AKTE").Rows.Add(pkey)
-        For Each t In {"AKTEST18", "AKTEST18ST01", "KLASSMRID"}
-            ds.Tables.Add(t).Columns.Add("PKEY", GetType(String))
-            ds.Tables(t).Columns.Add("REFPKEY", GetType(String))
-        Next
-        ds.Tables("KLASSMRID").Columns.Add("VALUEDB", GetType(String))
-        ds.Relations.Add("AKTE_AKTEST18", ds.Tables("AKTE").Columns("PKEY"), ds.Tables("AKTEST18").Columns("REFPKEY")).Nested = True
-        ds.Relations.Add("AKTEST18_AKTEST18ST01", ds.Tables("AKTEST18").Columns("PKEY"), ds.Tables("AKTEST18ST01").Columns("REFPKEY")).Nested = True
-        ds.Relations.Add("AKTEST18ST01_KLASSMRID", ds.Tables("AKTEST18ST01").Columns("PKEY"), ds.Tables("KLASSMRID").Columns("REFPKEY")).Nested = True
+        Dim st18 = Child(ds, ds.Tables("AKTE"), "AKTEST18")
+        Child(ds, Child(ds, st18, "AKTEST18ST01"), "KLASSMRID", "VALUEDB")
         ds.Tables("AKTEST18").Rows.Add("M0", pkey)
         ' The last entry is a class row left empty.
         Dim entries As String() = {"7", "abc", "1-3", Nothing}

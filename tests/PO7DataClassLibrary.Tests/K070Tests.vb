@@ -10,20 +10,10 @@ Public Class K070Tests
     Public Sub ExitDateAndAccession_AreStoredAsyyyyMMddUnderAnyCulture()
         Dim ds As New DataSet("P6.K070")
         ds.Tables.Add("K070").Columns.Add("PKEY", GetType(String))
-        ds.Tables.Add("BV_LANDSLDTAUSBER")
+        Dim states = Child(ds, ds.Tables("K070"), "BV_LANDSLDTAUSBER")
         For Each t In {"LANDSLDTAUSBER", "LANDSLDTBER"}
-            ds.Tables.Add(t)
-            For Each c In {"VALUE", "VALUEDB"}
-                ds.Tables(t).Columns.Add(c, GetType(String))
-            Next
+            Child(ds, states, t, "VALUE", "VALUEDB")
         Next
-        For Each t In {"BV_LANDSLDTAUSBER", "LANDSLDTAUSBER", "LANDSLDTBER"}
-            ds.Tables(t).Columns.Add("PKEY", GetType(String))
-            ds.Tables(t).Columns.Add("REFPKEY", GetType(String))
-        Next
-        ds.Relations.Add("K070_BV_LANDSLDTAUSBER", ds.Tables("K070").Columns("PKEY"), ds.Tables("BV_LANDSLDTAUSBER").Columns("REFPKEY")).Nested = True
-        ds.Relations.Add("BV_LANDSLDTAUSBER_LANDSLDTAUSBER", ds.Tables("BV_LANDSLDTAUSBER").Columns("PKEY"), ds.Tables("LANDSLDTAUSBER").Columns("REFPKEY")).Nested = True
-        ds.Relations.Add("BV_LANDSLDTAUSBER_LANDSLDTBER", ds.Tables("BV_LANDSLDTAUSBER").Columns("PKEY"), ds.Tables("LANDSLDTBER").Columns("REFPKEY")).Nested = True
         ds.Tables("K070").Rows.Add("DE")
         ds.Tables("BV_LANDSLDTAUSBER").Rows.Add("B1", "DE")
         ds.AcceptChanges()

@@ -8,11 +8,7 @@ Public Class PoegTests
     Public Sub NewDocumentLink_GetsEmptyDirectoryAndPath()
         Dim ds As New DataSet("P6.POEG")
         ds.Tables.Add("POEG").Columns.Add("PKEY", GetType(String))
-        Dim link = ds.Tables.Add("VERBDOKBER")
-        For Each c In {"PKEY", "REFPKEY", "VALUEDB"}
-            link.Columns.Add(c, GetType(String))
-        Next
-        ds.Relations.Add("POEG_VERBDOKBER", ds.Tables("POEG").Columns("PKEY"), link.Columns("REFPKEY")).Nested = True
+        Child(ds, ds.Tables("POEG"), "VERBDOKBER", "VALUEDB")
         ds.Tables("POEG").Rows.Add("P1")
         ds.AcceptChanges()
 

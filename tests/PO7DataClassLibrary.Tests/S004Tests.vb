@@ -13,12 +13,7 @@ Public Class S004Tests
             s004.Columns.Add("PKEY", GetType(String))
             s004.Rows.Add("E1")
             For Each user In {({"USERDATZUIDBER", "SCHULZ"}), ({"USERDATAENIDBER", "MEIER"})}
-                Dim userTable = ds.Tables.Add(user(0))
-                userTable.Columns.Add("PKEY", GetType(String))
-                userTable.Columns.Add("REFPKEY", GetType(String))
-                userTable.Columns.Add("VALUEDB", GetType(String))
-                ds.Relations.Add("S004_" & user(0), s004.Columns("PKEY"), userTable.Columns("REFPKEY")).Nested = True
-                userTable.Rows.Add("U" & user(0), "E1", user(1))
+                Child(ds, s004, user(0), "VALUEDB").Rows.Add("U" & user(0), "E1", user(1))
             Next
             ds.AcceptChanges()
             doc.Load(ds)
