@@ -4,16 +4,9 @@ Imports Xunit
 
 Public Class DocumentTests
 
-    Private Shared Function LoadedDocument() As OrderDocument
-        Dim doc As New OrderDocument()
-        doc.Load(LoadTests.OrderDataSet())
-        doc.WaitUntilLoaded()
-        Return doc
-    End Function
-
     <Fact>
     Public Sub ToDataSet_KeepsRowStateAndOriginalValue()
-        Dim doc = LoadedDocument()
+        Dim doc = LoadTests.LoadedDocument()
         Dim table = DirectCast(doc.MainTable, OrderTable)
         Dim row = DirectCast(table.Rows(0), ModelRow)
         row(table.NAMEColumn) = "Changed"
@@ -27,7 +20,7 @@ Public Class DocumentTests
 
     <Fact>
     Public Sub ToJson_LoadsBackIntoANewDocument()
-        Dim json = LoadedDocument().ToJSON()
+        Dim json = LoadTests.LoadedDocument().ToJSON()
         Dim copy As New OrderDocument()
         copy.Load(json)
         copy.WaitUntilLoaded()
@@ -39,7 +32,7 @@ Public Class DocumentTests
 
     <Fact>
     Public Sub Index_FindsChildRowsByKey()
-        Dim doc = LoadedDocument()
+        Dim doc = LoadTests.LoadedDocument()
         Dim items = DirectCast(doc.MainTable, OrderTable).Items
         Dim rows = items.IndexContainer.GetIndex(items.REFPKEYColumn)("O1")
         Assert.Equal(2, rows.Count)
@@ -47,7 +40,7 @@ Public Class DocumentTests
 
     <Fact>
     Public Sub AddDeepCopy_CopiesRowWithChildren()
-        Dim doc = LoadedDocument()
+        Dim doc = LoadTests.LoadedDocument()
         Dim table = DirectCast(doc.MainTable, OrderTable)
         Dim copy = table.AddDeepCopy(DirectCast(table.Rows(0), ModelRow), "O2")
         Assert.Equal(2, table.Rows.Count)
@@ -57,8 +50,8 @@ Public Class DocumentTests
 
     <Fact>
     Public Sub Merge_TakesChangedAndNewRowsOfAnotherDocument()
-        Dim doc = LoadedDocument()
-        Dim other = LoadedDocument()
+        Dim doc = LoadTests.LoadedDocument()
+        Dim other = LoadTests.LoadedDocument()
         Dim otherTable = DirectCast(other.MainTable, OrderTable)
         DirectCast(otherTable.Rows(0), ModelRow)(otherTable.NAMEColumn) = "Changed"
         otherTable.AddDeepCopy(DirectCast(otherTable.Rows(0), ModelRow), "O2")
@@ -73,7 +66,7 @@ Public Class DocumentTests
 
     <Fact>
     Public Sub View_FiltersSortsAndAddsRows()
-        Dim doc = LoadedDocument()
+        Dim doc = LoadTests.LoadedDocument()
         Dim items = DirectCast(doc.MainTable, OrderTable).Items
         Dim view As New ModelView("ITEMS", items)
         view.ApplySort("TEXT", System.ComponentModel.ListSortDirection.Ascending)
@@ -87,7 +80,7 @@ Public Class DocumentTests
 
     <Fact>
     Public Sub Columns_MoveToTheEndKeepsEveryColumn()
-        Dim table = DirectCast(LoadedDocument().MainTable, OrderTable)
+        Dim table = DirectCast(LoadTests.LoadedDocument().MainTable, OrderTable)
         table.Columns.Move(0, table.Columns.Count)
         Assert.Same(table.NAMEColumn, table.Columns(0))
         Assert.Same(table.PKEYColumn, table.Columns(table.Columns.Count - 1))
@@ -95,7 +88,7 @@ Public Class DocumentTests
 
     <Fact>
     Public Sub RowView_GetsOriginalValueOfChangedRow()
-        Dim doc = LoadedDocument()
+        Dim doc = LoadTests.LoadedDocument()
         Dim table = DirectCast(doc.MainTable, OrderTable)
         DirectCast(table.Rows(0), ModelRow)(table.NAMEColumn) = "Changed"
         For Each rowStates In {DataViewRowState.CurrentRows, DataViewRowState.OriginalRows}
@@ -107,7 +100,7 @@ Public Class DocumentTests
 
     <Fact>
     Public Sub RowHandlers_StayRaisedWhenAnotherIsRemoved()
-        Dim doc = LoadedDocument()
+        Dim doc = LoadTests.LoadedDocument()
         Dim table = DirectCast(doc.MainTable, OrderTable)
         Dim row = DirectCast(table.Rows(0), ModelRow)
         Dim raised = 0
@@ -121,7 +114,7 @@ Public Class DocumentTests
 
     <Fact>
     Public Sub ToDataTable_WithConstraints_PutsRowConstraintsUnderTheirColumn()
-        Dim table = DirectCast(LoadedDocument().MainTable, OrderTable)
+        Dim table = DirectCast(LoadTests.LoadedDocument().MainTable, OrderTable)
         Dim dt = ModelRowContainer.ToDataTableConverter.IncludeConstraints.ToDataTable(table)
         Dim row = DirectCast(table.Rows(0), ModelRow)
         Assert.Equal(CInt(row.RowConstraints), dt.Rows(0)("¶"))

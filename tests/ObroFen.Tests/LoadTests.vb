@@ -23,6 +23,14 @@ Public Class LoadTests
         Return ds
     End Function
 
+    ''' <summary>An OrderDocument loaded from OrderDataSet.</summary>
+    Friend Shared Function LoadedDocument() As OrderDocument
+        Dim doc As New OrderDocument()
+        doc.Load(OrderDataSet())
+        doc.WaitUntilLoaded()
+        Return doc
+    End Function
+
     <Fact>
     Public Sub LoadDataSet_FillsMainAndChildTable()
         Dim doc As New OrderDocument()

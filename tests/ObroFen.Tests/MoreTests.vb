@@ -5,16 +5,9 @@ Imports Xunit
 
 Public Class MoreTests
 
-    Private Shared Function LoadedDocument() As OrderDocument
-        Dim doc As New OrderDocument()
-        doc.Load(LoadTests.OrderDataSet())
-        doc.WaitUntilLoaded()
-        Return doc
-    End Function
-
     <Fact>
     Public Sub BinaryFormatter_RoundTripsDocument()
-        Dim bytes = ObroFen.Data.Serialization.BinaryFormatter.ToArray(LoadedDocument())
+        Dim bytes = ObroFen.Data.Serialization.BinaryFormatter.ToArray(LoadTests.LoadedDocument())
         Dim copy = DirectCast(ObroFen.Data.Serialization.BinaryFormatter.Deserialize(bytes), OrderDocument)
         copy.WaitUntilLoaded()
         Dim table = DirectCast(copy.MainTable, OrderTable)
@@ -24,7 +17,7 @@ Public Class MoreTests
 
     <Fact>
     Public Sub TwoTypeColumn_ConvertsBothWays()
-        Dim doc = LoadedDocument()
+        Dim doc = LoadTests.LoadedDocument()
         Dim table = DirectCast(doc.MainTable, OrderTable)
         Dim view As New ModelView("FLAGS", table, False)
         Dim flag As New ModelColumn(Of Boolean, String)("FLAG", table.NAMEColumn, New ObroFen.ValueConverter.StringBooleanConverter(), False)

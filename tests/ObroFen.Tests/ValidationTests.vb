@@ -24,9 +24,7 @@ Public Class ValidationTests
 
     <Fact>
     Public Sub ColumnMessages_ReadBackFromTheRow()
-        Dim doc As New OrderDocument()
-        doc.Load(LoadTests.OrderDataSet())
-        doc.WaitUntilLoaded()
+        Dim doc = LoadTests.LoadedDocument()
         Dim row = DirectCast(doc.MainTable.Rows(0), ModelRow)
         row.ColumnError("NAME") = "wrong"
         row.ValidationMessage("NAME") = "check"
