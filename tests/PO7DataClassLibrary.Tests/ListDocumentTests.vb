@@ -3,6 +3,14 @@ Imports Xunit
 
 Public Class ListDocumentTests
 
+    ''' <summary>The list document the type provider names for PS.LIST, loaded with listing.</summary>
+    Private Shared Function LoadListing(listing As DataTable) As PO7DataClassLibrary.Runtime.ListDocument
+        Dim doc = DirectCast(Activator.CreateInstance(PO7DataClassLibrary.Runtime.ModelDocumentTypeProvider.GetType("PS.LIST")), PO7DataClassLibrary.Runtime.ListDocument)
+        doc.Load(listing)
+        doc.WaitUntilLoaded()
+        Return doc
+    End Function
+
     ' A list (the LISTING a query gives) loads into the list document the type provider names for PS.LIST.
     <Fact>
     Public Sub AListLoadsIntoTheListDocument()
@@ -14,9 +22,7 @@ Public Class ListDocumentTests
             listing.Rows.Add(key, "list " & key)
         Next
         ds.AcceptChanges()
-        Dim doc = DirectCast(Activator.CreateInstance(PO7DataClassLibrary.Runtime.ModelDocumentTypeProvider.GetType("PS.LIST")), PO7DataClassLibrary.Runtime.ListDocument)
-        doc.Load(listing)
-        doc.WaitUntilLoaded()
+        Dim doc = LoadListing(listing)
         Assert.Equal({"list pt", "list tm", "list gm"}, doc.MainTable.Rows.Cast(Of ObroFen.Data.ModelRowBase).Select(Function(r) CStr(r.Item("BEZ"))))
     End Sub
 
@@ -32,9 +38,7 @@ Public Class ListDocumentTests
         listInfo.Columns.Add("LISTDEF", GetType(Object))
         listInfo.Rows.Add("L1", DBNull.Value)
         ds.AcceptChanges()
-        Dim doc = DirectCast(Activator.CreateInstance(PO7DataClassLibrary.Runtime.ModelDocumentTypeProvider.GetType("PS.LIST")), PO7DataClassLibrary.Runtime.ListDocument)
-        doc.Load(listing)
-        doc.WaitUntilLoaded()
+        Dim doc = LoadListing(listing)
         Assert.Null(doc.ListDefinitions("L1"))
         Assert.Equal(1, doc.MainTable.Rows.Count)
     End Sub
