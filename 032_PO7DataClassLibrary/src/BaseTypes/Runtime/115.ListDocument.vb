@@ -176,7 +176,7 @@ Namespace BaseTypes.Runtime
                     Dim fncoDoc As New PO7DataClassLibrary.GS.FNCO.FNCODocument
                     _fncoTable = New PO7DataClassLibrary.GS.FNCO.FNCOView.FNCOTable(fncoDoc)
                     ' The table is assigned before its fill starts. Readers may therefore see it
-                    ' while it is still loading, and must wait on IsLoading or IsLoaded.
+                    ' while it is still loading, and must wait until IsLoaded is True.
                     Task.Factory.StartNew(Sub() TableBuilder.Fill(dt, _fncoTable, Nothing))
                 Case "LISTINFO"
                     _listInfoTable = New LISTINFOView.LISTINFOTable(Me)
@@ -256,8 +256,8 @@ Namespace BaseTypes.Runtime
             Get
                 If _fncoTable Is Nothing Then Return Nothing
 
-                ' Blocks the calling thread until the background fill ends.
-                Do While _fncoTable.IsLoaded <> ObroFen.Common.Enums.enumTriState.True : Loop
+                ' Blocks the calling thread until the background fill ends, yielding while it spins.
+                System.Threading.SpinWait.SpinUntil(Function() _fncoTable.IsLoaded = ObroFen.Common.Enums.enumTriState.True)
 
                 Return _fncoTable.DefaultView
             End Get
