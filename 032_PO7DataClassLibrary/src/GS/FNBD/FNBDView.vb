@@ -74,11 +74,11 @@ Namespace GS.FNBD
             ''' FNBDST01Table gets its parent.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim ct1 As New FNBDST01View.FNBDST01Table(Me)
+                Dim fnbdst01Table As New FNBDST01View.FNBDST01Table(Me)
 
-                Dim ct2 As New FNBDView.USERDATZUIDBERTable(Me)
+                Dim userdatzuidberTable As New FNBDView.USERDATZUIDBERTable(Me)
 
-                Dim ct3 As New FNBDView.USERDATAENIDBERTable(Me)
+                Dim userdataenidberTable As New FNBDView.USERDATAENIDBERTable(Me)
 
             End Sub
 

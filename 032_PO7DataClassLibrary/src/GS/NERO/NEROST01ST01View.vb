@@ -82,7 +82,7 @@ Namespace GS.NERO
             ''' below NEROST01ST01.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim ct1 As New PO7DataClassLibrary.GS.NERO.CONTENTIDBERView.CONTENTIDBERTable(Me)
+                Dim contentidberTable As New PO7DataClassLibrary.GS.NERO.CONTENTIDBERView.CONTENTIDBERTable(Me)
             End Sub
 
             ''' <summary>

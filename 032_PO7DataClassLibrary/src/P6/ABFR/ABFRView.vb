@@ -70,13 +70,13 @@ Namespace P6.ABFR
             Protected Overrides Sub CreateChildTables()
                 ' Each child table is created by constructing it with this table as parent. The
                 ' locals are not read again, so deleting a line drops that child table.
-                Dim c1 As New BV_FLTFLDBERView.BV_FLTFLDBERTable(Me)
-                Dim c2 As New FEGRUView.FEGRUTable(Me)
-                Dim c3 As New SORTBERView.SORTBERTable(Me)
-                Dim c4 As New SORTOPTBERView.SORTOPTBERTable(Me)
+                Dim bv_fltfldberTable As New BV_FLTFLDBERView.BV_FLTFLDBERTable(Me)
+                Dim fegruTable As New FEGRUView.FEGRUTable(Me)
+                Dim sortberTable As New SORTBERView.SORTBERTable(Me)
+                Dim sortoptberTable As New SORTOPTBERView.SORTOPTBERTable(Me)
 
-                Dim c11 As New ABFRView.USERDATAENIDBERTable(Me)
-                Dim c12 As New ABFRView.USERDATZUIDBERTable(Me)
+                Dim userdataenidberTable As New ABFRView.USERDATAENIDBERTable(Me)
+                Dim userdatzuidberTable As New ABFRView.USERDATZUIDBERTable(Me)
 
             End Sub
 

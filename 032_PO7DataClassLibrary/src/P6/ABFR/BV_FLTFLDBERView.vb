@@ -85,13 +85,13 @@ Namespace P6.ABFR
                 ' These seven child tables are the BaseTypes classes themselves, not subclasses
                 ' from this namespace. Each is constructed with this table as parent, and the
                 ' local is not read afterwards.
-                Dim c1 As New BaseTypes.P6.ABFR.BV_FLTFLDBERView.FLTFLDBERTable(Me)
-                Dim c2 As New BaseTypes.P6.ABFR.BV_FLTFLDBERView.FILTERINHBISTable(Me)
-                Dim c3 As New BaseTypes.P6.ABFR.BV_FLTFLDBERView.FILTERINHIDTable(Me)
-                Dim c4 As New BaseTypes.P6.ABFR.BV_FLTFLDBERView.FILTERINHVONTable(Me)
-                Dim c5 As New BaseTypes.P6.ABFR.BV_FLTFLDBERView.UABFRTable(Me)
-                Dim c6 As New BaseTypes.P6.ABFR.BV_FLTFLDBERView.UABFRDIALOGTable(Me)
-                Dim c7 As New BaseTypes.P6.ABFR.BV_FLTFLDBERView.VERGLOPERTable(Me)
+                Dim fltfldberTable As New BaseTypes.P6.ABFR.BV_FLTFLDBERView.FLTFLDBERTable(Me)
+                Dim filterinhbisTable As New BaseTypes.P6.ABFR.BV_FLTFLDBERView.FILTERINHBISTable(Me)
+                Dim filterinhidTable As New BaseTypes.P6.ABFR.BV_FLTFLDBERView.FILTERINHIDTable(Me)
+                Dim filterinhvonTable As New BaseTypes.P6.ABFR.BV_FLTFLDBERView.FILTERINHVONTable(Me)
+                Dim uabfrTable As New BaseTypes.P6.ABFR.BV_FLTFLDBERView.UABFRTable(Me)
+                Dim uabfrdialogTable As New BaseTypes.P6.ABFR.BV_FLTFLDBERView.UABFRDIALOGTable(Me)
+                Dim vergloperTable As New BaseTypes.P6.ABFR.BV_FLTFLDBERView.VERGLOPERTable(Me)
 
             End Sub
 

@@ -75,8 +75,8 @@ Public Class AKTEST16View
         ''' Each child table is created with this table passed as its parent.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim r02 As New BaseTypes.P6.AKTE.AKTEST16View.BDMERKIDTable(Me)
-            Dim r03 As New BaseTypes.P6.AKTE.AKTEST16View.BDMERKPERSIDTable(Me)
+            Dim bdmerkidTable As New BaseTypes.P6.AKTE.AKTEST16View.BDMERKIDTable(Me)
+            Dim bdmerkpersidTable As New BaseTypes.P6.AKTE.AKTEST16View.BDMERKPERSIDTable(Me)
         End Sub
 
         ''' <summary>

@@ -75,10 +75,10 @@ Public Class AKTEST17View
         ''' All four child tables are created with this table passed as their parent.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim r02 As New BaseTypes.P6.AKTE.AKTEST17View.ERGGERICHTTable(Me)
-            Dim r03 As New BaseTypes.P6.AKTE.AKTEST17View.ERGTXTTable(Me)
-            Dim r04 As New BaseTypes.P6.AKTE.AKTEST17View.ERGVERFARTTable(Me)
-            Dim r05 As New BaseTypes.P6.AKTE.AKTEST17View.ERGZNRTable(Me)
+            Dim erggerichtTable As New BaseTypes.P6.AKTE.AKTEST17View.ERGGERICHTTable(Me)
+            Dim ergtxtTable As New BaseTypes.P6.AKTE.AKTEST17View.ERGTXTTable(Me)
+            Dim ergverfartTable As New BaseTypes.P6.AKTE.AKTEST17View.ERGVERFARTTable(Me)
+            Dim ergznrTable As New BaseTypes.P6.AKTE.AKTEST17View.ERGZNRTable(Me)
         End Sub
 
         ''' <summary>

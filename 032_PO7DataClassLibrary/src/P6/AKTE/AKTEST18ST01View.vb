@@ -79,7 +79,7 @@ Public Class AKTEST18ST01View
         ''' The child table is created with this table passed as its parent.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim r02 As New BaseTypes.P6.AKTE.AKTEST18ST01View.KLASSMRIDTable(Me)
+            Dim klassmridTable As New BaseTypes.P6.AKTE.AKTEST18ST01View.KLASSMRIDTable(Me)
         End Sub
 
         ''' <summary>

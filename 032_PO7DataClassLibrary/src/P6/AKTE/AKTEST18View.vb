@@ -73,8 +73,8 @@ Public Class AKTEST18View
         ''' its rows and views use the typed classes in AKTEST18ST01.vb.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim r02 As New AKTEST18ST01View.AKTEST18ST01Table(Me)
-            Dim r03 As New BaseTypes.P6.AKTE.AKTEST18View.KLASSMRLDTable(Me)
+            Dim aktest18st01Table As New AKTEST18ST01View.AKTEST18ST01Table(Me)
+            Dim klassmrldTable As New BaseTypes.P6.AKTE.AKTEST18View.KLASSMRLDTable(Me)
         End Sub
 
         ''' <summary>

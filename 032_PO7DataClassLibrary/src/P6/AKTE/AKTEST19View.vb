@@ -73,8 +73,8 @@ Public Class AKTEST19View
         ''' it uses the typed classes defined for that table.
         ''' </summary>
         Protected Overrides Sub CreateChildTables()
-            Dim r02 As New AKTEST19ST01View.AKTEST19ST01Table(Me)
-            Dim r03 As New BaseTypes.P6.AKTE.AKTEST19View.WICHTUZTable(Me)
+            Dim aktest19st01Table As New AKTEST19ST01View.AKTEST19ST01Table(Me)
+            Dim wichtuzTable As New BaseTypes.P6.AKTE.AKTEST19View.WICHTUZTable(Me)
         End Sub
 
         ''' <summary>

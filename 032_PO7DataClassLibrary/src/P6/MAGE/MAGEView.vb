@@ -106,18 +106,18 @@ Namespace P6.MAGE
             Protected Overrides Sub CreateChildTables()
                 ' The variables are never read, so only the constructor calls matter, each given
                 ' Me as parent. Keep every line even though the names look unused.
-                Dim t0 As New AMTBETRAGBERView.AMTBETRAGBERTable(Me)
-                Dim t1 As New AMTCODEBERView.AMTCODEBERTable(Me)
-                Dim t2 As New AMTFAKTORBERView.AMTFAKTORBERTable(Me)
-                Dim t3 As New BaseTypes.P6.MAGE.MAGEView.AMTIDTable(Me)
-                Dim t4 As New BaseTypes.P6.MAGE.MAGEView.AMTQUIUIDTable(Me)
-                Dim t5 As New BaseTypes.P6.MAGE.MAGEView.AMTZHLARTTable(Me)
-                Dim t6 As New BaseTypes.P6.MAGE.MAGEView.AMTZHLFREIGABETable(Me)
-                Dim t7 As New BaseTypes.P6.MAGE.MAGEView.AMTZHLUIDTable(Me)
-                Dim t8 As New BaseTypes.P6.MAGE.MAGEView.GEPABRSTUFETable(Me)
-                Dim t9 As New BaseTypes.P6.MAGE.MAGEView.REGABRSTUFETable(Me)
-                Dim t10 As New BaseTypes.P6.MAGE.MAGEView.USERDATAENIDBERTable(Me)
-                Dim t11 As New BaseTypes.P6.MAGE.MAGEView.USERDATZUIDBERTable(Me)
+                Dim amtbetragberTable As New AMTBETRAGBERView.AMTBETRAGBERTable(Me)
+                Dim amtcodeberTable As New AMTCODEBERView.AMTCODEBERTable(Me)
+                Dim amtfaktorberTable As New AMTFAKTORBERView.AMTFAKTORBERTable(Me)
+                Dim amtidTable As New BaseTypes.P6.MAGE.MAGEView.AMTIDTable(Me)
+                Dim amtquiuidTable As New BaseTypes.P6.MAGE.MAGEView.AMTQUIUIDTable(Me)
+                Dim amtzhlartTable As New BaseTypes.P6.MAGE.MAGEView.AMTZHLARTTable(Me)
+                Dim amtzhlfreigabeTable As New BaseTypes.P6.MAGE.MAGEView.AMTZHLFREIGABETable(Me)
+                Dim amtzhluidTable As New BaseTypes.P6.MAGE.MAGEView.AMTZHLUIDTable(Me)
+                Dim gepabrstufeTable As New BaseTypes.P6.MAGE.MAGEView.GEPABRSTUFETable(Me)
+                Dim regabrstufeTable As New BaseTypes.P6.MAGE.MAGEView.REGABRSTUFETable(Me)
+                Dim userdataenidberTable As New BaseTypes.P6.MAGE.MAGEView.USERDATAENIDBERTable(Me)
+                Dim userdatzuidberTable As New BaseTypes.P6.MAGE.MAGEView.USERDATZUIDBERTable(Me)
 
             End Sub
 

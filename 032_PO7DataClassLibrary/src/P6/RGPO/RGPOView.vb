@@ -107,15 +107,15 @@ Namespace P6.RGPO
             Protected Overrides Sub CreateChildTables()
                 ' None of these variables is read afterwards; the constructor calls with Me are
                 ' the whole effect. Keep each line even though it looks unused.
-                Dim t0 As New RGPOST01View.RGPOST01Table(Me)
-                Dim t1 As New RGPOST02View.RGPOST02Table(Me)
-                Dim t2 As New MNGIDBERView.MNGIDBERTable(Me)
-                Dim t3 As New BaseTypes.P6.RGPO.RGPOView.GEBONRTable(Me)
-                Dim t4 As New BaseTypes.P6.RGPO.RGPOView.GRUIDTable(Me)
-                Dim t5 As New BaseTypes.P6.RGPO.RGPOView.MAGEKYTable(Me)
-                Dim t6 As New BaseTypes.P6.RGPO.RGPOView.USERDATAENIDBERTable(Me)
-                Dim t7 As New BaseTypes.P6.RGPO.RGPOView.USERDATZUIDBERTable(Me)
-                Dim t8 As New BaseTypes.P6.RGPO.RGPOView.RGKO__RGKOTable(Me)
+                Dim rgpost01Table As New RGPOST01View.RGPOST01Table(Me)
+                Dim rgpost02Table As New RGPOST02View.RGPOST02Table(Me)
+                Dim mngidberTable As New MNGIDBERView.MNGIDBERTable(Me)
+                Dim gebonrTable As New BaseTypes.P6.RGPO.RGPOView.GEBONRTable(Me)
+                Dim gruidTable As New BaseTypes.P6.RGPO.RGPOView.GRUIDTable(Me)
+                Dim magekyTable As New BaseTypes.P6.RGPO.RGPOView.MAGEKYTable(Me)
+                Dim userdataenidberTable As New BaseTypes.P6.RGPO.RGPOView.USERDATAENIDBERTable(Me)
+                Dim userdatzuidberTable As New BaseTypes.P6.RGPO.RGPOView.USERDATZUIDBERTable(Me)
+                Dim rgko__rgkoTable As New BaseTypes.P6.RGPO.RGPOView.RGKO__RGKOTable(Me)
 
             End Sub
 

@@ -87,7 +87,7 @@ Namespace P6.RGRE
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
                 Dim l As New BEFEHLSCODEBERTable(Me)
-                Dim l2 As New SLWORTPARBERTable(Me)
+                Dim slwortparberTable As New SLWORTPARBERTable(Me)
 
             End Sub
 

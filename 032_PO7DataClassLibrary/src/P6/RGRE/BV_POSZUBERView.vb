@@ -85,10 +85,10 @@ Namespace P6.RGRE
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
                 Dim l As New SEKTXTAUFBBERTable(Me)
-                Dim l2 As New POSZUSBERTable(Me)
-                Dim l3 As New SAMGEBONRBERTable(Me)
-                Dim l4 As New AMTHONCDBERTable(Me)
-                Dim l5 As New POSTXTBERTable(Me)
+                Dim poszusberTable As New POSZUSBERTable(Me)
+                Dim samgebonrberTable As New SAMGEBONRBERTable(Me)
+                Dim amthoncdberTable As New AMTHONCDBERTable(Me)
+                Dim postxtberTable As New POSTXTBERTable(Me)
             End Sub
 
 

@@ -118,13 +118,13 @@ Namespace P6.RGRE
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
                 Dim l As New BV_ANWEISUNGENBERView.BV_ANWEISUNGENBERTable(Me)
-                Dim l2 As New BV_POSZUBERView.BV_POSZUBERTable(Me)
-                Dim l3 As New BUCHTYPTable(Me)
-                Dim l31 As New FORMBRIEFTable(Me)
-                Dim l4 As New RABTXBSTable(Me)
-                Dim l5 As New UEBERTRPARTable(Me)
-                Dim l6 As New RGREView.USERDATAENIDBERTable(Me)
-                Dim l7 As New RGREView.USERDATZUIDBERTable(Me)
+                Dim bv_poszuberTable As New BV_POSZUBERView.BV_POSZUBERTable(Me)
+                Dim buchtypTable As New BUCHTYPTable(Me)
+                Dim formbriefTable As New FORMBRIEFTable(Me)
+                Dim rabtxbsTable As New RABTXBSTable(Me)
+                Dim uebertrparTable As New UEBERTRPARTable(Me)
+                Dim userdataenidberTable As New RGREView.USERDATAENIDBERTable(Me)
+                Dim userdatzuidberTable As New RGREView.USERDATZUIDBERTable(Me)
             End Sub
 
             ''' <summary>

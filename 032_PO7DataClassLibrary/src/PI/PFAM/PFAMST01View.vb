@@ -105,7 +105,7 @@ Public Class PFAMST01View
         Protected Overrides Sub CreateChildTables()
 
             'PFAMST01ST01Table
-            Dim tb0 As New PFAMST01ST01View.PFAMST01ST01Table(Me)
+            Dim pfamst01st01Table As New PFAMST01ST01View.PFAMST01ST01Table(Me)
 
         End Sub
 

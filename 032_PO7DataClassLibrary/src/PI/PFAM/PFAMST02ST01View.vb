@@ -106,7 +106,7 @@ Public Class PFAMST02ST01View
         Protected Overrides Sub CreateChildTables()
 
             'PUBNUMBERTable
-            Dim tb0 As New BaseTypes.PI.PFAM.PFAMST02ST01View.PUBNUMBERTable(Me)
+            Dim pubnumberTable As New BaseTypes.PI.PFAM.PFAMST02ST01View.PUBNUMBERTable(Me)
 
         End Sub
 

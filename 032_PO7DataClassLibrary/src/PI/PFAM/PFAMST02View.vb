@@ -104,7 +104,7 @@ Public Class PFAMST02View
         Protected Overrides Sub CreateChildTables()
 
             'PFAMST02ST01Table
-            Dim tb0 As New PFAMST02ST01View.PFAMST02ST01Table(Me)
+            Dim pfamst02st01Table As New PFAMST02ST01View.PFAMST02ST01Table(Me)
 
         End Sub
 

@@ -99,19 +99,19 @@ Public Class PFAMView
         Protected Overrides Sub CreateChildTables()
 
             'PFAMST02Table
-            Dim tb7 As New PFAMST02View.PFAMST02Table(Me)
+            Dim pfamst02Table As New PFAMST02View.PFAMST02Table(Me)
 
             'PFAMST01Table
-            Dim tb2 As New PFAMST01View.PFAMST01Table(Me)
+            Dim pfamst01Table As New PFAMST01View.PFAMST01Table(Me)
 
             'USERDATZUIDBERTable
-            Dim tb0 As New PFAMView.USERDATZUIDBERTable(Me)
+            Dim userdatzuidberTable As New PFAMView.USERDATZUIDBERTable(Me)
 
             'USERDATAENIDBERTable
-            Dim tb1 As New PFAMView.USERDATAENIDBERTable(Me)
+            Dim userdataenidberTable As New PFAMView.USERDATAENIDBERTable(Me)
 
             'REPRESENTATIVETable
-            Dim tb5 As New BaseTypes.PI.PFAM.PFAMView.REPRESENTATIVETable(Me)
+            Dim representativeTable As New BaseTypes.PI.PFAM.PFAMView.REPRESENTATIVETable(Me)
 
         End Sub
 

@@ -82,8 +82,8 @@ Namespace PO.AKTE
             ''' parent.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim t1 As New PO7DataClassLibrary.BaseTypes.PO.AKTE.AKTEST01View.AMTAZIDTable(Me)
-                Dim t2 As New PO7DataClassLibrary.BaseTypes.PO.AKTE.AKTEST01View.AMTLANDTable(Me)
+                Dim amtazidTable As New PO7DataClassLibrary.BaseTypes.PO.AKTE.AKTEST01View.AMTAZIDTable(Me)
+                Dim amtlandTable As New PO7DataClassLibrary.BaseTypes.PO.AKTE.AKTEST01View.AMTLANDTable(Me)
             End Sub
 
             Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView

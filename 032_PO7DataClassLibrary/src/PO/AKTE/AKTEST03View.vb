@@ -82,8 +82,8 @@ Namespace PO.AKTE
             ''' parent.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim t1 As New PO7DataClassLibrary.BaseTypes.PO.AKTE.AKTEST03View.BETRAGIDTable(Me)
-                Dim t2 As New PO7DataClassLibrary.BaseTypes.PO.AKTE.AKTEST03View.BETRAGEINHEITTable(Me)
+                Dim betragidTable As New PO7DataClassLibrary.BaseTypes.PO.AKTE.AKTEST03View.BETRAGIDTable(Me)
+                Dim betrageinheitTable As New PO7DataClassLibrary.BaseTypes.PO.AKTE.AKTEST03View.BETRAGEINHEITTable(Me)
             End Sub
 
             Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView

@@ -81,7 +81,7 @@ Namespace PO.AKTE
             ''' Single lookup table for this sub-table, constructed with this table as its parent.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim t1 As New PO7DataClassLibrary.BaseTypes.PO.AKTE.AKTEST04View.FILEREFTYPETable(Me)
+                Dim filereftypeTable As New PO7DataClassLibrary.BaseTypes.PO.AKTE.AKTEST04View.FILEREFTYPETable(Me)
             End Sub
 
             Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView

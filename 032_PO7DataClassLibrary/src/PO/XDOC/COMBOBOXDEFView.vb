@@ -77,9 +77,9 @@ Namespace PO.XDOC
       ''' locals are never read, so the lines are not dead code.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Dim t0 As New COMBOBOXDEF_VALUEST00View.COMBOBOXDEF_VALUEST00Table(Me)
-        Dim t1 As New COMBOBOXDEF_VALUEST01View.COMBOBOXDEF_VALUEST01Table(Me)
-        Dim t2 As New COMBOBOXDEF_VALUEST02View.COMBOBOXDEF_VALUEST02Table(Me)
+        Dim comboboxdef_valuest00Table As New COMBOBOXDEF_VALUEST00View.COMBOBOXDEF_VALUEST00Table(Me)
+        Dim comboboxdef_valuest01Table As New COMBOBOXDEF_VALUEST01View.COMBOBOXDEF_VALUEST01Table(Me)
+        Dim comboboxdef_valuest02Table As New COMBOBOXDEF_VALUEST02View.COMBOBOXDEF_VALUEST02Table(Me)
       End Sub
       ''' <summary>
       ''' A null parent gives the unfiltered view. The typed branches cover XDOCST04 and COMBOBOXDEF

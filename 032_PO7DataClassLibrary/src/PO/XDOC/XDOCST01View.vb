@@ -71,7 +71,7 @@ Namespace PO.XDOC
       Protected Overrides Sub CreateChildTables()
         ' The local is never read. The line matters because the child table is built with this
         ' table as its parent, so it is not dead code.
-        Dim t0 As New XDOCST01ST01View.XDOCST01ST01Table(Me)
+        Dim xdocst01st01Table As New XDOCST01ST01View.XDOCST01ST01Table(Me)
       End Sub
       ''' <summary>
       ''' Each known parent kind maps to its own constructor. A null parent gives the unfiltered

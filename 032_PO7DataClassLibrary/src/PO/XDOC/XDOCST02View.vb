@@ -74,8 +74,8 @@ Namespace PO.XDOC
       ''' table as its parent.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Dim t0 As New PO7DataClassLibrary.BaseTypes.PO.XDOC.XDOCST02View.REFCONTEXTTable(Me)
-        Dim t1 As New PO7DataClassLibrary.BaseTypes.PO.XDOC.XDOCST02View.REFIDTable(Me)
+        Dim refcontextTable As New PO7DataClassLibrary.BaseTypes.PO.XDOC.XDOCST02View.REFCONTEXTTable(Me)
+        Dim refidTable As New PO7DataClassLibrary.BaseTypes.PO.XDOC.XDOCST02View.REFIDTable(Me)
       End Sub
       ''' <summary>
       ''' A null parent gives the unfiltered view. Any parent type not listed falls through to the

@@ -73,7 +73,7 @@ Namespace PO.XDOC
       ''' matters only because the table is built with this one as its parent.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Dim t0 As New PO7DataClassLibrary.BaseTypes.PO.XDOC.XDOCST03View.TXTIDTable(Me)
+        Dim txtidTable As New PO7DataClassLibrary.BaseTypes.PO.XDOC.XDOCST03View.TXTIDTable(Me)
       End Sub
       ''' <summary>
       ''' A null parent gives the unfiltered view. Any parent type not listed falls through to the

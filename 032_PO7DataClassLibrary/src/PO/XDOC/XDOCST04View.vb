@@ -74,8 +74,8 @@ Namespace PO.XDOC
       ''' counts only for building a child of this table.
       ''' </summary>
       Protected Overrides Sub CreateChildTables()
-        Dim t0 As New COMBOBOXDEFView.COMBOBOXDEFTable(Me)
-        Dim t1 As New PO7DataClassLibrary.BaseTypes.PO.XDOC.XDOCST04View.COMBOVARFIELDTable(Me)
+        Dim comboboxdefTable As New COMBOBOXDEFView.COMBOBOXDEFTable(Me)
+        Dim combovarfieldTable As New PO7DataClassLibrary.BaseTypes.PO.XDOC.XDOCST04View.COMBOVARFIELDTable(Me)
       End Sub
       ''' <summary>
       ''' A null parent gives the unfiltered view. Any parent type not listed falls through to the

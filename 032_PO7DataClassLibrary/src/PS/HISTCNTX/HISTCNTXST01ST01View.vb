@@ -74,7 +74,7 @@ Namespace PS.HISTCNTX
             ''' The single child table is given this table as its parent.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim t1 As New PO7DataClassLibrary.BaseTypes.PS.HISTCNTX.HISTCNTXST01ST01View.AUTOCOMMENTLFLDTable(Me)
+                Dim autocommentlfldTable As New PO7DataClassLibrary.BaseTypes.PS.HISTCNTX.HISTCNTXST01ST01View.AUTOCOMMENTLFLDTable(Me)
             End Sub
 
             ''' <summary>

@@ -74,8 +74,8 @@ Namespace PS.HISTCNTX
             ''' table, whose own constructor in turn builds that table's child tables.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim t1 As New HISTCNTXST01ST01View.HISTCNTXST01ST01Table(Me)
-                Dim t2 As New PO7DataClassLibrary.BaseTypes.PS.HISTCNTX.HISTCNTXST01View.LFLDTable(Me)
+                Dim histcntxst01st01Table As New HISTCNTXST01ST01View.HISTCNTXST01ST01Table(Me)
+                Dim lfldTable As New PO7DataClassLibrary.BaseTypes.PS.HISTCNTX.HISTCNTXST01View.LFLDTable(Me)
             End Sub
 
             ''' <summary>

@@ -74,8 +74,8 @@ Namespace PS.HISTCNTX
             ''' Both child tables are built with this table as their parent.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim t1 As New PO7DataClassLibrary.BaseTypes.PS.HISTCNTX.HISTCNTXST02View.REFCNTXLFLDTable(Me)
-                Dim t2 As New PO7DataClassLibrary.BaseTypes.PS.HISTCNTX.HISTCNTXST02View.REFIDLFLDTable(Me)
+                Dim refcntxlfldTable As New PO7DataClassLibrary.BaseTypes.PS.HISTCNTX.HISTCNTXST02View.REFCNTXLFLDTable(Me)
+                Dim refidlfldTable As New PO7DataClassLibrary.BaseTypes.PS.HISTCNTX.HISTCNTXST02View.REFIDLFLDTable(Me)
             End Sub
 
             ''' <summary>

@@ -67,11 +67,11 @@ Namespace PS.HISTCNTX
             ''' and each is given this table as its parent.
             ''' </summary>
             Protected Overrides Sub CreateChildTables()
-                Dim t1 As New HISTCNTXST01View.HISTCNTXST01Table(Me)
-                Dim t2 As New HISTCNTXST02View.HISTCNTXST02Table(Me)
-                Dim t3 As New HISTCNTXView.USERDATAENIDBERTable(Me)
-                Dim t4 As New PO7DataClassLibrary.BaseTypes.PS.HISTCNTX.HISTCNTXView.CONTEXTTable(Me)
-                Dim t5 As New HISTCNTXView.USERDATZUIDBERTable(Me)
+                Dim histcntxst01Table As New HISTCNTXST01View.HISTCNTXST01Table(Me)
+                Dim histcntxst02Table As New HISTCNTXST02View.HISTCNTXST02Table(Me)
+                Dim userdataenidberTable As New HISTCNTXView.USERDATAENIDBERTable(Me)
+                Dim contextTable As New PO7DataClassLibrary.BaseTypes.PS.HISTCNTX.HISTCNTXView.CONTEXTTable(Me)
+                Dim userdatzuidberTable As New HISTCNTXView.USERDATZUIDBERTable(Me)
             End Sub
 
             ''' <summary>

@@ -89,9 +89,9 @@ Namespace PW.AKTE
 			''' view in this folder has this step.
 			''' </summary>
 			Protected Overrides Sub CreateChildTables()
-				Dim t1 As New BaseTypes.PW.AKTE.BV_VERWEIIDBERView.VERWEIIDBERTable(Me)
-				Dim t11 As New BaseTypes.PW.AKTE.BV_VERWEIIDBERView.VERWEIBEMIDBERTable(Me)
-				Dim t12 As New BaseTypes.PW.AKTE.BV_VERWEIIDBERView.VERWEIIPCIDBERTable(Me)
+				Dim verweiidberTable As New BaseTypes.PW.AKTE.BV_VERWEIIDBERView.VERWEIIDBERTable(Me)
+				Dim verweibemidberTable As New BaseTypes.PW.AKTE.BV_VERWEIIDBERView.VERWEIBEMIDBERTable(Me)
+				Dim verweiipcidberTable As New BaseTypes.PW.AKTE.BV_VERWEIIDBERView.VERWEIIPCIDBERTable(Me)
 			End Sub
 			Public Overrides Function CreateView(ByVal parentRelation As ModelRelation, ByVal parentRow As ModelRowBase) As ModelView
 

@@ -137,7 +137,7 @@ Public Class TMPLST02View
         Protected Overridable Sub CreateChildTables()
 
             ' Passing Me as the parent attaches the child table to this table.
-            Dim t1 As New TMPLST02ST01View.TMPLST02ST01Table(Me)
+            Dim tmplst02st01Table As New TMPLST02ST01View.TMPLST02ST01Table(Me)
 
         End Sub
 

@@ -328,10 +328,10 @@ Partial Public Class BV_UMSATZView
       ''' </summary>
       Protected Overridable Sub CreateChildTables()
         Dim tbl As New UMSPRODBERTable(Me)
-        Dim tbl1 As New UMSBETRAGBERTable(Me)
-        Dim tbl2 As New UMSPROZBERTable(Me)
-        Dim tbl3 As New UMSEINZELBETRAGBERTable(Me)
-        Dim tbl4 As New UMSMENGEBERTable(Me)
+        Dim umsbetragberTable As New UMSBETRAGBERTable(Me)
+        Dim umsprozberTable As New UMSPROZBERTable(Me)
+        Dim umseinzelbetragberTable As New UMSEINZELBETRAGBERTable(Me)
+        Dim umsmengeberTable As New UMSMENGEBERTable(Me)
       End Sub
 
       ''' <summary>

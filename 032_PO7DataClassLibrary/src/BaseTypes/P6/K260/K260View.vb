@@ -580,8 +580,8 @@ Namespace BaseTypes.P6.K260
       ''' </summary>
       Protected Overridable Sub CreateChildTables()
         'create inner tables...
-        Dim mt6 As New USERDATAENIDBERTable(Me)
-        Dim mt7 As New USERDATZUIDBERTable(Me)
+        Dim userdataenidberTable As New USERDATAENIDBERTable(Me)
+        Dim userdatzuidberTable As New USERDATZUIDBERTable(Me)
 
       End Sub
 

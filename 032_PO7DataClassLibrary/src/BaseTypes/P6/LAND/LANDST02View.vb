@@ -315,8 +315,8 @@ Public Class LANDST02View
         ''' cannot find them.
         ''' </summary>
         Protected Overridable Sub CreateChildTables()
-            Dim c1 As New AMTAZIDTable(Me)
-            Dim c2 As New PRUEFALGOTable(Me)
+            Dim amtazidTable As New AMTAZIDTable(Me)
+            Dim pruefalgoTable As New PRUEFALGOTable(Me)
         End Sub
 
         ''' <summary>

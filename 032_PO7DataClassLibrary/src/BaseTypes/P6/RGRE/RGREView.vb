@@ -498,10 +498,10 @@ Namespace BaseTypes.P6.RGRE
         Dim CT2 As New BV_POSZUBERView.BV_POSZUBERTable(Me)
         Dim CT3 As New RGREView.BUCHTYPTable(Me)
         Dim CT4 As New RGREView.FORMBRIEFTable(Me)
-        Dim CT5 As New RGREView.RABTXBSTable(Me)
-        Dim CT6 As New RGREView.UEBERTRPARTable(Me)
-        Dim CT7 As New RGREView.USERDATAENIDBERTable(Me)
-        Dim CT8 As New RGREView.USERDATZUIDBERTable(Me)
+        Dim rabtxbsTable As New RGREView.RABTXBSTable(Me)
+        Dim uebertrparTable As New RGREView.UEBERTRPARTable(Me)
+        Dim userdataenidberTable As New RGREView.USERDATAENIDBERTable(Me)
+        Dim userdatzuidberTable As New RGREView.USERDATZUIDBERTable(Me)
       End Sub
 
 

@@ -171,7 +171,7 @@ Namespace BaseTypes.PI.CUBE
                 ' The child is built with Me as its parent table. The relation in the constructor
                 ' above finds it by the name "TXTID", which TXTIDTable passes to its base
                 ' constructor.
-                Dim t1 As New TXTIDTable(Me)
+                Dim txtidTable As New TXTIDTable(Me)
             End Sub
 
             ''' <summary>

@@ -300,8 +300,8 @@ Namespace BaseTypes.PI.LETT
             ''' </summary>
             Protected Overridable Sub CreateChildTables()
 
-                Dim tmp1 As New LETTST05ST01View.LETTST05ST01Table(Me)
-                Dim tmp2 As New CITIDTable(Me)
+                Dim lettst05st01Table As New LETTST05ST01View.LETTST05ST01Table(Me)
+                Dim citidTable As New CITIDTable(Me)
 
             End Sub
 

@@ -440,9 +440,9 @@ Partial Public Class RECOST03View
         ''' </summary>
         Protected Overridable Sub CreateChildTables()
             'Child 0
-            Dim ct0 As New COMBOBOXDEFView.COMBOBOXDEFTable(Me)
+            Dim comboboxdefTable As New COMBOBOXDEFView.COMBOBOXDEFTable(Me)
             'Child 1
-            Dim ct1 As New COMBOVARFIELDTable(Me)
+            Dim combovarfieldTable As New COMBOVARFIELDTable(Me)
         End Sub
 
         ''' <summary>

@@ -217,7 +217,7 @@ Namespace BaseTypes.PO.AKTE
             Protected Overridable Sub CreateChildTables()
                 ' Constructing the text table with this table as its parent is what attaches it.
                 ' The local variable is not read afterwards.
-                Dim t1 As New AKTEST12View.TXTIDTable(Me)
+                Dim txtidTable As New AKTEST12View.TXTIDTable(Me)
             End Sub
 
             Public Overrides Function Clone() As ObroFen.Data.ModelTable

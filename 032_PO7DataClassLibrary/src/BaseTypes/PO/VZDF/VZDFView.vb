@@ -112,7 +112,7 @@ Namespace BaseTypes.PO.VZDF
                 Dim x5 As VZDFView.USERDATZUIDBERTable = New VZDFView.USERDATZUIDBERTable(Me)
                 ' VALUELISTCONTEXTTable is declared at the VZDFView level, not nested inside a
                 ' view class like the other children.
-                Dim x6 As New VALUELISTCONTEXTTable(Me)
+                Dim valuelistcontextTable As New VALUELISTCONTEXTTable(Me)
             End Sub
 
             ''' <summary>

@@ -508,14 +508,14 @@ Namespace BaseTypes.PS.QUVI
          ''' CreateRelation calls, or those calls lose their target.
          ''' </summary>
          Protected Overridable Sub CreateChildTables()
-            Dim t0 As New QUVIST01View.QUVIST01Table(Me)
-            Dim t1 As New QUVIST02View.QUVIST02Table(Me)
-            Dim t2 As New QUVIView.USERDATAENIDBERTable(Me)
-            Dim t3 As New QUVIView.USERDATZUIDBERTable(Me)
-            Dim t4 As New CONTEXTTable(Me)
-            Dim t5 As New ENDACTIVITYView.ENDACTIVITYTable(Me)
-            Dim t6 As New LISTIDTable(Me)
-            Dim t7 As New STARTACTIVITYView.STARTACTIVITYTable(Me)
+            Dim quvist01Table As New QUVIST01View.QUVIST01Table(Me)
+            Dim quvist02Table As New QUVIST02View.QUVIST02Table(Me)
+            Dim userdataenidberTable As New QUVIView.USERDATAENIDBERTable(Me)
+            Dim userdatzuidberTable As New QUVIView.USERDATZUIDBERTable(Me)
+            Dim contextTable As New CONTEXTTable(Me)
+            Dim endactivityTable As New ENDACTIVITYView.ENDACTIVITYTable(Me)
+            Dim listidTable As New LISTIDTable(Me)
+            Dim startactivityTable As New STARTACTIVITYView.STARTACTIVITYTable(Me)
          End Sub
 
          ''' <summary>

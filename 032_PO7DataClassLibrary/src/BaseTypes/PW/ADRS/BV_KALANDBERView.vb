@@ -317,9 +317,9 @@ Public Class BV_KALANDBERView
         ''' </summary>
         Protected Overridable Sub CreateChildTables()
             ' KALANDBER table
-            Dim t1 As New BV_KALANDBERView.KALANDBERTable(Me)
+            Dim kalandberTable As New BV_KALANDBERView.KALANDBERTable(Me)
             ' KAADRSBER table
-            Dim t2 As New BV_KALANDBERView.KAADRSBERTable(Me)
+            Dim kaadrsberTable As New BV_KALANDBERView.KAADRSBERTable(Me)
         End Sub
 #End Region
 

@@ -239,7 +239,7 @@ Partial Public Class BV_VARFLDIDBERView
 
             ' The table name "VARFLDIDBER" comes from the child constructor. The relation in the
             ' parent constructor and the lookup in VARFLDIDBER_Row both find it by that name.
-            Dim c0 As New VARFLDIDBERTable(Me)
+            Dim varfldidberTable As New VARFLDIDBERTable(Me)
 
         End Sub
 #End Region

@@ -454,12 +454,12 @@ Namespace BaseTypes.PW.AKTE
                 Dim temp0 As New ADRSBERTable(Me)
                 Dim temp1 As New ADRSFKTBERTable(Me)
                 Dim temp2 As New ADRSSZBERTable(Me)
-                Dim temp3 As New ADRSRABERTable(Me)
-                Dim temp4 As New ADRSANGBERTable(Me)
-                Dim temp5 As New ADRSAPBERTable(Me)
-                Dim temp6 As New ADRSPOSTARTBERTable(Me)
-                Dim temp7 As New ADRSIDPABERTable(Me)
-                Dim temp8 As New RT_ADRSKRZNAMEIDSBERTable(Me)
+                Dim adrsraberTable As New ADRSRABERTable(Me)
+                Dim adrsangberTable As New ADRSANGBERTable(Me)
+                Dim adrsapberTable As New ADRSAPBERTable(Me)
+                Dim adrspostartberTable As New ADRSPOSTARTBERTable(Me)
+                Dim adrsidpaberTable As New ADRSIDPABERTable(Me)
+                Dim rt_adrskrznameidsberTable As New RT_ADRSKRZNAMEIDSBERTable(Me)
             End Sub
 
             ''' <summary>

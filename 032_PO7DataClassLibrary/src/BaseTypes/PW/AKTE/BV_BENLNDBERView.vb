@@ -317,10 +317,10 @@ Namespace BaseTypes.PW.AKTE
 			''' CreateColumns use to find them, so they must stay in step.
 			''' </summary>
 			Protected Overridable Sub CreateChildTables()
-				Dim x1 As New BENLNDBERTable(Me)
-				Dim x2 As New BENABKOMMBERTable(Me)
-				Dim x3 As New BENSTATBERTable(Me)
-				Dim x4 As New BEMBERTable(Me)
+				Dim benlndberTable As New BENLNDBERTable(Me)
+				Dim benabkommberTable As New BENABKOMMBERTable(Me)
+				Dim benstatberTable As New BENSTATBERTable(Me)
+				Dim bemberTable As New BEMBERTable(Me)
 			End Sub
 
 #End Region

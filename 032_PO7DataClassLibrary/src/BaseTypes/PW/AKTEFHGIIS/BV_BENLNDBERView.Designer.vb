@@ -292,10 +292,10 @@ Namespace BaseTypes.PW.AKTEFHGIIS
 
             '   used for setting up the table and all child tables
             Protected Overridable Sub CreateChildTables()
-                Dim table1 As New BENLNDBERTable(Me)
-                Dim table2 As New BENABKOMMBERTable(Me)
-                Dim table3 As New BENSTATBERTable(Me)
-                Dim table4 As New BEMBERTable(Me)
+                Dim benlndberTable As New BENLNDBERTable(Me)
+                Dim benabkommberTable As New BENABKOMMBERTable(Me)
+                Dim benstatberTable As New BENSTATBERTable(Me)
+                Dim bemberTable As New BEMBERTable(Me)
             End Sub
 
             '   CreateView

@@ -586,14 +586,14 @@ Namespace BaseTypes.PW.AKTEFHGIIS
          ''' used there.
          ''' </summary>
          Protected Overridable Sub CreateChildTables()
-            Dim tmp1 As New ERGGERICHTBERTable(Me)
-            Dim tmp2 As New ERGVERFARTBERTable(Me)
-            Dim tmp3 As New ERGDATEINRBERTable(Me)
-            Dim tmp4 As New ERGTXTBERTable(Me)
-            Dim tmp5 As New ERGZNRBERTable(Me)
-            Dim tmp6 As New ERGAKTZEIBERTable(Me)
-            Dim tmp7 As New ERGDATVERKBERTable(Me)
-            Dim tmp8 As New ERGDATZUGBERTable(Me)
+            Dim erggerichtberTable As New ERGGERICHTBERTable(Me)
+            Dim ergverfartberTable As New ERGVERFARTBERTable(Me)
+            Dim ergdateinrberTable As New ERGDATEINRBERTable(Me)
+            Dim ergtxtberTable As New ERGTXTBERTable(Me)
+            Dim ergznrberTable As New ERGZNRBERTable(Me)
+            Dim ergaktzeiberTable As New ERGAKTZEIBERTable(Me)
+            Dim ergdatverkberTable As New ERGDATVERKBERTable(Me)
+            Dim ergdatzugberTable As New ERGDATZUGBERTable(Me)
          End Sub
 
          ''' <summary>

@@ -188,7 +188,7 @@ Partial Public Class BV_VARFLDIDBERView
             ' The new child table is not kept in a local field. Its constructor receives Me as
             ' parent table, and later lookups by the name "VARFLDIDBER" rely on the child being
             ' attached that way.
-            Dim ct2 As New VARFLDIDBERTable(Me)
+            Dim varfldidberTable As New VARFLDIDBERTable(Me)
         End Sub
 
         ''' <summary>
