@@ -447,15 +447,14 @@ Namespace BaseTypes.PS.EXECWOFL
 			''' not through these variables.
 			''' </summary>
 			Protected Overridable Sub CreateChildTables()
-				' The two user tables are built from the library's USERDATAENIDBERView and
-				' USERDATZUIDBERView. They are not the classes of the same name that are nested in
-				' this view.
-				Dim table1 As New EXECWOFLView.USERDATAENIDBERTable(Me)
-				Dim table2 As New EXECWOFLView.USERDATZUIDBERTable(Me)
-				Dim table3 As New EXECWOFLView.GALBETOTable(Me)
-				Dim table4 As New EXECWOFLView.ICONTable(Me)
-				Dim table5 As New EXECWOFLView.KATEGORIETable(Me)
-				Dim table6 As New EXECWOFLView.WRAPWOFLIDTable(Me)
+				' The two user tables are the classes of the same name nested in this view, which
+				' the row accessors cast to.
+				Dim userdataenidberTable As New EXECWOFLView.USERDATAENIDBERTable(Me)
+				Dim userdatzuidberTable As New EXECWOFLView.USERDATZUIDBERTable(Me)
+				Dim galbetoTable As New EXECWOFLView.GALBETOTable(Me)
+				Dim iconTable As New EXECWOFLView.ICONTable(Me)
+				Dim kategorieTable As New EXECWOFLView.KATEGORIETable(Me)
+				Dim wrapwoflidTable As New EXECWOFLView.WRAPWOFLIDTable(Me)
 			End Sub
 			''' <summary>
 			''' Both arguments are ignored. Every call returns a new EXECWOFLView over this table,
