@@ -219,9 +219,9 @@ Public Class AKTEDocument
 
 
   ''' <summary>
-  ''' These ids must equal the handler numbers passed to GetOrCreateDynamicInstance for the matching
-  ''' ColumnInfo (10000 to 10004). They must also stay distinct from the enumForeignKeyColumnInfo
-  ''' values in the same Select Case in OnFailure, because the first matching Case wins.
+  ''' The handler numbers the dynamic ColumnInfos are created with (GetOrCreateDynamicInstance).
+  ''' They must stay distinct from the enumForeignKeyColumnInfo values in the same Select Case in
+  ''' OnFailure, because the first matching Case wins.
   ''' </summary>
   Public Class MissingRefIDHandler
     Public Const ciBenLndBer As Integer = 10000
