@@ -352,7 +352,7 @@ Namespace Communication.IO
                     ' ==> This is what the client gets from the server and
                     ' this is what the server (or the image service or the conversion service) is about to process with their logic.
                     Dim isWindowsSession As Boolean = Me._sessionSetting IsNot Nothing AndAlso Not (Me._sessionSetting.CompressionMode = PatConstants.enumCompressionMode.noCompression)
-                    Dim bf As New BinaryFormatter
+                    Dim bf As New BinaryFormatter With {.Binder = New ProcessedTypeBinder(GetType(ResourceInfo))}
                     Dim ms As MemoryStream = Me.DecryptAndInflate(New MemoryStream(Me._processedDetail) With {.Position = 0}, isWindowsSession)
                     Me._detail = DirectCast(bf.Deserialize(ms), ResourceInfo)
                 End If
@@ -670,6 +670,34 @@ Namespace Communication.IO
             End Set
         End Property
 
+        ''' <summary> Restricts the types read from a peer's Detail, Failure and ContentStreamInfo bytes to those
+        ''' that ProcessedDetail, ProcessedFailure and ProcessedContentStreamInfo write: the root type (ResourceInfo,
+        ''' Exception or DataTable) with its subtypes, for a DataTable the System.Data types but DataSets,
+        ''' and the mscorlib helper types that a DataTable or an Exception writes.
+        ''' </summary>
+        Private NotInheritable Class ProcessedTypeBinder
+            Inherits SerializationBinder
+
+            Private Shared ReadOnly HelperTypes() As Type = {GetType(Version), GetType(Global.System.Collections.ArrayList), GetType(Global.System.Collections.Hashtable), GetType(Global.System.Collections.BitArray), GetType(Guid), GetType(DateTimeOffset), Type.GetType("System.UnitySerializationHolder"), Type.GetType("System.Collections.ListDictionaryInternal"), Type.GetType("System.Collections.ListDictionaryInternal+DictionaryNode")}
+
+            Private ReadOnly _rootType As Type
+
+            Public Sub New(ByVal rootType As Type)
+                Me._rootType = rootType
+            End Sub
+
+            Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
+                Dim t As Type = Type.GetType(typeName & ", " & assemblyName, False)
+                If t IsNot Nothing AndAlso
+                    (Me._rootType.IsAssignableFrom(t) OrElse
+                     (Me._rootType IsNot GetType(ResourceInfo) AndAlso Array.IndexOf(HelperTypes, t) >= 0) OrElse
+                     (Me._rootType Is GetType(DataTable) AndAlso t.Assembly Is GetType(DataTable).Assembly AndAlso Not GetType(DataSet).IsAssignableFrom(t))) Then
+                    Return t
+                End If
+                Throw New SerializationException("Unexpected type in content stream: " & typeName)
+            End Function
+        End Class
+
         Private _contentStreamInfo As DataRow
         Private _contentStreamInfoTable As DataTable
         Private _detail As ResourceInfo
@@ -685,7 +713,7 @@ Namespace Communication.IO
                 If Me._failure Is Nothing AndAlso
                     Me._processedFailure IsNot Nothing Then
                     Try
-                        Dim bf As New BinaryFormatter
+                        Dim bf As New BinaryFormatter With {.Binder = New ProcessedTypeBinder(GetType(Exception))}
                         Dim ms As MemoryStream = Me.DecryptAndInflate(New MemoryStream(Me._processedFailure) With {.Position = 0},
                                                                       Me._sessionSetting IsNot Nothing AndAlso Not (Me._sessionSetting.CompressionMode = PatConstants.enumCompressionMode.noCompression))
                         Me._failure = DirectCast(bf.Deserialize(ms), Exception)
@@ -1101,7 +1129,7 @@ Namespace Communication.IO
                 Me.InitContentStreamInfo()
             Else
                 Try
-                    Dim bf As New BinaryFormatter
+                    Dim bf As New BinaryFormatter With {.Binder = New ProcessedTypeBinder(GetType(DataTable))}
                     Me._contentStreamInfoTable = TryCast(bf.Deserialize(ms), Data.DataTable)
                     Me._contentStreamInfo = Me._contentStreamInfoTable.Rows(0)
                 Catch
