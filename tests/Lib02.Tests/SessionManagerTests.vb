@@ -62,6 +62,15 @@ Public Class SessionManagerTests
     End Sub
 
     <Fact>
+    Public Sub CompressionFlagOverloadKeepsTheCryptoMode()
+        Dim session = SessionManager.CreateSession("F1", "user", "profile", "", False, enumCryptoMode.AES, "", "", 1)
+
+        Assert.Equal(enumCryptoMode.AES, session.CryptoMode)
+        Assert.Equal(enumDataRepresentationMode.Binary, session.DataRepresentationMode)
+        SessionManager.RemoveSessionSetting(session.SessionId)
+    End Sub
+
+    <Fact>
     Public Sub LeaseTimeIsKeptWithinItsBounds()
         Dim original = SessionManager.LeaseTime
         Try

@@ -94,7 +94,7 @@ Public Class SessionManager
                                          firstLeaseTimeMinutes As Double) As SessionSetting
         Return CreateSession(firm, user, profile, signatureIdentifier,
                              If(compression, enumCompressionMode.gZip, enumCompressionMode.none),
-                             enumCryptoMode.Symmetric, cryptoMode, serializedTimeZoneInfo, sessionId, firstLeaseTimeMinutes, Nothing, enumSessionSettingUsage.[default])
+                             cryptoMode, enumDataRepresentationMode.Binary, serializedTimeZoneInfo, sessionId, firstLeaseTimeMinutes, Nothing, enumSessionSettingUsage.[default])
     End Function
 
     Public Shared Function CreateSession(firm As String, user As String, profile As String, signatureIdentifier As String,
@@ -103,7 +103,7 @@ Public Class SessionManager
                                          firstLeaseTimeMinutes As Double, userHostAddress As String) As SessionSetting
         Return CreateSession(firm, user, profile, signatureIdentifier,
                              If(compression, enumCompressionMode.gZip, enumCompressionMode.none),
-                             enumCryptoMode.Symmetric, cryptoMode, serializedTimeZoneInfo, sessionId, firstLeaseTimeMinutes, userHostAddress, enumSessionSettingUsage.[default])
+                             cryptoMode, enumDataRepresentationMode.Binary, serializedTimeZoneInfo, sessionId, firstLeaseTimeMinutes, userHostAddress, enumSessionSettingUsage.[default])
     End Function
 
     Public Shared Function CreateSession(firm As String, user As String, profile As String, signatureIdentifier As String,
