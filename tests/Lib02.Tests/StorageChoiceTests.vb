@@ -74,4 +74,28 @@ Public Class StorageChoiceTests
         Assert.Null(john("other.local", "aws", "bucket"))
     End Sub
 
+    <Fact>
+    Public Sub InheritedMailSettingsStayTheUsersOwn()
+        Dim firm = "F" & Guid.NewGuid().ToString("N")
+        Dim st09Columns = {"REFPKEY", "AUTH", "AUTOZIP", "MAKEDOVE", "DOVEMASKOUT", "DOVEMASKIN", "SENDERNAME", "IMAPFILTER", "IMAPFOLDER", "MSR", "PROTOKOLL"}
+        Dim ds As New DataSet()
+        ds.Tables.Add(Table("USERPSWD", {"PKEY", "BEZEICHNUNG", "PASSWORDHASH", "CNSTPROFILEBER"},
+                            New Object() {"~admin", "Administration", Nothing, "¤Admin¤"},
+                            New Object() {"jdoe", "John Doe", Nothing, Nothing},
+                            New Object() {"jane", "Jane Roe", Nothing, Nothing}))
+        ds.Tables.Add(Table("USERPSWDST09", st09Columns, New Object() {"~admin", "0", "0", "0", "", "", "Office", "", "INBOX", "0", "imap"}))
+        UserPasswordInfo.Service.Singleton.UpdateUserPasswordInfos(firm, ds)
+        ' John gets mail settings of his own; the administrator and Jane keep the inherited ones.
+        Dim update As New DataSet()
+        update.Tables.Add(Table("USERPSWD", {"PKEY", "BEZEICHNUNG", "PASSWORDHASH", "CNSTPROFILEBER"},
+                                New Object() {"jane", "Jane Roe", Nothing, Nothing},
+                                New Object() {"jdoe", "John Doe", Nothing, Nothing}))
+        update.Tables.Add(Table("USERPSWDST09", st09Columns, New Object() {"jdoe", "0", "0", "0", "", "", "John", "", "INBOX", "0", "imap"}))
+        UserPasswordInfo.Service.Singleton.UpdateUserPasswordInfos(firm, update)
+
+        Assert.Equal("John", UserPasswordInfo.Service.Singleton.GetUserEmailSettings(firm, "jdoe").SenderName)
+        Assert.Equal("Office", UserPasswordInfo.Service.Singleton.GetUserEmailSettings(firm, "~admin").SenderName)
+        Assert.Equal("Office", UserPasswordInfo.Service.Singleton.GetUserEmailSettings(firm, "jane").SenderName)
+    End Sub
+
 End Class

@@ -1299,7 +1299,7 @@ Public Class UserPasswordInfo
 
             If Not emailSettings Is Nothing Then
               For Each u As UserPasswordInfo In targetUsers
-                If String.IsNullOrEmpty(u._emailSettings.Protocol) Then u._emailSettings = emailSettings
+                If String.IsNullOrEmpty(u._emailSettings.Protocol) Then u._emailSettings.Copy(emailSettings)
               Next u
             End If
 
