@@ -98,4 +98,32 @@ Public Class StorageChoiceTests
         Assert.Equal("Office", UserPasswordInfo.Service.Singleton.GetUserEmailSettings(firm, "jane").SenderName)
     End Sub
 
+    ''' <summary>Counts how often it is deserialized.</summary>
+    <Serializable>
+    Private Class Counted
+        Implements Runtime.Serialization.IDeserializationCallback
+        Public Shared Count As Integer
+        Public Sub OnDeserialization(sender As Object) Implements Runtime.Serialization.IDeserializationCallback.OnDeserialization
+            Count += 1
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub UserPathInfosComeBackFromTheirExportButNoForeignType()
+        Dim firm = "F" & Guid.NewGuid().ToString("N")
+        UserPathInfo.Service.Singleton.UpdateUserPathInfos(firm, Table("USERPATH", {"USERID", "LANCLIENT", "LANDOCUMENT", "WORKSTATION", "STORAGEID", "PO5DOCDIRECT", "PATHBER"},
+                                                                       New Object() {"jdoe", "INT", "INT", "~", "S1", "1", "001D:\Docs"}))
+        Dim exported = UserPathInfo.Service.Singleton.Export(firm, "jdoe", "INT", "WS1", Nothing)
+        UserPathInfo.Service.Singleton.Remove(firm)
+        UserPathInfo.Service.Singleton.Import(exported, Nothing)
+        Assert.Equal("D:\", UserPathInfo.Service.Singleton.UserPathInfo(firm, "jdoe", "INT", "INT", "WS1")("001", Nothing).DriveOrRepositoryId)
+
+        Using ms As New IO.MemoryStream()
+            Call New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Serialize(ms, New Counted())
+            Counted.Count = 0
+            UserPathInfo.Service.Singleton.Import(ms.ToArray(), Nothing)
+        End Using
+        Assert.Equal(0, Counted.Count)
+    End Sub
+
 End Class

@@ -470,6 +470,7 @@ Namespace Communication.IO
                 End If
                 If ms.Length > 0 Then
                   Dim f As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
+                  f.Binder = New ImportTypeBinder()
                   Dim sh As SerializationHelper = DirectCast(f.Deserialize(ms), SerializationHelper)
                   For Each si In sh._storageInfos
                     With StorageInfo.Service._singleton.StorageInfo(si.Firm, si.PKey)
@@ -493,6 +494,24 @@ Namespace Communication.IO
 
         Private _storageInfos As New HashSet(Of StorageInfo)
         Private _userPathInfos As New HashSet(Of UserPathInfo)
+
+        ' Restricts the types read by Import to those written by Export
+        Private NotInheritable Class ImportTypeBinder
+          Inherits SerializationBinder
+          Public Overrides Function BindToType(assemblyName As String, typeName As String) As Type
+            Dim t As Type = Type.GetType(typeName & ", " & assemblyName, False)
+            If t IsNot Nothing AndAlso
+               (t Is GetType(SerializationHelper) OrElse
+                GetType(UserPathInfo).IsAssignableFrom(t) OrElse
+                GetType(StorageInfo).IsAssignableFrom(t) OrElse
+                t Is GetType(StorageInfo.StorageItem) OrElse
+                t.IsPrimitive OrElse
+                t Is GetType(String)) Then
+              Return t
+            End If
+            Throw New SerializationException("Unexpected type in user path data: " & typeName)
+          End Function
+        End Class
       End Class
     End Class
 
