@@ -16,6 +16,25 @@ Public Class MoreTests
     End Sub
 
     <Fact>
+    Public Sub BinaryFormatter_RoundTripsChangedRowAndRefusesForeignTypes()
+        Dim doc = LoadTests.LoadedDocument()
+        Dim row = DirectCast(DirectCast(doc.MainTable, OrderTable).Rows(0), ModelRow)
+        row(DirectCast(doc.MainTable, OrderTable).NAMEColumn) = "Changed"
+        doc.MainTable.ExtendedProperties("NOTE") = "kept"
+        Dim copy = DirectCast(ObroFen.Data.Serialization.BinaryFormatter.Deserialize(ObroFen.Data.Serialization.BinaryFormatter.ToArray(doc)), OrderDocument)
+        copy.WaitUntilLoaded()
+        Dim table = DirectCast(copy.MainTable, OrderTable)
+        Assert.Equal("Changed", DirectCast(table.Rows(0), ModelRow)(table.NAMEColumn))
+        Assert.Equal("kept", table.ExtendedProperties("NOTE"))
+
+        Using ms As New IO.MemoryStream()
+            Dim foreign As New Hashtable From {{"file", New IO.FileInfo("a.txt")}}
+            Call New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter().Serialize(ms, foreign)
+            Assert.Throws(Of System.Runtime.Serialization.SerializationException)(Function() ObroFen.Data.Serialization.BinaryFormatter.Deserialize(ms.ToArray()))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TwoTypeColumn_ConvertsBothWays()
         Dim doc = LoadTests.LoadedDocument()
         Dim table = DirectCast(doc.MainTable, OrderTable)

@@ -219,10 +219,43 @@ Namespace Data.Serialization
             ' Constructs a new formatter.
             Dim formatter As System.Runtime.Serialization.Formatters.Binary.BinaryFormatter = _
                             New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter(Nothing, context)
+            formatter.Binder = New ModelTypeBinder()
             Dim obj As BinaryFormatter = DirectCast(formatter.Deserialize(serializedObject), BinaryFormatter)
 
             Return additional.Finalize(obj)
         End Function
+
+        ''' --------------------------------------------------------------------------------
+        ''' <summary>
+        ''' Restricts the types read by Deserialize to those the serialization writes: the types
+        ''' of this assembly, plain values and enums, the extended properties, column errors and
+        ''' constraints dictionaries with their string comparers, and Type and DBNull values.
+        ''' </summary>
+        ''' --------------------------------------------------------------------------------
+        Private NotInheritable Class ModelTypeBinder
+            Inherits SerializationBinder
+
+            Private Shared ReadOnly PartTypes() As Type = {GetType(String), GetType(Decimal), GetType(DateTime), GetType(TimeSpan), GetType(Guid), GetType(DateTimeOffset),
+                                                          GetType(Dictionary(Of String, Object)), GetType(KeyValuePair(Of String, Object)),
+                                                          GetType(Dictionary(Of String, String)), GetType(KeyValuePair(Of String, String)),
+                                                          GetType(Dictionary(Of String, enumConstraints)), GetType(KeyValuePair(Of String, enumConstraints)),
+                                                          EqualityComparer(Of String).Default.GetType(), Type.GetType("System.UnitySerializationHolder")}
+
+            Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
+                Dim resolved As Type = Type.GetType(typeName & ", " & assemblyName, False)
+                Dim element As Type = resolved
+                While element IsNot Nothing AndAlso element.IsArray
+                    element = element.GetElementType()
+                End While
+                If element IsNot Nothing AndAlso (element.IsPrimitive OrElse element.IsEnum OrElse
+                                                  element.Assembly Is GetType(BinaryFormatter).Assembly OrElse
+                                                  GetType(StringComparer).IsAssignableFrom(element) OrElse
+                                                  Array.IndexOf(PartTypes, element) >= 0) Then
+                    Return resolved
+                End If
+                Throw New SerializationException("Unexpected type in model data: " & typeName)
+            End Function
+        End Class
 
         ''' --------------------------------------------------------------------------------
         ''' <summary>
