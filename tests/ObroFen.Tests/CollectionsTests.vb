@@ -1,7 +1,43 @@
 Imports ObroFen.Collections.Generic
 Imports Xunit
 
+Public Class StreamedTrieCore
+    Inherits ObroFen.Collections.Generic.Serialization.TrieCore(Of String, ObroFen.Common.Generic.ComparerFactory(Of String), Integer)
+
+    Public Sub New()
+        MyBase.New(5, 4)
+    End Sub
+
+    Protected Overrides Function CreateInstance(defaultValue As Integer, capacity As Integer?) As ObroFen.Collections.Generic.Serialization.TrieCore(Of String, ObroFen.Common.Generic.ComparerFactory(Of String), Integer)
+        Return New StreamedTrieCore()
+    End Function
+
+    Public Function Copy() As StreamedTrieCore
+        Dim result As New StreamedTrieCore()
+        result.Load(StreamOut(ObroFen.Common.Enums.enumContentType.unrestricted))
+        Return result
+    End Function
+
+    Public Sub Load(data() As Byte)
+        StreamIn(data)
+    End Sub
+End Class
+
 Public Class CollectionsTests
+
+    <Fact>
+    Public Sub TrieCore_StreamsAndRefusesForeignTypes()
+        Assert.NotNull(New StreamedTrieCore().Copy())
+        ' A data section whose values hold a foreign type: content type, array length, object length, object.
+        Using payload As New IO.MemoryStream(), data As New IO.MemoryStream()
+            Call New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter().Serialize(payload, New Hashtable From {{"file", New IO.FileInfo("a.txt")}})
+            For Each value As Integer In {CInt(ObroFen.Common.Enums.enumContentType.data), 1, CInt(payload.Length)}
+                data.Write(BitConverter.GetBytes(value), 0, 4)
+            Next
+            payload.WriteTo(data)
+            Assert.Throws(Of System.Runtime.Serialization.SerializationException)(Sub() Call New StreamedTrieCore().Load(data.ToArray()))
+        End Using
+    End Sub
 
     <Fact>
     Public Sub RingBuffer_OverwritesOldestWhenFull()

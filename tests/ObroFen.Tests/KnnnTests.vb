@@ -50,6 +50,34 @@ Public Class KnnnTests
     End Sub
 
     <Fact>
+    Public Sub Collector_StreamsRowsAndRefusesForeignTypes()
+        Dim rc = KNNNRequestCollectorFactory.CreateRequestCollector("F1", 7)
+        Dim tableId = rc.AddTable("CUSTOMER", Nothing, Nothing, False, New FieldDefinition("ID"), New FieldDefinition("NAME"))
+        rc.AddRequest(tableId, "K1")
+        rc.Seal()
+        Dim answer As New DataTable()
+        answer.Columns.Add("ID", GetType(String))
+        answer.Columns.Add("NAME", GetType(String))
+        answer.Columns.Add("TI", GetType(Integer))
+        answer.Rows.Add("K1", "Alice", 0)
+        rc.Write(answer.CreateDataReader())
+        Dim copy = KNNNRequestCollectorFactory.CreateRequestCollector("F1", 7)
+        copy.StreamIn(rc.StreamOut(ObroFen.Common.Enums.enumContentType.unrestricted))
+        Assert.Contains("Alice", copy.ItemArray(tableId, "K1").Select(Function(v) If(v, "").ToString()))
+
+        ' A data section whose values hold a foreign type: content type, array length, object length, object.
+        Using payload As New IO.MemoryStream(), data As New IO.MemoryStream()
+            Call New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter().Serialize(payload, New Hashtable From {{"file", New IO.FileInfo("a.txt")}})
+            For Each value As Integer In {CInt(ObroFen.Common.Enums.enumContentType.data), 1, CInt(payload.Length)}
+                data.Write(BitConverter.GetBytes(value), 0, 4)
+            Next
+            payload.WriteTo(data)
+            Dim trie As New ObroFen.Collections.Generic.Serialization.Trie(Of String, ObroFen.Common.Generic.ComparerFactory(Of String), Integer)()
+            Assert.Throws(Of System.Runtime.Serialization.SerializationException)(Sub() trie.StreamIn(data.ToArray()))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub GetRequestId_GivesTheIdOfAddRequest()
         Dim rc = KNNNRequestCollectorFactory.CreateRequestCollector("F1", 7)
         Dim tableId = rc.AddTable("CUSTOMER", Nothing, Nothing, False, New FieldDefinition("ID"))

@@ -346,7 +346,7 @@ Namespace Collections.Generic.Serialization
 
 #Region "ReadOnly Fields"
 
-		Protected Shared ReadOnly _bf As New BinaryFormatter()
+		Protected Shared ReadOnly _bf As New BinaryFormatter() With {.Binder = New TrieTypeBinder(Of TKey, TValue)()}
 		Protected Shared ReadOnly _comparer As IEqualityComparer(Of TKey) = (New TComparerFactory()).CreateComparer()
 		Protected Shared ReadOnly _sizeOfEntry As Integer = Marshal.SizeOf(New Entry())
 		Protected Shared ReadOnly _sizeOfInteger As Integer = Marshal.SizeOf(Of Integer)()
@@ -536,7 +536,7 @@ Namespace Collections.Generic.Serialization
 					Global.System.Threading.Monitor.TryEnter(_bf, lockTaken)
 
 					' Gets a internal binary formatter or create a new one. This is for saving an object instance.
-					Dim bf As BinaryFormatter = If(lockTaken, _bf, New BinaryFormatter())
+					Dim bf As BinaryFormatter = If(lockTaken, _bf, New BinaryFormatter() With {.Binder = New TrieTypeBinder(Of TKey, TValue)()})
 
 					' set stream position maximum
 					If objMaxPosition < ms.Length Then ms.MaxLength = objMaxPosition
@@ -4241,6 +4241,28 @@ Namespace Collections.Generic.Serialization
 
 #End Region
 
+	End Class
+
+	''' <summary>
+	''' Restricts the types a trie reads from its stream to those its StreamOut writes: the key and
+	''' value types, the strings and primitive values of derived storages, and arrays of them.
+	''' </summary>
+	Friend NotInheritable Class TrieTypeBinder(Of TKey, TValue)
+		Inherits SerializationBinder
+
+		Public Overrides Function BindToType(assemblyName As String, typeName As String) As Type
+			Dim resolved As Type = Type.GetType(typeName & ", " & assemblyName, False)
+			Dim element As Type = resolved
+			While element IsNot Nothing AndAlso element.IsArray
+				element = element.GetElementType()
+			End While
+			If element IsNot Nothing AndAlso
+				(element Is GetType(TKey) OrElse element Is GetType(TValue) OrElse
+				 element.IsPrimitive OrElse element Is GetType(String)) Then
+				Return resolved
+			End If
+			Throw New SerializationException("Unexpected type in trie data: " & typeName)
+		End Function
 	End Class
 
 End Namespace

@@ -314,7 +314,7 @@ Namespace Collections.Generic.Serialization
 
     Protected Const _nullHashCode As Integer = 371857150
 
-    Protected Shared ReadOnly _bf As New BinaryFormatter()
+    Protected Shared ReadOnly _bf As New BinaryFormatter() With {.Binder = New TrieTypeBinder(Of TKey, TValue)()}
     Protected Shared ReadOnly _comparer As IEqualityComparer(Of TKey) = (New TComparerFactory()).CreateComparer()
     Protected Shared ReadOnly _sizeOfByte As Integer = Marshal.SizeOf(Of Byte)()
     Protected Shared ReadOnly _sizeOfEntry As Integer = Marshal.SizeOf(New Entry())
@@ -2184,7 +2184,7 @@ Namespace Collections.Generic.Serialization
         Try
           Monitor.TryEnter(_bf, locked)
 
-          Dim fmt As BinaryFormatter = If(locked, _bf, New BinaryFormatter())
+          Dim fmt As BinaryFormatter = If(locked, _bf, New BinaryFormatter() With {.Binder = New TrieTypeBinder(Of TKey, TValue)()})
 
           If netStreamPosition < ms.Length Then ms.MaxLength = netStreamPosition
           Return fmt.Deserialize(ms)
