@@ -14,7 +14,40 @@ Public Class TestSettingsProvider
     End Sub
 End Class
 
+Public Class FixedSettingsProvider
+    Inherits SettingsProviderBase(Of Object)
+
+    Public Value As Object
+
+    Protected Overrides Function LoadFromStorage() As Object
+        Return Value
+    End Function
+
+    Protected Overrides Sub SaveToStorage(settings As Object)
+    End Sub
+End Class
+
+Public Class NameSettingsCollection
+    Inherits SettingsProviderCollection(Of TestSettings)
+
+    Protected Overrides Sub Load(settings As TestSettings, settingsValue As Object, settingsType As Type)
+        settings.Name = CStr(settingsValue)
+    End Sub
+
+    Protected Overrides Function GetRequestedSettings(settings As TestSettings, requestedSettingsProviderType As Type) As Object
+        Return settings.Name
+    End Function
+End Class
+
 Public Class SettingsProviderTests
+
+    <Fact>
+    Public Sub CollectionLoadsTheProviderValuesIntoTheSettings()
+        Using collection As New NameSettingsCollection()
+            collection.Add(New FixedSettingsProvider With {.Value = "alpha"})
+            Assert.Equal("alpha", collection.Load().Name)
+        End Using
+    End Sub
 
     <Fact>
     Public Sub SavedSettingsAreLoadedAgain()

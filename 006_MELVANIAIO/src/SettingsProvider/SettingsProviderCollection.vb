@@ -24,11 +24,12 @@ Namespace SettingsProvider
 
 
     ''' <summary>
-    ''' Loads the settings into the specified settings.
+    ''' Loads the settings value of one provider into the specified settings.
     ''' </summary>
     ''' <param name="settings">The settings to load into.</param>
-    ''' <param name="settingsType">The type of the settings.</param>
-    Protected MustOverride Sub Load(settings As Object, settingsType As Type)
+    ''' <param name="settingsValue">The settings loaded by one provider.</param>
+    ''' <param name="settingsType">The type of the loaded settings.</param>
+    Protected MustOverride Sub Load(settings As TSettings, settingsValue As Object, settingsType As Type)
 
     ''' <summary>
     ''' Gets the requested settings.
@@ -122,7 +123,7 @@ Namespace SettingsProvider
         ' generic throws InvalidOperationException here.
         Dim settingsValueType = If(settingsValue Is Nothing, settingsProvider.GetType().GetGenericTypeDefinition(), settingsValue.GetType())
 
-        Load(settingsValue, settingsValueType)
+        Load(settings, settingsValue, settingsValueType)
       Next
 
       Return settings
