@@ -14,9 +14,9 @@ Public Class VB6Formatter
     ''' <summary>
     ''' Alternatives are tried left to right, so longer tokens must stay ahead of shorter ones:
     ''' "dddddd" before "ddddd" before "d{1,4}", "ww" before "w", "AM/PM" before "/". An "m" run
-    ''' counts as minutes only between colons; otherwise it is a month.
+    ''' counts as minutes right after "h:" or "hh:" or right before ":s"; otherwise it is a month.
     ''' </summary>
-    Private _regExDate As New Regex("((?<TimeSeparator>\:)|(?<Hour>h{1,2})|((?<Minute>n{1,2})|(?<=:\s*)(?<Minute>m{1,2})(?=\s*:))|(?<Second>s{1,2})|(?<ShortTime>short time)|(?<LongTime>(long time|t{5}))|(?<AM_PM>AM\/PM)|(?<DateSeparator>\/)|(?<LongDate>(long date|d{6}))|(?<ShortDate>(short date|d{5}))|(?<Day>d{1,4})|(?<Week>w{2})|(?<DayOfWeek>w)|(?<Month>m{1,4})|(?<Quarter>q)|(?<Year>(yy){1,2})|(?<FormattedChar>\\[\s\S]))", RegexOptions.IgnoreCase)
+    Private _regExDate As New Regex("((?<TimeSeparator>\:)|(?<Hour>h{1,2})|((?<Minute>n{1,2})|(?<=h\s*:\s*)(?<Minute>m{1,2})|(?<Minute>m{1,2})(?=\s*:\s*s))|(?<Second>s{1,2})|(?<ShortTime>short time)|(?<LongTime>(long time|t{5}))|(?<AM_PM>AM\/PM)|(?<DateSeparator>\/)|(?<LongDate>(long date|d{6}))|(?<ShortDate>(short date|d{5}))|(?<Day>d{1,4})|(?<Week>w{2})|(?<DayOfWeek>w)|(?<Month>m{1,4})|(?<Quarter>q)|(?<Year>(yy){1,2})|(?<FormattedChar>\\[\s\S]))", RegexOptions.IgnoreCase)
     Private _regExString As New Regex("((?<At>\@+)|(?<And>\&+)|(?<Lower>\<)|(?<Upper>\>))", RegexOptions.IgnoreCase)
 
     Public Sub New(Optional firstDayOfWeek As FirstDayOfWeek = FirstDayOfWeek.Sunday, Optional firstWeekOfYear As FirstWeekOfYear = FirstWeekOfYear.Jan1)
@@ -50,7 +50,7 @@ Public Class VB6Formatter
                                                         If TypeOf inner Is DateTime Then
                                                             dt = CDate(inner)
                                                         ElseIf TypeOf inner Is DateTimeOffset Then
-                                                            dt = CType(inner, DateTimeOffset).Date
+                                                            dt = CType(inner, DateTimeOffset).DateTime
                                                         Else
                                                             dt = CDate(inner)
                                                         End If
@@ -81,7 +81,7 @@ Public Class VB6Formatter
                                                     End If
                                                     group = match.Groups("Minute")
                                                     If group IsNot Nothing AndAlso group.Success Then
-                                                        ' Both "n" and a colon-bounded "m" map to .NET
+                                                        ' Both "n" and a minute "m" map to .NET
                                                         ' minutes of the same width; "n" becomes "%m".
                                                         Return If(match.Value.Length = 1, "%", "") & New String("m"c, match.Value.Length)
                                                     End If

@@ -39,6 +39,10 @@ Public Class StringHlpTests
         Dim d As New DateTime(2024, 3, 5, 9, 7, 30)
         Assert.Equal("2024-03-05", VB6Formatter.Format(d, "yyyy-mm-dd"))
         Assert.Equal("09:07:30", VB6Formatter.Format(d, "hh:mm:ss"))
+        Assert.Equal("09:07", VB6Formatter.Format(d, "hh:mm"))
+        Assert.Equal("07:30", VB6Formatter.Format(d, "mm:ss"))
+        Assert.Equal("9:07 AM", VB6Formatter.Format(d, "h:mm AM/PM"))
+        Assert.Equal("09:07", VB6Formatter.Format(New DateTimeOffset(d), "hh:mm"))
         Assert.Equal((1234.5).ToString("#,##0.00"), VB6Formatter.Format(1234.5, "#,##0.00"))
     End Sub
 
