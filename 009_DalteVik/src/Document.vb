@@ -142,7 +142,10 @@ Public Class Document
     End Sub
 
     Public Shared Sub Save([source] As IFile, [loadOptions] As LoadOptions, destination As IFile, saveOptions As ISaveOptions)
-        Using doc As IDocument = LoadDocument([source])
+        Using doc As IDocument = DocumentMappings.CreateDocument([source])
+            ' Loaded with the caller's options (password, encoding ...), from the stream if the
+            ' source has one, else from its path.
+            If [source].Stream IsNot Nothing Then doc.Load([source].Stream, [loadOptions]) Else doc.Load([source].Path, [loadOptions])
             Save(doc, destination, saveOptions)
         End Using
     End Sub

@@ -84,6 +84,34 @@ Public Class ContentAndProtectionTests
         End Using
     End Sub
 
+    ''' <summary>Load options as a caller hands them to Document.Save: the PDF's user password.</summary>
+    Private Class PasswordLoadOptions
+        Inherits DalteVik.Loading.LoadOptions
+
+        Public Sub New(password As String)
+            MyBase.New("application/pdf", Secure(password))
+        End Sub
+
+        Protected Overrides Function Convert() As Object
+            Return Me
+        End Function
+    End Class
+
+    <Fact>
+    Public Sub SavingAFileLoadsItWithTheGivenLoadOptions()
+        Dim protectedPdf As New MemoryStream()
+        Using pdf = TextPdf("Annex to the letter"), sharp = PdfSharp.Pdf.IO.PdfReader.Open(pdf, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Modify)
+            sharp.SecuritySettings.UserPassword = "kanzlei42"
+            sharp.Save(protectedPdf, False)
+        End Using
+        protectedPdf.Position = 0
+        Dim converted As New MemoryStream()
+        Using source As New MELVANIA.IO.File(protectedPdf, "application/pdf"), destination As New MELVANIA.IO.File(converted, "application/pdf"), options As New PasswordLoadOptions("kanzlei42")
+            DalteVik.Document.Save(source, options, destination, New MELVANIA.Documents.Saving.SaveOptions(MELVANIA.Documents.Saving.SaveFormat.Pdf))
+        End Using
+        Assert.NotEmpty(converted.ToArray())
+    End Sub
+
     <Fact>
     Public Sub AttachmentsAddedTogetherOrLaterAreAllKept()
         Dim saved As New MemoryStream()

@@ -52,6 +52,34 @@ Public Class DocumentTests
         Assert.Null(MELVANIA.Documents.Document.LoadDocument(Path.Combine(_folder, "unknown.x-022")))
     End Sub
 
+    ''' <summary>Load options as a caller hands them to Document.Save: the PDF's user password.</summary>
+    Private Class PasswordLoadOptions
+        Inherits DalteVik.Loading.LoadOptions
+
+        Public Sub New(password As String)
+            MyBase.New("application/pdf", New System.Net.NetworkCredential(String.Empty, password).SecurePassword)
+        End Sub
+
+        Protected Overrides Function Convert() As Object
+            Return Me
+        End Function
+    End Class
+
+    <Fact>
+    Public Sub SavingAFileLoadsItWithTheGivenLoadOptions()
+        Dim source = Path.Combine(_folder, "protected.pdf")
+        Using doc As New PdfSharp.Pdf.PdfDocument()
+            doc.AddPage()
+            doc.SecuritySettings.UserPassword = "kanzlei42"
+            doc.Save(source)
+        End Using
+        Dim converted As New MemoryStream()
+        Using file As New MELVANIA.IO.File(source, "application/pdf"), destination As New MELVANIA.IO.File(converted, "application/pdf"), options As New PasswordLoadOptions("kanzlei42")
+            MELVANIA.Documents.Document.Save(file, options, destination, New MELVANIA.Documents.Saving.SaveOptions(MELVANIA.Documents.Saving.SaveFormat.Pdf))
+        End Using
+        Assert.NotEmpty(converted.ToArray())
+    End Sub
+
     <Fact>
     Public Sub ImagesAreExtractedPerPage()
         Using pdf As New MELVANIA.IO.File(MakePdf("images.pdf", 2, withImage:=True))
