@@ -149,6 +149,21 @@ Public Class PdfDocumentTests
     End Sub
 
     <Fact>
+    Public Sub ANewLinkActionIsWrittenToThePdf()
+        Using pdf = BlankPdf(1), saved As New MemoryStream()
+            Using doc As New DalteVik.Pdf.Document(pdf)
+                doc.Pages(0).Annotations.AddLinkAnnotation("https://old.example/", New Global.System.Drawing.Rectangle(10, 10, 100, 20))
+                doc.Pages(0).Annotations.OfType(Of DalteVik.Pdf.Annotations.LinkAnnotation)().Single().Action = New DalteVik.Pdf.Actions.UriAction("https://new.example/")
+                doc.Save(saved)
+            End Using
+            saved.Position = 0
+            Using sharp = PdfSharp.Pdf.IO.PdfReader.Open(saved, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import)
+                Assert.Equal("https://new.example/", sharp.Pages(0).Annotations(0).Elements.GetDictionary("/A").Elements.GetString("/URI"))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub StampsALetterheadOnEveryPage()
         Using letterhead = TextPdf("LETTERHEAD"), pdf = BlankPdf(2), saved As New MemoryStream()
             Using doc As New DalteVik.Pdf.Document(pdf)

@@ -3,6 +3,7 @@ Imports MELVANIA.Documents.Pdf.Actions
 Namespace Pdf.Actions
 	Public Class Action
 		Inherits ActionBase(Of Aspose.Pdf.Annotations.PdfAction)
+		Implements IAsposePdfAction
 
 		''' <see cref="IAction"/>
 		Private _ActionType As ActionType
@@ -14,6 +15,13 @@ Namespace Pdf.Actions
 		Friend Sub New(action As Aspose.Pdf.Annotations.PdfAction)
 			MyBase.New(action)
 		End Sub
+
+		''' <summary>The wrapped toolkit action, which annotations, widgets and outlines write into the PDF.</summary>
+		Private ReadOnly Property AsposeAction As Aspose.Pdf.Annotations.PdfAction Implements IAsposePdfAction.Action
+			Get
+				Return Action
+			End Get
+		End Property
 
 		''' <see cref="IAction"/>
 		Public Overrides ReadOnly Property ActionType As ActionType

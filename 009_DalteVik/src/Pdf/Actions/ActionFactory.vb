@@ -27,11 +27,18 @@ Namespace Pdf.Actions
 	''' <summary>An action that runs a script.</summary>
 	Public Class JavaScriptAction
 		Inherits ActionBase(Of Aspose.Pdf.Annotations.JavascriptAction)
-		Implements IJavaScriptAction
+		Implements IJavaScriptAction, IAsposePdfAction
 
 		Friend Sub New(action As Aspose.Pdf.Annotations.JavascriptAction)
 			MyBase.New(action)
 		End Sub
+
+		''' <summary>The wrapped toolkit action, which annotations, widgets and outlines write into the PDF.</summary>
+		Private ReadOnly Property AsposeAction As Aspose.Pdf.Annotations.PdfAction Implements IAsposePdfAction.Action
+			Get
+				Return Action
+			End Get
+		End Property
 
 		Public Overrides ReadOnly Property ActionType As ActionType
 			Get

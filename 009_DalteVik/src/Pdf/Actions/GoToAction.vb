@@ -6,6 +6,7 @@ Namespace Pdf.Actions
 	''' </summary>
 	Public Class GoToAction
 		Inherits ActionBase(Of Aspose.Pdf.Annotations.GoToAction)
+		Implements IAsposePdfAction
 
 		Private _Page As Page
 
@@ -17,6 +18,13 @@ Namespace Pdf.Actions
 			MyBase.New(action)
 			_Page = page
 		End Sub
+
+		''' <summary>The wrapped toolkit action, which annotations, widgets and outlines write into the PDF.</summary>
+		Private ReadOnly Property AsposeAction As Aspose.Pdf.Annotations.PdfAction Implements IAsposePdfAction.Action
+			Get
+				Return Action
+			End Get
+		End Property
 
 		Public Overrides ReadOnly Property ActionType As ActionType
 			Get

@@ -7,7 +7,7 @@ Namespace Pdf.Actions
 	''' </summary>
 	Public Class UriAction
 		Inherits ActionBase(Of Aspose.Pdf.Annotations.GoToURIAction)
-		Implements IUriAction
+		Implements IUriAction, IAsposePdfAction
 
 		Friend Sub New(action As Aspose.Pdf.Annotations.GoToURIAction)
 			MyBase.New(action)
@@ -16,6 +16,13 @@ Namespace Pdf.Actions
 		Public Sub New(destination As String)
 			MyBase.New(New Aspose.Pdf.Annotations.GoToURIAction(destination))
 		End Sub
+
+		''' <summary>The wrapped toolkit action, which annotations, widgets and outlines write into the PDF.</summary>
+		Private ReadOnly Property AsposeAction As Aspose.Pdf.Annotations.PdfAction Implements IAsposePdfAction.Action
+			Get
+				Return Action
+			End Get
+		End Property
 
 		''' <see cref="IUriAction"/>
 		Public Overrides ReadOnly Property ActionType As ActionType

@@ -44,7 +44,7 @@ Namespace Pdf.Annotations
 				Return _action
 			End Get
 			Set(ByVal value As IAction)
-				If SetProperty(_action, value) Then GenericAdapter.Action = DirectCast(ActionFactory.Create(GenericAdapter.Action), Aspose.Pdf.Annotations.PdfAction)
+				If SetProperty(_action, value) Then GenericAdapter.Action = TryCast(value, IAsposePdfAction)?.Action
 			End Set
 		End Property
 
