@@ -48,8 +48,7 @@ Public Class SaveFormatConverter
 	End Function
 
 	''' <summary>
-	''' This method has no Case Else and throws nothing for unlisted formats. Mhtml is mapped back
-	''' by TryConvertFromWords but has no case here.
+	''' The inverse of TryConvertFromWords; any other format throws NotSupportedException.
 	''' </summary>
 	Friend Shared Function ConvertToWords(saveFormat As MELVANIA.Documents.Saving.SaveFormat) As Aspose.Words.SaveFormat
 		Select Case saveFormat
@@ -63,12 +62,16 @@ Public Class SaveFormatConverter
 				Return Aspose.Words.SaveFormat.Odt
 			Case MELVANIA.Documents.Saving.SaveFormat.Html
 				Return Aspose.Words.SaveFormat.Html
+			Case MELVANIA.Documents.Saving.SaveFormat.Mhtml
+				Return Aspose.Words.SaveFormat.Mhtml
 			Case MELVANIA.Documents.Saving.SaveFormat.Jpeg
 				Return Aspose.Words.SaveFormat.Jpeg
 			Case MELVANIA.Documents.Saving.SaveFormat.Png
 				Return Aspose.Words.SaveFormat.Png
 			Case MELVANIA.Documents.Saving.SaveFormat.Text
 				Return Aspose.Words.SaveFormat.Text
+			Case Else
+				Throw New NotSupportedException($"Words to {saveFormat.ToString()} is not supported")
 		End Select
 	End Function
 

@@ -79,6 +79,15 @@ Public Class WordTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub SavesAsMhtmlAndRefusesAFormatWithoutAWordTarget()
+        Using docx = MakeDocx(), document As New DalteVik.Words.Document(docx), mhtml As New MemoryStream()
+            document.Save(mhtml, New DalteVik.Words.Saving.HtmlSaveOptions(MELVANIA.Documents.Saving.SaveFormat.Mhtml))
+            Assert.Contains("Dear Applicant", Global.System.Text.Encoding.UTF8.GetString(mhtml.ToArray()))
+        End Using
+        Assert.Throws(Of NotSupportedException)(Function() New DalteVik.SaveFormatConverter().ConvertTo(Nothing, Nothing, MELVANIA.Documents.Saving.SaveFormat.Rtf, GetType(Aspose.Words.SaveFormat)))
+    End Sub
+
 End Class
 
 Public Class CellsTests
