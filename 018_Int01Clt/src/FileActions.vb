@@ -322,9 +322,11 @@ Public Class FileActions
     ThreadPool.QueueUserWorkItem(Sub(state)
                                    Try
                                      ' If fnRequest throws, Result stays Nothing and IsCompleted
-                                     ' stays False. The Finally still runs the callback and sets
-                                     ' the handle.
+                                     ' stays False. The exception is dropped here, since one that
+                                     ' escapes a pool thread ends the process. The Finally still
+                                     ' runs the callback and sets the handle.
                                      asyncResult.Result = fnRequest()
+                                   Catch
                                    Finally
                                      Try
                                        ' The callback runs on the pool thread, not on the thread
