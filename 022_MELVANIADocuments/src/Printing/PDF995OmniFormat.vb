@@ -280,9 +280,11 @@ Namespace Printing
                             ' The PDF beside the copy is removed once the copy step has run. Up to
                             ' 5 attempts are made 500 ms apart, about 2.5 s at most.
                             Invoker.TryInvoke(Sub() System.IO.File.Delete(f), 5, TimeSpan.FromMilliseconds(500))
-                            ' Success is judged only by the destination file, which the ini copy
-                            ' step writes.
-                            If Not System.IO.File.Exists(documentItem.Destination) Then
+                            ' Success is judged only by the file the ini copy step writes: the
+                            ' destination, or for a folder destination (trailing separator) the
+                            ' PDF under its own name inside that folder.
+                            Dim written = If(documentItem.Destination.EndsWith(Path.DirectorySeparatorChar), Path.Combine(documentItem.Destination, Path.GetFileName(f)), documentItem.Destination)
+                            If Not System.IO.File.Exists(written) Then
                                 Dim ef = OmniFiles.ErrAtSource(sourceAtTemp)
                                 Invoker.TryInvoke(Sub() System.IO.File.Delete(ef), 5, TimeSpan.FromMilliseconds(500))
                                 documentItem.Modify(Status.Attribute.Failed)
