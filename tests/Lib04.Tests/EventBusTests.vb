@@ -40,6 +40,26 @@ Public Class EventBusTests
     End Sub
 
     <Fact>
+    Public Sub EventArgs_StringRoundTrip_ReadsNoForeignTypes()
+        Dim request As New DataSet("REQ") With {.RemotingFormat = SerializationFormat.Binary}
+        request.ExtendedProperties("Note") = "text"
+        Dim e As New EventArgs(enumEventBusAction.saved, "named", "F1", "CTX", "K1", request)
+        e.Reply("answer", 42, False)
+        e.Reply("uid", "reference")
+        Dim te As New ThrottleEventArgs(e, WeakListener.ThrottleEventMode.all)
+        te.Add(New EventArgs(enumEventBusAction.saved, Nothing, "F1", "CTX", "K2", Nothing))
+        Dim copy = CType(EventArgs.FromTable(te.ToTable("T", "E"), "E"), ThrottleEventArgs)
+        Assert.Equal({"K1", "K2"}, copy.InnerEventArgs().Select(Function(i) i.PKey).ToArray())
+        Dim first = CType(CType(e, String), EventArgs)
+        Assert.Equal("text", first.Request.ExtendedProperties("Note"))
+        Assert.Equal(42, first.Response("answer"))
+        Assert.Equal("reference", CType(first.Response("uid"), List(Of Object)).Single())
+
+        request.ExtendedProperties("Note") = New IO.FileInfo("note.txt")
+        Assert.Null(CType(CType(e, String), EventArgs))
+    End Sub
+
+    <Fact>
     Public Sub Debounce_BundlesABurstIntoOneCall()
         Dim calls As Integer = 0
         Dim bundled As Integer = 0

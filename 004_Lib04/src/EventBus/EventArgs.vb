@@ -345,7 +345,7 @@ Namespace EventBus
 		Public Shared Widening Operator CType(value As String) As EventArgs
 			If value = "" Then Return Nothing
 			Try
-				Dim binaryFormatter = New BinaryFormatter()
+				Dim binaryFormatter = New BinaryFormatter() With {.Binder = New KnownTypesBinder(GetType(EventArgs), GetType(Dictionary(Of String, Object)), GetType(KeyValuePair(Of String, Object)), GetType(List(Of Object)), GetType(List(Of EventArgs)))}
 				Dim memoryStream = New MemoryStream(Global.System.Convert.FromBase64String(value))
 				Return DirectCast(binaryFormatter.Deserialize(memoryStream), EventArgs)
 			Catch
