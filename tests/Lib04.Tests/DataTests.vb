@@ -55,6 +55,14 @@ Public Class DataTests
                                               New Dictionary(Of String, List(Of DataSet)) From {{"D", New List(Of DataSet) From {data}}})
         Dim copy = CType(WordPressEntities.Deserialize(post.Serialize()), WordPressEntities.Post)
         Assert.Equal("v", copy.DataReferences("D").Single().Tables("T").Rows(0)("C"))
+
+        ' A data set in binary format carries its extended properties as objects; a foreign one is refused.
+        data.RemotingFormat = SerializationFormat.Binary
+        data.ExtendedProperties("Note") = "text"
+        copy = CType(WordPressEntities.Deserialize(post.Serialize()), WordPressEntities.Post)
+        Assert.Equal("text", copy.DataReferences("D").Single().ExtendedProperties("Note"))
+        data.ExtendedProperties("Note") = New IO.FileInfo("note.txt")
+        Assert.Null(WordPressEntities.Deserialize(post.Serialize()))
     End Sub
 
     <Fact>
@@ -112,6 +120,21 @@ Public Class DataTests
         Assert.Equal("4711", pkey)
         Assert.Equal("Patent file", row("BEZEICHNUNG"))
         Assert.Equal(DataRowState.Added, row.RowState)
+    End Sub
+
+    <Fact>
+    Public Sub ImportExport_ReadsBinaryDataSetsButNoForeignTypes()
+        Dim ds As New DataSet("DOC") With {.RemotingFormat = SerializationFormat.Binary}
+        Dim dt = ds.Tables.Add("AKTE")
+        dt.Columns.Add("PKEY")
+        dt.Rows.Add("4711")
+        ds.ExtendedProperties("Note") = "text"
+        Dim row = Evrenex.Data.ImportExport.GetDocumentFromXmlString(Evrenex.Data.ImportExport.GetXmlFromDocument("P6.AKTE", dt.Rows(0)).OuterXml, Nothing, Nothing)
+        Assert.Equal("text", row.Table.DataSet.ExtendedProperties("Note"))
+
+        ds.ExtendedProperties("Note") = New IO.FileInfo("note.txt")
+        Dim xml = Evrenex.Data.ImportExport.GetXmlFromDocument("P6.AKTE", dt.Rows(0)).OuterXml
+        Assert.Throws(Of System.Runtime.Serialization.SerializationException)(Sub() Evrenex.Data.ImportExport.GetDocumentFromXmlString(xml, Nothing, Nothing))
     End Sub
 
     <Fact>

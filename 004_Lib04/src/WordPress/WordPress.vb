@@ -45,7 +45,9 @@ Public MustInherit Class WordPressEntities
 
         Try : serializationStream.Position = 0 : Catch : End Try
 
-        Dim binaryFormatter As New Global.System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+        Dim binaryFormatter As New Global.System.Runtime.Serialization.Formatters.Binary.BinaryFormatter With {
+            .Binder = New Global.Lib04.Serialization.KnownTypesBinder(GetType(WordPressEntities), GetType(IO.MemoryStream), GetType(Dictionary(Of String, String)), GetType(KeyValuePair(Of String, String)),
+                                                                      GetType(Dictionary(Of String, List(Of DataSet))), GetType(KeyValuePair(Of String, List(Of DataSet))), GetType(List(Of DataSet)))}
 
         Try
             Dim item = TryCast(binaryFormatter.Deserialize(serializationStream), WordPressEntities)

@@ -83,7 +83,7 @@ Public Class ImportExport
         Dim data As String = Zip.Decompress(encodedData)
 
         ' convert
-        Dim binaryFormatter As New BinaryFormatter()
+        Dim binaryFormatter As New BinaryFormatter() With {.Binder = New Lib04.Serialization.KnownTypesBinder()}
         Dim dataSet As DataSet
 
         Using memoryStream = New MemoryStream(Global.System.Convert.FromBase64String(data))
