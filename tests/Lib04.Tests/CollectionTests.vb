@@ -24,6 +24,14 @@ Public Class CollectionTests
         Assert.Contains("System.String", ex.Message)
     End Sub
 
+    <Fact>
+    Public Sub List_BinarySearchInARange_ReturnsTheIndex()
+        Dim list As New Lib04.Collections.Generic.List(Of Integer)({1, 3, 5})
+        Assert.Equal(1, list.BinarySearch(0, 3, 3, Comparer(Of Integer).Default))
+        ' Not found: the complement of the index of the next larger element.
+        Assert.Equal(Not 2, list.BinarySearch(0, 3, 4, Nothing))
+    End Sub
+
     Public Class Person
         Public Property Name As String
         Public Property Age As Integer

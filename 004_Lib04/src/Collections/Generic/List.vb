@@ -485,9 +485,9 @@ Partial Public Class List(Of T)
    ''' If the default comparer cannot find an implementation of the IComparable(Of T) generic interface or the IComparable interface 
    ''' for type T, it throws an InvalidOperationException.
    ''' </remarks>
-   Public Overridable Function BinarySearch(ByVal index As Integer, ByVal count As Integer, ByVal item As T, ByVal comparer As System.Collections.Generic.ICollection(Of T)) As Boolean
+   Public Overridable Function BinarySearch(ByVal index As Integer, ByVal count As Integer, ByVal item As T, ByVal comparer As IComparer(Of T)) As Integer
 
-      Return CBool(_list.BinarySearch(index, count, item, CType(comparer, IComparer(Of T))))
+      Return _list.BinarySearch(index, count, item, comparer)
 
    End Function
 
