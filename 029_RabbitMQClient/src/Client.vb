@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Runtime.Serialization
 Imports System.Runtime.Serialization.Formatters.Binary
 Imports System.Text.RegularExpressions
 Imports System.Threading
@@ -47,7 +48,7 @@ Public Class Client
             Return System.Text.Encoding.UTF8.GetString(messageBody)
         End If
 
-        Dim formatter = New BinaryFormatter()
+        Dim formatter = New BinaryFormatter() With {.Binder = New MessageTypeBinder()}
         Using stream = New MemoryStream(messageBody)
             stream.Position = 0
 
@@ -58,6 +59,35 @@ Public Class Client
             End Try
         End Using
     End Function
+
+    ''' <summary>
+    ''' Restricts the types read from a message body to those that senders write: this library's own types
+    ''' (PropertyBag, RPCRequestException), the types of the programs built on it, exceptions (a failed service
+    ''' replies with one, its Data in a ListDictionaryInternal), primitive values, and the generic lists,
+    ''' dictionaries with their pairs and string comparer, and nullables that hold them.
+    ''' </summary>
+    Private NotInheritable Class MessageTypeBinder
+        Inherits SerializationBinder
+
+        Private Shared ReadOnly HelperTypes() As Type = {GetType(String), GetType(Date), GetType(Decimal), GetType(TimeSpan), EqualityComparer(Of String).Default.GetType(),
+                                                         Type.GetType("System.Collections.ListDictionaryInternal"), Type.GetType("System.Collections.ListDictionaryInternal+DictionaryNode")}
+        Private Shared ReadOnly GenericHelperTypes() As Type = {GetType(List(Of )), GetType(Dictionary(Of ,)), GetType(KeyValuePair(Of ,)), GetType(Nullable(Of ))}
+
+        Public Overrides Function BindToType(assemblyName As String, typeName As String) As Type
+            Dim t As Type = Type.GetType(typeName & ", " & assemblyName, False)
+            Dim ownName = GetType(Client).Assembly.GetName().Name
+            If t IsNot Nothing AndAlso
+               (t.Assembly Is GetType(Client).Assembly OrElse
+                t.Assembly.GetReferencedAssemblies().Any(Function(reference) reference.Name = ownName) OrElse
+                GetType(Exception).IsAssignableFrom(t) OrElse
+                t.IsPrimitive OrElse
+                Array.IndexOf(HelperTypes, t) >= 0 OrElse
+                (t.IsGenericType AndAlso Array.IndexOf(GenericHelperTypes, t.GetGenericTypeDefinition()) >= 0)) Then
+                Return t
+            End If
+            Throw New SerializationException("Unexpected type in message body: " & typeName)
+        End Function
+    End Class
 
     Private Shared Function ConvertToMessageBody(response As Object, ByVal replyProperties As IBasicProperties) As Byte()
         Dim result As Byte() = Nothing

@@ -43,6 +43,18 @@ Public Class ClientTests
     End Sub
 
     <Fact>
+    Public Sub RpcServiceReadsNoForeignTypeFromTheBody()
+        Dim serviceName = UniqueName("foreign")
+        Using server = NewClient(), caller = NewClient()
+            server.AddRPCService(serviceName, Function(name, received) If(TypeOf received Is PropertyBag, "bag", received.GetType().Name))
+            Dim arg As New PropertyBag()
+            arg("File") = New IO.FileInfo("report.txt")
+            ' The body stays unread bytes, as for any body that cannot be deserialized.
+            Assert.Equal("Byte[]", caller.RPC(serviceName, arg, 10000))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EndRpcWaitsForTheResult()
         Dim serviceName = UniqueName("late")
         Using server = NewClient(), caller = NewClient()
