@@ -72,17 +72,17 @@ Public Class Client
         Private Shared ReadOnly HelperTypes() As Type = {GetType(String), GetType(Date), GetType(Decimal), GetType(TimeSpan), EqualityComparer(Of String).Default.GetType(),
                                                          Type.GetType("System.Collections.ListDictionaryInternal"), Type.GetType("System.Collections.ListDictionaryInternal+DictionaryNode")}
         Private Shared ReadOnly GenericHelperTypes() As Type = {GetType(List(Of )), GetType(Dictionary(Of ,)), GetType(KeyValuePair(Of ,)), GetType(Nullable(Of ))}
+        Private Shared ReadOnly OwnName As String = GetType(Client).Assembly.GetName().Name
 
         Public Overrides Function BindToType(assemblyName As String, typeName As String) As Type
             Dim t As Type = Type.GetType(typeName & ", " & assemblyName, False)
-            Dim ownName = GetType(Client).Assembly.GetName().Name
             If t IsNot Nothing AndAlso
                (t.Assembly Is GetType(Client).Assembly OrElse
-                t.Assembly.GetReferencedAssemblies().Any(Function(reference) reference.Name = ownName) OrElse
                 GetType(Exception).IsAssignableFrom(t) OrElse
                 t.IsPrimitive OrElse
                 Array.IndexOf(HelperTypes, t) >= 0 OrElse
-                (t.IsGenericType AndAlso Array.IndexOf(GenericHelperTypes, t.GetGenericTypeDefinition()) >= 0)) Then
+                (t.IsGenericType AndAlso Array.IndexOf(GenericHelperTypes, t.GetGenericTypeDefinition()) >= 0) OrElse
+                t.Assembly.GetReferencedAssemblies().Any(Function(reference) reference.Name = OwnName)) Then
                 Return t
             End If
             Throw New SerializationException("Unexpected type in message body: " & typeName)
