@@ -28,15 +28,7 @@ Public Class CollectionsTests
     <Fact>
     Public Sub TrieCore_StreamsAndRefusesForeignTypes()
         Assert.NotNull(New StreamedTrieCore().Copy())
-        ' A data section whose values hold a foreign type: content type, array length, object length, object.
-        Using payload As New IO.MemoryStream(), data As New IO.MemoryStream()
-            Call New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter().Serialize(payload, New Hashtable From {{"file", New IO.FileInfo("a.txt")}})
-            For Each value As Integer In {CInt(ObroFen.Common.Enums.enumContentType.data), 1, CInt(payload.Length)}
-                data.Write(BitConverter.GetBytes(value), 0, 4)
-            Next
-            payload.WriteTo(data)
-            Assert.Throws(Of System.Runtime.Serialization.SerializationException)(Sub() Call New StreamedTrieCore().Load(data.ToArray()))
-        End Using
+        Assert.Throws(Of System.Runtime.Serialization.SerializationException)(Sub() Call New StreamedTrieCore().Load(KnnnTests.ForeignDataSection()))
     End Sub
 
     <Fact>

@@ -65,17 +65,21 @@ Public Class KnnnTests
         copy.StreamIn(rc.StreamOut(ObroFen.Common.Enums.enumContentType.unrestricted))
         Assert.Contains("Alice", copy.ItemArray(tableId, "K1").Select(Function(v) If(v, "").ToString()))
 
-        ' A data section whose values hold a foreign type: content type, array length, object length, object.
+        Dim trie As New ObroFen.Collections.Generic.Serialization.Trie(Of String, ObroFen.Common.Generic.ComparerFactory(Of String), Integer)()
+        Assert.Throws(Of System.Runtime.Serialization.SerializationException)(Sub() trie.StreamIn(ForeignDataSection()))
+    End Sub
+
+    ''' <summary>A trie data section whose values hold a foreign type: content type, array length, object length, object.</summary>
+    Friend Shared Function ForeignDataSection() As Byte()
         Using payload As New IO.MemoryStream(), data As New IO.MemoryStream()
             Call New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter().Serialize(payload, New Hashtable From {{"file", New IO.FileInfo("a.txt")}})
             For Each value As Integer In {CInt(ObroFen.Common.Enums.enumContentType.data), 1, CInt(payload.Length)}
                 data.Write(BitConverter.GetBytes(value), 0, 4)
             Next
             payload.WriteTo(data)
-            Dim trie As New ObroFen.Collections.Generic.Serialization.Trie(Of String, ObroFen.Common.Generic.ComparerFactory(Of String), Integer)()
-            Assert.Throws(Of System.Runtime.Serialization.SerializationException)(Sub() trie.StreamIn(data.ToArray()))
+            Return data.ToArray()
         End Using
-    End Sub
+    End Function
 
     <Fact>
     Public Sub GetRequestId_GivesTheIdOfAddRequest()
