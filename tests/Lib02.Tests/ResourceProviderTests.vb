@@ -1,6 +1,7 @@
 Imports System.IO
 Imports System.Text
 Imports Lib02.Communication.IO
+Imports Lib02.Security
 Imports PatConstants
 Imports Xunit
 
@@ -40,9 +41,10 @@ Public Class ResourceProviderTests
     End Function
 
     Private Shared Function Provider(setupResult As Tuple(Of StorageInfo.StorageItem, String), objectId As String,
-                                     Optional reader As Func(Of Byte()) = Nothing, Optional writer As Action(Of Byte()) = Nothing, Optional isNew As Boolean = True) As ResourceProvider
+                                     Optional reader As Func(Of Byte()) = Nothing, Optional writer As Action(Of Byte()) = Nothing, Optional isNew As Boolean = True,
+                                     Optional sessionId As String = "session1") As ResourceProvider
         Dim info As New ResourceInfo(setupResult.Item2, "PO.XDOC", "P1", objectId, Nothing, True, objectId, "INT", "A1", "2024", Nothing, isNew)
-        Dim response = ResourceProvider.CreateResourceProvider("session1", "jdoe", setupResult.Item1, info, Nothing, reader, writer)
+        Dim response = ResourceProvider.CreateResourceProvider(sessionId, "jdoe", setupResult.Item1, info, Nothing, reader, writer)
         Assert.Null(response.Failure)
         Return response.Success
     End Function
@@ -120,6 +122,28 @@ Public Class ResourceProviderTests
         Assert.Equal("first", Read(rp))
         ' The bucket keeps each checked-in content as a version of its own.
         EditRenameDelete(rp, "second", 2)
+    End Sub
+
+    <Fact>
+    Public Sub AwsListsTheWorkingCopyAsTheNewestVersionInTheSessionsTimeZone()
+        Dim zone = TimeZoneInfo.CreateCustomTimeZone("UTC+05", TimeSpan.FromHours(5), "UTC+05", "UTC+05")
+        Dim session = SessionManager.CreateSession("F1", "jdoe", "profile", "", enumCompressionMode.none, enumCryptoMode.none,
+                                                   enumDataRepresentationMode.Binary, zone.ToSerializedString(), "", 1, Nothing)
+        Try
+            Dim rp = Provider(Setup("aws", "http://s3-" & Guid.NewGuid().ToString("N") & ".local:9000", "bucket", "docs"), "a.txt", sessionId:=session.SessionId)
+            Assert.Null(Message(rp.CreateDocument(Content("first"))))
+            Assert.Null(Message(rp.CheckIn(True, "v1")))
+            Assert.True(rp.CheckOut())
+            Assert.Null(Message(rp.SetContentStream(Content("draft"))))
+            ' Every date, the working copy's too, is given in the session's zone; the working copy is the newest.
+            Dim now = TimeZoneInfo.ConvertTimeFromUtc(DateTime.UtcNow, zone)
+            Dim all = rp.GetAllVersions()
+            Assert.All(all.AllVersions, Sub(v) Assert.InRange(v.LastModificationDate, now.AddMinutes(-1), now))
+            Assert.Contains("@", all.AllVersions(0).Detail.ObjectId)
+            Assert.Equal(all.AllVersions(0).LastModificationDate, all.LastModificationDate)
+        Finally
+            SessionManager.RemoveSessionSetting(session.SessionId)
+        End Try
     End Sub
 
     <Fact>

@@ -576,7 +576,7 @@ Namespace Communication.IO
           ' Working-copy entries carry "@" plus the PWC bucket after the version id. Main-bucket
           ' entries end at the version id.
           detail("ObjectId") = $"{objectId};{pwcDocument.VersionId}@{_pwcBucketId}"
-          creationDate = pwcDocument.LastModified
+          creationDate = ToLocalTime(pwcDocument.LastModified)
           lastModificationDate = creationDate
           ' One slot more than the listed versions, for the working copy at index 0.
           ReDim allVersions(cnt + 1)
