@@ -98,6 +98,29 @@ Public Class StorageChoiceTests
         Assert.Equal("Office", UserPasswordInfo.Service.Singleton.GetUserEmailSettings(firm, "jane").SenderName)
     End Sub
 
+    <Fact>
+    Public Sub VariableRowsWithAnEmptyKeyOrValueLeaveTheOthersReadable()
+        Dim firm = "F" & Guid.NewGuid().ToString("N")
+        Dim ds As New DataSet()
+        ds.Tables.Add(Table("USERPSWD", {"PKEY", "BEZEICHNUNG", "PASSWORDHASH", "CNSTPROFILEBER"}, New Object() {"jdoe", "John Doe", Nothing, Nothing}))
+        Dim st10 = Table("USERPSWDST10", {"REFPKEY", "VARID", "VARVALUE"})
+        ' Untyped columns: an empty cell reads as Nothing, not as "".
+        st10.Columns("VARID").DataType = GetType(Object)
+        st10.Columns("VARVALUE").DataType = GetType(Object)
+        st10.Rows.Add("jdoe", Nothing, "a")
+        st10.Rows.Add("jdoe", "EMPTY", Nothing)
+        st10.Rows.Add("jdoe", "EMPTY", "b")
+        st10.Rows.Add("jdoe", "CITY", "Berlin")
+        ds.Tables.Add(st10)
+        UserPasswordInfo.Service.Singleton.UpdateUserPasswordInfos(firm, ds)
+
+        ' The row without a key is not taken; the one without a value is.
+        Dim john = UserPasswordInfo.Service.Singleton.UserPasswordInfo(firm, "jdoe")
+        Assert.Equal(3, john.GetVariables().Count)
+        Assert.Equal(2, john.Variables("EMPTY").Count)
+        Assert.Equal("Berlin", Assert.Single(john.Variables("CITY")).Value)
+    End Sub
+
     ''' <summary>Counts how often it is deserialized.</summary>
     <Serializable>
     Private Class Counted

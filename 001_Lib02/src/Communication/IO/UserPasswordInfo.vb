@@ -369,7 +369,7 @@ Public Class UserPasswordInfo
     Public Function GetOrCreateFlyWeight(ByVal k As String,
                                          ByVal v As String) As UserVariable
       Dim var = (From uv As UserVariable In _vars
-                 Where uv.Key.Equals(k) AndAlso uv.Value.Equals(v)
+                 Where String.Equals(uv.Key, k) AndAlso String.Equals(uv.Value, v)
                  Select uv)?.FirstOrDefault
 
       If var Is Nothing Then
