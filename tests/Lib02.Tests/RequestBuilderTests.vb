@@ -42,6 +42,7 @@ Public Class RequestBuilderTests
     Public Sub AddQueryNeedsAWritableRequest()
         Dim server As New ReqRes(New CultureInfo("en"), New DataSet())
         Assert.Null(server.Request)
+        Assert.Null(server.PkeyBezFilter)
         Dim readOnlyRequest As New ReqRes(New ReqRes(New CultureInfo("en"), "L", "W").Request.Result(enumDataRepresentationMode.Default))
         Assert.Equal(-1, readOnlyRequest.Request.AddQuery("F1", "P6.AKTE", "PS.QERY", "T", Nothing))
     End Sub
