@@ -60,6 +60,7 @@ Public Class ComponentModelTests
 
     Private Class Document
         Public Property Caption As String = "initial"
+        Public Property Child As Document
     End Class
 
     Private Class TargetProvider
@@ -87,6 +88,18 @@ Public Class ComponentModelTests
         props("PropertyValue").SetValue(rp, "changed")
         Assert.Equal("changed", provider.Target.Caption)
         Assert.Equal("Caption", props("ReflectedPropertyName").GetValue(rp))
+    End Sub
+
+    <Fact>
+    Public Sub ReflectedProperty_KeepsAPathBehindANothingObject()
+        Dim provider As New TargetProvider
+        Dim rp As New ReflectedProperty("Title", "Child.Caption")
+        rp.TargetProvider = provider
+        Assert.Equal("Child.Caption", rp.ReflectedPropertyName)
+        rp.PropertyValue = "changed"
+        provider.Target.Child = New Document
+        rp.TargetProvider = provider
+        Assert.Equal("initial", rp.PropertyValue)
     End Sub
 
 End Class

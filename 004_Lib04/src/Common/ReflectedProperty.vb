@@ -384,12 +384,13 @@ Namespace Common
                 Dim iTarget As Object = iPreviousTarget
                 For Each match As Match In matches
                     iPreviousTarget = iTarget
-                    ' Parts that cannot be reached are cut off. _reflectedPropertyName is
-                    ' rewritten to the resolved prefix without its trailing dot, so those parts
-                    ' are lost even if a later target could resolve them.
+                    ' A part behind a Nothing object cannot be resolved yet. The path is emptied,
+                    ' so no write lands on an intermediate property, and _reflectedPropertyName
+                    ' keeps its full text, so a later refresh can resolve it.
                     If iTarget Is Nothing Then
-                        If reflectedPath.Length > 0 Then reflectedPath.Length -= 1
-                        _reflectedPropertyName = reflectedPath.ToString
+                        _reflectionPath.Clear()
+                        _propertyIndices.Clear()
+                        _reflectedPropertyChangedEvents.Clear()
                         ' This Path is missing a property or the property cannot be accessed 
                         ' because it depends on PropertyIndice(s).
                         Return
