@@ -55,6 +55,12 @@ Public Class WebTests
     End Sub
 
     <Fact>
+    Public Sub GetHtml_DeleteButtonPostsTheForm()
+        Dim page As String = Html.GetHtml("text", "Status", {New Html.HtmlFormElement With {.Type = Html.HtmlForm.Delete, .Id = "remove", .Action = "items/1", .Value = "Delete"}})
+        Assert.Contains("<input type='submit' formmethod='post' name='remove' formaction='items/1' value='Delete'/>", page)
+    End Sub
+
+    <Fact>
     Public Sub ParseHtmlBody_ReadsMultipartFieldsAndFiles()
         Dim boundary As String = "----------da3f41113ec9"
         Dim body As String = "--" & boundary & vbCrLf &

@@ -247,7 +247,8 @@ Public Module Html
                         result &= String.Format(dataRow, item.Caption, item.Description, "<input type='submit' formmethod='post' name='" & item.Id & "' formaction='" & item.Action & "' value='" & WebUtility.HtmlEncode(item.Value) & "'/>")
 
                     Case HtmlForm.Delete
-                        result &= String.Format(dataRow, item.Caption, item.Description, "<input type='submit' formmethod='delete' name='" & item.Id & "' formaction='" & item.Action & "' value='" & WebUtility.HtmlEncode(item.Value) & "'/>")
+                        ' HTML forms only send get or post, and an unknown formmethod falls back to get.
+                        result &= String.Format(dataRow, item.Caption, item.Description, "<input type='submit' formmethod='post' name='" & item.Id & "' formaction='" & item.Action & "' value='" & WebUtility.HtmlEncode(item.Value) & "'/>")
 
                     Case HtmlForm.ButtonRight
                         result &= String.Format(rightAlignedDataRow, item.Caption, item.Description, "<input type='submit' formmethod='get' name='" & item.Id & "' formaction='" & item.Action & "' value='" & WebUtility.HtmlEncode(item.Value) & "'/>")
