@@ -18,7 +18,7 @@ Public Class Zip
         compressionStream.Write(bytes, 0, bytes.Length)
         compressionStream.Close()
 
-        result = Global.System.Convert.ToBase64String(ms.GetBuffer)
+        result = Global.System.Convert.ToBase64String(ms.ToArray)
       End If
     Catch e As Exception
     End Try
@@ -78,7 +78,7 @@ Public Class Zip
       Using compressionStream As New GZipStream(stream, CompressionMode.Decompress, False)
         Dim buffer(0 To _bufferLength - 1) As Byte
         Dim count As Integer = _bufferLength
-        While count = _bufferLength = True
+        While count > 0
 
           count = compressionStream.Read(buffer, 0, _bufferLength)
           If count > 0 Then

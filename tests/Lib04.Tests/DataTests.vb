@@ -9,6 +9,9 @@ Public Class DataTests
         Dim text As String = String.Join(",", Enumerable.Repeat("Patent application äöü", 50))
         Dim packed As String = Lib04.Zip.Compress(text)
         Assert.True(packed.Length < text.Length)
+        ' A gzip stream ends with the input length, so no padding may follow it.
+        Dim raw As Byte() = System.Convert.FromBase64String(packed)
+        Assert.Equal(System.Text.Encoding.UTF8.GetByteCount(text), BitConverter.ToInt32(raw, raw.Length - 4))
         Assert.Equal(text, Lib04.Zip.Decompress(packed))
     End Sub
 
