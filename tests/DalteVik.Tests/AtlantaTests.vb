@@ -57,4 +57,17 @@ Public Class AtlantaTests
         Assert.Contains("@Bad@", errors.ToString())
     End Sub
 
+    <Fact>
+    Public Sub TextEndingWithTheRtfHeaderIsResolved()
+        Dim html As String = Nothing
+        Dim run = Task.Run(Sub()
+                               Using builder As New Web.AtlantaDocumentBuilder(New Instructor())
+                                   html = builder.ExecuteHtmlString("<html><body><p>{\rtf1</p></body></html>", New StringBuilder())
+                               End Using
+                           End Sub)
+        Assert.True(run.Wait(TimeSpan.FromSeconds(20)), "the split never ends")
+        Assert.NotNull(html)
+        Assert.DoesNotContain("rtf1", html)
+    End Sub
+
 End Class

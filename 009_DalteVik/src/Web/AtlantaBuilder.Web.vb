@@ -569,7 +569,7 @@ Namespace Web
                     If Not String.IsNullOrEmpty(part) Then
                         result.Add(part)
                     End If
-                    If content.Length > index + rtfHeader.Length Then
+                    If content.Length >= index + rtfHeader.Length Then
                         ' Starts at 1 to count the header's own '{', which workIndex skips by
                         ' starting at index + 1.
                         Dim braceDepth As Integer = 1
