@@ -88,6 +88,23 @@ Public Class WordTests
         Assert.Throws(Of NotSupportedException)(Function() New DalteVik.SaveFormatConverter().ConvertTo(Nothing, Nothing, MELVANIA.Documents.Saving.SaveFormat.Rtf, GetType(Aspose.Words.SaveFormat)))
     End Sub
 
+    <Fact>
+    Public Sub LinearizeJoinsFourParagraphsIntoOne()
+        Dim source As New Aspose.Words.Document()
+        Dim builder As New Aspose.Words.DocumentBuilder(source)
+        builder.Writeln("The first paragraph")
+        builder.Writeln("The second paragraph")
+        builder.Writeln("The third paragraph")
+        builder.Write("The fourth paragraph")
+        Dim docx As New MemoryStream()
+        source.Save(docx, Aspose.Words.SaveFormat.Docx)
+        docx.Position = 0
+        Using document As New DalteVik.Words.Document(docx)
+            DalteVik.Words.DocumentLinearizer.Linearize(document)
+            Assert.Equal("The first paragraph The second paragraph The third paragraph The fourth paragraph", document.Range.Text.Trim())
+        End Using
+    End Sub
+
 End Class
 
 Public Class CellsTests

@@ -49,9 +49,10 @@ Namespace Words
                     Dim body = TryCast(bodyNode, Aspose.Words.Body)
                     For Each paragraphNode As Node In body.GetChildNodes(NodeType.Paragraph, False)
                         Dim par = TryCast(paragraphNode, Aspose.Words.Paragraph)
-                        ' Each paragraph is merged into the next one; the last paragraph, having
-                        ' no next sibling, merges backwards into the previous one.
-                        Merge(par, Not paragraphNode.NextSibling Is Nothing)
+                        ' Each paragraph takes in the following ones until none is left; a
+                        ' paragraph with no next sibling merges backwards into the previous one.
+                        Do While Merge(par, Not paragraphNode.NextSibling Is Nothing)
+                        Loop
                     Next
                 Next
             Next
