@@ -69,8 +69,12 @@ Public Class VB6Formatter
                                                             ' Single-letter custom specifiers need a "%" prefix,
                                                             ' or .NET reads "d", "s" or "h" alone as a standard
                                                             ' format; "d" becomes "%d" and yields the day
-                                                            ' number, not the short date.
-                                                            Return If(match.Value.Length = 1, "%", "") & match.Value
+                                                            ' number, not the short date. The tokens are matched
+                                                            ' ignoring case but .NET is case-sensitive, so they are
+                                                            ' lower-cased ("YYYY" becomes "yyyy"); an hour is
+                                                            ' upper-cased to the 24-hour "H" unless the pattern
+                                                            ' has an AM/PM marker, so "hh:mm" prints 15:30.
+                                                            Return If(match.Value.Length = 1, "%", "") & If(groupName = "Hour" AndAlso formatExpression.IndexOf("AM/PM", StringComparison.OrdinalIgnoreCase) < 0, match.Value.ToUpperInvariant, match.Value.ToLowerInvariant)
                                                         End If
                                                     Next
                                                     group = match.Groups("Month")

@@ -43,6 +43,9 @@ Public Class StringHlpTests
         Assert.Equal("07:30", VB6Formatter.Format(d, "mm:ss"))
         Assert.Equal("9:07 AM", VB6Formatter.Format(d, "h:mm AM/PM"))
         Assert.Equal("09:07", VB6Formatter.Format(New DateTimeOffset(d), "hh:mm"))
+        Assert.Equal("15:30", VB6Formatter.Format(New DateTime(2024, 3, 5, 15, 30, 0), "hh:mm"))
+        Assert.Equal("3:30 PM", VB6Formatter.Format(New DateTime(2024, 3, 5, 15, 30, 0), "h:mm AM/PM"))
+        Assert.Equal("05.03.2024", VB6Formatter.Format(d, "DD.MM.YYYY"))
         Assert.Equal((1234.5).ToString("#,##0.00"), VB6Formatter.Format(1234.5, "#,##0.00"))
     End Sub
 
