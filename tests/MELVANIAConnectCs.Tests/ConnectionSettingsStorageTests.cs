@@ -1,5 +1,7 @@
 using System.Collections.Generic;
+using System.IO;
 using System.Linq;
+using System.Xml;
 using MELVANIA.Connect.Settings;
 using MELVANIA.IO.SettingsProvider;
 using Xunit;
@@ -88,6 +90,41 @@ namespace MELVANIA.Connect.Tests
             Assert.Equal(new[] { "c1", "c2" }, saved.References.OrderBy(x => x));
             Assert.Equal(2, credentials.Stored.Count);
             Assert.Equal(2, CreateStorage().Load().Count);
+        }
+
+        [Fact]
+        public void APairWithAMissingHalfIsAddedAndItsPresentHalfGetsAnId()
+        {
+            var address = Address(null);
+            var items = new ConnectionSettingsCollection { new ConnectionSettings(), new ConnectionSettings(address, null) };
+
+            Assert.Equal(2, items.Count);
+            Assert.Null(items[0].AddressSettings);
+            Assert.False(string.IsNullOrEmpty(address.Id));
+            Assert.Null(items[1].CredentialSettings);
+        }
+
+        [Fact]
+        public void TheServiceNameOfALoginSurvivesWritingAndReadingTheXml()
+        {
+            var written = new CredentialSettingsCollection { new CredentialSettings { Id = "c1", Name = "one", ServiceName = "svc" } };
+            var text = new StringWriter();
+            using (XmlWriter writer = XmlWriter.Create(text))
+            {
+                writer.WriteStartElement("CredentialSettingsCollection");
+                written.WriteXml(writer);
+                writer.WriteEndElement();
+            }
+
+            var read = new CredentialSettingsCollection();
+            using (XmlReader reader = XmlReader.Create(new StringReader(text.ToString())))
+            {
+                reader.MoveToContent();
+                read.ReadXml(reader);
+            }
+
+            ICredentialSettings login = Assert.Single(read);
+            Assert.Equal("svc", login.ServiceName);
         }
     }
 }

@@ -7,7 +7,7 @@ namespace MELVANIA.Connect.Settings
 {
     /// <summary>
     /// Observable list that ensures each inserted pair has ids and cross-references before it is
-    /// stored.
+    /// stored. A missing half stays null.
     /// </summary>
     public class ConnectionSettingsCollection : ObservableList<IConnectionSettings>, IConnectionSettingsCollection
     {
@@ -26,20 +26,26 @@ namespace MELVANIA.Connect.Settings
         public IConnectionSettingsRelation DefaultSettingsRelation { get; set; }
 
         /// <summary>
-        /// Fills in missing ids and references, so every stored pair ends up with ids and
-        /// cross-links set.
+        /// Fills in missing ids and references, so every stored pair ends up with ids and, when
+        /// both halves are present, cross-links set.
         /// </summary>
         protected override void InsertItem(int index, IConnectionSettings item)
         {
             // A fresh GUID is assigned to a missing or empty id, so lookups by relation can find
             // the entry.
-            if (string.IsNullOrEmpty(item.AddressSettings?.Id))
+            if (item.AddressSettings != null && string.IsNullOrEmpty(item.AddressSettings.Id))
             {
                 item.AddressSettings.Id = Guid.NewGuid().ToString();
             }
-            if (string.IsNullOrEmpty(item.CredentialSettings?.Id))
+            if (item.CredentialSettings != null && string.IsNullOrEmpty(item.CredentialSettings.Id))
             {
                 item.CredentialSettings.Id = Guid.NewGuid().ToString();
+            }
+            // A half without its partner has nothing to link to, so the pair is stored as it is.
+            if (item.AddressSettings == null || item.CredentialSettings == null)
+            {
+                base.InsertItem(index, item);
+                return;
             }
             if (item.AddressSettings.References == null)
             {

@@ -164,6 +164,10 @@ namespace MELVANIA.Connect.Settings
                         credentialSettings.References = reader.GetElementItemCollection(referenceElementName).ToList();
                         break;
 
+                    case "ServiceName":
+                        credentialSettings.ServiceName = reader.ReadElementString("ServiceName");
+                        break;
+
                     default:
                         reader.Skip();
                         break;
@@ -207,7 +211,6 @@ namespace MELVANIA.Connect.Settings
                 writer.WriteXmlIfNotNullOrEmpty("CultureName", credentialSettings.CultureName);
                 writer.WriteXml("AutomaticConnect", credentialSettings.AutomaticConnect);
                 writer.WriteXml("UseVpn", credentialSettings.UseVpn);
-                // ServiceName is written but ReadXml does not handle it, so it is skipped on load.
                 writer.WriteXmlIfNotNullOrEmpty("ServiceName", credentialSettings.ServiceName);
                 writer.WriteEndElement();
             }
