@@ -241,7 +241,7 @@ Namespace ModiHlp
               MODI.OCR()
 
               ' INFO: Abschließender Versuch
-              Close(True)
+              If Not Close(True) Then Return Attribute.Failed
 
           Catch ex As Exception
 
