@@ -401,8 +401,8 @@ Namespace Data.Validation
 
         ''' <summary>
         ''' Returns Nothing for keys outside the string table, such as -1. Only nodes keyed by a
-        ''' string index give a name here; the small numeric keys of base nodes also fall inside the
-        ''' table.
+        ''' string index give a name here; the small numeric keys of table base nodes also fall inside
+        ''' the table.
         ''' </summary>
         Private Function GetKey(trieIndex As Integer) As String
             Dim key As Integer = _entries(trieIndex).Key
@@ -3469,10 +3469,11 @@ Namespace Data.Validation
                     While bvEnumerator.MoveNext()
                         Dim bvTrieIndex As Integer = dest.IndexOf(tableTrieIndex + ciBVsBaseTrieIndexOffset, bvEnumerator.Name)
                         ' Created first, even without a name (key -1), so the two bases land at bv
-                        ' + 2 and bv + 3.
+                        ' + 2 and bv + 3. The bases take negative keys, which no string index has, so
+                        ' an ID name with string index 2 or 3 cannot return the ID node instead.
                         dest.IndexOf(bvTrieIndex, bvEnumerator.IdCollectionName)
-                        dest.IndexOf(bvTrieIndex, ciBVPrimaryCollectionsBaseTrieIndexOffset)
-                        dest.IndexOf(bvTrieIndex, ciBVSecondaryCollectionsBaseTrieIndexOffset)
+                        dest.IndexOf(bvTrieIndex, -ciBVPrimaryCollectionsBaseTrieIndexOffset)
+                        dest.IndexOf(bvTrieIndex, -ciBVSecondaryCollectionsBaseTrieIndexOffset)
 
                         columnInfoEnum = bvEnumerator.GetPrimaryCollections()
                         While columnInfoEnum.MoveNext()
@@ -3571,10 +3572,11 @@ Namespace Data.Validation
                     _template._entries(bvTrieIndex).Value = 0
 
                     ' Always created, even with no ID name (key -1), to keep the bases at bv + 2
-                    ' and bv + 3.
+                    ' and bv + 3. The bases take negative keys, which no string index has, so an
+                    ' ID name with string index 2 or 3 cannot return the ID node instead.
                     _template.IndexOf(bvTrieIndex, _template.IndexOfString(idCollectionName))
-                    _template.IndexOf(bvTrieIndex, ciBVPrimaryCollectionsBaseTrieIndexOffset)
-                    _template.IndexOf(bvTrieIndex, ciBVSecondaryCollectionsBaseTrieIndexOffset)
+                    _template.IndexOf(bvTrieIndex, -ciBVPrimaryCollectionsBaseTrieIndexOffset)
+                    _template.IndexOf(bvTrieIndex, -ciBVSecondaryCollectionsBaseTrieIndexOffset)
 
                     If primaryCollectionNames IsNot Nothing Then
                         Dim len As Integer = primaryCollectionNames.Length
