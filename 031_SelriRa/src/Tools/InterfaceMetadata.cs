@@ -10,7 +10,7 @@ namespace SelriRa.Tools {
 	/// <summary>
 	/// Builds lookup tables from the IWebApi and IWebAuthentication interfaces once, in the static
 	/// constructor; every table is keyed by the route path derived from each operation's
-	/// UriTemplate.
+	/// UriTemplate, or by the method name when an earlier operation already holds that path.
 	/// </summary>
 	public static class InterfaceMetadata {
 
@@ -84,14 +84,17 @@ namespace SelriRa.Tools {
 						category = "default";
 					}
 
+					// A route shared with an operation already listed (e.g. GET and POST on one
+					// template) is keyed by the method name, so both operations are kept.
+					if (FunctionInfos.ContainsKey (url)) {
+						url = method.Name;
+					}
+
 					if (!Categories.ContainsKey (category)) {
 						Categories.Add (category, new List<string> ());
 					}
 					Categories[category].Add (url);
 
-					// Dictionary.Add throws on a duplicate url, so a second operation mapping to
-					// the same path is skipped by the catch. Its url has already been added to
-					// Categories by then.
 					FunctionInfos.Add (url, new string[] { httpmethod, displayname, description });
 
 					// Parameters without a Description attribute are left out of the inner
