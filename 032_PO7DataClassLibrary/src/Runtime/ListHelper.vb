@@ -760,15 +760,15 @@ Public Class ListHelper
                         End If
                       Case (operand And enumFieldColorOperands.evenvalue) > 0
                         If (operand And enumFieldColorOperands.evenvalue) = enumFieldColorOperands.evenvalue Then
-                          rowFilter = m_SOURCE & " % " & m_SOURCE & " <> 0"
+                          rowFilter = m_SOURCE & " % 2 = 0"
                         Else
-                          rowFilter = m_SOURCE & " % " & m_SOURCE & " = 0"
+                          rowFilter = m_SOURCE & " % 2 <> 0"
                         End If
                       Case (operand And enumFieldColorOperands.oddvalue) > 0
-                        If (operand And enumFieldColorOperands.evenvalue) = enumFieldColorOperands.evenvalue Then
-                          rowFilter = m_SOURCE & " % " & m_SOURCE & " <> 0"
+                        If (operand And enumFieldColorOperands.oddvalue) = enumFieldColorOperands.oddvalue Then
+                          rowFilter = m_SOURCE & " % 2 <> 0"
                         Else
-                          rowFilter = m_SOURCE & " % " & m_SOURCE & " = 0"
+                          rowFilter = m_SOURCE & " % 2 = 0"
                         End If
                     End Select
                   Else
