@@ -115,6 +115,10 @@ Public Class ResourceProviderTests
         Assert.True(rp.IsCheckedOut)
         Assert.Null(Message(rp.CheckIn(True, "v1")))
         Assert.Equal("first", Read(rp))
+        ' Another document whose name begins with this one's is none of its versions.
+        Dim other = Provider(su, "a.txt.bak")
+        Assert.Null(Message(other.CreateDocument(Content("other"))))
+        Assert.Null(Message(other.CheckIn(True, "v1")))
         Assert.True(rp.CheckOut())
         ' While checked out the stored version still reads the old content.
         Assert.Null(Message(rp.SetContentStream(Content("draft"))))
@@ -122,6 +126,7 @@ Public Class ResourceProviderTests
         Assert.Equal("first", Read(rp))
         ' The bucket keeps each checked-in content as a version of its own.
         EditRenameDelete(rp, "second", 2)
+        Assert.Equal("other", Read(other))
     End Sub
 
     <Fact>
@@ -173,7 +178,28 @@ Public Class ResourceProviderTests
         Dim rp = Provider(su, "c.txt")
         ' The document does not exist yet: it is created checked out, so the content is written.
         Assert.Null(Message(rp.SetContentStream(Content("c"))))
+        ' A stream that cannot seek, as from the network, has no Length; it is written all the same.
+        Dim written = rp.SetContentStream(New UnseekableStream(Encoding.UTF8.GetBytes("net")))
+        Assert.Null(Message(written))
+        Assert.Equal(3L, written.StreamLength)
     End Sub
+
+    Private Class UnseekableStream
+        Inherits MemoryStream
+        Public Sub New(bytes As Byte())
+            MyBase.New(bytes)
+        End Sub
+        Public Overrides ReadOnly Property CanSeek As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+        Public Overrides ReadOnly Property Length As Long
+            Get
+                Throw New NotSupportedException()
+            End Get
+        End Property
+    End Class
 
     Private Shared Function ReadPost(provider As ResourceProvider) As String
         Dim cs = provider.GetContentStream()

@@ -635,21 +635,23 @@ Namespace Communication.IO
       End Function
 
       ''' <summary>
-      ''' Lists every version under the object id as prefix. Returns Nothing when listing throws.
+      ''' Lists every version of the object id. The listing takes the id as prefix, so objects
+      ''' whose names only begin with it are skipped. Returns Nothing when listing throws.
       ''' </summary>
       Private Function GetAllVersionsCore(ByVal bucketId As String, ByVal detail As ResourceInfo) As List(Of Item)
         Try
           Dim versions As New List(Of Item)
+          Dim objectId As String = GetObjectId(detail)
           Dim observable As IObservable(Of Item) = _client.ListObjectsAsync(New ListObjectsArgs().
             WithBucket(bucketId).
-            WithPrefix(GetObjectId(detail)).
+            WithPrefix(objectId).
             WithRecursive(False).
             WithVersions(True))
           Dim waiting As Boolean = True
           Using SubscriptionWaitHandle As New Threading.EventWaitHandle(initialState:=False, mode:=Threading.EventResetMode.AutoReset)
             Using subscription = observable.Subscribe(
                 Sub(itm)
-                  versions.Add(itm)
+                  If itm.Key = objectId Then versions.Add(itm)
                 End Sub,
                 Sub(ex)
                   SubscriptionWaitHandle.Set()

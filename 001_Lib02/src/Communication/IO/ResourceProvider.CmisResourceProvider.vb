@@ -93,8 +93,9 @@ Namespace Communication.IO
 
         Dim document = Me.GetDocument()
         ' Length is taken before the writer reads the content, so the result reports the size of
-        ' the supplied stream. No content counts as 0.
-        Dim streamLength As Long = If(content Is Nothing, 0, content.Length)
+        ' the supplied stream. No content counts as 0; a stream that cannot seek has no Length, so
+        ' -1 marks it and the result then reports the length the repository stored.
+        Dim streamLength As Long = If(content Is Nothing, 0, If(content.CanSeek, content.Length, -1))
         ' A missing document is created first, without content, and the writer below sends the
         ' content.
         If document Is Nothing Then
@@ -120,7 +121,7 @@ Namespace Communication.IO
               Dim lastModified As DateTime = If(document.LastModificationDate.HasValue, document.LastModificationDate.Value.UtcDateTime, DateTime.MinValue)
               result.LastModificationDate = lastModified
               result.LastModifiedBy = CStr(document.LastModifiedBy)
-              result.StreamLength = streamLength
+              result.StreamLength = If(streamLength < 0, Me.GetContentStreamLength(document), streamLength)
               ' Every successful write gets a new ticket.
               result.TransferTicket = Guid.NewGuid().ToString("N")
               Me.CopyProperties(result, document)
@@ -538,9 +539,9 @@ Namespace Communication.IO
           Me._owner = owner
           Me._document = document
           Me._content = content
-          Me._streamLength = If(Me._content Is Nothing, 0, Me._content.Length)
+          Me._streamLength = If(Me._content Is Nothing OrElse Not Me._content.CanSeek, 0, Me._content.Length)
           ' Remaining bytes count down from the full length as chunks are read; zero marks the
-          ' last chunk.
+          ' last chunk. A source that cannot seek has no Length and is sent in one upload.
           Me._remainingBytes = Me._streamLength
         End Sub
 
