@@ -63,6 +63,8 @@ Public Class StorageChoiceTests
                             New Object() {"~admin", "s3.local", "aws", "bucket", "minio", "secret"},
                             New Object() {"jdoe", "wp.local", "wordPress", "wp-json", "john", "pw"}))
         UserPasswordInfo.Service.Singleton.UpdateUserPasswordInfos(firm, ds)
+        ' Without a dataset there is nothing to take over; the users stay as they are.
+        UserPasswordInfo.Service.Singleton.UpdateUserPasswordInfos(firm)
 
         Dim john = UserPasswordInfo.Service.Singleton.UserPasswordInfo(firm, "jdoe")
         Assert.Equal("John Doe", john.UserDesegnation)

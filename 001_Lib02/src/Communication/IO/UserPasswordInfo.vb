@@ -1152,8 +1152,10 @@ Public Class UserPasswordInfo
     End Property
 
     Public Sub UpdateUserPasswordInfos(ByVal firm As String, Optional ByVal dsUserPswd As DataSet = Nothing)
-      Dim userName As String = CStr(dsUserPswd.Tables(0).Rows(0).Item(0))
-      Remove(firm, userName)
+      If dsUserPswd IsNot Nothing Then
+        Dim userName As String = CStr(dsUserPswd.Tables(0).Rows(0).Item(0))
+        Remove(firm, userName)
+      End If
       UpdateUserPasswordInfos(firm, GetOrCreateUserPasswordInfos(firm), New HashSet(Of String), dsUserPswd)
     End Sub
 
