@@ -337,7 +337,7 @@ Namespace P6.DOCL
                                     docCaller = New Document(activImage)
                                     docCaller.Filename = filename
                                     Try
-                                        clearText = ExtractText(activImage, docCaller, getDetails:=getDetails).Content
+                                        clearText &= ExtractText(activImage, docCaller, getDetails:=getDetails).Content & vbLf
                                     Catch ex As Exception
                                         Throw New Exception("Fehler bei Bilderkennung ExtractText() trace: " & ex.StackTrace)
                                     End Try
