@@ -10,10 +10,12 @@ Public Class AtlantaTests
 
         Public Property WebDocument As Web.AtlantaDocument Implements IAtInstructor.WebDocument
         Public Property MailMessage As Mails.MailMessage Implements IAtInstructor.MailMessage
+        ''' <summary>The file that variable 001 names, for @X40mA001@.</summary>
+        Public Property IncludePath As String
 
         Public Function IsValidInstruction(ByRef atExpression As String) As IAtInstructor.InstructionType Implements IAtInstructor.IsValidInstruction
             Select Case atExpression
-                Case "@Name@", "@Lines@", "@Bad@" : Return IAtInstructor.InstructionType.RegularInstruction
+                Case "@Name@", "@Lines@", "@Bad@", "@X40mA001@" : Return IAtInstructor.InstructionType.RegularInstruction
                 Case "@CTrue@", "@CFalse@" : Return IAtInstructor.InstructionType.ConditionStart
                 Case "@E@" : Return IAtInstructor.InstructionType.ConditionEnd
                 Case Else : Return IAtInstructor.InstructionType.NoInstruction
@@ -39,7 +41,7 @@ Public Class AtlantaTests
         End Function
 
         Public Function ReadVariable(variableName As String) As Object Implements IAtInstructor.ReadVariable
-            Return Nothing
+            Return If(variableName = "001", IncludePath, Nothing)
         End Function
     End Class
 
@@ -68,6 +70,23 @@ Public Class AtlantaTests
         Assert.True(run.Wait(TimeSpan.FromSeconds(20)), "the split never ends")
         Assert.NotNull(html)
         Assert.DoesNotContain("rtf1", html)
+    End Sub
+
+    <Fact>
+    Public Sub TextAfterAFileIncludeIsKept()
+        Dim include = IO.Path.GetTempFileName()
+        Try
+            IO.File.WriteAllText(include, "<html><body><p>Inhalt der Anlage</p></body></html>")
+            Dim html As String
+            Using builder As New Web.AtlantaDocumentBuilder(New Instructor() With {.IncludePath = include})
+                html = builder.ExecuteHtmlString("<html><body><p>Anlage: @X40mA001@ siehe oben</p></body></html>", New StringBuilder())
+            End Using
+            Assert.Contains("Anlage: ", html)
+            Assert.Contains("Inhalt der Anlage", html)
+            Assert.Contains(" siehe oben", html)
+        Finally
+            IO.File.Delete(include)
+        End Try
     End Sub
 
 End Class

@@ -419,12 +419,12 @@ Namespace Web
                                             Dim body As Html.HTMLElement = document.Body
                                             ProcessRange(body)
                                             InsertDocumentBodyBeforeNode(body, node)
-                                            ' For a file include, node is queued for removal
-                                            ' whatever its position among the parts. A converted
-                                            ' RTF part removes it only when it is the last part,
-                                            ' because otherwise a later text part still lives in
-                                            ' node.
-                                            removeNodes.Add(node)
+                                            ' Like a converted RTF part, a file include removes
+                                            ' node only when it is the last part, because
+                                            ' otherwise a later text part still lives in node.
+                                            If c = parts.Count - 1 Then
+                                                removeNodes.Add(node)
+                                            End If
                                         End Using
                                     Catch ex As Exception
                                         nodeErrors.Add(New NodeErrorElement() With {
@@ -648,15 +648,15 @@ Namespace Web
                                                 ' A repeat-range start is kept verbatim so
                                                 ' GetWorkflowTableIdentifier can read it and the
                                                 ' clones can re-evaluate it. An @X40mA instruction
-                                                ' is instead emitted behind "{\rtf1", so that the
-                                                ' RTF split in ProcessNode sees it as a part of its
-                                                ' own and loads the file.
+                                                ' is instead emitted between "{\rtf1" and "}", so
+                                                ' that the RTF split in ProcessNode sees it as a
+                                                ' part of its own and loads the file.
                                                 retVal.Append(instruction)
                                                 currentJumpType = JumpType.RepeatRangeJump
                                                 nestedJumpStarts = 0
                                             ElseIf IsInstructionX40(instruction, False) Then
                                                 'insert an rtf?
-                                                retVal.Append(rtfHeader & instruction)
+                                                retVal.Append(rtfHeader & instruction & closingBrace)
                                             Else
                                                 'InstructionEvaluated
                                                 Dim evaluatedInstruction = AtInstructor.EvaluateKAff(instruction)
@@ -824,7 +824,7 @@ Namespace Web
             If String.IsNullOrEmpty(content) Then Return String.Empty
             Dim result As String = Trim(content)
             If Not String.IsNullOrEmpty(result) AndAlso result.Length >= rtfHeader.Length Then
-                result = Mid(result, rtfHeader.Length + 1)
+                result = Mid(result, rtfHeader.Length + 1).TrimEnd(closingBrace)
             End If
             If Not String.IsNullOrEmpty(result) AndAlso result.Length > InstructionNameX40.Length AndAlso result.EndsWith("@") Then
                 result = Left(result, result.Length - 1)
