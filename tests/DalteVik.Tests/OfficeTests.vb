@@ -105,6 +105,49 @@ Public Class WordTests
         End Using
     End Sub
 
+    ''' <summary>Wraps a toolkit document the test builds node by node.</summary>
+    Private Class WrappedDocument
+        Inherits DalteVik.Words.Document
+
+        Public Sub New(document As Aspose.Words.Document)
+            MyBase.New(document)
+        End Sub
+    End Class
+
+    ''' <summary>Empty paragraphs go; a paragraph that holds only an image stays with its image.</summary>
+    <Fact>
+    Public Sub RemoveEmptyLinesKeepsAParagraphHoldingOnlyAnImage()
+        Dim source As New Aspose.Words.Document()
+        Dim builder As New Aspose.Words.DocumentBuilder(source)
+        builder.Writeln("Above")
+        builder.Writeln()
+        builder.Writeln()
+        builder.Writeln()
+        builder.Write("Below")
+        Dim body = source.FirstSection.Body
+        CType(body.GetChildNodes(Aspose.Words.NodeType.Paragraph, False)(2), Aspose.Words.Paragraph).AppendChild(New Aspose.Words.Drawing.Shape(source))
+        Using document As New WrappedDocument(source)
+            DalteVik.Words.DocumentLinearizer.RemoveEmptyLines(document)
+        End Using
+        Assert.Equal(3, body.GetChildNodes(Aspose.Words.NodeType.Paragraph, False).Count)
+        Assert.Equal(1, body.GetChildNodes(Aspose.Words.NodeType.Shape, True).Count)
+    End Sub
+
+    ''' <summary>A paragraph with no child nodes takes in the next one.</summary>
+    <Fact>
+    Public Sub MergeIntoAParagraphWithoutChildrenTakesTheNextOne()
+        Dim source As New Aspose.Words.Document()
+        Dim builder As New Aspose.Words.DocumentBuilder(source)
+        builder.Writeln()
+        builder.Write("The only words")
+        Dim first = source.FirstSection.Body.FirstParagraph
+        Assert.False(first.HasChildNodes)
+        Dim merge = GetType(DalteVik.Words.DocumentLinearizer).GetMethod("Merge", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        Assert.True(CBool(merge.Invoke(Nothing, New Object() {first, True})))
+        Assert.Equal("The only words", first.GetText().Trim())
+        Assert.Equal(1, source.FirstSection.Body.GetChildNodes(Aspose.Words.NodeType.Paragraph, False).Count)
+    End Sub
+
 End Class
 
 Public Class CellsTests

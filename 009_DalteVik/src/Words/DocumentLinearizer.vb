@@ -13,9 +13,9 @@ Namespace Words
         End Sub
 
         Private Shared Sub RemoveEmptyLinesParagraphs(doc As Aspose.Words.Document)
-            Dim paragraphs = doc.GetChildNodes(NodeType.Paragraph, True).Cast(Of Paragraph)
+            Dim paragraphs = doc.GetChildNodes(NodeType.Paragraph, True).Cast(Of Paragraph).ToArray()
             For Each par In paragraphs
-                If String.IsNullOrWhiteSpace(par.ToString(SaveFormat.Text)) Then par.Remove()
+                If String.IsNullOrWhiteSpace(par.ToString(SaveFormat.Text)) AndAlso par.GetChildNodes(NodeType.Shape, True).Count = 0 Then par.Remove()
             Next
         End Sub
 
@@ -92,7 +92,7 @@ Namespace Words
             For Each child In source
                 child.Remove()
                 ' Adds a separating space so the words of joined runs don't run together.
-                If (target.LastChild.NodeType = NodeType.Run AndAlso
+                If (target.LastChild?.NodeType = NodeType.Run AndAlso
  Not target.GetText.EndsWith(" ")) Then
                     target.AppendChild(New Run(target.Document, " "))
                 End If

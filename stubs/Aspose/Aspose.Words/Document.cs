@@ -306,7 +306,7 @@ namespace Aspose.Words
             BuiltInDocumentProperties.Words = GetText().Split(new[] { ' ', '\r', '\n', '\t', '\a', '\f' }, StringSplitOptions.RemoveEmptyEntries).Length;
         }
 
-        public string ToString(SaveFormat saveFormat) => ToString(SaveOptions.CreateSaveOptions(saveFormat));
+        public override string ToString(SaveFormat saveFormat) => ToString(SaveOptions.CreateSaveOptions(saveFormat));
 
         /// <summary>The document written with the options (e.g. HTML, text) as a string.</summary>
         public string ToString(SaveOptions saveOptions)

@@ -71,6 +71,9 @@ namespace Aspose.Words
         public virtual string GetText() => string.Empty;
 
         public override string ToString() => GetText();
+
+        /// <summary>The node's text; only the plain-text format is modelled for nodes below the document.</summary>
+        public virtual string ToString(SaveFormat saveFormat) => GetText();
     }
 
     public class NodeCollection : IEnumerable<Node>
