@@ -13,10 +13,11 @@ Public Class VB6Formatter
     Private _regExNumeric As New Regex("((?<PlaceHolder>#+(,#+)?)?(?<Digits>0+(\.0+)?)(?<Percent>\s*\%)?|(?<Sign>[\+\-])|(?<Currency>currency)|(?<FormattedChar>\\[\s\S])|(?<SelectOne>(?<First>[^\/]+)\/(?<Second>[\s\S]+)))", RegexOptions.IgnoreCase)
     ''' <summary>
     ''' Alternatives are tried left to right, so longer tokens must stay ahead of shorter ones:
-    ''' "dddddd" before "ddddd" before "d{1,4}", "ww" before "w", "AM/PM" before "/". An "m" run
-    ''' counts as minutes right after "h:" or "hh:" or right before ":s"; otherwise it is a month.
+    ''' "dddddd" before "ddddd" before "d{1,4}", "ww" before "w", "AM/PM" before "/", "short time"
+    ''' and "short date" before "s". An "m" run counts as minutes right after "h:" or "hh:" or right
+    ''' before ":s"; otherwise it is a month.
     ''' </summary>
-    Private _regExDate As New Regex("((?<TimeSeparator>\:)|(?<Hour>h{1,2})|((?<Minute>n{1,2})|(?<=h\s*:\s*)(?<Minute>m{1,2})|(?<Minute>m{1,2})(?=\s*:\s*s))|(?<Second>s{1,2})|(?<ShortTime>short time)|(?<LongTime>(long time|t{5}))|(?<AM_PM>AM\/PM)|(?<DateSeparator>\/)|(?<LongDate>(long date|d{6}))|(?<ShortDate>(short date|d{5}))|(?<Day>d{1,4})|(?<Week>w{2})|(?<DayOfWeek>w)|(?<Month>m{1,4})|(?<Quarter>q)|(?<Year>(yy){1,2})|(?<FormattedChar>\\[\s\S]))", RegexOptions.IgnoreCase)
+    Private _regExDate As New Regex("((?<TimeSeparator>\:)|(?<Hour>h{1,2})|((?<Minute>n{1,2})|(?<=h\s*:\s*)(?<Minute>m{1,2})|(?<Minute>m{1,2})(?=\s*:\s*s))|(?<ShortTime>short time)|(?<LongTime>(long time|t{5}))|(?<AM_PM>AM\/PM)|(?<DateSeparator>\/)|(?<LongDate>(long date|d{6}))|(?<ShortDate>(short date|d{5}))|(?<Second>s{1,2})|(?<Day>d{1,4})|(?<Week>w{2})|(?<DayOfWeek>w)|(?<Month>m{1,4})|(?<Quarter>q)|(?<Year>(yy){1,2})|(?<FormattedChar>\\[\s\S]))", RegexOptions.IgnoreCase)
     Private _regExString As New Regex("((?<At>\@+)|(?<And>\&+)|(?<Lower>\<)|(?<Upper>\>))", RegexOptions.IgnoreCase)
 
     Public Sub New(Optional firstDayOfWeek As FirstDayOfWeek = FirstDayOfWeek.Sunday, Optional firstWeekOfYear As FirstWeekOfYear = FirstWeekOfYear.Jan1)
@@ -98,6 +99,11 @@ Public Class VB6Formatter
                                                         Return "T"
                                                     End If
                                                     Dim weekRule As CalendarWeekRule
+                                                    ' FirstDayOfWeek counts Sunday as 1, DayOfWeek as 0;
+                                                    ' System takes the culture's first day. Week, weekday
+                                                    ' and quarter numbers go in quotes, so a lone digit is
+                                                    ' a literal and not a standard format.
+                                                    Dim firstDay As DayOfWeek = If(_firstDayOfWeek = FirstDayOfWeek.System, DateTimeFormatInfo.CurrentInfo.FirstDayOfWeek, CType(_firstDayOfWeek - 1, DayOfWeek))
                                                     group = match.Groups("Week")
                                                     If group IsNot Nothing AndAlso group.Success Then
                                                         ' Jan1 and any other value fall to
@@ -110,20 +116,20 @@ Public Class VB6Formatter
                                                             Case Else
                                                                 weekRule = CalendarWeekRule.FirstDay
                                                         End Select
-                                                        Return DateTimeFormatInfo.CurrentInfo.Calendar.GetWeekOfYear(dt, weekRule, _firstDayOfWeek).ToString
+                                                        Return "'" & DateTimeFormatInfo.CurrentInfo.Calendar.GetWeekOfYear(dt, weekRule, firstDay).ToString & "'"
                                                     End If
                                                     group = match.Groups("DayOfWeek")
                                                     If group IsNot Nothing AndAlso group.Success Then
                                                         ' Negative differences wrap by 7, so the result
-                                                        ' always stays in 0 to 6.
-                                                        Dim offset As Integer = CInt(dt.DayOfWeek) - CInt(_firstDayOfWeek)
-                                                        Return (If(offset >= 0, offset, offset + 7)).ToString
+                                                        ' always stays in 1 to 7, the first day giving 1.
+                                                        Dim offset As Integer = CInt(dt.DayOfWeek) - CInt(firstDay)
+                                                        Return "'" & (If(offset >= 0, offset, offset + 7) + 1).ToString & "'"
                                                     End If
                                                     group = match.Groups("Quarter")
                                                     If group IsNot Nothing AndAlso group.Success Then
                                                         ' Months 1-3 give 1 and 10-12 give 4; May gives (5 -
                                                         ' 1) \ 3 + 1 = 2.
-                                                        Return ((dt.Month - 1) \ 3 + 1).ToString
+                                                        Return "'" & ((dt.Month - 1) \ 3 + 1).ToString & "'"
                                                     End If
                                                     group = match.Groups("AM_PM")
                                                     If group IsNot Nothing AndAlso group.Success Then

@@ -50,6 +50,28 @@ Public Class StringHlpTests
     End Sub
 
     <Fact>
+    Public Sub VB6Formatter_RecognisesShortTimeAndShortDate()
+        Dim d As New DateTime(2024, 3, 5, 9, 7, 30)
+        Assert.Equal(d.ToString("t"), VB6Formatter.Format(d, "Short Time"))
+        Assert.Equal(d.ToString("d"), VB6Formatter.Format(d, "Short Date"))
+    End Sub
+
+    <Fact>
+    Public Sub VB6Formatter_WeekdayCountsOneToSevenFromSunday()
+        Assert.Equal("1.", VB6Formatter.Format(New DateTime(2024, 3, 3), "w."))
+        Assert.Equal("3.", VB6Formatter.Format(New DateTime(2024, 3, 5), "w."))
+        Assert.Equal("7", VB6Formatter.Format(New DateTime(2024, 3, 9), "w"))
+        Assert.Equal("1", VB6Formatter.Format(New DateTime(2024, 3, 9), "q"))
+    End Sub
+
+    <Fact>
+    Public Sub VB6Formatter_WeekOfYearStartsOnSunday()
+        ' 1 January 2024 is a Monday; Sunday the 7th opens week 2.
+        Assert.Equal("1.", VB6Formatter.Format(New DateTime(2024, 1, 6), "ww."))
+        Assert.Equal("2.", VB6Formatter.Format(New DateTime(2024, 1, 7), "ww."))
+    End Sub
+
+    <Fact>
     Public Sub StringNode_StoresAndRebuildsValues()
         Dim node As New StringNode("NAME", "a<b")
         node("CITY", 1) = "Bern"
