@@ -87,18 +87,20 @@ Public Class FileActions
 
     Public ReadOnly Property AsyncWaitHandle As WaitHandle Implements IAsyncResult.AsyncWaitHandle
       Get
-        ' The handle is created on first request and starts unsignaled. Only BeginAsyncRequest
-        ' sets it, when the work finishes, and only if the handle exists by then.
+        ' The handle is created on first request and starts unsignaled. BeginAsyncRequest
+        ' creates it too if needed and sets it when the work finishes.
         Return Me(True)
       End Get
     End Property
 
     Default Public ReadOnly Property Item(ByVal ensureHandle As Boolean) As EventWaitHandle
       Get
-        If (_asyncWaitHandle Is Nothing) AndAlso ensureHandle Then
-          _asyncWaitHandle = New EventWaitHandle(False, EventResetMode.ManualReset)
-        End If
-        Return _asyncWaitHandle
+        SyncLock Me
+          If (_asyncWaitHandle Is Nothing) AndAlso ensureHandle Then
+            _asyncWaitHandle = New EventWaitHandle(False, EventResetMode.ManualReset)
+          End If
+          Return _asyncWaitHandle
+        End SyncLock
       End Get
     End Property
 
@@ -341,11 +343,11 @@ Public Class FileActions
                                      End Try
 
                                      Try
-                                       ' False means no handle is created here. Only a handle that
-                                       ' a caller already obtained through AsyncWaitHandle gets
-                                       ' set. The separate Try keeps a failure at this step from
+                                       ' True creates the handle if no caller has asked for it
+                                       ' yet, so a caller that asks after this point gets a set
+                                       ' handle. The separate Try keeps a failure at this step from
                                        ' escaping the work item.
-                                       Dim iwhAsyncWaitHandle As Threading.EventWaitHandle = asyncResult(False)
+                                       Dim iwhAsyncWaitHandle As Threading.EventWaitHandle = asyncResult(True)
                                        If (Not (iwhAsyncWaitHandle) Is Nothing) Then
                                          iwhAsyncWaitHandle.Set()
                                        End If

@@ -45,6 +45,9 @@ Public Class FileActionsTests
       Dim done As New Threading.ManualResetEventSlim()
       Dim ar = fa.BeginCheckOut(detail, Sub(r) done.Set())
       Assert.True(done.Wait(30000))
+      ' The wait handle, first asked for after the request has finished, is signaled too.
+      Threading.Thread.Sleep(500)
+      Assert.True(ar.AsyncWaitHandle.WaitOne(5000))
       Assert.True(fa.EndCheckOut(ar).Success)
       ' While checked out, the versions are the private working copy and the latest version.
       Assert.Equal({True, False}, fa.GetAllVersions(detail).AllVersions.Select(Function(v) v.Detail.IsVersionSeriesId))
