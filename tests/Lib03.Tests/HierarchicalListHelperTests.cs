@@ -80,5 +80,18 @@ namespace Lib03.Tests
             // Removing a definition row runs its pending action (none registered: the no-op).
             def.LISTST03.Rows[0].Delete();
         }
+
+        [Fact]
+        public void AValueSetForAColumnTheRowDoesNotHoldYetIsKept()
+        {
+            var def = new ListDefinition();
+            var helper = new HierarchicalListHelper(def);
+            var number = HierarchicalListHelper.Column.CreateInstance(helper, Column(def, "N", enumDatabaseDataTypes.enumNumeric));
+            var row = (HierarchicalListHelper.Row)Activator.CreateInstance(typeof(HierarchicalListHelper.Row), BindingFlags.NonPublic | BindingFlags.Instance, null,
+                new object[] { helper, new Dictionary<HierarchicalListHelper.Column, ListDefinition.LISTST03ST01Row>() }, null);
+
+            row[number] = 2.5;
+            Assert.Equal(2.5, row[number]);
+        }
     }
 }

@@ -186,8 +186,8 @@ namespace Lib03.List
 				}
 				set
 				{
-					System.Data.DataColumn dataColumn = GetValueColumn(column);
 					ListDefinition.LISTST03ST01Row rowST03ST01 = GetValueRow(column);
+					System.Data.DataColumn dataColumn = GetValueColumn(column);
 					bool updateValue = true;
 					if (updateValue && ReferenceEquals(dataColumn, _helper._dtListST03ST01.VALUESTRColumn))
 					{
