@@ -35,6 +35,18 @@ Public Class ServerContentTests
             connector.File.GetContentStream(doc.Id, result)
             Assert.Equal(content, result.ToArray())
 
+            ' Content that cannot be read is not set, and the checkout made for it is ended.
+            Dim unreadablePath = Path.GetTempFileName()
+            Try
+                Using unreadable As New FileStream(unreadablePath, FileMode.Create, FileAccess.Write)
+                    unreadable.WriteByte(65)
+                    Assert.ThrowsAny(Of Exception)(Sub() connector.File.SetContentStream(doc.Id, unreadable))
+                End Using
+            Finally
+                Global.System.IO.File.Delete(unreadablePath)
+            End Try
+            Assert.False(connector.Connection.GetResourceProvider(Lib02.Communication.ObjectTypeId.P6.DOVE, doc.Id, Nothing, Nothing).Success.IsCheckedOut)
+
             ' New content goes in through a check-out and check-in.
             Dim edited = Global.System.Text.Encoding.UTF8.GetBytes("Sehr geehrte Frau Muster")
             connector.File.SetContentStream(doc.Id, New MemoryStream(edited))

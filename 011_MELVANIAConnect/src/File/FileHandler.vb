@@ -135,7 +135,11 @@ Public Class FileHandler
 
         Dim contentStream = file.SetContentStream(editedStream)
 
-        If contentStream.Failure IsNot Nothing Then Throw contentStream.Failure
+        ' Content that cannot be set ends the checkout, so the document is not left locked.
+        If contentStream.Failure IsNot Nothing Then
+            file.CancelCheckOut()
+            Throw contentStream.Failure
+        End If
 
         contentStream = file.CheckIn()
 
