@@ -60,6 +60,7 @@ Partial Public Class Connector
 
         Dim keys As String() = {"PKEY", "REFPKEY", "IDX"}
 
+        srcBvKommber.MergeFirstRow(trgBvKommber, keys)
         srcKommber.MergeFirstRow(trgKommber, keys)
         srcKommbeavonber.MergeFirstRow(trgKommbeavonber, keys)
         srcKommbeafueber.MergeFirstRow(trgKommbeafueber, keys)

@@ -135,6 +135,32 @@ Public Class ConnectorTests
     End Sub
 
     <Fact>
+    Public Sub TheFirstCommentOfTheSourceIsMergedIntoTheTargetsFirstComment()
+        ' Each data set holds a DOVE row and one comment row in every comment table.
+        Dim makeData = Function(pkey As String, commentKey As String, text As String)
+                           Dim data As New DataSet()
+                           data.Tables.Add("DOVE").Columns.Add("PKEY")
+                           data.Tables("DOVE").Rows.Add(pkey)
+                           For Each name In {"BV_KOMMBER", "KOMMBER", "KOMMBEAVONBER", "KOMMBEAFUEBER", "KOMMDATTERBER", "KOMMBEAERLBER", "KOMMDATERLBER", "FEGRU"}
+                               Dim table = data.Tables.Add(name)
+                               For Each column In {"PKEY", "REFPKEY", "IDX", If(name = "FEGRU", "VALUEDB", "KOMM")}
+                                   table.Columns.Add(column)
+                               Next
+                               table.Rows.Add(commentKey, pkey, "0", If(name = "FEGRU", "06", text))
+                           Next
+                           Return data
+                       End Function
+        Dim source = makeData("S1", "C1", "Call back")
+        Dim target = makeData("D1", "T1", Nothing)
+        Using connector As New Connector("h", New Identity("u", Secure("p"), "FIRM1"))
+            GetType(Connector).GetMethod("MergeDataSet", Global.System.Reflection.BindingFlags.NonPublic Or Global.System.Reflection.BindingFlags.Instance).Invoke(connector, {source, target})
+        End Using
+        Dim comment = Assert.Single(target.Tables("BV_KOMMBER").Rows.Cast(Of DataRow)())
+        Assert.Equal("T1", comment("PKEY").ToString())
+        Assert.Equal("Call back", comment("KOMM").ToString())
+    End Sub
+
+    <Fact>
     Public Async Function ADocumentTypeIsAppliedOnlyWithAnIdAndAnItem() As Task
         Using notConnected As New Connector("h", New Identity("u", Secure("p"), "FIRM1"))
             Dim item = MELVANIA.Data.P6.DOVE.DocumentFactory.Create()
