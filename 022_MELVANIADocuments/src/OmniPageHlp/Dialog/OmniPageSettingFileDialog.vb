@@ -20,13 +20,18 @@ Friend Class OmniPageSettingFileDialog
         oFileDialog.Filter = My.Resources.OmniPageSettingFileLoadDesc & " (*.sts)|*sts"
 
         oFileDialog.FileName = txtPath.Text
-        ' With a path, the browser opens in that file's folder; with none, it starts in the user's
+        ' With a path, the browser opens in that file's folder (a drive root, which has none, opens
+        ' in itself); with none, or with text that is no valid path, it starts in the user's
         ' documents folder.
         Select Case String.IsNullOrEmpty(txtPath.Text)
             Case True
                 If bContinue Then oFileDialog.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
             Case Else
-                oFileDialog.InitialDirectory = Directory.GetParent(txtPath.Text).FullName
+                Try
+                    oFileDialog.InitialDirectory = If(Directory.GetParent(txtPath.Text)?.FullName, txtPath.Text)
+                Catch ex As Exception When TypeOf ex Is ArgumentException OrElse TypeOf ex Is NotSupportedException
+                    oFileDialog.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
+                End Try
         End Select
 
         If oFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then txtPath.Text = oFileDialog.FileName
