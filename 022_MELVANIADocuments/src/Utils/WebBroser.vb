@@ -190,20 +190,21 @@ Partial Public Class WebBroser
                 ' (i.e. it could be pdf, doc, docx, rtf or whatever)
                 ' 
                 _fileWatcher = New System.IO.FileSystemWatcher(documentDestination, "*.*")
-            Else
+            ElseIf Not String.IsNullOrWhiteSpace(documentDestination) Then
                 ' In file mode the parent folder is watched with a filter on the exact file name.
                 _fileWatcher = New System.IO.FileSystemWatcher(System.IO.Directory.GetParent(documentDestination).FullName, System.IO.Path.GetFileName(documentDestination))
             End If
             ' The watcher is armed and the flag reset before MyBase.Print, so a file written
-            ' quickly is not missed and an earlier print cannot end this wait.
-            _fileWatcher.EnableRaisingEvents = True
-            _fileCreated = False
+            ' quickly is not missed and an earlier print cannot end this wait. With no destination
+            ' there is no watcher and no file to wait for.
+            If _fileWatcher IsNot Nothing Then _fileWatcher.EnableRaisingEvents = True
+            _fileCreated = _fileWatcher Is Nothing
             Me.Focus()
             MyBase.Print()
             System.Windows.Forms.Application.DoEvents()
 
             ' Messages are pumped while waiting. The loop ends when the Created handler sets
-            ' _fileCreated or the user confirms an abort.
+            ' _fileCreated or the user confirms an abort; with no destination, after one pass.
             Do
                 ' This is just a failsafe backup - could be removed in the future
                 If Keyboard.IsKeyDown(Key.F8) Then
