@@ -45,4 +45,43 @@ Public Class FilterTests
         Assert.Equal(1, view.Rows.Count)
     End Sub
 
+    <Fact>
+    Public Sub RowFilter_ComparesWithANegativeNumber()
+        Dim view As New ModelView("ORDERS", DirectCast(TwoOrders().MainTable, OrderTable))
+        view.RowFilter = "QTY > -1 And QTY < 2"
+        Assert.Equal("Second", view.Rows.Cast(Of ModelRowBase)().Single()("NAME"))
+    End Sub
+
+    <Fact>
+    Public Sub RowFilter_StringWithDoubledQuoteMatchesTheApostrophe()
+        Dim table = DirectCast(TwoOrders().MainTable, OrderTable)
+        DirectCast(table.Rows(1), ModelRow)(table.NAMEColumn) = "O'Neil"
+        Dim view As New ModelView("ORDERS", table)
+        view.RowFilter = "NAME = 'O''Neil'"
+        Assert.Equal(1, view.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub RowFilter_InMatchesAValueOfTheList()
+        Dim view As New ModelView("ORDERS", DirectCast(TwoOrders().MainTable, OrderTable))
+        view.RowFilter = "QTY In (1, 2)"
+        Assert.Equal("Second", view.Rows.Cast(Of ModelRowBase)().Single()("NAME"))
+    End Sub
+
+    <Fact>
+    Public Sub RowFilter_BracketedArithmeticKeepsItsNumber()
+        Dim view As New ModelView("ORDERS", DirectCast(TwoOrders().MainTable, OrderTable))
+        view.RowFilter = "QTY = (2 - 1)"
+        Assert.Equal("Second", view.Rows.Cast(Of ModelRowBase)().Single()("NAME"))
+    End Sub
+
+    <Fact>
+    Public Sub ColumnFilterText_WithAnApostropheParsesBack()
+        Dim table = DirectCast(TwoOrders().MainTable, OrderTable)
+        DirectCast(table.Rows(1), ModelRow)(table.NAMEColumn) = "O'Neil"
+        Dim view As New ModelView("ORDERS", table)
+        view.RowFilter = (table.NAMEColumn + "O'Neil").ToString()
+        Assert.Equal(1, view.Rows.Count)
+    End Sub
+
 End Class

@@ -23,8 +23,9 @@ Namespace Data
                 value = Me.GetValue.Invoke(Nothing)
 
                 ' A null String gives = '' and a null non-String, non-Date gives = Nothing. For a
-                ' String column and value Ann the text ends in = 'Ann'.
-                _toStringResult = Me.Column.FullName & " = " & strValueKind & If(value Is Nothing, If(strValueKind = "", "Nothing", ""), value.ToString()) & strValueKind
+                ' String column and value Ann the text ends in = 'Ann', and O'Neil is written
+                ' 'O''Neil' so the text parses back as a row filter.
+                _toStringResult = Me.Column.FullName & " = " & strValueKind & If(value Is Nothing, If(strValueKind = "", "Nothing", ""), If(strValueKind = "'", value.ToString().Replace("'", "''"), value.ToString())) & strValueKind
             End If
 
         End Sub

@@ -73,8 +73,8 @@ Namespace Data.Expressions
 					IsString = group IsNot Nothing AndAlso group.Success
 					If IsString Then
 						Expression = group.Value
-						' Removes the enclosing quotes: "'abc'" yields "abc".
-						Result = Expression.Substring(1, group.Value.Length - 2)
+						' Removes the enclosing quotes and undoes doubled quotes: "'O''Neil'" yields "O'Neil".
+						Result = Expression.Substring(1, group.Value.Length - 2).Replace("''", "'")
 					Else
 						group = match.Groups("DateValue")
 						IsDate = group IsNot Nothing AndAlso group.Success
@@ -505,8 +505,9 @@ Namespace Data.Expressions
 							If Operands.Count = 1 Then ProcessResult(Operands(0).Result, CType(_factory._container.Pop(), ModelTable))
 						Case ","
 							If Operands.Count > 1 Then
-								' A HashSet drops repeated values: "(1, 1, 2)" holds 1 and 2.
-								Dim list As New HashSet(Of Object)
+								' A HashSet drops repeated values: "(1, 1, 2)" holds 1 and 2. It is the
+								' System set, the one In and Any test for.
+								Dim list As New System.Collections.Generic.HashSet(Of Object)
 
 								For index = 0 To Operands.Count - 1
 									list.Add(Operands(index).Result)
@@ -521,9 +522,10 @@ Namespace Data.Expressions
 							Select Case Operands.Count
 								Case 0
 								Case 1
-									' A bracketed value list passes through unchanged, so a
-									' surrounding In or Any still receives the set.
-									If TypeOf Operands(0).Result Is HashSet(Of Object) Then
+									' A bracketed value list or other non-Boolean value passes
+									' through unchanged, so a surrounding In or Any still receives
+									' the set and "(2 - 1)" stays the number 1.
+									If TypeOf Operands(0).Result Is System.Collections.Generic.HashSet(Of Object) OrElse Not Operands(0).IsBoolean Then
 										Result = Operands(0).Result
 									Else
 										IsBoolean = True
@@ -582,7 +584,7 @@ Namespace Data.Expressions
 			''' match when spaces or brackets surround them, so a column name that contains them is
 			''' not split.
 			''' </summary>
-			Private ReadOnly _regEx As New Regex("((?<Space>\s+)|\(|(\)|(?<BooleanValue>(True|False))|(?<=([\s\(]|^))(?<Operator>(Exists|Count))\[(?<ContainerName>[^\]]+)\](?=\s*\()|(?<![\+\-\/\*\(]\s*)(?<Operator>[\+\-])|(?<Operator>(\*|\/|\|\||%|&|\<[\>=]?|\>=?|=|!=|,))|(?<=\s)(?<Operator>(Like|Between|Is|In|Any))(?=\s)|(?<=([\s\(]|\A))(?<Operator>Not)(?=[\s\(])|(?<=[\s\)])(?<Operator>(AndAlso|And|OrElse|Or))(?=[\s\(])|(?<StringValue>\'(\'\'|[^\'])*\')|#(?<DateValue>[^#]+)#|(?<DoubleValue>[\-\+]?\d+((?<Separator>\.)\d+)?)|((?<TableName>[^\.\s=<>&%!()']+)\.)?(\[(?<ColumnName>([^\]\\]|\\[\s\S])+)\]|(?<ColumnName>[A-ZÄÖÜß][A-ZÄÖÜß0-9_]*))))", RegexOptions.ExplicitCapture Or RegexOptions.IgnoreCase)
+			Private ReadOnly _regEx As New Regex("((?<Space>\s+)|\(|(\)|(?<BooleanValue>(True|False))|(?<=([\s\(]|^))(?<Operator>(Exists|Count))\[(?<ContainerName>[^\]]+)\](?=\s*\()|(?<!([\+\-\/\*\(%&|<>=,]\s*|(\A|[\s\(\)])(Like|Between|Is|In|Any|Not|AndAlso|And|OrElse|Or)\s+))(?<Operator>[\+\-])|(?<Operator>(\*|\/|\|\||%|&|\<[\>=]?|\>=?|=|!=|,))|(?<=\s)(?<Operator>(Like|Between|Is|In|Any))(?=\s)|(?<=([\s\(]|\A))(?<Operator>Not)(?=[\s\(])|(?<=[\s\)])(?<Operator>(AndAlso|And|OrElse|Or))(?=[\s\(])|(?<StringValue>\'(\'\'|[^\'])*\')|#(?<DateValue>[^#]+)#|(?<DoubleValue>[\-\+]?\d+((?<Separator>\.)\d+)?)|((?<TableName>[^\.\s=<>&%!()']+)\.)?(\[(?<ColumnName>([^\]\\]|\\[\s\S])+)\]|(?<ColumnName>[A-ZÄÖÜß][A-ZÄÖÜß0-9_]*))))", RegexOptions.ExplicitCapture Or RegexOptions.IgnoreCase)
 			Private _rowStateFilter As DataViewRowState
 			Friend LastException As Exception
 			Friend Result As Logical.OperatorBase
