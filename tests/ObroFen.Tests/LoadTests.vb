@@ -44,4 +44,31 @@ Public Class LoadTests
         Assert.Equal(2, table.Items.Rows.Count)
     End Sub
 
+    ''' <summary>A GUI view whose default detail views are not created yet.</summary>
+    Private Class LateDetailViewsView
+        Inherits ModelView
+        Public Sub New(table As ModelTable)
+            MyBase.New("ORDERS", table)
+        End Sub
+        Public Overrides ReadOnly Property IsGUICompatible As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+        Public Overrides Sub CreateDefaultDetailViews()
+        End Sub
+        Public Sub SetLoadThreadState(value As Global.System.Threading.ThreadState)
+            Me(Nothing) = value
+        End Sub
+    End Class
+
+    ' A state other than an abort is kept while the default detail views are still to come.
+    <Fact>
+    Public Sub LoadThreadState_RunningIsKeptBeforeDetailViewsAreCreated()
+        Dim view As New LateDetailViewsView(LoadedDocument().MainTable)
+        view.SetLoadThreadState(Global.System.Threading.ThreadState.Running)
+        Assert.Equal(Global.System.Threading.ThreadState.Running, view.LoadThreadState)
+        Assert.NotEqual(ObroFen.Common.enumTriState.True, view.DefaultDetailViewsCreatedState)
+    End Sub
+
 End Class

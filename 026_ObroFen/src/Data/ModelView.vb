@@ -254,8 +254,9 @@ Namespace Data
 
     Protected Default Overrides WriteOnly Property LoadThreadState(ds As Object) As System.Threading.ThreadState
       Set(value As System.Threading.ThreadState)
-        ' Either way, the pending wait is released and the state is marked True without the event.
-        If _defaultDetailViewsCreatedState <> enumTriState.True OrElse (value And ThreadState.Aborted) = ThreadState.Aborted Then
+        ' Only an abort before the views are created releases the pending wait and marks the state
+        ' True without the event. Any other state is passed on unchanged.
+        If _defaultDetailViewsCreatedState <> enumTriState.True AndAlso (value And ThreadState.Aborted) = ThreadState.Aborted Then
           ' there is a chance that the load-thread will be aborted while running here
           ' so, in order to circumvent Abort-Exceptions, we only try to abort the current thread if the views creation
           ' had not started yet
