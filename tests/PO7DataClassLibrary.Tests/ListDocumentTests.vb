@@ -26,6 +26,18 @@ Public Class ListDocumentTests
         Assert.Equal({"list pt", "list tm", "list gm"}, doc.MainTable.Rows.Cast(Of ObroFen.Data.ModelRowBase).Select(Function(r) CStr(r.Item("BEZ"))))
     End Sub
 
+    ' A loaded row with no server conflict reports none.
+    <Fact>
+    Public Sub ALoadedRowHasNoServerConflict()
+        Dim ds As New DataSet()
+        Dim listing = ds.Tables.Add("LISTING")
+        listing.Columns.Add("PKEY", GetType(String))
+        listing.Rows.Add("pt")
+        ds.AcceptChanges()
+        Dim row = DirectCast(LoadListing(listing).MainTable.Rows(0), PO7DataClassLibrary.Runtime.ListHelper.ModelRow)
+        Assert.False(row.HasServerConflict)
+    End Sub
+
     ' A list info row without a stored list definition adds no definition, and the list still loads.
     <Fact>
     Public Sub AListInfoWithoutDefinitionIsSkipped()

@@ -799,9 +799,9 @@ Public Class ListHelper
                         Case (operand And enumFieldColorOperands.contains) > 0
                           rowFilter = m_SOURCE & " ANY ('*" & String.Join("*','*", words) & "*')"
                         Case (operand And enumFieldColorOperands.startswith) > 0
-                          rowFilter = m_SOURCE & " ANY ('*" & String.Join("','*", words) & "')"
-                        Case (operand And enumFieldColorOperands.endswith) > 0
                           rowFilter = m_SOURCE & " ANY ('" & String.Join("*','", words) & "*')"
+                        Case (operand And enumFieldColorOperands.endswith) > 0
+                          rowFilter = m_SOURCE & " ANY ('*" & String.Join("','*", words) & "')"
                         Case (operand And enumFieldColorOperands.between) > 0
                           Dim val2 As String
                           If .IsVALUE2Null Then
@@ -1340,7 +1340,7 @@ Public Class ListHelper
 
     Public ReadOnly Property HasServerConflict As Boolean
       Get
-        Return ServerConflict IsNot Nothing
+        Return _serverConflict IsNot Nothing AndAlso _serverConflict.Count > 0
       End Get
     End Property
 
@@ -1361,6 +1361,12 @@ Public Class ListHelper
       Default Public ReadOnly Property Item(ByVal fieldName As String) As ServerConflictElement
         Get
           Return CType(_internal(fieldName), ServerConflictElement)
+        End Get
+      End Property
+
+      Public ReadOnly Property Count As Integer
+        Get
+          Return _internal.Count
         End Get
       End Property
 
