@@ -10,7 +10,7 @@ Public Class VB6Formatter
 
     Private _firstDayOfWeek As FirstDayOfWeek
     Private _firstWeekOfYear As FirstWeekOfYear
-    Private _regExNumeric As New Regex("((?<PlaceHolder>#+(,#+)?)?(?<Digits>0+(\.0+)?)(?<Percent>\s*\%)?|(?<Sign>[\+\-])|(?<Currency>currency)|(?<FormattedChar>\\[\s\S])|(?<SelectOne>(?<First>[^\/]+)\/(?<Second>[\s\S]+)))", RegexOptions.IgnoreCase)
+    Private _regExNumeric As New Regex("((?<PlaceHolder>#+(,#+)*)?(?<Digits>[0#]+(\.[0#]+)?)(?<Percent>\s*\%)?|(?<Sign>[\+\-])|(?<Currency>currency)|(?<FormattedChar>\\[\s\S])|(?<SelectOne>(?<First>[^\/]+)\/(?<Second>[\s\S]+)))", RegexOptions.IgnoreCase)
     ''' <summary>
     ''' Alternatives are tried left to right, so longer tokens must stay ahead of shorter ones:
     ''' "dddddd" before "ddddd" before "d{1,4}", "ww" before "w", "AM/PM" before "/", "short time"
@@ -33,10 +33,15 @@ Public Class VB6Formatter
     End Function
 
     ''' <summary>
-    ''' Dates are tried first, then numbers, then text; the first path where any token matched
-    ''' returns.
+    ''' Dates are tried first, then numbers, then text; the first path where any token (other than
+    ''' a lone numeric sign) matched returns.
     ''' </summary>
     Public Function Format(formatExpression As String, arg As Object, formatProvider As IFormatProvider) As String Implements ICustomFormatter.Format
+        ' A Nothing or empty format ("{0}" in String.Format passes Nothing) gives the value's own
+        ' text under the current culture, as VB6 Format does without a format.
+        If String.IsNullOrEmpty(formatExpression) Then
+            Return If(TypeOf arg Is IFormattable, CType(arg, IFormattable).ToString(Nothing, CultureInfo.CurrentCulture), If(arg Is Nothing, String.Empty, arg.ToString))
+        End If
         Dim isFormatted As Boolean = False
         Dim inner As Object = arg
         If TypeOf inner Is DateTime OrElse TypeOf inner Is DateTimeOffset OrElse IsDate(inner) Then
@@ -150,7 +155,9 @@ Public Class VB6Formatter
         End If
         If IsNumeric(inner) Then
             Dim evaluator As New MatchEvaluator(Function(match As Match) As String
-                                                    isFormatted = True
+                                                    ' A sign alone inserts no value, so "@@@-@@" still
+                                                    ' reaches the string placeholders.
+                                                    isFormatted = isFormatted OrElse Not match.Groups("Sign").Success
                                                     Dim group As Group = match.Groups("Digits")
                                                     If group IsNot Nothing AndAlso group.Success Then
                                                         ' The whole match, including a "#,##" prefix and a
@@ -241,15 +248,18 @@ Public Class VB6Formatter
                                                        End If
                                                    End If
                                                    placeHolder = match.Groups("Lower")
+                                                   ' A "<" or ">" marker lowercases or uppercases the
+                                                   ' input under the current culture; the placeholders
+                                                   ' after it take that text, and without placeholders
+                                                   ' the marker is replaced by the whole input. Only the
+                                                   ' Upper group can reach the Else, since the pattern
+                                                   ' has four alternatives.
                                                    If placeHolder IsNot Nothing AndAlso placeHolder.Success Then
-                                                       ' A "<" or ">" marker is replaced by the whole
-                                                       ' input, lowercased or uppercased under the current
-                                                       ' culture.
-                                                       Return str.ToLower
+                                                       str = str.ToLower
+                                                   Else
+                                                       str = str.ToUpper
                                                    End If
-                                                   ' Only the Upper group can reach this line, since
-                                                   ' the pattern has four alternatives.
-                                                   Return str.ToUpper
+                                                   Return If(formatExpression.IndexOfAny({"@"c, "&"c}) < 0, str, String.Empty)
                                                End Function)
         ' If no token matches, the format text is returned as-is and the value does not appear.
         Return _regExString.Replace(formatExpression, strEvaluator)

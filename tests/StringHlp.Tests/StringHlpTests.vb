@@ -47,6 +47,25 @@ Public Class StringHlpTests
         Assert.Equal("3:30 PM", VB6Formatter.Format(New DateTime(2024, 3, 5, 15, 30, 0), "h:mm AM/PM"))
         Assert.Equal("05.03.2024", VB6Formatter.Format(d, "DD.MM.YYYY"))
         Assert.Equal((1234.5).ToString("#,##0.00"), VB6Formatter.Format(1234.5, "#,##0.00"))
+        Assert.Equal((1234.5).ToString("#,##0.##"), VB6Formatter.Format(1234.5, "#,##0.##"))
+        Assert.Equal((1234.5).ToString("#.##"), VB6Formatter.Format(1234.5, "#.##"))
+        Assert.Equal("1234", VB6Formatter.Format(1234, "###"))
+        Assert.Equal((1234567.5).ToString("#,##0.00"), VB6Formatter.Format(1234567.5, "#,###,##0.00"))
+        Assert.Equal((1234.5).ToString(), VB6Formatter.Format(1234.5, ""))
+    End Sub
+
+    <Fact>
+    Public Sub VB6Formatter_FormatsStrings()
+        Assert.Equal("ABC-DEF", VB6Formatter.Format("abcdef", ">@@@-@@@"))
+        Assert.Equal("abc", VB6Formatter.Format("ABC", "<&&&"))
+        Assert.Equal("HELLO", VB6Formatter.Format("Hello", ">"))
+        Assert.Equal("123-45", VB6Formatter.Format("12345", "@@@-@@"))
+    End Sub
+
+    <Fact>
+    Public Sub VB6Formatter_ServesAsProviderWithoutFormat()
+        Dim provider As New VB6Formatter()
+        Assert.Equal("5 " & (1.5).ToString("0.00"), String.Format(provider, "{0} {1:0.00}", 5, 1.5))
     End Sub
 
     <Fact>
