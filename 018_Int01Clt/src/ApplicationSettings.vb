@@ -600,7 +600,9 @@ Public Class ApplicationSettings
         colorHelper.Style = PaintStyle2VisualStyle(allSettings.viewSettings.ViewStyle, allSettings.viewSettings.SkinName)
 
         ' Options are used from a copy. They go back into startSettings only when
-        ' InternContextSpecific is assigned, as SaveAppSettings does.
+        ' InternContextSpecific is assigned, as SaveAppSettings does. Emptied first, so that for
+        ' allSettings being Me the getter decodes them anew from these start settings.
+        _contextSpecific = New DataSet("Options")
         _contextSpecific = allSettings.InternContextSpecific.Copy
 
         RaiseEvent ApplicationSettingsChanged(Me, New System.EventArgs)
@@ -677,8 +679,8 @@ Public Class ApplicationSettings
             If Not startSettings Is Nothing Then
 
                 _contextSpecific = value
-                ' The XML is encoded as ASCII, so any non-ASCII character is stored as '?'.
-                Dim xmlEnc As New System.Text.ASCIIEncoding
+                ' The XML is encoded with the same system ANSI code page the getter reads it with.
+                Dim xmlEnc As System.Text.Encoding = System.Text.Encoding.Default
                 startSettings.ContextSpecific = System.Convert.ToBase64String(xmlEnc.GetBytes(value.GetXml))
             End If
         End Set
@@ -921,11 +923,11 @@ Public Class ApplicationSettings
 
         ElseIf TypeOf newValue Is Windows.Size Then
 
-            xmlNode.Attributes(strKey).Value = (CType(newValue, Windows.Size)).Height & "," & CType(newValue, Windows.Size).Width
+            xmlNode.Attributes(strKey).Value = (CType(newValue, Windows.Size)).Width & "," & CType(newValue, Windows.Size).Height
 
         ElseIf TypeOf newValue Is Drawing.Size Then
 
-            xmlNode.Attributes(strKey).Value = CType(newValue, Drawing.Size).Height & "," & CType(newValue, Drawing.Size).Width
+            xmlNode.Attributes(strKey).Value = CType(newValue, Drawing.Size).Width & "," & CType(newValue, Drawing.Size).Height
 
         Else
             xmlNode.Attributes(strKey).Value = newValue.ToString()
@@ -1132,8 +1134,8 @@ Public Class ApplicationSettings
 
     ''' <summary>
     ''' The exe-level config is used here. If it is missing, pre.config from the startup folder is
-    ''' copied to "&lt;appName&gt;.vshost.exe.config" and opened. An exception yields the default
-    ''' False.
+    ''' copied to the path the exe config is looked for at, and opened. An exception yields the
+    ''' default False.
     ''' </summary>
     Public Function LoadPreConfigSettings(Optional ByVal filename As String = "") As Boolean
         Dim config As System.Configuration.Configuration = Nothing
@@ -1145,7 +1147,7 @@ Public Class ApplicationSettings
                     If IO.File.Exists(IO.Path.Combine(allSettings.pathSettings.startupPath, "pre.config")) Then
 
                         IO.File.Copy(IO.Path.Combine(allSettings.pathSettings.startupPath, "pre.config"), _
-                        IO.Path.Combine(allSettings.pathSettings.startupPath, _appName & ".vshost.exe.config"))
+                        config.FilePath)
                         config = ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None)
                     Else
                         Return FinishConfiguration(config)
@@ -1161,10 +1163,10 @@ Public Class ApplicationSettings
                 If config.HasFile Then
                     Return FinishConfiguration(config)
                 ElseIf IO.File.Exists(IO.Path.Combine(allSettings.pathSettings.startupPath, "pre.config")) Then
-                    ' For "C:\App\Client.exe" the copy is "C:\App\Client.exe.config". File.Copy
-                    ' throws if that file exists.
-                    IO.File.Copy(IO.Path.Combine(allSettings.pathSettings.startupPath, "pre.config"), filename & ".config")
-                    config = ConfigurationManager.OpenExeConfiguration(filename)
+                    ' For "C:\App\Client.exe" the copy is "C:\App\Client.exe.config", for any other name
+                    ' the file itself. File.Copy throws if that file exists.
+                    IO.File.Copy(IO.Path.Combine(allSettings.pathSettings.startupPath, "pre.config"), config.FilePath)
+                    config = If(filename.EndsWith(".exe", StringComparison.OrdinalIgnoreCase), ConfigurationManager.OpenExeConfiguration(filename), ConfigurationManager.OpenMappedMachineConfiguration(New System.Configuration.ConfigurationFileMap(filename)))
                     Return FinishConfiguration(config)
                 End If
             End If

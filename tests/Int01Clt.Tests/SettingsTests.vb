@@ -45,6 +45,64 @@ Public Class ApplicationSettingsTests
 
 
     <Fact>
+    Public Sub UpdateUserSettings_DecodesTheOptionsOfTheNewUser()
+        Dim settings As New ApplicationSettings("Int01Clt.Tests", False)
+        AlgCls.allSettings = settings
+        settings.UpdateUserSettings(UserData("first"))
+        Assert.Equal("first", settings.InternContextSpecific.Tables("Opt").Rows(0)("Name"))
+        settings.UpdateUserSettings(UserData("second"))
+        Assert.Equal("second", settings.InternContextSpecific.Tables("Opt").Rows(0)("Name"))
+        ' Stored again as SaveAppSettings does: a non-ASCII value comes back unchanged.
+        settings.InternContextSpecific.Tables("Opt").Rows(0)("Name") = "K" & ChrW(&HF6) & "ln"
+        settings.InternContextSpecific = settings.InternContextSpecific
+        settings.UpdateUserSettings(settings.userSettingsDataSet)
+        Assert.Equal("K" & ChrW(&HF6) & "ln", settings.InternContextSpecific.Tables("Opt").Rows(0)("Name"))
+    End Sub
+
+    ''' <summary>User settings whose start settings hold one option row, encoded as the client stores it.</summary>
+    Private Shared Function UserData(ByVal optionName As String) As DataSet
+        Dim options As New DataSet("Options")
+        options.Tables.Add("Opt").Columns.Add("Name")
+        options.Tables("Opt").Rows.Add(optionName)
+        Dim ds As New DataSet
+        For Each name In {"USERPSWDST01", "USERPSWDST02", "USERPSWDST03", "USERPSWDST04"}
+            ds.Tables.Add(name).Columns.Add("PKEY")
+        Next
+        ds.Tables("USERPSWDST03").Columns.Add("ContextSpecific")
+        ds.Tables("USERPSWDST03").Rows.Add("1", Convert.ToBase64String(Text.Encoding.ASCII.GetBytes(options.GetXml)))
+        Return ds
+    End Function
+
+    <Fact>
+    Public Sub UpdateConfigKey_WritesSizesAsWidthThenHeight()
+        Dim dir = Path.Combine(Path.GetTempPath(), Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(dir)
+        Dim file = Path.Combine(dir, "client.config")
+        IO.File.WriteAllText(file, "<?xml version=""1.0"" encoding=""utf-8""?><configuration></configuration>")
+        ' UpdateConfigKey also writes the AppDomain config file, here the test assembly's.
+        Dim hostConfig = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile
+        IO.File.Copy(hostConfig, hostConfig & ".bak", True)
+        Try
+            Dim settings As New ApplicationSettings("Int01Clt.Tests", False)
+            AlgCls.allSettings = settings
+            settings.pathSettings.SetPaths(dir, dir, dir, dir, dir)
+            settings.LoadAppSettings(file)
+            settings.SaveAppSettings(file, True, True)
+            settings.UpdateConfigKey("GeneralSettings", "FormSize", New Drawing.Size(800, 600))
+
+            Dim again As New ApplicationSettings("Int01Clt.Tests", False)
+            AlgCls.allSettings = again
+            again.pathSettings.SetPaths(dir, dir, dir, dir, dir)
+            again.LoadAppSettings(file)
+            Assert.Equal(New Drawing.Size(800, 600), again.generalSettings.FormSize)
+        Finally
+            IO.File.Copy(hostConfig & ".bak", hostConfig, True)
+            IO.File.Delete(hostConfig & ".bak")
+            Directory.Delete(dir, True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Path_SetterChangesTheStoredItem()
         Dim dir = Path.Combine(Path.GetTempPath(), Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(dir)
