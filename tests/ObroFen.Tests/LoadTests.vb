@@ -42,6 +42,7 @@ Public Class LoadTests
         Assert.Equal("First", row(table.NAMEColumn))
         Assert.Equal(3, row(table.QTYColumn))
         Assert.Equal(2, table.Items.Rows.Count)
+        Assert.Equal(ObroFen.Common.enumTriState.True, New ModelView("ORDERS", table).IsLoaded)
     End Sub
 
     ''' <summary>A GUI view whose default detail views are not created yet.</summary>
@@ -60,6 +61,10 @@ Public Class LoadTests
         Public Sub SetLoadThreadState(value As Global.System.Threading.ThreadState)
             Me(Nothing) = value
         End Sub
+        Public Sub WaitForDetailViews(ParamArray relationNames() As String)
+            AddDefaultDetailViewsCreatedHandler(relationNames)
+            UpdateDefaultDetailViewsCreatedState(True)
+        End Sub
     End Class
 
     ' A state other than an abort is kept while the default detail views are still to come.
@@ -69,6 +74,34 @@ Public Class LoadTests
         view.SetLoadThreadState(Global.System.Threading.ThreadState.Running)
         Assert.Equal(Global.System.Threading.ThreadState.Running, view.LoadThreadState)
         Assert.NotEqual(ObroFen.Common.enumTriState.True, view.DefaultDetailViewsCreatedState)
+    End Sub
+
+    ' A view disposed before its table has loaded is no longer called when the load finishes.
+    <Fact>
+    Public Sub Dispose_BeforeTableLoaded_GetsNoLoadedCallback()
+        Dim doc As New OrderDocument()
+        Dim view As New ModelView("ORDERS", doc.MainTable)
+        Dim loadedCalls As Integer = 0
+        AddHandler view.Loaded, Sub(sender, e) loadedCalls += 1
+        view.Dispose()
+        doc.Load(OrderDataSet())
+        doc.WaitUntilLoaded()
+        Assert.Equal(0, loadedCalls)
+    End Sub
+
+    ' A view disposed while a detail view it waits for is unfinished is no longer called by it.
+    <Fact>
+    Public Sub Dispose_BeforeDetailViewsCreated_GetsNoCallback()
+        Dim doc = LoadedDocument()
+        Dim view As New LateDetailViewsView(doc.MainTable)
+        Dim detailView = view.Rows(0).DetailViews("ORDER_ITEM")
+        DirectCast(doc.MainTable, OrderTable).Items.Invalidate()
+        view.WaitForDetailViews("ORDER_ITEM")
+        Dim createdCalls As Integer = 0
+        AddHandler view.DefaultDetailViewsCreated, Sub(sender, e) createdCalls += 1
+        view.Dispose()
+        detailView.CreateDefaultDetailViews()
+        Assert.Equal(0, createdCalls)
     End Sub
 
 End Class

@@ -115,7 +115,6 @@ Namespace Data
     Private _detailViewSettings As DetailViewSettings = Nothing
     Protected ReadOnly _innerRowAssigns As PeerToPeerDictionary(Of ModelColumn, ModelColumnFilter).PeerToPeerMappedList =
                           New PeerToPeerDictionary(Of ModelColumn, ModelColumnFilter).PeerToPeerMappedList(Function(filter) filter.Column)
-    Private _isLoaded As enumTriState
     Private ReadOnly _wehf As New WeakEventHandlerFactory
 
     Private _pendingLoadables As PendingLoadableCollection
@@ -140,9 +139,9 @@ Namespace Data
         End If
       End Sub
       ''' <summary>
-      ''' Private, so it is only called by a new collection of this class on the one it replaces.
+      ''' Called by a new collection of this class on the one it replaces, and by Dispose.
       ''' </summary>
-      Private Function Release() As EventHandler
+      Public Function Release() As EventHandler
         For i As Integer = 0 To _loadables.Count - 1
           RemoveHandler _loadables.Items(i).Loaded, _handler
         Next
@@ -1077,6 +1076,11 @@ Namespace Data
             Next
             _pendingReleaseRefs.Clear()
             RemoveWeakEventHandler()
+            AbortWaitForDetailViewsCreated()
+            SyncLock _loadedSyncObject
+              _pendingLoadables?.Release()
+              _pendingLoadables = Nothing
+            End SyncLock
             ' Walked from the end so the loop stays valid if a disposed row leaves the collection.
             For i As Integer = _rows.Count - 1 To 0 Step -1
               _rows(i).Dispose()
