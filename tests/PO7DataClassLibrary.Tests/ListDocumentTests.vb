@@ -55,4 +55,25 @@ Public Class ListDocumentTests
         Assert.Equal(1, doc.MainTable.Rows.Count)
     End Sub
 
+    ' An edit whose transaction cannot be opened because the opening throws is reported through TransactionFailedEvent.
+    <Fact>
+    Public Sub AnEditWhoseTransactionThrowsRaisesTransactionFailed()
+        Dim ds As New DataSet()
+        Dim listing = ds.Tables.Add("LISTING")
+        listing.Columns.Add("PKEY", GetType(String))
+        listing.Columns.Add("BEZ", GetType(String))
+        listing.Rows.Add("pt", "old")
+        ds.AcceptChanges()
+        listing.Rows(0)("BEZ") = "new"
+        Dim doc = LoadListing(listing)
+        Dim table = DirectCast(doc.MainTable, PO7DataClassLibrary.Runtime.ListHelper.ModelTable)
+        Dim row = DirectCast(table.Rows(0), PO7DataClassLibrary.Runtime.ListHelper.ModelRow)
+        AddHandler table.BeginTransaction, Sub(t, e) Throw New InvalidOperationException("server down")
+        Dim failedKey As String = "none"
+        AddHandler row.TransactionFailedEvent, Sub(s, e) failedKey = e.PKey
+        Assert.Equal(System.Data.DataRowState.Modified, row.RowState)
+        row.CellValueChanged(row, "BEZ", "old", "new", False)
+        Assert.Equal("pt", failedKey)
+    End Sub
+
 End Class

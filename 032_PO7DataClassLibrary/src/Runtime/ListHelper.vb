@@ -682,9 +682,9 @@ Public Class ListHelper
                 End If
                 ' Names holding any character other than letters, digits, umlauts or ß are
                 ' bracketed. Example: "Amount" stays as it is, while "Due Date" becomes "[Due
-                ' Date]".
+                ' Date]". A name already bracketed, as ExpressionBuilder gives, stays as it is.
                 Dim nonIdentifierChar = New Text.RegularExpressions.Regex("[^A-Z0-9ÄÖÜß]", Text.RegularExpressions.RegexOptions.IgnoreCase).Match(m_SOURCE)
-                If nonIdentifierChar.Success Then
+                If nonIdentifierChar.Success AndAlso Not (m_SOURCE.StartsWith("[") AndAlso m_SOURCE.EndsWith("]")) Then
                   m_SOURCE = "[" & m_SOURCE & "]"
                 End If
                 Dim rowFilter As String = ""
@@ -1244,7 +1244,10 @@ Public Class ListHelper
                   End If
                 End If
               Catch ex As Exception
-                ' Any exception ends the operation silently. Only the busy flag is reset.
+                ' Any exception ends the operation. Listeners are told through TransactionFailedEvent,
+                ' whose key is Nothing when the throw came before the main row's key was read. The
+                ' row is left as it is, and the busy flag is reset.
+                r.RaiseTransactionFailedEvent(r, parentPkey)
                 _busy = False
               End Try
             End Sub)
