@@ -40,7 +40,7 @@ Public Class VB6Formatter
         ' A Nothing or empty format ("{0}" in String.Format passes Nothing) gives the value's own
         ' text under the current culture, as VB6 Format does without a format.
         If String.IsNullOrEmpty(formatExpression) Then
-            Return If(TypeOf arg Is IFormattable, CType(arg, IFormattable).ToString(Nothing, CultureInfo.CurrentCulture), If(arg Is Nothing, String.Empty, arg.ToString))
+            Return System.Convert.ToString(arg, CultureInfo.CurrentCulture)
         End If
         Dim isFormatted As Boolean = False
         Dim inner As Object = arg
